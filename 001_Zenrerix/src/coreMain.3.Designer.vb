@@ -1,0 +1,56 @@
+Partial Class coreMain
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents btnSystemStatus As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnIssuedCheque As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnAnyDesk As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnUltraViewer As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPageGroup19 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents btnDuesReport As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnInstagram As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnWebsite As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnemail As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarStaticItem5 As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents btnSMSSettings As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnSMSLog As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnCostsReport As DevExpress.XtraBars.BarButtonItem
+    Private WithEvents dmCosts As DevExpress.XtraBars.PopupMenu
+    Friend WithEvents btnHazineha As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnSend2WebService As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnExpensesFromSubMenu As DevExpress.XtraBars.BarButtonItem
+    Private WithEvents dmWebSite As DevExpress.XtraBars.PopupMenu
+    Friend WithEvents btnContractSamples As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnUsefulInfo As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnAboutBuildingExp As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarStaticItem8 As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents btnReportsSettings As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnChangePassword As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnDabirkhaneh As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnAddDebit As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnChecks As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents btnPeople As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnBedehkaran As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents PopupControlContainer1 As DevExpress.XtraBars.PopupControlContainer
+    Friend WithEvents LayoutControl2 As DevExpress.XtraLayout.LayoutControl
+    Friend WithEvents LayoutControlGroup9 As DevExpress.XtraLayout.LayoutControlGroup
+    Friend WithEvents btnAddDues As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents LayoutControlItem3 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents btnAddMonthlyCharge As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents LayoutControlItem4 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents SimpleLabelItem1 As DevExpress.XtraLayout.SimpleLabelItem
+    Friend WithEvents BarManager1 As DevExpress.XtraBars.BarManager
+    Friend WithEvents BarNotification As DevExpress.XtraBars.Bar
+    Friend WithEvents BarStaticItemSetAutoBackup As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents BarStaticItemEndSupport As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents barDockControlTop As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlBottom As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlLeft As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlRight As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents btnExtendSupport As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPageGroupExtendSupport As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents btnListCharge As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents txtMojodi As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents btnUnitDues As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents TimerLoad1 As Timer
+    Friend WithEvents TimerLoad2 As Timer
+End Class

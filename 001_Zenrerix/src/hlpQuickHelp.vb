@@ -1,0 +1,10 @@
+Public Class hlpQuickHelp
+
+    ''' <summary>
+    ''' Only closes the window; nothing is saved or returned.
+    ''' </summary>
+    Private Sub SimpleButton2_Click(sender As Object, e As EventArgs) Handles SimpleButton2.Click
+        Me.Close()
+    End Sub
+
+End Class

@@ -1,0 +1,5 @@
+Partial Class mngSMSSettings
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Private WithEvents cmbBaudRate As DevExpress.XtraEditors.ComboBoxEdit
+End Class

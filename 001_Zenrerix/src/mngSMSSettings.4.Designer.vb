@@ -1,0 +1,4 @@
+Partial Class mngSMSSettings
+    Inherits DevExpress.XtraEditors.XtraForm
+
+End Class

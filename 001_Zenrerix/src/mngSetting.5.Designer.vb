@@ -1,0 +1,4 @@
+Partial Class mngSetting
+    Inherits DevExpress.XtraEditors.XtraForm
+
+End Class

@@ -1,0 +1,234 @@
+Imports DevExpress.XtraEditors.Controls
+Imports DevExpress.XtraEditors
+Imports Zenrerix.Core.Access
+Imports Zenrerix.Core
+
+Imports Zenrerix.Reports
+Imports Zenrerix.Forms.Reports
+Imports DevExpress.XtraReports.UI
+Imports System.Linq
+Imports Zenrerix.DAL
+Imports Zenrerix.DALAccess
+Imports EntityClasses = Zenrerix.DALAccess.EntityClasses
+
+Partial Public Class mngSetting
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    ''' <summary>
+    ''' Fills every control from stored settings when the form opens. Only the block from the
+    ''' complex name down to the document upload toggle is guarded. The logo, backup and filter row
+    ''' steps after it run even if that block fails, and any exception there reaches the caller.
+    ''' </summary>
+    Private Sub mngSetting_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
+        ''Load OtherSettings
+        cmbCOMPort.Properties.Items.Add("NoDevice")
+        ' NoDevice is added before the real ports, so it stays first even when this returns an
+        ' empty array. The same text is the fallback value when COMPort is read back below.
+        Dim PortNames As String() = System.IO.Ports.SerialPort.GetPortNames()
+        For Each portName As String In PortNames
+            Dim dl = cmbCOMPort.Properties.Items.Add(portName)
+        Next
+
+        ''load accounts
+        Dim dlsf As List(Of Zenrerix.Core.Access.Account) = Zenrerix.Core.Access.Accounts.GetAccounts(Globals.llblgenProConfiguration.ConnectionString, True)
+        For i As Integer = 0 To dlsf.Count - 1
+            ' The same item instance goes into both account combos. EditValue on either one is
+            ' matched against the account Id stored in Value.
+            Dim item1 As New ImageComboBoxItem
+            item1.Description = dlsf(i).Name
+            item1.Value = dlsf(i).Id
+            Dim xcs = cmbAccounts.Properties.Items.Add(item1)
+            Dim xcs2 = cmbTargetAccount.Properties.Items.Add(item1)
+        Next
+        ''Load Settings
+        If (GetLocalSettingValue(Globals.OtherSettings.AllowCheckInternetUpdate, "1") = "1") Then tsCheckNewerVersion.IsOn = True
+        If (GetLocalSettingValue(Globals.OtherSettings.AllowDownloadNewVersion, "1") = "1") Then tsDownloadNewerVersion.IsOn = True
+        If (GetLocalSettingValue(Globals.OtherSettings.ShowTodayMessageAlways, "1") = "1") Then tsShowKalamBozorgan.IsOn = True
+        If (GetLocalSettingValue(Globals.OtherSettings.ConnectInternetWithSSL, "1") = "1") Then tsConnectToHTTPS.IsOn = True
+        ' A failure anywhere in this block, such as a non-numeric id reaching Convert.ToInt32,
+        ' skips every later field in it. Those fields keep their designer values, and the message
+        ' box shows the exception text.
+        Try
+            txtComplexName.Text = GetSettingValue(Globals.OtherSettings.ComplexName, Globals.OtherSettings.ApplicationMisc)
+            txtComplexCashier.Text = GetSettingValue(Globals.OtherSettings.ComplexCashier, Zenrerix.OtherSettings.POS)
+
+            PersianDatePickerStartDate.PersianText.Text = GetSettingValue(Globals.OtherSettings.ReportsStartDate, Globals.OtherSettings.ReportsInfoFromLastYear)
+            Dim rmember As String = GetSettingValue(Globals.OtherSettings.RememberReportsStartDate, Globals.OtherSettings.No)
+            ' Only an exact match with Yes turns a toggle on. Any other stored text, or a missing
+            ' entry that falls back to No, turns it off. The same rule applies to each toggle pair
+            ' below.
+            If (rmember = Globals.OtherSettings.Yes) Then tsRememberReportsStartDate.IsOn = True Else tsRememberReportsStartDate.IsOn = False
+
+            rmember = GetSettingValue(Globals.OtherSettings.PayOnlyWithPOS, Globals.OtherSettings.No)
+            If (rmember = Globals.OtherSettings.Yes) Then tsPayOnlyWithPOS.IsOn = True Else tsPayOnlyWithPOS.IsOn = False
+
+            rmember = GetSettingValue(Globals.OtherSettings.RemainingCalculationMode, Globals.OtherSettings.CalculateRemainByDays)
+            ' A stored value matching none of the three modes leaves the radio group's selection
+            ' unchanged.
+            Select Case rmember
+                Case Globals.OtherSettings.CalculateRemainByDays
+                    rdgrpRemainigCalcMethod.SelectedIndex = 0
+                Case Globals.OtherSettings.CalculateRemainByMonths
+                    rdgrpRemainigCalcMethod.SelectedIndex = 1
+                Case Globals.OtherSettings.CalculateRemainByMonthsandDays
+                    rdgrpRemainigCalcMethod.SelectedIndex = 2
+            End Select
+
+            rmember = GetSettingValue(Globals.OtherSettings.ShowDockPanels, Globals.OtherSettings.No)
+            If (rmember = Globals.OtherSettings.Yes) Then tsAlwaysShowMainDockPanels.IsOn = True Else tsAlwaysShowMainDockPanels.IsOn = False
+
+            ' Unlike the dock panels and caller ID toggles, these main-window display toggles
+            ' default to on when no entry exists.
+            rmember = GetSettingValue(Globals.OtherSettings.ShowChartProfitAndDataInMainWindow, Globals.OtherSettings.Yes)
+            If (rmember = Globals.OtherSettings.Yes) Then tsShowChartAndDataInMainWindow.IsOn = True Else tsShowChartAndDataInMainWindow.IsOn = False
+
+            rmember = GetSettingValue(Globals.OtherSettings.ShowMonthCalendarInMainWindow, Globals.OtherSettings.Yes)
+            If (rmember = Globals.OtherSettings.Yes) Then tsShowMonthCalendar.IsOn = True Else tsShowMonthCalendar.IsOn = False
+
+            rmember = GetSettingValue(Globals.OtherSettings.ShowContactDetailsInMainWindow, Globals.OtherSettings.Yes)
+            If (rmember = Globals.OtherSettings.Yes) Then tsShowContactDetailsInMainWindow.IsOn = True Else tsShowContactDetailsInMainWindow.IsOn = False
+
+            rmember = GetSettingValue(Globals.OtherSettings.ShowCallerIDInMainWindow, Globals.OtherSettings.No)
+            If (rmember = Globals.OtherSettings.Yes) Then tsActivateCallerID.IsOn = True Else tsActivateCallerID.IsOn = False
+
+            rmember = GetSettingValue(Globals.OtherSettings.Reminder4PayingCheques, Globals.OtherSettings.Yes)
+            If (rmember = Globals.OtherSettings.Yes) Then tsReminder4IssuedCheques.IsOn = True Else tsReminder4IssuedCheques.IsOn = False
+
+            rmember = GetSettingValue(Globals.OtherSettings.Reminder4ReceivingCheques, Globals.OtherSettings.Yes)
+            If (rmember = Globals.OtherSettings.Yes) Then tsReminder4IncomingCheques.IsOn = True Else tsReminder4IncomingCheques.IsOn = False
+
+            rmember = GetSettingValue(Globals.OtherSettings.Reminder4RentEnd, Globals.OtherSettings.No)
+            If (rmember = Globals.OtherSettings.Yes) Then tsReminder4FinishedRents.IsOn = True Else tsReminder4FinishedRents.IsOn = False
+
+            ' When charges are calculated automatically, the monthly charge reminder is forced off
+            ' and its layout item disabled. The stored Reminder4MonthlyCharge value is not read in
+            ' that case.
+            If GetSettingValue(Globals.OtherSettings.AllowCalculateChargeAutomatically, Globals.OtherSettings.No) = Globals.OtherSettings.Yes Then
+                tsReminder4CalcMonthlyCharge.IsOn = False
+                lciReminder4CalcMonthlyCharge.Enabled = False
+            Else
+                rmember = GetSettingValue(Globals.OtherSettings.Reminder4MonthlyCharge, Globals.OtherSettings.Yes)
+                If (rmember = Globals.OtherSettings.Yes) Then tsReminder4CalcMonthlyCharge.IsOn = True Else tsReminder4CalcMonthlyCharge.IsOn = False
+            End If
+            rmember = GetSettingValue(Globals.OtherSettings.Reminder4Cost, Globals.OtherSettings.Yes)
+            If (rmember = Globals.OtherSettings.Yes) Then tsReminder4RecurringCosts.IsOn = True Else tsReminder4RecurringCosts.IsOn = False
+
+            rmember = GetSettingValue(Globals.OtherSettings.Reminder4Due, Globals.OtherSettings.Yes)
+            If (rmember = Globals.OtherSettings.Yes) Then tsReminder4RecurringDues.IsOn = True Else tsReminder4RecurringDues.IsOn = False
+
+            rmember = GetSettingValue(Globals.OtherSettings.Reminder4Contract, Globals.OtherSettings.Yes)
+            If (rmember = Globals.OtherSettings.Yes) Then tsReminder4MandatoryContracts.IsOn = True Else tsReminder4MandatoryContracts.IsOn = False
+
+            rmember = GetSettingValue(Globals.OtherSettings.Reminder4ContractExpiration, Globals.OtherSettings.Yes)
+            If (rmember = Globals.OtherSettings.Yes) Then tsReminder4ContractsExpiration.IsOn = True Else tsReminder4ContractsExpiration.IsOn = False
+
+            rmember = GetSettingValue(Globals.OtherSettings.Reminder4ContractServicesDelay, Globals.OtherSettings.Yes)
+            If (rmember = Globals.OtherSettings.Yes) Then tsReminder4ContractsServicesDelay.IsOn = True Else tsReminder4ContractsServicesDelay.IsOn = False
+
+            rmember = GetSettingValue(Globals.OtherSettings.Reminder4LowInventory, Globals.OtherSettings.Yes)
+            If (rmember = Globals.OtherSettings.Yes) Then tsReminder4LowInventory.IsOn = True Else tsReminder4LowInventory.IsOn = False
+
+            ''Web Service
+            txtWebServiceUsername.Text = GetSettingValue(Globals.OtherSettings.WebServiceUsername, "")
+            rmember = GetSettingValue(OtherSettings.AutoSyncWithWeb, Globals.OtherSettings.No)
+            If (rmember = Globals.OtherSettings.Yes) Then tsSyncWithWebAutomatically.IsOn = True Else tsSyncWithWebAutomatically.IsOn = False
+            rmember = GetSettingValue(OtherSettings.PeriodicallySyncWithWeb, Globals.OtherSettings.No)
+            If (rmember = Globals.OtherSettings.Yes) Then tsSyncWithWebPeriodically.IsOn = True Else tsSyncWithWebPeriodically.IsOn = False
+            ' The stored id must parse as an Int32 so that it matches an account item's Value.
+            ' Non-numeric text throws and abandons the rest of this block.
+            cmbTargetAccount.EditValue = Convert.ToInt32(GetSettingValue(OtherSettings.Web_TargetAccountId, OtherSettings.Web))
+            rmember = GetSettingValue(OtherSettings.SyncOnlinePaymentConfirm, Globals.OtherSettings.No)
+            If (rmember = Globals.OtherSettings.Yes) Then tsSyncOnlinePaymentConfirm.IsOn = True Else tsSyncOnlinePaymentConfirm.IsOn = False
+
+            rmember = GetSettingValue(OtherSettings.ManuallySyncWithWeb, Globals.OtherSettings.No)
+            If (rmember = Globals.OtherSettings.Yes) Then tsSyncWithWebManuallyConfirm.IsOn = True Else tsSyncWithWebManuallyConfirm.IsOn = False
+
+            ''POS
+            rmember = GetSettingValue(OtherSettings.PosConnectionType, OtherSettings.DefaultPosConnectionType)
+            ' Any connection type other than COM selects the second option.
+            If (rmember = OtherSettings.COM) Then
+                rdgrpPOSConnectionType.SelectedIndex = 0
+                cmbPOSBANPort.SelectedItem = GetSettingValue(OtherSettings.COMPort, "NoDevice")
+                ' This branch writes POSBaudRate from the speed combo's current text during load
+                ' rather than reading it.
+                Zenrerix.Core.Access.Settings.SetSettingValue(Globals.OtherSettings.POSBaudRate, cmbPOSSpeed.Text, SettingsCategory, Globals.llblgenProConfiguration.ConnectionString)
+            Else
+                rdgrpPOSConnectionType.SelectedIndex = 1
+                cmbCOMPort.SelectedItem = GetSettingValue(OtherSettings.COMPort, "NoDevice")
+            End If
+
+            ' The company id is converted to Int32 because the combo's items are matched on an
+            ' integer value.
+            cmbPOSCompany.EditValue = Convert.ToInt32(GetSettingValue(OtherSettings.POSCompanyId, OtherSettings.DefaultPOSCompanyId))
+            txtPOSSerial.Text = GetSettingValue(OtherSettings.POSSerial, "")
+            txtPOSTerminal.Text = GetSettingValue(OtherSettings.POSTerminalId, "")
+            txtPOSReceiver.Text = GetSettingValue(OtherSettings.POSReceiverId, "")
+
+            ''Fanava
+            cmbAccounts.EditValue = Convert.ToInt32(GetSettingValue(OtherSettings.FanavaAccountId, OtherSettings.Web))
+            rmember = GetSettingValue(OtherSettings.BackupInCloud, Globals.OtherSettings.No)
+            If (rmember = Globals.OtherSettings.Yes) Then tsBackupInCloud.IsOn = True Else tsBackupInCloud.IsOn = False
+
+            Dim aaa = GetSettingValue(OtherSettings.CloudServer, "")
+            ' An empty stored server leaves the combo's current selection as it is.
+            If aaa <> "" Then
+                cmbCloudServer.SelectedItem = aaa
+            End If
+            rmember = GetSettingValue(OtherSettings.UploadDocsToFanava, Globals.OtherSettings.No)
+            If (rmember = Globals.OtherSettings.Yes) Then tsSendDocuments.IsOn = True Else tsSendDocuments.IsOn = False
+        Catch ex As Exception
+            Dim result1 As DialogResult = DevExpress.XtraEditors.XtraMessageBox.Show(String.Format(DialogInfo_ErrorDescription, "error", ex.Message), "Error", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+        End Try
+
+
+        ' The logo is optional. Nothing is shown unless logo.bmp exists in DirectoryPath.
+        If (System.IO.File.Exists(DirectoryPath + "\logo.bmp") = True) Then
+            Dim fileStream As New System.IO.FileStream(DirectoryPath + "\logo.bmp", System.IO.FileMode.Open)
+            Me.PictureEdit1.Image = System.Drawing.Image.FromStream(fileStream)
+
+            fileStream.Close()
+        End If
+
+
+        ' BackupFolderPathModeAutoValue is the value that turns on both this toggle and the
+        ' automatic backup toggle below. Any other stored value, including the Backup default,
+        ' shows them off.
+        If GetLocalSettingValue(OtherSettings.BackupFolderPathMode, OtherSettings.Backup) = Globals.OtherSettings.BackupFolderPathModeAutoValue Then
+            tsUseUnlimitBackup.IsOn = True
+        Else
+            tsUseUnlimitBackup.IsOn = False
+        End If
+
+        If GetLocalSettingValue(OtherSettings.AutoBackup, OtherSettings.Backup) = Globals.OtherSettings.BackupFolderPathModeAutoValue Then
+            tsAutoBackup.IsOn = True
+        Else
+            tsAutoBackup.IsOn = False
+        End If
+        ' CDec throws on non-numeric text. This line is outside the Try, so a bad stored count is
+        ' not caught here.
+        spnedtAutoBackupfilecount.Value = CDec(GetLocalSettingValue(OtherSettings.AutoBackupFilesCount, OtherSettings.DefaultAutoBackupFilesCount))
+        ' An empty result leaves the backup path blank until a folder is picked.
+        btnedtAutoBackupPath.Text = GetLocalSettingValue(OtherSettings.UnlimitBackupPath, "")
+
+        ' The filter row toggle is on only when the stored value equals ShowMainFilterRowEnabled.
+        If GetSettingValue(Globals.OtherSettings.ShowMainFilterRow, Globals.OtherSettings.ShowMainFilterRowDefault) = Globals.OtherSettings.ShowMainFilterRowEnabled Then
+            tsShowFilterRow.IsOn = True
+        Else
+            tsShowFilterRow.IsOn = False
+        End If
+
+        ' This runs last on every load, after all controls are filled, to record that the settings
+        ' form has been opened.
+        SetSettingValue(Globals.OtherSettings.SettingsFormOpened, Globals.OtherSettings.SettingsFormOpenedValue)
+    End Sub
+
+    Private Sub SimpleButton2_Click(sender As System.Object, e As System.EventArgs) Handles SimpleButton2.Click
+        Me.Close()
+    End Sub
+    Private Sub btnedtAutoBackupPath_ButtonClick(sender As Object, e As ButtonPressedEventArgs) Handles btnedtAutoBackupPath.ButtonClick
+        ' A cancelled dialog keeps the existing path text unchanged.
+        If (FolderBrowserDialog1.ShowDialog = Windows.Forms.DialogResult.OK) Then
+            btnedtAutoBackupPath.Text = FolderBrowserDialog1.SelectedPath
+        End If
+    End Sub
+End Class

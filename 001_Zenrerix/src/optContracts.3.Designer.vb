@@ -1,0 +1,4 @@
+Partial Class optContracts
+    Inherits DevExpress.XtraEditors.XtraForm
+
+End Class

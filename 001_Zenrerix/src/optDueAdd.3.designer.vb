@@ -1,0 +1,4 @@
+Partial Class optDueAdd
+    Inherits DevExpress.XtraEditors.XtraForm
+
+End Class

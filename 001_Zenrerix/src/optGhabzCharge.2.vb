@@ -1,0 +1,13 @@
+Partial Public Class optGhabzCharge
+    Private bsi As Boolean = True
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    ''' <summary>
+    ''' Default values mean no person or unit is preselected.
+    ''' </summary>
+    Public preselectedperson As Int32 = 0
+    Public preselectedunit As String = ""
+End Class

@@ -1,0 +1,26 @@
+Imports DevExpress.XtraEditors
+Imports Microsoft.Win32
+
+Public Class widgetCostsAsPieChartPrint
+    Inherits XtraForm
+
+#Region " Form closing data persist "
+
+    Private Sub closing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+        If WindowState = FormWindowState.Maximized Then
+            ' One value under HKCU\Software holds either "Maximized" or a size string such as
+            ' "1064x649".
+            Registry.CurrentUser.CreateSubKey("Software").SetValue("widgetCostsAsPieChartPrint", ("Maximized"))
+        Else
+            ' Width and Height give the outer form size, not ClientSize.
+            Registry.CurrentUser.CreateSubKey("Software").SetValue("widgetCostsAsPieChartPrint", (String.Format("{0}x{1}", Width, Height)))
+        End If
+    End Sub
+
+    Private Sub formLoad(sender As Object, e As EventArgs) Handles Me.Load
+        WidgetCostsAsPieChart1.LoadCostsCharts(True)
+    End Sub
+
+#End Region
+
+End Class

@@ -1,0 +1,28 @@
+using SD.LLBLGen.Pro.ORMSupportClasses;
+using System;
+using Zenrerix.DALAccess.EntityClasses;
+using Zenrerix.DALAccess.HelperClasses;
+using Zenrerix.DALAccess;
+namespace Zenrerix.DALAccess.FactoryClasses
+{ 
+	/// <summary>Concrete factory for AssetEntity instances</summary>
+	[Serializable]
+	public class AssetEntityFactory : EntityFactoryBase2<Zenrerix.DALAccess.EntityClasses.AssetEntity>
+	{
+		/// <summary>CTor</summary>
+		public AssetEntityFactory() : base("AssetEntity", EntityType.AssetEntity, false)
+		{
+		}
+	
+		/// <summary>Create a new AssetEntity object using the passed in IEntityFields object, and if necessary, additional factories from related factory objects.</summary>
+		/// <param name="fields">IEntityFields implementation with which the entity has to be initialized.</param>
+		/// <returns>Requested entity.</returns>
+		public override IEntity2 Create(IEntityFields2 fields)
+		{
+			// The entity is built around the given fields; its factory passes false for
+			// isInHierarchy.
+			IEntity2 toReturn = new AssetEntity(fields);
+			return toReturn;
+		}
+	}
+}
