@@ -1,0 +1,212 @@
+// Stand-in for DevExpress XtraLayout (no registry serves it): LayoutControl as a scrolling panel. The designer
+// places every hosted control itself, so nothing is re-flowed; the panel draws the items' captions, the groups'
+// frames and the tabbed groups' headers where the designer put them, right-to-left aware.
+using System;
+using System.Collections;
+using System.Collections.Generic;
+using System.ComponentModel;
+using System.Drawing;
+using System.Linq;
+using System.Windows.Forms;
+using DevExpress.Utils;
+
+namespace DevExpress.XtraLayout
+{
+    public class OptionsView
+    {
+        public bool RightToLeftMirroringApplied { get; set; }
+        public bool AllowHotTrack { get; set; }
+    }
+
+    public class OptionsFocus
+    {
+        public MoveFocusDirection MoveFocusDirection { get; set; }
+        public bool MoveFocusRightToLeft { get; set; }
+    }
+
+    public class OptionsCustomizationForm
+    {
+        public Rectangle? DesignTimeCustomizationFormPositionAndSize { get; set; }
+    }
+
+    public class ReadOnlyItemCollection : IEnumerable
+    {
+        readonly List<BaseLayoutItem> items;
+        internal ReadOnlyItemCollection(List<BaseLayoutItem> items) { this.items = items; }
+        public int Count { get { return items.Count; } }
+        public BaseLayoutItem this[int index] { get { return items[index]; } }
+        public IEnumerator GetEnumerator() { return items.GetEnumerator(); }
+    }
+
+    public class LayoutControl : Panel, ISupportInitialize
+    {
+        const int HeaderHeight = 22;
+        LayoutControlGroup root;
+        Font boldFont;
+        readonly List<KeyValuePair<Rectangle, Action>> clickables = new List<KeyValuePair<Rectangle, Action>>();
+
+        public LayoutControl()
+        {
+            AutoScroll = true;
+            DoubleBuffered = true;
+            ResizeRedraw = true;
+        }
+
+        public LayoutControlGroup Root
+        {
+            get { return root; }
+            set
+            {
+                if (root != null) root.owner = null;
+                root = value;
+                if (root != null) root.owner = this;
+                Invalidate();
+            }
+        }
+
+        public bool AllowCustomization { get; set; }
+        public OptionsView OptionsView { get; } = new OptionsView();
+        public OptionsFocus OptionsFocus { get; } = new OptionsFocus();
+        public OptionsCustomizationForm OptionsCustomizationForm { get; } = new OptionsCustomizationForm();
+
+        /// <summary>Every item of the layout, the root first.</summary>
+        public ReadOnlyItemCollection Items
+        {
+            get { return new ReadOnlyItemCollection(root == null ? new List<BaseLayoutItem>() : root.Descendants().ToList()); }
+        }
+
+        public void BeginInit() { }
+
+        /// <summary>Hides and disables the controls of the items the designer hid or disabled.</summary>
+        public void EndInit()
+        {
+            if (root == null) return;
+            foreach (var item in root.Descendants().OfType<LayoutControlItem>().Where(i => i.Control != null))
+            {
+                if (!item.Shown) item.Control.Visible = false;
+                if (!item.EffectiveEnabled) item.Control.Enabled = false;
+            }
+            Invalidate();
+        }
+
+        protected override void OnCreateControl()
+        {
+            base.OnCreateControl();
+            EndInit();
+        }
+
+        bool RightToLeftShown { get { return RightToLeft == RightToLeft.Yes; } }
+
+        /// <summary>Where a group's items are measured from, in client coordinates. Taken from the hosted
+        /// controls the designer placed (the nearest to the group's corner), else from the group's own place.</summary>
+        Point Origin(BaseLayoutItem group)
+        {
+            var placed = group.Children.OfType<LayoutControlItem>().Where(i => i.Control != null && i.Control.Parent == this).ToList();
+            if (placed.Count > 0)
+            {
+                Func<LayoutControlItem, int> padLeft = i => i.PaddingSet.HasValue ? i.Padding.Left : 2;
+                Func<LayoutControlItem, int> padTop = i => i.PaddingSet.HasValue ? i.Padding.Top : 2;
+                return new Point(placed.Min(i => i.Control.Left - i.Location.X - padLeft(i)),
+                                 placed.Min(i => i.Control.Top - i.Location.Y - padTop(i)));
+            }
+            if (group.Parent == null)
+            {
+                var pad = group.PaddingSet ?? new Utils.Padding(10, 10, 10, 10);
+                return new Point(AutoScrollPosition.X + pad.Left, AutoScrollPosition.Y + pad.Top);
+            }
+            var place = Bounds(group).Location;
+            if (group is TabbedGroup) return new Point(place.X + 4, place.Y + HeaderHeight + 4);
+            var layoutGroup = (LayoutGroup)group;
+            if (!layoutGroup.GroupBordersVisible || group.Parent is TabbedGroup)
+                return new Point(place.X + group.Padding.Left, place.Y + group.Padding.Top);
+            return new Point(place.X + 4, place.Y + (group.TextVisible ? HeaderHeight : 4));
+        }
+
+        Rectangle Bounds(BaseLayoutItem item)
+        {
+            var origin = Origin(item.Parent);
+            return new Rectangle(origin.X + item.Location.X, origin.Y + item.Location.Y, item.Size.Width, item.Size.Height);
+        }
+
+        protected override void OnPaint(PaintEventArgs e)
+        {
+            base.OnPaint(e);
+            clickables.Clear();
+            if (root != null) Paint(e.Graphics, root);
+        }
+
+        void Paint(Graphics g, BaseLayoutItem item)
+        {
+            if (!item.Shown) return;
+            if (item.Parent != null) PaintItem(g, item, Bounds(item));
+            foreach (var child in item.Children) Paint(g, child);
+        }
+
+        void PaintItem(Graphics g, BaseLayoutItem item, Rectangle r)
+        {
+            var flags = TextFormatFlags.VerticalCenter | TextFormatFlags.EndEllipsis | (RightToLeftShown ? TextFormatFlags.RightToLeft | TextFormatFlags.Right : 0);
+            var color = item.EffectiveEnabled ? ForeColor : SystemColors.GrayText;
+            var control = (item as LayoutControlItem)?.Control;
+            if (control != null)
+            {
+                if (!item.TextVisible || item.Text == "" || item.TextSize.Width == 0) return;
+                var c = control.Bounds;
+                int left = c.Left - r.Left, right = r.Right - c.Right, top = c.Top - r.Top;
+                int gap = ((LayoutControlItem)item).TextToControlDistance;
+                Rectangle caption;
+                if (top >= item.TextSize.Height && top > Math.Max(left, right))
+                    caption = new Rectangle(c.Left, r.Top, c.Width, top);
+                else if (right >= left)
+                    caption = new Rectangle(c.Right + gap, c.Top, right - gap, c.Height);
+                else
+                    caption = new Rectangle(r.Left, c.Top, left - gap, c.Height);
+                TextRenderer.DrawText(g, item.Text, Font, caption, color, flags);
+            }
+            else if (item is SimpleLabelItem)
+                TextRenderer.DrawText(g, item.Text, Font, r, color, flags);
+            else if (item is SimpleSeparator)
+                g.DrawLine(SystemPens.ControlDark, r.Left, r.Top + r.Height / 2, r.Right, r.Top + r.Height / 2);
+            else if (item is TabbedGroup)
+                PaintTabs(g, (TabbedGroup)item, r, flags);
+            else if (item is LayoutGroup && ((LayoutGroup)item).GroupBordersVisible && !(item.Parent is TabbedGroup))
+            {
+                g.DrawRectangle(SystemPens.ControlDark, r.Left, r.Top, r.Width - 1, r.Height - 1);
+                if (item.TextVisible)
+                    TextRenderer.DrawText(g, item.Text, boldFont ?? (boldFont = new Font(Font, FontStyle.Bold)), new Rectangle(r.Left + 6, r.Top, r.Width - 12, HeaderHeight), color, flags);
+            }
+        }
+
+        /// <summary>Draws a tab per shown page along the group's top; a click on one selects its page.</summary>
+        void PaintTabs(Graphics g, TabbedGroup tabbed, Rectangle r, TextFormatFlags flags)
+        {
+            g.DrawRectangle(SystemPens.ControlDark, r.Left, r.Top + HeaderHeight, r.Width - 1, r.Height - HeaderHeight - 1);
+            int x = RightToLeftShown ? r.Right : r.Left;
+            foreach (LayoutGroup page in tabbed.TabPages)
+            {
+                if (page.Visibility != XtraLayout.Utils.LayoutVisibility.Always) continue;
+                int width = TextRenderer.MeasureText(page.Text, Font).Width + 16;
+                var tab = new Rectangle(RightToLeftShown ? x - width : x, r.Top, width, HeaderHeight);
+                x += RightToLeftShown ? -width : width;
+                bool selected = page == tabbed.SelectedTabPage;
+                using (var fill = new SolidBrush(selected ? SystemColors.Window : SystemColors.Control)) g.FillRectangle(fill, tab);
+                g.DrawRectangle(SystemPens.ControlDark, tab.Left, tab.Top, tab.Width - 1, tab.Height - 1);
+                TextRenderer.DrawText(g, page.Text, Font, tab, ForeColor, TextFormatFlags.HorizontalCenter | TextFormatFlags.VerticalCenter);
+                var chosen = page;
+                clickables.Add(new KeyValuePair<Rectangle, Action>(tab, () => tabbed.SelectedTabPage = chosen));
+            }
+        }
+
+        protected override void OnMouseClick(MouseEventArgs e)
+        {
+            base.OnMouseClick(e);
+            foreach (var clickable in clickables.ToList())
+                if (clickable.Key.Contains(e.Location)) { clickable.Value(); break; }
+        }
+
+        protected override void OnScroll(ScrollEventArgs se)
+        {
+            base.OnScroll(se);
+            Invalidate();
+        }
+    }
+}
