@@ -70,7 +70,7 @@ Public Class optAssetsChanges
                 XtraMessageBox.Show("لطفا تاریخ را برای این عملیات مشخص کنید", "خطا", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
             End If
         Catch exp As Exception
-            Dim r = XtraMessageBox.Show(String.Format(Env.ErrorTemplate, ReadString(1922), exp.Message), ReadString(1927), MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            Dim r = XtraMessageBox.Show(String.Format(Env.ErrorTemplate, A.i.hh(1922), exp.Message), A.i.hh(1927), MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
     End Sub
 
@@ -115,7 +115,7 @@ Public Class optAssetsChanges
             Dim dt As DataTable = Core.Access.GroupAssets.ListSerials(selectedAsset, MainConnection.ConnectionString)
             SearchLookUpEditAssetSerial.Properties.DataSource = dt
         Catch exp As Exception
-            Dim r = XtraMessageBox.Show(String.Format(Env.ErrorTemplate, ReadString(1922), exp.Message), ReadString(1927), MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            Dim r = XtraMessageBox.Show(String.Format(Env.ErrorTemplate, A.i.hh(1922), exp.Message), A.i.hh(1927), MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
     End Sub
 
@@ -132,7 +132,7 @@ Public Class optAssetsChanges
                 e.DisplayText = String.Format("{0} / {1}", row("AssetCode"), row("SerialNumber"))
             End If
         Catch exp As Exception
-            Dim r = XtraMessageBox.Show(String.Format(Env.ErrorTemplate, ReadString(1922), exp.Message), ReadString(1927), MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            Dim r = XtraMessageBox.Show(String.Format(Env.ErrorTemplate, A.i.hh(1922), exp.Message), A.i.hh(1927), MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
     End Sub
 

@@ -73,7 +73,7 @@ Partial Public Class optContracts
 
 
     Private Sub btnPrint_Click(sender As Object, e As EventArgs) Handles btnPrint.Click
-        GeneralModule.PrintDevExpressGrid(grdContracts, fa35686, 100, True)
+        GeneralModule.PrintDevExpressGrid(grdContracts, A.i.hh(35686), 100, True)
     End Sub
 
     Private Sub btnDelete_Click(sender As Object, e As EventArgs) Handles btnDelete.Click
@@ -83,7 +83,7 @@ Partial Public Class optContracts
         If Not IsNothing(GridViewContracts.GetFocusedRow()) Then
             ' Button3 is Cancel here, so pressing Enter does not delete. Only Yes deletes; No and
             ' Cancel both leave the contract as it is.
-            If XtraMessageBox.Show(fa35733, fa35822, MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button3) = Windows.Forms.DialogResult.Yes Then
+            If XtraMessageBox.Show(A.i.hh(35733), A.i.hh(35822), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button3) = Windows.Forms.DialogResult.Yes Then
                 Try
                     Dim ContractId As Integer
 
@@ -92,7 +92,7 @@ Partial Public Class optContracts
                     ' and the grid still shows the row.
                     Access.Contracts.Delete(ContractId, LogonInfo.HostName, LogonInfo.SessionId, SysConnection.ConnectionString)
                     Dim dr As DialogResult
-                    dr = XtraMessageBox.Show(fa35837, fa35888, MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
+                    dr = XtraMessageBox.Show(A.i.hh(35837), A.i.hh(35888), MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
 
                     ' The grid is reloaded from the database after the delete so the removed
                     ' contract disappears from the list.
@@ -131,7 +131,7 @@ Partial Public Class optContracts
     Private Sub optContracts_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' The filter row is shown only when the stored setting equals this exact value. Any other
         ' value hides it.
-        If GetSettingValue(fa15823, fa15858) = fa15863 Then
+        If GetSettingValue(A.i.hh(15823), A.i.hh(15858)) = A.i.hh(15863) Then
             GridViewContracts.OptionsView.ShowAutoFilterRow = True
         Else
             GridViewContracts.OptionsView.ShowAutoFilterRow = False
@@ -165,12 +165,12 @@ Partial Public Class optContracts
 
             ' CreateSubKey opens the key if it already exists, so this overwrites the previous
             ' value instead of failing.
-            Microsoft.Win32.Registry.CurrentUser.CreateSubKey(fa15712).SetValue(fa35642, fa15789) ' Form was maximized
+            Microsoft.Win32.Registry.CurrentUser.CreateSubKey(A.i.hh(15712)).SetValue(A.i.hh(35642), A.i.hh(15789)) ' Form was maximized
         Else
 
             ' The size is stored under the current user, so each Windows user keeps their own
             ' window size.
-            Microsoft.Win32.Registry.CurrentUser.CreateSubKey(fa15712).SetValue(fa35642, String.Format(fa15808, Me.Width, Me.Height)) ' Form was not maximized
+            Microsoft.Win32.Registry.CurrentUser.CreateSubKey(A.i.hh(15712)).SetValue(A.i.hh(35642), String.Format(A.i.hh(15808), Me.Width, Me.Height)) ' Form was not maximized
         End If
     End Sub
 
@@ -181,7 +181,7 @@ Partial Public Class optContracts
                 ContractId = GridViewContracts.GetFocusedRowCellValue(colId)
                 Dim fx As New optGeneralMoreInfo
                 fx.objID = ContractId
-                fx.objKind = fa35903
+                fx.objKind = A.i.hh(35903)
                 ' The dialog result is ignored and the grid is not reloaded afterwards.
                 fx.ShowDialog()
             Catch ex As Exception

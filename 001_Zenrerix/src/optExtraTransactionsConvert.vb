@@ -64,7 +64,7 @@ Public Class optExtraTransactionsConvert
 
 
         Catch ex As Exception
-            DevExpress.XtraEditors.XtraMessageBox.Show(String.Format(i.hh(1811), i.hh(1922), ex.Message), i.hh(1927), Windows.Forms.MessageBoxButtons.OK, Windows.Forms.MessageBoxIcon.Error)
+            DevExpress.XtraEditors.XtraMessageBox.Show(String.Format(A.i.hh(1811), A.i.hh(1922), ex.Message), A.i.hh(1927), Windows.Forms.MessageBoxButtons.OK, Windows.Forms.MessageBoxIcon.Error)
 
         End Try
     End Sub
@@ -78,18 +78,18 @@ Public Class optExtraTransactionsConvert
                     ' Both selectors start at EditValue 0, which here means nothing chosen.
                     Case PersonSelector1.EditValue = 0
 
-                        DevExpress.XtraEditors.XtraMessageBox.Show("پر کردن فیلد پرداخت کننده الزامی می باشد.", i.hh(32396), Windows.Forms.MessageBoxButtons.OK, Windows.Forms.MessageBoxIcon.Error)
+                        DevExpress.XtraEditors.XtraMessageBox.Show("پر کردن فیلد پرداخت کننده الزامی می باشد.", A.i.hh(32396), Windows.Forms.MessageBoxButtons.OK, Windows.Forms.MessageBoxIcon.Error)
                         Exit Sub
                 End Select
             Else
                 If CostKindSelector1.EditValue = 0 Then
-                    Dim Result = DevExpress.XtraEditors.XtraMessageBox.Show("پر کردن فیلد بابت الزامی می باشد.", i.hh(32396), Windows.Forms.MessageBoxButtons.OK, Windows.Forms.MessageBoxIcon.Error)
+                    Dim Result = DevExpress.XtraEditors.XtraMessageBox.Show("پر کردن فیلد بابت الزامی می باشد.", A.i.hh(32396), Windows.Forms.MessageBoxButtons.OK, Windows.Forms.MessageBoxIcon.Error)
                     Exit Sub
                 End If
             End If
 
             ' Only Yes converts; No or Cancel leaves the dialog open with its selections.
-            If DevExpress.XtraEditors.XtraMessageBox.Show("تعیین محل پرداخت برای این عملیات قابل برگشت می نمی باشد.  آیا تبدیل انجام شود؟", i.hh(32396), Windows.Forms.MessageBoxButtons.YesNoCancel, Windows.Forms.MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
+            If DevExpress.XtraEditors.XtraMessageBox.Show("تعیین محل پرداخت برای این عملیات قابل برگشت می نمی باشد.  آیا تبدیل انجام شود؟", A.i.hh(32396), Windows.Forms.MessageBoxButtons.YesNoCancel, Windows.Forms.MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
                 If Trans.IsDeposite Then
 
                     ExtraTransactions.ConvertDepositToRecMoney(TransactionID, PersonSelector1.EditValue, LoginAdmin.LoginNameID, LocalSettings.ConnectionString)
@@ -105,7 +105,7 @@ Public Class optExtraTransactionsConvert
             End If
 
         Catch ex As Exception
-            DevExpress.XtraEditors.XtraMessageBox.Show(String.Format(i.hh(1811), i.hh(1922), ex.Message), i.hh(1927), Windows.Forms.MessageBoxButtons.OK, Windows.Forms.MessageBoxIcon.Error)
+            DevExpress.XtraEditors.XtraMessageBox.Show(String.Format(A.i.hh(1811), A.i.hh(1922), ex.Message), A.i.hh(1927), Windows.Forms.MessageBoxButtons.OK, Windows.Forms.MessageBoxIcon.Error)
 
         End Try
     End Sub
