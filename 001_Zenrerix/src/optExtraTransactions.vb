@@ -142,7 +142,7 @@ Public Class optExtraTransactions
             row1("CreateDate") = grdviewTransactions.GetFocusedRowCellValue(colTransDate)
             row1("CostTotalAmount") = grdviewTransactions.GetFocusedRowCellValue(colWithdrawAmount)
             ' The amount is also spelled out in Farsi words, followed by the currency label.
-            row1("totalAmount") = HumanReadableInteger.GetString(grdviewTransactions.GetFocusedRowCellValue(colWithdrawAmount), Core.Language.Farsi) & " label.monnavar"
+            row1("totalAmount") = HumanReadableInteger.NumberToString(grdviewTransactions.GetFocusedRowCellValue(colWithdrawAmount), Core.Language.Farsi) & " label.monnavar"
             row1("CostsSumAmount") = grdviewTransactions.GetFocusedRowCellValue(colWithdrawAmount)
 
 

@@ -160,7 +160,7 @@ Partial Public Class optHazineha
         DR(ReportResidHazineha.PageTitle) = LanguageSupport("LSTitResidCosts", "")
         DR(ReportResidHazineha.YearMonth) = grdviewExpense.GetFocusedRowCellValue(colYearMonth)
         DR(ReportResidHazineha.Value) = grdviewExpense.GetFocusedRowCellValue(colExpenseValue)
-        DR(ReportResidHazineha.ValueHReadable) = HumanReadableInteger.HumanReadableInteger(grdviewExpense.GetFocusedRowCellValue(colExpenseValue), Language.Farsi) & Marks5
+        DR(ReportResidHazineha.ValueHReadable) = HumanReadableInteger.NumberToString(grdviewExpense.GetFocusedRowCellValue(colExpenseValue), Language.Farsi) & Marks5
         DR(ReportResidHazineha.PaidValue) = grdviewExpense.GetFocusedRowCellValue(colPaidValue)
         DR(ReportResidHazineha.ExpenseKind) = grdviewExpense.GetFocusedRowCellDisplayText(colExpenseTypeId)
         DR(ReportResidHazineha.Comment) = grdviewExpense.GetFocusedRowCellDisplayText(colComment)
