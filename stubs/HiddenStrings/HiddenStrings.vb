@@ -39,7 +39,10 @@ Friend Class _msg : Inherits Global.A.i : End Class
 ''' </summary>
 Partial Friend Class acfg1 : Inherits Global.A.i : End Class
 
-Friend Class msg
+''' <summary>
+''' rptSMSList.3 reads named messages from Msg as well; they belong to another piece of this class.
+''' </summary>
+Partial Friend Class msg
     Public Shared Function Text(ByVal n As Integer) As String
         Return A.i.hh(n)
     End Function
