@@ -171,16 +171,24 @@ namespace DevExpress.XtraEditors
 
         protected override void ApplyProperties()
         {
-            foreach (RadioButton old in buttons) { panel.Controls.Remove(old); old.Dispose(); }
-            buttons.Clear();
             RadioGroupItemCollection items = Properties.Items;
+            if (items.Count != buttons.Count)
+            {
+                foreach (RadioButton old in buttons) { panel.Controls.Remove(old); old.Dispose(); }
+                buttons.Clear();
+                for (int i = 0; i < items.Count; i++)
+                {
+                    int index = i;
+                    var button = new RadioButton { AutoCheck = false };
+                    button.Click += (s, e) => { if (!Properties.ReadOnly) SelectedIndex = index; };
+                    buttons.Add(button);
+                    panel.Controls.Add(button);
+                }
+            }
             for (int i = 0; i < items.Count; i++)
             {
-                int index = i;
-                var button = new RadioButton { AutoCheck = false, Text = items[i].Description, Enabled = items[i].Enabled };
-                button.Click += (s, e) => { if (!Properties.ReadOnly) SelectedIndex = index; };
-                buttons.Add(button);
-                panel.Controls.Add(button);
+                buttons[i].Text = items[i].Description;
+                buttons[i].Enabled = items[i].Enabled;
             }
             PlaceButtons();
             base.ApplyProperties();

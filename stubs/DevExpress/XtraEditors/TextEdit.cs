@@ -22,7 +22,7 @@ namespace DevExpress.XtraEditors
         {
             Host(box);
             box.TextChanged += (s, e) => OnBoxTextChanged();
-            box.Leave += (s, e) => ShowValue();
+            box.LostFocus += (s, e) => ShowValue();
             ApplyProperties();
         }
 
@@ -147,23 +147,34 @@ namespace DevExpress.XtraEditors
         protected override void ApplyProperties()
         {
             Box.Visible = Properties.TextEditStyle != TextEditStyles.HideTextEditor;
-            SuspendLayout();
-            foreach (Button old in shown) { Controls.Remove(old); old.Dispose(); }
-            shown.Clear();
             var buttons = new List<EditorButton>();
             foreach (EditorButton button in Properties.Buttons) if (ShowsButton(button)) buttons.Add(button);
             buttons.AddRange(ExtraButtons());
-            bool mirrored = RightToLeft == RightToLeft.Yes;
-            foreach (EditorButton button in buttons)
+            SuspendLayout();
+            if (buttons.Count != shown.Count)
             {
-                EditorButton b = button;
-                var control = new Button { TabStop = false, Enabled = b.Enabled, Image = b.Image, Text = b.Image == null ? Glyph(b) : "" };
+                foreach (Button old in shown) { Controls.Remove(old); old.Dispose(); }
+                shown.Clear();
+                foreach (EditorButton button in buttons)
+                {
+                    var control = new Button { TabStop = false };
+                    control.Click += (s, e) => OnEditorButtonClick((EditorButton)((Control)s).Tag);
+                    Controls.Add(control);
+                    shown.Add(control);
+                }
+            }
+            bool mirrored = RightToLeft == RightToLeft.Yes;
+            for (int i = 0; i < buttons.Count; i++)
+            {
+                EditorButton b = buttons[i];
+                Button control = shown[i];
+                control.Tag = b;
+                control.Enabled = b.Enabled;
+                control.Image = b.Image;
+                control.Text = b.Image == null ? Glyph(b) : "";
                 control.Dock = b.IsLeft != mirrored ? DockStyle.Left : DockStyle.Right;
                 control.Width = b.Width > 0 ? b.Width : b.Image != null ? b.Image.Width + 8 : Math.Max(20, TextRenderer.MeasureText(control.Text, Font).Width + 8);
-                control.Click += (s, e) => OnEditorButtonClick(b);
-                if (!string.IsNullOrEmpty(b.ToolTip)) ToolTips.Set(control, b.ToolTip);
-                Controls.Add(control);
-                shown.Add(control);
+                ToolTips.Set(control, b.ToolTip);
             }
             ResumeLayout();
             base.ApplyProperties();
