@@ -150,16 +150,20 @@ namespace DevExpress.XtraEditors
 
         protected override void OnEditValueChanged()
         {
-            RadioGroupItemCollection items = Properties.Items;
-            if (selectedIndex < 0 || selectedIndex >= items.Count || !Values.Same(items[selectedIndex].Value, EditValue))
-            {
-                selectedIndex = -1;
-                for (int i = 0; i < items.Count && selectedIndex < 0; i++)
-                    if (Values.Same(items[i].Value, EditValue)) selectedIndex = i;
-                ShowValue();
-            }
+            FindIndex();
             base.OnEditValueChanged();
             RaiseSelectedIndexChanged();
+        }
+
+        /// <summary>Points SelectedIndex at the first item holding EditValue, unless the chosen one holds it.</summary>
+        void FindIndex()
+        {
+            RadioGroupItemCollection items = Properties.Items;
+            if (selectedIndex >= 0 && selectedIndex < items.Count && Values.Same(items[selectedIndex].Value, EditValue)) return;
+            selectedIndex = -1;
+            for (int i = 0; i < items.Count && selectedIndex < 0; i++)
+                if (Values.Same(items[i].Value, EditValue)) selectedIndex = i;
+            ShowValue();
         }
 
         void RaiseSelectedIndexChanged()
@@ -190,6 +194,8 @@ namespace DevExpress.XtraEditors
                 buttons[i].Text = items[i].Description;
                 buttons[i].Enabled = items[i].Enabled;
             }
+            FindIndex();
+            lastIndex = selectedIndex;
             PlaceButtons();
             base.ApplyProperties();
         }

@@ -60,6 +60,12 @@ namespace DevExpress.XtraEditors
             if (!Loading) SelectedIndexChanged?.Invoke(this, EventArgs.Empty);
         }
 
+        protected override void ApplyProperties()
+        {
+            base.ApplyProperties();
+            lastIndex = SelectedIndex;
+        }
+
         protected override bool HasPopup { get { return true; } }
 
         protected override Control PopupContent()

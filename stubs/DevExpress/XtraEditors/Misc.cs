@@ -89,8 +89,8 @@ namespace DevExpress.XtraEditors.ButtonPanel
         string caption;
         bool enabled = true;
 
-        /// <summary>Raised when Caption or Enabled changes.</summary>
-        public event EventHandler Changed;
+        /// <summary>Raised when Caption or Enabled changes, for the group that shows the button.</summary>
+        internal event EventHandler Changed;
 
         public string Caption { get { return caption; } set { caption = value; Changed?.Invoke(this, EventArgs.Empty); } }
         public bool Enabled { get { return enabled; } set { enabled = value; Changed?.Invoke(this, EventArgs.Empty); } }
