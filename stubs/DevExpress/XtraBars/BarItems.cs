@@ -7,6 +7,8 @@ using System.Collections.Generic;
 using System.ComponentModel;
 using System.Drawing;
 using System.Windows.Forms;
+using DevExpress.XtraEditors;
+using DevExpress.XtraEditors.Repository;
 
 namespace DevExpress.XtraBars
 {
@@ -131,13 +133,15 @@ namespace DevExpress.XtraBars
 
     public class BarHeaderItem : BarStaticItem { }
 
-    /// <summary>An item that holds a value.</summary>
+    /// <summary>An item that holds a value, shown with its caption in an editor made from Edit.</summary>
     public class BarEditItem : BarItem
     {
         object editValue;
+        readonly List<BaseEdit> editors = new List<BaseEdit>();
 
         public BarItemLinkAlignment Alignment { get; set; }
         public Utils.HorzAlignment CaptionAlignment { get; set; }
+        public RepositoryItem Edit { get; set; }
 
         public object EditValue
         {
@@ -146,6 +150,7 @@ namespace DevExpress.XtraBars
             {
                 if (Equals(editValue, value)) return;
                 editValue = value;
+                foreach (var editor in editors) editor.EditValue = value;
                 EditValueChanged?.Invoke(this, EventArgs.Empty);
             }
         }
@@ -154,7 +159,27 @@ namespace DevExpress.XtraBars
 
         internal override ToolStripItem NewLink(bool inMenu)
         {
-            return new ToolStripLabel { Alignment = Alignment == BarItemLinkAlignment.Right ? ToolStripItemAlignment.Right : ToolStripItemAlignment.Left };
+            var row = new Panel();
+            var label = new Label { Text = Caption, AutoSize = true };
+            row.Controls.Add(label);
+            int width = label.PreferredWidth + 4;
+            if (Edit != null)
+            {
+                var editor = Edit.CreateEditor();
+                editor.Size = new Size(120, 22);
+                editor.EditValue = editValue;
+                editor.EditValueChanged += delegate { EditValue = editor.EditValue; };
+                editors.Add(editor);
+                row.Controls.Add(editor);
+                width += editor.Width;
+            }
+            row.Size = new Size(width, 24);
+            row.Layout += delegate
+            {
+                foreach (Control part in row.Controls)
+                    part.Location = new Point(row.RightToLeft == RightToLeft.Yes ^ part == label ? 0 : width - part.Width, (24 - part.Height) / 2);
+            };
+            return new ToolStripControlHost(row) { AutoSize = false, Size = row.Size, Alignment = Alignment == BarItemLinkAlignment.Right ? ToolStripItemAlignment.Right : ToolStripItemAlignment.Left };
         }
     }
 

@@ -7,6 +7,9 @@ using System.Drawing;
 using System.Linq;
 using System.Windows.Forms;
 using DevExpress.Utils;
+using DevExpress.XtraBars.Docking;
+using DevExpress.XtraEditors;
+using DevExpress.XtraEditors.Repository;
 
 namespace DevExpress.XtraBars
 {
@@ -68,6 +71,7 @@ namespace DevExpress.XtraBars
         public BarAndDockingController() { }
         public BarAndDockingController(IContainer container) { container.Add(this); }
         public BarManagerProperties PropertiesBar { get; } = new BarManagerProperties();
+        public DockManagerAppearances AppearancesDocking { get; } = new DockManagerAppearances();
         public void BeginInit() { }
         public void EndInit() { }
     }
@@ -93,9 +97,14 @@ namespace DevExpress.XtraBars
         public int MaxItemId { get; set; }
         public bool AllowQuickCustomization { get; set; }
         public DefaultBoolean RightToLeft { get; set; }
+        public RepositoryItemCollection RepositoryItems { get; } = new RepositoryItemCollection();
 
         public void BeginInit() { }
-        public void EndInit() { if (Form != null && Form.IsHandleCreated) ShowBars(); }
+        public void EndInit()
+        {
+            if (Form == null) return;
+            if (Form.IsHandleCreated) ShowBars(); else Form.HandleCreated += delegate { ShowBars(); };
+        }
 
         /// <summary>Puts each bar, as a ToolStrip of its links, into the dock control on its side (else on the form).</summary>
         internal void ShowBars()
@@ -121,7 +130,7 @@ namespace DevExpress.XtraBars
     }
 
     /// <summary>A menu of item links, shown as a context menu.</summary>
-    public class PopupMenu : Component, ISupportInitialize, IBarPopup
+    public class PopupMenu : Component, ISupportInitialize, IBarPopup, IDXDropDownControl
     {
         ContextMenuStrip menu;
 
@@ -144,6 +153,8 @@ namespace DevExpress.XtraBars
         }
 
         public void ShowPopup(Point screenPosition) { DropDown.Show(screenPosition); }
+        /// <summary>Opens the menu at a point of the owner, as a DropDownButton does.</summary>
+        public void Show(Control owner, Point location) { DropDown.Show(owner, location); }
         public void HidePopup() { menu?.Close(); }
         public void BeginInit() { }
         public void EndInit() { }

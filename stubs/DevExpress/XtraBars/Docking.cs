@@ -35,6 +35,12 @@ namespace DevExpress.XtraBars.Docking
         public VerticalTextOrientation AutoHidePanelVerticalTextOrientation { get; set; }
     }
 
+    public class DockManagerAppearances
+    {
+        public AppearanceObject PanelCaption { get; } = new AppearanceObject();
+        public AppearanceObject PanelCaptionActive { get; } = new AppearanceObject();
+    }
+
     public class AutoHideContainerCollection : IEnumerable
     {
         readonly List<AutoHideContainer> containers = new List<AutoHideContainer>();
@@ -141,6 +147,7 @@ namespace DevExpress.XtraBars.Docking
         public string Header { get; set; }
         public string Hint { get; set; }
         public DefaultBoolean AllowGlyphSkinning { get; set; }
+        public AppearanceObject Appearance { get; } = new AppearanceObject();
 
         DockStyle Side
         {

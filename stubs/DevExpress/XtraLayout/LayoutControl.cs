@@ -9,6 +9,7 @@ using System.Drawing;
 using System.Linq;
 using System.Windows.Forms;
 using DevExpress.Utils;
+using DevExpress.XtraEditors.ButtonPanel;
 
 namespace DevExpress.XtraLayout
 {
@@ -29,6 +30,11 @@ namespace DevExpress.XtraLayout
         public Rectangle? DesignTimeCustomizationFormPositionAndSize { get; set; }
     }
 
+    public class LayoutAppearanceCollection
+    {
+        public AppearanceObject Control { get; } = new AppearanceObject();
+    }
+
     public class ReadOnlyItemCollection : IEnumerable
     {
         readonly List<BaseLayoutItem> items;
@@ -44,6 +50,7 @@ namespace DevExpress.XtraLayout
         LayoutControlGroup root;
         Font boldFont;
         readonly List<KeyValuePair<Rectangle, Action>> clickables = new List<KeyValuePair<Rectangle, Action>>();
+        readonly HashSet<BaseButtonProperties> watched = new HashSet<BaseButtonProperties>();
 
         public LayoutControl()
         {
@@ -65,6 +72,7 @@ namespace DevExpress.XtraLayout
         }
 
         public bool AllowCustomization { get; set; }
+        public LayoutAppearanceCollection Appearance { get; } = new LayoutAppearanceCollection();
         public OptionsView OptionsView { get; } = new OptionsView();
         public OptionsFocus OptionsFocus { get; } = new OptionsFocus();
         public OptionsCustomizationForm OptionsCustomizationForm { get; } = new OptionsCustomizationForm();
@@ -142,10 +150,21 @@ namespace DevExpress.XtraLayout
             foreach (var child in item.Children) Paint(g, child);
         }
 
+        /// <summary>The nearest caption appearance, up the item's groups, that sets a value.</summary>
+        static T Caption<T>(BaseLayoutItem item, Func<AppearanceObject, bool> sets, Func<AppearanceObject, T> value, T otherwise)
+        {
+            for (var each = item; each != null; each = each.Parent)
+                if (sets(each.AppearanceItemCaption)) return value(each.AppearanceItemCaption);
+            return otherwise;
+        }
+
         void PaintItem(Graphics g, BaseLayoutItem item, Rectangle r)
         {
-            var flags = TextFormatFlags.VerticalCenter | TextFormatFlags.EndEllipsis | (RightToLeftShown ? TextFormatFlags.RightToLeft | TextFormatFlags.Right : 0);
-            var color = item.EffectiveEnabled ? ForeColor : SystemColors.GrayText;
+            var align = Caption(item, a => a.TextOptions.HAlignment != HorzAlignment.Default, a => a.TextOptions.HAlignment, HorzAlignment.Near);
+            var flags = TextFormatFlags.VerticalCenter | TextFormatFlags.EndEllipsis | (RightToLeftShown ? TextFormatFlags.RightToLeft : 0)
+                | (align == HorzAlignment.Center ? TextFormatFlags.HorizontalCenter : (align == HorzAlignment.Far) == RightToLeftShown ? TextFormatFlags.Left : TextFormatFlags.Right);
+            var font = Caption(item, a => a.Font != null, a => a.Font, Font);
+            var color = item.EffectiveEnabled ? Caption(item, a => !a.ForeColor.IsEmpty, a => a.ForeColor, ForeColor) : SystemColors.GrayText;
             var control = (item as LayoutControlItem)?.Control;
             if (control != null)
             {
@@ -160,24 +179,46 @@ namespace DevExpress.XtraLayout
                     caption = new Rectangle(c.Right + gap, c.Top, right - gap, c.Height);
                 else
                     caption = new Rectangle(r.Left, c.Top, left - gap, c.Height);
-                TextRenderer.DrawText(g, item.Text, Font, caption, color, flags);
+                TextRenderer.DrawText(g, item.Text, font, caption, color, flags);
             }
             else if (item is SimpleLabelItem)
-                TextRenderer.DrawText(g, item.Text, Font, r, color, flags);
+                TextRenderer.DrawText(g, item.Text, font, r, color, flags);
             else if (item is SimpleSeparator)
                 g.DrawLine(SystemPens.ControlDark, r.Left, r.Top + r.Height / 2, r.Right, r.Top + r.Height / 2);
             else if (item is TabbedGroup)
-                PaintTabs(g, (TabbedGroup)item, r, flags);
+                PaintTabs(g, (TabbedGroup)item, r);
             else if (item is LayoutGroup && ((LayoutGroup)item).GroupBordersVisible && !(item.Parent is TabbedGroup))
             {
+                var group = (LayoutGroup)item;
+                var header = new Rectangle(r.Left + 6, r.Top, r.Width - 12, HeaderHeight);
                 g.DrawRectangle(SystemPens.ControlDark, r.Left, r.Top, r.Width - 1, r.Height - 1);
                 if (item.TextVisible)
-                    TextRenderer.DrawText(g, item.Text, boldFont ?? (boldFont = new Font(Font, FontStyle.Bold)), new Rectangle(r.Left + 6, r.Top, r.Width - 12, HeaderHeight), color, flags);
+                    TextRenderer.DrawText(g, item.Text, group.AppearanceGroup.Font ?? boldFont ?? (boldFont = new Font(Font, FontStyle.Bold)), header, color,
+                        TextFormatFlags.VerticalCenter | (RightToLeftShown ? TextFormatFlags.Right | TextFormatFlags.RightToLeft : 0));
+                PaintHeaderButtons(g, group.CustomHeaderButtons, header, group.OnCustomButtonClick);
+            }
+        }
+
+        /// <summary>Draws header buttons from the header's far end; a click on an enabled one hands it to click.</summary>
+        void PaintHeaderButtons(Graphics g, BaseButtonCollection buttons, Rectangle header, Action<IBaseButton> click)
+        {
+            int x = RightToLeftShown ? header.Left : header.Right;
+            foreach (IBaseButton button in buttons)
+            {
+                var properties = button.Properties;
+                if (watched.Add(properties)) properties.Changed += delegate { Invalidate(); };
+                int width = TextRenderer.MeasureText(properties.Caption ?? "", Font).Width + 12;
+                var r = new Rectangle(RightToLeftShown ? x : x - width, header.Top + 2, width, header.Height - 4);
+                x += RightToLeftShown ? width + 2 : -width - 2;
+                ControlPaint.DrawButton(g, r, properties.Enabled ? ButtonState.Normal : ButtonState.Inactive);
+                TextRenderer.DrawText(g, properties.Caption, Font, r, properties.Enabled ? ForeColor : SystemColors.GrayText,
+                    TextFormatFlags.HorizontalCenter | TextFormatFlags.VerticalCenter);
+                if (properties.Enabled) clickables.Add(new KeyValuePair<Rectangle, Action>(r, () => click(button)));
             }
         }
 
         /// <summary>Draws a tab per shown page along the group's top; a click on one selects its page.</summary>
-        void PaintTabs(Graphics g, TabbedGroup tabbed, Rectangle r, TextFormatFlags flags)
+        void PaintTabs(Graphics g, TabbedGroup tabbed, Rectangle r)
         {
             g.DrawRectangle(SystemPens.ControlDark, r.Left, r.Top + HeaderHeight, r.Width - 1, r.Height - HeaderHeight - 1);
             int x = RightToLeftShown ? r.Right : r.Left;
@@ -194,6 +235,8 @@ namespace DevExpress.XtraLayout
                 var chosen = page;
                 clickables.Add(new KeyValuePair<Rectangle, Action>(tab, () => tabbed.SelectedTabPage = chosen));
             }
+            var rest = RightToLeftShown ? new Rectangle(r.Left, r.Top, x - r.Left, HeaderHeight) : new Rectangle(x, r.Top, r.Right - x, HeaderHeight);
+            PaintHeaderButtons(g, tabbed.CustomHeaderButtons, rest, tabbed.OnCustomHeaderButtonClick);
         }
 
         protected override void OnMouseClick(MouseEventArgs e)

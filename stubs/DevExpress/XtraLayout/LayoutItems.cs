@@ -6,7 +6,10 @@ using System.ComponentModel;
 using System.Drawing;
 using System.Windows.Forms;
 using DevExpress.Utils;
+using DevExpress.XtraBars.Docking2010;
+using DevExpress.XtraEditors.ButtonPanel;
 using DevExpress.XtraLayout.Utils;
+using DevExpress.XtraTab.ViewInfo;
 
 namespace DevExpress.XtraLayout.Utils
 {
@@ -56,6 +59,8 @@ namespace DevExpress.XtraLayout
         public bool AllowHotTrack { get; set; }
         public bool TextVisible { get; set; } = true;
         public BaseLayoutItemOptionsToolTip OptionsToolTip { get; } = new BaseLayoutItemOptionsToolTip();
+        /// <summary>The caption's look; a group's applies to its items' captions where theirs sets nothing.</summary>
+        public AppearanceObject AppearanceItemCaption { get; } = new AppearanceObject();
 
         /// <summary>The group holding this item; Nothing for a root group.</summary>
         public BaseLayoutItem Parent { get; internal set; }
@@ -194,6 +199,11 @@ namespace DevExpress.XtraLayout
         public DefaultBoolean EnableIndentsWithoutBorders { get; set; }
         public Image CaptionImage { get; set; }
         public GroupElementLocation HeaderButtonsLocation { get; set; }
+        public AppearanceObject AppearanceGroup { get; } = new AppearanceObject();
+        /// <summary>Buttons in the group's header; a click on an enabled one raises CustomButtonClick.</summary>
+        public BaseButtonCollection CustomHeaderButtons { get; } = new BaseButtonCollection();
+        public event BaseButtonEventHandler CustomButtonClick;
+        internal void OnCustomButtonClick(IBaseButton button) { CustomButtonClick?.Invoke(this, new BaseButtonEventArgs(button)); }
         internal override IEnumerable<BaseLayoutItem> Children { get { return Items.Items; } }
     }
 
@@ -213,6 +223,10 @@ namespace DevExpress.XtraLayout
         public TabbedGroup() { TabPages = new TabbedGroupsCollection(this); }
         public TabbedGroupsCollection TabPages { get; }
         public DefaultBoolean HeaderAutoFill { get; set; }
+        /// <summary>Buttons beside the tabs; a click on an enabled one raises CustomHeaderButtonClick.</summary>
+        public BaseButtonCollection CustomHeaderButtons { get; } = new BaseButtonCollection();
+        public event CustomHeaderButtonEventHandler CustomHeaderButtonClick;
+        internal void OnCustomHeaderButtonClick(IBaseButton button) { CustomHeaderButtonClick?.Invoke(this, new CustomHeaderButtonEventArgs(button)); }
 
         public LayoutGroup SelectedTabPage
         {
