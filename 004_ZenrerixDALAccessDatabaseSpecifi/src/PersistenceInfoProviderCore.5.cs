@@ -7,7 +7,6 @@ namespace Zenrerix.DALAccess.DatabaseSpecific
 	using Zenrerix.DALAccess.HelperClasses;
 	using Zenrerix.DALAccess;
 	using SD.LLBLGen.Pro.QuerySpec;
-	using SD.LLBLGen.Pro.QuerySpec.SelectExpressions;
 	using SD.LLBLGen.Pro.ORMSupportClasses;
 
 	/// <summary>

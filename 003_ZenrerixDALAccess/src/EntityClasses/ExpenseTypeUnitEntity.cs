@@ -243,7 +243,7 @@ namespace Zenrerix.DALAccess.EntityClasses
 			switch(propertyName)
 			{
 				default:
-					return numberOfOneWayRelations > 0 ? CheckIfOneWayRelationIsPossible(propertyName) : base.CheckOneWayRelations(propertyName);
+					return numberOfOneWayRelations > 0 ? true : base.CheckOneWayRelations(propertyName);
 			}
 		}
 		

@@ -43,10 +43,7 @@ namespace Zenrerix.DALAccess.HelperClasses
 		private void InitCostEntityInfos()
 		{
 			base.AddFieldIndexEnumForElementName(typeof(CostFieldIndex), "CostEntity");
-			// The element field name here is "AccountId_" while the enum member is
-			// CostFieldIndex.AccountId. The string must stay as written, since it is what the
-			// mapper looks up for this element, not the enum name.
-			base.AddElementFieldInfo("CostEntity", "AccountId_", typeof(System.Nullable<System.Int32>), false, false, false, true,  (int)CostFieldIndex.AccountId, 0, 0, 10);
+			base.AddElementFieldInfo("CostEntity", "AccountId_", typeof(System.Nullable<System.Int32>), false, false, false, true,  (int)CostFieldIndex.AccountId_, 0, 0, 10);
 			// Double columns are declared with precision 15, the number of significant decimal
 			// digits a Double reliably keeps. Money values in Amount, ConsumptionAmount, MoneyT
 			// and Subscription share this limit.
@@ -157,10 +154,7 @@ namespace Zenrerix.DALAccess.HelperClasses
 		{
 			base.AddFieldIndexEnumForElementName(typeof(CreditLockFieldIndex), "CreditLockEntity");
 			base.AddElementFieldInfo("CreditLockEntity", "Amount", typeof(System.Nullable<System.Double>), false, false, false, true,  (int)CreditLockFieldIndex.Amount, 0, 0, 15);
-			// The element field name is "GroupId_" while the enum member is
-			// CreditLockFieldIndex.GroupId. The trailing underscore is part of the registered name
-			// and must be kept.
-			base.AddElementFieldInfo("CreditLockEntity", "GroupId_", typeof(System.Nullable<System.Int32>), false, false, false, true,  (int)CreditLockFieldIndex.GroupId, 0, 0, 10);
+			base.AddElementFieldInfo("CreditLockEntity", "GroupId_", typeof(System.Nullable<System.Int32>), false, false, false, true,  (int)CreditLockFieldIndex.GroupId_, 0, 0, 10);
 			base.AddElementFieldInfo("CreditLockEntity", "Id", typeof(System.Int32), true, false, true, false,  (int)CreditLockFieldIndex.Id, 0, 0, 10);
 			base.AddElementFieldInfo("CreditLockEntity", "InsertDate", typeof(System.String), false, false, false, true,  (int)CreditLockFieldIndex.InsertDate, 10, 0, 0);
 			base.AddElementFieldInfo("CreditLockEntity", "InsertPersonId", typeof(System.Nullable<System.Int32>), false, false, false, true,  (int)CreditLockFieldIndex.InsertPersonId, 0, 0, 10);
@@ -173,7 +167,7 @@ namespace Zenrerix.DALAccess.HelperClasses
 			// UnitId_ is a string of up to 30 characters, registered under
 			// CreditLockFieldIndex.UnitId. Values longer than 30 characters do not fit this
 			// declared length.
-			base.AddElementFieldInfo("CreditLockEntity", "UnitId_", typeof(System.String), false, false, false, true,  (int)CreditLockFieldIndex.UnitId, 30, 0, 0);
+			base.AddElementFieldInfo("CreditLockEntity", "UnitId_", typeof(System.String), false, false, false, true,  (int)CreditLockFieldIndex.UnitId_, 30, 0, 0);
 			// UnitIdnew is a nullable Int32, separate from the string UnitId_ above. Both can be
 			// set or unset independently.
 			base.AddElementFieldInfo("CreditLockEntity", "UnitIdnew", typeof(System.Nullable<System.Int32>), false, false, false, true,  (int)CreditLockFieldIndex.UnitIdnew, 0, 0, 10);

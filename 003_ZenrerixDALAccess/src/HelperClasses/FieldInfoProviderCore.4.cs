@@ -6,8 +6,6 @@ using Zenrerix.DALAccess;
 using Zenrerix.DALAccess.HelperClasses;
 using Zenrerix.DALAccess.FactoryClasses;
 using Zenrerix.DALAccess.EntityClasses;
-using Zenrerix.DALAccess.ElementFactories;
-using Zenrerix.DALAccess.Validators;
 
 
 namespace Zenrerix.DALAccess.HelperClasses

@@ -55,10 +55,7 @@ namespace Zenrerix.DALAccess.HelperClasses {
 			this.AddElementFieldInfo("PersonUnitEntity", "Active", typeof(System.Boolean), false, false, false, false, (int)PersonUnitFieldIndex.Active, 2, 0, 0);
 			this.AddElementFieldInfo("PersonUnitEntity", "EndDate", typeof(System.String), false, false, false, true, (int)PersonUnitFieldIndex.EndDate, 10, 0, 0);
 			this.AddElementFieldInfo("PersonUnitEntity", "EntryDate", typeof(System.String), false, false, false, true, (int)PersonUnitFieldIndex.EntryDate, 10, 0, 0);
-			// The registered field name "GroupId_" carries a trailing underscore while the enum
-			// member is GroupId. The name must stay spelled exactly as registered, because lookups
-			// by name and by index both go through this entry.
-			this.AddElementFieldInfo("PersonUnitEntity", "GroupId_", typeof(System.Nullable<System.Int32>), false, false, false, true, (int)PersonUnitFieldIndex.GroupId, 0, 0, 10);
+			this.AddElementFieldInfo("PersonUnitEntity", "GroupId_", typeof(System.Nullable<System.Int32>), false, false, false, true, (int)PersonUnitFieldIndex.GroupId_, 0, 0, 10);
 			this.AddElementFieldInfo("PersonUnitEntity", "Id", typeof(System.Int32), true, false, true, false, (int)PersonUnitFieldIndex.Id, 0, 0, 10);
 			this.AddElementFieldInfo("PersonUnitEntity", "InsertDate", typeof(System.String), false, false, false, true, (int)PersonUnitFieldIndex.InsertDate, 10, 0, 0);
 			this.AddElementFieldInfo("PersonUnitEntity", "InsertPersonId", typeof(System.Nullable<System.Int32>), false, false, false, true, (int)PersonUnitFieldIndex.InsertPersonId, 0, 0, 10);
@@ -75,7 +72,7 @@ namespace Zenrerix.DALAccess.HelperClasses {
 			// Both "UnitId_" (a string of up to 255 characters) and UnitIdnew (a nullable Int32)
 			// are registered. Each is a separate column, and writing one does not update the
 			// other.
-			this.AddElementFieldInfo("PersonUnitEntity", "UnitId_", typeof(System.String), false, false, false, true, (int)PersonUnitFieldIndex.UnitId, 255, 0, 0);
+			this.AddElementFieldInfo("PersonUnitEntity", "UnitId_", typeof(System.String), false, false, false, true, (int)PersonUnitFieldIndex.UnitId_, 255, 0, 0);
 			this.AddElementFieldInfo("PersonUnitEntity", "UnitIdnew", typeof(System.Nullable<System.Int32>), false, false, false, true, (int)PersonUnitFieldIndex.UnitIdnew, 0, 0, 10);
 			this.AddElementFieldInfo("PersonUnitEntity", "UpdateDate", typeof(System.String), false, false, false, true, (int)PersonUnitFieldIndex.UpdateDate, 10, 0, 0);
 			this.AddElementFieldInfo("PersonUnitEntity", "UpdatePersonId", typeof(System.Nullable<System.Int32>), false, false, false, true, (int)PersonUnitFieldIndex.UpdatePersonId, 0, 0, 10);
@@ -136,9 +133,7 @@ namespace Zenrerix.DALAccess.HelperClasses {
 			this.AddElementFieldInfo("ReceivedChequeEntity", "Branch", typeof(System.String), false, false, false, true, (int)ReceivedChequeFieldIndex.Branch, 255, 0, 0);
 			this.AddElementFieldInfo("ReceivedChequeEntity", "ChequeDate", typeof(System.String), false, false, false, true, (int)ReceivedChequeFieldIndex.ChequeDate, 10, 0, 0);
 			this.AddElementFieldInfo("ReceivedChequeEntity", "Id", typeof(System.Int32), true, false, true, false, (int)ReceivedChequeFieldIndex.Id, 0, 0, 10);
-			// The field names "IncId_" and "RecId_" keep their trailing underscore, while the enum
-			// members IncId and RecId do not.
-			this.AddElementFieldInfo("ReceivedChequeEntity", "IncId_", typeof(System.Nullable<System.Int32>), false, false, false, true, (int)ReceivedChequeFieldIndex.IncId, 0, 0, 10);
+			this.AddElementFieldInfo("ReceivedChequeEntity", "IncId_", typeof(System.Nullable<System.Int32>), false, false, false, true, (int)ReceivedChequeFieldIndex.IncId_, 0, 0, 10);
 			this.AddElementFieldInfo("ReceivedChequeEntity", "InsertDate", typeof(System.String), false, false, false, true, (int)ReceivedChequeFieldIndex.InsertDate, 10, 0, 0);
 			this.AddElementFieldInfo("ReceivedChequeEntity", "InsertPersonId", typeof(System.Nullable<System.Int32>), false, false, false, true, (int)ReceivedChequeFieldIndex.InsertPersonId, 0, 0, 10);
 			// The cheque Number is a string of up to 255 characters, not a numeric type, so
@@ -146,7 +141,7 @@ namespace Zenrerix.DALAccess.HelperClasses {
 			this.AddElementFieldInfo("ReceivedChequeEntity", "Number", typeof(System.String), false, false, false, true, (int)ReceivedChequeFieldIndex.Number, 255, 0, 0);
 			this.AddElementFieldInfo("ReceivedChequeEntity", "Owner", typeof(System.String), false, false, false, true, (int)ReceivedChequeFieldIndex.Owner, 255, 0, 0);
 			this.AddElementFieldInfo("ReceivedChequeEntity", "RecAmountDate", typeof(System.String), false, false, false, true, (int)ReceivedChequeFieldIndex.RecAmountDate, 10, 0, 0);
-			this.AddElementFieldInfo("ReceivedChequeEntity", "RecId_", typeof(System.Nullable<System.Int32>), false, false, false, true, (int)ReceivedChequeFieldIndex.RecId, 0, 0, 10);
+			this.AddElementFieldInfo("ReceivedChequeEntity", "RecId_", typeof(System.Nullable<System.Int32>), false, false, false, true, (int)ReceivedChequeFieldIndex.RecId_, 0, 0, 10);
 			this.AddElementFieldInfo("ReceivedChequeEntity", "ReturnBackDate", typeof(System.String), false, false, false, true, (int)ReceivedChequeFieldIndex.ReturnBackDate, 10, 0, 0);
 			this.AddElementFieldInfo("ReceivedChequeEntity", "UpdateDate", typeof(System.String), false, false, false, true, (int)ReceivedChequeFieldIndex.UpdateDate, 10, 0, 0);
 			this.AddElementFieldInfo("ReceivedChequeEntity", "UpdatePersonId", typeof(System.Nullable<System.Int32>), false, false, false, true, (int)ReceivedChequeFieldIndex.UpdatePersonId, 0, 0, 10);
@@ -190,10 +185,10 @@ namespace Zenrerix.DALAccess.HelperClasses {
 			this.AddElementFieldInfo("RecMoneyEntity", "ExtraPaid", typeof(System.Nullable<System.Double>), false, false, false, true, (int)RecMoneyFieldIndex.ExtraPaid, 0, 0, 15);
 			// "FkUnitId_" is a non-nullable string of at most 30 characters, shorter than the 255
 			// used for PersonUnitEntity's "UnitId_". A longer value copied across does not fit.
-			this.AddElementFieldInfo("RecMoneyEntity", "FkUnitId_", typeof(System.String), false, false, false, false, (int)RecMoneyFieldIndex.FkUnitId, 30, 0, 0);
+			this.AddElementFieldInfo("RecMoneyEntity", "FkUnitId_", typeof(System.String), false, false, false, false, (int)RecMoneyFieldIndex.FkUnitId_, 30, 0, 0);
 			// "GroupId_" is non-nullable here, while PersonUnitEntity's "GroupId_" is nullable. A
 			// null group on a unit cannot be carried over unchanged.
-			this.AddElementFieldInfo("RecMoneyEntity", "GroupId_", typeof(System.Int32), false, false, false, false, (int)RecMoneyFieldIndex.GroupId, 0, 0, 10);
+			this.AddElementFieldInfo("RecMoneyEntity", "GroupId_", typeof(System.Int32), false, false, false, false, (int)RecMoneyFieldIndex.GroupId_, 0, 0, 10);
 			this.AddElementFieldInfo("RecMoneyEntity", "Id", typeof(System.Int32), true, false, true, false, (int)RecMoneyFieldIndex.Id, 0, 0, 10);
 			this.AddElementFieldInfo("RecMoneyEntity", "InsertDate", typeof(System.String), false, false, false, true, (int)RecMoneyFieldIndex.InsertDate, 10, 0, 0);
 			this.AddElementFieldInfo("RecMoneyEntity", "InsertPersonId", typeof(System.Nullable<System.Int32>), false, false, false, true, (int)RecMoneyFieldIndex.InsertPersonId, 0, 0, 10);
@@ -226,17 +221,14 @@ namespace Zenrerix.DALAccess.HelperClasses {
 			this.AddElementFieldInfo("RecMoneyDetailEntity", "BehalfOf", typeof(System.Nullable<System.Int32>), false, false, false, true, (int)RecMoneyDetailFieldIndex.BehalfOf, 0, 0, 10);
 			this.AddElementFieldInfo("RecMoneyDetailEntity", "DuesId", typeof(System.Nullable<System.Int32>), false, false, false, true, (int)RecMoneyDetailFieldIndex.DuesId, 0, 0, 10);
 			this.AddElementFieldInfo("RecMoneyDetailEntity", "Id", typeof(System.Int32), true, false, true, false, (int)RecMoneyDetailFieldIndex.Id, 0, 0, 10);
-			// "IncomeId_", "MonthlyChargeId_" and "OtherExpenseId_" keep their trailing underscore
-			// in the registered name, but the enum members IncomeId, MonthlyChargeId and
-			// OtherExpenseId do not.
-			this.AddElementFieldInfo("RecMoneyDetailEntity", "IncomeId_", typeof(System.Nullable<System.Int32>), false, false, false, true, (int)RecMoneyDetailFieldIndex.IncomeId, 0, 0, 10);
+			this.AddElementFieldInfo("RecMoneyDetailEntity", "IncomeId_", typeof(System.Nullable<System.Int32>), false, false, false, true, (int)RecMoneyDetailFieldIndex.IncomeId_, 0, 0, 10);
 			this.AddElementFieldInfo("RecMoneyDetailEntity", "InsertDate", typeof(System.String), false, false, false, true, (int)RecMoneyDetailFieldIndex.InsertDate, 10, 0, 0);
 			this.AddElementFieldInfo("RecMoneyDetailEntity", "InsertPersonId", typeof(System.Nullable<System.Int32>), false, false, false, true, (int)RecMoneyDetailFieldIndex.InsertPersonId, 0, 0, 10);
 			// IsCanceled here is spelled differently from IsCancel on RecMoneyEntity. The two are
 			// independent fields, and code must use each spelling as registered.
 			this.AddElementFieldInfo("RecMoneyDetailEntity", "IsCanceled", typeof(System.Boolean), false, false, false, false, (int)RecMoneyDetailFieldIndex.IsCanceled, 2, 0, 0);
-			this.AddElementFieldInfo("RecMoneyDetailEntity", "MonthlyChargeId_", typeof(System.Nullable<System.Int32>), false, false, false, true, (int)RecMoneyDetailFieldIndex.MonthlyChargeId, 0, 0, 10);
-			this.AddElementFieldInfo("RecMoneyDetailEntity", "OtherExpenseId_", typeof(System.Nullable<System.Int32>), false, false, false, true, (int)RecMoneyDetailFieldIndex.OtherExpenseId, 0, 0, 10);
+			this.AddElementFieldInfo("RecMoneyDetailEntity", "MonthlyChargeId_", typeof(System.Nullable<System.Int32>), false, false, false, true, (int)RecMoneyDetailFieldIndex.MonthlyChargeId_, 0, 0, 10);
+			this.AddElementFieldInfo("RecMoneyDetailEntity", "OtherExpenseId_", typeof(System.Nullable<System.Int32>), false, false, false, true, (int)RecMoneyDetailFieldIndex.OtherExpenseId_, 0, 0, 10);
 			this.AddElementFieldInfo("RecMoneyDetailEntity", "PartialAmount", typeof(System.Nullable<System.Double>), false, false, false, true, (int)RecMoneyDetailFieldIndex.PartialAmount, 0, 0, 15);
 			this.AddElementFieldInfo("RecMoneyDetailEntity", "PayDate", typeof(System.String), false, false, false, true, (int)RecMoneyDetailFieldIndex.PayDate, 10, 0, 0);
 			this.AddElementFieldInfo("RecMoneyDetailEntity", "RecMoneyId", typeof(System.Nullable<System.Int32>), false, false, false, true, (int)RecMoneyDetailFieldIndex.RecMoneyId, 0, 0, 10);
@@ -251,9 +243,7 @@ namespace Zenrerix.DALAccess.HelperClasses {
 			// method.
 			this.AddFieldIndexEnumForElementName(typeof(RecurringCostFieldIndex), "RecurringCostEntity");
 			this.AddElementFieldInfo("RecurringCostEntity", "Amount", typeof(System.Nullable<System.Double>), false, false, false, true, (int)RecurringCostFieldIndex.Amount, 0, 0, 15);
-			// The field name is "BankAccount_" with an underscore, while the enum member is
-			// BankAccount.
-			this.AddElementFieldInfo("RecurringCostEntity", "BankAccount_", typeof(System.Nullable<System.Int32>), false, false, false, true, (int)RecurringCostFieldIndex.BankAccount, 0, 0, 10);
+			this.AddElementFieldInfo("RecurringCostEntity", "BankAccount_", typeof(System.Nullable<System.Int32>), false, false, false, true, (int)RecurringCostFieldIndex.BankAccount_, 0, 0, 10);
 			this.AddElementFieldInfo("RecurringCostEntity", "Comment", typeof(System.String), false, false, false, true, (int)RecurringCostFieldIndex.Comment, 536870911, 0, 0);
 			this.AddElementFieldInfo("RecurringCostEntity", "Contractor", typeof(System.Nullable<System.Int32>), false, false, false, true, (int)RecurringCostFieldIndex.Contractor, 0, 0, 10);
 			this.AddElementFieldInfo("RecurringCostEntity", "CostKindId", typeof(System.Nullable<System.Int32>), false, false, false, true, (int)RecurringCostFieldIndex.CostKindId, 0, 0, 10);

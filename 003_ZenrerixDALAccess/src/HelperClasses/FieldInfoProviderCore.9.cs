@@ -3,7 +3,6 @@ using SD.LLBLGen.Pro.ORMSupportClasses;
 using Zenrerix.DALAccess.EntityClasses;
 using Zenrerix.DALAccess.RelationClasses;
 using Zenrerix.DALAccess.FactoryClasses;
-using Zenrerix.DALAccess.FactoryClasses.EntityFieldsFactories;
 using Zenrerix.DALAccess.HelperClasses;
 using Zenrerix.DALAccess;
 

@@ -3,7 +3,6 @@ using System;
 using Zenrerix.DALAccess.FactoryClasses;
 using Zenrerix.DALAccess.RelationClasses;
 using Zenrerix.DALAccess.HelperClasses;
-using Zenrerix.DALAccess.ValidatorClasses;
 using SD.LLBLGen.Pro.ORMSupportClasses;
 
 namespace Zenrerix.DALAccess.HelperClasses

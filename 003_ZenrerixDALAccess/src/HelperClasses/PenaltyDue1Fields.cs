@@ -2,7 +2,6 @@ using System.Data.SqlTypes;
 using Zenrerix.DALAccess.FactoryClasses;
 using Zenrerix.DALAccess.RelationClasses;
 using Zenrerix.DALAccess.HelperClasses;
-using Zenrerix.DALAccess.ValidatorClasses;
 using SD.LLBLGen.Pro.ORMSupportClasses;
 
 namespace Zenrerix.DALAccess.HelperClasses

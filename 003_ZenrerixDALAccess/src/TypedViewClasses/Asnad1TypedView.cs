@@ -168,7 +168,7 @@ namespace Zenrerix.DALAccess.TypedViewClasses {
 			_columnUpdatePersonId = GeneralUtils.CreateTypedDataTableColumn("UpdatePersonId", @"UpdatePersonId", typeof(System.Int32), base.Columns);
 			// The field set is created after the columns, and with the same view type that
 			// InitMembers uses, so both paths produce the same field info.
-			_fields = Zenrerix.DALAccess.FactoryClasses.EntityFieldsFactory.CreateTypedViewEntityFieldsObject(Zenrerix.DALAccess.TypedViewClasses.TypedViewType.Asnad1TypedView);
+			_fields = Zenrerix.DALAccess.FactoryClasses.EntityFieldsFactory.CreateTypedViewEntityFieldsObject(Zenrerix.DALAccess.TypedViewType.Asnad1TypedView);
 			// Called last so that any handler sees a table whose columns and field info are
 			// complete.
 			OnInitialized();
@@ -198,7 +198,7 @@ namespace Zenrerix.DALAccess.TypedViewClasses {
 			_columnUpdatePersonId = base.Columns["UpdatePersonId"];
 			// The field set is rebuilt here because it is not carried over by deserialization or
 			// cloning.
-			_fields = Zenrerix.DALAccess.FactoryClasses.EntityFieldsFactory.CreateTypedViewEntityFieldsObject(Zenrerix.DALAccess.TypedViewClasses.TypedViewType.Asnad1TypedView);
+			_fields = Zenrerix.DALAccess.FactoryClasses.EntityFieldsFactory.CreateTypedViewEntityFieldsObject(Zenrerix.DALAccess.TypedViewType.Asnad1TypedView);
 		}
 
 		/// <summary>Clones this instance.</summary>

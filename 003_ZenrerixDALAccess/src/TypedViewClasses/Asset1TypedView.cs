@@ -131,7 +131,7 @@ namespace Zenrerix.DALAccess.TypedViewClasses {
 			_columnUpdateDate = GeneralUtils.CreateTypedDataTableColumn("UpdateDate", @"UpdateDate", typeof(System.String), base.Columns);
 			_columnUpdatePersonId = GeneralUtils.CreateTypedDataTableColumn("UpdatePersonId", @"UpdatePersonId", typeof(System.Int32), base.Columns);
 			// Created after the columns, with the same view type that InitMembers uses.
-			_fields = Zenrerix.DALAccess.FactoryClasses.EntityFieldsFactory.CreateTypedViewEntityFieldsObject(Zenrerix.DALAccess.TypedViewClasses.TypedViewType.Asset1TypedView);
+			_fields = Zenrerix.DALAccess.FactoryClasses.EntityFieldsFactory.CreateTypedViewEntityFieldsObject(Zenrerix.DALAccess.TypedViewType.Asset1TypedView);
 			// Called last so that handlers see a complete table.
 			OnInitialized();
 		}
@@ -153,7 +153,7 @@ namespace Zenrerix.DALAccess.TypedViewClasses {
 			_columnUpdateDate = base.Columns["UpdateDate"];
 			_columnUpdatePersonId = base.Columns["UpdatePersonId"];
 			// The field set is not serialized or cloned, so it is rebuilt here.
-			_fields = Zenrerix.DALAccess.FactoryClasses.EntityFieldsFactory.CreateTypedViewEntityFieldsObject(Zenrerix.DALAccess.TypedViewClasses.TypedViewType.Asset1TypedView);
+			_fields = Zenrerix.DALAccess.FactoryClasses.EntityFieldsFactory.CreateTypedViewEntityFieldsObject(Zenrerix.DALAccess.TypedViewType.Asset1TypedView);
 		}
 
 		/// <summary>Clones this instance.</summary>

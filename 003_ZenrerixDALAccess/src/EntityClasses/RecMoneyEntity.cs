@@ -1,0 +1,589 @@
+using System;
+using System.Collections.Generic;
+using System.ComponentModel;
+using System.Runtime.Serialization;
+using System.Xml.Serialization;
+using SD.LLBLGen.Pro.ORMSupportClasses;
+using Zenrerix.DALAccess.FactoryClasses;
+using Zenrerix.DALAccess.HelperClasses;
+using Zenrerix.DALAccess.RelationClasses;
+
+namespace Zenrerix.DALAccess.EntityClasses
+{
+	/// <summary>
+	/// Entity class which represents the entity 'RecMoney'.<br/><br/>
+	/// 
+	/// </summary>
+	[Serializable]
+	public class RecMoneyEntity : CommonEntityBase
+	{
+		#region Class Member Declarations
+		private static Dictionary<string, string> _customProperties;
+		private static Dictionary<string, Dictionary<string, string>> _fieldsCustomProperties;
+
+		#endregion
+
+		/// <summary> Static CTor for setting up custom property hashtables. Is executed before the first instance creation of this entity class or derived classes.</summary>
+		static RecMoneyEntity()
+		{
+			SetupCustomPropertyHashtables();
+		}
+
+		/// <summary> CTor</summary>
+		public RecMoneyEntity() : base("RecMoneyEntity")
+		{
+			InitClassEmpty(null, null);
+		}
+
+		/// <summary> CTor</summary>
+		/// <param name="fields">Fields object to set as the fields for this entity.</param>
+		/// <remarks>Used for Entity Clone operations mainly.</remarks>
+		public RecMoneyEntity(IEntityFields2 fields) : base("RecMoneyEntity")
+		{
+			InitClassEmpty(null, fields);
+		}
+
+		/// <summary> CTor</summary>
+		/// <param name="validator">The custom validator object for this RecMoneyEntity</param>
+		public RecMoneyEntity(IValidator validator) : base("RecMoneyEntity")
+		{
+			InitClassEmpty(validator, null);
+		}
+		
+		/// <summary> CTor</summary>
+		/// <param name="id">PK value for RecMoney which data should be fetched into this RecMoney object</param>
+		public RecMoneyEntity(System.Int32 id) : base("RecMoneyEntity")
+		{
+			InitClassEmpty(null, null);
+			this.Id = id;
+		}
+
+		/// <summary> CTor</summary>
+		/// <param name="id">PK value for RecMoney which data should be fetched into this RecMoney object</param>
+		/// <param name="validator">The custom validator object for this RecMoneyEntity</param>
+		public RecMoneyEntity(System.Int32 id, IValidator validator) : base("RecMoneyEntity")
+		{
+			InitClassEmpty(validator, null);
+			this.Id = id;
+		}
+
+		/// <summary>Protected CTor for deserialization</summary>
+		#if !CF
+		[System.Security.Permissions.SecurityPermission(System.Security.Permissions.SecurityAction.Demand, SerializationFormatter=true)]
+		#endif
+		[System.ComponentModel.EditorBrowsable(System.ComponentModel.EditorBrowsableState.Never)]
+		protected RecMoneyEntity(SerializationInfo info, StreamingContext context) : base(info, context)
+		{
+			if(SerializationHelper.Optimization != SerializationOptimization.Fast)
+			{
+				base.FixupDeserialization(FieldInfoProviderSingleton.GetInstance());
+			}
+			// __LLBLGENPRO_USER_CODE_REGION_START DeserializationConstructor
+			// __LLBLGENPRO_USER_CODE_REGION_END
+		}
+
+
+		/// <summary>Sets the related entity property to the entity specified. If the property is a collection, it will add the entity specified to that collection.</summary>
+		/// <remarks>Used by prefetch path logic.</remarks>
+		protected override void SetRelatedEntityProperty(string propertyName, IEntityCore entity)
+		{
+			switch(propertyName)
+			{
+				default:
+					break;
+			}
+			OnSetRelatedEntityProperty(propertyName, entity);
+		}
+
+
+		/// <summary>Gets a relationcollection based on the entity field passed in. Used by DataAccessAdapter to be able to do recursive deletes/saves</summary>
+		/// <param name="fieldName">Name of the field mapped onto the related field</param>
+		/// <returns>Related Entity, or empty collection if not found.</returns>
+		protected override SD.LLBLGen.Pro.ORMSupportClasses.RelationCollection GetRelationsForFieldOfType(string fieldName)
+		{
+			return GetRelationsForField(fieldName);
+		}
+
+		/// <summary>Gets a relationcollection based on the entity field passed in. Used by DataAccessAdapter to be able to do recursive deletes/saves. Static overload.</summary>
+		/// <param name="fieldName">Name of the field mapped onto the related field</param>
+		/// <returns>Related Entity, or empty collection if not found.</returns>
+		internal static SD.LLBLGen.Pro.ORMSupportClasses.RelationCollection GetRelationsForField(string fieldName)
+		{
+			SD.LLBLGen.Pro.ORMSupportClasses.RelationCollection toReturn = new SD.LLBLGen.Pro.ORMSupportClasses.RelationCollection();
+			switch(fieldName)
+			{
+				default:
+					// field name was not found: return an empty relation collection, not resulting in any action.
+					break;
+			}
+			return toReturn;
+		}
+
+		/// <summary> Checks if the relation mapped by the property name specified is a one way / single sided relation. If the passed in
+		/// name is null, it´ll check if the entity has any single-sided relations</summary>
+		/// <param name="propertyName">Name of the property which is mapped onto the relation to check, or null to check if the entity has any relations at all which
+		/// are single sided / one way</param>
+		/// <returns>true if the relation is one way / single sided, false otherwise. If propertyName is null, it'll return true if the entity has any single-sided relation at all</returns>
+		protected override bool CheckOneWayRelations(string propertyName)
+		{
+			int numberOfOneWayRelations = 0;
+			switch(propertyName ?? string.Empty)
+			{
+				default:
+					break;
+			}
+
+			return ((numberOfOneWayRelations > 0) || base.CheckOneWayRelations(propertyName));
+		}
+
+		/// <summary>Sets the related entity property to the entity specified. If the property is a collection, it will add the entity specified to that collection</summary>
+		/// <remarks>Used by EntityCollection for collection management</remarks>
+		protected override void SetRelatedEntity(IEntityCore relatedEntity, string fieldName)
+		{
+			switch(fieldName)
+			{
+				default:
+					// unknown fieldname specified, therefor not effectuated here.
+					break;
+			}
+		}
+
+		/// <summary> Unsets the related entity property which maps onto the fieldname specified. If the property is a collection, it will try to remove the entity passed in
+		/// from that collection</summary>
+		/// <remarks>Used by EntityCollection for collection management</remarks>
+		protected override void UnsetRelatedEntity(IEntityCore relatedEntity, string fieldName, bool signalRelatedEntityManyToOne)
+		{
+			switch(fieldName)
+			{
+				default:
+					// unknown fieldname specified, therefor not effectuated here.
+					break;
+			}
+		}
+
+		/// <summary> Gets a list of all entities where this entity has a relation to. These entities are depending on this entity, as this entity
+		/// is the leaf and the entities retrieved are the roots (e.g. Customer->Orders, Customer is returned)</summary>
+		/// <returns>A list with zero or more IEntity objects which are target of relations of this entity.</returns>
+		protected override List<SD.LLBLGen.Pro.ORMSupportClasses.IEntity2> GetDependingRelatedEntities()
+		{
+ 			// No entities are directly related (and depending on this one) on this entity, return empty collection
+			return new List<SD.LLBLGen.Pro.ORMSupportClasses.IEntity2>();
+		}
+
+		/// <summary> Gets a list of all entities where this entity has a relation to. These entities are depending on this entity, as this entity
+		/// is the leaf and the entities retrieved are the roots (e.g. Customer->Orders, Customer is returned)</summary>
+		/// <returns>A list with zero or more IEntity references</returns>
+		protected override List<SD.LLBLGen.Pro.ORMSupportClasses.IEntity2> GetDependentRelatedEntities()
+		{
+ 			// No entities depend on this entity, return empty collection
+			return new List<SD.LLBLGen.Pro.ORMSupportClasses.IEntity2>();
+		}
+
+		/// <summary> Gets the collections which are members of this entity. Can be used for recursive handling of entities.</summary>
+		/// <returns>A list with zero or more IEntityCollection objects.</returns>
+		protected override List<SD.LLBLGen.Pro.ORMSupportClasses.IEntityCollection2> GetMemberEntityCollections()
+		{
+			// No member collections are available, return empty collection
+			return new List<SD.LLBLGen.Pro.ORMSupportClasses.IEntityCollection2>();
+		}
+
+		/// <summary>Populates the serialization info with the data of this entity.
+		/// Calls the Base implementation of this method</summary>
+		#if !CF
+		[System.Security.Permissions.SecurityPermission(System.Security.Permissions.SecurityAction.Demand, SerializationFormatter=true)]
+		#endif
+		[System.ComponentModel.EditorBrowsable(System.ComponentModel.EditorBrowsableState.Never)]
+		protected override void GetObjectData(SerializationInfo info, StreamingContext context)
+		{
+			// __LLBLGENPRO_USER_CODE_REGION_START GetObjectData
+			// __LLBLGENPRO_USER_CODE_REGION_END
+			base.GetObjectData(info, context);
+		}
+
+
+		/// <summary>Returns a new IEntityRelation object, merged with the IEntityRelation object of the inheritance hierarchy root (if there is one)</summary>
+		protected override List<SD.LLBLGen.Pro.ORMSupportClasses.IEntityRelation> GetAllRelations()
+		{
+			return new RecMoneyRelations().GetAllRelations();
+		}
+		
+		/// <summary>Creates a new instance of the factory related to this entity</summary>
+		protected override SD.LLBLGen.Pro.ORMSupportClasses.IEntityFactory2 CreateEntityFactory()
+		{
+			return EntityFactoryCache2.GetEntityFactory(typeof(RecMoneyEntityFactory));
+		}
+
+
+		/// <summary>Adds the member collections to the collections queue (detailed process). Requires base collection to add itself</summary>
+		/// <param name="collectionsQueue">The collections queue.</param>
+		protected override void AddToMemberEntityCollectionsQueue(Queue<SD.LLBLGen.Pro.ORMSupportClasses.IEntityCollection2> collectionsQueue)
+		{
+			base.AddToMemberEntityCollectionsQueue(collectionsQueue);
+		}
+
+		/// <summary>Gets the member collections from the collections queue (detailed process). Requires base collection to retrieve its own collections.</summary>
+		/// <param name="collectionsQueue">The collections queue.</param>
+		protected override void GetFromMemberEntityCollectionsQueue(Queue<SD.LLBLGen.Pro.ORMSupportClasses.IEntityCollection2> collectionsQueue)
+		{
+			base.GetFromMemberEntityCollectionsQueue(collectionsQueue);
+		}
+		
+		/// <summary>Returns true if this entity have any populated child-collections</summary>
+		/// <returns></returns>
+		protected override bool HasPopulatedMemberEntityCollections()
+		{
+			var result = false;
+			return result || base.HasPopulatedMemberEntityCollections();
+		}
+
+
+		/// <summary>Creates the member entity collections queue with member collections. Requires base method to be called so it can do its process.</summary>
+		/// <param name="collectionsQueue">The collections queue.</param>
+		/// <param name="requiredQueue">List of graphs which have to be used for a fetch.</param>
+		protected override void CreateMemberEntityCollectionsQueue(Queue<SD.LLBLGen.Pro.ORMSupportClasses.IEntityCollection2> collectionsQueue, Queue<bool> requiredQueue)
+		{
+			base.CreateMemberEntityCollectionsQueue(collectionsQueue, requiredQueue);
+		}
+		
+		/// <summary>
+		/// Gets the queue of related data, as initialized by the prefetch logic.
+		/// </summary>
+		/// <returns>null if no related queues were required to be fetched, or a Dictionary of Queues keyed by entity type which contain data.</returns>
+		protected override Dictionary<string, object> GetRelatedData()
+		{
+			var toReturn = new Dictionary<string, object>();
+			return toReturn;
+		}
+
+
+		/// <summary>Initializes the class members</summary>
+		private void InitClassMembers()
+		{
+			PerformDependencyInjection();
+
+			// __LLBLGENPRO_USER_CODE_REGION_START InitClassMembers
+			// __LLBLGENPRO_USER_CODE_REGION_END			
+			
+			OnInitClassMembersComplete();
+		}
+
+
+		/// <summary>Sets up the custom property hashtables.</summary>
+		private static void SetupCustomPropertyHashtables()
+		{
+			_customProperties = new Dictionary<string, string>();
+			_fieldsCustomProperties = new Dictionary<string, Dictionary<string, string>>();
+			Dictionary<string, string> fieldHashtable;
+			fieldHashtable = new Dictionary<string, string>();
+			_fieldsCustomProperties.Add("AccountId", fieldHashtable);
+			fieldHashtable = new Dictionary<string, string>();
+			_fieldsCustomProperties.Add("Amount", fieldHashtable);
+			fieldHashtable = new Dictionary<string, string>();
+			_fieldsCustomProperties.Add("ChequeId", fieldHashtable);
+			fieldHashtable = new Dictionary<string, string>();
+			_fieldsCustomProperties.Add("Comment", fieldHashtable);
+			fieldHashtable = new Dictionary<string, string>();
+			_fieldsCustomProperties.Add("ExtraPaid", fieldHashtable);
+			fieldHashtable = new Dictionary<string, string>();
+			_fieldsCustomProperties.Add("FkUnitId_", fieldHashtable);
+			fieldHashtable = new Dictionary<string, string>();
+			_fieldsCustomProperties.Add("GroupId_", fieldHashtable);
+			fieldHashtable = new Dictionary<string, string>();
+			_fieldsCustomProperties.Add("Id", fieldHashtable);
+			fieldHashtable = new Dictionary<string, string>();
+			_fieldsCustomProperties.Add("InsertDate", fieldHashtable);
+			fieldHashtable = new Dictionary<string, string>();
+			_fieldsCustomProperties.Add("InsertPersonId", fieldHashtable);
+			fieldHashtable = new Dictionary<string, string>();
+			_fieldsCustomProperties.Add("IsCancel", fieldHashtable);
+			fieldHashtable = new Dictionary<string, string>();
+			_fieldsCustomProperties.Add("ManualPaymentId", fieldHashtable);
+			fieldHashtable = new Dictionary<string, string>();
+			_fieldsCustomProperties.Add("NewCredit", fieldHashtable);
+			fieldHashtable = new Dictionary<string, string>();
+			_fieldsCustomProperties.Add("OldCredit", fieldHashtable);
+			fieldHashtable = new Dictionary<string, string>();
+			_fieldsCustomProperties.Add("OnlineOrderId", fieldHashtable);
+			fieldHashtable = new Dictionary<string, string>();
+			_fieldsCustomProperties.Add("PayerId", fieldHashtable);
+			fieldHashtable = new Dictionary<string, string>();
+			_fieldsCustomProperties.Add("PayKind", fieldHashtable);
+			fieldHashtable = new Dictionary<string, string>();
+			_fieldsCustomProperties.Add("RealReceivedDate", fieldHashtable);
+			fieldHashtable = new Dictionary<string, string>();
+			_fieldsCustomProperties.Add("RecDate", fieldHashtable);
+			fieldHashtable = new Dictionary<string, string>();
+			_fieldsCustomProperties.Add("ReferenceId", fieldHashtable);
+			fieldHashtable = new Dictionary<string, string>();
+			_fieldsCustomProperties.Add("RemainingDuesAmount", fieldHashtable);
+			fieldHashtable = new Dictionary<string, string>();
+			_fieldsCustomProperties.Add("ResidNo", fieldHashtable);
+			fieldHashtable = new Dictionary<string, string>();
+			_fieldsCustomProperties.Add("UpdateDate", fieldHashtable);
+			fieldHashtable = new Dictionary<string, string>();
+			_fieldsCustomProperties.Add("UpdatePersonId", fieldHashtable);
+		}
+
+
+		/// <summary>Initializes the class with empty data, as if it is a new Entity.</summary>
+		private void InitClassEmpty(IValidator validator, IEntityFields2 fields)
+		{
+			OnInitializing();
+			this.Fields = fields ?? CreateFields();
+			this.Validator = validator;
+			InitClassMembers();
+
+			// __LLBLGENPRO_USER_CODE_REGION_START InitClassEmpty
+			// __LLBLGENPRO_USER_CODE_REGION_END
+			
+			OnInitialized();
+		}
+
+
+		/// <summary>Returns a new instance of this entity's IRelationCollection implementing class.</summary>
+		public static RecMoneyRelations Relations
+		{
+			get	{ return new RecMoneyRelations(); }
+		}
+
+
+		/// <summary>Returns the static dictionary with custom properties</summary>
+		public static Dictionary<string, string> CustomProperties
+		{
+			get { return _customProperties;}
+		}
+
+		/// <summary> Gets the custom properties for this entity type</summary>
+		/// <remarks> Useful in presentation layers to enhance/store data with entities. </remarks>
+		[Browsable(false), XmlIgnore]
+		protected override Dictionary<string, string> CustomPropertiesOfType
+		{
+			get { return CustomProperties;}
+		}
+
+		/// <summary>Returns the static dictionary with custom field properties.</summary>
+		public static Dictionary<string, Dictionary<string, string>> FieldsCustomProperties
+		{
+			get { return _fieldsCustomProperties;}
+		}
+
+		/// <summary> Gets the custom fields properties for this entity type</summary>
+		/// <remarks> Useful in presentation layers to enhance/store data with fields (of this entity type).</remarks>
+		[Browsable(false), XmlIgnore]
+		protected override Dictionary<string, Dictionary<string, string>> FieldsCustomPropertiesOfType
+		{
+			get { return FieldsCustomProperties;}
+		}
+
+		/// <summary> The AccountId property of the Entity RecMoney<br/><br/></summary>
+		/// <remarks>Mapped on  table field: "RecMoney"."AccountID".<br/>Table field type characteristics (type, precision, scale, length): Integer, 10, 0, 0.<br/>Table field behavior characteristics (is nullable, is PK, is identity): true, false, false</remarks>
+		public virtual Nullable<System.Int32> AccountId
+		{
+			get { return (Nullable<System.Int32>)GetValue((int)RecMoneyFieldIndex.AccountId, false); }
+			set	{ SetValue((int)RecMoneyFieldIndex.AccountId, value); }
+		}
+
+		/// <summary> The Amount property of the Entity RecMoney<br/><br/></summary>
+		/// <remarks>Mapped on  table field: "RecMoney"."Amount".<br/>Table field type characteristics (type, precision, scale, length): Double, 15, 0, 0.<br/>Table field behavior characteristics (is nullable, is PK, is identity): false, false, false</remarks>
+		public virtual System.Double Amount
+		{
+			get { return (System.Double)GetValue((int)RecMoneyFieldIndex.Amount, true); }
+			set	{ SetValue((int)RecMoneyFieldIndex.Amount, value); }
+		}
+
+		/// <summary> The ChequeId property of the Entity RecMoney<br/><br/></summary>
+		/// <remarks>Mapped on  table field: "RecMoney"."ChequeID".<br/>Table field type characteristics (type, precision, scale, length): Integer, 10, 0, 0.<br/>Table field behavior characteristics (is nullable, is PK, is identity): true, false, false</remarks>
+		public virtual Nullable<System.Int32> ChequeId
+		{
+			get { return (Nullable<System.Int32>)GetValue((int)RecMoneyFieldIndex.ChequeId, false); }
+			set	{ SetValue((int)RecMoneyFieldIndex.ChequeId, value); }
+		}
+
+		/// <summary> The Comment property of the Entity RecMoney<br/><br/></summary>
+		/// <remarks>Mapped on  table field: "RecMoney"."Comment".<br/>Table field type characteristics (type, precision, scale, length): LongVarWChar, 0, 0, 536870911.<br/>Table field behavior characteristics (is nullable, is PK, is identity): true, false, false</remarks>
+		public virtual System.String Comment
+		{
+			get { return (System.String)GetValue((int)RecMoneyFieldIndex.Comment, true); }
+			set	{ SetValue((int)RecMoneyFieldIndex.Comment, value); }
+		}
+
+		/// <summary> The ExtraPaid property of the Entity RecMoney<br/><br/></summary>
+		/// <remarks>Mapped on  table field: "RecMoney"."ExtraPaid".<br/>Table field type characteristics (type, precision, scale, length): Double, 15, 0, 0.<br/>Table field behavior characteristics (is nullable, is PK, is identity): true, false, false</remarks>
+		public virtual Nullable<System.Double> ExtraPaid
+		{
+			get { return (Nullable<System.Double>)GetValue((int)RecMoneyFieldIndex.ExtraPaid, false); }
+			set	{ SetValue((int)RecMoneyFieldIndex.ExtraPaid, value); }
+		}
+
+		/// <summary> The FkUnitId_ property of the Entity RecMoney<br/><br/></summary>
+		/// <remarks>Mapped on  table field: "RecMoney"."FK_UnitID_".<br/>Table field type characteristics (type, precision, scale, length): VarWChar, 0, 0, 30.<br/>Table field behavior characteristics (is nullable, is PK, is identity): false, false, false</remarks>
+		public virtual System.String FkUnitId_
+		{
+			get { return (System.String)GetValue((int)RecMoneyFieldIndex.FkUnitId_, true); }
+			set	{ SetValue((int)RecMoneyFieldIndex.FkUnitId_, value); }
+		}
+
+		/// <summary> The GroupId_ property of the Entity RecMoney<br/><br/></summary>
+		/// <remarks>Mapped on  table field: "RecMoney"."GroupID_".<br/>Table field type characteristics (type, precision, scale, length): Integer, 10, 0, 0.<br/>Table field behavior characteristics (is nullable, is PK, is identity): false, false, false</remarks>
+		public virtual System.Int32 GroupId_
+		{
+			get { return (System.Int32)GetValue((int)RecMoneyFieldIndex.GroupId_, true); }
+			set	{ SetValue((int)RecMoneyFieldIndex.GroupId_, value); }
+		}
+
+		/// <summary> The Id property of the Entity RecMoney<br/><br/></summary>
+		/// <remarks>Mapped on  table field: "RecMoney"."ID".<br/>Table field type characteristics (type, precision, scale, length): Integer, 10, 0, 0.<br/>Table field behavior characteristics (is nullable, is PK, is identity): false, true, true</remarks>
+		public virtual System.Int32 Id
+		{
+			get { return (System.Int32)GetValue((int)RecMoneyFieldIndex.Id, true); }
+			set	{ SetValue((int)RecMoneyFieldIndex.Id, value); }
+		}
+
+		/// <summary> The InsertDate property of the Entity RecMoney<br/><br/></summary>
+		/// <remarks>Mapped on  table field: "RecMoney"."InsertDate".<br/>Table field type characteristics (type, precision, scale, length): VarWChar, 0, 0, 10.<br/>Table field behavior characteristics (is nullable, is PK, is identity): true, false, false</remarks>
+		public virtual System.String InsertDate
+		{
+			get { return (System.String)GetValue((int)RecMoneyFieldIndex.InsertDate, true); }
+			set	{ SetValue((int)RecMoneyFieldIndex.InsertDate, value); }
+		}
+
+		/// <summary> The InsertPersonId property of the Entity RecMoney<br/><br/></summary>
+		/// <remarks>Mapped on  table field: "RecMoney"."InsertPersonID".<br/>Table field type characteristics (type, precision, scale, length): Integer, 10, 0, 0.<br/>Table field behavior characteristics (is nullable, is PK, is identity): true, false, false</remarks>
+		public virtual Nullable<System.Int32> InsertPersonId
+		{
+			get { return (Nullable<System.Int32>)GetValue((int)RecMoneyFieldIndex.InsertPersonId, false); }
+			set	{ SetValue((int)RecMoneyFieldIndex.InsertPersonId, value); }
+		}
+
+		/// <summary> The IsCancel property of the Entity RecMoney<br/><br/></summary>
+		/// <remarks>Mapped on  table field: "RecMoney"."isCancel".<br/>Table field type characteristics (type, precision, scale, length): Boolean, 0, 0, 2.<br/>Table field behavior characteristics (is nullable, is PK, is identity): false, false, false</remarks>
+		public virtual System.Boolean IsCancel
+		{
+			get { return (System.Boolean)GetValue((int)RecMoneyFieldIndex.IsCancel, true); }
+			set	{ SetValue((int)RecMoneyFieldIndex.IsCancel, value); }
+		}
+
+		/// <summary> The ManualPaymentId property of the Entity RecMoney<br/><br/></summary>
+		/// <remarks>Mapped on  table field: "RecMoney"."ManualPaymentID".<br/>Table field type characteristics (type, precision, scale, length): Integer, 10, 0, 0.<br/>Table field behavior characteristics (is nullable, is PK, is identity): true, false, false</remarks>
+		public virtual Nullable<System.Int32> ManualPaymentId
+		{
+			get { return (Nullable<System.Int32>)GetValue((int)RecMoneyFieldIndex.ManualPaymentId, false); }
+			set	{ SetValue((int)RecMoneyFieldIndex.ManualPaymentId, value); }
+		}
+
+		/// <summary> The NewCredit property of the Entity RecMoney<br/><br/></summary>
+		/// <remarks>Mapped on  table field: "RecMoney"."NewCredit".<br/>Table field type characteristics (type, precision, scale, length): Double, 15, 0, 0.<br/>Table field behavior characteristics (is nullable, is PK, is identity): true, false, false</remarks>
+		public virtual Nullable<System.Double> NewCredit
+		{
+			get { return (Nullable<System.Double>)GetValue((int)RecMoneyFieldIndex.NewCredit, false); }
+			set	{ SetValue((int)RecMoneyFieldIndex.NewCredit, value); }
+		}
+
+		/// <summary> The OldCredit property of the Entity RecMoney<br/><br/></summary>
+		/// <remarks>Mapped on  table field: "RecMoney"."OldCredit".<br/>Table field type characteristics (type, precision, scale, length): Double, 15, 0, 0.<br/>Table field behavior characteristics (is nullable, is PK, is identity): true, false, false</remarks>
+		public virtual Nullable<System.Double> OldCredit
+		{
+			get { return (Nullable<System.Double>)GetValue((int)RecMoneyFieldIndex.OldCredit, false); }
+			set	{ SetValue((int)RecMoneyFieldIndex.OldCredit, value); }
+		}
+
+		/// <summary> The OnlineOrderId property of the Entity RecMoney<br/><br/></summary>
+		/// <remarks>Mapped on  table field: "RecMoney"."OnlineOrderID".<br/>Table field type characteristics (type, precision, scale, length): Integer, 10, 0, 0.<br/>Table field behavior characteristics (is nullable, is PK, is identity): true, false, false</remarks>
+		public virtual Nullable<System.Int32> OnlineOrderId
+		{
+			get { return (Nullable<System.Int32>)GetValue((int)RecMoneyFieldIndex.OnlineOrderId, false); }
+			set	{ SetValue((int)RecMoneyFieldIndex.OnlineOrderId, value); }
+		}
+
+		/// <summary> The PayerId property of the Entity RecMoney<br/><br/></summary>
+		/// <remarks>Mapped on  table field: "RecMoney"."PayerID".<br/>Table field type characteristics (type, precision, scale, length): Integer, 10, 0, 0.<br/>Table field behavior characteristics (is nullable, is PK, is identity): false, false, false</remarks>
+		public virtual System.Int32 PayerId
+		{
+			get { return (System.Int32)GetValue((int)RecMoneyFieldIndex.PayerId, true); }
+			set	{ SetValue((int)RecMoneyFieldIndex.PayerId, value); }
+		}
+
+		/// <summary> The PayKind property of the Entity RecMoney<br/><br/></summary>
+		/// <remarks>Mapped on  table field: "RecMoney"."PayKind".<br/>Table field type characteristics (type, precision, scale, length): VarWChar, 0, 0, 50.<br/>Table field behavior characteristics (is nullable, is PK, is identity): true, false, false</remarks>
+		public virtual System.String PayKind
+		{
+			get { return (System.String)GetValue((int)RecMoneyFieldIndex.PayKind, true); }
+			set	{ SetValue((int)RecMoneyFieldIndex.PayKind, value); }
+		}
+
+		/// <summary> The RealReceivedDate property of the Entity RecMoney<br/><br/></summary>
+		/// <remarks>Mapped on  table field: "RecMoney"."RealReceivedDate".<br/>Table field type characteristics (type, precision, scale, length): VarWChar, 0, 0, 10.<br/>Table field behavior characteristics (is nullable, is PK, is identity): true, false, false</remarks>
+		public virtual System.String RealReceivedDate
+		{
+			get { return (System.String)GetValue((int)RecMoneyFieldIndex.RealReceivedDate, true); }
+			set	{ SetValue((int)RecMoneyFieldIndex.RealReceivedDate, value); }
+		}
+
+		/// <summary> The RecDate property of the Entity RecMoney<br/><br/></summary>
+		/// <remarks>Mapped on  table field: "RecMoney"."RecDate".<br/>Table field type characteristics (type, precision, scale, length): VarWChar, 0, 0, 10.<br/>Table field behavior characteristics (is nullable, is PK, is identity): false, false, false</remarks>
+		public virtual System.String RecDate
+		{
+			get { return (System.String)GetValue((int)RecMoneyFieldIndex.RecDate, true); }
+			set	{ SetValue((int)RecMoneyFieldIndex.RecDate, value); }
+		}
+
+		/// <summary> The ReferenceId property of the Entity RecMoney<br/><br/></summary>
+		/// <remarks>Mapped on  table field: "RecMoney"."ReferenceID".<br/>Table field type characteristics (type, precision, scale, length): VarWChar, 0, 0, 255.<br/>Table field behavior characteristics (is nullable, is PK, is identity): true, false, false</remarks>
+		public virtual System.String ReferenceId
+		{
+			get { return (System.String)GetValue((int)RecMoneyFieldIndex.ReferenceId, true); }
+			set	{ SetValue((int)RecMoneyFieldIndex.ReferenceId, value); }
+		}
+
+		/// <summary> The RemainingDuesAmount property of the Entity RecMoney<br/><br/></summary>
+		/// <remarks>Mapped on  table field: "RecMoney"."RemainingDuesAmount".<br/>Table field type characteristics (type, precision, scale, length): Double, 15, 0, 0.<br/>Table field behavior characteristics (is nullable, is PK, is identity): true, false, false</remarks>
+		public virtual Nullable<System.Double> RemainingDuesAmount
+		{
+			get { return (Nullable<System.Double>)GetValue((int)RecMoneyFieldIndex.RemainingDuesAmount, false); }
+			set	{ SetValue((int)RecMoneyFieldIndex.RemainingDuesAmount, value); }
+		}
+
+		/// <summary> The ResidNo property of the Entity RecMoney<br/><br/></summary>
+		/// <remarks>Mapped on  table field: "RecMoney"."ResidNo".<br/>Table field type characteristics (type, precision, scale, length): Integer, 10, 0, 0.<br/>Table field behavior characteristics (is nullable, is PK, is identity): false, false, false</remarks>
+		public virtual System.Int32 ResidNo
+		{
+			get { return (System.Int32)GetValue((int)RecMoneyFieldIndex.ResidNo, true); }
+			set	{ SetValue((int)RecMoneyFieldIndex.ResidNo, value); }
+		}
+
+		/// <summary> The UpdateDate property of the Entity RecMoney<br/><br/></summary>
+		/// <remarks>Mapped on  table field: "RecMoney"."UpdateDate".<br/>Table field type characteristics (type, precision, scale, length): VarWChar, 0, 0, 10.<br/>Table field behavior characteristics (is nullable, is PK, is identity): true, false, false</remarks>
+		public virtual System.String UpdateDate
+		{
+			get { return (System.String)GetValue((int)RecMoneyFieldIndex.UpdateDate, true); }
+			set	{ SetValue((int)RecMoneyFieldIndex.UpdateDate, value); }
+		}
+
+		/// <summary> The UpdatePersonId property of the Entity RecMoney<br/><br/></summary>
+		/// <remarks>Mapped on  table field: "RecMoney"."UpdatePersonID".<br/>Table field type characteristics (type, precision, scale, length): Integer, 10, 0, 0.<br/>Table field behavior characteristics (is nullable, is PK, is identity): true, false, false</remarks>
+		public virtual Nullable<System.Int32> UpdatePersonId
+		{
+			get { return (Nullable<System.Int32>)GetValue((int)RecMoneyFieldIndex.UpdatePersonId, false); }
+			set	{ SetValue((int)RecMoneyFieldIndex.UpdatePersonId, value); }
+		}
+
+		/// <summary>Gets the inheritance hierarchy type of this instantiated entity.</summary>
+		protected override SD.LLBLGen.Pro.ORMSupportClasses.InheritanceHierarchyType LLBLGenProIsInHierarchyOfType
+		{
+			get { return SD.LLBLGen.Pro.ORMSupportClasses.InheritanceHierarchyType.None; }
+		}
+
+		/// <summary>Determines whether this entity instance is a subtype of another entity in the hierarchy.</summary>
+		protected override bool LLBLGenProIsSubType
+		{
+			get { return (false); }
+		}
+
+		/// <summary>Gets the LLBLGen Pro runtime type value of this instantiated entity.</summary>
+		[Browsable(false), XmlIgnore]
+		protected override int LLBLGenProEntityTypeValue
+		{
+			get { return (int)Zenrerix.DALAccess.EntityType.RecMoneyEntity; }
+		}
+	}
+}

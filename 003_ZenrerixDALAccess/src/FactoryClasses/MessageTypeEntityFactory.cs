@@ -1,0 +1,26 @@
+using SD.LLBLGen.Pro.ORMSupportClasses;
+using System;
+using Zenrerix.DALAccess.EntityClasses;
+using Zenrerix.DALAccess.HelperClasses;
+using Zenrerix.DALAccess;
+namespace Zenrerix.DALAccess.FactoryClasses
+{ 
+	/// <summary>Concrete factory for MessageTypeEntity instances</summary>
+	[Serializable]
+	public class MessageTypeEntityFactory : EntityFactoryBase2<Zenrerix.DALAccess.EntityClasses.MessageTypeEntity>
+	{
+		/// <summary>CTor</summary>
+		public MessageTypeEntityFactory() : base("MessageTypeEntity", EntityType.MessageTypeEntity, false)
+		{
+		}
+	
+		/// <summary>Create a new MessageTypeEntity object using the passed in IEntityFields object, and if necessary, additional factories from related factory objects.</summary>
+		/// <param name="fields">IEntityFields implementation with which the entity has to be initialized.</param>
+		/// <returns>Requested entity.</returns>
+		public override IEntity2 Create(IEntityFields2 fields)
+		{
+			IEntity2 toReturn = new MessageTypeEntity(fields);
+			return toReturn;
+		}
+	}
+}

@@ -1,0 +1,23 @@
+using System;
+using System.Collections.Generic;
+using SD.LLBLGen.Pro.ORMSupportClasses;
+
+namespace Zenrerix.DALAccess.RelationClasses
+{
+	/// <summary>Implements the relations factory for the entity: Account. </summary>
+	public partial class AccountRelations
+	{
+		/// <summary>CTor</summary>
+		public AccountRelations()
+		{
+		}
+
+		/// <summary>Gets all relations of the AccountEntity as a list of IEntityRelation objects.</summary>
+		/// <returns>a list of IEntityRelation objects</returns>
+		public virtual List<IEntityRelation> GetAllRelations()
+		{
+			List<IEntityRelation> toReturn = new List<IEntityRelation>();
+			return toReturn;
+		}
+	}
+}

@@ -1,0 +1,23 @@
+using System;
+using System.Collections.Generic;
+using SD.LLBLGen.Pro.ORMSupportClasses;
+
+namespace Zenrerix.DALAccess.RelationClasses
+{
+	/// <summary>Implements the relations factory for the entity: Contract. </summary>
+	public partial class ContractRelations
+	{
+		/// <summary>CTor</summary>
+		public ContractRelations()
+		{
+		}
+
+		/// <summary>Gets all relations of the ContractEntity as a list of IEntityRelation objects.</summary>
+		/// <returns>a list of IEntityRelation objects</returns>
+		public virtual List<IEntityRelation> GetAllRelations()
+		{
+			List<IEntityRelation> toReturn = new List<IEntityRelation>();
+			return toReturn;
+		}
+	}
+}

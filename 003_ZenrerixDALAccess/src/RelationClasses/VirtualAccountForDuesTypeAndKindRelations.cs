@@ -1,0 +1,23 @@
+using System;
+using System.Collections.Generic;
+using SD.LLBLGen.Pro.ORMSupportClasses;
+
+namespace Zenrerix.DALAccess.RelationClasses
+{
+	/// <summary>Implements the relations factory for the entity: VirtualAccountForDuesTypeAndKind. </summary>
+	public partial class VirtualAccountForDuesTypeAndKindRelations
+	{
+		/// <summary>CTor</summary>
+		public VirtualAccountForDuesTypeAndKindRelations()
+		{
+		}
+
+		/// <summary>Gets all relations of the VirtualAccountForDuesTypeAndKindEntity as a list of IEntityRelation objects.</summary>
+		/// <returns>a list of IEntityRelation objects</returns>
+		public virtual List<IEntityRelation> GetAllRelations()
+		{
+			List<IEntityRelation> toReturn = new List<IEntityRelation>();
+			return toReturn;
+		}
+	}
+}
