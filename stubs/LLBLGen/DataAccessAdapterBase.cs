@@ -5,6 +5,7 @@ using System;
 using System.Data;
 using System.Data.Common;
 using System.Globalization;
+using System.IO;
 using Mono.Data.Sqlite;
 using SD.LLBLGen.Pro.DQE.Access;
 
@@ -219,7 +220,8 @@ namespace SD.LLBLGen.Pro.ORMSupportClasses
 				DbConnectionStringBuilder jetConnectionString = new DbConnectionStringBuilder();
 				jetConnectionString.ConnectionString = _connectionString;
 				SqliteConnectionStringBuilder sqliteConnectionString = new SqliteConnectionStringBuilder();
-				sqliteConnectionString.DataSource = (string)jetConnectionString["Data Source"];
+				// Backslashes, as the program writes paths for Windows, become this system's separator.
+				sqliteConnectionString.DataSource = ((string)jetConnectionString["Data Source"]).Replace('\\', Path.DirectorySeparatorChar);
 				sqliteConnectionString.FailIfMissing = true;
 				_activeConnection = new SqliteConnection(sqliteConnectionString.ConnectionString);
 				_activeConnection.Open();
