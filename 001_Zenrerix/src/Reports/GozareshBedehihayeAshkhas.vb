@@ -1,0 +1,134 @@
+Imports DevExpress.XtraPrinting
+Imports DevExpress.XtraReports.UI
+
+Namespace Reports
+
+    ''' <summary>
+    ''' The persons debt report, previewed by rptDues over GozareshBedehihayeAshkhasDataSet.
+    ''' </summary>
+    Public Class GozareshBedehihayeAshkhas
+        Inherits XtraReport
+
+        Friend WithEvents TopMargin As TopMarginBand
+        Friend WithEvents Detail As DetailBand
+        Friend WithEvents BottomMargin As BottomMarginBand
+        Friend WithEvents XrLabel1 As XRLabel
+        Friend WithEvents XrLabel2 As XRLabel
+        Friend WithEvents XrLabel3 As XRLabel
+        Friend WithEvents Detail1 As DetailBand
+        Friend WithEvents DetailReport As DetailReportBand
+        Friend WithEvents XrLabel4 As XRLabel
+        Friend WithEvents XrLabel5 As XRLabel
+        Friend WithEvents XrLabel6 As XRLabel
+        Friend WithEvents XrLabel7 As XRLabel
+        Friend WithEvents XrLabel8 As XRLabel
+        Friend WithEvents XrLabel9 As XRLabel
+        Friend WithEvents XrLabel10 As XRLabel
+        Friend WithEvents XrLabel11 As XRLabel
+        Friend WithEvents XrLabel12 As XRLabel
+
+        Public Sub New()
+            InitializeComponent()
+        End Sub
+
+        Private Sub InitializeComponent()
+            Me.TopMargin = New TopMarginBand()
+            Me.Detail = New DetailBand()
+            Me.BottomMargin = New BottomMarginBand()
+            Me.XrLabel1 = New XRLabel()
+            Me.XrLabel2 = New XRLabel()
+            Me.XrLabel3 = New XRLabel()
+            Me.Detail1 = New DetailBand()
+            Me.DetailReport = New DetailReportBand()
+            Me.XrLabel4 = New XRLabel()
+            Me.XrLabel5 = New XRLabel()
+            Me.XrLabel6 = New XRLabel()
+            Me.XrLabel7 = New XRLabel()
+            Me.XrLabel8 = New XRLabel()
+            Me.XrLabel9 = New XRLabel()
+            Me.XrLabel10 = New XRLabel()
+            Me.XrLabel11 = New XRLabel()
+            Me.XrLabel12 = New XRLabel()
+            'XrLabel1
+            Me.XrLabel1.DataBindings.AddRange(New XRBinding() {New XRBinding("Text", Nothing, "GozareshBedehihayeAshkhasInfo.CompanyName")})
+            Me.XrLabel1.LocationF = New PointF(0!, 0!)
+            Me.XrLabel1.SizeF = New SizeF(969!, 25!)
+            Me.XrLabel1.TextAlignment = TextAlignment.TopRight
+            'XrLabel2
+            Me.XrLabel2.DataBindings.AddRange(New XRBinding() {New XRBinding("Text", Nothing, "GozareshBedehihayeAshkhasInfo.ReportTitle")})
+            Me.XrLabel2.LocationF = New PointF(0!, 25!)
+            Me.XrLabel2.SizeF = New SizeF(969!, 25!)
+            Me.XrLabel2.TextAlignment = TextAlignment.TopRight
+            'XrLabel3
+            Me.XrLabel3.DataBindings.AddRange(New XRBinding() {New XRBinding("Text", Nothing, "GozareshBedehihayeAshkhasInfo.RunDate")})
+            Me.XrLabel3.LocationF = New PointF(0!, 50!)
+            Me.XrLabel3.SizeF = New SizeF(969!, 25!)
+            Me.XrLabel3.TextAlignment = TextAlignment.TopRight
+            'Detail
+            Me.Detail.Controls.AddRange(New XRControl() {Me.XrLabel1, Me.XrLabel2, Me.XrLabel3})
+            Me.Detail.HeightF = 85!
+            'XrLabel4
+            Me.XrLabel4.DataBindings.AddRange(New XRBinding() {New XRBinding("Text", Nothing, "GozareshBedehihayeAshkhas.DuesDate")})
+            Me.XrLabel4.LocationF = New PointF(861.33!, 0!)
+            Me.XrLabel4.SizeF = New SizeF(107.67!, 25!)
+            Me.XrLabel4.TextAlignment = TextAlignment.TopRight
+            'XrLabel5
+            Me.XrLabel5.DataBindings.AddRange(New XRBinding() {New XRBinding("Text", Nothing, "GozareshBedehihayeAshkhas.UnitNo")})
+            Me.XrLabel5.LocationF = New PointF(753.67!, 0!)
+            Me.XrLabel5.SizeF = New SizeF(107.67!, 25!)
+            Me.XrLabel5.TextAlignment = TextAlignment.TopRight
+            'XrLabel6
+            Me.XrLabel6.DataBindings.AddRange(New XRBinding() {New XRBinding("Text", Nothing, "GozareshBedehihayeAshkhas.PersonName")})
+            Me.XrLabel6.LocationF = New PointF(646!, 0!)
+            Me.XrLabel6.SizeF = New SizeF(107.67!, 25!)
+            Me.XrLabel6.TextAlignment = TextAlignment.TopRight
+            'XrLabel7
+            Me.XrLabel7.DataBindings.AddRange(New XRBinding() {New XRBinding("Text", Nothing, "GozareshBedehihayeAshkhas.AddDueKind")})
+            Me.XrLabel7.LocationF = New PointF(538.33!, 0!)
+            Me.XrLabel7.SizeF = New SizeF(107.67!, 25!)
+            Me.XrLabel7.TextAlignment = TextAlignment.TopRight
+            'XrLabel8
+            Me.XrLabel8.DataBindings.AddRange(New XRBinding() {New XRBinding("Text", Nothing, "GozareshBedehihayeAshkhas.Amount")})
+            Me.XrLabel8.LocationF = New PointF(430.67!, 0!)
+            Me.XrLabel8.SizeF = New SizeF(107.67!, 25!)
+            Me.XrLabel8.TextAlignment = TextAlignment.TopRight
+            'XrLabel9
+            Me.XrLabel9.DataBindings.AddRange(New XRBinding() {New XRBinding("Text", Nothing, "GozareshBedehihayeAshkhas.PaidAmount")})
+            Me.XrLabel9.LocationF = New PointF(323!, 0!)
+            Me.XrLabel9.SizeF = New SizeF(107.67!, 25!)
+            Me.XrLabel9.TextAlignment = TextAlignment.TopRight
+            'XrLabel10
+            Me.XrLabel10.DataBindings.AddRange(New XRBinding() {New XRBinding("Text", Nothing, "GozareshBedehihayeAshkhas.UnitPayMethod")})
+            Me.XrLabel10.LocationF = New PointF(215.33!, 0!)
+            Me.XrLabel10.SizeF = New SizeF(107.67!, 25!)
+            Me.XrLabel10.TextAlignment = TextAlignment.TopRight
+            'XrLabel11
+            Me.XrLabel11.DataBindings.AddRange(New XRBinding() {New XRBinding("Text", Nothing, "GozareshBedehihayeAshkhas.RemainderToPay")})
+            Me.XrLabel11.LocationF = New PointF(107.67!, 0!)
+            Me.XrLabel11.SizeF = New SizeF(107.67!, 25!)
+            Me.XrLabel11.TextAlignment = TextAlignment.TopRight
+            'XrLabel12
+            Me.XrLabel12.DataBindings.AddRange(New XRBinding() {New XRBinding("Text", Nothing, "GozareshBedehihayeAshkhas.Comment")})
+            Me.XrLabel12.LocationF = New PointF(0!, 0!)
+            Me.XrLabel12.SizeF = New SizeF(107.67!, 25!)
+            Me.XrLabel12.TextAlignment = TextAlignment.TopRight
+            'Detail1
+            Me.Detail1.Controls.AddRange(New XRControl() {Me.XrLabel4, Me.XrLabel5, Me.XrLabel6, Me.XrLabel7, Me.XrLabel8, Me.XrLabel9, Me.XrLabel10, Me.XrLabel11, Me.XrLabel12})
+            Me.Detail1.HeightF = 25!
+            'DetailReport
+            Me.DetailReport.Bands.AddRange(New Band() {Me.Detail1})
+            Me.DetailReport.DataMember = "GozareshBedehihayeAshkhas"
+            'TopMargin
+            Me.TopMargin.HeightF = 100!
+            'BottomMargin
+            Me.BottomMargin.HeightF = 100!
+            'GozareshBedehihayeAshkhas
+            Me.Bands.AddRange(New Band() {Me.TopMargin, Me.Detail, Me.DetailReport, Me.BottomMargin})
+            Me.DataMember = "GozareshBedehihayeAshkhasInfo"
+            Me.Landscape = True
+            Me.PaperKind = System.Drawing.Printing.PaperKind.A4
+        End Sub
+
+    End Class
+
+End Namespace
