@@ -9,7 +9,6 @@ using System.Data;
 using System.Drawing;
 using System.Globalization;
 using System.Linq;
-using System.Text;
 using System.Windows.Forms;
 using DevExpress.XtraEditors.Controls;
 using DevExpress.XtraEditors.Repository;
@@ -207,7 +206,7 @@ namespace DevExpress.XtraEditors
             var view = rows as DataView;
             if (view != null)
             {
-                var filtered = new DataView(view.Table) { RowFilter = RowFilter(view.Table, text) };
+                var filtered = new DataView(view.Table) { RowFilter = Values.RowFilter(view.Table.Columns.Cast<DataColumn>(), text) };
                 grid.DataSource = filtered;
             }
             else
@@ -223,14 +222,6 @@ namespace DevExpress.XtraEditors
         static bool Contains(object value, string text)
         {
             return Convert.ToString(value, CultureInfo.CurrentCulture).IndexOf(text, StringComparison.CurrentCultureIgnoreCase) >= 0;
-        }
-
-        static string RowFilter(DataTable table, string text)
-        {
-            if (text.Length == 0) return "";
-            var escaped = new StringBuilder();
-            foreach (char c in text) escaped.Append("*%[]".IndexOf(c) >= 0 ? "[" + c + "]" : c == '\'' ? "''" : c.ToString());
-            return string.Join(" OR ", table.Columns.Cast<DataColumn>().Select(c => "CONVERT([" + c.ColumnName.Replace("]", "\\]") + "], 'System.String') LIKE '%" + escaped + "%'"));
         }
 
         void SelectRow(object row)

@@ -2,9 +2,12 @@
 // data source (DataTable, DataView, IListSource or IList).
 using System;
 using System.Collections;
+using System.Collections.Generic;
 using System.ComponentModel;
 using System.Data;
 using System.Globalization;
+using System.Linq;
+using System.Text;
 
 namespace DevExpress.XtraEditors
 {
@@ -72,6 +75,15 @@ namespace DevExpress.XtraEditors
             if (dataRow != null) return dataRow.Table.Columns.Contains(member) ? dataRow[member] : null;
             PropertyDescriptor property = TypeDescriptor.GetProperties(row).Find(member, true);
             return property == null ? null : property.GetValue(row);
+        }
+
+        /// <summary>A DataView row filter that keeps the rows with the text in one of the columns ("" for no text).</summary>
+        internal static string RowFilter(IEnumerable<DataColumn> columns, string text)
+        {
+            if (text.Length == 0) return "";
+            var escaped = new StringBuilder();
+            foreach (char c in text) escaped.Append("*%[]".IndexOf(c) >= 0 ? "[" + c + "]" : c == '\'' ? "''" : c.ToString());
+            return string.Join(" OR ", columns.Select(c => "CONVERT([" + c.ColumnName.Replace("]", "\\]") + "], 'System.String') LIKE '%" + escaped + "%'"));
         }
     }
 }
