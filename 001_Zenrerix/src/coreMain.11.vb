@@ -178,10 +178,10 @@ Partial Class coreMain
             End Try
             row(A.i.hh(16665)) = A.l.lwc(A.i.hh(47108), "")
             row(A.i.hh(17020)) = Persons.GetNameOf(PersonSelector1.EditValue, A.l.lvq.ConnectionString)
-            Dim selectedUnit As Zenrerix.Core.Access.Unit = Units.GetUnitById(mna, A.l.lvq.ConnectionString)
-            ' The membership is read for the person in PersonSelector1 and the unit in mna. Both
+            Dim selectedUnit As Zenrerix.Core.Access.Unit = Units.GetUnitById(_unitid, A.l.lvq.ConnectionString)
+            ' The membership is read for the person in PersonSelector1 and the unit in _unitid. Both
             ' must match for the type text below.
-            Dim membership As PersonUnitEntity = PersonUnit.GetPersonUnit(mna, PersonSelector1.EditValue, A.l.lvq.ConnectionString)
+            Dim membership As PersonUnitEntity = PersonUnit.GetPersonUnit(_unitid, PersonSelector1.EditValue, A.l.lvq.ConnectionString)
             ' The owner/tenant text is set first, and the inactive suffix below is appended to it,
             ' so an inactive owner gets both parts. Reversing these steps would lose the suffix.
             If membership.IsOwner Then
@@ -290,7 +290,7 @@ Partial Class coreMain
         End If
         frm.ShowDialog()
         ' Runs after the dialog closes, however it was closed.
-        mni()
+        LoadTenantCharts()
     End Sub
 
     Private Sub ChartControlSakenin_ObjectSelected(sender As Object, e As DevExpress.XtraCharts.HotTrackEventArgs) Handles ChartControlSakenin.ObjectSelected

@@ -8,8 +8,15 @@ Partial Public Class coreMain
     Private mLoadWellcomForm As Boolean = True
     Private mLoadPasswordForm As Boolean = True
 
+    Private kargahAsli As String
+    ''' <summary>
+    ''' The skin applied while none is stored.
+    ''' </summary>
+    Private mshkhssxldd As String = "DevExpress Style"
+
     Public Sub New()
         MyBase.New()
+        InitializeComponent()
 
         Try
 

@@ -120,7 +120,7 @@ Partial Public Class coreMain
 
         _sLoading = G("Text.AppLoad.Wait")
 
-        AutoReminder()
+        ShowReminders()
 
         TimerLoad1.Enabled = True
 
@@ -132,7 +132,7 @@ Partial Public Class coreMain
 
     Private Sub ShowCharts(ByVal ReloadFromDB As Boolean)
         Try
-            If _FormReady Then
+            If mnc Then
                 ' Pending window messages are processed first, so the form stays responsive before
                 ' the chart loads run.
                 Application.DoEvents()
@@ -158,11 +158,11 @@ Partial Public Class coreMain
         Try
 
             ' The unit selector reloads even when the form is not ready. Only the figures and
-            ' chart below depend on _FormReady.
+            ' chart below depend on mnc.
             UnitSelector1.LoadData(0)
 
 
-            If _FormReady Then
+            If mnc Then
 
                 AsyncDo(lblAllMetrazh, Sub() SetTextToLabel(PersianTools.ToPersianNumber(Statistics.AllMetrazhSummery(_CurrentDB.ConnectionString)) & G("Text.M")))
                 AsyncDo(lblUnitCount, Sub() SetTextToLabel(PersianTools.ToPersianNumber(Statistics.GetCountOfUnits(_CurrentDB.ConnectionString)) & G("Text.Item") & " - " & PersianTools.ToPersianNumber(Statistics.GetNoOfUnitsTenantResident(_CurrentDB.ConnectionString)) & G("Text.Person")))

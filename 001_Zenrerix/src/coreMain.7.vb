@@ -99,7 +99,7 @@ Partial Public Class coreMain
         End Using
         ' The navigation data is refreshed after the dialog closes, whatever its DialogResult, so
         ' changes made in the dialog show up in the main window.
-        _initializeNavis(True)
+        ShowCharts(True)
     End Sub
     Private Sub BtnGroups_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BtnGroups.ItemClick
         ' In the demo edition this feature does not open and only shows the demo notice.
@@ -226,7 +226,7 @@ Partial Public Class coreMain
             _am.Height = CInt(settings.Substring(settings.IndexOf("-") + 1))
         End If
         Dim _dr As System.Windows.Forms.DialogResult = _am.ShowDialog()
-        _initializeNavis(True)
+        ShowCharts(True)
     End Sub
     Private Sub btnMoshakhkhasatVahedha_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnMoshakhkhasatVahedha.ItemClick
         Dim _am As New rptMoshakhkhasatVahedha
@@ -434,7 +434,7 @@ Partial Public Class coreMain
         Dim _dr As System.Windows.Forms.DialogResult = _opt.ShowDialog()
         ' The people list is reloaded after the dialog closes so that edits appear in the main
         ' window.
-        _initializePersons()
+        loadPersonSelector()
     End Sub
 #End Region
 End Class

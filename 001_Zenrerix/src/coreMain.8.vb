@@ -221,7 +221,7 @@ Partial Public Class coreMain
             lciUnitsPhones.Visibility = DevExpress.XtraLayout.Utils.LayoutVisibility.Never
         End If
 
-        mnh()
+        ShowStatisticCharts()
 
         ' With mnc False none of the chart widgets load, and every dashboard group, including the
         ' balance and debt groups, is hidden.
@@ -253,7 +253,7 @@ Partial Public Class coreMain
             tsWithHistory.IsOn = False
         End If
         loadPersonSelector()
-        mrd()
+        LoadTenantCharts()
         mnb = False
     End Sub
 
@@ -271,7 +271,7 @@ Partial Public Class coreMain
         Try
             TimerLoad2.Enabled = False
 
-            mnk()
+            LoadSkinsGallery()
 
             If Functions.getSettingValue("", frmPreferences.DefaultNo) = frmPreferences.DefaultNo Then
                 If Functions.getSettingValue(frmPreferences.cSodoorGhabz, frmPreferences.DefaultYes) = frmPreferences.DefaultYes Then
@@ -423,7 +423,7 @@ Partial Public Class coreMain
     Private Sub btnSodourGhabzVahed_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSodourGhabzVahed.Click
         If PersonSelector1.EditValue > 0 Then
             Using obj As New optGhabzCharge
-                obj.preselectedunit = mna
+                obj.preselectedunit = _unitid
                 Dim opt As String
 
                 opt = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(DBSettings.RegistryPath & frmFilters.CodePlace).GetValue(frmFilters.CodeAkharinGhabzCharge)

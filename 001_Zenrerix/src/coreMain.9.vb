@@ -34,7 +34,7 @@ Partial Public Class coreMain
             ' A missing or unreadable logo file is not fatal. The Logo field is left as Nothing
             ' and the report still prints.
             Try
-                Dim logo As String = REsourceFilesPAth & "logo.jpg"
+                Dim logo As String = IO.Path.Combine(A.k.lhn, "logo.jpg")
 
                 If IO.File.Exists(logo) Then
                     row("Logo") = File.ReadAllBytes(logo)
@@ -118,7 +118,7 @@ Partial Public Class coreMain
             Dim dr = frm.ShowDialog
         End Using
     End Sub
-    Private Sub btnSodourGhabzVahed_Click(sender As Object, e As EventArgs) Handles btnSodourGhabzVahedSideBar2.Click
+    Private Sub btnSodourGhabzVahedSideBar2_Click(sender As Object, e As EventArgs) Handles btnSodourGhabzVahedSideBar2.Click
         ' Only opens when a unit is selected. With no selection the click does nothing.
         If UnitSelector1.EditValue > 0 Then
             Using frm As New optGhabzCharge
@@ -170,8 +170,8 @@ Partial Public Class coreMain
             Dim dr = frm.ShowDialog
             ' The unit edits may change the person's figures, so the person data and the balance
             ' are reloaded after the dialog closes.
-            InitDataOfFinancialPerson()
-            ShowTaraz()
+            PersonSelector1_EditValueChanged()
+            loadPersonSelector()
         Catch ex As Exception
             DevExpress.XtraEditors.XtraMessageBox.Show(String.Format(LanguageMessageOperationError, LanguageMessageSorry, ex.Message), LanguageMessageOperationErrorTitle, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
@@ -343,7 +343,7 @@ Partial Public Class coreMain
             ' written.
             AllSettingValues = Settings.GetAllSettingValues(DataBaseConection.ConnectionString)
         End If
-        ShowTaraz()
+        loadPersonSelector()
     End Sub
 
     Private Sub btnRecPaySettings_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnRecPaySettings.ItemClick
@@ -402,9 +402,9 @@ Partial Public Class coreMain
             ' e.Item is Nothing when the double-click is not on a tile.
             If Not IsNothing(e.Item) Then
                 Dim RowIndex As Integer = e.Item.RowHandle
-                ' The person id is read from TileColumnPersonId of the clicked tile's row. A value
+                ' The person id is read from TileViewColumnPersonId of the clicked tile's row. A value
                 ' that cannot convert to Integer ends in the error box.
-                Dim personid As Integer = CType(TileViewPersonsAssets.GetRowCellValue(RowIndex, TileColumnPersonId), Integer)
+                Dim personid As Integer = CType(TileViewPersonsAssets.GetRowCellValue(RowIndex, TileViewColumnPersonId), Integer)
                 PersonSelector1.EditValue = personid
                 DockPanelQuickAccessToPerson.Show()
             End If
@@ -423,7 +423,7 @@ Partial Public Class coreMain
             Dim dr = frm.ShowDialog()
             ' Refreshes the dues data after the dialog closes, with False, while the form is still
             ' inside the Using block.
-            RefreshDuesData(False)
+            ShowCharts(False)
         End Using
     End Sub
 
@@ -440,7 +440,7 @@ Partial Public Class coreMain
             frm.Height = CInt(vbLen.Substring(vbLen.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator) + 1))
         End If
         Dim dr = frm.ShowDialog()
-        RefreshDuesData(True)
+        ShowCharts(True)
     End Sub
 
     Private Sub btnPenaltyProfiles_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnPenaltyProfiles.ItemClick
