@@ -1074,6 +1074,13 @@ CREATE TABLE "VirtualAccounts" (
   "UpdatePersonID" INT
 );
 
+-- views for the given SQL
+-- widgetDakhlKharj reads two saved queries of the Access database. Transactions: the costs, by date and
+-- amount; the fund and the center the chart may filter on are kept nowhere, so TransactionParentId is
+-- empty and the unset filters ('%') take every cost. Payments: the receipts not cancelled.
+CREATE VIEW "Transactions" AS SELECT "CostDate" AS "ExpenseDate", "Amount", '' AS "TransactionParentId" FROM "Cost";
+CREATE VIEW "Payments" AS SELECT "RecDate" AS "PaidDate", "Amount" AS "PaidAmount" FROM "RecMoney" WHERE "isCancel" = 0;
+
 -- First start: the complex as group 1 (the settings form renames it), and one user who can log in:
 -- administrator / admin, in the administrators' role.
 INSERT INTO "Groups" ("ID", "Name") VALUES (1, 'مجتمع');
