@@ -71,6 +71,13 @@ Partial Public Class coreMain
         cmbPersonUnits.Properties.Items.Clear()
     End Sub
 
+    ''' <summary>
+    ''' The ribbon's button for the correction of the account codes opens what Ctrl+Shift+F8 opens.
+    ''' </summary>
+    Private Sub btnKBCorrect_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnKBCorrect.ItemClick
+        coreMain_KeyDown(Me, New KeyEventArgs(Keys.Control Or Keys.Shift Or Keys.F8))
+    End Sub
+
 #End Region
 
 #Region "Texts of the error boxes"
@@ -169,45 +176,4 @@ Partial Public Class coreMain
 
 #End Region
 
-End Class
-
-Partial Friend NotInheritable Class co
-
-    ''' <summary>
-    ''' Whether the reminder stored under key is on: a stored yes is Active, a stored no Inactive,
-    ''' and defaultState while none is stored.
-    ''' </summary>
-    Public Shared Function controlVariables(ByVal key As String, ByVal defaultState As controlSetState) As controlSetState
-        Dim value As String = A.l.lwc(key, "")
-        If value = A.i.hh(14471) Then Return controlSetState.Active
-        If value = A.i.hh(14568) Then Return controlSetState.Inactive
-        Return defaultState
-    End Function
-
-End Class
-
-Partial Friend NotInheritable Class Consts
-    Public Const KeyShowHistoryOfPersonAccounting As String = "ShowHistoryOfPersonAccounting"
-End Class
-
-Partial Friend NotInheritable Class frmPreferences
-    Public Const cDefaultIsHistory As String = Consts.KeyShowHistoryOfPersonAccounting
-    Public Const cSodoorGhabz As String = "Reminder4CalcMonthlyCharge"
-End Class
-
-Partial Friend NotInheritable Class frmConfigs
-    Public Const ttsPersons As String = "سابق"
-    Public Const cShartTarikhSare_Mahane As String = "MonthlyChargeReminderDay"
-    Public Const DefaultDay As String = "1"
-End Class
-
-Partial Friend NotInheritable Class DBSettings
-    Public Const RegistryPath As String = "Software\Zenrerix"
-End Class
-
-Partial Public Class AccessDBFunctions
-    ''' <summary>
-    ''' The web service's password while none is set.
-    ''' </summary>
-    Public Const DefaultPassword As String = ""
 End Class

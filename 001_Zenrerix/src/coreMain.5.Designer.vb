@@ -1315,8 +1315,6 @@ Partial Class coreMain
         Me.Timer1.Interval = 60000
         Me.TimerLoad1.Interval = 200
         Me.TimerLoad2.Interval = 200
-        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(1184, 761)
         Me.Controls.Add(Me.LayoutControl1)
         Me.Controls.Add(Me.DockPanelNotifications)
