@@ -39,13 +39,6 @@ Partial Friend NotInheritable Class DBSettings
     Public Const RegistryPath As String = "Software\Zenrerix"
 End Class
 
-Partial Public Class AccessDBFunctions
-    ''' <summary>
-    ''' The web service's password while none is set.
-    ''' </summary>
-    Public Const DefaultPassword As String = ""
-End Class
-
 Partial Friend NotInheritable Class ApplicationTools
     Public Shared ReadOnly currentLibraryVersion As String = Application.ProductVersion
 End Class
