@@ -45,7 +45,7 @@ Partial Public Class coreMain
             Catch ex As Exception
                 row("Logo") = Nothing
             End Try
-            row("Vahedname") = GetReportSettingValue(ReportRegistery.Keys.ManagerName, "")
+            row("Vahedname") = A.l.lwc(ReportRegistery.Keys.ManagerName, "")
             row("FullName") = Persons.GetNameOf(PersonSelector1.EditValue, DataBaseConection.ConnectionString)
             Dim unit = Units.GetUnitById(_unitid, DataBaseConection.ConnectionString)
             Dim unitOfPerson = PersonUnit.GetPersonUnit(_unitid, PersonSelector1.EditValue, DataBaseConection.ConnectionString)
@@ -77,8 +77,8 @@ Partial Public Class coreMain
             datasource.Tables(0).Rows.Add(row)
             Dim rpt As New Reports.BargeTasvieh
 
-            If GetReportFileSettingValue(ReportRegistery.Keys.BargeTasviehName, "default") = "default" Then
-                rpt = DevExpress.XtraReports.UI.XtraReport.FromFile(GetReportFileSettingValue(ReportRegistery.Keys.BargeTasviehPath, ""), True)
+            If A.l.lwc(ReportRegistery.Keys.BargeTasviehName, "default") = "default" Then
+                rpt = DevExpress.XtraReports.UI.XtraReport.FromFile(A.l.lwc(ReportRegistery.Keys.BargeTasviehPath, ""), True)
             Else
                 rpt = New Reports.BargeTasvieh
             End If
@@ -335,13 +335,13 @@ Partial Public Class coreMain
     Private Sub tsWithHistory_Toggled(sender As Object, e As EventArgs) Handles tsWithHistory.Toggled
         If Not _enableevents Then
             If tsWithHistory.IsOn Then
-                Settings.SetSettingValue(Consts.KeyShowHistoryOfPersonAccounting, GeneralYesValue, DomainPath, DataBaseConection.ConnectionString)
+                Settings.SetSettingValue(Consts.KeyShowHistoryOfPersonAccounting, A.i.hh(14471), A.k.lho, DataBaseConection.ConnectionString)
             Else
-                Settings.SetSettingValue(Consts.KeyShowHistoryOfPersonAccounting, GeneralNoValue, DomainPath, DataBaseConection.ConnectionString)
+                Settings.SetSettingValue(Consts.KeyShowHistoryOfPersonAccounting, A.i.hh(14568), A.k.lho, DataBaseConection.ConnectionString)
             End If
             ' Reloads the cache so that later reads of AllSettingValues see the value just
             ' written.
-            AllSettingValues = Settings.GetAllSettingValues(DataBaseConection.ConnectionString)
+            A.l.lvz = Settings.GetAllSettingValues(DataBaseConection.ConnectionString)
         End If
         ShowTaraz()
     End Sub

@@ -63,7 +63,7 @@ Public Class mngContractTypes
                     Case DataRowState.Deleted
                         ' A deleted row's fields can only be read through the Original version.
                         ' Reading the current version throws.
-                        ContractTypes.Delete(dttContractTypes.Rows(r)("Id", DataRowVersion.Original), BLL.clsCurrentUser.FullName, BLL.clsCurrentUser.ID, CurrentAppConfig.ConnectionString)
+                        ContractTypes.Delete(dttContractTypes.Rows(r)("Id", DataRowVersion.Original), Persons.GetNameOf(A.k.lho, CurrentAppConfig.ConnectionString), BLL.clsCurrentUser.ID, CurrentAppConfig.ConnectionString)
                 End Select
             Next
             ' The flag is cleared only after every row has been sent. If a row throws, the flag
@@ -123,7 +123,7 @@ Public Class mngContractTypes
     Private Sub mngContractTypes_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             ' The setting is compared as the exact string "True".
-            If GetConfig(ConfigBoundry.User, ConfigCategory.AutoFilterRow) = "True" Then
+            If A.l.lwc(ConfigBoundry.User, ConfigCategory.AutoFilterRow) = "True" Then
                 GridViewContractTypes.OptionsView.ShowAutoFilterRow = True
             Else
                 GridViewContractTypes.OptionsView.ShowAutoFilterRow = False

@@ -131,7 +131,7 @@ Public Class mngCostKinds
     Private Sub mngCostKinds_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             ' The auto-filter row is shown only when the stored setting equals GridLoaded.
-            If Globals.ReadSetting(My.Resources.sgesList, My.Resources.sgesListDefault) = My.Resources.GridLoaded Then
+            If A.l.lwc(My.Resources.sgesList, My.Resources.sgesListDefault) = My.Resources.GridLoaded Then
                 Me.GridViewCostKind.OptionsView.ShowAutoFilterRow = True
 
             Else

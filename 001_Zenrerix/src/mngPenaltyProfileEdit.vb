@@ -95,7 +95,7 @@ Public Class mngPenaltyProfileEdit
             ' For this application the charging mode is forced to daily, overriding the stored
             ' value. Selecting index 1 also raises SelectedIndexChanged, which enables the
             ' end-of-month option.
-            Dim IsMarketTahkim As Boolean = GetConfig("MainApplication") = "MarketTahkim"
+            Dim IsMarketTahkim As Boolean = A.l.lwc("MainApplication") = "MarketTahkim"
             If IsMarketTahkim Then
                 Me.rdgrppMonthlyOrDaily.SelectedIndex = 1
                 Me.rdgrppMonthlyOrDaily.Properties.Items(0).Enabled = False
@@ -251,9 +251,9 @@ Public Class mngPenaltyProfileEdit
                     End If
                     ' Keeping the new ID makes any later save from this same dialog an update
                     ' instead of a second insert.
-                    Me.PenaltyProfileID = Core.Access.PenaltyProfiles.CreatePenaltyProfile(PP, My.Common.Z.GetCurrentPersonnelID, DBContext.ConnectionString)
+                    Me.PenaltyProfileID = Core.Access.PenaltyProfiles.CreatePenaltyProfile(PP, A.k.lho, DBContext.ConnectionString)
                 Else
-                    Core.Access.PenaltyProfiles.UpdatePenaltyProfile(PP, My.Common.Z.GetCurrentPersonnelID, DBContext.ConnectionString)
+                    Core.Access.PenaltyProfiles.UpdatePenaltyProfile(PP, A.k.lho, DBContext.ConnectionString)
                 End If
 
                 ' A confirmation pops up and the form stays open for further edits.

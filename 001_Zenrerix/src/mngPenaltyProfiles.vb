@@ -216,7 +216,7 @@ Public Class mngPenaltyProfiles
     Private Sub tsSendSMS_Toggled(sender As Object, e As EventArgs) Handles tsSendSMS.Toggled
         If Not myLoad Then
             If tsSendSMS.IsOn Then
-                Settings.SetSettingValue(SettingsKeys.AllowSendSMSAfterPayrollSave, MySettingValues.TrueString, LoginInfo.LogedUser, AppSettings.AppConn.ConnectionString)
+                Settings.SetSettingValue(SettingsKeys.AllowSendSMSAfterPayrollSave, A.i.hh(14471), LoginInfo.LogedUser, AppSettings.AppConn.ConnectionString)
             Else
                 Settings.SetSettingValue(SettingsKeys.AllowSendSMSAfterPayrollSave, MySettingValues.FalseString, LoginInfo.LogedUser, AppSettings.AppConn.ConnectionString)
             End If
@@ -227,7 +227,7 @@ Public Class mngPenaltyProfiles
     Private Sub tsConfirmBeforeInsert_Toggled(sender As Object, e As EventArgs) Handles tsConfirmBeforeInsert.Toggled
         If Not myLoad Then
             If tsConfirmBeforeInsert.IsOn Then
-                Settings.SetSettingValue(SettingsKeys.ConfirmBeforeInsert, MySettingValues.TrueString, LoginInfo.LogedUser, AppSettings.AppConn.ConnectionString)
+                Settings.SetSettingValue(SettingsKeys.ConfirmBeforeInsert, A.i.hh(14471), LoginInfo.LogedUser, AppSettings.AppConn.ConnectionString)
             Else
                 Settings.SetSettingValue(SettingsKeys.ConfirmBeforeInsert, MySettingValues.FalseString, LoginInfo.LogedUser, AppSettings.AppConn.ConnectionString)
             End If

@@ -117,7 +117,7 @@ Public Class mngRecurringCosts
     Private Sub DetailWindow_Load(sender As Object, e As EventArgs) Handles Me.Load
 
         ' Any registry value other than the True constant hides the auto-filter row.
-        If GetRegistryValue(KashConsts.KashReg, KashConsts.KashReg_ShowSearchBar) = KashConsts.KashReg_ShowSearchBar_True Then
+        If A.l.lwc(KashConsts.KashReg, KashConsts.KashReg_ShowSearchBar) = KashConsts.KashReg_ShowSearchBar_True Then
             GridView1.OptionsView.ShowAutoFilterRow = True
         Else
             GridView1.OptionsView.ShowAutoFilterRow = False

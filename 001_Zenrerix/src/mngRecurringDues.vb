@@ -287,7 +287,7 @@ Public Class mngRecurringDues
 
     Private Sub mngRecurringDues_Load(sender As Object, e As EventArgs) Handles Me.Load
 
-        If GetValueInRegistry(Constants.WinShowAutoFilterRows, Constants.WinShowAutoFilterRowsDefVal) = Constants.ShowAutoFilterRows Then
+        If A.l.lwc(Constants.WinShowAutoFilterRows, Constants.WinShowAutoFilterRowsDefVal) = Constants.ShowAutoFilterRows Then
             GridView1.OptionsView.ShowAutoFilterRow = True
         Else
             GridView1.OptionsView.ShowAutoFilterRow = False

@@ -30,7 +30,7 @@ Partial Public Class mngSetting
         Next
 
         ''load accounts
-        Dim dlsf As List(Of Zenrerix.Core.Access.Account) = Zenrerix.Core.Access.Accounts.GetAccounts(Globals.llblgenProConfiguration.ConnectionString, True)
+        Dim dlsf As List(Of Zenrerix.Core.Access.Account) = Zenrerix.Core.Access.Accounts.GetAccounts(A.l.lvq.ConnectionString, True)
         For i As Integer = 0 To dlsf.Count - 1
             ' The same item instance goes into both account combos. EditValue on either one is
             ' matched against the account Id stored in Value.
@@ -151,7 +151,7 @@ Partial Public Class mngSetting
                 cmbPOSBANPort.SelectedItem = GetSettingValue(OtherSettings.COMPort, "NoDevice")
                 ' This branch writes POSBaudRate from the speed combo's current text during load
                 ' rather than reading it.
-                Zenrerix.Core.Access.Settings.SetSettingValue(Globals.OtherSettings.POSBaudRate, cmbPOSSpeed.Text, SettingsCategory, Globals.llblgenProConfiguration.ConnectionString)
+                Zenrerix.Core.Access.Settings.SetSettingValue(Globals.OtherSettings.POSBaudRate, cmbPOSSpeed.Text, SettingsCategory, A.l.lvq.ConnectionString)
             Else
                 rdgrpPOSConnectionType.SelectedIndex = 1
                 cmbCOMPort.SelectedItem = GetSettingValue(OtherSettings.COMPort, "NoDevice")
@@ -182,8 +182,8 @@ Partial Public Class mngSetting
 
 
         ' The logo is optional. Nothing is shown unless logo.bmp exists in DirectoryPath.
-        If (System.IO.File.Exists(DirectoryPath + "\logo.bmp") = True) Then
-            Dim fileStream As New System.IO.FileStream(DirectoryPath + "\logo.bmp", System.IO.FileMode.Open)
+        If (System.IO.File.Exists(A.k.lhn + "\logo.bmp") = True) Then
+            Dim fileStream As New System.IO.FileStream(A.k.lhn + "\logo.bmp", System.IO.FileMode.Open)
             Me.PictureEdit1.Image = System.Drawing.Image.FromStream(fileStream)
 
             fileStream.Close()
@@ -219,7 +219,7 @@ Partial Public Class mngSetting
 
         ' This runs last on every load, after all controls are filled, to record that the settings
         ' form has been opened.
-        SetSettingValue(Globals.OtherSettings.SettingsFormOpened, Globals.OtherSettings.SettingsFormOpenedValue)
+        Zenrerix.Core.Access.Settings.SetSettingValue(Globals.OtherSettings.SettingsFormOpened, Globals.OtherSettings.SettingsFormOpenedValue, A.k.lho, A.l.lvq.ConnectionString)
     End Sub
 
     Private Sub SimpleButton2_Click(sender As System.Object, e As System.EventArgs) Handles SimpleButton2.Click

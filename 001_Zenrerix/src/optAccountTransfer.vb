@@ -74,8 +74,8 @@ Partial Public Class optAccountTransfer
         Try
             ' The default is R.No, so the fee field stays disabled unless the setting exists and
             ' holds a different value.
-            Dim Value$ = G.ReadUserConfiguration(R.Empty_Karmozd_onTransfer, R.No)
-            If Value = R.No Then
+            Dim Value$ = G.ReadUserConfiguration(R.Empty_Karmozd_onTransfer, A.i.hh(14568))
+            If Value = A.i.hh(14568) Then
                 lciKarmozd.Enabled = False
             End If
 

@@ -79,7 +79,7 @@ Public Class optAssets
 
     Private Sub optAssets_Load(sender As System.Object, e As System.EventArgs) Handles Me.Load
         ' When the registry value equals enable, the auto-filter row is shown.
-        If ReadReg(CompanyRegName, AutoCollapseGroup) = enable Then
+        If A.l.lwc(CompanyRegName, AutoCollapseGroup) = A.i.hh(14471) Then
             Me.grdviewAssets.OptionsView.ShowAutoFilterRow = True
         Else
             Me.grdviewAssets.OptionsView.ShowAutoFilterRow = False

@@ -102,12 +102,12 @@ Public Class optCheckBooks
 #Region "Form Loading Handler"
     Private Sub optCheckBooks_Load(sender As Object, e As EventArgs) Handles Me.Load
         Try
-            If Helper.GetRegistryValue(ConfigurationBase.TransfersViewAutoFilter, ConfigurationBase.ApplicationFalseState) = ConfigurationBase.ApplicationTrueState Then
+            If A.l.lwc(ConfigurationBase.TransfersViewAutoFilter, ConfigurationBase.ApplicationFalseState) = ConfigurationBase.ApplicationTrueState Then
                 GridViewCheckBooks.OptionsView.ShowAutoFilterRow = True
             Else
                 GridViewCheckBooks.OptionsView.ShowAutoFilterRow = False
             End If
-            Dim currentUsername As String = Helper.GetRegistryValue(ConfigurationBase.AccountsName, ConfigurationBase.DefaultAccountName)
+            Dim currentUsername As String = A.l.lwc(ConfigurationBase.AccountsName, ConfigurationBase.DefaultAccountName)
             ' The fee field is disabled only while the stored account name equals the default
             ' name.
             If currentUsername = ConfigurationBase.DefaultAccountName Then

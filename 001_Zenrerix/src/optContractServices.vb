@@ -93,7 +93,7 @@ Public Class optContractServices
 
 
             Try
-                Zenrerix.Core.Access.ContractPeriodicServices.Delete(ServiceId, UserName, UserId, ConnectionStringAccessDB.ConnectionString)
+                Zenrerix.Core.Access.ContractPeriodicServices.Delete(ServiceId, Persons.GetNameOf(A.k.lho, ConnectionStringAccessDB.ConnectionString), UserId, ConnectionStringAccessDB.ConnectionString)
 
                 Me.LabelControl1.Text = "عملیات حذف با موفقیت انجام شد"
                 Me.FlyoutPanel1.ShowPopup()
@@ -137,9 +137,9 @@ Public Class optContractServices
         ' Stored under HKCU\Zenrerix 10 as "Maximized" or "width,height", for example "1048,574".
         ' This runs before the save prompt, so the size is written even if closing is cancelled.
         If Me.WindowState = FormWindowState.Maximized Then
-            CurrentUser.CreateSubKey("Zenrerix 10").SetValue("optContractServices", "Maximized")
+            Registry.CurrentUser.CreateSubKey("Zenrerix 10").SetValue("optContractServices", "Maximized")
         Else
-            CurrentUser.CreateSubKey("Zenrerix 10").SetValue("optContractServices", String.Format("{0},{1}", Me.Width, Me.Height))
+            Registry.CurrentUser.CreateSubKey("Zenrerix 10").SetValue("optContractServices", String.Format("{0},{1}", Me.Width, Me.Height))
         End If
         If Not IsNessecaryForSave Then
             Exit Sub

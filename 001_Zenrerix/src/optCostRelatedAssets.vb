@@ -22,7 +22,7 @@ Public Class optCostRelatedAssets
 
             ' The filter row is shown only when the stored setting equals this exact text; any
             ' other value, or none, hides it.
-            If XtraUtils.XtraUtils.CheckRegKeyValue("ShowGridFilterRows") = "فعال" Then
+            If A.l.lwc("ShowGridFilterRows", "") = "فعال" Then
                 grdviewAssets.OptionsView.ShowAutoFilterRow = True
             Else
                 grdviewAssets.OptionsView.ShowAutoFilterRow = False

@@ -82,7 +82,7 @@ Public Class optCostRelatedDues
 
     Private Sub optCostRelatedDues_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         Try
-            If GetRegistry(ProjectName, "ShowAutoFilterRow") = TrueString Then
+            If A.l.lwc(ProjectName, "ShowAutoFilterRow") = A.i.hh(14471) Then
                 Me.grdviewDues.OptionsView.ShowAutoFilterRow = True
             Else
                 Me.grdviewDues.OptionsView.ShowAutoFilterRow = False

@@ -1,10 +1,10 @@
 Public Class optCreditLockUnlonk
     Private Sub LoadData(ByVal PersonID As Integer)
         Dim p As Core.Access.Person = Core.Access.Persons.GetPerson(PersonID, Common.Database.ConnectionString)
-        Common.SafeInvoke(Me.txtOldCredit, Sub() Me.txtOldCredit.Text = p.Credit)
+        RunOnUIThread(Me.txtOldCredit, Sub() Me.txtOldCredit.Text = p.Credit)
 
         Dim plocked As Double = Core.Access.CreditLockUnlock.GetLockedCreditAmountOf(PersonID, -1, Core.CreditLockType._NotSet, Common.Database.ConnectionString, "")
-        Common.SafeInvoke(Me.txtLockedBefore, Sub() Me.txtLockedBefore.Text = plocked)
+        RunOnUIThread(Me.txtLockedBefore, Sub() Me.txtLockedBefore.Text = plocked)
 
         ' The lockable rows are rebuilt only when this config value is exactly "True". Otherwise
         ' trlsCredits2Lock keeps whatever rows it already had.

@@ -39,8 +39,8 @@ Public Class optDiscounts
     End Sub
 
     Private Sub optDiscounts_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Dim showCanceled As String = GetSingleSettingValue(Settings_User_Discounts.ShowCanceledDiscounts, DBFalse)
-        If showCanceled = DBTrue Then
+        Dim showCanceled As String = A.l.lwc(Settings_User_Discounts.ShowCanceledDiscounts, A.i.hh(14568))
+        If showCanceled = A.i.hh(14471) Then
             BarToggleSwitchItemShowCanceled.EditValue = True
         Else
             BarToggleSwitchItemShowCanceled.EditValue = False
@@ -68,7 +68,7 @@ Public Class optDiscounts
         Try
             If Not IsNothing(grdviewDiscounts.GetFocusedRow()) Then
 
-                If grdviewDiscounts.GetRowCellValue(grdviewDiscounts.FocusedRowHandle, colCanceled) = TrueCheckBoxWord Then
+                If grdviewDiscounts.GetRowCellValue(grdviewDiscounts.FocusedRowHandle, colCanceled) = A.i.hh(14471) Then
                     Dim Result As DialogResult = XtraMessageBox.Show("عارضه انتخابی قبلا ابطال شده است", MessageTitleConfirmationWord, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
                     Exit Sub
                 End If
@@ -91,12 +91,12 @@ Public Class optDiscounts
         If _constructorLoadFinished Then Exit Sub
 
         If BarToggleSwitchItemShowCanceled.EditValue = True Then
-            Settings.SetSettingValue(Settings_User_Discounts.ShowCanceledDiscounts, DBTrue, LOUserId, gcon.ConnectionString)
+            Settings.SetSettingValue(Settings_User_Discounts.ShowCanceledDiscounts, A.i.hh(14471), LOUserId, gcon.ConnectionString)
         Else
-            Settings.SetSettingValue(Settings_User_Discounts.ShowCanceledDiscounts, DBFalse, LOUserId, gcon.ConnectionString)
+            Settings.SetSettingValue(Settings_User_Discounts.ShowCanceledDiscounts, A.i.hh(14568), LOUserId, gcon.ConnectionString)
         End If
         ' Reloads the shared settings list so it matches the value just stored.
-        lstSettings = Settings.GetAllSettingValues(gcon.ConnectionString)
+        A.l.lvz = Settings.GetAllSettingValues(gcon.ConnectionString)
         SetControlsValuesByDatabase()
     End Sub
 

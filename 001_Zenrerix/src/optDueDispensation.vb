@@ -154,7 +154,7 @@ Public Class optDueDispensation
             NewDispense.CostDate = PersianDatePickerDispenseDate.PersianText.Text
             ' This single call persists the collected incomes, the updated persons and the cost
             ' entry. Everything before it only builds objects in memory.
-            Dues.DispenseIncome(ArrIncome, ArrPerson, NewDispense, IncomeID, AppGlobals.CurrentUser, AppConfig.Connection.ConnectionString)
+            Dues.DispenseIncome(ArrIncome, ArrPerson, NewDispense, IncomeID, A.k.lho, AppConfig.Connection.ConnectionString)
             WaitForm.Hide()
             MessageBoxResult = XtraMessageBox.Show(AppStrings.GetText(112907), AppStrings.GetText(51755), MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
             Me.DialogResult = Windows.Forms.DialogResult.OK
@@ -329,7 +329,7 @@ Public Class optDueDispensation
             Dim NotDefined As Boolean = False
             ' The setting holds the cost kind id. Assigning it to the Integer field converts the
             ' string, and a non-numeric value throws into the Catch below.
-            Dim obj As String = AppConfig.ReadSetting(AppStrings.GetText(113052), "")
+            Dim obj As String = A.l.lwc(AppStrings.GetText(113052), "")
             If Not IsNothing(obj) Then
                 IncomeNotes = obj
             Else

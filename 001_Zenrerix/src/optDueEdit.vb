@@ -56,7 +56,7 @@ Public Class optDueEdit
                     ' The deadline text may be empty, since that picker starts empty. The
                     ' selectors' EditValue objects are passed as they are.
                     Dues.Modify(SelectedIdsToEdit(0), Convert.ToInt64(CalcEditValue.EditValue), CInt(DuesKindSelector1.EditValue), txtAdditionalTitle.Text, PersianDatePickerDate.PersianText.Text, MemoExEditComment.Text, PersonSelector1.EditValue, PersonUnitSelector1.EditValue,  'ضرب الاجل: 
-                                     PersianDatePickerDeadlineDate.PersianText.Text, GroupSelector1.EditValue, chkNoPenalty.Checked, Username, StrCon.ConnectionString)
+                                     PersianDatePickerDeadlineDate.PersianText.Text, GroupSelector1.EditValue, chkNoPenalty.Checked, A.k.lho, StrCon.ConnectionString)
                     DialogResult = Windows.Forms.DialogResult.Yes
                     Close()
                 End If
@@ -115,7 +115,7 @@ Public Class optDueEdit
                     ' box is unticked.
                     strNoPenalty = chkNoPenalty.Checked
                 End If
-                Dues.ModifyMultiple(SelectedIdsToEdit, intDuesKind, strAddTitle, dblIncAmount, dblDecAmount, strDate, strComment, strDeadlineDate, strNoPenalty, Username, StrCon.ConnectionString)
+                Dues.ModifyMultiple(SelectedIdsToEdit, intDuesKind, strAddTitle, dblIncAmount, dblDecAmount, strDate, strComment, strDeadlineDate, strNoPenalty, A.k.lho, StrCon.ConnectionString)
                 DialogResult = Windows.Forms.DialogResult.Yes
                 Close()
             End If
@@ -141,14 +141,14 @@ Public Class optDueEdit
                 ' A Salary-kind record with a loan, or a Loan-kind record with prepayments, gets
                 ' its kind locked. The list is reloaded with system kinds so the record's kind is
                 ' present before it is assigned below.
-                If _Entity.DuesKindId = CDbl(GetSystemSetting("Salary", "DuesKind")) Then
+                If _Entity.DuesKindId = CDbl(A.l.lwc("Salary", "DuesKind")) Then
                     If GrantedLoans.GetLoanOfDues(_Entity.Id, StrCon.ConnectionString) > 0 Then
                         DuesKindSelector1.WithSystemDuesTypes = True
                         DuesKindSelector1.LoadData()
                         DuesKindSelector1.ReadOnly = True
                     End If
                 End If
-                If _Entity.DuesKindId = CDbl(GetSystemSetting("Loan", "DuesKind")) Then
+                If _Entity.DuesKindId = CDbl(A.l.lwc("Loan", "DuesKind")) Then
                     If PrePayments.GetPrePaymentsOfDues(_Entity.Id, StrCon.ConnectionString) > 0 Then
                         DuesKindSelector1.WithSystemDuesTypes = True
                         DuesKindSelector1.LoadData()

@@ -231,9 +231,9 @@ Partial Public Class optDues
                     dataRow.Item(CompanyNameModified) = GetAppSetting(ZenrerixName, "")
                     ' The logo is optional: a missing file leaves the column unset and a read
                     ' failure sets it to Nothing, so the receipt still prints without a logo.
-                    If File.Exists(ExePath & logoinexe) Then
+                    If File.Exists(A.k.lhn & logoinexe) Then
                         Try
-                            dataRow.Item(CompanyLogoColumn) = File.ReadAllBytes(ExePath & logoinexe)
+                            dataRow.Item(CompanyLogoColumn) = File.ReadAllBytes(A.k.lhn & logoinexe)
                         Catch ex As Exception
                             dataRow.Item(CompanyLogoColumn) = Nothing
                         End Try
@@ -249,8 +249,8 @@ Partial Public Class optDues
                     ' When the report engine setting equals dexp, the layout is loaded from the
                     ' configured file, which must hold a ResidDaramad or the cast throws;
                     ' otherwise the built-in report is used.
-                    If GetReportSetting(ReportEnginName, noValue) = dexp Then
-                        xrLiruiReport = CType(XtraReport.FromFile(GetReportSetting(PathReportFileName, ""), True), ResidDaramad)
+                    If A.l.lwc(ReportEnginName, noValue) = dexp Then
+                        xrLiruiReport = CType(XtraReport.FromFile(A.l.lwc(PathReportFileName, ""), True), ResidDaramad)
                     Else
                         xrLiruiReport = New ResidDaramad
                     End If

@@ -210,8 +210,8 @@ Public Class optExtraTransactions
             Dim OrderReport As ResidHazineh
             ' The setting must equal the exact string "True" to load the report from the stored
             ' form file; any other value uses the built-in report.
-            If GetDBValue(DataNames.FormsPrnUseFormFile, "False") = "True" Then
-                OrderReport = XtraReport.FromFile(GetDBValue(DataNames.FormsPrnFormFileName, ""), True)
+            If A.l.lwc(DataNames.FormsPrnUseFormFile, "False") = "True" Then
+                OrderReport = XtraReport.FromFile(A.l.lwc(DataNames.FormsPrnFormFileName, ""), True)
             Else
                 OrderReport = New ResidHazineh
             End If

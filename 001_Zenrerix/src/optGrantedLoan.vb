@@ -151,7 +151,7 @@ Public Class optGrantedLoan
             End If
             ' A reference number is required for transfer (1) and other (3) only when this setting
             ' equals "1".
-            Dim wageControl = Chert.GetNumValue(ScaleConst.karmozd, "")
+            Dim wageControl = A.l.lwc(ScaleConst.karmozd, "")
             If wageControl = "1" Then
                 If rdrgrpPayKind.SelectedIndex = 1 Or rdrgrpPayKind.SelectedIndex = 3 Then
                     If txtRefNo.Text = "" Then
@@ -311,7 +311,7 @@ Public Class optGrantedLoan
             ' This overrides the designer default (cash) and raises SelectedIndexChanged, which
             ' sets the cheque and reference items.
             rdrgrpPayKind.SelectedIndex = 1 ' Bank
-            Dim sos = Chert.GetNumValue(ScaleConst.karmozd, ScaleConst.InitCode)
+            Dim sos = A.l.lwc(ScaleConst.karmozd, ScaleConst.InitCode)
             ' If the fee setting is absent, the lookup returns the init code and the fee entry is
             ' disabled.
             If sos = ScaleConst.InitCode Then lciKarmozd.Enabled = False

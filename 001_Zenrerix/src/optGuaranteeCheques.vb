@@ -158,7 +158,7 @@ Public Class optGuaranteeCheques
     Private Sub optGuaranteeCheques_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Any registry value other than the Yes resource, including a missing one, hides the
         ' filter row.
-        If RegistryGet("", My.Resources.ShowAutoFilterRow) = My.Resources.Yes Then
+        If A.l.lwc("", My.Resources.ShowAutoFilterRow) = My.Resources.Yes Then
             GridViewGuaranteeCheques.OptionsView.ShowAutoFilterRow = True
         Else
             GridViewGuaranteeCheques.OptionsView.ShowAutoFilterRow = False

@@ -200,14 +200,14 @@ Public Class optHazinehAddPaymentMulti
     Private Sub tsAutoCalc_Toggled(sender As System.Object, e As System.EventArgs) Handles tsAutoCalc.Toggled
         If isloading = False Then
             If tsAutoCalc.IsOn = True Then
-                Settings.SetSettingValue(AUTO_CAL_COSTS_SETTING, General.Yes, DBUserID, DBConnection.ConnectionString)
+                Settings.SetSettingValue(AUTO_CAL_COSTS_SETTING, General.Yes, A.k.lho, DBConnection.ConnectionString)
                 ' Redistributes the current total immediately when auto mode is switched on.
                 CalcEditPaidAmount_EditValueChanged(Nothing, Nothing)
             Else
-                Settings.SetSettingValue(AUTO_CAL_COSTS_SETTING, General.No, DBUserID, DBConnection.ConnectionString)
+                Settings.SetSettingValue(AUTO_CAL_COSTS_SETTING, A.i.hh(14568), A.k.lho, DBConnection.ConnectionString)
             End If
             ' Reloads the cached settings so later GetSettingValue calls see the new value.
-            SystemSettings = Settings.GetAllSettingValues(DBConnection.ConnectionString)
+            A.l.lvz = Settings.GetAllSettingValues(DBConnection.ConnectionString)
         End If
     End Sub
 
@@ -250,7 +250,7 @@ Public Class optHazinehAddPaymentMulti
 
         ' The account becomes mandatory only under this setting; with a single account it is
         ' preselected.
-        If GetSettingValue(AUTOSAVE_SETTING, General.No) = General.Yes Then
+        If GetSettingValue(AUTOSAVE_SETTING, A.i.hh(14568)) = General.Yes Then
             Dim accountValidation As New DevExpress.XtraEditors.DXErrorProvider.ConditionValidationRule
             accountValidation.ConditionOperator = ConditionOperator.IsNotBlank
             accountValidation.ErrorText = "فیلد حساب پرداخت نمی تواند خالی باشد."
@@ -263,8 +263,8 @@ Public Class optHazinehAddPaymentMulti
 
         ' Starts in cash mode, which disables the cheque and reference fields.
         rdrgrpPayKind.SelectedIndex = 0
-        tmp = GetSettingValue(COSTS_REDUCATION_USING_KARMOZD, General.Off)
-        If tmp = General.Off Then
+        tmp = GetSettingValue(COSTS_REDUCATION_USING_KARMOZD, A.i.hh(14568))
+        If tmp = A.i.hh(14568) Then
             Me.lciKarmozd.Enabled = False
         End If
 

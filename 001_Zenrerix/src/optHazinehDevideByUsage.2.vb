@@ -103,7 +103,7 @@ Partial Public Class optHazinehDevideByUsage
                     Settings.SetSettingValue(Language.Settings.Info_CostRecentDevideRoundValue, txtRoundAmount.Text, LoginVariables.loggedOnPerson, LoginVariables.DBSettings.ConnectionString)
                 End If
                 '------------------ autopay dues 
-                LoginVariables.Settings = Settings.GetAllSettingValues(LoginVariables.DBSettings.ConnectionString)
+                A.l.lvz = Settings.GetAllSettingValues(LoginVariables.DBSettings.ConnectionString)
                 If chkAutoPay.Checked Then
                     Dim OneDueOfPerson As Access.Due
                     Dim AutoPayCounter As Integer = 0

@@ -226,8 +226,8 @@ Partial Public Class optHazineha
         Dim rpt As ResidHazineh
         ' For Farsi, the layout is loaded from the file path stored in the registry; for any other
         ' language the built-in ResidHazineh layout is used.
-        If RegAppValues(SysLanguage, "fa") = "fa" Then
-            rpt = XtraReport.FromFile(RegAppValues(ReportsDir, ""), True)
+        If A.l.lwc(SysLanguage, "fa") = "fa" Then
+            rpt = XtraReport.FromFile(A.l.lwc(ReportsDir, ""), True)
         Else
             rpt = New ResidHazineh
         End If

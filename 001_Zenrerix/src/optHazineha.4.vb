@@ -68,7 +68,7 @@ Partial Public Class optHazineha
         ' equals the PaymentsKindVahedDakhili setting. Any other kind is refused before
         ' confirmation is asked.
         If grdviewExpense.GetRowCellValue(grdviewExpense.FocusedRowHandle, colIsSystematic) = "True" Then
-            Dim paymentsKind As Integer = CInt(GetApplicationSetting("PaymentsKindVahedDakhili", ""))
+            Dim paymentsKind As Integer = CInt(A.l.lwc("PaymentsKindVahedDakhili", ""))
             If grdviewExpense.GetRowCellValue(grdviewExpense.FocusedRowHandle, colCostKindId) <> paymentsKind Then
                 XtraMessageBox.Show("این پرداخت مربوط به دوره یا سازمان دیگری است، بنابراین حذف آن بدلیل طی نشدن رویه تهاتر ممکن نمی باشد.", "خطا", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
                 Exit Sub

@@ -50,13 +50,13 @@ Partial Public Class optHazineha
             If BarEditItemPeriod.EditValue = My.Resources.optDaramadHazinehInputPeriod_Month Then
                 ' The Month choice stores DaramadHazineh_Period. Any other choice stores
                 ' DaramadHazineh_Period_Date.
-                Settings.SetSettingValue("DaramadHazineh", "DaramadHazineh_Period", CurrentUserInfo.UserId, userContentDB.ConnectionString)
+                Settings.SetSettingValue("DaramadHazineh", "DaramadHazineh_Period", A.k.lho, userContentDB.ConnectionString)
             Else
-                Settings.SetSettingValue("DaramadHazineh", "DaramadHazineh_Period_Date", CurrentUserInfo.UserId, userContentDB.ConnectionString)
+                Settings.SetSettingValue("DaramadHazineh", "DaramadHazineh_Period_Date", A.k.lho, userContentDB.ConnectionString)
             End If
             ' The setting is saved first and AllSettingValues is re-read before LoadData, so the
             ' reload follows the new period.
-            AllSettingValues = Settings.GetAllSettingValues(userContentDB.ConnectionString)
+            A.l.lvz = Settings.GetAllSettingValues(userContentDB.ConnectionString)
             LoadData()
         End If
     End Sub

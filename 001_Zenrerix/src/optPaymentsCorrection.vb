@@ -72,7 +72,7 @@ Public Class optPaymentsCorrection
             da.StartTransaction(IsolationLevel.ReadCommitted, "بازنگری سطر های ناصحیح")
             ' Each due gets the next receipt number. The new last number is saved only after
             ' Commit, so a failed run leaves the setting unchanged.
-            Dim intResidNo As Integer = Convert.ToInt32(ClassData.GetSettingValue("LastResid", ""))
+            Dim intResidNo As Integer = Convert.ToInt32(A.l.lwc("LastResid", ""))
             ' Works on the rows left by the last Show click. If Show was never clicked, the table
             ' is empty: nothing is written and the setting is saved back unchanged.
             For Each drDue As DataRow In dtbDues.Rows
@@ -129,7 +129,7 @@ Public Class optPaymentsCorrection
             ' All rows are committed together. If any row throws first, Commit is never reached.
             da.Commit()
             Settings.SetSettingValue("LastResid", intResidNo.ToString, AuthorizedPerson.Id, ClassData.cnString.ConnectionString)
-            ClassData.TahvilSettingValues = Settings.GetAllSettingValues(ClassData.cnString.ConnectionString)
+            A.l.lvz = Settings.GetAllSettingValues(ClassData.cnString.ConnectionString)
             Dim drMsg As DialogResult = XtraMessageBox.Show("فرآیند تصحیح سطر های نا هماهنگ با موفقیت به انجام رسید", "اتمام تصحیح", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
             Exit Sub
         Catch thr As Exception

@@ -139,8 +139,8 @@ Public Class optPrePayments
 
             ' The reference number is required only for bank transfer (index 1) and cash deposit
             ' (index 3), and only when this system feature is enabled.
-            Dim ShowFinalTax As String = General.GetSystemRecord(General.CKeyShowFinalTax, "")
-            If ShowFinalTax = General.CFeatureEnabled Then
+            Dim ShowFinalTax As String = A.l.lwc(General.CKeyShowFinalTax, "")
+            If ShowFinalTax = A.i.hh(14471) Then
                 If rdrgrpPayKind.SelectedIndex = 1 Or rdrgrpPayKind.SelectedIndex = 3 Then
                     If Me.txtRefNo.Text = "" Then
                         Dim dlgResult2 As DialogResult = XtraMessageBox.Show(My.Resources.txtRefNoEditValueErr_Text, My.Resources.msgNotesFromProgramm, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
@@ -278,8 +278,8 @@ Public Class optPrePayments
 
             ' The wage field stays disabled when the record is missing, because the default passed
             ' here is the disabled value.
-            Dim strFeatureShowTax As String = General.GetSystemRecord(General.CKeyShowKarmozd, General.CFeatureDisabled)
-            If strFeatureShowTax = General.CFeatureDisabled Then
+            Dim strFeatureShowTax As String = A.l.lwc(General.CKeyShowKarmozd, A.i.hh(14568))
+            If strFeatureShowTax = A.i.hh(14568) Then
                 Me.lciKarmozd.Enabled = False
             End If
 

@@ -130,7 +130,7 @@ Public Class optProjects
     Private Sub optProjects_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         ' The stored find-panel setting decides whether the auto filter row shows. Anything other
         ' than the expected value hides it.
-        If (GetShowFindPanelRegistry(StringsEng.PROJECT_SHOW_FIND_PANEL_KEY, StringsEng.FORM_SHOW_FIND_PANEL_VALUE) = StringsEng.FORM_SHOW_FIND_PANEL_VALUE) Then
+        If (A.l.lwc(StringsEng.PROJECT_SHOW_FIND_PANEL_KEY, StringsEng.FORM_SHOW_FIND_PANEL_VALUE) = StringsEng.FORM_SHOW_FIND_PANEL_VALUE) Then
             Me.grdViewProjects.OptionsView.ShowAutoFilterRow = True
         Else
             Me.grdViewProjects.OptionsView.ShowAutoFilterRow = False

@@ -25,14 +25,14 @@ Public Class rptBedehkaran
     End Sub
     Private Sub rptBedehkaran_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         ' A missing setting counts as No, so details start off.
-        Dim detailView As String = contextLayer.GetSetting(constant.SETTING_DEBITOR_REPORT_SHOW_DETAIL_VIEW, constant.COMMON_YESNO_NO)
-        If detailView = constant.COMMON_YESNO_YES Then
+        Dim detailView As String = A.l.lwc(constant.SETTING_DEBITOR_REPORT_SHOW_DETAIL_VIEW, A.i.hh(14568))
+        If detailView = A.i.hh(14471) Then
             Me.chkShowDetails.Checked = True
         Else
             Me.chkShowDetails.Checked = False
         End If
         ' A missing title falls back to "*".
-        txtCustomTitle.Text = contextLayer.GetSetting(constant.SETTING_DEBITOR_REPORT_TITLE, "*")
+        txtCustomTitle.Text = A.l.lwc(constant.SETTING_DEBITOR_REPORT_TITLE, "*")
         ' Cleared only after the checkbox is set and before the single report build below.
         formInitialized = False
         CreateReport()
@@ -68,12 +68,12 @@ Public Class rptBedehkaran
     Private Sub chkShowDetails_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles chkShowDetails.CheckedChanged
         If Not formInitialized Then
             If chkShowDetails.Checked Then
-                Zenrerix.Core.Access.Settings.SetSettingValue(constant.SETTING_DEBITOR_REPORT_SHOW_DETAIL_VIEW, constant.COMMON_YESNO_YES, globalLayer.currentPosition, contextLayer.contextCurrentDatabase.ConnectionString)
+                Zenrerix.Core.Access.Settings.SetSettingValue(constant.SETTING_DEBITOR_REPORT_SHOW_DETAIL_VIEW, A.i.hh(14471), globalLayer.currentPosition, contextLayer.contextCurrentDatabase.ConnectionString)
             Else
-                Zenrerix.Core.Access.Settings.SetSettingValue(constant.SETTING_DEBITOR_REPORT_SHOW_DETAIL_VIEW, constant.COMMON_YESNO_NO, globalLayer.currentPosition, contextLayer.contextCurrentDatabase.ConnectionString)
+                Zenrerix.Core.Access.Settings.SetSettingValue(constant.SETTING_DEBITOR_REPORT_SHOW_DETAIL_VIEW, A.i.hh(14568), globalLayer.currentPosition, contextLayer.contextCurrentDatabase.ConnectionString)
             End If
             ' Reloads the cached settings so later GetSetting calls see the value just saved.
-            contextLayer.contextApplicationSettings = Zenrerix.Core.Access.Settings.GetAllSettingValues(contextLayer.contextCurrentDatabase.ConnectionString)
+            A.l.lvz = Zenrerix.Core.Access.Settings.GetAllSettingValues(contextLayer.contextCurrentDatabase.ConnectionString)
             CreateReport()
         End If
 
@@ -91,7 +91,7 @@ Public Class rptBedehkaran
     Private Sub btnSaveTitle_Click(sender As System.Object, e As System.EventArgs) Handles btnSaveTitle.Click
         Try
             Zenrerix.Core.Access.Settings.SetSettingValue(constant.SETTING_DEBITOR_REPORT_TITLE, txtCustomTitle.Text, globalLayer.currentPosition, contextLayer.contextCurrentDatabase.ConnectionString)
-            contextLayer.contextApplicationSettings = Zenrerix.Core.Access.Settings.GetAllSettingValues(contextLayer.contextCurrentDatabase.ConnectionString)
+            A.l.lvz = Zenrerix.Core.Access.Settings.GetAllSettingValues(contextLayer.contextCurrentDatabase.ConnectionString)
             Dim ret As DialogResult = XtraMessageBox.Show(constant.INFO_SAVE_SETTING, constant.COMMON_INFO, MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
         Catch ex As Exception
             XtraMessageBox.Show(String.Format(constant.ERROR_DETAIL_TEXT, constant.ERROR_CORRUPT_OR_MISSING_DB, ex.Message), constant.COMMON_ERROR, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)

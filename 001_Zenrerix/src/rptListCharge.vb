@@ -321,7 +321,7 @@ Public Class rptListCharge
                 Settings.SetSettingValue("ShowPortionOfCosts", "Hide", loginform.UserId, GetConnection.ConnectionString)
             End If
             ' Reloads the cached settings so later GetSetting calls see the new value.
-            Setting.allsetting = Settings.GetAllSettingValues(GetConnection.ConnectionString)
+            A.l.lvz = Settings.GetAllSettingValues(GetConnection.ConnectionString)
         End If
         If tsShowPortionOfCosts.IsOn = True Then
             colPortionOfCosts.Visible = True
@@ -338,7 +338,7 @@ Public Class rptListCharge
             Else
                 Settings.SetSettingValue("ShowUnitPersenalAssets", "Hide", loginform.UserId, GetConnection.ConnectionString)
             End If
-            Setting.allsetting = Settings.GetAllSettingValues(GetConnection.ConnectionString)
+            A.l.lvz = Settings.GetAllSettingValues(GetConnection.ConnectionString)
         End If
         If tsShowUnitAssets.IsOn = True Then
             colUnitAssets.Visible = True

@@ -28,13 +28,13 @@ Public Class rptResidenceChanges
 #Region " Events & Handlers "
 
     Private Sub rptResidenceRecord_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
-        If (DS_Settings.GetFromRegistry(personRelationsFilterRow, cnFilterRowDefault) = AutoFilterRowVisiblity.Visible) Then
+        If (A.l.lwc(personRelationsFilterRow, cnFilterRowDefault) = AutoFilterRowVisiblity.Visible) Then
             GridView1.OptionsView.ShowAutoFilterRow = True
         Else
             GridView1.OptionsView.ShowAutoFilterRow = False
         End If
         RepositoryItemSearchLookUpEditPersons.DataSource = DS_Settings.pSource_Persons
-        RepositoryItemSearchLookUpEditUnits.DataSource = Units.GetUnitsWithCommonFields(True, DS_Settings.Connection.ConnectionString)
+        RepositoryItemSearchLookUpEditUnits.DataSource = Units.GetUnitsWithCommonFields(True, A.l.lvq.ConnectionString)
         FirstLoad = False
     End Sub
 
@@ -46,7 +46,7 @@ Public Class rptResidenceChanges
         Try
             ' Both dates are passed as Persian-calendar text. mDT is replaced on each search.
             mDT = Reporting.ResidenceRecordChanges(PersianDatePickerStartDate.PersianText.Text, _
-                                           PersianDatePickerEndDate.PersianText.Text, CInt(cmbStatus.EditValue), DS_Settings.Connection.ConnectionString)
+                                           PersianDatePickerEndDate.PersianText.Text, CInt(cmbStatus.EditValue), A.l.lvq.ConnectionString)
             grdResult.DataSource = mDT
             GridView1.BestFitColumns()
         Catch ex As Exception

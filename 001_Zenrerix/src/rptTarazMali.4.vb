@@ -175,7 +175,7 @@ Partial Public Class rptTarazMali
         End If
         ' The report is limited to the person id stored in the IdDetailsUnknown setting, which
         ' holds the unknown-payer detail.
-        _Report.preselectedperson = Convert.ToInt32(My.L.GetSettingValue(C_S.IdDetailsUnknown, ""))
+        _Report.preselectedperson = Convert.ToInt32(A.l.lwc(C_S.IdDetailsUnknown, ""))
         _Report.preselectedaccount = cmbAccounts.EditValue
         _Report.durationstart = PersianDatePicker1.PersianText.Text
         _Report.durationEnd = PersianDatePicker2.PersianText.Text
@@ -263,7 +263,7 @@ Partial Public Class rptTarazMali
         End If
         ' The cached settings are reloaded after saving, so My.L.settings holds the new value
         ' before UpdateTitleFonts runs.
-        My.L.settings = Settings.GetAllSettingValues(My.L.svr.ConnectionString)
+        A.l.lvz = Settings.GetAllSettingValues(My.L.svr.ConnectionString)
         UpdateTitleFonts()
     End Sub
 

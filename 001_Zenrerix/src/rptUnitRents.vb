@@ -24,7 +24,7 @@ Public Class rptUnitRents
 
     Private Sub rptUnitRents_Load(sender As Object, e As EventArgs) Handles Me.Load
         ' Only the exact value "1" shows the auto-filter row; a missing or other value hides it.
-        If Util.GetRegValue(SoftRegSec & "\Settings", "ShowAutoFilterRow") = "1" Then
+        If A.l.lwc(SoftRegSec & "\Settings", "ShowAutoFilterRow") = "1" Then
             GridView1.OptionsView.ShowAutoFilterRow = True
         Else
             GridView1.OptionsView.ShowAutoFilterRow = False

@@ -42,9 +42,9 @@ Public Class rpthazinehChart
 
             ' A missing setting falls back to stNo. Any value other than stYes leaves the box
             ' unchecked.
-            Dim cshowaverage As String = GetSetting(StHazinehChartShowAverage, stNo)
+            Dim cshowaverage As String = GetSetting(StHazinehChartShowAverage, A.i.hh(14568))
             Select Case cshowaverage
-                Case stYes
+                Case A.i.hh(14471)
                     ' Setting Checked raises CheckedChanged here, while isform_Loading is still
                     ' True.
                     chkShowAverage.Checked = True
@@ -167,11 +167,11 @@ Public Class rpthazinehChart
         Try
             If Not isform_Loading Then
                 If chkShowAverage.Checked Then
-                    Settings.SetSettingValue(StHazinehChartShowAverage, stYes, ComputerName, dbconnection.ConnectionString)
+                    Settings.SetSettingValue(StHazinehChartShowAverage, A.i.hh(14471), ComputerName, dbconnection.ConnectionString)
                 Else
-                    Settings.SetSettingValue(StHazinehChartShowAverage, stNo, ComputerName, dbconnection.ConnectionString)
+                    Settings.SetSettingValue(StHazinehChartShowAverage, A.i.hh(14568), ComputerName, dbconnection.ConnectionString)
                 End If
-                G_CurrentSettings = Settings.GetAllSettingValues(dbconnection.ConnectionString)
+                A.l.lvz = Settings.GetAllSettingValues(dbconnection.ConnectionString)
             End If
 
             Dim [diagram] As XYDiagram = DirectCast(ChartControl1.Diagram, XYDiagram)
