@@ -24,9 +24,11 @@ Namespace Core.Access
         End Function
 
         ''' <summary>
-        ''' Stores the value under the key, adding the setting when it is new.
+        ''' Stores the value under the key, adding the setting when it is new. Nothing is stored
+        ''' as empty text.
         ''' </summary>
         Public Shared Sub SetSettingValue(ByVal key As String, ByVal value As String, ByVal userId As Integer, ByVal connectionString As String)
+            value = If(value, "")
             If Sql.Execute(connectionString, "UPDATE Settings SET VValue = ?, UpdatePersonID = ? WHERE Variable = ?", value, userId, key) = 0 Then
                 Sql.Execute(connectionString, "INSERT INTO Settings (GroupID_, Variable, VValue, InsertPersonID) VALUES (0, ?, ?, ?)", key, value, userId)
             End If
