@@ -89,7 +89,7 @@ Friend Module SharedNames
         Return A.l.lwc(key, defaultValue)
     End Function
 
-    Public Function GetSetting(ByVal key As String, ByVal defaultValue As String) As String
+    Public Function GetSetting(ByVal key As String, Optional ByVal defaultValue As String = "") As String
         Return A.l.lwc(key, defaultValue)
     End Function
 
@@ -173,6 +173,42 @@ Friend Module SharedNames
     End Property
 
     Public ReadOnly Property UserId As Integer
+        Get
+            Return A.k.lho
+        End Get
+    End Property
+
+    Public ReadOnly Property LastFormKey As Integer
+        Get
+            Return A.k.lho
+        End Get
+    End Property
+
+    Public ReadOnly Property LogChanges As Integer
+        Get
+            Return A.k.lho
+        End Get
+    End Property
+
+    Public ReadOnly Property NRMDCompanyId As Integer
+        Get
+            Return A.k.lho
+        End Get
+    End Property
+
+    Public ReadOnly Property SystemUser As Integer
+        Get
+            Return A.k.lho
+        End Get
+    End Property
+
+    Public ReadOnly Property UserSettingValuesKind As Integer
+        Get
+            Return A.k.lho
+        End Get
+    End Property
+
+    Public ReadOnly Property _UserIDType As Integer
         Get
             Return A.k.lho
         End Get
@@ -398,6 +434,14 @@ Namespace Configuration
     Friend Class k : Inherits Global.A.k : End Class
 End Namespace
 
+Partial Friend NotInheritable Class ConfigClass
+    Public Shared ReadOnly Property SysName As Integer
+        Get
+            Return A.k.lho
+        End Get
+    End Property
+End Class
+
 Partial Friend NotInheritable Class ConnectionInfo
     Public Shared ReadOnly Connection As OleDbConnection = A.l.lvq
 
@@ -419,6 +463,8 @@ Namespace Core
         End Property
     End Module
 End Namespace
+
+Partial Friend NotInheritable Class contextLayer : Public Shared ReadOnly contextCurrentDatabase As OleDbConnection = A.l.lvq : End Class
 
 Partial Friend NotInheritable Class CoreAppConfig : Public Shared ReadOnly coreAccessDBConnectionString As OleDbConnection = A.l.lvq : End Class
 
@@ -526,6 +572,14 @@ Partial Friend NotInheritable Class Globals
     End Class
 End Class
 
+Partial Friend NotInheritable Class globalLayer
+    Public Shared ReadOnly Property currentPosition As Integer
+        Get
+            Return A.k.lho
+        End Get
+    End Property
+End Class
+
 Partial Friend NotInheritable Class HelpersS
     Public Shared ReadOnly DatabaseConnection As OleDbConnection = A.l.lvq
     Public Shared Settings As DataTable
@@ -533,6 +587,14 @@ Partial Friend NotInheritable Class HelpersS
     Public Shared Function GetSettingValue(ByVal key As String, ByVal defaultValue As String) As String
         Return A.l.lwc(key, defaultValue)
     End Function
+End Class
+
+Partial Friend NotInheritable Class KashSettings
+    Public Shared ReadOnly Property UseTransaction As Integer
+        Get
+            Return A.k.lho
+        End Get
+    End Property
 End Class
 
 Partial Friend NotInheritable Class KashGeneral : Public Shared ReadOnly DBConnection As OleDbConnection = A.l.lvq : End Class
@@ -770,6 +832,12 @@ Namespace Global.ZenrerixBlockADO.clsCore
 End Namespace
 
 ' Names a form gives a meaning of its own, which the same name has another one elsewhere.
+
+Partial Class mngDuesKinds
+    Partial Private NotInheritable Class Settings
+        Public Shared ReadOnly Database As OleDbConnection = A.l.lvq
+    End Class
+End Class
 
 Partial Class mngVirtualAccountEdit : Private ReadOnly CurrentUser As OleDbConnection = A.l.lvq : End Class
 

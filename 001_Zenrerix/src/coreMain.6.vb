@@ -83,7 +83,7 @@ Partial Public Class coreMain
                     ' entry.
                     If entGroups.Count > 1 Then
 
-                        For Each g In entGroups
+                        For Each g As Access.Group In entGroups
                             If g.Id = row(FieldsSanads._GroupID) Then
                                 AlertControl1.Show(Parent, msg.Text(1527), "حساب: " & g.Name & vbNewLine _
                                  & "شماره قرارداد: " & row("NumberOfContract") & "," & msg.Text(1528) & ": " & row("ContractorName") & "," & msg.Text(1531) & ": " & row("ContractObject") & "," & "" & row(""))

@@ -55,7 +55,7 @@ Public Class mngPeopleAdd
 
                 ' If this call throws, the catch block shows the error and PersonID stays
                 ' unchanged.
-                PersonID = Core.Access.Persons.AddNewPerson(person, UserAccountID, CurrentDBSpecific.ConnectionString)
+                PersonID = Core.Access.Persons.AddNewPerson(person, A.k.lho, CurrentDBSpecific.ConnectionString)
                 Me.DialogResult = Windows.Forms.DialogResult.OK
                 ' The shared list is reloaded only after the new record has been added.
                 Persons = Core.Access.Persons.GetPersons(CurrentDBSpecific.ConnectionString)

@@ -151,7 +151,7 @@ Partial Public Class mngSetting
                 cmbPOSBANPort.SelectedItem = GetSettingValue(OtherSettings.COMPort, "NoDevice")
                 ' This branch writes POSBaudRate from the speed combo's current text during load
                 ' rather than reading it.
-                Zenrerix.Core.Access.Settings.SetSettingValue(Globals.OtherSettings.POSBaudRate, cmbPOSSpeed.Text, SettingsCategory, A.l.lvq.ConnectionString)
+                Zenrerix.Core.Access.Settings.SetSettingValue(Globals.OtherSettings.POSBaudRate, cmbPOSSpeed.Text, A.k.lho, A.l.lvq.ConnectionString)
             Else
                 rdgrpPOSConnectionType.SelectedIndex = 1
                 cmbCOMPort.SelectedItem = GetSettingValue(OtherSettings.COMPort, "NoDevice")
@@ -181,7 +181,7 @@ Partial Public Class mngSetting
         End Try
 
 
-        ' The logo is optional. Nothing is shown unless logo.bmp exists in DirectoryPath.
+        ' The logo is optional. Nothing is shown unless logo.bmp exists in the program's folder.
         If (System.IO.File.Exists(A.k.lhn + "\logo.bmp") = True) Then
             Dim fileStream As New System.IO.FileStream(A.k.lhn + "\logo.bmp", System.IO.FileMode.Open)
             Me.PictureEdit1.Image = System.Drawing.Image.FromStream(fileStream)

@@ -72,7 +72,7 @@ Partial Public Class optAccountTransfer
 
     Private Sub optAccountTransfer_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
-            ' The default is R.No, so the fee field stays disabled unless the setting exists and
+            ' The default is no, so the fee field stays disabled unless the setting exists and
             ' holds a different value.
             Dim Value$ = G.ReadUserConfiguration(R.Empty_Karmozd_onTransfer, A.i.hh(14568))
             If Value = A.i.hh(14568) Then

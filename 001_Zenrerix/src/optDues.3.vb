@@ -491,8 +491,8 @@ Partial Public Class optDues
                                                                                  MessageBoxDefaultButton.Button1)
                     End If
                     If alDuesForDelete.Count > 0 Then            'اگر حداقل یک حق عضویت برای حذف در نظر گرفته شده باشد
-                        ' IdentityName is passed together with the collected IDs.
-                        Zenrerix.Core.Access.Dues.DeleteDuesPenaltyProfileStatus(alDuesForDelete, IdentityName, cn.ConnectionString)
+                        ' The user logged in is passed together with the collected IDs.
+                        Zenrerix.Core.Access.Dues.DeleteDuesPenaltyProfileStatus(alDuesForDelete, A.k.lho, cn.ConnectionString)
                         XtraMessageBox.Show(deleteDuesPenaltyProfileStatusConfirmation, _
                                             logger, _
                                             MessageBoxButtons.OK, _

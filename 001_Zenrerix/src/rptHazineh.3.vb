@@ -449,7 +449,7 @@ Partial Public Class rptHazineh
             ' calendar setting is Persian.
             If strTemp = PersianCalenderSetting Then
 
-                Settings.SetSettingValue(CostLastFromDateSetting, PersianDatePickerFrom.PersianText.Text, g_SystemDirectory, g_Connection.ConnectionString)
+                Settings.SetSettingValue(CostLastFromDateSetting, PersianDatePickerFrom.PersianText.Text, A.k.lho, g_Connection.ConnectionString)
 
                 A.l.lvz = Settings.GetAllSettingValues(g_Connection.ConnectionString)
             End If

@@ -40,7 +40,7 @@ Public Class rpthazinehChart
             PersianDatePickerStartDate.PersianDate.year = PersianDatePickerStartDate.PersianDate.year - 1
             PersianDatePickerStartDate.PersianText.Text = PersianDatePickerStartDate.PersianDate.year & PersianDatePickerStartDate.PersianText.Text.Substring(4)
 
-            ' A missing setting falls back to stNo. Any value other than stYes leaves the box
+            ' A missing setting falls back to no. Any value other than yes leaves the box
             ' unchecked.
             Dim cshowaverage As String = GetSetting(StHazinehChartShowAverage, A.i.hh(14568))
             Select Case cshowaverage
@@ -167,9 +167,9 @@ Public Class rpthazinehChart
         Try
             If Not isform_Loading Then
                 If chkShowAverage.Checked Then
-                    Settings.SetSettingValue(StHazinehChartShowAverage, A.i.hh(14471), ComputerName, dbconnection.ConnectionString)
+                    Settings.SetSettingValue(StHazinehChartShowAverage, A.i.hh(14471), A.k.lho, dbconnection.ConnectionString)
                 Else
-                    Settings.SetSettingValue(StHazinehChartShowAverage, A.i.hh(14568), ComputerName, dbconnection.ConnectionString)
+                    Settings.SetSettingValue(StHazinehChartShowAverage, A.i.hh(14568), A.k.lho, dbconnection.ConnectionString)
                 End If
                 A.l.lvz = Settings.GetAllSettingValues(dbconnection.ConnectionString)
             End If

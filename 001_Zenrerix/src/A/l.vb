@@ -37,9 +37,9 @@ Namespace Global.A
         End Property
 
         ''' <summary>
-        ''' The stored value of a setting, or defaultValue while none is stored.
+        ''' The stored value of a setting, or defaultValue (empty when not given) while none is stored.
         ''' </summary>
-        Public Shared Function lwc(ByVal key As String, ByVal defaultValue As String) As String
+        Public Shared Function lwc(ByVal key As String, Optional ByVal defaultValue As String = "") As String
             Return Settings.GetSettingValue(key, defaultValue, lvq.ConnectionString)
         End Function
 
