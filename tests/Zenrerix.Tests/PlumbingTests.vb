@@ -2,6 +2,10 @@ Imports System.IO
 Imports Microsoft.Win32
 Imports Zenrerix.Core.Access
 
+' The program has one connection (A.l.lvq), which each database test points at a fresh database
+' of its own, so the tests of this assembly run one at a time.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>
 ''' The shared plumbing on a fresh database made from the shipped Zenrerix.sql: the connection the
 ''' start builds (pointed at that database's folder), the OleDb stand-in and the settings.
