@@ -2,6 +2,11 @@ Imports system.data.oledb
 Imports DevExpress.XtraEditors
 Public Class AccessDBFunctions
     ''' <summary>
+    ''' The password of the online services before one is set; the main form keeps their buttons off
+    ''' while the stored password is this or empty.
+    ''' </summary>
+    Public Const DefaultPassword As String = "0000"
+    ''' <summary>
     ''' Ping can throw instead of returning False, for example when the host name cannot be
     ''' resolved. The catch turns every such case into False. False can also mean the host ignores
     ''' pings.
