@@ -4,8 +4,8 @@ Imports Zenrerix.Core.Access
 ' The program's shared plumbing under the other names its files give it: the connection
 ' (A.l.lvq), the setting reader (A.l.lwc) and writer (Settings.SetSettingValue), the settings a
 ' form last read back, the user logged in (A.k.lho) and his role (A.k.lhp), the program's folder
-' (A.k.lhn), the yes and no values a setting holds and the helper that runs a change of a control
-' on the control's thread.
+' (A.k.lhn), the yes and no values a setting holds, the print preview of a grid or a chart
+' (A.l.lwb) and the helper that runs a change of a control on the control's thread.
 
 ''' <summary>
 ''' The names a file uses bare.
@@ -251,6 +251,32 @@ Friend Module SharedNames
     Public ReadOnly msgTrue As String = A.i.hh(14471)
     Public ReadOnly msgFalse As String = A.i.hh(14568)
     Public ReadOnly SYes As String = A.i.hh(14471)
+#End Region
+
+#Region " A grid's or a chart's print preview "
+    Public Sub ExporGridVie2Excel(ByVal control As Control, ByVal title As String, ByVal scale As Integer, ByVal landscape As Boolean)
+        A.l.lwb(control, title, scale, landscape)
+    End Sub
+
+    Public Sub LoadResultDirect2GRID(ByVal control As Control, ByVal title As String, ByVal scale As Integer, ByVal landscape As Boolean)
+        A.l.lwb(control, title, scale, landscape)
+    End Sub
+
+    Public Sub PrintControl(ByVal control As Control, ByVal title As String, ByVal scale As Integer, ByVal landscape As Boolean)
+        A.l.lwb(control, title, scale, landscape)
+    End Sub
+
+    Public Sub PrintGrid(ByVal control As Control, ByVal title As String, ByVal scale As Integer, ByVal landscape As Boolean)
+        A.l.lwb(control, title, scale, landscape)
+    End Sub
+
+    Public Sub PrintGridControl(ByVal control As Control, ByVal title As String, ByVal scale As Integer, ByVal landscape As Boolean)
+        A.l.lwb(control, title, scale, landscape)
+    End Sub
+
+    Public Sub SaveAsPicture(ByVal control As Control, ByVal title As String, ByVal scale As Integer, ByVal landscape As Boolean)
+        A.l.lwb(control, title, scale, landscape)
+    End Sub
 #End Region
 
 #Region " A change of a control, run on the control's thread "

@@ -91,7 +91,7 @@ Public Class mngContractTypes
     End Sub
 
     Private Sub btnPrint_Click(sender As Object, e As EventArgs) Handles btnPrint.Click
-        SaveViewToExcel(grdContractTypes, "لیست انواع قرارداد", 100, False)
+        A.l.lwb(grdContractTypes, "لیست انواع قرارداد", 100, False)
     End Sub
 
     Private Sub mngContractTypes_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing

@@ -218,7 +218,7 @@ Public Class mngCostKinds
     End Sub
 
     Private Sub btnPrint_Click(sender As Object, e As EventArgs) Handles btnPrint.Click
-        Globals.PrintGridControl(grdHazinehKind, My.Resources.CostKind, 100, False)
+        A.l.lwb(grdHazinehKind, My.Resources.CostKind, 100, False)
     End Sub
 
     Private Sub GridViewCostKind_ValidateRow(ByVal sender As Object, ByVal e As ValidateRowEventArgs) Handles GridViewCostKind.ValidateRow

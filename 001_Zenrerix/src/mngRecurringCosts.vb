@@ -21,7 +21,7 @@ Public Class mngRecurringCosts
     End Sub
 
     Private Sub btnPrint_Click(sender As Object, e As EventArgs) Handles btnPrint.Click
-        ExportToHTML(Me.GridControl1, GridView1.Name & ".txt", 100, True)
+        A.l.lwb(Me.GridControl1, GridView1.Name & ".txt", 100, True)
     End Sub
 
     Private Sub btnSaveChanges_Click(sender As Object, e As EventArgs) Handles btnSaveChanges.Click

@@ -36,7 +36,7 @@ Public Class mngRecurringDues
     End Sub
 
     Private Sub btnPrint_Click(sender As Object, e As EventArgs) Handles btnPrint.Click
-        SetPrintOptionsForControl(GridControl1, "", 100, True)
+        A.l.lwb(GridControl1, "", 100, True)
     End Sub
 
     Private Sub btnSaveChanges_Click(sender As Object, e As EventArgs) Handles btnSaveChanges.Click

@@ -69,7 +69,7 @@ Public Class optAssets
         ' Description is switched to far alignment only for the export and is put back to near
         ' alignment afterward. Both lines must stay around the call.
         colDescription.AppearanceCell.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
-        ExportToExcel(grdAssets, assetreporttitle, 100, True)
+        A.l.lwb(grdAssets, assetreporttitle, 100, True)
         colDescription.AppearanceCell.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Near
     End Sub
 
@@ -149,7 +149,7 @@ Public Class optAssets
             body = String.Format(printbodyassetandhistory, grdviewAssets.GetFocusedRowCellValue(colId), grdviewAssets.GetFocusedRowCellDisplayText(colAssetTypeTitle), grdviewAssets.GetFocusedRowCellValue(colCountAmount))
 
             ' The body is built from the asset Id, its title as displayed, and its current count.
-            ExportToExcel(grdAssetHistory, [String].Format(printassethead, msgerror, body), 100, False)
+            A.l.lwb(grdAssetHistory, [String].Format(printassethead, msgerror, body), 100, False)
         End If
     End Sub
 

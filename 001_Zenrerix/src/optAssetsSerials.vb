@@ -12,9 +12,9 @@ Public Class optAssetsSerials   ' این صفحه برای ویرایش گروه
     End Sub
     Private Sub btnPrint_Click(sender As Object, e As EventArgs) Handles btnPrint.Click
         If AssetId = 0 Then
-            R.ExportToPdf(grdAssetsSerials, "مدیریت شماره های سریال کالاها", 100, True)
+            A.l.lwb(grdAssetsSerials, "مدیریت شماره های سریال کالاها", 100, True)
         Else
-            R.ExportToPdf(grdAssetsSerials, "مدیریت شماره های سریال کالاها", 100, True)
+            A.l.lwb(grdAssetsSerials, "مدیریت شماره های سریال کالاها", 100, True)
         End If
     End Sub
 

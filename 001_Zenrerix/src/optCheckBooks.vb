@@ -46,7 +46,7 @@ Public Class optCheckBooks
     End Sub
 
     Private Sub btnPrint_Click(sender As Object, e As EventArgs) Handles btnPrint.Click
-        Helper.Print(grdCheckBooks, "", 100, False)
+        A.l.lwb(grdCheckBooks, "", 100, False)
     End Sub
 
     Private Sub btnInsert_Click(sender As Object, e As EventArgs) Handles btnInsert.Click
@@ -234,6 +234,6 @@ Public Class optCheckBooks
             Exit Sub
         End If
         ' The focused book's title is appended to the print heading.
-        Helper.Print(grdIssuedCheques, Resources.IssuedChecksPrintTitle & GridViewCheckBooks.GetFocusedRowCellValue(colTitle), 100, False)
+        A.l.lwb(grdIssuedCheques, Resources.IssuedChecksPrintTitle & GridViewCheckBooks.GetFocusedRowCellValue(colTitle), 100, False)
     End Sub
 End Class

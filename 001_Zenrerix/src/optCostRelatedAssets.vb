@@ -15,7 +15,7 @@ Public Class optCostRelatedAssets
         Me.Close()
     End Sub
     Private Sub btnPrint_Click(sender As Object, e As EventArgs) Handles btnPrint.Click
-        XtraUtils.XtraUtils.CreatRprt(grdAssets, "هزینه نوع: " & txtExpType.Text & " به تاریخ = " & txtCostDate.Text & " - مبلغ = " & CalcEditCostValue.Value.ToString("n0") & " ریال", 100, True)
+        A.l.lwb(grdAssets, "هزینه نوع: " & txtExpType.Text & " به تاریخ = " & txtCostDate.Text & " - مبلغ = " & CalcEditCostValue.Value.ToString("n0") & " ریال", 100, True)
     End Sub
     Private Sub optRequestedMaterialsByProject_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try

@@ -11,7 +11,7 @@ Partial Public Class optDues
     End Sub
 
     Private Sub btnPrint_Click(sender As Object, e As EventArgs) Handles btnPrint.Click
-        General.PrintDataGrid(Me.grdDues, "Dues", 100, True)
+        A.l.lwb(Me.grdDues, "Dues", 100, True)
     End Sub
 
     Private Sub btnEdit_Click(sender As Object, e As EventArgs) Handles btnEdit.Click

@@ -68,7 +68,7 @@ Public Class optExtraTransactions
     End Sub
 
     Private Sub btnPrintList_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnPrintList.ItemClick
-        CommonTasks.ExportGridToXlsOrPdfFiles(grdTransactions, ReportCaption, 100, True)
+        A.l.lwb(grdTransactions, ReportCaption, 100, True)
     End Sub
 
     Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click

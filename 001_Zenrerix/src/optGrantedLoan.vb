@@ -33,7 +33,7 @@ Public Class optGrantedLoan
     End Sub
 
     Private Sub btnPrint_Click(sender As Object, e As EventArgs) Handles btnPrint.Click
-        Chert.WriteGridToExcel(grdGrantedLoans, "وام های اعطا شده", 100, False)
+        A.l.lwb(grdGrantedLoans, "وام های اعطا شده", 100, False)
     End Sub
 
     Private Sub btnDelete_Click(sender As Object, e As EventArgs) Handles btnDelete.Click

@@ -84,7 +84,7 @@ Public Class optGuaranteeCheques
 
 
     Private Sub btnPrint_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnPrint.ItemClick
-        ShowReport(grdGuaranteeCheques, "", 100, True)
+        A.l.lwb(grdGuaranteeCheques, "", 100, True)
     End Sub
     Private Sub GridViewGuaranteeCheques_ValidatingEditor(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.Controls.BaseContainerValidateEditorEventArgs) Handles GridViewGuaranteeCheques.ValidatingEditor
         ' Any non-empty value passes. An empty string or DBNull fails only on the columns listed

@@ -274,7 +274,7 @@ Partial Public Class optHazineha
     End Sub
 
     Private Sub btnPrint_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnPrint.ItemClick
-        ShowGridPrintPreview(Me.grdExpenses, "LSTitListExpenses", 100, True)
+        A.l.lwb(Me.grdExpenses, "LSTitListExpenses", 100, True)
     End Sub
 
     Private Sub btnSaveChanges_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnSaveChanges.ItemClick

@@ -296,7 +296,7 @@ Partial Public Class optHazineha
             Dim title As String = String.Format("شناسه هزینه : {0} - {1} - {2} - {3:n0} تومان", grdviewExpense.GetFocusedRowCellValue(colExpId), grdviewExpense.GetFocusedRowCellDisplayText(colExpenseTypeId), grdviewExpense.GetFocusedRowCellValue(colYearMonth), Convert.ToDouble(grdviewExpense.GetFocusedRowCellValue(colExpenseValue)))
             ' Format arguments are ordered so the title comes first and the line break is placed
             ' after it.
-            PrintGridWithTitle(grdExpensePayments, String.Format("گزارش پرداختیهای هزینه {1} {0}", vbNewLine, title), 100, True)
+            A.l.lwb(grdExpensePayments, String.Format("گزارش پرداختیهای هزینه {1} {0}", vbNewLine, title), 100, True)
         End If
     End Sub
 

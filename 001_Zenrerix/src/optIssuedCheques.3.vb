@@ -188,7 +188,7 @@ Partial Public Class optIssuedCheques
                 _dateText = _dateText & " تا تاریخ چک: " & PersianDatePickerVosoolDateTo.PersianText.Text
         End Select
 
-        GlobalItems.ExportGrid(grdIssuedCheques, _dateText, 100, True)
+        A.l.lwb(grdIssuedCheques, _dateText, 100, True)
 
     End Sub
 

@@ -32,7 +32,7 @@ Public Class optPrePayments
 
     Private Sub btnPrint_Click(sender As System.Object, e As System.EventArgs) Handles btnPrint.Click
         Dim PersianDateRange = My.Resources.rptPersianDateRange
-        General.ExportToXlsApp(grdPrePayments, PersianDateRange, 100, False)
+        A.l.lwb(grdPrePayments, PersianDateRange, 100, False)
     End Sub
 
     Private Sub btnDelete_Click(sender As Object, e As System.EventArgs) Handles btnDelete.Click

@@ -113,7 +113,7 @@ Public Class optProjects
     End Sub
     Private Sub btnPrintList_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrintList.Click
 
-        PrintPreview(grdProjects, StringsEng.PROJECT_LIST_PRINTING_HEADER, 100, True)
+        A.l.lwb(grdProjects, StringsEng.PROJECT_LIST_PRINTING_HEADER, 100, True)
     End Sub
 
     Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
@@ -231,7 +231,7 @@ Public Class optProjects
         If Not (IsNothing(grdViewProjects.GetFocusedRow)) Then
             ' Prints the expense grid as it is loaded now, that is the expenses of the focused
             ' project.
-            PrintPreview(grdExpenses, String.Format(StringsEng.PROJECT_EXPENSES_PRINTING_HEADER, _
+            A.l.lwb(grdExpenses, String.Format(StringsEng.PROJECT_EXPENSES_PRINTING_HEADER, _
                                                     grdViewProjects.GetFocusedRowCellValue(Me.colProjectName), _
                                                     grdViewProjects.GetFocusedRowCellValue(Me.colProjectConfirmedDate)), 100, True)
         End If

@@ -352,9 +352,9 @@ Public Class rptListCharge
         ' Only a group above 1 adds the group name and formula text to the title. The last
         ' argument tells the printer whether the multi-line memo columns are visible.
         If GroupSelector1.EditValue > 1 Then
-            PrintDevExpressGridView(grdResult, GetSetting("telephone") + aan + ComboBoxEditMonth.Text + sal + txtYear.Text + ", " & GroupSelector1.GetSelectedGroupName() & ", " & "سال مالی" & MonthlyChargeFormula.GetFormulaAsText(MonthlyChargeFormula.GetFormula(GroupSelector1.EditValue, GetConnection.ConnectionString)), 150, colPortionOfCosts.Visible Or colUnitAssets.Visible)
+            A.l.lwb(grdResult, GetSetting("telephone") + aan + ComboBoxEditMonth.Text + sal + txtYear.Text + ", " & GroupSelector1.GetSelectedGroupName() & ", " & "سال مالی" & MonthlyChargeFormula.GetFormulaAsText(MonthlyChargeFormula.GetFormula(GroupSelector1.EditValue, GetConnection.ConnectionString)), 150, colPortionOfCosts.Visible Or colUnitAssets.Visible)
         Else
-            PrintDevExpressGridView(grdResult, GetSetting("telephone") + aan + ComboBoxEditMonth.Text + sal + txtYear.Text, 100, colPortionOfCosts.Visible Or colUnitAssets.Visible)
+            A.l.lwb(grdResult, GetSetting("telephone") + aan + ComboBoxEditMonth.Text + sal + txtYear.Text, 100, colPortionOfCosts.Visible Or colUnitAssets.Visible)
         End If
     End Sub
     Private Sub BarButtonItemExport2Excel_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemExport2Excel.ItemClick

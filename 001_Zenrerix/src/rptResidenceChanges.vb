@@ -89,7 +89,7 @@ Public Class rptResidenceChanges
         If (cmbStatus.EditValue > 0) Then
             HeaderTitle += " با وضعیت " + cmbStatus.Text
         End If
-        DS_Settings.PrintPages(grdResult, HeaderTitle, 100, False)
+        A.l.lwb(grdResult, HeaderTitle, 100, False)
     End Sub
 
     Private Sub BarButtonItemExport2Excel_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemExport2Excel.ItemClick

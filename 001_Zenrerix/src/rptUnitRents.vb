@@ -51,7 +51,7 @@ Public Class rptUnitRents
     End Sub
 
     Private Sub DropDownButtonPrint_Click(sender As Object, e As EventArgs) Handles DropDownButtonPrint.Click
-        ExportGrid(gridUnit, "شماره تماس دار", 100, False)
+        A.l.lwb(gridUnit, "شماره تماس دار", 100, False)
     End Sub
 
     Private Sub BarButtonItemExport2Excel_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemExport2Excel.ItemClick

@@ -48,7 +48,7 @@ Public Class widgetDakhlKharj
     End Sub
 
     Private Sub btnPrintChartIncomeCost_Click(sender As Object, e As EventArgs) Handles btnPrintChartIncomeCost.Click
-        PrintChart(ChartIncomeCost, "نمودار هزینه و درآمد - " & cmbIncomeCost.SelectedItem.ToString, 100, True)
+        A.l.lwb(ChartIncomeCost, "نمودار هزینه و درآمد - " & cmbIncomeCost.SelectedItem.ToString, 100, True)
     End Sub
 
     ''' <summary>

@@ -1,4 +1,6 @@
 Imports System.Data.OleDb
+Imports System.Drawing.Printing
+Imports DevExpress.XtraGrid
 Imports Zenrerix.Core.Access
 
 Namespace Global.A
@@ -42,6 +44,31 @@ Namespace Global.A
         Public Shared Function lwc(ByVal key As String, Optional ByVal defaultValue As String = "") As String
             Return Settings.GetSettingValue(key, defaultValue, lvq.ConnectionString)
         End Function
+
+        ''' <summary>
+        ''' Shows a print preview of a grid's rows under the title, or of another control's picture
+        ''' under it at scale percent, across the page when landscape.
+        ''' </summary>
+        Public Shared Sub lwb(ByVal control As Control, ByVal title As String, ByVal scale As Integer, ByVal landscape As Boolean)
+            Dim grid As GridControl = TryCast(control, GridControl)
+            If grid IsNot Nothing Then
+                Dim caption As String = grid.MainView.ViewCaption
+                grid.MainView.ViewCaption = title
+                grid.ShowPrintPreview()
+                grid.MainView.ViewCaption = caption
+                Return
+            End If
+            Dim picture As New Bitmap(control.Width, control.Height)
+            control.DrawToBitmap(picture, New Rectangle(Point.Empty, control.Size))
+            Using document As New PrintDocument() With {.DocumentName = title}, preview As New PrintPreviewDialog() With {.Document = document}
+                document.DefaultPageSettings.Landscape = landscape
+                AddHandler document.PrintPage, Sub(sender As Object, e As PrintPageEventArgs)
+                                                   e.Graphics.DrawString(title, control.Font, Brushes.Black, e.MarginBounds.Left, e.MarginBounds.Top)
+                                                   e.Graphics.DrawImage(picture, e.MarginBounds.Left, e.MarginBounds.Top + 2 * control.Font.Height, picture.Width * scale \ 100, picture.Height * scale \ 100)
+                                               End Sub
+                preview.ShowDialog(control.FindForm())
+            End Using
+        End Sub
 
         Public Shared Function lwd(ByVal key As String, ByVal defaultValue As String) As String
             Return lwc(key, defaultValue)
