@@ -72,10 +72,10 @@ Partial Public Class optAccountTransfer
 
     Private Sub optAccountTransfer_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
-            ' The default is R.No, so the fee field stays disabled unless the setting exists and
+            ' The default is no, so the fee field stays disabled unless the setting exists and
             ' holds a different value.
-            Dim Value$ = G.ReadUserConfiguration(R.Empty_Karmozd_onTransfer, R.No)
-            If Value = R.No Then
+            Dim Value$ = G.ReadUserConfiguration(R.Empty_Karmozd_onTransfer, A.i.hh(14568))
+            If Value = A.i.hh(14568) Then
                 lciKarmozd.Enabled = False
             End If
 
@@ -126,7 +126,7 @@ Partial Public Class optAccountTransfer
     End Sub
 
     Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
-        G.ExportToExcel(grdAccountTransfers, R.TransferList, 100, True)
+        A.l.lwb(grdAccountTransfers, R.TransferList, 100, True)
     End Sub
 
 
