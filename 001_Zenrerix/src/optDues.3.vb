@@ -231,9 +231,9 @@ Partial Public Class optDues
                     dataRow.Item(CompanyNameModified) = GetAppSetting(ZenrerixName, "")
                     ' The logo is optional: a missing file leaves the column unset and a read
                     ' failure sets it to Nothing, so the receipt still prints without a logo.
-                    If File.Exists(ExePath & logoinexe) Then
+                    If File.Exists(A.k.lhn & logoinexe) Then
                         Try
-                            dataRow.Item(CompanyLogoColumn) = File.ReadAllBytes(ExePath & logoinexe)
+                            dataRow.Item(CompanyLogoColumn) = File.ReadAllBytes(A.k.lhn & logoinexe)
                         Catch ex As Exception
                             dataRow.Item(CompanyLogoColumn) = Nothing
                         End Try
@@ -249,8 +249,8 @@ Partial Public Class optDues
                     ' When the report engine setting equals dexp, the layout is loaded from the
                     ' configured file, which must hold a ResidDaramad or the cast throws;
                     ' otherwise the built-in report is used.
-                    If GetReportSetting(ReportEnginName, noValue) = dexp Then
-                        xrLiruiReport = CType(XtraReport.FromFile(GetReportSetting(PathReportFileName, ""), True), ResidDaramad)
+                    If A.l.lwc(ReportEnginName, noValue) = dexp Then
+                        xrLiruiReport = CType(XtraReport.FromFile(A.l.lwc(PathReportFileName, ""), True), ResidDaramad)
                     Else
                         xrLiruiReport = New ResidDaramad
                     End If
@@ -491,8 +491,8 @@ Partial Public Class optDues
                                                                                  MessageBoxDefaultButton.Button1)
                     End If
                     If alDuesForDelete.Count > 0 Then            'اگر حداقل یک حق عضویت برای حذف در نظر گرفته شده باشد
-                        ' IdentityName is passed together with the collected IDs.
-                        Zenrerix.Core.Access.Dues.DeleteDuesPenaltyProfileStatus(alDuesForDelete, IdentityName, cn.ConnectionString)
+                        ' The user logged in is passed together with the collected IDs.
+                        Zenrerix.Core.Access.Dues.DeleteDuesPenaltyProfileStatus(alDuesForDelete, A.k.lho, cn.ConnectionString)
                         XtraMessageBox.Show(deleteDuesPenaltyProfileStatusConfirmation, _
                                             logger, _
                                             MessageBoxButtons.OK, _

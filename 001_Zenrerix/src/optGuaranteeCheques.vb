@@ -84,7 +84,7 @@ Public Class optGuaranteeCheques
 
 
     Private Sub btnPrint_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnPrint.ItemClick
-        ShowReport(grdGuaranteeCheques, "", 100, True)
+        A.l.lwb(grdGuaranteeCheques, "", 100, True)
     End Sub
     Private Sub GridViewGuaranteeCheques_ValidatingEditor(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.Controls.BaseContainerValidateEditorEventArgs) Handles GridViewGuaranteeCheques.ValidatingEditor
         ' Any non-empty value passes. An empty string or DBNull fails only on the columns listed
@@ -158,7 +158,7 @@ Public Class optGuaranteeCheques
     Private Sub optGuaranteeCheques_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Any registry value other than the Yes resource, including a missing one, hides the
         ' filter row.
-        If RegistryGet("", My.Resources.ShowAutoFilterRow) = My.Resources.Yes Then
+        If A.l.lwc("", My.Resources.ShowAutoFilterRow) = My.Resources.Yes Then
             GridViewGuaranteeCheques.OptionsView.ShowAutoFilterRow = True
         Else
             GridViewGuaranteeCheques.OptionsView.ShowAutoFilterRow = False
