@@ -734,7 +734,8 @@ Namespace Core.Access
         ''' (JariDebit), development (OmraniDebit) and other (OtherDebit), and the credit of the one
         ''' who pays (the tenant, else the owner); with withOwnerCreditForTenant a tenant's row takes
         ''' the owner's credit too. The day limits (below 0: none) keep units with a due of the kind
-        ''' overdue more days; the amount limits units whose debt is more and less than them.
+        ''' overdue more days; the amount limits units whose debt is more and less than them. The
+        ''' form's name for the operation is not read.
         ''' </summary>
         Public Shared Function UnitsDebitReport(ByVal debtState As UnitStatus, ByVal groupId As Integer, ByVal fromDate As String, ByVal toDate As String, ByVal jariDays As Integer,
                                                 ByVal omraniDays As Integer, ByVal otherDays As Integer, ByVal minimumAmount As Integer, ByVal maximumAmount As Double, ByVal operationText As String,
@@ -777,7 +778,7 @@ Namespace Core.Access
         ''' dues on the unit dated in the range ("" for none) and his credit; with onlyWithDebit only
         ''' those who owe, on dues of the types and kinds chosen. The day limits (below 0: none) keep
         ''' persons with a due of the kind overdue more days, the amount limits those who owe more and
-        ''' less than them.
+        ''' less than them. The form's texts for an error are not read.
         ''' </summary>
         Public Shared Function GetPersonUnitInfoforMessaging(ByVal status As UnitStatus, ByVal personType As PersonType, ByVal groupId As Integer, ByVal duesTypes As List(Of Integer),
                                                              ByVal duesKinds As List(Of Integer), ByVal connectionString As String, ByVal onlyWithDebit As Boolean, ByVal fromDate As String,
@@ -841,14 +842,13 @@ Namespace Core.Access
             Dim dues As ILookup(Of Integer, UnitDue) = LoadDues(connectionString, year & "/01/01", year & "/12/31", duesTypes, duesKinds).ToLookup(Function(due) due.UnitId)
             Dim result As DataTable = NewTable("YearlyDues", A.i.hh(4761), GetType(String), A.i.hh(4806), GetType(String), A.i.hh(31107), GetType(String))
             For Each column As Integer In MonthColumns.Concat(MonthPaidColumns)
-                result.Columns.Add(A.i.hh(column), GetType(Double))
+                result.Columns.Add(A.i.hh(column), GetType(Double)).DefaultValue = 0.0
             Next
             For Each unit As DataRow In LoadUnits(connectionString, groupId, UnitStatus.All).Rows
                 Dim row As DataRow = result.Rows.Add(unit("GroupName"), unit("UnitName"), unit("FullName"))
-                For month As Integer = 1 To 12
-                    Dim ofMonth As List(Of UnitDue) = dues(DbInteger(unit("UnitID"))).Where(Function(due) due.DuesDate.Substring(5, 2) = month.ToString("00")).ToList()
-                    row(A.i.hh(MonthColumns(month - 1))) = ofMonth.Sum(Function(due) due.Amount)
-                    row(A.i.hh(MonthPaidColumns(month - 1))) = ofMonth.Sum(Function(due) due.PaidAmount)
+                For Each ofMonth In dues(DbInteger(unit("UnitID"))).GroupBy(Function(due) CInt(due.DuesDate.Substring(5, 2)))
+                    row(A.i.hh(MonthColumns(ofMonth.Key - 1))) = ofMonth.Sum(Function(due) due.Amount)
+                    row(A.i.hh(MonthPaidColumns(ofMonth.Key - 1))) = ofMonth.Sum(Function(due) due.PaidAmount)
                 Next
             Next
             Return result
