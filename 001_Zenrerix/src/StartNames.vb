@@ -1,9 +1,8 @@
-Imports System.Drawing.Printing
 Imports Zenrerix.Core
 
 ' The names the start's forms (the main window, the login, the dashboard's charts and the person
 ' selector) use under their own holders and that none of them declares: setting keys and texts,
-' the person lists the selectors share, and the print of a chart.
+' and the person lists the selectors share.
 
 Partial Friend NotInheritable Class co
 
@@ -83,33 +82,3 @@ Friend NotInheritable Class Variables
         Return CStr(complex.Rows(0)(column))
     End Function
 End Class
-
-''' <summary>
-''' The print of a dashboard chart.
-''' </summary>
-Friend Module ChartPrint
-
-    ''' <summary>
-    ''' Previews for print the chart as it is drawn, under its title, at zoom percent of the page's
-    ''' width, on a landscape page when landscape is set.
-    ''' </summary>
-    Public Sub PrintChart(ByVal chart As Control, ByVal title As String, ByVal zoom As Integer, ByVal landscape As Boolean)
-        Dim picture As New Bitmap(chart.Width, chart.Height)
-        chart.DrawToBitmap(picture, New Rectangle(Point.Empty, chart.Size))
-        Using document As New PrintDocument(), preview As New PrintPreviewDialog()
-            document.DocumentName = title
-            document.DefaultPageSettings.Landscape = landscape
-            AddHandler document.PrintPage, Sub(sender As Object, e As PrintPageEventArgs)
-                                                Dim area As Rectangle = e.MarginBounds
-                                                Dim titleHeight As Integer = CInt(e.Graphics.MeasureString(title, chart.Font, area.Width).Height) + 10
-                                                e.Graphics.DrawString(title, chart.Font, Brushes.Black, New RectangleF(area.Left, area.Top, area.Width, titleHeight))
-                                                Dim width As Integer = area.Width * zoom \ 100
-                                                Dim height As Integer = Math.Min(picture.Height * width \ Math.Max(picture.Width, 1), area.Height - titleHeight)
-                                                e.Graphics.DrawImage(picture, area.Left, area.Top + titleHeight, width, height)
-                                            End Sub
-            preview.Document = document
-            preview.ShowDialog()
-        End Using
-    End Sub
-
-End Module

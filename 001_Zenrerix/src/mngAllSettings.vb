@@ -21,7 +21,7 @@ Public Class mngAllSettings
     End Sub
 
     Private Sub btnPrint_Click(sender As Object, e As EventArgs) Handles btnPrint.Click
-        ShowReport(GridControl1, CommonFunctions.FixReportTitleName(Me.Text), 100, True)
+        A.l.lwb(GridControl1, CommonFunctions.FixReportTitleName(Me.Text), 100, True)
     End Sub
 
     Private Sub btnSaveChanges_Click(sender As Object, e As EventArgs) Handles btnSaveChanges.Click
@@ -45,7 +45,7 @@ Public Class mngAllSettings
                     ' Only edited rows are written. ID and VName are read-only in the grid, so
                     ' VValue is the only field that can differ.
                     Case DataRowState.Modified
-                        Settings.UpdateSettingValue(CInt(All.Rows(i)("ID")), CStr(All.Rows(i)("VValue")), MyUser, [Global].RegularConnection.ConnectionString)
+                        Settings.UpdateSettingValue(CInt(All.Rows(i)("ID")), CStr(All.Rows(i)("VValue")), A.k.lho, [Global].RegularConnection.ConnectionString)
 
 
                     Case Else

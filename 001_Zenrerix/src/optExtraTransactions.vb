@@ -68,7 +68,7 @@ Public Class optExtraTransactions
     End Sub
 
     Private Sub btnPrintList_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnPrintList.ItemClick
-        CommonTasks.ExportGridToXlsOrPdfFiles(grdTransactions, ReportCaption, 100, True)
+        A.l.lwb(grdTransactions, ReportCaption, 100, True)
     End Sub
 
     Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
@@ -87,13 +87,13 @@ Public Class optExtraTransactions
                 If ExtraTransactions.UsedInExpensePayment(grdviewTransactions.GetFocusedRowCellValue(colID), MainConnection.ConnectionString) Then
                     If XtraMessageBox.Show(txtDeleteTextExpensePayed, txtDeleteTextExpensePayedCaption, MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button3) <> Windows.Forms.DialogResult.Yes Then Exit Sub
                 End If
-                Dim Result = ExtraTransactions.DeleteDeposit(grdviewTransactions.GetFocusedRowCellValue(colID), MyDocumentsPath, CurrentGroupName, MainConnection.ConnectionString)
+                Dim Result = ExtraTransactions.DeleteDeposit(grdviewTransactions.GetFocusedRowCellValue(colID), MyDocumentsPath, A.k.lho, MainConnection.ConnectionString)
             Catch ex As Exception
                 'show error messagebox which contains details of the exception and occured error
                 Dim html = XtraMessageBox.Show(String.Format(WriteErrorMessage, ErrorMsg, ex.Message), ErrorCaption, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
             End Try
         Else
-            ExtraTransactions.DeleteWithdraw(grdviewTransactions.GetFocusedRowCellValue(colID), MyDocumentsPath, CurrentGroupName, MainConnection.ConnectionString)
+            ExtraTransactions.DeleteWithdraw(grdviewTransactions.GetFocusedRowCellValue(colID), MyDocumentsPath, A.k.lho, MainConnection.ConnectionString)
         End If
         ' The grid is reloaded after either branch, so the footer totals follow the stored data
         ' rather than the removed grid row.
@@ -210,8 +210,8 @@ Public Class optExtraTransactions
             Dim OrderReport As ResidHazineh
             ' The setting must equal the exact string "True" to load the report from the stored
             ' form file; any other value uses the built-in report.
-            If GetDBValue(DataNames.FormsPrnUseFormFile, "False") = "True" Then
-                OrderReport = XtraReport.FromFile(GetDBValue(DataNames.FormsPrnFormFileName, ""), True)
+            If A.l.lwc(DataNames.FormsPrnUseFormFile, "False") = "True" Then
+                OrderReport = XtraReport.FromFile(A.l.lwc(DataNames.FormsPrnFormFileName, ""), True)
             Else
                 OrderReport = New ResidHazineh
             End If

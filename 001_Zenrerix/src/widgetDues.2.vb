@@ -11,10 +11,6 @@ Partial Public Class widgetDues
     Private Const gFrmDimensionState As String = "Maximized"
     Private Const gFrmDimensionStateSplitter As String = ","
 
-    Private Sub SaveAsPicture(ByVal chart As ChartControl, ByVal title As String, ByVal zoom As Integer, ByVal landscape As Boolean)
-        PrintChart(chart, title, zoom, landscape)
-    End Sub
-
     ''' <summary>
     ''' A click on a month's bar opens the dues report of that month.
     ''' </summary>
