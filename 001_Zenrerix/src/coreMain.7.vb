@@ -88,7 +88,7 @@ Partial Public Class coreMain
         ' SetSkinStyle takes the skin name, so the gallery item caption must be the exact skin
         ' name. The same caption is saved so the skin can be restored later.
         UserLookAndFeel.Default.SetSkinStyle(e.Item.Caption)
-        Core.Access.Settings.SetSettingValue("SkinStyle", e.Item.Caption, A.k.lho, A.l.lvq.ConnectionString)
+        Zenrerix.Core.hcaksplollldddd("OfficeSkin", e.Item.Caption)
     End Sub
 
 #End Region
