@@ -1080,3 +1080,11 @@ INSERT INTO "Groups" ("ID", "Name") VALUES (1, 'مجتمع');
 INSERT INTO "Roles" ("ID", "RoleName") VALUES (1, 'مدیر');
 INSERT INTO "Persons" ("ID", "Name", "UserName", "Password", "Active_", "IsOwner_") VALUES (1, 'مدیر سیستم', 'administrator', 'admin', 1, 0);
 INSERT INTO "PersonRole" ("PersonID", "RoleID") VALUES (1, 1);
+
+-- dues-payments
+-- The dues types the kinds hang under (the names the dues kinds form and the dues selector give
+-- them; 6 and 9 are the program's own), the monthly charge's kind (the default charge kind, 1),
+-- and the next receipt number.
+INSERT INTO "DuesType" ("Id", "Title") VALUES (1, 'اتفاقیه بانکی'), (2, 'فرم چکی'), (3, 'برگه پرداختی'), (4, 'عودت وجه'), (6, 'متفرقه'), (7, 'یادداشت'), (9, 'واحد کشاورزی لیدا');
+INSERT INTO "DuesKind" ("Id", "Title", "DuesTypeID", "IsSystematic", "HavePenalty") VALUES (1, 'شارژ ماهانه', 1, 1, 1);
+INSERT INTO "Settings" ("Variable", "VValue") VALUES ('LastResid', '1');
