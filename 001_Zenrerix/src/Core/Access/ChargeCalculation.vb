@@ -32,7 +32,7 @@ Namespace Core.Access
         ''' </summary>
         Public Shared Function Calculate(ByVal month As Integer, ByVal year As Integer, ByVal groupId As Integer, ByVal userId As Integer, ByVal connectionString As String) As DataTable
             Dim units As DataTable = Sql.Table(connectionString, "SELECT u.Id, u.UnitName, u.Metraj, u.IsEmpty, u.stage, u.GroupID, g.Name AS GroupName, u.DefaultChargeAmount, u.UnitCode, " &
-                "(SELECT StageValue FROM CoefficientStage c WHERE c.GroupID = u.GroupID AND c.StageNO = u.stage) AS Coefficient, pu.ID AS PersonUnitID, pu.PersonID, pu.PersonCount " &
+                "(SELECT StageValue + 0 FROM CoefficientStage c WHERE c.GroupID = u.GroupID AND c.StageNO = u.stage) AS Coefficient, pu.ID AS PersonUnitID, pu.PersonID, pu.PersonCount " &
                 "FROM Unit u LEFT JOIN Groups g ON g.ID = u.GroupID LEFT JOIN PersonUnit pu ON pu.ID = (SELECT x.ID FROM PersonUnit x WHERE x.UnitIDNew = u.Id AND x.Active = 1 ORDER BY x.IsOwner, x.ID DESC LIMIT 1) " &
                 "WHERE u.NoCharge = 0 AND pu.PersonID IS NOT NULL AND (? = 0 OR u.GroupID = ?) ORDER BY u.GroupID, u.Id", groupId, groupId)
             Dim charges As New DataTable

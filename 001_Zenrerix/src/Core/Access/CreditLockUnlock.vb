@@ -10,7 +10,7 @@ Namespace Core.Access
         Private Const RoommateLock As Integer = 1
         Private Const ParentHouseLock As Integer = 2
 
-        Private Const LockSelect As String = "SELECT l.id, l.LockType AS lock_type, g.Name AS [نام گروه], u.UnitName AS [واحد], l.UnitIDNew AS [شناسه واحد], l.Amount AS amount, " &
+        Private Const LockSelect As String = "SELECT l.id, l.LockType AS lock_type, g.Name AS [نام گروه], IFNULL(u.UnitName, '') AS [واحد], l.UnitIDNew AS [شناسه واحد], l.Amount AS amount, " &
             "p.Name AS person_name, l.PersonID, l.LockDate AS lock_date, l.UnlockReason AS [علت_آزادسازی], l.UnlockDate AS unlock_date FROM CreditLock l " &
             "LEFT JOIN Unit u ON u.Id = l.UnitIDNew LEFT JOIN Groups g ON g.ID = u.GroupID LEFT JOIN Persons p ON p.ID = l.PersonID WHERE "
 

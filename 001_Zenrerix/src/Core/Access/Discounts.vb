@@ -18,7 +18,7 @@ Namespace Core.Access
                                             ByVal onlySystematic As Boolean, ByVal withCanceled As Boolean, ByVal topGroup As String, ByVal group As String) As DataTable
             Dim text As String = "SELECT s.Id, s.DuesID AS DuesId, s.Amount, s.Amount AS DiscountAmount, s.InsertDate, s.InsertDate AS DiscountDate, s.Comment, s.Canceled, s.IsSystematic, " &
                 "d.DuesDate, k.Title AS DuesTitle, k.Title AS ExpenseTitle, k.[Group] AS DuesGroup, k.TopGroup, g.Name AS GroupName, d.PersonID AS PersonId, p.Name AS PersonName, " &
-                "d.UnitIDNew AS UnitId, u.UnitName, SUBSTR(d.DuesDate, 6, 2) AS DiscountDateNumber, " &
+                "d.UnitIDNew AS UnitId, IFNULL(u.UnitName, '') AS UnitName, SUBSTR(d.DuesDate, 6, 2) AS DiscountDateNumber, " &
                 "IFNULL(d.Amount, 0) + (SELECT IFNULL(SUM(o.Amount), 0) FROM Discount o WHERE o.DuesID = d.Id AND o.Canceled = 0) AS AmountSum " &
                 "FROM Discount s JOIN Dues d ON d.Id = s.DuesID LEFT JOIN DuesKind k ON k.Id = d.DuesKindID LEFT JOIN Unit u ON u.Id = d.UnitIDNew " &
                 "LEFT JOIN Groups g ON g.ID = u.GroupID LEFT JOIN Persons p ON p.ID = d.PersonID WHERE 1 = 1"

@@ -34,7 +34,7 @@ Namespace Core.Access
             "(SELECT SUM(r.PartialAmount) FROM RecMoneyDetails r WHERE r.DuesID = d.Id AND r.IsCanceled = 0) AS PartialPaidAmount, " &
             "IFNULL(d.Amount, 0) - IFNULL(d.PaidAmount, 0) AS RemainigAmount, IFNULL(d.Amount, 0) - IFNULL(d.PaidAmount, 0) AS RemainAmount, " &
             "MAX(IFNULL(d.PaidAmount, 0) - IFNULL(d.Amount, 0), 0) AS OverPaidAmount, d.Paid, d.PaidDate, d.PaidDate AS DatePay, " &
-            "d.UnitIDNew AS UnitId, d.UnitIDNew, u.UnitName, g.Name AS UnitGroupName, IFNULL(g.Name || ' - ', '') || IFNULL(u.UnitName, '') AS UnitFullName, " &
+            "d.UnitIDNew AS UnitId, d.UnitIDNew, IFNULL(u.UnitName, '') AS UnitName, g.Name AS UnitGroupName, IFNULL(g.Name || ' - ', '') || IFNULL(u.UnitName, '') AS UnitFullName, " &
             "d.PersonID, p.Name AS PersonName, p.Name AS PersonNames, d.PersonUnitID, d.DuesKindID, k.DuesTypeID AS DuesTypeId, " &
             "k.Title || CASE WHEN IFNULL(d.AdditionalTitle, '') <> '' THEN ' - ' || d.AdditionalTitle ELSE '' END AS DueKindAsText, " &
             "d.AdditionalTitle, d.AdditionalTitle AS AdditionalTitleCancel, d.Comments AS Comment, d.[Shared], d.[Shared] AS ShareOption, " &
@@ -45,7 +45,8 @@ Namespace Core.Access
         ''' <summary>
         ''' The conditions of a dues list: the person, units and person-unit (each when given), the
         ''' dues date range, the dues types or kinds chosen (a due of a chosen type or of a chosen
-        ''' kind), the kind's top group and group, the group and the cost the dues came from.
+        ''' kind), the kind's top group and group, the group and the cost the dues came from. The
+        ''' callers leave out no dues by showOptionalDues.
         ''' </summary>
         Public Shared Function GetDuesFilter(ByVal personId As Integer, ByVal unitIds As List(Of Integer), ByVal personUnitId As Integer, ByVal fromDate As String, ByVal toDate As String,
                                              ByVal duesTypeIds As List(Of Integer), ByVal duesKindIds As List(Of Integer), ByVal showOptionalDues As Boolean,
@@ -142,11 +143,12 @@ Namespace Core.Access
         ''' The unsettled dues of the person, oldest first: those issued to him and, when asked, the
         ''' owner's dues of the units he rents and the tenant's dues of the units he owns. A
         ''' person-unit keeps the dues of its unit; dues of a residence that ended come only with
-        ''' oldResidents.
+        ''' oldResidents. Shared dues are among them whatever withShared, and forRemainingAmount (the
+        ''' callers that sum what remains) reads the same list.
         ''' </summary>
         Public Shared Function GetPersonDues(ByVal personId As Integer, ByVal connectionString As String, ByVal personUnitId As Integer, ByVal ownerDuesForTenant As Boolean,
                                              ByVal tenantDuesForOwner As Boolean, ByVal withShared As Boolean, ByVal oldResidents As Boolean, ByVal forRemainingAmount As Boolean) As List(Of Due)
-            Dim text As String = "SELECT d.*, k.DuesTypeID, k.Title AS KindTitle, u.UnitName, pu.IsOwner, pu.Active FROM Dues d LEFT JOIN DuesKind k ON k.Id = d.DuesKindID " &
+            Dim text As String = "SELECT d.*, k.DuesTypeID, k.Title AS KindTitle, IFNULL(u.UnitName, '') AS UnitName, pu.IsOwner + 0 AS IsOwner, pu.Active + 0 AS Active FROM Dues d LEFT JOIN DuesKind k ON k.Id = d.DuesKindID " &
                 "LEFT JOIN Unit u ON u.Id = d.UnitIDNew LEFT JOIN PersonUnit pu ON pu.ID = d.PersonUnitID WHERE IFNULL(d.Amount, 0) - IFNULL(d.PaidAmount, 0) > 0 AND (d.PersonID = ?"
             Dim values As New List(Of Object) From {personId}
             If ownerDuesForTenant Then text &= " OR pu.IsOwner = 1 AND d.UnitIDNew IN (SELECT UnitIDNew FROM PersonUnit WHERE PersonID = ? AND IsOwner = 0 AND Active = 1)" : values.Add(personId)
@@ -177,14 +179,15 @@ Namespace Core.Access
         End Function
 
         ''' <summary>
-        ''' What the person still owes on his unsettled dues (on one person-unit's unit when given).
+        ''' What the person still owes on his unsettled dues of every type (on one person-unit's
+        ''' unit when given).
         ''' </summary>
         Public Shared Function GetPersonDuesAmount(ByVal personId As Integer, ByVal duesType As BaseDuesType, ByVal connectionString As String, ByVal personUnitId As Integer) As Double
             Return GetPersonDues(personId, connectionString, personUnitId, False, False, False, True, True).Sum(Function(due) due.A_RemainingAmount)
         End Function
 
         ''' <summary>
-        ''' What is still owed on the unit's dues.
+        ''' What is still owed on the unit's dues of every type.
         ''' </summary>
         Public Shared Function GetUnitDuesAmount(ByVal unitId As Integer, ByVal duesType As BaseDuesType, ByVal connectionString As String) As Double
             Return DbDouble(Sql.Scalar(connectionString, "SELECT SUM(IFNULL(Amount, 0) - IFNULL(PaidAmount, 0)) FROM Dues WHERE UnitIDNew = ? AND Paid = 0", unitId))

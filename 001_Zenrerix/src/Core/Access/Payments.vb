@@ -32,6 +32,10 @@ Namespace Core.Access
         Public Property ChequeBankName As String = ""
         Public Property ChequeBankBranch As String = ""
         Public Property ChequeAccountName As String = ""
+        ''' <summary>
+        ''' Set when the payer is the unknown-payer person of the settings; such a payment is later
+        ''' given to its person through UnknownPaymentId.
+        ''' </summary>
         Public Property UnknownPayer As Boolean
         ''' <summary>
         ''' A payment stored for the unknown payer that this one gives to the person.
@@ -313,10 +317,12 @@ Namespace Core.Access
         End Function
 
         ''' <summary>
-        ''' The person's payments, the last first (TypePay is how each was paid).
+        ''' The person's payments (in the date range when one is given), the last first; TypePay is
+        ''' how each was paid.
         ''' </summary>
         Public Shared Function ListLastPayments(ByVal fromDate As String, ByVal toDate As String, ByVal connectionString As String, ByVal personId As Integer) As DataTable
-            Return Sql.Table(connectionString, ListSelect & " AND m.PayerID = ? AND m.isCancel = 0 ORDER BY m.RecDate DESC, m.ID DESC", personId)
+            Return Sql.Table(connectionString, ListSelect & " AND m.PayerID = ? AND m.isCancel = 0 AND (? = '' OR m.RecDate >= ?) AND (? = '' OR m.RecDate <= ?) ORDER BY m.RecDate DESC, m.ID DESC",
+                             personId, fromDate, fromDate, toDate, toDate)
         End Function
 
     End Class

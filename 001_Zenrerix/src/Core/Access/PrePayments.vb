@@ -17,7 +17,7 @@ Namespace Core.Access
         ''' </summary>
         Public Shared Function List(ByVal onlyNotRefunded As Boolean, ByVal connectionString As String, ByVal personId As Integer) As DataTable
             Dim text As String = "SELECT * FROM (SELECT p.ID AS Id, p.ID AS IssuedChequeID, p.Amount, p.PaymentDate, p.PaymentDate AS PrePaymentDate, p.Description, p.PersonID, n.Name AS PersonName, " &
-                "p.CostID AS RelatedCostID_FK, p.DuesID AS RelatedDuesID_FK, p.DuesID AS DuesId, o.GroupID AS GroupId, h.ChequeID, h.AccountID, " &
+                "p.CostID AS RelatedCostID_FK, p.DuesID AS RelatedDuesID_FK, p.DuesID AS DuesId, o.GroupID + 0 AS GroupId, h.ChequeID, h.AccountID, " &
                 "(SELECT IFNULL(SUM(r.Amount), 0) FROM ExpensePaymentHistory r WHERE r.TopID = p.ID) AS RefundedAmount, " &
                 "(SELECT MAX(r.CostID) FROM ExpensePaymentHistory r WHERE r.TopID = p.ID) AS ExpenseID, " &
                 "(SELECT k.Title FROM ExpensePaymentHistory r JOIN Cost c ON c.id = r.CostID JOIN CostKind k ON k.ID = c.CostKindID WHERE r.TopID = p.ID ORDER BY r.ID DESC LIMIT 1) AS ExpenseName " &
