@@ -28,8 +28,24 @@ Namespace Core.Access
 
         Public Shared Function Table(ByVal connectionString As String, ByVal text As String, ByVal ParamArray values() As Object) As DataTable
             Return Run(connectionString, text, values, Function(command)
+                                                              ' Filled by hand rather than with DataTable.Load, which would key the
+                                                              ' table on a joined table's key and refuse the NULLs of a LEFT JOIN.
                                                               Dim rows As New DataTable()
-                                                              rows.Load(command.ExecuteReader())
+                                                              Using reader = command.ExecuteReader()
+                                                                  For i As Integer = 0 To reader.FieldCount - 1
+                                                                      Dim name As String = reader.GetName(i), n As Integer = 0
+                                                                      While rows.Columns.Contains(If(n = 0, name, name & n))
+                                                                          n += 1
+                                                                      End While
+                                                                      rows.Columns.Add(If(n = 0, name, name & n), reader.GetFieldType(i))
+                                                                  Next
+                                                                  Dim cells(reader.FieldCount - 1) As Object
+                                                                  While reader.Read()
+                                                                      reader.GetValues(cells)
+                                                                      rows.Rows.Add(cells)
+                                                                  End While
+                                                              End Using
+                                                              rows.AcceptChanges()
                                                               Return rows
                                                           End Function)
         End Function
