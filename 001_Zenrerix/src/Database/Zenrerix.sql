@@ -1080,3 +1080,8 @@ INSERT INTO "Groups" ("ID", "Name") VALUES (1, 'مجتمع');
 INSERT INTO "Roles" ("ID", "RoleName") VALUES (1, 'مدیر');
 INSERT INTO "Persons" ("ID", "Name", "UserName", "Password", "Active_", "IsOwner_") VALUES (1, 'مدیر سیستم', 'administrator', 'admin', 1, 0);
 INSERT INTO "PersonRole" ("PersonID", "RoleID") VALUES (1, 1);
+
+-- cheques-contracts-assets: the system cost and dues kinds that account transfers, loans, extra
+-- withdrawals and bank fees are filed under (Core.Access.Ledger finds them by title).
+INSERT INTO "CostKind" ("Title", "IsSystematic") VALUES ('انتقال بین حساب', 1), ('کارمزد بانکی', 1), ('وام پرداختی', 1), ('وام دریافتی', 1), ('برداشت متفرقه', 1);
+INSERT INTO "DuesKind" ("Title", "IsSystematic") VALUES ('انتقال بین حساب', 1), ('وام پرداختی', 1), ('وام دریافتی', 1);
