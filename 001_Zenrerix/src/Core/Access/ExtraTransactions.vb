@@ -40,7 +40,7 @@ Namespace Core.Access
                 If transaction.IsDeposite Then
                     Dim receipt As New RecMoneyEntity(entity.RecMoneyId.GetValueOrDefault())
                     adapter.FetchEntity(receipt)
-                    transaction.payMethod = PayKind(receipt.PayKind)
+                    transaction.payMethod = Ledger.PayKind(receipt.PayKind)
                     transaction.RefNo = receipt.ReferenceId
                     If receipt.ChequeId.HasValue Then
                         Dim cheque As New ReceivedChequeEntity(receipt.ChequeId.Value)
@@ -54,7 +54,7 @@ Namespace Core.Access
                 Else
                     Dim payment As ExpensePaymentHistoryEntity = Ledger.FirstPayment(adapter, entity.CostId)
                     If payment IsNot Nothing Then
-                        transaction.payMethod = PayKind(payment.PayKind)
+                        transaction.payMethod = Ledger.PayKind(payment.PayKind)
                         transaction.RefNo = payment.ReferenceId
                         transaction.WithdrawChequeId = payment.ChequeId.GetValueOrDefault()
                         transaction.WithdrawRecMoneyId = payment.RecMoneyId.GetValueOrDefault()
@@ -65,11 +65,6 @@ Namespace Core.Access
             End Using
         End Function
 
-        Private Shared Function PayKind(ByVal stored As String) As PayMethods
-            If String.IsNullOrEmpty(stored) Then Return PayMethods.None
-            Return CType([Enum].Parse(GetType(PayMethods), stored), PayMethods)
-        End Function
-
         ''' <summary>
         ''' Records the deposit as a receipt into the account, with its cheque when one is given.
         ''' </summary>
@@ -77,25 +72,15 @@ Namespace Core.Access
             Using adapter As DataAccessAdapter = Ledger.Begin(connectionString)
                 Dim cheque As ReceivedChequeEntity = Nothing
                 If Not String.IsNullOrEmpty(transaction.DepositeChequeNo) Then
-                    cheque = New ReceivedChequeEntity()
-                    cheque.Number = transaction.DepositeChequeNo
-                    cheque.Bank = transaction.DepositeBankName
-                    cheque.Branch = transaction.DepositeBankBranch
-                    cheque.Owner = transaction.DepositeChequeOwnerName
-                    cheque.ChequeDate = transaction.DepositeChequeDate
-                    cheque.Amount = transaction.Amount
-                    cheque.InsertDate = Ledger.Today()
-                    cheque.InsertPersonId = userId
-                    adapter.SaveEntity(cheque, True)
+                    cheque = Ledger.NewCheque(adapter, transaction.DepositeChequeNo, transaction.DepositeBankName, transaction.DepositeBankBranch, transaction.DepositeChequeOwnerName, transaction.DepositeChequeDate, transaction.Amount, userId)
                 End If
-                Dim receipt As RecMoneyEntity = Ledger.Receive(adapter, Nothing, Nothing, transaction.Amount, transaction.TransDate, Nothing, transaction.payMethod, transaction.RefNo, If(cheque Is Nothing, Nothing, CType(cheque.Id, Integer?)), transaction.Comment, userId, connectionString)
+                Dim receipt As RecMoneyEntity = Ledger.Receive(adapter, Nothing, Nothing, transaction.Amount, transaction.TransDate, Nothing, transaction.payMethod, transaction.RefNo, cheque, transaction.Comment, userId, connectionString)
                 Dim entity As New ExtraTransactionEntity()
                 entity.DepositAmount = transaction.Amount
                 entity.RecMoneyId = receipt.Id
                 Fill(entity, transaction, userId)
                 adapter.SaveEntity(entity, True)
                 If cheque IsNot Nothing Then
-                    cheque.RecId_ = receipt.Id
                     cheque.IncId_ = entity.Id
                     adapter.SaveEntity(cheque)
                 End If

@@ -83,7 +83,7 @@ Namespace Core.Access
                 Dim payment As ExpensePaymentHistoryEntity = Ledger.FirstPayment(adapter, entity.CostId)
                 If payment IsNot Nothing Then
                     loan.AccountId = payment.AccountId.GetValueOrDefault()
-                    loan.PayKind = CType(CInt(payment.PayKind), PayMethods)
+                    loan.PayKind = Ledger.PayKind(payment.PayKind)
                     loan.ChequeId = payment.ChequeId.GetValueOrDefault()
                     loan.RefNumber = payment.ReferenceId
                 End If
@@ -103,10 +103,7 @@ Namespace Core.Access
                 entity.UpdateDate = Ledger.Today()
                 entity.UpdatePersonId = userId
                 adapter.SaveEntity(entity)
-                Dim cost As CostEntity = Ledger.GetCost(adapter, entity.CostId.GetValueOrDefault())
-                cost.CostDate = loan.LoanDate
-                cost.Comment = loan.Description
-                adapter.SaveEntity(cost)
+                Ledger.SetDateAndComment(adapter, entity.CostId, entity.DuesId, loan.LoanDate, loan.Description)
                 Dim payment As ExpensePaymentHistoryEntity = Ledger.FirstPayment(adapter, entity.CostId)
                 If payment IsNot Nothing Then
                     payment.PayDate = loan.LoanDate
@@ -114,10 +111,6 @@ Namespace Core.Access
                     payment.Comment = loan.Description
                     adapter.SaveEntity(payment)
                 End If
-                Dim due As DueEntity = Ledger.GetDue(adapter, entity.DuesId.GetValueOrDefault())
-                due.DuesDate = loan.LoanDate
-                due.Comments = loan.Description
-                adapter.SaveEntity(due)
                 adapter.Commit()
             End Using
         End Sub

@@ -1,4 +1,3 @@
-Imports SD.LLBLGen.Pro.ORMSupportClasses
 Imports Zenrerix.DALAccess.DatabaseSpecific
 Imports Zenrerix.DALAccess.EntityClasses
 Imports Zenrerix.DALAccess.HelperClasses
@@ -156,12 +155,7 @@ Namespace Core.Access
         ''' already past.
         ''' </summary>
         Public Shared Function LoadIncomingIssuedCheques(ByVal connectionString As String) As EntityCollection(Of IssuedChequeEntity)
-            Dim cheques As New EntityCollection(Of IssuedChequeEntity)()
-            Dim filter As New RelationPredicateBucket()
-            filter.PredicateExpression.Add(New FieldCompareValuePredicate(IssuedChequeFields.ChequeDate, Nothing, ComparisonOperator.LesserEqual, PersianTools.GetPersianDate(Date.Now.AddDays(ReminderDays))))
-            Using adapter As New DataAccessAdapter(connectionString)
-                adapter.FetchEntityCollection(cheques, filter)
-            End Using
+            Dim cheques = Ledger.ChequesDueWithin(Of IssuedChequeEntity)(IssuedChequeFields.ChequeDate, ReminderDays, connectionString)
             Return New EntityCollection(Of IssuedChequeEntity)(cheques.Where(Function(c) String.IsNullOrEmpty(c.VosoolDate) AndAlso String.IsNullOrEmpty(c.ReturnBackDate)))
         End Function
 

@@ -48,6 +48,14 @@ Namespace Core.Access
         End Function
 
         ''' <summary>
+        ''' The pay kind a payment or receipt holds (its number, or a PayMethods name).
+        ''' </summary>
+        Friend Shared Function PayKind(ByVal stored As String) As PayMethods
+            If String.IsNullOrEmpty(stored) Then Return PayMethods.None
+            Return CType([Enum].Parse(GetType(PayMethods), stored), PayMethods)
+        End Function
+
+        ''' <summary>
         ''' The person a write is recorded under, where the caller passes one by id.
         ''' </summary>
         Friend Shared Function PersonId(ByVal user As Object) As Integer?
@@ -129,10 +137,27 @@ Namespace Core.Access
         End Function
 
         ''' <summary>
-        ''' A receipt of the amount into the account from the payer, by the pay kind; with a due,
-        ''' it is that due's payment.
+        ''' A received cheque of the amount, to be the money of a receipt.
         ''' </summary>
-        Friend Shared Function Receive(ByVal adapter As DataAccessAdapter, ByVal due As DueEntity, ByVal payerId As Integer?, ByVal amount As Double, ByVal day As String, ByVal accountId As Integer?, ByVal payKind As PayMethods, ByVal referenceId As String, ByVal chequeId As Integer?, ByVal comment As String, ByVal userId As Integer, ByVal connectionString As String) As RecMoneyEntity
+        Friend Shared Function NewCheque(ByVal adapter As DataAccessAdapter, ByVal number As String, ByVal bank As String, ByVal branch As String, ByVal owner As String, ByVal chequeDate As String, ByVal amount As Double, ByVal userId As Integer) As ReceivedChequeEntity
+            Dim cheque As New ReceivedChequeEntity()
+            cheque.Number = number
+            cheque.Bank = bank
+            cheque.Branch = branch
+            cheque.Owner = owner
+            cheque.ChequeDate = chequeDate
+            cheque.Amount = amount
+            cheque.InsertDate = Today()
+            cheque.InsertPersonId = userId
+            adapter.SaveEntity(cheque, True)
+            Return cheque
+        End Function
+
+        ''' <summary>
+        ''' A receipt of the amount into the account from the payer, by the pay kind, with the
+        ''' cheque that is its money; with a due, it is that due's payment.
+        ''' </summary>
+        Friend Shared Function Receive(ByVal adapter As DataAccessAdapter, ByVal due As DueEntity, ByVal payerId As Integer?, ByVal amount As Double, ByVal day As String, ByVal accountId As Integer?, ByVal payKind As PayMethods, ByVal referenceId As String, ByVal cheque As ReceivedChequeEntity, ByVal comment As String, ByVal userId As Integer, ByVal connectionString As String) As RecMoneyEntity
             Dim receipt As New RecMoneyEntity()
             receipt.ResidNo = CInt(Sql.Scalar(connectionString, "SELECT IFNULL(MAX(ResidNo), 0) + 1 FROM RecMoney"))
             receipt.RecDate = day
@@ -142,11 +167,15 @@ Namespace Core.Access
             receipt.AccountId = accountId
             receipt.PayKind = CInt(payKind).ToString()
             receipt.ReferenceId = referenceId
-            receipt.ChequeId = chequeId
             receipt.Comment = comment
             receipt.InsertDate = Today()
             receipt.InsertPersonId = userId
+            If cheque IsNot Nothing Then receipt.ChequeId = cheque.Id
             adapter.SaveEntity(receipt, True)
+            If cheque IsNot Nothing Then
+                cheque.RecId_ = receipt.Id
+                adapter.SaveEntity(cheque)
+            End If
             If due IsNot Nothing Then
                 Dim detail As New RecMoneyDetailEntity()
                 detail.RecMoneyId = receipt.Id
@@ -165,6 +194,33 @@ Namespace Core.Access
             due.PaidAmount = paid
             due.Paid = paid >= due.Amount.GetValueOrDefault()
             due.PaidDate = If(paid > 0, day, Nothing)
+            adapter.SaveEntity(due)
+        End Sub
+
+        ''' <summary>
+        ''' The cheques whose date (the field) is at most the days away or already past.
+        ''' </summary>
+        Friend Shared Function ChequesDueWithin(Of T As {EntityBase2, IEntity2})(ByVal chequeDate As EntityField2, ByVal days As Integer, ByVal connectionString As String) As EntityCollection(Of T)
+            Dim cheques As New EntityCollection(Of T)()
+            Dim filter As New RelationPredicateBucket()
+            filter.PredicateExpression.Add(New FieldCompareValuePredicate(chequeDate, Nothing, ComparisonOperator.LesserEqual, PersianTools.GetPersianDate(Date.Now.AddDays(days))))
+            Using adapter As New DataAccessAdapter(connectionString)
+                adapter.FetchEntityCollection(cheques, filter)
+            End Using
+            Return cheques
+        End Function
+
+        ''' <summary>
+        ''' Dates and describes the cost and the due anew.
+        ''' </summary>
+        Friend Shared Sub SetDateAndComment(ByVal adapter As DataAccessAdapter, ByVal costId As Integer?, ByVal dueId As Integer?, ByVal day As String, ByVal comment As String)
+            Dim cost As CostEntity = GetCost(adapter, costId.GetValueOrDefault())
+            cost.CostDate = day
+            cost.Comment = comment
+            adapter.SaveEntity(cost)
+            Dim due As DueEntity = GetDue(adapter, dueId.GetValueOrDefault())
+            due.DuesDate = day
+            due.Comments = comment
             adapter.SaveEntity(due)
         End Sub
 

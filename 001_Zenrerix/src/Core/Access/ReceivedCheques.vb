@@ -1,4 +1,3 @@
-Imports SD.LLBLGen.Pro.ORMSupportClasses
 Imports Zenrerix.DALAccess.DatabaseSpecific
 Imports Zenrerix.DALAccess.EntityClasses
 Imports Zenrerix.DALAccess.HelperClasses
@@ -34,12 +33,7 @@ Namespace Core.Access
         ''' already past.
         ''' </summary>
         Public Shared Function LoadIncomingReceivedCheques(ByVal connectionString As String) As EntityCollection(Of ReceivedChequeEntity)
-            Dim cheques As New EntityCollection(Of ReceivedChequeEntity)()
-            Dim filter As New RelationPredicateBucket()
-            filter.PredicateExpression.Add(New FieldCompareValuePredicate(ReceivedChequeFields.ChequeDate, Nothing, ComparisonOperator.LesserEqual, PersianTools.GetPersianDate(Date.Now.AddDays(ReminderDays))))
-            Using adapter As New DataAccessAdapter(connectionString)
-                adapter.FetchEntityCollection(cheques, filter)
-            End Using
+            Dim cheques = Ledger.ChequesDueWithin(Of ReceivedChequeEntity)(ReceivedChequeFields.ChequeDate, ReminderDays, connectionString)
             Return New EntityCollection(Of ReceivedChequeEntity)(cheques.Where(Function(c) String.IsNullOrEmpty(c.RecAmountDate) AndAlso String.IsNullOrEmpty(c.ReturnBackDate)))
         End Function
 

@@ -35,23 +35,10 @@ Namespace Core.Access
             Using adapter As DataAccessAdapter = Ledger.Begin(connectionString)
                 Dim cheque As ReceivedChequeEntity = Nothing
                 If loan.PayKind = PayMethods.Cheque Then
-                    cheque = New ReceivedChequeEntity()
-                    cheque.Number = loan.ChequeNumber
-                    cheque.Bank = loan.ChequeBankName
-                    cheque.Branch = loan.ChequeBankBranch
-                    cheque.Owner = loan.ChequeAccountName
-                    cheque.ChequeDate = loan.ChequeDate
-                    cheque.Amount = loan.Amount
-                    cheque.InsertDate = Ledger.Today()
-                    cheque.InsertPersonId = userId
-                    adapter.SaveEntity(cheque, True)
+                    cheque = Ledger.NewCheque(adapter, loan.ChequeNumber, loan.ChequeBankName, loan.ChequeBankBranch, loan.ChequeAccountName, loan.ChequeDate, loan.Amount, userId)
                 End If
                 Dim due As DueEntity = Ledger.AddDue(adapter, duesKind, loan.PersonID, loan.Amount, loan.LoanDate, loan.Description, userId)
-                Dim receipt As RecMoneyEntity = Ledger.Receive(adapter, due, loan.PersonID, loan.Amount, loan.LoanDate, loan.AccountId, loan.PayKind, loan.RefNumber, If(cheque Is Nothing, Nothing, CType(cheque.Id, Integer?)), loan.Description, userId, connectionString)
-                If cheque IsNot Nothing Then
-                    cheque.RecId_ = receipt.Id
-                    adapter.SaveEntity(cheque)
-                End If
+                Ledger.Receive(adapter, due, loan.PersonID, loan.Amount, loan.LoanDate, loan.AccountId, loan.PayKind, loan.RefNumber, cheque, loan.Description, userId, connectionString)
                 Dim cost As CostEntity = Ledger.AddCost(adapter, costKind, loan.ReturnedAmount, loan.LoanDate, loan.Description, loan.PersonID, userId)
                 Dim entity As New ReceivedLoanEntity()
                 entity.PersonId = loan.PersonID
@@ -83,7 +70,7 @@ Namespace Core.Access
                 Dim receipt As RecMoneyEntity = Ledger.FirstReceipt(adapter, entity.DuesId)
                 If receipt IsNot Nothing Then
                     loan.AccountId = receipt.AccountId.GetValueOrDefault()
-                    loan.PayKind = CType(CInt(receipt.PayKind), PayMethods)
+                    loan.PayKind = Ledger.PayKind(receipt.PayKind)
                     loan.RefNumber = receipt.ReferenceId
                     If receipt.ChequeId.HasValue Then
                         Dim cheque As New ReceivedChequeEntity(receipt.ChequeId.Value)
@@ -111,10 +98,7 @@ Namespace Core.Access
                 entity.UpdateDate = Ledger.Today()
                 entity.UpdatePersonId = Ledger.PersonId(user)
                 adapter.SaveEntity(entity)
-                Dim due As DueEntity = Ledger.GetDue(adapter, entity.DuesId.GetValueOrDefault())
-                due.DuesDate = loan.LoanDate
-                due.Comments = loan.Description
-                adapter.SaveEntity(due)
+                Ledger.SetDateAndComment(adapter, entity.CostId, entity.DuesId, loan.LoanDate, loan.Description)
                 Dim receipt As RecMoneyEntity = Ledger.FirstReceipt(adapter, entity.DuesId)
                 If receipt IsNot Nothing Then
                     receipt.RecDate = loan.LoanDate
@@ -123,10 +107,6 @@ Namespace Core.Access
                     receipt.Comment = loan.Description
                     adapter.SaveEntity(receipt)
                 End If
-                Dim cost As CostEntity = Ledger.GetCost(adapter, entity.CostId.GetValueOrDefault())
-                cost.CostDate = loan.LoanDate
-                cost.Comment = loan.Description
-                adapter.SaveEntity(cost)
                 adapter.Commit()
             End Using
         End Sub
