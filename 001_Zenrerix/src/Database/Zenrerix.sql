@@ -1080,3 +1080,9 @@ INSERT INTO "Groups" ("ID", "Name") VALUES (1, 'مجتمع');
 INSERT INTO "Roles" ("ID", "RoleName") VALUES (1, 'مدیر');
 INSERT INTO "Persons" ("ID", "Name", "UserName", "Password", "Active_", "IsOwner_") VALUES (1, 'مدیر سیستم', 'administrator', 'admin', 1, 0);
 INSERT INTO "PersonRole" ("PersonID", "RoleID") VALUES (1, 1);
+
+-- cheques-contracts-assets: the system cost and dues kinds that account transfers, loans, extra
+-- withdrawals and bank fees are filed under (Core.Access.Ledger finds them by title), numbered
+-- apart from the kinds the users make.
+INSERT INTO "CostKind" ("Id", "Title", "IsSystematic") VALUES (901, 'انتقال بین حساب', 1), (902, 'کارمزد بانکی', 1), (903, 'وام پرداختی', 1), (904, 'وام دریافتی', 1), (905, 'برداشت متفرقه', 1);
+INSERT INTO "DuesKind" ("Id", "Title", "IsSystematic") VALUES (901, 'انتقال بین حساب', 1), (902, 'وام پرداختی', 1), (903, 'وام دریافتی', 1);
