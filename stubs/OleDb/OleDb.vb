@@ -247,8 +247,12 @@ Namespace Global.System.Data.OleDb
             Return New DbEnumerator(Me)
         End Function
 
+        ''' <summary>
+        ''' Jet's whole numbers (AutoNumber, Long, Count) are 32-bit: SQLite's 64-bit ones are given as such.
+        ''' </summary>
         Public Overrides Function GetFieldType(ByVal ordinal As Integer) As Type
-            Return Rows.GetFieldType(ordinal)
+            Dim type As Type = Rows.GetFieldType(ordinal)
+            Return If(type Is GetType(Long), GetType(Integer), type)
         End Function
 
         Public Overrides Function GetFloat(ByVal ordinal As Integer) As Single
@@ -284,11 +288,17 @@ Namespace Global.System.Data.OleDb
         End Function
 
         Public Overrides Function GetValue(ByVal ordinal As Integer) As Object
-            Return Rows.GetValue(ordinal)
+            Dim value As Object = Rows.GetValue(ordinal)
+            If TypeOf value Is Long AndAlso CLng(value) >= Integer.MinValue AndAlso CLng(value) <= Integer.MaxValue Then Return CInt(value)
+            Return value
         End Function
 
         Public Overrides Function GetValues(ByVal values() As Object) As Integer
-            Return Rows.GetValues(values)
+            Dim count As Integer = Math.Min(values.Length, FieldCount)
+            For i As Integer = 0 To count - 1
+                values(i) = GetValue(i)
+            Next
+            Return count
         End Function
 
         Public Overrides Function IsDBNull(ByVal ordinal As Integer) As Boolean
