@@ -1,0 +1,47 @@
+Imports SD.LLBLGen.Pro.ORMSupportClasses
+Imports Zenrerix.DALAccess.DatabaseSpecific
+
+Namespace Core.Access
+
+    ''' <summary>
+    ''' Reads and writes the records of the costs and profiles classes through the data layer.
+    ''' </summary>
+    Friend NotInheritable Class Stored
+
+        ''' <summary>
+        ''' The entity read by the key set on it, or Nothing when no row has that key.
+        ''' </summary>
+        Public Shared Function Fetched(Of T As IEntity2)(ByVal entity As T, ByVal connectionString As String) As T
+            Using adapter As New DataAccessAdapter(connectionString)
+                If Not adapter.FetchEntity(entity) Then Return Nothing
+            End Using
+            Return entity
+        End Function
+
+        ''' <summary>
+        ''' Stores the entity, a new row or, when existing (or fetched), the values set on it under
+        ''' its key, recording the user who made or changed it.
+        ''' </summary>
+        Public Shared Function Save(ByVal entity As IEntity2, ByVal userId As Integer, ByVal connectionString As String, Optional ByVal existing As Boolean = False) As Boolean
+            If existing Then entity.IsNew = False
+            If entity.IsNew Then CObj(entity).InsertPersonId = userId Else CObj(entity).UpdatePersonId = userId
+            Using adapter As New DataAccessAdapter(connectionString)
+                Return adapter.SaveEntity(entity)
+            End Using
+        End Function
+
+        ''' <summary>
+        ''' Runs the work in one transaction, committed when it returns.
+        ''' </summary>
+        Public Shared Function InTransaction(Of T)(ByVal connectionString As String, ByVal work As Func(Of DataAccessAdapter, T)) As T
+            Using adapter As New DataAccessAdapter(connectionString)
+                adapter.StartTransaction(IsolationLevel.ReadCommitted, "Stored")
+                Dim result As T = work(adapter)
+                adapter.Commit()
+                Return result
+            End Using
+        End Function
+
+    End Class
+
+End Namespace
