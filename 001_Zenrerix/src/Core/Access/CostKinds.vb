@@ -1,5 +1,3 @@
-Imports SD.LLBLGen.Pro.ORMSupportClasses
-Imports Zenrerix.DALAccess.DatabaseSpecific
 Imports Zenrerix.DALAccess.EntityClasses
 Imports Zenrerix.DALAccess.HelperClasses
 
@@ -120,13 +118,7 @@ Namespace Core.Access
         End Function
 
         Public Shared Function GetCostPriceRangesAsCollection(ByVal costKindId As Integer, ByVal connectionString As String) As EntityCollection(Of CostPriceRangeEntity)
-            Dim ranges As New EntityCollection(Of CostPriceRangeEntity)
-            Dim filter As New RelationPredicateBucket()
-            filter.PredicateExpression.Add(CostPriceRangeFields.CostKindId = costKindId)
-            Using adapter As New DataAccessAdapter(connectionString)
-                adapter.FetchEntityCollection(ranges, filter)
-            End Using
-            Return ranges
+            Return Stored.Collection(Of CostPriceRangeEntity)(connectionString, CostPriceRangeFields.CostKindId = costKindId)
         End Function
 
         Public Shared Sub InsertPriceRange(ByVal range As CostPriceRange, ByVal userId As Integer, ByVal connectionString As String)

@@ -105,7 +105,7 @@ Namespace Core.Access
             adapter.SaveEntity(payment)
             Recount(adapter, cost)
             If WageAmount > 0 Then
-                Dim wageKind As SettingEntity = Fetch(Of SettingEntity)(adapter, SettingFields.Variable = "KeyCostKindIdKarmozd").FirstOrDefault()
+                Dim wageKind As SettingEntity = Stored.Collection(Of SettingEntity)(adapter, SettingFields.Variable = "KeyCostKindIdKarmozd").FirstOrDefault()
                 Dim wage As New CostEntity With {.CostKindId = If(wageKind IsNot Nothing AndAlso Val(wageKind.Vvalue) > 0, CInt(Val(wageKind.Vvalue)), CType(Nothing, Integer?)),
                                                  .Amount = WageAmount, .CostDate = PaidDate, .Comment = CommentForPayment, .GroupId = GroupID, .MoneyT = 0, .InsertPersonId = userId}
                 adapter.SaveEntity(wage)
@@ -125,17 +125,6 @@ Namespace Core.Access
         End Function
 
         ''' <summary>
-        ''' The entities read through the adapter that pass the filter.
-        ''' </summary>
-        Private Shared Function Fetch(Of T As {EntityBase2, IEntity2})(ByVal adapter As DataAccessAdapter, ByVal filter As IPredicate) As EntityCollection(Of T)
-            Dim entities As New EntityCollection(Of T)
-            Dim bucket As New RelationPredicateBucket()
-            bucket.PredicateExpression.Add(filter)
-            adapter.FetchEntityCollection(entities, bucket)
-            Return entities
-        End Function
-
-        ''' <summary>
         ''' The id, or Nothing for 0.
         ''' </summary>
         Private Shared Function OrNothing(ByVal value As Integer) As Integer?
@@ -147,7 +136,7 @@ Namespace Core.Access
         ''' Sets the cost's MoneyT to the sum of its payments, and Paid and PaidDate from them.
         ''' </summary>
         Private Shared Sub Recount(ByVal adapter As DataAccessAdapter, ByVal cost As CostEntity)
-            Dim payments As EntityCollection(Of ExpensePaymentHistoryEntity) = Fetch(Of ExpensePaymentHistoryEntity)(adapter, ExpensePaymentHistoryFields.CostId = cost.Id)
+            Dim payments As EntityCollection(Of ExpensePaymentHistoryEntity) = Stored.Collection(Of ExpensePaymentHistoryEntity)(adapter, ExpensePaymentHistoryFields.CostId = cost.Id)
             cost.MoneyT = payments.Sum(Function(payment) payment.Amount.GetValueOrDefault())
             cost.Paid = cost.MoneyT > 0 AndAlso cost.MoneyT >= cost.Amount.GetValueOrDefault()
             cost.PaidDate = payments.Select(Function(payment) payment.PayDate).Max()

@@ -1,5 +1,3 @@
-Imports SD.LLBLGen.Pro.ORMSupportClasses
-Imports Zenrerix.DALAccess.DatabaseSpecific
 Imports Zenrerix.DALAccess.EntityClasses
 Imports Zenrerix.DALAccess.HelperClasses
 
@@ -22,14 +20,7 @@ Namespace Core.Access
         End Sub
 
         Public Shared Function GetUnitsInvolvedWithExpenseType(ByVal costKindId As Integer, ByVal groupId As Integer, ByVal connectionString As String) As EntityCollection(Of ExpenseTypeUnitEntity)
-            Dim units As New EntityCollection(Of ExpenseTypeUnitEntity)
-            Dim filter As New RelationPredicateBucket()
-            filter.PredicateExpression.Add(ExpenseTypeUnitFields.CostKindId = costKindId)
-            filter.PredicateExpression.Add(ExpenseTypeUnitFields.GroupId = groupId)
-            Using adapter As New DataAccessAdapter(connectionString)
-                adapter.FetchEntityCollection(units, filter)
-            End Using
-            Return units
+            Return Stored.Collection(Of ExpenseTypeUnitEntity)(connectionString, ExpenseTypeUnitFields.CostKindId = costKindId, ExpenseTypeUnitFields.GroupId = groupId)
         End Function
 
     End Class

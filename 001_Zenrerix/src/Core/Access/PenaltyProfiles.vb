@@ -1,7 +1,4 @@
-Imports SD.LLBLGen.Pro.ORMSupportClasses
-Imports Zenrerix.DALAccess.DatabaseSpecific
 Imports Zenrerix.DALAccess.EntityClasses
-Imports Zenrerix.DALAccess.HelperClasses
 
 Namespace Core.Access
 
@@ -47,11 +44,7 @@ Namespace Core.Access
         ''' </summary>
         Public Shared Function GetSamePenaltyProfile(ByVal profile As PenaltyProfile, ByVal connectionString As String) As Integer
             Dim notRules() As String = {"Id", "Title", "Description", "InsertDate", "InsertPersonId", "UpdateDate", "UpdatePersonId"}
-            Dim profiles As New EntityCollection(Of PenaltyProfileEntity)
-            Using adapter As New DataAccessAdapter(connectionString)
-                adapter.FetchEntityCollection(profiles, Nothing)
-            End Using
-            For Each other As PenaltyProfileEntity In profiles
+            For Each other As PenaltyProfileEntity In Stored.Collection(Of PenaltyProfileEntity)(connectionString)
                 If Enumerable.Range(0, other.Fields.Count).All(Function(i) notRules.Contains(other.Fields(i).Name) OrElse Equals(other.Fields(i).CurrentValue, profile.Fields(i).CurrentValue)) Then Return other.Id
             Next
             Return -1

@@ -1,5 +1,6 @@
 Imports SD.LLBLGen.Pro.ORMSupportClasses
 Imports Zenrerix.DALAccess.DatabaseSpecific
+Imports Zenrerix.DALAccess.HelperClasses
 
 Namespace Core.Access
 
@@ -16,6 +17,25 @@ Namespace Core.Access
                 If Not adapter.FetchEntity(entity) Then Return Nothing
             End Using
             Return entity
+        End Function
+
+        ''' <summary>
+        ''' The entities that pass every filter, read through the adapter.
+        ''' </summary>
+        Public Shared Function Collection(Of T As {EntityBase2, IEntity2})(ByVal adapter As DataAccessAdapter, ByVal ParamArray filters() As IPredicate) As EntityCollection(Of T)
+            Dim entities As New EntityCollection(Of T)
+            Dim bucket As New RelationPredicateBucket()
+            For Each filter As IPredicate In filters
+                bucket.PredicateExpression.Add(filter)
+            Next
+            adapter.FetchEntityCollection(entities, bucket)
+            Return entities
+        End Function
+
+        Public Shared Function Collection(Of T As {EntityBase2, IEntity2})(ByVal connectionString As String, ByVal ParamArray filters() As IPredicate) As EntityCollection(Of T)
+            Using adapter As New DataAccessAdapter(connectionString)
+                Return Collection(Of T)(adapter, filters)
+            End Using
         End Function
 
         ''' <summary>
