@@ -1,5 +1,7 @@
 Imports Zenrerix.Core
 Imports Zenrerix.Core.Access
+Imports SD.LLBLGen.Pro.ORMSupportClasses
+Imports Zenrerix.DALAccess.DatabaseSpecific
 Imports Zenrerix.DALAccess.EntityClasses
 
 ''' <summary>
@@ -7,35 +9,46 @@ Imports Zenrerix.DALAccess.EntityClasses
 ''' </summary>
 Public Class CostsProfilesTests
 
+    ''' <summary>
+    ''' Stores the entity in the database as a new row (or, when not new, its changes) and gives
+    ''' it back with its key.
+    ''' </summary>
+    Private Shared Function Save(Of T As IEntity2)(ByVal db As TestDatabase, ByVal entity As T) As T
+        Using adapter As New DataAccessAdapter(db.ConnectionString)
+            adapter.SaveEntity(entity)
+        End Using
+        Return entity
+    End Function
+
     Private Shared Function Amounts(ByVal rows As DataTable, ByVal column As String) As Double()
         Return rows.Rows.Cast(Of DataRow).Select(Function(row) CDbl(row(column))).ToArray()
     End Function
 
     Private Shared Function NewUnit(ByVal db As TestDatabase, ByVal metraj As Single, ByVal isEmpty As Boolean, ByVal isOwner As Boolean, ByVal entryDate As String) As UnitEntity
-        Dim unit As UnitEntity = db.Save(New UnitEntity With {.UnitName = "U" & metraj, .Metraj = metraj, .IsEmpty = isEmpty})
-        Dim person As PersonEntity = db.Save(New PersonEntity With {.Name = "P" & metraj})
-        db.Save(New PersonUnitEntity With {.PersonId = person.Id, .UnitIdnew = unit.Id, .IsOwner = isOwner, .Active = True, .PersonCount = 2, .EntryDate = entryDate})
+        Dim unit As UnitEntity = Save(db, New UnitEntity With {.UnitName = "U" & metraj, .Metraj = metraj, .IsEmpty = isEmpty})
+        Dim person As PersonEntity = Save(db, New PersonEntity With {.Name = "P" & metraj})
+        Save(db, New PersonUnitEntity With {.PersonId = person.Id, .UnitIdnew = unit.Id, .IsOwner = isOwner, .Active = True, .PersonCount = 2, .EntryDate = entryDate})
         Return unit
     End Function
 
     <Fact>
     Public Sub DivisionByParameterGivesEachUnitItsShareOfTheKindsMethod()
         Using db As New TestDatabase()
-            Dim kind As CostKindEntity = db.Save(New CostKindEntity With {.Title = "آسانسور"})
+            Dim kind As CostKindEntity = Save(db, New CostKindEntity With {.Title = "آسانسور"})
             Dim units() As UnitEntity = {NewUnit(db, 50, False, True, "1400/01/01"), NewUnit(db, 100, False, True, "1400/01/01"), NewUnit(db, 150, True, True, "1400/01/01")}
             Dim costId As Integer = New CostsAndPayments With {.CostKindId = kind.Id, .Amount = 300000, .CostDate = "1402/07/10"}.AddExpensePayment(1, db.ConnectionString)
             Assert.Equal(0, CostDivisionByParameter.DevideOneCost(costId, "1402/07/01", "1402/07/30", 30, PersonType.FirstCreditor, False, db.ConnectionString).Rows.Count)
             Assert.Equal("", CostKinds.GetCostKindDivisionMethodAsText(kind.Id, 0, db.ConnectionString))
 
             ' Half by area over all units, half by unit over the units not empty.
-            db.Save(New ExpenseTypeDivisionMethodEntity With {.CostKindId = kind.Id, .GroupId = 0, .ByMetrazhForAllUnit = 50, .ByUnitCountForNonemptyUnit = 50})
+            Save(db, New ExpenseTypeDivisionMethodEntity With {.CostKindId = kind.Id, .GroupId = 0, .ByMetrazhForAllUnit = 50, .ByUnitCountForNonemptyUnit = 50})
             Dim portions As DataTable = CostDivisionByParameter.DevideOneCost(costId, "1402/07/01", "1402/07/30", 30, PersonType.FirstCreditor, False, db.ConnectionString)
             Assert.Equal({100000.0, 125000.0, 75000.0}, Amounts(portions, "Amount"))
             Assert.Equal(units.Select(Function(unit) unit.Id), portions.Rows.Cast(Of DataRow).Select(Function(row) CInt(row("UnitId"))))
             Assert.NotEqual("", CostKinds.GetCostKindDivisionMethodAsText(kind.Id, 0, db.ConnectionString))
 
             ' A unit kept from charges takes no share unless asked for.
-            db.Save(New UnitEntity With {.Id = units(0).Id, .NoCharge = True, .IsNew = False})
+            Save(db, New UnitEntity With {.Id = units(0).Id, .NoCharge = True, .IsNew = False})
             Assert.Equal({210000.0, 90000.0}, Amounts(CostDivisionByParameter.DevideOneCost(costId, "", "", 30, PersonType.FirstCreditor, False, db.ConnectionString), "Amount"))
             Assert.Equal(3, CostDivisionByParameter.DevideOneCost(costId, "", "", 30, PersonType.FirstCreditor, True, db.ConnectionString).Rows.Count)
         End Using
@@ -44,11 +57,11 @@ Public Class CostsProfilesTests
     <Fact>
     Public Sub ResidentsShareTheUnitsPortionByTheDaysTheyLivedThere()
         Using db As New TestDatabase()
-            Dim kind As CostKindEntity = db.Save(New CostKindEntity With {.Title = "آب"})
+            Dim kind As CostKindEntity = Save(db, New CostKindEntity With {.Title = "آب"})
             Dim unit As UnitEntity = NewUnit(db, 100, False, True, "1400/01/01")
-            Dim tenant As PersonEntity = db.Save(New PersonEntity With {.Name = "مستاجر"})
-            db.Save(New PersonUnitEntity With {.PersonId = tenant.Id, .UnitIdnew = unit.Id, .IsOwner = False, .Active = True, .PersonCount = 3, .EntryDate = "1402/07/16"})
-            db.Save(New ExpenseTypeDivisionMethodEntity With {.CostKindId = kind.Id, .GroupId = 0, .ByUnitCountForAllUnit = 100})
+            Dim tenant As PersonEntity = Save(db, New PersonEntity With {.Name = "مستاجر"})
+            Save(db, New PersonUnitEntity With {.PersonId = tenant.Id, .UnitIdnew = unit.Id, .IsOwner = False, .Active = True, .PersonCount = 3, .EntryDate = "1402/07/16"})
+            Save(db, New ExpenseTypeDivisionMethodEntity With {.CostKindId = kind.Id, .GroupId = 0, .ByUnitCountForAllUnit = 100})
             Dim costId As Integer = New CostsAndPayments With {.CostKindId = kind.Id, .Amount = 30000, .CostDate = "1402/07/30"}.AddExpensePayment(1, db.ConnectionString)
 
             Dim residents As DataRow = Assert.Single(CostDivisionByParameter.DevideOneCost(costId, "1402/07/01", "1402/07/30", 30, PersonType.AllResidencePersons, False, db.ConnectionString).Rows.Cast(Of DataRow))
@@ -65,8 +78,8 @@ Public Class CostsProfilesTests
     Public Sub UsageIsTheCounterSinceTheKindsEarlierReadingAndRangesBelongToTheKind()
         Using db As New TestDatabase()
             Dim cs As String = db.ConnectionString
-            Dim kind As CostKindEntity = db.Save(New CostKindEntity With {.Title = "گاز"})
-            Dim other As CostKindEntity = db.Save(New CostKindEntity With {.Title = "برق"})
+            Dim kind As CostKindEntity = Save(db, New CostKindEntity With {.Title = "گاز"})
+            Dim other As CostKindEntity = Save(db, New CostKindEntity With {.Title = "برق"})
             Dim first As UnitEntity = NewUnit(db, 80, False, True, "1400/01/01")
             Dim second As UnitEntity = NewUnit(db, 90, False, True, "1400/01/01")
             Dim june As Integer = New CostsAndPayments With {.CostKindId = kind.Id, .Amount = 1000, .CostDate = "1402/06/01"}.AddExpensePayment(1, cs)
@@ -96,7 +109,7 @@ Public Class CostsProfilesTests
     Public Sub PaymentsLeaveTheCostsRemainingAmountAndMayNotPassIt()
         Using db As New TestDatabase()
             Dim cs As String = db.ConnectionString
-            Dim kind As CostKindEntity = db.Save(New CostKindEntity With {.Title = "نظافت"})
+            Dim kind As CostKindEntity = Save(db, New CostKindEntity With {.Title = "نظافت"})
             Dim costId As Integer = New CostsAndPayments With {.CostKindId = kind.Id, .Amount = 1000, .CostDate = "1402/07/01", .PaidAmount = 400, .PaidDate = "1402/07/01", .PayKind = PayMethods.Cash}.AddExpensePayment(1, cs)
             Dim row As DataRow = CostsAndPayments.GetCosts(New List(Of Integer), New List(Of Integer), cs, False, False, 0, "", "", 0, DivisionStatus.All).Rows(0)
             Assert.Equal(600.0, CDbl(row("باقیمانده")))
@@ -135,8 +148,8 @@ Public Class CostsProfilesTests
     Public Sub MergingCostKindsMovesTheirCostsToTheFirstButNotASystematicKind()
         Using db As New TestDatabase()
             Dim cs As String = db.ConnectionString
-            Dim kinds() As Integer = Enumerable.Range(1, 3).Select(Function(i) db.Save(New CostKindEntity With {.Title = "K" & i}).Id).ToArray()
-            Dim systematic As Integer = db.Save(New CostKindEntity With {.Title = "S", .IsSystematic = True}).Id
+            Dim kinds() As Integer = Enumerable.Range(1, 3).Select(Function(i) Save(db, New CostKindEntity With {.Title = "K" & i}).Id).ToArray()
+            Dim systematic As Integer = Save(db, New CostKindEntity With {.Title = "S", .IsSystematic = True}).Id
             CostsAndPayments.BatchInsert(New ArrayList From {New CostEntity With {.CostKindId = kinds(1), .Amount = 5}, New CostEntity With {.CostKindId = kinds(2), .Amount = 6}}, 1, cs)
 
             CostKinds.Merge(kinds, 1, cs)
@@ -155,9 +168,9 @@ Public Class CostsProfilesTests
     Public Sub PenaltyProfilesConflictOnlyWhereTheirPeriodsMeetOnTheSameDues()
         Using db As New TestDatabase()
             Dim cs As String = db.ConnectionString
-            db.Save(New DuesTypeEntity With {.Id = 3, .Title = "مقررات عمومی"})
-            Dim sameType As Integer = db.Save(New DuesKindEntity With {.Title = "شارژ", .DuesTypeId = 3}).Id
-            Dim otherType As Integer = db.Save(New DuesKindEntity With {.Title = "جریمه", .DuesTypeId = 4}).Id
+            Save(db, New DuesTypeEntity With {.Id = 3, .Title = "مقررات عمومی"})
+            Dim sameType As Integer = Save(db, New DuesKindEntity With {.Title = "شارژ", .DuesTypeId = 3}).Id
+            Dim otherType As Integer = Save(db, New DuesKindEntity With {.Title = "جریمه", .DuesTypeId = 4}).Id
             Dim first As Integer = PenaltyProfiles.CreatePenaltyProfile(New PenaltyProfile With {.Title = "A", .Active = True, .ValidDateFromOn = True, .ValidDateFrom = "1402/01/01", .ValidDateToOn = True, .ValidDateTo = "1402/06/31"}, 1, cs)
             PenaltyProfiles.SetPenaltyProfileForDuesTypeAndKindInGroups(first, 1, New List(Of PenaltyProfileForDuesTypeAndKindInGroups) From {New PenaltyProfileForDuesTypeAndKindInGroups With {.Active = True, .DuesTypeID = 3}}, 1, cs)
             Dim link As PenaltyProfileForDuesTypeAndKindInGroups = Assert.Single(PenaltyProfiles.GetPenaltyProfileForDuesTypeAndKindInGroups(cs, first, 0, 0, 0))
@@ -182,7 +195,7 @@ Public Class CostsProfilesTests
     Public Sub AnEncouragementProfileTakesItsDuesFromTheOtherProfilesOfTheGroup()
         Using db As New TestDatabase()
             Dim cs As String = db.ConnectionString
-            Dim kind As Integer = db.Save(New DuesKindEntity With {.Title = "شارژ", .DuesTypeId = 3}).Id
+            Dim kind As Integer = Save(db, New DuesKindEntity With {.Title = "شارژ", .DuesTypeId = 3}).Id
             Dim first As Integer = EncouragementProfiles.CreateEncouragementProfile(New EncouragementProfile With {.Title = "A"}, 1, cs)
             Dim second As Integer = EncouragementProfiles.CreateEncouragementProfile(New EncouragementProfile With {.Title = "B"}, 1, cs)
             Dim links As New List(Of EncouragementProfileForDuesTypeAndKindInGroups) From {New EncouragementProfileForDuesTypeAndKindInGroups With {.Active = True, .DuesKindID = kind}}
@@ -201,19 +214,19 @@ Public Class CostsProfilesTests
     Public Sub AVirtualAccountTakesTheReceiptsAndPaysTheCostsOfItsLinkedKinds()
         Using db As New TestDatabase()
             Dim cs As String = db.ConnectionString
-            db.Save(New DuesTypeEntity With {.Id = 3, .Title = "مقررات عمومی"})
-            Dim duesKind As Integer = db.Save(New DuesKindEntity With {.Title = "شارژ", .DuesTypeId = 3}).Id
-            Dim costKind As Integer = db.Save(New CostKindEntity With {.Title = "نظافت", .CostTypeId = CostTypes.PeriodicCost}).Id
-            Dim otherKind As Integer = db.Save(New CostKindEntity With {.Title = "آب", .CostTypeId = CostTypes.SubscriptionCost}).Id
+            Save(db, New DuesTypeEntity With {.Id = 3, .Title = "مقررات عمومی"})
+            Dim duesKind As Integer = Save(db, New DuesKindEntity With {.Title = "شارژ", .DuesTypeId = 3}).Id
+            Dim costKind As Integer = Save(db, New CostKindEntity With {.Title = "نظافت", .CostTypeId = CostTypes.PeriodicCost}).Id
+            Dim otherKind As Integer = Save(db, New CostKindEntity With {.Title = "آب", .CostTypeId = CostTypes.SubscriptionCost}).Id
             Dim account As Integer = VirtualAccounts.CreateVirtualAccount(New VirtualAccount With {.Title = "صندوق", .Active = True, .InitialAmount = 1000}, 1, cs)
             VirtualAccounts.SetDuesTypeAndKind(account, New List(Of VirtualAccountForDuesTypeAndKind) From {New VirtualAccountForDuesTypeAndKind With {.Active = True, .DuesKindID = duesKind}}, 1, cs)
             VirtualAccounts.SetCostTypeAndKind(account, New List(Of VirtualAccountForCostTypeAndKind) From {New VirtualAccountForCostTypeAndKind With {.Active = True, .CostKindID = costKind}}, 1, cs)
             Assert.Equal("مقررات عمومی", Assert.Single(VirtualAccounts.GetDuesTypeAndKind(account, cs)).DuesTypeTitle)
             Assert.Equal(CostTypes.PeriodicCost.GetTitle(), Assert.Single(VirtualAccounts.GetCostTypeAndKind(account, cs)).CostTypeTitle)
 
-            Dim due As DueEntity = db.Save(New DueEntity With {.DuesKindId = duesKind, .Amount = 300})
-            Dim receipt As RecMoneyEntity = db.Save(New RecMoneyEntity With {.RecDate = "1402/07/05", .Amount = 200})
-            db.Save(New RecMoneyDetailEntity With {.RecMoneyId = receipt.Id, .DuesId = due.Id, .PartialAmount = 200, .PayDate = "1402/07/05"})
+            Dim due As DueEntity = Save(db, New DueEntity With {.DuesKindId = duesKind, .Amount = 300})
+            Dim receipt As RecMoneyEntity = Save(db, New RecMoneyEntity With {.RecDate = "1402/07/05", .Amount = 200})
+            Save(db, New RecMoneyDetailEntity With {.RecMoneyId = receipt.Id, .DuesId = due.Id, .PartialAmount = 200, .PayDate = "1402/07/05"})
             For Each kind As Integer In {costKind, otherKind}
                 Call New CostsAndPayments With {.CostKindId = kind, .Amount = 500, .CostDate = "1402/07/10", .PaidAmount = 500, .PaidDate = "1402/07/10"}.AddExpensePayment(1, cs)
             Next

@@ -1,41 +1,45 @@
-Imports System.Diagnostics
 Imports System.IO
-Imports SD.LLBLGen.Pro.ORMSupportClasses
-Imports Zenrerix.DALAccess.DatabaseSpecific
+Imports Mono.Data.Sqlite
 
 ''' <summary>
-''' A fresh database made from the shipped Zenrerix.sql by sqlite3, in a folder of its own that
-''' Dispose deletes, with the connection string the program builds for it.
+''' A fresh database made from the shipped Zenrerix.sql in a file of its own, with the Jet-style
+''' connection string the program passes, and a way to put the rows a test needs into it.
 ''' </summary>
-Public Class TestDatabase
+Public NotInheritable Class TestDatabase
     Implements IDisposable
 
-    Public ReadOnly Folder As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString())
-    Public ReadOnly ConnectionString As String
+    Private ReadOnly File As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString() & ".db")
+
+    Public ReadOnly Property ConnectionString As String
+        Get
+            Return "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & File & ";Jet OLEDB:Database Password=x"
+        End Get
+    End Property
 
     Public Sub New()
-        Directory.CreateDirectory(Folder)
-        Dim file As String = Path.Combine(Folder, "Zenrerix.db")
-        Using sqlite As Process = Process.Start(New ProcessStartInfo("sqlite3", """" & file & """") With {.UseShellExecute = False, .RedirectStandardInput = True})
-            sqlite.StandardInput.Write(IO.File.ReadAllText(Path.Combine(Path.GetDirectoryName(GetType(TestDatabase).Assembly.Location), "Zenrerix.sql")))
-            sqlite.StandardInput.Close()
-            sqlite.WaitForExit()
-        End Using
-        ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & file & ";Jet OLEDB:Database Password=test"
+        Insert(IO.File.ReadAllText(Path.Combine(Path.GetDirectoryName(GetType(TestDatabase).Assembly.Location), "Zenrerix.sql")))
     End Sub
 
     ''' <summary>
-    ''' Stores the entity as a new row and gives it back with its key.
+    ''' Runs the SQL with the values bound in order to its ? marks and gives the id of the last
+    ''' row it inserted.
     ''' </summary>
-    Public Function Save(Of T As IEntity2)(ByVal entity As T) As T
-        Using adapter As New DataAccessAdapter(ConnectionString)
-            adapter.SaveEntity(entity)
+    Public Function Insert(ByVal text As String, ByVal ParamArray values() As Object) As Integer
+        Using connection As New SqliteConnection("Data Source=" & File), command As SqliteCommand = connection.CreateCommand()
+            connection.Open()
+            command.CommandText = text
+            For Each value As Object In values
+                command.Parameters.Add(New SqliteParameter() With {.Value = value})
+            Next
+            command.ExecuteNonQuery()
+            command.CommandText = "SELECT last_insert_rowid()"
+            command.Parameters.Clear()
+            Return CInt(command.ExecuteScalar())
         End Using
-        Return entity
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        Directory.Delete(Folder, True)
+        IO.File.Delete(File)
     End Sub
 
 End Class
