@@ -17,11 +17,11 @@ Public Class DuesPaymentsTests
     End Sub
 
     Private Function NewPerson(Optional ByVal credit As Double = 0) As Integer
-        Return Db.Insert("INSERT INTO Persons (Name, Credit) VALUES ('p', @1)", credit)
+        Return Db.Insert("INSERT INTO Persons (Name, Credit) VALUES ('p', ?)", credit)
     End Function
 
     Private Function Credit(ByVal personId As Integer) As Double
-        Return CDbl(Db.Execute("SELECT Credit FROM Persons WHERE ID = @1", personId))
+        Return CDbl(Db.Scalar("SELECT Credit FROM Persons WHERE ID = ?", personId))
     End Function
 
     Private Function NewDue(ByVal personId As Integer, ByVal amount As Double, ByVal dueDate As String) As Integer
@@ -59,9 +59,9 @@ Public Class DuesPaymentsTests
         Dim free As Integer = Db.Insert("INSERT INTO Unit (UnitName, Metraj, stage, GroupID, NoCharge) VALUES ('C', 50, 1, 1, 1)")
         For Each unit In {New With {.Person = owner, .Unit = rented, .Owner = 1, .Count = 0}, New With {.Person = tenant, .Unit = rented, .Owner = 0, .Count = 3},
                           New With {.Person = owner, .Unit = empty, .Owner = 1, .Count = 0}, New With {.Person = owner, .Unit = free, .Owner = 1, .Count = 2}}
-            Db.Execute("INSERT INTO PersonUnit (PersonID, UnitIDNew, IsOwner, Active, PersonCount) VALUES (@1, @2, @3, 1, @4)", unit.Person, unit.Unit, unit.Owner, unit.Count)
+            Db.Scalar("INSERT INTO PersonUnit (PersonID, UnitIDNew, IsOwner, Active, PersonCount) VALUES (?, ?, ?, 1, ?)", unit.Person, unit.Unit, unit.Owner, unit.Count)
         Next
-        Db.Execute("INSERT INTO CoefficientStage (StageNO, StageValue, GroupID) VALUES (2, 1.5, 1)")
+        Db.Scalar("INSERT INTO CoefficientStage (StageNO, StageValue, GroupID) VALUES (2, 1.5, 1)")
         MonthlyChargeFormula.SetFormula(1, New MonthlyChargeFormulaSettings With {.ConstantChargeOn = True, .ConstantChargeAmount = 100250, .MeterBasedOn = True, .MeterBasedAmount = 1000,
             .NumberOfPeopleBasedOn = True, .NumberOfPeopleBasedAmount = 20000, .FloorBasedOn = True, .FloorBasedAmount = 50000, .FloorBasedAmountMultiplyFloorCoefficient = True,
             .EmptyUnitsChargeOn = True, .EmptyUnitsChargeConstantAmount = 30000, .EmptyUnitsChargePerMeterAmount = 100, .Rounding = True, .RoundingAmount = 1000}, 1, Cs)

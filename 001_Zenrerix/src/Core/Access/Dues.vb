@@ -148,7 +148,7 @@ Namespace Core.Access
         ''' </summary>
         Public Shared Function GetPersonDues(ByVal personId As Integer, ByVal connectionString As String, ByVal personUnitId As Integer, ByVal ownerDuesForTenant As Boolean,
                                              ByVal tenantDuesForOwner As Boolean, ByVal withShared As Boolean, ByVal oldResidents As Boolean, ByVal forRemainingAmount As Boolean) As List(Of Due)
-            Dim text As String = "SELECT d.*, k.DuesTypeID, k.Title AS KindTitle, IFNULL(u.UnitName, '') AS UnitName, pu.IsOwner + 0 AS IsOwner, pu.Active + 0 AS Active FROM Dues d LEFT JOIN DuesKind k ON k.Id = d.DuesKindID " &
+            Dim text As String = "SELECT d.*, k.DuesTypeID, k.Title AS KindTitle, IFNULL(u.UnitName, '') AS UnitName, pu.IsOwner, pu.Active FROM Dues d LEFT JOIN DuesKind k ON k.Id = d.DuesKindID " &
                 "LEFT JOIN Unit u ON u.Id = d.UnitIDNew LEFT JOIN PersonUnit pu ON pu.ID = d.PersonUnitID WHERE IFNULL(d.Amount, 0) - IFNULL(d.PaidAmount, 0) > 0 AND (d.PersonID = ?"
             Dim values As New List(Of Object) From {personId}
             If ownerDuesForTenant Then text &= " OR pu.IsOwner = 1 AND d.UnitIDNew IN (SELECT UnitIDNew FROM PersonUnit WHERE PersonID = ? AND IsOwner = 0 AND Active = 1)" : values.Add(personId)
@@ -201,7 +201,7 @@ Namespace Core.Access
         End Function
 
         Public Shared Function GetDueEntity(ByVal id As Integer, ByVal connectionString As String) As DueEntity
-            Return Fetched(New DueEntity(id), connectionString)
+            Return Stored.Fetched(New DueEntity(id), connectionString)
         End Function
 
         ''' <summary>
@@ -439,16 +439,8 @@ Namespace Core.Access
         ''' "yyyy/MM*".
         ''' </summary>
         Public Shared Function GetDispensedIncomeForUnit(ByVal personId As Integer, ByVal month As String, ByVal connectionString As String) As EntityCollection(Of RecMoneyEntity)
-            Dim receipts As New EntityCollection(Of RecMoneyEntity)
-            Dim bucket As New RelationPredicateBucket
-            bucket.PredicateExpression.Add(RecMoneyFields.PayerId = personId)
-            bucket.PredicateExpression.Add(RecMoneyFields.PayKind = "شارژ")
-            bucket.PredicateExpression.Add(RecMoneyFields.IsCancel = False)
-            bucket.PredicateExpression.Add(RecMoneyFields.RecDate Mod month.Replace("*", "%"))
-            Using adapter As New DataAccessAdapter(connectionString)
-                adapter.FetchEntityCollection(receipts, bucket)
-            End Using
-            Return receipts
+            Return Stored.Collection(Of RecMoneyEntity)(connectionString, RecMoneyFields.PayerId = personId, RecMoneyFields.PayKind = "شارژ", RecMoneyFields.IsCancel = False,
+                                                        RecMoneyFields.RecDate Mod month.Replace("*", "%"))
         End Function
 
     End Class

@@ -52,7 +52,7 @@ Namespace Core.Access
         End Function
 
         Public Shared Function GetDuesKind(ByVal id As Integer, ByVal connectionString As String) As DuesKind
-            Dim entity As DuesKindEntity = Fetched(New DuesKindEntity(id), connectionString)
+            Dim entity As DuesKindEntity = Stored.Fetched(New DuesKindEntity(id), connectionString)
             Return New DuesKind With {.Id = entity.Id, .DuesTypeId = entity.DuesTypeId.GetValueOrDefault(), .Title = entity.Title, .Group = entity.Group,
                 .TopGroup = entity.TopGroup, .IsSystematic = entity.IsSystematic, .HavePenalty = entity.HavePenalty}
         End Function
@@ -63,7 +63,7 @@ Namespace Core.Access
         End Sub
 
         Public Shared Sub Update(ByVal kind As DuesKind, ByVal userId As Integer, ByVal connectionString As String)
-            Dim entity As DuesKindEntity = Fetched(New DuesKindEntity(kind.Id), connectionString)
+            Dim entity As DuesKindEntity = Stored.Fetched(New DuesKindEntity(kind.Id), connectionString)
             entity.UpdateDate = PersianTools.GetPersianDate(Now)
             entity.UpdatePersonId = userId
             Save(entity, kind, connectionString)

@@ -106,13 +106,7 @@ Namespace Core.Access
         End Sub
 
         Private Shared Function Fetch(ByVal groupId As Integer, ByVal connectionString As String) As MonthlyChargeFormulaEntity
-            Dim formulas As New EntityCollection(Of MonthlyChargeFormulaEntity)
-            Dim bucket As New RelationPredicateBucket
-            bucket.PredicateExpression.Add(MonthlyChargeFormulaFields.GroupId = groupId)
-            Using adapter As New DataAccessAdapter(connectionString)
-                adapter.FetchEntityCollection(formulas, bucket)
-            End Using
-            Return formulas.FirstOrDefault()
+            Return Stored.Collection(Of MonthlyChargeFormulaEntity)(connectionString, MonthlyChargeFormulaFields.GroupId = groupId).FirstOrDefault()
         End Function
 
         ''' <summary>

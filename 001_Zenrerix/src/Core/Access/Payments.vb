@@ -179,19 +179,18 @@ Namespace Core.Access
         End Function
 
         ''' <summary>
-        ''' The next receipt number, kept in the setting LastResid, which moves on by one.
+        ''' The next receipt number, kept in the setting LastResid, which moves on by one (past any
+        ''' receipt stored with a higher number).
         ''' </summary>
         Friend Shared Function NextReceiptNumber(ByVal adapter As DataAccessAdapter, ByVal userId As Integer) As Integer
-            Dim settings As New EntityCollection(Of SettingEntity)
-            Dim bucket As New RelationPredicateBucket
-            bucket.PredicateExpression.Add(SettingFields.Variable = "LastResid")
-            adapter.FetchEntityCollection(settings, bucket)
+            Dim settings As EntityCollection(Of SettingEntity) = Stored.Collection(Of SettingEntity)(adapter, SettingFields.Variable = "LastResid")
             Dim setting As SettingEntity = If(settings.Count > 0, settings(0), New SettingEntity With {.Variable = "LastResid", .GroupId_ = 0, .InsertPersonId = userId})
             Dim number As Integer = 1
             Integer.TryParse(setting.Vvalue, number)
-            setting.Vvalue = (Math.Max(number, 1) + 1).ToString()
+            number = Math.Max(number, CInt(Sql.Scalar(adapter.ConnectionString, "SELECT IFNULL(MAX(ResidNo), 0) + 1 FROM RecMoney")))
+            setting.Vvalue = (number + 1).ToString()
             adapter.SaveEntity(setting)
-            Return Math.Max(number, 1)
+            Return number
         End Function
 
         ''' <summary>
@@ -212,13 +211,8 @@ Namespace Core.Access
                 Dim receipt As New RecMoneyEntity(id)
                 adapter.FetchEntity(receipt)
                 If Not receipt.IsCancel Then
-                    Dim details As New EntityCollection(Of RecMoneyDetailEntity)
-                    Dim bucket As New RelationPredicateBucket
-                    bucket.PredicateExpression.Add(RecMoneyDetailFields.RecMoneyId = id)
-                    bucket.PredicateExpression.Add(RecMoneyDetailFields.IsCanceled = False)
-                    adapter.FetchEntityCollection(details, bucket)
                     Dim settled As Double = 0
-                    For Each detail As RecMoneyDetailEntity In details
+                    For Each detail As RecMoneyDetailEntity In Stored.Collection(Of RecMoneyDetailEntity)(adapter, RecMoneyDetailFields.RecMoneyId = id, RecMoneyDetailFields.IsCanceled = False)
                         settled += detail.PartialAmount.GetValueOrDefault()
                         If detail.DuesId.HasValue Then
                             Dim due As New DueEntity(detail.DuesId.Value)

@@ -8,7 +8,7 @@ Namespace Core.Access
     Public Class ReceivedMoneys
 
         Public Shared Function GetReceivedMoneyEntity(ByVal id As Integer, ByVal connectionString As String) As RecMoneyEntity
-            Return Fetched(New RecMoneyEntity(id), connectionString)
+            Return Stored.Fetched(New RecMoneyEntity(id), connectionString)
         End Function
 
         ''' <summary>

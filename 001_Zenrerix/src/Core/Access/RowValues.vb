@@ -1,11 +1,8 @@
-Imports SD.LLBLGen.Pro.ORMSupportClasses
-Imports Zenrerix.DALAccess.DatabaseSpecific
-
 Namespace Core.Access
 
     ''' <summary>
-    ''' What the dues and payments classes read from the database: a value, with DBNull (or
-    ''' Nothing) read as 0, "" or False, or an entity by its key.
+    ''' A value read from the database as the dues and payments classes use it, with DBNull (or
+    ''' Nothing) read as 0, "" or False.
     ''' </summary>
     Friend Module RowValues
 
@@ -23,16 +20,6 @@ Namespace Core.Access
 
         Friend Function DbBoolean(ByVal value As Object) As Boolean
             Return Not (IsDBNull(value) OrElse value Is Nothing) AndAlso Convert.ToBoolean(value)
-        End Function
-
-        ''' <summary>
-        ''' The entity of the key set on it, read from the database.
-        ''' </summary>
-        Friend Function Fetched(Of T As EntityBase2)(ByVal entity As T, ByVal connectionString As String) As T
-            Using adapter As New DataAccessAdapter(connectionString)
-                If Not adapter.FetchEntity(entity) Then Throw New ArgumentException("No such " & entity.LLBLGenProEntityName)
-            End Using
-            Return entity
         End Function
 
         ''' <summary>
