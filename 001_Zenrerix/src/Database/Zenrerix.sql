@@ -1088,9 +1088,7 @@ INSERT INTO "CostKind" ("Id", "Title", "IsSystematic") VALUES (901, 'انتقا�
 INSERT INTO "DuesKind" ("Id", "Title", "IsSystematic") VALUES (901, 'انتقال بین حساب', 1), (902, 'وام پرداختی', 1), (903, 'وام دریافتی', 1);
 
 -- dues-payments
--- The dues types the kinds hang under (the names the dues kinds form and the dues selector give
--- them; 6 and 9 are the program's own), the monthly charge's kind (the default charge kind, 1),
--- and the next receipt number.
-INSERT INTO "DuesType" ("Id", "Title") VALUES (1, 'اتفاقیه بانکی'), (2, 'فرم چکی'), (3, 'برگه پرداختی'), (4, 'عودت وجه'), (6, 'متفرقه'), (7, 'یادداشت'), (9, 'واحد کشاورزی لیدا');
-INSERT INTO "DuesKind" ("Id", "Title", "DuesTypeID", "IsSystematic", "HavePenalty") VALUES (1, 'شارژ ماهانه', 1, 1, 1);
+-- The monthly charge's dues kind (the default charge kind, 1), of the current charges' dues type
+-- (BaseDuesType.Jari, 7), and the next receipt number.
+INSERT INTO "DuesKind" ("Id", "Title", "DuesTypeID", "IsSystematic", "HavePenalty") VALUES (1, 'شارژ ماهانه', 7, 1, 1);
 INSERT INTO "Settings" ("Variable", "VValue") VALUES ('LastResid', '1');
