@@ -1080,3 +1080,7 @@ INSERT INTO "Groups" ("ID", "Name") VALUES (1, 'مجتمع');
 INSERT INTO "Roles" ("ID", "RoleName") VALUES (1, 'مدیر');
 INSERT INTO "Persons" ("ID", "Name", "UserName", "Password", "Active_", "IsOwner_") VALUES (1, 'مدیر سیستم', 'administrator', 'admin', 1, 0);
 INSERT INTO "PersonRole" ("PersonID", "RoleID") VALUES (1, 1);
+
+-- people-setup
+-- The administrators' role may use every section the program checks access to.
+INSERT INTO "RoleSectionAccess" ("SectionID", "RoleID", "AllowView", "AllowEdit", "AllowAdd", "AllowDelete") VALUES (14, 1, 1, 1, 1, 1), (15, 1, 1, 1, 1, 1), (21, 1, 1, 1, 1, 1), (29, 1, 1, 1, 1, 1), (30, 1, 1, 1, 1, 1), (42, 1, 1, 1, 1, 1);

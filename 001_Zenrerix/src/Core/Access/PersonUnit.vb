@@ -1,0 +1,189 @@
+Imports SD.LLBLGen.Pro.ORMSupportClasses
+Imports Zenrerix.DALAccess.DatabaseSpecific
+Imports Zenrerix.DALAccess.EntityClasses
+Imports Zenrerix.DALAccess.HelperClasses
+
+Namespace Core.Access
+
+    ''' <summary>
+    ''' Who owns and who rents each unit, in the PersonUnit table: one row a period, the owner's
+    ''' (IsOwner) or a tenant's, active while it lasts. The resident of a unit is its active tenant,
+    ''' or its active owner while it has none.
+    ''' </summary>
+    Public Class PersonUnit
+
+        ''' <summary>
+        ''' A person's period in a unit, with the person, the unit and its group.
+        ''' </summary>
+        Private Const Periods As String = "SELECT pu.ID, pu.ID AS PersonUnitID, pu.PersonID, pu.PersonID AS UnitWithPerson, p.Name, p.Name AS Value, pu.UnitIDNew AS UnitID, u.UnitName, u.UnitName AS UnitNo, u.GroupID, u.GroupID AS UnitGroupId, g.Name AS GroupName, g.Name AS PageNo, g.Name || ' / ' || u.UnitName AS PersonUnitName, pu.IsOwner, pu.Active AS IsActive, pu.Active AS UnitStatus, pu.PersonCount, pu.EntryDate, pu.EndDate, pu.OwnerID AS OwnerName, pu.RealState AS OwnerRealState, pu.Portion FROM PersonUnit pu LEFT JOIN Persons p ON p.ID = pu.PersonID LEFT JOIN Unit u ON u.Id = pu.UnitIDNew LEFT JOIN Groups g ON g.ID = u.GroupID WHERE 1 = 1"
+
+        ''' <summary>
+        ''' The SQL condition on a PersonUnit row (under the alias given) for the owner and active
+        ''' filters: owners, tenants or both; active, ended or both periods.
+        ''' </summary>
+        Friend Shared Function Filter(ByVal owner As OwnerStatus, ByVal active As ActiveStatus, Optional ByVal tableAlias As String = "") As String
+            Dim condition As String = ""
+            Select Case owner
+                Case OwnerStatus.Owner, OwnerStatus.Ceo, OwnerStatus.LastOwner
+                    condition &= " AND " & tableAlias & "IsOwner = 1"
+                Case OwnerStatus.Tenant, OwnerStatus.Moein
+                    condition &= " AND " & tableAlias & "IsOwner = 0"
+            End Select
+            Select Case active
+                Case ActiveStatus.Active, ActiveStatus.Actives, ActiveStatus.LastResidence
+                    condition &= " AND " & tableAlias & "Active = 1"
+                Case ActiveStatus.InActives
+                    condition &= " AND " & tableAlias & "Active = 0"
+            End Select
+            Return condition
+        End Function
+
+        ''' <summary>
+        ''' The periods of owners or tenants, of the unit or, for unit 0, of every unit.
+        ''' </summary>
+        Public Shared Function GetPersonUnits(ByVal owner As OwnerStatus, ByVal active As ActiveStatus, ByVal connectionString As String, Optional ByVal unitId As Integer = 0) As DataTable
+            If unitId > 0 Then Return Sql.Table(connectionString, Periods & Filter(owner, active, "pu.") & " AND pu.UnitIDNew = ? ORDER BY pu.IsOwner DESC, pu.EntryDate, pu.ID", unitId)
+            Return Sql.Table(connectionString, Periods & Filter(owner, active, "pu.") & " ORDER BY u.GroupID, u.UnitName, pu.ID")
+        End Function
+
+        ''' <summary>
+        ''' The person's periods in units of the group (every group for 0), only the active ones
+        ''' when onlyActive is set.
+        ''' </summary>
+        Public Shared Function GetUnitsOfPerson(ByVal personId As Integer, ByVal connectionString As String, ByVal groupId As Integer, ByVal onlyActive As Boolean) As DataTable
+            Return Sql.Table(connectionString, Periods & If(onlyActive, " AND pu.Active = 1", "") & " AND pu.PersonID = ? AND (? = 0 OR u.GroupID = ?) ORDER BY pu.Active DESC, pu.ID", personId, groupId, groupId)
+        End Function
+
+        ''' <summary>
+        ''' The id of the unit's active owner period, or -1 when it has none.
+        ''' </summary>
+        Public Shared Function GetOwner(ByVal unitId As Integer, ByVal connectionString As String) As Integer
+            Return ActivePeriod(unitId, " AND IsOwner = 1", connectionString)
+        End Function
+
+        ''' <summary>
+        ''' The id of the unit's active tenant period, or -1 when it has none.
+        ''' </summary>
+        Public Shared Function GetTenant(ByVal unitId As Integer, ByVal connectionString As String) As Integer
+            Return ActivePeriod(unitId, " AND IsOwner = 0", connectionString)
+        End Function
+
+        ''' <summary>
+        ''' The id of the period of whoever lives in the unit: its tenant, else its owner; -1 for none.
+        ''' </summary>
+        Public Shared Function GetResident(ByVal unitId As Integer, ByVal connectionString As String) As Integer
+            Return ActivePeriod(unitId, "", connectionString)
+        End Function
+
+        Private Shared Function ActivePeriod(ByVal unitId As Integer, ByVal condition As String, ByVal connectionString As String) As Integer
+            Dim id As Object = Sql.Scalar(connectionString, "SELECT ID FROM PersonUnit WHERE UnitIDNew = ? AND Active = 1" & condition & " ORDER BY IsOwner, ID DESC LIMIT 1", unitId)
+            If id Is Nothing OrElse IsDBNull(id) Then Return -1
+            Return CInt(id)
+        End Function
+
+        ''' <summary>
+        ''' The number of people living in the unit, as its resident's period gives it.
+        ''' </summary>
+        Public Shared Function ActivePersonCount(ByVal unitId As Integer, ByVal connectionString As String) As Integer
+            Dim count As Object = Sql.Scalar(connectionString, "SELECT PersonCount FROM PersonUnit WHERE ID = ?", GetResident(unitId, connectionString))
+            If count Is Nothing OrElse IsDBNull(count) Then Return 0
+            Return CInt(count)
+        End Function
+
+        ''' <summary>
+        ''' The person of the period, or 0 when there is no such period.
+        ''' </summary>
+        Public Shared Function GetPersonID(ByVal personUnitId As Integer, ByVal connectionString As String) As Integer
+            Dim id As Object = Sql.Scalar(connectionString, "SELECT PersonID FROM PersonUnit WHERE ID = ?", personUnitId)
+            If id Is Nothing OrElse IsDBNull(id) Then Return 0
+            Return CInt(id)
+        End Function
+
+        Public Shared Function GetPersonUnitEntity(ByVal personUnitId As Integer, ByVal connectionString As String) As PersonUnitEntity
+            Dim entity As New PersonUnitEntity(personUnitId)
+            If Not New DataAccessAdapter(connectionString).FetchEntity(entity) Then Return Nothing
+            Return entity
+        End Function
+
+        ''' <summary>
+        ''' The person's period in the unit: the active one, else the latest; Nothing when he has
+        ''' none there.
+        ''' </summary>
+        Public Shared Function GetPersonUnit(ByVal unitId As Integer, ByVal personId As Integer, ByVal connectionString As String) As PersonUnitEntity
+            Dim periods As New EntityCollection(Of PersonUnitEntity)
+            Dim bucket As New RelationPredicateBucket()
+            bucket.PredicateExpression.Add(PersonUnitFields.UnitIdnew = unitId)
+            bucket.PredicateExpression.Add(PersonUnitFields.PersonId = personId)
+            Dim adapter As New DataAccessAdapter(connectionString)
+            adapter.FetchEntityCollection(periods, bucket)
+            Return periods.OrderByDescending(Function(period) period.Active).ThenByDescending(Function(period) period.Id).FirstOrDefault()
+        End Function
+
+        ''' <summary>
+        ''' The people with their periods in units, one row a period (a person without one gets a
+        ''' row of his own unless onlyWithUnits or onlyActiveOwnerTenant is set). UnitCode names the
+        ''' unit, with formerText after an ended period. The filters: periods of the owner or tenant
+        ''' kind of personType, only active ones unless withHistory, none in exceptUnitId or in
+        ''' empty units (unless withEmptyUnits), only in the group or unit when given, only the
+        ''' person when given, and the program's users only with withSystemPersons. The ids repeat and
+        ''' the period's columns may be empty, so they are read as plain values (CAST), not with the
+        ''' keys and NOT NULL of their tables.
+        ''' </summary>
+        Public Shared Function GetPersonsWithUnits(ByVal onlyActiveOwnerTenant As Boolean, Optional ByVal formerText As String = "", Optional ByVal connectionString As String = "", Optional ByVal exceptUnitId As Integer = 0, Optional ByVal personId As Integer = 0, Optional ByVal groupId As Integer = 0, Optional ByVal onlyWithUnits As Boolean = False, Optional ByVal personType As PersonType = PersonType.All, Optional ByVal withEmptyUnits As Boolean = True, Optional ByVal exceptPersonType As PersonType = PersonType.All, Optional ByVal withHistory As Boolean = True, Optional ByVal withSystemPersons As Boolean = False, Optional ByVal unitId As Integer = 0, Optional ByVal last As Boolean = False) As DataTable
+            Dim onPeriod As String = ""
+            Select Case personType
+                Case PersonType.Owner, PersonType.OnlyProprietor, PersonType.OnlyOwnerDefacto
+                    onPeriod &= " AND l.IsOwner = 1"
+                Case PersonType.Tenant, PersonType.OnlyTenant, PersonType.OnlyTenantDefacto
+                    onPeriod &= " AND l.IsOwner = 0"
+            End Select
+            If onlyActiveOwnerTenant Or Not withHistory Then onPeriod &= " AND l.Active = 1"
+            If Not withEmptyUnits Then onPeriod &= " AND l.IsEmpty = 0"
+            Dim where As String = If(withSystemPersons, "", " AND COALESCE(p.UserName, '') = ''")
+            If onlyActiveOwnerTenant Or onlyWithUnits Then where &= " AND l.ID IS NOT NULL"
+            Dim unitCode As String = "l.UnitName || CASE WHEN l.Active = 0 THEN ' (' || ? || ')' ELSE '' END"
+            Return Sql.Table(connectionString, "SELECT CAST(p.ID AS INT) AS ID, CAST(p.ID AS INT) AS PersonID, CAST(p.ID AS INT) AS [شناسه], p.Name, p.Name AS FullName, p.Name AS Title, p.Name AS [نام], p.Mobile1, TRIM(COALESCE(p.Mobile1, '') || ' ' || COALESCE(p.Mobile2, '') || ' ' || COALESCE(p.Phone, '')) AS Tel, p.BankAccount, p.Credit, l.ID AS PersonUnitID, l.UnitIDNew AS UnitID, l.GroupID, l.GroupName, " &
+                             unitCode & " AS UnitCode, l.UnitName AS [څUnitCode], l.GroupName AS [څBlockCode], CASE WHEN l.IsOwner = 1 THEN " & unitCode & " END AS Owner, CASE WHEN l.IsOwner = 0 THEN " & unitCode & " END AS Tenant " &
+                             "FROM Persons p LEFT JOIN (SELECT CAST(pu.ID AS INT) AS ID, pu.PersonID, pu.UnitIDNew, pu.IsOwner, pu.Active, CAST(u.UnitName AS TEXT) AS UnitName, CAST(u.GroupID AS INT) AS GroupID, u.IsEmpty, g.Name AS GroupName FROM PersonUnit pu JOIN Unit u ON u.Id = pu.UnitIDNew LEFT JOIN Groups g ON g.ID = u.GroupID) l " &
+                             "ON l.PersonID = p.ID AND l.UnitIDNew <> ? AND (? = 0 OR l.GroupID = ?) AND (? = 0 OR l.UnitIDNew = ?)" & onPeriod & " WHERE (? = 0 OR p.ID = ?)" & where & " ORDER BY p.Name, p.ID, l.Active DESC",
+                             formerText, formerText, formerText, exceptUnitId, groupId, groupId, unitId, unitId, personId, personId)
+        End Function
+
+        ''' <summary>
+        ''' The units of the group (every group for 0) with their current persons, or with every
+        ''' person they had unless onlyCurrent: one row a period, a unit without one in a row of its own
+        ''' (its ids repeat and its period's columns may be empty, hence the CASTs).
+        ''' </summary>
+        Public Shared Function GetUnitsWithItsPersons(ByVal onlyCurrent As Boolean, ByVal connectionString As String, ByVal groupId As Integer, ByVal personId As Integer) As DataTable
+            Return Sql.Table(connectionString, "SELECT CAST(u.Id AS INT) AS UnitID, u.UnitName, u.GroupID, g.Name AS GroupName, u.IsEmpty, CAST(pu.ID AS INT) AS PersonUnitID, pu.PersonID, p.Name, CAST(pu.IsOwner AS INT) AS IsOwner, CAST(pu.Active AS INT) AS Active, pu.PersonCount FROM Unit u LEFT JOIN Groups g ON g.ID = u.GroupID " &
+                             "LEFT JOIN PersonUnit pu ON pu.UnitIDNew = u.Id" & If(onlyCurrent, " AND pu.Active = 1", "") & " AND (? = 0 OR pu.PersonID = ?) LEFT JOIN Persons p ON p.ID = pu.PersonID WHERE (? = 0 OR u.GroupID = ?) ORDER BY u.GroupID, u.UnitName, pu.IsOwner DESC",
+                             personId, personId, groupId, groupId)
+        End Function
+
+        ''' <summary>
+        ''' Stores the fields set on the period over the stored period with its id.
+        ''' </summary>
+        Public Shared Sub Update(ByVal period As PersonUnitEntity, ByVal userId As Integer, ByVal connectionString As String)
+            period.IsNew = False
+            period.UpdatePersonId = userId
+            period.UpdateDate = PersianTools.GetPersianDate(Date.Now)
+            Dim adapter As New DataAccessAdapter(connectionString)
+            adapter.SaveEntity(period)
+        End Sub
+
+        ''' <summary>
+        ''' Sets the owner of the unit's active tenants to the unit's active owner.
+        ''' </summary>
+        Public Shared Sub UpdateOwnerofTenant(ByVal unitId As Integer, ByVal userId As Integer, ByVal connectionString As String)
+            Sql.Execute(connectionString, "UPDATE PersonUnit SET OwnerID = (SELECT PersonID FROM PersonUnit WHERE ID = ?), UpdatePersonID = ?, UpdateDate = ? WHERE UnitIDNew = ? AND IsOwner = 0 AND Active = 1",
+                        GetOwner(unitId, connectionString), userId, PersianTools.GetPersianDate(Date.Now), unitId)
+        End Sub
+
+        Public Shared Sub Delete(ByVal personUnitId As Integer, ByVal userId As Integer, ByVal connectionString As String)
+            Dim adapter As New DataAccessAdapter(connectionString)
+            adapter.DeleteEntity(New PersonUnitEntity(personUnitId))
+        End Sub
+
+    End Class
+
+End Namespace

@@ -1,0 +1,66 @@
+Imports SD.LLBLGen.Pro.ORMSupportClasses
+Imports Zenrerix.DALAccess.DatabaseSpecific
+Imports Zenrerix.DALAccess.EntityClasses
+Imports Zenrerix.DALAccess.HelperClasses
+
+Namespace Core.Access
+
+    ''' <summary>
+    ''' What a unit has that its charge may count (a parking place, a store room ...): a type of
+    ''' unit asset, its number and amount; and the charge details the monthly charge made of them.
+    ''' </summary>
+    Public Class UnitAssets
+
+        ''' <summary>
+        ''' The assets of the unit (of every unit for 0).
+        ''' </summary>
+        Public Shared Function List(ByVal unitId As Integer, ByVal connectionString As String) As DataTable
+            Return Sql.Table(connectionString, "SELECT ID, AssetTypeID, Number, Number AS AssetNumber, Comment, Amount, Amount AS PrimaryAmount, UnitIDNew AS UnitID FROM UnitAsset WHERE ? = 0 OR UnitIDNew = ? ORDER BY UnitIDNew, ID", unitId, unitId)
+        End Function
+
+        ''' <summary>
+        ''' The unit's assets of the type (of any type for -1).
+        ''' </summary>
+        Public Shared Function GetUnitAssets(ByVal unitId As Integer, ByVal assetTypeId As Integer, ByVal connectionString As String) As EntityCollection(Of UnitAssetEntity)
+            Dim assets As New EntityCollection(Of UnitAssetEntity)
+            Dim bucket As New RelationPredicateBucket()
+            bucket.PredicateExpression.Add(UnitAssetFields.UnitIdnew = unitId)
+            If assetTypeId <> -1 Then bucket.PredicateExpression.Add(UnitAssetFields.AssetTypeId = assetTypeId)
+            Dim adapter As New DataAccessAdapter(connectionString)
+            adapter.FetchEntityCollection(assets, bucket)
+            Return assets
+        End Function
+
+        ''' <summary>
+        ''' The unit-asset charge details of the charge month ("yyyy/MM").
+        ''' </summary>
+        Public Shared Function ListOfUnitAssetChargeDetail(ByVal chargeMonth As String, ByVal connectionString As String) As DataTable
+            Return Sql.Table(connectionString, "SELECT * FROM UnitAssetChargeDetail WHERE ChargeDate = ? ORDER BY UnitIDNew, Id", chargeMonth)
+        End Function
+
+        Public Shared Sub Insert(ByVal asset As UnitAssetEntity, ByVal userId As Integer, ByVal connectionString As String)
+            asset.InsertPersonId = userId
+            asset.InsertDate = PersianTools.GetPersianDate(Date.Now)
+            Dim adapter As New DataAccessAdapter(connectionString)
+            adapter.SaveEntity(asset)
+        End Sub
+
+        ''' <summary>
+        ''' Stores the fields set on the asset over the stored asset with its id.
+        ''' </summary>
+        Public Shared Sub Update(ByVal asset As UnitAssetEntity, ByVal userId As Integer, ByVal connectionString As String)
+            asset.IsNew = False
+            asset.UpdatePersonId = userId
+            asset.UpdateDate = PersianTools.GetPersianDate(Date.Now)
+            Dim adapter As New DataAccessAdapter(connectionString)
+            adapter.SaveEntity(asset)
+        End Sub
+
+        Public Shared Sub Delete(ByVal assetId As Integer, ByVal userId As Integer, ByVal connectionString As String)
+            Dim adapter As New DataAccessAdapter(connectionString)
+            adapter.DeleteEntity(New UnitAssetEntity(assetId))
+        End Sub
+
+    End Class
+
+End Namespace

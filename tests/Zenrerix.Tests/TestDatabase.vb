@@ -1,0 +1,45 @@
+Imports System.IO
+Imports Mono.Data.Sqlite
+
+''' <summary>
+''' A fresh database made from the shipped Zenrerix.sql in a file of its own, with the Jet-style
+''' connection string the program passes, and a way to put the rows a test needs into it.
+''' </summary>
+Public NotInheritable Class TestDatabase
+    Implements IDisposable
+
+    Private ReadOnly File As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString() & ".db")
+
+    Public ReadOnly Property ConnectionString As String
+        Get
+            Return "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & File & ";Jet OLEDB:Database Password=x"
+        End Get
+    End Property
+
+    Public Sub New()
+        Insert(IO.File.ReadAllText(Path.Combine(Path.GetDirectoryName(GetType(TestDatabase).Assembly.Location), "Zenrerix.sql")))
+    End Sub
+
+    ''' <summary>
+    ''' Runs the SQL with the values bound in order to its ? marks and gives the id of the last
+    ''' row it inserted.
+    ''' </summary>
+    Public Function Insert(ByVal text As String, ByVal ParamArray values() As Object) As Integer
+        Using connection As New SqliteConnection("Data Source=" & File), command As SqliteCommand = connection.CreateCommand()
+            connection.Open()
+            command.CommandText = text
+            For Each value As Object In values
+                command.Parameters.Add(New SqliteParameter() With {.Value = value})
+            Next
+            command.ExecuteNonQuery()
+            command.CommandText = "SELECT last_insert_rowid()"
+            command.Parameters.Clear()
+            Return CInt(command.ExecuteScalar())
+        End Using
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        IO.File.Delete(File)
+    End Sub
+
+End Class
