@@ -27,9 +27,7 @@ Namespace Core.Access
         ''' The account's name, or "" when no account has the id.
         ''' </summary>
         Public Shared Function GetName(ByVal accountId As Integer, ByVal connectionString As String) As String
-            Dim name As Object = Sql.Scalar(connectionString, "SELECT Name FROM Accounts WHERE ID = ?", accountId)
-            If name Is Nothing OrElse IsDBNull(name) Then Return ""
-            Return CStr(name)
+            Return ValueOr(Sql.Scalar(connectionString, "SELECT Name FROM Accounts WHERE ID = ?", accountId), "")
         End Function
 
         ''' <summary>
@@ -40,10 +38,7 @@ Namespace Core.Access
             entity.Name = account.Name
             entity.Enabled = account.Enabled
             entity.InitialAmount = account.InitialAmount
-            entity.InsertPersonId = userId
-            entity.InsertDate = PersianTools.GetPersianDate(Date.Now)
-            Dim adapter As New DataAccessAdapter(connectionString)
-            adapter.SaveEntity(entity)
+            SaveNew(entity, userId, connectionString)
             Return entity.Id
         End Function
 

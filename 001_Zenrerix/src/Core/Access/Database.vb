@@ -12,9 +12,7 @@ Namespace Core.Access
         ''' extra transaction) on or before toDate; toDate itself when there is none.
         ''' </summary>
         Public Shared Function GetMinimumTransactionDate(ByVal toDate As String, ByVal connection As OleDbConnection) As String
-            Dim first As Object = Sql.Scalar(connection.ConnectionString, "SELECT MIN(Day) FROM (SELECT DuesDate AS Day FROM Dues UNION ALL SELECT RecDate FROM RecMoney UNION ALL SELECT CostDate FROM Cost UNION ALL SELECT PayDate FROM ExpensePaymentHistory UNION ALL SELECT TransferDate FROM AccountTransfer UNION ALL SELECT TransDate FROM ExtraTransaction) WHERE COALESCE(Day, '') <> '' AND Day <= ?", toDate)
-            If first Is Nothing OrElse IsDBNull(first) Then Return toDate
-            Return CStr(first)
+            Return ValueOr(Sql.Scalar(connection.ConnectionString, "SELECT MIN(Day) FROM (SELECT DuesDate AS Day FROM Dues UNION ALL SELECT RecDate FROM RecMoney UNION ALL SELECT CostDate FROM Cost UNION ALL SELECT PayDate FROM ExpensePaymentHistory UNION ALL SELECT TransferDate FROM AccountTransfer UNION ALL SELECT TransDate FROM ExtraTransaction) WHERE COALESCE(Day, '') <> '' AND Day <= ?", toDate), toDate)
         End Function
 
     End Class

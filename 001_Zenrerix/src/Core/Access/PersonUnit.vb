@@ -76,27 +76,21 @@ Namespace Core.Access
         End Function
 
         Private Shared Function ActivePeriod(ByVal unitId As Integer, ByVal condition As String, ByVal connectionString As String) As Integer
-            Dim id As Object = Sql.Scalar(connectionString, "SELECT ID FROM PersonUnit WHERE UnitIDNew = ? AND Active = 1" & condition & " ORDER BY IsOwner, ID DESC LIMIT 1", unitId)
-            If id Is Nothing OrElse IsDBNull(id) Then Return -1
-            Return CInt(id)
+            Return ValueOr(Sql.Scalar(connectionString, "SELECT ID FROM PersonUnit WHERE UnitIDNew = ? AND Active = 1" & condition & " ORDER BY IsOwner, ID DESC LIMIT 1", unitId), -1)
         End Function
 
         ''' <summary>
         ''' The number of people living in the unit, as its resident's period gives it.
         ''' </summary>
         Public Shared Function ActivePersonCount(ByVal unitId As Integer, ByVal connectionString As String) As Integer
-            Dim count As Object = Sql.Scalar(connectionString, "SELECT PersonCount FROM PersonUnit WHERE ID = ?", GetResident(unitId, connectionString))
-            If count Is Nothing OrElse IsDBNull(count) Then Return 0
-            Return CInt(count)
+            Return ValueOr(Sql.Scalar(connectionString, "SELECT PersonCount FROM PersonUnit WHERE ID = ?", GetResident(unitId, connectionString)), 0)
         End Function
 
         ''' <summary>
         ''' The person of the period, or 0 when there is no such period.
         ''' </summary>
         Public Shared Function GetPersonID(ByVal personUnitId As Integer, ByVal connectionString As String) As Integer
-            Dim id As Object = Sql.Scalar(connectionString, "SELECT PersonID FROM PersonUnit WHERE ID = ?", personUnitId)
-            If id Is Nothing OrElse IsDBNull(id) Then Return 0
-            Return CInt(id)
+            Return ValueOr(Sql.Scalar(connectionString, "SELECT PersonID FROM PersonUnit WHERE ID = ?", personUnitId), 0)
         End Function
 
         Public Shared Function GetPersonUnitEntity(ByVal personUnitId As Integer, ByVal connectionString As String) As PersonUnitEntity
@@ -164,11 +158,7 @@ Namespace Core.Access
         ''' Stores the fields set on the period over the stored period with its id.
         ''' </summary>
         Public Shared Sub Update(ByVal period As PersonUnitEntity, ByVal userId As Integer, ByVal connectionString As String)
-            period.IsNew = False
-            period.UpdatePersonId = userId
-            period.UpdateDate = PersianTools.GetPersianDate(Date.Now)
-            Dim adapter As New DataAccessAdapter(connectionString)
-            adapter.SaveEntity(period)
+            SaveChanged(period, userId, connectionString)
         End Sub
 
         ''' <summary>

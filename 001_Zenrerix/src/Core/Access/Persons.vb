@@ -27,9 +27,7 @@ Namespace Core.Access
         ''' The person's name, or "" when no person has the id.
         ''' </summary>
         Public Shared Function GetNameOf(ByVal personId As Integer, ByVal connectionString As String) As String
-            Dim name As Object = Sql.Scalar(connectionString, "SELECT Name FROM Persons WHERE ID = ?", personId)
-            If name Is Nothing OrElse IsDBNull(name) Then Return ""
-            Return CStr(name)
+            Return ValueOr(Sql.Scalar(connectionString, "SELECT Name FROM Persons WHERE ID = ?", personId), "")
         End Function
 
         ''' <summary>
@@ -44,9 +42,7 @@ Namespace Core.Access
         ''' The user's role (the lowest role id he holds), or 0 when he holds none.
         ''' </summary>
         Public Shared Function GetUserRole(ByVal userId As Integer, ByVal connectionString As String) As Integer
-            Dim role As Object = Sql.Scalar(connectionString, "SELECT MIN(RoleID) FROM PersonRole WHERE PersonID = ?", userId)
-            If role Is Nothing OrElse IsDBNull(role) Then Return 0
-            Return CInt(role)
+            Return ValueOr(Sql.Scalar(connectionString, "SELECT MIN(RoleID) FROM PersonRole WHERE PersonID = ?", userId), 0)
         End Function
 
         ''' <summary>
@@ -67,10 +63,7 @@ Namespace Core.Access
         Public Shared Function AddNewPerson(ByVal person As Person, ByVal userId As Integer, ByVal connectionString As String) As Integer
             Dim entity As New PersonEntity
             Fill(entity, person)
-            entity.InsertPersonId = userId
-            entity.InsertDate = PersianTools.GetPersianDate(Date.Now)
-            Dim adapter As New DataAccessAdapter(connectionString)
-            adapter.SaveEntity(entity)
+            SaveNew(entity, userId, connectionString)
             Return entity.Id
         End Function
 
@@ -82,9 +75,7 @@ Namespace Core.Access
             Dim entity As New PersonEntity(person.Id)
             If Not adapter.FetchEntity(entity) Then Exit Sub
             Fill(entity, person)
-            entity.UpdatePersonId = userId
-            entity.UpdateDate = PersianTools.GetPersianDate(Date.Now)
-            adapter.SaveEntity(entity)
+            SaveChanged(entity, userId, connectionString)
         End Sub
 
         ''' <summary>
@@ -97,9 +88,7 @@ Namespace Core.Access
             If Not adapter.FetchEntity(entity) Then Throw New ArgumentException("No person has the id " & personId)
             entity.Credit = entity.Credit.GetValueOrDefault() + initialCredit - entity.InitialCredit.GetValueOrDefault()
             entity.InitialCredit = initialCredit
-            entity.UpdatePersonId = userId
-            entity.UpdateDate = PersianTools.GetPersianDate(Date.Now)
-            adapter.SaveEntity(entity)
+            SaveChanged(entity, userId, connectionString)
         End Sub
 
         Public Shared Sub DeletePerson(ByVal personId As Integer, ByVal userId As Integer, ByVal connectionString As String)

@@ -1,7 +1,11 @@
+Imports Zenrerix.DALAccess.DatabaseSpecific
+
 Namespace Core.Access
 
     ''' <summary>
-    ''' Turns rows read by SQL into the plain objects of this namespace.
+    ''' What the classes of this namespace do alike with what they read and store: rows become
+    ''' plain objects, missing values defaults, and entities are stored with who added or changed
+    ''' them and when.
     ''' </summary>
     Friend Module Records
 
@@ -21,6 +25,36 @@ Namespace Core.Access
             Next
             Return items
         End Function
+
+        ''' <summary>
+        ''' The value read, or defaultValue where the database gave none (no row, or NULL).
+        ''' </summary>
+        Public Function ValueOr(Of T)(ByVal value As Object, ByVal defaultValue As T) As T
+            If value Is Nothing OrElse IsDBNull(value) Then Return defaultValue
+            Return CType(Convert.ChangeType(value, GetType(T)), T)
+        End Function
+
+        ''' <summary>
+        ''' Stores the new entity (it then holds the id it was given), as added by the user today.
+        ''' </summary>
+        Public Sub SaveNew(ByVal entity As Object, ByVal userId As Integer, ByVal connectionString As String)
+            entity.InsertPersonId = userId
+            entity.InsertDate = PersianTools.GetPersianDate(Date.Now)
+            Dim adapter As New DataAccessAdapter(connectionString)
+            adapter.SaveEntity(entity)
+        End Sub
+
+        ''' <summary>
+        ''' Stores the fields set on the entity over the stored one with its key, as changed by the
+        ''' user today.
+        ''' </summary>
+        Public Sub SaveChanged(ByVal entity As Object, ByVal userId As Integer, ByVal connectionString As String)
+            entity.IsNew = False
+            entity.UpdatePersonId = userId
+            entity.UpdateDate = PersianTools.GetPersianDate(Date.Now)
+            Dim adapter As New DataAccessAdapter(connectionString)
+            adapter.SaveEntity(entity)
+        End Sub
 
     End Module
 

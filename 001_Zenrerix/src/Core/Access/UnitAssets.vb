@@ -39,21 +39,11 @@ Namespace Core.Access
         End Function
 
         Public Shared Sub Insert(ByVal asset As UnitAssetEntity, ByVal userId As Integer, ByVal connectionString As String)
-            asset.InsertPersonId = userId
-            asset.InsertDate = PersianTools.GetPersianDate(Date.Now)
-            Dim adapter As New DataAccessAdapter(connectionString)
-            adapter.SaveEntity(asset)
+            SaveNew(asset, userId, connectionString)
         End Sub
 
-        ''' <summary>
-        ''' Stores the fields set on the asset over the stored asset with its id.
-        ''' </summary>
         Public Shared Sub Update(ByVal asset As UnitAssetEntity, ByVal userId As Integer, ByVal connectionString As String)
-            asset.IsNew = False
-            asset.UpdatePersonId = userId
-            asset.UpdateDate = PersianTools.GetPersianDate(Date.Now)
-            Dim adapter As New DataAccessAdapter(connectionString)
-            adapter.SaveEntity(asset)
+            SaveChanged(asset, userId, connectionString)
         End Sub
 
         Public Shared Sub Delete(ByVal assetId As Integer, ByVal userId As Integer, ByVal connectionString As String)
