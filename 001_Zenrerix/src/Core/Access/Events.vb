@@ -1,4 +1,3 @@
-Imports Zenrerix.DALAccess.DatabaseSpecific
 Imports Zenrerix.DALAccess.EntityClasses
 Imports Zenrerix.DALAccess.HelperClasses
 
@@ -10,10 +9,7 @@ Namespace Core.Access
     Public Class Events
 
         Public Shared Function LoadEvents(ByVal connectionString As String) As EntityCollection(Of NoteEntity)
-            Dim notes As New EntityCollection(Of NoteEntity)
-            Dim adapter As New DataAccessAdapter(connectionString)
-            adapter.FetchEntityCollection(notes, Nothing)
-            Return notes
+            Return Fetch(Of NoteEntity)(connectionString)
         End Function
 
     End Class

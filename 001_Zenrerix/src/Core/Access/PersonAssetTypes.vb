@@ -1,4 +1,3 @@
-Imports Zenrerix.DALAccess.DatabaseSpecific
 Imports Zenrerix.DALAccess.EntityClasses
 Imports Zenrerix.DALAccess.HelperClasses
 
@@ -10,10 +9,7 @@ Namespace Core.Access
     Public Class PersonAssetTypes
 
         Public Shared Function GetPersonAssetTypes(ByVal connectionString As String) As EntityCollection(Of PersonAssetTypeEntity)
-            Dim types As New EntityCollection(Of PersonAssetTypeEntity)
-            Dim adapter As New DataAccessAdapter(connectionString)
-            adapter.FetchEntityCollection(types, Nothing)
-            Return types
+            Return Fetch(Of PersonAssetTypeEntity)(connectionString)
         End Function
 
         ''' <summary>

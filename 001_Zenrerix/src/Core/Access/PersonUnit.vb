@@ -104,13 +104,10 @@ Namespace Core.Access
         ''' none there.
         ''' </summary>
         Public Shared Function GetPersonUnit(ByVal unitId As Integer, ByVal personId As Integer, ByVal connectionString As String) As PersonUnitEntity
-            Dim periods As New EntityCollection(Of PersonUnitEntity)
             Dim bucket As New RelationPredicateBucket()
             bucket.PredicateExpression.Add(PersonUnitFields.UnitIdnew = unitId)
             bucket.PredicateExpression.Add(PersonUnitFields.PersonId = personId)
-            Dim adapter As New DataAccessAdapter(connectionString)
-            adapter.FetchEntityCollection(periods, bucket)
-            Return periods.OrderByDescending(Function(period) period.Active).ThenByDescending(Function(period) period.Id).FirstOrDefault()
+            Return Fetch(Of PersonUnitEntity)(connectionString, bucket).OrderByDescending(Function(period) period.Active).ThenByDescending(Function(period) period.Id).FirstOrDefault()
         End Function
 
         ''' <summary>

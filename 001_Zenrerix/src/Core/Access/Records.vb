@@ -1,11 +1,13 @@
+Imports SD.LLBLGen.Pro.ORMSupportClasses
 Imports Zenrerix.DALAccess.DatabaseSpecific
+Imports Zenrerix.DALAccess.HelperClasses
 
 Namespace Core.Access
 
     ''' <summary>
     ''' What the classes of this namespace do alike with what they read and store: rows become
-    ''' plain objects, missing values defaults, and entities are stored with who added or changed
-    ''' them and when.
+    ''' plain objects, missing values defaults, entities are fetched, and stored with who added or
+    ''' changed them and when.
     ''' </summary>
     Friend Module Records
 
@@ -32,6 +34,16 @@ Namespace Core.Access
         Public Function ValueOr(Of T)(ByVal value As Object, ByVal defaultValue As T) As T
             If value Is Nothing OrElse IsDBNull(value) Then Return defaultValue
             Return CType(Convert.ChangeType(value, GetType(T)), T)
+        End Function
+
+        ''' <summary>
+        ''' Every entity of its table that passes the filter (all of them without one).
+        ''' </summary>
+        Public Function Fetch(Of TEntity As {EntityBase2, IEntity2})(ByVal connectionString As String, Optional ByVal filter As IRelationPredicateBucket = Nothing) As EntityCollection(Of TEntity)
+            Dim entities As New EntityCollection(Of TEntity)
+            Dim adapter As New DataAccessAdapter(connectionString)
+            adapter.FetchEntityCollection(entities, filter)
+            Return entities
         End Function
 
         ''' <summary>

@@ -1,4 +1,3 @@
-Imports Zenrerix.DALAccess.DatabaseSpecific
 Imports Zenrerix.DALAccess.EntityClasses
 Imports Zenrerix.DALAccess.HelperClasses
 
@@ -11,10 +10,7 @@ Namespace Core.Access
     Public Class UnitAssetTypes
 
         Public Shared Function GetUnitAssetTypes(ByVal connectionString As String) As EntityCollection(Of UnitAssetTypeEntity)
-            Dim types As New EntityCollection(Of UnitAssetTypeEntity)
-            Dim adapter As New DataAccessAdapter(connectionString)
-            adapter.FetchEntityCollection(types, Nothing)
-            Return types
+            Return Fetch(Of UnitAssetTypeEntity)(connectionString)
         End Function
 
         ''' <summary>

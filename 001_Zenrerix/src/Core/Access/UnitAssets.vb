@@ -22,13 +22,10 @@ Namespace Core.Access
         ''' The unit's assets of the type (of any type for -1).
         ''' </summary>
         Public Shared Function GetUnitAssets(ByVal unitId As Integer, ByVal assetTypeId As Integer, ByVal connectionString As String) As EntityCollection(Of UnitAssetEntity)
-            Dim assets As New EntityCollection(Of UnitAssetEntity)
             Dim bucket As New RelationPredicateBucket()
             bucket.PredicateExpression.Add(UnitAssetFields.UnitIdnew = unitId)
             If assetTypeId <> -1 Then bucket.PredicateExpression.Add(UnitAssetFields.AssetTypeId = assetTypeId)
-            Dim adapter As New DataAccessAdapter(connectionString)
-            adapter.FetchEntityCollection(assets, bucket)
-            Return assets
+            Return Fetch(Of UnitAssetEntity)(connectionString, bucket)
         End Function
 
         ''' <summary>
