@@ -1084,3 +1084,9 @@ INSERT INTO "PersonRole" ("PersonID", "RoleID") VALUES (1, 1);
 -- people-setup
 -- The administrators' role may use every section the program checks access to.
 INSERT INTO "RoleSectionAccess" ("SectionID", "RoleID", "AllowView", "AllowEdit", "AllowAdd", "AllowDelete") VALUES (14, 1, 1, 1, 1, 1), (15, 1, 1, 1, 1, 1), (21, 1, 1, 1, 1, 1), (29, 1, 1, 1, 1, 1), (30, 1, 1, 1, 1, 1), (42, 1, 1, 1, 1, 1);
+
+-- cheques-contracts-assets: the system cost and dues kinds that account transfers, loans, extra
+-- withdrawals and bank fees are filed under (Core.Access.Ledger finds them by title), numbered
+-- apart from the kinds the users make.
+INSERT INTO "CostKind" ("Id", "Title", "IsSystematic") VALUES (901, 'انتقال بین حساب', 1), (902, 'کارمزد بانکی', 1), (903, 'وام پرداختی', 1), (904, 'وام دریافتی', 1), (905, 'برداشت متفرقه', 1);
+INSERT INTO "DuesKind" ("Id", "Title", "IsSystematic") VALUES (901, 'انتقال بین حساب', 1), (902, 'وام پرداختی', 1), (903, 'وام دریافتی', 1);
