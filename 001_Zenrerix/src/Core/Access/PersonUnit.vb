@@ -116,9 +116,7 @@ Namespace Core.Access
         ''' unit, with formerText after an ended period. The filters: periods of the owner or tenant
         ''' kind of personType, only active ones unless withHistory, none in exceptUnitId or in
         ''' empty units (unless withEmptyUnits), only in the group or unit when given, only the
-        ''' person when given, and the program's users only with withSystemPersons. The ids repeat and
-        ''' the period's columns may be empty, so they are read as plain values (CAST), not with the
-        ''' keys and NOT NULL of their tables.
+        ''' person when given, and the program's users only with withSystemPersons.
         ''' </summary>
         Public Shared Function GetPersonsWithUnits(ByVal onlyActiveOwnerTenant As Boolean, Optional ByVal formerText As String = "", Optional ByVal connectionString As String = "", Optional ByVal exceptUnitId As Integer = 0, Optional ByVal personId As Integer = 0, Optional ByVal groupId As Integer = 0, Optional ByVal onlyWithUnits As Boolean = False, Optional ByVal personType As PersonType = PersonType.All, Optional ByVal withEmptyUnits As Boolean = True, Optional ByVal exceptPersonType As PersonType = PersonType.All, Optional ByVal withHistory As Boolean = True, Optional ByVal withSystemPersons As Boolean = False, Optional ByVal unitId As Integer = 0, Optional ByVal last As Boolean = False) As DataTable
             Dim onPeriod As String = ""
@@ -133,20 +131,19 @@ Namespace Core.Access
             Dim where As String = If(withSystemPersons, "", " AND COALESCE(p.UserName, '') = ''")
             If onlyActiveOwnerTenant Or onlyWithUnits Then where &= " AND l.ID IS NOT NULL"
             Dim unitCode As String = "l.UnitName || CASE WHEN l.Active = 0 THEN ' (' || ? || ')' ELSE '' END"
-            Return Sql.Table(connectionString, "SELECT CAST(p.ID AS INT) AS ID, CAST(p.ID AS INT) AS PersonID, CAST(p.ID AS INT) AS [شناسه], p.Name, p.Name AS FullName, p.Name AS Title, p.Name AS [نام], p.Mobile1, TRIM(COALESCE(p.Mobile1, '') || ' ' || COALESCE(p.Mobile2, '') || ' ' || COALESCE(p.Phone, '')) AS Tel, p.BankAccount, p.Credit, l.ID AS PersonUnitID, l.UnitIDNew AS UnitID, l.GroupID, l.GroupName, " &
+            Return Sql.Table(connectionString, "SELECT p.ID, p.ID AS PersonID, p.ID AS [شناسه], p.Name, p.Name AS FullName, p.Name AS Title, p.Name AS [نام], p.Mobile1, TRIM(COALESCE(p.Mobile1, '') || ' ' || COALESCE(p.Mobile2, '') || ' ' || COALESCE(p.Phone, '')) AS Tel, p.BankAccount, p.Credit, l.ID AS PersonUnitID, l.UnitIDNew AS UnitID, l.GroupID, l.GroupName, " &
                              unitCode & " AS UnitCode, l.UnitName AS [څUnitCode], l.GroupName AS [څBlockCode], CASE WHEN l.IsOwner = 1 THEN " & unitCode & " END AS Owner, CASE WHEN l.IsOwner = 0 THEN " & unitCode & " END AS Tenant " &
-                             "FROM Persons p LEFT JOIN (SELECT CAST(pu.ID AS INT) AS ID, pu.PersonID, pu.UnitIDNew, pu.IsOwner, pu.Active, CAST(u.UnitName AS TEXT) AS UnitName, CAST(u.GroupID AS INT) AS GroupID, u.IsEmpty, g.Name AS GroupName FROM PersonUnit pu JOIN Unit u ON u.Id = pu.UnitIDNew LEFT JOIN Groups g ON g.ID = u.GroupID) l " &
+                             "FROM Persons p LEFT JOIN (SELECT pu.*, u.UnitName, u.GroupID, u.IsEmpty, g.Name AS GroupName FROM PersonUnit pu JOIN Unit u ON u.Id = pu.UnitIDNew LEFT JOIN Groups g ON g.ID = u.GroupID) l " &
                              "ON l.PersonID = p.ID AND l.UnitIDNew <> ? AND (? = 0 OR l.GroupID = ?) AND (? = 0 OR l.UnitIDNew = ?)" & onPeriod & " WHERE (? = 0 OR p.ID = ?)" & where & " ORDER BY p.Name, p.ID, l.Active DESC",
                              formerText, formerText, formerText, exceptUnitId, groupId, groupId, unitId, unitId, personId, personId)
         End Function
 
         ''' <summary>
         ''' The units of the group (every group for 0) with their current persons, or with every
-        ''' person they had unless onlyCurrent: one row a period, a unit without one in a row of its own
-        ''' (its ids repeat and its period's columns may be empty, hence the CASTs).
+        ''' person they had unless onlyCurrent: one row a period, a unit without one in a row of its own.
         ''' </summary>
         Public Shared Function GetUnitsWithItsPersons(ByVal onlyCurrent As Boolean, ByVal connectionString As String, ByVal groupId As Integer, ByVal personId As Integer) As DataTable
-            Return Sql.Table(connectionString, "SELECT CAST(u.Id AS INT) AS UnitID, u.UnitName, u.GroupID, g.Name AS GroupName, u.IsEmpty, CAST(pu.ID AS INT) AS PersonUnitID, pu.PersonID, p.Name, CAST(pu.IsOwner AS INT) AS IsOwner, CAST(pu.Active AS INT) AS Active, pu.PersonCount FROM Unit u LEFT JOIN Groups g ON g.ID = u.GroupID " &
+            Return Sql.Table(connectionString, "SELECT u.Id AS UnitID, u.UnitName, u.GroupID, g.Name AS GroupName, u.IsEmpty, pu.ID AS PersonUnitID, pu.PersonID, p.Name, pu.IsOwner, pu.Active, pu.PersonCount FROM Unit u LEFT JOIN Groups g ON g.ID = u.GroupID " &
                              "LEFT JOIN PersonUnit pu ON pu.UnitIDNew = u.Id" & If(onlyCurrent, " AND pu.Active = 1", "") & " AND (? = 0 OR pu.PersonID = ?) LEFT JOIN Persons p ON p.ID = pu.PersonID WHERE (? = 0 OR u.GroupID = ?) ORDER BY u.GroupID, u.UnitName, pu.IsOwner DESC",
                              personId, personId, groupId, groupId)
         End Function

@@ -40,34 +40,13 @@ Namespace Core.Access
         End Function
 
         ''' <summary>
-        ''' The balance of the account (of all accounts for 0) up to the date (all dates for ""): its
-        ''' initial amount, plus the payments received into it and the transfers and deposits to it,
-        ''' less the costs paid from it and the transfers and withdrawals from it. A returned cheque
-        ''' moves nothing; on the cashed basis (Vosool, Passed, IsCurrentAccountCheq ...) a cheque
-        ''' counts only once it is cashed, on any other basis once it is registered.
+        ''' The balance of the account (of all accounts for 0) up to the date (all dates for ""), with
+        ''' cheques counted on the basis given, as the account's transactions give it after their last
+        ''' one, transfers between accounts included.
         ''' </summary>
         Public Shared Function LoadMojodi(ByVal accountId As Integer, ByVal connectionString As String, ByVal basis As ChequeStatus, ByVal toDate As String) As Double
-            Dim cashedOnly As Boolean = {ChequeStatus.OnlyCashedCheques, ChequeStatus.Vosool, ChequeStatus.VusoolShodeh, ChequeStatus.CashedOnly, ChequeStatus.CashedCheque, ChequeStatus.IsCurrentAccountCheq, ChequeStatus.availableInBank}.Contains(basis)
-            Dim values As New List(Of Object)
-            Dim account = Function(column As String)
-                              values.AddRange({accountId, accountId})
-                              Return "(? = 0 AND COALESCE(" & column & ", 0) <> 0 OR " & column & " = ?)"
-                          End Function
-            Dim upTo = Function(column As String)
-                           values.AddRange({If(toDate, ""), If(toDate, "")})
-                           Return "(? = '' OR " & column & " <= ?)"
-                       End Function
-            Dim cheque = Function(table As String, cashedColumn As String)
-                             values.AddRange({cashedOnly, If(toDate, ""), If(toDate, "")})
-                             Return "(ChequeID IS NULL OR ChequeID IN (SELECT ID FROM " & table & " WHERE COALESCE(ReturnBackDate, '') = '' AND (? = 0 OR COALESCE(" & cashedColumn & ", '') <> '' AND (? = '' OR " & cashedColumn & " <= ?))))"
-                         End Function
-            Dim text As String = "SELECT (SELECT COALESCE(SUM(InitialAmount), 0) FROM Accounts WHERE " & account("ID") & ")" &
-                " + (SELECT COALESCE(SUM(Amount), 0) FROM RecMoney WHERE isCancel = 0 AND " & account("AccountID") & " AND " & upTo("RecDate") & " AND " & cheque("ReceivedCheques", "RecAmountDate") & ")" &
-                " - (SELECT COALESCE(SUM(Amount), 0) FROM ExpensePaymentHistory WHERE " & account("AccountID") & " AND " & upTo("PayDate") & " AND " & cheque("IssuedCheques", "VosoolDate") & ")" &
-                " + (SELECT COALESCE(SUM(Amount), 0) FROM AccountTransfer WHERE " & account("TargetAccountID") & " AND " & upTo("TransferDate") & ")" &
-                " - (SELECT COALESCE(SUM(Amount), 0) FROM AccountTransfer WHERE " & account("SourceAccountID") & " AND " & upTo("TransferDate") & ")" &
-                " + (SELECT COALESCE(SUM(COALESCE(DepositAmount, 0) - COALESCE(WithdrawAmount, 0)), 0) FROM ExtraTransaction WHERE " & account("AccountID") & " AND " & upTo("TransDate") & ")"
-            Return CDbl(Sql.Scalar(connectionString, text, values.ToArray()))
+            Dim transactions As DataTable = Reporting.TransactionsReport("", "", "", "", "", "", "", "", False, basis, "", If(toDate, ""), "", "", "", "", connectionString, accountId, True, "", False, False, False)
+            Return CDbl(transactions.Rows(transactions.Rows.Count - 1)("Mandeh"))
         End Function
 
         ''' <summary>
