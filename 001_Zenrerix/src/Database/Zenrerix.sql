@@ -1090,3 +1090,9 @@ INSERT INTO "RoleSectionAccess" ("SectionID", "RoleID", "AllowView", "AllowEdit"
 -- apart from the kinds the users make.
 INSERT INTO "CostKind" ("Id", "Title", "IsSystematic") VALUES (901, 'انتقال بین حساب', 1), (902, 'کارمزد بانکی', 1), (903, 'وام پرداختی', 1), (904, 'وام دریافتی', 1), (905, 'برداشت متفرقه', 1);
 INSERT INTO "DuesKind" ("Id", "Title", "IsSystematic") VALUES (901, 'انتقال بین حساب', 1), (902, 'وام پرداختی', 1), (903, 'وام دریافتی', 1);
+
+-- dues-payments
+-- The monthly charge's dues kind (the default charge kind, 1), of the current charges' dues type
+-- (BaseDuesType.Jari, 7), and the next receipt number.
+INSERT INTO "DuesKind" ("Id", "Title", "DuesTypeID", "IsSystematic", "HavePenalty") VALUES (1, 'شارژ ماهانه', 7, 1, 1);
+INSERT INTO "Settings" ("Variable", "VValue") VALUES ('LastResid', '1');
