@@ -18,7 +18,7 @@ Public Class ReportingTests
             INSERT INTO Persons (ID, Name, Credit) VALUES (2, 'A', 0), (3, 'B', 200), (4, 'C', 200), (5, 'D', 0);
             INSERT INTO Unit (Id, UnitName, GroupID, IsEmpty) VALUES (1, '1', 1, 0), (2, '2', 1, 0);
             INSERT INTO PersonUnit (PersonID, UnitIDNew, IsOwner, Active) VALUES (2, 1, 1, 1), (3, 1, 0, 1), (4, 2, 1, 1);
-            INSERT INTO DuesKind (Id, Title, DuesTypeID) VALUES (1, 'شارژ', ?), (2, 'عمرانی', 2), (3, 'آب', 3);
+            INSERT OR REPLACE INTO DuesKind (Id, Title, DuesTypeID) VALUES (1, 'شارژ', ?), (2, 'عمرانی', 2), (3, 'آب', 3);
             INSERT INTO Dues (Id, DuesDate, Amount, PaidAmount, Paid, PaidDate, PersonID, UnitIDNew, DuesKindID) VALUES
                 (1, '1402/01/01', 500, 500, 1, '1402/01/05', 3, 1, 1), (2, '1402/02/01', 500, 0, 0, NULL, 3, 1, 1),
                 (3, '1402/01/15', 300, 0, 0, NULL, 3, 1, 2), (4, '1402/01/10', 200, 0, 0, NULL, 4, 2, 3);
