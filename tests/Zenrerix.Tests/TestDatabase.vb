@@ -3,7 +3,8 @@ Imports Mono.Data.Sqlite
 
 ''' <summary>
 ''' A fresh database made from the shipped Zenrerix.sql in a file of its own, with the Jet-style
-''' connection string the program passes, and a way to put the rows a test needs into it.
+''' connection string the program passes, and a way to put the rows a test needs into it and read
+''' values back.
 ''' </summary>
 Public NotInheritable Class TestDatabase
     Implements IDisposable
@@ -25,16 +26,20 @@ Public NotInheritable Class TestDatabase
     ''' row it inserted.
     ''' </summary>
     Public Function Insert(ByVal text As String, ByVal ParamArray values() As Object) As Integer
+        Return CInt(Scalar(text & ";SELECT last_insert_rowid()", values))
+    End Function
+
+    ''' <summary>
+    ''' The first value the SQL gives, with the values bound in order to its ? marks.
+    ''' </summary>
+    Public Function Scalar(ByVal text As String, ByVal ParamArray values() As Object) As Object
         Using connection As New SqliteConnection("Data Source=" & File), command As SqliteCommand = connection.CreateCommand()
             connection.Open()
             command.CommandText = text
             For Each value As Object In values
                 command.Parameters.Add(New SqliteParameter() With {.Value = value})
             Next
-            command.ExecuteNonQuery()
-            command.CommandText = "SELECT last_insert_rowid()"
-            command.Parameters.Clear()
-            Return CInt(command.ExecuteScalar())
+            Return command.ExecuteScalar()
         End Using
     End Function
 
