@@ -1090,7 +1090,7 @@ INSERT INTO "PersonRole" ("PersonID", "RoleID") VALUES (1, 1);
 
 -- people-setup
 -- The administrators' role may use every section the program checks access to.
-INSERT INTO "RoleSectionAccess" ("SectionID", "RoleID", "AllowView", "AllowEdit", "AllowAdd", "AllowDelete") VALUES (14, 1, 1, 1, 1, 1), (15, 1, 1, 1, 1, 1), (21, 1, 1, 1, 1, 1), (29, 1, 1, 1, 1, 1), (30, 1, 1, 1, 1, 1), (42, 1, 1, 1, 1, 1);
+INSERT INTO "RoleSectionAccess" ("SectionID", "RoleID", "AllowView", "AllowEdit", "AllowAdd", "AllowDelete") VALUES (14, 1, 1, 1, 1, 1), (15, 1, 1, 1, 1, 1), (21, 1, 1, 1, 1, 1), (29, 1, 1, 1, 1, 1), (30, 1, 1, 1, 1, 1), (42, 1, 1, 1, 1, 1), (16, 1, 1, 1, 1, 1);
 
 -- cheques-contracts-assets: the system cost and dues kinds that account transfers, loans, extra
 -- withdrawals and bank fees are filed under (Core.Access.Ledger finds them by title), numbered
