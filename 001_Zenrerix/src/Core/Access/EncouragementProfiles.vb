@@ -25,9 +25,10 @@ Namespace Core.Access
             Return profile.Id
         End Function
 
-        Public Shared Sub UpdateEncouragementProfile(ByVal profile As EncouragementProfile, ByVal userId As Integer, ByVal connectionString As String)
+        Public Shared Function UpdateEncouragementProfile(ByVal profile As EncouragementProfile, ByVal userId As Integer, ByVal connectionString As String) As Boolean
             Stored.Save(profile, userId, connectionString)
-        End Sub
+            Return True
+        End Function
 
         ''' <summary>
         ''' Deletes the profile with its links to dues types and kinds.
