@@ -95,3 +95,106 @@ Partial Class mngVirtualAccounts
     Private ReadOnly lcnMsgBoxTitleError As String = My.Resources.ErrorTitle
     Private Const lcnStr_Inactive As String = "غیرفعال"
 End Class
+
+''' <summary>
+''' The settings form's own values: the stored defaults of what has none yet.
+''' </summary>
+Partial Friend Class Globals
+    Partial Friend Class OtherSettings
+        Public Const AllowCalculateChargeAutomatically As String = "AllowCalculateChargeAutomatically"
+        Public Const ApplicationMisc As String = ""
+        Public Shared ReadOnly ReportsInfoFromLastYear As String = Core.PersianTools.GetPersianDate(Now.AddYears(-1))
+        Public Const SettingsFormOpened As String = "SettingsFormOpened"
+        Public Shared ReadOnly SettingsFormOpenedValue As String = IsTrue
+    End Class
+End Class
+
+Friend NotInheritable Class OtherSettings
+    Public Const DefaultAutoBackupFilesCount As String = "10"
+    Public Const DefaultPOSCompanyId As String = "1"
+    Public Const DefaultPosConnectionType As String = "COM"
+    Public Const Web As String = "0"
+    Public Const POS As String = ""
+End Class
+
+''' <summary>
+''' The names of the settings the settings form keeps, and its messages. The reminders are read
+''' under these names by the main window, the complex's name by the units' debts report, and the
+''' quick-access panels' setting by the start.
+''' </summary>
+Partial Class mngSetting
+    Private Const CalculateRemainingMethod_Default As String = "CalculateRemainingMethod"
+    Private Const AscendingDate As String = "AscendingDate", FIFO As String = "FIFO", Manual As String = "Manual"
+    Private ReadOnly ShowMainDockPanels As String = G("res.db.table.Setting.field.ShowQuickAccessDockPanels")
+    Private Const IsShowFilterRow As String = "ShowFilterRow"
+    Private Const ShowChartAndDataInMainWindow As String = "ShowChartAndDataInMainWindow"
+    Private Const ShowMonthCalendar As String = "ShowMonthCalendar"
+    Private Const ShowContactDetailsInMainWindow As String = "ShowContactDetailsInMainWindow"
+    Private Const ShowKalamBozorgan As String = "ShowKalamBozorgan"
+    Private Const CheckNewerVersion As String = "CheckNewerVersion"
+    Private Const AutoDownloadUpdate As String = "AutoDownloadUpdate"
+    Private Const ConnectToHTTPS As String = "ConnectToHTTPS"
+    Private Const ComplexName As String = "ComplexNameSetting"
+    Private Const DefaultCashierName As String = "DefaultCashierName"
+    Private Const DefaultStartDate As String = "DefaultStartDate"
+    Private Const PayOnlyWithPOS As String = "PayOnlyWithPOS"
+    Private Const RememberReportsStartDate As String = "RememberReportsStartDate"
+    Private Const ActivateCallerID As String = "ActivateCallerID"
+    Private Const Reminder4IssuedCheques As String = "Reminder4IssuedCheques"
+    Private Const Reminder4IncomingCheques As String = "Reminder4IncomingCheques"
+    Private Const Reminder4FinishedRents As String = "Reminder4FinishedRents"
+    Private Const Reminder4CalcMonthlyCharge As String = "Reminder4CalcMonthlyCharge"
+    Private Const Reminder4RecurringCosts As String = "Reminder4RecurringCosts"
+    Private Const Reminder4RecurringDues As String = "Reminder4RecurringDues"
+    Private Const Reminder4MandatoryContracts As String = "Reminder4MandatoryContracts"
+    Private Const Reminder4ContractsExpiration As String = "Reminder4ContractsExpiration"
+    Private Const Reminder4ContractsServicesDelay As String = "Reminder4ContractsServicesDelay"
+    Private Const Reminder4LowInventory As String = "Reminder4GroupAssets"
+    Private Const CollaborationSystemUsername As String = "WebServiceUsername"
+    Private Const SyncWithWebAutomatically As String = "SyncWithWebAutomatically"
+    Private Const SyncWithWebPeriodically As String = "SyncWithWebPeriodically"
+    Private Const SyncWithWebManuallyConfirm As String = "SyncWithWebManuallyConfirm"
+    Private Const SyncOnlinePaymentConfirm As String = "SyncOnlinePaymentConfirm"
+    Private Const TargetBankAccount As String = "TargetBankAccount"
+    Private Const PosNetworkInterface As String = "PosConnectionType"
+    Private Const PosInternetAddress As String = OtherSettings.DefaultPosConnectionType, PosSerialPort As String = "Kish"
+    Private Const PosInternetPort As String = "PosPort"
+    Private Const PosCompanySetting As String = "PosCompanyId"
+    Private Const PosSerialSetting As String = "PosSerial"
+    Private Const PosTerminalIDSetting As String = "PosTerminalId"
+    Private Const PosSortCodeSetting As String = "PosReceiverId"
+    Private Const PosSpeed As String = "PosSpeed"
+    Private Const PosAccountSetting As String = "PosAccountId"
+    Private Const automatic_backup As String = "AutoBackup"
+    Private Const unlimit_backup As String = "UnlimitBackup"
+    Private Const backup_file_count_limit As String = "AutoBackupFilesCount"
+    Private Const BackupPath As String = "BackupPath"
+    Private Const BackupInCloud As String = "BackupInCloud"
+    Private Const CloudServerName As String = "CloudServer"
+    Private Const SendDocumentHistoryToCloud As String = "SendDocumentHistoryToCloud"
+    Private Const DropBoxToken As String = "DropBoxToken", SpecificFolder As String = "SpecificFolder"
+    Private Const GoogleFolderId As String = "GoogleFolderId", GoogleRefreshToken As String = "GoogleRefreshToken"
+
+    Private ReadOnly DialogInfo_ErrorDescription As String = My.Resources.ErrorMessageFormat
+    Private ReadOnly msgErrorInDataOParation As String = My.Resources.ErrorMessageFormat
+    Private ReadOnly txtBtnNo As String = My.Resources.MSG_saving
+    Private ReadOnly txtError As String = My.Resources.ErrorTitle
+    Private ReadOnly txtAttention As String = My.Resources.notific_caption_Attention
+    Private Const msgErrorInOpenBrowser As String = "{1}: {0}" & vbCrLf & "{2}"
+    Private Const msgAreYouSureRemoveDefaultCloudServer As String = "اطلاعات ورود به این سرور ابری پاک شود؟"
+    Private Const msgPoS_ErrorMessage As String = "دستگاه کارتخوان پاسخ نداد."
+
+    ''' <summary>
+    ''' The online payment help link opens the address it shows.
+    ''' </summary>
+    Private ReadOnly Property msgOnlinePayWebsite As String
+        Get
+            Return CStr(HyperLinkEditOnlinePaymentHelp.EditValue)
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' The wait panel of a terminal's test, which nothing shows yet (btnTestPOS does nothing).
+    ''' </summary>
+    Private ReadOnly pcwPOSWaitForComming As New DevExpress.XtraEditors.PanelControl()
+End Class

@@ -41,63 +41,63 @@ Partial Public Class mngSetting
             Dim xcs2 = cmbTargetAccount.Properties.Items.Add(item1)
         Next
         ''Load Settings
-        If (GetLocalSettingValue(Globals.OtherSettings.AllowCheckInternetUpdate, "1") = "1") Then tsCheckNewerVersion.IsOn = True
-        If (GetLocalSettingValue(Globals.OtherSettings.AllowDownloadNewVersion, "1") = "1") Then tsDownloadNewerVersion.IsOn = True
-        If (GetLocalSettingValue(Globals.OtherSettings.ShowTodayMessageAlways, "1") = "1") Then tsShowKalamBozorgan.IsOn = True
-        If (GetLocalSettingValue(Globals.OtherSettings.ConnectInternetWithSSL, "1") = "1") Then tsConnectToHTTPS.IsOn = True
+        If (GetLocalSettingValue(CheckNewerVersion, "1") = "1") Then tsCheckNewerVersion.IsOn = True
+        If (GetLocalSettingValue(AutoDownloadUpdate, "1") = "1") Then tsDownloadNewerVersion.IsOn = True
+        If (GetLocalSettingValue(ShowKalamBozorgan, "1") = "1") Then tsShowKalamBozorgan.IsOn = True
+        If (GetLocalSettingValue(ConnectToHTTPS, "1") = "1") Then tsConnectToHTTPS.IsOn = True
         ' A failure anywhere in this block, such as a non-numeric id reaching Convert.ToInt32,
         ' skips every later field in it. Those fields keep their designer values, and the message
         ' box shows the exception text.
         Try
-            txtComplexName.Text = GetSettingValue(Globals.OtherSettings.ComplexName, Globals.OtherSettings.ApplicationMisc)
-            txtComplexCashier.Text = GetSettingValue(Globals.OtherSettings.ComplexCashier, Zenrerix.OtherSettings.POS)
+            txtComplexName.Text = GetSettingValue(ComplexName, Globals.OtherSettings.ApplicationMisc)
+            txtComplexCashier.Text = GetSettingValue(DefaultCashierName, Zenrerix.OtherSettings.POS)
 
-            PersianDatePickerStartDate.PersianText.Text = GetSettingValue(Globals.OtherSettings.ReportsStartDate, Globals.OtherSettings.ReportsInfoFromLastYear)
-            Dim rmember As String = GetSettingValue(Globals.OtherSettings.RememberReportsStartDate, Globals.OtherSettings.No)
+            PersianDatePickerStartDate.PersianText.Text = GetSettingValue(DefaultStartDate, Globals.OtherSettings.ReportsInfoFromLastYear)
+            Dim rmember As String = GetSettingValue(RememberReportsStartDate, Globals.OtherSettings.No)
             ' Only an exact match with Yes turns a toggle on. Any other stored text, or a missing
             ' entry that falls back to No, turns it off. The same rule applies to each toggle pair
             ' below.
             If (rmember = Globals.OtherSettings.Yes) Then tsRememberReportsStartDate.IsOn = True Else tsRememberReportsStartDate.IsOn = False
 
-            rmember = GetSettingValue(Globals.OtherSettings.PayOnlyWithPOS, Globals.OtherSettings.No)
+            rmember = GetSettingValue(PayOnlyWithPOS, Globals.OtherSettings.No)
             If (rmember = Globals.OtherSettings.Yes) Then tsPayOnlyWithPOS.IsOn = True Else tsPayOnlyWithPOS.IsOn = False
 
-            rmember = GetSettingValue(Globals.OtherSettings.RemainingCalculationMode, Globals.OtherSettings.CalculateRemainByDays)
+            rmember = GetSettingValue(CalculateRemainingMethod_Default, AscendingDate)
             ' A stored value matching none of the three modes leaves the radio group's selection
             ' unchanged.
             Select Case rmember
-                Case Globals.OtherSettings.CalculateRemainByDays
+                Case AscendingDate
                     rdgrpRemainigCalcMethod.SelectedIndex = 0
-                Case Globals.OtherSettings.CalculateRemainByMonths
+                Case FIFO
                     rdgrpRemainigCalcMethod.SelectedIndex = 1
-                Case Globals.OtherSettings.CalculateRemainByMonthsandDays
+                Case Manual
                     rdgrpRemainigCalcMethod.SelectedIndex = 2
             End Select
 
-            rmember = GetSettingValue(Globals.OtherSettings.ShowDockPanels, Globals.OtherSettings.No)
+            rmember = GetSettingValue(ShowMainDockPanels, Globals.OtherSettings.No)
             If (rmember = Globals.OtherSettings.Yes) Then tsAlwaysShowMainDockPanels.IsOn = True Else tsAlwaysShowMainDockPanels.IsOn = False
 
             ' Unlike the dock panels and caller ID toggles, these main-window display toggles
             ' default to on when no entry exists.
-            rmember = GetSettingValue(Globals.OtherSettings.ShowChartProfitAndDataInMainWindow, Globals.OtherSettings.Yes)
+            rmember = GetSettingValue(ShowChartAndDataInMainWindow, Globals.OtherSettings.Yes)
             If (rmember = Globals.OtherSettings.Yes) Then tsShowChartAndDataInMainWindow.IsOn = True Else tsShowChartAndDataInMainWindow.IsOn = False
 
-            rmember = GetSettingValue(Globals.OtherSettings.ShowMonthCalendarInMainWindow, Globals.OtherSettings.Yes)
+            rmember = GetSettingValue(ShowMonthCalendar, Globals.OtherSettings.Yes)
             If (rmember = Globals.OtherSettings.Yes) Then tsShowMonthCalendar.IsOn = True Else tsShowMonthCalendar.IsOn = False
 
-            rmember = GetSettingValue(Globals.OtherSettings.ShowContactDetailsInMainWindow, Globals.OtherSettings.Yes)
+            rmember = GetSettingValue(ShowContactDetailsInMainWindow, Globals.OtherSettings.Yes)
             If (rmember = Globals.OtherSettings.Yes) Then tsShowContactDetailsInMainWindow.IsOn = True Else tsShowContactDetailsInMainWindow.IsOn = False
 
-            rmember = GetSettingValue(Globals.OtherSettings.ShowCallerIDInMainWindow, Globals.OtherSettings.No)
+            rmember = GetSettingValue(ActivateCallerID, Globals.OtherSettings.No)
             If (rmember = Globals.OtherSettings.Yes) Then tsActivateCallerID.IsOn = True Else tsActivateCallerID.IsOn = False
 
-            rmember = GetSettingValue(Globals.OtherSettings.Reminder4PayingCheques, Globals.OtherSettings.Yes)
+            rmember = GetSettingValue(Reminder4IssuedCheques, Globals.OtherSettings.Yes)
             If (rmember = Globals.OtherSettings.Yes) Then tsReminder4IssuedCheques.IsOn = True Else tsReminder4IssuedCheques.IsOn = False
 
-            rmember = GetSettingValue(Globals.OtherSettings.Reminder4ReceivingCheques, Globals.OtherSettings.Yes)
+            rmember = GetSettingValue(Reminder4IncomingCheques, Globals.OtherSettings.Yes)
             If (rmember = Globals.OtherSettings.Yes) Then tsReminder4IncomingCheques.IsOn = True Else tsReminder4IncomingCheques.IsOn = False
 
-            rmember = GetSettingValue(Globals.OtherSettings.Reminder4RentEnd, Globals.OtherSettings.No)
+            rmember = GetSettingValue(Reminder4FinishedRents, Globals.OtherSettings.No)
             If (rmember = Globals.OtherSettings.Yes) Then tsReminder4FinishedRents.IsOn = True Else tsReminder4FinishedRents.IsOn = False
 
             ' When charges are calculated automatically, the monthly charge reminder is forced off
@@ -107,74 +107,74 @@ Partial Public Class mngSetting
                 tsReminder4CalcMonthlyCharge.IsOn = False
                 lciReminder4CalcMonthlyCharge.Enabled = False
             Else
-                rmember = GetSettingValue(Globals.OtherSettings.Reminder4MonthlyCharge, Globals.OtherSettings.Yes)
+                rmember = GetSettingValue(Reminder4CalcMonthlyCharge, Globals.OtherSettings.Yes)
                 If (rmember = Globals.OtherSettings.Yes) Then tsReminder4CalcMonthlyCharge.IsOn = True Else tsReminder4CalcMonthlyCharge.IsOn = False
             End If
-            rmember = GetSettingValue(Globals.OtherSettings.Reminder4Cost, Globals.OtherSettings.Yes)
+            rmember = GetSettingValue(Reminder4RecurringCosts, Globals.OtherSettings.Yes)
             If (rmember = Globals.OtherSettings.Yes) Then tsReminder4RecurringCosts.IsOn = True Else tsReminder4RecurringCosts.IsOn = False
 
-            rmember = GetSettingValue(Globals.OtherSettings.Reminder4Due, Globals.OtherSettings.Yes)
+            rmember = GetSettingValue(Reminder4RecurringDues, Globals.OtherSettings.Yes)
             If (rmember = Globals.OtherSettings.Yes) Then tsReminder4RecurringDues.IsOn = True Else tsReminder4RecurringDues.IsOn = False
 
-            rmember = GetSettingValue(Globals.OtherSettings.Reminder4Contract, Globals.OtherSettings.Yes)
+            rmember = GetSettingValue(Reminder4MandatoryContracts, Globals.OtherSettings.Yes)
             If (rmember = Globals.OtherSettings.Yes) Then tsReminder4MandatoryContracts.IsOn = True Else tsReminder4MandatoryContracts.IsOn = False
 
-            rmember = GetSettingValue(Globals.OtherSettings.Reminder4ContractExpiration, Globals.OtherSettings.Yes)
+            rmember = GetSettingValue(Reminder4ContractsExpiration, Globals.OtherSettings.Yes)
             If (rmember = Globals.OtherSettings.Yes) Then tsReminder4ContractsExpiration.IsOn = True Else tsReminder4ContractsExpiration.IsOn = False
 
-            rmember = GetSettingValue(Globals.OtherSettings.Reminder4ContractServicesDelay, Globals.OtherSettings.Yes)
+            rmember = GetSettingValue(Reminder4ContractsServicesDelay, Globals.OtherSettings.Yes)
             If (rmember = Globals.OtherSettings.Yes) Then tsReminder4ContractsServicesDelay.IsOn = True Else tsReminder4ContractsServicesDelay.IsOn = False
 
-            rmember = GetSettingValue(Globals.OtherSettings.Reminder4LowInventory, Globals.OtherSettings.Yes)
+            rmember = GetSettingValue(Reminder4LowInventory, Globals.OtherSettings.Yes)
             If (rmember = Globals.OtherSettings.Yes) Then tsReminder4LowInventory.IsOn = True Else tsReminder4LowInventory.IsOn = False
 
             ''Web Service
-            txtWebServiceUsername.Text = GetSettingValue(Globals.OtherSettings.WebServiceUsername, "")
-            rmember = GetSettingValue(OtherSettings.AutoSyncWithWeb, Globals.OtherSettings.No)
+            txtWebServiceUsername.Text = GetSettingValue(CollaborationSystemUsername, "")
+            rmember = GetSettingValue(SyncWithWebAutomatically, Globals.OtherSettings.No)
             If (rmember = Globals.OtherSettings.Yes) Then tsSyncWithWebAutomatically.IsOn = True Else tsSyncWithWebAutomatically.IsOn = False
-            rmember = GetSettingValue(OtherSettings.PeriodicallySyncWithWeb, Globals.OtherSettings.No)
+            rmember = GetSettingValue(SyncWithWebPeriodically, Globals.OtherSettings.No)
             If (rmember = Globals.OtherSettings.Yes) Then tsSyncWithWebPeriodically.IsOn = True Else tsSyncWithWebPeriodically.IsOn = False
             ' The stored id must parse as an Int32 so that it matches an account item's Value.
             ' Non-numeric text throws and abandons the rest of this block.
-            cmbTargetAccount.EditValue = Convert.ToInt32(GetSettingValue(OtherSettings.Web_TargetAccountId, OtherSettings.Web))
-            rmember = GetSettingValue(OtherSettings.SyncOnlinePaymentConfirm, Globals.OtherSettings.No)
+            cmbTargetAccount.EditValue = Convert.ToInt32(GetSettingValue(TargetBankAccount, OtherSettings.Web))
+            rmember = GetSettingValue(SyncOnlinePaymentConfirm, Globals.OtherSettings.No)
             If (rmember = Globals.OtherSettings.Yes) Then tsSyncOnlinePaymentConfirm.IsOn = True Else tsSyncOnlinePaymentConfirm.IsOn = False
 
-            rmember = GetSettingValue(OtherSettings.ManuallySyncWithWeb, Globals.OtherSettings.No)
+            rmember = GetSettingValue(SyncWithWebManuallyConfirm, Globals.OtherSettings.No)
             If (rmember = Globals.OtherSettings.Yes) Then tsSyncWithWebManuallyConfirm.IsOn = True Else tsSyncWithWebManuallyConfirm.IsOn = False
 
             ''POS
-            rmember = GetSettingValue(OtherSettings.PosConnectionType, OtherSettings.DefaultPosConnectionType)
+            rmember = GetSettingValue(PosNetworkInterface, OtherSettings.DefaultPosConnectionType)
             ' Any connection type other than COM selects the second option.
-            If (rmember = OtherSettings.COM) Then
+            If (rmember = PosInternetAddress) Then
                 rdgrpPOSConnectionType.SelectedIndex = 0
-                cmbPOSBANPort.SelectedItem = GetSettingValue(OtherSettings.COMPort, "NoDevice")
+                cmbPOSBANPort.SelectedItem = GetSettingValue(PosInternetPort, "NoDevice")
                 ' This branch writes POSBaudRate from the speed combo's current text during load
                 ' rather than reading it.
-                Zenrerix.Core.Access.Settings.SetSettingValue(Globals.OtherSettings.POSBaudRate, cmbPOSSpeed.Text, A.k.lho, A.l.lvq.ConnectionString)
+                Zenrerix.Core.Access.Settings.SetSettingValue(PosSpeed, cmbPOSSpeed.Text, A.k.lho, A.l.lvq.ConnectionString)
             Else
                 rdgrpPOSConnectionType.SelectedIndex = 1
-                cmbCOMPort.SelectedItem = GetSettingValue(OtherSettings.COMPort, "NoDevice")
+                cmbCOMPort.SelectedItem = GetSettingValue(PosInternetPort, "NoDevice")
             End If
 
             ' The company id is converted to Int32 because the combo's items are matched on an
             ' integer value.
-            cmbPOSCompany.EditValue = Convert.ToInt32(GetSettingValue(OtherSettings.POSCompanyId, OtherSettings.DefaultPOSCompanyId))
-            txtPOSSerial.Text = GetSettingValue(OtherSettings.POSSerial, "")
-            txtPOSTerminal.Text = GetSettingValue(OtherSettings.POSTerminalId, "")
-            txtPOSReceiver.Text = GetSettingValue(OtherSettings.POSReceiverId, "")
+            cmbPOSCompany.EditValue = Convert.ToInt32(GetSettingValue(PosCompanySetting, OtherSettings.DefaultPOSCompanyId))
+            txtPOSSerial.Text = GetSettingValue(PosSerialSetting, "")
+            txtPOSTerminal.Text = GetSettingValue(PosTerminalIDSetting, "")
+            txtPOSReceiver.Text = GetSettingValue(PosSortCodeSetting, "")
 
             ''Fanava
-            cmbAccounts.EditValue = Convert.ToInt32(GetSettingValue(OtherSettings.FanavaAccountId, OtherSettings.Web))
-            rmember = GetSettingValue(OtherSettings.BackupInCloud, Globals.OtherSettings.No)
+            cmbAccounts.EditValue = Convert.ToInt32(GetSettingValue(PosAccountSetting, OtherSettings.Web))
+            rmember = GetSettingValue(BackupInCloud, Globals.OtherSettings.No)
             If (rmember = Globals.OtherSettings.Yes) Then tsBackupInCloud.IsOn = True Else tsBackupInCloud.IsOn = False
 
-            Dim aaa = GetSettingValue(OtherSettings.CloudServer, "")
+            Dim aaa = GetSettingValue(CloudServerName, "")
             ' An empty stored server leaves the combo's current selection as it is.
             If aaa <> "" Then
                 cmbCloudServer.SelectedItem = aaa
             End If
-            rmember = GetSettingValue(OtherSettings.UploadDocsToFanava, Globals.OtherSettings.No)
+            rmember = GetSettingValue(SendDocumentHistoryToCloud, Globals.OtherSettings.No)
             If (rmember = Globals.OtherSettings.Yes) Then tsSendDocuments.IsOn = True Else tsSendDocuments.IsOn = False
         Catch ex As Exception
             Dim result1 As DialogResult = DevExpress.XtraEditors.XtraMessageBox.Show(String.Format(DialogInfo_ErrorDescription, "error", ex.Message), "Error", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
@@ -193,25 +193,25 @@ Partial Public Class mngSetting
         ' BackupFolderPathModeAutoValue is the value that turns on both this toggle and the
         ' automatic backup toggle below. Any other stored value, including the Backup default,
         ' shows them off.
-        If GetLocalSettingValue(OtherSettings.BackupFolderPathMode, OtherSettings.Backup) = Globals.OtherSettings.BackupFolderPathModeAutoValue Then
+        If GetLocalSettingValue(unlimit_backup, IsFalse) = IsTrue Then
             tsUseUnlimitBackup.IsOn = True
         Else
             tsUseUnlimitBackup.IsOn = False
         End If
 
-        If GetLocalSettingValue(OtherSettings.AutoBackup, OtherSettings.Backup) = Globals.OtherSettings.BackupFolderPathModeAutoValue Then
+        If GetLocalSettingValue(automatic_backup, IsFalse) = IsTrue Then
             tsAutoBackup.IsOn = True
         Else
             tsAutoBackup.IsOn = False
         End If
         ' CDec throws on non-numeric text. This line is outside the Try, so a bad stored count is
         ' not caught here.
-        spnedtAutoBackupfilecount.Value = CDec(GetLocalSettingValue(OtherSettings.AutoBackupFilesCount, OtherSettings.DefaultAutoBackupFilesCount))
+        spnedtAutoBackupfilecount.Value = CDec(GetLocalSettingValue(backup_file_count_limit, OtherSettings.DefaultAutoBackupFilesCount))
         ' An empty result leaves the backup path blank until a folder is picked.
-        btnedtAutoBackupPath.Text = GetLocalSettingValue(OtherSettings.UnlimitBackupPath, "")
+        btnedtAutoBackupPath.Text = GetLocalSettingValue(BackupPath, "")
 
         ' The filter row toggle is on only when the stored value equals ShowMainFilterRowEnabled.
-        If GetSettingValue(Globals.OtherSettings.ShowMainFilterRow, Globals.OtherSettings.ShowMainFilterRowDefault) = Globals.OtherSettings.ShowMainFilterRowEnabled Then
+        If GetSettingValue(IsShowFilterRow, IsFalse) = IsTrue Then
             tsShowFilterRow.IsOn = True
         Else
             tsShowFilterRow.IsOn = False
