@@ -1,0 +1,87 @@
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports DevExpress.XtraEditors
+Imports Zenrerix.Core.Access
+
+''' <summary>
+''' The settings and setup jobs through their own forms on a fresh database, as the program opens
+''' them, and the rules of the Core.Access methods they rest on.
+''' </summary>
+Public Class SetupTests
+    Implements IDisposable
+
+    Private ReadOnly Database As New TestDatabase()
+    Private ReadOnly Cs As String = Database.ConnectionString
+    Private ReadOnly StartConnection As String = A.l.lvq.ConnectionString
+
+    Public Sub New()
+        A.l.lvq.ConnectionString = Cs
+        A.k.lho = 1
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        A.l.lvq.ConnectionString = StartConnection
+        Database.Dispose()
+    End Sub
+
+    ''' <summary>
+    ''' A control or component of the form, by the name its designer gives it.
+    ''' </summary>
+    Private Shared Function Part(Of T)(ByVal form As Form, ByVal name As String) As T
+        Return CType(form.GetType().GetProperty(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(form), T)
+    End Function
+
+    ''' <summary>
+    ''' Shows the form, and gives it back once the messages its load may show are answered.
+    ''' </summary>
+    Private Shared Function Opened(Of T As {Form, New})(Optional ByVal prepare As Action(Of T) = Nothing) As T
+        Dim form As New T()
+        If prepare IsNot Nothing Then prepare(form)
+        Assert.Equal(0, Dialogs.Answer(DialogResult.OK, Sub() form.Show()))
+        Return form
+    End Function
+
+    Private Shared Function Click(ByVal form As Form, ByVal button As String, Optional ByVal answer As DialogResult = DialogResult.Yes) As Integer
+        Return Dialogs.Answer(answer, Sub() Part(Of SimpleButton)(form, button).PerformClick())
+    End Function
+
+    ' J28: a new virtual account with its title and initial amount.
+    <Fact>
+    Public Sub VirtualAccountEditCreatesTheAccount()
+        Using form As mngVirtualAccountEdit = Opened(Of mngVirtualAccountEdit)()
+            Part(Of TextEdit)(form, "txtTilte").Text = "Repairs fund"
+            Part(Of CalcEdit)(form, "CalcEditInitialAmount").Value = 500
+            Assert.Equal(0, Click(form, "btnSaveChanges"))
+            Click(form, "btnSaveChanges")
+        End Using
+        Assert.Equal(1L, Database.Scalar("SELECT COUNT(*) FROM VirtualAccounts"))
+        Dim account As VirtualAccount = VirtualAccounts.GetVirtualAccount(CInt(Database.Scalar("SELECT Id FROM VirtualAccounts")), Cs)
+        Assert.Equal("Repairs fund", account.Title)
+        Assert.Equal(500.0, account.InitialAmount)
+        Assert.True(account.Active)
+    End Sub
+
+    ' J27, J29, J30: the account's dues and cost links, listed and then gone with the account.
+    <Fact>
+    Public Sub VirtualAccountLinksAreSavedListedAndDeletedWithTheAccount()
+        Dim id As Integer = VirtualAccounts.CreateVirtualAccount(New VirtualAccount With {.Title = "Fund", .Active = True}, 1, Cs)
+        Dim kind As Integer = Database.Insert("INSERT INTO DuesKind (Title, DuesTypeID) VALUES ('Fee', 1)")
+        Using form As mngVirtualAccountDuesKinds = Opened(Of mngVirtualAccountDuesKinds)(Sub(f) f.VirtualAccountId = id)
+            Part(Of DevExpress.XtraTreeList.TreeList)(form, "trlsDuesOfVirtualAccount").FindNodeByFieldValue("DuesKindId", kind).Checked = True
+            Assert.Equal(0, Click(form, "btnSave"))
+        End Using
+        Using form As mngVirtualAccountCostKinds = Opened(Of mngVirtualAccountCostKinds)(Sub(f) f.VirtualAccountId = id)
+            Part(Of DevExpress.XtraTreeList.TreeList)(form, "trlsCostsOfVirtualAccount").FindNodeByFieldValue("CostTypeID", 3).Checked = True
+            Assert.Equal(0, Click(form, "btnSave"))
+        End Using
+        Assert.Equal(kind, Assert.Single(VirtualAccounts.GetDuesTypeAndKind(id, Cs)).DuesKindID)
+        Assert.Equal(3, Assert.Single(VirtualAccounts.GetCostTypeAndKind(id, Cs)).CostTypeID)
+        Using form As mngVirtualAccounts = Opened(Of mngVirtualAccounts)()
+            Assert.Equal(1, Part(Of ListBoxControl)(form, "ListBoxControlVirtualAccountRelatedDuesKindsAndTypes").Items.Count)
+            Assert.Equal(1, Click(form, "btnDelete"))
+        End Using
+        Assert.Equal(0L, Database.Scalar("SELECT COUNT(*) FROM VirtualAccounts"))
+        Assert.Equal(0L, Database.Scalar("SELECT (SELECT COUNT(*) FROM VirtualAccountForDuesTypeAndKind) + (SELECT COUNT(*) FROM VirtualAccountForCostTypeAndKind)"))
+    End Sub
+
+End Class
