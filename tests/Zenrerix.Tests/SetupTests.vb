@@ -84,4 +84,79 @@ Public Class SetupTests
         Assert.Equal(0L, Database.Scalar("SELECT (SELECT COUNT(*) FROM VirtualAccountForDuesTypeAndKind) + (SELECT COUNT(*) FROM VirtualAccountForCostTypeAndKind)"))
     End Sub
 
+    ''' <summary>
+    ''' The table the grid shows, which the form saves from.
+    ''' </summary>
+    Private Shared Function Rows(ByVal form As Form, ByVal grid As String) As DataTable
+        Return CType(Part(Of DevExpress.XtraGrid.GridControl)(form, grid).DataSource, DataTable)
+    End Function
+
+    ' J20: a type of the group's, the persons' and the units' assets.
+    <Fact>
+    Public Sub AssetTypesOfEachKindAreSaved()
+        Using form As AssestType = Opened(Of AssestType)()
+            Dim group As DataRow = Rows(form, "grdGroupAssets").NewRow()
+            group("Title") = "Lift"
+            group("TopGroup") = "Building"
+            Rows(form, "grdGroupAssets").Rows.Add(group)
+            Rows(form, "grdPersonsAssets").Rows.Add(Nothing, "Parking")
+            Rows(form, "grdUnitAssets").Rows.Add(Nothing, "Storage")
+            Assert.Equal(0, Click(form, "btnSaveChanges"))
+            Assert.Equal(1, Rows(form, "grdGroupAssets").Rows.Count)
+        End Using
+        Assert.Equal("Building", Database.Scalar("SELECT TopGroup FROM AssetType WHERE Title = 'Lift'"))
+        Assert.Equal(1L, Database.Scalar("SELECT COUNT(*) FROM PersonAssetType WHERE Name = 'Parking'"))
+        Assert.Equal(1L, Database.Scalar("SELECT COUNT(*) FROM UnitAssetType WHERE Name = 'Storage'"))
+    End Sub
+
+    ' J11: an account added and another renamed in the grid.
+    <Fact>
+    Public Sub AccountsAreAddedAndRenamed()
+        Dim cash As Integer = Accounts.Insert(New Account With {.Name = "Cash", .Enabled = True}, 1, Cs)
+        Using form As mngAccounts = Opened(Of mngAccounts)()
+            Rows(form, "grdZaribTabaghat").Rows(0)("Name") = "Treasury"
+            Rows(form, "grdZaribTabaghat").Rows.Add(Nothing, "Bank", True, 1000)
+            Assert.Equal(0, Click(form, "btnSaveChanges"))
+        End Using
+        Assert.Equal("Treasury", Accounts.GetName(cash, Cs))
+        Assert.Equal(1000.0, Database.Scalar("SELECT InitialAmount FROM Accounts WHERE Name = 'Bank'"))
+    End Sub
+
+    ' J10: a stored setting's value changed in the raw settings grid.
+    <Fact>
+    Public Sub RawSettingsEditorStoresTheChangedValue()
+        Settings.SetSettingValue("ChartType", "Pie", 1, Cs)
+        Using form As mngAllSettings = Opened(Of mngAllSettings)()
+            Rows(form, "GridControl1").Select("VName = 'ChartType'")(0)("VValue") = "Bar"
+            Assert.Equal(0, Click(form, "btnSaveChanges"))
+        End Using
+        Assert.Equal("Bar", A.l.lwc("ChartType", ""))
+    End Sub
+
+    ' J15: a dues kind added in the grid, then two kinds merged into the first, with their dues.
+    <Fact>
+    Public Sub DuesKindsAreAddedAndMergedWithTheirDues()
+        Using form As mngDuesKinds = Opened(Of mngDuesKinds)()
+            Dim kind As DataRow = Rows(form, "grdDuesKinds").NewRow()
+            kind("DuesTypeID") = 1
+            kind("Title") = "Water"
+            kind("HavePenalty") = False
+            Rows(form, "grdDuesKinds").Rows.Add(kind)
+            Assert.Equal(0, Click(form, "btnSaveChanges"))
+        End Using
+        Dim water As Integer = CInt(Database.Scalar("SELECT Id FROM DuesKind WHERE Title = 'Water'"))
+        Dim gas As Integer = Database.Insert("INSERT INTO DuesKind (Title, DuesTypeID, IsSystematic, HavePenalty) VALUES ('Gas', 1, 0, 0)")
+        Database.Insert("INSERT INTO Dues (DuesKindID, Amount) VALUES (?, 10)", gas)
+        Using form As mngDuesKinds = Opened(Of mngDuesKinds)()
+            Dim view As DevExpress.XtraGrid.Views.Grid.GridView = Part(Of DevExpress.XtraGrid.Views.Grid.GridView)(form, "GridViewDuesKinds")
+            view.ClearSelection()
+            view.SelectRow(view.LocateByValue("KindID", water))
+            view.SelectRow(view.LocateByValue("KindID", gas))
+            Assert.Equal(1, Click(form, "btnMergeKinds"))
+        End Using
+        Dim kept As Object = Database.Scalar("SELECT Id FROM DuesKind WHERE Id IN (?, ?)", water, gas)
+        Assert.Equal(1L, Database.Scalar("SELECT COUNT(*) FROM DuesKind WHERE Id IN (?, ?)", water, gas))
+        Assert.Equal(CLng(kept), CLng(Database.Scalar("SELECT DuesKindID FROM Dues")))
+    End Sub
+
 End Class
