@@ -159,4 +159,63 @@ Public Class SetupTests
         Assert.Equal(CLng(kept), CLng(Database.Scalar("SELECT DuesKindID FROM Dues")))
     End Sub
 
+    ' J22: a penalty profile whose date range ends before it begins is refused, and stored once the
+    ' range is right.
+    <Fact>
+    Public Sub PenaltyProfileIsStoredOnlyWithItsDatesInOrder()
+        Using form As mngPenaltyProfileEdit = Opened(Of mngPenaltyProfileEdit)()
+            Part(Of TextEdit)(form, "txtTilte").Text = "Late"
+            For Each amount As String In {"txtAmount", "txtValidAmountFrom", "txtValidAmountTo", "txtTotalDuesFrom", "txtTotalDuesTo"}
+                Part(Of TextEdit)(form, amount).Text = "0"
+            Next
+            Part(Of CheckEdit)(form, "chkValidDateFromOn").Checked = True
+            Part(Of CheckEdit)(form, "chkValidDateToOn").Checked = True
+            Part(Of PersianDatePicker.PersianDatePicker)(form, "PersianDatePickerValidDateFrom").PersianText.Text = "1403/06/01"
+            Part(Of PersianDatePicker.PersianDatePicker)(form, "PersianDatePickerValidDateTo").PersianText.Text = "1403/01/01"
+            Assert.Equal(1, Click(form, "btnSaveChanges"))
+            Assert.Equal(0L, Database.Scalar("SELECT COUNT(*) FROM PenaltyProfile"))
+            Part(Of PersianDatePicker.PersianDatePicker)(form, "PersianDatePickerValidDateTo").PersianText.Text = "1403/12/29"
+            Assert.Equal(0, Click(form, "btnSaveChanges"))
+        End Using
+        Assert.Equal("1403/12/29", Database.Scalar("SELECT ValidDateTo FROM PenaltyProfile WHERE Title = 'Late'"))
+    End Sub
+
+    ' J25: an encouragement profile for payments before a day of the month.
+    <Fact>
+    Public Sub EncouragementProfileIsStoredWithItsReward()
+        Dim id As Integer
+        Using form As mngEncouragementProfileEdit = Opened(Of mngEncouragementProfileEdit)()
+            Part(Of TextEdit)(form, "txtTilte").Text = "Early"
+            Part(Of ToggleSwitch)(form, "tsPaidToDateOn").IsOn = True
+            Part(Of SpinEdit)(form, "spnedtPaidToDatePercent").EditValue = 5
+            Part(Of SpinEdit)(form, "spnedtPaidToDateDay").EditValue = 10
+            Assert.Equal(0, Click(form, "btnSaveChanges"))
+            id = form.EncouragementProfileID
+        End Using
+        Dim profile As EncouragementProfile = EncouragementProfiles.GetEncouragementProfile(id, Cs)
+        Assert.Equal("Early", profile.Title)
+        Assert.True(profile.PaidToDate)
+        Assert.Equal(5.0, CDbl(profile.PaidToDatePercent))
+        Assert.Equal(10, CInt(profile.PaidToDateDay))
+    End Sub
+
+    ' J18: the units a cost kind is divided over, chosen from the group's units.
+    <Fact>
+    Public Sub UnitsInvolvedWithACostKindAreStored()
+        Dim kind As Integer = Database.Insert("INSERT INTO CostKind (Title, CostTypeID) VALUES ('Lift', 2)")
+        Database.Insert("INSERT INTO Unit (UnitName, GroupID) VALUES ('1', 1)")
+        Dim second As Integer = Database.Insert("INSERT INTO Unit (UnitName, GroupID) VALUES ('2', 1)")
+        Using form As mngUnitsInvolvedWithExpenseType = Opened(Of mngUnitsInvolvedWithExpenseType)(Sub(f) f.CostKindID = kind)
+            Dim view As DevExpress.XtraGrid.Views.Grid.GridView = Part(Of DevExpress.XtraGrid.Views.Grid.GridView)(form, "grdviewUnit")
+            view.ClearSelection()
+            view.SelectRow(view.LocateByValue("UnitId", second))
+            Assert.Equal(1, Click(form, "btnSave", DialogResult.OK))
+        End Using
+        Assert.Equal(second, Assert.Single(ExpenseTypeUnit.GetUnitsInvolvedWithExpenseType(kind, 1, Cs)).UnitIdnew)
+        Using form As mngUnitsInvolvedWithExpenseType = Opened(Of mngUnitsInvolvedWithExpenseType)(Sub(f) f.CostKindID = kind)
+            Dim view As DevExpress.XtraGrid.Views.Grid.GridView = Part(Of DevExpress.XtraGrid.Views.Grid.GridView)(form, "grdviewUnit")
+            Assert.True(view.IsRowSelected(view.LocateByValue("UnitId", second)))
+        End Using
+    End Sub
+
 End Class

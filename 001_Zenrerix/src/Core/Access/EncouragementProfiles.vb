@@ -45,11 +45,11 @@ Namespace Core.Access
             Dim p As EncouragementProfile = GetEncouragementProfile(id, connectionString)
             Dim lines As New List(Of String) From {p.Title}
             If p.PaidOnline Then lines.Add("پرداخت اینترنتی: " & Reward(p.PaidOnlineAmountOn, p.PaidOnlineAmount, p.PaidOnlinePercentOn, p.PaidOnlinePercent))
-            If p.PaidToDate Then lines.Add("پرداخت تا روز " & p.PaidToDateDay.GetValueOrDefault() & ": " & Reward(p.PaidToDateAmountOn, p.PaidToDateAmount, p.PaidToDatePercentOn, p.PaidToDatePercent))
+            If p.PaidToDate Then lines.Add("پرداخت تا روز " & p.PaidToDateDay & ": " & Reward(p.PaidToDateAmountOn, p.PaidToDateAmount, p.PaidToDatePercentOn, p.PaidToDatePercent))
             If p.EnoughCreditOn Then lines.Add("اعتبار کافی: " & Reward(p.EnoughCreditAmountOn, p.EnoughCreditAmount, p.EnoughCreditPercentOn, p.EnoughCreditPercent))
-            If p.GoodDealler Then lines.Add("خوش حسابی " & p.GoodDeallerMonths.GetValueOrDefault() & " ماه: " & Reward(p.GoodDeallerAmountOn, p.GoodDeallerAmount, p.GoodDeallerPercentOn, p.GoodDeallerPercent))
+            If p.GoodDealler Then lines.Add("خوش حسابی " & p.GoodDeallerMonths & " ماه: " & Reward(p.GoodDeallerAmountOn, p.GoodDeallerAmount, p.GoodDeallerPercentOn, p.GoodDeallerPercent))
             If p.MaxAmountOn Then lines.Add("حداکثر مبلغ: " & p.MaxAmount.GetValueOrDefault().ToString("n0"))
-            If p.MaxPercentOn Then lines.Add("حداکثر درصد: " & p.MaxPercent.GetValueOrDefault())
+            If p.MaxPercentOn Then lines.Add("حداکثر درصد: " & p.MaxPercent)
             If p.OnlyForWithoutDebtPerson Then lines.Add("فقط برای اشخاص بدون بدهی")
             Return String.Join(vbCrLf, lines)
         End Function
