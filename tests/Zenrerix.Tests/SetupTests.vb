@@ -218,4 +218,32 @@ Public Class SetupTests
         End Using
     End Sub
 
+    ' J09: the program's settings saved and read back by the settings form, the complex renamed,
+    ' and the reminder and quick-access panel settings stored where the main window reads them.
+    <Fact>
+    Public Sub SettingsAreStoredWhereTheProgramReadsThemAndShownAgain()
+        Dim account As Integer = Accounts.Insert(New Account With {.Name = "Bank", .Enabled = True}, 1, Cs)
+        Using form As mngSetting = Opened(Of mngSetting)()
+            Part(Of TextEdit)(form, "txtComplexName").Text = "Sunrise"
+            Part(Of TextEdit)(form, "txtComplexCashier").Text = "Cashier"
+            Part(Of ImageComboBoxEdit)(form, "cmbTargetAccount").EditValue = account
+            Part(Of ImageComboBoxEdit)(form, "cmbAccounts").EditValue = account
+            Part(Of ToggleSwitch)(form, "tsAlwaysShowMainDockPanels").IsOn = True
+            Part(Of ToggleSwitch)(form, "tsReminder4IssuedCheques").IsOn = False
+            Part(Of RadioGroup)(form, "rdgrpRemainigCalcMethod").SelectedIndex = 1
+            Assert.Equal(0, Click(form, "btnSave"))
+        End Using
+        Assert.Equal("Sunrise", Groups.GetGroupName(1, Cs))
+        Assert.Equal(A.i.hh(14471), A.l.lwc("ShowQuickAccessDockPanels", ""))
+        Assert.Equal(A.i.hh(14568), A.l.lwc("Reminder4IssuedCheques", ""))
+        Using form As mngSetting = Opened(Of mngSetting)()
+            Assert.Equal("Sunrise", Part(Of TextEdit)(form, "txtComplexName").Text)
+            Assert.True(Part(Of ToggleSwitch)(form, "tsAlwaysShowMainDockPanels").IsOn)
+            Assert.False(Part(Of ToggleSwitch)(form, "tsReminder4IssuedCheques").IsOn)
+            Assert.True(Part(Of ToggleSwitch)(form, "tsReminder4IncomingCheques").IsOn)
+            Assert.Equal(1, Part(Of RadioGroup)(form, "rdgrpRemainigCalcMethod").SelectedIndex)
+            Assert.Equal(account, Part(Of ImageComboBoxEdit)(form, "cmbAccounts").EditValue)
+        End Using
+    End Sub
+
 End Class
