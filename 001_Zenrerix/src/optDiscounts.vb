@@ -17,7 +17,7 @@ Public Class optDiscounts
 
 #Region "Form Buttons"
     Private Sub btnPrint_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnPrint.ItemClick
-        Print(grdDiscounts, "لیست عوارض", 100, True)
+        A.l.lwb(grdDiscounts, "لیست عوارض", 100, True)
     End Sub
 #End Region
 
