@@ -56,3 +56,69 @@ Friend NotInheritable Class Field_Discounts
     Public Const Comment As String = "Comment"
     Public Const IsSystematic As String = "IsSystematic"
 End Class
+
+''' <summary>
+''' The recurring dues grid's columns, texts and setting keys; the window's size is stored where
+''' optRecurringDuesInsert reads it back (IsMaximized, or width x height).
+''' </summary>
+Friend NotInheritable Class Constants
+    Public Const ID As String = "ID"
+    Public Const Amount As String = "Amount"
+    Public Const Comments As String = "Comments"
+    Public Const FromDate As String = "FromDate"
+    Public Const ToDate As String = "ToDate"
+    Public Const DuesKindId As String = "DuesKindID"
+    Public Const AdditionalTitle As String = "AdditionalTitle"
+    Public Const PersonId As String = "PersonID"
+    Public Const PersonUnitId As String = "PersonUnitID"
+    Public Const DatabaseErrorMessage As String = Core.MyError_ExceptionMsg
+    Public Const DatabaseSaveErrorMessage As String = "خطا در ذخیره وجوه مکرر"
+    Public Const DatabaseErrorMessageTitle As String = "خطا"
+    Public Const ValueMissingError As String = "این مقدار را وارد کنید"
+    Public Const SelectPersonUnitMsg As String = "انتخاب ----"
+    Public Const OwnerDescTemp As String = " - مالک: "
+    Public Const SaveChangesMessage As String = "تغییرات ذخیره شود؟"
+    Public Const SaveChanges As String = "ذخیره تغییرات"
+    Public Const RecurringDuesWinState As String = "mngRecurringDues"
+    Public Const MaximizedState As String = "IsMaximized"
+    Public Const RecurringDuesWinSize As String = "{0}x{1}"
+    Public Const WinShowAutoFilterRows As String = "ShowAutoFilterRow"
+    Public Shared ReadOnly WinShowAutoFilterRowsDefVal As String = A.i.hh(14568)
+    Public Shared ReadOnly ShowAutoFilterRows As String = A.i.hh(14471)
+End Class
+
+Friend NotInheritable Class DBFieldNames
+    Public Const UnitName As String = "UnitName"
+    Public Const Owner As String = "IsOwner"
+End Class
+
+Friend NotInheritable Class FieldNames
+    Public Const PersonId As String = "PersonID"
+End Class
+
+Friend NotInheritable Class FieldNamesWithParam
+    Public Const Id As String = "ID = "
+End Class
+
+Partial Class mngRecurringDues
+    Private Const BaseRegistry As String = "Software\Zenrerix"
+    Private Const BaseDfs As String = "سابق"
+
+    ''' <summary>
+    ''' The persons the grid's person column offers, read once.
+    ''' </summary>
+    Private Shared formPersonsWithUnits As DataTable
+End Class
+
+Partial Class optRecurringDuesInsert
+    ''' <summary>
+    ''' The persons the grid's person column offers, read once.
+    ''' </summary>
+    Private Shared InfrastructurePersonList As DataTable
+End Class
+
+Friend NotInheritable Class PublicMessageTemplates
+    Public Const MSG004_UnClassified As String = Core.MyError_ExceptionMsg
+    Public Const MSG004_UnClassified_Error01 As String = "خطا در ثبت وجوه مکرر"
+    Public Const MSG004_UnClassified_Title As String = "خطا"
+End Class

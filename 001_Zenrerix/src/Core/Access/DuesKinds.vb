@@ -22,7 +22,7 @@ Namespace Core.Access
         ''' group filters nothing.
         ''' </summary>
         Public Shared Function GetDuesKindsAsDataTable(Optional ByVal duesType As BaseDuesType = BaseDuesType.All, Optional ByVal withSystematic As Boolean = True, Optional ByVal withSystemTypes As Boolean = False, Optional ByVal connectionString As String = "", Optional ByVal topGroup As String = "", Optional ByVal group As String = "") As DataTable
-            Dim text As String = "SELECT k.Id AS KindID, k.Id AS ID, IFNULL(k.TopGroup, '') AS TopGroup, IFNULL(k.[Group], '') AS [Group], k.TopGroup AS TopGroupTitle, k.[Group] AS GroupTitle, k.Title, " &
+            Dim text As String = "SELECT k.Id AS KindID, k.Id AS ID, IFNULL(k.TopGroup, '') AS TopGroup, IFNULL(k.[Group], '') AS [Group], k.TopGroup AS TopGroupTitle, k.TopGroup AS OwnerDuesKindTitle, k.[Group] AS GroupTitle, k.[Group] AS groups, k.Title, k.Title AS Name, " &
                 "CASE WHEN IFNULL(k.TopGroup, '') <> '' THEN k.TopGroup || ':' ELSE '' END || CASE WHEN IFNULL(k.[Group], '') <> '' THEN k.[Group] || ':' ELSE '' END || k.Title AS FullName, " &
                 "k.IsSystematic, k.HavePenalty, k.DuesTypeID, t.Title AS DuesType FROM DuesKind k LEFT JOIN DuesType t ON t.Id = k.DuesTypeID WHERE 1 = 1"
             Dim values As New List(Of Object)

@@ -15,7 +15,7 @@ Namespace Core.Access
         ''' <summary>
         ''' A person's period in a unit, with the person, the unit and its group.
         ''' </summary>
-        Private Const Periods As String = "SELECT pu.ID, pu.ID AS PersonUnitID, pu.PersonID, pu.PersonID AS UnitWithPerson, p.Name, p.Name AS Value, pu.UnitIDNew AS UnitID, u.UnitName, u.UnitName AS UnitNo, u.GroupID, u.GroupID AS UnitGroupId, g.Name AS GroupName, g.Name AS PageNo, g.Name || ' / ' || u.UnitName AS PersonUnitName, pu.IsOwner, pu.Active AS IsActive, pu.Active AS UnitStatus, pu.PersonCount, pu.EntryDate, pu.EndDate, pu.OwnerID AS OwnerName, pu.RealState AS OwnerRealState, pu.Portion FROM PersonUnit pu LEFT JOIN Persons p ON p.ID = pu.PersonID LEFT JOIN Unit u ON u.Id = pu.UnitIDNew LEFT JOIN Groups g ON g.ID = u.GroupID WHERE 1 = 1"
+        Private Const Periods As String = "SELECT pu.ID, pu.ID AS PersonUnitID, pu.PersonID, pu.PersonID AS UnitWithPerson, p.Name, p.Name AS Value, pu.UnitIDNew AS UnitID, pu.UnitIDNew, u.UnitName, u.UnitName AS UnitNo, u.GroupID, u.GroupID AS UnitGroupId, g.Name AS GroupName, g.Name AS PageNo, g.Name || ' / ' || u.UnitName AS PersonUnitName, pu.IsOwner, pu.Active AS IsActive, pu.Active AS UnitStatus, pu.PersonCount, pu.EntryDate, pu.EndDate, pu.OwnerID AS OwnerName, pu.RealState AS OwnerRealState, pu.Portion FROM PersonUnit pu LEFT JOIN Persons p ON p.ID = pu.PersonID LEFT JOIN Unit u ON u.Id = pu.UnitIDNew LEFT JOIN Groups g ON g.ID = u.GroupID WHERE 1 = 1"
 
         ''' <summary>
         ''' The SQL condition on a PersonUnit row (under the alias given) for the owner and active
