@@ -37,4 +37,23 @@ Public Class CostsTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub RecurringCostsAreDefinedThenInsertedAsCostsOfTheDate()
+        Dim kind As Integer = Database.Insert("INSERT INTO CostKind (Title, CostTypeID) VALUES ('Cleaning', 1)")
+        Using manager As New mngRecurringCosts()
+            manager.Show()
+            Dim rows As DataTable = Find(manager, "GridControl1").DataSource
+            rows.Rows.Add(Nothing, kind, 1200.0, "1402/01/01", "1402/12/29", "Monthly", 1)
+            Find(manager, "btnSaveChanges").PerformClick()
+        End Using
+        Assert.Equal("1200|1402/01/01", Database.Scalar("SELECT CAST(Amount AS INT) || '|' || FromDate FROM RecurringCosts WHERE CostKindID = ?", kind))
+
+        Using insert As New optRecurringCostsInsert()
+            insert.Show()
+            Find(insert, "PersianDatePickerInsertDate").PersianText.Text = "1402/05/01"
+            Dialogs.Answer(Sub() Find(insert, "btnInsert").PerformClick())
+        End Using
+        Assert.Equal("1200|1402/05/01|1", Database.Scalar("SELECT CAST(Amount AS INT) || '|' || CostDate || '|' || GroupID FROM Cost WHERE CostKindID = ?", kind))
+    End Sub
+
 End Class
