@@ -56,4 +56,20 @@ Public Class CostsTests
         Assert.Equal("1200|1402/05/01|1", Database.Scalar("SELECT CAST(Amount AS INT) || '|' || CostDate || '|' || GroupID FROM Cost WHERE CostKindID = ?", kind))
     End Sub
 
+    <Fact>
+    Public Sub ProjectsListShowsItsCostsAndStoresEdits()
+        Dim project As Integer = Database.Insert("INSERT INTO Projects (ProjectName, ConfirmedDate, Budget) VALUES ('Roof', '1402/01/01', 100)")
+        Database.Insert("INSERT INTO Cost (CostKindID, Amount, CostDate, ProjectID, MoneyT) VALUES (901, 70, '1402/02/01', ?, 20)", project)
+        Using form As New optProjects()
+            form.Show()
+            Dim projects As DataTable = Find(form, "grdProjects").DataSource
+            Assert.Equal(70.0, projects.Rows(0)("CostsAmount"))
+            Assert.Equal(1, CType(Find(form, "grdExpenses").DataSource, DataTable).Rows.Count)
+            projects.Rows(0)("Budget") = 250.0
+            Find(form, "btnAcceptChanges").PerformClick()
+        End Using
+        Assert.Equal(250.0, Database.Scalar("SELECT Budget FROM Projects WHERE Id = ?", project))
+    End Sub
+
 End Class
+
