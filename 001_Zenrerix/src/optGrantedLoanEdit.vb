@@ -23,7 +23,7 @@ Public Class optGrantedLoanEdit
             Me.Close()
 
         Catch ex As Exception
-            XtraMessageBox.Show(String.Format(cICHEGONE_KHATAST_GOZARESH_MIKONID, cKHATA, ex.Message), cPEYAM, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            XtraMessageBox.Show(String.Format(A.i.hh(1811), A.i.hh(1922), ex.Message), A.i.hh(1927), MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
     End Sub
 
@@ -56,7 +56,7 @@ Public Class optGrantedLoanEdit
             Me.MemoExEdit.Text = _GrantedLoan.Description
 
         Catch ex As Exception
-            XtraMessageBox.Show(String.Format(cICHEGONE_KHATAST_GOZARESH_MIKONID, cKHATA, ex.Message), cPEYAM, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            XtraMessageBox.Show(String.Format(A.i.hh(1811), A.i.hh(1922), ex.Message), A.i.hh(1927), MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
     End Sub
 

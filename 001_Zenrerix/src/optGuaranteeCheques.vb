@@ -17,6 +17,7 @@ Public Class optGuaranteeCheques
     ''' Replaced on every Refresh, so never keep a reference to it across a save.
     ''' </summary>
     Dim GuaranteeCheques As New DataTable
+    Private Shared Persons As DataTable
 
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
         Me.Close()

@@ -114,7 +114,7 @@ Partial Public Class optIssuedCheques
 
 #Region "List"
 
-    Private Sub List()
+    Private Sub RefreshForm()
         Try
 
             Dim DurationStartCheckDate As String = ""
@@ -244,7 +244,7 @@ Partial Public Class optIssuedCheques
 
 #Region "Reset"
 
-    Private Sub Reset()
+    Private Sub RefreshGridFilter()
         grdIssuedCheques.DataSource = Nothing
     End Sub
 

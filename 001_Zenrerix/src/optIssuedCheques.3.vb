@@ -8,8 +8,14 @@ Imports Zenrerix.Core
 Partial Public Class optIssuedCheques
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Private _isEdited As Boolean
-    Private _issuedChequesDatatable As DataTable
+    ''' <summary>
+    ''' The list the grid shows, which RefreshForm loads as grd.
+    ''' </summary>
+    Private ReadOnly Property _issuedChequesDatatable As DataTable
+        Get
+            Return grd
+        End Get
+    End Property
 
 #Region "Add/Edit/Remove"
 
@@ -83,7 +89,7 @@ Partial Public Class optIssuedCheques
     ''' only place that clears it.
     ''' </summary>
     Private Sub grdViewIssuedCheques_RowUpdated(ByVal sender As System.Object, ByVal e As DevExpress.XtraGrid.Views.Base.RowObjectEventArgs) Handles grdViewIssuedCheques.RowUpdated
-        _isEdited = True
+        ChangesDone = True
     End Sub
 
     Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
@@ -207,8 +213,8 @@ Partial Public Class optIssuedCheques
             frm.WindowState = FormWindowState.Maximized
         End If
         Dim result As DialogResult = frm.ShowDialog
-        ' The accounts combo is reloaded whatever result the chequebook dialog returns.
-        RefreshAccountsComboBox()
+        ' The cheque books are reloaded whatever result the chequebook dialog returns.
+        FillCheckBooks()
     End Sub
 
     Private Sub cmbCheckDatePeriod_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbCheckDatePeriod.SelectedIndexChanged
@@ -300,7 +306,7 @@ Partial Public Class optIssuedCheques
             ' The edit flag is cleared and the list reloaded only when BatchEdit returns without
             ' throwing. On an exception both are skipped, so the pending changes stay in the table
             ' for another try.
-            _isEdited = False
+            ChangesDone = False
             RefreshForm()
         Catch ex As Exception
             ' Any failure during the save is shown with the access-denied template, filled with

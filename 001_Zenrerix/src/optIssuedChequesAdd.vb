@@ -60,7 +60,7 @@ Public Class optIssuedChequesAdd
                 Me.Close()
 
             Catch ex As Exception
-                XtraMessageBox.Show(String.Format(msgError, "ثبت فاکتور خرید", ex.Message), msgErrorCap, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+                XtraMessageBox.Show(String.Format(msgError, "ثبت فاکتور خرید", ex.Message), A.i.hh(1927), MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
             End Try
 
         End If
@@ -83,7 +83,7 @@ Public Class optIssuedChequesAdd
             lciCheckBook.Enabled = True
 
         Catch ex As Exception
-            Dim result As DialogResult = XtraMessageBox.Show(String.Format(msgError, "ثبت فاکتور خرید", ex.Message), msgErrorCap, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            Dim result As DialogResult = XtraMessageBox.Show(String.Format(msgError, "ثبت فاکتور خرید", ex.Message), A.i.hh(1927), MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
     End Sub
 

@@ -21,12 +21,12 @@ Public Class optReceivedChequeEdit
             ' The amount is not passed, so it stays as loaded; the due date is sent as the
             ' picker's Persian text.
             ReceivedCheques.EditReceivedCheque(ChequeID, txtChequeNo.Text, cmbBankName.Text, txtBranchName.Text, txtAccountOwner.Text,
-                                           PersianDatePickerChequeDate.PersianText.Text, Main.CurrentYear, My.Settings.ConnectionString)
+                                           PersianDatePickerChequeDate.PersianText.Text, A.k.lho, My.Settings.ConnectionString)
             ' OK is set only after a successful save; on an exception the dialog stays open.
             Me.DialogResult = DialogResult.OK
             Me.Close()
         Catch ex As Exception
-            XtraMessageBox.Show(String.Format(ErrorInDataBase, ErrorInEdit, ex.Message), Information, MessageBoxButtons.OK,
+            XtraMessageBox.Show(String.Format(A.i.hh(1811), A.i.hh(1922), ex.Message), A.i.hh(1927), MessageBoxButtons.OK,
                                MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
     End Sub
@@ -44,7 +44,7 @@ Public Class optReceivedChequeEdit
             CalcEditChequeValue.EditValue = chequeEntity.Amount
 
         Catch ex As Exception
-            XtraMessageBox.Show(String.Format(ErrorInDataBase, ErrorInEdit, ex.Message), Information, MessageBoxButtons.OK,
+            XtraMessageBox.Show(String.Format(A.i.hh(1811), A.i.hh(1922), ex.Message), A.i.hh(1927), MessageBoxButtons.OK,
                                MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
     End Sub

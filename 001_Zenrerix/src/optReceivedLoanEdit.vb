@@ -32,7 +32,7 @@ Public Class optReceivedLoanEdit
             Me.DialogResult = DialogResult.OK
             Me.Close()
         Catch ex As Exception
-            Dim Res = XtraMessageBox.Show(String.Format(BankErrorMessage, ActionEditErrorText, ex.Message), ActionEditErrorName, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            Dim Res = XtraMessageBox.Show(String.Format(A.i.hh(1811), A.i.hh(1922), ex.Message), A.i.hh(1927), MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
         
     End Sub
@@ -63,7 +63,7 @@ Public Class optReceivedLoanEdit
             cmbAccount.EditValue = cReceivedLoan.AccountId
             MemoExEdit.Text = cReceivedLoan.Description
         Catch ex As Exception
-            Dim Res = XtraMessageBox.Show(String.Format(BankErrorMessage, ActionEditErrorText, ex.Message), ActionEditErrorName, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            Dim Res = XtraMessageBox.Show(String.Format(A.i.hh(1811), A.i.hh(1922), ex.Message), A.i.hh(1927), MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
     End Sub
 

@@ -361,4 +361,8 @@ Namespace Core
         optReceivedChequesDetails
     End Enum
 
+    Public Enum SettingSubCategory
+        General
+    End Enum
+
 End Namespace

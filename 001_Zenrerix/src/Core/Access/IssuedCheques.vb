@@ -29,14 +29,17 @@ Namespace Core.Access
 
         ''' <summary>
         ''' The cheques of the account and cheque book (0 for all), with what their payments took
-        ''' (CostsAmount) and when (PayDate). An empty bound leaves its side of a range open. Cashed
+        ''' (CostsAmount) and when (PayDate); the id, number and date are also under the names the
+        ''' cheque pickers and lists give them, and the account under ChequeBookRef. An empty bound leaves its side of a range open. Cashed
         ''' cheques are listed by their cashing date, and those not cashed only when
         ''' withNotVosooled is set; returned ones only without onlyNotReturned, and those used in
         ''' account transfers only with withAccountTransfer.
         ''' </summary>
         Public Shared Function LoadIssuedCheques(ByVal connectionString As String, ByVal accountId As Integer, ByVal checkBookId As Integer, ByVal onlyNotReturned As Boolean, ByVal chequeDateFrom As String, ByVal chequeDateTo As String, ByVal payDateFrom As String, ByVal payDateTo As String, ByVal vosoolDateFrom As String, ByVal vosoolDateTo As String, ByVal withNotVosooled As Boolean, ByVal withAccountTransfer As Boolean) As DataTable
             Return Sql.Table(connectionString,
-                "SELECT c.ID, c.Number, c.ChequeDate, c.Amount, c.VosoolDate, c.ReturnBackDate, c.AccountID, c.Comment, c.CheckBookID, b.Title AS CheckBookTitle, p.PayDate, p.CostDate, p.CostsAmount " &
+                "SELECT c.ID, c.Number, c.ChequeDate, c.Amount, c.VosoolDate, c.ReturnBackDate, c.AccountID, c.Comment, c.CheckBookID, b.Title AS CheckBookTitle, p.PayDate, p.CostDate, p.CostsAmount, " &
+                "c.ID AS IssuedChequeID, c.Number AS ChequeNo, c.Number AS ChequeID, c.Number AS ChqID, c.Number AS Serial, c.Number AS SerialText, c.Number AS IssuedChequeNumber, " &
+                "c.ChequeDate AS ChqDate, c.ChequeDate AS DueDate, c.ChequeDate AS IssueDate, c.AccountID AS ChequeBookRef, c.InsertDate AS AddTime " &
                 "FROM IssuedCheques c LEFT JOIN CheckBook b ON b.Id = c.CheckBookID " &
                 "LEFT JOIN (SELECT e.ChequeID, MIN(e.PayDate) AS PayDate, MIN(k.CostDate) AS CostDate, SUM(e.Amount) AS CostsAmount FROM ExpensePaymentHistory e LEFT JOIN Cost k ON k.id = e.CostID WHERE e.ChequeID IS NOT NULL GROUP BY e.ChequeID) p ON p.ChequeID = c.ID " &
                 "WHERE (? = 0 OR c.AccountID = ?) AND (? = 0 OR c.CheckBookID = ?) AND (? = 0 OR IFNULL(c.ReturnBackDate, '') = '') " &
