@@ -2,6 +2,7 @@
 ''' The program's title and version, as the About window shows them, read from the program's assembly.
 ''' </summary>
 Friend Module ProgramInfo
-    Public ReadOnly VersionTitle As String = My.Application.Info.Title
-    Public ReadOnly VersionNumber As String = My.Application.Info.Version.ToString()
+    Private ReadOnly Info As New ApplicationServices.AssemblyInfo(GetType(ProgramInfo).Assembly)
+    Public ReadOnly VersionTitle As String = Info.Title
+    Public ReadOnly VersionNumber As String = Info.Version.ToString()
 End Module

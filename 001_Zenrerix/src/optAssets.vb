@@ -183,7 +183,7 @@ Public Class optAssets
             Catch ex As Exception
                 ' Matching is by exact message text. If either string is changed, the dedicated
                 ' message stops appearing.
-                If ex.Message = stockissmall Then
+                If ex.Message = GroupAssets.StockIsSmall Then
                     XtraMessageBox.Show(dontdeleteconsumehistory, msgerror, MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Else
                     i = XtraMessageBox.Show(ex.Message, msghead, MessageBoxButtons.OK, MessageBoxIcon.Error)

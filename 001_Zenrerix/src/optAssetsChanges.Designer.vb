@@ -121,7 +121,7 @@ Partial Class optAssetsChanges
 		Me.SearchLookUpEditAssetSerial.Name = "SearchLookUpEditAssetSerial"
 		Me.SearchLookUpEditAssetSerial.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
 		Me.SearchLookUpEditAssetSerial.Properties.NullText = ")انتخاب کنید(:"
-		Me.SearchLookUpEditAssetSerial.Properties.ValueMember = "AssetId"
+		Me.SearchLookUpEditAssetSerial.Properties.ValueMember = "Id"
 		Me.SearchLookUpEditAssetSerial.Properties.View = Me.SearchLookUpEdit1View
 		Me.SearchLookUpEditAssetSerial.Size = New System.Drawing.Size(260, 20)
 		Me.SearchLookUpEditAssetSerial.StyleController = Me.LayoutControl1

@@ -110,7 +110,7 @@ Public Class optAssetsChanges
                     lciPerson.Text = "تحویل گیرنده"
             End Select
 
-            ' The lookup's ValueMember is AssetId, so its EditValue is the AssetId that is
+            ' The lookup's ValueMember is the serial's Id, so its EditValue is the serial id that is
             ' converted with CInt on save.
             Dim dt As DataTable = Core.Access.GroupAssets.ListSerials(selectedAsset, MainConnection.ConnectionString)
             SearchLookUpEditAssetSerial.Properties.DataSource = dt

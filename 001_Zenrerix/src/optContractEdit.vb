@@ -13,7 +13,7 @@ Public Class optContractEdit
         Me.slueProject.Properties.DataSource = dt
     End Sub
     Private Sub LoadContractors()
-        Me.slueContractor.Properties.DataSource = Contractors
+        Me.slueContractor.Properties.DataSource = Persons.GetPersons(PackageConfig.ConnectionString)
     End Sub
     Private Sub LoadContractType()
         Try

@@ -71,7 +71,7 @@ Partial Public Class optContracts
                 ' The cost amount is passed to Add on its own and is not stored on the contract
                 ' object.
                 Core.Access.Contracts.Add(ct, CalcEditCostAmount.Value, A.k.lho, DB.ConnectionString)
-                losReload()
+                LoadContracts()
                 Me.TabPane1.SelectedPageIndex = 1
                 FlyoutPanel1.ShowPopup()
                 ' After a save, only these fields are reset and the days return to 30. Project,
@@ -185,7 +185,7 @@ Partial Public Class optContracts
         If e.Button.Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Glyph Then
             Dim fa As New mngPeopleAdd()
             If fa.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-                LoadPeople()
+                LoadContractors()
                 slueContractor.EditValue = fa.PersonID
             End If
         End If

@@ -25,10 +25,10 @@ Partial Public Class rptSMSList
     End Sub
 
     Private Sub rptSMSList_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' Outside the Try, so a failure here or in PopulateSMSTemplates is not shown in the error
+        ' Outside the Try, so a failure here or in LoadTemplates is not shown in the error
         ' message box.
         GroupSelector1.LoadData(True, True, 0, False)
-        PopulateSMSTemplates()
+        LoadTemplates()
         ' Only these steps report errors in a message box. The form still opens and the steps
         ' below still run, so the person list or lookup may be left empty.
         Try
@@ -45,7 +45,7 @@ Partial Public Class rptSMSList
         MultiDuesKindSelector1.LoadDuesKinds()
         ' Cleared last, so code that checks this flag sees loading as finished only after every
         ' list above is filled, even when the Try block failed.
-        bLoadingRpt = False
+        mblnUnderLoading = False
     End Sub
 
 End Class

@@ -8,8 +8,12 @@ Namespace Core.Access
     ''' </summary>
     Public Class GroupAssetTypes
 
+        ''' <summary>
+        ''' The types; the top group also as Code and TypeGroupId and the group as TypeGroupCode, the
+        ''' names the asset forms' lookups read.
+        ''' </summary>
         Public Shared Function List(ByVal connectionString As String) As DataTable
-            Return Sql.Table(connectionString, "SELECT ID, Title, TopGroup, ""Group"" FROM AssetType ORDER BY TopGroup, ""Group"", Title")
+            Return Sql.Table(connectionString, "SELECT ID, Title, TopGroup, ""Group"", TopGroup AS Code, TopGroup AS TypeGroupId, ""Group"" AS TypeGroupCode FROM AssetType ORDER BY TopGroup, ""Group"", Title")
         End Function
 
         Public Shared Sub Insert(ByVal type As AssetTypeEntity, ByVal userId As Integer, ByVal connectionString As String)

@@ -223,11 +223,12 @@ Namespace Core.Access
         End Sub
 
         ''' <summary>
-        ''' The serials of the asset (of every asset for 0).
+        ''' The serials of the asset (of every asset for 0); the asset number also as AssetCode and
+        ''' ActiveSerialNo and the serial as SerialNo, the names the action forms read.
         ''' </summary>
         Public Shared Function ListSerials(ByVal assetId As Integer, ByVal connectionString As String) As DataTable
             Return Sql.Table(connectionString,
-                "SELECT s.ID AS Id, s.AssetID AS AssetId, t.Title AS AssetTypeTitle, s.SerialNumber, s.AssetNumber, s.Status, s.Description, s.InstallDate, s.InstallPlace, s.ServiceAlarmDays, s.InitialValue, s.CurrentValue, s.WarrantyDate " &
+                "SELECT s.ID AS Id, s.AssetID AS AssetId, t.Title AS AssetTypeTitle, s.SerialNumber, s.AssetNumber, s.AssetNumber AS AssetCode, s.SerialNumber AS SerialNo, s.AssetNumber AS ActiveSerialNo, s.Status, s.Description, s.InstallDate, s.InstallPlace, s.ServiceAlarmDays, s.InitialValue, s.CurrentValue, s.WarrantyDate " &
                 "FROM AssetSerial s LEFT JOIN Assets a ON a.ID = s.AssetID LEFT JOIN AssetType t ON t.ID = a.AssetTypeID WHERE ? = 0 OR s.AssetID = ? ORDER BY s.ID", assetId, assetId)
         End Function
 
