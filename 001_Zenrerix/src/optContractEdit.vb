@@ -13,7 +13,7 @@ Public Class optContractEdit
         Me.slueProject.Properties.DataSource = dt
     End Sub
     Private Sub LoadContractors()
-        Me.slueContractor.Properties.DataSource = Persons.GetPersons(PackageConfig.ConnectionString)
+        Me.slueContractor.Properties.DataSource = Contractors
     End Sub
     Private Sub LoadContractType()
         Try

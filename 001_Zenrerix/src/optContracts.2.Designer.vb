@@ -322,7 +322,7 @@ Partial Class optContracts
         Me.slueContractor.Name = "slueContractor"
         Me.slueContractor.Properties.ActionButtonIndex = 1
         Me.slueContractor.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo), New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Delete)})
-        Me.slueContractor.Properties.DisplayMember = "CustName"
+        Me.slueContractor.Properties.DisplayMember = "Name"
         Me.slueContractor.Properties.NullText = ""
         Me.slueContractor.Properties.ValueMember = "ID"
         Me.slueContractor.Properties.View = Me.GridView2
@@ -356,7 +356,7 @@ Partial Class optContracts
         Me.colName.AppearanceHeader.Options.UseTextOptions = True
         Me.colName.AppearanceHeader.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
         Me.colName.Caption = "نام"
-        Me.colName.FieldName = "CustName"
+        Me.colName.FieldName = "Name"
         Me.colName.Name = "colName"
         Me.colName.Visible = True
         Me.colName.VisibleIndex = 0
@@ -1039,7 +1039,7 @@ Partial Class optContracts
         '
         Me.RepositoryItemSearchLookUpEditContractor.AutoHeight = False
         Me.RepositoryItemSearchLookUpEditContractor.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Delete)})
-        Me.RepositoryItemSearchLookUpEditContractor.DisplayMember = "CustName"
+        Me.RepositoryItemSearchLookUpEditContractor.DisplayMember = "Name"
         Me.RepositoryItemSearchLookUpEditContractor.Name = "RepositoryItemSearchLookUpEditContractor"
         Me.RepositoryItemSearchLookUpEditContractor.ValueMember = "ID"
         Me.RepositoryItemSearchLookUpEditContractor.View = Me.GridView1

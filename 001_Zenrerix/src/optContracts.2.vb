@@ -25,13 +25,13 @@ Partial Public Class optContracts
     End Sub
 
     ''' <summary>
-    ''' this method loads contractors from the persons list and set the data sources for slueContractor and RepositoryItemSearchLookUpEditContractor
+    ''' this method loads contractors from the contractors list and set the data sources for slueContractor and RepositoryItemSearchLookUpEditContractor
     ''' </summary>
     Private Sub LoadContractors()
 
         ' Both contractor editors share one source, so they always list the same contractors.
-        slueContractor.Properties.DataSource = Access.Persons.GetPersons(SysConnection.ConnectionString)
-        RepositoryItemSearchLookUpEditContractor.DataSource = slueContractor.Properties.DataSource
+        slueContractor.Properties.DataSource = Contractors
+        RepositoryItemSearchLookUpEditContractor.DataSource = Contractors
 
     End Sub
 
