@@ -25,13 +25,13 @@ Partial Public Class optContracts
     End Sub
 
     ''' <summary>
-    ''' this method loads contractors from hashDictionary data structure and set the data sources for slueContractor and RepositoryItemSearchLookUpEditContractor
+    ''' this method loads contractors from the contractors list and set the data sources for slueContractor and RepositoryItemSearchLookUpEditContractor
     ''' </summary>
     Private Sub LoadContractors()
 
         ' Both contractor editors share one source, so they always list the same contractors.
-        slueContractor.Properties.DataSource = hashDictionary
-        RepositoryItemSearchLookUpEditContractor.DataSource = hashDictionary
+        slueContractor.Properties.DataSource = Contractors
+        RepositoryItemSearchLookUpEditContractor.DataSource = Contractors
 
     End Sub
 
@@ -73,7 +73,7 @@ Partial Public Class optContracts
 
 
     Private Sub btnPrint_Click(sender As Object, e As EventArgs) Handles btnPrint.Click
-        GeneralModule.PrintDevExpressGrid(grdContracts, A.i.hh(35686), 100, True)
+        A.l.lwb(grdContracts, A.i.hh(35686), 100, True)
     End Sub
 
     Private Sub btnDelete_Click(sender As Object, e As EventArgs) Handles btnDelete.Click
@@ -90,7 +90,7 @@ Partial Public Class optContracts
                     ContractId = GridViewContracts.GetFocusedRowCellValue(colId)
                     ' If the delete throws, the success message and the reload below are skipped
                     ' and the grid still shows the row.
-                    Access.Contracts.Delete(ContractId, LogonInfo.HostName, LogonInfo.SessionId, SysConnection.ConnectionString)
+                    Access.Contracts.Delete(ContractId, Access.Persons.GetNameOf(A.k.lho, SysConnection.ConnectionString), A.k.lho, SysConnection.ConnectionString)
                     Dim dr As DialogResult
                     dr = XtraMessageBox.Show(A.i.hh(35837), A.i.hh(35888), MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
 

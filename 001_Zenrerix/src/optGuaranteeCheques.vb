@@ -17,6 +17,7 @@ Public Class optGuaranteeCheques
     ''' Replaced on every Refresh, so never keep a reference to it across a save.
     ''' </summary>
     Dim GuaranteeCheques As New DataTable
+    Private Shared Persons As DataTable
 
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
         Me.Close()
@@ -84,7 +85,7 @@ Public Class optGuaranteeCheques
 
 
     Private Sub btnPrint_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnPrint.ItemClick
-        ShowReport(grdGuaranteeCheques, "", 100, True)
+        A.l.lwb(grdGuaranteeCheques, "", 100, True)
     End Sub
     Private Sub GridViewGuaranteeCheques_ValidatingEditor(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.Controls.BaseContainerValidateEditorEventArgs) Handles GridViewGuaranteeCheques.ValidatingEditor
         ' Any non-empty value passes. An empty string or DBNull fails only on the columns listed
@@ -158,7 +159,7 @@ Public Class optGuaranteeCheques
     Private Sub optGuaranteeCheques_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Any registry value other than the Yes resource, including a missing one, hides the
         ' filter row.
-        If RegistryGet("", My.Resources.ShowAutoFilterRow) = My.Resources.Yes Then
+        If A.l.lwc("", My.Resources.ShowAutoFilterRow) = My.Resources.Yes Then
             GridViewGuaranteeCheques.OptionsView.ShowAutoFilterRow = True
         Else
             GridViewGuaranteeCheques.OptionsView.ShowAutoFilterRow = False

@@ -53,14 +53,14 @@ Public Class optIssuedChequesAdd
                 End If
 
 
-                ChqueID = Access.IssuedCheques.Insert(txtChequeNo.Text, Me.PersianDatePickerChequeDate.PersianText.Text, Convert.ToDouble(Me.CalcEditMoney.Value), CInt(cmbAccounts.EditValue), MemoExEditComment.Text, ChequeBookId, LoginUsername, constring.ConnectionString)
+                ChqueID = Access.IssuedCheques.Insert(txtChequeNo.Text, Me.PersianDatePickerChequeDate.PersianText.Text, Convert.ToDouble(Me.CalcEditMoney.Value), CInt(cmbAccounts.EditValue), MemoExEditComment.Text, ChequeBookId, A.k.lho, constring.ConnectionString)
 
                 ' OK tells the caller ChqueID is set; a duplicate or error leaves the dialog open.
                 Me.DialogResult = Windows.Forms.DialogResult.OK
                 Me.Close()
 
             Catch ex As Exception
-                XtraMessageBox.Show(String.Format(msgError, "ثبت فاکتور خرید", ex.Message), msgErrorCap, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+                XtraMessageBox.Show(String.Format(msgError, "ثبت فاکتور خرید", ex.Message), A.i.hh(1927), MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
             End Try
 
         End If
@@ -83,7 +83,7 @@ Public Class optIssuedChequesAdd
             lciCheckBook.Enabled = True
 
         Catch ex As Exception
-            Dim result As DialogResult = XtraMessageBox.Show(String.Format(msgError, "ثبت فاکتور خرید", ex.Message), msgErrorCap, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            Dim result As DialogResult = XtraMessageBox.Show(String.Format(msgError, "ثبت فاکتور خرید", ex.Message), A.i.hh(1927), MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
     End Sub
 

@@ -26,13 +26,13 @@ Public Class optReceivedLoanEdit
             cReceivedLoan.Description = MemoExEdit.Text
             ' EditValue holds the account Id stored as the item Value during Load.
             cReceivedLoan.AccountId = cmbAccount.EditValue
-            Core.Access.ReceivedLoans.Edit(cReceivedLoan, UserC.User, Core.Variants.DBSetting.ConnectionString)
+            Core.Access.ReceivedLoans.Edit(cReceivedLoan, A.k.lho, Core.Variants.DBSetting.ConnectionString)
             ' OK is set only after Edit returns; on an exception the dialog stays open for another
             ' try.
             Me.DialogResult = DialogResult.OK
             Me.Close()
         Catch ex As Exception
-            Dim Res = XtraMessageBox.Show(String.Format(BankErrorMessage, ActionEditErrorText, ex.Message), ActionEditErrorName, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            Dim Res = XtraMessageBox.Show(String.Format(A.i.hh(1811), A.i.hh(1922), ex.Message), A.i.hh(1927), MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
         
     End Sub
@@ -63,7 +63,7 @@ Public Class optReceivedLoanEdit
             cmbAccount.EditValue = cReceivedLoan.AccountId
             MemoExEdit.Text = cReceivedLoan.Description
         Catch ex As Exception
-            Dim Res = XtraMessageBox.Show(String.Format(BankErrorMessage, ActionEditErrorText, ex.Message), ActionEditErrorName, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            Dim Res = XtraMessageBox.Show(String.Format(A.i.hh(1811), A.i.hh(1922), ex.Message), A.i.hh(1927), MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
     End Sub
 
