@@ -198,3 +198,63 @@ Partial Class mngSetting
     ''' </summary>
     Private ReadOnly pcwPOSWaitForComming As New DevExpress.XtraEditors.PanelControl()
 End Class
+
+Partial Class mngEncouragementProfileDuesKinds
+    Private ReadOnly ServerGroupMessageShowFormat As String = My.Resources.ErrorMessageFormat
+    Private ReadOnly DatabaseQueryError As String = My.Resources.RetriveData
+    Private ReadOnly ErrorCaption As String = My.Resources.ErrorTitle
+End Class
+
+''' <summary>
+''' The monthly charge formula's settings; the default charge kind is the monthly charge's kind
+''' the database ships (1), under its title.
+''' </summary>
+Partial Friend NotInheritable Class SettingStrings
+    Public Const perceptionDateNormalDays As String = "PerceptionDateNormalDays"
+    Public Const IsResidencePersistResponse As String = "UseResidenceRecords"
+    Public Const IsWinterPeriod As String = "SeasonalCharge"
+    Public Const UseHijriSolarMonth As String = "UseHijriMonth"
+    Public Const defaultChargeKindId As String = "DefaultChargeKindId"
+    Public Const defaultChargekindTitle As String = "شارژ ماهانه"
+End Class
+
+Partial Class mngFormula
+    Private ReadOnly lstAppTitle As String = Application.ProductName
+    Private ReadOnly errTryAgain As String = My.Resources.ErrorMessageFormat
+    Private ReadOnly errDescription As String = My.Resources.MSG_saving
+    Private ReadOnly errText As String = My.Resources.ErrorTitle
+End Class
+
+''' <summary>
+''' The penalty settings: when a penalty is recorded (1 at once, 4 with the receipt) and the
+''' rounding of its amount.
+''' </summary>
+Partial Class mngPenaltyProfiles
+    Private NotInheritable Class SettingsKeys
+        Public Const AllowSendSMSAfterPayrollSave As String = "PenaltySendSMS"
+        Public Const ConfirmBeforeInsert As String = "PenaltyConfirmBeforeInsert"
+        Public Const PenaltyRecordTimingKey As String = "PenaltyRecordingTimeTypeID"
+        Public Const UseMoneyRounding As String = "PenaltyUseRounding"
+        Public Const RoundAmount As String = "PenaltyRoundAmount"
+    End Class
+
+    Private NotInheritable Class SettingsDefaultValues
+        Public Const PenaltyRecordTimingDefaultValue As String = "1"
+        Public Const UseMoneyRoundingDefaultValue As String = "False"
+    End Class
+
+    Private NotInheritable Class MyMessages
+        Public Shared ReadOnly LoadingDataError As String = My.Resources.ErrorMessageFormat
+        Public Const PenaltyProfile As String = "پروفایل جریمه"
+        Public Shared ReadOnly Err As String = My.Resources.Err
+        Public Const DeleteReferencesFirst As String = "نخست پیوند این پروفایل با انواع بدهی را بردارید."
+        Public Shared ReadOnly DeleteReferencesFirst2 As String = DeleteReferencesFirst
+        Public Shared ReadOnly Notification As String = My.Resources.notific_caption_Attention
+        Public Shared ReadOnly SureToDeleteItem As String = My.Resources.DoyousureToDelet
+        Public Shared ReadOnly Confirmation As String = My.Resources.CONFIRMATION_TITLE
+    End Class
+
+    Private NotInheritable Class AccessMessages
+        Public Const FKConstraintRefError As String = "FOREIGN KEY constraint failed"
+    End Class
+End Class
