@@ -42,7 +42,8 @@ Public Class SetupTests
     End Function
 
     Private Shared Function Click(ByVal form As Form, ByVal button As String, Optional ByVal answer As DialogResult = DialogResult.Yes) As Integer
-        Return Dialogs.Answer(answer, Sub() Part(Of SimpleButton)(form, button).PerformClick())
+        Dim pressed As SimpleButton = Part(Of SimpleButton)(form, button)
+        Return Dialogs.Answer(answer, Sub() GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(pressed, {EventArgs.Empty}))
     End Function
 
     ' J28: a new virtual account with its title and initial amount.
@@ -244,6 +245,83 @@ Public Class SetupTests
             Assert.Equal(1, Part(Of RadioGroup)(form, "rdgrpRemainigCalcMethod").SelectedIndex)
             Assert.Equal(account, Part(Of ImageComboBoxEdit)(form, "cmbAccounts").EditValue)
         End Using
+    End Sub
+
+    ' J13: a floor's coefficient in the complex.
+    <Fact>
+    Public Sub FloorCoefficientIsStoredForTheGroup()
+        Using form As mngZaribTabaghat = Opened(Of mngZaribTabaghat)()
+            Part(Of GroupSelector)(form, "GroupSelector1").EditValue = 1
+            Rows(form, "grdZaribTabaghat").Rows.Add(2, 1.5, 1)
+            Assert.Equal(0, Click(form, "btnSaveChanges"))
+        End Using
+        Assert.Equal(1.5, Database.Scalar("SELECT StageValue FROM CoefficientStage WHERE GroupID = 1 AND StageNO = 2"))
+    End Sub
+
+    ' J14: the complex's charge formula; the winter charge renames the monthly charge's kind.
+    <Fact>
+    Public Sub ChargeFormulaIsStoredAndTheWinterChargeRenamesTheChargeKind()
+        Using form As mngFormula = Opened(Of mngFormula)()
+            Part(Of GroupSelector)(form, "GroupSelector1").EditValue = 1
+            Part(Of CheckEdit)(form, "chkUseConstCharge").Checked = True
+            Part(Of TextEdit)(form, "txtConstChargeValue").Text = "500000"
+            Part(Of ToggleSwitch)(form, "tsSeasonalCharge").IsOn = True
+            Assert.Equal(0, Click(form, "btnSaveChanges"))
+        End Using
+        Dim formula As MonthlyChargeFormulaSettings = MonthlyChargeFormula.GetFormula(1, Cs)
+        Assert.True(formula.ConstantChargeOn)
+        Assert.Equal(500000.0, formula.ConstantChargeAmount)
+        Assert.Equal("هزینه فصل زمستان", DuesKinds.GetDuesKind(1, Cs).Title)
+    End Sub
+
+    ' J21, J22: the penalty profiles' settings, and a profile deleted from the list.
+    <Fact>
+    Public Sub PenaltyProfilesListKeepsItsSettingsAndDeletesAProfile()
+        PenaltyProfiles.CreatePenaltyProfile(New PenaltyProfile With {.Title = "Late"}, 1, Cs)
+        Using form As mngPenaltyProfiles = Opened(Of mngPenaltyProfiles)()
+            Part(Of ImageComboBoxEdit)(form, "cmbPenaltyRecordingTimeTypeID").EditValue = CByte(4)
+            Part(Of CheckEdit)(form, "chkUseRounding").Checked = True
+            Part(Of TextEdit)(form, "txtRoundAmount").EditValue = "500"
+            Assert.Equal(0, Click(form, "btnSaveSettings"))
+            Assert.Equal(1, Click(form, "btnDelete"))
+        End Using
+        Assert.Equal(0L, Database.Scalar("SELECT COUNT(*) FROM PenaltyProfile"))
+        Using form As mngPenaltyProfiles = Opened(Of mngPenaltyProfiles)()
+            Assert.Equal(CByte(4), Part(Of ImageComboBoxEdit)(form, "cmbPenaltyRecordingTimeTypeID").EditValue)
+            Assert.True(Part(Of CheckEdit)(form, "chkUseRounding").Checked)
+            Assert.Equal("500", Part(Of TextEdit)(form, "txtRoundAmount").EditValue)
+        End Using
+    End Sub
+
+    ' J23, J26: a dues kind linked in the complex to a penalty and to an encouragement profile.
+    <Fact>
+    Public Sub ProfilesAreLinkedToADuesKindInTheGroup()
+        Dim kind As Integer = Database.Insert("INSERT INTO DuesKind (Title, DuesTypeID, IsSystematic, HavePenalty) VALUES ('Fee', 3, 0, 1)")
+        Dim penalty As Integer = PenaltyProfiles.CreatePenaltyProfile(New PenaltyProfile With {.Title = "Late"}, 1, Cs)
+        Dim encouragement As Integer = EncouragementProfiles.CreateEncouragementProfile(New EncouragementProfile With {.Title = "Early"}, 1, Cs)
+        Using form As mngPenaltyProfileDuesKinds = Opened(Of mngPenaltyProfileDuesKinds)(Sub(f) f.PenaltyProfileId = penalty)
+            Part(Of GroupSelector)(form, "GroupSelector1").EditValue = 1
+            Part(Of DevExpress.XtraTreeList.TreeList)(form, "trlsDuesOfPenaltyProfile").FindNodeByFieldValue("DuesKindID", kind).Checked = True
+            Assert.Equal(0, Click(form, "btnSave"))
+        End Using
+        Using form As mngEncouragementProfileDuesKinds = Opened(Of mngEncouragementProfileDuesKinds)(Sub(f) f.EncouragementProfileId = encouragement)
+            Part(Of GroupSelector)(form, "GroupSelector1").EditValue = 1
+            Part(Of DevExpress.XtraTreeList.TreeList)(form, "trlsDuesOfEncouragementProfile").FindNodeByFieldValue("trlscolDuesKindId", kind).Checked = True
+            Assert.Equal(0, Click(form, "btnSave"))
+        End Using
+        Assert.Equal(kind, Assert.Single(PenaltyProfiles.GetPenaltyProfileForDuesTypeAndKindInGroups(Cs, penalty, 1, 0, 0)).DuesKindID)
+        Assert.Equal(kind, Assert.Single(EncouragementProfiles.GetEncouragementProfileForDuesTypeAndKindInGroups(Cs, encouragement, 1, 0, 0)).DuesKindID)
+    End Sub
+
+    ' J24: the encouragement profiles' list shows a profile and deletes it.
+    <Fact>
+    Public Sub EncouragementProfilesListDeletesAProfile()
+        EncouragementProfiles.CreateEncouragementProfile(New EncouragementProfile With {.Title = "Early"}, 1, Cs)
+        Using form As mngEncouragementProfiles = Opened(Of mngEncouragementProfiles)()
+            Assert.Equal(1, Rows(form, "grdEncouragementProfile").Rows.Count)
+            Assert.Equal(1, Click(form, "btnDelete"))
+        End Using
+        Assert.Equal(0L, Database.Scalar("SELECT COUNT(*) FROM EncouragementProfile"))
     End Sub
 
 End Class
