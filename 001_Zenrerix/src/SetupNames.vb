@@ -258,3 +258,30 @@ Partial Class mngPenaltyProfiles
         Public Const FKConstraintRefError As String = "FOREIGN KEY constraint failed"
     End Class
 End Class
+
+Partial Friend NotInheritable Class FieldValues
+    Public Const ValZero As String = "0"
+End Class
+
+''' <summary>
+''' The receipt and payment rules' settings: the next receipt number is the one the receipts take
+''' (LastResid), and the bank wage's cost kind the one the payments file their wage under.
+''' </summary>
+Partial Class mngRecPaySetting
+    Private NotInheritable Class TableCols
+        Public Const KeyResidentCount As String = "LastResid"
+        Public Const KeyNecessaryAccount As String = "KeyNecessaryAccount"
+        Public Const KeyNecessaryPayNum As String = "KeyNecessaryPayNum"
+        Public Const KeyMustPayAllDues As String = "KeyMustPayAllDues"
+        Public Const KeyLockCreditFormPayersReciepts As String = "KeyLockCreditFormPayersReciepts"
+        Public Const KeyLockCreditAmountOfOwners As String = "KeyLockCreditAmountOfOwners"
+        Public Const KeyLockCreditAmountOfResidents As String = "KeyLockCreditAmountOfResidents"
+        Public Const KeyCostKindIdKarmozd As String = "KeyCostKindIdKarmozd"
+    End Class
+
+    Private NotInheritable Class ErrorMessages
+        Public Shared ReadOnly MsgConnectDbFailed As String = My.Resources.ErrorMessageFormat
+        Public Shared ReadOnly msgErrorDetail As String = My.Resources.RetriveData
+        Public Shared ReadOnly msgConnectDbFailedtitle As String = My.Resources.ErrorTitle
+    End Class
+End Class
