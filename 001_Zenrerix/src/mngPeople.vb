@@ -56,9 +56,9 @@ Public Class mngPeople
     ''' its value.
     ''' </summary>
     Private Sub RefreshDataSource()
-        tbPeople = Zenrerix.Core.Access.Persons.GetPersons(cn.ConnectionString)
-        ' Works on a copy so the added Status column stays out of tbPeople.
-        tblPeople = tbPeople.Copy
+        AppEntity.Persons = Zenrerix.Core.Access.Persons.GetPersons(cn.ConnectionString)
+        ' Works on a copy so the added Status column stays out of the shared list.
+        tblPeople = AppEntity.Persons.Copy
         tblPeople.Columns.Add("Status")
         Dim s As String = ""
         Dim tU As DataTable

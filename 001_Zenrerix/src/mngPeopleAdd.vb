@@ -58,7 +58,7 @@ Public Class mngPeopleAdd
                 PersonID = Core.Access.Persons.AddNewPerson(person, A.k.lho, CurrentDBSpecific.ConnectionString)
                 Me.DialogResult = Windows.Forms.DialogResult.OK
                 ' The shared list is reloaded only after the new record has been added.
-                Persons = Core.Access.Persons.GetPersons(CurrentDBSpecific.ConnectionString)
+                AppEntity.Persons = Core.Access.Persons.GetPersons(CurrentDBSpecific.ConnectionString)
                 Me.Close()
             Catch ex As Exception
                 Dim return_ = DevExpress.XtraEditors.XtraMessageBox.Show(String.Format("{0} {1}", "خطایی در هنگام ثبت اطلاعات مشتری توسط نرم افزار رخ داده است :", ex.Message), "مدیریت اطلاعات مشتری", _

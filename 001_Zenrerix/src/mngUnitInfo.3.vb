@@ -58,7 +58,7 @@ Partial Public Class mngUnitInfo
 
                     ' CByte takes the person count from 0 to 255. A count of 300 raises
                     ' OverflowException, which the catch below shows as a save error.
-                    Zenrerix.Core.Access.ResidenceRecords.Update(CInt(dtResidence.Rows(k).Item(colResidenceRecordsId)), CStr(dtResidence.Rows(k).Item(colResidenceRecordsPersonName)), CByte(dtResidence.Rows(k).Item(colResidenceRecordsPersonCount)), AccessSettings.UserId, AccessSettings.ConnectionString)
+                    Zenrerix.Core.Access.ResidenceRecords.Update(CInt(dtResidence.Rows(k).Item(GridColumn7.FieldName)), CStr(dtResidence.Rows(k).Item(colChangeDate.FieldName)), CByte(dtResidence.Rows(k).Item(colPersonCount.FieldName)), AccessSettings.UserId, AccessSettings.ConnectionString)
 
                 End If
 
@@ -79,8 +79,8 @@ Partial Public Class mngUnitInfo
                     If Not IsDBNull(dtOwners.Rows(k).Item(PersonUnitColumns.EndDate)) Then
                         objPersonUnit.EndDate = CType(dtOwners.Rows(k).Item(PersonUnitColumns.EndDate), String)
                     End If
-                    If Not IsDBNull(dtOwners.Rows(k).Item(colOwnerEntry.FieldName)) Then
-                        objPersonUnit.EntryDate = CType(dtOwners.Rows(k).Item(colOwnerEntry.FieldName), String)
+                    If Not IsDBNull(dtOwners.Rows(k).Item(colOwnerEntryDate.FieldName)) Then
+                        objPersonUnit.EntryDate = CType(dtOwners.Rows(k).Item(colOwnerEntryDate.FieldName), String)
                     End If
                     objPersonUnit.Id = CInt(dtOwners.Rows(k).Item(PersonUnitColumns.PersonUnitId))
                     objPersonUnit.IsOwner = True
@@ -146,8 +146,8 @@ Partial Public Class mngUnitInfo
                     If Not IsDBNull(dtTenants.Rows(k).Item(PersonUnitColumns.EndDate)) Then
                         objPersonUnit.EndDate = CType(dtTenants.Rows(k).Item(PersonUnitColumns.EndDate), String)
                     End If
-                    If Not IsDBNull(dtTenants.Rows(k).Item(colOwnerEntry.FieldName)) Then
-                        objPersonUnit.EntryDate = CType(dtTenants.Rows(k).Item(colOwnerEntry.FieldName), String)
+                    If Not IsDBNull(dtTenants.Rows(k).Item(colOwnerEntryDate.FieldName)) Then
+                        objPersonUnit.EntryDate = CType(dtTenants.Rows(k).Item(colOwnerEntryDate.FieldName), String)
                     End If
                     objPersonUnit.Id = CInt(dtTenants.Rows(k).Item(PersonUnitColumns.PersonUnitId))
                     objPersonUnit.IsOwner = False
@@ -232,7 +232,7 @@ Partial Public Class mngUnitInfo
 
             ' The flag is cleared only when every step above finished. After an error it stays
             ' set, so closing the form still asks about saving.
-            blnHasChanges = False
+            dataChanged = False
 
         Catch ex As Exception
             ' All failures end here, including a failed cast on a row value. Rows sent before the
@@ -395,11 +395,11 @@ Partial Public Class mngUnitInfo
 
     Private Sub mngUnitInfo_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' With auto-save checked, changes are saved without a prompt.
-        If blnHasChanges And chkAutoSaveChanges.Checked Then
+        If dataChanged And chkAutoSaveChanges.Checked Then
             ' A save stopped by validation or an error does not set e.Cancel, so the form still
             ' closes.
             xSaveChanges()
-        ElseIf blnHasChanges Then
+        ElseIf dataChanged Then
             Select Case DevExpress.XtraEditors.XtraMessageBox.Show(R.i.str_4_Ask_Save_On_Close, R.i.str_4_Changes_Not_Saved, MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button3)
                 Case DialogResult.Yes
                     xSaveChanges()

@@ -6,8 +6,6 @@ Partial Public Class mngUnitInfo
     Inherits DevExpress.XtraEditors.XtraForm
 
     Dim _isChangeByUser As Boolean
-    Private _ownerDt As DataTable
-    Private _tenantDt As DataTable
 
 #Region "Events"
     Private Sub GridViewTenants_ValidateRow(e As Object, o As DevExpress.XtraGrid.Views.Base.ValidateRowEventArgs) Handles GridViewTenants.ValidateRow
@@ -50,22 +48,22 @@ Partial Public Class mngUnitInfo
         If _isChangeByUser = True And chkAutoSaveChanges.Checked Then
             ' When the row change follows a user edit and auto-save is checked, the save call runs
             ' before the asset grid is rebound to the newly focused owner.
-            Me.Cmd_SaveAndClose()
+            Me.xSaveChanges()
         End If
         ' With no owner rows, the owner asset grid keeps whatever it was last bound to.
         If GridViewOwners.RowCount > 0 Then
             ' A new or unfilled owner row has no person id yet, so the list is requested with -1
             ' instead of the empty cell.
             If Not GridViewOwners.GetFocusedRowCellDisplayText(colPersonUnitOwnerID).Length > 0 Then
-                _ownerDt = PersonAssets.List(-1, ActiveDatabase.ConnectionString)
-                Me.grdOwnerAsset.DataSource = _ownerDt
+                dtPersonAssetsOwners = PersonAssets.List(-1, ActiveDatabase.ConnectionString)
+                Me.grdOwnerAsset.DataSource = dtPersonAssetsOwners
                 ' Clears any row changes the table holds, so only edits made after this point
                 ' count as pending.
-                _ownerDt.RejectChanges()
+                dtPersonAssetsOwners.RejectChanges()
             Else
-                _ownerDt = PersonAssets.List(GridViewOwners.GetFocusedRowCellValue(colPersonUnitOwnerID), ActiveDatabase.ConnectionString)
-                Me.grdOwnerAsset.DataSource = _ownerDt
-                _ownerDt.RejectChanges()
+                dtPersonAssetsOwners = PersonAssets.List(GridViewOwners.GetFocusedRowCellValue(colPersonUnitOwnerID), ActiveDatabase.ConnectionString)
+                Me.grdOwnerAsset.DataSource = dtPersonAssetsOwners
+                dtPersonAssetsOwners.RejectChanges()
             End If
         End If
 
@@ -77,7 +75,7 @@ Partial Public Class mngUnitInfo
         If _isChangeByUser = True And chkAutoSaveChanges.Checked Then
             ' Same auto-save rule as the owners grid. It runs before the tenant asset grid is
             ' rebound.
-            Me.Cmd_SaveAndClose()
+            Me.xSaveChanges()
         End If
 
         '-------------------------------------------------------------------------------------------------------------------
@@ -85,13 +83,13 @@ Partial Public Class mngUnitInfo
             ' The tenant asset group is enabled only once the tenants grid has at least one row.
             grpTenantAsset.Enabled = True
             If Not GridViewTenants.GetFocusedRowCellDisplayText(colPersonUnitTenantID).Length > 0 Then
-                _tenantDt = PersonAssets.List(-1, ActiveDatabase.ConnectionString)
-                Me.grdTenantAssets.DataSource = _tenantDt
-                _tenantDt.RejectChanges()
+                dtPersonAssetsTenant = PersonAssets.List(-1, ActiveDatabase.ConnectionString)
+                Me.grdTenantAssets.DataSource = dtPersonAssetsTenant
+                dtPersonAssetsTenant.RejectChanges()
             Else
-                _tenantDt = PersonAssets.List(GridViewTenants.GetFocusedRowCellDisplayText(colPersonUnitTenantID), ActiveDatabase.ConnectionString)
-                Me.grdTenantAssets.DataSource = _tenantDt
-                _tenantDt.RejectChanges()
+                dtPersonAssetsTenant = PersonAssets.List(GridViewTenants.GetFocusedRowCellDisplayText(colPersonUnitTenantID), ActiveDatabase.ConnectionString)
+                Me.grdTenantAssets.DataSource = dtPersonAssetsTenant
+                dtPersonAssetsTenant.RejectChanges()
             End If
 
         End If
@@ -175,8 +173,8 @@ Partial Public Class mngUnitInfo
 
 
         '--------------------------------------------------------------------------------------
-        LoadUnitAssets()
-        LoadTenantsList()
+        xLoadSepcials()
+        xFillAllGrids()
 
     End Sub
 
@@ -186,7 +184,7 @@ Partial Public Class mngUnitInfo
             fAdd.UnitId = UnitId
             Dim dlr = fAdd.ShowDialog
             ' The tenant list is reloaded after the dialog closes, whatever result it returns.
-            LoadTenantsList()
+            xFillAllGrids()
 
         Catch ex As Exception
             ' The message names the residence record failure together with the exception text.

@@ -48,17 +48,17 @@ Partial Public Class mngUnitInfo
     ''' These tables start empty with no columns. A grid bound to one before it is filled shows no
     ''' rows, and the same instance is reused for the life of the form.
     ''' </summary>
-    Dim UnitOwnersTable As New DataTable
-    Dim UnitTenantsTable As New DataTable
-    Dim UnitOwnersAssetsTable As New DataTable
-    Dim UnitTentnsAssetsTable As New DataTable
-    Dim UnitAssetTable As New DataTable
+    Dim dtOwners As New DataTable
+    Dim dtTenants As New DataTable
+    Dim dtPersonAssetsOwners As New DataTable
+    Dim dtPersonAssetsTenant As New DataTable
+    Dim dtUnitAsset As New DataTable
     ''' <summary>
     ''' Unlike the tables above, this one has no New, so it stays Nothing until it is assigned. Any
     ''' code that reads it before then must check for Nothing, or it will throw a
     ''' NullReferenceException.
     ''' </summary>
-    Dim UnitResidenceTable As DataTable
+    Dim dtResidence As DataTable
 
     ''' <summary>
     ''' InitializeComponent must run before anything touches a control field. Every WithEvents field

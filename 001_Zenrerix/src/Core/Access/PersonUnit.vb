@@ -163,7 +163,13 @@ Namespace Core.Access
                         GetOwner(unitId, connectionString), userId, PersianTools.GetPersianDate(Date.Now), unitId)
         End Sub
 
+        ''' <summary>
+        ''' Deletes the period; one that still has its person's assets, or tenants whose owner its
+        ''' person is in the unit, is refused with the message the unit file tells apart.
+        ''' </summary>
         Public Shared Sub Delete(ByVal personUnitId As Integer, ByVal userId As Integer, ByVal connectionString As String)
+            If CInt(Sql.Scalar(connectionString, "SELECT COUNT(*) FROM PersonAsset WHERE PersonUnitID = ?", personUnitId)) > 0 Then Throw New Exception(R.i.str_4_CanNotDeleteThisOwner_HaveAsset)
+            If CInt(Sql.Scalar(connectionString, "SELECT COUNT(*) FROM PersonUnit t JOIN PersonUnit p ON p.ID = ? WHERE t.IsOwner = 0 AND t.ID <> p.ID AND t.UnitIDNew = p.UnitIDNew AND t.OwnerID = p.PersonID", personUnitId)) > 0 Then Throw New Exception(R.i.str_4_CanNotDeleteThisPersonUnit_HaveSubTenants)
             Dim adapter As New DataAccessAdapter(connectionString)
             adapter.DeleteEntity(New PersonUnitEntity(personUnitId))
         End Sub

@@ -10,10 +10,10 @@ Namespace Core.Access
     Public Class Persons
 
         ''' <summary>
-        ''' Every person, with the columns the people grid shows.
+        ''' Every person, with the columns the people grid and the contractor selectors show.
         ''' </summary>
         Public Shared Function GetPersons(ByVal connectionString As String) As DataTable
-            Return Sql.Table(connectionString, "SELECT ID, Name, Mobile1, Phone, Credit, InitialCredit, UserName, Password, email AS Email, Mobile2, EmergencyPhone, EmergencyMobile, EmergencyAddress, MalekLivingAddress, CodeMelli, BankAccount, PersonCode, Job, ContractStartDate, ContractEndDate, Comment FROM Persons ORDER BY ID")
+            Return Sql.Table(connectionString, "SELECT ID, Name, Name AS PersonName, Mobile1, Phone, Credit, InitialCredit, UserName, Password, email AS Email, Mobile2, EmergencyPhone, EmergencyMobile, EmergencyAddress, MalekLivingAddress, CodeMelli, BankAccount, PersonCode, Job, ContractStartDate, ContractEndDate, Comment FROM Persons ORDER BY ID")
         End Function
 
         ''' <summary>

@@ -5,7 +5,7 @@ Namespace Core.Access
     ''' </summary>
     Public Class Units
 
-        Private Const UnitsWithGroup As String = "SELECT u.*, u.Id AS UnitID, g.Name AS GroupName FROM Unit u LEFT JOIN Groups g ON g.ID = u.GroupID WHERE (? = 0 OR u.GroupID = ?)"
+        Private Const UnitsWithGroup As String = "SELECT u.*, u.Id AS UnitID, g.Name AS GroupName, u.Id AS [کد واحد], g.Name AS [گروه], u.UnitName AS [شماره واحد], u.stage AS [طبقه], u.Metraj AS [متراژ], u.IsEmpty AS [واحد تخلیه شده], u.NoCharge AS [عدم محاسبه شارژ] FROM Unit u LEFT JOIN Groups g ON g.ID = u.GroupID WHERE (? = 0 OR u.GroupID = ?)"
 
         ''' <summary>
         ''' The number of units, which the start checks against the licence's limit.
@@ -30,7 +30,8 @@ Namespace Core.Access
 
         ''' <summary>
         ''' The units of the group (every group for 0) with every column and their group's name;
-        ''' the units that pay no charge only with withNoChargeUnits.
+        ''' the units that pay no charge only with withNoChargeUnits. The multi-unit selector reads the
+        ''' columns under their Persian names.
         ''' </summary>
         Public Shared Function GetUnitsAsDataTable(ByVal groupId As Integer, ByVal connectionString As String, ByVal withNoChargeUnits As Boolean, ByVal empty As EmptyStatus) As DataTable
             Dim condition As String = If(withNoChargeUnits, "", " AND u.NoCharge = 0")

@@ -1,0 +1,135 @@
+Imports System.Windows.Forms
+Imports Zenrerix.Core.Access
+
+''' <summary>
+''' The people and units jobs through their own forms on a fresh database, as the program opens them.
+''' </summary>
+Public Class PeopleUnitsTests
+    Implements IDisposable
+
+    Private ReadOnly Database As New TestDatabase()
+    Private ReadOnly StartConnection As String = A.l.lvq.ConnectionString
+
+    Public Sub New()
+        A.l.lvq.ConnectionString = Database.ConnectionString
+        A.k.lho = 1
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        A.l.lvq.ConnectionString = StartConnection
+        Database.Dispose()
+    End Sub
+
+    Private Shared Function Find(ByVal form As Control, ByVal name As String) As Object
+        Return form.Controls.Find(name, True)(0)
+    End Function
+
+    Private Function AddPeriod(ByVal person As Integer, ByVal unit As Integer, ByVal isOwner As Boolean, Optional ByVal owner As Integer = 0) As Integer
+        Return Database.Insert("INSERT INTO PersonUnit (PersonID, UnitIDNew, IsOwner, Active, PersonCount, OwnerID) VALUES (?, ?, ?, 1, 2, ?)", person, unit, isOwner, owner)
+    End Function
+
+    <Fact>
+    Public Sub PeopleListSavesAnEditAndDeletesAPerson()
+        Dim tenant As Integer = Database.Insert("INSERT INTO Persons (Name, Credit) VALUES ('Tenant', 0)")
+        Dim gone As Integer = Database.Insert("INSERT INTO Persons (Name, Credit) VALUES ('Gone', 0)")
+        Using form As New mngPeople()
+            form.Show()
+            Dim people As DataTable = Find(form, "grdPeople").DataSource
+            people.Select("ID = " & tenant)(0)("Phone") = "021"
+            Find(form, "btnSaveChanges").PerformClick()
+            Assert.Equal("021", Database.Scalar("SELECT Phone FROM Persons WHERE ID = ?", tenant))
+
+            Dim view = Find(form, "grdPeople").MainView
+            view.FocusedRowHandle = view.LocateByValue("ID", gone)
+            Dialogs.Answer(Sub() Find(form, "BtnDeletePerson").PerformClick(), Sub(window) window.DialogResult = DialogResult.Yes)
+        End Using
+        Assert.Equal(0L, Database.Scalar("SELECT COUNT(*) FROM Persons WHERE ID = ?", gone))
+    End Sub
+
+    ' The contractor selector lists a person added by its "+" button.
+    <Fact>
+    Public Sub AddedPersonIsStoredAndTheContractorSelectorListsHim()
+        Using form As New mngPeopleAdd()
+            form.Show()
+            Find(form, "txtName").EditValue = "Builder"
+            Find(form, "txtJob").EditValue = "Mason"
+            Find(form, "CalcEditMoney").EditValue = 500
+            Find(form, "btnSaveChanges").PerformClick()
+            Assert.Equal(DialogResult.OK, form.DialogResult)
+            Assert.Equal("Builder|Mason|500|500", Database.Scalar("SELECT Name || '|' || Job || '|' || CAST(Credit AS INT) || '|' || CAST(InitialCredit AS INT) FROM Persons WHERE ID = ?", form.PersonID))
+            Using selector As New ContractorSelector()
+                selector.LoadData()
+                selector.EditValue = form.PersonID
+                Assert.Equal("Builder", selector.PersonName)
+            End Using
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub InitialCreditChangedFromThePeopleListMovesTheCredit()
+        Dim person As Integer = Database.Insert("INSERT INTO Persons (Name, Credit, InitialCredit) VALUES ('Owner', 300, 100)")
+        Using form As New mngPeople()
+            form.Show()
+            Dim view = Find(form, "grdPeople").MainView
+            view.FocusedRowHandle = view.LocateByValue("ID", person)
+            Dialogs.Answer(Sub() Find(form, "btnChangeInitialCredit").PerformClick(),
+                           Sub(window)
+                               Find(window, "txtNewInitialCredit").Text = "250"
+                               Find(window, "btnChange").PerformClick()
+                           End Sub)
+            Assert.Equal(450.0, CDbl(view.GetFocusedRowCellValue("Credit")))
+        End Using
+        Assert.Equal("250|450", Database.Scalar("SELECT CAST(InitialCredit AS INT) || '|' || CAST(Credit AS INT) FROM Persons WHERE ID = ?", person))
+    End Sub
+
+    <Fact>
+    Public Sub PersonAssetsOfHisUnitAreSaved()
+        Dim unit As Integer = Database.Insert("INSERT INTO Unit (UnitName, GroupID) VALUES ('1', 1)")
+        Dim person As Integer = Database.Insert("INSERT INTO Persons (Name) VALUES ('Owner')")
+        Dim period As Integer = AddPeriod(person, unit, True)
+        Dim key As Integer = Database.Insert("INSERT INTO PersonAssetType (Name) VALUES ('Key')")
+        Using form As New mngPersonAssets() With {.PersonID = person}
+            form.Show()
+            Dim assets As DataTable = Find(form, "grdAsset").DataSource
+            Dim row As DataRow = assets.NewRow()
+            row("AssetTypeId") = key
+            row("Number") = "K-7"
+            row("PersonUnitID") = period
+            assets.Rows.Add(row)
+            Find(form, "btnSaveChanges").PerformClick()
+        End Using
+        Assert.Equal("K-7", Database.Scalar("SELECT Number FROM PersonAsset WHERE PersonUnitID = ? AND AssetTypeID = ?", period, key))
+    End Sub
+
+    <Fact>
+    Public Sub MultiUnitSelectorGivesTheSelectedUnits()
+        Dim first As Integer = Database.Insert("INSERT INTO Unit (UnitName, GroupID) VALUES ('1', 1)")
+        Dim second As Integer = Database.Insert("INSERT INTO Unit (UnitName, GroupID) VALUES ('2', ?)", Database.Insert("INSERT INTO Groups (Name) VALUES ('Block B')"))
+        Using form As New Form(), selector As New MultiUnitSelector()
+            form.Controls.Add(selector)
+            form.Show()
+            selector.LoadData(0)
+            Find(selector, "btnSelectAllUnits").PerformClick()
+            Assert.Equal({first, second}, selector.EditValue.OrderBy(Function(id) id))
+        End Using
+    End Sub
+
+    ' mngUnitInfo tells these refusals apart by their messages.
+    <Fact>
+    Public Sub PeriodWithAssetsOrTenantsUnderItIsNotDeleted()
+        Dim unit As Integer = Database.Insert("INSERT INTO Unit (UnitName, GroupID) VALUES ('1', 1)")
+        Dim owner As Integer = Database.Insert("INSERT INTO Persons (Name) VALUES ('Owner')")
+        Dim tenant As Integer = Database.Insert("INSERT INTO Persons (Name) VALUES ('Tenant')")
+        Dim ownerPeriod As Integer = AddPeriod(owner, unit, True)
+        Dim tenantPeriod As Integer = AddPeriod(tenant, unit, False, owner)
+        Database.Insert("INSERT INTO PersonAsset (PersonUnitID, Number) VALUES (?, 'K-1')", tenantPeriod)
+
+        Assert.Equal(A.StrReg.GetReg("str_4_CanNotDeleteThisPersonUnit_HaveSubTenants"), Assert.ThrowsAny(Of Exception)(Sub() PersonUnit.Delete(ownerPeriod, 1, Database.ConnectionString)).Message)
+        Assert.Equal(A.StrReg.GetReg("str_4_CanNotDeleteThisOwner_HaveAsset"), Assert.ThrowsAny(Of Exception)(Sub() PersonUnit.Delete(tenantPeriod, 1, Database.ConnectionString)).Message)
+        Database.Insert("DELETE FROM PersonAsset")
+        PersonUnit.Delete(tenantPeriod, 1, Database.ConnectionString)
+        PersonUnit.Delete(ownerPeriod, 1, Database.ConnectionString)
+        Assert.Equal(0L, Database.Scalar("SELECT COUNT(*) FROM PersonUnit"))
+    End Sub
+
+End Class
