@@ -131,7 +131,7 @@ Namespace Core.Access
             Dim where As String = If(withSystemPersons, "", " AND COALESCE(p.UserName, '') = ''")
             If onlyActiveOwnerTenant Or onlyWithUnits Then where &= " AND l.ID IS NOT NULL"
             Dim unitCode As String = "l.UnitName || CASE WHEN l.Active = 0 THEN ' (' || ? || ')' ELSE '' END"
-            Return Sql.Table(connectionString, "SELECT p.ID, p.ID AS PersonID, p.ID AS [شناسه], p.Name, p.Name AS FullName, p.Name AS Title, p.Name AS [نام], p.Mobile1, TRIM(COALESCE(p.Mobile1, '') || ' ' || COALESCE(p.Mobile2, '') || ' ' || COALESCE(p.Phone, '')) AS Tel, p.BankAccount, p.Credit, l.ID AS PersonUnitID, l.UnitIDNew AS UnitID, l.GroupID, l.GroupName, " &
+            Return Sql.Table(connectionString, "SELECT p.ID, p.ID AS PersonID, p.ID AS [شناسه], p.Name, p.Name AS FullName, p.Name AS Title, p.Name AS [نام], p.Mobile1, p.Phone AS Bizcode, TRIM(COALESCE(p.Mobile1, '') || ' ' || COALESCE(p.Mobile2, '') || ' ' || COALESCE(p.Phone, '')) AS Tel, p.BankAccount, p.Credit, l.ID AS PersonUnitID, l.UnitIDNew AS UnitID, l.GroupID, l.GroupName, " &
                              unitCode & " AS UnitCode, l.UnitName AS [څUnitCode], l.GroupName AS [څBlockCode], CASE WHEN l.IsOwner = 1 THEN " & unitCode & " END AS Owner, CASE WHEN l.IsOwner = 0 THEN " & unitCode & " END AS Tenant " &
                              "FROM Persons p LEFT JOIN (SELECT pu.*, u.UnitName, u.GroupID, u.IsEmpty, g.Name AS GroupName FROM PersonUnit pu JOIN Unit u ON u.Id = pu.UnitIDNew LEFT JOIN Groups g ON g.ID = u.GroupID) l " &
                              "ON l.PersonID = p.ID AND l.UnitIDNew <> ? AND (? = 0 OR l.GroupID = ?) AND (? = 0 OR l.UnitIDNew = ?)" & onPeriod & " WHERE (? = 0 OR p.ID = ?)" & where & " ORDER BY p.Name, p.ID, l.Active DESC",
