@@ -308,7 +308,7 @@ Partial Public Class coreMain
         Dim dr = f.ShowDialog
         ' The unit list is refiltered and reloaded after the dialog closes, so edits made there
         ' appear here.
-        FilterUnits(False)
-        LoadUnits()
+        UnitSelector1.LoadData(0)
+        ShowStatisticCharts()
     End Sub
 End Class

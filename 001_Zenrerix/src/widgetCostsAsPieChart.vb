@@ -216,7 +216,7 @@ Public Class widgetCostsAsPieChart
 
     Private Sub ChartCosts_ObjectSelected(sender As System.Object, e As HotTrackEventArgs) Handles ChartCosts.ObjectSelected
         ' When access is denied, the click is ignored without a message.
-        If Not Access.Security.GetAccess(Application.ReportCostResource, 15, HelpersS.DatabaseConnection.ConnectionString) Then Exit Sub
+        If Not Access.Security.GetAccess(A.k.lhp, 15, HelpersS.DatabaseConnection.ConnectionString) Then Exit Sub
         If TypeOf e.AdditionalObject Is SeriesPoint Then
             Dim Argument As String = CType(e.AdditionalObject, SeriesPoint).Argument
             ' The merged "others" slice has no single group behind it, so it opens no report.

@@ -25,4 +25,11 @@ Public NotInheritable Class Dialogs
         Return captions
     End Function
 
+    ''' <summary>
+    ''' Runs the action, answering each modal window it opens with the given result; gives how many.
+    ''' </summary>
+    Public Shared Function Answer(ByVal result As DialogResult, ByVal action As Action) As Integer
+        Return Answer(action, Sub(window) window.DialogResult = result).Count
+    End Function
+
 End Class
