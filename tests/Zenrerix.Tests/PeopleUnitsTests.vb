@@ -77,6 +77,7 @@ Public Class PeopleUnitsTests
                                Find(window, "txtNewInitialCredit").Text = "250"
                                Find(window, "btnChange").PerformClick()
                            End Sub)
+            Assert.Equal("250|450", Database.Scalar("SELECT CAST(InitialCredit AS INT) || '|' || CAST(Credit AS INT) FROM Persons WHERE ID = ?", person))
             Assert.Equal(450.0, CDbl(view.GetFocusedRowCellValue("Credit")))
         End Using
         Assert.Equal("250|450", Database.Scalar("SELECT CAST(InitialCredit AS INT) || '|' || CAST(Credit AS INT) FROM Persons WHERE ID = ?", person))
