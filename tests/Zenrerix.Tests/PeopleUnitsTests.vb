@@ -80,7 +80,6 @@ Public Class PeopleUnitsTests
             Assert.Equal("250|450", Database.Scalar("SELECT CAST(InitialCredit AS INT) || '|' || CAST(Credit AS INT) FROM Persons WHERE ID = ?", person))
             Assert.Equal(450.0, CDbl(view.GetFocusedRowCellValue("Credit")))
         End Using
-        Assert.Equal("250|450", Database.Scalar("SELECT CAST(InitialCredit AS INT) || '|' || CAST(Credit AS INT) FROM Persons WHERE ID = ?", person))
     End Sub
 
     <Fact>
