@@ -37,7 +37,7 @@ Public Class optEditPayment
 
             If Valid = True Then
 
-                EditPayment(RecID, CType(rdrgrpPayKind.EditValue, Zenrerix.Core.PayMethods), A.k.lho, mSession.connection.ConnectionString, PersianDatePickerPayDate.PersianText.Text, cmbAccounts.EditValue, txtRefNo.Text, MemoExEdit1.Text)
+                Payments.EditPayment(RecID, CType(rdrgrpPayKind.EditValue, Zenrerix.Core.PayMethods), A.k.lho, mSession.connection.ConnectionString, PersianDatePickerPayDate.PersianText.Text, cmbAccounts.EditValue, txtRefNo.Text, MemoExEdit1.Text)
 
                 ' Reached only when the save does not throw, so a failed save leaves the dialog
                 ' open.
@@ -64,7 +64,7 @@ Public Class optEditPayment
 
             cmbAccounts.Properties.Items.Clear()
 
-            Dim Accounts As List(Of Account) = GetAccounts(mSession.connection.ConnectionString, False)
+            Dim Accounts As List(Of Account) = Core.Access.Accounts.GetAccounts(mSession.connection.ConnectionString, False)
 
             For i = 0 To Accounts.Count - 1
                 Dim NewItem As ImageComboBoxItem = New ImageComboBoxItem With {.Description = Accounts(i).Name, .Value = Accounts(i).Id}
@@ -80,7 +80,7 @@ Public Class optEditPayment
             dtSqlCondition.Add(RecID)
 
 
-            Dim dt As DataTable = ListPayments("", "", "", "", "", "", "", True, "", "", Zenrerix.Core.ChequeStatus.All, True, "", dtSqlCondition, "ZenrerixCheque.PayDate", "ZenrerixCheque.ChequeNo", "ZenrerixChequeHistory .HistoryNumber", mSession.connection.ConnectionString, 0, 0, True, False, "", "", "", "", "", False, True, "", True, True, Nothing, False, False)
+            Dim dt As DataTable = Payments.ListPayments("", "", "", "", "", "", "", True, "", "", Zenrerix.Core.ChequeStatus.All, True, "", dtSqlCondition, "ZenrerixCheque.PayDate", "ZenrerixCheque.ChequeNo", "ZenrerixChequeHistory .HistoryNumber", mSession.connection.ConnectionString, 0, 0, True, False, "", "", "", "", "", False, True, "", True, True, Nothing, False, False)
 
             Me.PersianDatePickerPayDate.PersianText.Text = dt.Rows(0).Item("PayDateString")
             If Not IsDBNull(dt.Rows(0).Item("AccountId")) Then Me.cmbAccounts.EditValue = dt.Rows(0).Item("AccountId")

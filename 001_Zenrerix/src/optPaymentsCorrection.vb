@@ -73,6 +73,8 @@ Public Class optPaymentsCorrection
             ' Each due gets the next receipt number. The new last number is saved only after
             ' Commit, so a failed run leaves the setting unchanged.
             Dim intResidNo As Integer = Convert.ToInt32(A.l.lwc("LastResid", ""))
+            ' The receipts are logged after Commit, on a connection of the log's own.
+            Dim logged As New List(Of Integer)
             ' Works on the rows left by the last Show click. If Show was never clicked, the table
             ' is empty: nothing is written and the setting is saved back unchanged.
             For Each drDue As DataRow In dtbDues.Rows
@@ -124,10 +126,13 @@ Public Class optPaymentsCorrection
                 entDue.UpdatePersonId = AuthorizedPerson.Id
                 Dim dueResult2 As Boolean = da.SaveEntity(entDue)
                 intResidNo += 1
-                Logs.Insert(LogSections.RecMoney, LogActions.Insert, entRecMoney.Id, AuthorizedPerson.Id, "", ClassData.cnString.ConnectionString)
+                logged.Add(entRecMoney.Id)
             Next
             ' All rows are committed together. If any row throws first, Commit is never reached.
             da.Commit()
+            For Each id As Integer In logged
+                Logs.Insert(LogSections.RecMoney, LogActions.Insert, id, AuthorizedPerson.Id, "", ClassData.cnString.ConnectionString)
+            Next
             Settings.SetSettingValue("LastResid", intResidNo.ToString, AuthorizedPerson.Id, ClassData.cnString.ConnectionString)
             A.l.lvz = Settings.GetAllSettingValues(ClassData.cnString.ConnectionString)
             Dim drMsg As DialogResult = XtraMessageBox.Show("فرآیند تصحیح سطر های نا هماهنگ با موفقیت به انجام رسید", "اتمام تصحیح", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)

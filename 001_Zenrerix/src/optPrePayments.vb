@@ -271,7 +271,7 @@ Public Class optPrePayments
             Next
 
 
-            Me.PersonSelector1.LoadData(PersonListScheme.DefaultScheme)
+            Me.PersonSelector1.LoadData(PersonListScheme.DefaultScheme, False)
             ' Index 1 makes bank transfer the default in place of the designer's cash value. This
             ' raises SelectedIndexChanged before any account is chosen.
             Me.rdrgrpPayKind.SelectedIndex = 1

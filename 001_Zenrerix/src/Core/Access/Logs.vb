@@ -6,6 +6,18 @@ Namespace Core.Access
     ''' </summary>
     Public Class Logs
 
+        ''' <summary>
+        ''' The log's sections past those the log report lists, and its actions as the report
+        ''' numbers them.
+        ''' </summary>
+        Public Enum LogSections
+            RecMoney = 57
+        End Enum
+
+        Public Enum LogActions
+            Insert = 3
+        End Enum
+
         Public Shared Sub Insert(ByVal section As Integer, ByVal action As Integer, ByVal itemId As Integer, ByVal userId As Integer, ByVal description As String, ByVal connectionString As String)
             Sql.Execute(connectionString, "INSERT INTO Logs (Section, Action, ItemID, UserID, Description, ActionDate, ActionTime) VALUES (?, ?, ?, ?, ?, ?, ?)",
                         section, action, itemId, userId, description, PersianTools.GetPersianDate(Date.Now), Date.Now.ToString("HH:mm:ss"))

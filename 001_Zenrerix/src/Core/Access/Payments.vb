@@ -245,6 +245,15 @@ Namespace Core.Access
             End Using
         End Function
 
+        ''' <summary>
+        ''' Stores the payment's date, pay method, account, reference and comment as edited.
+        ''' </summary>
+        Public Shared Sub EditPayment(ByVal id As Integer, ByVal payMethod As PayMethods, ByVal userId As Integer, ByVal connectionString As String, ByVal payDate As String,
+                                      ByVal accountId As Object, ByVal reference As String, ByVal comment As String)
+            Sql.Execute(connectionString, "UPDATE RecMoney SET RecDate = ?, PayKind = ?, AccountID = ?, ReferenceID = ?, Comment = ?, UpdateDate = ?, UpdatePersonID = ? WHERE ID = ?",
+                        payDate, CInt(payMethod).ToString(), If(accountId, DBNull.Value), reference, comment, PersianTools.GetPersianDate(Now), userId, id)
+        End Sub
+
         Public Shared Function [Get](ByVal id As Integer, ByVal connectionString As String) As Payment
             Dim receipt As RecMoneyEntity = ReceivedMoneys.GetReceivedMoneyEntity(id, connectionString)
             Return New Payment With {.InsertDate = receipt.InsertDate, .InsertPersonID = receipt.InsertPersonId, .UpdateDate = receipt.UpdateDate, .UpdatePersonID = receipt.UpdatePersonId}
@@ -258,10 +267,10 @@ Namespace Core.Access
             Return CInt(Sql.Scalar(connectionString, "SELECT COUNT(*) FROM RecMoney"))
         End Function
 
-        Private Const ListSelect As String = "SELECT m.ID, m.ResidNo, m.ResidNo AS ResidNumber, m.RecDate, m.RecDate AS VajhDate, m.RecDate AS PayDate, m.Amount, m.Amount AS Money, " &
+        Private Const ListSelect As String = "SELECT m.ID, m.ResidNo, m.ResidNo AS ResidNumber, m.RecDate, m.RecDate AS VajhDate, m.RecDate AS PayDate, m.RecDate AS PayDateString, m.Amount, m.Amount AS Money, " &
             "m.Amount AS FromNumber, m.PayerID, m.PayerID AS PersonId, p.Name AS Payer, p.Name AS PersonName, p.Name, p.CodeMelli, p.PersonCode, p.PersonCode AS ClubStudentCode, " &
-            "p.MalekLivingAddress AS Address, p.BankAccount AS ShabaNumber, NULL AS CardNumber, NULL AS StudentId, m.PayKind, m.PayKind AS VajhType, m.PayKind AS TypePay, " &
-            "m.ReferenceID, m.AccountID, a.Name AS AccountName, m.Comment, m.Comment AS Description, '' AS VajhDescription, m.OldCredit, m.NewCredit, m.ExtraPaid, m.isCancel, " &
+            "p.MalekLivingAddress AS Address, p.BankAccount AS ShabaNumber, NULL AS CardNumber, NULL AS StudentId, m.PayKind, m.PayKind AS VajhType, m.PayKind AS TypePay, m.PayKind AS PayMethod, " &
+            "m.ReferenceID, m.ReferenceID AS RefrenceNumber, m.AccountID, a.Name AS AccountName, m.Comment, m.Comment AS Description, '' AS VajhDescription, m.OldCredit, m.NewCredit, m.ExtraPaid, m.isCancel, " &
             "m.RemainingDuesAmount, m.InsertPersonID AS InsertedByPersonId, (SELECT COUNT(*) FROM ExpensePaymentHistory e WHERE e.RecMoneyID = m.ID) > 0 AS UsedInExp, " &
             "(SELECT GROUP_CONCAT(IFNULL(k.Title, '') || ' ' || IFNULL(d.DuesDate, '') || ': ' || r.PartialAmount, ', ') FROM RecMoneyDetails r JOIN Dues d ON d.Id = r.DuesID " &
             "LEFT JOIN DuesKind k ON k.Id = d.DuesKindID WHERE r.RecMoneyID = m.ID AND r.IsCanceled = 0) AS Details, " &
