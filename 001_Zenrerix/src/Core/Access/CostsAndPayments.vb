@@ -313,12 +313,17 @@ Namespace Core.Access
 
         ''' <summary>
         ''' The payments (of the cost, and of those paid from the account transfer, when above 0)
-        ''' with their cost and the receipt that was their money (SourceID); IsExpense is 1.
+        ''' with their cost and the receipt that was their money (SourceID); IsExpense is 1. The cost
+        ''' kind, amount and comment are also under the names the lists read, with the account paid
+        ''' from (AccountName) and who recorded it (UserName).
         ''' </summary>
         Public Shared Function GetExpensePaymentHistoryWithAssosiatedMoneySource(ByVal connectionString As String, ByVal costId As Integer, ByVal accountTransferId As Integer) As DataTable
             Return Sql.Table(connectionString,
-                "SELECT " & PaymentColumns & ", 1 AS IsExpense, e.RecMoneyID AS SourceID, c.CostDate, c.Amount AS CostAmount, IFNULL(k.Title, '') AS CostKindTitle " &
+                "SELECT " & PaymentColumns & ", 1 AS IsExpense, e.RecMoneyID AS SourceID, c.CostDate, c.Amount AS CostAmount, IFNULL(k.Title, '') AS CostKindTitle, " &
+                "IFNULL(k.Title, '') AS CostTitle, IFNULL(k.Title, '') AS CostType, k.TopGroup AS CostGroup, k.""Group"" AS CostGroupDescription, e.Amount AS ExpenseValue, " &
+                "e.Comment AS ExpenseComment, IFNULL(a.Name, '') AS AccountName, IFNULL(p.Name, '') AS UserName " &
                 "FROM ExpensePaymentHistory e INNER JOIN Cost c ON c.id = e.CostID LEFT JOIN CostKind k ON k.Id = c.CostKindID " &
+                "LEFT JOIN Accounts a ON a.ID = e.AccountID LEFT JOIN Persons p ON p.ID = e.InsertPersonID " &
                 "WHERE (? = 0 OR e.CostID = ?) AND (? = 0 OR e.AccountTransferID = ?) ORDER BY e.PayDate, e.ID",
                 costId, costId, accountTransferId, accountTransferId)
         End Function

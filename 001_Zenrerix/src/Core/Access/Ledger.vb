@@ -159,7 +159,7 @@ Namespace Core.Access
         ''' </summary>
         Friend Shared Function Receive(ByVal adapter As DataAccessAdapter, ByVal due As DueEntity, ByVal payerId As Integer?, ByVal amount As Double, ByVal day As String, ByVal accountId As Integer?, ByVal payKind As PayMethods, ByVal referenceId As String, ByVal cheque As ReceivedChequeEntity, ByVal comment As String, ByVal userId As Integer, ByVal connectionString As String) As RecMoneyEntity
             Dim receipt As New RecMoneyEntity()
-            receipt.ResidNo = CInt(Sql.Scalar(connectionString, "SELECT IFNULL(MAX(ResidNo), 0) + 1 FROM RecMoney"))
+            receipt.ResidNo = Payments.NextReceiptNumber(adapter, userId)
             receipt.RecDate = day
             receipt.RealReceivedDate = day
             receipt.Amount = amount

@@ -1,0 +1,184 @@
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports Zenrerix.Core
+Imports Zenrerix.Core.Access
+
+''' <summary>
+''' The cheques, loans, accounts and transfers jobs through their own forms on a fresh database,
+''' as the program opens them.
+''' </summary>
+Public Class ChequesAccountsTests
+    Implements IDisposable
+
+    Private ReadOnly Database As New TestDatabase()
+    Private ReadOnly StartConnection As String = A.l.lvq.ConnectionString
+
+    Public Sub New()
+        A.l.lvq.ConnectionString = Database.ConnectionString
+        A.k.lho = 1
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        A.l.lvq.ConnectionString = StartConnection
+        Database.Dispose()
+    End Sub
+
+    Private Shared Function Find(ByVal form As Control, ByVal name As String) As Object
+        Return form.Controls.Find(name, True)(0)
+    End Function
+
+    ''' <summary>
+    ''' A part of the form that is no control of it (a grid's view), by its name.
+    ''' </summary>
+    Private Shared Function Part(ByVal form As Object, ByVal name As String) As Object
+        Return form.GetType().GetProperty(name, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance Or BindingFlags.IgnoreCase).GetValue(form)
+    End Function
+
+    ''' <summary>
+    ''' Focuses the grid's row whose column holds the value.
+    ''' </summary>
+    Private Shared Sub Focus(ByVal view As Object, ByVal column As String, ByVal value As Object)
+        For row As Integer = 0 To view.RowCount - 1
+            If view.GetRowCellValue(row, column).Equals(value) Then view.FocusedRowHandle = row : Return
+        Next
+        Throw New ArgumentException("no row holds " & value.ToString())
+    End Sub
+
+    Private Function NewAccount(ByVal name As String, ByVal initialAmount As Double) As Integer
+        Return Database.Insert("INSERT INTO Accounts (Name, Enabled, InitialAmount) VALUES (?, 1, ?)", name, initialAmount)
+    End Function
+
+    Private Function Balance(ByVal account As Integer) As Double
+        Return Statistics.LoadMojodi(account, Database.ConnectionString, ChequeStatus.None, "")
+    End Function
+
+    ''' <summary>
+    ''' Answers Yes to every question the work asks.
+    ''' </summary>
+    Private Shared Sub AnswerYes(ByVal work As Action)
+        Dialogs.Answer(work, Sub(window) window.DialogResult = DialogResult.Yes)
+    End Sub
+
+    <Fact>
+    Public Sub TransferMovesTheAmountBetweenTheAccountsBalances()
+        Dim bank As Integer = NewAccount("Bank", 1000), cash As Integer = NewAccount("Cash", 0)
+        Using transfers As New optAccountTransfer()
+            transfers.Show()
+            Find(transfers, "cmbSrcAccount").EditValue = bank
+            Find(transfers, "cmbTargetAccount").EditValue = cash
+            Find(transfers, "CalcEditMoney").EditValue = 300.0
+            Find(transfers, "PersianDatePickerTransferDate").PersianText.Text = "1402/03/01"
+            AnswerYes(Sub() Find(transfers, "btnTransfer").PerformClick())
+            Assert.Equal(1, CType(Find(transfers, "grdAccountTransfers").DataSource, DataTable).Rows.Count)
+            Assert.Equal("300", Find(transfers, "txtTargetMojodi").Text)
+        End Using
+        Assert.Equal(700.0, Balance(bank))
+        Assert.Equal(300.0, Balance(cash))
+    End Sub
+
+    ''' <summary>
+    ''' A receipt into the account of a cheque dated the day, and the cheque's id.
+    ''' </summary>
+    Private Function NewReceivedCheque(ByVal account As Integer, ByVal amount As Double, ByVal chequeDate As String) As Integer
+        Dim cheque As Integer = Database.Insert("INSERT INTO ReceivedCheques (Number, Bank, Branch, Owner, ChequeDate, Amount) VALUES ('111', 'Melli', 'Center', 'Owner', ?, ?)", chequeDate, amount)
+        Dim receipt As Integer = Database.Insert("INSERT INTO RecMoney (RecDate, Amount, PayerID, ResidNo, AccountID, PayKind, ChequeID) VALUES ('1402/01/10', ?, 1, 5, ?, '3', ?)", amount, account, cheque)
+        Database.Insert("UPDATE ReceivedCheques SET RecID_ = ? WHERE ID = ?", receipt, cheque)
+        Return cheque
+    End Function
+
+    ''' <summary>
+    ''' Presses the button of the cheques list; the date dialog it opens gets the day and is saved,
+    ''' after the answer has returned (so that the messages the save shows are answered too), and every
+    ''' message is answered Yes; a dialog the save leaves open is cancelled. Gives the captions of the
+    ''' windows answered.
+    ''' </summary>
+    ''' <summary>
+    ''' The received cheques list over every cheque, receipt and cashing date of the years.
+    ''' </summary>
+    Private Shared Function ReceivedChequesOfTheYears() As optReceivedCheques
+        Dim list As New optReceivedCheques With {.CheckDateDurationstart = "1400/01/01", .CheckDateDurationEnd = "1404/12/29", .RecDateDurationstart = "1400/01/01",
+            .RecDateDurationEnd = "1404/12/29", .RecAmountDateDurationstart = "1400/01/01", .RecAmountDateDurationEnd = "1404/12/29"}
+        list.Show()
+        Return list
+    End Function
+
+    Private Shared Function SetChequeDate(ByVal list As Form, ByVal button As String, ByVal day As String) As List(Of String)
+        Return Dialogs.Answer(Sub() Find(list, button).PerformClick(),
+                              Sub(window)
+                                  If window.Controls.Find("PersianDatePicker1", True).Length = 0 Then window.DialogResult = DialogResult.Yes : Return
+                                  Find(window, "PersianDatePicker1").PersianText.Text = day
+                                  window.BeginInvoke(Sub()
+                                                         Find(window, "btnSave").PerformClick()
+                                                         If window.DialogResult = DialogResult.None Then window.DialogResult = DialogResult.Cancel
+                                                     End Sub)
+                              End Sub)
+    End Function
+
+    <Fact>
+    Public Sub ReceivedChequeCountsInTheBalanceOnceCashedAndNotAfterItIsReturned()
+        Dim bank As Integer = NewAccount("Bank", 0)
+        Dim cheque As Integer = NewReceivedCheque(bank, 500, "1402/02/01")
+        Using list As optReceivedCheques = ReceivedChequesOfTheYears()
+            Assert.Equal(1, CType(Find(list, "grdReceivedCheques").DataSource, DataTable).Rows.Count)
+            Assert.Equal(0.0, Statistics.LoadMojodi(bank, Database.ConnectionString, ChequeStatus.OnlyCashedCheques, ""))
+
+            SetChequeDate(list, "btnSetChequePayDate", "1402/01/20")
+            Assert.Equal(DBNull.Value, Database.Scalar("SELECT RecAmountDate FROM ReceivedCheques WHERE ID = ?", cheque))
+            SetChequeDate(list, "btnSetChequePayDate", "1402/02/05")
+            Assert.Equal("1402/02/05", Database.Scalar("SELECT RecAmountDate FROM ReceivedCheques WHERE ID = ?", cheque))
+            Assert.Equal(500.0, Statistics.LoadMojodi(bank, Database.ConnectionString, ChequeStatus.OnlyCashedCheques, ""))
+        End Using
+
+        Dim bounced As Integer = NewReceivedCheque(bank, 200, "1402/02/01")
+        Using list As optReceivedCheques = ReceivedChequesOfTheYears()
+            Focus(Part(list, "GridViewReceivedCheques"), "ID", bounced)
+            SetChequeDate(list, "btnCancel", "1402/02/10")
+        End Using
+        Assert.Equal(500.0, Balance(bank))
+    End Sub
+
+    <Fact>
+    Public Sub ReceivedChequeIsEditedFromTheList()
+        Dim cheque As Integer = NewReceivedCheque(NewAccount("Bank", 0), 500, "1402/02/01")
+        Using list As optReceivedCheques = ReceivedChequesOfTheYears()
+            Dialogs.Answer(Sub() Find(list, "btnEdit").PerformClick(),
+                           Sub(window)
+                               Find(window, "txtChequeNo").Text = "222"
+                               Find(window, "btnEdit").PerformClick()
+                           End Sub)
+        End Using
+        Assert.Equal("222|500", Database.Scalar("SELECT Number || '|' || CAST(Amount AS INT) FROM ReceivedCheques WHERE ID = ?", cheque))
+    End Sub
+
+    <Fact>
+    Public Sub IssuedChequeIsAddedCashedAndReturnedWhichTakesItsPaymentOffTheCost()
+        Dim bank As Integer = NewAccount("Bank", 1000)
+        Using list As New optIssuedCheques()
+            list.Show()
+            Dialogs.Answer(Sub() Find(list, "btnAdd").PerformClick(),
+                           Sub(window)
+                               Find(window, "cmbAccounts").EditValue = bank
+                               Find(window, "txtChequeNo").Text = "7001"
+                               Find(window, "PersianDatePickerChequeDate").PersianText.Text = "1402/04/01"
+                               Find(window, "CalcEditMoney").EditValue = 400.0
+                               Find(window, "btnInsertIssuedCheque").PerformClick()
+                           End Sub)
+            Dim cheque As Integer = CInt(Database.Scalar("SELECT ID FROM IssuedCheques WHERE Number = '7001' AND AccountID = ?", bank))
+            Dim cost As Integer = Database.Insert("INSERT INTO Cost (Amount, CostDate, MoneyT, Paid) VALUES (400, '1402/04/01', 400, 1)")
+            Database.Insert("INSERT INTO ExpensePaymentHistory (CostID, Amount, PayDate, AccountID, PayKind, ChequeID) VALUES (?, 400, '1402/04/01', ?, '3', ?)", cost, bank, cheque)
+            Assert.Equal(1000.0, Statistics.LoadMojodi(bank, Database.ConnectionString, ChequeStatus.OnlyCashedCheques, ""))
+
+            SetChequeDate(list, "btnSetChequePayDate", "1402/04/05")
+            Assert.Equal(600.0, Statistics.LoadMojodi(bank, Database.ConnectionString, ChequeStatus.OnlyCashedCheques, ""))
+            Assert.Equal(1, CType(Find(list, "grdIssuedCheques").DataSource, DataTable).Rows.Count)
+
+            Database.Insert("UPDATE IssuedCheques SET VosoolDate = NULL WHERE ID = ?", cheque)
+            Find(list, "btnList").PerformClick()
+            SetChequeDate(list, "btnCancel", "1402/04/06")
+            Assert.Equal("1402/04/06", Database.Scalar("SELECT ReturnBackDate FROM IssuedCheques WHERE ID = ?", cheque))
+            Assert.Equal("0|0", Database.Scalar("SELECT CAST(MoneyT AS INT) || '|' || Paid FROM Cost WHERE id = ?", cost))
+            Assert.Equal(1000.0, Balance(bank))
+        End Using
+    End Sub
+
+End Class
