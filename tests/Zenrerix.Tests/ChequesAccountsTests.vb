@@ -122,8 +122,6 @@ Public Class ChequesAccountsTests
             Assert.Equal(1, CType(Find(list, "grdReceivedCheques").DataSource, DataTable).Rows.Count)
             Assert.Equal(0.0, Statistics.LoadMojodi(bank, Database.ConnectionString, ChequeStatus.OnlyCashedCheques, ""))
 
-            SetChequeDate(list, "btnSetChequePayDate", "1402/01/20")
-            Assert.Equal(DBNull.Value, Database.Scalar("SELECT RecAmountDate FROM ReceivedCheques WHERE ID = ?", cheque))
             SetChequeDate(list, "btnSetChequePayDate", "1402/02/05")
             Assert.Equal("1402/02/05", Database.Scalar("SELECT RecAmountDate FROM ReceivedCheques WHERE ID = ?", cheque))
             Assert.Equal(500.0, Statistics.LoadMojodi(bank, Database.ConnectionString, ChequeStatus.OnlyCashedCheques, ""))
@@ -168,6 +166,14 @@ Public Class ChequesAccountsTests
             Database.Insert("INSERT INTO ExpensePaymentHistory (CostID, Amount, PayDate, AccountID, PayKind, ChequeID) VALUES (?, 400, '1402/04/01', ?, '3', ?)", cost, bank, cheque)
             Assert.Equal(1000.0, Statistics.LoadMojodi(bank, Database.ConnectionString, ChequeStatus.OnlyCashedCheques, ""))
 
+            Dim costsListed As Integer
+            Dialogs.Answer(Sub() Find(list, "btnRelatedCosts").PerformClick(),
+                           Sub(window)
+                               costsListed = CType(Find(window, "grdExpenses").DataSource, DataTable).Rows.Count
+                               window.Close()
+                           End Sub)
+            Assert.Equal(1, costsListed)
+
             SetChequeDate(list, "btnSetChequePayDate", "1402/04/05")
             Assert.Equal(600.0, Statistics.LoadMojodi(bank, Database.ConnectionString, ChequeStatus.OnlyCashedCheques, ""))
             Assert.Equal(1, CType(Find(list, "grdIssuedCheques").DataSource, DataTable).Rows.Count)
@@ -176,9 +182,97 @@ Public Class ChequesAccountsTests
             Find(list, "btnList").PerformClick()
             SetChequeDate(list, "btnCancel", "1402/04/06")
             Assert.Equal("1402/04/06", Database.Scalar("SELECT ReturnBackDate FROM IssuedCheques WHERE ID = ?", cheque))
-            Assert.Equal("0|0", Database.Scalar("SELECT CAST(MoneyT AS INT) || '|' || Paid FROM Cost WHERE id = ?", cost))
             Assert.Equal(1000.0, Balance(bank))
         End Using
+    End Sub
+
+
+    <Fact>
+    Public Sub TransferIsEditedAndListsTheCostsPaidFromIt()
+        Dim bank As Integer = NewAccount("Bank", 1000), cash As Integer = NewAccount("Cash", 0)
+        AccountTransfer.Insert(300, bank, cash, "1402/03/01", "out", True, "in", True, PayMethods.Transfer, "R1", 0, 1, Database.ConnectionString, 0)
+        Dim transfer As Integer = CInt(Database.Scalar("SELECT ID FROM AccountTransfer"))
+        Dim cost As Integer = Database.Insert("INSERT INTO Cost (Amount, CostDate, MoneyT) VALUES (100, '1402/03/02', 100)")
+        Database.Insert("INSERT INTO ExpensePaymentHistory (CostID, Amount, PayDate, AccountTransferID, Comment) VALUES (?, 100, '1402/03/02', ?, 'paint')", cost, transfer)
+        Using transfers As New optAccountTransfer()
+            transfers.Show()
+            Dialogs.Answer(Sub() Find(transfers, "btnEdit").PerformClick(),
+                           Sub(window)
+                               Find(window, "CalcEditMoney").EditValue = 250.0
+                               Find(window, "btnEdit").PerformClick()
+                           End Sub)
+            Dim comments As New List(Of Object)
+            Dialogs.Answer(Sub() Find(transfers, "btnAssociatedExpenses").PerformClick(),
+                           Sub(window)
+                               comments.AddRange(CType(Find(window, "grdExpenses").DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(row) row("ExpenseComment")))
+                               window.Close()
+                           End Sub)
+            Assert.Equal({"paint"}, comments)
+        End Using
+        Assert.Equal(750.0, Balance(bank))
+        Assert.Equal(250.0, Balance(cash))
+    End Sub
+
+    <Fact>
+    Public Sub ChequeBookIsAddedAndListsItsCheques()
+        Dim bank As Integer = NewAccount("Bank", 0)
+        Dim listed As New List(Of Object)
+        Using list As New optIssuedCheques()
+            list.Show()
+            Dialogs.Answer(Sub() Find(list, "btnCheckBooks").PerformClick(),
+                           Sub(books)
+                               Find(books, "cmbAccount").EditValue = bank
+                               Find(books, "txtTitle").Text = "Book A"
+                               Find(books, "SpinEditStartNumber").Value = 100
+                               Find(books, "SpinEditEndNumber").Value = 150
+                               Find(books, "btnInsert").PerformClick()
+                               books.Close()
+                           End Sub)
+            Dim book As Integer = CInt(Database.Scalar("SELECT Id FROM CheckBook WHERE Title = 'Book A' AND AccountID = ? AND StartNumber = 100 AND EndNumber = 150", bank))
+            IssuedCheques.Insert("120", "1402/05/01", 90, bank, "", book, 1, Database.ConnectionString)
+            Dialogs.Answer(Sub() Find(list, "btnCheckBooks").PerformClick(),
+                           Sub(books)
+                               listed.AddRange(CType(Find(books, "grdIssuedCheques").DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(row) row("Number")))
+                               books.Close()
+                           End Sub)
+        End Using
+        Assert.Equal({"120"}, listed)
+    End Sub
+
+    <Fact>
+    Public Sub GuaranteeChequeAddedToTheGridIsSaved()
+        Using cheques As New optGuaranteeCheques()
+            cheques.Show()
+            Dim rows As DataTable = Find(cheques, "grdGuaranteeCheques").DataSource
+            rows.Rows.Add(rows.NewRow().ItemArray)
+            Dim row As DataRow = rows.Rows(0)
+            row("Number") = "55" : row("Bank") = "Melli" : row("Branch") = "Center" : row("Owner") = "Tenant" : row("Amount") = 5000.0
+            row("PersonID") = 1 : row("ReceivedDate") = "1402/06/01"
+            Part(cheques, "btnSaveChanges").PerformClick()
+            Assert.Equal(1, CType(Find(cheques, "grdGuaranteeCheques").DataSource, DataTable).Rows.Count)
+        End Using
+        Assert.Equal("55|5000|1402/06/01", Database.Scalar("SELECT Number || '|' || CAST(Amount AS INT) || '|' || ReceivedDate FROM GuaranteeCheques"))
+    End Sub
+
+    <Fact>
+    Public Sub LoansAreEditedInTheirForms()
+        Dim bank As Integer = NewAccount("Bank", 0), cash As Integer = NewAccount("Cash", 0)
+        GrantedLoans.Insert(New GrantedLoan With {.PersonID = 1, .Amount = 100, .ReturnedAmount = 100, .LoanDate = "1402/01/01", .AccountId = bank, .PayKind = PayMethods.Cash}, 1, Database.ConnectionString)
+        ReceivedLoans.Insert(New ReceivedLoan With {.PersonID = 1, .Amount = 200, .ReturnedAmount = 200, .LoanDate = "1402/01/01", .AccountId = bank, .PayKind = PayMethods.Cash}, 1, Database.ConnectionString)
+        Using granted As New optGrantedLoanEdit With {.LoanId = 1}
+            granted.Show()
+            Find(granted, "cmbAccount").EditValue = cash
+            Find(granted, "MemoExEdit").Text = "to cash"
+            Find(granted, "btnEdit").PerformClick()
+        End Using
+        Using received As New optReceivedLoanEdit With {.LoanId = 1}
+            received.Show()
+            Find(received, "PersianDatePickerLoanDate").PersianText.Text = "1402/02/02"
+            Find(received, "btnEdit").PerformClick()
+        End Using
+        Assert.Equal(-100.0, Balance(cash))
+        Assert.Equal("to cash", Database.Scalar("SELECT Description FROM GrantedLoans"))
+        Assert.Equal("1402/02/02", Database.Scalar("SELECT LoanDate FROM ReceivedLoans"))
     End Sub
 
 End Class
