@@ -52,13 +52,6 @@ Public Class ChequesAccountsTests
         Return Statistics.LoadMojodi(account, Database.ConnectionString, ChequeStatus.None, "")
     End Function
 
-    ''' <summary>
-    ''' Answers Yes to every question the work asks.
-    ''' </summary>
-    Private Shared Sub AnswerYes(ByVal work As Action)
-        Dialogs.Answer(work, Sub(window) window.DialogResult = DialogResult.Yes)
-    End Sub
-
     <Fact>
     Public Sub TransferMovesTheAmountBetweenTheAccountsBalances()
         Dim bank As Integer = NewAccount("Bank", 1000), cash As Integer = NewAccount("Cash", 0)
@@ -68,7 +61,7 @@ Public Class ChequesAccountsTests
             Find(transfers, "cmbTargetAccount").EditValue = cash
             Find(transfers, "CalcEditMoney").EditValue = 300.0
             Find(transfers, "PersianDatePickerTransferDate").PersianText.Text = "1402/03/01"
-            AnswerYes(Sub() Find(transfers, "btnTransfer").PerformClick())
+            Dialogs.Answer(DialogResult.Yes, Sub() Find(transfers, "btnTransfer").PerformClick())
             Assert.Equal(1, CType(Find(transfers, "grdAccountTransfers").DataSource, DataTable).Rows.Count)
             Assert.Equal("300", Find(transfers, "txtTargetMojodi").Text)
         End Using

@@ -1074,6 +1074,13 @@ CREATE TABLE "VirtualAccounts" (
   "UpdatePersonID" INT
 );
 
+-- views for the given SQL
+-- widgetDakhlKharj reads two saved queries of the Access database. Transactions: the costs, by date and
+-- amount; the fund and the center the chart may filter on are kept nowhere, so TransactionParentId is
+-- empty and the unset filters ('%') take every cost. Payments: the receipts not cancelled.
+CREATE VIEW "Transactions" AS SELECT "CostDate" AS "ExpenseDate", "Amount", '' AS "TransactionParentId" FROM "Cost";
+CREATE VIEW "Payments" AS SELECT "RecDate" AS "PaidDate", "Amount" AS "PaidAmount" FROM "RecMoney" WHERE "isCancel" = 0;
+
 -- First start: the complex as group 1 (the settings form renames it), and one user who can log in:
 -- administrator / admin, in the administrators' role.
 INSERT INTO "Groups" ("ID", "Name") VALUES (1, 'مجتمع');
@@ -1083,7 +1090,7 @@ INSERT INTO "PersonRole" ("PersonID", "RoleID") VALUES (1, 1);
 
 -- people-setup
 -- The administrators' role may use every section the program checks access to.
-INSERT INTO "RoleSectionAccess" ("SectionID", "RoleID", "AllowView", "AllowEdit", "AllowAdd", "AllowDelete") VALUES (14, 1, 1, 1, 1, 1), (15, 1, 1, 1, 1, 1), (21, 1, 1, 1, 1, 1), (29, 1, 1, 1, 1, 1), (30, 1, 1, 1, 1, 1), (42, 1, 1, 1, 1, 1);
+INSERT INTO "RoleSectionAccess" ("SectionID", "RoleID", "AllowView", "AllowEdit", "AllowAdd", "AllowDelete") VALUES (14, 1, 1, 1, 1, 1), (15, 1, 1, 1, 1, 1), (21, 1, 1, 1, 1, 1), (29, 1, 1, 1, 1, 1), (30, 1, 1, 1, 1, 1), (42, 1, 1, 1, 1, 1), (16, 1, 1, 1, 1, 1);
 
 -- cheques-contracts-assets: the system cost and dues kinds that account transfers, loans, extra
 -- withdrawals and bank fees are filed under (Core.Access.Ledger finds them by title), numbered
