@@ -268,4 +268,30 @@ Public Class ChequesAccountsTests
         Assert.Equal("1402/02/02", Database.Scalar("SELECT LoanDate FROM ReceivedLoans"))
     End Sub
 
+
+    ''' <summary>
+    ''' Records an extra transaction through its dialog: a deposit (transaction type 0) or a
+    ''' withdrawal (1), paid in cash.
+    ''' </summary>
+    Private Shared Sub AddExtraTransaction(ByVal account As Integer, ByVal type As Integer, ByVal amount As Double)
+        Using dialog As New optExtraTransactionsAddEdit()
+            dialog.Show()
+            Find(dialog, "rdgrpTransactionType").SelectedIndex = type
+            Find(dialog, "cmbAccounts").EditValue = account
+            Find(dialog, "CalcEditValue").EditValue = amount
+            Find(dialog, "PersianDatePickerDate").PersianText.Text = "1402/07/01"
+            Dialogs.Answer(DialogResult.Yes, Sub() Find(dialog, "btnInsert").PerformClick())
+            Assert.Equal(DialogResult.Yes, dialog.DialogResult)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ExtraDepositAndWithdrawalAreRecordedInTheAccount()
+        Dim bank As Integer = NewAccount("Bank", 0)
+        AddExtraTransaction(bank, 0, 300)
+        AddExtraTransaction(bank, 1, 100)
+        Assert.Equal(2, ExtraTransactions.List(Database.ConnectionString).Rows.Count)
+        Assert.Equal(200.0, Balance(bank))
+    End Sub
+
 End Class
