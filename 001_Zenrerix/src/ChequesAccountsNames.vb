@@ -137,8 +137,59 @@ Friend NotInheritable Class kshne
 End Class
 
 ''' <summary>
-''' The names of the error box that several forms share.
+''' The granted loans form's setting key for the bank's fee: while none is stored the fee is not
+''' asked, and a stored 1 asks a reference number for a transfer or other payment.
+''' </summary>
+Friend NotInheritable Class ScaleConst
+    Public Const karmozd As String = "Karmozd"
+    Public Const InitCode As String = "-1"
+End Class
+
+''' <summary>
+''' The extra transactions form's setting keys: the auto-filter row, and the receipt printed from a
+''' stored report file.
+''' </summary>
+Friend NotInheritable Class MySettings
+    Public Const FtsNewOrders As String = "optExtraTransactionsAutoFilter"
+    Public Const IsInDefaultLocationAndMemberOfGroup As String = "0"
+End Class
+
+Friend NotInheritable Class SettingsEnum
+    Public Const ChangeThisItem As String = "1"
+End Class
+
+Friend NotInheritable Class DataNames
+    Public Const FormsPrnUseFormFile As String = "FormsPrnUseFormFile"
+    Public Const FormsPrnFormFileName As String = "FormsPrnFormFileName"
+End Class
+
+''' <summary>
+''' The names these forms use bare: the error box, texts, registry keys, the logo a receipt shows
+''' (the program's folder and the logo's file) and the payment history's column names.
 ''' </summary>
 Friend Module ChequesAccountsNames
     Public ReadOnly msgError As String = A.i.hh(1811)
+    Public ReadOnly msgUnknownError As String = A.i.hh(1811)
+    Public ReadOnly msgExecption As String = A.i.hh(1922)
+    Public ReadOnly WriteErrorMessage As String = A.i.hh(1811)
+    Public ReadOnly ErrorMsg As String = A.i.hh(1922)
+    Public ReadOnly ErrorCaption As String = A.i.hh(1927)
+    Public Const msgFillTheFields As String = "فیلدهای لازم را پر کنید"
+    Public Const msgInsertRefNo As String = "شماره پیگیری را وارد نمایید"
+    Public Const ReportCaption As String = "لیست تراکنش های متفرقه"
+    Public Const txtDeleteText As String = "آیا مایل به حذف این تراکنش هستید؟"
+    Public Const AreYouSureCaption As String = "تایید"
+    Public Const txtDeleteTextExpensePayed As String = "این واریز در پرداخت هزینه ها آمده است. آیا ادامه می دهید؟"
+    Public Const txtDeleteTextExpensePayedCaption As String = "اطلاعات مرتبط"
+    Public Const SubKey As String = "Software\Zenrerix"
+    Public Const FrmRegValueName As String = "Software\Zenrerix"
+    Public Const FrmStateIsMaximized As String = "Maximized"
+    Public ReadOnly MyDocumentsPath As String = A.k.lhn
+    Public ReadOnly FrxResidDaryaftVajhPath As String = A.i.hh(47181)
+    Public Const PayMethodColumnName As String = "PayMethod"
+    Public Const AccountCodeColumnName As String = "ReferenceId"
+    Public Const ChequeIDColumn As String = "ChequeID"
+    Public Const ChequeNumberColumn As String = "ChequeNumber"
+    Public Const ChequeDateColumn As String = "ChequeDate"
+    Public Const ChequeBankNameColumn As String = "BankName"
 End Module

@@ -53,7 +53,7 @@ Public Class optGrantedLoan
         Catch ex As Exception
             ' The in-use case is recognised only by an exact match of the exception message text
             ' against the constant.
-            If ex.Message = ConstExceptionDeleteCodeInUse Then
+            If ex.Message = GrantedLoans.InUse Then
                 XtraMessageBox.Show("امکان حذف این پرداخت وجود ندارد",
                                     "خطا",
                                     MessageBoxButtons.OK,
