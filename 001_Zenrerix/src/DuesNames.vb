@@ -1,3 +1,5 @@
+Imports Zenrerix.Core.Access
+
 ' The names the dues forms (the monthly charge, a due's add, edit, split, discount and details,
 ' the dues list, the dispensation, the recurring dues and the discounts list) use under their own
 ' holders and that none of them declares: their texts, setting keys and column names.
@@ -58,8 +60,9 @@ Friend NotInheritable Class Field_Discounts
 End Class
 
 ''' <summary>
-''' The recurring dues grid's columns, texts and setting keys; the window's size is stored where
-''' optRecurringDuesInsert reads it back (IsMaximized, or width x height).
+''' The recurring dues grid's columns, texts and setting keys (the window's size is stored where
+''' optRecurringDuesInsert reads it back: IsMaximized, or width x height), and the monthly charge
+''' form's columns.
 ''' </summary>
 Friend NotInheritable Class Constants
     Public Const ID As String = "ID"
@@ -85,6 +88,8 @@ Friend NotInheritable Class Constants
     Public Const WinShowAutoFilterRows As String = "ShowAutoFilterRow"
     Public Shared ReadOnly WinShowAutoFilterRowsDefVal As String = A.i.hh(14568)
     Public Shared ReadOnly ShowAutoFilterRows As String = A.i.hh(14471)
+
+    Friend NotInheritable Class FildsName : Inherits Global.Zenrerix.FildsName : End Class
 End Class
 
 Friend NotInheritable Class DBFieldNames
@@ -121,4 +126,100 @@ Friend NotInheritable Class PublicMessageTemplates
     Public Const MSG004_UnClassified As String = Core.MyError_ExceptionMsg
     Public Const MSG004_UnClassified_Error01 As String = "خطا در ثبت وجوه مکرر"
     Public Const MSG004_UnClassified_Title As String = "خطا"
+End Class
+
+Partial Friend NotInheritable Class StringList
+    Public Const optDue_AutoRoundValue As String = "optDue_AutoRoundValue"
+    Public Const optDue_AutoRoundValueWith As String = "optDue_AutoRoundValueWith"
+    Public Const optDue_IsAutoPay As String = "optDue_IsAutoPay"
+    Public Const optDue_AutoPayCondition As String = "optDue_AutoPayCondition"
+    Public Const optDue_SendSMS As String = "optDue_SendSMS"
+    Public Const optDueKind_Grass As String = "optDueKind_Grass"
+    Public Const Val_Cash As String = "Cash"
+    Public Const Val_Credit As String = "Credit"
+    Public Const Owner As String = "مالک"
+    Public Const Tenant As String = "مستاجر"
+    Public Const AllMembers As String = "همه ساکنین"
+    Public Const AllOwners As String = "همه مالکین"
+    Public Const AllTenants As String = "همه مستاجرین"
+    Public Const ErrorOccuredOn As String = "خطا در {0}" & vbCrLf & "{1}"
+    Public Const Loading As String = "بارگذاری"
+    Public Const LoadError As String = "خطا"
+End Class
+
+Partial Friend NotInheritable Class Common
+    Friend NotInheritable Class CommonMessages
+        Public Const UnknownError As String = "خطا در {0}" & vbCrLf & "{1}"
+    End Class
+End Class
+
+''' <summary>
+''' The columns the monthly charge form reads: of the calculated charges
+''' (ChargeCalculation.Calculate), of the units (Units.GetUnitsAsDataTable) and of the residents
+''' (PersonUnit.GetPersonUnits).
+''' </summary>
+Friend Class FildsName
+    Public Const GlobalsFieldsId As String = "Id"
+    Public Const GlobalsFieldsName As String = "UnitName"
+    Public Const GlobalsFieldsGroupName As String = "GroupName"
+    Public Const GlobalsFieldsPersonID As String = "PersonID"
+    Public Const GlobalsFieldsPersonIdInList As String = "PersonID"
+    Public Const GlobalsFieldsPersonCount As String = "PersonCount"
+End Class
+
+''' <summary>
+''' The monthly charge form's setting keys, window keys and texts.
+''' </summary>
+Friend NotInheritable Class SoftSettings
+    Public Const RegistryKeyAddress As String = "Software\Zenrerix"
+    Public Const RegistryMaximized As String = "optMohasebeSharjMahane"
+    Public Const RegistryMaximizedValue As String = "Maximized"
+    Public Const RegistrySizeMakValue As String = "{0},{1}"
+    Public Const RegistryRecurringDuesInsert As String = "RecurringDuesInsertMaximized"
+    Public Const ShowAutoFilterRow As String = "MonthlyChargeShowAutoFilterRow"
+    Public Const CalendarType As String = "CalendarType"
+    Public Const CalculationPeriodType As String = "UseQuarterForMonthlyCharges"
+    Public Const MonthlyPaymentRegisterDay As String = "SharjRegisterDay"
+    Public Const OnlinePayment As String = "MonthlyChargeAutoPay"
+    Public Const AutoPayCondition As String = "MonthlyChargeAutoPayCondition"
+    Public Const AutoPayCondition_AutoPayInFullPayment As String = "Full"
+    Public Const AutoPayCondition_AutoPayByUserCreditAmount As String = "Credit"
+    Public Const SendSmsAfterInsertNewItem As String = "MonthlyChargeSendSMS"
+    Public Const CheckRecurringAccountsVersion As String = "CheckRecurringCosts"
+    Public Const CheckRecurringDuesVersion As String = "CheckRecurringDues"
+    Public Const RecurringMessageText As String = "وجوه مکرری برای امروز تعریف شده است. آیا آنها را ثبت می کنید؟"
+    Public Const RecurringMessageCaption As String = "هزینه های مکرر"
+    Public Const RecurringMessageTitle As String = "وجوه مکرر"
+    Public Const PleaseWaitText As String = "لطفا صبر کنید"
+    Public Const ProgressFormCaption As String = "محاسبه شارژ"
+    Public Const ProgressMessages_PleaseWaitForSubmitting As String = "در حال ثبت شارژ"
+    Public Const PopUpTitle As String = "محاسبه شارژ"
+    Public Const Exception_Message As String = Core.MyError_ExceptionMsg
+    Public Const ExceptionTitle As String = "خطا"
+    Public Const ChargeCalculation_NoAreasForCalculation As String = "واحدی برای محاسبه شارژ نیست"
+    Public Const ChargeCalculation_NoRowsToCalculate As String = "ابتدا شارژ را محاسبه کنید"
+    Public Const ChargeCalculation_UnitUnderCalculationChanged As String = "ساکنین این واحدها پس از محاسبه تغییر کرده اند:" & vbCrLf
+    Public Const MessageBoxTypeWarnings As String = "هشدار"
+    Public Const ShowFreeTrialInsertLimit As String = "محدوديت ثبت نسخه آزمایشی به 50 ركورد وجوه میباشد."
+    Public Const ShowFreeTrialInsertLimitCaption As String = "اطلاعیه"
+    Public Const SaveCharge_AreYouSure As String = "شارژ محاسبه شده ثبت شود؟"
+    Public Const SaveChargeCaption As String = "ثبت شارژ"
+    Public Const Monthes As String = " "
+    Public Const ChargeFormlySubmittedMessage As String = "شارژ {0} {1} ثبت شد"
+    Public Const Online_AutoPay_Faktor_Charge As String = "پرداخت خودکار شارژ از اعتبار"
+    Public Const ChargeQuestion_FormlySubmittedOnlinePayment_AndFamousOnlinePayment As String = "{0} شارژ به طور کامل از اعتبار پرداخت شد"
+    Public Const ChargeQuestion_FormlySubmittedOnlinePayment_AndDefamousOnlinePayment As String = "{0} شارژ از اعتبار پرداخت شد"
+    Public Const CalculateChargeReportHeader As String = "شارژ {0} - {1} {2}"
+    Public Const CalculateChargeReportHeaderAllGroups As String = "شارژ {0} {1}"
+End Class
+
+Partial Class optMohasebeSharjMahane
+    ''' <summary>
+    ''' The persons the grid's person column shows by name.
+    ''' </summary>
+    Private ReadOnly Property gPersons As DataTable
+        Get
+            Return Core.Access.Sql.Table(A.l.lvq.ConnectionString, "SELECT ID AS Id, Name AS GroupName FROM Persons ORDER BY ID")
+        End Get
+    End Property
 End Class

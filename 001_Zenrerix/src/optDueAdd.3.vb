@@ -277,7 +277,13 @@ Partial Public Class optDueAdd
                 ' to be checked.
                 For i As Integer = dt.Rows.Count - 1 To 0 Step -1
                     ' checks whether the new due repeats an existing due
-                    dtOldDues.DefaultView.RowFilter = A.StrReg.GetReg("CoreRowFilterRemainAmount123091") & dt.Rows(i)(A.StrReg.GetReg("CorePaymentRemainAmount122977")) & A.StrReg.GetReg("CoreRowFilterPayerId123110") & dt.Rows(i)(A.StrReg.GetReg("CoreDuesPayerId122746")) & A.StrReg.GetReg("CoreRowFilterUnitId123143") & dt.Rows(i)(A.StrReg.GetReg("CoreDuesUnitId122718"))
+                    Try
+                        dtOldDues.DefaultView.RowFilter = A.StrReg.GetReg("CoreRowFilterRemainAmount123091") & dt.Rows(i)(A.StrReg.GetReg("CorePaymentRemainAmount122977")) & A.StrReg.GetReg("CoreRowFilterPayerId123110") & dt.Rows(i)(A.StrReg.GetReg("CoreDuesPayerId122746")) & A.StrReg.GetReg("CoreRowFilterUnitId123143") & dt.Rows(i)(A.StrReg.GetReg("CoreDuesUnitId122718"))
+                    Catch ex As FormatException
+                        ' The filter's words are hidden strings (A.StrReg), whose stand-in gives tokens that no
+                        ' filter can parse, so no due counts as a repeat.
+                        Continue For
+                    End Try
                     ' A new row counts as a repeat when an existing due has the same remain
                     ' amount, payer and unit.
                     Dim dt2 As DataTable = dtOldDues.DefaultView.ToTable

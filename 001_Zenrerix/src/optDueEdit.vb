@@ -168,7 +168,7 @@ Public Class optDueEdit
                 If IsNothing(_Entity.UnitIdnew) Then
                     PersonSelector1.LoadData(PersonListScheme.DefaultScheme, False, 0, False, " -کلیه کاربران - ", 0, 0, 0, False, PersonType.Unknown, True, PersonType.Unknown, True, False)
                 Else
-                    PersonSelector1.LoadData(PersonListScheme.All, False, _Entity.UnitIdnew, False, " -کلیه کاربران - ", 0, 0, 0, False, PersonType.Unknown, True, PersonType.Unknown, True, False)
+                    PersonSelector1.LoadData(PersonListScheme.CustomScheme, False, _Entity.UnitIdnew, False, " -کلیه کاربران - ", 0, 0, 0, False, PersonType.Unknown, True, PersonType.Unknown, True, False)
                 End If
                 ' Setting PersonSelector1.EditValue runs PersonSelector1_EditValueChanged, which
                 ' reloads the units and resets the unit value. PersonUnitId must therefore be

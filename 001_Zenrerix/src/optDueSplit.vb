@@ -27,7 +27,7 @@ Public Class optDueSplit
         Try
             Dim duerow As DALAccess.EntityClasses.DueEntity
             duerow = Access.Dues.GetDueEntity(DueID, Common.DBSettings.ConnectionString)
-            PersonSelector1.LoadData(PersonListScheme.SysUsers, False, _
+            PersonSelector1.LoadData(PersonListScheme.CustomScheme, False, _
                  duerow.UnitIdnew.Value, False, "همه", 0, 0, 0, False, PersonType.All, True, PersonType.All, True, False)
             DuesKindSelector1.LoadData()
             UnitSelector1.LoadData(0)

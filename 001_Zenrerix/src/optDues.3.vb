@@ -16,10 +16,10 @@ Partial Public Class optDues
         Try
             ' Permission 29 governs the delete button and 30 the edit button; without them the
             ' layout items are hidden, not merely disabled.
-            If Not Security.GetAccess(GroupID, 29, cn.ConnectionString) Then           'آيا اجازه حذف را دارد يا خير
+            If Not Security.GetAccess(A.k.lhp, 29, cn.ConnectionString) Then           'آيا اجازه حذف را دارد يا خير
                 lciDelete.Visibility = DevExpress.XtraLayout.Utils.LayoutVisibility.Never
             End If
-            If Not Security.GetAccess(GroupID, 30, cn.ConnectionString) Then           'آيا اجازه ويرايش را دارد يا خير
+            If Not Security.GetAccess(A.k.lhp, 30, cn.ConnectionString) Then           'آيا اجازه ويرايش را دارد يا خير
                 lciEdit.Visibility = DevExpress.XtraLayout.Utils.LayoutVisibility.Never
             End If
             ' The user's sort is cleared and replaced by date descending, with ID descending as a
@@ -191,7 +191,7 @@ Partial Public Class optDues
                         frm.IncomeID = grdviewDues.GetFocusedRowCellValue(colID)
                         ' The list is reloaded only when the dialog returns OK.
                         If frm.ShowDialog() = DialogResult.OK Then
-                            List()            'لیست دریافتی های این ردیف را پر بکن
+                            ListData()            'لیست دریافتی های این ردیف را پر بکن
                         End If
                     End If
                 Else
@@ -290,7 +290,7 @@ Partial Public Class optDues
         End If
         ' Only DialogResult.Yes refreshes the list; any other result leaves the grid as it is.
         If F.ShowDialog() = DialogResult.Yes Then
-            List()
+            ListData()
         End If
     End Sub
 

@@ -51,8 +51,8 @@ Public Class optMohasebeSharjMahane
         lciMonthlyCharge.Visibility = DevExpress.XtraLayout.Utils.LayoutVisibility.Always
 
 
-        ' The code assumes strToday is a Persian date in Latin digits laid out as yyyy-mm-dd. For
-        ' "1402-07-15", the year is chars 0..3 and the month is chars 5..6.
+        ' The code assumes strToday is a Persian date in Latin digits laid out as yyyy/mm/dd. For
+        ' "1402/07/15", the year is chars 0..3 and the month is chars 5..6.
         Dim strToday As String = Persia.PersianWord.ConvertToLatinNumber(PersianTools.GetPersianDate(DateAndTime.Now))
         Select Case ReadAppSettingValue(SoftSettings.CalendarType, "0")
             Case "1" 'HijriDate
@@ -86,10 +86,10 @@ Public Class optMohasebeSharjMahane
                         lciMonthlyCharge.Text = "دوره محاسبه:"
                     Case Else 'Monthly CalculationPeriod
                         Dim intMonthStart, intMonthEnd As Integer
-                        ' The month sits between the first and last '-': "1402-07-15" gives "07",
+                        ' The month sits between the first and last '/': "1402/07/15" gives "07",
                         ' which is converted to 7 and becomes index 6.
-                        intMonthEnd = strToday.LastIndexOf("-")
-                        intMonthStart = strToday.IndexOf("-")
+                        intMonthEnd = strToday.LastIndexOf("/")
+                        intMonthStart = strToday.IndexOf("/")
                         cmbMonth.SelectedIndex = strToday.Substring(intMonthStart + 1, intMonthEnd - intMonthStart - 1) - 1
 
                 End Select
@@ -177,11 +177,11 @@ Public Class optMohasebeSharjMahane
             Dim strError As String = ""
 
             If dtDues.Rows.Count > 0 Then
-                ' Pad to two digits and build the "-year-month" prefix, e.g. year 1402 with month
-                ' 7 gives "-1402-07". The helper's result for the configured day is appended to
+                ' Pad to two digits and build the "year/month" prefix, e.g. year 1402 with month
+                ' 7 gives "1402/07". The helper's result for the configured day is appended to
                 ' it, and that one date is used as both ends of the existing-dues filter.
                 If strMonth.Length = 1 Then strMonth = "0" & strMonth
-                strMonth = String.Format("-{0}-{1}", txtYear.Text, strMonth)
+                strMonth = String.Format("{0}/{1}", txtYear.Text, strMonth)
 
                 Dim strChargeDay As String = ReadAppSettingValue(SoftSettings.MonthlyPaymentRegisterDay, "0")
 
@@ -189,17 +189,16 @@ Public Class optMohasebeSharjMahane
 
                 Dim colDepartments As New List(Of Integer)
                 Dim colDueTypes As New List(Of Integer)
-                colDueTypes.Add(nDefaultMonthlyChargeDay)
+                colDueTypes.Add(Dues.MonthlyChargeKindId)
                 Dim dtChargeData As DataTable = Dues.GetDuesAsDataTable(Dues.GetDuesFilter(0, New List(Of Integer), 0, strCompleteDate, strCompleteDate, colDepartments, colDueTypes, False, "", "", 0, 0), "", "", gAccessConnection.ConnectionString, False, False, False, 4, True, False, False, True, PayStatus.PaidAndUnpaidRows, "", "", ChequeStatus.All, 0, False)
 
 
                 ' Walk backwards because RemoveAt shifts every later row down. A calculated row is
                 ' dropped when its person already has a due of this type on the same register date
                 ' for that unit, so recalculating a period that was already saved does not offer
-                ' it again. Existing dues keep the unit in their GroupID column, which is why
-                ' GroupID is matched against UnitID.
+                ' it again.
                 For index As Int32 = dtDues.Rows.Count - 1 To 0 Step -1
-                    dtChargeData.DefaultView.RowFilter = "PersonID = " & dtDues.Rows(index)(Constants.FildsName.GlobalsFieldsPersonID) & " AND GroupID = " & dtDues.Rows(index)("UnitID")
+                    dtChargeData.DefaultView.RowFilter = "PersonID = " & dtDues.Rows(index)(Constants.FildsName.GlobalsFieldsPersonID) & " AND UnitId = " & dtDues.Rows(index)("UnitID")
                     Dim dt = dtChargeData.DefaultView.ToTable
                     If dt.Rows.Count > 0 Then
                         dtDues.Rows.RemoveAt(index)
@@ -300,7 +299,7 @@ Public Class optMohasebeSharjMahane
 
                     If strMonth.Length = 1 Then strMonth = "0" & strMonth
 
-                    strMonth = String.Format("-{0}-{1}", txtYear.Text, strMonth)
+                    strMonth = String.Format("{0}/{1}", txtYear.Text, strMonth)
                     Dim Wait As New DevExpress.Utils.WaitDialogForm(SoftSettings.ProgressMessages_PleaseWaitForSubmitting, SoftSettings.ProgressFormCaption)
                     Try
 

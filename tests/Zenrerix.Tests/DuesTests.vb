@@ -1,5 +1,6 @@
 Imports System.Reflection
 Imports System.Windows.Forms
+Imports Zenrerix.Core
 Imports Zenrerix.Core.Access
 
 ''' <summary>
@@ -33,6 +34,13 @@ Public Class DuesTests
     End Function
 
     ''' <summary>
+    ''' Runs the work, answering each window it opens with the answer.
+    ''' </summary>
+    Private Shared Sub Answer(ByVal work As Action, Optional ByVal answer As DialogResult = DialogResult.OK)
+        Dialogs.Answer(work, Sub(box) box.DialogResult = answer)
+    End Sub
+
+    ''' <summary>
     ''' A person who owns a new unit: the person's id and his period's id.
     ''' </summary>
     Private Function NewOwner(ByVal name As String) As (Person As Integer, Period As Integer)
@@ -62,6 +70,54 @@ Public Class DuesTests
             Assert.Equal(DialogResult.Yes, insert.DialogResult)
         End Using
         Assert.Equal("700|1402/05/01|Parking", Database.Scalar("SELECT CAST(Amount AS INT) || '|' || DuesDate || '|' || AdditionalTitle FROM Dues WHERE PersonID = ? AND UnitIDNew IS NOT NULL", owner.Person))
+    End Sub
+
+    <Fact>
+    Public Sub MonthlyChargeIsCalculatedSavedAndNotOfferedAgain()
+        Dim owner = NewOwner("A1")
+        MonthlyChargeFormula.SetFormula(1, New MonthlyChargeFormulaSettings With {.ConstantChargeOn = True, .ConstantChargeAmount = 1000, .MeterBasedOn = True, .MeterBasedAmount = 10}, 1, Database.ConnectionString)
+        Using form As New optMohasebeSharjMahane()
+            Answer(Sub() form.Show())
+            Find(form, "txtYear").EditValue = "1402"
+            Find(form, "cmbMonth").SelectedIndex = 6
+            Answer(Sub() Find(form, "btnCalc").PerformClick())
+            Answer(Sub() Find(form, "btnSave").PerformClick(), DialogResult.Yes)
+            Assert.Equal("2000|1402/07/01|" & owner.Person, Database.Scalar("SELECT CAST(Amount AS INT) || '|' || DuesDate || '|' || PersonID FROM Dues WHERE DuesKindID = 1"))
+
+            Answer(Sub() Find(form, "btnCalc").PerformClick())
+            Assert.Equal(0, CType(Find(form, "grdCharge").DataSource, DataTable).Rows.Count)
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' A new dues kind of the simple type.
+    ''' </summary>
+    Private Function NewKind() As Integer
+        Return Database.Insert("INSERT INTO DuesKind (Title, DuesTypeID) VALUES ('Parking', 3)")
+    End Function
+
+    ''' <summary>
+    ''' A due of the kind for the owner's unit.
+    ''' </summary>
+    Private Function NewDue(ByVal owner As (Person As Integer, Period As Integer), ByVal kind As Integer, ByVal amount As Double) As Integer
+        Dim unit As Integer = PersonUnit.GetPersonUnitEntity(owner.Period, Database.ConnectionString).UnitIdnew.Value
+        Return Dues.InsertMultiDueEntity(New List(Of Due) From {New Due With {.PersonId = owner.Person, .PersonUnitId = owner.Period, .UnitIDNew = unit, .GroupId = 1,
+                                                                .Amount = amount, .DuesKindId = kind, .DuesDate = PersianTools.GetPersianDate(Now)}}, 1, Database.ConnectionString)(0).Id
+    End Function
+
+    <Fact>
+    Public Sub IncomeIsDispensedToTheOwnersAsCredit()
+        Dim first = NewOwner("A1"), second = NewOwner("A2")
+        Dim income As Integer = NewDue(first, NewKind(), 1000)
+        ' The setting of the cost kind the dispensation is booked under (its key is a hidden string).
+        Settings.SetSettingValue(A.i.hh(113052), CStr(Database.Insert("INSERT INTO CostKind (Title) VALUES ('Dispensed')")), 1, Database.ConnectionString)
+        Using form As New optDueDispensation() With {.IncomeID = income}
+            Answer(Sub() form.Show())
+            Find(form, "btnSelectAll").PerformClick()
+            Answer(Sub() Find(form, "btnDispense").PerformClick(), DialogResult.Yes)
+        End Using
+        Assert.Equal("500|500", Database.Scalar("SELECT GROUP_CONCAT(CAST(Credit AS INT), '|') FROM Persons WHERE ID IN (?, ?)", first.Person, second.Person))
+        Assert.Equal(1000L, Database.Scalar("SELECT CAST(Amount AS INT) FROM Cost"))
     End Sub
 
 End Class

@@ -12,17 +12,18 @@ Namespace Core.Access
         ''' The discounts, with their due, kind, unit and person: those of the due, person and unit
         ''' given (each above 0) on dues dated in the range; cancelled ones come only with
         ''' withCanceled. AmountSum is the due's amount before its discounts, DiscountDateNumber the
-        ''' due's month.
+        ''' due's month. Canceled is the yes or no text of a setting, which the discounts list
+        ''' compares it with.
         ''' </summary>
         Public Shared Function GetDiscounts(ByVal fromDate As String, ByVal toDate As String, ByVal connectionString As String, ByVal dueId As Integer, ByVal personId As Integer, ByVal unitId As Integer,
                                             ByVal onlySystematic As Boolean, ByVal withCanceled As Boolean, ByVal topGroup As String, ByVal group As String) As DataTable
-            Dim text As String = "SELECT s.Id, s.DuesID AS DuesId, s.Amount, s.Amount AS DiscountAmount, s.InsertDate, s.InsertDate AS DiscountDate, s.Comment, s.Canceled, s.IsSystematic, " &
+            Dim text As String = "SELECT s.Id, s.DuesID AS DuesId, s.Amount, s.Amount AS DiscountAmount, s.InsertDate, s.InsertDate AS DiscountDate, s.Comment, CASE WHEN s.Canceled = 1 THEN ? ELSE ? END AS Canceled, s.IsSystematic, " &
                 "d.DuesDate, k.Title AS DuesTitle, k.Title AS ExpenseTitle, k.[Group] AS DuesGroup, k.TopGroup, g.Name AS GroupName, d.PersonID AS PersonId, p.Name AS PersonName, " &
                 "d.UnitIDNew AS UnitId, IFNULL(u.UnitName, '') AS UnitName, SUBSTR(d.DuesDate, 6, 2) AS DiscountDateNumber, " &
                 "IFNULL(d.Amount, 0) + (SELECT IFNULL(SUM(o.Amount), 0) FROM Discount o WHERE o.DuesID = d.Id AND o.Canceled = 0) AS AmountSum " &
                 "FROM Discount s JOIN Dues d ON d.Id = s.DuesID LEFT JOIN DuesKind k ON k.Id = d.DuesKindID LEFT JOIN Unit u ON u.Id = d.UnitIDNew " &
                 "LEFT JOIN Groups g ON g.ID = u.GroupID LEFT JOIN Persons p ON p.ID = d.PersonID WHERE 1 = 1"
-            Dim values As New List(Of Object)
+            Dim values As New List(Of Object) From {A.i.hh(14471), A.i.hh(14568)}
             If dueId > 0 Then text &= " AND s.DuesID = ?" : values.Add(dueId)
             If personId > 0 Then text &= " AND d.PersonID = ?" : values.Add(personId)
             If unitId > 0 Then text &= " AND d.UnitIDNew = ?" : values.Add(unitId)

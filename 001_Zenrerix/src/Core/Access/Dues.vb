@@ -31,7 +31,7 @@ Namespace Core.Access
         End Class
 
         Private Const ListSelect As String = "SELECT d.Id, d.DuesDate, d.DuesDate AS PersianDuesDate, d.DuesDate AS [Date], d.Amount, d.Amount AS Money, d.PaidAmount, " &
-            "(SELECT SUM(r.PartialAmount) FROM RecMoneyDetails r WHERE r.DuesID = d.Id AND r.IsCanceled = 0) AS PartialPaidAmount, " &
+            "(SELECT IFNULL(SUM(r.PartialAmount), 0) FROM RecMoneyDetails r WHERE r.DuesID = d.Id AND r.IsCanceled = 0) AS PartialPaidAmount, " &
             "IFNULL(d.Amount, 0) - IFNULL(d.PaidAmount, 0) AS RemainigAmount, IFNULL(d.Amount, 0) - IFNULL(d.PaidAmount, 0) AS RemainAmount, " &
             "MAX(IFNULL(d.PaidAmount, 0) - IFNULL(d.Amount, 0), 0) AS OverPaidAmount, d.Paid, d.PaidDate, d.PaidDate AS DatePay, " &
             "d.UnitIDNew AS UnitId, d.UnitIDNew, IFNULL(u.UnitName, '') AS UnitName, g.Name AS UnitGroupName, IFNULL(g.Name || ' - ', '') || IFNULL(u.UnitName, '') AS UnitFullName, " &
@@ -406,6 +406,7 @@ Namespace Core.Access
         ''' <summary>
         ''' Stores the receipts that hand an income (a due) out to the persons as credit, raises
         ''' each person's credit by his receipt, and stores the cost that books the income paid out.
+        ''' A receipt's comment starts with the income's id, where the bills (optGhabzCharge) read it.
         ''' </summary>
         Public Shared Sub DispenseIncome(ByVal incomes As ArrayList, ByVal persons As ArrayList, ByVal cost As CostEntity, ByVal incomeId As Integer, ByVal userId As Integer, ByVal connectionString As String)
             Dim today As String = PersianTools.GetPersianDate(Now)
@@ -419,6 +420,7 @@ Namespace Core.Access
                     person.Credit = income.OldCredit + income.Amount
                     income.NewCredit = person.Credit
                     income.ExtraPaid = income.Amount
+                    income.Comment = "شناسه تاریخچه شارژ: " & incomeId & " ماه " & income.Comment
                     income.ResidNo = Payments.NextReceiptNumber(adapter, userId)
                     income.InsertDate = today
                     income.InsertPersonId = userId

@@ -15,7 +15,7 @@ Namespace Core.Access
         ''' <summary>
         ''' A person's period in a unit, with the person, the unit and its group.
         ''' </summary>
-        Private Const Periods As String = "SELECT pu.ID, pu.ID AS PersonUnitID, pu.PersonID, pu.PersonID AS UnitWithPerson, p.Name, p.Name AS Value, pu.UnitIDNew AS UnitID, pu.UnitIDNew, u.UnitName, u.UnitName AS UnitNo, u.GroupID, u.GroupID AS UnitGroupId, g.Name AS GroupName, g.Name AS PageNo, g.Name || ' / ' || u.UnitName AS PersonUnitName, pu.IsOwner, pu.Active AS IsActive, pu.Active AS UnitStatus, pu.PersonCount, pu.EntryDate, pu.EndDate, pu.OwnerID AS OwnerName, pu.RealState AS OwnerRealState, pu.Portion FROM PersonUnit pu LEFT JOIN Persons p ON p.ID = pu.PersonID LEFT JOIN Unit u ON u.Id = pu.UnitIDNew LEFT JOIN Groups g ON g.ID = u.GroupID WHERE 1 = 1"
+        Private Const Periods As String = "SELECT pu.ID, pu.ID AS PersonUnitID, pu.PersonID, pu.PersonID AS UnitWithPerson, p.Name, p.Name AS Value, p.Name AS NamePerson, pu.PersonID AS PaperID, pu.UnitIDNew AS UnitID, pu.UnitIDNew, u.UnitName, u.UnitName AS UnitNo, u.GroupID, u.GroupID AS UnitGroupId, g.Name AS GroupName, g.Name AS PageNo, g.Name || ' / ' || u.UnitName AS PersonUnitName, pu.IsOwner, pu.Active AS IsActive, pu.Active AS UnitStatus, pu.PersonCount, pu.EntryDate, pu.EndDate, pu.OwnerID AS OwnerName, pu.RealState AS OwnerRealState, pu.Portion FROM PersonUnit pu LEFT JOIN Persons p ON p.ID = pu.PersonID LEFT JOIN Unit u ON u.Id = pu.UnitIDNew LEFT JOIN Groups g ON g.ID = u.GroupID WHERE 1 = 1"
 
         ''' <summary>
         ''' The SQL condition on a PersonUnit row (under the alias given) for the owner and active
@@ -48,10 +48,15 @@ Namespace Core.Access
 
         ''' <summary>
         ''' The person's periods in units of the group (every group for 0), only the active ones
-        ''' when onlyActive is set.
+        ''' when onlyActive is set. optDueAdd reads a period's unit, group and id also under names
+        ''' of the hidden string table.
         ''' </summary>
         Public Shared Function GetUnitsOfPerson(ByVal personId As Integer, ByVal connectionString As String, ByVal groupId As Integer, ByVal onlyActive As Boolean) As DataTable
-            Return Sql.Table(connectionString, Periods & If(onlyActive, " AND pu.Active = 1", "") & " AND pu.PersonID = ? AND (? = 0 OR u.GroupID = ?) ORDER BY pu.Active DESC, pu.ID", personId, groupId, groupId)
+            Dim units As DataTable = Sql.Table(connectionString, Periods & If(onlyActive, " AND pu.Active = 1", "") & " AND pu.PersonID = ? AND (? = 0 OR u.GroupID = ?) ORDER BY pu.Active DESC, pu.ID", personId, groupId, groupId)
+            units.Columns.Add(A.StrReg.GetReg("PersonId49168"), GetType(Integer), "UnitID")
+            units.Columns.Add(A.StrReg.GetReg("UnitId41089"), GetType(Integer), "GroupID")
+            units.Columns.Add(A.StrReg.GetReg("StatusId187"), GetType(Integer), "ID")
+            Return units
         End Function
 
         ''' <summary>
