@@ -168,13 +168,12 @@ Public Class CostsProfilesTests
     Public Sub PenaltyProfilesConflictOnlyWhereTheirPeriodsMeetOnTheSameDues()
         Using db As New TestDatabase()
             Dim cs As String = db.ConnectionString
-            Save(db, New DuesTypeEntity With {.Id = 3, .Title = "مقررات عمومی"})
             Dim sameType As Integer = Save(db, New DuesKindEntity With {.Title = "شارژ", .DuesTypeId = 3}).Id
             Dim otherType As Integer = Save(db, New DuesKindEntity With {.Title = "جریمه", .DuesTypeId = 4}).Id
             Dim first As Integer = PenaltyProfiles.CreatePenaltyProfile(New PenaltyProfile With {.Title = "A", .Active = True, .ValidDateFromOn = True, .ValidDateFrom = "1402/01/01", .ValidDateToOn = True, .ValidDateTo = "1402/06/31"}, 1, cs)
             PenaltyProfiles.SetPenaltyProfileForDuesTypeAndKindInGroups(first, 1, New List(Of PenaltyProfileForDuesTypeAndKindInGroups) From {New PenaltyProfileForDuesTypeAndKindInGroups With {.Active = True, .DuesTypeID = 3}}, 1, cs)
             Dim link As PenaltyProfileForDuesTypeAndKindInGroups = Assert.Single(PenaltyProfiles.GetPenaltyProfileForDuesTypeAndKindInGroups(cs, first, 0, 0, 0))
-            Assert.Equal("مقررات عمومی", link.DuesTypeTitle)
+            Assert.Equal("نظافت منزل", link.DuesTypeTitle)
             Assert.Equal("مجتمع", link.GroupName)
 
             Dim second As New PenaltyProfile With {.Title = "B", .Active = True, .ValidDateFromOn = True, .ValidDateFrom = "1402/07/01"}
@@ -214,14 +213,13 @@ Public Class CostsProfilesTests
     Public Sub AVirtualAccountTakesTheReceiptsAndPaysTheCostsOfItsLinkedKinds()
         Using db As New TestDatabase()
             Dim cs As String = db.ConnectionString
-            Save(db, New DuesTypeEntity With {.Id = 3, .Title = "مقررات عمومی"})
             Dim duesKind As Integer = Save(db, New DuesKindEntity With {.Title = "شارژ", .DuesTypeId = 3}).Id
             Dim costKind As Integer = Save(db, New CostKindEntity With {.Title = "نظافت", .CostTypeId = CostTypes.PeriodicCost}).Id
             Dim otherKind As Integer = Save(db, New CostKindEntity With {.Title = "آب", .CostTypeId = CostTypes.SubscriptionCost}).Id
             Dim account As Integer = VirtualAccounts.CreateVirtualAccount(New VirtualAccount With {.Title = "صندوق", .Active = True, .InitialAmount = 1000}, 1, cs)
             VirtualAccounts.SetDuesTypeAndKind(account, New List(Of VirtualAccountForDuesTypeAndKind) From {New VirtualAccountForDuesTypeAndKind With {.Active = True, .DuesKindID = duesKind}}, 1, cs)
             VirtualAccounts.SetCostTypeAndKind(account, New List(Of VirtualAccountForCostTypeAndKind) From {New VirtualAccountForCostTypeAndKind With {.Active = True, .CostKindID = costKind}}, 1, cs)
-            Assert.Equal("مقررات عمومی", Assert.Single(VirtualAccounts.GetDuesTypeAndKind(account, cs)).DuesTypeTitle)
+            Assert.Equal("نظافت منزل", Assert.Single(VirtualAccounts.GetDuesTypeAndKind(account, cs)).DuesTypeTitle)
             Assert.Equal(CostTypes.PeriodicCost.GetTitle(), Assert.Single(VirtualAccounts.GetCostTypeAndKind(account, cs)).CostTypeTitle)
 
             Dim due As DueEntity = Save(db, New DueEntity With {.DuesKindId = duesKind, .Amount = 300})

@@ -74,6 +74,8 @@ Public Class DuesTests
 
     <Fact>
     Public Sub MonthlyChargeIsCalculatedSavedAndNotOfferedAgain()
+        ' A unit that takes no charge, so that the charged unit's id is not its group's.
+        Database.Insert("INSERT INTO Unit (UnitName, GroupID, NoCharge) VALUES ('X', 1, 1)")
         Dim owner = NewOwner("A1")
         MonthlyChargeFormula.SetFormula(1, New MonthlyChargeFormulaSettings With {.ConstantChargeOn = True, .ConstantChargeAmount = 1000, .MeterBasedOn = True, .MeterBasedAmount = 10}, 1, Database.ConnectionString)
         Using form As New optMohasebeSharjMahane()
@@ -118,6 +120,59 @@ Public Class DuesTests
         End Using
         Assert.Equal("500|500", Database.Scalar("SELECT GROUP_CONCAT(CAST(Credit AS INT), '|') FROM Persons WHERE ID IN (?, ?)", first.Person, second.Person))
         Assert.Equal(1000L, Database.Scalar("SELECT CAST(Amount AS INT) FROM Cost"))
+    End Sub
+
+    <Fact>
+    Public Sub DiscountAboveWhatRemainsIsRefusedAndOneWithinItLowersTheDue()
+        Dim due As Integer = NewDue(NewOwner("A1"), NewKind(), 1000)
+        Using form As New optDueAddDiscount() With {.DueId = due}
+            form.Show()
+            Find(form, "CalcEditDiscountAmount").EditValue = 1001
+            Answer(Sub() Find(form, "btnAddDiscount").PerformClick())
+            Assert.Equal(0L, Database.Scalar("SELECT COUNT(*) FROM Discount"))
+            Find(form, "CalcEditDiscountAmount").EditValue = 600
+            Answer(Sub() Find(form, "btnAddDiscount").PerformClick(), DialogResult.Yes)
+            Assert.Equal(DialogResult.Yes, form.DialogResult)
+        End Using
+        Assert.Equal(400L, Database.Scalar("SELECT CAST(Amount AS INT) FROM Dues WHERE Id = ?", due))
+    End Sub
+
+    <Fact>
+    Public Sub DueDetailsShowItsDiscounts()
+        Dim due As Integer = NewDue(NewOwner("A1"), NewKind(), 1000)
+        Discounts.Add(New Discount With {.DuesID = due, .Amount = 300}, 1, Database.ConnectionString)
+        Using form As New optDueMoreInfo() With {.DueID = due}
+            form.Show()
+            Assert.Equal(300.0, CType(Find(form, "grdDiscounts").DataSource, DataTable).Rows(0)("DiscountAmount"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub DiscountsListStoresAComment()
+        Dim due As Integer = NewDue(NewOwner("A1"), NewKind(), 1000)
+        Discounts.Add(New Discount With {.DuesID = due, .Amount = 300}, 1, Database.ConnectionString)
+        Using form As New optDiscounts()
+            form.Show()
+            CType(Find(form, "grdDiscounts").DataSource, DataTable).Rows(0)("Comment") = "agreed"
+            Part(form, "btnSaveChanges").PerformClick()
+        End Using
+        Assert.Equal("agreed", Database.Scalar("SELECT Comment FROM Discount"))
+    End Sub
+
+    <Fact>
+    Public Sub TrialRefusesTheChargeOnceFiftyDuesAreStored()
+        Dim owner = NewOwner("A1")
+        Dim kind As Integer = NewKind()
+        For count As Integer = 1 To 50
+            NewDue(owner, kind, 10)
+        Next
+        MonthlyChargeFormula.SetFormula(1, New MonthlyChargeFormulaSettings With {.ConstantChargeOn = True, .ConstantChargeAmount = 1000}, 1, Database.ConnectionString)
+        Using form As New optMohasebeSharjMahane()
+            Answer(Sub() form.Show())
+            Answer(Sub() Find(form, "btnCalc").PerformClick())
+            Answer(Sub() Find(form, "btnSave").PerformClick(), DialogResult.Yes)
+        End Using
+        Assert.Equal(50L, Database.Scalar("SELECT COUNT(*) FROM Dues"))
     End Sub
 
 End Class

@@ -1103,3 +1103,11 @@ INSERT INTO "DuesKind" ("Id", "Title", "IsSystematic") VALUES (901, 'انتقا�
 -- (BaseDuesType.Jari, 7), and the next receipt number.
 INSERT INTO "DuesKind" ("Id", "Title", "DuesTypeID", "IsSystematic", "HavePenalty") VALUES (1, 'شارژ ماهانه', 7, 1, 1);
 INSERT INTO "Settings" ("Variable", "VValue") VALUES ('LastResid', '1');
+
+-- dues
+-- The dues types, titled as the dues kinds selector (MultiDuesKindSelector) lists them, and the
+-- dues kinds some dues forms look for, none until set in the settings: the penalties' (1006, read
+-- by the due details) and those whose kind the due edit locks (Salary with a loan, Loan with
+-- prepayments).
+INSERT INTO "DuesType" ("Id", "Title") VALUES (1, 'حق عضویت شهریه'), (2, 'انتشارات نفس و حق اشتراک خبرنامه'), (3, 'نظافت منزل'), (4, 'آیین نامه سال آینده'), (6, 'متفرقه'), (7, 'مالک شدن در باشگاه ها'), (9, 'واحد کشاورزی لیدا');
+INSERT INTO "Settings" ("Variable", "VValue") VALUES ('1006', '0'), ('Salary', '0'), ('Loan', '0');
