@@ -324,4 +324,27 @@ Public Class SetupTests
         Assert.Equal(0L, Database.Scalar("SELECT COUNT(*) FROM EncouragementProfile"))
     End Sub
 
+    ' J16, J17: a cost kind added in the grid, and how it is divided among the complex's units set
+    ' through its division method button.
+    <Fact>
+    Public Sub CostKindIsAddedAndItsDivisionMethodSet()
+        Using form As mngCostKinds = Opened(Of mngCostKinds)()
+            Dim kind As DataRow = Rows(form, "grdHazinehKind").NewRow()
+            kind("CostTypeId") = 2
+            kind("Title") = "Lift"
+            Rows(form, "grdHazinehKind").Rows.Add(kind)
+            Assert.Equal(0, Click(form, "btnSaveChanges"))
+            Dim view As DevExpress.XtraGrid.Views.Grid.GridView = Part(Of DevExpress.XtraGrid.Views.Grid.GridView)(form, "GridViewCostKind")
+            view.FocusedRowHandle = view.LocateByValue("Title", "Lift")
+            Dialogs.Answer(Sub() Part(Of SimpleButton)(form, "btnHowDevide").PerformClick(),
+                           Sub(method)
+                               Rows(method, "grdMethod").Select("UnitSet = 'AllUnit'")(0)("Metrazh") = 100
+                               Part(Of SimpleButton)(method, "btnSave").PerformClick()
+                           End Sub)
+        End Using
+        Dim id As Integer = CInt(Database.Scalar("SELECT Id FROM CostKind WHERE Title = 'Lift'"))
+        Assert.Equal(2, CInt(Database.Scalar("SELECT CostTypeID FROM CostKind WHERE Id = ?", id)))
+        Assert.Equal(100, CInt(Database.Scalar("SELECT ByMetrazhForAllUnit FROM ExpenseTypeDivisionMethod WHERE CostKindID = ? AND GroupID = 1", id)))
+    End Sub
+
 End Class
