@@ -60,3 +60,58 @@ End Class
 Partial Class mngPersonAssets
     Private Const Form_NewInfo As String = "پیام"
 End Class
+
+Partial Class mngUnit
+    ''' <summary>
+    ''' The string table under its short name: each member gives the token of its own name.
+    ''' </summary>
+    Private NotInheritable Class i
+        Public Shared ReadOnly [Error] As String = A.StrReg.GetReg(NameOf([Error])), ErrorColumnCanNotEmpty As String = A.StrReg.GetReg(NameOf(ErrorColumnCanNotEmpty)), ErrorInDatabase As String = A.StrReg.GetReg(NameOf(ErrorInDatabase))
+        Public Shared ReadOnly GetAutoFilter As String = A.StrReg.GetReg(NameOf(GetAutoFilter)), MaximizeRegval As String = A.StrReg.GetReg(NameOf(MaximizeRegval)), mngUnitInfoSizeRegName As String = A.StrReg.GetReg(NameOf(mngUnitInfoSizeRegName))
+        Public Shared ReadOnly mngUnitSizeRegName As String = A.StrReg.GetReg(NameOf(mngUnitSizeRegName)), OwnerOfUnit As String = A.StrReg.GetReg(NameOf(OwnerOfUnit)), OwnerOfUnit_NotDefined As String = A.StrReg.GetReg(NameOf(OwnerOfUnit_NotDefined))
+        Public Shared ReadOnly Reason As String = A.StrReg.GetReg(NameOf(Reason)), Registery As String = A.StrReg.GetReg(NameOf(Registery)), SoftwareRegKey As String = A.StrReg.GetReg(NameOf(SoftwareRegKey)), SVSeperator As String = A.StrReg.GetReg(NameOf(SVSeperator))
+        Public Shared ReadOnly TORofUnit As String = A.StrReg.GetReg(NameOf(TORofUnit)), TORofUnit_NotDefined As String = A.StrReg.GetReg(NameOf(TORofUnit_NotDefined)), [True] As String = A.StrReg.GetReg(NameOf([True]))
+    End Class
+
+    Private Sub ShowMessageOfDemoVersion()
+        AccessDBFunctions.ShowMessageOfDemoVersion()
+    End Sub
+End Class
+
+Partial Class optUnitChangeAddEvent
+    Private NotInheritable Class Messages
+        Public Const GeneralError As String = MyError_ExceptionMsg
+        Public Const Row As String = "خطا در نمایش ردیف"
+        Public Shared ReadOnly GeneralErrorTitle As String = My.Resources.cError
+    End Class
+End Class
+
+''' <summary>
+''' The unit file's texts and the columns of its tables (PersonUnit.GetPersonUnits, PersonAssets.List
+''' and UnitAssets.List) under the names its grids edit.
+''' </summary>
+Partial Class mngUnitInfo
+    Private Const strInvalidEntry As String = "مقدار وارد شده معتبر نیست"
+    Private Const strGlobalErrorInvalidEntry As String = strInvalidEntry
+    Private Const strGlobalErrorAmountInvalidEntry As String = "مقدار را وارد نمایید"
+    Private Const strGlobalErrorNumberInvalidEntry As String = "شماره را وارد نمایید"
+    Private Const strGlobalErrorInErrorHandling As String = MyError_ExceptionMsg
+    Private Const strResidenceRecordDidntSaved As String = "وضعیت سکونت ثبت نشد"
+    Private ReadOnly strGlobalServerErrorTitle As String = My.Resources.cError
+
+    Private NotInheritable Class PersonUnitColumns
+        Public Const PersonUnitId As String = "ID", UnitIdnew As String = "UnitID", EndDate As String = "EndDate", PersonUnit_OwnerId As String = "OwnerName"
+    End Class
+
+    Private NotInheritable Class PersonUnitTenantColumns
+        Public Const PersonId As String = "UnitWithPerson"
+    End Class
+
+    Private NotInheritable Class PersonUnitAssets
+        Public Const PersonAssetID As String = "Id", AssetTypeID As String = "AssetTypeId", Number As String = "AssetNumber", Comment As String = "Comment", PersonUnitID As String = "PersonUnitID"
+    End Class
+
+    Private NotInheritable Class UnitAssetColumns
+        Public Const UnitAssetID As String = "ID", AssetTypeID As String = "AssetTypeID", Number As String = "AssetNumber", Comment As String = "Comment", Amount As String = "PrimaryAmount", UnitID As String = "UnitID"
+    End Class
+End Class

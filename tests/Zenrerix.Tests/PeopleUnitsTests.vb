@@ -114,6 +114,64 @@ Public Class PeopleUnitsTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub UnitsListShowsTheUnitsWithTheFocusedOnesOwnerAndOpensItsFile()
+        Dim unit As Integer = Database.Insert("INSERT INTO Unit (UnitName, GroupID, Metraj) VALUES ('7', 1, 80)")
+        Database.Insert("INSERT INTO Unit (UnitName, GroupID, Metraj) VALUES ('8', 1, 90)")
+        AddPeriod(Database.Insert("INSERT INTO Persons (Name) VALUES ('Owner')"), unit, True)
+        Using form As New mngUnit()
+            form.Show()
+            Dim view = Find(form, "grdUnits").MainView
+            Assert.Equal(2, view.RowCount)
+            view.FocusedRowHandle = view.LocateByValue("Id", unit)
+            Assert.Contains(A.StrReg.GetReg("OwnerOfUnit") & "Owner", CType(Find(form, "ListBoxControlUnitInfo").Items, IEnumerable).Cast(Of Object).Select(Function(item) CStr(item)))
+            Dim opened As List(Of String) = Dialogs.Answer(Sub() Find(form, "btnViewEdit").PerformClick(), Sub(window) window.Close())
+            Assert.Single(opened)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub UnitFileSavesItsTenantAndAssetsAndLinksTheTenantToTheOwner()
+        Dim unit As Integer = Database.Insert("INSERT INTO Unit (UnitName, GroupID) VALUES ('7', 1)")
+        Dim owner As Integer = Database.Insert("INSERT INTO Persons (Name) VALUES ('Owner')")
+        AddPeriod(owner, unit, True)
+        Dim tenantPeriod As Integer = AddPeriod(Database.Insert("INSERT INTO Persons (Name) VALUES ('Tenant')"), unit, False)
+        Dim parking As Integer = Database.Insert("INSERT INTO UnitAssetType (Name) VALUES ('Parking')")
+        Using form As New mngUnitInfo() With {.UnitId = unit}
+            form.Show()
+            Dim tenants As DataTable = Find(form, "grdTenants").DataSource
+            tenants.Select("ID = " & tenantPeriod)(0)("PersonCount") = 4
+            Dim assets As DataTable = Find(form, "grdUnitAsset").DataSource
+            Dim asset As DataRow = assets.NewRow()
+            asset("AssetTypeID") = parking
+            asset("AssetNumber") = "P-3"
+            asset("PrimaryAmount") = 1
+            asset("UnitID") = unit
+            assets.Rows.Add(asset)
+            Find(form, "btnSaveChanges").PerformClick()
+        End Using
+        Assert.Equal("4|" & owner, Database.Scalar("SELECT PersonCount || '|' || OwnerID FROM PersonUnit WHERE ID = ?", tenantPeriod))
+        Assert.Equal("P-3|1", Database.Scalar("SELECT Number || '|' || CAST(Amount AS INT) FROM UnitAsset WHERE UnitIDNew = ? AND AssetTypeID = ?", unit, parking))
+    End Sub
+
+    <Fact>
+    Public Sub ResidenceRecordIsAddedAfterTheUnitsLastOne()
+        Dim unit As Integer = Database.Insert("INSERT INTO Unit (UnitName, GroupID) VALUES ('7', 1)")
+        Dim owner As Integer = Database.Insert("INSERT INTO Persons (Name) VALUES ('Owner')")
+        Dim period As Integer = AddPeriod(owner, unit, True)
+        For Each day As String In {"1402/01/01", "1402/02/01"}
+            Database.Insert("INSERT INTO ResidenceRecords (ChangeDate, UnitIDNew, PersonID, PersonUnitID, StatusID, PersonCount) VALUES (?, ?, ?, ?, 3, 2)", day, unit, owner, period)
+        Next
+        Using form As New optUnitChangeAddEvent() With {.UnitId = unit}
+            form.Show()
+            Find(form, "PersianDatePicker1").PersianText.Text = "1402/03/01"
+            Find(form, "SpinEdit1").EditValue = 3
+            Find(form, "imgcmbStatus").EditValue = CByte(3)
+            Find(form, "btnSave").PerformClick()
+        End Using
+        Assert.Equal("3|" & owner & "|" & period, Database.Scalar("SELECT PersonCount || '|' || PersonID || '|' || PersonUnitID FROM ResidenceRecords WHERE ChangeDate = '1402/03/01'"))
+    End Sub
+
     ' mngUnitInfo tells these refusals apart by their messages.
     <Fact>
     Public Sub PeriodWithAssetsOrTenantsUnderItIsNotDeleted()
