@@ -80,3 +80,104 @@ Friend NotInheritable Class StringsEng
     Public Const FORM_MAXIMIZED_STATUS_VALUE As String = My.Language.Maximize
     Public Const FORMAT_WIDTH_HEIGHT_CYCLE As String = My.Language.SizeFormat
 End Class
+
+Partial Class optHazinehAddPaymentMulti
+    Private Const REFERENCE_NO_REQUIRED_SETTING As String = "ReferenceNoRequiredForCostPayment"
+    Private Const AUTO_CAL_COSTS_SETTING As String = "AutoCalcCostsPayment"
+    Private Const AUTOSAVE_SETTING As String = "AccountRequiredForCostPayment"
+    Private Const COSTS_REDUCATION_USING_KARMOZD As String = "CostsReductionUsingKarmozd"
+    Private Const COSTS_PAYMENT_EXCEPTION_OPTION As String = "مصرف چک از پرداخت بیشتر است"
+    Private Const RESOURCE_HELPER_FORMAT_EXCEPTION_MESSAGE As String = "پرداخت هزینه‌ها"
+    Private Const RESOURCE_HELPER_FORMAT_EXCEPTION_TITLE As String = "خطا"
+
+    Private NotInheritable Class SettingsManager
+        Public Shared ReadOnly Property DBUserID As Integer
+            Get
+                Return A.k.lho
+            End Get
+        End Property
+    End Class
+End Class
+
+Partial Class optHazinehDevideByParameter
+    Private NotInheritable Class BaseObjects
+        Public NotInheritable Class MessageCaption
+            Public Const Checking As String = "بررسی"
+        End Class
+    End Class
+End Class
+
+Partial Friend NotInheritable Class [Lib]
+    ''' <summary>
+    ''' Every person's name by id, for the lookups of a unit's payer.
+    ''' </summary>
+    Public Shared ReadOnly Property PersonNames As DataTable
+        Get
+            Return Core.Access.Sql.Table(A.l.lvq.ConnectionString, "SELECT ID AS Id, Name AS FullName FROM Persons ORDER BY Name, ID")
+        End Get
+    End Property
+End Class
+
+''' <summary>
+''' The texts and setting keys of the division of a cost by usage. Its load reads back the keys its
+''' save writes: the dues kind per cost kind, the way, the coefficient and the rounding.
+''' </summary>
+Partial Friend NotInheritable Class Language
+    Public NotInheritable Class Dues
+        Public Const FormTitle As String = "بدهی‌ها"
+        Public Const LimitDemoCountFullFilled As String = "در نسخه آزمایشی بیش از ۵۰ بدهی ثبت نمی‌شود."
+        Public Const GeneratedByCost As String = "تقسیم هزینه بر اساس مصرف"
+        Public Const PaymentByCreditOnGeneratingDues As String = "پرداخت از بستانکاری هنگام تقسیم هزینه"
+    End Class
+
+    Public NotInheritable Class CostsAndPayments
+        Public Const FormTitle As String = "تقسیم هزینه"
+        Public Const NeedSelectCostKind As String = "نوع بدهی را انتخاب کنید."
+        Public Const WantGenerateDues As String = "بدهی واحدها از این هزینه ساخته شود؟"
+        Public Const NoDueGeneratedByCost As String = "هیچ بدهی ساخته نشد."
+        Public Const AdditionalTitleWithUnitNumber As String = "واحد {0}"
+        Public Const AdditionalTitleWithConsumeCounter As String = "مصرف {0}"
+        Public Const AdditionalTitleWithConsumeCounterAndUnitNumber As String = "مصرف {0} واحد {1}"
+        Public Const DueKindOfExpenseKind As String = "Group"
+
+        Public NotInheritable Class CostOperation
+            Public Const AutoPayByCreditWithAllCredit As String = "{0} بدهی از بستانکاری {1} به‌طور کامل پرداخت شد."
+            Public Const AutoPayByCreditWithPartialCredit As String = "{0} بدهی از بستانکاری {1} پرداخت شد."
+            Public Const ReportTitleDividableByUsage As String = "تقسیم هزینه {0} بر اساس مصرف"
+            Public Const ReportTitleDividableByUsagePerGroup As String = "تقسیم هزینه {1} بر اساس مصرف - {0}"
+        End Class
+    End Class
+
+    Public NotInheritable Class MessageBoxes
+        Public Const InfoTitle As String = "پیام"
+        Public Const ErrorTitle As String = "خطا"
+        Public Const ExceptionText As String = "عملیات انجام نشد."
+        Public Const ExceptionTextFormat As String = "{0}" & vbCrLf & "{1}"
+    End Class
+
+    Public Const Farsi As Core.Language = Core.Language.Farsi
+
+    Public NotInheritable Class Settings
+        Public Const Info_CostRecentDevideHow As String = "cmbExp"
+        Public Const Info_CostRecentDevideCof As String = "txtDueCoeff"
+        Public Const Info_CostRecentDevideRoundValue As String = "txtRoundAmount"
+    End Class
+End Class
+
+Partial Friend NotInheritable Class AppGlobals
+    Public Shared ReadOnly Property ContractorsTable As DataTable
+        Get
+            Return Contractors
+        End Get
+    End Property
+End Class
+
+Partial Class optUnitExpenseUsageHistory
+    Private Const str_CostsAndPayments As String = "هزینه‌ها"
+    Private Const str_MainData As String = "کارکرد کنتور واحدها"
+    Private Const str_ErrorInLoadingX As String = "خطا در {0}" & vbCrLf & "{1}"
+    Private Const str_SaveAndAdd As String = "ذخیره"
+    Private Const str_SaveSuccessfuly As String = "کارکرد کنتورها ذخیره شد."
+    Private Const str_DeleteData As String = "حذف"
+    Private Const str_DoYouWantDeleteCounterAndUsageValue As String = "کارکرد کنتور واحدها در این دوره حذف شود؟"
+End Class

@@ -635,7 +635,7 @@ Partial Friend NotInheritable Class Language
     Public Shared Function GetSettingValueOrAdd(ByVal key As String, ByVal defaultValue As String) As String
         Dim value As String = A.l.lwc(key, Nothing)
         If value IsNot Nothing Then Return value
-        Settings.SetSettingValue(key, defaultValue, A.k.lho, A.l.lvq.ConnectionString)
+        Core.Access.Settings.SetSettingValue(key, defaultValue, A.k.lho, A.l.lvq.ConnectionString)
         Return defaultValue
     End Function
 End Class

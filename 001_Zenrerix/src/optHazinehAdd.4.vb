@@ -60,9 +60,10 @@ Partial Public Class optHazinehAdd
     End Sub
 
     Private Sub OnRemindingDevideToggled(sender As Object, e As EventArgs)
-        ' The preference is stored only while hve is False; toggles made while it is set change no
+        ' The preference is stored only while SetDefaultState is False; toggles made while it is set
+        ' change no
         ' saved value.
-        If Not hve Then
+        If Not SetDefaultState Then
             If Me.tsRemindingDevide.IsOn Then
                 Settings.SetSettingValue(A.i.hh(144628), A.i.hh(14471), A.k.lho, A.l.lvq.ConnectionString)
             Else

@@ -332,7 +332,7 @@ Public Class optHazinehAddPaymentMulti
 
     Private Sub SearchLookUpEditCheques_ButtonClick(sender As Object, e As Controls.ButtonPressedEventArgs) Handles SearchLookUpEditCheques.ButtonClick
 
-        If e.Button.Kind = Controls.ButtonPredefines.Plus Then
+        If e.Button.Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Plus Then
             Dim frmAddIssuedCheques As New optIssuedChequesAdd
             If Me.cmbAccounts.SelectedIndex > -1 Then
                 frmAddIssuedCheques.AccountID = Me.cmbAccounts.EditValue

@@ -290,7 +290,7 @@ Public Class optHazinehDevideByParameter
                 DuesKindSelector1.EditValue = Convert.ToInt32(s)
             End If
 
-            s = [Lib].GetSetting(My.Resources.SettingsName_DuesDivisionResidenceMethodIdFor & CostEntityDivision.CostKindId, NameOf(My.Resources.DivisionComboIndex_Value0))
+            s = [Lib].GetSetting(My.Resources.SettingsName_DuesDivisionResidenceMethodIdFor & CostEntityDivision.CostKindId, NameOf(My.Resources.DefaultValueDynamic))
             If s <> NameOf(My.Resources.DefaultValueDynamic) Then
                 cmbDueFor.SelectedIndex = Convert.ToInt32(s)
             Else

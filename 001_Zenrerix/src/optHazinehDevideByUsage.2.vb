@@ -11,7 +11,14 @@ Partial Public Class optHazinehDevideByUsage
 
 #Region "Variables"
 
-    Dim GettedCost As CostEntity
+    ''' <summary>
+    ''' The cost being divided, which Load reads into dyy.
+    ''' </summary>
+    Private ReadOnly Property GettedCost As CostEntity
+        Get
+            Return dyy
+        End Get
+    End Property
 
 #End Region
 
@@ -53,7 +60,7 @@ Partial Public Class optHazinehDevideByUsage
                     OneDue.DuesKindId = DuesKindSelector1.EditValue
                     Select Case rdgrpOtherExpenseKindHow.SelectedIndex
                         Case 0
-                            OneDue.AdditionalTitle = String.Format(Language.CostsAndPayments.AdditionalTitleWithUnitNumber, DataRow("UnitNumber"))
+                            OneDue.AdditionalTitle = String.Format(Language.CostsAndPayments.AdditionalTitleWithUnitNumber, DataRow("UnitName"))
                         Case 1
                             ' Rows(0) below assumes the unit has a usage row. Without one, the
                             ' exception reaches the Catch before anything is inserted, so no due
@@ -64,7 +71,7 @@ Partial Public Class optHazinehDevideByUsage
                         Case 2
                             DataTableGet1.DefaultView.RowFilter = String.Format("[UnitID] = {0}", DataRow("ID"))
                             DataTableGet = DataTableGet1.DefaultView.ToTable
-                            OneDue.AdditionalTitle = String.Format(Language.CostsAndPayments.AdditionalTitleWithConsumeCounterAndUnitNumber, DataTableGet.Rows(0)("CounterDifference"), DataRow("UnitNumber"))
+                            OneDue.AdditionalTitle = String.Format(Language.CostsAndPayments.AdditionalTitleWithConsumeCounterAndUnitNumber, DataTableGet.Rows(0)("CounterDifference"), DataRow("UnitName"))
                     End Select
                     ' Index 0 bills the unit's owner and index 1 its resident.
                     Select Case cmbDueFor.SelectedIndex
@@ -177,9 +184,9 @@ Partial Public Class optHazinehDevideByUsage
         ' EditValue above 1 puts the selected group's name into the report title. Otherwise the
         ' title without a group is used.
         If GroupSelector1.EditValue > 1 Then
-            Core.Windows_Reporting.ShowReportInGridControl(GridControl1, String.Format(Language.CostsAndPayments.CostOperation.ReportTitleDividableByUsagePerGroup, GroupSelector1.GetSelectedGroupName, txtExpType.Text), 100, False)
+            A.l.lwb(GridControl1, String.Format(Language.CostsAndPayments.CostOperation.ReportTitleDividableByUsagePerGroup, GroupSelector1.GetSelectedGroupName, txtExpType.Text), 100, False)
         Else
-            Core.Windows_Reporting.ShowReportInGridControl(GridControl1, String.Format(Language.CostsAndPayments.CostOperation.ReportTitleDividableByUsage, txtExpType.Text), 100, False)
+            A.l.lwb(GridControl1, String.Format(Language.CostsAndPayments.CostOperation.ReportTitleDividableByUsage, txtExpType.Text), 100, False)
         End If
     End Sub
 

@@ -8,7 +8,7 @@ Partial Public Class optHazinehDevideByUsage
 
     Dim dyy As CostEntity
     Dim dyz As Integer
-    Dim dza As Boolean
+    Dim dza As Boolean = True
 
     Private Sub btnCalc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalc.Click
         If DxValidationProvider1.Validate = False Then Exit Sub
@@ -68,40 +68,40 @@ Partial Public Class optHazinehDevideByUsage
             ' Every row starts again from its subscription share, so a repeated calculation never
             ' adds to an old result. Rows with no usage keep just this value, and it is not
             ' rounded.
-            row("txtReportGridAmount") = SubscriptionToDevideSeparately_int
-            If IsNothing(row("UnitUsagecap")) = False And IsDBNull(row("UnitUsagecap")) = False Then
+            row("Amount") = SubscriptionToDevideSeparately_int
+            If IsNothing(row("UnitUsage")) = False And IsDBNull(row("UnitUsage")) = False Then
                 Select Case rdgrpCalcCostType.SelectedIndex
                     Case 0
-                        row("txtReportGridAmount") += row("UnitUsagecap") * eachAmount_float * txtCoeff.Text
+                        row("Amount") += row("UnitUsage") * eachAmount_float * txtCoeff.Text
                     Case 1
-                        row("txtReportGridAmount") += row("UnitUsagecap") * eachUsage_float * txtCoeff.Text
+                        row("Amount") += row("UnitUsage") * eachUsage_float * txtCoeff.Text
                     Case 2
                         ' A usage of zero or less adds nothing here, so the row keeps only its
                         ' subscription share.
-                        If row("UnitUsagecap") > 0 Then
+                        If row("UnitUsage") > 0 Then
 
                             Dim AnyValid As Boolean = False
                             For Each Range As CostPriceRangeEntity In allranges
                                 ' Each band is charged on its own, so the order of the ranges does
                                 ' not matter. With bands 0-10 at 100 and 10-20 at 150, a usage of
                                 ' 15 adds 10*100 + 5*150 = 1750, less each band's SubtractionItem.
-                                If row("UnitUsagecap") > Range.RangeFrom Then
-                                    If row("UnitUsagecap") >= Range.RangeTo Then
+                                If row("UnitUsage") > Range.RangeFrom Then
+                                    If row("UnitUsage") >= Range.RangeTo Then
                                         'from lower range to max range
-                                        row("txtReportGridAmount") += ((Range.RangeTo - Range.RangeFrom) * Range.Amount) - Range.SubtractionItem
+                                        row("Amount") += ((Range.RangeTo - Range.RangeFrom) * Range.Amount) - Range.SubtractionItem
                                     Else
                                         'under range
-                                        row("txtReportGridAmount") += ((row("UnitUsagecap") - Range.RangeFrom) * Range.Amount) - Range.SubtractionItem
+                                        row("Amount") += ((row("UnitUsage") - Range.RangeFrom) * Range.Amount) - Range.SubtractionItem
                                     End If
                                     ' AnyValid stays False only when the usage is above the top of
                                     ' every range. That row is set to 0 and the loop stops, so the
                                     ' rows after it keep their old amounts.
-                                    If row("UnitUsagecap") <= Range.RangeTo Then AnyValid = True
+                                    If row("UnitUsage") <= Range.RangeTo Then AnyValid = True
                                 End If
                             Next
                             If AnyValid = False Then
-                                row("txtReportGridAmount") = 0
-                                Dim res = XtraMessageBox.Show("usageOfThisUnitIs" & row("UnitUsagecap") & "shomareGir", "Important", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+                                row("Amount") = 0
+                                Dim res = XtraMessageBox.Show("usageOfThisUnitIs" & row("UnitUsage") & "shomareGir", "Important", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
                                 Exit Sub
                             End If
                         End If
@@ -110,11 +110,11 @@ Partial Public Class optHazinehDevideByUsage
                     ' Math.Round uses banker's rounding by default, so with a step of 100 an
                     ' amount of 1250 gives 12.5, then 12, then 1200, while 1350 gives 13.5, then
                     ' 14, then 1400.
-                    row("txtReportGridAmount") = Math.Round(Convert.ToDouble(row("txtReportGridAmount")) / Convert.ToDouble(txtRoundAmount.Text)) * Convert.ToDouble(txtRoundAmount.Text)
+                    row("Amount") = Math.Round(Convert.ToDouble(row("Amount")) / Convert.ToDouble(txtRoundAmount.Text)) * Convert.ToDouble(txtRoundAmount.Text)
                 Else
                     ' With no rounding step the amount is still made whole. Convert.ToInt64 sends
                     ' halves to the even number.
-                    row("txtReportGridAmount") = Convert.ToInt64(row("txtReportGridAmount"))
+                    row("Amount") = Convert.ToInt64(row("Amount"))
                 End If
             End If
         Next
@@ -156,10 +156,10 @@ Partial Public Class optHazinehDevideByUsage
         For Each usageValue In units
             Dim row As DataRow = DataSet1.Tables(0).NewRow
             row("Id") = usageValue.UnitID
-            If IsNothing(usageValue.Usage) = False Then row("UnitUsagecap") = usageValue.Usage
-            row("txtReportGridAmount") = "numZero"
-            row("grpReportGridCap") = usageValue.GroupName
-            row("UnitCap") = usageValue.UnitName
+            If IsNothing(usageValue.Usage) = False Then row("UnitUsage") = usageValue.Usage
+            row("Amount") = 0
+            row("GroupName") = usageValue.GroupName
+            row("UnitName") = usageValue.UnitName
             DataSet1.Tables(0).Rows.Add(row)
         Next
         GridControl1.RefreshDataSource()
@@ -200,10 +200,10 @@ Partial Public Class optHazinehDevideByUsage
             chkDivideSubscriptionSeparately.Checked = True
         End If
 
-        Dim Settingcmbkind As Integer = Language.GetSettingValueOrAdd("cmbExp", "settingValue_5")
+        Dim Settingcmbkind As Integer = Language.GetSettingValueOrAdd("cmbExp", "1")
         rdgrpCalcCostType.SelectedIndex = Settingcmbkind
 
-        Dim SettingTxtCoef As String = Language.GetSettingValueOrAdd("txtDueCoeff", "settingValue_5")
+        Dim SettingTxtCoef As String = Language.GetSettingValueOrAdd("txtDueCoeff", "1")
         txtCoeff.Text = SettingTxtCoef
 
         GroupSelector1.LoadData(False, False, 0, False)
@@ -245,7 +245,7 @@ Partial Public Class optHazinehDevideByUsage
             tsRoundValue.IsOn = False
         End If
 
-        txtRoundAmount.Text = Language.GetSettingValueOrAdd("txtRoundAmount", "settingValue_100")
+        txtRoundAmount.Text = Language.GetSettingValueOrAdd("txtRoundAmount", "100")
         UnitLoad()
 
         ' The dues kind is stored per cost kind. "autogenerateError" means nothing has been stored
@@ -320,12 +320,12 @@ Partial Public Class optHazinehDevideByUsage
                     Dim row As DataRow = DataSet1.Tables(0).NewRow
                     row("Id") = UnitUsageValue.UnitID
                     If UnitUsageValue.Usage.HasValue Then
-                        row("UnitUsagecap") = UnitUsageValue.Usage
+                        row("UnitUsage") = UnitUsageValue.Usage
                     End If
                     ' This is a placeholder until a calculation fills in the amount.
-                    row("txtReportGridAmount") = "numZero"
-                    row("UnitCap") = UnitUsageValue.UnitName
-                    row("grpReportGridCap") = UnitUsageValue.GroupName
+                    row("Amount") = 0
+                    row("UnitName") = UnitUsageValue.UnitName
+                    row("GroupName") = UnitUsageValue.GroupName
                     DataSet1.Tables(0).Rows.Add(row)
                 Next
 

@@ -4,13 +4,10 @@ Partial Class optHazinehDevideByUsage
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
-        If disposing AndAlso dvi IsNot Nothing Then
-            dvi.Dispose()
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
         End If
         MyBase.Dispose(disposing)
     End Sub
-
-    'Required by the Windows Form Designer
-    Private dvi As System.ComponentModel.IContainer
 
 End Class

@@ -63,12 +63,12 @@ Partial Public Class optHazineha
 
     Private Sub btnPayWithPrePayment_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnPayWithPrePayment.ItemClick
         ' A DBNull person id marks a systematic expense, which cannot be paid from a prepayment.
-        If IsDBNull(grdviewExpense.GetFocusedRowCellValue(colExpenseToofaId)) Then
+        If IsDBNull(grdviewExpense.GetFocusedRowCellValue(colContractor)) Then
             Dim dlgRes As DialogResult = DevExpress.XtraEditors.XtraMessageBox.Show(My.Resources.Msg_Warning_CantPaySystematic, My.Resources.notific_caption_Attention, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         Else
-            If grdviewExpense.GetFocusedRowCellValue(colExpense_Paid) = False Then
+            If grdviewExpense.GetFocusedRowCellValue(colPaid) = False Then
                 Dim op As New optPrePaymentPayWithCost
-                op.PersonId = grdviewExpense.GetFocusedRowCellValue(colExpenseToofaId)
+                op.PersonId = grdviewExpense.GetFocusedRowCellValue(colContractor)
                 op.CostId = grdviewExpense.GetFocusedRowCellValue(colExpId)
                 Dim intDlgRes As DialogResult = op.ShowDialog
                 If intDlgRes = Windows.Forms.DialogResult.OK Then
@@ -93,7 +93,7 @@ Partial Public Class optHazineha
             If objCostEntity.Paid = False Then
                 Dim dlgRes As DialogResult = DevExpress.XtraEditors.XtraMessageBox.Show(My.Resources.msg_info_CantDiscountNoPayments, My.Resources.notific_caption_Attention, MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
             Else
-                If IsDBNull(grdviewExpense.GetFocusedRowCellValue(colExpenseToofaId)) Then
+                If IsDBNull(grdviewExpense.GetFocusedRowCellValue(colContractor)) Then
                     DevExpress.XtraEditors.XtraMessageBox.Show(My.Resources.Msg_Warning_CantPaySystematic, My.Resources.notific_caption_Attention, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
                 Else
                     Dim op As New optHazinehDiscountAfterPayment

@@ -149,7 +149,7 @@ Public Class optUnitExpenseUsageHistory
             'save and update counter value and usage of units 
 
             ExpenseUnitUsageHistory.SaveCounterValueOfUnits(ls, CostKindId, fEntityID, _
-                                                            UserInfo.LoginNumber, _
+                                                            UserInfo.UserId, _
                                                             AppMainForm.ApplicationConnection.ConnectionString)
 
             XtraMessageBox.Show(str_SaveSuccessfuly, str_SaveAndAdd,
@@ -201,7 +201,7 @@ Public Class optUnitExpenseUsageHistory
             ' after the delete.
             fEntityID = CInt(CardView1.GetFocusedRowCellValue("شناسه"))
             ExpenseUnitUsageHistory.DeleteSavedCounterValueOfUnits(fEntityID,
-                                                            UserInfo.LoginNumber,
+                                                            UserInfo.UserId,
                                                             AppMainForm.ApplicationConnection.ConnectionString)
             fDTCounterValueOfUnit = ExpenseUnitUsageHistory.GetCounterValueAndUsageOfUnits(fEntityID, GroupId,
                                                   AppMainForm.ApplicationConnection.ConnectionString)

@@ -7,8 +7,9 @@ Imports System.Windows.Forms
 Public NotInheritable Class Dialogs
 
     ''' <summary>
-    ''' Runs the work; each modal window it opens is handed to reply (by default closed with OK).
-    ''' Gives the captions of the windows answered, in order.
+    ''' Runs the work; each modal window it opens is handed to reply (by default closed with OK),
+    ''' after the timer's tick, so the windows the reply opens are answered too. Gives the captions
+    ''' of the windows answered, in order.
     ''' </summary>
     Public Shared Function Answer(ByVal work As Action, Optional ByVal reply As Action(Of Form) = Nothing) As List(Of String)
         Dim captions As New List(Of String), answered As New HashSet(Of Form)
@@ -16,7 +17,7 @@ Public NotInheritable Class Dialogs
             AddHandler timer.Tick, Sub()
                                        For Each window As Form In Application.OpenForms.Cast(Of Form).Where(Function(f) f.Modal AndAlso f.Visible AndAlso answered.Add(f)).ToArray()
                                            captions.Add(window.Text)
-                                           If reply Is Nothing Then window.DialogResult = DialogResult.OK Else reply(window)
+                                           If reply Is Nothing Then window.DialogResult = DialogResult.OK Else window.BeginInvoke(reply, window)
                                        Next
                                    End Sub
             timer.Start()

@@ -332,8 +332,9 @@ Namespace Core.Access
         ''' The costs, oldest first, under the names the lists read. Empty lists and 0 or "" select
         ''' all: the groups and kinds listed, the contractor (personId) and group, the cost dates
         ''' from and to. Systematic kinds only with showSystematics, only costs not paid in full with
-        ''' onlyNotPaid, and the division status: divided (Divided, DividedToUnits), not paid in full
-        ''' (OnlyHaveNotPaid), with an end of period (CalculateWithEndPeriod), or any.
+        ''' onlyNotPaid, and the division status: divided (Divided), not paid in full (OnlyHaveNotPaid),
+        ''' with an end of period (CalculateWithEndPeriod), or any (the costs a unit's readings are
+        ''' entered for, DividedToUnits, whether divided yet or not).
         ''' </summary>
         Public Shared Function GetCosts(ByVal groupIds As List(Of Integer), ByVal costKindIds As List(Of Integer), ByVal connectionString As String, ByVal showSystematics As Boolean, ByVal onlyNotPaid As Boolean,
                                         ByVal personId As Integer, ByVal fromDate As String, ByVal toDate As String, ByVal groupId As Integer, ByVal status As DivisionStatus) As DataTable
@@ -343,7 +344,7 @@ Namespace Core.Access
             If groupIds.Count > 0 Then where &= " AND c.GroupID IN (" & String.Join(", ", groupIds.Select(Function(x) "?")) & ")" : values.AddRange(groupIds.Cast(Of Object))
             If costKindIds.Count > 0 Then where &= " AND c.CostKindID IN (" & String.Join(", ", costKindIds.Select(Function(x) "?")) & ")" : values.AddRange(costKindIds.Cast(Of Object))
             Select Case status
-                Case DivisionStatus.Divided, DivisionStatus.DividedToUnits : where &= " AND c.Divided = 1"
+                Case DivisionStatus.Divided : where &= " AND c.Divided = 1"
                 Case DivisionStatus.OnlyHaveNotPaid : where &= " AND c.Paid = 0"
                 Case DivisionStatus.CalculateWithEndPeriod : where &= " AND IFNULL(c.FinishDate, '') <> ''"
             End Select

@@ -85,13 +85,14 @@ Namespace Core.Access
         End Sub
 
         ''' <summary>
-        ''' Pays the amount of the cost from the prepayment; the cost is paid once its payments cover
-        ''' it.
+        ''' Pays the amount of the cost from the prepayment; the cost's MoneyT is the sum of its
+        ''' payments, and it is paid once they cover it.
         ''' </summary>
         Public Shared Sub Pay(ByVal prePaymentId As Integer, ByVal costId As Integer, ByVal amount As Double, ByVal payDate As String, ByVal comment As String, ByVal userId As Integer, ByVal connectionString As String)
             Dim today As String = PersianTools.GetPersianDate(Now)
             Sql.Execute(connectionString, "INSERT INTO ExpensePaymentHistory (CostID, TopID, Amount, PayDate, Comment, InsertDate, InsertPersonID) VALUES (?, ?, ?, ?, ?, ?, ?)",
                         costId, prePaymentId, amount, payDate, comment, today, userId)
+            Sql.Execute(connectionString, "UPDATE Cost SET MoneyT = (SELECT SUM(Amount) FROM ExpensePaymentHistory WHERE CostID = ?) WHERE id = ?", costId, costId)
             Sql.Execute(connectionString, "UPDATE Cost SET Paid = 1, PaidDate = ? WHERE id = ? AND Amount <= (SELECT SUM(Amount) FROM ExpensePaymentHistory WHERE CostID = ?)", payDate, costId, costId)
         End Sub
 
