@@ -1096,3 +1096,8 @@ INSERT INTO "DuesKind" ("Id", "Title", "IsSystematic") VALUES (901, 'انتقا�
 -- (BaseDuesType.Jari, 7), and the next receipt number.
 INSERT INTO "DuesKind" ("Id", "Title", "DuesTypeID", "IsSystematic", "HavePenalty") VALUES (1, 'شارژ ماهانه', 7, 1, 1);
 INSERT INTO "Settings" ("Variable", "VValue") VALUES ('LastResid', '1');
+
+-- contracts-assets-sms-help
+-- The SMS modem's parity, stop bits and flow control, as the index the SMS settings window selects
+-- (none, one, none).
+INSERT INTO "Settings" ("Variable", "VValue") VALUES ('SMSParity', '0'), ('SMSStopBits', '1'), ('SMSFlowControl', '0');
