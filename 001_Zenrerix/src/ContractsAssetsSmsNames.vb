@@ -136,3 +136,25 @@ Namespace Global
         End Property
     End Class
 End Namespace
+
+Partial Class mngSMSSettings
+    ''' <summary>
+    ''' The pattern buttons of the dues texts copy the text's pattern parameters as the others do.
+    ''' </summary>
+    Private Sub DisplayPattern(ByVal smsText As String)
+        CopyPatternParametersToClipboard(smsText)
+    End Sub
+
+    Private NotInheritable Class ClsLanguage
+        Public Const Zenrerix As String = "Zenrerix"
+        Public Const DBAccessError As String = "{0}:" & vbCrLf & "{1}"
+        Public Const DBAccessErrorDescription As String = "خطا در خواندن تنظیمات پیامک"
+        Public Const DBAccessErrorTitle As String = "خطا"
+        Public Const DBInsertError As String = "{0}:" & vbCrLf & "{1}"
+        Public Const DBInsertErrorDescription As String = "خطا در انجام عملیات"
+        Public Const DBInsertErrorTitle As String = "خطا"
+        Public Const HTMLHelpError As String = "راهنمای {1} باز نشد: {0}"
+        Public Const CopyingPatternParametorInClipboardWasSuccessful As String = "متن پیام با پارامترهای الگو کپی شد."
+        Public Const OperationSuccessful As String = "عملیات موفق"
+    End Class
+End Class

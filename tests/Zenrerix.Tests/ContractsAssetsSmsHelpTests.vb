@@ -34,11 +34,11 @@ Public Class ContractsAssetsSmsHelpTests
     End Function
 
     ''' <summary>
-    ''' Presses the editor's button of the index, as a click on it does.
+    ''' Clicks the editor's button of the index, shown or not.
     ''' </summary>
     Private Shared Sub PressButton(ByVal editor As Control, ByVal index As Integer)
         For Each button As Button In editor.Controls.OfType(Of Button)()
-            If CType(button.Tag, DevExpress.XtraEditors.Controls.EditorButton).Index = index Then button.PerformClick()
+            If CType(button.Tag, DevExpress.XtraEditors.Controls.EditorButton).Index = index Then GetType(Button).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(button, {EventArgs.Empty})
         Next
     End Sub
 
@@ -106,6 +106,60 @@ Public Class ContractsAssetsSmsHelpTests
             Find(form, "btnOK").PerformClick()
             Assert.Equal("سلام (Name)نام", form.SMSText)
             Assert.Equal(DialogResult.OK, form.DialogResult)
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' A pump asset of the count in group 1, recorded on 1402/01/01; gives its id.
+    ''' </summary>
+    Private Function NewAsset(ByVal count As Double) As Integer
+        Dim typeId As Integer = Database.Insert("INSERT INTO AssetType (Title) VALUES ('pump')")
+        GroupAssets.Insert(New GroupAsset With {.AssetTypeId = typeId, .GroupId = 1, .Count = count, .ActionDate = "1402/01/01"}, 1, Database.ConnectionString)
+        Return GroupAssets.GetAssetForType(typeId, Database.ConnectionString)
+    End Function
+
+    <Fact>
+    Public Sub AssetEditKeepsItsThresholdAndDescription()
+        Dim assetId As Integer = NewAsset(3)
+        Using form As New optAssetsEdit() With {.selectedAsset = GroupAssets.Get(assetId, Database.ConnectionString)}
+            form.Show()
+            Find(form, "spnThresholdCount").EditValue = 2
+            Find(form, "MemoExEditDescription").Text = "basement"
+            Find(form, "btnSaveChanges").PerformClick()
+            Assert.Equal(DialogResult.OK, form.DialogResult)
+        End Using
+        Assert.Equal("2.0|basement", Database.Scalar("SELECT StockThresholdAlarm || '|' || Description FROM Assets WHERE ID = ?", assetId))
+    End Sub
+
+    <Fact>
+    Public Sub ContractEditStoresTheNewTerms()
+        Dim typeId As Integer = Database.Insert("INSERT INTO ContractType (Title, Mandatory, HaveReminder) VALUES ('lift', 0, 1)")
+        Dim contractId As Integer = Database.Insert("INSERT INTO Contracts (Title, ContractTypeID, ContractorID, StartDate, EndDate, HaveReminder, Amount, PaymentsNumber) VALUES ('c', ?, 1, '1402/01/01', '1402/12/29', 1, 1200, 12)", typeId)
+        Using form As New optContractEdit() With {.ContractId = contractId}
+            form.Show()
+            Assert.Equal("c", Find(form, "txtTitle").Text)
+            Find(form, "txtTitle").Text = "lift service"
+            Find(form, "PersianDatePickerEndDate").PersianText.Text = "1403/06/31"
+            Find(form, "btnEdit").PerformClick()
+            Assert.Equal(DialogResult.OK, form.DialogResult)
+        End Using
+        Assert.Equal("lift service|1403/06/31|1200.0|12", Database.Scalar("SELECT Title || '|' || EndDate || '|' || Amount || '|' || PaymentsNumber FROM Contracts WHERE Id = ?", contractId))
+    End Sub
+
+    <Fact>
+    Public Sub SettingsShowTheStoredTextAndItsEditorChangesIt()
+        Settings.SetSettingValue("SMSSendSMSAfterRecMoney", "True", 1, Database.ConnectionString)
+        Settings.SetSettingValue("SMSSendSMSAfterRecMoneySMSText", "دریافت شد", 1, Database.ConnectionString)
+        Using form As New mngSMSSettings()
+            form.Show()
+            Dim text As Object = Find(form, "MemoExEditSMSTextRecMoney")
+            Assert.True(Find(form, "tsSendSMSAfterRecMoney").IsOn)
+            Assert.Equal("دریافت شد", text.Text)
+            Dialogs.Answer(Sub() PressButton(text, 1), Sub(editor As Form)
+                                                            Find(editor, "MemoEditSMSText").Text &= " (Amount)"
+                                                            Find(editor, "btnOK").PerformClick()
+                                                        End Sub)
+            Assert.Equal("دریافت شد (Amount)", text.Text)
         End Using
     End Sub
 
