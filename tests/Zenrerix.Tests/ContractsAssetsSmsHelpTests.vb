@@ -164,6 +164,18 @@ Public Class ContractsAssetsSmsHelpTests
     End Sub
 
     <Fact>
+    Public Sub SmsListTakesTheChosenTemplatesText()
+        Dim typeId As Integer = MessageTypes.Insert("بدهی", 1, Database.ConnectionString)
+        Dim templateId As Integer = MessageTemplates.Insert("یادآوری", typeId, "<FirstName> بدهکار است", 1, Database.ConnectionString)
+        Using form As New rptSMSList()
+            form.Show()
+            Find(form, "slueMessageTemplates").EditValue = templateId
+            Assert.Equal("<FirstName> بدهکار است", Find(form, "memoSMSTemplate").Text)
+            Assert.False(Find(form, "memoSMSTemplate").ReadOnly)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub HelpWindowsShowTheirText()
         Using quick As New hlpQuickHelp(), about As New hlpAbout()
             quick.Show()
