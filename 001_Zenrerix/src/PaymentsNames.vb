@@ -51,3 +51,37 @@ Partial Class optPaymentsCorrection
     Private ReadOnly ErorrCaption As String = A.i.hh(1927)
     Private ReadOnly ersLoadingErrorCaption As String = A.i.hh(1927)
 End Class
+
+''' <summary>
+''' The receipts history checks whether the role logged in may cancel entries of received money.
+''' </summary>
+Friend NotInheritable Class ModuleName
+    Public Shared ReadOnly Property ReceivedMoneys As Integer
+        Get
+            Return A.k.lhp
+        End Get
+    End Property
+End Class
+
+''' <summary>
+''' The messages by which a refused cancel of a payment is told apart.
+''' </summary>
+Friend NotInheritable Class ErrorMessage
+    Public Const payment_in_this_period_is_registered As String = "در این دوره پرداخت ثبت شده است"
+    Public Const date_of_cancel_is_before_last_data_of_calculate_cancel_entry_impossible As String = "تاریخ ابطال پیش از آخرین محاسبه است؛ ابطال ممکن نیست"
+End Class
+
+Partial Friend NotInheritable Class rsm
+    Public Shared ReadOnly lbvString1 As String = A.i.hh(1811)
+    Public Shared ReadOnly lbvString3 As String = A.i.hh(1922)
+    Public Shared ReadOnly lbvString5 As String = A.i.hh(1927)
+End Class
+
+''' <summary>
+''' The receipt form's texts are kept as they are shown.
+''' </summary>
+Partial Friend NotInheritable Class CommonFunctions
+    Public Shared Function ExtractRes(ByVal text As String) As String
+        Return text
+    End Function
+End Class

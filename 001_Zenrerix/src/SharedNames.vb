@@ -439,9 +439,13 @@ Partial Friend NotInheritable Class Common
     End Function
 End Class
 
+''' <summary>
+''' The payment form stores its switches as "1" and "0" and reads them back as "1".
+''' </summary>
 Partial Friend NotInheritable Class CommonSettingValues
-    Public Shared ReadOnly setValue As String = A.i.hh(14471)
-    Public Shared ReadOnly unsetValue As String = A.i.hh(14568)
+    Public Const setValue As String = "1"
+    Public Const unsetValue As String = "0"
+    Public Const defaultValue As String = "0"
 End Class
 
 ''' <summary>

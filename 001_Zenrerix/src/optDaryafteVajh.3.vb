@@ -25,7 +25,7 @@ Partial Public Class optDaryafteVajh
     ''' </summary>
     Private Sub btnPay_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnPay.Click
         Try
-            If (ValidateForm()) Then
+            If (checkNewCredit()) Then
 
                 ' When this entry lowers the person's credit, any payment of theirs dated from the
                 ' day after the receipt date up to today blocks the save, because later payments
@@ -49,7 +49,7 @@ Partial Public Class optDaryafteVajh
 
                 End If
 
-                Dim checkCompletion As Boolean = IsPaymentComplete()
+                Dim checkCompletion As Boolean = checkNewCreditForIncome()
 
                 ' And binds tighter than Or, so this rejects the form when the date is empty, when
                 ' no person is chosen, when the amount is zero or less on a payment that is not
@@ -388,7 +388,7 @@ Partial Public Class optDaryafteVajh
             Dim newcreditvalue As Long = txtOldCredit.EditValue + CalcEditMoney.Value
             For index As Integer = 0 To Me.trlsDues.Nodes.Count - 1
                 If tsAutoCalc.IsOn Then
-                    If Me.trlsDues.Nodes(index).GetValue(trlscolDueType) = DuesTypeToChange Or DuesTypeToChange = BaseDuesType.Nothing Then
+                    If Me.trlsDues.Nodes(index).GetValue(trlscolDueType) = curDuesType Or curDuesType = BaseDuesType.Nothing Then
                         ' An empty pre-selection means every due of a matching type is eligible.
                         If (preSelectedDuesIDs.Count = 0) Or (preSelectedDuesIDs.Contains(Me.trlsDues.Nodes(index).GetValue(TrlscolDueID))) Then
                             If Me.trlsDues.Nodes(index).GetValue(Me.trlscolDueValue) <= newcreditvalue Then

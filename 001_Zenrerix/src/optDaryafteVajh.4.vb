@@ -34,7 +34,7 @@ Partial Public Class optDaryafteVajh
         ' saved values mean. There is no isloading check, so a change made during loading is
         ' stored too.
         If tsRememberLastPayKind.IsOn Then
-            Settings.SetSettingValue(kSettingName_RememberLastPayKind, CType(rdrgrpPayKind.SelectedIndex, String), kSettingPerson_ja, rsm.lbvConnection.ConnectionString)
+            Settings.SetSettingValue(SettingBank.LastPayKind, CType(rdrgrpPayKind.SelectedIndex, String), kSettingPerson_ja, rsm.lbvConnection.ConnectionString)
             ' The cached settings are reloaded after each write so rsm.lbvSettings matches the
             ' stored value.
             rsm.lbvSettings = Settings.GetAllSettingValues(rsm.lbvConnection.ConnectionString)
@@ -88,7 +88,7 @@ Partial Public Class optDaryafteVajh
             rsm.SafeInvoke(CalcEditMoney, AddressOf ResetPayValue)
         End If
 
-        Call prAutoCalcFill()
+        Call SetAllDuesToEntireValue()
 
     End Sub
 
@@ -127,11 +127,10 @@ Partial Public Class optDaryafteVajh
             Dim allDues = Dues.GetPersonDues(PersonSelector1.EditValue, rsm.lbvConnection.ConnectionString, tmpUnitID, tsShowOwnerDuesForTenant.IsOn, tsShowTenantDuesForOwner.IsOn, False, tsShowOldResidnetsDues.IsOn, False)
 
             rsm.SafeInvoke(trlsDues, AddressOf ClearDuesNodes)
-            rsm.SafeInvoke(trlsDues, AddressOf AddDuesRootNodes)
 
             ' Every branch below appends the same value layout: ID, Kind, DueDate, Amount, 0,
-            ' Description, 0, then the unit ID or -1. Only UnitIDNew decides the parent node,
-            ' whatever A_ForOwner, A_ForTenant or A_OldResident hold.
+            ' Description, 0, then the unit ID or -1, as a row of the list, whatever A_ForOwner,
+            ' A_ForTenant or A_OldResident hold.
             For i As Integer = 0 To allDues.Count - 1
                 If allDues(i).A_ForOwner Then
 
@@ -143,28 +142,15 @@ Partial Public Class optDaryafteVajh
                             ' it would read a later due.
                             rsm.SafeInvoke(trlsDues, Sub()
                                                          Dim newNode As DevExpress.XtraTreeList.Nodes.TreeListNode
-                                                         ' Dues with no unit (UnitIDNew = 0) go under the
-                                                         ' parent of the node found by
-                                                         ' FindNodeByFieldValue("-1", 6), and their last
-                                                         ' value is -1 in place of a unit ID.
                                                          newNode = trlsDues.AppendNode(New Object() {allDues(i).ID, allDues(i).Kind, allDues(i).DueDate, allDues(i).Amount, 0, _
-                                                                               allDues(i).Description, 0, -1}, trlsDues.FindNodeByFieldValue("-1", 6).ParentNode)
-                                                         newNode.ImageIndex = newNode.ParentNode.ImageIndex
+                                                                               allDues(i).Description, 0, -1}, -1)
                                                      End Sub)
 
                         Else
                             rsm.SafeInvoke(trlsDues, Sub()
-                                                         ' Dues with a unit are placed under the node
-                                                         ' FindNodeByID returns for UnitIDNew with the
-                                                         ' UDSFIXEDKEY/UDSUNITKEY keys. The new node copies
-                                                         ' that parent's ImageIndex, so the parent must
-                                                         ' exist.
-                                                         Dim newNodeParent As DevExpress.XtraTreeList.Nodes.TreeListNode = trlsDues.FindNodeByID(allDues(i).UnitIDNew,
-                                                                                                                UDSFIXEDKEY, UDSUNITKEY)
                                                          Dim newNode As DevExpress.XtraTreeList.Nodes.TreeListNode
                                                          newNode = trlsDues.AppendNode(New Object() {allDues(i).ID, allDues(i).Kind, allDues(i).DueDate, allDues(i).Amount, 0, _
-                                                                               allDues(i).Description, 0, allDues(i).UnitIDNew}, newNodeParent)
-                                                         newNode.ImageIndex = newNode.ParentNode.ImageIndex
+                                                                               allDues(i).Description, 0, allDues(i).UnitIDNew}, -1)
                                                      End Sub)
 
                         End If
@@ -176,19 +162,15 @@ Partial Public Class optDaryafteVajh
                             rsm.SafeInvoke(trlsDues, Sub()
                                                          Dim newNode As DevExpress.XtraTreeList.Nodes.TreeListNode
                                                          newNode = trlsDues.AppendNode(New Object() {allDues(i).ID, allDues(i).Kind, allDues(i).DueDate, allDues(i).Amount, 0, _
-                                                                               allDues(i).Description, 0, -1}, trlsDues.FindNodeByFieldValue("-1", 6).ParentNode)
-                                                         newNode.ImageIndex = newNode.ParentNode.ImageIndex
+                                                                               allDues(i).Description, 0, -1}, -1)
                                                      End Sub)
 
                         Else
 
                             rsm.SafeInvoke(trlsDues, Sub()
-                                                         Dim newNodeParent As DevExpress.XtraTreeList.Nodes.TreeListNode = trlsDues.FindNodeByID(allDues(i).UnitIDNew,
-                                                                                                                UDSFIXEDKEY, UDSUNITKEY)
                                                          Dim newNode As DevExpress.XtraTreeList.Nodes.TreeListNode
                                                          newNode = trlsDues.AppendNode(New Object() {allDues(i).ID, allDues(i).Kind, allDues(i).DueDate, allDues(i).Amount, 0, _
-                                                                               allDues(i).Description, 0, allDues(i).UnitIDNew}, newNodeParent)
-                                                         newNode.ImageIndex = newNode.ParentNode.ImageIndex
+                                                                               allDues(i).Description, 0, allDues(i).UnitIDNew}, -1)
                                                      End Sub)
 
                         End If
@@ -204,17 +186,13 @@ Partial Public Class optDaryafteVajh
                             rsm.SafeInvoke(trlsDues, Sub()
                                                          Dim newNode As DevExpress.XtraTreeList.Nodes.TreeListNode
                                                          newNode = trlsDues.AppendNode(New Object() {allDues(i).ID, allDues(i).Kind, allDues(i).DueDate, allDues(i).Amount, 0, _
-                                                                               allDues(i).Description, 0, -1}, trlsDues.FindNodeByFieldValue("-1", 6).ParentNode)
-                                                         newNode.ImageIndex = newNode.ParentNode.ImageIndex
+                                                                               allDues(i).Description, 0, -1}, -1)
                                                      End Sub)
                         Else
                             rsm.SafeInvoke(trlsDues, Sub()
-                                                         Dim newNodeParent As DevExpress.XtraTreeList.Nodes.TreeListNode = trlsDues.FindNodeByID(allDues(i).UnitIDNew,
-                                                                                                                UDSFIXEDKEY, UDSUNITKEY)
                                                          Dim newNode As DevExpress.XtraTreeList.Nodes.TreeListNode
                                                          newNode = trlsDues.AppendNode(New Object() {allDues(i).ID, allDues(i).Kind, allDues(i).DueDate, allDues(i).Amount, 0, _
-                                                                               allDues(i).Description, 0, allDues(i).UnitIDNew}, newNodeParent)
-                                                         newNode.ImageIndex = newNode.ParentNode.ImageIndex
+                                                                               allDues(i).Description, 0, allDues(i).UnitIDNew}, -1)
                                                      End Sub)
                         End If
 
@@ -225,17 +203,13 @@ Partial Public Class optDaryafteVajh
                             rsm.SafeInvoke(trlsDues, Sub()
                                                          Dim newNode As DevExpress.XtraTreeList.Nodes.TreeListNode
                                                          newNode = trlsDues.AppendNode(New Object() {allDues(i).ID, allDues(i).Kind, allDues(i).DueDate, allDues(i).Amount, 0, _
-                                                                               allDues(i).Description, 0, -1}, trlsDues.FindNodeByFieldValue("-1", 6).ParentNode)
-                                                         newNode.ImageIndex = newNode.ParentNode.ImageIndex
+                                                                               allDues(i).Description, 0, -1}, -1)
                                                      End Sub)
                         Else
                             rsm.SafeInvoke(trlsDues, Sub()
-                                                         Dim newNodeParent As DevExpress.XtraTreeList.Nodes.TreeListNode = trlsDues.FindNodeByID(allDues(i).UnitIDNew,
-                                                                                                                UDSFIXEDKEY, UDSUNITKEY)
                                                          Dim newNode As DevExpress.XtraTreeList.Nodes.TreeListNode
                                                          newNode = trlsDues.AppendNode(New Object() {allDues(i).ID, allDues(i).Kind, allDues(i).DueDate, allDues(i).Amount, 0, _
-                                                                               allDues(i).Description, 0, allDues(i).UnitIDNew}, newNodeParent)
-                                                         newNode.ImageIndex = newNode.ParentNode.ImageIndex
+                                                                               allDues(i).Description, 0, allDues(i).UnitIDNew}, -1)
                                                      End Sub)
                         End If
 
@@ -248,17 +222,13 @@ Partial Public Class optDaryafteVajh
                         rsm.SafeInvoke(trlsDues, Sub()
                                                      Dim newNode As DevExpress.XtraTreeList.Nodes.TreeListNode
                                                      newNode = trlsDues.AppendNode(New Object() {allDues(i).ID, allDues(i).Kind, allDues(i).DueDate, allDues(i).Amount, 0, _
-                                                                           allDues(i).Description, 0, -1}, trlsDues.FindNodeByFieldValue("-1", 6).ParentNode)
-                                                     newNode.ImageIndex = newNode.ParentNode.ImageIndex
+                                                                           allDues(i).Description, 0, -1}, -1)
                                                  End Sub)
                     Else
                         rsm.SafeInvoke(trlsDues, Sub()
-                                                     Dim newNodeParent As DevExpress.XtraTreeList.Nodes.TreeListNode = trlsDues.FindNodeByID(allDues(i).UnitIDNew,
-                                                                                                            UDSFIXEDKEY, UDSUNITKEY)
                                                      Dim newNode As DevExpress.XtraTreeList.Nodes.TreeListNode
                                                      newNode = trlsDues.AppendNode(New Object() {allDues(i).ID, allDues(i).Kind, allDues(i).DueDate, allDues(i).Amount, 0, _
-                                                                           allDues(i).Description, 0, allDues(i).UnitIDNew}, newNodeParent)
-                                                     newNode.ImageIndex = newNode.ParentNode.ImageIndex
+                                                                           allDues(i).Description, 0, allDues(i).UnitIDNew}, -1)
                                                  End Sub)
                     End If
 
@@ -266,9 +236,7 @@ Partial Public Class optDaryafteVajh
 
             Next
 
-            rsm.SafeInvoke(trlsDues, AddressOf ExpandDuesNodes)
             ' Sorting is by the value of the type column, then by due date ascending.
-            rsm.SafeInvoke(trlsDues, AddressOf CollapseDuesNodes)
             'order by type
             trlscolDueType.SortMode = DevExpress.XtraGrid.ColumnSortMode.Value
             'Order By Date
@@ -625,7 +593,7 @@ Partial Public Class optDaryafteVajh
             End If
             rsm.lbvSettings = Settings.GetAllSettingValues(rsm.lbvConnection.ConnectionString)
             ' Changing this filter reloads the person list right away.
-            prFillPersonsCMB(True)
+            LoadPersons(True)
         End If
     End Sub
 

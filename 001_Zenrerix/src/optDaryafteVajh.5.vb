@@ -284,7 +284,7 @@ Partial Public Class optDaryafteVajh
         If PersonSelector1.EditValue = 0 Then
             OptionSetting.InvokeSafe(txtOldCredit, AddressOf ClearOldCredit)
             OptionSetting.InvokeSafe(txtAccountOwner, AddressOf ClearAccountOwner)
-            OptionSetting.InvokeSafe(CalcEditMoney, AddressOf ClearMoney)
+            OptionSetting.InvokeSafe(CalcEditMoney, AddressOf ResetPayValue)
             SearchLookUpEditUnits.Properties.DataSource = Nothing
             trlsDues.ClearNodes()
             ' Header buttons are addressed by index, so the order of lcgDues custom buttons must
@@ -295,7 +295,7 @@ Partial Public Class optDaryafteVajh
             lcgSavabegh.Enabled = False
         Else
             lciCalcEditMoney.Enabled = True
-            LoadPersonDues(PersonSelector1.EditValue)
+            prFillPerson(PersonSelector1.EditValue)
             lcgDues.CustomHeaderButtons(0).Properties.Enabled = canUpdateDues
             lcgDues.CustomHeaderButtons(1).Properties.Enabled = canDeleteDues
             ' With the switch on, every payer change clicks btnPenalty. In this form that click

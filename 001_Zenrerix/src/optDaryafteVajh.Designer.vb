@@ -611,7 +611,7 @@ Partial Class optDaryafteVajh
         '
         Me.trlsDues.Appearance.FooterPanel.Options.UseTextOptions = True
         Me.trlsDues.Appearance.FooterPanel.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Near
-        Me.trlsDues.Columns.AddRange(New DevExpress.XtraTreeList.Columns.TreeListColumn() {Me.TrlscolDueID, Me.trlscolDueType, Me.TrlscolDueTitle, Me.TrlscolDueDate, Me.trlscolGroup, Me.trlscolUnit, Me.trlscolDueValue, Me.trlscolPayValue})
+        Me.trlsDues.Columns.AddRange(New DevExpress.XtraTreeList.Columns.TreeListColumn() {Me.TrlscolDueID, Me.trlscolDueType, Me.TrlscolDueDate, Me.trlscolDueValue, Me.trlscolPayValue, Me.TrlscolDueTitle, Me.trlscolGroup, Me.trlscolUnit})
         Me.trlsDues.Cursor = System.Windows.Forms.Cursors.Default
         TreeListFormatRule1.ApplyToRow = True
         TreeListFormatRule1.Column = Me.trlscolPayValue

@@ -4,7 +4,6 @@ Partial Public Class rptSavabeghDaryaft
     Inherits DevExpress.XtraEditors.XtraForm
 
 
-    Dim kwl As IContainer
     Dim lac As Boolean = True
     Public month As String = ""
     Public durationstart As String = ""
@@ -17,15 +16,15 @@ Partial Public Class rptSavabeghDaryaft
     Private lad As Object = 0
 
     Public Sub New()
-        lae()
+        InitializeComponent()
     End Sub
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
         ' Only release the container on an explicit Dispose, not from the finalizer, and only if
         ' it exists.
-        If disposing AndAlso kwl IsNot Nothing Then
-            kwl.Dispose()
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
         End If
         ' Always call the base so the form's own resources are released.
         MyBase.Dispose(disposing)

@@ -112,11 +112,9 @@ Partial Public Class rptSavabeghDaryaft
         End If
     End Sub
 
-    Private noauto As Boolean
-
     Private currentPersonId As Object
     Private Sub rptSavabeghDaryaft_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        noauto = True
+        lac = True
         currentPersonId = cn.GetAppSetting("DefaultPerson", "")
 
         ' If any preference fails, one error is shown and the remaining settings in this block are
@@ -237,13 +235,13 @@ Partial Public Class rptSavabeghDaryaft
                 If Me.currentPersonId <> preselectedperson Then cmbPeriod.SelectedIndex = 7
             End If
 
-            ' noauto is cleared before the explicit list refresh, so that refresh is the only
+            ' lac is cleared before the explicit list refresh, so that refresh is the only
             ' automatic search on this path.
-            noauto = False
+            lac = False
             btnList.PerformClick()
         Else
-            ' noauto is already False here, so the period changes below happen with it cleared.
-            noauto = False
+            ' lac is cleared here, so the period changes below happen with it cleared.
+            lac = False
             Dim tmpsetting = cn.GetAppSetting("ActivePeriodicDate", My.Resources.Yes)
             If tmpsetting = My.Resources.Yes Then
                 Dim lastperiod = cn.GetAppSetting("DefaultReceivesMonturnbundPeriod", "")

@@ -128,6 +128,9 @@ Namespace Core
         General = 6
     End Enum
 
+    ''' <summary>
+    ''' A dues type. Nothing and Unknown, as the payment form names "any type", are All.
+    ''' </summary>
     Public Enum BaseDuesType
         All
         AnyType
@@ -141,11 +144,11 @@ Namespace Core
         None
         Normal
         NormalDue
-        [Nothing]
-        Specific
+        [Nothing] = All
+        Specific = 13
         Tarakonesh
         Tavanir
-        Unknown
+        Unknown = All
     End Enum
 
     ''' <summary>
@@ -282,8 +285,11 @@ Namespace Core
         All
     End Enum
 
+    ''' <summary>
+    ''' The sections (RoleSectionAccess) of what a role may do to entries.
+    ''' </summary>
     Public Enum AccessType
-        CancelEntry
+        CancelEntry = 31
     End Enum
 
     Public Enum Language
@@ -343,9 +349,12 @@ Namespace Core
         _Pardakhti = 2
     End Enum
 
+    ''' <summary>
+    ''' The sections of deleting and editing dues, as the dues list checks them.
+    ''' </summary>
     Public Enum ManagmentActions
-        Halts_Delete = 1
-        Edit_Own_Halts = 2
+        Halts_Delete = 29
+        Edit_Own_Halts = 30
     End Enum
 
     Public Enum SettingTypes

@@ -1103,3 +1103,6 @@ INSERT INTO "DuesKind" ("Id", "Title", "IsSystematic") VALUES (901, 'انتقا�
 -- (BaseDuesType.Jari, 7), and the next receipt number.
 INSERT INTO "DuesKind" ("Id", "Title", "DuesTypeID", "IsSystematic", "HavePenalty") VALUES (1, 'شارژ ماهانه', 7, 1, 1);
 INSERT INTO "Settings" ("Variable", "VValue") VALUES ('LastResid', '1');
+
+-- payments: the administrators may cancel receipts (section 31, Core.AccessType.CancelEntry).
+INSERT INTO "RoleSectionAccess" ("SectionID", "RoleID", "AllowView", "AllowEdit", "AllowAdd", "AllowDelete") VALUES (31, 1, 1, 1, 1, 1);

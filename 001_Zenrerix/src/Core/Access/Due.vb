@@ -34,22 +34,23 @@ Namespace Core.Access
         Public Property A_ForTenant As Boolean
         Public Property A_OldResident As Boolean
 
-        ' The names the payment form gives the same values.
+        ' The names the payment form gives the same values: its type column holds the due's type,
+        ' its title column the kind's title with the due's own.
         Public ReadOnly Property DueDate As String
             Get
                 Return DuesDate
             End Get
         End Property
 
-        Public ReadOnly Property Kind As String
+        Public ReadOnly Property Kind As Integer
             Get
-                Return A_DueTitle
+                Return A_DuesType
             End Get
         End Property
 
         Public ReadOnly Property Description As String
             Get
-                Return AdditionalTitle
+                Return (A_DueTitle & " " & AdditionalTitle).Trim()
             End Get
         End Property
     End Class

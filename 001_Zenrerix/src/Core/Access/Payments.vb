@@ -316,6 +316,8 @@ Namespace Core.Access
             If chequeStatus = ChequeStatus.CashedOnly Then text &= " AND (IFNULL(m.ChequeID, 0) = 0 OR IFNULL(c.RecAmountDate, '') <> '')"
             Dim rows As DataTable = Sql.Table(connectionString, text & " ORDER BY m.RecDate, m.ResidNo", values.ToArray())
             rows.Columns.Add("Month", GetType(String), "Details")
+            ' The receipt number under the name the receipt form's message reads it by.
+            rows.Columns.Add(A.i.hh(100563), GetType(Integer), "ResidNo")
             Return rows
         End Function
 

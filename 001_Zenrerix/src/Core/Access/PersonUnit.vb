@@ -51,7 +51,8 @@ Namespace Core.Access
         ''' when onlyActive is set.
         ''' </summary>
         Public Shared Function GetUnitsOfPerson(ByVal personId As Integer, ByVal connectionString As String, ByVal groupId As Integer, ByVal onlyActive As Boolean) As DataTable
-            Return Sql.Table(connectionString, Periods & If(onlyActive, " AND pu.Active = 1", "") & " AND pu.PersonID = ? AND (? = 0 OR u.GroupID = ?) ORDER BY pu.Active DESC, pu.ID", personId, groupId, groupId)
+            ' The receipt form's unit look-up reads these columns by their Persian names.
+            Return Sql.Table(connectionString, Periods.Replace(" FROM PersonUnit pu", ", pu.ID AS [ردیف], g.Name AS [شرح گروه], u.UnitName AS [واحد مسکونی], u.UnitCode AS [شماره واحد مسکونی], u.UnitName AS DoorNo FROM PersonUnit pu") & If(onlyActive, " AND pu.Active = 1", "") & " AND pu.PersonID = ? AND (? = 0 OR u.GroupID = ?) ORDER BY pu.Active DESC, pu.ID", personId, groupId, groupId)
         End Function
 
         ''' <summary>

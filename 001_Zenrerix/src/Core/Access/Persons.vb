@@ -10,6 +10,13 @@ Namespace Core.Access
     Public Class Persons
 
         ''' <summary>
+        ''' The unit a person list leaves out: All leaves out none.
+        ''' </summary>
+        Public Enum UnitCodeType
+            All = 0
+        End Enum
+
+        ''' <summary>
         ''' Every person, with the columns the people grid shows.
         ''' </summary>
         Public Shared Function GetPersons(ByVal connectionString As String) As DataTable
