@@ -1108,3 +1108,5 @@ INSERT INTO "Settings" ("Variable", "VValue") VALUES ('LastResid', '1');
 -- The SMS modem's parity, stop bits and flow control, as the index the SMS settings window selects
 -- (none, one, none).
 INSERT INTO "Settings" ("Variable", "VValue") VALUES ('SMSParity', '0'), ('SMSStopBits', '1'), ('SMSFlowControl', '0');
+-- payments: the administrators may cancel receipts (section 31, Core.AccessType.CancelEntry).
+INSERT INTO "RoleSectionAccess" ("SectionID", "RoleID", "AllowView", "AllowEdit", "AllowAdd", "AllowDelete") VALUES (31, 1, 1, 1, 1, 1);
