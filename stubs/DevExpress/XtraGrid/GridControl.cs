@@ -270,6 +270,7 @@ namespace DevExpress.XtraGrid
             DataGridViewColumn column = grid.CurrentCell != null ? grid.CurrentCell.OwningColumn : grid.FirstColumn ?? grid.Columns[0];
             try { Quietly(() => grid.CurrentCell = grid.Rows[position].Cells[column.Index]); }
             catch (InvalidOperationException) { } // the grid is changing its current cell itself
+            catch (ArgumentOutOfRangeException) { } // a column was hidden after binding: the row has fewer cells now
         }
 
         /// <summary>Changes the grid without taking its current row as the focused row.</summary>
