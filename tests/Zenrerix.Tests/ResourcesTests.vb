@@ -1,25 +1,41 @@
-Imports System.Drawing
-Imports System.Globalization
+Imports System.Reflection
 Imports System.Resources
+Imports System.Windows.Forms
 
 Public Class ResourcesTests
+    Implements IDisposable
 
-    ' Each form reads its designer values through ComponentResourceManager(GetType(form)), so every
-    ' embedded set must open under its class's name and give back each value it holds: images as
-    ' images, texts as texts.
+    Private ReadOnly Database As New TestDatabase()
+    Private ReadOnly StartConnection As String = A.l.lvq.ConnectionString
+
+    Public Sub New()
+        A.l.lvq.ConnectionString = Database.ConnectionString
+        A.k.lho = 1
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        A.l.lvq.ConnectionString = StartConnection
+        Database.Dispose()
+    End Sub
+
+    ' Each form and control of the program reads its designer values through
+    ' ComponentResourceManager(GetType(form)) when it is made: none may lack one.
     <Fact>
-    Public Sub EveryResourceSetOpensAndGivesBackItsValues()
+    Public Sub EveryFormIsMadeWithItsResources()
         Dim program = GetType(Global.Zenrerix.PersonListScheme).Assembly
-        Dim names = program.GetManifestResourceNames()
-        Assert.Contains("Zenrerix.optReceivedLoan.resources", names)
-        For Each name In names
-            Dim manager As New ResourceManager(name.Substring(0, name.Length - ".resources".Length), program)
-            For Each entry As DictionaryEntry In manager.GetResourceSet(CultureInfo.InvariantCulture, True, True)
-                If CStr(entry.Key).EndsWith(".Image") Then Assert.IsAssignableFrom(Of Image)(entry.Value)
-            Next
+        Dim wanting As New List(Of String)
+        For Each formType In program.GetTypes().Where(Function(t) GetType(Control).IsAssignableFrom(t) AndAlso Not t.IsAbstract AndAlso t.GetConstructor(Type.EmptyTypes) IsNot Nothing)
+            Try
+                CType(Activator.CreateInstance(formType), Control).Dispose()
+            Catch ex As TargetInvocationException
+                Dim cause As Exception = ex
+                While cause IsNot Nothing AndAlso Not TypeOf cause Is MissingManifestResourceException
+                    cause = cause.InnerException
+                End While
+                If cause IsNot Nothing Then wanting.Add(formType.Name & ": " & cause.Message)
+            End Try
         Next
-        Dim issuedCheques As New ResourceManager("Zenrerix.optIssuedCheques", program)
-        Assert.Equal("ChequeDate", issuedCheques.GetString("colChequeDate.FieldName"))
+        Assert.Empty(wanting)
     End Sub
 
 End Class
