@@ -439,9 +439,13 @@ Partial Friend NotInheritable Class Common
     End Function
 End Class
 
+''' <summary>
+''' The payment form stores its switches as "1" and "0" and reads them back as "1".
+''' </summary>
 Partial Friend NotInheritable Class CommonSettingValues
-    Public Shared ReadOnly setValue As String = A.i.hh(14471)
-    Public Shared ReadOnly unsetValue As String = A.i.hh(14568)
+    Public Const setValue As String = "1"
+    Public Const unsetValue As String = "0"
+    Public Const defaultValue As String = "0"
 End Class
 
 ''' <summary>
@@ -635,7 +639,7 @@ Partial Friend NotInheritable Class Language
     Public Shared Function GetSettingValueOrAdd(ByVal key As String, ByVal defaultValue As String) As String
         Dim value As String = A.l.lwc(key, Nothing)
         If value IsNot Nothing Then Return value
-        Settings.SetSettingValue(key, defaultValue, A.k.lho, A.l.lvq.ConnectionString)
+        Core.Access.Settings.SetSettingValue(key, defaultValue, A.k.lho, A.l.lvq.ConnectionString)
         Return defaultValue
     End Function
 End Class

@@ -1104,6 +1104,13 @@ INSERT INTO "DuesKind" ("Id", "Title", "IsSystematic") VALUES (901, 'انتقا�
 INSERT INTO "DuesKind" ("Id", "Title", "DuesTypeID", "IsSystematic", "HavePenalty") VALUES (1, 'شارژ ماهانه', 7, 1, 1);
 INSERT INTO "Settings" ("Variable", "VValue") VALUES ('LastResid', '1');
 
+-- contracts-assets-sms-help
+-- The SMS modem's parity, stop bits and flow control, as the index the SMS settings window selects
+-- (none, one, none).
+INSERT INTO "Settings" ("Variable", "VValue") VALUES ('SMSParity', '0'), ('SMSStopBits', '1'), ('SMSFlowControl', '0');
+-- payments: the administrators may cancel receipts (section 31, Core.AccessType.CancelEntry).
+INSERT INTO "RoleSectionAccess" ("SectionID", "RoleID", "AllowView", "AllowEdit", "AllowAdd", "AllowDelete") VALUES (31, 1, 1, 1, 1, 1);
+
 -- dues
 -- The dues types, titled as the dues kinds selector (MultiDuesKindSelector) lists them, and the
 -- dues kinds some dues forms look for, none until set in the settings: the penalties' (1006, read
