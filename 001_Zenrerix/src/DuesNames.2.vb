@@ -1,6 +1,6 @@
 Imports Zenrerix.Core.Access
 
-' The names the add, edit and list forms of dues use under their own holders and that none of
+' The names the add and list forms of dues use under their own holders and that none of
 ' them declares; DuesNames.vb holds the rest.
 
 Partial Class optDueAdd
@@ -8,11 +8,6 @@ Partial Class optDueAdd
     ''' Set once a due was added.
     ''' </summary>
     Private InsertMode As Boolean
-End Class
-
-Partial Class optDueEdit
-    Private Const ERROR_DB As String = "خطا در ویرایش وجه" & vbCrLf
-    Private Const ERROR_SHOW_MSG_TITLE As String = "خطا"
 End Class
 
 Partial Class optDues

@@ -147,6 +147,11 @@ Partial Friend NotInheritable Class StringList
     Public Const LoadError As String = "خطا"
 End Class
 
+Partial Class optDueEdit
+    Private Const ERROR_DB As String = "خطا در ویرایش وجه" & vbCrLf
+    Private Const ERROR_SHOW_MSG_TITLE As String = "خطا"
+End Class
+
 Partial Friend NotInheritable Class Common
     Friend NotInheritable Class CommonMessages
         Public Const UnknownError As String = "خطا در {0}" & vbCrLf & "{1}"

@@ -175,4 +175,35 @@ Public Class DuesTests
         Assert.Equal(50L, Database.Scalar("SELECT COUNT(*) FROM Dues"))
     End Sub
 
+    <Fact>
+    Public Sub DueIsEdited()
+        Dim owner = NewOwner("A1")
+        Dim due As Integer = NewDue(owner, NewKind(), 1000)
+        Using form As New optDueEdit() With {.SelectedIdsToEdit = New List(Of Integer) From {due}}
+            Answer(Sub() form.Show())
+            Find(form, "CalcEditValue").EditValue = 1200
+            Find(form, "txtAdditionalTitle").Text = "Spring"
+            Answer(Sub() Find(form, "btnSaveChanges").PerformClick())
+            Assert.Equal(DialogResult.Yes, form.DialogResult)
+        End Using
+        Assert.Equal("1200|Spring|" & owner.Period, Database.Scalar("SELECT CAST(Amount AS INT) || '|' || AdditionalTitle || '|' || PersonUnitID FROM Dues WHERE Id = ?", due))
+    End Sub
+
+    <Fact>
+    Public Sub DueIsSplitBetweenTwoPersons()
+        Dim owner = NewOwner("A1")
+        Dim tenant As Integer = Database.Insert("INSERT INTO Persons (Name) VALUES ('T')")
+        Database.Insert("INSERT INTO PersonUnit (PersonID, UnitIDNew, IsOwner, Active, PersonCount) SELECT ?, UnitIDNew, 0, 1, 1 FROM PersonUnit WHERE ID = ?", tenant, owner.Period)
+        Dim due As Integer = NewDue(owner, NewKind(), 1000)
+        Using form As New optDueSplit() With {.DueID = due}
+            Answer(Sub() form.Show())
+            Find(form, "PersonSelectorPart2").EditValue = tenant
+            Find(form, "CalcEditValue1").EditValue = 700
+            Find(form, "CalcEditValue2").EditValue = 300
+            Answer(Sub() Find(form, "btnSplit").PerformClick())
+            Assert.Equal(DialogResult.Yes, form.DialogResult)
+        End Using
+        Assert.Equal("700|300", Database.Scalar("SELECT GROUP_CONCAT(CAST(Amount AS INT), '|') FROM (SELECT Amount FROM Dues ORDER BY Id)"))
+    End Sub
+
 End Class
