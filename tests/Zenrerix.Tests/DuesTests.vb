@@ -120,6 +120,8 @@ Public Class DuesTests
         End Using
         Assert.Equal("500|500", Database.Scalar("SELECT GROUP_CONCAT(CAST(Credit AS INT), '|') FROM Persons WHERE ID IN (?, ?)", first.Person, second.Person))
         Assert.Equal(1000L, Database.Scalar("SELECT CAST(Amount AS INT) FROM Cost"))
+        ' The bills (optGhabzCharge) read the income's id from the start of each receipt's comment.
+        Assert.StartsWith("شناسه تاریخچه شارژ: " & income & " ماه ", CStr(Database.Scalar("SELECT Comment FROM RecMoney WHERE PayerID = ?", first.Person)))
     End Sub
 
     <Fact>
