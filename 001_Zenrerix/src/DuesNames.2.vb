@@ -1,14 +1,7 @@
 Imports Zenrerix.Core.Access
 
-' The names the add and list forms of dues use under their own holders and that none of
-' them declares; DuesNames.vb holds the rest.
-
-Partial Class optDueAdd
-    ''' <summary>
-    ''' Set once a due was added.
-    ''' </summary>
-    Private InsertMode As Boolean
-End Class
+' The names the dues list uses under its own holders and that none of its pieces declares;
+' DuesNames.vb holds the rest.
 
 Partial Class optDues
     Private Const ShowGridLayoutInIni As String = "optDuesShowAutoFilterRow"

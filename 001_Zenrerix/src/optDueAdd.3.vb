@@ -407,7 +407,7 @@ Partial Public Class optDueAdd
                     Access.Settings.SetSettingValue("CoreSettingTextRoundValue123770", txtRoundAmount.Text, CurrentUserId, AccessCon.ConnectionString)
                     AllSettings = Access.Settings.GetAllSettingValues(AccessCon.ConnectionString)
                 End If
-                InsertMode = True
+                PerformSave = True
 
             Catch ex As Exception
                 ' A primary-key clash is recognised by a case-sensitive search for "PRIMARY KEY"
