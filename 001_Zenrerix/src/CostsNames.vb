@@ -181,3 +181,37 @@ Partial Class optUnitExpenseUsageHistory
     Private Const str_DeleteData As String = "حذف"
     Private Const str_DoYouWantDeleteCounterAndUsageValue As String = "کارکرد کنتور واحدها در این دوره حذف شود؟"
 End Class
+
+Partial Class optGrantedLoanTahatorWithCost
+    Private Const cap_Warning As String = "هشدار"
+    Private Const cap_Error As String = "خطا"
+    Private Const cap_General As String = "زنریکس"
+
+    Private NotInheritable Class CA
+        Public Const fullname As String = "سابق"
+        Public Const lblError As String = "{0}" & vbCrLf & "{1}"
+    End Class
+
+    ''' <summary>
+    ''' The texts of the barter; two are the refusals GrantedLoans.Barter throws.
+    ''' </summary>
+    Private NotInheritable Class PA
+        Public Const noOpenGrantedLoan As String = "این شخص وام باز ندارد."
+        Public Const ErrorInVoghoo As String = Core.Access.GrantedLoans.MoreThanCostRemain
+        Public Const operatoins_CheckOustandingTahator As String = Core.Access.GrantedLoans.MoreThanLoanRemain
+        Public Const LabelLoanAmountNotBiggerThanVoghooKharjDaryafti As String = "مبلغ تهاتر نباید از مانده هزینه بیشتر باشد."
+        Public Const LabelLoanAmounIsGreater As String = "مبلغ تهاتر نباید از مانده وام بیشتر باشد."
+    End Class
+End Class
+
+Partial Class optHazinehAddPayment
+    Private flgSubmit As Boolean = False
+
+    Private NotInheritable Class optHazinehStruct
+        Public Shared ReadOnly Property OP As Integer
+            Get
+                Return A.k.lho
+            End Get
+        End Property
+    End Class
+End Class

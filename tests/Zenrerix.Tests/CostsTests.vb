@@ -1,10 +1,11 @@
 Imports System.Windows.Forms
+Imports DevExpress.XtraEditors
 Imports Zenrerix.Core.Access
 
 ''' <summary>
 ''' The costs jobs through their own forms on a fresh database, as the program opens them.
 ''' </summary>
-Public Class CostsTests
+Partial Public Class CostsTests
     Implements IDisposable
 
     Private ReadOnly Database As New TestDatabase()
@@ -23,6 +24,43 @@ Public Class CostsTests
     Private Shared Function Find(ByVal form As Control, ByVal name As String) As Object
         Return form.Controls.Find(name, True)(0)
     End Function
+
+    ''' <summary>
+    ''' A control or component the form's designer declares, found by its name.
+    ''' </summary>
+    Private Shared Function Member(ByVal form As Object, ByVal name As String) As Object
+        Return form.GetType().GetProperty(name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public).GetValue(form)
+    End Function
+
+    ''' <summary>
+    ''' A cost of this year, unpaid, of a new kind; gives its id.
+    ''' </summary>
+    Private Function NewCost(ByVal amount As Double, Optional ByVal kindTitle As String = "Lift repair", Optional ByVal contractor As Object = Nothing) As Integer
+        Dim kind As Integer = Database.Insert("INSERT INTO CostKind (Title, CostTypeID) VALUES (?, 1)", kindTitle)
+        Return Database.Insert("INSERT INTO Cost (CostKindID, Amount, CostDate, GroupID, MoneyT, Contractor) VALUES (?, ?, ?, 1, 0, ?)", kind, amount, Zenrerix.Core.PersianTools.GetPersianDate(Now), contractor)
+    End Function
+
+    ''' <summary>
+    ''' A unit of the complex with its owner, who lives there; gives the unit's id.
+    ''' </summary>
+    Private Function NewUnit(ByVal name As String, ByVal area As Double) As Integer
+        Dim unit As Integer = Database.Insert("INSERT INTO Unit (UnitName, Metraj, GroupID) VALUES (?, ?, 1)", name, area)
+        Dim owner As Integer = Database.Insert("INSERT INTO Persons (Name, Credit) VALUES (?, 0)", "Owner " & name)
+        Database.Insert("INSERT INTO PersonUnit (PersonID, UnitIDNew, IsOwner, Active, PersonCount, EntryDate) VALUES (?, ?, 1, 1, 2, '1390/01/01')", owner, unit)
+        Return unit
+    End Function
+
+    ''' <summary>
+    ''' Shows the dialog as the workspace shows it, answering it with reply and the message boxes
+    ''' it opens with Yes.
+    ''' </summary>
+    Private Shared Sub Shown(ByVal dialog As Form, ByVal reply As Action(Of Form))
+        Using dialog
+            Dialogs.Answer(Sub() dialog.ShowDialog(), Sub(window)
+                                                          If TypeOf window Is XtraForm Then reply(window) Else window.DialogResult = DialogResult.Yes
+                                                      End Sub)
+        End Using
+    End Sub
 
     <Fact>
     Public Sub AddProjectStoresIt()
@@ -71,5 +109,114 @@ Public Class CostsTests
         Assert.Equal(250.0, Database.Scalar("SELECT Budget FROM Projects WHERE Id = ?", project))
     End Sub
 
-End Class
+    <Fact>
+    Public Sub PayACostLeavesItsRemaining()
+        Dim cost As Integer = NewCost(1000)
+        Shown(New optHazinehAddPayment With {.expid = cost},
+               Sub(window)
+                   Member(window, "CalcEditPaidAmount").EditValue = 1200.0
+                   Member(window, "CalcEditPaidAmount").EditValue = 400.0
+                   Member(window, "btnInsert").PerformClick()
+               End Sub)
+        Assert.Equal("400|0", Database.Scalar("SELECT CAST(MoneyT AS INT) || '|' || Paid FROM Cost WHERE id = ?", cost))
+    End Sub
 
+    <Fact>
+    Public Sub DivideACostByParameterGivesEachUnitADue()
+        Dim units() As Integer = {NewUnit("1", 60), NewUnit("2", 140)}
+        Dim cost As Integer = NewCost(10000)
+        Database.Insert("INSERT INTO ExpenseTypeDivisionMethod (CostKindID, GroupID, ByMetrazhForAllUnit) SELECT CostKindID, 1, 100 FROM Cost WHERE id = ?", cost)
+        Shown(New optHazinehDevideByParameter With {.CostId = cost},
+               Sub(window)
+                   Member(window, "DuesKindSelector1").EditValue = 1
+                   Member(window, "btnSave").PerformClick()
+               End Sub)
+        Assert.Equal("3000|7000", Database.Scalar("SELECT GROUP_CONCAT(CAST(Amount AS INT), '|') FROM (SELECT Amount FROM Dues WHERE CostID = ? ORDER BY UnitIDNew)", cost))
+        Assert.True(CBool(Database.Scalar("SELECT Divided FROM Cost WHERE id = ?", cost)))
+    End Sub
+
+    <Fact>
+    Public Sub PaySeveralCostsSharesTheAmountOverThemInTurn()
+        Dim costs() As Integer = {NewCost(300), NewCost(500, "Cleaning")}
+        Shown(New optHazinehAddPaymentMulti(),
+               Sub(window)
+                   Member(window, "CalcEditPaidAmount").EditValue = 600D
+                   Member(window, "btnPay").PerformClick()
+                   window.Close()
+               End Sub)
+        Assert.Equal("300|1,300|0", Database.Scalar("SELECT GROUP_CONCAT(CAST(MoneyT AS INT) || '|' || Paid) FROM (SELECT MoneyT, Paid FROM Cost ORDER BY id)"))
+    End Sub
+
+    <Fact>
+    Public Sub EditACostsPaymentStoresItsNewDateAndComment()
+        Dim cost As Integer = NewCost(1000)
+        Dim payment As Integer = Database.Insert("INSERT INTO ExpensePaymentHistory (CostID, PayDate, Amount, PayKind) VALUES (?, '1402/01/01', 400, '0')", cost)
+        Database.Insert("UPDATE Cost SET MoneyT = 400 WHERE id = ?", cost)
+        Shown(New optHazinehEditPayment With {.exppayid = payment},
+               Sub(window)
+                   Member(window, "PersianDatePickerPayDate").PersianText.Text = "1402/02/02"
+                   Member(window, "MemoExEditComment").Text = "Corrected"
+                   Member(window, "btnEdit").PerformClick()
+               End Sub)
+        Assert.Equal("1402/02/02|Corrected|400", Database.Scalar("SELECT PayDate || '|' || Comment || '|' || CAST(Amount AS INT) FROM ExpensePaymentHistory WHERE ID = ?", payment))
+    End Sub
+
+    <Fact>
+    Public Sub ACostsDuesAndAssetsAreListed()
+        Dim cost As Integer = NewCost(1000)
+        Dim unit As Integer = NewUnit("1", 60)
+        Database.Insert("INSERT INTO Dues (UnitIDNew, Amount, PaidAmount, DuesDate, DuesKindID, CostID, Paid) VALUES (?, 1000, 0, '1402/01/01', 1, ?, 0)", unit, cost)
+        Database.Insert("UPDATE Cost SET Divided = 1 WHERE id = ?", cost)
+        Dim type As Integer = Database.Insert("INSERT INTO AssetType (Title) VALUES ('Lamp')")
+        Dim asset As Integer = Database.Insert("INSERT INTO Assets (AssetTypeID, GroupID, CountAmount) VALUES (?, 1, 4)", type)
+        Database.Insert("INSERT INTO AssetHistory (AssetID, CostID, Action, CountAmount) VALUES (?, ?, 'Add', 4)", asset, cost)
+        Dim listed As New List(Of Integer)
+        For Each dialog As Form In {New optCostRelatedDues With {.CostId = cost}, New optCostRelatedAssets With {.CostId = cost}}
+            Shown(dialog, Sub(window)
+                              listed.Add(CType(Member(window, If(TypeOf window Is optCostRelatedDues, "grdDues", "grdAssets")).DataSource, DataTable).Rows.Count)
+                              window.Close()
+                          End Sub)
+        Next
+        Assert.Equal({1, 1}, listed)
+    End Sub
+
+    <Fact>
+    Public Sub PayACostFromThePersonsPrePayment()
+        Dim person As Integer = Database.Insert("INSERT INTO Persons (Name, Credit) VALUES ('Gardener', 0)")
+        Dim cost As Integer = NewCost(1000, contractor:=person)
+        Dim prePayment As Integer = Database.Insert("INSERT INTO PrePayment (Amount, PaymentDate, PersonID) VALUES (300, '1402/01/01', ?)", person)
+        Shown(New optPrePaymentPayWithCost With {.PersonId = person, .CostId = cost}, Sub(window) Member(window, "btnPay").PerformClick())
+        Assert.Equal("300|0", Database.Scalar("SELECT CAST(MoneyT AS INT) || '|' || Paid FROM Cost WHERE id = ?", cost))
+        Assert.Equal(300.0, Database.Scalar("SELECT Amount FROM ExpensePaymentHistory WHERE CostID = ? AND TopID = ?", cost, prePayment))
+    End Sub
+
+    <Fact>
+    Public Sub OffsetACostAgainstTheLoanGrantedToThePerson()
+        Dim person As Integer = Database.Insert("INSERT INTO Persons (Name, Credit) VALUES ('Guard', 0)")
+        Dim cost As Integer = NewCost(1000, contractor:=person)
+        Dim due As Integer = Database.Insert("INSERT INTO Dues (PersonID, Amount, PaidAmount, DuesDate, Paid) VALUES (?, 500, 0, '1402/01/01', 0)", person)
+        Database.Insert("INSERT INTO GrantedLoans (Amount, ReturnedAmount, LoanDate, DuesID, PersonID) VALUES (500, 500, '1402/01/01', ?, ?)", due, person)
+        Shown(New optGrantedLoanTahatorWithCost With {.PersonId = person, .CostId = cost}, Sub(window) Member(window, "btnTahator").PerformClick())
+        Assert.Equal(500.0, Database.Scalar("SELECT MoneyT FROM Cost WHERE id = ?", cost))
+        Assert.Equal(500.0, Database.Scalar("SELECT PaidAmount FROM Dues WHERE Id = ?", due))
+    End Sub
+
+    <Fact>
+    Public Sub MeterReadingsGiveEachUnitItsUsageSinceTheLastReading()
+        Dim units() As Integer = {NewUnit("1", 60), NewUnit("2", 60)}
+        Dim cost As Integer = NewCost(900)
+        Dim kind As Integer = CInt(Database.Scalar("SELECT CostKindID FROM Cost WHERE id = ?", cost))
+        Dim earlier As Integer = Database.Insert("INSERT INTO Cost (CostKindID, Amount, CostDate, GroupID, MoneyT) VALUES (?, 500, '1390/01/01', 1, 0)", kind)
+        Database.Insert("INSERT INTO ExpenseUnitUsageHistory (UnitIDNew, CostKindID, CostID, CounterNumber) VALUES (?, ?, ?, 100), (?, ?, ?, 200)", units(0), kind, earlier, units(1), kind, earlier)
+        Shown(New optUnitExpenseUsageHistory With {.CostKindId = kind, .GroupId = 1, .ExpDetailGroupId = 1},
+              Sub(window)
+                  Dim readings As DataTable = Member(window, "grdUsages").DataSource
+                  readings.Rows(0)("مقدار شمارنده") = 130
+                  readings.Rows(1)("مقدار شمارنده") = 260
+                  Member(window, "btnSave").PerformClick()
+                  window.Close()
+              End Sub)
+        Assert.Equal("30|60", Database.Scalar("SELECT GROUP_CONCAT(CAST(Usage AS INT), '|') FROM (SELECT Usage FROM ExpenseUnitUsageHistory WHERE CostID = ? ORDER BY UnitIDNew)", cost))
+    End Sub
+
+End Class
