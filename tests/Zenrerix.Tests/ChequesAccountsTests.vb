@@ -247,25 +247,45 @@ Public Class ChequesAccountsTests
         Assert.Equal("55|5000|1402/06/01", Database.Scalar("SELECT Number || '|' || CAST(Amount AS INT) || '|' || ReceivedDate FROM GuaranteeCheques"))
     End Sub
 
+    ''' <summary>
+    ''' Records a loan through its list form: to or from a new person, of the amount, by the
+    ''' account; then edits it from the list, where the edit dialog gets the description.
+    ''' </summary>
+    Private Function LendThroughTheList(ByVal list As Form, ByVal account As Integer, ByVal amount As Double, ByVal description As String) As Integer
+        Dim person As Integer = Database.Insert("INSERT INTO Persons (Name, Active_) VALUES ('Lender', 1)")
+        list.Show()
+        Find(list, "PersonSelector1").EditValue = person
+        Find(list, "CalcEditAmount").EditValue = amount
+        Find(list, "CalcEditReturnedAmount").EditValue = amount
+        Find(list, "cmbAccount").EditValue = account
+        Find(list, "PersianDatePickerLoanDate").PersianText.Text = "1402/08/01"
+        Dialogs.Answer(DialogResult.Yes, Sub() Find(list, "btnInsert").PerformClick())
+        Dialogs.Answer(Sub() Find(list, "btnEdit").PerformClick(),
+                       Sub(window)
+                           Find(window, "MemoExEdit").Text = description
+                           Find(window, "btnEdit").PerformClick()
+                       End Sub)
+        Return person
+    End Function
+
     <Fact>
-    Public Sub LoansAreEditedInTheirForms()
-        Dim bank As Integer = NewAccount("Bank", 0), cash As Integer = NewAccount("Cash", 0)
-        GrantedLoans.Insert(New GrantedLoan With {.PersonID = 1, .Amount = 100, .ReturnedAmount = 100, .LoanDate = "1402/01/01", .AccountId = bank, .PayKind = PayMethods.Cash}, 1, Database.ConnectionString)
-        ReceivedLoans.Insert(New ReceivedLoan With {.PersonID = 1, .Amount = 200, .ReturnedAmount = 200, .LoanDate = "1402/01/01", .AccountId = bank, .PayKind = PayMethods.Cash}, 1, Database.ConnectionString)
-        Using granted As New optGrantedLoanEdit With {.LoanId = 1}
-            granted.Show()
-            Find(granted, "cmbAccount").EditValue = cash
-            Find(granted, "MemoExEdit").Text = "to cash"
-            Find(granted, "btnEdit").PerformClick()
+    Public Sub GrantedLoanIsPaidOutOfTheAccountAndEditedFromTheList()
+        Dim bank As Integer = NewAccount("Bank", 5000)
+        Using list As New optGrantedLoan()
+            Dim person As Integer = LendThroughTheList(list, bank, 1000, "edited")
+            Assert.Equal("1000|edited", Database.Scalar("SELECT CAST(Amount AS INT) || '|' || Description FROM GrantedLoans WHERE PersonID = ?", person))
         End Using
-        Using received As New optReceivedLoanEdit With {.LoanId = 1}
-            received.Show()
-            Find(received, "PersianDatePickerLoanDate").PersianText.Text = "1402/02/02"
-            Find(received, "btnEdit").PerformClick()
+        Assert.Equal(4000.0, Balance(bank))
+    End Sub
+
+    <Fact>
+    Public Sub ReceivedLoanComesIntoTheAccountAndIsEditedFromTheList()
+        Dim bank As Integer = NewAccount("Bank", 0)
+        Using list As New optReceivedLoan()
+            Dim person As Integer = LendThroughTheList(list, bank, 2000, "edited")
+            Assert.Equal("2000|edited", Database.Scalar("SELECT CAST(Amount AS INT) || '|' || Description FROM ReceivedLoans WHERE PersonID = ?", person))
         End Using
-        Assert.Equal(-100.0, Balance(cash))
-        Assert.Equal("to cash", Database.Scalar("SELECT Description FROM GrantedLoans"))
-        Assert.Equal("1402/02/02", Database.Scalar("SELECT LoanDate FROM ReceivedLoans"))
+        Assert.Equal(2000.0, Balance(bank))
     End Sub
 
 
