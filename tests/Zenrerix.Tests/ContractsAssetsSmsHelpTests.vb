@@ -176,6 +176,57 @@ Public Class ContractsAssetsSmsHelpTests
     End Sub
 
     <Fact>
+    Public Sub AssetAddedThroughItsFormIsInStock()
+        Dim typeId As Integer = Database.Insert("INSERT INTO AssetType (Title) VALUES ('chair')")
+        Using form As New optAssetsAdd()
+            form.Show()
+            Find(form, "SearchLookUpEditAssetType").EditValue = typeId
+            Find(form, "spnCount").EditValue = 4
+            Find(form, "PersianDatePickerDate").PersianText.Text = "1402/03/01"
+            Find(form, "btnSaveChanges").PerformClick()
+            Assert.Equal(DialogResult.OK, form.DialogResult)
+        End Using
+        Assert.Equal("4.0|Add|1402/03/01", Database.Scalar("SELECT a.CountAmount || '|' || h.Action || '|' || h.ActionDate FROM Assets a JOIN AssetHistory h ON h.AssetID = a.ID WHERE a.AssetTypeID = ?", typeId))
+    End Sub
+
+    <Fact>
+    Public Sub ConsumingThroughTheActionFormLowersTheStock()
+        Dim assetId As Integer = NewAsset(5)
+        Using form As New optAssetsChanges() With {.selectedAsset = assetId, .thisAction = AssetActions.Consume}
+            form.Show()
+            Assert.Equal("5", Find(form, "txtCurrentCount").Text)
+            Find(form, "spnCount").EditValue = 2
+            Find(form, "PersianDatePickerDate").PersianText.Text = "1402/04/01"
+            Find(form, "btnSaveChanges").PerformClick()
+            Assert.Equal(DialogResult.OK, form.DialogResult)
+        End Using
+        Assert.Equal(3.0, GroupAssets.Get(assetId, Database.ConnectionString).Count)
+    End Sub
+
+    <Fact>
+    Public Sub HistoryEditKeepsTheNewDate()
+        Dim assetId As Integer = NewAsset(5)
+        Dim historyId As Integer = CInt(GroupAssets.AssetHistory(assetId, Database.ConnectionString).Rows(0)("Id"))
+        Using form As New optAssetHistoryEdit() With {.AssetHistoryId = historyId}
+            form.Show()
+            Find(form, "PersianDatePickerDate").PersianText.Text = "1402/05/05"
+            Find(form, "btnSaveChanges").PerformClick()
+            Assert.Equal(DialogResult.OK, form.DialogResult)
+        End Using
+        Assert.Equal("1402/05/05|5.0", Database.Scalar("SELECT ActionDate || '|' || CountAmount FROM AssetHistory WHERE ID = ?", historyId))
+    End Sub
+
+    <Fact>
+    Public Sub AssetsListShowsTheFocusedAssetsHistory()
+        NewAsset(5)
+        Using form As New optAssets()
+            form.Show()
+            Assert.Equal(1, Rows(form, "grdAssets").Rows.Count)
+            Assert.Equal("Add", Rows(form, "grdAssetHistory").Rows(0)("Action"))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub HelpWindowsShowTheirText()
         Using quick As New hlpQuickHelp(), about As New hlpAbout()
             quick.Show()
