@@ -302,12 +302,15 @@ Namespace Core
         Tenant
     End Enum
 
+    ''' <summary>
+    ''' How a receipt was paid, as its pay kind (RecMoney.PayKind, PayMethods) holds it.
+    ''' </summary>
     Public Enum PaymentTypes
-        Cash = 1
-        Cheque
-        Card
-        Pos
-        Banking
+        Cash = PayMethods.Cash
+        Card = PayMethods.Transfer
+        Cheque = PayMethods.Cheque
+        Pos = PayMethods.Pos
+        Banking = PayMethods.BankTransfer
         Reparation
         PlaceDamageExpense
         Christmas

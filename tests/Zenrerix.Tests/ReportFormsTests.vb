@@ -1,0 +1,67 @@
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports Zenrerix.Core.Access
+
+''' <summary>
+''' The report and print jobs through their own forms on a fresh database, as the program opens them.
+''' </summary>
+Public Class ReportFormsTests
+    Implements IDisposable
+
+    Private ReadOnly Database As New TestDatabase()
+    Private ReadOnly StartConnection As String = A.l.lvq.ConnectionString
+
+    Public Sub New()
+        A.l.lvq.ConnectionString = Database.ConnectionString
+        A.k.lho = 1
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        A.l.lvq.ConnectionString = StartConnection
+        Database.Dispose()
+    End Sub
+
+    Private Shared Function Find(ByVal form As Control, ByVal name As String) As Object
+        Return form.Controls.Find(name, True)(0)
+    End Function
+
+    ''' <summary>
+    ''' A part of the form that is no control of it (a grid's view, a field), by its name.
+    ''' </summary>
+    Private Shared Function Part(ByVal form As Object, ByVal name As String) As Object
+        Const Flags As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance
+        Dim field As FieldInfo = form.GetType().GetField(name, Flags)
+        Return If(field IsNot Nothing, field.GetValue(form), form.GetType().GetProperty(name, Flags).GetValue(form))
+    End Function
+
+    ''' <summary>
+    ''' Runs the work and gives the texts that the report preview windows it opens print, in order
+    ''' (the stand-in's preview keeps its pages in its own view).
+    ''' </summary>
+    Private Shared Function Previewed(ByVal work As Action) As String
+        Dim texts As New List(Of String)
+        Dialogs.Answer(work, Sub(window)
+                                 Dim pages As Control = window.Controls.Cast(Of Control).FirstOrDefault(Function(c) c.GetType().Name = "PagesView")
+                                 If pages IsNot Nothing Then
+                                     For Each page As IEnumerable In Part(Part(pages, "document"), "Pages")
+                                         texts.AddRange(page.Cast(Of Object).Select(Function(item) CStr(Part(item, "Text"))))
+                                     Next
+                                 End If
+                                 window.Close()
+                             End Sub)
+        Return String.Join("|", texts)
+    End Function
+
+    <Fact>
+    Public Sub AReceiptPrintsItsPayerAmountAndPayKind()
+        Dim person As Integer = Database.Insert("INSERT INTO Persons (Name) VALUES ('Payer1')")
+        Dim receipt As Integer = Database.Insert("INSERT INTO RecMoney (RecDate, Amount, PayerID, ResidNo, PayKind, Comment) VALUES ('1402/05/01', 250000, ?, 7, '3', 'Note1')", person)
+        Dim payments As DataTable = Core.Access.Payments.ListPayments("", "", "", "", "", "", "", True, "", "", Core.ChequeStatus.All, True, "", New ArrayList From {receipt}, "", "", "",
+                                                          A.l.lvq.ConnectionString, 0, 0, True, False, "", "", "", "", "", False, True, "", True, True, Core.PayMethods.All, False, False)
+        Dim text As String = Previewed(Sub() PrintReports.ResidDaryaftVajh(payments, "", A.l.lvq.ConnectionString, ""))
+        Assert.Contains("Payer1", text)
+        Assert.Contains("Note1", text)
+        Assert.Contains("چک", text)
+    End Sub
+
+End Class
