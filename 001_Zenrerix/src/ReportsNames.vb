@@ -32,3 +32,126 @@ Partial Class PrintReports
         End Select
     End Function
 End Class
+
+Namespace Core.Access
+    ''' <summary>
+    ''' The settings the costs report reads for its header: the company's name and the logo beside
+    ''' the program, and whether a report layout of the user's own (LogoReportName) replaces the
+    ''' program's. A setting not stored reads as UserSettingFileName, which is no yes.
+    ''' </summary>
+    Partial Public Class Settings
+        Public Const CompanyName As String = "CompanyName"
+        Public Const LogoName As String = "logo.png"
+        Public Const UseLogoInReports As String = "UseLogoInReports"
+        Public Const LogoReportName As String = "LogoReportName"
+        Public Const UserSettingFileName As String = ""
+        Public Shared ReadOnly SettingValue_Yes As String = A.i.hh(14471)
+    End Class
+End Namespace
+
+''' <summary>
+''' The costs report: the columns of CostReport (cNameOf) and of the form's own expense table
+''' (DataTable1, which the expense list's DataSet repeats), its header's texts, its setting keys
+''' and the values they hold. A calendar not stored is the Persian one, under which the last from
+''' date is kept.
+''' </summary>
+Partial Public Class rptHazineh
+    Private NotInheritable Class cNameOf
+        Public Const Id As String = "آی_دی"
+        Public Const CostId As String = "CostId"
+        Public Const CostCode As String = "CostCode"
+        Public Const CostDate As String = "CostDate"
+        Public Const CostTitle As String = "CostTitle"
+        Public Const CostKind As String = "CostKind"
+        Public Const ContractorId As String = "ContractorId"
+        Public Const Receiver As String = "Receiver"
+        Public Const CostAmount As String = "CostAmount"
+        Public Const CostRemain As String = "CostRemain"
+        Public Const ChequeNo As String = "ChequeNo"
+        Public Const ChequeDate As String = "ChequeDate"
+        Public Const PersonName As String = ""
+    End Class
+    Private Const InsertIModifyUserField As String = "InsertIModifyUser"
+
+    Private Const RepositoryTableName As String = "DataTable1"
+    Private Const rptHazinehDataSetSub1Name As String = RepositoryTableName
+    Private Const rptHazinehDataSetSub1CostTitle As String = "نام_هزینه"
+    Private Const rptHazinehDataSetSub1CostAmount As String = "مقدار_هزینه"
+    Private Const rptHazinehDataSetSub1CostDate As String = "تاریخ_هزینه"
+    Private Const rptHazinehDataSetSub1ContractorName As String = "قرارداد"
+    Private Const rptHazinehDataSetSub1CostCode As String = "از_تاریخ"
+    Private Const rptHazinehDataSetSub1CostKind As String = "تا_تاریخ"
+    Private Const rptHazinehDataSetSub1CostFollowUp As String = "مشخصه_هزینه"
+    Private Const rptHazinehDataSetSub1Id As String = "آی_دی"
+    Private Const rptHazinehDataSetSub1InsertIModify As String = "استفاده_کننده"
+    Private Const rptHazinehDataSetSub1CostRemain As String = "پرداخت_نشده"
+    Private Const rptHazinehDataSetSub1Receiver As String = "تاریخ_پرداخت"
+    Private Const rptHazinehDataSetSub1ChequeDate As String = "زمان_سررسید"
+    Private Const rptHazinehDataSetSub1ChequeNo As String = "زمان_پرداخت"
+
+    Private Const rptListHazinehDataSetTableName As String = "ListHazineh"
+    Private Const rptHazinehDataSetCampanyName As String = "CompanyName"
+    Private Const rptHazinehDataSetParameters As String = "Parameters"
+    Private Const rptHazinehDataSetIcon As String = "Icon"
+    Private Const rptHazinehDataSetPaidFrom As String = "PaidFrom"
+
+    Private Const strPaidHazineh As String = "پرداختها"
+    Private Const strChequeHazineh As String = "چکهای تأمین شده"
+    Private Const strDisHonoredCheques As String = "چکهای واخواست"
+    Private Const strHasFactorCosts As String = "دارای صورتحساب"
+    Private Const strInvoiceCost As String = "بیعانه"
+    Private Const rptHazinehParamPeriod As String = " از تاریخ {0} تا تاریخ {1}"
+    Private Const rptHazinehParamPeriod2 As String = " تا تاریخ {0}"
+    Private Const rptHazinehParamPaidStatus As String = " وضعیت پرداخت: "
+    Private Const rptHazinehParamPaidSeperator As String = "، "
+    Private Const rptHazinehParamSearchGroup As String = "بخش: "
+    Private Const rptHazinehParamAccountName As String = "حساب: "
+    Private Const rptHazinehParamCostKind As String = "نوع هزینه: "
+    Private Const rptHazinehParamContractorFilter As String = "طرف حساب: "
+    Private ReadOnly rsglbErrorGetRecords As String = A.i.hh(1811)
+    Private ReadOnly rsglbDailyCost As String = A.i.hh(1922)
+    Private ReadOnly rsglbErrGEeneralCaptin As String = A.i.hh(1927)
+
+    Private Shared g_ContractorsList As DataTable
+
+    Private NotInheritable Class SysDirSetting
+        Public Const SystemDirectory As String = "Reports"
+    End Class
+
+    Private NotInheritable Class eparam
+        Public Shared ReadOnly Separator As String = IO.Path.DirectorySeparatorChar
+    End Class
+
+    Private NotInheritable Class DBKey
+        Public Const ShowAutoFilterRow As String = "rptHazineh_ShowAutoFilterRow"
+        Public Const ChequeDate As String = "rptHazineh_ChequeDate"
+        Public Const ChequeDateType As String = "rptHazineh_ChequeDateType"
+        Public Const UseCostDuration As String = "rptHazineh_UseCostDuration"
+        Public Const WithTopGroup As String = "rptHazineh_WithTopGroup"
+        Public Const WithSubGroup As String = "rptHazineh_WithSubGroup"
+        Public Const GroupBy As String = "rptHazineh_GroupBy"
+        Public Const CostGroupBy As String = "rptHazineh_CostGroupBy"
+        Public Const CostShowID As String = "rptHazineh_CostShowID"
+        Public Const RememberLastDate As String = "rptHazineh_RememberLastDate"
+        Public Const LastCostDateFrom As String = "rptHazineh_LastCostDateFrom"
+    End Class
+    Private Const CostLastFromDateSetting As String = DBKey.LastCostDateFrom
+    Private Const SearchCalender As String = "SearchCalender"
+    Private Const PersianCalenderSetting As String = "Persian"
+    Private Const FeaturesSettingsFileName As String = PersianCalenderSetting
+
+    Private NotInheritable Class FilterRowValue
+        Public Const Hidden As String = "0"
+        Public Const Shown As String = "1"
+    End Class
+
+    ''' <summary>
+    ''' Prepares the controls the settings leave: the contractors' names in the grid and the date
+    ''' pickers of the periods chosen.
+    ''' </summary>
+    Private Sub PrepareControls()
+        LoadContractorsLookup()
+        cmbPeriod_SelectedIndexChanged(cmbPeriod, EventArgs.Empty)
+        cmbPaidPeriod_SelectedIndexChanged(cmbPaidPeriod, EventArgs.Empty)
+    End Sub
+End Class

@@ -397,8 +397,7 @@ Partial Public Class rptHazineh
     End Sub
 
     Private Sub DropDownButtonPrint_Click(ByVal e As Object, ByVal o As System.EventArgs) Handles DropDownButtonPrint.Click
-        ' PrintGrid is called with False.
-        PrintGrid(False)
+        ShowPreviewOrPrintDailyCostReport(False)
     End Sub
 
     Private Sub BarButtonItemExport2Excel_ItemClick(ByVal e As Object, ByVal o As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemExport2Excel.ItemClick

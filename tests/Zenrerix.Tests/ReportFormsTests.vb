@@ -64,4 +64,20 @@ Public Class ReportFormsTests
         Assert.Contains("چک", text)
     End Sub
 
+    <Fact>
+    Public Sub TheCostsReportListsTheCostsAndPreviewsThem()
+        Dim kind As Integer = Database.Insert("INSERT INTO CostKind (Title, CostTypeID) VALUES ('Elevator', 1)")
+        Database.Insert("INSERT INTO Cost (CostKindID, GroupID, Amount, MoneyT, CostDate) VALUES (?, 1, 900, 400, '1402/02/01')", kind)
+        Database.Insert("INSERT INTO Cost (CostKindID, GroupID, Amount, MoneyT, CostDate) VALUES (?, 1, 300, 0, '1402/03/01')", kind)
+        Using report As New rptHazineh()
+            report.Show()
+            Find(report, "btnSearch").PerformClick()
+            Dim rows As DataTable = Find(report, "grdResult").DataSource
+            Assert.Equal({"Elevator|900|500", "Elevator|300|300"}, rows.Rows.Cast(Of DataRow).Select(Function(r) r("نام_هزینه") & "|" & r("مقدار_هزینه") & "|" & r("پرداخت_نشده")).ToArray())
+            Dim text As String = Previewed(Sub() Find(report, "DropDownButtonPrint").PerformClick())
+            Assert.Contains("Elevator", text)
+            Assert.Contains("900", text)
+        End Using
+    End Sub
+
 End Class

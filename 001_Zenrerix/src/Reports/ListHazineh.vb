@@ -5,19 +5,19 @@ Namespace Reports
 
     ''' <summary>
     ''' The expense list, previewed or printed by rptHazineh over ListHazinehDataSet. rptHazineh binds
-    ''' DetailReport to the expenses and sorts through Detail's sort fields, of which it rewrites the
-    ''' first.
+    ''' DetailReport to the expenses and sorts them through the sort fields of Detail, DetailReport's
+    ''' band, of which it rewrites the first.
     ''' </summary>
     Public Class ListHazineh
         Inherits XtraReport
 
         Friend WithEvents TopMargin As TopMarginBand
-        Friend WithEvents Detail As DetailBand
+        Friend WithEvents Detail1 As DetailBand
         Friend WithEvents BottomMargin As BottomMarginBand
         Friend WithEvents XrLabel1 As XRLabel
         Friend WithEvents XrLabel2 As XRLabel
         Friend WithEvents XrLabel3 As XRLabel
-        Friend WithEvents Detail1 As DetailBand
+        Friend WithEvents Detail As DetailBand
         Friend WithEvents DetailReport As DetailReportBand
         Friend WithEvents XrLabel4 As XRLabel
         Friend WithEvents XrLabel5 As XRLabel
@@ -40,12 +40,12 @@ Namespace Reports
 
         Private Sub InitializeComponent()
             Me.TopMargin = New TopMarginBand()
-            Me.Detail = New DetailBand()
+            Me.Detail1 = New DetailBand()
             Me.BottomMargin = New BottomMarginBand()
             Me.XrLabel1 = New XRLabel()
             Me.XrLabel2 = New XRLabel()
             Me.XrLabel3 = New XRLabel()
-            Me.Detail1 = New DetailBand()
+            Me.Detail = New DetailBand()
             Me.DetailReport = New DetailReportBand()
             Me.XrLabel4 = New XRLabel()
             Me.XrLabel5 = New XRLabel()
@@ -76,10 +76,9 @@ Namespace Reports
             Me.XrLabel3.LocationF = New PointF(0!, 50!)
             Me.XrLabel3.SizeF = New SizeF(969!, 25!)
             Me.XrLabel3.TextAlignment = TextAlignment.TopRight
-            'Detail
-            Me.Detail.Controls.AddRange(New XRControl() {Me.XrLabel1, Me.XrLabel2, Me.XrLabel3})
-            Me.Detail.HeightF = 85!
-            Me.Detail.SortFields.Add(New GroupField("آی_دی", XRColumnSortOrder.Ascending))
+            'Detail1
+            Me.Detail1.Controls.AddRange(New XRControl() {Me.XrLabel1, Me.XrLabel2, Me.XrLabel3})
+            Me.Detail1.HeightF = 85!
             'XrLabel4
             Me.XrLabel4.DataBindings.AddRange(New XRBinding() {New XRBinding("Text", Nothing, "DataTable1.نام_هزینه")})
             Me.XrLabel4.LocationF = New PointF(899.79!, 0!)
@@ -150,18 +149,19 @@ Namespace Reports
             Me.XrLabel17.LocationF = New PointF(0!, 0!)
             Me.XrLabel17.SizeF = New SizeF(69.21!, 25!)
             Me.XrLabel17.TextAlignment = TextAlignment.TopRight
-            'Detail1
-            Me.Detail1.Controls.AddRange(New XRControl() {Me.XrLabel4, Me.XrLabel5, Me.XrLabel6, Me.XrLabel7, Me.XrLabel8, Me.XrLabel9, Me.XrLabel10, Me.XrLabel11, Me.XrLabel12, Me.XrLabel13, Me.XrLabel14, Me.XrLabel15, Me.XrLabel16, Me.XrLabel17})
-            Me.Detail1.HeightF = 25!
+            'Detail
+            Me.Detail.Controls.AddRange(New XRControl() {Me.XrLabel4, Me.XrLabel5, Me.XrLabel6, Me.XrLabel7, Me.XrLabel8, Me.XrLabel9, Me.XrLabel10, Me.XrLabel11, Me.XrLabel12, Me.XrLabel13, Me.XrLabel14, Me.XrLabel15, Me.XrLabel16, Me.XrLabel17})
+            Me.Detail.HeightF = 25!
+            Me.Detail.SortFields.Add(New GroupField("آی_دی", XRColumnSortOrder.Ascending))
             'DetailReport
-            Me.DetailReport.Bands.AddRange(New Band() {Me.Detail1})
+            Me.DetailReport.Bands.AddRange(New Band() {Me.Detail})
             Me.DetailReport.DataMember = "DataTable1"
             'TopMargin
             Me.TopMargin.HeightF = 100!
             'BottomMargin
             Me.BottomMargin.HeightF = 100!
             'ListHazineh
-            Me.Bands.AddRange(New Band() {Me.TopMargin, Me.Detail, Me.DetailReport, Me.BottomMargin})
+            Me.Bands.AddRange(New Band() {Me.TopMargin, Me.Detail1, Me.DetailReport, Me.BottomMargin})
             Me.DataMember = "ListHazineh"
             Me.Landscape = True
             Me.PaperKind = System.Drawing.Printing.PaperKind.A4

@@ -924,7 +924,7 @@ Namespace Core.Access
         ''' contractor and account (paid from it) when above 0, paid in the paid range when one is
         ''' given (a cheque's payment on its day by the basis), not paid or paid (the PayStatus values)
         ''' or all; with onlyWithCheque those paid by cheque, without withSystemCosts none of a system
-        ''' kind. Columns Id and CostId the cost's id, CostCode its kind's, CostTitle the kind (after
+        ''' kind. Columns آی_دی (as the form's table names it) and CostId the cost's id, CostCode its kind's, CostTitle the kind (after
         ''' its top group and group when asked), CostKind the kind's type, Receiver the contractor,
         ''' CostAmount, CostRemain what is unpaid, ChequeNo and ChequeDate of its last cheque and
         ''' InsertIModifyUser who last wrote it. With groupBy the rows of one type (1), start date
@@ -948,7 +948,7 @@ Namespace Core.Access
             End If
             Dim payments As ILookup(Of Integer, DataRow) = Sql.Table(connectionString, "SELECT e.CostID, e.PayDate, e.AccountID, IFNULL(c.ID, 0) AS ChequeRow, c.Number, c.ChequeDate, c.VosoolDate, c.ReturnBackDate " &
                 "FROM ExpensePaymentHistory e LEFT JOIN IssuedCheques c ON c.ID = e.ChequeID ORDER BY e.PayDate, e.ID").Rows.Cast(Of DataRow)().ToLookup(Function(row) DbInteger(row("CostID")))
-            Dim result As DataTable = NewTable("Costs", "Id", GetType(Integer), "CostId", GetType(Integer), "CostCode", GetType(Integer), "CostDate", GetType(String), "StartDate", GetType(String),
+            Dim result As DataTable = NewTable("Costs", "آی_دی", GetType(Integer), "CostId", GetType(Integer), "CostCode", GetType(Integer), "CostDate", GetType(String), "StartDate", GetType(String),
                                                "FinishDate", GetType(String), "CostTitle", GetType(String), "CostKind", GetType(String), "ContractorId", GetType(Integer), "Receiver", GetType(String),
                                                "CostAmount", GetType(Double), "CostRemain", GetType(Double), "ChequeNo", GetType(String), "ChequeDate", GetType(String), "InsertIModifyUser", GetType(String))
             For Each cost As DataRow In Sql.Table(connectionString, text & " ORDER BY c.CostDate, c.id", values.ToArray()).Rows
