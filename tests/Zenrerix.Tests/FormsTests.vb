@@ -113,4 +113,20 @@ Public Class FormsTests
         End Using
     End Sub
 
+    ' The costs list's edit button opens this form on a cost: a new amount is stored, and a cost
+    ' whose payments no longer cover it is no longer paid.
+    <Fact>
+    Public Sub CostEditStoresTheNewAmount()
+        Dim kind As Integer = Database.Insert("INSERT INTO CostKind (Title, CostTypeID) VALUES ('آسانسور', 1)")
+        Dim cost As Integer = Database.Insert("INSERT INTO Cost (CostKindID, GroupID, Amount, CostDate, Paid, MoneyT) VALUES (?, 1, 100, '1402/05/01', 1, 100)", kind)
+        Using form As New Zenrerix.optHazinehEdit() With {.CostId = cost}
+            form.Show()
+            Find(form, "CalcEditCostValue").EditValue = 150D
+            Find(form, "btnSave").PerformClick()
+            Assert.Equal(DialogResult.Yes, form.DialogResult)
+        End Using
+        Assert.Equal(150.0, Database.Scalar("SELECT Amount FROM Cost WHERE id = ?", cost))
+        Assert.False(CBool(Database.Scalar("SELECT Paid FROM Cost WHERE id = ?", cost)))
+    End Sub
+
 End Class
