@@ -347,4 +347,38 @@ Public Class SetupTests
         Assert.Equal(100, CInt(Database.Scalar("SELECT ByMetrazhForAllUnit FROM ExpenseTypeDivisionMethod WHERE CostKindID = ? AND GroupID = 1", id)))
     End Sub
 
+    ' J12: the receipt rules; the next receipt number and the bank wage's cost kind are stored where
+    ' the receipts and the payments read them.
+    <Fact>
+    Public Sub ReceiptRulesAreStoredWhereReceiptsAndPaymentsReadThem()
+        Dim wage As Integer = Database.Insert("INSERT INTO CostKind (Title, CostTypeID, IsSystematic) VALUES ('Wage', 2, 0)")
+        Using form As mngRecPaySetting = Opened(Of mngRecPaySetting)()
+            Part(Of SpinEdit)(form, "spnedtNextResid").EditValue = 25
+            Part(Of ToggleSwitch)(form, "tsMustPayAllDues").IsOn = True
+            Part(Of CostKindSelector)(form, "CostKindSelectorKarmozd").EditValue = wage
+            Assert.Equal(0, Click(form, "btnSave"))
+        End Using
+        Assert.Equal("25", A.l.lwc("LastResid", ""))
+        Assert.Equal(CStr(wage), A.l.lwc("KeyCostKindIdKarmozd", ""))
+        Using form As mngRecPaySetting = Opened(Of mngRecPaySetting)()
+            Assert.True(Part(Of ToggleSwitch)(form, "tsMustPayAllDues").IsOn)
+            Assert.Equal(wage, Part(Of CostKindSelector)(form, "CostKindSelectorKarmozd").EditValue)
+        End Using
+    End Sub
+
+    ' J19: a cost kind's usage price ranges; a range starting inside the one before it is refused.
+    <Fact>
+    Public Sub UsagePriceRangesAreStoredOnlyWhenTheyDoNotOverlap()
+        Dim kind As Integer = Database.Insert("INSERT INTO CostKind (Title, CostTypeID, IsSystematic) VALUES ('Water', 2, 0)")
+        Using form As mngCostPriceRange = Opened(Of mngCostPriceRange)(Sub(f) f.CostKindId = kind)
+            Rows(form, "grdCostPriceRanges").Rows.Add(Nothing, kind, 0, 100, 1000, 0)
+            Rows(form, "grdCostPriceRanges").Rows.Add(Nothing, kind, 50, 200, 2000, 0)
+            Assert.Equal(1, Click(form, "btnSaveChanges"))
+            Assert.Equal(0L, Database.Scalar("SELECT COUNT(*) FROM CostPriceRange"))
+            Rows(form, "grdCostPriceRanges").Rows(1)("RangeFrom") = 100
+            Assert.Equal(0, Click(form, "btnSaveChanges"))
+        End Using
+        Assert.Equal(2L, Database.Scalar("SELECT COUNT(*) FROM CostPriceRange WHERE CostKindID = ?", kind))
+    End Sub
+
 End Class
