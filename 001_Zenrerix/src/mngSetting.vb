@@ -190,9 +190,8 @@ Partial Public Class mngSetting
         End If
 
 
-        ' BackupFolderPathModeAutoValue is the value that turns on both this toggle and the
-        ' automatic backup toggle below. Any other stored value, including the Backup default,
-        ' shows them off.
+        ' IsTrue is the value that turns on both this toggle and the automatic backup toggle
+        ' below. Any other stored value, including the IsFalse default, shows them off.
         If GetLocalSettingValue(unlimit_backup, IsFalse) = IsTrue Then
             tsUseUnlimitBackup.IsOn = True
         Else
@@ -210,7 +209,7 @@ Partial Public Class mngSetting
         ' An empty result leaves the backup path blank until a folder is picked.
         btnedtAutoBackupPath.Text = GetLocalSettingValue(BackupPath, "")
 
-        ' The filter row toggle is on only when the stored value equals ShowMainFilterRowEnabled.
+        ' The filter row toggle is on only when the stored value equals IsTrue.
         If GetSettingValue(IsShowFilterRow, IsFalse) = IsTrue Then
             tsShowFilterRow.IsOn = True
         Else
