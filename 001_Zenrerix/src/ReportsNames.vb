@@ -155,3 +155,43 @@ Partial Public Class rptHazineh
         cmbPaidPeriod_SelectedIndexChanged(cmbPaidPeriod, EventArgs.Empty)
     End Sub
 End Class
+
+Partial Class rptUnitRents
+    Private Const SoftRegSec As String = "SOFTWARE\Zenrerix"
+End Class
+
+''' <summary>
+''' The residents' changes: the people the grid names (by name, as owners or tenants), the filter
+''' row's setting and the place the window's size is kept.
+''' </summary>
+Partial Class rptResidenceChanges
+    Private NotInheritable Class AutoFilterRowVisiblity
+        Public Const Visible As String = "1"
+        Public Const Hidden As String = "0"
+    End Class
+
+    Private NotInheritable Class DS_Settings
+        Public Shared ReadOnly Property pSource_Persons As DataTable
+            Get
+                Return Core.Access.Sql.Table(A.l.lvq.ConnectionString, "SELECT p.ID, p.Name AS LastName, EXISTS (SELECT 1 FROM PersonUnit WHERE PersonID = p.ID AND IsOwner = 1) AS IsOwner, " &
+                                             "EXISTS (SELECT 1 FROM PersonUnit WHERE PersonID = p.ID AND IsOwner = 0) AS IsTenant FROM Persons p ORDER BY p.Name")
+            End Get
+        End Property
+    End Class
+
+    Private Const personRelationsFilterRow As String = "rptResidenceChanges_ShowAutoFilterRow"
+    Private Const cnFilterRowDefault As String = AutoFilterRowVisiblity.Hidden
+    Private ReadOnly cnCapErr As String = A.i.hh(1927)
+    Private Const rptResidenceChangesKey As String = "Software\Zenrerix"
+    Private Const msgMaximized As String = "Maximized"
+    Private Const msgWidthHeight As String = "{0},{1}"
+End Class
+
+Partial Class rptListCharge
+    Private ReadOnly form_error As String = A.i.hh(1811)
+    Private ReadOnly alert_error As String = A.i.hh(1922)
+    Private ReadOnly alert As String = A.i.hh(1927)
+    Private Const path As String = "Software\Zenrerix"
+    Private Const aan As String = " ماه "
+    Private Const sal As String = " سال "
+End Class

@@ -129,7 +129,7 @@ Public Class rptListCharge
             End If
             ' Pads to two digits so yearmon is always yyyy/mm.
             If selectedmonth.Length = 1 Then selectedmonth = "0" & selectedmonth
-            yearmon = String.Format("{0}/{1}", txtYear.Text, selectedmonth)
+            yearmon = String.Format("{0}/{1}", txtYear.EditValue, selectedmonth)
             Dim MonthlyChargeRegisterDate As String
             If useHijriCalendar Then
                 ' Register dates are compared as Persian date strings, so the first of the Hijri
@@ -161,11 +161,11 @@ Public Class rptListCharge
             ' month. Index 0 wraps to month 12 of the year before.
             If dividebefor Then
                 If ComboBoxEditMonth.SelectedIndex = 0 Then
-                    yearmon = String.Format("{0}/{1}", Convert.ToInt32(txtYear.Text) - 1, 12)
+                    yearmon = String.Format("{0}/{1}", Convert.ToInt32(txtYear.EditValue) - 1, 12)
                 Else
                     selectedmonth = ComboBoxEditMonth.SelectedIndex
                     If selectedmonth.Length = 1 Then selectedmonth = "0" & selectedmonth
-                    yearmon = String.Format("{0}/{1}", txtYear.Text, selectedmonth)
+                    yearmon = String.Format("{0}/{1}", txtYear.EditValue, selectedmonth)
                 End If
             End If
             'Prepare Gird table
@@ -188,7 +188,7 @@ Public Class rptListCharge
             ' The string range /01 to /31 covers every day of the month in yyyy/mm/dd form.
             Dim _dtCost As DataTable = CostsAndPayments.GetCosts(New List(Of Integer), New List(Of Integer), GetConnection.ConnectionString, False, False, 0, yearmon + "/01", yearmon + "/31", 0, DivisionStatus.All)
             ' Uses the selected month unpadded and unshifted, so it can differ from yearmon.
-            Dim _dtUnitAssets As DataTable = UnitAssets.ListOfUnitAssetChargeDetail(String.Format("{0}/{1}", txtYear.Text, ComboBoxEditMonth.SelectedIndex + 1), GetConnection.ConnectionString)
+            Dim _dtUnitAssets As DataTable = UnitAssets.ListOfUnitAssetChargeDetail(String.Format("{0}/{1}", txtYear.EditValue, ComboBoxEditMonth.SelectedIndex + 1), GetConnection.ConnectionString)
             Dim _list As DataTable = UnitAssetTypes.List(GetConnection.ConnectionString)
             Dim paidCount As Integer = 0
             For Each itemunit As Unit In lstUnits

@@ -39,7 +39,7 @@ Public Class rptUnitRents
             RepositoryItemImageComboBoxGroups.Items.Add(comboBoxItem1)
         Next
         Try
-            Dim dt = Reporting.UnitRentsReport(CurrentUser, MainConnection.ConnectionString)
+            Dim dt = Reporting.UnitRentsReport(Core.PersianTools.GetPersianDate(Date.Now), MainConnection.ConnectionString)
             gridUnit.DataSource = dt
             ' Runs after binding so the column widths follow the loaded rows.
             GridView1.BestFitColumns()

@@ -52,6 +52,28 @@ Public Class ReportFormsTests
         Return String.Join("|", texts)
     End Function
 
+    ''' <summary>
+    ''' A new unit of the building with its owner and, when named, its tenant: the unit's id and the
+    ''' people's ids.
+    ''' </summary>
+    Private Function NewUnit(ByVal name As String, ByVal owner As String, Optional ByVal tenant As String = Nothing) As (Unit As Integer, Owner As Integer, Tenant As Integer)
+        Dim unit As Integer = Database.Insert("INSERT INTO Unit (UnitName, GroupID, Metraj, stage) VALUES (?, 1, 100, 1)", name)
+        Dim ownerId As Integer = Database.Insert("INSERT INTO Persons (Name) VALUES (?)", owner)
+        Database.Insert("INSERT INTO PersonUnit (PersonID, UnitIDNew, IsOwner, Active, PersonCount) VALUES (?, ?, 1, 1, 2)", ownerId, unit)
+        If tenant Is Nothing Then Return (unit, ownerId, 0)
+        Dim tenantId As Integer = Database.Insert("INSERT INTO Persons (Name) VALUES (?)", tenant)
+        Database.Insert("INSERT INTO PersonUnit (PersonID, UnitIDNew, IsOwner, Active, PersonCount, EntryDate, EndDate) VALUES (?, ?, 0, 1, 3, '1402/01/01', '1499/01/01')", tenantId, unit)
+        Return (unit, ownerId, tenantId)
+    End Function
+
+    ''' <summary>
+    ''' The rows a grid shows, each as its fields' values joined by "|".
+    ''' </summary>
+    Private Shared Function Rows(ByVal grid As Object, ByVal ParamArray fields() As String) As String()
+        Dim table As DataTable = If(TypeOf grid.DataSource Is DataSet, grid.DataSource.Tables(grid.DataMember), grid.DataSource)
+        Return table.Rows.Cast(Of DataRow).Select(Function(row) String.Join("|", fields.Select(Function(field) Convert.ToString(row(field))))).ToArray()
+    End Function
+
     <Fact>
     Public Sub AReceiptPrintsItsPayerAmountAndPayKind()
         Dim person As Integer = Database.Insert("INSERT INTO Persons (Name) VALUES ('Payer1')")
@@ -77,6 +99,43 @@ Public Class ReportFormsTests
             Dim text As String = Previewed(Sub() Find(report, "DropDownButtonPrint").PerformClick())
             Assert.Contains("Elevator", text)
             Assert.Contains("900", text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TheRentsReportShowsEachUnitsOwnerAndTenant()
+        NewUnit("A1", "Owner1", "Tenant1")
+        NewUnit("A2", "Owner2")
+        Using report As New rptUnitRents()
+            report.Show()
+            Assert.Equal({"A1|Owner1|Tenant1|1499/01/01", "A2|Owner2||"}, Rows(Find(report, "gridUnit"), "UnitID", "OwnerName", "TenantName", "RentFinishDate"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TheResidentsTurnoverListsTheChangesOfThePeriod()
+        Dim unit = NewUnit("A1", "Owner1")
+        Database.Insert("INSERT INTO ResidenceRecords (ChangeDate, UnitIDNew, PersonID, StatusID, PersonCount) VALUES ('1402/03/01', ?, ?, 1, 4)", unit.Unit, unit.Owner)
+        Database.Insert("INSERT INTO ResidenceRecords (ChangeDate, UnitIDNew, PersonID, StatusID, PersonCount) VALUES ('1401/03/01', ?, ?, 1, 2)", unit.Unit, unit.Owner)
+        Using report As New rptResidenceChanges()
+            report.Show()
+            Find(report, "PersianDatePickerStartDate").PersianText.Text = "1402/01/01"
+            Find(report, "PersianDatePickerEndDate").PersianText.Text = "1402/12/29"
+            Find(report, "btnSearch").PerformClick()
+            Assert.Equal({"1402/03/01|4|" & unit.Owner}, Rows(Find(report, "grdResult"), "Date", "Count", "PersonID"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TheChargeListShowsEachUnitsChargeOfTheMonth()
+        Dim unit = NewUnit("A1", "Owner1")
+        Database.Insert("INSERT INTO Dues (DuesDate, Amount, UnitIDNew, PersonID, DuesKindID, GroupID) VALUES ('1402/05/01', 700, ?, ?, 1, 1)", unit.Unit, unit.Owner)
+        Using report As New rptListCharge()
+            report.Show()
+            Find(report, "txtYear").Text = "1402"
+            Find(report, "ComboBoxEditMonth").SelectedIndex = 4
+            Find(report, "btnCreateList").PerformClick()
+            Assert.Equal({"A1|Owner1|700"}, Rows(Find(report, "grdResult"), "UnitName", "PersonName", "Amount"))
         End Using
     End Sub
 

@@ -45,8 +45,8 @@ Namespace Core.Access
         ''' <summary>
         ''' The conditions of a dues list: the person, units and person-unit (each when given), the
         ''' dues date range, the dues types or kinds chosen (a due of a chosen type or of a chosen
-        ''' kind), the kind's top group and group, the group and the cost the dues came from. The
-        ''' callers leave out no dues by showOptionalDues.
+        ''' kind; an id 0, all, chooses none), the kind's top group and group, the group and the cost
+        ''' the dues came from. The callers leave out no dues by showOptionalDues.
         ''' </summary>
         Public Shared Function GetDuesFilter(ByVal personId As Integer, ByVal unitIds As List(Of Integer), ByVal personUnitId As Integer, ByVal fromDate As String, ByVal toDate As String,
                                              ByVal duesTypeIds As List(Of Integer), ByVal duesKindIds As List(Of Integer), ByVal showOptionalDues As Boolean,
@@ -57,8 +57,8 @@ Namespace Core.Access
             If personUnitId > 0 Then filter.Add("d.PersonUnitID = ?", personUnitId)
             If Not String.IsNullOrEmpty(fromDate) Then filter.Add("d.DuesDate >= ?", fromDate)
             If Not String.IsNullOrEmpty(toDate) Then filter.Add("d.DuesDate <= ?", toDate)
-            Dim types As List(Of Integer) = If(duesTypeIds, New List(Of Integer))
-            Dim kinds As List(Of Integer) = If(duesKindIds, New List(Of Integer))
+            Dim types As List(Of Integer) = If(duesTypeIds, New List(Of Integer)).Where(Function(id) id > 0).ToList()
+            Dim kinds As List(Of Integer) = If(duesKindIds, New List(Of Integer)).Where(Function(id) id > 0).ToList()
             If types.Count + kinds.Count > 0 Then
                 filter.Add("(k.DuesTypeID IN (" & Marks(types.Count) & ") OR d.DuesKindID IN (" & Marks(kinds.Count) & "))", types.Concat(kinds).Cast(Of Object).ToArray())
             End If

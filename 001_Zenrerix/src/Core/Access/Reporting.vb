@@ -924,8 +924,9 @@ Namespace Core.Access
         ''' contractor and account (paid from it) when above 0, paid in the paid range when one is
         ''' given (a cheque's payment on its day by the basis), not paid or paid (the PayStatus values)
         ''' or all; with onlyWithCheque those paid by cheque, without withSystemCosts none of a system
-        ''' kind. Columns آی_دی (as the form's table names it) and CostId the cost's id, CostCode its kind's, CostTitle the kind (after
-        ''' its top group and group when asked), CostKind the kind's type, Receiver the contractor,
+        ''' kind. Columns آی_دی (the name the form's own table gives it) and CostId the cost's id,
+        ''' CostCode its kind's, CostTitle the kind (after its top group and group when asked),
+        ''' CostKind the kind's type, Receiver the contractor,
         ''' CostAmount, CostRemain what is unpaid, ChequeNo and ChequeDate of its last cheque and
         ''' InsertIModifyUser who last wrote it. With groupBy the rows of one type (1), start date
         ''' (2), end date (3) or title (4) make one.
