@@ -195,3 +195,67 @@ Partial Class rptListCharge
     Private Const aan As String = " ماه "
     Private Const sal As String = " سال "
 End Class
+
+''' <summary>
+''' The accounts' transactions: its error box, the all-accounts item (account 0), the folder of
+''' the report's logo and the words the print puts before the opening and closing balances.
+''' </summary>
+Partial Class rptTarakonesh
+    Private NotInheritable Class resourceGeneral
+        Public Shared ReadOnly MessageExceptionOKError As String = A.i.hh(1811)
+    End Class
+
+    Private NotInheritable Class resourceTransactions
+        Public Const AllAccounts As Integer = 0
+    End Class
+
+    Private NotInheritable Class resourceTarakonesh
+        Public Const StartingRecord As String = "مانده ابتدای دوره: "
+        Public Const FinishingRecord As String = "مانده پایان دوره: "
+    End Class
+
+    Private Const ProgramName As String = "زنریکس"
+    Private ReadOnly CaptionError As String = A.i.hh(1927)
+    Private ReadOnly NRMDCompanyHomeFolder As String = A.k.lhn & IO.Path.DirectorySeparatorChar
+End Class
+
+''' <summary>
+''' The accounts' turnover: the captions it passes for the transactions' table, the columns of
+''' that table it sums (Inc, Dec and the balance Mandeh), its setting keys and their values, its
+''' header's texts and the place the window's size is kept.
+''' </summary>
+Partial Class rptTarakoneshSummary
+    Private Const lngPayDeduction As String = "Transactions"
+    Private Const msgTarikh As String = "تاریخ"
+    Private Const msgNumber As String = "شماره"
+    Private Const msgMowzooh As String = "موضوع"
+    Private Const msgDescription As String = "شرح"
+    Private Const msgAmount As String = "مبلغ"
+    Private Const msgPayed As String = "پرداخت"
+    Private Const lngBed As String = "بدهکار"
+    Private Const lngBestan As String = "بستانکار"
+    Private Const msgAccount As String = "حساب"
+    Private Const msgRemainTitle As String = "مانده"
+    Private Const msgRemain As String = "Mandeh"
+    Private Const msgBed As String = "Inc"
+    Private Const msgBestan As String = "Dec"
+    Private Const msgSum As String = "Sum"
+
+    Private Const msgLastSelectedDate As String = "rptTarakoneshSummary_LastSelectedDate"
+    Private Const msgLastSelectedChequeOrDocumentDateFilterEnabled As String = "rptTarakoneshSummary_ChequeDateFilterEnabled"
+    Private Const msgLastSelectedChequeOrDocumentDateFilter As String = "rptTarakoneshSummary_ChequeDateFilter"
+    Private Const msgLastSelectedDisabledAccountSetting As String = "rptTarakoneshSummary_WithDisabledAccounts"
+    Private Const msgLastSelectedWithInternalTransactionSetting As String = "rptTarakoneshSummary_WithInternalTransaction"
+    Private Const msgDocumentDate As String = "DocumentDate"
+    Private Const msgChequeDueDate As String = "ChequeDueDate"
+
+    Private ReadOnly msgErrorFormat As String = A.i.hh(1811)
+    Private Const msgZenrerix As String = "زنریکس"
+    Private Const msgInstanceName As String = "CompanyName"
+    Private Const msgShowDisabledAccounts As String = " (بدون حساب‌های غیرفعال)"
+    Private Const msgReportDateInterval As String = " از تاریخ {0} تا تاریخ {1}"
+    Private Const msgFormWidthHeigh As String = "Software\Zenrerix"
+    Private Const msgformSize As String = "rptTarakoneshSummary"
+    Private Const msgformSizeMaximized As String = "Maximized"
+    Private Const msgformSizeidthHeigh As String = "{0},{1}"
+End Class

@@ -139,4 +139,43 @@ Public Class ReportFormsTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' An account that starts with 1000, takes in a receipt of 500 and pays out 200.
+    ''' </summary>
+    Private Function NewAccount() As Integer
+        Dim account As Integer = Database.Insert("INSERT INTO Accounts (Name, Enabled, InitialAmount) VALUES ('Bank1', 1, 1000)")
+        Database.Insert("INSERT INTO RecMoney (RecDate, Amount, PayerID, ResidNo, AccountID) VALUES ('1402/02/01', 500, 1, 1, ?)", account)
+        Database.Insert("INSERT INTO ExtraTransaction (TransDate, AccountID, DepositAmount, WithdrawAmount, Description) VALUES ('1402/03/01', ?, 0, 200, 'Fee')", account)
+        Return account
+    End Function
+
+    <Fact>
+    Public Sub TheTransactionsOfAnAccountCarryItsBalanceAndPrint()
+        Dim account As Integer = NewAccount()
+        Database.Insert("INSERT INTO Settings (Variable, VValue) VALUES ('LogoPosition', 'Right')")
+        Using report As New rptTarakonesh()
+            report.Show()
+            Find(report, "PersianDatePicker1").PersianText.Text = "1402/01/01"
+            Find(report, "PersianDatePicker2").PersianText.Text = "1402/12/29"
+            Find(report, "cmbAccounts").EditValue = account
+            Find(report, "btnCalc").PerformClick()
+            Assert.Equal({"||1000", "500|0|1500", "0|200|1300"}, Rows(Find(report, "grdResult"), "Inc", "Dec", "Mandeh"))
+            Dim text As String = Previewed(Sub() Find(report, "DropDownButtonPrint").PerformClick())
+            Assert.Contains("Fee", text)
+            Assert.Contains("1,300", text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TheAccountsTurnoverSumsEachAccountsMovementsToItsBalance()
+        Dim account As Integer = NewAccount()
+        Using report As New rptTarakoneshSummary()
+            report.Show()
+            Find(report, "PersianDatePicker1").PersianText.Text = "1402/01/01"
+            Find(report, "PersianDatePicker2").PersianText.Text = "1402/12/29"
+            Find(report, "btnCalc").PerformClick()
+            Assert.Contains(account & "|1000|500|200|1300", Rows(Find(report, "grdResult"), "Account", "Title", "Inc", "Dec", "Mandeh"))
+        End Using
+    End Sub
+
 End Class
