@@ -1,5 +1,6 @@
 Imports System.Reflection
 Imports System.Windows.Forms
+Imports Zenrerix.Core
 Imports Zenrerix.Core.Access
 
 ''' <summary>
@@ -33,6 +34,13 @@ Public Class DuesTests
     End Function
 
     ''' <summary>
+    ''' Runs the work, answering each window it opens with the answer.
+    ''' </summary>
+    Private Shared Sub Answer(ByVal work As Action, Optional ByVal answer As DialogResult = DialogResult.OK)
+        Dialogs.Answer(work, Sub(box) box.DialogResult = answer)
+    End Sub
+
+    ''' <summary>
     ''' A person who owns a new unit: the person's id and his period's id.
     ''' </summary>
     Private Function NewOwner(ByVal name As String) As (Person As Integer, Period As Integer)
@@ -62,6 +70,142 @@ Public Class DuesTests
             Assert.Equal(DialogResult.Yes, insert.DialogResult)
         End Using
         Assert.Equal("700|1402/05/01|Parking", Database.Scalar("SELECT CAST(Amount AS INT) || '|' || DuesDate || '|' || AdditionalTitle FROM Dues WHERE PersonID = ? AND UnitIDNew IS NOT NULL", owner.Person))
+    End Sub
+
+    <Fact>
+    Public Sub MonthlyChargeIsCalculatedSavedAndNotOfferedAgain()
+        ' A unit that takes no charge, so that the charged unit's id is not its group's.
+        Database.Insert("INSERT INTO Unit (UnitName, GroupID, NoCharge) VALUES ('X', 1, 1)")
+        Dim owner = NewOwner("A1")
+        MonthlyChargeFormula.SetFormula(1, New MonthlyChargeFormulaSettings With {.ConstantChargeOn = True, .ConstantChargeAmount = 1000, .MeterBasedOn = True, .MeterBasedAmount = 10}, 1, Database.ConnectionString)
+        Using form As New optMohasebeSharjMahane()
+            Answer(Sub() form.Show())
+            Find(form, "txtYear").EditValue = "1402"
+            Find(form, "cmbMonth").SelectedIndex = 6
+            Answer(Sub() Find(form, "btnCalc").PerformClick())
+            Answer(Sub() Find(form, "btnSave").PerformClick(), DialogResult.Yes)
+            Assert.Equal("2000|1402/07/01|" & owner.Person, Database.Scalar("SELECT CAST(Amount AS INT) || '|' || DuesDate || '|' || PersonID FROM Dues WHERE DuesKindID = 1"))
+
+            Answer(Sub() Find(form, "btnCalc").PerformClick())
+            Assert.Equal(0, CType(Find(form, "grdCharge").DataSource, DataTable).Rows.Count)
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' A new dues kind of the simple type.
+    ''' </summary>
+    Private Function NewKind() As Integer
+        Return Database.Insert("INSERT INTO DuesKind (Title, DuesTypeID) VALUES ('Parking', 3)")
+    End Function
+
+    ''' <summary>
+    ''' A due of the kind for the owner's unit.
+    ''' </summary>
+    Private Function NewDue(ByVal owner As (Person As Integer, Period As Integer), ByVal kind As Integer, ByVal amount As Double) As Integer
+        Dim unit As Integer = PersonUnit.GetPersonUnitEntity(owner.Period, Database.ConnectionString).UnitIdnew.Value
+        Return Dues.InsertMultiDueEntity(New List(Of Due) From {New Due With {.PersonId = owner.Person, .PersonUnitId = owner.Period, .UnitIDNew = unit, .GroupId = 1,
+                                                                .Amount = amount, .DuesKindId = kind, .DuesDate = PersianTools.GetPersianDate(Now)}}, 1, Database.ConnectionString)(0).Id
+    End Function
+
+    <Fact>
+    Public Sub IncomeIsDispensedToTheOwnersAsCredit()
+        Dim first = NewOwner("A1"), second = NewOwner("A2")
+        Dim income As Integer = NewDue(first, NewKind(), 1000)
+        ' The setting of the cost kind the dispensation is booked under (its key is a hidden string).
+        Settings.SetSettingValue(A.i.hh(113052), CStr(Database.Insert("INSERT INTO CostKind (Title) VALUES ('Dispensed')")), 1, Database.ConnectionString)
+        Using form As New optDueDispensation() With {.IncomeID = income}
+            Answer(Sub() form.Show())
+            Find(form, "btnSelectAll").PerformClick()
+            Answer(Sub() Find(form, "btnDispense").PerformClick(), DialogResult.Yes)
+        End Using
+        Assert.Equal("500|500", Database.Scalar("SELECT GROUP_CONCAT(CAST(Credit AS INT), '|') FROM Persons WHERE ID IN (?, ?)", first.Person, second.Person))
+        Assert.Equal(1000L, Database.Scalar("SELECT CAST(Amount AS INT) FROM Cost"))
+        ' The bills (optGhabzCharge) read the income's id from the start of each receipt's comment.
+        Assert.StartsWith("شناسه تاریخچه شارژ: " & income & " ماه ", CStr(Database.Scalar("SELECT Comment FROM RecMoney WHERE PayerID = ?", first.Person)))
+    End Sub
+
+    <Fact>
+    Public Sub DiscountAboveWhatRemainsIsRefusedAndOneWithinItLowersTheDue()
+        Dim due As Integer = NewDue(NewOwner("A1"), NewKind(), 1000)
+        Using form As New optDueAddDiscount() With {.DueId = due}
+            form.Show()
+            Find(form, "CalcEditDiscountAmount").EditValue = 1001
+            Answer(Sub() Find(form, "btnAddDiscount").PerformClick())
+            Assert.Equal(0L, Database.Scalar("SELECT COUNT(*) FROM Discount"))
+            Find(form, "CalcEditDiscountAmount").EditValue = 600
+            Answer(Sub() Find(form, "btnAddDiscount").PerformClick(), DialogResult.Yes)
+            Assert.Equal(DialogResult.Yes, form.DialogResult)
+        End Using
+        Assert.Equal(400L, Database.Scalar("SELECT CAST(Amount AS INT) FROM Dues WHERE Id = ?", due))
+    End Sub
+
+    <Fact>
+    Public Sub DueDetailsShowItsDiscounts()
+        Dim due As Integer = NewDue(NewOwner("A1"), NewKind(), 1000)
+        Discounts.Add(New Discount With {.DuesID = due, .Amount = 300}, 1, Database.ConnectionString)
+        Using form As New optDueMoreInfo() With {.DueID = due}
+            form.Show()
+            Assert.Equal(300.0, CType(Find(form, "grdDiscounts").DataSource, DataTable).Rows(0)("DiscountAmount"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub DiscountsListStoresAComment()
+        Dim due As Integer = NewDue(NewOwner("A1"), NewKind(), 1000)
+        Discounts.Add(New Discount With {.DuesID = due, .Amount = 300}, 1, Database.ConnectionString)
+        Using form As New optDiscounts()
+            form.Show()
+            CType(Find(form, "grdDiscounts").DataSource, DataTable).Rows(0)("Comment") = "agreed"
+            Part(form, "btnSaveChanges").PerformClick()
+        End Using
+        Assert.Equal("agreed", Database.Scalar("SELECT Comment FROM Discount"))
+    End Sub
+
+    <Fact>
+    Public Sub TrialRefusesTheChargeOnceFiftyDuesAreStored()
+        Dim owner = NewOwner("A1")
+        Dim kind As Integer = NewKind()
+        For count As Integer = 1 To 50
+            NewDue(owner, kind, 10)
+        Next
+        MonthlyChargeFormula.SetFormula(1, New MonthlyChargeFormulaSettings With {.ConstantChargeOn = True, .ConstantChargeAmount = 1000}, 1, Database.ConnectionString)
+        Using form As New optMohasebeSharjMahane()
+            Answer(Sub() form.Show())
+            Answer(Sub() Find(form, "btnCalc").PerformClick())
+            Answer(Sub() Find(form, "btnSave").PerformClick(), DialogResult.Yes)
+        End Using
+        Assert.Equal(50L, Database.Scalar("SELECT COUNT(*) FROM Dues"))
+    End Sub
+
+    <Fact>
+    Public Sub DueIsEdited()
+        Dim owner = NewOwner("A1")
+        Dim due As Integer = NewDue(owner, NewKind(), 1000)
+        Using form As New optDueEdit() With {.SelectedIdsToEdit = New List(Of Integer) From {due}}
+            Answer(Sub() form.Show())
+            Find(form, "CalcEditValue").EditValue = 1200
+            Find(form, "txtAdditionalTitle").Text = "Spring"
+            Answer(Sub() Find(form, "btnSaveChanges").PerformClick())
+            Assert.Equal(DialogResult.Yes, form.DialogResult)
+        End Using
+        Assert.Equal("1200|Spring|" & owner.Period, Database.Scalar("SELECT CAST(Amount AS INT) || '|' || AdditionalTitle || '|' || PersonUnitID FROM Dues WHERE Id = ?", due))
+    End Sub
+
+    <Fact>
+    Public Sub DueIsSplitBetweenTwoPersons()
+        Dim owner = NewOwner("A1")
+        Dim tenant As Integer = Database.Insert("INSERT INTO Persons (Name) VALUES ('T')")
+        Database.Insert("INSERT INTO PersonUnit (PersonID, UnitIDNew, IsOwner, Active, PersonCount) SELECT ?, UnitIDNew, 0, 1, 1 FROM PersonUnit WHERE ID = ?", tenant, owner.Period)
+        Dim due As Integer = NewDue(owner, NewKind(), 1000)
+        Using form As New optDueSplit() With {.DueID = due}
+            Answer(Sub() form.Show())
+            Find(form, "PersonSelectorPart2").EditValue = tenant
+            Find(form, "CalcEditValue1").EditValue = 700
+            Find(form, "CalcEditValue2").EditValue = 300
+            Answer(Sub() Find(form, "btnSplit").PerformClick())
+            Assert.Equal(DialogResult.Yes, form.DialogResult)
+        End Using
+        Assert.Equal("700|300", Database.Scalar("SELECT GROUP_CONCAT(CAST(Amount AS INT), '|') FROM (SELECT Amount FROM Dues ORDER BY Id)"))
     End Sub
 
 End Class
