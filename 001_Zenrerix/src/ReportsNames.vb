@@ -259,3 +259,73 @@ Partial Class rptTarakoneshSummary
     Private Const msgformSizeMaximized As String = "Maximized"
     Private Const msgformSizeidthHeigh As String = "{0},{1}"
 End Class
+
+''' <summary>
+''' The dues report: its texts, the sort orders its sort choices give the dues' rows, its setting
+''' keys and values, the people its due-for column names, the logo beside the program and the
+''' setting that would take the report's layout from a file. A filter's change empties the grid
+''' (CustomizeReportData), as the other filters' handlers do.
+''' </summary>
+Partial Public Class rptDues
+    Private NotInheritable Class SR
+        Public Const PleaseWait As String = "لطفا صبر کنید"
+        Public Const DCategoryName_Due_Code As String = "DueKindAsText, Id"
+        Public Const UnitNo_Due_Code As String = "UnitName, Id"
+        Public Const PersonCode_Unit_Code_Due_Code As String = "PersonID, UnitName, Id"
+        Public Const group_DCategoryName_Due_Code As String = "GroupID, DueKindAsText, Id"
+        Public Const PersonCode_D_DCategoryName_Due_Code As String = "PersonID, DuesDate, DueKindAsText, Id"
+        Public Const PersonCode_Due_Code As String = "PersonID, Id"
+        Public Const group_Unitcode_due_code As String = "GroupID, UnitName, Id"
+        Public Const DueFor_UnitNo_Code As String = "PersonNames, UnitName, Id"
+        Public Const Cheque_status_not_selected As String = "ChequeStatusNotSelected"
+        Public Const Setting_Key_Last_Type_Dues_Register_Grid_Show As String = "rptDues_ShowType"
+        Public Const Value_Setting_Dues_Register_Grid_Period_Select As String = "Period"
+        Public Const Setting_Key_Last_Period_Dues_Register_Grid_Show As String = "rptDues_LastPeriod"
+        Public Const Setting_Key_ShowGridFilter As String = "rptDues_ShowGridFilter"
+        Public Const Value_Setting_ShowGridFilter_Show As String = "Show"
+        Public Const FormMaximized As String = "Maximized"
+    End Class
+
+    Private NotInheritable Class Lang
+        Public Const Title_Information As String = "گزارش بدهی ها"
+        Public Const Please_select_type_of_cheque As String = "نوع تاریخ چک را انتخاب کنید"
+        Public Shared ReadOnly Message_Box_Error_Message_Format As String = A.i.hh(1811)
+        Public Shared ReadOnly Report_Dues As String = A.i.hh(1922)
+        Public Shared ReadOnly Title_Error As String = A.i.hh(1927)
+    End Class
+
+    Private NotInheritable Class Language
+        Public Const AnalysingData As String = "در حال آماده سازی گزارش"
+        Public Const Running As String = "لطفا صبر کنید"
+        Public Shared ReadOnly ErrLoadDetails As String = A.i.hh(1811)
+        Public Const GroupOfUnits As String = " در بخش "
+        Public Const DuesDate As String = " تاریخ: "
+        Public Const [To] As String = "تا"
+        Public Const PayStatus As String = " وضعیت پرداخت: "
+        Public Const PaidDateText As String = " تاریخ پرداخت: "
+    End Class
+
+    Private Const FormRegKey As String = "Software\Zenrerix"
+    Private Const RegKeyWindowState As String = "rptDues"
+    Private ReadOnly PicturesAbsoluteFolder As String = A.k.lhn & IO.Path.DirectorySeparatorChar
+    Private Const SettingsFileName As String = Core.Access.Settings.LogoName
+    Private Const ReportSourceName As String = "rptDues_ReportSource"
+    Private Const DefaultReportSource As String = "Program"
+    Private Const DefaultStorageReport As String = "File"
+    Private Const ReportKindName As String = "rptDues_ReportFile"
+
+    Private Sub CustomizeReportData()
+        ClearGridResult()
+    End Sub
+End Class
+
+Partial Friend NotInheritable Class App
+    ''' <summary>
+    ''' The people a due can be for, by name (the dues report's due-for column).
+    ''' </summary>
+    Public Shared ReadOnly Property DuesForList As DataTable
+        Get
+            Return Core.Access.Sql.Table(A.l.lvq.ConnectionString, "SELECT ID, Name AS FullName FROM Persons ORDER BY Name")
+        End Get
+    End Property
+End Class

@@ -72,7 +72,7 @@ Partial Public Class rptDues
     End Sub
 
     ''' <summary>
-    ''' Every filter change rebuilds the grid immediately through CustomizeReportData.
+    ''' Every filter change empties the grid through CustomizeReportData.
     ''' </summary>
     Private Sub PersonSelector1_EditValueChanged() Handles PersonSelector1.EditValueChanged
         CustomizeReportData()
@@ -138,7 +138,7 @@ Partial Public Class rptDues
                     rndrData("Logo") = Nothing
                 End Try
             End If
-            rndrData("CompanyName") = ReadString("CompanyName", "")
+            rndrData("CompanyName") = A.l.lwc("CompanyName", "")
 
             ' Data related to the report itself
             Dim rptTitle As String = ""

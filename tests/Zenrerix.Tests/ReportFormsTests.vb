@@ -178,4 +178,20 @@ Public Class ReportFormsTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub TheDuesReportListsTheDuesAndPrintsWhatRemains()
+        Dim unit = NewUnit("A1", "Owner1")
+        Database.Insert("INSERT INTO Dues (DuesDate, Amount, PaidAmount, UnitIDNew, PersonID, DuesKindID, GroupID) VALUES ('1402/05/01', 700, 200, ?, ?, 1, 1)", unit.Unit, unit.Owner)
+        Database.Insert("INSERT INTO Dues (DuesDate, Amount, PaidAmount, Paid, UnitIDNew, PersonID, DuesKindID, GroupID) VALUES ('1402/06/01', 300, 300, 1, ?, ?, 1, 1)", unit.Unit, unit.Owner)
+        Using report As New rptDues()
+            report.Show()
+            Find(report, "cmbPeriod").SelectedIndex = 7
+            Find(report, "btnList").PerformClick()
+            Assert.Equal({"1402/05/01|700|500", "1402/06/01|300|0"}, Rows(Find(report, "GridControl1"), "DuesDate", "Amount", "RemainAmount"))
+            Dim text As String = Previewed(Sub() Find(report, "DropDownButtonPrint").PerformClick())
+            Assert.Contains("500", text)
+            Assert.Contains("Owner1", text)
+        End Using
+    End Sub
+
 End Class
