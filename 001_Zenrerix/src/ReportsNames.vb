@@ -329,3 +329,12 @@ Partial Friend NotInheritable Class App
         End Get
     End Property
 End Class
+
+Partial Class rptVirtualAccounts
+    Private Const gstrReportSearchingText As String = "گزارش گیری"
+    Private ReadOnly gstrMsgErrOccured As String = A.i.hh(1811)
+    Private Const gstrMsgPleaseReportToDeveloper As String = "گزارش حساب‌های مجازی"
+    Private ReadOnly gstrMsgTitleError As String = A.i.hh(1927)
+    Private Const gstrRegistryRoot As String = "Software\Zenrerix"
+    Private Const gstrReportRangeSQLDateformat As String = " از تاریخ {0} تا تاریخ {1}"
+End Class

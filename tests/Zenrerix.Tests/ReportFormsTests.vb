@@ -194,4 +194,21 @@ Public Class ReportFormsTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub AVirtualAccountTakesInTheReceiptsOfItsDuesKinds()
+        Dim unit = NewUnit("A1", "Owner1")
+        Dim account As Integer = Database.Insert("INSERT INTO VirtualAccounts (Title, Active, InitialAmount) VALUES ('Repairs', 1, 100)")
+        Database.Insert("INSERT INTO VirtualAccountForDuesTypeAndKind (VirtualAccountID, DuesKindID, Active) VALUES (?, 1, 1)", account)
+        Dim due As Integer = Database.Insert("INSERT INTO Dues (DuesDate, Amount, UnitIDNew, PersonID, DuesKindID, GroupID) VALUES ('1402/05/01', 700, ?, ?, 1, 1)", unit.Unit, unit.Owner)
+        Dim receipt As Integer = Database.Insert("INSERT INTO RecMoney (RecDate, Amount, PayerID, ResidNo) VALUES ('1402/05/02', 400, ?, 1)", unit.Owner)
+        Database.Insert("INSERT INTO RecMoneyDetails (RecMoneyID, DuesID, PartialAmount, PayDate) VALUES (?, ?, 400, '1402/05/02')", receipt, due)
+        Using report As New rptVirtualAccounts()
+            report.Show()
+            Find(report, "PersianDatePicker1").PersianText.Text = "1402/01/01"
+            Find(report, "PersianDatePicker2").PersianText.Text = "1402/12/29"
+            Find(report, "btnCalc").PerformClick()
+            Assert.Equal({"Repairs|100|400|0|500"}, Rows(Find(report, "grdResult"), "عنوان", "موجودی اولیه", "گردش عریضی واریزیهاجاری", "گردش عریضی پرداختی هاجاری", "باقیمانده"))
+        End Using
+    End Sub
+
 End Class
