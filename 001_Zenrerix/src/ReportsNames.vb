@@ -338,3 +338,79 @@ Partial Class rptVirtualAccounts
     Private Const gstrRegistryRoot As String = "Software\Zenrerix"
     Private Const gstrReportRangeSQLDateformat As String = " از تاریخ {0} تا تاریخ {1}"
 End Class
+
+Namespace Global
+    ''' <summary>
+    ''' The person's statement: its texts, the columns of its report's DataSet, its setting keys and
+    ''' values, the logo beside the program and the setting that would take the report's layout
+    ''' from a file.
+    ''' </summary>
+    Partial Friend NotInheritable Class Localization
+        Public Const Info As String = "Info"
+        Public Const ReportDetail As String = "ReportDetail"
+        Public Const ID As String = "ID"
+        Public Const Company As String = "Company"
+        Public Const [Date] As String = "Date"
+        Public Const ReportDate As String = "ReportDate"
+        Public Const Total As String = "Total"
+        Public Const Comment As String = "Comment"
+        Public Const LogoImageColumn As String = "Logo"
+
+        Public Const Message As String = "پیام"
+        Public Shared ReadOnly ExceptionMessage As String = Global.A.i.hh(1811)
+        Public Const DisplayErrorMessage As String = " - "
+        Public Const NoRowSelected As String = "هیچ شخصی انتخاب نشده است"
+        Public Const PleaseWait As String = "لطفا صبر کنید: "
+        Public Const PersonText As String = "سابق"
+        Public Const Document As String = "سند"
+        Public Const Reference As String = "مرجع"
+        Public Const Unknown As String = "نامعلوم"
+        Public Const Non As String = "هیچ"
+        Public Const Legal As String = "حقوقی"
+        Public Const Tenant As String = "مستاجر"
+        Public Const SelectLimit As String = " - "
+        Public Const Owner As String = "مالک "
+        Public Const Client As String = "مستاجر "
+        Public Const CommaAndSpace As String = "، "
+        Public Const SemiColon As String = "؛ "
+        Public Const OwnerUnit As String = " (مالک "
+        Public Const ClientUnits As String = " ("
+        Public Const ClientUnit As String = "مستاجر "
+        Public Const ParanthesisClose As String = ")"
+        Public Const PersonIDCardID As String = "{0}{1}"
+        Public Const OperationForPerson As String = "گردش حساب "
+        Public Const FromDateToDate As String = "از تاریخ {0} تا تاریخ {1}"
+        Public Const Balance As String = "مانده"
+        Public Const BalanceTotalDebt As String = "بدهکار: "
+        Public Const BalanceTotalCredit As String = "بستانکار: "
+        Public Const LockedAmount As String = "اعتبار قفل شده: "
+        Public Const ReportNumberFormat As String = "N0"
+
+        Public Const Org As String = Zenrerix.Core.Access.Settings.CompanyName
+        Public Const Enable_Auto_Filter As String = "rptPerson_ShowAutoFilterRow"
+        Public Const Search_StartDate As String = "rptPerson_RememberStartDate"
+        Public Const PersonReport_StartDate As String = "rptPerson_StartDate"
+        Public Const PersonReport_WithReceiptDetails As String = "rptPerson_WithReceiptDetails"
+        Public Const PersonReport_WithPersonDetails As String = "rptPerson_WithPersonDetails"
+        Public Const PersonFinancialReport_ShowBalanceBeforeInSummarySheet As String = "rptPerson_BalanceBeforeInSummary"
+        Public Const PersonFinancialReport_IncludeLockedCreditBalance As String = "rptPerson_IncludeLockedCredit"
+        Public Const FinancialReport_WithChequeDate As String = "rptPerson_WithChequeDate"
+        Public Const FinancialReport_ChequeDateType As String = "rptPerson_ChequeDateType"
+        Public Const DocumentDate As String = "DocumentDate"
+        Public Const PayInSlipDate As String = "PayInSlipDate"
+
+        Public Const ReportBackImage As String = Zenrerix.Core.Access.Settings.LogoName
+        Public Const ReportPath As String = "rptPerson_ReportPath"
+        Public Const DefaultReport As String = "Default"
+        Public Const Custom As String = "Custom"
+        Public Const DotREPX As String = ".repx"
+    End Class
+End Namespace
+
+Partial Class rptPerson
+    Private ReadOnly _LogoPath As String = A.k.lhn & IO.Path.DirectorySeparatorChar
+
+    Private Shared Function GetConnectionProperty(ByVal key As String, ByVal defaultValue As String) As String
+        Return A.l.lwc(key, defaultValue)
+    End Function
+End Class

@@ -211,4 +211,22 @@ Public Class ReportFormsTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub APersonsStatementRunsHisDuesAndReceiptsToHisBalanceAndPrints()
+        Dim unit = NewUnit("A1", "Owner1")
+        Database.Insert("INSERT INTO Dues (DuesDate, Amount, UnitIDNew, PersonID, DuesKindID, GroupID) VALUES ('1402/05/01', 700, ?, ?, 1, 1)", unit.Unit, unit.Owner)
+        Database.Insert("INSERT INTO RecMoney (RecDate, Amount, PayerID, ResidNo) VALUES ('1402/05/10', 500, ?, 1)", unit.Owner)
+        Using report As New rptPerson()
+            report.Show()
+            Find(report, "PersianDatePicker1").PersianText.Text = "1402/01/01"
+            Find(report, "PersianDatePicker2").PersianText.Text = "1402/12/29"
+            Find(report, "PersonSelector1").EditValue = unit.Owner
+            Find(report, "btnCalc").PerformClick()
+            Assert.Equal({"700|0|-700", "0|500|-200"}, Rows(Find(report, "grdResult"), "بدهکار", "بستانکار", "مانده"))
+            Dim text As String = Previewed(Sub() Find(report, "DropDownButtonPrint").PerformClick())
+            Assert.Contains("Owner1", text)
+            Assert.Contains("بدهکار: 200", text)
+        End Using
+    End Sub
+
 End Class
