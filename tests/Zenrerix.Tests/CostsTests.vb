@@ -219,4 +219,35 @@ Partial Public Class CostsTests
         Assert.Equal("30|60", Database.Scalar("SELECT GROUP_CONCAT(CAST(Usage AS INT), '|') FROM (SELECT Usage FROM ExpenseUnitUsageHistory WHERE CostID = ? ORDER BY UnitIDNew)", cost))
     End Sub
 
+    <Fact>
+    Public Sub AddACostStoresItPaid()
+        Dim kind As Integer = Database.Insert("INSERT INTO CostKind (Title, CostTypeID) VALUES ('Lift repair', 1)")
+        Shown(New optHazinehAdd(),
+              Sub(window)
+                  Member(window, "CostKindSelector1").EditValue = kind
+                  Member(window, "CalcEditCostValue").EditValue = 800.0
+                  Member(window, "PersianDatePickerCostDate").PersianText.Text = "1402/03/04"
+                  Member(window, "btnInsert").PerformClick()
+                  window.Close()
+              End Sub)
+        Assert.Equal("800|800|1|1402/03/04", Database.Scalar("SELECT CAST(Amount AS INT) || '|' || CAST(MoneyT AS INT) || '|' || Paid || '|' || CostDate FROM Cost WHERE CostKindID = ?", kind))
+        Assert.Equal(800.0, Database.Scalar("SELECT SUM(e.Amount) FROM ExpensePaymentHistory e JOIN Cost c ON c.id = e.CostID WHERE c.CostKindID = ?", kind))
+    End Sub
+
+    <Fact>
+    Public Sub TheTrialKeepsTheCostsAtThirty()
+        Dim kind As Integer = Database.Insert("INSERT INTO CostKind (Title, CostTypeID) VALUES ('Water', 1)")
+        For i As Integer = 1 To 30
+            Database.Insert("INSERT INTO Cost (CostKindID, Amount, CostDate, GroupID) VALUES (?, 10, '1402/01/01', 1)", kind)
+        Next
+        Using form As New optHazinehAdd()
+            form.Show()
+            Member(form, "CostKindSelector1").EditValue = kind
+            Member(form, "CalcEditCostValue").EditValue = 800.0
+            Dim refusals = Dialogs.Answer(Sub() Member(form, "btnInsert").PerformClick())
+            Assert.Single(refusals)
+        End Using
+        Assert.Equal(30L, Database.Scalar("SELECT COUNT(*) FROM Cost"))
+    End Sub
+
 End Class
