@@ -5,8 +5,8 @@ Imports Zenrerix.Core.Access
 
 ''' <summary>
 ''' The transfers form's handlers that its other pieces name and none holds: the balances and
-''' cheques of the chosen accounts, a new transfer's entry, the grid's texts, and the forms that
-''' edit a transfer and list the costs paid from it.
+''' cheques of the chosen accounts, a new transfer's entry, the grid's texts, the forms that edit a
+''' transfer and list the costs paid from it, and the transfer's receipt.
 ''' </summary>
 Partial Public Class optAccountTransfer
 
@@ -95,6 +95,21 @@ Partial Public Class optAccountTransfer
             expenses.AccountTransferID = CInt(GridViewAccountTransfers.GetFocusedRowCellValue(colId))
             expenses.ShowDialog()
         End Using
+    End Sub
+
+    ''' <summary>
+    ''' Prints the receipt of the money the focused transfer brought into its target account, as
+    ''' the extra transactions print a deposit's.
+    ''' </summary>
+    Private Sub BtnPrintResid_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BtnPrintResid.Click
+        If IsNothing(GridViewAccountTransfers.GetFocusedRow) Then Exit Sub
+        Dim receipts As New ArrayList
+        For Each receipt As DataRow In Dues.GetPaymentsHistory(CInt(GridViewAccountTransfers.GetFocusedRowCellValue(colIncID)), G.ConnectionString).Rows
+            receipts.Add(receipt("ID"))
+        Next
+        If receipts.Count = 0 Then Exit Sub
+        Dim dtPayment As DataTable = Payments.ListPayments("", "", "", "", "", "", "", True, "", "", ChequeStatus.All, True, "", receipts, "", "", "", G.ConnectionString, 0, 0, True, False, "", "", "", "", "", False, True, "", True, True, PayMethods.All, False, False)
+        PrintReports.ResidDaryaftVajh(dtPayment, MyDocumentsPath & FrxResidDaryaftVajhPath, G.ConnectionString, "")
     End Sub
 
     ''' <summary>

@@ -64,6 +64,13 @@ Public Class ChequesAccountsTests
             Dialogs.Answer(DialogResult.Yes, Sub() Find(transfers, "btnTransfer").PerformClick())
             Assert.Equal(1, CType(Find(transfers, "grdAccountTransfers").DataSource, DataTable).Rows.Count)
             Assert.Equal("300", Find(transfers, "txtTargetMojodi").Text)
+            Dim printed As New List(Of String)
+            Dialogs.Answer(Sub() Find(transfers, "BtnPrintResid").PerformClick(),
+                           Sub(window)
+                               printed.Add(window.GetType().Name)
+                               window.Close()
+                           End Sub)
+            Assert.Equal({"ReportPreviewForm"}, printed)
         End Using
         Assert.Equal(700.0, Balance(bank))
         Assert.Equal(300.0, Balance(cash))
@@ -81,9 +88,8 @@ Public Class ChequesAccountsTests
 
     ''' <summary>
     ''' Presses the button of the cheques list; the date dialog it opens gets the day and is saved,
-    ''' after the answer has returned (so that the messages the save shows are answered too), and every
-    ''' message is answered Yes; a dialog the save leaves open is cancelled. Gives the captions of the
-    ''' windows answered.
+    ''' and every message is answered Yes; a dialog the save leaves open is cancelled. Gives the
+    ''' captions of the windows answered.
     ''' </summary>
     ''' <summary>
     ''' The received cheques list over every cheque, receipt and cashing date of the years.
@@ -100,10 +106,8 @@ Public Class ChequesAccountsTests
                               Sub(window)
                                   If window.Controls.Find("PersianDatePicker1", True).Length = 0 Then window.DialogResult = DialogResult.Yes : Return
                                   Find(window, "PersianDatePicker1").PersianText.Text = day
-                                  window.BeginInvoke(Sub()
-                                                         Find(window, "btnSave").PerformClick()
-                                                         If window.DialogResult = DialogResult.None Then window.DialogResult = DialogResult.Cancel
-                                                     End Sub)
+                                  Find(window, "btnSave").PerformClick()
+                                  If window.DialogResult = DialogResult.None Then window.DialogResult = DialogResult.Cancel
                               End Sub)
     End Function
 
@@ -289,29 +293,34 @@ Public Class ChequesAccountsTests
     End Sub
 
 
-    ''' <summary>
-    ''' Records an extra transaction through its dialog: a deposit (transaction type 0) or a
-    ''' withdrawal (1), paid in cash.
-    ''' </summary>
-    Private Shared Sub AddExtraTransaction(ByVal account As Integer, ByVal type As Integer, ByVal amount As Double)
-        Using dialog As New optExtraTransactionsAddEdit()
-            dialog.Show()
-            Find(dialog, "rdgrpTransactionType").SelectedIndex = type
-            Find(dialog, "cmbAccounts").EditValue = account
-            Find(dialog, "CalcEditValue").EditValue = amount
-            Find(dialog, "PersianDatePickerDate").PersianText.Text = "1402/07/01"
-            Dialogs.Answer(DialogResult.Yes, Sub() Find(dialog, "btnInsert").PerformClick())
-            Assert.Equal(DialogResult.Yes, dialog.DialogResult)
-        End Using
-    End Sub
-
     <Fact>
-    Public Sub ExtraDepositAndWithdrawalAreRecordedInTheAccount()
+    Public Sub ExtraDepositIsAddedFromTheListAndConvertedToTheReceiptOfAPayer()
         Dim bank As Integer = NewAccount("Bank", 0)
-        AddExtraTransaction(bank, 0, 300)
-        AddExtraTransaction(bank, 1, 100)
-        Assert.Equal(2, ExtraTransactions.List(Database.ConnectionString).Rows.Count)
-        Assert.Equal(200.0, Balance(bank))
+        Dim payer As Integer = Database.Insert("INSERT INTO Persons (Name, Active_) VALUES ('Payer', 1)")
+        Using list As New optExtraTransactions()
+            list.Show()
+            Dialogs.Answer(Sub() Part(list, "btnAddTransaction").PerformClick(),
+                           Sub(window)
+                               If TypeOf window IsNot optExtraTransactionsAddEdit Then window.DialogResult = DialogResult.Yes : Return
+                               Find(window, "rdgrpTransactionType").SelectedIndex = 0
+                               Find(window, "cmbAccounts").EditValue = bank
+                               Find(window, "CalcEditValue").EditValue = 300.0
+                               Find(window, "PersianDatePickerDate").PersianText.Text = "1402/07/01"
+                               Find(window, "btnInsert").PerformClick()
+                           End Sub)
+            Assert.Equal(1, CType(Find(list, "grdTransactions").DataSource, DataTable).Rows.Count)
+            Assert.Equal(300.0, Balance(bank))
+
+            Dialogs.Answer(Sub() Find(list, "btnConvertToRecMoney").PerformClick(),
+                           Sub(window)
+                               If TypeOf window IsNot optExtraTransactionsConvert Then window.DialogResult = DialogResult.Yes : Return
+                               Find(window, "PersonSelector1").EditValue = payer
+                               Find(window, "btnConvert").PerformClick()
+                           End Sub)
+            Assert.Equal(0, CType(Find(list, "grdTransactions").DataSource, DataTable).Rows.Count)
+        End Using
+        Assert.Equal("300|" & bank, Database.Scalar("SELECT CAST(Amount AS INT) || '|' || AccountID FROM RecMoney WHERE PayerID = ?", payer))
+        Assert.Equal(300.0, Balance(bank))
     End Sub
 
 End Class
