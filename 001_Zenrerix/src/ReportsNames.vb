@@ -155,3 +155,262 @@ Partial Public Class rptHazineh
         cmbPaidPeriod_SelectedIndexChanged(cmbPaidPeriod, EventArgs.Empty)
     End Sub
 End Class
+
+Partial Class rptUnitRents
+    Private Const SoftRegSec As String = "SOFTWARE\Zenrerix"
+End Class
+
+''' <summary>
+''' The residents' changes: the people the grid names (by name, as owners or tenants), the filter
+''' row's setting and the place the window's size is kept.
+''' </summary>
+Partial Class rptResidenceChanges
+    Private NotInheritable Class AutoFilterRowVisiblity
+        Public Const Visible As String = "1"
+        Public Const Hidden As String = "0"
+    End Class
+
+    Private NotInheritable Class DS_Settings
+        Public Shared ReadOnly Property pSource_Persons As DataTable
+            Get
+                Return Core.Access.Sql.Table(A.l.lvq.ConnectionString, "SELECT p.ID, p.Name AS LastName, EXISTS (SELECT 1 FROM PersonUnit WHERE PersonID = p.ID AND IsOwner = 1) AS IsOwner, " &
+                                             "EXISTS (SELECT 1 FROM PersonUnit WHERE PersonID = p.ID AND IsOwner = 0) AS IsTenant FROM Persons p ORDER BY p.Name")
+            End Get
+        End Property
+    End Class
+
+    Private Const personRelationsFilterRow As String = "rptResidenceChanges_ShowAutoFilterRow"
+    Private Const cnFilterRowDefault As String = AutoFilterRowVisiblity.Hidden
+    Private ReadOnly cnCapErr As String = A.i.hh(1927)
+    Private Const rptResidenceChangesKey As String = "Software\Zenrerix"
+    Private Const msgMaximized As String = "Maximized"
+    Private Const msgWidthHeight As String = "{0},{1}"
+End Class
+
+Partial Class rptListCharge
+    Private ReadOnly form_error As String = A.i.hh(1811)
+    Private ReadOnly alert_error As String = A.i.hh(1922)
+    Private ReadOnly alert As String = A.i.hh(1927)
+    Private Const path As String = "Software\Zenrerix"
+    Private Const aan As String = " ماه "
+    Private Const sal As String = " سال "
+End Class
+
+''' <summary>
+''' The accounts' transactions: its error box, the all-accounts item (account 0), the folder of
+''' the report's logo and the words the print puts before the opening and closing balances.
+''' </summary>
+Partial Class rptTarakonesh
+    Private NotInheritable Class resourceGeneral
+        Public Shared ReadOnly MessageExceptionOKError As String = A.i.hh(1811)
+    End Class
+
+    Private NotInheritable Class resourceTransactions
+        Public Const AllAccounts As Integer = 0
+    End Class
+
+    Private NotInheritable Class resourceTarakonesh
+        Public Const StartingRecord As String = "مانده ابتدای دوره: "
+        Public Const FinishingRecord As String = "مانده پایان دوره: "
+    End Class
+
+    Private Const ProgramName As String = "زنریکس"
+    Private ReadOnly CaptionError As String = A.i.hh(1927)
+    Private ReadOnly NRMDCompanyHomeFolder As String = A.k.lhn & IO.Path.DirectorySeparatorChar
+End Class
+
+''' <summary>
+''' The accounts' turnover: the captions it passes for the transactions' table, the columns of
+''' that table it sums (Inc, Dec and the balance Mandeh), its setting keys and their values, its
+''' header's texts and the place the window's size is kept.
+''' </summary>
+Partial Class rptTarakoneshSummary
+    Private Const lngPayDeduction As String = "Transactions"
+    Private Const msgTarikh As String = "تاریخ"
+    Private Const msgNumber As String = "شماره"
+    Private Const msgMowzooh As String = "موضوع"
+    Private Const msgDescription As String = "شرح"
+    Private Const msgAmount As String = "مبلغ"
+    Private Const msgPayed As String = "پرداخت"
+    Private Const lngBed As String = "بدهکار"
+    Private Const lngBestan As String = "بستانکار"
+    Private Const msgAccount As String = "حساب"
+    Private Const msgRemainTitle As String = "مانده"
+    Private Const msgRemain As String = "Mandeh"
+    Private Const msgBed As String = "Inc"
+    Private Const msgBestan As String = "Dec"
+    Private Const msgSum As String = "Sum"
+
+    Private Const msgLastSelectedDate As String = "rptTarakoneshSummary_LastSelectedDate"
+    Private Const msgLastSelectedChequeOrDocumentDateFilterEnabled As String = "rptTarakoneshSummary_ChequeDateFilterEnabled"
+    Private Const msgLastSelectedChequeOrDocumentDateFilter As String = "rptTarakoneshSummary_ChequeDateFilter"
+    Private Const msgLastSelectedDisabledAccountSetting As String = "rptTarakoneshSummary_WithDisabledAccounts"
+    Private Const msgLastSelectedWithInternalTransactionSetting As String = "rptTarakoneshSummary_WithInternalTransaction"
+    Private Const msgDocumentDate As String = "DocumentDate"
+    Private Const msgChequeDueDate As String = "ChequeDueDate"
+
+    Private ReadOnly msgErrorFormat As String = A.i.hh(1811)
+    Private Const msgZenrerix As String = "زنریکس"
+    Private Const msgInstanceName As String = "CompanyName"
+    Private Const msgShowDisabledAccounts As String = " (بدون حساب‌های غیرفعال)"
+    Private Const msgReportDateInterval As String = " از تاریخ {0} تا تاریخ {1}"
+    Private Const msgFormWidthHeigh As String = "Software\Zenrerix"
+    Private Const msgformSize As String = "rptTarakoneshSummary"
+    Private Const msgformSizeMaximized As String = "Maximized"
+    Private Const msgformSizeidthHeigh As String = "{0},{1}"
+End Class
+
+''' <summary>
+''' The dues report: its texts, the sort orders its sort choices give the dues' rows, its setting
+''' keys and values, the people its due-for column names, the logo beside the program and the
+''' setting that would take the report's layout from a file. A filter's change empties the grid
+''' (CustomizeReportData), as the other filters' handlers do.
+''' </summary>
+Partial Public Class rptDues
+    Private NotInheritable Class SR
+        Public Const PleaseWait As String = "لطفا صبر کنید"
+        Public Const DCategoryName_Due_Code As String = "DueKindAsText, Id"
+        Public Const UnitNo_Due_Code As String = "UnitName, Id"
+        Public Const PersonCode_Unit_Code_Due_Code As String = "PersonID, UnitName, Id"
+        Public Const group_DCategoryName_Due_Code As String = "GroupID, DueKindAsText, Id"
+        Public Const PersonCode_D_DCategoryName_Due_Code As String = "PersonID, DuesDate, DueKindAsText, Id"
+        Public Const PersonCode_Due_Code As String = "PersonID, Id"
+        Public Const group_Unitcode_due_code As String = "GroupID, UnitName, Id"
+        Public Const DueFor_UnitNo_Code As String = "PersonNames, UnitName, Id"
+        Public Const Cheque_status_not_selected As String = "ChequeStatusNotSelected"
+        Public Const Setting_Key_Last_Type_Dues_Register_Grid_Show As String = "rptDues_ShowType"
+        Public Const Value_Setting_Dues_Register_Grid_Period_Select As String = "Period"
+        Public Const Setting_Key_Last_Period_Dues_Register_Grid_Show As String = "rptDues_LastPeriod"
+        Public Const Setting_Key_ShowGridFilter As String = "rptDues_ShowGridFilter"
+        Public Const Value_Setting_ShowGridFilter_Show As String = "Show"
+        Public Const FormMaximized As String = "Maximized"
+    End Class
+
+    Private NotInheritable Class Lang
+        Public Const Title_Information As String = "گزارش بدهی ها"
+        Public Const Please_select_type_of_cheque As String = "نوع تاریخ چک را انتخاب کنید"
+        Public Shared ReadOnly Message_Box_Error_Message_Format As String = A.i.hh(1811)
+        Public Shared ReadOnly Report_Dues As String = A.i.hh(1922)
+        Public Shared ReadOnly Title_Error As String = A.i.hh(1927)
+    End Class
+
+    Private NotInheritable Class Language
+        Public Const AnalysingData As String = "در حال آماده سازی گزارش"
+        Public Const Running As String = "لطفا صبر کنید"
+        Public Shared ReadOnly ErrLoadDetails As String = A.i.hh(1811)
+        Public Const GroupOfUnits As String = " در بخش "
+        Public Const DuesDate As String = " تاریخ: "
+        Public Const [To] As String = "تا"
+        Public Const PayStatus As String = " وضعیت پرداخت: "
+        Public Const PaidDateText As String = " تاریخ پرداخت: "
+    End Class
+
+    Private Const FormRegKey As String = "Software\Zenrerix"
+    Private Const RegKeyWindowState As String = "rptDues"
+    Private ReadOnly PicturesAbsoluteFolder As String = A.k.lhn & IO.Path.DirectorySeparatorChar
+    Private Const SettingsFileName As String = Core.Access.Settings.LogoName
+    Private Const ReportSourceName As String = "rptDues_ReportSource"
+    Private Const DefaultReportSource As String = "Program"
+    Private Const DefaultStorageReport As String = "File"
+    Private Const ReportKindName As String = "rptDues_ReportFile"
+
+    Private Sub CustomizeReportData()
+        ClearGridResult()
+    End Sub
+End Class
+
+Partial Friend NotInheritable Class App
+    ''' <summary>
+    ''' The people a due can be for, by name (the dues report's due-for column).
+    ''' </summary>
+    Public Shared ReadOnly Property DuesForList As DataTable
+        Get
+            Return Core.Access.Sql.Table(A.l.lvq.ConnectionString, "SELECT ID, Name AS FullName FROM Persons ORDER BY Name")
+        End Get
+    End Property
+End Class
+
+Partial Class rptVirtualAccounts
+    Private Const gstrReportSearchingText As String = "گزارش گیری"
+    Private ReadOnly gstrMsgErrOccured As String = A.i.hh(1811)
+    Private Const gstrMsgPleaseReportToDeveloper As String = "گزارش حساب‌های مجازی"
+    Private ReadOnly gstrMsgTitleError As String = A.i.hh(1927)
+    Private Const gstrRegistryRoot As String = "Software\Zenrerix"
+    Private Const gstrReportRangeSQLDateformat As String = " از تاریخ {0} تا تاریخ {1}"
+End Class
+
+Namespace Global
+    ''' <summary>
+    ''' The person's statement: its texts, the columns of its report's DataSet, its setting keys and
+    ''' values, the logo beside the program and the setting that would take the report's layout
+    ''' from a file.
+    ''' </summary>
+    Partial Friend NotInheritable Class Localization
+        Public Const Info As String = "Info"
+        Public Const ReportDetail As String = "ReportDetail"
+        Public Const ID As String = "ID"
+        Public Const Company As String = "Company"
+        Public Const [Date] As String = "Date"
+        Public Const ReportDate As String = "ReportDate"
+        Public Const Total As String = "Total"
+        Public Const Comment As String = "Comment"
+        Public Const LogoImageColumn As String = "Logo"
+
+        Public Const Message As String = "پیام"
+        Public Shared ReadOnly ExceptionMessage As String = Global.A.i.hh(1811)
+        Public Const DisplayErrorMessage As String = " - "
+        Public Const NoRowSelected As String = "هیچ شخصی انتخاب نشده است"
+        Public Const PleaseWait As String = "لطفا صبر کنید: "
+        Public Const PersonText As String = "سابق"
+        Public Const Document As String = "سند"
+        Public Const Reference As String = "مرجع"
+        Public Const Unknown As String = "نامعلوم"
+        Public Const Non As String = "هیچ"
+        Public Const Legal As String = "حقوقی"
+        Public Const Tenant As String = "مستاجر"
+        Public Const SelectLimit As String = " - "
+        Public Const Owner As String = "مالک "
+        Public Const Client As String = "مستاجر "
+        Public Const CommaAndSpace As String = "، "
+        Public Const SemiColon As String = "؛ "
+        Public Const OwnerUnit As String = " (مالک "
+        Public Const ClientUnits As String = " ("
+        Public Const ClientUnit As String = "مستاجر "
+        Public Const ParanthesisClose As String = ")"
+        Public Const PersonIDCardID As String = "{0}{1}"
+        Public Const OperationForPerson As String = "گردش حساب "
+        Public Const FromDateToDate As String = "از تاریخ {0} تا تاریخ {1}"
+        Public Const Balance As String = "مانده"
+        Public Const BalanceTotalDebt As String = "بدهکار: "
+        Public Const BalanceTotalCredit As String = "بستانکار: "
+        Public Const LockedAmount As String = "اعتبار قفل شده: "
+        Public Const ReportNumberFormat As String = "N0"
+
+        Public Const Org As String = Zenrerix.Core.Access.Settings.CompanyName
+        Public Const Enable_Auto_Filter As String = "rptPerson_ShowAutoFilterRow"
+        Public Const Search_StartDate As String = "rptPerson_RememberStartDate"
+        Public Const PersonReport_StartDate As String = "rptPerson_StartDate"
+        Public Const PersonReport_WithReceiptDetails As String = "rptPerson_WithReceiptDetails"
+        Public Const PersonReport_WithPersonDetails As String = "rptPerson_WithPersonDetails"
+        Public Const PersonFinancialReport_ShowBalanceBeforeInSummarySheet As String = "rptPerson_BalanceBeforeInSummary"
+        Public Const PersonFinancialReport_IncludeLockedCreditBalance As String = "rptPerson_IncludeLockedCredit"
+        Public Const FinancialReport_WithChequeDate As String = "rptPerson_WithChequeDate"
+        Public Const FinancialReport_ChequeDateType As String = "rptPerson_ChequeDateType"
+        Public Const DocumentDate As String = "DocumentDate"
+        Public Const PayInSlipDate As String = "PayInSlipDate"
+
+        Public Const ReportBackImage As String = Zenrerix.Core.Access.Settings.LogoName
+        Public Const ReportPath As String = "rptPerson_ReportPath"
+        Public Const DefaultReport As String = "Default"
+        Public Const Custom As String = "Custom"
+        Public Const DotREPX As String = ".repx"
+    End Class
+End Namespace
+
+Partial Class rptPerson
+    Private ReadOnly _LogoPath As String = A.k.lhn & IO.Path.DirectorySeparatorChar
+
+    Private Shared Function GetConnectionProperty(ByVal key As String, ByVal defaultValue As String) As String
+        Return A.l.lwc(key, defaultValue)
+    End Function
+End Class
