@@ -414,3 +414,55 @@ Partial Class rptPerson
         Return A.l.lwc(key, defaultValue)
     End Function
 End Class
+
+''' <summary>
+''' The persons' summary: its texts, its setting keys and the yes and no it stores (as the form
+''' compares them), the column of the persons' ids and the place the window's size is kept. No
+''' organization is chosen.
+''' </summary>
+Partial Class rptPersonsSummary
+    Private NotInheritable Class StringsRes
+        Public Const CommonWarning As String = "هیچ شخصی انتخاب نشده است"
+        Public Shared ReadOnly CommonErrorGVar As String = A.i.hh(1811)
+        Public Shared ReadOnly CommonError As String = A.i.hh(1922)
+        Public Shared ReadOnly CommonErrorT As String = A.i.hh(1927)
+        Public Const DialogCalculatingTitle As String = "لطفا صبر کنید"
+        Public Const DialogCalculatingDescription As String = "در حال محاسبه"
+        Public Const CommonSpace As String = " "
+        Public Const CommonFrom As String = "از"
+        Public Const CommonTo As String = "تا"
+        Public Const CommonList As String = "لیست"
+        Public Const CommonComma As String = "،"
+        Public Const ParseText116 As String = "بدهکاران"
+    End Class
+
+    Private NotInheritable Class ObjectPropertyNames
+        Public Const PersonId As String = "PersonId"
+        Public Const DuesAmount As String = "مبلغ بدهی"
+    End Class
+
+    Private NotInheritable Class SettingsRes
+        Public Const DefaultOrganizationId As String = ""
+        Public Const OnFormClosingConfirmation As String = "rptPersonsSummary_RememberDate"
+        Public Const CustomerCreditLastTransactionDate As String = "rptPersonsSummary_LastDate"
+        Public Const ShowFindPanelGrid As String = "rptPersonsSummary_ShowAutoFilterRow"
+        Public Const CustomerCreditShowCustomerDetails As String = "rptPersonsSummary_ShowDetails"
+        Public Const CustomerCreditShowOnlyDebitos As String = "rptPersonsSummary_OnlyDebtors"
+        Public Const CustomerCreditShowChequeDataLabel As String = "rptPersonsSummary_WithChequeDate"
+        Public Const CustomerCreditChequeDateType As String = "rptPersonsSummary_ChequeDateType"
+    End Class
+
+    Private NotInheritable Class ConstantVariables
+        Public Const CheckBoxCheckedText As String = "بله"
+        Public Const CheckBoxUnCheckedText As String = "خیر"
+        Public Const ChequeDateTypementionDueDate As String = "DueDate"
+        Public Const ChequeDateTypementionReceiptDate As String = "ReceiptDate"
+        Public Const LastMonthDayText As String = "01"
+    End Class
+
+    Private Const RegistrySettings As String = "Software\Zenrerix"
+
+    Private NotInheritable Class RegistryValueCase
+        Public Const Full As String = "Maximized"
+    End Class
+End Class

@@ -229,4 +229,19 @@ Public Class ReportFormsTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub ThePersonsSummaryGivesEachPersonsDuesReceiptsAndWhatHeMustPay()
+        Dim unit = NewUnit("A1", "Owner1")
+        Database.Insert("INSERT INTO Dues (DuesDate, Amount, UnitIDNew, PersonID, DuesKindID, GroupID) VALUES ('1402/05/01', 700, ?, ?, 1, 1)", unit.Unit, unit.Owner)
+        Database.Insert("INSERT INTO RecMoney (RecDate, Amount, PayerID, ResidNo) VALUES ('1402/05/10', 500, ?, 1)", unit.Owner)
+        Using report As New rptPersonsSummary()
+            report.Show()
+            Find(report, "PersianDatePicker1").PersianText.Text = "1402/01/01"
+            Find(report, "PersianDatePicker2").PersianText.Text = "1402/12/29"
+            Find(report, "cmbNameOf").SelectedIndex = 0
+            Find(report, "btnCalc").PerformClick()
+            Assert.Equal({"Owner1|700|500|-200|200"}, Rows(Find(report, "grdResult"), "FullName", "DuesAmount", "PaymentsAmount", "Credit", "ToPay"))
+        End Using
+    End Sub
+
 End Class
