@@ -466,3 +466,31 @@ Partial Class rptPersonsSummary
         Public Const Full As String = "Maximized"
     End Class
 End Class
+
+''' <summary>
+''' The units' debts: the connection under its name here, the report's titles for the units of
+''' each state, the words the grid shows for whom a unit's debt is of (as UnitsDebitReport names
+''' them), its setting keys, error box and the logo's folder.
+''' </summary>
+Partial Class rptBedehiVahedha
+    Private ReadOnly LOC As OleDb.OleDbConnection = A.l.lvq
+    Private ReadOnly ApplicationDataPath As String = A.k.lhn & IO.Path.DirectorySeparatorChar
+    Private ReadOnly MessageErrorToolString As String = A.i.hh(1811)
+    Private ReadOnly MessageErrorTitleString As String = A.i.hh(1927)
+    Private Const NotTsafieShodeUnitsString As String = "واحدهای بدهکار"
+    Private Const TsafieShodeUnitsString As String = "واحدهای تسویه شده"
+    Private Const PositiveUnitsString As String = "واحدهای بستانکار"
+    Private Const OwnerColumnString_Owner As String = "Owner"
+    Private Const OwnerColumnString_Tenant As String = "Tenant"
+    Private Const OwnerColumnString_OwnerWithoutTenant As String = "OwnerWithoutTenant"
+    Private Const OwnerColumnString_OwnerFromTenant As String = "OwnerFromTenant"
+    Private Const OwnerColumnStringDisplayed_Owner As String = "مالک"
+    Private Const OwnerColumnStringDisplayed_Tenant As String = "مستاجر"
+    Private Const OwnerColumnStringDisplayed_OwnerWithoutTenant As String = "مالک (بدون مستاجر)"
+    Private Const OwnerColumnStringDisplayed_OwnerFromTenant As String = "مالک (از مستاجر)"
+    Private Const FormSizeSettingKey As String = "rptBedehiVahedha"
+    Private Const ShowPoneNumberSettingKey As String = "UnitsDebitReportShowPhone"
+    Private Const ShowOnlyResidentSettingKey As String = "UnitsDebitReportOnlyResidents"
+    Private Const ShowDetailsSettingKey As String = "UnitsDebitReportShowDetails"
+    Private Const ChargedUnitsReportDatePeriodSettingKey As String = "UnitsDebitReportJariTitle"
+End Class

@@ -244,4 +244,21 @@ Public Class ReportFormsTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub TheUnitsDebtListsTheDebtorUnitsAndPrintsThem()
+        Dim debtor = NewUnit("A1", "Owner1")
+        NewUnit("A2", "Owner2")
+        Database.Insert("INSERT INTO Dues (DuesDate, Amount, UnitIDNew, PersonID, DuesKindID, GroupID) VALUES ('1402/05/01', 700, ?, ?, 1, 1)", debtor.Unit, debtor.Owner)
+        Using report As New rptBedehiVahedha()
+            report.Show()
+            Find(report, "PersianDatePickerFromDate").PersianText.Text = "1402/01/01"
+            Find(report, "PersianDatePickerEndDate").PersianText.Text = "1402/12/29"
+            Find(report, "cmbUnits").EditValue = 1
+            Find(report, "btnCreateReport").PerformClick()
+            Assert.Equal({"A1|Owner1|700|700"}, Rows(Find(report, "grdResult"), "UnitNumber", "PersonName", "DebitAmount", "ToPay"))
+            Dim text As String = Previewed(Sub() Find(report, "DropDownButtonPrint").PerformClick())
+            Assert.Contains("Owner1", text)
+        End Using
+    End Sub
+
 End Class
