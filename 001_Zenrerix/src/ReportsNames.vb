@@ -494,3 +494,32 @@ Partial Class rptBedehiVahedha
     Private Const ShowDetailsSettingKey As String = "UnitsDebitReportShowDetails"
     Private Const ChargedUnitsReportDatePeriodSettingKey As String = "UnitsDebitReportJariTitle"
 End Class
+
+''' <summary>
+''' A unit's dues: its error box, setting keys, the place the window's size is kept and the user
+''' (RegistryHelper.UserProfilePath) its settings are stored under.
+''' </summary>
+Partial Class rptUnitDues
+    Private NotInheritable Class My_Const
+        Public Const cst_ReadErrorText As String = "خطا در خواندن اطلاعات"
+        Public Const cst_Error As String = "خطا"
+    End Class
+
+    Private Const cst_AlwaysShowFilterRow As String = "rptUnitDues_ShowAutoFilterRow"
+    Private Const cst_ShowSummary As String = "rptUnitDues_ShowSummary"
+    Private Const cst_ApplicationName As String = Core.Access.Settings.CompanyName
+    Private Const cst_Kind_security As String = "rptUnitDues_ReportFile"
+    Private Const cst_RegistryProgramKey As String = "Software\Zenrerix"
+    Private Const cst_RegistryUnitDuesKey As String = "rptUnitDues"
+    Private Const cst_Full As String = "Maximized"
+    Private Const cst_Width As String = "Width"
+    Private Const cst_Height As String = "Height"
+End Class
+
+Partial Friend NotInheritable Class RegistryHelper
+    Public Shared ReadOnly Property UserProfilePath As Integer
+        Get
+            Return A.k.lho
+        End Get
+    End Property
+End Class

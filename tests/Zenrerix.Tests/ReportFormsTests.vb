@@ -261,4 +261,21 @@ Public Class ReportFormsTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub AUnitsDuesShowWhatRemainsOfThemAndPrint()
+        Dim unit = NewUnit("A1", "Owner1")
+        Database.Insert("INSERT INTO Dues (DuesDate, Amount, PaidAmount, UnitIDNew, PersonID, DuesKindID, GroupID) VALUES ('1402/05/01', 700, 200, ?, ?, 1, 1)", unit.Unit, unit.Owner)
+        Database.Insert("INSERT INTO Dues (DuesDate, Amount, PaidAmount, Paid, UnitIDNew, PersonID, DuesKindID, GroupID) VALUES ('1402/06/01', 300, 300, 1, ?, ?, 1, 1)", unit.Unit, unit.Owner)
+        Using report As New rptUnitDues()
+            report.Show()
+            Find(report, "PersianDatePicker1").PersianText.Text = "1402/01/01"
+            Find(report, "PersianDatePicker2").PersianText.Text = "1402/12/29"
+            Find(report, "UnitSelector1").EditValue = unit.Unit
+            Find(report, "btnCalc").PerformClick()
+            Assert.Equal({"700|200|500", "300|300|0"}, Rows(Find(report, "grdResult"), "Amount", "PaidAmount", "NotPaidAmount"))
+            Dim text As String = Previewed(Sub() Find(report, "DropDownButtonPrint").PerformClick())
+            Assert.Contains("مانده از تراز = 500", text)
+        End Using
+    End Sub
+
 End Class
