@@ -414,3 +414,112 @@ Partial Class rptPerson
         Return A.l.lwc(key, defaultValue)
     End Function
 End Class
+
+''' <summary>
+''' The persons' summary: its texts, its setting keys and the yes and no it stores (as the form
+''' compares them), the column of the persons' ids and the place the window's size is kept. No
+''' organization is chosen.
+''' </summary>
+Partial Class rptPersonsSummary
+    Private NotInheritable Class StringsRes
+        Public Const CommonWarning As String = "هیچ شخصی انتخاب نشده است"
+        Public Shared ReadOnly CommonErrorGVar As String = A.i.hh(1811)
+        Public Shared ReadOnly CommonError As String = A.i.hh(1922)
+        Public Shared ReadOnly CommonErrorT As String = A.i.hh(1927)
+        Public Const DialogCalculatingTitle As String = "لطفا صبر کنید"
+        Public Const DialogCalculatingDescription As String = "در حال محاسبه"
+        Public Const CommonSpace As String = " "
+        Public Const CommonFrom As String = "از"
+        Public Const CommonTo As String = "تا"
+        Public Const CommonList As String = "لیست"
+        Public Const CommonComma As String = "،"
+        Public Const ParseText116 As String = "بدهکاران"
+    End Class
+
+    Private NotInheritable Class ObjectPropertyNames
+        Public Const PersonId As String = "PersonId"
+        Public Const DuesAmount As String = "مبلغ بدهی"
+    End Class
+
+    Private NotInheritable Class SettingsRes
+        Public Const DefaultOrganizationId As String = ""
+        Public Const OnFormClosingConfirmation As String = "rptPersonsSummary_RememberDate"
+        Public Const CustomerCreditLastTransactionDate As String = "rptPersonsSummary_LastDate"
+        Public Const ShowFindPanelGrid As String = "rptPersonsSummary_ShowAutoFilterRow"
+        Public Const CustomerCreditShowCustomerDetails As String = "rptPersonsSummary_ShowDetails"
+        Public Const CustomerCreditShowOnlyDebitos As String = "rptPersonsSummary_OnlyDebtors"
+        Public Const CustomerCreditShowChequeDataLabel As String = "rptPersonsSummary_WithChequeDate"
+        Public Const CustomerCreditChequeDateType As String = "rptPersonsSummary_ChequeDateType"
+    End Class
+
+    Private NotInheritable Class ConstantVariables
+        Public Const CheckBoxCheckedText As String = "بله"
+        Public Const CheckBoxUnCheckedText As String = "خیر"
+        Public Const ChequeDateTypementionDueDate As String = "DueDate"
+        Public Const ChequeDateTypementionReceiptDate As String = "ReceiptDate"
+        Public Const LastMonthDayText As String = "01"
+    End Class
+
+    Private Const RegistrySettings As String = "Software\Zenrerix"
+
+    Private NotInheritable Class RegistryValueCase
+        Public Const Full As String = "Maximized"
+    End Class
+End Class
+
+''' <summary>
+''' The units' debts: the connection under its name here, the report's titles for the units of
+''' each state, the words the grid shows for whom a unit's debt is of (as UnitsDebitReport names
+''' them), its setting keys, error box and the logo's folder.
+''' </summary>
+Partial Class rptBedehiVahedha
+    Private ReadOnly LOC As OleDb.OleDbConnection = A.l.lvq
+    Private ReadOnly ApplicationDataPath As String = A.k.lhn & IO.Path.DirectorySeparatorChar
+    Private ReadOnly MessageErrorToolString As String = A.i.hh(1811)
+    Private ReadOnly MessageErrorTitleString As String = A.i.hh(1927)
+    Private Const NotTsafieShodeUnitsString As String = "واحدهای بدهکار"
+    Private Const TsafieShodeUnitsString As String = "واحدهای تسویه شده"
+    Private Const PositiveUnitsString As String = "واحدهای بستانکار"
+    Private Const OwnerColumnString_Owner As String = "Owner"
+    Private Const OwnerColumnString_Tenant As String = "Tenant"
+    Private Const OwnerColumnString_OwnerWithoutTenant As String = "OwnerWithoutTenant"
+    Private Const OwnerColumnString_OwnerFromTenant As String = "OwnerFromTenant"
+    Private Const OwnerColumnStringDisplayed_Owner As String = "مالک"
+    Private Const OwnerColumnStringDisplayed_Tenant As String = "مستاجر"
+    Private Const OwnerColumnStringDisplayed_OwnerWithoutTenant As String = "مالک (بدون مستاجر)"
+    Private Const OwnerColumnStringDisplayed_OwnerFromTenant As String = "مالک (از مستاجر)"
+    Private Const FormSizeSettingKey As String = "rptBedehiVahedha"
+    Private Const ShowPoneNumberSettingKey As String = "UnitsDebitReportShowPhone"
+    Private Const ShowOnlyResidentSettingKey As String = "UnitsDebitReportOnlyResidents"
+    Private Const ShowDetailsSettingKey As String = "UnitsDebitReportShowDetails"
+    Private Const ChargedUnitsReportDatePeriodSettingKey As String = "UnitsDebitReportJariTitle"
+End Class
+
+''' <summary>
+''' A unit's dues: its error box, setting keys, the place the window's size is kept and the user
+''' (RegistryHelper.UserProfilePath) its settings are stored under.
+''' </summary>
+Partial Class rptUnitDues
+    Private NotInheritable Class My_Const
+        Public Const cst_ReadErrorText As String = "خطا در خواندن اطلاعات"
+        Public Const cst_Error As String = "خطا"
+    End Class
+
+    Private Const cst_AlwaysShowFilterRow As String = "rptUnitDues_ShowAutoFilterRow"
+    Private Const cst_ShowSummary As String = "rptUnitDues_ShowSummary"
+    Private Const cst_ApplicationName As String = Core.Access.Settings.CompanyName
+    Private Const cst_Kind_security As String = "rptUnitDues_ReportFile"
+    Private Const cst_RegistryProgramKey As String = "Software\Zenrerix"
+    Private Const cst_RegistryUnitDuesKey As String = "rptUnitDues"
+    Private Const cst_Full As String = "Maximized"
+    Private Const cst_Width As String = "Width"
+    Private Const cst_Height As String = "Height"
+End Class
+
+Partial Friend NotInheritable Class RegistryHelper
+    Public Shared ReadOnly Property UserProfilePath As Integer
+        Get
+            Return A.k.lho
+        End Get
+    End Property
+End Class

@@ -229,4 +229,53 @@ Public Class ReportFormsTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub ThePersonsSummaryGivesEachPersonsDuesReceiptsAndWhatHeMustPay()
+        Dim unit = NewUnit("A1", "Owner1")
+        Database.Insert("INSERT INTO Dues (DuesDate, Amount, UnitIDNew, PersonID, DuesKindID, GroupID) VALUES ('1402/05/01', 700, ?, ?, 1, 1)", unit.Unit, unit.Owner)
+        Database.Insert("INSERT INTO RecMoney (RecDate, Amount, PayerID, ResidNo) VALUES ('1402/05/10', 500, ?, 1)", unit.Owner)
+        Using report As New rptPersonsSummary()
+            report.Show()
+            Find(report, "PersianDatePicker1").PersianText.Text = "1402/01/01"
+            Find(report, "PersianDatePicker2").PersianText.Text = "1402/12/29"
+            Find(report, "cmbNameOf").SelectedIndex = 0
+            Find(report, "btnCalc").PerformClick()
+            Assert.Equal({"Owner1|700|500|-200|200"}, Rows(Find(report, "grdResult"), "FullName", "DuesAmount", "PaymentsAmount", "Credit", "ToPay"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TheUnitsDebtListsTheDebtorUnitsAndPrintsThem()
+        Dim debtor = NewUnit("A1", "Owner1")
+        NewUnit("A2", "Owner2")
+        Database.Insert("INSERT INTO Dues (DuesDate, Amount, UnitIDNew, PersonID, DuesKindID, GroupID) VALUES ('1402/05/01', 700, ?, ?, 1, 1)", debtor.Unit, debtor.Owner)
+        Using report As New rptBedehiVahedha()
+            report.Show()
+            Find(report, "PersianDatePickerFromDate").PersianText.Text = "1402/01/01"
+            Find(report, "PersianDatePickerEndDate").PersianText.Text = "1402/12/29"
+            Find(report, "cmbUnits").EditValue = 1
+            Find(report, "btnCreateReport").PerformClick()
+            Assert.Equal({"A1|Owner1|700|700"}, Rows(Find(report, "grdResult"), "UnitNumber", "PersonName", "DebitAmount", "ToPay"))
+            Dim text As String = Previewed(Sub() Find(report, "DropDownButtonPrint").PerformClick())
+            Assert.Contains("Owner1", text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AUnitsDuesShowWhatRemainsOfThemAndPrint()
+        Dim unit = NewUnit("A1", "Owner1")
+        Database.Insert("INSERT INTO Dues (DuesDate, Amount, PaidAmount, UnitIDNew, PersonID, DuesKindID, GroupID) VALUES ('1402/05/01', 700, 200, ?, ?, 1, 1)", unit.Unit, unit.Owner)
+        Database.Insert("INSERT INTO Dues (DuesDate, Amount, PaidAmount, Paid, UnitIDNew, PersonID, DuesKindID, GroupID) VALUES ('1402/06/01', 300, 300, 1, ?, ?, 1, 1)", unit.Unit, unit.Owner)
+        Using report As New rptUnitDues()
+            report.Show()
+            Find(report, "PersianDatePicker1").PersianText.Text = "1402/01/01"
+            Find(report, "PersianDatePicker2").PersianText.Text = "1402/12/29"
+            Find(report, "UnitSelector1").EditValue = unit.Unit
+            Find(report, "btnCalc").PerformClick()
+            Assert.Equal({"700|200|500", "300|300|0"}, Rows(Find(report, "grdResult"), "Amount", "PaidAmount", "NotPaidAmount"))
+            Dim text As String = Previewed(Sub() Find(report, "DropDownButtonPrint").PerformClick())
+            Assert.Contains("مانده از تراز = 500", text)
+        End Using
+    End Sub
+
 End Class
