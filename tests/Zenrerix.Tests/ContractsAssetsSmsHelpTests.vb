@@ -132,6 +132,24 @@ Public Class ContractsAssetsSmsHelpTests
     End Sub
 
     <Fact>
+    Public Sub ContractAddedThroughTheListIsListed()
+        Dim typeId As Integer = Database.Insert("INSERT INTO ContractType (Title, Mandatory, HaveReminder) VALUES ('lift', 0, 1)")
+        Dim contractorId As Integer = Database.Insert("INSERT INTO Persons (Name) VALUES ('D')")
+        Using form As New optContracts()
+            form.Show()
+            Find(form, "slueContractor").EditValue = contractorId
+            Find(form, "slueContractType").EditValue = typeId
+            Find(form, "txtTitle").Text = "lift service"
+            Find(form, "PersianDatePickerStartDate").PersianText.Text = "1402/01/01"
+            Find(form, "PersianDatePickerEndDate").PersianText.Text = "1402/12/29"
+            Find(form, "CalcEditAmount").EditValue = 1200
+            Find(form, "btnAdd").PerformClick()
+            Assert.Equal("lift service", Assert.Single(Rows(form, "grdContracts").Rows.Cast(Of DataRow)())("Title"))
+        End Using
+        Assert.Equal(contractorId & "|" & typeId & "|1402/12/29|1200.0", Database.Scalar("SELECT ContractorID || '|' || ContractTypeID || '|' || EndDate || '|' || Amount FROM Contracts"))
+    End Sub
+
+    <Fact>
     Public Sub ContractEditStoresTheNewTerms()
         Dim typeId As Integer = Database.Insert("INSERT INTO ContractType (Title, Mandatory, HaveReminder) VALUES ('lift', 0, 1)")
         Dim contractId As Integer = Database.Insert("INSERT INTO Contracts (Title, ContractTypeID, ContractorID, StartDate, EndDate, HaveReminder, Amount, PaymentsNumber) VALUES ('c', ?, 1, '1402/01/01', '1402/12/29', 1, 1200, 12)", typeId)
