@@ -208,4 +208,40 @@ Public Class DuesTests
         Assert.Equal("700|300", Database.Scalar("SELECT GROUP_CONCAT(CAST(Amount AS INT), '|') FROM (SELECT Amount FROM Dues ORDER BY Id)"))
     End Sub
 
+    <Fact>
+    Public Sub DuesListShowsThePersonsDuesAndDeletesOne()
+        Dim owner = NewOwner("A1")
+        Dim due As Integer = NewDue(owner, NewKind(), 900)
+        Using form As New optDues() With {.preSelectedPerson = owner.Person}
+            Answer(Sub() form.Show())
+            Dim rows As DataTable = Find(form, "grdDues").DataSource
+            Assert.Equal(due, CInt(rows.Rows.Cast(Of DataRow).Single()("Id")))
+            Answer(Sub() Find(form, "btnDelete").PerformClick(), DialogResult.Yes)
+        End Using
+        Assert.Equal(0L, Database.Scalar("SELECT COUNT(*) FROM Dues"))
+    End Sub
+
+    <Fact>
+    Public Sub PenaltyHistoryOfADueIsReset()
+        Dim owner = NewOwner("A1")
+        Dim due As Integer = NewDue(owner, NewKind(), 900)
+        Database.Insert("INSERT INTO DuesPenaltyProfileStatus (DuesID, PenaltyProfileID, NumberOfOccurrence) VALUES (?, 1, 2)", due)
+        Using form As New optDues() With {.preSelectedPerson = owner.Person}
+            Answer(Sub() form.Show())
+            Answer(Sub() Find(form, "btnResetPenaltyHistory").PerformClick(), DialogResult.Yes)
+        End Using
+        Assert.Equal(0L, Database.Scalar("SELECT COUNT(*) FROM DuesPenaltyProfileStatus"))
+    End Sub
+
+    <Fact>
+    Public Sub IncomeReceiptOfADueIsPreviewed()
+        Dim owner = NewOwner("A1")
+        NewDue(owner, NewKind(), 900)
+        Using form As New optDues() With {.preSelectedPerson = owner.Person}
+            Answer(Sub() form.Show())
+            Dim windows As List(Of String) = Dialogs.Answer(Sub() Find(form, "btnPrintResid").PerformClick())
+            Assert.Equal(1, windows.Count)
+        End Using
+    End Sub
+
 End Class
