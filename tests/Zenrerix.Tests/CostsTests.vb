@@ -114,7 +114,6 @@ Partial Public Class CostsTests
         Dim cost As Integer = NewCost(1000)
         Shown(New optHazinehAddPayment With {.expid = cost},
                Sub(window)
-                   Member(window, "CalcEditPaidAmount").EditValue = 1200.0
                    Member(window, "CalcEditPaidAmount").EditValue = 400.0
                    Member(window, "btnInsert").PerformClick()
                End Sub)
@@ -248,6 +247,25 @@ Partial Public Class CostsTests
             Assert.Single(refusals)
         End Using
         Assert.Equal(30L, Database.Scalar("SELECT COUNT(*) FROM Cost"))
+    End Sub
+
+    <Fact>
+    Public Sub DivideACostByUsageChargesEachUnitByThePriceRanges()
+        Dim units() As Integer = {NewUnit("1", 60), NewUnit("2", 60)}
+        Dim cost As Integer = NewCost(2250)
+        Dim kind As Object = Database.Scalar("SELECT CostKindID FROM Cost WHERE id = ?", cost)
+        Database.Insert("INSERT INTO CostPriceRange (CostKindID, RangeFrom, RangeTo, Amount, SubtractionItem) VALUES (?, 0, 10, 100, 0), (?, 10, 50, 150, 0)", kind, kind)
+        Database.Insert("INSERT INTO ExpenseUnitUsageHistory (UnitIDNew, CostKindID, CostID, CounterNumber, Usage) VALUES (?, ?, ?, 15, 15), (?, ?, ?, 5, 5)", units(0), kind, cost, units(1), kind, cost)
+        Shown(New optHazinehDevideByUsage With {.CostId = cost},
+               Sub(window)
+                   Member(window, "rdgrpCalcCostType").SelectedIndex = 2
+                   Member(window, "btnCalc").PerformClick()
+                   Member(window, "DuesKindSelector1").EditValue = 1
+                   Member(window, "btnSave").PerformClick()
+                   window.Close()
+               End Sub)
+        ' 15 is 10 at 100 and 5 at 150; 5 is 5 at 100.
+        Assert.Equal("1750|500", Database.Scalar("SELECT GROUP_CONCAT(CAST(Amount AS INT), '|') FROM (SELECT Amount FROM Dues WHERE CostID = ? ORDER BY UnitIDNew)", cost))
     End Sub
 
 End Class
