@@ -1106,3 +1106,8 @@ INSERT INTO "Settings" ("Variable", "VValue") VALUES ('LastResid', '1');
 
 -- payments: the administrators may cancel receipts (section 31, Core.AccessType.CancelEntry).
 INSERT INTO "RoleSectionAccess" ("SectionID", "RoleID", "AllowView", "AllowEdit", "AllowAdd", "AllowDelete") VALUES (31, 1, 1, 1, 1, 1);
+-- The receipt form reads the unknown payer's person id under A.i.hh(4543) (its key as the hidden-strings
+-- stand-in gives it) and stores no receipt while it is missing: none, 0, as the receipts history takes it.
+INSERT INTO "Settings" ("Variable", "VValue") VALUES ('#4543', '0');
+-- The receipts history compares the person it opens for with DefaultPerson: none, 0.
+INSERT INTO "Settings" ("Variable", "VValue") VALUES ('DefaultPerson', '0');
