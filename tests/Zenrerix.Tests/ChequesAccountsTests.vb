@@ -64,6 +64,13 @@ Public Class ChequesAccountsTests
             Dialogs.Answer(DialogResult.Yes, Sub() Find(transfers, "btnTransfer").PerformClick())
             Assert.Equal(1, CType(Find(transfers, "grdAccountTransfers").DataSource, DataTable).Rows.Count)
             Assert.Equal("300", Find(transfers, "txtTargetMojodi").Text)
+            Dim printed As New List(Of String)
+            Dialogs.Answer(Sub() Find(transfers, "BtnPrintResid").PerformClick(),
+                           Sub(window)
+                               printed.Add(window.GetType().Name)
+                               window.Close()
+                           End Sub)
+            Assert.Equal({"ReportPreviewForm"}, printed)
         End Using
         Assert.Equal(700.0, Balance(bank))
         Assert.Equal(300.0, Balance(cash))
@@ -81,9 +88,8 @@ Public Class ChequesAccountsTests
 
     ''' <summary>
     ''' Presses the button of the cheques list; the date dialog it opens gets the day and is saved,
-    ''' after the answer has returned (so that the messages the save shows are answered too), and every
-    ''' message is answered Yes; a dialog the save leaves open is cancelled. Gives the captions of the
-    ''' windows answered.
+    ''' and every message is answered Yes; a dialog the save leaves open is cancelled. Gives the
+    ''' captions of the windows answered.
     ''' </summary>
     ''' <summary>
     ''' The received cheques list over every cheque, receipt and cashing date of the years.
@@ -100,10 +106,8 @@ Public Class ChequesAccountsTests
                               Sub(window)
                                   If window.Controls.Find("PersianDatePicker1", True).Length = 0 Then window.DialogResult = DialogResult.Yes : Return
                                   Find(window, "PersianDatePicker1").PersianText.Text = day
-                                  window.BeginInvoke(Sub()
-                                                         Find(window, "btnSave").PerformClick()
-                                                         If window.DialogResult = DialogResult.None Then window.DialogResult = DialogResult.Cancel
-                                                     End Sub)
+                                  Find(window, "btnSave").PerformClick()
+                                  If window.DialogResult = DialogResult.None Then window.DialogResult = DialogResult.Cancel
                               End Sub)
     End Function
 
@@ -247,51 +251,76 @@ Public Class ChequesAccountsTests
         Assert.Equal("55|5000|1402/06/01", Database.Scalar("SELECT Number || '|' || CAST(Amount AS INT) || '|' || ReceivedDate FROM GuaranteeCheques"))
     End Sub
 
-    <Fact>
-    Public Sub LoansAreEditedInTheirForms()
-        Dim bank As Integer = NewAccount("Bank", 0), cash As Integer = NewAccount("Cash", 0)
-        GrantedLoans.Insert(New GrantedLoan With {.PersonID = 1, .Amount = 100, .ReturnedAmount = 100, .LoanDate = "1402/01/01", .AccountId = bank, .PayKind = PayMethods.Cash}, 1, Database.ConnectionString)
-        ReceivedLoans.Insert(New ReceivedLoan With {.PersonID = 1, .Amount = 200, .ReturnedAmount = 200, .LoanDate = "1402/01/01", .AccountId = bank, .PayKind = PayMethods.Cash}, 1, Database.ConnectionString)
-        Using granted As New optGrantedLoanEdit With {.LoanId = 1}
-            granted.Show()
-            Find(granted, "cmbAccount").EditValue = cash
-            Find(granted, "MemoExEdit").Text = "to cash"
-            Find(granted, "btnEdit").PerformClick()
-        End Using
-        Using received As New optReceivedLoanEdit With {.LoanId = 1}
-            received.Show()
-            Find(received, "PersianDatePickerLoanDate").PersianText.Text = "1402/02/02"
-            Find(received, "btnEdit").PerformClick()
-        End Using
-        Assert.Equal(-100.0, Balance(cash))
-        Assert.Equal("to cash", Database.Scalar("SELECT Description FROM GrantedLoans"))
-        Assert.Equal("1402/02/02", Database.Scalar("SELECT LoanDate FROM ReceivedLoans"))
-    End Sub
-
-
     ''' <summary>
-    ''' Records an extra transaction through its dialog: a deposit (transaction type 0) or a
-    ''' withdrawal (1), paid in cash.
+    ''' Records a loan through its list form: to or from a new person, of the amount, by the
+    ''' account; then edits it from the list, where the edit dialog gets the description.
     ''' </summary>
-    Private Shared Sub AddExtraTransaction(ByVal account As Integer, ByVal type As Integer, ByVal amount As Double)
-        Using dialog As New optExtraTransactionsAddEdit()
-            dialog.Show()
-            Find(dialog, "rdgrpTransactionType").SelectedIndex = type
-            Find(dialog, "cmbAccounts").EditValue = account
-            Find(dialog, "CalcEditValue").EditValue = amount
-            Find(dialog, "PersianDatePickerDate").PersianText.Text = "1402/07/01"
-            Dialogs.Answer(DialogResult.Yes, Sub() Find(dialog, "btnInsert").PerformClick())
-            Assert.Equal(DialogResult.Yes, dialog.DialogResult)
+    Private Function LendThroughTheList(ByVal list As Form, ByVal account As Integer, ByVal amount As Double, ByVal description As String) As Integer
+        Dim person As Integer = Database.Insert("INSERT INTO Persons (Name, Active_) VALUES ('Lender', 1)")
+        list.Show()
+        Find(list, "PersonSelector1").EditValue = person
+        Find(list, "CalcEditAmount").EditValue = amount
+        Find(list, "CalcEditReturnedAmount").EditValue = amount
+        Find(list, "cmbAccount").EditValue = account
+        Find(list, "PersianDatePickerLoanDate").PersianText.Text = "1402/08/01"
+        Dialogs.Answer(DialogResult.Yes, Sub() Find(list, "btnInsert").PerformClick())
+        Dialogs.Answer(Sub() Find(list, "btnEdit").PerformClick(),
+                       Sub(window)
+                           Find(window, "MemoExEdit").Text = description
+                           Find(window, "btnEdit").PerformClick()
+                       End Sub)
+        Return person
+    End Function
+
+    <Fact>
+    Public Sub GrantedLoanIsPaidOutOfTheAccountAndEditedFromTheList()
+        Dim bank As Integer = NewAccount("Bank", 5000)
+        Using list As New optGrantedLoan()
+            Dim person As Integer = LendThroughTheList(list, bank, 1000, "edited")
+            Assert.Equal("1000|edited", Database.Scalar("SELECT CAST(Amount AS INT) || '|' || Description FROM GrantedLoans WHERE PersonID = ?", person))
         End Using
+        Assert.Equal(4000.0, Balance(bank))
     End Sub
 
     <Fact>
-    Public Sub ExtraDepositAndWithdrawalAreRecordedInTheAccount()
+    Public Sub ReceivedLoanComesIntoTheAccountAndIsEditedFromTheList()
         Dim bank As Integer = NewAccount("Bank", 0)
-        AddExtraTransaction(bank, 0, 300)
-        AddExtraTransaction(bank, 1, 100)
-        Assert.Equal(2, ExtraTransactions.List(Database.ConnectionString).Rows.Count)
-        Assert.Equal(200.0, Balance(bank))
+        Using list As New optReceivedLoan()
+            Dim person As Integer = LendThroughTheList(list, bank, 2000, "edited")
+            Assert.Equal("2000|edited", Database.Scalar("SELECT CAST(Amount AS INT) || '|' || Description FROM ReceivedLoans WHERE PersonID = ?", person))
+        End Using
+        Assert.Equal(2000.0, Balance(bank))
+    End Sub
+
+
+    <Fact>
+    Public Sub ExtraDepositIsAddedFromTheListAndConvertedToTheReceiptOfAPayer()
+        Dim bank As Integer = NewAccount("Bank", 0)
+        Dim payer As Integer = Database.Insert("INSERT INTO Persons (Name, Active_) VALUES ('Payer', 1)")
+        Using list As New optExtraTransactions()
+            list.Show()
+            Dialogs.Answer(Sub() Part(list, "btnAddTransaction").PerformClick(),
+                           Sub(window)
+                               If TypeOf window IsNot optExtraTransactionsAddEdit Then window.DialogResult = DialogResult.Yes : Return
+                               Find(window, "rdgrpTransactionType").SelectedIndex = 0
+                               Find(window, "cmbAccounts").EditValue = bank
+                               Find(window, "CalcEditValue").EditValue = 300.0
+                               Find(window, "PersianDatePickerDate").PersianText.Text = "1402/07/01"
+                               Find(window, "btnInsert").PerformClick()
+                           End Sub)
+            Assert.Equal(1, CType(Find(list, "grdTransactions").DataSource, DataTable).Rows.Count)
+            Assert.Equal(300.0, Balance(bank))
+
+            Dialogs.Answer(Sub() Find(list, "btnConvertToRecMoney").PerformClick(),
+                           Sub(window)
+                               If TypeOf window IsNot optExtraTransactionsConvert Then window.DialogResult = DialogResult.Yes : Return
+                               Find(window, "PersonSelector1").EditValue = payer
+                               Find(window, "btnConvert").PerformClick()
+                           End Sub)
+            Assert.Equal(0, CType(Find(list, "grdTransactions").DataSource, DataTable).Rows.Count)
+        End Using
+        Assert.Equal("300|" & bank, Database.Scalar("SELECT CAST(Amount AS INT) || '|' || AccountID FROM RecMoney WHERE PayerID = ?", payer))
+        Assert.Equal(300.0, Balance(bank))
     End Sub
 
 End Class

@@ -1104,6 +1104,10 @@ INSERT INTO "DuesKind" ("Id", "Title", "IsSystematic") VALUES (901, 'انتقا�
 INSERT INTO "DuesKind" ("Id", "Title", "DuesTypeID", "IsSystematic", "HavePenalty") VALUES (1, 'شارژ ماهانه', 7, 1, 1);
 INSERT INTO "Settings" ("Variable", "VValue") VALUES ('LastResid', '1');
 
+-- contracts-assets-sms-help
+-- The SMS modem's parity, stop bits and flow control, as the index the SMS settings window selects
+-- (none, one, none).
+INSERT INTO "Settings" ("Variable", "VValue") VALUES ('SMSParity', '0'), ('SMSStopBits', '1'), ('SMSFlowControl', '0');
 -- payments: the administrators may cancel receipts (section 31, Core.AccessType.CancelEntry).
 INSERT INTO "RoleSectionAccess" ("SectionID", "RoleID", "AllowView", "AllowEdit", "AllowAdd", "AllowDelete") VALUES (31, 1, 1, 1, 1, 1);
 -- The receipt form reads the unknown payer's person id under A.i.hh(4543) (its key as the hidden-strings
@@ -1111,3 +1115,11 @@ INSERT INTO "RoleSectionAccess" ("SectionID", "RoleID", "AllowView", "AllowEdit"
 INSERT INTO "Settings" ("Variable", "VValue") VALUES ('#4543', '0');
 -- The receipts history compares the person it opens for with DefaultPerson: none, 0.
 INSERT INTO "Settings" ("Variable", "VValue") VALUES ('DefaultPerson', '0');
+
+-- dues
+-- The dues types, titled as the dues kinds selector (MultiDuesKindSelector) lists them, and the
+-- dues kinds some dues forms look for, none until set in the settings: the penalties' (1006, read
+-- by the due details) and those whose kind the due edit locks (Salary with a loan, Loan with
+-- prepayments).
+INSERT INTO "DuesType" ("Id", "Title") VALUES (1, 'حق عضویت شهریه'), (2, 'انتشارات نفس و حق اشتراک خبرنامه'), (3, 'نظافت منزل'), (4, 'آیین نامه سال آینده'), (6, 'متفرقه'), (7, 'مالک شدن در باشگاه ها'), (9, 'واحد کشاورزی لیدا');
+INSERT INTO "Settings" ("Variable", "VValue") VALUES ('1006', '0'), ('Salary', '0'), ('Loan', '0');

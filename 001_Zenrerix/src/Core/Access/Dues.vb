@@ -31,7 +31,7 @@ Namespace Core.Access
         End Class
 
         Private Const ListSelect As String = "SELECT d.Id, d.DuesDate, d.DuesDate AS PersianDuesDate, d.DuesDate AS [Date], d.Amount, d.Amount AS Money, d.PaidAmount, " &
-            "(SELECT SUM(r.PartialAmount) FROM RecMoneyDetails r WHERE r.DuesID = d.Id AND r.IsCanceled = 0) AS PartialPaidAmount, " &
+            "(SELECT IFNULL(SUM(r.PartialAmount), 0) FROM RecMoneyDetails r WHERE r.DuesID = d.Id AND r.IsCanceled = 0) AS PartialPaidAmount, " &
             "IFNULL(d.Amount, 0) - IFNULL(d.PaidAmount, 0) AS RemainigAmount, IFNULL(d.Amount, 0) - IFNULL(d.PaidAmount, 0) AS RemainAmount, " &
             "MAX(IFNULL(d.PaidAmount, 0) - IFNULL(d.Amount, 0), 0) AS OverPaidAmount, d.Paid, d.PaidDate, d.PaidDate AS DatePay, " &
             "d.UnitIDNew AS UnitId, d.UnitIDNew, IFNULL(u.UnitName, '') AS UnitName, g.Name AS UnitGroupName, IFNULL(g.Name || ' - ', '') || IFNULL(u.UnitName, '') AS UnitFullName, " &
@@ -45,8 +45,8 @@ Namespace Core.Access
         ''' <summary>
         ''' The conditions of a dues list: the person, units and person-unit (each when given), the
         ''' dues date range, the dues types or kinds chosen (a due of a chosen type or of a chosen
-        ''' kind), the kind's top group and group, the group and the cost the dues came from. The
-        ''' callers leave out no dues by showOptionalDues.
+        ''' kind; an id 0, all, chooses none), the kind's top group and group, the group and the cost
+        ''' the dues came from. The callers leave out no dues by showOptionalDues.
         ''' </summary>
         Public Shared Function GetDuesFilter(ByVal personId As Integer, ByVal unitIds As List(Of Integer), ByVal personUnitId As Integer, ByVal fromDate As String, ByVal toDate As String,
                                              ByVal duesTypeIds As List(Of Integer), ByVal duesKindIds As List(Of Integer), ByVal showOptionalDues As Boolean,
@@ -57,8 +57,8 @@ Namespace Core.Access
             If personUnitId > 0 Then filter.Add("d.PersonUnitID = ?", personUnitId)
             If Not String.IsNullOrEmpty(fromDate) Then filter.Add("d.DuesDate >= ?", fromDate)
             If Not String.IsNullOrEmpty(toDate) Then filter.Add("d.DuesDate <= ?", toDate)
-            Dim types As List(Of Integer) = If(duesTypeIds, New List(Of Integer))
-            Dim kinds As List(Of Integer) = If(duesKindIds, New List(Of Integer))
+            Dim types As List(Of Integer) = If(duesTypeIds, New List(Of Integer)).Where(Function(id) id > 0).ToList()
+            Dim kinds As List(Of Integer) = If(duesKindIds, New List(Of Integer)).Where(Function(id) id > 0).ToList()
             If types.Count + kinds.Count > 0 Then
                 filter.Add("(k.DuesTypeID IN (" & Marks(types.Count) & ") OR d.DuesKindID IN (" & Marks(kinds.Count) & "))", types.Concat(kinds).Cast(Of Object).ToArray())
             End If
@@ -406,6 +406,7 @@ Namespace Core.Access
         ''' <summary>
         ''' Stores the receipts that hand an income (a due) out to the persons as credit, raises
         ''' each person's credit by his receipt, and stores the cost that books the income paid out.
+        ''' A receipt's comment starts with the income's id, where the bills (optGhabzCharge) read it.
         ''' </summary>
         Public Shared Sub DispenseIncome(ByVal incomes As ArrayList, ByVal persons As ArrayList, ByVal cost As CostEntity, ByVal incomeId As Integer, ByVal userId As Integer, ByVal connectionString As String)
             Dim today As String = PersianTools.GetPersianDate(Now)
@@ -419,6 +420,7 @@ Namespace Core.Access
                     person.Credit = income.OldCredit + income.Amount
                     income.NewCredit = person.Credit
                     income.ExtraPaid = income.Amount
+                    income.Comment = "شناسه تاریخچه شارژ: " & incomeId & " ماه " & income.Comment
                     income.ResidNo = Payments.NextReceiptNumber(adapter, userId)
                     income.InsertDate = today
                     income.InsertPersonId = userId

@@ -15,7 +15,7 @@ Namespace Core.Access
         ''' <summary>
         ''' A person's period in a unit, with the person, the unit and its group.
         ''' </summary>
-        Private Const Periods As String = "SELECT pu.ID, pu.ID AS PersonUnitID, pu.PersonID, pu.PersonID AS UnitWithPerson, p.Name, p.Name AS Value, pu.UnitIDNew AS UnitID, pu.UnitIDNew, u.UnitName, u.UnitName AS UnitNo, u.GroupID, u.GroupID AS UnitGroupId, g.Name AS GroupName, g.Name AS PageNo, g.Name || ' / ' || u.UnitName AS PersonUnitName, pu.IsOwner, pu.Active AS IsActive, pu.Active AS UnitStatus, pu.PersonCount, pu.EntryDate, pu.EndDate, pu.OwnerID AS OwnerName, pu.RealState AS OwnerRealState, pu.Portion FROM PersonUnit pu LEFT JOIN Persons p ON p.ID = pu.PersonID LEFT JOIN Unit u ON u.Id = pu.UnitIDNew LEFT JOIN Groups g ON g.ID = u.GroupID WHERE 1 = 1"
+        Private Const Periods As String = "SELECT pu.ID, pu.ID AS PersonUnitID, pu.PersonID, pu.PersonID AS UnitWithPerson, p.Name, p.Name AS Value, p.Name AS NamePerson, pu.PersonID AS PaperID, pu.UnitIDNew AS UnitID, pu.UnitIDNew, u.UnitName, u.UnitName AS UnitNo, u.GroupID, u.GroupID AS UnitGroupId, g.Name AS GroupName, g.Name AS PageNo, g.Name || ' / ' || u.UnitName AS PersonUnitName, pu.IsOwner, pu.Active AS IsActive, pu.Active AS UnitStatus, pu.PersonCount, pu.EntryDate, pu.EndDate, pu.OwnerID AS OwnerName, pu.RealState AS OwnerRealState, pu.Portion FROM PersonUnit pu LEFT JOIN Persons p ON p.ID = pu.PersonID LEFT JOIN Unit u ON u.Id = pu.UnitIDNew LEFT JOIN Groups g ON g.ID = u.GroupID WHERE 1 = 1"
 
         ''' <summary>
         ''' The SQL condition on a PersonUnit row (under the alias given) for the owner and active
@@ -48,11 +48,16 @@ Namespace Core.Access
 
         ''' <summary>
         ''' The person's periods in units of the group (every group for 0), only the active ones
-        ''' when onlyActive is set.
+        ''' when onlyActive is set. optDueAdd reads a period's unit, group and id also under names
+        ''' of the hidden string table.
         ''' </summary>
         Public Shared Function GetUnitsOfPerson(ByVal personId As Integer, ByVal connectionString As String, ByVal groupId As Integer, ByVal onlyActive As Boolean) As DataTable
             ' The receipt form's unit look-up reads these columns by their Persian names.
-            Return Sql.Table(connectionString, Periods.Replace(" FROM PersonUnit pu", ", pu.ID AS [ردیف], g.Name AS [شرح گروه], u.UnitName AS [واحد مسکونی], u.UnitCode AS [شماره واحد مسکونی], u.UnitName AS DoorNo FROM PersonUnit pu") & If(onlyActive, " AND pu.Active = 1", "") & " AND pu.PersonID = ? AND (? = 0 OR u.GroupID = ?) ORDER BY pu.Active DESC, pu.ID", personId, groupId, groupId)
+            Dim units As DataTable = Sql.Table(connectionString, Periods.Replace(" FROM PersonUnit pu", ", pu.ID AS [ردیف], g.Name AS [شرح گروه], u.UnitName AS [واحد مسکونی], u.UnitCode AS [شماره واحد مسکونی], u.UnitName AS DoorNo FROM PersonUnit pu") & If(onlyActive, " AND pu.Active = 1", "") & " AND pu.PersonID = ? AND (? = 0 OR u.GroupID = ?) ORDER BY pu.Active DESC, pu.ID", personId, groupId, groupId)
+            units.Columns.Add(A.StrReg.GetReg("PersonId49168"), GetType(Integer), "UnitID")
+            units.Columns.Add(A.StrReg.GetReg("UnitId41089"), GetType(Integer), "GroupID")
+            units.Columns.Add(A.StrReg.GetReg("StatusId187"), GetType(Integer), "ID")
+            Return units
         End Function
 
         ''' <summary>
@@ -132,8 +137,9 @@ Namespace Core.Access
             Dim where As String = If(withSystemPersons, "", " AND COALESCE(p.UserName, '') = ''")
             If onlyActiveOwnerTenant Or onlyWithUnits Then where &= " AND l.ID IS NOT NULL"
             Dim unitCode As String = "l.UnitName || CASE WHEN l.Active = 0 THEN ' (' || ? || ')' ELSE '' END"
-            Return Sql.Table(connectionString, "SELECT p.ID, p.ID AS PersonID, p.ID AS [شناسه], p.Name, p.Name AS FullName, p.Name AS Title, p.Name AS [نام], p.Mobile1, p.Phone AS Bizcode, TRIM(COALESCE(p.Mobile1, '') || ' ' || COALESCE(p.Mobile2, '') || ' ' || COALESCE(p.Phone, '')) AS Tel, p.BankAccount, p.Credit, l.ID AS PersonUnitID, l.UnitIDNew AS UnitID, l.GroupID, l.GroupName, " &
-                             unitCode & " AS UnitCode, l.UnitName AS [څUnitCode], l.GroupName AS [څBlockCode], CASE WHEN l.IsOwner = 1 THEN " & unitCode & " END AS Owner, CASE WHEN l.IsOwner = 0 THEN " & unitCode & " END AS Tenant " &
+            Return Sql.Table(connectionString, "SELECT p.ID, p.ID AS PersonID, p.ID AS [شناسه], p.Name, p.Name AS FullName, p.Name AS Title, p.Name AS [نام], p.ID AS [آی_دی], p.Name AS [شرح], p.ID AS [ردیف], p.Name AS [نام کامل], p.Mobile1, p.Phone AS Bizcode, TRIM(COALESCE(p.Mobile1, '') || ' ' || COALESCE(p.Mobile2, '') || ' ' || COALESCE(p.Phone, '')) AS Tel, p.BankAccount, p.Credit, l.ID AS PersonUnitID, l.UnitIDNew AS UnitID, l.GroupID, l.GroupName, " &
+                             unitCode & " AS UnitCode, l.UnitName AS [څUnitCode], l.GroupName AS [څBlockCode], CASE WHEN l.IsOwner = 1 THEN " & unitCode & " END AS Owner, CASE WHEN l.IsOwner = 0 THEN " & unitCode & " END AS Tenant, " &
+                             "IFNULL(CASE WHEN l.IsOwner = 1 THEN l.UnitName END, '') AS [املاک مالک], IFNULL(CASE WHEN l.IsOwner = 0 THEN l.UnitName END, '') AS [املاک مشتری] " &
                              "FROM Persons p LEFT JOIN (SELECT pu.*, u.UnitName, u.GroupID, u.IsEmpty, g.Name AS GroupName FROM PersonUnit pu JOIN Unit u ON u.Id = pu.UnitIDNew LEFT JOIN Groups g ON g.ID = u.GroupID) l " &
                              "ON l.PersonID = p.ID AND l.UnitIDNew <> ? AND (? = 0 OR l.GroupID = ?) AND (? = 0 OR l.UnitIDNew = ?)" & onPeriod & " WHERE (? = 0 OR p.ID = ?)" & where & " ORDER BY p.Name, p.ID, l.Active DESC",
                              formerText, formerText, formerText, exceptUnitId, groupId, groupId, unitId, unitId, personId, personId)

@@ -1,0 +1,281 @@
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports Zenrerix.Core.Access
+
+''' <summary>
+''' The report and print jobs through their own forms on a fresh database, as the program opens them.
+''' </summary>
+Public Class ReportFormsTests
+    Implements IDisposable
+
+    Private ReadOnly Database As New TestDatabase()
+    Private ReadOnly StartConnection As String = A.l.lvq.ConnectionString
+
+    Public Sub New()
+        A.l.lvq.ConnectionString = Database.ConnectionString
+        A.k.lho = 1
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        A.l.lvq.ConnectionString = StartConnection
+        Database.Dispose()
+    End Sub
+
+    Private Shared Function Find(ByVal form As Control, ByVal name As String) As Object
+        Return form.Controls.Find(name, True)(0)
+    End Function
+
+    ''' <summary>
+    ''' A part of the form that is no control of it (a grid's view, a field), by its name.
+    ''' </summary>
+    Private Shared Function Part(ByVal form As Object, ByVal name As String) As Object
+        Const Flags As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance
+        Dim field As FieldInfo = form.GetType().GetField(name, Flags)
+        Return If(field IsNot Nothing, field.GetValue(form), form.GetType().GetProperty(name, Flags).GetValue(form))
+    End Function
+
+    ''' <summary>
+    ''' Runs the work and gives the texts that the report preview windows it opens print, in order
+    ''' (the stand-in's preview keeps its pages in its own view).
+    ''' </summary>
+    Private Shared Function Previewed(ByVal work As Action) As String
+        Dim texts As New List(Of String)
+        Dialogs.Answer(work, Sub(window)
+                                 Dim pages As Control = window.Controls.Cast(Of Control).FirstOrDefault(Function(c) c.GetType().Name = "PagesView")
+                                 If pages IsNot Nothing Then
+                                     For Each page As IEnumerable In Part(Part(pages, "document"), "Pages")
+                                         texts.AddRange(page.Cast(Of Object).Select(Function(item) CStr(Part(item, "Text"))))
+                                     Next
+                                 End If
+                                 window.Close()
+                             End Sub)
+        Return String.Join("|", texts)
+    End Function
+
+    ''' <summary>
+    ''' A new unit of the building with its owner and, when named, its tenant: the unit's id and the
+    ''' people's ids.
+    ''' </summary>
+    Private Function NewUnit(ByVal name As String, ByVal owner As String, Optional ByVal tenant As String = Nothing) As (Unit As Integer, Owner As Integer, Tenant As Integer)
+        Dim unit As Integer = Database.Insert("INSERT INTO Unit (UnitName, GroupID, Metraj, stage) VALUES (?, 1, 100, 1)", name)
+        Dim ownerId As Integer = Database.Insert("INSERT INTO Persons (Name) VALUES (?)", owner)
+        Database.Insert("INSERT INTO PersonUnit (PersonID, UnitIDNew, IsOwner, Active, PersonCount) VALUES (?, ?, 1, 1, 2)", ownerId, unit)
+        If tenant Is Nothing Then Return (unit, ownerId, 0)
+        Dim tenantId As Integer = Database.Insert("INSERT INTO Persons (Name) VALUES (?)", tenant)
+        Database.Insert("INSERT INTO PersonUnit (PersonID, UnitIDNew, IsOwner, Active, PersonCount, EntryDate, EndDate) VALUES (?, ?, 0, 1, 3, '1402/01/01', '1499/01/01')", tenantId, unit)
+        Return (unit, ownerId, tenantId)
+    End Function
+
+    ''' <summary>
+    ''' The rows a grid shows, each as its fields' values joined by "|".
+    ''' </summary>
+    Private Shared Function Rows(ByVal grid As Object, ByVal ParamArray fields() As String) As String()
+        Dim table As DataTable = If(TypeOf grid.DataSource Is DataSet, grid.DataSource.Tables(grid.DataMember), grid.DataSource)
+        Return table.Rows.Cast(Of DataRow).Select(Function(row) String.Join("|", fields.Select(Function(field) Convert.ToString(row(field))))).ToArray()
+    End Function
+
+    <Fact>
+    Public Sub AReceiptPrintsItsPayerAmountAndPayKind()
+        Dim person As Integer = Database.Insert("INSERT INTO Persons (Name) VALUES ('Payer1')")
+        Dim receipt As Integer = Database.Insert("INSERT INTO RecMoney (RecDate, Amount, PayerID, ResidNo, PayKind, Comment) VALUES ('1402/05/01', 250000, ?, 7, '3', 'Note1')", person)
+        Dim payments As DataTable = Core.Access.Payments.ListPayments("", "", "", "", "", "", "", True, "", "", Core.ChequeStatus.All, True, "", New ArrayList From {receipt}, "", "", "",
+                                                          A.l.lvq.ConnectionString, 0, 0, True, False, "", "", "", "", "", False, True, "", True, True, Core.PayMethods.All, False, False)
+        Dim text As String = Previewed(Sub() PrintReports.ResidDaryaftVajh(payments, "", A.l.lvq.ConnectionString, ""))
+        Assert.Contains("Payer1", text)
+        Assert.Contains("Note1", text)
+        Assert.Contains("چک", text)
+    End Sub
+
+    <Fact>
+    Public Sub TheCostsReportListsTheCostsAndPreviewsThem()
+        Dim kind As Integer = Database.Insert("INSERT INTO CostKind (Title, CostTypeID) VALUES ('Elevator', 1)")
+        Database.Insert("INSERT INTO Cost (CostKindID, GroupID, Amount, MoneyT, CostDate) VALUES (?, 1, 900, 400, '1402/02/01')", kind)
+        Database.Insert("INSERT INTO Cost (CostKindID, GroupID, Amount, MoneyT, CostDate) VALUES (?, 1, 300, 0, '1402/03/01')", kind)
+        Using report As New rptHazineh()
+            report.Show()
+            Find(report, "btnSearch").PerformClick()
+            Dim rows As DataTable = Find(report, "grdResult").DataSource
+            Assert.Equal({"Elevator|900|500", "Elevator|300|300"}, rows.Rows.Cast(Of DataRow).Select(Function(r) r("نام_هزینه") & "|" & r("مقدار_هزینه") & "|" & r("پرداخت_نشده")).ToArray())
+            Dim text As String = Previewed(Sub() Find(report, "DropDownButtonPrint").PerformClick())
+            Assert.Contains("Elevator", text)
+            Assert.Contains("900", text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TheRentsReportShowsEachUnitsOwnerAndTenant()
+        NewUnit("A1", "Owner1", "Tenant1")
+        NewUnit("A2", "Owner2")
+        Using report As New rptUnitRents()
+            report.Show()
+            Assert.Equal({"A1|Owner1|Tenant1|1499/01/01", "A2|Owner2||"}, Rows(Find(report, "gridUnit"), "UnitID", "OwnerName", "TenantName", "RentFinishDate"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TheResidentsTurnoverListsTheChangesOfThePeriod()
+        Dim unit = NewUnit("A1", "Owner1")
+        Database.Insert("INSERT INTO ResidenceRecords (ChangeDate, UnitIDNew, PersonID, StatusID, PersonCount) VALUES ('1402/03/01', ?, ?, 1, 4)", unit.Unit, unit.Owner)
+        Database.Insert("INSERT INTO ResidenceRecords (ChangeDate, UnitIDNew, PersonID, StatusID, PersonCount) VALUES ('1401/03/01', ?, ?, 1, 2)", unit.Unit, unit.Owner)
+        Using report As New rptResidenceChanges()
+            report.Show()
+            Find(report, "PersianDatePickerStartDate").PersianText.Text = "1402/01/01"
+            Find(report, "PersianDatePickerEndDate").PersianText.Text = "1402/12/29"
+            Find(report, "btnSearch").PerformClick()
+            Assert.Equal({"1402/03/01|4|" & unit.Owner}, Rows(Find(report, "grdResult"), "Date", "Count", "PersonID"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TheChargeListShowsEachUnitsChargeOfTheMonth()
+        Dim unit = NewUnit("A1", "Owner1")
+        Database.Insert("INSERT INTO Dues (DuesDate, Amount, UnitIDNew, PersonID, DuesKindID, GroupID) VALUES ('1402/05/01', 700, ?, ?, 1, 1)", unit.Unit, unit.Owner)
+        Using report As New rptListCharge()
+            report.Show()
+            Find(report, "txtYear").Text = "1402"
+            Find(report, "ComboBoxEditMonth").SelectedIndex = 4
+            Find(report, "btnCreateList").PerformClick()
+            Assert.Equal({"A1|Owner1|700"}, Rows(Find(report, "grdResult"), "UnitName", "PersonName", "Amount"))
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' An account that starts with 1000, takes in a receipt of 500 and pays out 200.
+    ''' </summary>
+    Private Function NewAccount() As Integer
+        Dim account As Integer = Database.Insert("INSERT INTO Accounts (Name, Enabled, InitialAmount) VALUES ('Bank1', 1, 1000)")
+        Database.Insert("INSERT INTO RecMoney (RecDate, Amount, PayerID, ResidNo, AccountID) VALUES ('1402/02/01', 500, 1, 1, ?)", account)
+        Database.Insert("INSERT INTO ExtraTransaction (TransDate, AccountID, DepositAmount, WithdrawAmount, Description) VALUES ('1402/03/01', ?, 0, 200, 'Fee')", account)
+        Return account
+    End Function
+
+    <Fact>
+    Public Sub TheTransactionsOfAnAccountCarryItsBalanceAndPrint()
+        Dim account As Integer = NewAccount()
+        Database.Insert("INSERT INTO Settings (Variable, VValue) VALUES ('LogoPosition', 'Right')")
+        Using report As New rptTarakonesh()
+            report.Show()
+            Find(report, "PersianDatePicker1").PersianText.Text = "1402/01/01"
+            Find(report, "PersianDatePicker2").PersianText.Text = "1402/12/29"
+            Find(report, "cmbAccounts").EditValue = account
+            Find(report, "btnCalc").PerformClick()
+            Assert.Equal({"||1000", "500|0|1500", "0|200|1300"}, Rows(Find(report, "grdResult"), "Inc", "Dec", "Mandeh"))
+            Dim text As String = Previewed(Sub() Find(report, "DropDownButtonPrint").PerformClick())
+            Assert.Contains("Fee", text)
+            Assert.Contains("1,300", text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TheAccountsTurnoverSumsEachAccountsMovementsToItsBalance()
+        Dim account As Integer = NewAccount()
+        Using report As New rptTarakoneshSummary()
+            report.Show()
+            Find(report, "PersianDatePicker1").PersianText.Text = "1402/01/01"
+            Find(report, "PersianDatePicker2").PersianText.Text = "1402/12/29"
+            Find(report, "btnCalc").PerformClick()
+            Assert.Contains(account & "|1000|500|200|1300", Rows(Find(report, "grdResult"), "Account", "Title", "Inc", "Dec", "Mandeh"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TheDuesReportListsTheDuesAndPrintsWhatRemains()
+        Dim unit = NewUnit("A1", "Owner1")
+        Database.Insert("INSERT INTO Dues (DuesDate, Amount, PaidAmount, UnitIDNew, PersonID, DuesKindID, GroupID) VALUES ('1402/05/01', 700, 200, ?, ?, 1, 1)", unit.Unit, unit.Owner)
+        Database.Insert("INSERT INTO Dues (DuesDate, Amount, PaidAmount, Paid, UnitIDNew, PersonID, DuesKindID, GroupID) VALUES ('1402/06/01', 300, 300, 1, ?, ?, 1, 1)", unit.Unit, unit.Owner)
+        Using report As New rptDues()
+            report.Show()
+            Find(report, "cmbPeriod").SelectedIndex = 7
+            Find(report, "btnList").PerformClick()
+            Assert.Equal({"1402/05/01|700|500", "1402/06/01|300|0"}, Rows(Find(report, "GridControl1"), "DuesDate", "Amount", "RemainAmount"))
+            Dim text As String = Previewed(Sub() Find(report, "DropDownButtonPrint").PerformClick())
+            Assert.Contains("500", text)
+            Assert.Contains("Owner1", text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AVirtualAccountTakesInTheReceiptsOfItsDuesKinds()
+        Dim unit = NewUnit("A1", "Owner1")
+        Dim account As Integer = Database.Insert("INSERT INTO VirtualAccounts (Title, Active, InitialAmount) VALUES ('Repairs', 1, 100)")
+        Database.Insert("INSERT INTO VirtualAccountForDuesTypeAndKind (VirtualAccountID, DuesKindID, Active) VALUES (?, 1, 1)", account)
+        Dim due As Integer = Database.Insert("INSERT INTO Dues (DuesDate, Amount, UnitIDNew, PersonID, DuesKindID, GroupID) VALUES ('1402/05/01', 700, ?, ?, 1, 1)", unit.Unit, unit.Owner)
+        Dim receipt As Integer = Database.Insert("INSERT INTO RecMoney (RecDate, Amount, PayerID, ResidNo) VALUES ('1402/05/02', 400, ?, 1)", unit.Owner)
+        Database.Insert("INSERT INTO RecMoneyDetails (RecMoneyID, DuesID, PartialAmount, PayDate) VALUES (?, ?, 400, '1402/05/02')", receipt, due)
+        Using report As New rptVirtualAccounts()
+            report.Show()
+            Find(report, "PersianDatePicker1").PersianText.Text = "1402/01/01"
+            Find(report, "PersianDatePicker2").PersianText.Text = "1402/12/29"
+            Find(report, "btnCalc").PerformClick()
+            Assert.Equal({"Repairs|100|400|0|500"}, Rows(Find(report, "grdResult"), "عنوان", "موجودی اولیه", "گردش عریضی واریزیهاجاری", "گردش عریضی پرداختی هاجاری", "باقیمانده"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub APersonsStatementRunsHisDuesAndReceiptsToHisBalanceAndPrints()
+        Dim unit = NewUnit("A1", "Owner1")
+        Database.Insert("INSERT INTO Dues (DuesDate, Amount, UnitIDNew, PersonID, DuesKindID, GroupID) VALUES ('1402/05/01', 700, ?, ?, 1, 1)", unit.Unit, unit.Owner)
+        Database.Insert("INSERT INTO RecMoney (RecDate, Amount, PayerID, ResidNo) VALUES ('1402/05/10', 500, ?, 1)", unit.Owner)
+        Using report As New rptPerson()
+            report.Show()
+            Find(report, "PersianDatePicker1").PersianText.Text = "1402/01/01"
+            Find(report, "PersianDatePicker2").PersianText.Text = "1402/12/29"
+            Find(report, "PersonSelector1").EditValue = unit.Owner
+            Find(report, "btnCalc").PerformClick()
+            Assert.Equal({"700|0|-700", "0|500|-200"}, Rows(Find(report, "grdResult"), "بدهکار", "بستانکار", "مانده"))
+            Dim text As String = Previewed(Sub() Find(report, "DropDownButtonPrint").PerformClick())
+            Assert.Contains("Owner1", text)
+            Assert.Contains("بدهکار: 200", text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ThePersonsSummaryGivesEachPersonsDuesReceiptsAndWhatHeMustPay()
+        Dim unit = NewUnit("A1", "Owner1")
+        Database.Insert("INSERT INTO Dues (DuesDate, Amount, UnitIDNew, PersonID, DuesKindID, GroupID) VALUES ('1402/05/01', 700, ?, ?, 1, 1)", unit.Unit, unit.Owner)
+        Database.Insert("INSERT INTO RecMoney (RecDate, Amount, PayerID, ResidNo) VALUES ('1402/05/10', 500, ?, 1)", unit.Owner)
+        Using report As New rptPersonsSummary()
+            report.Show()
+            Find(report, "PersianDatePicker1").PersianText.Text = "1402/01/01"
+            Find(report, "PersianDatePicker2").PersianText.Text = "1402/12/29"
+            Find(report, "cmbNameOf").SelectedIndex = 0
+            Find(report, "btnCalc").PerformClick()
+            Assert.Equal({"Owner1|700|500|-200|200"}, Rows(Find(report, "grdResult"), "FullName", "DuesAmount", "PaymentsAmount", "Credit", "ToPay"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TheUnitsDebtListsTheDebtorUnitsAndPrintsThem()
+        Dim debtor = NewUnit("A1", "Owner1")
+        NewUnit("A2", "Owner2")
+        Database.Insert("INSERT INTO Dues (DuesDate, Amount, UnitIDNew, PersonID, DuesKindID, GroupID) VALUES ('1402/05/01', 700, ?, ?, 1, 1)", debtor.Unit, debtor.Owner)
+        Using report As New rptBedehiVahedha()
+            report.Show()
+            Find(report, "PersianDatePickerFromDate").PersianText.Text = "1402/01/01"
+            Find(report, "PersianDatePickerEndDate").PersianText.Text = "1402/12/29"
+            Find(report, "cmbUnits").EditValue = 1
+            Find(report, "btnCreateReport").PerformClick()
+            Assert.Equal({"A1|Owner1|700|700"}, Rows(Find(report, "grdResult"), "UnitNumber", "PersonName", "DebitAmount", "ToPay"))
+            Dim text As String = Previewed(Sub() Find(report, "DropDownButtonPrint").PerformClick())
+            Assert.Contains("Owner1", text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AUnitsDuesShowWhatRemainsOfThemAndPrint()
+        Dim unit = NewUnit("A1", "Owner1")
+        Database.Insert("INSERT INTO Dues (DuesDate, Amount, PaidAmount, UnitIDNew, PersonID, DuesKindID, GroupID) VALUES ('1402/05/01', 700, 200, ?, ?, 1, 1)", unit.Unit, unit.Owner)
+        Database.Insert("INSERT INTO Dues (DuesDate, Amount, PaidAmount, Paid, UnitIDNew, PersonID, DuesKindID, GroupID) VALUES ('1402/06/01', 300, 300, 1, ?, ?, 1, 1)", unit.Unit, unit.Owner)
+        Using report As New rptUnitDues()
+            report.Show()
+            Find(report, "PersianDatePicker1").PersianText.Text = "1402/01/01"
+            Find(report, "PersianDatePicker2").PersianText.Text = "1402/12/29"
+            Find(report, "UnitSelector1").EditValue = unit.Unit
+            Find(report, "btnCalc").PerformClick()
+            Assert.Equal({"700|200|500", "300|300|0"}, Rows(Find(report, "grdResult"), "Amount", "PaidAmount", "NotPaidAmount"))
+            Dim text As String = Previewed(Sub() Find(report, "DropDownButtonPrint").PerformClick())
+            Assert.Contains("مانده از تراز = 500", text)
+        End Using
+    End Sub
+
+End Class
