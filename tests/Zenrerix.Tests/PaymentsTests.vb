@@ -102,4 +102,87 @@ Public Class PaymentsTests
         Assert.Equal("2", A.l.lwc("LastResid", ""))
     End Sub
 
+    Private Function NewPerson(ByVal credit As Double) As Integer
+        Return Database.Insert("INSERT INTO Persons (Name, Credit) VALUES ('p', ?)", credit)
+    End Function
+
+    Private Function Credit(ByVal personId As Integer) As Double
+        Return CDbl(Database.Scalar("SELECT Credit FROM Persons WHERE ID = ?", personId))
+    End Function
+
+    Private Shared Function Click(ByVal form As Form, ByVal button As String, Optional ByVal answer As DialogResult = DialogResult.Yes) As Integer
+        Return Dialogs.Answer(answer, Sub() Part(Of SimpleButton)(form, button).PerformClick())
+    End Function
+
+    ' J85: credit moved from one person to another; the source may not give more than it has.
+    <Fact>
+    Public Sub TransferCreditMovesTheAmountAndRefusesMoreThanTheSourceHas()
+        Dim source As Integer = NewPerson(500), target As Integer = NewPerson(50)
+        Using form As New optTransferCredit()
+            Assert.Equal(0, Dialogs.Answer(DialogResult.OK, Sub() form.Show()))
+            Dialogs.Answer(DialogResult.OK, Sub() Part(Of PersonSelector)(form, "PersonSelectorSource").EditValue = source)
+            Part(Of PersonSelector)(form, "PersonSelectorTarget").EditValue = target
+            Part(Of CalcEdit)(form, "CalcEditAmount").EditValue = 600
+            Assert.Equal(0.0, CDbl(Part(Of CalcEdit)(form, "CalcEditAmount").Value))
+            Part(Of CalcEdit)(form, "CalcEditAmount").EditValue = 200
+            Click(form, "btnTransfer")
+        End Using
+        Assert.Equal({300.0, 250.0}, {Credit(source), Credit(target)})
+    End Sub
+
+    ' J86: part of a person's credit locked, then unlocked with a reason.
+    <Fact>
+    Public Sub CreditIsLockedAndUnlocked()
+        Dim person As Integer = NewPerson(555)
+        Using form As New optCreditLockUnlonk()
+            Assert.Equal(0, Dialogs.Answer(DialogResult.OK, Sub() form.Show()))
+            Part(Of PersonSelector)(form, "PersonSelector1").EditValue = person
+            Part(Of CheckEdit)(form, "chkCustom").Checked = True
+            Part(Of ImageComboBoxEdit)(form, "cmbLockType").EditValue = CByte(4)
+            ' What is left unlocked may hold no 0 digit, as the form's rule on it asks.
+            Part(Of CalcEdit)(form, "CalcEditCustomValue").EditValue = 222
+            Click(form, "btnLock")
+            Assert.Equal(222.0, CDbl(Part(Of TextEdit)(form, "txtLockedBefore").Text))
+            Assert.Equal(222.0, CreditLockUnlock.GetLockedCreditAmountOf(person, -1, CreditLockType._NotSet, Cs, ""))
+            Part(Of DevExpress.XtraTreeList.TreeList)(form, "trlsLockCredits2Unlock").Nodes(0).Checked = True
+            Part(Of MemoEdit)(form, "MemoEditUnlockReason").Text = "paid"
+            Click(form, "btnUnlock")
+        End Using
+        Assert.Equal(0.0, CreditLockUnlock.GetLockedCreditAmountOf(person, -1, CreditLockType._NotSet, Cs, ""))
+        Assert.Equal("paid", Database.Scalar("SELECT UnlockReason FROM CreditLock"))
+    End Sub
+
+    ' J84: part of a person's credit paid back to him.
+    <Fact>
+    Public Sub PaymentReturnPaysBackPartOfTheCredit()
+        Dim person As Integer = NewPerson(500)
+        Using form As New optPaymentReturn()
+            Assert.Equal(0, Dialogs.Answer(DialogResult.OK, Sub() form.Show()))
+            Part(Of PersonSelector)(form, "PersonSelector1").EditValue = person
+            Part(Of PersianDatePicker.PersianDatePicker)(form, "PersianDatePicker1").PersianText.Text = "1402/03/01"
+            Part(Of CalcEdit)(form, "CalcEditMoney").EditValue = 200
+            Assert.Equal(0, Click(form, "btnPay"))
+        End Using
+        Assert.Equal(300.0, Credit(person))
+        Assert.Equal(-200.0, Database.Scalar("SELECT Amount FROM RecMoney WHERE PayerID = ?", person))
+    End Sub
+
+    ' J87: a prepayment paid to a person from an account, listed with the others.
+    <Fact>
+    Public Sub PrePaymentIsStoredAndListed()
+        Dim person As Integer = NewPerson(0)
+        Dim account As Integer = Accounts.Insert(New Account With {.Name = "Bank", .Enabled = True}, 1, Cs)
+        Using form As New optPrePayments()
+            Assert.Equal(0, Dialogs.Answer(DialogResult.OK, Sub() form.Show()))
+            Part(Of PersonSelector)(form, "PersonSelector1").EditValue = person
+            Part(Of CalcEdit)(form, "CalcEditAmount").EditValue = 800
+            Part(Of ImageComboBoxEdit)(form, "cmbAccount").EditValue = account
+            Part(Of TextEdit)(form, "txtRefNo").Text = "T-1"
+            Part(Of PersianDatePicker.PersianDatePicker)(form, "PersianDatePickerPaymentDate").PersianText.Text = "1402/01/01"
+            Assert.Equal(1, Click(form, "btnInsert"))
+            Assert.Equal(1, CType(Part(Of DevExpress.XtraGrid.GridControl)(form, "grdPrePayments").DataSource, DataTable).Rows.Count)
+        End Using
+        Assert.Equal(800.0, Database.Scalar("SELECT Amount FROM PrePayment WHERE PersonID = ?", person))
+    End Sub
+
 End Class
