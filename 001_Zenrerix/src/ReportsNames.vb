@@ -523,3 +523,22 @@ Partial Friend NotInheritable Class RegistryHelper
         End Get
     End Property
 End Class
+
+''' <summary>
+''' The costs chart: its texts, setting key and the place the window's size is kept. Its query is
+''' the saved Access query the chart calls by name with its four values (Jet's EXECUTE), which
+''' the database here cannot hold: SQLite keeps no saved queries that take values (README).
+''' </summary>
+Partial Class rpthazinehChart
+    Private Const ReadSearchCostByGroupHeader_sp As String = "EXECUTE ReadSearchCostByGroupHeader"
+    Private Const SubKey As String = "Software\Zenrerix"
+    Private Const rpthazinehChartFormWidth As String = "rpthazinehChart"
+    Private Const RegistryFormWidthHeight As String = "{0},{1}"
+    Private Const rsyError As String = "نمودار هزینه"
+    Private Const ReportNameFormat As String = "{2}: {0}، {1}، {3} از {4} تا {5}"
+    Private ReadOnly msgError_caption As String = A.i.hh(1927)
+    Private Const msgEmptyCostKind As String = "نوع هزینه و گروه را انتخاب کنید"
+    Private Const msgEmptyCostKind_caption As String = "پیام"
+    Private Const msg_averagecostline As String = "میانگین"
+    Private Const StHazinehChartShowAverage As String = "HazinehChartShowAverage"
+End Class
