@@ -542,3 +542,37 @@ Partial Class rpthazinehChart
     Private Const msg_averagecostline As String = "میانگین"
     Private Const StHazinehChartShowAverage As String = "HazinehChartShowAverage"
 End Class
+
+''' <summary>
+''' The units' shares of the costs: its texts, setting keys and the yes and no they hold, the
+''' people its person column names and the place the window's size is kept.
+''' </summary>
+Partial Class rptHazinehSahmeVahedha
+    Private Const REGISTRYHomeKey As String = "Software\Zenrerix"
+    Private Const SHORTFORMc01 As String = "Maximized"
+    Private Const FORMc04 As String = "{0},{1}"
+    Private Const FORMc05 As String = "لطفا صبر کنید"
+    Private Const TOOLTIPm09 As String = "در حال محاسبه سهم واحدها"
+    Private ReadOnly ERRORTEMPLATE As String = A.i.hh(1811)
+    Private ReadOnly FORMT04 As String = A.i.hh(1927)
+    Private Const CHARGEKINDSUMMERIZED As String = "rptHazinehSahmeVahedha_SameCostsAsOne"
+    Private Const HEADGROUPTYPE As String = "rptHazinehSahmeVahedha_GroupExpensesBy"
+    Private Const SHOWASSUMMARYc04 As String = "rptHazinehSahmeVahedha_ShowAsSummary"
+    Private Const GROUPBYUNITc05 As String = "rptHazinehSahmeVahedha_GroupByUnit"
+    Private ReadOnly SettingValue As String = A.i.hh(14471)
+    Private ReadOnly SettingValue0 As String = A.i.hh(14568)
+    Private Const PERIODPARAMc01 As String = "از تاریخ "
+    Private Const PERIODPARAMc02 As String = "از تاریخ "
+    Private Const ARAMc01 As String = " تا تاریخ "
+    Private Const PRINTPROPERTIESTITLE As String = "سهم واحدها از هزینه ها "
+
+    Private NotInheritable Class MODULENAMES
+        Public Shared ReadOnly DISPLAYDATA As String = A.i.hh(1922)
+    End Class
+
+    Private ReadOnly Property AllPersons As DataTable
+        Get
+            Return Core.Access.Sql.Table(A.l.lvq.ConnectionString, "SELECT ID AS Id, Name AS PaymentOrPerson FROM Persons ORDER BY Name")
+        End Get
+    End Property
+End Class

@@ -278,4 +278,20 @@ Public Class ReportFormsTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub TheUnitsShareACostByItsKindsDivisionMethod()
+        Dim first = NewUnit("A1", "Owner1")
+        Dim second = NewUnit("A2", "Owner2", "Tenant2")
+        Dim kind As Integer = Database.Insert("INSERT INTO CostKind (Title, CostTypeID) VALUES ('Elevator', 1)")
+        Database.Insert("INSERT INTO ExpenseTypeDivisionMethod (CostKindID, GroupID, ByUnitCountForAllUnit) VALUES (?, 1, 100)", kind)
+        Database.Insert("INSERT INTO Cost (CostKindID, GroupID, Amount, CostDate) VALUES (?, 1, 900, '1402/05/10')", kind)
+        Using report As New rptHazinehSahmeVahedha()
+            report.Show()
+            Find(report, "PersianDatePicker1").PersianText.Text = "1402/05/01"
+            Find(report, "PersianDatePicker2").PersianText.Text = "1402/05/31"
+            Find(report, "btnCalc").PerformClick()
+            Assert.Equal({first.Unit & "|" & first.Owner & "|450", second.Unit & "|" & second.Tenant & "|450"}, Rows(Find(report, "grdResult"), "UnitId", "PersonId", "PersonAmount"))
+        End Using
+    End Sub
+
 End Class
