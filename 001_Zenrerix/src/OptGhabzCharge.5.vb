@@ -62,7 +62,7 @@ Partial Public Class optGhabzCharge
           Settings.SetSettingValue(Configuration.i.hh(49303), Me.txtCustomTitle.Text, Configuration.k.lho, Configuration.l.lvq.ConnectionString)
           Configuration.l.lvz = Settings.GetAllSettingValues(Configuration.l.lvq.ConnectionString)
         End If
-        CreateGhabz("")
+        bsp("")
     End Sub
 
     ''' <summary>

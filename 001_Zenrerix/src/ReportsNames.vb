@@ -576,3 +576,55 @@ Partial Class rptHazinehSahmeVahedha
         End Get
     End Property
 End Class
+
+''' <summary>
+''' The bills: the formulas of the groups (gf), the dues tables the bills read, the loading flag
+''' under the name the form's Load gives it, and the settings its options store, which are the
+''' ones its Load reads back (the hidden keys).
+''' </summary>
+Partial Public Class optGhabzCharge
+    Private gf(,) As Object
+    Private oDtDuesPivot As DataTable
+    Private oDtSumOfPrevDues As DataTable
+
+    Private Property LoadingSettings As Boolean
+        Get
+            Return bsi
+        End Get
+        Set(ByVal value As Boolean)
+            bsi = value
+        End Set
+    End Property
+End Class
+
+Partial Friend NotInheritable Class static_data_ids
+    Public Shared ReadOnly PrintExpensesSeperatly As String = A.i.hh(50057)
+    Public Shared ReadOnly PrintCostFullName As String = A.i.hh(49861)
+    Public Shared ReadOnly GroupExpensesOnPrintDiscountsBy As String = A.i.hh(50148)
+    Public Shared ReadOnly PrintCostPeriodAndCreditStatus As String = A.i.hh(49958)
+    Public Shared ReadOnly SeparatePersonsDuesFromExactCharge As String = A.i.hh(50567)
+    Public Shared ReadOnly DontPrintCostsWhenIsZero As String = A.i.hh(49746)
+    Public Shared ReadOnly ShowFormerlyPersonsDues As String = A.i.hh(51190)
+    Public Shared ReadOnly UseCustomTitleOnPrintHeader As String = A.i.hh(49494)
+    Public Shared ReadOnly CustomTitleOnPrintHeader As String = A.i.hh(49303)
+    Public Shared ReadOnly PrintUnitAssets As String = A.i.hh(49685)
+    Public Shared ReadOnly PrintDeadlineDateInGhabz As String = A.i.hh(50709)
+    Public Shared ReadOnly PrintUnitCostCommentOnGhabz As String = A.i.hh(50244)
+    Public Shared ReadOnly PrintDiscounts As String = A.i.hh(50843)
+End Class
+
+Partial Friend NotInheritable Class Consts
+    Public Const UnitName As String = "UnitName"
+    Public Const UnitID As String = "unit_ID"
+    Public Const PartyID As String = "Party_ID"
+End Class
+
+Partial Friend NotInheritable Class Globals
+    ''' <summary>
+    ''' The first value the SQL gives, or defaultValue when it gives none.
+    ''' </summary>
+    Public Shared Function GetScalar(ByVal text As String, ByVal defaultValue As Object) As Object
+        Dim value As Object = Core.Access.Sql.Scalar(A.l.lvq.ConnectionString, text)
+        Return If(value Is Nothing OrElse IsDBNull(value), defaultValue, value)
+    End Function
+End Class

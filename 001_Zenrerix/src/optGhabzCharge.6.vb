@@ -250,7 +250,7 @@ Partial Public Class optGhabzCharge
 
     Private Sub GroupSelector1_EditValueChanged() Handles GroupSelector1.EditValueChanged
 
-        Call btc()
+        Call ClearDataset1()
 
     End Sub
 
