@@ -294,4 +294,34 @@ Public Class ReportFormsTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub TheLogListsTheChangesOfThePeriod()
+        Database.Insert("INSERT INTO Logs (Section, Action, ActionDate, UserID, Description) VALUES (1, 1, '1402/05/01', 1, 'Changed1')")
+        Database.Insert("INSERT INTO Logs (Section, Action, ActionDate, UserID, Description) VALUES (1, 1, '1401/05/01', 1, 'Changed0')")
+        Using report As New rptLogs()
+            report.Show()
+            Find(report, "PersianDatePicker1").PersianText.Text = "1402/01/01"
+            Find(report, "PersianDatePicker2").PersianText.Text = "1402/12/29"
+            Find(report, "btnList").PerformClick()
+            Assert.Equal({"Changed1"}, Rows(Find(report, "grdResult"), "توضیحات"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TheGoodDealersAreTheOwnersWhoPaidOnTime()
+        Dim good = NewUnit("A1", "Owner1")
+        Dim late = NewUnit("A2", "Owner2")
+        Database.Insert("INSERT INTO Dues (DuesDate, Amount, PaidAmount, Paid, PaidDate, UnitIDNew, PersonID, DuesKindID, GroupID) VALUES ('1402/05/01', 700, 700, 1, '1402/05/03', ?, ?, 1, 1)", good.Unit, good.Owner)
+        Database.Insert("INSERT INTO Dues (DuesDate, Amount, PaidAmount, UnitIDNew, PersonID, DuesKindID, GroupID) VALUES ('1402/05/01', 700, 0, ?, ?, 1, 1)", late.Unit, late.Owner)
+        Using report As New rptGoodDealers()
+            report.Show()
+            Find(report, "PersianDatePickerFromDate").PersianText.Text = "1402/01/01"
+            Find(report, "PersianDatePickerEndDate").PersianText.Text = "1402/12/29"
+            Find(report, "cmbUnits").EditValue = 1
+            Find(report, "spnedtGoodDeallerToDay").EditValue = 10
+            Find(report, "btnCreateReport").PerformClick()
+            Assert.Equal({"A1|Owner1|1"}, Rows(Find(report, "grdResult"), "UnitNumber", "HandInPerson", "PaymentNo"))
+        End Using
+    End Sub
+
 End Class
