@@ -77,7 +77,7 @@ Partial Public Class coreMain
             datasource.Tables(0).Rows.Add(row)
             Dim rpt As New Reports.BargeTasvieh
 
-            If A.l.lwc(ReportRegistery.Keys.BargeTasviehName, "default") = "default" Then
+            If A.l.lwc(ReportRegistery.Keys.BargeTasviehName, "default") <> "default" Then
                 rpt = DevExpress.XtraReports.UI.XtraReport.FromFile(A.l.lwc(ReportRegistery.Keys.BargeTasviehPath, ""), True)
             Else
                 rpt = New Reports.BargeTasvieh

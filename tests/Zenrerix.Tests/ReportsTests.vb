@@ -41,4 +41,26 @@ Public Class ReportsTests
         Assert.Equal(2, text.Split({"ChargeA101"}, StringSplitOptions.None).Length)
     End Sub
 
+    <Fact>
+    Public Sub TheLettersPrintThePersonAndHisUnitAsTheMainFormFillsThem()
+        ' coreMain.11 (the warning letter) names its columns by hidden strings, coreMain.9 (the
+        ' settlement letter) by plain names.
+        Dim warning As New EkhtariehDataSet
+        Dim row As DataRow = warning.Tables(0).NewRow()
+        row(A.i.hh(17020)) = "Person1"
+        row(A.i.hh(5166)) = "A101"
+        row(A.i.hh(121923)) = 2500
+        warning.Tables(0).Rows.Add(row)
+        Dim settlement As New BargeTasviehDataSet
+        row = settlement.Tables(0).NewRow()
+        row("FullName") = "Person2"
+        row("Vahed") = "A102"
+        settlement.Tables(0).Rows.Add(row)
+
+        Dim text As String = PdfText(New Ekhtarieh With {.DataSource = warning}) & PdfText(New BargeTasvieh With {.DataSource = settlement})
+        For Each printed As String In {"Person1", "A101", "2500", "Person2", "A102"}
+            Assert.Contains(printed, text)
+        Next
+    End Sub
+
 End Class
