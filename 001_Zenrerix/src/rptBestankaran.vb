@@ -72,9 +72,9 @@ Public Class rptBestankaran
     Private Sub DropDownButtonPrint_Click(sender As System.Object, e As System.EventArgs) Handles DropDownButtonPrint.Click
         ' The print title follows the checkbox so it matches the rows shown.
         If chkOnlyContractors.Checked Then
-            DXPrinting(grdResult, "چاپ لیست بستانکاران", 100, False)
+            A.l.lwb(grdResult, "چاپ لیست بستانکاران", 100, False)
         Else
-            DXPrinting(grdResult, "چاپ لیست طلبکاران", 100, False)
+            A.l.lwb(grdResult, "چاپ لیست طلبکاران", 100, False)
         End If
     End Sub
 

@@ -261,10 +261,10 @@ Partial Public Class rptTarazMali
         Else
             Settings.SetSettingValue(C_S.Gozareshat_PrintType, C_S.Gozareshat_PrintType_AvalinMand, My.Settings.svrConnectionType, My.L.svr.ConnectionString)
         End If
-        ' The cached settings are reloaded after saving, so My.L.settings holds the new value
-        ' before UpdateTitleFonts runs.
+        ' The cached settings are reloaded after saving, and the result, whose titles followed the
+        ' old choice, is cleared.
         A.l.lvz = Settings.GetAllSettingValues(My.L.svr.ConnectionString)
-        UpdateTitleFonts()
+        ClearResultData()
     End Sub
 
 #End Region

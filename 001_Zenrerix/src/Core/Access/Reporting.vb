@@ -367,8 +367,8 @@ Namespace Core.Access
         ''' Table 0 is one row of the SummaryColumns; table 1 the lines, the balance before and what
         ''' came in (by person, dues kind or both, as duesGroupBy) beside what went out (as
         ''' expensesGroupBy), each line's ColRemained what it adds, so that they sum to the balance
-        ''' after; table 2, with withAccountsInfo, each account's balance before, in, out and after.
-        ''' With byChequeDate, cheques count by the basis chequeDateType names.
+        ''' after; table 2 the accounts, with withAccountsInfo each account's balance before, in, out
+        ''' and after. With byChequeDate, cheques count by the basis chequeDateType names.
         ''' </summary>
         Public Shared Function FinancialBalanceReport(ByVal titles As AmountTypeText, ByVal chequeDateType As ChequeStatus, ByVal byChequeDate As Boolean, ByVal fromDate As String, ByVal toDate As String,
                                                       ByVal singleAccount As Boolean, ByVal connectionString As String, ByVal expensesGroupBy As GroupByType, ByVal duesGroupBy As GroupByType,
@@ -443,9 +443,10 @@ Namespace Core.Access
             Dim report As New DataSet()
             report.Tables.Add(summary)
             report.Tables.Add(lines)
+            AddPrintedNames(lines, {"ColWithoutPayment", 217067, "ColInAmount", 127641, "ColWithoutReceive", 217195, "ColOutAmount", 127749, "ColRemained", 217256})
+            Dim accounts As DataTable = NewTable("AccountsInfo", "ColAccount", GetType(Integer), "ColTitle", GetType(String), "ColDate", GetType(String), "ColComment", GetType(String),
+                                                "ColKind", GetType(String), "ColPayer", GetType(String), "ColInAmount", GetType(Double), "ColOutAmount", GetType(Double), "ColRemained", GetType(Double))
             If withAccountsInfo Then
-                Dim accounts As DataTable = NewTable("AccountsInfo", "ColAccount", GetType(Integer), "ColTitle", GetType(String), "ColDate", GetType(String), "ColComment", GetType(String),
-                                                    "ColKind", GetType(String), "ColPayer", GetType(String), "ColInAmount", GetType(Double), "ColOutAmount", GetType(Double), "ColRemained", GetType(Double))
                 For Each account As DataRow In Sql.Table(connectionString, "SELECT ID, Name, InitialAmount FROM Accounts WHERE ? = 1 OR Enabled = 1 ORDER BY ID", If(withDisabledAccounts, 1, 0)).Rows
                     Dim id As Integer = DbInteger(account("ID"))
                     Dim own As List(Of Movement) = movements.Where(Function(m) m.AccountId = id AndAlso m.Day(basis) IsNot Nothing).ToList()
@@ -454,10 +455,21 @@ Namespace Core.Access
                     Dim dec As Double = own.Where(Function(m) inPeriod(m.Day(basis))).Sum(Function(m) m.Dec)
                     accounts.Rows.Add(id, DbString(account("Name")), toDate, String.Format("{0}: {1:N0}", titles.BalanceBefore, opening), "", "", inc, dec, opening + inc - dec)
                 Next
-                report.Tables.Add(accounts)
             End If
+            AddPrintedNames(accounts, {"ColAccount", 127995, "ColTitle", 128837, "ColInAmount", 127641, "ColOutAmount", 127749, "ColRemained", 128877})
+            report.Tables.Add(accounts)
             Return report
         End Function
+
+        ''' <summary>
+        ''' The columns again under the names the balance's print reads them by (hidden strings):
+        ''' pairs of a column and the number of its other name.
+        ''' </summary>
+        Private Shared Sub AddPrintedNames(ByVal table As DataTable, ByVal pairs As Object())
+            For i As Integer = 0 To pairs.Length - 1 Step 2
+                table.Columns.Add(A.i.hh(CInt(pairs(i + 1))), table.Columns(CStr(pairs(i))).DataType, "[" & CStr(pairs(i)) & "]")
+            Next
+        End Sub
 
 #End Region
 
