@@ -5,7 +5,8 @@
 ''' <summary>
 ''' The financial balance: the result it shows and prints (dsRep and lfq are one), the flag that
 ''' keeps Load's settings from being stored back, its setting keys and texts, the print type in
-''' the titles stored where Load reads it, and the place the window's size is kept.
+''' the titles stored where Load reads it, the unknown payer where the receipt form keeps him, and
+''' the place the window's size is kept.
 ''' </summary>
 Partial Public Class rptTarazMali
     Private _freezeControls As Boolean = True
@@ -31,7 +32,7 @@ Partial Public Class rptTarazMali
         Public Const rptSavabegh_Size As String = "rptSavabeghDaryaft"
         Public Const recieveCheques_Size As String = "optReceivedCheques"
         Public Const IssueCheques_Size As String = "optIssuedCheques"
-        Public Const IdDetailsUnknown As String = "UnknownPayerId"
+        Public Shared ReadOnly IdDetailsUnknown As String = A.i.hh(4543)
         Public Const Gozareshat_PrintType As String = Core.Access.Settings.ReportsOptions.PrintTypeInTitles
         Public Const Gozareshat_PrintType_All As String = "1"
         Public Const Gozareshat_PrintType_AvalinMand As String = "0"
