@@ -523,3 +523,108 @@ Partial Friend NotInheritable Class RegistryHelper
         End Get
     End Property
 End Class
+
+''' <summary>
+''' The costs chart: its texts, setting key and the place the window's size is kept. Its query is
+''' the saved Access query the chart calls by name with its four values (Jet's EXECUTE), which
+''' the database here cannot hold: SQLite keeps no saved queries that take values (README).
+''' </summary>
+Partial Class rpthazinehChart
+    Private Const ReadSearchCostByGroupHeader_sp As String = "EXECUTE ReadSearchCostByGroupHeader"
+    Private Const SubKey As String = "Software\Zenrerix"
+    Private Const rpthazinehChartFormWidth As String = "rpthazinehChart"
+    Private Const RegistryFormWidthHeight As String = "{0},{1}"
+    Private Const rsyError As String = "نمودار هزینه"
+    Private Const ReportNameFormat As String = "{2}: {0}، {1}، {3} از {4} تا {5}"
+    Private ReadOnly msgError_caption As String = A.i.hh(1927)
+    Private Const msgEmptyCostKind As String = "نوع هزینه و گروه را انتخاب کنید"
+    Private Const msgEmptyCostKind_caption As String = "پیام"
+    Private Const msg_averagecostline As String = "میانگین"
+    Private Const StHazinehChartShowAverage As String = "HazinehChartShowAverage"
+End Class
+
+''' <summary>
+''' The units' shares of the costs: its texts, setting keys and the yes and no they hold, the
+''' people its person column names and the place the window's size is kept.
+''' </summary>
+Partial Class rptHazinehSahmeVahedha
+    Private Const REGISTRYHomeKey As String = "Software\Zenrerix"
+    Private Const SHORTFORMc01 As String = "Maximized"
+    Private Const FORMc04 As String = "{0},{1}"
+    Private Const FORMc05 As String = "لطفا صبر کنید"
+    Private Const TOOLTIPm09 As String = "در حال محاسبه سهم واحدها"
+    Private ReadOnly ERRORTEMPLATE As String = A.i.hh(1811)
+    Private ReadOnly FORMT04 As String = A.i.hh(1927)
+    Private Const CHARGEKINDSUMMERIZED As String = "rptHazinehSahmeVahedha_SameCostsAsOne"
+    Private Const HEADGROUPTYPE As String = "rptHazinehSahmeVahedha_GroupExpensesBy"
+    Private Const SHOWASSUMMARYc04 As String = "rptHazinehSahmeVahedha_ShowAsSummary"
+    Private Const GROUPBYUNITc05 As String = "rptHazinehSahmeVahedha_GroupByUnit"
+    Private ReadOnly SettingValue As String = A.i.hh(14471)
+    Private ReadOnly SettingValue0 As String = A.i.hh(14568)
+    Private Const PERIODPARAMc01 As String = "از تاریخ "
+    Private Const PERIODPARAMc02 As String = "از تاریخ "
+    Private Const ARAMc01 As String = " تا تاریخ "
+    Private Const PRINTPROPERTIESTITLE As String = "سهم واحدها از هزینه ها "
+
+    Private NotInheritable Class MODULENAMES
+        Public Shared ReadOnly DISPLAYDATA As String = A.i.hh(1922)
+    End Class
+
+    Private ReadOnly Property AllPersons As DataTable
+        Get
+            Return Core.Access.Sql.Table(A.l.lvq.ConnectionString, "SELECT ID AS Id, Name AS PaymentOrPerson FROM Persons ORDER BY Name")
+        End Get
+    End Property
+End Class
+
+''' <summary>
+''' The bills: the formulas of the groups (gf), the dues tables the bills read, the loading flag
+''' under the name the form's Load gives it, and the settings its options store, which are the
+''' ones its Load reads back (the hidden keys).
+''' </summary>
+Partial Public Class optGhabzCharge
+    Private gf(,) As Object
+    Private oDtDuesPivot As DataTable
+    Private oDtSumOfPrevDues As DataTable
+
+    Private Property LoadingSettings As Boolean
+        Get
+            Return bsi
+        End Get
+        Set(ByVal value As Boolean)
+            bsi = value
+        End Set
+    End Property
+End Class
+
+Partial Friend NotInheritable Class static_data_ids
+    Public Shared ReadOnly PrintExpensesSeperatly As String = A.i.hh(50057)
+    Public Shared ReadOnly PrintCostFullName As String = A.i.hh(49861)
+    Public Shared ReadOnly GroupExpensesOnPrintDiscountsBy As String = A.i.hh(50148)
+    Public Shared ReadOnly PrintCostPeriodAndCreditStatus As String = A.i.hh(49958)
+    Public Shared ReadOnly SeparatePersonsDuesFromExactCharge As String = A.i.hh(50567)
+    Public Shared ReadOnly DontPrintCostsWhenIsZero As String = A.i.hh(49746)
+    Public Shared ReadOnly ShowFormerlyPersonsDues As String = A.i.hh(51190)
+    Public Shared ReadOnly UseCustomTitleOnPrintHeader As String = A.i.hh(49494)
+    Public Shared ReadOnly CustomTitleOnPrintHeader As String = A.i.hh(49303)
+    Public Shared ReadOnly PrintUnitAssets As String = A.i.hh(49685)
+    Public Shared ReadOnly PrintDeadlineDateInGhabz As String = A.i.hh(50709)
+    Public Shared ReadOnly PrintUnitCostCommentOnGhabz As String = A.i.hh(50244)
+    Public Shared ReadOnly PrintDiscounts As String = A.i.hh(50843)
+End Class
+
+Partial Friend NotInheritable Class Consts
+    Public Const UnitName As String = "UnitName"
+    Public Const UnitID As String = "unit_ID"
+    Public Const PartyID As String = "Party_ID"
+End Class
+
+Partial Friend NotInheritable Class Globals
+    ''' <summary>
+    ''' The first value the SQL gives, or defaultValue when it gives none.
+    ''' </summary>
+    Public Shared Function GetScalar(ByVal text As String, ByVal defaultValue As Object) As Object
+        Dim value As Object = Core.Access.Sql.Scalar(A.l.lvq.ConnectionString, text)
+        Return If(value Is Nothing OrElse IsDBNull(value), defaultValue, value)
+    End Function
+End Class
