@@ -8,12 +8,12 @@ Public Class widgetCostsAsPieChartPrint
 
     Private Sub closing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         If WindowState = FormWindowState.Maximized Then
-            ' One value under HKCU\Software holds either "Maximized" or a size string such as
-            ' "1064x649".
-            Registry.CurrentUser.CreateSubKey("Software").SetValue("widgetCostsAsPieChartPrint", ("Maximized"))
+            ' One value, where the chart's expand button reads it, holds either "Maximize" or a size
+            ' string such as "1064;649".
+            Registry.CurrentUser.CreateSubKey("Zenrerix").SetValue("widgetCostsAsPieChart", ("Maximize"))
         Else
             ' Width and Height give the outer form size, not ClientSize.
-            Registry.CurrentUser.CreateSubKey("Software").SetValue("widgetCostsAsPieChartPrint", (String.Format("{0}x{1}", Width, Height)))
+            Registry.CurrentUser.CreateSubKey("Zenrerix").SetValue("widgetCostsAsPieChart", (String.Format("{0};{1}", Width, Height)))
         End If
     End Sub
 

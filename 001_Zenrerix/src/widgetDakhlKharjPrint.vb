@@ -10,13 +10,13 @@ Public Class widgetDakhlKharjPrint
     End Sub
 
     Private Sub widgetDakhlKharjPrint_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
-        ' When maximized, "Max" replaces the stored size.
+        ' When maximized, "Maximum" replaces the stored size.
         If Not (Me.WindowState = FormWindowState.Maximized) Then
-            ' Saved as width and height joined by "Ü", e.g. "1060Ü649"; readers must split on that
-            ' character.
-            Registry.CurrentUser.CreateSubKey("settings.example").SetValue("widgetDakhlKharjPrint", String.Format("{0}Ü{1}", Me.Width, Me.Height))
+            ' Saved as width and height joined by "~", e.g. "1060~649", where the chart's expand
+            ' button reads it.
+            Registry.CurrentUser.CreateSubKey("AppSettings").SetValue("sizeOfPrintPreviewDakhlKharjChart", String.Format("{0}~{1}", Me.Width, Me.Height))
         Else
-            Registry.CurrentUser.CreateSubKey("settings.example").SetValue("widgetDakhlKharjPrint", "Max")
+            Registry.CurrentUser.CreateSubKey("AppSettings").SetValue("sizeOfPrintPreviewDakhlKharjChart", "Maximum")
         End If
     End Sub
 End Class

@@ -4,9 +4,9 @@ Partial Public Class widgetDues
 
     Private Const cst_ConfigKey_DashboardShowDuesChartLegend As String = "DashboardShowDuesChartLegend"
     ''' <summary>
-    ''' Where the size of the enlarged chart is stored: "width,height", or Maximized.
+    ''' Where widgetDuesPrint stores its size on closing: "width, height", or Maximized.
     ''' </summary>
-    Private Const gAppRegPath As String = "Software\Zenrerix\FormSizes"
+    Private Const gAppRegPath As String = "Zenrerix"
     Private Const gRegKeyFrmDuesChartPrint As String = "widgetDuesPrint"
     Private Const gFrmDimensionState As String = "Maximized"
     Private Const gFrmDimensionStateSplitter As String = ","
