@@ -185,4 +185,35 @@ Public Class PaymentsTests
         Assert.Equal(800.0, Database.Scalar("SELECT Amount FROM PrePayment WHERE PersonID = ?", person))
     End Sub
 
+    Private Function NewDue(ByVal personId As Integer, ByVal amount As Double, ByVal dueDate As String) As Integer
+        Return Dues.InsertMultiDueEntity(New List(Of Due) From {New Due With {.PersonId = personId, .Amount = amount, .DuesDate = dueDate, .DuesKindId = 1, .GroupId = 1}}, 1, Cs)(0).Id
+    End Function
+
+    ' J79: a receipt spread over the payer's dues, the oldest first, with what is locked of his
+    ' credit kept out of it.
+    <Fact>
+    Public Sub ReceiptSettlesTheOldestDuesFirstAndLeavesLockedCredit()
+        Dim person As Integer = NewPerson(300)
+        CreditLockUnlock.Insert(person, 0, 4, 200, "1402/01/01", 1, Cs)
+        Dim later As Integer = NewDue(person, 700, "1402/02/10")
+        Dim older As Integer = NewDue(person, 500, "1402/01/10")
+        Using form As New optDaryafteVajh()
+            Assert.Equal(0, Dialogs.Answer(DialogResult.OK, Sub() form.Show()))
+            Part(Of ToggleSwitch)(form, "tsPrintResid").IsOn = False
+            Part(Of PersonSelector)(form, "PersonSelector1").EditValue = person
+            Assert.Equal(100.0, CDbl(Part(Of TextEdit)(form, "txtOldCredit").EditValue))
+            Part(Of PersianDatePicker.PersianDatePicker)(form, "PersianDatePickerRecDate").PersianText.Text = PersianTools.GetPersianDate(Now)
+            Part(Of CalcEdit)(form, "CalcEditMoney").EditValue = 900
+            Assert.Equal(0, Click(form, "btnPay"))
+        End Using
+        Assert.Equal({0.0, 200.0}, {Remaining(older), Remaining(later)})
+        Assert.Equal(200.0, Credit(person))
+        Assert.Equal(900.0, Database.Scalar("SELECT Amount FROM RecMoney WHERE PayerID = ?", person))
+    End Sub
+
+    Private Function Remaining(ByVal dueId As Integer) As Double
+        Dim due = Dues.GetDueEntity(dueId, Cs)
+        Return due.Amount.Value - due.PaidAmount.Value
+    End Function
+
 End Class
