@@ -132,9 +132,7 @@ namespace DevExpress.XtraEditors.Repository
         internal virtual bool TryParseText(string text, out object value)
         {
             value = text;
-            if (!IsNumeric) return true;
-            value = null;
-            if (string.IsNullOrWhiteSpace(text)) return true;
+            if (!IsNumeric || string.IsNullOrWhiteSpace(text)) return true;
             decimal number;
             if (!decimal.TryParse(text, NumberStyles.Any, CultureInfo.CurrentCulture, out number)) return false;
             value = number;

@@ -70,6 +70,7 @@ namespace DevExpress.XtraGrid
         internal void ShowColumns(IEnumerable<DataGridViewColumn> columns)
         {
             bool mirror = RightToLeft == RightToLeft.Yes && Type.GetType("Mono.Runtime") != null;
+            FirstColumn = null; // the columns are shown anew (Mono's Columns.Clear tells no column of its removal)
             foreach (DataGridViewColumn column in columns)
             {
                 if (mirror) Columns.Insert(0, column);
