@@ -150,6 +150,18 @@ Public Class DuesTests
     End Sub
 
     <Fact>
+    Public Sub DiscountsListCancelsADiscount()
+        Dim due As Integer = NewDue(NewOwner("A1"), NewKind(), 1000)
+        Discounts.Add(New Discount With {.DuesID = due, .Amount = 300}, 1, Database.ConnectionString)
+        Using form As New optDiscounts()
+            form.Show()
+            Answer(Sub() Find(form, "btnCancel").PerformClick(), DialogResult.Yes)
+        End Using
+        Assert.Equal(1L, Database.Scalar("SELECT COUNT(*) FROM Discount WHERE Canceled = 1"))
+        Assert.Equal(1000L, Database.Scalar("SELECT CAST(Amount AS INT) FROM Dues WHERE Id = ?", due))
+    End Sub
+
+    <Fact>
     Public Sub DiscountsListStoresAComment()
         Dim due As Integer = NewDue(NewOwner("A1"), NewKind(), 1000)
         Discounts.Add(New Discount With {.DuesID = due, .Amount = 300}, 1, Database.ConnectionString)

@@ -15,7 +15,7 @@ namespace DevExpress.XtraEditors
     {
         internal static bool IsNull(object value) { return value == null || value is DBNull; }
 
-        internal static bool IsTrue(object value) { return !IsNull(value) && Convert.ToBoolean(value, CultureInfo.InvariantCulture); }
+        internal static bool IsTrue(object value) { bool b; return value is string ? bool.TryParse((string)value, out b) && b : !IsNull(value) && Convert.ToBoolean(value, CultureInfo.InvariantCulture); }
 
         /// <summary>The value as a number, when it is one (an enum counts); else null.</summary>
         internal static decimal? ToNumber(object value)
