@@ -324,4 +324,47 @@ Public Class ReportFormsTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub TheFinancialBalanceSumsItsLinesToTheBalanceAndPrints()
+        NewAccount()
+        Using report As New rptTarazMali()
+            report.Show()
+            Find(report, "PersianDatePicker1").PersianText.Text = "1402/01/01"
+            Find(report, "PersianDatePicker2").PersianText.Text = "1402/12/29"
+            Find(report, "btnCalc").PerformClick()
+            Dim lines As DataTable = Find(report, "grdResult").DataSource
+            Assert.Equal(1300.0, lines.Rows.Cast(Of DataRow).Sum(Function(line) CDbl(line("ColRemained"))))
+            Assert.Equal("1,300", Find(report, "txtStockRemained").Text)
+            Assert.Contains("1000", Previewed(Sub() Find(report, "DropDownButtonPrint").PerformClick()))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TheDebtorsAreThoseWhoseDuesAreMoreThanTheirCredit()
+        Dim debtor = NewUnit("A1", "Owner1")
+        Dim covered = NewUnit("A2", "Owner2")
+        Database.Insert("UPDATE Persons SET Credit = 200 WHERE ID = ?", debtor.Owner)
+        Database.Insert("UPDATE Persons SET Credit = 500 WHERE ID = ?", covered.Owner)
+        Database.Insert("INSERT INTO Dues (DuesDate, Amount, UnitIDNew, PersonID, DuesKindID, GroupID) VALUES ('1402/05/01', 700, ?, ?, 1, 1)", debtor.Unit, debtor.Owner)
+        Database.Insert("INSERT INTO Dues (DuesDate, Amount, UnitIDNew, PersonID, DuesKindID, GroupID) VALUES ('1402/05/01', 300, ?, ?, 1, 1)", covered.Unit, covered.Owner)
+        Using report As New rptBedehkaran()
+            report.Show()
+            Assert.Equal({"Owner1|700|500"}, Rows(Find(report, "grdResult"), "Col4", "Col7", "Col6"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TheCreditorsAreOwedWhatTheirCostsAskBeyondWhatWasPaid()
+        Dim contractor As Integer = Database.Insert("INSERT INTO Persons (Name) VALUES ('Contractor1')")
+        Database.Insert("INSERT INTO Persons (Name, Credit) VALUES ('Member1', 300)")
+        Database.Insert("INSERT INTO Cost (CostKindID, GroupID, Amount, MoneyT, CostDate, Contractor) VALUES (1, 1, 900, 400, '1402/02/01', ?)", contractor)
+        Using report As New rptBestankaran()
+            report.Show()
+            Find(report, "chkOnlyContractors").Checked = False
+            Assert.Equal({"Contractor1|500", "Member1|300"}, Rows(Find(report, "grdResult"), "Name", "Kasti"))
+            Find(report, "chkOnlyContractors").Checked = True
+            Assert.Equal({"Contractor1|500"}, Rows(Find(report, "grdResult"), "Name", "Kasti"))
+        End Using
+    End Sub
+
 End Class
