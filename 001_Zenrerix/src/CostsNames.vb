@@ -215,3 +215,117 @@ Partial Class optHazinehAddPayment
         End Property
     End Class
 End Class
+
+''' <summary>
+''' The costs workspace's texts, setting keys, registry names and the columns of its costs and of
+''' the voucher it prints.
+''' </summary>
+Partial Class optHazineha
+    Private Shadows Const Enter As String = vbCrLf
+    Private Const tMsg_Error As String = "{0}" & vbCrLf & "{1}"
+    Private Const tID As String = "ID"
+    Private Const tSeparator_1_1 As String = "/"
+    Private Const tDateRanges_AllDays As String = "همه"
+    Private Const fa1 As String = tDateRanges_AllDays
+    Private ReadOnly fa5 As String = My.Resources.optDaramadHazinehInputPeriod_Month
+    Private Const CostsListPeriod As String = "DaramadHazineh"
+    Private Const LastSixMonths As String = "DaramadHazineh_Period"
+    Private Const ShowFilterRow As String = "optHazineha_ShowAutoFilterRow"
+    Private Const ShowSystematics As String = "optHazineha_ShowSystematics"
+    Private ReadOnly SNo As String = A.i.hh(14568)
+    Private Const SysLanguage As String = "SysLanguage"
+    Private Const ReportsDir As String = "ResidHazinehReportFile"
+    Private ReadOnly buildingDir As String = A.k.lhn & IO.Path.DirectorySeparatorChar
+    Private Const DocsIcon As String = "DocsIcon.png"
+    Private Const SubKeyName As String = "Software\SAP\Settings"
+    Private Const FormSearchSize As String = "ReportWinState"
+    Private Const FormSearchDefaultSize As String = My.Language.Maximize
+    Private Const FormRecurringCostSize As String = My.Language.optRecurringCostsInsertFormSize
+    Private Const MarkX As String = My.Language.VirgoolSplitter
+    Private Const Marks5 As String = " ریال"
+    Private Const Marks6 As String = " - "
+    Private Const Marks8 As String = " شماره: "
+    Private Const Marks9 As String = " از حساب: "
+    Private Const Marks10 As String = " چک: "
+    Private Const Marks11 As String = "نام: "
+    Private Const Marks12 As String = "کد ملی: "
+    Private Const Marks13 As String = "کد اقتصادی: "
+    Private Const Marks14 As String = " نشانی: "
+
+    Private Shared ReadOnly Property BuildingPasswd As Integer
+        Get
+            Return A.k.lho
+        End Get
+    End Property
+
+    Private Shared Function LanguageSupport(ByVal key As String, ByVal defaultValue As String) As String
+        Return A.l.lwc(key, defaultValue)
+    End Function
+
+    Private NotInheritable Class SecNames
+        Public Shared ReadOnly Property SpendingsList As Integer
+            Get
+                Return A.k.lhp
+            End Get
+        End Property
+    End Class
+
+    Private NotInheritable Class Messages
+        Public Const Message6 As String = "عملیات انجام نشد."
+        Public Const MessageTitle1 As String = "خطا"
+        Public Const Message20 As String = "هزینه سیستمی حذف نمی‌شود."
+        Public Const QuestionMessage10 As String = "هزینه حذف شود؟"
+        Public Const Message73 As String = "این هزینه از انتقال بین حساب‌ها است و حذف نمی‌شود."
+        Public Const Question33 As String = "این هزینه در شارژ واحدها آمده است. باز هم حذف شود؟"
+        Public Const Message27 As String = "این هزینه با وام شماره "
+        Public Const Message29 As String = " تهاتر شده است و حذف نمی‌شود."
+        Public Const Message30 As String = "تاریخ هزینه الزامی است"
+        Public Const Message24 As String = "مبلغ هزینه الزامی است"
+        Public Const Message74 As String = "تغییرات ذخیره شدند."
+    End Class
+
+    Private NotInheritable Class Captions
+        Public Const Caption6 As String = "حذف هزینه"
+        Public Const Caption13 As String = "خطا"
+        Public Const Caption14 As String = "ذخیره"
+        Public Const Caption15 As String = "ResidHazinehSystemCaption"
+    End Class
+
+    ''' <summary>
+    ''' The columns of the costs list (CostsAndPayments.GetCosts) that a save reads back.
+    ''' </summary>
+    Private NotInheritable Class CostFields
+        Public Const ExpId As String = "ExpID"
+        Public Const Amount As String = "Amount"
+        Public Const CostDate As String = "CostDate"
+        Public Const GroupId As String = "GroupId"
+        Public Const CostKindId As String = "CostKindId"
+        Public Const Comment As String = "Comment"
+        Public Const StartDate As String = "StartDate"
+        Public Const FinishDate As String = "FinishDate"
+        Public Const GroupUsage As String = "GroupUsage"
+    End Class
+
+    ''' <summary>
+    ''' The columns of the voucher's data (Reports.ResidHazinehhaDataSet) under the names the
+    ''' workspace gives them.
+    ''' </summary>
+    Private NotInheritable Class ReportResidHazineha
+        Public Const ExpId As String = "expenseID"
+        Public Const Contractor As String = "PaydTo"
+        Public Const Icon As String = "Logo"
+        Public Const System As String = "LogoTitle"
+        Public Const PageTitle As String = "PageTitle"
+        Public Const YearMonth As String = "CreateDate"
+        Public Const ExpenseKind As String = "ExpenseKind"
+        Public Const Value As String = "CostTotalAmount"
+        Public Const ValueHReadable As String = "totalAmount"
+        Public Const PaidValue As String = "CostsSumAmount"
+        Public Const Comment As String = "CostDescription"
+        Public Const PaymentValue As String = "transsalaryamount"
+        Public Const RemainValue As String = "totaldiscountamount"
+        Public Const PaymentDate As String = "CostPayCreateDate"
+        Public Const PaymentMethod As String = "PayMethod"
+        Public Const ReportDate As String = "costtext"
+    End Class
+End Class

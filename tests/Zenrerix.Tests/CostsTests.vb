@@ -5,7 +5,7 @@ Imports Zenrerix.Core.Access
 ''' <summary>
 ''' The costs jobs through their own forms on a fresh database, as the program opens them.
 ''' </summary>
-Partial Public Class CostsTests
+Public Class CostsTests
     Implements IDisposable
 
     Private ReadOnly Database As New TestDatabase()
@@ -59,6 +59,21 @@ Partial Public Class CostsTests
             Dialogs.Answer(Sub() dialog.ShowDialog(), Sub(window)
                                                           If TypeOf window Is XtraForm Then reply(window) Else window.DialogResult = DialogResult.Yes
                                                       End Sub)
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' Opens the costs workspace with the cost focused, runs the work on it and answers the
+    ''' windows it opens with reply.
+    ''' </summary>
+    Private Shared Sub OnCost(ByVal costId As Integer, ByVal work As Action(Of optHazineha), ByVal reply As Action(Of Form))
+        Using workspace As New optHazineha()
+            workspace.Show()
+            Dim view As Object = Member(workspace, "grdviewExpense")
+            view.FocusedRowHandle = view.LocateByValue("ExpID", costId)
+            Dialogs.Answer(Sub() work(workspace), Sub(window)
+                                                      If TypeOf window Is XtraForm Then reply(window) Else window.DialogResult = DialogResult.Yes
+                                                  End Sub)
         End Using
     End Sub
 
@@ -266,6 +281,32 @@ Partial Public Class CostsTests
                End Sub)
         ' 15 is 10 at 100 and 5 at 150; 5 is 5 at 100.
         Assert.Equal("1750|500", Database.Scalar("SELECT GROUP_CONCAT(CAST(Amount AS INT), '|') FROM (SELECT Amount FROM Dues WHERE CostID = ? ORDER BY UnitIDNew)", cost))
+    End Sub
+
+    <Fact>
+    Public Sub ADiscountAfterPaymentMakesWhatWasOverpaidADueOfTheContractor()
+        Dim contractor As Integer = Database.Insert("INSERT INTO Persons (Name, Credit) VALUES ('Lift company', 0)")
+        Dim cost As Integer = NewCost(1000, contractor:=contractor)
+        Database.Insert("INSERT INTO ExpensePaymentHistory (CostID, PayDate, Amount, PayKind) VALUES (?, '1402/01/01', 1000, '0')", cost)
+        Database.Insert("UPDATE Cost SET MoneyT = 1000, Paid = 1 WHERE id = ?", cost)
+        Shown(New optHazinehDiscountAfterPayment With {.CostId = cost},
+               Sub(window)
+                   Member(window, "CalcEditDiscountAmount").EditValue = 200.0
+                   Member(window, "btnSave").PerformClick()
+               End Sub)
+        Assert.Equal(800.0, Database.Scalar("SELECT Amount FROM Cost WHERE id = ?", cost))
+        Assert.Equal(200.0, Database.Scalar("SELECT Amount FROM Dues WHERE CostID = ? AND PersonID = ?", cost, contractor))
+    End Sub
+
+    <Fact>
+    Public Sub TheWorkspaceStoresEditedCostsAndDeletesOne()
+        Dim costs() As Integer = {NewCost(1000), NewCost(500, "Cleaning")}
+        OnCost(costs(0), Sub(workspace)
+                             CType(Member(workspace, "grdExpenses").DataSource, DataTable).Rows(1)("Amount") = 600.0
+                             Member(workspace, "btnSaveChanges").PerformClick()
+                             Member(workspace, "btnDelete").PerformClick()
+                         End Sub, Nothing)
+        Assert.Equal("600", Database.Scalar("SELECT GROUP_CONCAT(CAST(Amount AS INT)) FROM Cost"))
     End Sub
 
 End Class
