@@ -20,7 +20,6 @@ Partial Public Class coreMain
     ''' The stage the start has reached.
     ''' </summary>
     Private _sLoading As String
-    Private _AllPersons As DataTable
     ''' <summary>
     ''' The rows of the notifications panel: the welcome and the reminders.
     ''' </summary>

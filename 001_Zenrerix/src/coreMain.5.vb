@@ -48,7 +48,7 @@ Partial Public Class coreMain
         ' or database copy happens on this path. Any unit count above _LicenseUserCount (10) ends
         ' the app before login.
         If Units.GetUnitsCount(_CurrentDB.ConnectionString) > _LicenseUserCount Then End
-        _AllPersons = Persons.GetPersons(_CurrentDB.ConnectionString)
+        AppEntity.Persons = Persons.GetPersons(_CurrentDB.ConnectionString)
 
         _sLoading = G("String.Starting")
 
@@ -91,8 +91,9 @@ Partial Public Class coreMain
         End If
 
 
-        ' If the setting is missing, it counts as No, so all four panels start auto-hidden.
-        If _GetSetting(G("res.db.table.Setting.field.ShowQuickAccessDockPanels"), G("Text.No")) = G("Text.No") Then
+        ' If the setting is missing, it counts as No, so all four panels start auto-hidden. The
+        ' settings form stores the hidden yes and no values.
+        If _GetSetting(G("res.db.table.Setting.field.ShowQuickAccessDockPanels"), Globals.OtherSettings.No) = Globals.OtherSettings.No Then
             DockPanelQuickAccessToPerson.Visibility = DevExpress.XtraBars.Docking.DockVisibility.AutoHide
             DockPanelQuickAccessToUnit.Visibility = DevExpress.XtraBars.Docking.DockVisibility.AutoHide
             DockPanelQuickSearch.Visibility = DevExpress.XtraBars.Docking.DockVisibility.AutoHide

@@ -157,7 +157,7 @@ namespace Zenrerix.DALAccess.Tests
 			new DataAccessAdapter(_connectionString).FetchTypedView(persons, bucket);
 			Assert.Equal(1, persons.Count);
 			Person1Row administrator = (Person1Row)persons.Rows[0];
-			Assert.Equal("admin", administrator.Password);
+			Assert.Equal("<PASSWORD>", administrator.Password);
 			Assert.True(administrator.IsInsertDateNull());
 		}
 	}

@@ -27,7 +27,7 @@ Public Class PeopleSetupTests
     <Fact>
     Public Sub FirstStartUserLogsInWithHisPasswordAndRole()
         Dim user As Person = Persons.GetPersonByUserName("administrator", Cs)
-        Assert.Equal("admin", user.Password)
+        Assert.Equal("<PASSWORD>", user.Password)
         Assert.Equal(1, user.Id)
         Assert.True(Persons.GetUserRole(user.Id, Cs) > 0)
         Assert.Null(Persons.GetPersonByUserName("admin", Cs))

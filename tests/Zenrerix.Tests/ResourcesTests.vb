@@ -26,7 +26,7 @@ Public Class ResourcesTests
         Dim wanting As New List(Of String)
         For Each formType In program.GetTypes().Where(Function(t) GetType(Control).IsAssignableFrom(t) AndAlso Not t.IsAbstract AndAlso t.GetConstructor(Type.EmptyTypes) IsNot Nothing)
             Try
-                CType(Activator.CreateInstance(formType), Control).Dispose()
+                Dialogs.Answer(Sub() CType(Activator.CreateInstance(formType), Control).Dispose())
             Catch ex As TargetInvocationException
                 Dim cause As Exception = ex
                 While cause IsNot Nothing AndAlso Not TypeOf cause Is MissingManifestResourceException

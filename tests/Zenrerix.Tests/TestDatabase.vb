@@ -17,7 +17,9 @@ Public NotInheritable Class TestDatabase
         End Get
     End Property
 
-    Public Sub New()
+    ''' <param name="location">The file to make it in, in place of a new temporary file.</param>
+    Public Sub New(Optional ByVal location As String = Nothing)
+        If location IsNot Nothing Then File = location : IO.File.Delete(location)
         Insert(IO.File.ReadAllText(Path.Combine(Path.GetDirectoryName(GetType(TestDatabase).Assembly.Location), "Zenrerix.sql")))
     End Sub
 

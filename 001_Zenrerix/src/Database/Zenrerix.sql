@@ -1082,10 +1082,10 @@ CREATE VIEW "Transactions" AS SELECT "CostDate" AS "ExpenseDate", "Amount", '' A
 CREATE VIEW "Payments" AS SELECT "RecDate" AS "PaidDate", "Amount" AS "PaidAmount" FROM "RecMoney" WHERE "isCancel" = 0;
 
 -- First start: the complex as group 1 (the settings form renames it), and one user who can log in:
--- administrator / admin, in the administrators' role.
+-- administrator, in the administrators' role, with the password the login form holds (its box is read-only).
 INSERT INTO "Groups" ("ID", "Name") VALUES (1, 'مجتمع');
 INSERT INTO "Roles" ("ID", "RoleName") VALUES (1, 'مدیر');
-INSERT INTO "Persons" ("ID", "Name", "UserName", "Password", "Active_", "IsOwner_") VALUES (1, 'مدیر سیستم', 'administrator', 'admin', 1, 0);
+INSERT INTO "Persons" ("ID", "Name", "UserName", "Password", "Active_", "IsOwner_") VALUES (1, 'مدیر سیستم', 'administrator', '<PASSWORD>', 1, 0);
 INSERT INTO "PersonRole" ("PersonID", "RoleID") VALUES (1, 1);
 
 -- people-setup
