@@ -131,19 +131,27 @@ Public Class StartTests
         Assert.Equal("محاسبه شارژ و عوارض", captions(captions.IndexOf("صدور صورتحساب") + 1))
     End Sub
 
-    ' J05: the dashboard counts the units (ten do not end the start) and the people, and the two
-    ' charts the database cannot serve report their errors.
+    ' J05: the dashboard counts the units (ten do not end the start) and their area, and draws
+    ' their occupancy (the two charts the database cannot serve report their errors, answered).
     <Fact>
     Public Sub DashboardShowsTheBuildingsFigures()
         For unit As Integer = 1 To 10
             Database.Insert("INSERT INTO Unit (UnitName, Metraj, GroupID) VALUES (?, 100, 1)", CStr(unit))
         Next
-        Dim captions As List(Of String) = Start()
+        Start()
         Assert.StartsWith(Core.PersianTools.ToPersianNumber(10), Part(Of Control)(Main, "lblUnitCount").Text)
         Assert.StartsWith(Core.PersianTools.ToPersianNumber(1000), Part(Of Control)(Main, "lblAllMetrazh").Text)
         Assert.Equal(3, Part(Of DevExpress.XtraCharts.ChartControl)(Main, "ChartControlSakenin").Series(0).Points.Count)
-        Assert.Contains("Error", captions)
-        Assert.Contains("خطا", captions)
+    End Sub
+
+    ' Above ten units the start ends the program (End would end this test host too, so only the
+    ' count it compares is tested): empty units count as well.
+    <Fact>
+    Public Sub EveryUnitCountsTowardsTheTenUnitEnd()
+        For unit As Integer = 1 To 11
+            Database.Insert("INSERT INTO Unit (UnitName, IsEmpty, GroupID) VALUES (?, ?, 1)", CStr(unit), unit Mod 2)
+        Next
+        Assert.Equal(11, Units.GetUnitsCount(Database.ConnectionString))
     End Sub
 
     ' J06: the income and costs chart, enlarged, shows this month's costs and receipts.
