@@ -59,14 +59,13 @@ Public Class StartTests
     End Function
 
     ''' <summary>
-    ''' The login form after a user typed the name, and the password where one is given (else the
-    ''' form's own read-only password stays), and pressed OK.
+    ''' The login form after a user typed the name and the password and pressed OK.
     ''' </summary>
-    Private Shared Function LogIn(ByVal userName As String, Optional ByVal password As String = Nothing) As corePassword
+    Private Shared Function LogIn(ByVal userName As String, ByVal password As String) As corePassword
         Dim form As New corePassword()
         form.Show()
         form.Controls.Find("txtUsername", True)(0).Text = userName
-        If password IsNot Nothing Then form.Controls.Find("txtPassword", True)(0).Text = password
+        form.Controls.Find("txtPassword", True)(0).Text = password
         CType(form.Controls.Find("btnOK", True)(0), DevExpress.XtraEditors.SimpleButton).PerformClick()
         Return form
     End Function
