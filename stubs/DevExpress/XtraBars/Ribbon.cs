@@ -82,7 +82,7 @@ namespace DevExpress.XtraBars.Ribbon
             if (tabs.TabCount > 0) return;
             foreach (RibbonPage page in Pages)
             {
-                var row = new FlowLayoutPanel { Dock = DockStyle.Fill, WrapContents = false, FlowDirection = RightToLeft == RightToLeft.Yes ? FlowDirection.RightToLeft : FlowDirection.LeftToRight };
+                var row = new FlowLayoutPanel { Dock = DockStyle.Fill, WrapContents = false, AutoScroll = true, FlowDirection = RightToLeft == RightToLeft.Yes ? FlowDirection.RightToLeft : FlowDirection.LeftToRight };
                 foreach (RibbonPageGroup group in page.Groups)
                 {
                     var strip = new ToolStrip { GripStyle = ToolStripGripStyle.Hidden, Dock = DockStyle.Fill, ImageScalingSize = new Size(32, 32) };
