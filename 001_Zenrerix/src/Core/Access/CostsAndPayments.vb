@@ -341,8 +341,8 @@ Namespace Core.Access
             Dim values As New List(Of Object)
             Dim where As String = "WHERE (? = 1 OR IFNULL(k.IsSystematic, 0) = 0) AND (? = 0 OR c.Paid = 0) AND (? = 0 OR c.Contractor = ?) AND (? = '' OR c.CostDate >= ?) AND (? = '' OR c.CostDate <= ?) AND (? = 0 OR c.GroupID = ?)"
             values.AddRange({showSystematics, onlyNotPaid, personId, personId, If(fromDate, ""), If(fromDate, ""), If(toDate, ""), If(toDate, ""), groupId, groupId})
-            If groupIds.Count > 0 Then where &= " AND c.GroupID IN (" & String.Join(", ", groupIds.Select(Function(x) "?")) & ")" : values.AddRange(groupIds.Cast(Of Object))
-            If costKindIds.Count > 0 Then where &= " AND c.CostKindID IN (" & String.Join(", ", costKindIds.Select(Function(x) "?")) & ")" : values.AddRange(costKindIds.Cast(Of Object))
+            If groupIds.Count > 0 Then where &= " AND c.GroupID IN (" & Marks(groupIds.Count) & ")" : values.AddRange(groupIds.Cast(Of Object))
+            If costKindIds.Count > 0 Then where &= " AND c.CostKindID IN (" & Marks(costKindIds.Count) & ")" : values.AddRange(costKindIds.Cast(Of Object))
             Select Case status
                 Case DivisionStatus.Divided : where &= " AND c.Divided = 1"
                 Case DivisionStatus.OnlyHaveNotPaid : where &= " AND c.Paid = 0"

@@ -43,8 +43,9 @@ Namespace Core.Access
         ''' The id the value holds; 0, Nothing and DBNull are none.
         ''' </summary>
         Friend Shared Function Id(ByVal value As Object) As Integer?
-            If value Is Nothing OrElse IsDBNull(value) OrElse CInt(value) = 0 Then Return Nothing
-            Return CInt(value)
+            Dim read As Integer = DbInteger(value)
+            If read = 0 Then Return Nothing
+            Return read
         End Function
 
         ''' <summary>

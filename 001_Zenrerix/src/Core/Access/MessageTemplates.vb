@@ -28,9 +28,7 @@ Namespace Core.Access
         End Function
 
         Private Shared Function Text(ByVal connectionString As String, ByVal query As String, ByVal templateId As Integer) As String
-            Dim value As Object = Sql.Scalar(connectionString, query, templateId)
-            If value Is Nothing OrElse IsDBNull(value) Then Return ""
-            Return CStr(value)
+            Return DbString(Sql.Scalar(connectionString, query, templateId))
         End Function
 
         ''' <summary>

@@ -6,7 +6,7 @@ Namespace Core.Access
 
     ''' <summary>
     ''' What the classes of this namespace do alike with what they read and store: rows become
-    ''' plain objects, missing values defaults, entities are fetched, and stored with who added or
+    ''' plain objects, entities are fetched, and stored with who added or
     ''' changed them and when.
     ''' </summary>
     Friend Module Records
@@ -26,14 +26,6 @@ Namespace Core.Access
                 items.Add(item)
             Next
             Return items
-        End Function
-
-        ''' <summary>
-        ''' The value read, or defaultValue where the database gave none (no row, or NULL).
-        ''' </summary>
-        Public Function ValueOr(Of T)(ByVal value As Object, ByVal defaultValue As T) As T
-            If value Is Nothing OrElse IsDBNull(value) Then Return defaultValue
-            Return CType(Convert.ChangeType(value, GetType(T)), T)
         End Function
 
         ''' <summary>

@@ -56,26 +56,6 @@ Namespace Core.Access
 
 #Region " Reading "
 
-        Private Shared Function DbDouble(ByVal value As Object) As Double
-            Return If(IsDBNull(value) OrElse value Is Nothing, 0, Convert.ToDouble(value))
-        End Function
-
-        Private Shared Function DbInteger(ByVal value As Object) As Integer
-            Return If(IsDBNull(value) OrElse value Is Nothing, 0, Convert.ToInt32(value))
-        End Function
-
-        Private Shared Function DbString(ByVal value As Object) As String
-            Return If(IsDBNull(value) OrElse value Is Nothing, "", value.ToString())
-        End Function
-
-        Private Shared Function DbBoolean(ByVal value As Object) As Boolean
-            Return Not (IsDBNull(value) OrElse value Is Nothing) AndAlso Convert.ToBoolean(value)
-        End Function
-
-        Private Shared Function Marks(ByVal count As Integer) As String
-            Return String.Join(", ", Enumerable.Repeat("?", count))
-        End Function
-
         Private Shared Function NewTable(ByVal name As String, ByVal ParamArray columns() As Object) As DataTable
             Dim table As New DataTable(name)
             For i As Integer = 0 To columns.Length - 1 Step 2

@@ -1,25 +1,33 @@
 Namespace Core.Access
 
     ''' <summary>
-    ''' A value read from the database as the dues and payments classes use it, with DBNull (or
-    ''' Nothing) read as 0, "" or False.
+    ''' A value read from the database, with DBNull (or Nothing) read as a default: the one the
+    ''' caller names, or 0, "" or False.
     ''' </summary>
     Friend Module RowValues
 
+        ''' <summary>
+        ''' The value read, or defaultValue where the database gave none (no row, or NULL).
+        ''' </summary>
+        Public Function ValueOr(Of T)(ByVal value As Object, ByVal defaultValue As T) As T
+            If value Is Nothing OrElse IsDBNull(value) Then Return defaultValue
+            Return CType(Convert.ChangeType(value, GetType(T)), T)
+        End Function
+
         Friend Function DbDouble(ByVal value As Object) As Double
-            Return If(IsDBNull(value) OrElse value Is Nothing, 0, Convert.ToDouble(value))
+            Return ValueOr(value, 0.0)
         End Function
 
         Friend Function DbInteger(ByVal value As Object) As Integer
-            Return If(IsDBNull(value) OrElse value Is Nothing, 0, Convert.ToInt32(value))
+            Return ValueOr(value, 0)
         End Function
 
         Friend Function DbString(ByVal value As Object) As String
-            Return If(IsDBNull(value) OrElse value Is Nothing, "", value.ToString())
+            Return ValueOr(value, "")
         End Function
 
         Friend Function DbBoolean(ByVal value As Object) As Boolean
-            Return Not (IsDBNull(value) OrElse value Is Nothing) AndAlso Convert.ToBoolean(value)
+            Return ValueOr(value, False)
         End Function
 
         ''' <summary>

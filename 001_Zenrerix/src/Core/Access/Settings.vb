@@ -18,9 +18,7 @@ Namespace Core.Access
         End Function
 
         Friend Shared Function GetSettingValue(ByVal key As String, ByVal defaultValue As String, ByVal connectionString As String) As String
-            Dim value As Object = Sql.Scalar(connectionString, "SELECT VValue FROM Settings WHERE Variable = ?", key)
-            If value Is Nothing OrElse IsDBNull(value) Then Return defaultValue
-            Return CStr(value)
+            Return ValueOr(Sql.Scalar(connectionString, "SELECT VValue FROM Settings WHERE Variable = ?", key), defaultValue)
         End Function
 
         ''' <summary>
