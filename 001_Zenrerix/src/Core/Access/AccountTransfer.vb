@@ -70,7 +70,7 @@ Namespace Core.Access
                 transfer.UpdatePersonId = userId
                 adapter.SaveEntity(transfer)
 
-                Dim cost As CostEntity = Ledger.GetCost(adapter, costId)
+                Dim cost As CostEntity = Stored.Fetched(adapter, New CostEntity(costId))
                 cost.Amount = amount
                 cost.CostDate = transferDate
                 cost.Comment = sourceComment
@@ -87,7 +87,7 @@ Namespace Core.Access
                     adapter.SaveEntity(cost)
                 End If
 
-                Dim due As DueEntity = Ledger.GetDue(adapter, duesId)
+                Dim due As DueEntity = Stored.Fetched(adapter, New DueEntity(duesId))
                 due.Amount = amount
                 due.DuesDate = transferDate
                 due.Comments = targetComment
@@ -100,7 +100,7 @@ Namespace Core.Access
                     receipt.ReferenceId = referenceId
                     receipt.Comment = targetComment
                     adapter.SaveEntity(receipt)
-                    For Each detail As RecMoneyDetailEntity In Ledger.Fetch(Of RecMoneyDetailEntity)(adapter, RecMoneyDetailFields.RecMoneyId, receipt.Id)
+                    For Each detail As RecMoneyDetailEntity In Stored.Collection(Of RecMoneyDetailEntity)(adapter, RecMoneyDetailFields.RecMoneyId = receipt.Id)
                         detail.PartialAmount = amount
                         detail.PayDate = transferDate
                         adapter.SaveEntity(detail)
@@ -121,7 +121,7 @@ Namespace Core.Access
             Using adapter As DataAccessAdapter = Ledger.Begin(connectionString)
                 Dim transfer As New AccountTransferEntity(transferId)
                 adapter.FetchEntity(transfer)
-                For Each payment As ExpensePaymentHistoryEntity In Ledger.Fetch(Of ExpensePaymentHistoryEntity)(adapter, ExpensePaymentHistoryFields.AccountTransferId, transferId)
+                For Each payment As ExpensePaymentHistoryEntity In Stored.Collection(Of ExpensePaymentHistoryEntity)(adapter, ExpensePaymentHistoryFields.AccountTransferId = transferId)
                     payment.AccountTransferId = Nothing
                     adapter.SaveEntity(payment)
                 Next

@@ -38,7 +38,7 @@ Namespace Core.Access
             entity.Name = account.Name
             entity.Enabled = account.Enabled
             entity.InitialAmount = account.InitialAmount
-            SaveNew(entity, userId, connectionString)
+            Stored.Save(entity, userId, connectionString)
             Return entity.Id
         End Function
 

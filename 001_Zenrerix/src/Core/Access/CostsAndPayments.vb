@@ -66,27 +66,27 @@ Namespace Core.Access
         ''' Returns the cost's id, which ID then holds.
         ''' </summary>
         Public Function AddExpensePayment(ByVal userId As Integer, ByVal connectionString As String) As Integer
-            Return Stored.InTransaction(connectionString,
-                Function(adapter)
-                    Dim cost As New CostEntity With {.CostKindId = OrNothing(CostKindId), .Amount = Amount, .CostDate = CostDate, .StartDate = StartDate, .FinishDate = FinishDate,
-                        .Comment = CommentForExpense, .GroupId = GroupID, .GroupUsage = GroupUsage, .Subscription = SubscriptionAmount, .Branch = Branch,
-                        .Contractor = OrNothing(Contractor), .ProjectId = OrNothing(Project), .MoneyT = 0, .InsertPersonId = userId}
-                    adapter.SaveEntity(cost)
-                    ID = cost.Id
-                    For Each bought As Object In If(Assets, New Object() {})
-                        Dim asset As New AssetEntity With {.AssetTypeId = CInt(bought.AssetTypeId), .GroupId = GroupID, .CountAmount = CDbl(bought.Count), .InsertPersonId = userId}
-                        adapter.SaveEntity(asset)
-                        Dim serial As AssetSerialEntity = Nothing
-                        If CStr(bought.Serial) & CStr(bought.Number) <> "" Then
-                            serial = New AssetSerialEntity With {.AssetId = asset.Id, .SerialNumber = CStr(bought.Serial), .AssetNumber = CStr(bought.Number), .InsertPersonId = userId}
-                            adapter.SaveEntity(serial)
-                        End If
-                        adapter.SaveEntity(New AssetHistoryEntity With {.AssetId = asset.Id, .AssetserialId = If(serial Is Nothing, Nothing, CType(serial.Id, Integer?)), .CostId = cost.Id,
-                                                                       .Action = AssetActions.Add.ToString(), .ActionDate = CostDate, .CountAmount = asset.CountAmount, .InsertPersonId = userId})
-                    Next
-                    If PaidAmount > 0 Then Pay(adapter, cost, userId)
-                    Return ID
-                End Function)
+            Using adapter As DataAccessAdapter = Ledger.Begin(connectionString)
+                Dim cost As New CostEntity With {.CostKindId = OrNothing(CostKindId), .Amount = Amount, .CostDate = CostDate, .StartDate = StartDate, .FinishDate = FinishDate,
+                    .Comment = CommentForExpense, .GroupId = GroupID, .GroupUsage = GroupUsage, .Subscription = SubscriptionAmount, .Branch = Branch,
+                    .Contractor = OrNothing(Contractor), .ProjectId = OrNothing(Project), .MoneyT = 0, .InsertPersonId = userId}
+                adapter.SaveEntity(cost)
+                ID = cost.Id
+                For Each bought As Object In If(Assets, New Object() {})
+                    Dim asset As New AssetEntity With {.AssetTypeId = CInt(bought.AssetTypeId), .GroupId = GroupID, .CountAmount = CDbl(bought.Count), .InsertPersonId = userId}
+                    adapter.SaveEntity(asset)
+                    Dim serial As AssetSerialEntity = Nothing
+                    If CStr(bought.Serial) & CStr(bought.Number) <> "" Then
+                        serial = New AssetSerialEntity With {.AssetId = asset.Id, .SerialNumber = CStr(bought.Serial), .AssetNumber = CStr(bought.Number), .InsertPersonId = userId}
+                        adapter.SaveEntity(serial)
+                    End If
+                    adapter.SaveEntity(New AssetHistoryEntity With {.AssetId = asset.Id, .AssetserialId = If(serial Is Nothing, Nothing, CType(serial.Id, Integer?)), .CostId = cost.Id,
+                                                                   .Action = AssetActions.Add.ToString(), .ActionDate = CostDate, .CountAmount = asset.CountAmount, .InsertPersonId = userId})
+                Next
+                If PaidAmount > 0 Then Pay(adapter, cost, userId)
+                adapter.Commit()
+                Return ID
+            End Using
         End Function
 
         ''' <summary>
@@ -94,7 +94,11 @@ Namespace Core.Access
         ''' left. Returns the payment's id.
         ''' </summary>
         Public Function AddPayment(ByVal userId As Integer, ByVal connectionString As String) As Integer
-            Return Stored.InTransaction(connectionString, Function(adapter) Pay(adapter, Fetch(adapter, New CostEntity(ID)), userId))
+            Using adapter As DataAccessAdapter = Ledger.Begin(connectionString)
+                Dim paymentId As Integer = Pay(adapter, Stored.Fetched(adapter, New CostEntity(ID)), userId)
+                adapter.Commit()
+                Return paymentId
+            End Using
         End Function
 
         Private Function Pay(ByVal adapter As DataAccessAdapter, ByVal cost As CostEntity, ByVal userId As Integer) As Integer
@@ -114,14 +118,6 @@ Namespace Core.Access
                 Recount(adapter, wage)
             End If
             Return payment.Id
-        End Function
-
-        ''' <summary>
-        ''' The entity read through the adapter by the key set on it.
-        ''' </summary>
-        Private Shared Function Fetch(Of T As IEntity2)(ByVal adapter As DataAccessAdapter, ByVal entity As T) As T
-            adapter.FetchEntity(entity)
-            Return entity
         End Function
 
         ''' <summary>
@@ -165,41 +161,39 @@ Namespace Core.Access
         Public Shared Sub EditPayment(ByVal paymentId As Integer, ByVal accountId As Integer, ByVal comment As String, ByVal payDate As String, ByVal payKind As String, ByVal referenceId As String, ByVal userId As Integer, ByVal connectionString As String,
                                       ByVal amount As Double, ByVal toCredit As Boolean, ByVal recMoneyId As Integer, ByVal accountTransferId As Integer)
             If Not Regex.IsMatch(If(payDate, ""), "^\d{4}/\d{2}/\d{2}$") Then Throw New Exception(WrongDate)
-            Stored.InTransaction(connectionString,
-                Function(adapter)
-                    Dim payment As ExpensePaymentHistoryEntity = Fetch(adapter, New ExpensePaymentHistoryEntity(paymentId))
-                    Dim cost As CostEntity = Fetch(adapter, New CostEntity(payment.CostId.GetValueOrDefault()))
-                    If amount >= 0 Then
-                        If amount > cost.Amount.GetValueOrDefault() - cost.MoneyT.GetValueOrDefault() + payment.Amount.GetValueOrDefault() Then Throw New Exception(MoreThanRemain)
-                        payment.Amount = amount
-                    End If
-                    payment.AccountId = OrNothing(accountId)
-                    payment.Comment = comment
-                    payment.PayDate = payDate
-                    payment.PayKind = CInt([Enum].Parse(GetType(PayMethods), payKind)).ToString()
-                    payment.ReferenceId = referenceId
-                    payment.ToCredit = toCredit
-                    payment.RecMoneyId = OrNothing(recMoneyId)
-                    payment.AccountTransferId = OrNothing(accountTransferId)
-                    payment.UpdatePersonId = userId
-                    adapter.SaveEntity(payment)
-                    Recount(adapter, cost)
-                    Return payment
-                End Function)
+            Using adapter As DataAccessAdapter = Ledger.Begin(connectionString)
+                Dim payment As ExpensePaymentHistoryEntity = Stored.Fetched(adapter, New ExpensePaymentHistoryEntity(paymentId))
+                Dim cost As CostEntity = Stored.Fetched(adapter, New CostEntity(payment.CostId.GetValueOrDefault()))
+                If amount >= 0 Then
+                    If amount > cost.Amount.GetValueOrDefault() - cost.MoneyT.GetValueOrDefault() + payment.Amount.GetValueOrDefault() Then Throw New Exception(MoreThanRemain)
+                    payment.Amount = amount
+                End If
+                payment.AccountId = OrNothing(accountId)
+                payment.Comment = comment
+                payment.PayDate = payDate
+                payment.PayKind = CInt([Enum].Parse(GetType(PayMethods), payKind)).ToString()
+                payment.ReferenceId = referenceId
+                payment.ToCredit = toCredit
+                payment.RecMoneyId = OrNothing(recMoneyId)
+                payment.AccountTransferId = OrNothing(accountTransferId)
+                payment.UpdatePersonId = userId
+                adapter.SaveEntity(payment)
+                Recount(adapter, cost)
+                adapter.Commit()
+            End Using
         End Sub
 
         ''' <summary>
         ''' Deletes the payment; the cost's paid sum follows.
         ''' </summary>
         Public Shared Sub DeletePayment(ByVal paymentId As Integer, ByVal userId As Integer, ByVal connectionString As String)
-            Stored.InTransaction(connectionString,
-                Function(adapter)
-                    Dim payment As ExpensePaymentHistoryEntity = Fetch(adapter, New ExpensePaymentHistoryEntity(paymentId))
-                    adapter.DeleteEntity(payment)
-                    Dim cost As New CostEntity(payment.CostId.GetValueOrDefault())
-                    If adapter.FetchEntity(cost) Then Recount(adapter, cost)
-                    Return payment
-                End Function)
+            Using adapter As DataAccessAdapter = Ledger.Begin(connectionString)
+                Dim payment As ExpensePaymentHistoryEntity = Stored.Fetched(adapter, New ExpensePaymentHistoryEntity(paymentId))
+                adapter.DeleteEntity(payment)
+                Dim cost As New CostEntity(payment.CostId.GetValueOrDefault())
+                If adapter.FetchEntity(cost) Then Recount(adapter, cost)
+                adapter.Commit()
+            End Using
         End Sub
 
         ''' <summary>
@@ -281,23 +275,23 @@ Namespace Core.Access
         ''' building. Returns the ids of the dues made.
         ''' </summary>
         Public Shared Function SetDiscount(ByVal costId As Integer, ByVal discount As Double, ByVal userId As Integer, ByVal connectionString As String) As List(Of Integer)
-            Return Stored.InTransaction(connectionString,
-                Function(adapter)
-                    Dim cost As CostEntity = Fetch(adapter, New CostEntity(costId))
-                    If discount < cost.Amount.GetValueOrDefault() - cost.MoneyT.GetValueOrDefault() Then Throw New Exception(MoreThanRemain)
-                    cost.Amount = cost.Amount.GetValueOrDefault() - discount
-                    cost.UpdatePersonId = userId
-                    Recount(adapter, cost)
-                    Dim dues As New List(Of Integer)
-                    Dim overpaid As Double = cost.MoneyT.GetValueOrDefault() - cost.Amount.GetValueOrDefault()
-                    If overpaid > 0 AndAlso cost.Contractor.HasValue Then
-                        Dim due As New DueEntity With {.PersonId = cost.Contractor, .Amount = overpaid, .PaidAmount = 0, .DuesDate = PersianTools.GetPersianDate(Now), .CostId = costId,
-                                                       .GroupId = cost.GroupId, .IsSystematic = True, .Comments = cost.Comment, .InsertPersonId = userId}
-                        adapter.SaveEntity(due)
-                        dues.Add(due.Id)
-                    End If
-                    Return dues
-                End Function)
+            Using adapter As DataAccessAdapter = Ledger.Begin(connectionString)
+                Dim cost As CostEntity = Stored.Fetched(adapter, New CostEntity(costId))
+                If discount < cost.Amount.GetValueOrDefault() - cost.MoneyT.GetValueOrDefault() Then Throw New Exception(MoreThanRemain)
+                cost.Amount = cost.Amount.GetValueOrDefault() - discount
+                cost.UpdatePersonId = userId
+                Recount(adapter, cost)
+                Dim dues As New List(Of Integer)
+                Dim overpaid As Double = cost.MoneyT.GetValueOrDefault() - cost.Amount.GetValueOrDefault()
+                If overpaid > 0 AndAlso cost.Contractor.HasValue Then
+                    Dim due As New DueEntity With {.PersonId = cost.Contractor, .Amount = overpaid, .PaidAmount = 0, .DuesDate = PersianTools.GetPersianDate(Now), .CostId = costId,
+                                                   .GroupId = cost.GroupId, .IsSystematic = True, .Comments = cost.Comment, .InsertPersonId = userId}
+                    adapter.SaveEntity(due)
+                    dues.Add(due.Id)
+                End If
+                adapter.Commit()
+                Return dues
+            End Using
         End Function
 
         Private Const PaymentColumns As String = "e.ID AS Id, e.CostID AS CostId, e.PayDate AS [Date], e.PayDate, e.Amount, e.PayKind AS KindString, e.PayKind AS PayMethod, e.ReferenceID AS ReferenceId, " &

@@ -9,7 +9,7 @@ Namespace Core.Access
     Public Class Events
 
         Public Shared Function LoadEvents(ByVal connectionString As String) As EntityCollection(Of NoteEntity)
-            Return Fetch(Of NoteEntity)(connectionString)
+            Return Stored.Collection(Of NoteEntity)(connectionString)
         End Function
 
     End Class

@@ -171,7 +171,7 @@ Namespace Core.Access
                 entity.WithdrawAmount = transaction.Amount
                 Fill(entity, transaction, userId)
                 adapter.SaveEntity(entity)
-                Dim cost As CostEntity = Ledger.GetCost(adapter, entity.CostId.GetValueOrDefault())
+                Dim cost As CostEntity = Stored.Fetched(adapter, New CostEntity(entity.CostId.GetValueOrDefault()))
                 cost.Amount = transaction.Amount
                 cost.CostDate = transaction.TransDate
                 cost.Comment = transaction.Comment
@@ -262,7 +262,7 @@ Namespace Core.Access
             Using adapter As DataAccessAdapter = Ledger.Begin(connectionString)
                 Dim entity As New ExtraTransactionEntity(transactionId)
                 adapter.FetchEntity(entity)
-                Dim cost As CostEntity = Ledger.GetCost(adapter, entity.CostId.GetValueOrDefault())
+                Dim cost As CostEntity = Stored.Fetched(adapter, New CostEntity(entity.CostId.GetValueOrDefault()))
                 cost.CostKindId = costKindId
                 cost.UpdateDate = Ledger.Today()
                 cost.UpdatePersonId = Ledger.PersonId(user)

@@ -142,10 +142,10 @@ Namespace Core.Access
                 cheque.UpdateDate = Ledger.Today()
                 cheque.UpdatePersonId = userId
                 adapter.SaveEntity(cheque)
-                For Each payment As ExpensePaymentHistoryEntity In Ledger.Fetch(Of ExpensePaymentHistoryEntity)(adapter, ExpensePaymentHistoryFields.ChequeId, chequeId)
+                For Each payment As ExpensePaymentHistoryEntity In Stored.Collection(Of ExpensePaymentHistoryEntity)(adapter, ExpensePaymentHistoryFields.ChequeId = chequeId)
                     adapter.DeleteEntity(payment)
                     If payment.CostId.HasValue Then
-                        Dim cost As CostEntity = Ledger.GetCost(adapter, payment.CostId.Value)
+                        Dim cost As CostEntity = Stored.Fetched(adapter, New CostEntity(payment.CostId.Value))
                         Ledger.SetCostPaid(adapter, cost, cost.MoneyT.GetValueOrDefault() - payment.Amount.GetValueOrDefault(), cost.PaidDate)
                     End If
                 Next

@@ -73,14 +73,6 @@ Namespace Core.Access
             Return adapter
         End Function
 
-        Friend Shared Function Fetch(Of T As {EntityBase2, IEntity2})(ByVal adapter As DataAccessAdapter, ByVal field As EntityField2, ByVal value As Object) As EntityCollection(Of T)
-            Dim rows As New EntityCollection(Of T)()
-            Dim filter As New RelationPredicateBucket()
-            filter.PredicateExpression.Add(field = value)
-            adapter.FetchEntityCollection(rows, filter)
-            Return rows
-        End Function
-
         Friend Shared Function AddCost(ByVal adapter As DataAccessAdapter, ByVal kindId As Integer?, ByVal amount As Double, ByVal day As String, ByVal comment As String, ByVal contractorId As Integer?, ByVal userId As Integer) As CostEntity
             Dim cost As New CostEntity()
             cost.CostKindId = kindId
@@ -215,34 +207,22 @@ Namespace Core.Access
         ''' Dates and describes the cost and the due anew.
         ''' </summary>
         Friend Shared Sub SetDateAndComment(ByVal adapter As DataAccessAdapter, ByVal costId As Integer?, ByVal dueId As Integer?, ByVal day As String, ByVal comment As String)
-            Dim cost As CostEntity = GetCost(adapter, costId.GetValueOrDefault())
+            Dim cost As CostEntity = Stored.Fetched(adapter, New CostEntity(costId.GetValueOrDefault()))
             cost.CostDate = day
             cost.Comment = comment
             adapter.SaveEntity(cost)
-            Dim due As DueEntity = GetDue(adapter, dueId.GetValueOrDefault())
+            Dim due As DueEntity = Stored.Fetched(adapter, New DueEntity(dueId.GetValueOrDefault()))
             due.DuesDate = day
             due.Comments = comment
             adapter.SaveEntity(due)
         End Sub
-
-        Friend Shared Function GetCost(ByVal adapter As DataAccessAdapter, ByVal costId As Integer) As CostEntity
-            Dim cost As New CostEntity(costId)
-            adapter.FetchEntity(cost)
-            Return cost
-        End Function
-
-        Friend Shared Function GetDue(ByVal adapter As DataAccessAdapter, ByVal dueId As Integer) As DueEntity
-            Dim due As New DueEntity(dueId)
-            adapter.FetchEntity(due)
-            Return due
-        End Function
 
         ''' <summary>
         ''' Deletes the cost with its payments.
         ''' </summary>
         Friend Shared Sub DeleteCost(ByVal adapter As DataAccessAdapter, ByVal costId As Integer?)
             If Not costId.HasValue Then Return
-            For Each payment As ExpensePaymentHistoryEntity In Fetch(Of ExpensePaymentHistoryEntity)(adapter, ExpensePaymentHistoryFields.CostId, costId.Value)
+            For Each payment As ExpensePaymentHistoryEntity In Stored.Collection(Of ExpensePaymentHistoryEntity)(adapter, ExpensePaymentHistoryFields.CostId = costId.Value)
                 adapter.DeleteEntity(payment)
             Next
             adapter.DeleteEntity(New CostEntity(costId.Value))
@@ -253,7 +233,7 @@ Namespace Core.Access
         ''' </summary>
         Friend Shared Sub DeleteDue(ByVal adapter As DataAccessAdapter, ByVal dueId As Integer?)
             If Not dueId.HasValue Then Return
-            For Each detail As RecMoneyDetailEntity In Fetch(Of RecMoneyDetailEntity)(adapter, RecMoneyDetailFields.DuesId, dueId.Value)
+            For Each detail As RecMoneyDetailEntity In Stored.Collection(Of RecMoneyDetailEntity)(adapter, RecMoneyDetailFields.DuesId = dueId.Value)
                 adapter.DeleteEntity(detail)
                 If detail.RecMoneyId.HasValue Then DeleteReceipt(adapter, detail.RecMoneyId.Value)
             Next
@@ -264,7 +244,7 @@ Namespace Core.Access
         ''' Deletes the receipt; the payments it was the money of keep no source.
         ''' </summary>
         Friend Shared Sub DeleteReceipt(ByVal adapter As DataAccessAdapter, ByVal receiptId As Integer)
-            For Each payment As ExpensePaymentHistoryEntity In Fetch(Of ExpensePaymentHistoryEntity)(adapter, ExpensePaymentHistoryFields.RecMoneyId, receiptId)
+            For Each payment As ExpensePaymentHistoryEntity In Stored.Collection(Of ExpensePaymentHistoryEntity)(adapter, ExpensePaymentHistoryFields.RecMoneyId = receiptId)
                 payment.RecMoneyId = Nothing
                 adapter.SaveEntity(payment)
             Next
@@ -276,7 +256,7 @@ Namespace Core.Access
         ''' </summary>
         Friend Shared Function FirstPayment(ByVal adapter As DataAccessAdapter, ByVal costId As Integer?) As ExpensePaymentHistoryEntity
             If Not costId.HasValue Then Return Nothing
-            Return Fetch(Of ExpensePaymentHistoryEntity)(adapter, ExpensePaymentHistoryFields.CostId, costId.Value).FirstOrDefault()
+            Return Stored.Collection(Of ExpensePaymentHistoryEntity)(adapter, ExpensePaymentHistoryFields.CostId = costId.Value).FirstOrDefault()
         End Function
 
         ''' <summary>
@@ -284,11 +264,9 @@ Namespace Core.Access
         ''' </summary>
         Friend Shared Function FirstReceipt(ByVal adapter As DataAccessAdapter, ByVal dueId As Integer?) As RecMoneyEntity
             If Not dueId.HasValue Then Return Nothing
-            Dim detail As RecMoneyDetailEntity = Fetch(Of RecMoneyDetailEntity)(adapter, RecMoneyDetailFields.DuesId, dueId.Value).FirstOrDefault()
+            Dim detail As RecMoneyDetailEntity = Stored.Collection(Of RecMoneyDetailEntity)(adapter, RecMoneyDetailFields.DuesId = dueId.Value).FirstOrDefault()
             If detail Is Nothing OrElse Not detail.RecMoneyId.HasValue Then Return Nothing
-            Dim receipt As New RecMoneyEntity(detail.RecMoneyId.Value)
-            adapter.FetchEntity(receipt)
-            Return receipt
+            Return Stored.Fetched(adapter, New RecMoneyEntity(detail.RecMoneyId.Value))
         End Function
 
     End Class

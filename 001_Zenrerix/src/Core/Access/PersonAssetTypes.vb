@@ -9,7 +9,7 @@ Namespace Core.Access
     Public Class PersonAssetTypes
 
         Public Shared Function GetPersonAssetTypes(ByVal connectionString As String) As EntityCollection(Of PersonAssetTypeEntity)
-            Return Fetch(Of PersonAssetTypeEntity)(connectionString)
+            Return Stored.Collection(Of PersonAssetTypeEntity)(connectionString)
         End Function
 
         ''' <summary>

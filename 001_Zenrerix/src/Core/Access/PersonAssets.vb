@@ -17,11 +17,11 @@ Namespace Core.Access
         End Function
 
         Public Shared Sub Insert(ByVal asset As PersonAssetEntity, ByVal userId As Integer, ByVal connectionString As String)
-            SaveNew(asset, userId, connectionString)
+            Stored.Save(asset, userId, connectionString)
         End Sub
 
         Public Shared Sub Update(ByVal asset As PersonAssetEntity, ByVal userId As Integer, ByVal connectionString As String)
-            SaveChanged(asset, userId, connectionString)
+            Stored.Save(asset, userId, connectionString, True)
         End Sub
 
         Public Shared Sub Delete(ByVal assetId As Integer, ByVal userId As Integer, ByVal connectionString As String)

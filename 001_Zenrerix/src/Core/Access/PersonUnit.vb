@@ -110,10 +110,7 @@ Namespace Core.Access
         ''' none there.
         ''' </summary>
         Public Shared Function GetPersonUnit(ByVal unitId As Integer, ByVal personId As Integer, ByVal connectionString As String) As PersonUnitEntity
-            Dim bucket As New RelationPredicateBucket()
-            bucket.PredicateExpression.Add(PersonUnitFields.UnitIdnew = unitId)
-            bucket.PredicateExpression.Add(PersonUnitFields.PersonId = personId)
-            Return Fetch(Of PersonUnitEntity)(connectionString, bucket).OrderByDescending(Function(period) period.Active).ThenByDescending(Function(period) period.Id).FirstOrDefault()
+            Return Stored.Collection(Of PersonUnitEntity)(connectionString, PersonUnitFields.UnitIdnew = unitId, PersonUnitFields.PersonId = personId).OrderByDescending(Function(period) period.Active).ThenByDescending(Function(period) period.Id).FirstOrDefault()
         End Function
 
         ''' <summary>
@@ -159,7 +156,7 @@ Namespace Core.Access
         ''' Stores the fields set on the period over the stored period with its id.
         ''' </summary>
         Public Shared Sub Update(ByVal period As PersonUnitEntity, ByVal userId As Integer, ByVal connectionString As String)
-            SaveChanged(period, userId, connectionString)
+            Stored.Save(period, userId, connectionString, True)
         End Sub
 
         ''' <summary>

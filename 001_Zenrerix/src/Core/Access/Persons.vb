@@ -70,7 +70,7 @@ Namespace Core.Access
         Public Shared Function AddNewPerson(ByVal person As Person, ByVal userId As Integer, ByVal connectionString As String) As Integer
             Dim entity As New PersonEntity
             Fill(entity, person)
-            SaveNew(entity, userId, connectionString)
+            Stored.Save(entity, userId, connectionString)
             Return entity.Id
         End Function
 
@@ -82,7 +82,7 @@ Namespace Core.Access
             Dim entity As New PersonEntity(person.Id)
             If Not adapter.FetchEntity(entity) Then Exit Sub
             Fill(entity, person)
-            SaveChanged(entity, userId, connectionString)
+            Stored.Save(entity, userId, connectionString, True)
         End Sub
 
         ''' <summary>
@@ -95,7 +95,7 @@ Namespace Core.Access
             If Not adapter.FetchEntity(entity) Then Throw New ArgumentException("No person has the id " & personId)
             entity.Credit = entity.Credit.GetValueOrDefault() + initialCredit - entity.InitialCredit.GetValueOrDefault()
             entity.InitialCredit = initialCredit
-            SaveChanged(entity, userId, connectionString)
+            Stored.Save(entity, userId, connectionString, True)
         End Sub
 
         Public Shared Sub DeletePerson(ByVal personId As Integer, ByVal userId As Integer, ByVal connectionString As String)

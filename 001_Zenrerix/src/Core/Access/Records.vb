@@ -1,7 +1,3 @@
-Imports SD.LLBLGen.Pro.ORMSupportClasses
-Imports Zenrerix.DALAccess.DatabaseSpecific
-Imports Zenrerix.DALAccess.HelperClasses
-
 Namespace Core.Access
 
     ''' <summary>
@@ -27,38 +23,6 @@ Namespace Core.Access
             Next
             Return items
         End Function
-
-        ''' <summary>
-        ''' Every entity of its table that passes the filter (all of them without one).
-        ''' </summary>
-        Public Function Fetch(Of TEntity As {EntityBase2, IEntity2})(ByVal connectionString As String, Optional ByVal filter As IRelationPredicateBucket = Nothing) As EntityCollection(Of TEntity)
-            Dim entities As New EntityCollection(Of TEntity)
-            Dim adapter As New DataAccessAdapter(connectionString)
-            adapter.FetchEntityCollection(entities, filter)
-            Return entities
-        End Function
-
-        ''' <summary>
-        ''' Stores the new entity (it then holds the id it was given), as added by the user today.
-        ''' </summary>
-        Public Sub SaveNew(ByVal entity As Object, ByVal userId As Integer, ByVal connectionString As String)
-            entity.InsertPersonId = userId
-            entity.InsertDate = PersianTools.GetPersianDate(Date.Now)
-            Dim adapter As New DataAccessAdapter(connectionString)
-            adapter.SaveEntity(entity)
-        End Sub
-
-        ''' <summary>
-        ''' Stores the fields set on the entity over the stored one with its key, as changed by the
-        ''' user today.
-        ''' </summary>
-        Public Sub SaveChanged(ByVal entity As Object, ByVal userId As Integer, ByVal connectionString As String)
-            entity.IsNew = False
-            entity.UpdatePersonId = userId
-            entity.UpdateDate = PersianTools.GetPersianDate(Date.Now)
-            Dim adapter As New DataAccessAdapter(connectionString)
-            adapter.SaveEntity(entity)
-        End Sub
 
     End Module
 

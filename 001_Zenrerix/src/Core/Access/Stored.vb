@@ -5,7 +5,8 @@ Imports Zenrerix.DALAccess.HelperClasses
 Namespace Core.Access
 
     ''' <summary>
-    ''' Reads and writes the records of the costs and profiles classes through the data layer.
+    ''' Reads and writes the records of this namespace's classes through the data layer: entities
+    ''' fetched by key or by filters, and stored with who added or changed them and when.
     ''' </summary>
     Friend NotInheritable Class Stored
 
@@ -16,6 +17,14 @@ Namespace Core.Access
             Using adapter As New DataAccessAdapter(connectionString)
                 If Not adapter.FetchEntity(entity) Then Return Nothing
             End Using
+            Return entity
+        End Function
+
+        ''' <summary>
+        ''' The entity read through the adapter by the key set on it.
+        ''' </summary>
+        Public Shared Function Fetched(Of T As IEntity2)(ByVal adapter As DataAccessAdapter, ByVal entity As T) As T
+            adapter.FetchEntity(entity)
             Return entity
         End Function
 
@@ -40,25 +49,19 @@ Namespace Core.Access
 
         ''' <summary>
         ''' Stores the entity, a new row or, when existing (or fetched), the values set on it under
-        ''' its key, recording the user who made or changed it.
+        ''' its key, recording the user who made or changed it, and the day.
         ''' </summary>
         Public Shared Function Save(ByVal entity As IEntity2, ByVal userId As Integer, ByVal connectionString As String, Optional ByVal existing As Boolean = False) As Boolean
             If existing Then entity.IsNew = False
-            If entity.IsNew Then CObj(entity).InsertPersonId = userId Else CObj(entity).UpdatePersonId = userId
+            If entity.IsNew Then
+                CObj(entity).InsertPersonId = userId
+                CObj(entity).InsertDate = PersianTools.GetPersianDate(Date.Now)
+            Else
+                CObj(entity).UpdatePersonId = userId
+                CObj(entity).UpdateDate = PersianTools.GetPersianDate(Date.Now)
+            End If
             Using adapter As New DataAccessAdapter(connectionString)
                 Return adapter.SaveEntity(entity)
-            End Using
-        End Function
-
-        ''' <summary>
-        ''' Runs the work in one transaction, committed when it returns.
-        ''' </summary>
-        Public Shared Function InTransaction(Of T)(ByVal connectionString As String, ByVal work As Func(Of DataAccessAdapter, T)) As T
-            Using adapter As New DataAccessAdapter(connectionString)
-                adapter.StartTransaction(IsolationLevel.ReadCommitted, "Stored")
-                Dim result As T = work(adapter)
-                adapter.Commit()
-                Return result
             End Using
         End Function
 

@@ -10,7 +10,7 @@ Namespace Core.Access
     Public Class UnitAssetTypes
 
         Public Shared Function GetUnitAssetTypes(ByVal connectionString As String) As EntityCollection(Of UnitAssetTypeEntity)
-            Return Fetch(Of UnitAssetTypeEntity)(connectionString)
+            Return Stored.Collection(Of UnitAssetTypeEntity)(connectionString)
         End Function
 
         ''' <summary>

@@ -22,10 +22,9 @@ Namespace Core.Access
         ''' The unit's assets of the type (of any type for -1).
         ''' </summary>
         Public Shared Function GetUnitAssets(ByVal unitId As Integer, ByVal assetTypeId As Integer, ByVal connectionString As String) As EntityCollection(Of UnitAssetEntity)
-            Dim bucket As New RelationPredicateBucket()
-            bucket.PredicateExpression.Add(UnitAssetFields.UnitIdnew = unitId)
-            If assetTypeId <> -1 Then bucket.PredicateExpression.Add(UnitAssetFields.AssetTypeId = assetTypeId)
-            Return Fetch(Of UnitAssetEntity)(connectionString, bucket)
+            Dim filters As New List(Of IPredicate) From {UnitAssetFields.UnitIdnew = unitId}
+            If assetTypeId <> -1 Then filters.Add(UnitAssetFields.AssetTypeId = assetTypeId)
+            Return Stored.Collection(Of UnitAssetEntity)(connectionString, filters.ToArray())
         End Function
 
         ''' <summary>
@@ -36,11 +35,11 @@ Namespace Core.Access
         End Function
 
         Public Shared Sub Insert(ByVal asset As UnitAssetEntity, ByVal userId As Integer, ByVal connectionString As String)
-            SaveNew(asset, userId, connectionString)
+            Stored.Save(asset, userId, connectionString)
         End Sub
 
         Public Shared Sub Update(ByVal asset As UnitAssetEntity, ByVal userId As Integer, ByVal connectionString As String)
-            SaveChanged(asset, userId, connectionString)
+            Stored.Save(asset, userId, connectionString, True)
         End Sub
 
         Public Shared Sub Delete(ByVal assetId As Integer, ByVal userId As Integer, ByVal connectionString As String)
