@@ -82,7 +82,7 @@ Namespace Core.Access
                     payment.ReferenceId = referenceId
                     payment.Comment = sourceComment
                     adapter.SaveEntity(payment)
-                    Ledger.SetCostPaid(adapter, cost, amount, transferDate)
+                    Ledger.Recount(adapter, cost)
                 Else
                     adapter.SaveEntity(cost)
                 End If

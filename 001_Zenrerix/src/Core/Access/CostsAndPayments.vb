@@ -67,9 +67,9 @@ Namespace Core.Access
         ''' </summary>
         Public Function AddExpensePayment(ByVal userId As Integer, ByVal connectionString As String) As Integer
             Using adapter As DataAccessAdapter = Ledger.Begin(connectionString)
-                Dim cost As New CostEntity With {.CostKindId = OrNothing(CostKindId), .Amount = Amount, .CostDate = CostDate, .StartDate = StartDate, .FinishDate = FinishDate,
+                Dim cost As New CostEntity With {.CostKindId = Ledger.Id(CostKindId), .Amount = Amount, .CostDate = CostDate, .StartDate = StartDate, .FinishDate = FinishDate,
                     .Comment = CommentForExpense, .GroupId = GroupID, .GroupUsage = GroupUsage, .Subscription = SubscriptionAmount, .Branch = Branch,
-                    .Contractor = OrNothing(Contractor), .ProjectId = OrNothing(Project), .MoneyT = 0, .InsertPersonId = userId}
+                    .Contractor = Ledger.Id(Contractor), .ProjectId = Ledger.Id(Project), .MoneyT = 0, .InsertPersonId = userId}
                 adapter.SaveEntity(cost)
                 ID = cost.Id
                 For Each bought As Object In If(Assets, New Object() {})
@@ -104,10 +104,10 @@ Namespace Core.Access
         Private Function Pay(ByVal adapter As DataAccessAdapter, ByVal cost As CostEntity, ByVal userId As Integer) As Integer
             If PaidAmount > cost.Amount.GetValueOrDefault() - cost.MoneyT.GetValueOrDefault() Then Throw New Exception(MoreThanRemain)
             Dim payment As New ExpensePaymentHistoryEntity With {.CostId = cost.Id, .PayDate = PaidDate, .Amount = PaidAmount, .PayKind = CInt(PayKind).ToString(), .ReferenceId = ReferenceID,
-                .Comment = CommentForPayment, .AccountId = OrNothing(AccountID), .ChequeId = OrNothing(ChequeID), .RecMoneyId = OrNothing(RecMoneyId), .AccountTransferId = OrNothing(AccountTransferId),
-                .TopId = OrNothing(TopId), .InsertPersonId = userId}
+                .Comment = CommentForPayment, .AccountId = Ledger.Id(AccountID), .ChequeId = Ledger.Id(ChequeID), .RecMoneyId = Ledger.Id(RecMoneyId), .AccountTransferId = Ledger.Id(AccountTransferId),
+                .TopId = Ledger.Id(TopId), .InsertPersonId = userId}
             adapter.SaveEntity(payment)
-            Recount(adapter, cost)
+            Ledger.Recount(adapter, cost)
             If WageAmount > 0 Then
                 Dim wageKind As SettingEntity = Stored.Collection(Of SettingEntity)(adapter, SettingFields.Variable = "KeyCostKindIdKarmozd").FirstOrDefault()
                 Dim wage As New CostEntity With {.CostKindId = If(wageKind IsNot Nothing AndAlso Val(wageKind.Vvalue) > 0, CInt(Val(wageKind.Vvalue)), CType(Nothing, Integer?)),
@@ -115,29 +115,10 @@ Namespace Core.Access
                 adapter.SaveEntity(wage)
                 adapter.SaveEntity(New ExpensePaymentHistoryEntity With {.CostId = wage.Id, .PayDate = PaidDate, .Amount = WageAmount, .PayKind = payment.PayKind, .ReferenceId = ReferenceID,
                                                                         .AccountId = payment.AccountId, .TopId = payment.Id, .InsertPersonId = userId})
-                Recount(adapter, wage)
+                Ledger.Recount(adapter, wage)
             End If
             Return payment.Id
         End Function
-
-        ''' <summary>
-        ''' The id, or Nothing for 0.
-        ''' </summary>
-        Private Shared Function OrNothing(ByVal value As Integer) As Integer?
-            If value = 0 Then Return Nothing
-            Return value
-        End Function
-
-        ''' <summary>
-        ''' Sets the cost's MoneyT to the sum of its payments, and Paid and PaidDate from them.
-        ''' </summary>
-        Private Shared Sub Recount(ByVal adapter As DataAccessAdapter, ByVal cost As CostEntity)
-            Dim payments As EntityCollection(Of ExpensePaymentHistoryEntity) = Stored.Collection(Of ExpensePaymentHistoryEntity)(adapter, ExpensePaymentHistoryFields.CostId = cost.Id)
-            cost.MoneyT = payments.Sum(Function(payment) payment.Amount.GetValueOrDefault())
-            cost.Paid = cost.MoneyT > 0 AndAlso cost.MoneyT >= cost.Amount.GetValueOrDefault()
-            cost.PaidDate = payments.Select(Function(payment) payment.PayDate).Max()
-            adapter.SaveEntity(cost)
-        End Sub
 
         Public Shared Function GetCostEntity(ByVal costId As Integer, ByVal connectionString As String) As CostEntity
             Return Stored.Fetched(New CostEntity(costId), connectionString)
@@ -168,17 +149,17 @@ Namespace Core.Access
                     If amount > cost.Amount.GetValueOrDefault() - cost.MoneyT.GetValueOrDefault() + payment.Amount.GetValueOrDefault() Then Throw New Exception(MoreThanRemain)
                     payment.Amount = amount
                 End If
-                payment.AccountId = OrNothing(accountId)
+                payment.AccountId = Ledger.Id(accountId)
                 payment.Comment = comment
                 payment.PayDate = payDate
                 payment.PayKind = CInt([Enum].Parse(GetType(PayMethods), payKind)).ToString()
                 payment.ReferenceId = referenceId
                 payment.ToCredit = toCredit
-                payment.RecMoneyId = OrNothing(recMoneyId)
-                payment.AccountTransferId = OrNothing(accountTransferId)
+                payment.RecMoneyId = Ledger.Id(recMoneyId)
+                payment.AccountTransferId = Ledger.Id(accountTransferId)
                 payment.UpdatePersonId = userId
                 adapter.SaveEntity(payment)
-                Recount(adapter, cost)
+                Ledger.Recount(adapter, cost)
                 adapter.Commit()
             End Using
         End Sub
@@ -191,7 +172,7 @@ Namespace Core.Access
                 Dim payment As ExpensePaymentHistoryEntity = Stored.Fetched(adapter, New ExpensePaymentHistoryEntity(paymentId))
                 adapter.DeleteEntity(payment)
                 Dim cost As New CostEntity(payment.CostId.GetValueOrDefault())
-                If adapter.FetchEntity(cost) Then Recount(adapter, cost)
+                If adapter.FetchEntity(cost) Then Ledger.Recount(adapter, cost)
                 adapter.Commit()
             End Using
         End Sub
@@ -280,7 +261,7 @@ Namespace Core.Access
                 If discount < cost.Amount.GetValueOrDefault() - cost.MoneyT.GetValueOrDefault() Then Throw New Exception(MoreThanRemain)
                 cost.Amount = cost.Amount.GetValueOrDefault() - discount
                 cost.UpdatePersonId = userId
-                Recount(adapter, cost)
+                Ledger.Recount(adapter, cost)
                 Dim dues As New List(Of Integer)
                 Dim overpaid As Double = cost.MoneyT.GetValueOrDefault() - cost.Amount.GetValueOrDefault()
                 If overpaid > 0 AndAlso cost.Contractor.HasValue Then

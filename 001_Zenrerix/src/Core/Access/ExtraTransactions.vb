@@ -183,7 +183,7 @@ Namespace Core.Access
                 payment.ChequeId = Ledger.Id(transaction.WithdrawChequeId)
                 payment.Comment = transaction.Comment
                 SetSource(adapter, payment, transaction)
-                Ledger.SetCostPaid(adapter, cost, transaction.Amount, transaction.TransDate)
+                Ledger.Recount(adapter, cost)
                 adapter.Commit()
                 Return True
             End Using

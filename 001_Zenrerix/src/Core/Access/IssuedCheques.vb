@@ -144,10 +144,7 @@ Namespace Core.Access
                 adapter.SaveEntity(cheque)
                 For Each payment As ExpensePaymentHistoryEntity In Stored.Collection(Of ExpensePaymentHistoryEntity)(adapter, ExpensePaymentHistoryFields.ChequeId = chequeId)
                     adapter.DeleteEntity(payment)
-                    If payment.CostId.HasValue Then
-                        Dim cost As CostEntity = Stored.Fetched(adapter, New CostEntity(payment.CostId.Value))
-                        Ledger.SetCostPaid(adapter, cost, cost.MoneyT.GetValueOrDefault() - payment.Amount.GetValueOrDefault(), cost.PaidDate)
-                    End If
+                    If payment.CostId.HasValue Then Ledger.Recount(adapter, Stored.Fetched(adapter, New CostEntity(payment.CostId.Value)))
                 Next
                 adapter.Commit()
             End Using

@@ -103,14 +103,18 @@ Namespace Core.Access
             payment.InsertDate = Today()
             payment.InsertPersonId = userId
             adapter.SaveEntity(payment, True)
-            SetCostPaid(adapter, cost, cost.MoneyT.GetValueOrDefault() + amount, day)
+            Recount(adapter, cost)
             Return payment
         End Function
 
-        Friend Shared Sub SetCostPaid(ByVal adapter As DataAccessAdapter, ByVal cost As CostEntity, ByVal paid As Double, ByVal day As String)
-            cost.MoneyT = paid
-            cost.Paid = paid >= cost.Amount.GetValueOrDefault()
-            cost.PaidDate = If(paid > 0, day, Nothing)
+        ''' <summary>
+        ''' Sets the cost's MoneyT to the sum of its payments, and Paid and PaidDate from them.
+        ''' </summary>
+        Friend Shared Sub Recount(ByVal adapter As DataAccessAdapter, ByVal cost As CostEntity)
+            Dim payments As EntityCollection(Of ExpensePaymentHistoryEntity) = Stored.Collection(Of ExpensePaymentHistoryEntity)(adapter, ExpensePaymentHistoryFields.CostId = cost.Id)
+            cost.MoneyT = payments.Sum(Function(payment) payment.Amount.GetValueOrDefault())
+            cost.Paid = cost.MoneyT > 0 AndAlso cost.MoneyT >= cost.Amount.GetValueOrDefault()
+            cost.PaidDate = payments.Select(Function(payment) payment.PayDate).Max()
             adapter.SaveEntity(cost)
         End Sub
 
