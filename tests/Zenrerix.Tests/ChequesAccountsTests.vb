@@ -8,31 +8,7 @@ Imports Zenrerix.Core.Access
 ''' as the program opens them.
 ''' </summary>
 Public Class ChequesAccountsTests
-    Implements IDisposable
-
-    Private ReadOnly Database As New TestDatabase()
-    Private ReadOnly StartConnection As String = A.l.lvq.ConnectionString
-
-    Public Sub New()
-        A.l.lvq.ConnectionString = Database.ConnectionString
-        A.k.lho = 1
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        A.l.lvq.ConnectionString = StartConnection
-        Database.Dispose()
-    End Sub
-
-    Private Shared Function Find(ByVal form As Control, ByVal name As String) As Object
-        Return form.Controls.Find(name, True)(0)
-    End Function
-
-    ''' <summary>
-    ''' A part of the form that is no control of it (a grid's view), by its name.
-    ''' </summary>
-    Private Shared Function Part(ByVal form As Object, ByVal name As String) As Object
-        Return form.GetType().GetProperty(name, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance Or BindingFlags.IgnoreCase).GetValue(form)
-    End Function
+    Inherits FormTest
 
     ''' <summary>
     ''' Focuses the grid's row whose column holds the value.
@@ -183,7 +159,6 @@ Public Class ChequesAccountsTests
         End Using
     End Sub
 
-
     <Fact>
     Public Sub TransferIsEditedAndListsTheCostsPaidFromIt()
         Dim bank As Integer = NewAccount("Bank", 1000), cash As Integer = NewAccount("Cash", 0)
@@ -291,7 +266,6 @@ Public Class ChequesAccountsTests
         End Using
         Assert.Equal(2000.0, Balance(bank))
     End Sub
-
 
     <Fact>
     Public Sub ExtraDepositIsAddedFromTheListAndConvertedToTheReceiptOfAPayer()

@@ -7,31 +7,7 @@ Imports Zenrerix.Core.Access
 ''' program opens them.
 ''' </summary>
 Public Class ContractsAssetsSmsHelpTests
-    Implements IDisposable
-
-    Private ReadOnly Database As New TestDatabase()
-    Private ReadOnly StartConnection As String = A.l.lvq.ConnectionString
-
-    Public Sub New()
-        A.l.lvq.ConnectionString = Database.ConnectionString
-        A.k.lho = 1
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        A.l.lvq.ConnectionString = StartConnection
-        Database.Dispose()
-    End Sub
-
-    Private Shared Function Find(ByVal form As Control, ByVal name As String) As Object
-        Return form.Controls.Find(name, True)(0)
-    End Function
-
-    ''' <summary>
-    ''' The rows the grid shows, which its form saves from.
-    ''' </summary>
-    Private Shared Function Rows(ByVal form As Control, ByVal grid As String) As DataTable
-        Return CType(Find(form, grid).DataSource, DataTable)
-    End Function
+    Inherits FormTest
 
     ''' <summary>
     ''' Clicks the editor's button of the index, shown or not.

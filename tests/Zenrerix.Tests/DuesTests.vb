@@ -7,38 +7,7 @@ Imports Zenrerix.Core.Access
 ''' The dues jobs through their own forms on a fresh database, as the program opens them.
 ''' </summary>
 Public Class DuesTests
-    Implements IDisposable
-
-    Private ReadOnly Database As New TestDatabase()
-    Private ReadOnly StartConnection As String = A.l.lvq.ConnectionString
-
-    Public Sub New()
-        A.l.lvq.ConnectionString = Database.ConnectionString
-        A.k.lho = 1
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        A.l.lvq.ConnectionString = StartConnection
-        Database.Dispose()
-    End Sub
-
-    Private Shared Function Find(ByVal form As Control, ByVal name As String) As Object
-        Return form.Controls.Find(name, True)(0)
-    End Function
-
-    ''' <summary>
-    ''' A part of the form that is no control of it (a grid's view), by its name.
-    ''' </summary>
-    Private Shared Function Part(ByVal form As Object, ByVal name As String) As Object
-        Return form.GetType().GetProperty(name, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).GetValue(form)
-    End Function
-
-    ''' <summary>
-    ''' Runs the work, answering each window it opens with the answer.
-    ''' </summary>
-    Private Shared Sub Answer(ByVal work As Action, Optional ByVal answer As DialogResult = DialogResult.OK)
-        Dialogs.Answer(work, Sub(box) box.DialogResult = answer)
-    End Sub
+    Inherits FormTest
 
     ''' <summary>
     ''' A person who owns a new unit: the person's id and his period's id.
@@ -79,14 +48,14 @@ Public Class DuesTests
         Dim owner = NewOwner("A1")
         MonthlyChargeFormula.SetFormula(1, New MonthlyChargeFormulaSettings With {.ConstantChargeOn = True, .ConstantChargeAmount = 1000, .MeterBasedOn = True, .MeterBasedAmount = 10}, 1, Database.ConnectionString)
         Using form As New optMohasebeSharjMahane()
-            Answer(Sub() form.Show())
+            Dialogs.Answer(DialogResult.OK, Sub() form.Show())
             Find(form, "txtYear").EditValue = "1402"
             Find(form, "cmbMonth").SelectedIndex = 6
-            Answer(Sub() Find(form, "btnCalc").PerformClick())
-            Answer(Sub() Find(form, "btnSave").PerformClick(), DialogResult.Yes)
+            Dialogs.Answer(DialogResult.OK, Sub() Find(form, "btnCalc").PerformClick())
+            Dialogs.Answer(DialogResult.Yes, Sub() Find(form, "btnSave").PerformClick())
             Assert.Equal("2000|1402/07/01|" & owner.Person, Database.Scalar("SELECT CAST(Amount AS INT) || '|' || DuesDate || '|' || PersonID FROM Dues WHERE DuesKindID = 1"))
 
-            Answer(Sub() Find(form, "btnCalc").PerformClick())
+            Dialogs.Answer(DialogResult.OK, Sub() Find(form, "btnCalc").PerformClick())
             Assert.Equal(0, CType(Find(form, "grdCharge").DataSource, DataTable).Rows.Count)
         End Using
     End Sub
@@ -114,9 +83,9 @@ Public Class DuesTests
         ' The setting of the cost kind the dispensation is booked under (its key is a hidden string).
         Settings.SetSettingValue(A.i.hh(113052), CStr(Database.Insert("INSERT INTO CostKind (Title) VALUES ('Dispensed')")), 1, Database.ConnectionString)
         Using form As New optDueDispensation() With {.IncomeID = income}
-            Answer(Sub() form.Show())
+            Dialogs.Answer(DialogResult.OK, Sub() form.Show())
             Find(form, "btnSelectAll").PerformClick()
-            Answer(Sub() Find(form, "btnDispense").PerformClick(), DialogResult.Yes)
+            Dialogs.Answer(DialogResult.Yes, Sub() Find(form, "btnDispense").PerformClick())
         End Using
         Assert.Equal("500|500", Database.Scalar("SELECT GROUP_CONCAT(CAST(Credit AS INT), '|') FROM Persons WHERE ID IN (?, ?)", first.Person, second.Person))
         Assert.Equal(1000L, Database.Scalar("SELECT CAST(Amount AS INT) FROM Cost"))
@@ -130,10 +99,10 @@ Public Class DuesTests
         Using form As New optDueAddDiscount() With {.DueId = due}
             form.Show()
             Find(form, "CalcEditDiscountAmount").EditValue = 1001
-            Answer(Sub() Find(form, "btnAddDiscount").PerformClick())
+            Dialogs.Answer(DialogResult.OK, Sub() Find(form, "btnAddDiscount").PerformClick())
             Assert.Equal(0L, Database.Scalar("SELECT COUNT(*) FROM Discount"))
             Find(form, "CalcEditDiscountAmount").EditValue = 600
-            Answer(Sub() Find(form, "btnAddDiscount").PerformClick(), DialogResult.Yes)
+            Dialogs.Answer(DialogResult.Yes, Sub() Find(form, "btnAddDiscount").PerformClick())
             Assert.Equal(DialogResult.Yes, form.DialogResult)
         End Using
         Assert.Equal(400L, Database.Scalar("SELECT CAST(Amount AS INT) FROM Dues WHERE Id = ?", due))
@@ -155,7 +124,7 @@ Public Class DuesTests
         Discounts.Add(New Discount With {.DuesID = due, .Amount = 300}, 1, Database.ConnectionString)
         Using form As New optDiscounts()
             form.Show()
-            Answer(Sub() Find(form, "btnCancel").PerformClick(), DialogResult.Yes)
+            Dialogs.Answer(DialogResult.Yes, Sub() Find(form, "btnCancel").PerformClick())
         End Using
         Assert.Equal(1L, Database.Scalar("SELECT COUNT(*) FROM Discount WHERE Canceled = 1"))
         Assert.Equal(1000L, Database.Scalar("SELECT CAST(Amount AS INT) FROM Dues WHERE Id = ?", due))
@@ -182,9 +151,9 @@ Public Class DuesTests
         Next
         MonthlyChargeFormula.SetFormula(1, New MonthlyChargeFormulaSettings With {.ConstantChargeOn = True, .ConstantChargeAmount = 1000}, 1, Database.ConnectionString)
         Using form As New optMohasebeSharjMahane()
-            Answer(Sub() form.Show())
-            Answer(Sub() Find(form, "btnCalc").PerformClick())
-            Answer(Sub() Find(form, "btnSave").PerformClick(), DialogResult.Yes)
+            Dialogs.Answer(DialogResult.OK, Sub() form.Show())
+            Dialogs.Answer(DialogResult.OK, Sub() Find(form, "btnCalc").PerformClick())
+            Dialogs.Answer(DialogResult.Yes, Sub() Find(form, "btnSave").PerformClick())
         End Using
         Assert.Equal(50L, Database.Scalar("SELECT COUNT(*) FROM Dues"))
     End Sub
@@ -194,10 +163,10 @@ Public Class DuesTests
         Dim owner = NewOwner("A1")
         Dim due As Integer = NewDue(owner, NewKind(), 1000)
         Using form As New optDueEdit() With {.SelectedIdsToEdit = New List(Of Integer) From {due}}
-            Answer(Sub() form.Show())
+            Dialogs.Answer(DialogResult.OK, Sub() form.Show())
             Find(form, "CalcEditValue").EditValue = 1200
             Find(form, "txtAdditionalTitle").Text = "Spring"
-            Answer(Sub() Find(form, "btnSaveChanges").PerformClick())
+            Dialogs.Answer(DialogResult.OK, Sub() Find(form, "btnSaveChanges").PerformClick())
             Assert.Equal(DialogResult.Yes, form.DialogResult)
         End Using
         Assert.Equal("1200|Spring|" & owner.Period, Database.Scalar("SELECT CAST(Amount AS INT) || '|' || AdditionalTitle || '|' || PersonUnitID FROM Dues WHERE Id = ?", due))
@@ -210,11 +179,11 @@ Public Class DuesTests
         Database.Insert("INSERT INTO PersonUnit (PersonID, UnitIDNew, IsOwner, Active, PersonCount) SELECT ?, UnitIDNew, 0, 1, 1 FROM PersonUnit WHERE ID = ?", tenant, owner.Period)
         Dim due As Integer = NewDue(owner, NewKind(), 1000)
         Using form As New optDueSplit() With {.DueID = due}
-            Answer(Sub() form.Show())
+            Dialogs.Answer(DialogResult.OK, Sub() form.Show())
             Find(form, "PersonSelectorPart2").EditValue = tenant
             Find(form, "CalcEditValue1").EditValue = 700
             Find(form, "CalcEditValue2").EditValue = 300
-            Answer(Sub() Find(form, "btnSplit").PerformClick())
+            Dialogs.Answer(DialogResult.OK, Sub() Find(form, "btnSplit").PerformClick())
             Assert.Equal(DialogResult.Yes, form.DialogResult)
         End Using
         Assert.Equal("700|300", Database.Scalar("SELECT GROUP_CONCAT(CAST(Amount AS INT), '|') FROM (SELECT Amount FROM Dues ORDER BY Id)"))
@@ -225,10 +194,10 @@ Public Class DuesTests
         Dim owner = NewOwner("A1")
         Dim due As Integer = NewDue(owner, NewKind(), 900)
         Using form As New optDues() With {.preSelectedPerson = owner.Person}
-            Answer(Sub() form.Show())
+            Dialogs.Answer(DialogResult.OK, Sub() form.Show())
             Dim rows As DataTable = Find(form, "grdDues").DataSource
             Assert.Equal(due, CInt(rows.Rows.Cast(Of DataRow).Single()("Id")))
-            Answer(Sub() Find(form, "btnDelete").PerformClick(), DialogResult.Yes)
+            Dialogs.Answer(DialogResult.Yes, Sub() Find(form, "btnDelete").PerformClick())
         End Using
         Assert.Equal(0L, Database.Scalar("SELECT COUNT(*) FROM Dues"))
     End Sub
@@ -239,8 +208,8 @@ Public Class DuesTests
         Dim due As Integer = NewDue(owner, NewKind(), 900)
         Database.Insert("INSERT INTO DuesPenaltyProfileStatus (DuesID, PenaltyProfileID, NumberOfOccurrence) VALUES (?, 1, 2)", due)
         Using form As New optDues() With {.preSelectedPerson = owner.Person}
-            Answer(Sub() form.Show())
-            Answer(Sub() Find(form, "btnResetPenaltyHistory").PerformClick(), DialogResult.Yes)
+            Dialogs.Answer(DialogResult.OK, Sub() form.Show())
+            Dialogs.Answer(DialogResult.Yes, Sub() Find(form, "btnResetPenaltyHistory").PerformClick())
         End Using
         Assert.Equal(0L, Database.Scalar("SELECT COUNT(*) FROM DuesPenaltyProfileStatus"))
     End Sub
@@ -250,7 +219,7 @@ Public Class DuesTests
         Dim owner = NewOwner("A1")
         NewDue(owner, NewKind(), 900)
         Using form As New optDues() With {.preSelectedPerson = owner.Person}
-            Answer(Sub() form.Show())
+            Dialogs.Answer(DialogResult.OK, Sub() form.Show())
             Dim windows As List(Of String) = Dialogs.Answer(Sub() Find(form, "btnPrintResid").PerformClick())
             Assert.Equal(1, windows.Count)
         End Using
@@ -261,13 +230,13 @@ Public Class DuesTests
         Dim first = NewOwner("A1"), second = NewOwner("A2")
         Dim kind As Integer = NewKind()
         Using form As New optDueAdd()
-            Answer(Sub() form.Show())
+            Dialogs.Answer(DialogResult.OK, Sub() form.Show())
             Find(form, "DuesKindSelector1").EditValue = kind
             Find(form, "PersianDatePickerDate").PersianText.Text = "1402/05/01"
             Find(form, "rdgrpUnitSelection").SelectedIndex = 0
             Find(form, "chkConst").Checked = True
             Find(form, "CalcEditValueConst").EditValue = 500
-            Answer(Sub() Find(form, "btnInsert").PerformClick(), DialogResult.Yes)
+            Dialogs.Answer(DialogResult.Yes, Sub() Find(form, "btnInsert").PerformClick())
             form.Close()
             Assert.Equal(DialogResult.Yes, form.DialogResult)
         End Using
@@ -279,12 +248,12 @@ Public Class DuesTests
         Dim owner = NewOwner("A1")
         Dim kind As Integer = NewKind()
         Using form As New optDueAdd() With {.preSelectedPerson = owner.Person}
-            Answer(Sub() form.Show())
+            Dialogs.Answer(DialogResult.OK, Sub() form.Show())
             Find(form, "DuesKindSelector1").EditValue = kind
             Find(form, "PersianDatePickerDate").PersianText.Text = "1402/05/01"
             Find(form, "chkConst").Checked = True
             Find(form, "CalcEditValueConst").EditValue = 300
-            Answer(Sub() Find(form, "btnInsert").PerformClick(), DialogResult.Yes)
+            Dialogs.Answer(DialogResult.Yes, Sub() Find(form, "btnInsert").PerformClick())
         End Using
         Assert.Equal("300|" & owner.Period, Database.Scalar("SELECT CAST(Amount AS INT) || '|' || PersonUnitID FROM Dues WHERE PersonID = ? AND UnitIDNew IN (SELECT UnitIDNew FROM PersonUnit WHERE ID = ?)", owner.Person, owner.Period))
     End Sub

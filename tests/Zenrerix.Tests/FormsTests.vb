@@ -6,24 +6,7 @@ Imports DevExpress.XtraGrid.Views.Grid
 ''' The forms and controls the program opens that the first commit lacked, on a fresh database.
 ''' </summary>
 Public Class FormsTests
-    Implements IDisposable
-
-    Private ReadOnly Database As New TestDatabase()
-    Private ReadOnly StartConnection As String = A.l.lvq.ConnectionString
-
-    Public Sub New()
-        A.l.lvq.ConnectionString = Database.ConnectionString
-        A.k.lho = 1
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        A.l.lvq.ConnectionString = StartConnection
-        Database.Dispose()
-    End Sub
-
-    Private Shared Function Find(ByVal form As Control, ByVal name As String) As Object
-        Return form.Controls.Find(name, True)(0)
-    End Function
+    Inherits FormTest
 
     ' The help buttons open these forms, which show their text from their own resources.
     <Fact>

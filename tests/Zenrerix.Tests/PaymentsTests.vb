@@ -9,28 +9,9 @@ Imports Zenrerix.Core.Access
 ''' opens them.
 ''' </summary>
 Public Class PaymentsTests
-    Implements IDisposable
+    Inherits FormTest
 
-    Private ReadOnly Database As New TestDatabase()
     Private ReadOnly Cs As String = Database.ConnectionString
-    Private ReadOnly StartConnection As String = A.l.lvq.ConnectionString
-
-    Public Sub New()
-        A.l.lvq.ConnectionString = Cs
-        A.k.lho = 1
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        A.l.lvq.ConnectionString = StartConnection
-        Database.Dispose()
-    End Sub
-
-    ''' <summary>
-    ''' A control or component of the form, by the name its designer gives it.
-    ''' </summary>
-    Private Shared Function Part(Of T)(ByVal form As Form, ByVal name As String) As T
-        Return CType(form.GetType().GetProperty(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(form), T)
-    End Function
 
     Private Function NewPayment(ByVal personId As Integer, ByVal amount As Double) As Integer
         Return New Payments With {.PersonID = personId, .Amount = amount, .[Date] = "1402/03/01", .payMethod = PayMethods.Cash, .Comments = "first"}.Pay(1, Cs)

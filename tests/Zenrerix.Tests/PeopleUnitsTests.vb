@@ -5,24 +5,7 @@ Imports Zenrerix.Core.Access
 ''' The people and units jobs through their own forms on a fresh database, as the program opens them.
 ''' </summary>
 Public Class PeopleUnitsTests
-    Implements IDisposable
-
-    Private ReadOnly Database As New TestDatabase()
-    Private ReadOnly StartConnection As String = A.l.lvq.ConnectionString
-
-    Public Sub New()
-        A.l.lvq.ConnectionString = Database.ConnectionString
-        A.k.lho = 1
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        A.l.lvq.ConnectionString = StartConnection
-        Database.Dispose()
-    End Sub
-
-    Private Shared Function Find(ByVal form As Control, ByVal name As String) As Object
-        Return form.Controls.Find(name, True)(0)
-    End Function
+    Inherits FormTest
 
     Private Function AddPeriod(ByVal person As Integer, ByVal unit As Integer, ByVal isOwner As Boolean, Optional ByVal owner As Integer = 0) As Integer
         Return Database.Insert("INSERT INTO PersonUnit (PersonID, UnitIDNew, IsOwner, Active, PersonCount, OwnerID) VALUES (?, ?, ?, 1, 2, ?)", person, unit, isOwner, owner)

@@ -3,20 +3,7 @@ Imports System.Resources
 Imports System.Windows.Forms
 
 Public Class ResourcesTests
-    Implements IDisposable
-
-    Private ReadOnly Database As New TestDatabase()
-    Private ReadOnly StartConnection As String = A.l.lvq.ConnectionString
-
-    Public Sub New()
-        A.l.lvq.ConnectionString = Database.ConnectionString
-        A.k.lho = 1
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        A.l.lvq.ConnectionString = StartConnection
-        Database.Dispose()
-    End Sub
+    Inherits FormTest
 
     ' Each form and control of the program reads its designer values through
     ' ComponentResourceManager(GetType(form)) when it is made: none may lack one.

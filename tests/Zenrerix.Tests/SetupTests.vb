@@ -8,28 +8,9 @@ Imports Zenrerix.Core.Access
 ''' them, and the rules of the Core.Access methods they rest on.
 ''' </summary>
 Public Class SetupTests
-    Implements IDisposable
+    Inherits FormTest
 
-    Private ReadOnly Database As New TestDatabase()
     Private ReadOnly Cs As String = Database.ConnectionString
-    Private ReadOnly StartConnection As String = A.l.lvq.ConnectionString
-
-    Public Sub New()
-        A.l.lvq.ConnectionString = Cs
-        A.k.lho = 1
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        A.l.lvq.ConnectionString = StartConnection
-        Database.Dispose()
-    End Sub
-
-    ''' <summary>
-    ''' A control or component of the form, by the name its designer gives it.
-    ''' </summary>
-    Private Shared Function Part(Of T)(ByVal form As Form, ByVal name As String) As T
-        Return CType(form.GetType().GetProperty(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(form), T)
-    End Function
 
     ''' <summary>
     ''' Shows the form, and gives it back once the messages its load may show are answered.
@@ -84,13 +65,6 @@ Public Class SetupTests
         Assert.Equal(0L, Database.Scalar("SELECT COUNT(*) FROM VirtualAccounts"))
         Assert.Equal(0L, Database.Scalar("SELECT (SELECT COUNT(*) FROM VirtualAccountForDuesTypeAndKind) + (SELECT COUNT(*) FROM VirtualAccountForCostTypeAndKind)"))
     End Sub
-
-    ''' <summary>
-    ''' The table the grid shows, which the form saves from.
-    ''' </summary>
-    Private Shared Function Rows(ByVal form As Form, ByVal grid As String) As DataTable
-        Return CType(Part(Of DevExpress.XtraGrid.GridControl)(form, grid).DataSource, DataTable)
-    End Function
 
     ' J20: a type of the group's, the persons' and the units' assets.
     <Fact>

@@ -1,0 +1,50 @@
+Imports System.Reflection
+Imports System.Windows.Forms
+
+''' <summary>
+''' What the tests of the program's forms share: a fresh database that the program's one
+''' connection (A.l.lvq) points at while the test runs, with user 1 logged in, and the parts of a
+''' form found by their names.
+''' </summary>
+Public MustInherit Class FormTest
+    Implements IDisposable
+
+    Protected ReadOnly Database As New TestDatabase()
+    Private ReadOnly StartConnection As String = A.l.lvq.ConnectionString
+
+    Protected Sub New()
+        A.l.lvq.ConnectionString = Database.ConnectionString
+        A.k.lho = 1
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        A.l.lvq.ConnectionString = StartConnection
+        Database.Dispose()
+    End Sub
+
+    ''' <summary>
+    ''' A control of the form, at any depth, by its name.
+    ''' </summary>
+    Protected Shared Function Find(ByVal form As Control, ByVal name As String) As Object
+        Return form.Controls.Find(name, True)(0)
+    End Function
+
+    ''' <summary>
+    ''' A control or component of the form (a grid's view too), by the name its designer gives it.
+    ''' </summary>
+    Protected Shared Function Part(ByVal form As Object, ByVal name As String) As Object
+        Return form.GetType().GetProperty(name, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance Or BindingFlags.IgnoreCase).GetValue(form)
+    End Function
+
+    Protected Shared Function Part(Of T)(ByVal form As Object, ByVal name As String) As T
+        Return CType(Part(form, name), T)
+    End Function
+
+    ''' <summary>
+    ''' The table the grid shows, which its form saves from.
+    ''' </summary>
+    Protected Shared Function Rows(ByVal form As Object, ByVal grid As String) As DataTable
+        Return CType(Part(form, grid).DataSource, DataTable)
+    End Function
+
+End Class
