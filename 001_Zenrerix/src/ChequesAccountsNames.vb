@@ -70,7 +70,7 @@ End Class
 ''' The cheque books form's setting and registry keys.
 ''' </summary>
 Friend NotInheritable Class ConfigurationBase
-    Public Const RegistryPath As String = "Software\Zenrerix"
+    Public Const RegistryPath As String = Config.RootSubKey
     Public Const WindowStateMaximized As String = "Maximized"
     Public Const TransfersViewAutoFilter As String = "TransfersViewAutoFilter"
     Public Const AccountsName As String = "AccountsName"
@@ -87,7 +87,7 @@ Friend NotInheritable Class Resources
     Public Const CheckBooks As String = "دسته چک ها"
     Public Shared ReadOnly ErrorTitle As String = A.i.hh(1927)
     Public Const CheckStatesErrorMessage As String = "حساب را انتخاب کنید؛ شماره پایان نباید از شماره شروع کمتر باشد"
-    Public Const Warning As String = "هشدار"
+    Public Const Warning As String = R.Warning
     Public Const ModifyResultMessage As String = "تغییرات با موفقیت اعمال شد"
     Public Const CostumersRemoeWarning As String = "از این دسته چک، چک صادر شده است و حذف نمی شود"
     Public Const Info As String = "اطلاعات"
@@ -99,7 +99,7 @@ End Class
 ''' print heading.
 ''' </summary>
 Partial Friend NotInheritable Class DB
-    Public Const RegistryPath As String = "Software\Zenrerix"
+    Public Const RegistryPath As String = Config.RootSubKey
     Public Const FormSizeAsMaximize As String = "Maximized"
     Public Const FormSizeFormat As String = "{0},{1}"
     Public Const ReportFooterFooterTableName As String = "{0} شماره {1} تاریخ {2} مبلغ {3} {4}{5}" & vbCrLf & "{6} از حساب {7} به حساب {8}{9}"
@@ -178,11 +178,11 @@ Friend Module ChequesAccountsNames
     Public Const msgInsertRefNo As String = "شماره پیگیری را وارد نمایید"
     Public Const ReportCaption As String = "لیست تراکنش های متفرقه"
     Public Const txtDeleteText As String = "آیا مایل به حذف این تراکنش هستید؟"
-    Public Const AreYouSureCaption As String = "تایید"
+    Public Const AreYouSureCaption As String = O.Confirmation
     Public Const txtDeleteTextExpensePayed As String = "این واریز در پرداخت هزینه ها آمده است. آیا ادامه می دهید؟"
     Public Const txtDeleteTextExpensePayedCaption As String = "اطلاعات مرتبط"
-    Public Const SubKey As String = "Software\Zenrerix"
-    Public Const FrmRegValueName As String = "Software\Zenrerix"
+    Public Const SubKey As String = Config.RootSubKey
+    Public Const FrmRegValueName As String = Config.RootSubKey
     Public Const FrmStateIsMaximized As String = "Maximized"
     Public ReadOnly MyDocumentsPath As String = A.k.lhn
     Public ReadOnly FrxResidDaryaftVajhPath As String = A.i.hh(47181)

@@ -38,31 +38,31 @@ End Class
 
 Partial Class mngSMSTemplates
     Private Const ex_Error As String = "خطا: "
-    Private Const ex_Title As String = "خطا"
+    Private Const ex_Title As String = msg.Title_Error
 End Class
 
 Partial Class optAssetsSerials
     Private NotInheritable Class UI
         Public Const ErrorMessage As String = "خطا در انجام عملیات:{0}{1}"
         Public Const DeleteProcessserials As String = "شماره های سریال حذف شده از فهرست کالا پاک می شوند."
-        Public Const Warning As String = "هشدار"
+        Public Const Warning As String = R.Warning
         Public Const ValidateSerialError As String = "شماره سریال و شماره اموال را وارد کنید"
     End Class
 
     Private NotInheritable Class MessageTitle
-        Public Const Err As String = "خطا"
+        Public Const Err As String = msg.Title_Error
     End Class
 End Class
 
 Partial Class optAssets
     Private Const CompanyRegName As String = "optAssets_ShowAutoFilterRow"
     Private Const AutoCollapseGroup As String = ""
-    Private Const RegCompany As String = "Software\Zenrerix"
+    Private Const RegCompany As String = Config.RootSubKey
     Private Const FormMax As String = "Maximized"
     Private Const NormalSizeVal As String = "{0},{1}"
     Private Const insertdatabasemessage As String = "{0}:" & vbCrLf & "{1}"
     Private Const msgerror As String = "خطا در انجام عملیات"
-    Private Const msghead As String = "خطا"
+    Private Const msghead As String = msg.Title_Error
     Private Const areyousure As String = "آیا از حذف این دارایی و همه سوابق و شماره های سریال آن مطمئن هستید؟"
     Private Const areyousurehead As String = "حذف دارایی"
     Private Const rowdeletedmessage As String = "دارایی حذف شد"
@@ -88,14 +88,14 @@ Partial Class optAssetsAdd
     Private Const PublicMessageFormat As String = "{0}:" & vbCrLf & "{1}"
 
     Private NotInheritable Class Messageboxes
-        Public Const MessageTitle As String = "خطا"
+        Public Const MessageTitle As String = msg.Title_Error
         Public Const miscapp As String = "دارایی تکراری"
     End Class
 End Class
 
 Partial Class optAssetsEdit
     Private Const MsgStrTry As String = "{0}:" & vbCrLf & "{1}"
-    Private Const MsgTitleError As String = "خطا"
+    Private Const MsgTitleError As String = msg.Title_Error
     Private Const MsgStrExistAsset As String = "برای این نوع دارایی، دارایی دیگری ثبت شده است؛ آن را ویرایش کنید."
     Private Const MsgTitleInformation As String = "دارایی تکراری"
 End Class
@@ -107,7 +107,7 @@ Partial Class optAssetsChanges
 End Class
 
 Partial Class rptSMSList
-    Private Const REGISTRY_MAIN_KEY As String = "Software\Zenrerix"
+    Private Const REGISTRY_MAIN_KEY As String = Config.RootSubKey
     Private Const REGISTRY_SMSReport_FormSize As String = "rptSMSList"
 End Class
 
@@ -149,10 +149,10 @@ Partial Class mngSMSSettings
         Public Const Zenrerix As String = "Zenrerix"
         Public Const DBAccessError As String = "{0}:" & vbCrLf & "{1}"
         Public Const DBAccessErrorDescription As String = "خطا در خواندن تنظیمات پیامک"
-        Public Const DBAccessErrorTitle As String = "خطا"
+        Public Const DBAccessErrorTitle As String = msg.Title_Error
         Public Const DBInsertError As String = "{0}:" & vbCrLf & "{1}"
         Public Const DBInsertErrorDescription As String = "خطا در انجام عملیات"
-        Public Const DBInsertErrorTitle As String = "خطا"
+        Public Const DBInsertErrorTitle As String = msg.Title_Error
         Public Const HTMLHelpError As String = "راهنمای {1} باز نشد: {0}"
         Public Const CopyingPatternParametorInClipboardWasSuccessful As String = "متن پیام با پارامترهای الگو کپی شد."
         Public Const OperationSuccessful As String = "عملیات موفق"

@@ -50,20 +50,20 @@ Partial Class optCostRelatedAssets
     Private Const wsbase_end As String = ")"
 
     Private NotInheritable Class messages
-        Public Const msg_DBGeneralError As String = "خطا در {0}" & vbCrLf & "{1}"
+        Public Const msg_DBGeneralError As String = StringList.ErrorOccuredOn
     End Class
 End Class
 
 Partial Class optCostRelatedDues
     Private Const ProjectName As String = My.Language.CurrentUserRegPath
-    Private Const CaptionText As String = "خطا"
+    Private Const CaptionText As String = msg.Title_Error
 End Class
 
 ''' <summary>
 ''' The projects form's texts, setting key and the place it keeps its window's size.
 ''' </summary>
 Friend NotInheritable Class StringsEng
-    Public Const MSG_ERROR_HEADER_WORDING As String = "خطا"
+    Public Const MSG_ERROR_HEADER_WORDING As String = msg.Title_Error
     Public Const MSG_ERROR_BODY As String = "{0}" & vbCrLf & "{1}"
     Public Const MSG_SAVE_CHANGES_QUERY As String = "تغییرات ذخیره شوند؟"
     Public Const MSG_SAVED_SUCCESSFULLY As String = "تغییرات ذخیره شدند."
@@ -88,7 +88,7 @@ Partial Class optHazinehAddPaymentMulti
     Private Const COSTS_REDUCATION_USING_KARMOZD As String = "CostsReductionUsingKarmozd"
     Private Const COSTS_PAYMENT_EXCEPTION_OPTION As String = "مصرف چک از پرداخت بیشتر است"
     Private Const RESOURCE_HELPER_FORMAT_EXCEPTION_MESSAGE As String = "پرداخت هزینه‌ها"
-    Private Const RESOURCE_HELPER_FORMAT_EXCEPTION_TITLE As String = "خطا"
+    Private Const RESOURCE_HELPER_FORMAT_EXCEPTION_TITLE As String = msg.Title_Error
 
     Private NotInheritable Class SettingsManager
         Public Shared ReadOnly Property DBUserID As Integer
@@ -150,7 +150,7 @@ Partial Friend NotInheritable Class Language
 
     Public NotInheritable Class MessageBoxes
         Public Const InfoTitle As String = "پیام"
-        Public Const ErrorTitle As String = "خطا"
+        Public Const ErrorTitle As String = msg.Title_Error
         Public Const ExceptionText As String = "عملیات انجام نشد."
         Public Const ExceptionTextFormat As String = "{0}" & vbCrLf & "{1}"
     End Class
@@ -175,7 +175,7 @@ End Class
 Partial Class optUnitExpenseUsageHistory
     Private Const str_CostsAndPayments As String = "هزینه‌ها"
     Private Const str_MainData As String = "کارکرد کنتور واحدها"
-    Private Const str_ErrorInLoadingX As String = "خطا در {0}" & vbCrLf & "{1}"
+    Private Const str_ErrorInLoadingX As String = StringList.ErrorOccuredOn
     Private Const str_SaveAndAdd As String = "ذخیره"
     Private Const str_SaveSuccessfuly As String = "کارکرد کنتورها ذخیره شد."
     Private Const str_DeleteData As String = "حذف"
@@ -183,8 +183,8 @@ Partial Class optUnitExpenseUsageHistory
 End Class
 
 Partial Class optGrantedLoanTahatorWithCost
-    Private Const cap_Warning As String = "هشدار"
-    Private Const cap_Error As String = "خطا"
+    Private Const cap_Warning As String = R.Warning
+    Private Const cap_Error As String = msg.Title_Error
     Private Const cap_General As String = "زنریکس"
 
     Private NotInheritable Class CA
@@ -272,7 +272,7 @@ Partial Class optHazineha
 
     Private NotInheritable Class Messages
         Public Const Message6 As String = "عملیات انجام نشد."
-        Public Const MessageTitle1 As String = "خطا"
+        Public Const MessageTitle1 As String = msg.Title_Error
         Public Const Message20 As String = "هزینه سیستمی حذف نمی‌شود."
         Public Const QuestionMessage10 As String = "هزینه حذف شود؟"
         Public Const Message73 As String = "این هزینه از انتقال بین حساب‌ها است و حذف نمی‌شود."
@@ -286,7 +286,7 @@ Partial Class optHazineha
 
     Private NotInheritable Class Captions
         Public Const Caption6 As String = "حذف هزینه"
-        Public Const Caption13 As String = "خطا"
+        Public Const Caption13 As String = msg.Title_Error
         Public Const Caption14 As String = "ذخیره"
         Public Const Caption15 As String = "ResidHazinehSystemCaption"
     End Class

@@ -6,7 +6,7 @@ Imports Zenrerix.Core.Access
 
 Partial Friend NotInheritable Class FlipPersianTexts
     Public Const ExceptionText As String = "بارگذاری انواع عوارض"
-    Public Const ExceptionTitle As String = "خطا"
+    Public Const ExceptionTitle As String = msg.Title_Error
 End Class
 
 Partial Friend NotInheritable Class clsInfo
@@ -16,7 +16,7 @@ Partial Friend NotInheritable Class clsInfo
     Friend NotInheritable Class MsgText
         Public Const ERROR_Load As String = "خطا در بارگذاری {0}" & vbCrLf & "{1}"
         Public Const TEXT_Data As String = "اطلاعات"
-        Public Const TEXT_Release_Problem As String = "خطا"
+        Public Const TEXT_Release_Problem As String = msg.Title_Error
     End Class
 End Class
 
@@ -33,15 +33,15 @@ End Class
 
 Partial Class optDueAddDiscount
     Private Const ErrorMessageBase As String = Core.MyError_ExceptionMsg
-    Private Const ErrorMessageBaseCaption As String = "خطا"
+    Private Const ErrorMessageBaseCaption As String = msg.Title_Error
     Private Const MessageBoxCaption As String = "تخفیف"
 End Class
 
 Partial Class optDiscounts
     Private Const MessageErrorInUpdateputTemplate As String = "خطا در بارگذاری یا ذخیره تخفیف ها{0}{1}"
-    Private Const MessageErrorSaveChangesTitle As String = "خطا"
+    Private Const MessageErrorSaveChangesTitle As String = msg.Title_Error
     Private Const MessageTitleConfirmationWord As String = "پیغام"
-    Private Const Settings_User_FormsSizeKey As String = "Software\Zenrerix"
+    Private Const Settings_User_FormsSizeKey As String = Config.RootSubKey
     Private Const FormMaximizedWord As String = "Maximized"
     Private Const FormNormalSizeFormat As String = "{0}*{1}"
 End Class
@@ -76,7 +76,7 @@ Friend NotInheritable Class Constants
     Public Const PersonUnitId As String = "PersonUnitID"
     Public Const DatabaseErrorMessage As String = Core.MyError_ExceptionMsg
     Public Const DatabaseSaveErrorMessage As String = "خطا در ذخیره وجوه مکرر"
-    Public Const DatabaseErrorMessageTitle As String = "خطا"
+    Public Const DatabaseErrorMessageTitle As String = msg.Title_Error
     Public Const ValueMissingError As String = "این مقدار را وارد کنید"
     Public Const SelectPersonUnitMsg As String = "انتخاب ----"
     Public Const OwnerDescTemp As String = " - مالک: "
@@ -106,7 +106,7 @@ Friend NotInheritable Class FieldNamesWithParam
 End Class
 
 Partial Class mngRecurringDues
-    Private Const BaseRegistry As String = "Software\Zenrerix"
+    Private Const BaseRegistry As String = Config.RootSubKey
     Private Const BaseDfs As String = "سابق"
 
     ''' <summary>
@@ -125,7 +125,7 @@ End Class
 Friend NotInheritable Class PublicMessageTemplates
     Public Const MSG004_UnClassified As String = Core.MyError_ExceptionMsg
     Public Const MSG004_UnClassified_Error01 As String = "خطا در ثبت وجوه مکرر"
-    Public Const MSG004_UnClassified_Title As String = "خطا"
+    Public Const MSG004_UnClassified_Title As String = msg.Title_Error
 End Class
 
 Partial Friend NotInheritable Class StringList
@@ -144,17 +144,17 @@ Partial Friend NotInheritable Class StringList
     Public Const AllTenants As String = "همه مستاجرین"
     Public Const ErrorOccuredOn As String = "خطا در {0}" & vbCrLf & "{1}"
     Public Const Loading As String = "بارگذاری"
-    Public Const LoadError As String = "خطا"
+    Public Const LoadError As String = msg.Title_Error
 End Class
 
 Partial Class optDueEdit
     Private Const ERROR_DB As String = "خطا در ویرایش وجه" & vbCrLf
-    Private Const ERROR_SHOW_MSG_TITLE As String = "خطا"
+    Private Const ERROR_SHOW_MSG_TITLE As String = msg.Title_Error
 End Class
 
 Partial Friend NotInheritable Class Common
     Friend NotInheritable Class CommonMessages
-        Public Const UnknownError As String = "خطا در {0}" & vbCrLf & "{1}"
+        Public Const UnknownError As String = StringList.ErrorOccuredOn
     End Class
 End Class
 
@@ -165,7 +165,7 @@ Partial Class optDues
     ' The calendar of the month list (CalendarType) and whether the monthly charges are quarterly
     ' (UseQuarterForMonthlyCharges, which ListData reads too): "1" for the Hijri calendar and for
     ' quarters.
-    Private Const CalendarIni As String = "CalendarType"
+    Private Const CalendarIni As String = Core.Access.Settings.LocalizationOptions.CalendarType
     Private Const CalendarMonthsIni As String = "UseQuarterForMonthlyCharges"
     Private Const LanguageInt As String = "0"
     Private Const gregonain As String = "1"
@@ -180,8 +180,8 @@ Partial Class optDues
     Private Const onlyMonthlyChargesCaption As String = "فقط شارژهای فصلی"
     Private Const frmExps As String = Core.MyError_ExceptionMsg
     Private Const allExp As String = "خطا در فهرست وجوه"
-    Private Const allExpTitle As String = "خطا"
-    Private Const AppRegistryPath As String = "Software\Zenrerix"
+    Private Const allExpTitle As String = msg.Title_Error
+    Private Const AppRegistryPath As String = Config.RootSubKey
     Private Const allForms As String = "optDues"
     Private Const FormState As String = "optRecurringDuesInsertSize"
     Private Const optDuesState As String = "rptDuesSize"
@@ -203,7 +203,7 @@ Partial Class optDues
     Private Const cantSplitDocumentOrLawyer As String = "وجوهی که سامانه صادر کرده است را نمی توان تفکیک کرد یا تخفیف داد"
     Private Const deleteNotPermittedForPaidDues As String = "این وجه پرداخت شده است"
     Private Const deleteDuesPenaltyProfileStatus As String = "سابقه جریمه وجوه انتخاب شده پاک شود؟"
-    Private Const deleteConfirm As String = "تایید"
+    Private Const deleteConfirm As String = O.Confirmation
     Private Const resetPenaltyNotPermittedForPaidDues As String = "جریمه های پرداخت شده پاک نمی شوند"
     Private Const deleteDuesPenaltyProfileStatusConfirmation As String = "سابقه جریمه پاک شد"
     Private Const logger As String = "پیغام"
@@ -217,7 +217,7 @@ Partial Class optDues
     Private Const CaptionPrintTime As String = "PrintTime"
     Private Const ZenrerixName As String = "CompanyName"
     Private Const Address As String = "CompanyAddress"
-    Private Const logoinexe As String = "logo.png"
+    Private Const logoinexe As String = Core.Access.Settings.LogoName
     Private Const ReportEnginName As String = "ReportEngine"
     Private Const PathReportFileName As String = "ResidDaramadFile"
     Private Const noValue As String = "0"
@@ -251,13 +251,13 @@ End Class
 ''' The monthly charge form's setting keys, window keys and texts.
 ''' </summary>
 Friend NotInheritable Class SoftSettings
-    Public Const RegistryKeyAddress As String = "Software\Zenrerix"
+    Public Const RegistryKeyAddress As String = Config.RootSubKey
     Public Const RegistryMaximized As String = "optMohasebeSharjMahane"
     Public Const RegistryMaximizedValue As String = "Maximized"
     Public Const RegistrySizeMakValue As String = "{0},{1}"
     Public Const RegistryRecurringDuesInsert As String = "RecurringDuesInsertMaximized"
     Public Const ShowAutoFilterRow As String = "MonthlyChargeShowAutoFilterRow"
-    Public Const CalendarType As String = "CalendarType"
+    Public Const CalendarType As String = Core.Access.Settings.LocalizationOptions.CalendarType
     Public Const CalculationPeriodType As String = "UseQuarterForMonthlyCharges"
     Public Const MonthlyPaymentRegisterDay As String = "SharjRegisterDay"
     Public Const OnlinePayment As String = "MonthlyChargeAutoPay"
@@ -275,11 +275,11 @@ Friend NotInheritable Class SoftSettings
     Public Const ProgressMessages_PleaseWaitForSubmitting As String = "در حال ثبت شارژ"
     Public Const PopUpTitle As String = "محاسبه شارژ"
     Public Const Exception_Message As String = Core.MyError_ExceptionMsg
-    Public Const ExceptionTitle As String = "خطا"
+    Public Const ExceptionTitle As String = msg.Title_Error
     Public Const ChargeCalculation_NoAreasForCalculation As String = "واحدی برای محاسبه شارژ نیست"
     Public Const ChargeCalculation_NoRowsToCalculate As String = "ابتدا شارژ را محاسبه کنید"
     Public Const ChargeCalculation_UnitUnderCalculationChanged As String = "ساکنین این واحدها پس از محاسبه تغییر کرده اند:" & vbCrLf
-    Public Const MessageBoxTypeWarnings As String = "هشدار"
+    Public Const MessageBoxTypeWarnings As String = R.Warning
     Public Const ShowFreeTrialInsertLimit As String = "محدوديت ثبت نسخه آزمایشی به 50 ركورد وجوه میباشد."
     Public Const ShowFreeTrialInsertLimitCaption As String = "اطلاعیه"
     Public Const SaveCharge_AreYouSure As String = "شارژ محاسبه شده ثبت شود؟"

@@ -104,7 +104,7 @@ Partial Class optDaryafteVajh
     Private Const kSettingName_SendSMSAfterPayment As String = "SendSMSAfterPayment"
     Private Const kSettingName_ShowJustUnitPeople As String = "ShowJustUnitPeople"
 
-    Private Const RegedirPath As String = "Software\Zenrerix"
+    Private Const RegedirPath As String = Config.RootSubKey
     Private Const RegfmDuesDimFilePos As String = "optDuesFromReceipt"
     Private Const RegfmTafShmDimFilePos As String = "rptSavabeghDaryaftFromReceipt"
     Private Const SepKavesh As String = "*"
@@ -116,8 +116,8 @@ Partial Class optDaryafteVajh
     Private ReadOnly btnForHesab As New EditorButton With {.Caption = "ویژه واحد"}
     Private ReadOnly btnForGasResidents As New EditorButton With {.Caption = "ساکنین"}
     Private Const grpDues_None As String = "عوارض"
-    Private Const grpDues_forTenant As String = "مستاجر"
-    Private Const grpDues_forOwner As String = "مالک"
+    Private Const grpDues_forTenant As String = StringList.Tenant
+    Private Const grpDues_forOwner As String = StringList.Owner
     Private Const grpDues_General As String = "عمومی"
     Private Const grpDues_All As String = "همه"
 

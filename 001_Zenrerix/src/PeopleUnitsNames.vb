@@ -53,12 +53,12 @@ End Class
 
 Partial Class mngPeople
     Private Const msgerror As String = "خطا:{0}{1}"
-    Private Const msgI As String = "پیام"
+    Private Const msgI As String = Language.MessageBoxes.InfoTitle
     Private ReadOnly msgR As String = My.Resources.cError
 End Class
 
 Partial Class mngPersonAssets
-    Private Const Form_NewInfo As String = "پیام"
+    Private Const Form_NewInfo As String = Language.MessageBoxes.InfoTitle
 End Class
 
 Partial Class mngUnit

@@ -182,7 +182,7 @@ Partial Class rptResidenceChanges
     Private Const personRelationsFilterRow As String = "rptResidenceChanges_ShowAutoFilterRow"
     Private Const cnFilterRowDefault As String = AutoFilterRowVisiblity.Hidden
     Private ReadOnly cnCapErr As String = A.i.hh(1927)
-    Private Const rptResidenceChangesKey As String = "Software\Zenrerix"
+    Private Const rptResidenceChangesKey As String = Config.RootSubKey
     Private Const msgMaximized As String = "Maximized"
     Private Const msgWidthHeight As String = "{0},{1}"
 End Class
@@ -191,7 +191,7 @@ Partial Class rptListCharge
     Private ReadOnly form_error As String = A.i.hh(1811)
     Private ReadOnly alert_error As String = A.i.hh(1922)
     Private ReadOnly alert As String = A.i.hh(1927)
-    Private Const path As String = "Software\Zenrerix"
+    Private Const path As String = Config.RootSubKey
     Private Const aan As String = " ماه "
     Private Const sal As String = " سال "
 End Class
@@ -254,7 +254,7 @@ Partial Class rptTarakoneshSummary
     Private Const msgInstanceName As String = "CompanyName"
     Private Const msgShowDisabledAccounts As String = " (بدون حساب‌های غیرفعال)"
     Private Const msgReportDateInterval As String = " از تاریخ {0} تا تاریخ {1}"
-    Private Const msgFormWidthHeigh As String = "Software\Zenrerix"
+    Private Const msgFormWidthHeigh As String = Config.RootSubKey
     Private Const msgformSize As String = "rptTarakoneshSummary"
     Private Const msgformSizeMaximized As String = "Maximized"
     Private Const msgformSizeidthHeigh As String = "{0},{1}"
@@ -268,7 +268,7 @@ End Class
 ''' </summary>
 Partial Public Class rptDues
     Private NotInheritable Class SR
-        Public Const PleaseWait As String = "لطفا صبر کنید"
+        Public Const PleaseWait As String = SoftSettings.PleaseWaitText
         Public Const DCategoryName_Due_Code As String = "DueKindAsText, Id"
         Public Const UnitNo_Due_Code As String = "UnitName, Id"
         Public Const PersonCode_Unit_Code_Due_Code As String = "PersonID, UnitName, Id"
@@ -296,7 +296,7 @@ Partial Public Class rptDues
 
     Private NotInheritable Class Language
         Public Const AnalysingData As String = "در حال آماده سازی گزارش"
-        Public Const Running As String = "لطفا صبر کنید"
+        Public Const Running As String = SoftSettings.PleaseWaitText
         Public Shared ReadOnly ErrLoadDetails As String = A.i.hh(1811)
         Public Const GroupOfUnits As String = " در بخش "
         Public Const DuesDate As String = " تاریخ: "
@@ -305,7 +305,7 @@ Partial Public Class rptDues
         Public Const PaidDateText As String = " تاریخ پرداخت: "
     End Class
 
-    Private Const FormRegKey As String = "Software\Zenrerix"
+    Private Const FormRegKey As String = Config.RootSubKey
     Private Const RegKeyWindowState As String = "rptDues"
     Private ReadOnly PicturesAbsoluteFolder As String = A.k.lhn & IO.Path.DirectorySeparatorChar
     Private Const SettingsFileName As String = Core.Access.Settings.LogoName
@@ -335,7 +335,7 @@ Partial Class rptVirtualAccounts
     Private ReadOnly gstrMsgErrOccured As String = A.i.hh(1811)
     Private Const gstrMsgPleaseReportToDeveloper As String = "گزارش حساب‌های مجازی"
     Private ReadOnly gstrMsgTitleError As String = A.i.hh(1927)
-    Private Const gstrRegistryRoot As String = "Software\Zenrerix"
+    Private Const gstrRegistryRoot As String = Config.RootSubKey
     Private Const gstrReportRangeSQLDateformat As String = " از تاریخ {0} تا تاریخ {1}"
 End Class
 
@@ -356,7 +356,7 @@ Namespace Global
         Public Const Comment As String = "Comment"
         Public Const LogoImageColumn As String = "Logo"
 
-        Public Const Message As String = "پیام"
+        Public Const Message As String = Zenrerix.Language.MessageBoxes.InfoTitle
         Public Shared ReadOnly ExceptionMessage As String = Global.A.i.hh(1811)
         Public Const DisplayErrorMessage As String = " - "
         Public Const NoRowSelected As String = "هیچ شخصی انتخاب نشده است"
@@ -367,7 +367,7 @@ Namespace Global
         Public Const Unknown As String = "نامعلوم"
         Public Const Non As String = "هیچ"
         Public Const Legal As String = "حقوقی"
-        Public Const Tenant As String = "مستاجر"
+        Public Const Tenant As String = Zenrerix.StringList.Tenant
         Public Const SelectLimit As String = " - "
         Public Const Owner As String = "مالک "
         Public Const Client As String = "مستاجر "
@@ -426,7 +426,7 @@ Partial Class rptPersonsSummary
         Public Shared ReadOnly CommonErrorGVar As String = A.i.hh(1811)
         Public Shared ReadOnly CommonError As String = A.i.hh(1922)
         Public Shared ReadOnly CommonErrorT As String = A.i.hh(1927)
-        Public Const DialogCalculatingTitle As String = "لطفا صبر کنید"
+        Public Const DialogCalculatingTitle As String = SoftSettings.PleaseWaitText
         Public Const DialogCalculatingDescription As String = "در حال محاسبه"
         Public Const CommonSpace As String = " "
         Public Const CommonFrom As String = "از"
@@ -460,7 +460,7 @@ Partial Class rptPersonsSummary
         Public Const LastMonthDayText As String = "01"
     End Class
 
-    Private Const RegistrySettings As String = "Software\Zenrerix"
+    Private Const RegistrySettings As String = Config.RootSubKey
 
     Private NotInheritable Class RegistryValueCase
         Public Const Full As String = "Maximized"
@@ -484,8 +484,8 @@ Partial Class rptBedehiVahedha
     Private Const OwnerColumnString_Tenant As String = "Tenant"
     Private Const OwnerColumnString_OwnerWithoutTenant As String = "OwnerWithoutTenant"
     Private Const OwnerColumnString_OwnerFromTenant As String = "OwnerFromTenant"
-    Private Const OwnerColumnStringDisplayed_Owner As String = "مالک"
-    Private Const OwnerColumnStringDisplayed_Tenant As String = "مستاجر"
+    Private Const OwnerColumnStringDisplayed_Owner As String = StringList.Owner
+    Private Const OwnerColumnStringDisplayed_Tenant As String = StringList.Tenant
     Private Const OwnerColumnStringDisplayed_OwnerWithoutTenant As String = "مالک (بدون مستاجر)"
     Private Const OwnerColumnStringDisplayed_OwnerFromTenant As String = "مالک (از مستاجر)"
     Private Const FormSizeSettingKey As String = "rptBedehiVahedha"
@@ -502,14 +502,14 @@ End Class
 Partial Class rptUnitDues
     Private NotInheritable Class My_Const
         Public Const cst_ReadErrorText As String = "خطا در خواندن اطلاعات"
-        Public Const cst_Error As String = "خطا"
+        Public Const cst_Error As String = msg.Title_Error
     End Class
 
     Private Const cst_AlwaysShowFilterRow As String = "rptUnitDues_ShowAutoFilterRow"
     Private Const cst_ShowSummary As String = "rptUnitDues_ShowSummary"
     Private Const cst_ApplicationName As String = Core.Access.Settings.CompanyName
     Private Const cst_Kind_security As String = "rptUnitDues_ReportFile"
-    Private Const cst_RegistryProgramKey As String = "Software\Zenrerix"
+    Private Const cst_RegistryProgramKey As String = Config.RootSubKey
     Private Const cst_RegistryUnitDuesKey As String = "rptUnitDues"
     Private Const cst_Full As String = "Maximized"
     Private Const cst_Width As String = "Width"
@@ -531,14 +531,14 @@ End Class
 ''' </summary>
 Partial Class rpthazinehChart
     Private Const ReadSearchCostByGroupHeader_sp As String = "EXECUTE ReadSearchCostByGroupHeader"
-    Private Const SubKey As String = "Software\Zenrerix"
+    Private Const SubKey As String = Config.RootSubKey
     Private Const rpthazinehChartFormWidth As String = "rpthazinehChart"
     Private Const RegistryFormWidthHeight As String = "{0},{1}"
     Private Const rsyError As String = "نمودار هزینه"
     Private Const ReportNameFormat As String = "{2}: {0}، {1}، {3} از {4} تا {5}"
     Private ReadOnly msgError_caption As String = A.i.hh(1927)
     Private Const msgEmptyCostKind As String = "نوع هزینه و گروه را انتخاب کنید"
-    Private Const msgEmptyCostKind_caption As String = "پیام"
+    Private Const msgEmptyCostKind_caption As String = Language.MessageBoxes.InfoTitle
     Private Const msg_averagecostline As String = "میانگین"
     Private Const StHazinehChartShowAverage As String = "HazinehChartShowAverage"
 End Class
@@ -548,10 +548,10 @@ End Class
 ''' people its person column names and the place the window's size is kept.
 ''' </summary>
 Partial Class rptHazinehSahmeVahedha
-    Private Const REGISTRYHomeKey As String = "Software\Zenrerix"
+    Private Const REGISTRYHomeKey As String = Config.RootSubKey
     Private Const SHORTFORMc01 As String = "Maximized"
     Private Const FORMc04 As String = "{0},{1}"
-    Private Const FORMc05 As String = "لطفا صبر کنید"
+    Private Const FORMc05 As String = SoftSettings.PleaseWaitText
     Private Const TOOLTIPm09 As String = "در حال محاسبه سهم واحدها"
     Private ReadOnly ERRORTEMPLATE As String = A.i.hh(1811)
     Private ReadOnly FORMT04 As String = A.i.hh(1927)
@@ -648,7 +648,7 @@ Partial Public Class rptTarazMali
     End Property
 
     Private NotInheritable Class KeyEssentials
-        Public Const WhereToStore As String = "Software\Zenrerix"
+        Public Const WhereToStore As String = Config.RootSubKey
         Public Const WindowState As String = "rptTarazMali"
         Public Const WindowStateMaximized As String = "Maximized"
     End Class
@@ -714,7 +714,7 @@ Partial Class rptBedehkaran
         Public Shared ReadOnly ERROR_CORRUPT_OR_MISSING_DB As String = A.i.hh(1922)
         Public Shared ReadOnly COMMON_ERROR As String = A.i.hh(1927)
         Public Const INFO_SAVE_SETTING As String = "عنوان گزارش ذخیره شد"
-        Public Const COMMON_INFO As String = "پیام"
+        Public Const COMMON_INFO As String = Language.MessageBoxes.InfoTitle
     End Class
 End Class
 
@@ -726,5 +726,5 @@ Partial Class rptBestankaran
         Public Shared ReadOnly Error_ERR004 As String = A.i.hh(1811)
     End Class
 
-    Private Const RegAppKey As String = "Software\Zenrerix"
+    Private Const RegAppKey As String = Config.RootSubKey
 End Class

@@ -143,7 +143,7 @@ Partial Class mngSetting
     Private Const Reminder4IssuedCheques As String = "Reminder4IssuedCheques"
     Private Const Reminder4IncomingCheques As String = "Reminder4IncomingCheques"
     Private Const Reminder4FinishedRents As String = "Reminder4FinishedRents"
-    Private Const Reminder4CalcMonthlyCharge As String = "Reminder4CalcMonthlyCharge"
+    Private Const Reminder4CalcMonthlyCharge As String = frmPreferences.cSodoorGhabz
     Private Const Reminder4RecurringCosts As String = "Reminder4RecurringCosts"
     Private Const Reminder4RecurringDues As String = "Reminder4RecurringDues"
     Private Const Reminder4MandatoryContracts As String = "Reminder4MandatoryContracts"

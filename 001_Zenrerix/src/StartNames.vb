@@ -35,7 +35,7 @@ Partial Friend NotInheritable Class frmConfigs
 End Class
 
 Partial Friend NotInheritable Class DBSettings
-    Public Const RegistryPath As String = "Software\Zenrerix"
+    Public Const RegistryPath As String = Config.RootSubKey
 End Class
 
 Partial Friend NotInheritable Class ApplicationTools

@@ -9,14 +9,14 @@ Namespace My
         Public Const DefaultFilterMode As String = "خیر"
         Public Const ActiveFilterMode As String = "بله"
         Public Const MaxRow As String = "در نسخه آزمایشی بیش از ۳۰ هزینه ثبت نمی‌شود."
-        Public Const Warning As String = "هشدار"
+        Public Const Warning As String = R.Warning
         Public Const NotEnteredValue As String = "هزینه‌ای برای ثبت نیست. ابتدا تاریخ را انتخاب کنید."
         Public Const NoValue As String = "مقدار خالی"
         Public Const AddedToDataBase As String = "هزینه‌ها ثبت شدند."
         Public Const InsertOK As String = "ثبت موفق"
-        Public Const Message2 As String = "خطا در {0}" & vbCrLf & "{1}"
+        Public Const Message2 As String = StringList.ErrorOccuredOn
         Public Const Error1 As String = "ثبت هزینه‌های تکراری"
-        Public Const Error2 As String = "خطا"
+        Public Const Error2 As String = msg.Title_Error
         Public Const CurrentUserRegPath As String = "Zenrerix"
         Public Const Maximize As String = "Maximized"
         Public Const optRecurringCostsInsertFormSize As String = "optRecurringCostsInsert"
