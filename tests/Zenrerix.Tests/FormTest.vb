@@ -30,10 +30,13 @@ Public MustInherit Class FormTest
     End Function
 
     ''' <summary>
-    ''' A control or component of the form (a grid's view too), by the name its designer gives it.
+    ''' A control or component of the form (a grid's view too), or a field of it, by the name its
+    ''' designer or its code gives it.
     ''' </summary>
     Protected Shared Function Part(ByVal form As Object, ByVal name As String) As Object
-        Return form.GetType().GetProperty(name, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance Or BindingFlags.IgnoreCase).GetValue(form)
+        Const Flags As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance Or BindingFlags.IgnoreCase
+        Dim field As FieldInfo = form.GetType().GetField(name, Flags)
+        Return If(field IsNot Nothing, field.GetValue(form), form.GetType().GetProperty(name, Flags).GetValue(form))
     End Function
 
     Protected Shared Function Part(Of T)(ByVal form As Object, ByVal name As String) As T
