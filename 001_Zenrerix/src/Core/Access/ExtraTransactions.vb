@@ -171,7 +171,7 @@ Namespace Core.Access
                 entity.WithdrawAmount = transaction.Amount
                 Fill(entity, transaction, userId)
                 adapter.SaveEntity(entity)
-                Dim cost As CostEntity = Ledger.GetCost(adapter, entity.CostId.GetValueOrDefault())
+                Dim cost As CostEntity = Stored.Fetched(adapter, New CostEntity(entity.CostId.GetValueOrDefault()))
                 cost.Amount = transaction.Amount
                 cost.CostDate = transaction.TransDate
                 cost.Comment = transaction.Comment
@@ -183,7 +183,7 @@ Namespace Core.Access
                 payment.ChequeId = Ledger.Id(transaction.WithdrawChequeId)
                 payment.Comment = transaction.Comment
                 SetSource(adapter, payment, transaction)
-                Ledger.SetCostPaid(adapter, cost, transaction.Amount, transaction.TransDate)
+                Ledger.Recount(adapter, cost)
                 adapter.Commit()
                 Return True
             End Using
@@ -262,7 +262,7 @@ Namespace Core.Access
             Using adapter As DataAccessAdapter = Ledger.Begin(connectionString)
                 Dim entity As New ExtraTransactionEntity(transactionId)
                 adapter.FetchEntity(entity)
-                Dim cost As CostEntity = Ledger.GetCost(adapter, entity.CostId.GetValueOrDefault())
+                Dim cost As CostEntity = Stored.Fetched(adapter, New CostEntity(entity.CostId.GetValueOrDefault()))
                 cost.CostKindId = costKindId
                 cost.UpdateDate = Ledger.Today()
                 cost.UpdatePersonId = Ledger.PersonId(user)

@@ -142,12 +142,9 @@ Namespace Core.Access
                 cheque.UpdateDate = Ledger.Today()
                 cheque.UpdatePersonId = userId
                 adapter.SaveEntity(cheque)
-                For Each payment As ExpensePaymentHistoryEntity In Ledger.Fetch(Of ExpensePaymentHistoryEntity)(adapter, ExpensePaymentHistoryFields.ChequeId, chequeId)
+                For Each payment As ExpensePaymentHistoryEntity In Stored.Collection(Of ExpensePaymentHistoryEntity)(adapter, ExpensePaymentHistoryFields.ChequeId = chequeId)
                     adapter.DeleteEntity(payment)
-                    If payment.CostId.HasValue Then
-                        Dim cost As CostEntity = Ledger.GetCost(adapter, payment.CostId.Value)
-                        Ledger.SetCostPaid(adapter, cost, cost.MoneyT.GetValueOrDefault() - payment.Amount.GetValueOrDefault(), cost.PaidDate)
-                    End If
+                    If payment.CostId.HasValue Then Ledger.Recount(adapter, Stored.Fetched(adapter, New CostEntity(payment.CostId.Value)))
                 Next
                 adapter.Commit()
             End Using
