@@ -6,31 +6,7 @@ Imports Zenrerix.Core.Access
 ''' The costs jobs through their own forms on a fresh database, as the program opens them.
 ''' </summary>
 Public Class CostsTests
-    Implements IDisposable
-
-    Private ReadOnly Database As New TestDatabase()
-    Private ReadOnly StartConnection As String = A.l.lvq.ConnectionString
-
-    Public Sub New()
-        A.l.lvq.ConnectionString = Database.ConnectionString
-        A.k.lho = 1
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        A.l.lvq.ConnectionString = StartConnection
-        Database.Dispose()
-    End Sub
-
-    Private Shared Function Find(ByVal form As Control, ByVal name As String) As Object
-        Return form.Controls.Find(name, True)(0)
-    End Function
-
-    ''' <summary>
-    ''' A control or component the form's designer declares, found by its name.
-    ''' </summary>
-    Private Shared Function Member(ByVal form As Object, ByVal name As String) As Object
-        Return form.GetType().GetProperty(name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public).GetValue(form)
-    End Function
+    Inherits FormTest
 
     ''' <summary>
     ''' A cost of this year, unpaid, of a new kind; gives its id.
@@ -69,7 +45,7 @@ Public Class CostsTests
     Private Shared Sub OnCost(ByVal costId As Integer, ByVal work As Action(Of optHazineha), ByVal reply As Action(Of Form))
         Using workspace As New optHazineha()
             workspace.Show()
-            Dim view As Object = Member(workspace, "grdviewExpense")
+            Dim view As Object = Part(workspace, "grdviewExpense")
             view.FocusedRowHandle = view.LocateByValue("ExpID", costId)
             Dialogs.Answer(Sub() work(workspace), Sub(window)
                                                       If TypeOf window Is XtraForm Then reply(window) Else window.DialogResult = DialogResult.Yes
@@ -129,8 +105,8 @@ Public Class CostsTests
         Dim cost As Integer = NewCost(1000)
         Shown(New optHazinehAddPayment With {.expid = cost},
                Sub(window)
-                   Member(window, "CalcEditPaidAmount").EditValue = 400.0
-                   Member(window, "btnInsert").PerformClick()
+                   Part(window, "CalcEditPaidAmount").EditValue = 400.0
+                   Part(window, "btnInsert").PerformClick()
                End Sub)
         Assert.Equal("400|0", Database.Scalar("SELECT CAST(MoneyT AS INT) || '|' || Paid FROM Cost WHERE id = ?", cost))
     End Sub
@@ -142,8 +118,8 @@ Public Class CostsTests
         Database.Insert("INSERT INTO ExpenseTypeDivisionMethod (CostKindID, GroupID, ByMetrazhForAllUnit) SELECT CostKindID, 1, 100 FROM Cost WHERE id = ?", cost)
         Shown(New optHazinehDevideByParameter With {.CostId = cost},
                Sub(window)
-                   Member(window, "DuesKindSelector1").EditValue = 1
-                   Member(window, "btnSave").PerformClick()
+                   Part(window, "DuesKindSelector1").EditValue = 1
+                   Part(window, "btnSave").PerformClick()
                End Sub)
         Assert.Equal("3000|7000", Database.Scalar("SELECT GROUP_CONCAT(CAST(Amount AS INT), '|') FROM (SELECT Amount FROM Dues WHERE CostID = ? ORDER BY UnitIDNew)", cost))
         Assert.True(CBool(Database.Scalar("SELECT Divided FROM Cost WHERE id = ?", cost)))
@@ -154,8 +130,8 @@ Public Class CostsTests
         Dim costs() As Integer = {NewCost(300), NewCost(500, "Cleaning")}
         Shown(New optHazinehAddPaymentMulti(),
                Sub(window)
-                   Member(window, "CalcEditPaidAmount").EditValue = 600D
-                   Member(window, "btnPay").PerformClick()
+                   Part(window, "CalcEditPaidAmount").EditValue = 600D
+                   Part(window, "btnPay").PerformClick()
                    window.Close()
                End Sub)
         Assert.Equal("300|1,300|0", Database.Scalar("SELECT GROUP_CONCAT(CAST(MoneyT AS INT) || '|' || Paid) FROM (SELECT MoneyT, Paid FROM Cost ORDER BY id)"))
@@ -168,9 +144,9 @@ Public Class CostsTests
         Database.Insert("UPDATE Cost SET MoneyT = 400 WHERE id = ?", cost)
         Shown(New optHazinehEditPayment With {.exppayid = payment},
                Sub(window)
-                   Member(window, "PersianDatePickerPayDate").PersianText.Text = "1402/02/02"
-                   Member(window, "MemoExEditComment").Text = "Corrected"
-                   Member(window, "btnEdit").PerformClick()
+                   Part(window, "PersianDatePickerPayDate").PersianText.Text = "1402/02/02"
+                   Part(window, "MemoExEditComment").Text = "Corrected"
+                   Part(window, "btnEdit").PerformClick()
                End Sub)
         Assert.Equal("1402/02/02|Corrected|400", Database.Scalar("SELECT PayDate || '|' || Comment || '|' || CAST(Amount AS INT) FROM ExpensePaymentHistory WHERE ID = ?", payment))
     End Sub
@@ -187,7 +163,7 @@ Public Class CostsTests
         Dim listed As New List(Of Integer)
         For Each dialog As Form In {New optCostRelatedDues With {.CostId = cost}, New optCostRelatedAssets With {.CostId = cost}}
             Shown(dialog, Sub(window)
-                              listed.Add(CType(Member(window, If(TypeOf window Is optCostRelatedDues, "grdDues", "grdAssets")).DataSource, DataTable).Rows.Count)
+                              listed.Add(CType(Part(window, If(TypeOf window Is optCostRelatedDues, "grdDues", "grdAssets")).DataSource, DataTable).Rows.Count)
                               window.Close()
                           End Sub)
         Next
@@ -199,7 +175,7 @@ Public Class CostsTests
         Dim person As Integer = Database.Insert("INSERT INTO Persons (Name, Credit) VALUES ('Gardener', 0)")
         Dim cost As Integer = NewCost(1000, contractor:=person)
         Dim prePayment As Integer = Database.Insert("INSERT INTO PrePayment (Amount, PaymentDate, PersonID) VALUES (300, '1402/01/01', ?)", person)
-        Shown(New optPrePaymentPayWithCost With {.PersonId = person, .CostId = cost}, Sub(window) Member(window, "btnPay").PerformClick())
+        Shown(New optPrePaymentPayWithCost With {.PersonId = person, .CostId = cost}, Sub(window) Part(window, "btnPay").PerformClick())
         Assert.Equal("300|0", Database.Scalar("SELECT CAST(MoneyT AS INT) || '|' || Paid FROM Cost WHERE id = ?", cost))
         Assert.Equal(300.0, Database.Scalar("SELECT Amount FROM ExpensePaymentHistory WHERE CostID = ? AND TopID = ?", cost, prePayment))
     End Sub
@@ -210,7 +186,7 @@ Public Class CostsTests
         Dim cost As Integer = NewCost(1000, contractor:=person)
         Dim due As Integer = Database.Insert("INSERT INTO Dues (PersonID, Amount, PaidAmount, DuesDate, Paid) VALUES (?, 500, 0, '1402/01/01', 0)", person)
         Database.Insert("INSERT INTO GrantedLoans (Amount, ReturnedAmount, LoanDate, DuesID, PersonID) VALUES (500, 500, '1402/01/01', ?, ?)", due, person)
-        Shown(New optGrantedLoanTahatorWithCost With {.PersonId = person, .CostId = cost}, Sub(window) Member(window, "btnTahator").PerformClick())
+        Shown(New optGrantedLoanTahatorWithCost With {.PersonId = person, .CostId = cost}, Sub(window) Part(window, "btnTahator").PerformClick())
         Assert.Equal(500.0, Database.Scalar("SELECT MoneyT FROM Cost WHERE id = ?", cost))
         Assert.Equal(500.0, Database.Scalar("SELECT PaidAmount FROM Dues WHERE Id = ?", due))
     End Sub
@@ -224,10 +200,10 @@ Public Class CostsTests
         Database.Insert("INSERT INTO ExpenseUnitUsageHistory (UnitIDNew, CostKindID, CostID, CounterNumber) VALUES (?, ?, ?, 100), (?, ?, ?, 200)", units(0), kind, earlier, units(1), kind, earlier)
         Shown(New optUnitExpenseUsageHistory With {.CostKindId = kind, .GroupId = 1, .ExpDetailGroupId = 1},
               Sub(window)
-                  Dim readings As DataTable = Member(window, "grdUsages").DataSource
+                  Dim readings As DataTable = Part(window, "grdUsages").DataSource
                   readings.Rows(0)("مقدار شمارنده") = 130
                   readings.Rows(1)("مقدار شمارنده") = 260
-                  Member(window, "btnSave").PerformClick()
+                  Part(window, "btnSave").PerformClick()
                   window.Close()
               End Sub)
         Assert.Equal("30|60", Database.Scalar("SELECT GROUP_CONCAT(CAST(Usage AS INT), '|') FROM (SELECT Usage FROM ExpenseUnitUsageHistory WHERE CostID = ? ORDER BY UnitIDNew)", cost))
@@ -238,10 +214,10 @@ Public Class CostsTests
         Dim kind As Integer = Database.Insert("INSERT INTO CostKind (Title, CostTypeID) VALUES ('Lift repair', 1)")
         Shown(New optHazinehAdd(),
               Sub(window)
-                  Member(window, "CostKindSelector1").EditValue = kind
-                  Member(window, "CalcEditCostValue").EditValue = 800.0
-                  Member(window, "PersianDatePickerCostDate").PersianText.Text = "1402/03/04"
-                  Member(window, "btnInsert").PerformClick()
+                  Part(window, "CostKindSelector1").EditValue = kind
+                  Part(window, "CalcEditCostValue").EditValue = 800.0
+                  Part(window, "PersianDatePickerCostDate").PersianText.Text = "1402/03/04"
+                  Part(window, "btnInsert").PerformClick()
                   window.Close()
               End Sub)
         Assert.Equal("800|800|1|1402/03/04", Database.Scalar("SELECT CAST(Amount AS INT) || '|' || CAST(MoneyT AS INT) || '|' || Paid || '|' || CostDate FROM Cost WHERE CostKindID = ?", kind))
@@ -256,9 +232,9 @@ Public Class CostsTests
         Next
         Using form As New optHazinehAdd()
             form.Show()
-            Member(form, "CostKindSelector1").EditValue = kind
-            Member(form, "CalcEditCostValue").EditValue = 800.0
-            Dim refusals = Dialogs.Answer(Sub() Member(form, "btnInsert").PerformClick())
+            Part(form, "CostKindSelector1").EditValue = kind
+            Part(form, "CalcEditCostValue").EditValue = 800.0
+            Dim refusals = Dialogs.Answer(Sub() Part(form, "btnInsert").PerformClick())
             Assert.Single(refusals)
         End Using
         Assert.Equal(30L, Database.Scalar("SELECT COUNT(*) FROM Cost"))
@@ -273,10 +249,10 @@ Public Class CostsTests
         Database.Insert("INSERT INTO ExpenseUnitUsageHistory (UnitIDNew, CostKindID, CostID, CounterNumber, Usage) VALUES (?, ?, ?, 15, 15), (?, ?, ?, 5, 5)", units(0), kind, cost, units(1), kind, cost)
         Shown(New optHazinehDevideByUsage With {.CostId = cost},
                Sub(window)
-                   Member(window, "rdgrpCalcCostType").SelectedIndex = 2
-                   Member(window, "btnCalc").PerformClick()
-                   Member(window, "DuesKindSelector1").EditValue = 1
-                   Member(window, "btnSave").PerformClick()
+                   Part(window, "rdgrpCalcCostType").SelectedIndex = 2
+                   Part(window, "btnCalc").PerformClick()
+                   Part(window, "DuesKindSelector1").EditValue = 1
+                   Part(window, "btnSave").PerformClick()
                    window.Close()
                End Sub)
         ' 15 is 10 at 100 and 5 at 150; 5 is 5 at 100.
@@ -291,8 +267,8 @@ Public Class CostsTests
         Database.Insert("UPDATE Cost SET MoneyT = 1000, Paid = 1 WHERE id = ?", cost)
         Shown(New optHazinehDiscountAfterPayment With {.CostId = cost},
                Sub(window)
-                   Member(window, "CalcEditDiscountAmount").EditValue = 200.0
-                   Member(window, "btnSave").PerformClick()
+                   Part(window, "CalcEditDiscountAmount").EditValue = 200.0
+                   Part(window, "btnSave").PerformClick()
                End Sub)
         Assert.Equal(800.0, Database.Scalar("SELECT Amount FROM Cost WHERE id = ?", cost))
         Assert.Equal(200.0, Database.Scalar("SELECT Amount FROM Dues WHERE CostID = ? AND PersonID = ?", cost, contractor))
@@ -302,9 +278,9 @@ Public Class CostsTests
     Public Sub TheWorkspaceStoresEditedCostsAndDeletesOne()
         Dim costs() As Integer = {NewCost(1000), NewCost(500, "Cleaning")}
         OnCost(costs(0), Sub(workspace)
-                             CType(Member(workspace, "grdExpenses").DataSource, DataTable).Rows(1)("Amount") = 600.0
-                             Member(workspace, "btnSaveChanges").PerformClick()
-                             Member(workspace, "btnDelete").PerformClick()
+                             CType(Part(workspace, "grdExpenses").DataSource, DataTable).Rows(1)("Amount") = 600.0
+                             Part(workspace, "btnSaveChanges").PerformClick()
+                             Part(workspace, "btnDelete").PerformClick()
                          End Sub, Nothing)
         Assert.Equal("600", Database.Scalar("SELECT GROUP_CONCAT(CAST(Amount AS INT)) FROM Cost"))
     End Sub

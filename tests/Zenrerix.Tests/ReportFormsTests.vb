@@ -6,33 +6,7 @@ Imports Zenrerix.Core.Access
 ''' The report and print jobs through their own forms on a fresh database, as the program opens them.
 ''' </summary>
 Public Class ReportFormsTests
-    Implements IDisposable
-
-    Private ReadOnly Database As New TestDatabase()
-    Private ReadOnly StartConnection As String = A.l.lvq.ConnectionString
-
-    Public Sub New()
-        A.l.lvq.ConnectionString = Database.ConnectionString
-        A.k.lho = 1
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        A.l.lvq.ConnectionString = StartConnection
-        Database.Dispose()
-    End Sub
-
-    Private Shared Function Find(ByVal form As Control, ByVal name As String) As Object
-        Return form.Controls.Find(name, True)(0)
-    End Function
-
-    ''' <summary>
-    ''' A part of the form that is no control of it (a grid's view, a field), by its name.
-    ''' </summary>
-    Private Shared Function Part(ByVal form As Object, ByVal name As String) As Object
-        Const Flags As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance
-        Dim field As FieldInfo = form.GetType().GetField(name, Flags)
-        Return If(field IsNot Nothing, field.GetValue(form), form.GetType().GetProperty(name, Flags).GetValue(form))
-    End Function
+    Inherits FormTest
 
     ''' <summary>
     ''' Runs the work and gives the texts that the report preview windows it opens print, in order
