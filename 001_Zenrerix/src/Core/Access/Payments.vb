@@ -281,9 +281,9 @@ Namespace Core.Access
         ''' The payments, one row each with the columns the receipt lists, look-ups and prints read
         ''' (under each name they give them; Details names the dues each settled and Month carries
         ''' them for the printed receipt): those of the ids given, else of the person, account, pay
-        ''' method and date range. Cancelled ones come only with withCanceled; the cheque status
-        ''' PostdatedsOnly keeps the payments by a cheque not yet cashed, CashedOnly the others. The
-        ''' caption and column texts and the remaining flags choose what the callers show; the table
+        ''' method and date range. Cancelled ones come only with withCanceled; the cheque statuses
+        ''' sort the payments by a cheque (PostdatedsOnly keeps those not yet cashed, CashedOnly the
+        ''' cashed ones) and keep the others. The caption and column texts and the remaining flags choose what the callers show; the table
         ''' always carries every column.
         ''' </summary>
         Public Shared Function ListPayments(ByVal amountCaption As String, ByVal payerCaption As String, ByVal chequeNumberCaption As String, ByVal accountCaption As String,
@@ -312,7 +312,7 @@ Namespace Core.Access
             If accountId > 0 Then text &= " AND m.AccountID = ?" : values.Add(accountId)
             If Not String.IsNullOrEmpty(fromDate) Then text &= " AND m.RecDate >= ?" : values.Add(fromDate)
             If Not String.IsNullOrEmpty(toDate) Then text &= " AND m.RecDate <= ?" : values.Add(toDate)
-            If chequeStatus = ChequeStatus.PostdatedsOnly Then text &= " AND IFNULL(c.RecAmountDate, '') = '' AND m.ChequeID > 0"
+            If chequeStatus = ChequeStatus.PostdatedsOnly Then text &= " AND (IFNULL(m.ChequeID, 0) = 0 OR IFNULL(c.RecAmountDate, '') = '')"
             If chequeStatus = ChequeStatus.CashedOnly Then text &= " AND (IFNULL(m.ChequeID, 0) = 0 OR IFNULL(c.RecAmountDate, '') <> '')"
             Dim rows As DataTable = Sql.Table(connectionString, text & " ORDER BY m.RecDate, m.ResidNo", values.ToArray())
             rows.Columns.Add("Month", GetType(String), "Details")
