@@ -21,9 +21,9 @@ Partial Public Class StartTests
     ''' </summary>
     Private Function Owner() As Integer
         Dim unit As Integer = Database.Insert("INSERT INTO Unit (UnitName, Metraj, GroupID) VALUES ('7', 80, 1)")
-        Dim person As Integer = Database.Insert("INSERT INTO Persons (Name, Mobile1, Active_) VALUES ('Owner', '0912', 1)")
+        Dim person As Integer = Database.Insert("INSERT INTO Persons (Name, Mobile1, Active_, Credit) VALUES ('Owner', '0912', 1, 0)")
         Database.Insert("INSERT INTO PersonUnit (PersonID, UnitIDNew, GroupID_, Active, IsOwner, PersonCount, EntryDate) VALUES (?, ?, 1, 1, 1, 1, '1400/01/01')", person, unit)
-        Database.Insert("INSERT INTO Dues (DuesDate, Amount, UnitIDNew, PersonID, DuesKindID, GroupID) VALUES (?, 700, ?, ?, 1, 1)", Core.PersianTools.GetPersianDate(Date.Now), unit, person)
+        Database.Insert("INSERT INTO Dues (DuesDate, Amount, PaidAmount, UnitIDNew, PersonID, DuesKindID, GroupID) VALUES (?, 700, 0, ?, ?, 1, 1)", Core.PersianTools.GetPersianDate(Date.Now), unit, person)
         Return person
     End Function
 
@@ -154,6 +154,28 @@ Partial Public Class StartTests
         Choose(person)
         Assert.Equal({"optDaryafteVajh", "rptSavabeghDaryaft", "optCreditLockUnlonk", "optPrePayments", "optDaryafteVajh", "#nzz|rptSavabeghDaryaft", "optPaymentReturn", "optTransferCredit", "optPaymentsCorrection", "toolsKBCorrect", "disabled", "disabled"},
                      Press("btnQuick", "btnSavabegh", "btnLockUnlockCredit", "btnPrePayments", "btnQuickSideBar", "btnSavabeghSideBar", "btnPaymentReturn", "btnTransferCredit", "F7", "F8", "btnSend2WebService", "btnSyncOnlinePayments"))
+    End Sub
+
+    ' J79 from the person's panel: the receipt form chooses him itself, and what he pays, with no
+    ' credit of his own before, settles his due.
+    <Fact>
+    Public Sub ReceiptFromThePersonPanelSettlesHisDue()
+        Dim person As Integer = Owner()
+        StartWithoutCharts()
+        Choose(person)
+        Dialogs.Answer(AddressOf Part(Of DevExpress.XtraEditors.SimpleButton)(Main, "btnQuickSideBar").PerformClick,
+                       Sub(window)
+                           If TypeOf window Is optDaryafteVajh Then
+                               While Part(Of PersonSelector)(window, "PersonSelector1").EditValue <> person
+                                   Application.DoEvents()
+                               End While
+                               Part(Of DevExpress.XtraEditors.ToggleSwitch)(window, "tsPrintResid").IsOn = False
+                               Part(Of DevExpress.XtraEditors.CalcEdit)(window, "CalcEditMoney").EditValue = 700
+                               Part(Of DevExpress.XtraEditors.SimpleButton)(window, "btnPay").PerformClick()
+                           End If
+                           window.DialogResult = DialogResult.Cancel
+                       End Sub)
+        Assert.Equal(700.0, Database.Scalar("SELECT PaidAmount FROM Dues WHERE PersonID = ?", person))
     End Sub
 
     ' J92-J110: cheques, loans, transfers and bank transactions.

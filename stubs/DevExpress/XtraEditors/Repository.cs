@@ -123,7 +123,11 @@ namespace DevExpress.XtraEditors.Repository
         {
             if (Values.IsNull(editValue)) return NullText;
             if (IsNumeric && Mask.UseMaskAsDisplayFormat && !string.IsNullOrEmpty(Mask.EditMask))
-                return FormatInfo.FormatValue(Values.ToNumber(editValue) ?? editValue, Mask.EditMask);
+            {
+                // A numeric mask shows at least one digit: zero is "0" where all the mask's digits are optional.
+                string text = FormatInfo.FormatValue(Values.ToNumber(editValue) ?? editValue, Mask.EditMask);
+                return text.Length == 0 && Values.ToNumber(editValue).HasValue ? "0" : text;
+            }
             if (!DisplayFormat.IsEmpty) return DisplayFormat.GetDisplayText(editValue);
             return base.GetDisplayText(editValue);
         }
