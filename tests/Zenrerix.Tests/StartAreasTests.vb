@@ -144,8 +144,9 @@ Partial Public Class StartTests
         Assert.Equal({"optHazineha", "mngRecurringCosts"}, Press("btnCostsFromMenu", "btnRecurringCosts"))
     End Sub
 
-    ' J79-J91: receipts, credit locks and prepayments, the person's receipt, history, refund and
-    ' credit transfer from his panel, the repairs (Ctrl+Shift+F7, F8) and the online payments.
+    ' J79-J91: receipts, credit locks and prepayments, the person's receipt, history (listing his
+    ' receipt ends in its error box, README), refund and credit transfer from his panel, the repairs
+    ' (Ctrl+Shift+F7, F8) and the online payments, closed while no online account is set.
     <Fact>
     Public Sub PaymentsButtonsOpenTheirForms()
         Dim person As Integer = Owner()
