@@ -526,8 +526,8 @@ End Class
 
 ''' <summary>
 ''' The costs chart: its texts, setting key and the place the window's size is kept. Its query is
-''' the saved Access query the chart calls by name with its four values (Jet's EXECUTE), which
-''' the database here cannot hold: SQLite keeps no saved queries that take values (README).
+''' the saved Access query the chart calls by name with its four values (Jet's EXECUTE), kept in
+''' the schema's SavedQueries.
 ''' </summary>
 Partial Class rpthazinehChart
     Private Const ReadSearchCostByGroupHeader_sp As String = "EXECUTE ReadSearchCostByGroupHeader"

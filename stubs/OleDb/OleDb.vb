@@ -109,11 +109,21 @@ Namespace Global.System.Data.OleDb
         End Sub
 
         ''' <summary>
-        ''' The SQLite command for the text: Jet's Left(...) is called under the name SQLite
-        ''' registers it with, since LEFT is an SQLite keyword, and the values bind in order.
+        ''' The SQLite command for the text (a saved query's, for EXECUTE): Jet's Left(...) is called
+        ''' under the name SQLite registers it with, since LEFT is an SQLite keyword, and the values
+        ''' bind in order.
         ''' </summary>
         Private Function ToSqlite() As SqliteCommand
-            Dim command As New SqliteCommand(Regex.Replace(CommandText, "\bLeft\s*\(", "JetLeft(", RegexOptions.IgnoreCase), Connection.Sqlite)
+            Dim text As String = CommandText
+            ' Jet's EXECUTE name runs a query saved in the database; its text is the row of SavedQueries.
+            Dim saved As Match = Regex.Match(text, "^\s*EXECUTE\s+(\w+)", RegexOptions.IgnoreCase)
+            If saved.Success Then
+                Using lookup As New SqliteCommand("SELECT ""SQL"" FROM ""SavedQueries"" WHERE ""Name"" = @name", Connection.Sqlite)
+                    lookup.Parameters.AddWithValue("@name", saved.Groups(1).Value)
+                    text = CStr(lookup.ExecuteScalar())
+                End Using
+            End If
+            Dim command As New SqliteCommand(Regex.Replace(text, "\bLeft\s*\(", "JetLeft(", RegexOptions.IgnoreCase), Connection.Sqlite)
             If Transaction IsNot Nothing Then command.Transaction = Transaction.Sqlite
             For Each parameter As OleDbParameter In Parameters
                 command.Parameters.Add(New SqliteParameter() With {.Value = If(parameter.Value, DBNull.Value)})

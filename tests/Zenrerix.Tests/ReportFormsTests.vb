@@ -77,6 +77,31 @@ Public Class ReportFormsTests
     End Sub
 
     <Fact>
+    Public Sub TheCostsChartDrawsTheKindsCostsInTheGroupAndTheirForecast()
+        Dim kind As Integer = Database.Insert("INSERT INTO CostKind (Title, CostTypeID) VALUES ('Water', 1)")
+        Dim other As Integer = Database.Insert("INSERT INTO CostKind (Title, CostTypeID) VALUES ('Gas', 1)")
+        Database.Insert("INSERT INTO Cost (CostKindID, GroupID, Amount, CostDate, StartDate, FinishDate) VALUES (?, 1, 700, '1402/03/01', '1402/01/01', '1402/02/31')", kind)
+        Database.Insert("INSERT INTO Cost (CostKindID, GroupID, Amount, CostDate) VALUES (?, 1, 500, '1402/05/01')", kind)
+        Database.Insert("INSERT INTO Cost (CostKindID, GroupID, Amount, CostDate) VALUES (?, 1, 900, '1402/04/01')", other)
+        Database.Insert("INSERT INTO Cost (CostKindID, GroupID, Amount, CostDate) VALUES (?, 1, 800, '1403/04/01')", kind)
+        Database.Insert("INSERT INTO RecurringCosts (CostKindID, GroupID, Amount) VALUES (?, 1, 650)", kind)
+        Using chart As New rpthazinehChart()
+            chart.Show()
+            Part(chart, "slueCostKind").EditValue = kind
+            Part(chart, "GroupSelector1").EditValue = 1
+            Part(chart, "PersianDatePickerStartDate").PersianText.Text = "1402/01/01"
+            Part(chart, "PersianDatePickerEndDate").PersianText.Text = "1402/12/29"
+            Dim points = Function() CType(Part(chart, "DataTable1"), DataTable).Rows.Cast(Of DataRow).Select(Function(r) r("FullText") & "=" & r("Value")).ToArray()
+            Part(chart, "cmbKind").SelectedIndex = 0
+            Find(chart, "btnDraw").PerformClick()
+            Assert.Equal({"1402/01/01-1402/02/31=700", "1402/05/01=500"}, points())
+            Part(chart, "cmbKind").SelectedIndex = 1
+            Find(chart, "btnDraw").PerformClick()
+            Assert.Equal({"1402/01/01-1402/02/31=650", "1402/05/01=650"}, points())
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub TheRentsReportShowsEachUnitsOwnerAndTenant()
         NewUnit("A1", "Owner1", "Tenant1")
         NewUnit("A2", "Owner2")

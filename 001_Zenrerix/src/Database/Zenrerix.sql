@@ -1080,6 +1080,12 @@ CREATE TABLE "VirtualAccounts" (
 -- empty and the unset filters ('%') take every cost. Payments: the receipts not cancelled.
 CREATE VIEW "Transactions" AS SELECT "CostDate" AS "ExpenseDate", "Amount", '' AS "TransactionParentId" FROM "Cost";
 CREATE VIEW "Payments" AS SELECT "RecDate" AS "PaidDate", "Amount" AS "PaidAmount" FROM "RecMoney" WHERE "isCancel" = 0;
+-- rpthazinehChart runs the saved query ReadSearchCostByGroupHeader with its four values (Jet's EXECUTE);
+-- SQLite keeps no saved queries that take values, so their texts are kept here and the OleDb stand-in runs
+-- them by name. The costs of one kind in one group between two dates: date, amount, period start and end,
+-- and what the recurring costs of that kind and group expect (the chart's forecast).
+CREATE TABLE "SavedQueries" ("Name" NVARCHAR(64) PRIMARY KEY, "SQL" NTEXT);
+INSERT INTO "SavedQueries" ("Name", "SQL") VALUES ('ReadSearchCostByGroupHeader', 'SELECT c."CostDate", c."Amount", c."StartDate", c."FinishDate", (SELECT CAST(SUM(r."Amount") AS TEXT) FROM "RecurringCosts" r WHERE r."CostKindID" = c."CostKindID" AND r."GroupID" = c."GroupID") FROM "Cost" c WHERE c."GroupID" = ? AND c."CostKindID" = ? AND c."CostDate" BETWEEN ? AND ? ORDER BY c."CostDate"');
 
 -- First start: the complex as group 1 (the settings form renames it), and one user who can log in:
 -- administrator, in the administrators' role, with the password the login form holds (its box is read-only).
