@@ -77,6 +77,22 @@ Public Class ReportFormsTests
     End Sub
 
     <Fact>
+    Public Sub ACostsVoucherPrintsItsKindAndAmount()
+        Database.Insert("INSERT INTO Settings (Variable, VValue) VALUES ('SysLanguage', 'en')")
+        Dim kind As Integer = Database.Insert("INSERT INTO CostKind (Title, CostTypeID) VALUES ('Cleaning', 1)")
+        Dim cost As Integer = Database.Insert("INSERT INTO Cost (CostKindID, Amount, CostDate, GroupID, MoneyT) VALUES (?, 900, ?, 1, 900)", kind, Zenrerix.Core.PersianTools.GetPersianDate(Now))
+        Database.Insert("INSERT INTO ExpensePaymentHistory (CostID, PayDate, Amount, PayKind) VALUES (?, ?, 900, '0')", cost, Zenrerix.Core.PersianTools.GetPersianDate(Now))
+        Using workspace As New optHazineha()
+            workspace.Show()
+            Dim view As Object = Part(workspace, "grdviewExpense")
+            view.FocusedRowHandle = view.LocateByValue("ExpID", cost)
+            Dim text As String = Previewed(Sub() Part(workspace, "btnPrintResid").PerformClick())
+            Assert.Contains("Cleaning", text)
+            Assert.Contains("900", text)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub TheCostsChartDrawsTheKindsCostsInTheGroupAndTheirForecast()
         Dim kind As Integer = Database.Insert("INSERT INTO CostKind (Title, CostTypeID) VALUES ('Water', 1)")
         Dim other As Integer = Database.Insert("INSERT INTO CostKind (Title, CostTypeID) VALUES ('Gas', 1)")

@@ -324,7 +324,7 @@ Namespace Core.Access
                 Case DivisionStatus.CalculateWithEndPeriod : where &= " AND IFNULL(c.FinishDate, '') <> ''"
             End Select
             Return Sql.Table(connectionString,
-                "SELECT c.id AS ID, c.id AS ExpID, c.id AS CostId, c.id AS [شناسه], c.CostKindID AS KindId, c.CostKindID AS TypeId, c.CostKindID AS CostKindId, " &
+                "SELECT c.id AS ID, c.id AS ExpID, c.id AS CostId, c.id AS [شناسه], c.CostKindID AS KindId, IFNULL(k.Title, '') AS TypeId, c.CostKindID AS CostKindId, " &
                 "IFNULL(k.Title, '') AS ExpName, IFNULL(k.Title, '') AS CostsChapterTitle, k.TopGroup AS KindTopGroup, k.[Group] AS KindExpenseGroup, k.IsSystematic, " &
                 "c.Amount, c.Amount AS [مبلغ], c.Amount AS Costs, c.Paid AS IsPayed, IFNULL(c.MoneyT, 0.0) AS PayedValue, IFNULL(c.MoneyT, 0.0) AS [پرداخت شده], " &
                 "IFNULL(c.MoneyT, 0.0) AS Payments, IFNULL(c.Amount, 0.0) - IFNULL(c.MoneyT, 0.0) AS [باقیمانده], c.CostDate, c.CostDate AS YearMonthString, c.CostDate AS [تاریخ], " &
