@@ -63,11 +63,6 @@ Public Class ChequesAccountsTests
     End Function
 
     ''' <summary>
-    ''' Presses the button of the cheques list; the date dialog it opens gets the day and is saved,
-    ''' and every message is answered Yes; a dialog the save leaves open is cancelled. Gives the
-    ''' captions of the windows answered.
-    ''' </summary>
-    ''' <summary>
     ''' The received cheques list over every cheque, receipt and cashing date of the years.
     ''' </summary>
     Private Shared Function ReceivedChequesOfTheYears() As optReceivedCheques
@@ -77,6 +72,11 @@ Public Class ChequesAccountsTests
         Return list
     End Function
 
+    ''' <summary>
+    ''' Presses the button of the cheques list; the date dialog it opens gets the day and is saved,
+    ''' and every message is answered Yes; a dialog the save leaves open is cancelled. Gives the
+    ''' captions of the windows answered.
+    ''' </summary>
     Private Shared Function SetChequeDate(ByVal list As Form, ByVal button As String, ByVal day As String) As List(Of String)
         Return Dialogs.Answer(Sub() Find(list, button).PerformClick(),
                               Sub(window)
@@ -105,6 +105,7 @@ Public Class ChequesAccountsTests
             Focus(Part(list, "GridViewReceivedCheques"), "ID", bounced)
             SetChequeDate(list, "btnCancel", "1402/02/10")
         End Using
+        Assert.Equal("1402/02/10", Database.Scalar("SELECT ReturnBackDate FROM ReceivedCheques WHERE ID = ?", bounced))
         Assert.Equal(500.0, Balance(bank))
     End Sub
 
