@@ -228,9 +228,10 @@ Public Class ChequesAccountsTests
 
     ''' <summary>
     ''' Records a loan through its list form: to or from a new person, of the amount, by the
-    ''' account; then edits it from the list, where the edit dialog gets the description.
+    ''' account; then edits it from the list, where the edit dialog gets the description and the
+    ''' account it moves to.
     ''' </summary>
-    Private Function LendThroughTheList(ByVal list As Form, ByVal account As Integer, ByVal amount As Double, ByVal description As String) As Integer
+    Private Function LendThroughTheList(ByVal list As Form, ByVal account As Integer, ByVal amount As Double, ByVal description As String, ByVal editedAccount As Integer) As Integer
         Dim person As Integer = Database.Insert("INSERT INTO Persons (Name, Active_) VALUES ('Lender', 1)")
         list.Show()
         Find(list, "PersonSelector1").EditValue = person
@@ -242,6 +243,7 @@ Public Class ChequesAccountsTests
         Dialogs.Answer(Sub() Find(list, "btnEdit").PerformClick(),
                        Sub(window)
                            Find(window, "MemoExEdit").Text = description
+                           Find(window, "cmbAccount").EditValue = editedAccount
                            Find(window, "btnEdit").PerformClick()
                        End Sub)
         Return person
@@ -249,22 +251,24 @@ Public Class ChequesAccountsTests
 
     <Fact>
     Public Sub GrantedLoanIsPaidOutOfTheAccountAndEditedFromTheList()
-        Dim bank As Integer = NewAccount("Bank", 5000)
+        Dim bank As Integer = NewAccount("Bank", 5000), cash As Integer = NewAccount("Cash", 5000)
         Using list As New optGrantedLoan()
-            Dim person As Integer = LendThroughTheList(list, bank, 1000, "edited")
+            Dim person As Integer = LendThroughTheList(list, bank, 1000, "edited", cash)
             Assert.Equal("1000|edited", Database.Scalar("SELECT CAST(Amount AS INT) || '|' || Description FROM GrantedLoans WHERE PersonID = ?", person))
         End Using
-        Assert.Equal(4000.0, Balance(bank))
+        Assert.Equal(5000.0, Balance(bank))
+        Assert.Equal(4000.0, Balance(cash))
     End Sub
 
     <Fact>
     Public Sub ReceivedLoanComesIntoTheAccountAndIsEditedFromTheList()
-        Dim bank As Integer = NewAccount("Bank", 0)
+        Dim bank As Integer = NewAccount("Bank", 0), cash As Integer = NewAccount("Cash", 0)
         Using list As New optReceivedLoan()
-            Dim person As Integer = LendThroughTheList(list, bank, 2000, "edited")
+            Dim person As Integer = LendThroughTheList(list, bank, 2000, "edited", cash)
             Assert.Equal("2000|edited", Database.Scalar("SELECT CAST(Amount AS INT) || '|' || Description FROM ReceivedLoans WHERE PersonID = ?", person))
         End Using
-        Assert.Equal(2000.0, Balance(bank))
+        Assert.Equal(0.0, Balance(bank))
+        Assert.Equal(2000.0, Balance(cash))
     End Sub
 
     <Fact>
