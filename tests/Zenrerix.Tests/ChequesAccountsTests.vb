@@ -297,4 +297,80 @@ Public Class ChequesAccountsTests
         Assert.Equal(300.0, Balance(bank))
     End Sub
 
+    ' J96-J99: an issued cheque registered from a payment of costs, a repeated cheque, a cashed
+    ' cheque's return and the cheque books' edits and deletions.
+
+    <Fact>
+    Public Sub ChequeRegisteredFromThePaymentOfCostsTakesItsAccountAndBookAndPaysThem()
+        Dim bank As Integer = NewAccount("Bank", 1000)
+        Dim book As Integer = Database.Insert("INSERT INTO CheckBook (AccountID, Title, StartNumber, EndNumber) VALUES (?, 'Book A', 100, 150)", bank)
+        Dim kind As Integer = Database.Insert("INSERT INTO CostKind (Title, CostTypeID) VALUES ('Lift repair', 1)")
+        Dim cost As Integer = Database.Insert("INSERT INTO Cost (CostKindID, Amount, CostDate, GroupID, MoneyT) VALUES (?, 300, '1402/01/01', 1, 0)", kind)
+        Using payment As New optHazinehAddPaymentMulti()
+            payment.Show()
+            Find(payment, "cmbAccounts").EditValue = bank
+            Find(payment, "rdrgrpPayKind").SelectedIndex = 2
+            Dim plus As Button = CType(Find(payment, "SearchLookUpEditCheques"), Control).Controls.OfType(Of Button).First(Function(b) b.Tag.Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Plus)
+            Dialogs.Answer(Sub() plus.PerformClick(),
+                           Sub(window)
+                               If TypeOf window IsNot optIssuedChequesAdd Then window.DialogResult = DialogResult.OK : Return
+                               Find(window, "SearchLookUpEditChequeBooks").EditValue = book
+                               Find(window, "txtChequeNo").Text = "120"
+                               Find(window, "PersianDatePickerChequeDate").PersianText.Text = "1402/01/01"
+                               Find(window, "CalcEditMoney").EditValue = 300.0
+                               Find(window, "btnInsertIssuedCheque").PerformClick()
+                               If window.DialogResult = DialogResult.None Then window.DialogResult = DialogResult.Cancel
+                           End Sub)
+            Find(payment, "CalcEditPaidAmount").EditValue = 300D
+            Dialogs.Answer(Sub() Find(payment, "btnPay").PerformClick())
+        End Using
+        Dim cheque As Integer = CInt(Database.Scalar("SELECT ID FROM IssuedCheques WHERE Number = '120' AND AccountID = ? AND CheckBookID = ?", bank, book))
+        Assert.Equal("300|" & cheque, Database.Scalar("SELECT CAST(Amount AS INT) || '|' || ChequeID FROM ExpensePaymentHistory WHERE CostID = ?", cost))
+    End Sub
+
+    <Fact>
+    Public Sub RepeatedIssuedChequeIsRefused()
+        Dim bank As Integer = NewAccount("Bank", 0)
+        IssuedCheques.Insert("7001", "1402/04/01", 400, bank, "", 0, 1, Database.ConnectionString)
+        Using add As New optIssuedChequesAdd With {.AccountID = bank}
+            add.Show()
+            Find(add, "txtChequeNo").Text = "7001"
+            Find(add, "PersianDatePickerChequeDate").PersianText.Text = "1402/04/01"
+            Find(add, "CalcEditMoney").EditValue = 400.0
+            Assert.Equal(1, Dialogs.Answer(DialogResult.OK, Sub() Find(add, "btnInsertIssuedCheque").PerformClick()))
+            Assert.Equal(-1, add.ChqueID)
+        End Using
+        Assert.Equal(1L, Database.Scalar("SELECT COUNT(*) FROM IssuedCheques"))
+    End Sub
+
+    <Fact>
+    Public Sub CashedIssuedChequeIsNotReturned()
+        Dim bank As Integer = NewAccount("Bank", 1000)
+        Dim cheque As Integer = IssuedCheques.Insert("7001", "1402/04/01", 400, bank, "", 0, 1, Database.ConnectionString)
+        IssuedCheques.SetVosoolDate(cheque, "1402/04/05", 1, Database.ConnectionString)
+        Using list As New optIssuedCheques()
+            list.Show()
+            Assert.Equal(1, Rows(list, "grdIssuedCheques").Rows.Count)
+            Assert.Equal(1, SetChequeDate(list, "btnCancel", "1402/04/06").Count)
+        End Using
+        Assert.Equal(DBNull.Value, Database.Scalar("SELECT ReturnBackDate FROM IssuedCheques WHERE ID = ?", cheque))
+    End Sub
+
+    <Fact>
+    Public Sub ChequeBooksAreEditedAndDeletedButNotOneThatIssuedACheque()
+        Dim bank As Integer = NewAccount("Bank", 0)
+        Dim used As Integer = Database.Insert("INSERT INTO CheckBook (AccountID, Title, IssueDate, StartNumber, EndNumber) VALUES (?, 'Used', '1402/01/01', 100, 150)", bank)
+        Dim spare As Integer = Database.Insert("INSERT INTO CheckBook (AccountID, Title, IssueDate, StartNumber, EndNumber) VALUES (?, 'Spare', '1402/01/02', 200, 250)", bank)
+        IssuedCheques.Insert("120", "1402/05/01", 90, bank, "", used, 1, Database.ConnectionString)
+        Using books As New optCheckBooks()
+            books.Show()
+            Dim view As Object = Part(books, "GridViewCheckBooks")
+            Rows(books, "grdCheckBooks").Rows(0)("Title") = "Renamed"
+            Dialogs.Answer(Sub() view.DeleteRow(view.LocateByValue("Id", used)))
+            view.DeleteRow(view.LocateByValue("Id", spare))
+            Dialogs.Answer(Sub() Find(books, "btnSaveChanges").PerformClick())
+        End Using
+        Assert.Equal("Renamed|" & used, Database.Scalar("SELECT GROUP_CONCAT(Title || '|' || Id) FROM CheckBook"))
+    End Sub
+
 End Class
