@@ -159,9 +159,13 @@ Public Class ChequesAccountsTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' J106, J107: the edit dialog moves the transfer to another target account and keeps the
+    ''' comments and reference it loaded; the costs paid from it are listed.
+    ''' </summary>
     <Fact>
     Public Sub TransferIsEditedAndListsTheCostsPaidFromIt()
-        Dim bank As Integer = NewAccount("Bank", 1000), cash As Integer = NewAccount("Cash", 0)
+        Dim bank As Integer = NewAccount("Bank", 1000), cash As Integer = NewAccount("Cash", 0), safe As Integer = NewAccount("Safe", 0)
         AccountTransfer.Insert(300, bank, cash, "1402/03/01", "out", True, "in", True, PayMethods.Transfer, "R1", 0, 1, Database.ConnectionString, 0)
         Dim transfer As Integer = CInt(Database.Scalar("SELECT ID FROM AccountTransfer"))
         Dim cost As Integer = Database.Insert("INSERT INTO Cost (Amount, CostDate, MoneyT) VALUES (100, '1402/03/02', 100)")
@@ -171,6 +175,7 @@ Public Class ChequesAccountsTests
             Dialogs.Answer(Sub() Find(transfers, "btnEdit").PerformClick(),
                            Sub(window)
                                Find(window, "CalcEditMoney").EditValue = 250.0
+                               Find(window, "cmbTargetAccount").EditValue = safe
                                Find(window, "btnEdit").PerformClick()
                            End Sub)
             Dim comments As New List(Of Object)
@@ -181,8 +186,11 @@ Public Class ChequesAccountsTests
                            End Sub)
             Assert.Equal({"paint"}, comments)
         End Using
+        Assert.Equal("out|in|R1", Database.Scalar("SELECT k.Comment || '|' || d.Comments || '|' || e.ReferenceID FROM AccountTransfer t JOIN Cost k ON k.id = t.CostID " &
+                                                  "JOIN Dues d ON d.ID = t.DuesID JOIN ExpensePaymentHistory e ON e.CostID = t.CostID"))
         Assert.Equal(750.0, Balance(bank))
-        Assert.Equal(250.0, Balance(cash))
+        Assert.Equal(0.0, Balance(cash))
+        Assert.Equal(250.0, Balance(safe))
     End Sub
 
     <Fact>
