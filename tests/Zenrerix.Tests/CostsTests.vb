@@ -96,6 +96,14 @@ Public Class CostsTests
             Assert.Equal(1, CType(Find(form, "grdExpenses").DataSource, DataTable).Rows.Count)
             projects.Rows(0)("Budget") = 250.0
             Find(form, "btnAcceptChanges").PerformClick()
+            ' The list prints in a preview of its pages that needs no printer.
+            Dim pages As Integer = -1
+            Assert.Equal({"فهرست پروژه‌ها"}, Dialogs.Answer(Sub() Find(form, "btnPrintList").PerformClick(),
+                                                           Sub(window)
+                                                               pages = Part(window, "Pages").Count
+                                                               window.Close()
+                                                           End Sub).ToArray())
+            Assert.Equal(1, pages)
         End Using
         Assert.Equal(250.0, Database.Scalar("SELECT Budget FROM Projects WHERE Id = ?", project))
     End Sub

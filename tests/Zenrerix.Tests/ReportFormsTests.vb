@@ -114,6 +114,8 @@ Public Class ReportFormsTests
             Part(chart, "cmbKind").SelectedIndex = 1
             Find(chart, "btnDraw").PerformClick()
             Assert.Equal({"1402/01/01-1402/02/31=650", "1402/05/01=650"}, points())
+            ' The chart prints in a preview that needs no printer, under its title.
+            Assert.Equal(1, Dialogs.Answer(Sub() Find(chart, "btnPrint").PerformClick()).Count)
         End Using
     End Sub
 

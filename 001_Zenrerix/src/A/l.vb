@@ -60,12 +60,30 @@ Namespace Global.A
             End If
             Dim picture As New Bitmap(control.Width, control.Height)
             control.DrawToBitmap(picture, New Rectangle(Point.Empty, control.Size))
-            Using document As New PrintDocument() With {.DocumentName = title}, preview As New PrintPreviewDialog() With {.Document = document}
+            Dim printPage As PrintPageEventHandler = Sub(sender As Object, e As PrintPageEventArgs)
+                                                         e.Graphics.DrawString(title, control.Font, Brushes.Black, e.MarginBounds.Left, e.MarginBounds.Top)
+                                                         e.Graphics.DrawImage(picture, e.MarginBounds.Left, e.MarginBounds.Top + 2 * control.Font.Height, picture.Width * scale \ 100, picture.Height * scale \ 100)
+                                                     End Sub
+            ' The preview shows the page drawn on a sheet of its own (100 dots an inch, an inch of margin),
+            ' so it needs no printer; Print sends it to one.
+            Dim sheet As New Bitmap(If(landscape, 1100, 850), If(landscape, 850, 1100))
+            sheet.SetResolution(100, 100)
+            Using g As Graphics = Graphics.FromImage(sheet)
+                g.Clear(Color.White)
+                printPage(Nothing, New PrintPageEventArgs(g, New Rectangle(100, 100, sheet.Width - 200, sheet.Height - 200), New Rectangle(Point.Empty, sheet.Size), Nothing))
+            End Using
+            Using document As New PrintDocument() With {.DocumentName = title}, preview As New Form() With {.Text = title, .Size = New Size(900, 700), .StartPosition = FormStartPosition.CenterParent}
                 document.DefaultPageSettings.Landscape = landscape
-                AddHandler document.PrintPage, Sub(sender As Object, e As PrintPageEventArgs)
-                                                   e.Graphics.DrawString(title, control.Font, Brushes.Black, e.MarginBounds.Left, e.MarginBounds.Top)
-                                                   e.Graphics.DrawImage(picture, e.MarginBounds.Left, e.MarginBounds.Top + 2 * control.Font.Height, picture.Width * scale \ 100, picture.Height * scale \ 100)
-                                               End Sub
+                AddHandler document.PrintPage, printPage
+                Dim bar As New ToolStrip()
+                bar.Items.Add("Print", Nothing, Sub()
+                                                    Using dialog As New PrintDialog() With {.Document = document, .UseEXDialog = True}
+                                                        If dialog.ShowDialog(preview) = DialogResult.OK Then document.Print()
+                                                    End Using
+                                                End Sub)
+                preview.Controls.Add(New Panel() With {.Dock = DockStyle.Fill, .AutoScroll = True, .BackColor = Color.Gray})
+                preview.Controls(0).Controls.Add(New PictureBox() With {.Image = sheet, .Size = sheet.Size, .Location = New Point(20, 20)})
+                preview.Controls.Add(bar)
                 preview.ShowDialog(control.FindForm())
             End Using
         End Sub

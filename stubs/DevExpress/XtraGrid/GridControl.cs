@@ -488,9 +488,10 @@ namespace DevExpress.XtraGrid
         /// <summary>Shows the rows in a print preview: the view's caption, the column captions, the rows and the footer.</summary>
         public void ShowPrintPreview()
         {
-            using (PrintDocument document = NewPrintDocument())
-            using (var dialog = new PrintPreviewDialog { Document = document })
-                dialog.ShowDialog(FindForm());
+            int next = 0;
+            using (var printing = new PrintingSystemBase())
+            using (var preview = new PagesPreviewForm(DocumentName, e => next = PrintPage(e, next, printing), NewPrintDocument))
+                preview.ShowDialog(FindForm());
         }
 
         public void Print()
@@ -498,9 +499,11 @@ namespace DevExpress.XtraGrid
             using (PrintDocument document = NewPrintDocument()) document.Print();
         }
 
+        string DocumentName { get { return View == null ? Name : View.ViewCaption ?? Name; } }
+
         PrintDocument NewPrintDocument()
         {
-            var document = new PrintDocument { DocumentName = View == null ? Name : View.ViewCaption ?? Name };
+            var document = new PrintDocument { DocumentName = DocumentName };
             int next = 0;
             var printing = new PrintingSystemBase();
             document.BeginPrint += (s, e) => next = 0;
