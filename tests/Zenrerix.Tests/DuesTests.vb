@@ -49,6 +49,8 @@ Public Class DuesTests
         MonthlyChargeFormula.SetFormula(1, New MonthlyChargeFormulaSettings With {.ConstantChargeOn = True, .ConstantChargeAmount = 1000, .MeterBasedOn = True, .MeterBasedAmount = 10}, 1, Database.ConnectionString)
         Using form As New optMohasebeSharjMahane()
             Dialogs.Answer(DialogResult.OK, Sub() form.Show())
+            Dim units As DataTable = Part(form, "RepositoryItemSearchLookUpEditUnits").DataSource
+            Assert.Equal(units.Rows(0)("Id"), units.Rows(0)("شناسه واحد"))
             Find(form, "txtYear").EditValue = "1402"
             Find(form, "cmbMonth").SelectedIndex = 6
             Dialogs.Answer(DialogResult.OK, Sub() Find(form, "btnCalc").PerformClick())

@@ -133,12 +133,22 @@ Public Class PaymentsTests
         Assert.Equal("paid", Database.Scalar("SELECT UnlockReason FROM CreditLock"))
     End Sub
 
-    ' J84: part of a person's credit paid back to him.
+    ' J84: part of a person's credit paid back to him; the receipts and the transfers into the
+    ' account it may be paid from are offered with their payer or source account, date and comment.
     <Fact>
     Public Sub PaymentReturnPaysBackPartOfTheCredit()
         Dim person As Integer = NewPerson(500)
+        NewPayment(NewPerson(0), 300)
+        Dim bank As Integer = Accounts.Insert(New Account With {.Name = "Bank", .Enabled = True}, 1, Cs)
+        Database.Insert("INSERT INTO AccountTransfer (SourceAccountID, TargetAccountID, TransferDate, Amount) VALUES (?, ?, '1402/02/02', 50)", Accounts.Insert(New Account With {.Name = "Box", .Enabled = True}, 1, Cs), bank)
         Using form As New optPaymentReturn()
             Assert.Equal(0, Dialogs.Answer(DialogResult.OK, Sub() form.Show()))
+            Part(Of RadioGroup)(form, "rdrgrpMoneySource").SelectedIndex = 1
+            Dim receipt As DataRow = CType(Part(Of SearchLookUpEdit)(form, "slueRecMoneys").Properties.DataSource, DataTable).Rows(0)
+            Assert.Equal({"p", "1402/03/01", "first"}, {receipt("FullName"), receipt("mRecDate"), receipt("Comments")})
+            Part(Of ImageComboBoxEdit)(form, "cmbAccounts").EditValue = bank
+            Dim transfer As DataRow = CType(Part(Of SearchLookUpEdit)(form, "slueAccTransfers").Properties.DataSource, DataTable).Rows(0)
+            Assert.Equal({"Box", "1402/02/02"}, {transfer("mSrcAccount"), transfer("mDate")})
             Part(Of PersonSelector)(form, "PersonSelector1").EditValue = person
             Part(Of PersianDatePicker.PersianDatePicker)(form, "PersianDatePicker1").PersianText.Text = "1402/03/01"
             Part(Of CalcEdit)(form, "CalcEditMoney").EditValue = 200
@@ -170,14 +180,15 @@ Public Class PaymentsTests
         Return Dues.InsertMultiDueEntity(New List(Of Due) From {New Due With {.PersonId = personId, .Amount = amount, .DuesDate = dueDate, .DuesKindId = 1, .GroupId = 1}}, 1, Cs)(0).Id
     End Function
 
-    ' J79: a receipt spread over the payer's dues, the oldest first, with what is locked of his
-    ' credit kept out of it.
+    ' J79: a receipt spread over the payer's dues, the oldest first (each by what it still asks),
+    ' with what is locked of his credit kept out of it.
     <Fact>
     Public Sub ReceiptSettlesTheOldestDuesFirstAndLeavesLockedCredit()
         Dim person As Integer = NewPerson(300)
         CreditLockUnlock.Insert(person, 0, 4, 200, "1402/01/01", 1, Cs)
         Dim later As Integer = NewDue(person, 700, "1402/02/10")
         Dim older As Integer = NewDue(person, 500, "1402/01/10")
+        Database.Scalar("UPDATE Dues SET PaidAmount = 100 WHERE Id = ?", older)
         Using form As New optDaryafteVajh()
             Assert.Equal(0, Dialogs.Answer(DialogResult.OK, Sub() form.Show()))
             Part(Of ToggleSwitch)(form, "tsPrintResid").IsOn = False
@@ -187,9 +198,24 @@ Public Class PaymentsTests
             Part(Of CalcEdit)(form, "CalcEditMoney").EditValue = 900
             Assert.Equal(0, Click(form, "btnPay"))
         End Using
-        Assert.Equal({0.0, 200.0}, {Remaining(older), Remaining(later)})
+        Assert.Equal({0.0, 100.0}, {Remaining(older), Remaining(later)})
         Assert.Equal(200.0, Credit(person))
         Assert.Equal(900.0, Database.Scalar("SELECT Amount FROM RecMoney WHERE PayerID = ?", person))
+    End Sub
+
+    ' J79: a receipt into the account the settings name for costs books a cost too, of a project
+    ' chosen from a list that shows each project's start.
+    <Fact>
+    Public Sub ReceiptIntoTheCostsAccountOffersTheProjectsWithTheirStart()
+        Dim account As Integer = Accounts.Insert(New Account With {.Name = "Bank", .Enabled = True}, 1, Cs)
+        Database.Insert("INSERT INTO Settings (Variable, VValue) VALUES ('CostAccountId', ?)", account.ToString())
+        Projects.Insert("Roof", "", 0, "1402/01/05", "", 1, Cs)
+        Using form As New optDaryafteVajh()
+            Assert.Equal(0, Dialogs.Answer(DialogResult.OK, Sub() form.Show()))
+            Part(Of ImageComboBoxEdit)(form, "cmbAccounts").EditValue = account
+            Dim project As DataRow = CType(Part(Of SearchLookUpEdit)(form, "SearchLookUpEditProject").Properties.DataSource, DataTable).Rows(0)
+            Assert.Equal({"Roof", "1402/01/05"}, {project("عنوان"), project("تاریخ شروع")})
+        End Using
     End Sub
 
     Private Function Remaining(ByVal dueId As Integer) As Double

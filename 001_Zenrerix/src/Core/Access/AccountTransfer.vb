@@ -140,10 +140,10 @@ Namespace Core.Access
         ''' </summary>
         Public Shared Function List(ByVal connectionString As String, ByVal sourceAccountId As Integer, ByVal targetAccountId As Integer) As DataTable
             Return Sql.Table(connectionString,
-                "SELECT t.ID, t.SourceAccountID, t.SourceAccountID AS SrcAccountID, t.TargetAccountID, t.TransferDate, t.TransferTime, t.TransferTime AS AddTime, t.Amount, " &
+                "SELECT t.ID, t.SourceAccountID, t.SourceAccountID AS SrcAccountID, s.Name AS mSrcAccount, t.TargetAccountID, t.TransferDate, t.TransferDate AS mDate, t.TransferTime, t.TransferTime AS AddTime, t.Amount, " &
                 "t.CostID, t.CostID AS ExpenseID, t.DuesID, t.DuesID AS TransferIncID, e.PayKind, e.ReferenceID AS RefNo, e.ChequeID, k.Comment, " &
                 "IFNULL(u.Used, 0) AS UsedInExpenses, t.Amount - IFNULL(u.Used, 0) AS PayableAmount " &
-                "FROM AccountTransfer t LEFT JOIN Cost k ON k.id = t.CostID " &
+                "FROM AccountTransfer t LEFT JOIN Accounts s ON s.ID = t.SourceAccountID LEFT JOIN Cost k ON k.id = t.CostID " &
                 "LEFT JOIN ExpensePaymentHistory e ON e.ID = (SELECT MIN(ID) FROM ExpensePaymentHistory WHERE CostID = t.CostID) " &
                 "LEFT JOIN (SELECT AccountTransferID, SUM(Amount) AS Used FROM ExpensePaymentHistory WHERE AccountTransferID IS NOT NULL GROUP BY AccountTransferID) u ON u.AccountTransferID = t.ID " &
                 "WHERE (? = 0 OR t.SourceAccountID = ?) AND (? = 0 OR t.TargetAccountID = ?) ORDER BY t.TransferDate, t.ID",

@@ -144,7 +144,8 @@ Namespace Core.Access
         ''' owner's dues of the units he rents and the tenant's dues of the units he owns. A
         ''' person-unit keeps the dues of its unit; dues of a residence that ended come only with
         ''' oldResidents. Shared dues are among them whatever withShared, and forRemainingAmount (the
-        ''' callers that sum what remains) reads the same list.
+        ''' callers that sum what remains) reads the same list. Each due's Amount is what it still
+        ''' asks (the receipt form shows and pays it), as is its A_RemainingAmount.
         ''' </summary>
         Public Shared Function GetPersonDues(ByVal personId As Integer, ByVal connectionString As String, ByVal personUnitId As Integer, ByVal ownerDuesForTenant As Boolean,
                                              ByVal tenantDuesForOwner As Boolean, ByVal withShared As Boolean, ByVal oldResidents As Boolean, ByVal forRemainingAmount As Boolean) As List(Of Due)
@@ -161,6 +162,7 @@ Namespace Core.Access
                 Dim due As Due = ToDue(row)
                 due.A_DuesType = DbInteger(row("DuesTypeID"))
                 due.A_RemainingAmount = due.Amount - due.PaidAmount
+                due.Amount = due.A_RemainingAmount
                 due.A_DueTitle = DbString(row("KindTitle"))
                 due.A_UnitName = DbString(row("UnitName"))
                 due.A_ForOwner = DbBoolean(row("IsOwner"))

@@ -268,7 +268,7 @@ Namespace Core.Access
         End Function
 
         Private Const ListSelect As String = "SELECT m.ID, m.ResidNo, m.ResidNo AS ResidNumber, m.RecDate, m.RecDate AS VajhDate, m.RecDate AS PayDate, m.RecDate AS PayDateString, m.Amount, m.Amount AS Money, " &
-            "m.Amount AS FromNumber, m.PayerID, m.PayerID AS PersonId, p.Name AS Payer, p.Name AS PersonName, p.Name, p.CodeMelli, p.PersonCode, p.PersonCode AS ClubStudentCode, " &
+            "m.Amount AS FromNumber, m.PayerID, m.PayerID AS PersonId, p.Name AS Payer, p.Name AS PersonName, p.Name, p.Name AS FullName, m.RecDate AS mRecDate, m.Comment AS Comments, p.CodeMelli, p.PersonCode, p.PersonCode AS ClubStudentCode, " &
             "p.MalekLivingAddress AS Address, p.BankAccount AS ShabaNumber, NULL AS CardNumber, NULL AS StudentId, m.PayKind, m.PayKind AS VajhType, m.PayKind AS TypePay, m.PayKind AS PayMethod, " &
             "m.ReferenceID, m.ReferenceID AS RefrenceNumber, m.AccountID, a.Name AS AccountName, m.Comment, m.Comment AS Description, '' AS VajhDescription, 0 AS IsOptimistic, m.OldCredit, m.NewCredit, m.ExtraPaid, m.isCancel, " &
             "m.RemainingDuesAmount, m.InsertPersonID AS InsertedByPersonId, (SELECT COUNT(*) FROM ExpensePaymentHistory e WHERE e.RecMoneyID = m.ID) > 0 AS UsedInExp, " &

@@ -14,7 +14,7 @@ Namespace Core.Access
         Public Shared Function LoadProjects(ByVal connectionString As String) As DataTable
             Return Sql.Table(connectionString,
                 "SELECT p.Id, p.Id AS [ردیف], p.Id AS ChequeID, p.ProjectName, p.ProjectName AS Title, p.ProjectName AS Name, p.ProjectName AS Caption, p.ProjectName AS [عنوان], p.ConfirmedDate, p.Budget, " &
-                "p.StartDate, p.EndDate, p.Description, IFNULL((SELECT SUM(Amount) FROM Cost WHERE ProjectID = p.Id), 0.0) AS CostsAmount, " &
+                "p.StartDate, p.StartDate AS [تاریخ شروع], p.EndDate, p.Description, IFNULL((SELECT SUM(Amount) FROM Cost WHERE ProjectID = p.Id), 0.0) AS CostsAmount, " &
                 "IFNULL((SELECT SUM(MoneyT) FROM Cost WHERE ProjectID = p.Id), 0.0) AS PaidAmount FROM Projects p ORDER BY p.Id")
         End Function
 

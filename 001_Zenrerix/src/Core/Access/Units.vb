@@ -50,7 +50,7 @@ Namespace Core.Access
         ''' </summary>
         Public Shared Function GetUnitsWithCommonFields(ByVal withGroupName As Boolean, ByVal connectionString As String) As DataTable
             Dim name As String = If(withGroupName, "COALESCE(g.Name || ' / ', '') || u.UnitName", "u.UnitName")
-            Return Sql.Table(connectionString, "SELECT u.Id, u.UnitName, u.GroupID, g.Name AS GroupName, " & name & " AS Name, " & name & " AS Number, " & name & " AS NameWithTitle, " & name & " AS UnitIdNameAndPostOFUnit FROM Unit u LEFT JOIN Groups g ON g.ID = u.GroupID ORDER BY u.GroupID, u.Id")
+            Return Sql.Table(connectionString, "SELECT u.Id, u.Id AS [شناسه واحد], u.UnitName, u.GroupID, g.Name AS GroupName, " & name & " AS Name, " & name & " AS Number, " & name & " AS NameWithTitle, " & name & " AS UnitIdNameAndPostOFUnit FROM Unit u LEFT JOIN Groups g ON g.ID = u.GroupID ORDER BY u.GroupID, u.Id")
         End Function
 
     End Class
