@@ -70,9 +70,14 @@ Public Class PeopleUnitsTests
         Dim unit As Integer = Database.Insert("INSERT INTO Unit (UnitName, GroupID) VALUES ('1', 1)")
         Dim person As Integer = Database.Insert("INSERT INTO Persons (Name) VALUES ('Owner')")
         Dim period As Integer = AddPeriod(person, unit, True)
+        Database.Insert("INSERT INTO PersonUnit (PersonID, UnitIDNew, IsOwner, Active) VALUES (?, ?, 0, 0)", person, unit)
         Dim key As Integer = Database.Insert("INSERT INTO PersonAssetType (Name) VALUES ('Key')")
         Using form As New mngPersonAssets() With {.PersonID = person}
             form.Show()
+            ' The unit look-up marks his ended period inactive; he picks his current one.
+            Dim units = Find(form, "SearchLookUpEditPersonUnits")
+            Assert.Equal({False, True}, CType(units.Properties.DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(held) CBool(held("IsDisable"))))
+            units.EditValue = period
             Dim assets As DataTable = Find(form, "grdAsset").DataSource
             Dim row As DataRow = assets.NewRow()
             row("AssetTypeId") = key

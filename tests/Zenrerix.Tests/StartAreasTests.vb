@@ -117,14 +117,20 @@ Partial Public Class StartTests
     End Sub
 
     ' J33-J40: people and units, the people as users (Ctrl+Shift+F10), the chosen unit's file and
-    ' the person's assets from the panels.
+    ' the person's assets from the panels, after which the panel of the people's assets lists his
+    ' key under his name; the person panel shows his phone and, as his mobile, his mobile alone.
     <Fact>
     Public Sub PeopleAndUnitsButtonsOpenTheirForms()
         Dim person As Integer = Owner()
+        Database.Insert("UPDATE Persons SET Phone = '021' WHERE ID = ?", person)
+        Database.Insert("INSERT INTO PersonAsset (PersonUnitID, Number) SELECT ID, 'K-1' FROM PersonUnit WHERE PersonID = ?", person)
         StartWithoutCharts()
         Choose(person)
+        Assert.EndsWith("021" & vbTab & "همراه : 0912" & vbCrLf, Part(Of PersonSelector)(Main, "PersonSelector1").Controls.Find("SearchLookUpEditPerson", True)(0).Text)
         Assert.Equal({"mngPeople", "mngUnit", Demo, "mngPeople", "mngUnitInfo", "mngPersonAssets", Demo, Demo, Demo},
                      Press("btnPeople", "btnUnits", "BtnGroups", "F10", "btnUnitChangeInfo", "btnPersonAssets", "btnUnitChangeOwnerSideBar", "btnUnitChangeTenantSideBar", "btnUnitResidenceChangeSideBar"))
+        Dim assets As DataTable = Part(Of DevExpress.XtraGrid.GridControl)(Main, "grdPersonsAssets").DataSource
+        Assert.Equal("K-1|Owner|" & person, String.Join(";", assets.Rows.Cast(Of DataRow).Select(Function(row) row("Number") & "|" & row("Name") & "|" & row("PersonId"))))
     End Sub
 
     ' J44-J56, J59: the dues group, its popup and the person's and unit's dues from the panels.

@@ -53,7 +53,7 @@ Namespace Core.Access
         ''' </summary>
         Public Shared Function GetUnitsOfPerson(ByVal personId As Integer, ByVal connectionString As String, ByVal groupId As Integer, ByVal onlyActive As Boolean) As DataTable
             ' The receipt form's unit look-up reads these columns by their Persian names.
-            Dim units As DataTable = Sql.Table(connectionString, Periods.Replace(" FROM PersonUnit pu", ", pu.ID AS [ردیف], g.Name AS [شرح گروه], u.UnitName AS [واحد مسکونی], u.UnitCode AS [شماره واحد مسکونی], u.UnitName AS DoorNo FROM PersonUnit pu") & If(onlyActive, " AND pu.Active = 1", "") & " AND pu.PersonID = ? AND (? = 0 OR u.GroupID = ?) ORDER BY pu.Active DESC, pu.ID", personId, groupId, groupId)
+            Dim units As DataTable = Sql.Table(connectionString, Periods.Replace(" FROM PersonUnit pu", ", pu.ID AS [ردیف], g.Name AS [شرح گروه], u.UnitName AS [واحد مسکونی], u.UnitCode AS [شماره واحد مسکونی], u.UnitName AS DoorNo, pu.Active = 0 AS IsDisable FROM PersonUnit pu") & If(onlyActive, " AND pu.Active = 1", "") & " AND pu.PersonID = ? AND (? = 0 OR u.GroupID = ?) ORDER BY pu.Active DESC, pu.ID", personId, groupId, groupId)
             units.Columns.Add(A.StrReg.GetReg("PersonId49168"), GetType(Integer), "UnitID")
             units.Columns.Add(A.StrReg.GetReg("UnitId41089"), GetType(Integer), "GroupID")
             units.Columns.Add(A.StrReg.GetReg("StatusId187"), GetType(Integer), "ID")
@@ -134,7 +134,7 @@ Namespace Core.Access
             Dim where As String = If(withSystemPersons, "", " AND COALESCE(p.UserName, '') = ''")
             If onlyActiveOwnerTenant Or onlyWithUnits Then where &= " AND l.ID IS NOT NULL"
             Dim unitCode As String = "l.UnitName || CASE WHEN l.Active = 0 THEN ' (' || ? || ')' ELSE '' END"
-            Return Sql.Table(connectionString, "SELECT p.ID, p.ID AS PersonID, p.ID AS [شناسه], p.Name, p.Name AS FullName, p.Name AS Title, p.Name AS [نام], p.ID AS [آی_دی], p.Name AS [شرح], p.ID AS [ردیف], p.Name AS [نام کامل], p.Mobile1, p.Phone AS Bizcode, TRIM(COALESCE(p.Mobile1, '') || ' ' || COALESCE(p.Mobile2, '') || ' ' || COALESCE(p.Phone, '')) AS Tel, p.BankAccount, p.Credit, l.ID AS PersonUnitID, l.UnitIDNew AS UnitID, l.GroupID, l.GroupName, " &
+            Return Sql.Table(connectionString, "SELECT p.ID, p.ID AS PersonID, p.ID AS [شناسه], p.Name, p.Name AS FullName, p.Name AS Title, p.Name AS [نام], p.ID AS [آی_دی], p.Name AS [شرح], p.ID AS [ردیف], p.Name AS [نام کامل], p.Mobile1, p.Phone AS Bizcode, TRIM(COALESCE(p.Mobile1, '') || ' ' || COALESCE(p.Mobile2, '')) AS Tel, p.BankAccount, p.Credit, l.ID AS PersonUnitID, l.UnitIDNew AS UnitID, l.GroupID, l.GroupName, " &
                              unitCode & " AS UnitCode, l.UnitName AS [څUnitCode], l.GroupName AS [څBlockCode], CASE WHEN l.IsOwner = 1 THEN " & unitCode & " END AS Owner, CASE WHEN l.IsOwner = 0 THEN " & unitCode & " END AS Tenant, " &
                              "IFNULL(CASE WHEN l.IsOwner = 1 THEN l.UnitName END, '') AS [املاک مالک], IFNULL(CASE WHEN l.IsOwner = 0 THEN l.UnitName END, '') AS [املاک مشتری] " &
                              "FROM Persons p LEFT JOIN (SELECT pu.*, u.UnitName, u.GroupID, u.IsEmpty, g.Name AS GroupName FROM PersonUnit pu JOIN Unit u ON u.Id = pu.UnitIDNew LEFT JOIN Groups g ON g.ID = u.GroupID) l " &
