@@ -36,9 +36,11 @@ Public Class ChequesAccountsTests
             Find(transfers, "cmbSrcAccount").EditValue = bank
             Find(transfers, "cmbTargetAccount").EditValue = cash
             Find(transfers, "CalcEditMoney").EditValue = 300.0
+            Find(transfers, "CalcEditKarmozd").EditValue = 20.0
             Find(transfers, "PersianDatePickerTransferDate").PersianText.Text = "1402/03/01"
             Dialogs.Answer(DialogResult.Yes, Sub() Find(transfers, "btnTransfer").PerformClick())
             Assert.Equal(1, CType(Find(transfers, "grdAccountTransfers").DataSource, DataTable).Rows.Count)
+            Assert.Equal(20.0, CDbl(CType(Find(transfers, "grdAccountTransfers").DataSource, DataTable).Rows(0)("PayableAmount")))
             Assert.Equal("300", Find(transfers, "txtTargetMojodi").Text)
             Dim printed As New List(Of String)
             Dialogs.Answer(Sub() Find(transfers, "BtnPrintResid").PerformClick(),
@@ -48,7 +50,7 @@ Public Class ChequesAccountsTests
                            End Sub)
             Assert.Equal({"ReportPreviewForm"}, printed)
         End Using
-        Assert.Equal(700.0, Balance(bank))
+        Assert.Equal(680.0, Balance(bank))
         Assert.Equal(300.0, Balance(cash))
     End Sub
 
@@ -91,8 +93,12 @@ Public Class ChequesAccountsTests
     Public Sub ReceivedChequeCountsInTheBalanceOnceCashedAndNotAfterItIsReturned()
         Dim bank As Integer = NewAccount("Bank", 0)
         Dim cheque As Integer = NewReceivedCheque(bank, 500, "1402/02/01")
+        Dim payer As Integer = Database.Insert("INSERT INTO Persons (Name) VALUES ('Payer1')")
+        Database.Insert("INSERT INTO PersonUnit (PersonID, UnitIDNew, IsOwner, Active) VALUES (?, ?, 1, 1)", payer, Database.Insert("INSERT INTO Unit (UnitName, GroupID) VALUES ('A1', 1)"))
+        Database.Insert("UPDATE RecMoney SET PayerID = ? WHERE ChequeID = ?", payer, cheque)
         Using list As optReceivedCheques = ReceivedChequesOfTheYears()
             Assert.Equal(1, CType(Find(list, "grdReceivedCheques").DataSource, DataTable).Rows.Count)
+            Assert.StartsWith("Payer1", CStr(CType(Find(list, "grdReceivedCheques").DataSource, DataTable).Rows(0)("PayerName")))
             Assert.Equal(0.0, Statistics.LoadMojodi(bank, Database.ConnectionString, ChequeStatus.OnlyCashedCheques, ""))
 
             SetChequeDate(list, "btnSetChequePayDate", "1402/02/05")

@@ -285,6 +285,7 @@ Public Class ReportFormsTests
         Database.Insert("INSERT INTO Dues (DuesDate, Amount, PaidAmount, Paid, UnitIDNew, PersonID, DuesKindID, GroupID) VALUES ('1402/06/01', 300, 300, 1, ?, ?, 1, 1)", unit.Unit, unit.Owner)
         Using report As New rptUnitDues()
             report.Show()
+            Assert.Equal({"A1"}, Rows(Find(report, "grdUnits"), "UnitNum"))
             Find(report, "PersianDatePicker1").PersianText.Text = "1402/01/01"
             Find(report, "PersianDatePicker2").PersianText.Text = "1402/12/29"
             Find(report, "UnitSelector1").EditValue = unit.Unit
