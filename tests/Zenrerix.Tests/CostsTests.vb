@@ -148,15 +148,22 @@ Public Class CostsTests
     <Fact>
     Public Sub EditACostsPaymentStoresItsNewDateAndComment()
         Dim cost As Integer = NewCost(1000)
-        Dim payment As Integer = Database.Insert("INSERT INTO ExpensePaymentHistory (CostID, PayDate, Amount, PayKind) VALUES (?, '1402/01/01', 400, '0')", cost)
+        Dim fund As Integer = Database.Insert("INSERT INTO Accounts (Name, Enabled) VALUES ('Fund', 1)")
+        Dim bank As Integer = Database.Insert("INSERT INTO Accounts (Name, Enabled) VALUES ('Bank', 1)")
+        Database.Insert("INSERT INTO AccountTransfer (SourceAccountID, TargetAccountID, TransferDate, Amount) VALUES (?, ?, '1402/01/01', 900)", fund, bank)
+        Dim payment As Integer = Database.Insert("INSERT INTO ExpensePaymentHistory (CostID, PayDate, Amount, PayKind, AccountID) VALUES (?, '1402/01/01', 400, '0', ?)", cost, bank)
         Database.Insert("UPDATE Cost SET MoneyT = 400 WHERE id = ?", cost)
+        Dim transferSource As Object = Nothing
         Shown(New optHazinehEditPayment With {.exppayid = payment},
                Sub(window)
+                   transferSource = Part(window, "slueAccTransfers").Properties.View.GetRowCellDisplayText(0, "SrcAccountName")
                    Part(window, "PersianDatePickerPayDate").PersianText.Text = "1402/02/02"
                    Part(window, "MemoExEditComment").Text = "Corrected"
                    Part(window, "btnEdit").PerformClick()
                End Sub)
         Assert.Equal("1402/02/02|Corrected|400", Database.Scalar("SELECT PayDate || '|' || Comment || '|' || CAST(Amount AS INT) FROM ExpensePaymentHistory WHERE ID = ?", payment))
+        ' The transfers the payment may be spent from show the account they came from.
+        Assert.Equal("Fund", transferSource)
     End Sub
 
     <Fact>

@@ -184,6 +184,7 @@ Public Class SetupTests
             Dim view As DevExpress.XtraGrid.Views.Grid.GridView = Part(Of DevExpress.XtraGrid.Views.Grid.GridView)(form, "grdviewUnit")
             view.ClearSelection()
             view.SelectRow(view.LocateByValue("UnitId", second))
+            Assert.Equal("مجتمع|2|پر", String.Join("|", {"UnitgroupTitle", "UnitTitle", "TenantStatusTitle"}.Select(Function(field) view.GetRowCellDisplayText(view.LocateByValue("UnitId", second), field))))
             Assert.Equal(1, Click(form, "btnSave", DialogResult.OK))
         End Using
         Assert.Equal(second, Assert.Single(ExpenseTypeUnit.GetUnitsInvolvedWithExpenseType(kind, 1, Cs)).UnitIdnew)

@@ -133,17 +133,17 @@ Namespace Core.Access
         End Sub
 
         ''' <summary>
-        ''' The transfers out of the source and into the target account (0 for any), with how they
-        ''' were paid, what costs have used of them (UsedInExpenses) and what is left to use
-        ''' (PayableAmount). The accounts, cost, due and time are also under the names the
+        ''' The transfers out of the source and into the target account (0 for any), with the source
+        ''' account's name (SrcAccountName), how they were paid, what costs have used of them
+        ''' (UsedInExpenses) and what is left to use (PayableAmount). The accounts, cost, due and time are also under the names the
         ''' transfers grid gives them.
         ''' </summary>
         Public Shared Function List(ByVal connectionString As String, ByVal sourceAccountId As Integer, ByVal targetAccountId As Integer) As DataTable
             Return Sql.Table(connectionString,
-                "SELECT t.ID, t.SourceAccountID, t.SourceAccountID AS SrcAccountID, t.TargetAccountID, t.TransferDate, t.TransferTime, t.TransferTime AS AddTime, t.Amount, " &
+                "SELECT t.ID, t.SourceAccountID, t.SourceAccountID AS SrcAccountID, IFNULL(a.Name, '') AS SrcAccountName, t.TargetAccountID, t.TransferDate, t.TransferTime, t.TransferTime AS AddTime, t.Amount, " &
                 "t.CostID, t.CostID AS ExpenseID, t.DuesID, t.DuesID AS TransferIncID, e.PayKind, e.ReferenceID AS RefNo, e.ChequeID, k.Comment, " &
                 "IFNULL(u.Used, 0) AS UsedInExpenses, t.Amount - IFNULL(u.Used, 0) AS PayableAmount " &
-                "FROM AccountTransfer t LEFT JOIN Cost k ON k.id = t.CostID " &
+                "FROM AccountTransfer t LEFT JOIN Cost k ON k.id = t.CostID LEFT JOIN Accounts a ON a.ID = t.SourceAccountID " &
                 "LEFT JOIN ExpensePaymentHistory e ON e.ID = (SELECT MIN(ID) FROM ExpensePaymentHistory WHERE CostID = t.CostID) " &
                 "LEFT JOIN (SELECT AccountTransferID, SUM(Amount) AS Used FROM ExpensePaymentHistory WHERE AccountTransferID IS NOT NULL GROUP BY AccountTransferID) u ON u.AccountTransferID = t.ID " &
                 "WHERE (? = 0 OR t.SourceAccountID = ?) AND (? = 0 OR t.TargetAccountID = ?) ORDER BY t.TransferDate, t.ID",

@@ -5,7 +5,7 @@ Namespace Core.Access
     ''' </summary>
     Public Class Units
 
-        Private Const UnitsWithGroup As String = "SELECT u.*, u.Id AS UnitID, g.Name AS GroupName, u.Id AS [کد واحد], g.Name AS [گروه], u.UnitName AS [شماره واحد], u.stage AS [طبقه], u.Metraj AS [متراژ], u.IsEmpty AS [واحد تخلیه شده], u.NoCharge AS [عدم محاسبه شارژ] FROM Unit u LEFT JOIN Groups g ON g.ID = u.GroupID WHERE (? = 0 OR u.GroupID = ?)"
+        Private Const UnitsWithGroup As String = "SELECT u.*, u.Id AS UnitID, g.Name AS GroupName, u.Id AS [کد واحد], g.Name AS [گروه], u.UnitName AS [شماره واحد], u.stage AS [طبقه], u.Metraj AS [متراژ], u.IsEmpty AS [واحد تخلیه شده], u.NoCharge AS [عدم محاسبه شارژ], g.Name AS UnitgroupTitle, u.UnitName AS UnitTitle, CASE WHEN u.IsEmpty THEN 'خالی' ELSE 'پر' END AS TenantStatusTitle FROM Unit u LEFT JOIN Groups g ON g.ID = u.GroupID WHERE (? = 0 OR u.GroupID = ?)"
 
         ''' <summary>
         ''' The number of units, which the start checks against the licence's limit.
