@@ -133,14 +133,14 @@ Namespace Core.Access
         End Sub
 
         ''' <summary>
-        ''' The transfers out of the source and into the target account (0 for any), with how they
-        ''' were paid, what costs have used of them (UsedInExpenses) and what is left to use
-        ''' (PayableAmount). The accounts, cost, due and time are also under the names the
-        ''' transfers grid gives them.
+        ''' The transfers out of the source and into the target account (0 for any), with the source
+        ''' account's name (SrcAccountName), how they were paid, what costs have used of them
+        ''' (UsedInExpenses) and what is left to use (PayableAmount). The accounts, cost, due and
+        ''' time are also under the names the transfers grid gives them.
         ''' </summary>
         Public Shared Function List(ByVal connectionString As String, ByVal sourceAccountId As Integer, ByVal targetAccountId As Integer) As DataTable
             Return Sql.Table(connectionString,
-                "SELECT t.ID, t.SourceAccountID, t.SourceAccountID AS SrcAccountID, s.Name AS mSrcAccount, t.TargetAccountID, t.TransferDate, t.TransferDate AS mDate, t.TransferTime, t.TransferTime AS AddTime, t.Amount, " &
+                "SELECT t.ID, t.SourceAccountID, t.SourceAccountID AS SrcAccountID, s.Name AS mSrcAccount, IFNULL(s.Name, '') AS SrcAccountName, t.TargetAccountID, t.TransferDate, t.TransferDate AS mDate, t.TransferTime, t.TransferTime AS AddTime, t.Amount, " &
                 "t.CostID, t.CostID AS ExpenseID, t.DuesID, t.DuesID AS TransferIncID, e.PayKind, e.ReferenceID AS RefNo, e.ChequeID, k.Comment, " &
                 "IFNULL(u.Used, 0) AS UsedInExpenses, t.Amount - IFNULL(u.Used, 0) AS PayableAmount " &
                 "FROM AccountTransfer t LEFT JOIN Accounts s ON s.ID = t.SourceAccountID LEFT JOIN Cost k ON k.id = t.CostID " &
