@@ -535,11 +535,11 @@ Partial Class optHazinehAdd
         Me.slueAccTransfers.Name = "slueAccTransfers"
         Me.slueAccTransfers.Properties.ActionButtonIndex = 1
         Me.slueAccTransfers.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(), New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
-        Me.slueAccTransfers.Properties.DisplayMember = "ChequeID"
+        Me.slueAccTransfers.Properties.DisplayMember = "ID"
         Me.slueAccTransfers.Properties.NullText = ""
         Me.slueAccTransfers.Properties.RepositoryItems.AddRange(New DevExpress.XtraEditors.Repository.RepositoryItem() {Me.RepositoryItemImageComboBoxSrcAccount})
         Me.slueAccTransfers.Properties.ShowClearButton = False
-        Me.slueAccTransfers.Properties.ValueMember = "ChequeID"
+        Me.slueAccTransfers.Properties.ValueMember = "ID"
         Me.slueAccTransfers.Properties.View = Me.GridView4
         Me.slueAccTransfers.Size = New System.Drawing.Size(351, 20)
         Me.slueAccTransfers.StyleController = Me.LayoutControl2

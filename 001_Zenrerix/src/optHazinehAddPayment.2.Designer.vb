@@ -279,7 +279,7 @@ Partial Class optHazinehAddPayment
         Me.slueAccTransfers.Properties.NullText = ""
         Me.slueAccTransfers.Properties.RepositoryItems.AddRange(New DevExpress.XtraEditors.Repository.RepositoryItem() {Me.RepositoryItemImageComboBoxSrcAccount})
         Me.slueAccTransfers.Properties.ShowClearButton = False
-        Me.slueAccTransfers.Properties.ValueMember = "Date"
+        Me.slueAccTransfers.Properties.ValueMember = "ID"
         Me.slueAccTransfers.Properties.View = Me.GridView4
         Me.slueAccTransfers.Size = New System.Drawing.Size(406, 20)
         Me.slueAccTransfers.StyleController = Me.LayoutControl2
@@ -565,7 +565,7 @@ Partial Class optHazinehAddPayment
         Me.SearchLookUpEditCheques.Properties.DisplayMember = "Shobe"
         Me.SearchLookUpEditCheques.Properties.NullText = ""
         Me.SearchLookUpEditCheques.Properties.ShowClearButton = False
-        Me.SearchLookUpEditCheques.Properties.ValueMember = "Date"
+        Me.SearchLookUpEditCheques.Properties.ValueMember = "ID"
         Me.SearchLookUpEditCheques.Properties.View = Me.GridView1
         Me.SearchLookUpEditCheques.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.SearchLookUpEditCheques.Size = New System.Drawing.Size(193, 20)

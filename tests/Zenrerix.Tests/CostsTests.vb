@@ -1,4 +1,5 @@
 Imports System.Windows.Forms
+Imports System.Reflection
 Imports DevExpress.XtraEditors
 Imports Zenrerix.Core.Access
 
@@ -117,6 +118,27 @@ Public Class CostsTests
                    Part(window, "btnInsert").PerformClick()
                End Sub)
         Assert.Equal("400|0", Database.Scalar("SELECT CAST(MoneyT AS INT) || '|' || Paid FROM Cost WHERE id = ?", cost))
+    End Sub
+
+    <Fact>
+    Public Sub PayACostWithAChequeChosenFromTheAccountsCheques()
+        Dim cost As Integer = NewCost(1000)
+        Dim account As Integer = Database.Insert("INSERT INTO Accounts (Name, Enabled, InitialAmount) VALUES ('Bank', 1, 5000)")
+        Dim cheque As Integer = Database.Insert("INSERT INTO IssuedCheques (Number, ChequeDate, Amount, AccountID) VALUES ('8800', '1402/01/02', 400, ?)", account)
+        Shown(New optHazinehAddPayment With {.expid = cost},
+               Sub(window)
+                   Part(window, "cmbAccounts").EditValue = account
+                   Part(window, "rdrgrpPayKind").SelectedIndex = 2
+                   ' The user picks the cheque's row in the list.
+                   Dim list As Object = Part(window, "SearchLookUpEditCheques")
+                   list.ShowPopup()
+                   Dim grid As DataGridView = Part(list, "grid")
+                   grid.CurrentCell = grid.Rows(0).Cells.Cast(Of DataGridViewCell).First(Function(c) c.Visible)
+                   list.GetType().GetMethod("Pick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(list, Nothing)
+                   Part(window, "CalcEditPaidAmount").EditValue = 400.0
+                   Part(window, "btnInsert").PerformClick()
+               End Sub)
+        Assert.Equal(CLng(cheque), Database.Scalar("SELECT ChequeID FROM ExpensePaymentHistory WHERE CostID = ?", cost))
     End Sub
 
     <Fact>

@@ -38,7 +38,7 @@ Namespace Core.Access
         Public Shared Function LoadIssuedCheques(ByVal connectionString As String, ByVal accountId As Integer, ByVal checkBookId As Integer, ByVal onlyNotReturned As Boolean, ByVal chequeDateFrom As String, ByVal chequeDateTo As String, ByVal payDateFrom As String, ByVal payDateTo As String, ByVal vosoolDateFrom As String, ByVal vosoolDateTo As String, ByVal withNotVosooled As Boolean, ByVal withAccountTransfer As Boolean) As DataTable
             Return Sql.Table(connectionString,
                 "SELECT c.ID, c.Number, c.ChequeDate, c.Amount, c.VosoolDate, c.ReturnBackDate, c.AccountID, c.Comment, c.CheckBookID, b.Title AS CheckBookTitle, p.PayDate, p.CostDate, p.CostsAmount, " &
-                "c.ID AS IssuedChequeID, c.Number AS ChequeNo, c.Number AS ChequeID, c.Number AS ChqID, c.Number AS Serial, c.Number AS SerialText, c.Number AS IssuedChequeNumber, " &
+                "c.ID AS IssuedChequeID, c.Number AS ChequeNo, c.ID AS ChequeID, c.Number AS ChqID, c.Number AS Serial, c.Number AS SerialText, c.Number AS IssuedChequeNumber, " &
                 "c.ChequeDate AS ChqDate, c.ChequeDate AS DueDate, c.ChequeDate AS IssueDate, c.AccountID AS ChequeBookRef, c.InsertDate AS AddTime " &
                 "FROM IssuedCheques c LEFT JOIN CheckBook b ON b.Id = c.CheckBookID " &
                 "LEFT JOIN (SELECT e.ChequeID, MIN(e.PayDate) AS PayDate, MIN(k.CostDate) AS CostDate, SUM(e.Amount) AS CostsAmount FROM ExpensePaymentHistory e LEFT JOIN Cost k ON k.id = e.CostID WHERE e.ChequeID IS NOT NULL GROUP BY e.ChequeID) p ON p.ChequeID = c.ID " &
