@@ -134,6 +134,21 @@ Public Class SetupTests
         Assert.Equal(CLng(kept), CLng(Database.Scalar("SELECT DuesKindID FROM Dues")))
     End Sub
 
+    ' J15: a dues kind deleted from the grid takes its profile and virtual-account links along.
+    <Fact>
+    Public Sub DeletedDuesKindLeavesNoLinks()
+        Dim kind As Integer = Database.Insert("INSERT INTO DuesKind (Title, DuesTypeID, IsSystematic, HavePenalty) VALUES ('Fee', 3, 0, 1)")
+        Dim penalty As Integer = PenaltyProfiles.CreatePenaltyProfile(New PenaltyProfile With {.Title = "Late"}, 1, Cs)
+        PenaltyProfiles.SetPenaltyProfileForDuesTypeAndKindInGroups(penalty, 1, New List(Of PenaltyProfileForDuesTypeAndKindInGroups) From {New PenaltyProfileForDuesTypeAndKindInGroups With {.Active = True, .DuesKindID = kind}}, 1, Cs)
+        Using form As mngDuesKinds = Opened(Of mngDuesKinds)()
+            Dim view As DevExpress.XtraGrid.Views.Grid.GridView = Part(Of DevExpress.XtraGrid.Views.Grid.GridView)(form, "GridViewDuesKinds")
+            view.FocusedRowHandle = view.LocateByValue("KindID", kind)
+            Assert.Equal(1, Click(form, "btnDelete"))
+        End Using
+        Assert.Equal(0L, Database.Scalar("SELECT COUNT(*) FROM DuesKind WHERE Id = ?", kind))
+        Assert.Empty(PenaltyProfiles.GetPenaltyProfileForDuesTypeAndKindInGroups(Cs, penalty, 0, 0, 0))
+    End Sub
+
     ' J22: a penalty profile whose date range ends before it begins is refused, and stored once the
     ' range is right.
     <Fact>

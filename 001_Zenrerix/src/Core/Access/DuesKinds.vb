@@ -73,7 +73,14 @@ Namespace Core.Access
             Return CInt(Sql.Scalar(connectionString, "SELECT COUNT(*) FROM Dues WHERE DuesKindID = ?", id)) > 0
         End Function
 
+        ''' <summary>
+        ''' Deletes the kind with its links to penalty and encouragement profiles and virtual
+        ''' accounts.
+        ''' </summary>
         Public Shared Sub Delete(ByVal id As Integer, ByVal userId As Integer, ByVal connectionString As String)
+            For Each table As String In {"PenaltyProfileForDuesTypeAndKindInGroups", "EncouragementProfileForDuesTypeAndKindInGroups", "VirtualAccountForDuesTypeAndKind"}
+                Sql.Execute(connectionString, "DELETE FROM " & table & " WHERE DuesKindID = ?", id)
+            Next
             Sql.Execute(connectionString, "DELETE FROM DuesKind WHERE Id = ?", id)
         End Sub
 
