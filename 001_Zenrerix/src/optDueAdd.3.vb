@@ -100,9 +100,9 @@ Partial Public Class optDueAdd
                             End If
                             Select Case cmbDueFor.EditValue
                                 Case 1
-                                    po = PersonUnit.GetOwner(u(i).Id, AccessCon.ConnectionString)
-                                Case 2
                                     po = PersonUnit.GetResident(u(i).Id, AccessCon.ConnectionString)
+                                Case 2
+                                    po = PersonUnit.GetOwner(u(i).Id, AccessCon.ConnectionString)
                                 Case 3
                                     po = PersonUnit.GetTenant(u(i).Id, AccessCon.ConnectionString)
                             End Select
@@ -195,9 +195,9 @@ Partial Public Class optDueAdd
                                 End If
                                 Select Case cmbDueFor.EditValue
                                     Case 1
-                                        po = PersonUnit.GetOwner(i, AccessCon.ConnectionString)
-                                    Case 2
                                         po = PersonUnit.GetResident(i, AccessCon.ConnectionString)
+                                    Case 2
+                                        po = PersonUnit.GetOwner(i, AccessCon.ConnectionString)
                                     Case 3
                                         po = PersonUnit.GetTenant(i, AccessCon.ConnectionString)
                                 End Select

@@ -230,12 +230,15 @@ Public Class DuesTests
     <Fact>
     Public Sub DuesAreAddedToEveryUnitsOwner()
         Dim first = NewOwner("A1"), second = NewOwner("A2")
+        ' The second unit is rented: its owner, not its tenant, takes the due of "all owners".
+        Database.Insert("INSERT INTO PersonUnit (PersonID, UnitIDNew, IsOwner, Active) SELECT ?, UnitIDNew, 0, 1 FROM PersonUnit WHERE ID = ?", Database.Insert("INSERT INTO Persons (Name) VALUES ('T')"), second.Period)
         Dim kind As Integer = NewKind()
         Using form As New optDueAdd()
             Dialogs.Answer(DialogResult.OK, Sub() form.Show())
             Find(form, "DuesKindSelector1").EditValue = kind
             Find(form, "PersianDatePickerDate").PersianText.Text = "1402/05/01"
             Find(form, "rdgrpUnitSelection").SelectedIndex = 0
+            Find(form, "cmbDueFor").SelectedIndex = 1
             Find(form, "chkConst").Checked = True
             Find(form, "CalcEditValueConst").EditValue = 500
             Dialogs.Answer(DialogResult.Yes, Sub() Find(form, "btnInsert").PerformClick())
