@@ -315,6 +315,21 @@ Public Class ChequesAccountsTests
         Assert.Equal(300.0, Balance(bank))
     End Sub
 
+    <Fact>
+    Public Sub ExtraChequeDepositEditedFromTheListGivesItsChequeTheNewAmount()
+        ExtraTransactions.AddDeposit(New ExtraTransaction With {.AccountID = NewAccount("Bank", 0), .Amount = 300, .TransDate = "1402/07/01", .payMethod = PayMethods.Cheque,
+                                     .DepositeChequeNo = "55", .DepositeChequeDate = "1402/09/09"}, 1, Database.ConnectionString)
+        Using list As New optExtraTransactions()
+            list.Show()
+            Dialogs.Answer(Sub() Find(list, "btnEdit").PerformClick(),
+                           Sub(window)
+                               Find(window, "CalcEditValue").EditValue = 250.0
+                               Find(window, "btnInsert").PerformClick()
+                           End Sub)
+        End Using
+        Assert.Equal("250|250", Database.Scalar("SELECT CAST(r.Amount AS INT) || '|' || CAST(c.Amount AS INT) FROM RecMoney r JOIN ReceivedCheques c ON c.ID = r.ChequeID"))
+    End Sub
+
     ' J96-J99: an issued cheque registered from a payment of costs, a repeated cheque, a cashed
     ' cheque's return and the cheque books' edits and deletions.
 

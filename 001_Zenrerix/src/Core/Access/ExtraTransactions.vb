@@ -135,7 +135,8 @@ Namespace Core.Access
         End Sub
 
         ''' <summary>
-        ''' Stores the deposit's account, amount, date, pay kind and comment; its cheque stays.
+        ''' Stores the deposit's account, amount, date, pay kind and comment; its cheque takes the
+        ''' amount and keeps the rest.
         ''' </summary>
         Public Shared Function EditDeposit(ByVal transaction As ExtraTransaction, ByVal userId As Integer, ByVal connectionString As String) As Boolean
             Using adapter As DataAccessAdapter = Ledger.Begin(connectionString)
@@ -155,6 +156,11 @@ Namespace Core.Access
                 receipt.UpdateDate = Ledger.Today()
                 receipt.UpdatePersonId = userId
                 adapter.SaveEntity(receipt)
+                If receipt.ChequeId.HasValue Then
+                    Dim cheque As ReceivedChequeEntity = Stored.Fetched(adapter, New ReceivedChequeEntity(receipt.ChequeId.Value))
+                    cheque.Amount = transaction.Amount
+                    adapter.SaveEntity(cheque)
+                End If
                 adapter.Commit()
                 Return True
             End Using
