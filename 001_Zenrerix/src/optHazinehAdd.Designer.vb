@@ -427,7 +427,7 @@ Partial Class optHazinehAdd
         Me.slueRecMoneys.Properties.DisplayMember = "ResidNo"
         Me.slueRecMoneys.Properties.NullText = ""
         Me.slueRecMoneys.Properties.ShowClearButton = False
-        Me.slueRecMoneys.Properties.ValueMember = "ChequeID"
+        Me.slueRecMoneys.Properties.ValueMember = "ID"
         Me.slueRecMoneys.Properties.View = Me.GridView5
         Me.slueRecMoneys.Size = New System.Drawing.Size(351, 20)
         Me.slueRecMoneys.StyleController = Me.LayoutControl2

@@ -361,7 +361,7 @@ Partial Class optHazinehAddPayment
         Me.slueRecMoneys.Properties.DisplayMember = "ResidNo"
         Me.slueRecMoneys.Properties.NullText = ""
         Me.slueRecMoneys.Properties.ShowClearButton = False
-        Me.slueRecMoneys.Properties.ValueMember = "Date"
+        Me.slueRecMoneys.Properties.ValueMember = "ID"
         Me.slueRecMoneys.Properties.View = Me.GridView5
         Me.slueRecMoneys.Size = New System.Drawing.Size(406, 20)
         Me.slueRecMoneys.StyleController = Me.LayoutControl2

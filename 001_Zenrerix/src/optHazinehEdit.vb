@@ -53,7 +53,7 @@ Public Class optHazinehEdit
                 .FinishDate = PersianDatePickerCostEndPeriod.PersianText.Text
                 .GroupUsage = txtGroupUsage.Text
                 .Subscription = CDbl(CalcEditSubscription.EditValue)
-                .Contractor = ContractorSelector1.EditValue
+                .Contractor = Ledger.Id(ContractorSelector1.EditValue)
                 .Comment = MemoExEditExpenseComment.Text
                 ' The cost stays paid only while its payments cover the new amount.
                 .Paid = .MoneyT.GetValueOrDefault() > 0 AndAlso .MoneyT.GetValueOrDefault() >= .Amount.GetValueOrDefault()

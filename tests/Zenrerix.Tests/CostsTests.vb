@@ -54,6 +54,16 @@ Public Class CostsTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' Picks the first row of the SearchLookUpEdit's list, as the user does.
+    ''' </summary>
+    Private Shared Sub PickFirst(ByVal list As Object)
+        list.ShowPopup()
+        Dim grid As DataGridView = Part(list, "grid")
+        grid.CurrentCell = grid.Rows(0).Cells.Cast(Of DataGridViewCell).First(Function(c) c.Visible)
+        list.GetType().GetMethod("Pick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(list, Nothing)
+    End Sub
+
     <Fact>
     Public Sub AddProjectStoresIt()
         Using form As New optProjectsAdd()
@@ -112,12 +122,17 @@ Public Class CostsTests
     <Fact>
     Public Sub PayACostLeavesItsRemaining()
         Dim cost As Integer = NewCost(1000)
+        Dim receipt As Integer = Database.Insert("INSERT INTO RecMoney (RecDate, Amount, ResidNo, PayKind) VALUES ('1402/01/01', 700, 12, '1')")
         Shown(New optHazinehAddPayment With {.expid = cost},
                Sub(window)
                    Part(window, "CalcEditPaidAmount").EditValue = 400.0
+                   ' The money is spent from a receipt the user picks.
+                   Part(window, "rdrgrpMoneySource").SelectedIndex = 1
+                   PickFirst(Part(window, "slueRecMoneys"))
                    Part(window, "btnInsert").PerformClick()
                End Sub)
         Assert.Equal("400|0", Database.Scalar("SELECT CAST(MoneyT AS INT) || '|' || Paid FROM Cost WHERE id = ?", cost))
+        Assert.Equal(CLng(receipt), Database.Scalar("SELECT RecMoneyID FROM ExpensePaymentHistory WHERE CostID = ?", cost))
     End Sub
 
     <Fact>
@@ -129,12 +144,7 @@ Public Class CostsTests
                Sub(window)
                    Part(window, "cmbAccounts").EditValue = account
                    Part(window, "rdrgrpPayKind").SelectedIndex = 2
-                   ' The user picks the cheque's row in the list.
-                   Dim list As Object = Part(window, "SearchLookUpEditCheques")
-                   list.ShowPopup()
-                   Dim grid As DataGridView = Part(list, "grid")
-                   grid.CurrentCell = grid.Rows(0).Cells.Cast(Of DataGridViewCell).First(Function(c) c.Visible)
-                   list.GetType().GetMethod("Pick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(list, Nothing)
+                   PickFirst(Part(window, "SearchLookUpEditCheques"))
                    Part(window, "CalcEditPaidAmount").EditValue = 400.0
                    Part(window, "btnInsert").PerformClick()
                End Sub)
@@ -249,16 +259,20 @@ Public Class CostsTests
     <Fact>
     Public Sub AddACostStoresItPaid()
         Dim kind As Integer = Database.Insert("INSERT INTO CostKind (Title, CostTypeID) VALUES ('Lift repair', 1)")
+        Dim receipt As Integer = Database.Insert("INSERT INTO RecMoney (RecDate, Amount, ResidNo, PayKind) VALUES ('1402/01/01', 900, 12, '1')")
         Shown(New optHazinehAdd(),
               Sub(window)
                   Part(window, "CostKindSelector1").EditValue = kind
                   Part(window, "CalcEditCostValue").EditValue = 800.0
                   Part(window, "PersianDatePickerCostDate").PersianText.Text = "1402/03/04"
+                  Part(window, "rdrgrpMoneySource").SelectedIndex = 1
+                  PickFirst(Part(window, "slueRecMoneys"))
                   Part(window, "btnInsert").PerformClick()
                   window.Close()
               End Sub)
         Assert.Equal("800|800|1|1402/03/04", Database.Scalar("SELECT CAST(Amount AS INT) || '|' || CAST(MoneyT AS INT) || '|' || Paid || '|' || CostDate FROM Cost WHERE CostKindID = ?", kind))
-        Assert.Equal(800.0, Database.Scalar("SELECT SUM(e.Amount) FROM ExpensePaymentHistory e JOIN Cost c ON c.id = e.CostID WHERE c.CostKindID = ?", kind))
+        ' The payment is spent from the receipt picked.
+        Assert.Equal("800|" & receipt, Database.Scalar("SELECT CAST(SUM(e.Amount) AS INT) || '|' || MAX(e.RecMoneyID) FROM ExpensePaymentHistory e JOIN Cost c ON c.id = e.CostID WHERE c.CostKindID = ?", kind))
     End Sub
 
     <Fact>
@@ -314,12 +328,14 @@ Public Class CostsTests
     <Fact>
     Public Sub TheWorkspaceStoresEditedCostsAndDeletesOne()
         Dim costs() As Integer = {NewCost(1000), NewCost(500, "Cleaning")}
+        Database.Insert("UPDATE Cost SET MoneyT = 500, Paid = 1 WHERE id = ?", costs(1))
         OnCost(costs(0), Sub(workspace)
                              CType(Part(workspace, "grdExpenses").DataSource, DataTable).Rows(1)("Amount") = 600.0
                              Part(workspace, "btnSaveChanges").PerformClick()
                              Part(workspace, "btnDelete").PerformClick()
                          End Sub, Nothing)
-        Assert.Equal("600", Database.Scalar("SELECT GROUP_CONCAT(CAST(Amount AS INT)) FROM Cost"))
+        ' The paid cost raised to 600 has 100 left to pay, so it is no longer paid.
+        Assert.Equal("600|0", Database.Scalar("SELECT GROUP_CONCAT(CAST(Amount AS INT) || '|' || Paid) FROM Cost"))
     End Sub
 
 End Class

@@ -110,6 +110,8 @@ Public Class FormsTests
         End Using
         Assert.Equal(150.0, Database.Scalar("SELECT Amount FROM Cost WHERE id = ?", cost))
         Assert.False(CBool(Database.Scalar("SELECT Paid FROM Cost WHERE id = ?", cost)))
+        ' A cost with no contractor keeps none (0 would be a person no one is).
+        Assert.IsType(Of DBNull)(Database.Scalar("SELECT Contractor FROM Cost WHERE id = ?", cost))
     End Sub
 
 End Class

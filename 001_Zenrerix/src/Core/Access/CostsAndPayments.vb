@@ -189,11 +189,13 @@ Namespace Core.Access
         End Function
 
         ''' <summary>
-        ''' Stores the changes of the costs (CostEntity objects made with their ids).
+        ''' Stores the changes of the costs (CostEntity objects made with their ids); each is Paid
+        ''' once its payments reach its amount.
         ''' </summary>
         Public Shared Sub BatchUpdate(ByVal costs As ArrayList, ByVal userId As Integer, ByVal connectionString As String)
             For Each cost As CostEntity In costs
                 Stored.Save(cost, userId, connectionString, True)
+                Sql.Execute(connectionString, "UPDATE Cost SET Paid = (IFNULL(MoneyT, 0) > 0 AND IFNULL(MoneyT, 0) >= IFNULL(Amount, 0)) WHERE id = ?", cost.Id)
             Next
         End Sub
 
