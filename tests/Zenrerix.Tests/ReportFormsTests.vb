@@ -345,6 +345,10 @@ Public Class ReportFormsTests
     <Fact>
     Public Sub TheFinancialBalanceSumsItsLinesToTheBalanceAndPrints()
         NewAccount()
+        ' An income handed out to the members joins their credit, as the receipt's 500 did.
+        Dim share As New DALAccess.EntityClasses.RecMoneyEntity With {.RecDate = "1402/04/01", .PayerId = 1, .PayKind = "شارژ", .Amount = 300}
+        Dues.DispenseIncome(New ArrayList From {share}, New ArrayList From {Persons.GetPerson(1, A.l.lvq.ConnectionString)},
+                            New DALAccess.EntityClasses.CostEntity With {.Amount = 300, .MoneyT = 300, .GroupId = 1, .CostDate = "1402/04/01"}, 0, 1, A.l.lvq.ConnectionString)
         Using report As New rptTarazMali()
             report.Show()
             Find(report, "PersianDatePicker1").PersianText.Text = "1402/01/01"
@@ -353,6 +357,7 @@ Public Class ReportFormsTests
             Dim lines As DataTable = Find(report, "grdResult").DataSource
             Assert.Equal(1300.0, lines.Rows.Cast(Of DataRow).Sum(Function(line) CDbl(line("ColRemained"))))
             Assert.Equal("1,300", Find(report, "txtStockRemained").Text)
+            Assert.Equal("800", Find(report, "txtExtraPaid").Text)
             Assert.Contains("1000", Previewed(Sub() Find(report, "DropDownButtonPrint").PerformClick()))
         End Using
     End Sub
@@ -376,6 +381,9 @@ Public Class ReportFormsTests
         Dim contractor As Integer = Database.Insert("INSERT INTO Persons (Name) VALUES ('Contractor1')")
         Database.Insert("INSERT INTO Persons (Name, Credit) VALUES ('Member1', 300)")
         Database.Insert("INSERT INTO Cost (CostKindID, GroupID, Amount, MoneyT, CostDate, Contractor) VALUES (1, 1, 900, 400, '1402/02/01', ?)", contractor)
+        ' A cost paid in full and then discounted leaves its overpaid 100 as his due, not less owed him.
+        Dim paid As New CostsAndPayments With {.CostKindId = 1, .Amount = 300, .CostDate = "1402/03/01", .GroupID = 1, .Contractor = contractor, .PaidAmount = 300, .PaidDate = "1402/03/01"}
+        CostsAndPayments.SetDiscount(paid.AddExpensePayment(1, A.l.lvq.ConnectionString), 100, 1, A.l.lvq.ConnectionString)
         Using report As New rptBestankaran()
             report.Show()
             Find(report, "chkOnlyContractors").Checked = False

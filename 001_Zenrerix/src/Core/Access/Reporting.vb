@@ -321,12 +321,12 @@ Namespace Core.Access
 
         ''' <summary>
         ''' What the persons' credit came to on the day (before it when before is set): their
-        ''' initial credits and receipts less what their receipts settled.
+        ''' initial credits and receipts less what their receipts settled of dues.
         ''' </summary>
         Private Shared Function CreditsOn(ByVal connectionString As String, ByVal day As String, ByVal before As Boolean) As Double
             Dim upTo As String = If(before, " < ?", " <= ?")
             Return DbDouble(Sql.Scalar(connectionString, "SELECT (SELECT IFNULL(SUM(InitialCredit), 0) FROM Persons) + (SELECT IFNULL(SUM(Amount), 0) FROM RecMoney WHERE isCancel = 0 AND PayerID > 0 AND RecDate" & upTo & ") " &
-                "- (SELECT IFNULL(SUM(r.PartialAmount), 0) FROM RecMoneyDetails r JOIN RecMoney m ON m.ID = r.RecMoneyID WHERE r.IsCanceled = 0 AND m.isCancel = 0 AND m.PayerID > 0 AND IFNULL(r.PayDate, m.RecDate)" & upTo & ")", day, day))
+                "- (SELECT IFNULL(SUM(r.PartialAmount), 0) FROM RecMoneyDetails r JOIN RecMoney m ON m.ID = r.RecMoneyID JOIN Dues d ON d.Id = r.DuesID WHERE r.IsCanceled = 0 AND m.isCancel = 0 AND m.PayerID > 0 AND IFNULL(r.PayDate, m.RecDate)" & upTo & ")", day, day))
         End Function
 
         ''' <summary>
@@ -584,8 +584,8 @@ Namespace Core.Access
         End Function
 
         ''' <summary>
-        ''' The creditors: the persons the building owes, a contractor what his costs ask beyond what
-        ''' was paid of them and, with withCredit, a person his credit. Orders is the count of his
+        ''' The creditors: the persons the building owes, a contractor what each of his costs asks
+        ''' beyond what was paid of it and, with withCredit, a person his credit. Orders is the count of his
         ''' costs, TotalPayable their amount, TotalOrderAmount what was paid of them and Kasti what
         ''' is owed him; with onlyContractors, only persons with costs. The form's fixed codes are
         ''' not read.
@@ -594,9 +594,10 @@ Namespace Core.Access
                                               ByVal connectionString As String) As DataTable
             Dim result As DataTable = NewTable("Creditors", "PersonID", GetType(Integer), "Name", GetType(String), "Orders", GetType(Integer), "TotalPayable", GetType(Double),
                                                "TotalOrderAmount", GetType(Double), "Kasti", GetType(Double))
-            For Each row As DataRow In Sql.Table(connectionString, "SELECT p.ID, p.Name, IFNULL(p.Credit, 0) AS Credit, COUNT(c.id) AS Orders, IFNULL(SUM(c.Amount), 0) AS Payable, IFNULL(SUM(c.MoneyT), 0) AS Paid " &
+            For Each row As DataRow In Sql.Table(connectionString, "SELECT p.ID, p.Name, IFNULL(p.Credit, 0) AS Credit, COUNT(c.id) AS Orders, IFNULL(SUM(c.Amount), 0) AS Payable, IFNULL(SUM(c.MoneyT), 0) AS Paid, " &
+                    "IFNULL(SUM(MAX(IFNULL(c.Amount, 0) - IFNULL(c.MoneyT, 0), 0)), 0) AS Unpaid " &
                     "FROM Persons p LEFT JOIN Cost c ON c.Contractor = p.ID GROUP BY p.ID, p.Name, p.Credit ORDER BY p.Name").Rows
-                Dim owed As Double = DbDouble(row("Payable")) - DbDouble(row("Paid")) + If(withCredit, Math.Max(DbDouble(row("Credit")), 0), 0)
+                Dim owed As Double = DbDouble(row("Unpaid")) + If(withCredit, Math.Max(DbDouble(row("Credit")), 0), 0)
                 If owed > 0 AndAlso (Not onlyContractors OrElse DbInteger(row("Orders")) > 0) Then
                     result.Rows.Add(row("ID"), row("Name"), row("Orders"), row("Payable"), row("Paid"), owed)
                 End If
