@@ -199,6 +199,7 @@ Public Class DuesTests
             Dialogs.Answer(DialogResult.OK, Sub() form.Show())
             Dim rows As DataTable = Find(form, "grdDues").DataSource
             Assert.Equal(due, CInt(rows.Rows.Cast(Of DataRow).Single()("Id")))
+            Part(form, "grdviewDues").SelectRow(0)
             Dialogs.Answer(DialogResult.Yes, Sub() Find(form, "btnDelete").PerformClick())
         End Using
         Assert.Equal(0L, Database.Scalar("SELECT COUNT(*) FROM Dues"))
@@ -211,6 +212,7 @@ Public Class DuesTests
         Database.Insert("INSERT INTO DuesPenaltyProfileStatus (DuesID, PenaltyProfileID, NumberOfOccurrence) VALUES (?, 1, 2)", due)
         Using form As New optDues() With {.preSelectedPerson = owner.Person}
             Dialogs.Answer(DialogResult.OK, Sub() form.Show())
+            Part(form, "grdviewDues").SelectRow(0)
             Dialogs.Answer(DialogResult.Yes, Sub() Find(form, "btnResetPenaltyHistory").PerformClick())
         End Using
         Assert.Equal(0L, Database.Scalar("SELECT COUNT(*) FROM DuesPenaltyProfileStatus"))
@@ -222,6 +224,7 @@ Public Class DuesTests
         NewDue(owner, NewKind(), 900)
         Using form As New optDues() With {.preSelectedPerson = owner.Person}
             Dialogs.Answer(DialogResult.OK, Sub() form.Show())
+            Part(form, "grdviewDues").SelectRow(0)
             Dim windows As List(Of String) = Dialogs.Answer(Sub() Find(form, "btnPrintResid").PerformClick())
             Assert.Equal(1, windows.Count)
         End Using

@@ -147,12 +147,13 @@ Public Class ReportFormsTests
     Public Sub TheChargeListShowsEachUnitsChargeOfTheMonth()
         Dim unit = NewUnit("A1", "Owner1")
         Database.Insert("INSERT INTO Dues (DuesDate, Amount, UnitIDNew, PersonID, DuesKindID, GroupID) VALUES ('1402/05/01', 700, ?, ?, 1, 1)", unit.Unit, unit.Owner)
+        Database.Insert("INSERT INTO ResidenceRecords (ChangeDate, UnitIDNew, PersonID, StatusID, PersonCount) VALUES ('1402/03/01', ?, ?, 3, 4)", unit.Unit, unit.Owner)
         Using report As New rptListCharge()
             report.Show()
             Find(report, "txtYear").Text = "1402"
             Find(report, "ComboBoxEditMonth").SelectedIndex = 4
-            Find(report, "btnCreateList").PerformClick()
-            Assert.Equal({"A1|Owner1|700"}, Rows(Find(report, "grdResult"), "UnitName", "PersonName", "Amount"))
+            Assert.Empty(Dialogs.Answer(Sub() Find(report, "btnCreateList").PerformClick()))
+            Assert.Equal({"A1|Owner1|700|4"}, Rows(Find(report, "grdResult"), "UnitName", "PersonName", "Amount", "PersonCount"))
         End Using
     End Sub
 
@@ -200,11 +201,19 @@ Public Class ReportFormsTests
         Dim unit = NewUnit("A1", "Owner1")
         Database.Insert("INSERT INTO Dues (DuesDate, Amount, PaidAmount, UnitIDNew, PersonID, DuesKindID, GroupID) VALUES ('1402/05/01', 700, 200, ?, ?, 1, 1)", unit.Unit, unit.Owner)
         Database.Insert("INSERT INTO Dues (DuesDate, Amount, PaidAmount, Paid, UnitIDNew, PersonID, DuesKindID, GroupID) VALUES ('1402/06/01', 300, 300, 1, ?, ?, 1, 1)", unit.Unit, unit.Owner)
+        Dim other = NewUnit("A2", "Owner2")
+        Database.Insert("INSERT INTO Dues (DuesDate, Amount, UnitIDNew, PersonID, DuesKindID, GroupID) VALUES ('1402/07/01', 900, ?, ?, 1, 1)", other.Unit, other.Owner)
         Using report As New rptDues()
             report.Show()
             Find(report, "cmbPeriod").SelectedIndex = 7
             Find(report, "btnList").PerformClick()
-            Assert.Equal({"1402/05/01|700|500", "1402/06/01|300|0"}, Rows(Find(report, "GridControl1"), "DuesDate", "Amount", "RemainAmount"))
+            ' No unit is chosen: every unit's dues are listed.
+            Assert.Equal({"1402/05/01|700|500", "1402/06/01|300|0", "1402/07/01|900|900"}, Rows(Find(report, "GridControl1"), "DuesDate", "Amount", "RemainAmount"))
+            Find(report, "cmbPayStatus").EditValue = CByte(6)
+            Find(report, "btnList").PerformClick()
+            Assert.Equal({"1402/06/01|300|0"}, Rows(Find(report, "GridControl1"), "DuesDate", "Amount", "RemainAmount"))
+            Find(report, "cmbPayStatus").EditValue = CByte(4)
+            Find(report, "btnList").PerformClick()
             Dim text As String = Previewed(Sub() Find(report, "DropDownButtonPrint").PerformClick())
             Assert.Contains("500", text)
             Assert.Contains("Owner1", text)

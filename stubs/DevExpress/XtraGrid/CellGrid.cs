@@ -100,6 +100,22 @@ namespace DevExpress.XtraGrid
                 : owner.CellText(e.RowIndex, e.ColumnIndex);
         }
 
+        /// <summary>True while rows are chosen by a click or by the view's own calls: with row check boxes, moving the
+        /// current row alone selects none, as in DevExpress's check box selection.</summary>
+        internal bool Choosing { get; set; }
+
+        protected override void SetSelectedRowCore(int rowIndex, bool selected)
+        {
+            if (!selected || SelectorColumn == null || Choosing) base.SetSelectedRowCore(rowIndex, selected);
+        }
+
+        protected override void OnMouseDown(MouseEventArgs e)
+        {
+            Choosing = true;
+            try { base.OnMouseDown(e); }
+            finally { Choosing = false; }
+        }
+
         protected override void OnCellMouseDown(DataGridViewCellMouseEventArgs e)
         {
             if (e.RowIndex < 0 || e.ColumnIndex < 0 || Columns[e.ColumnIndex] != SelectorColumn) { base.OnCellMouseDown(e); return; }

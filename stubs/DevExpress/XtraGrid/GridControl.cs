@@ -324,9 +324,11 @@ namespace DevExpress.XtraGrid
         /// <summary>Selects or unselects a row, or every row for a negative handle.</summary>
         internal void Select(int rowHandle, bool selected)
         {
+            grid.Choosing = true;
             if (rowHandle >= 0) { if (rowHandle < grid.RowCount) grid.Rows[rowHandle].Selected = selected; }
             else if (selected) grid.SelectAll();
             else grid.ClearSelection();
+            grid.Choosing = false;
         }
 
         internal void SetError(int rowHandle, GridColumn column, string errorText)

@@ -71,9 +71,9 @@ Namespace Core.Access
 
         ''' <summary>
         ''' The dues of the filter, oldest first, one row a due with every column the dues grids
-        ''' show (under each name they give it). PayStatus NotPaid and Paid keep the unsettled or
-        ''' settled dues, 7 those unsettled at paidToDate; a paid date range keeps the dues settled
-        ''' in it. With aggregate, the rows are summed per kind (GroupByDue), per person
+        ''' show (under each name they give it). PayStatus NotPaid keeps the unsettled dues, Paid and
+        ''' General (the forms' "settled") the settled ones, 7 those unsettled at paidToDate; a paid
+        ''' date range keeps the dues settled in it. With aggregate, the rows are summed per kind (GroupByDue), per person
         ''' (GroupByFamily, GroupByIndividual) or per group (GroupByGroup), and with groupPerPerson
         ''' per person too. The show flags and the cheque status choose what the calling grids show;
         ''' the table always carries every column.
@@ -89,7 +89,7 @@ Namespace Core.Access
             Select Case CInt(payStatus)
                 Case PayStatus.NotPaid
                     text &= " AND d.Paid = 0"
-                Case PayStatus.Paid
+                Case PayStatus.Paid, PayStatus.General
                     text &= " AND d.Paid = 1"
                 Case 7
                     text &= " AND (d.Paid = 0 OR d.PaidDate > ?)"

@@ -11,7 +11,7 @@ Namespace Core.Access
         ''' </summary>
         Public Shared Function GetList(ByVal unitId As Integer, ByVal connectionString As String, ByVal newestFirst As Boolean, ByVal toDate As String, ByVal personId As Integer) As DataTable
             Dim order As String = If(newestFirst, " DESC", "")
-            Return Sql.Table(connectionString, "SELECT r.Id AS ID, r.Id AS [شناسه], r.ChangeDate, r.ChangeDate AS DateStr, r.PersonID, r.PersonID AS UnitWithPerson, r.PersonID AS [شناسه متصدی], p.Name AS PersonName, p.Name AS PersonFullName, r.PersonUnitID, r.PersonUnitID AS [شناسه واحد], r.StatusID AS StatusId, r.StatusID AS Status, r.PersonCount, r.InsertDate " &
+            Return Sql.Table(connectionString, "SELECT r.Id AS ID, r.Id AS [شناسه], r.ChangeDate, r.ChangeDate AS DateStr, r.PersonID, r.PersonID AS UnitWithPerson, r.PersonID AS [شناسه متصدی], p.Name AS PersonName, p.Name AS PersonFullName, r.PersonUnitID, r.PersonUnitID AS [شناسه واحد], r.StatusID AS StatusId, r.StatusID AS Status, r.StatusID AS ResidenceType, r.PersonCount, r.InsertDate " &
                              "FROM ResidenceRecords r LEFT JOIN Persons p ON p.ID = r.PersonID WHERE r.UnitIDNew = ? AND (? = '' OR r.ChangeDate <= ?) AND (? = 0 OR r.PersonID = ?) ORDER BY r.ChangeDate" & order & ", r.Id" & order,
                              unitId, If(toDate, ""), If(toDate, ""), personId, personId)
         End Function
