@@ -55,7 +55,7 @@ Public Class DuesPaymentsTests
     Public Sub MonthlyChargeFollowsTheFormulaTheFloorCoefficientAndTheUnitAndIsStored()
         Dim owner As Integer = NewPerson(), tenant As Integer = NewPerson()
         Dim rented As Integer = Db.Insert("INSERT INTO Unit (UnitName, Metraj, stage, GroupID) VALUES ('A', 100, 2, 1)")
-        Dim empty As Integer = Db.Insert("INSERT INTO Unit (UnitName, Metraj, stage, GroupID, IsEmpty) VALUES ('B', 80, 1, 1, 1)")
+        Dim empty As Integer = Db.Insert("INSERT INTO Unit (UnitName, Metraj, stage, GroupID, IsEmpty, UnitCode) VALUES ('B', 80, 1, 1, 1, 12)")
         Dim free As Integer = Db.Insert("INSERT INTO Unit (UnitName, Metraj, stage, GroupID, NoCharge) VALUES ('C', 50, 1, 1, 1)")
         For Each unit In {New With {.Person = owner, .Unit = rented, .Owner = 1, .Count = 0}, New With {.Person = tenant, .Unit = rented, .Owner = 0, .Count = 3},
                           New With {.Person = owner, .Unit = empty, .Owner = 1, .Count = 0}, New With {.Person = owner, .Unit = free, .Owner = 1, .Count = 2}}
@@ -64,20 +64,26 @@ Public Class DuesPaymentsTests
         Db.Scalar("INSERT INTO CoefficientStage (StageNO, StageValue, GroupID) VALUES (2, 1.5, 1)")
         MonthlyChargeFormula.SetFormula(1, New MonthlyChargeFormulaSettings With {.ConstantChargeOn = True, .ConstantChargeAmount = 100250, .MeterBasedOn = True, .MeterBasedAmount = 1000,
             .NumberOfPeopleBasedOn = True, .NumberOfPeopleBasedAmount = 20000, .FloorBasedOn = True, .FloorBasedAmount = 50000, .FloorBasedAmountMultiplyFloorCoefficient = True,
-            .EmptyUnitsChargeOn = True, .EmptyUnitsChargeConstantAmount = 30000, .EmptyUnitsChargePerMeterAmount = 100, .Rounding = True, .RoundingAmount = 1000}, 1, Cs)
+            .EmptyUnitsChargeOn = True, .EmptyUnitsChargeConstantAmount = 30000, .EmptyUnitsChargePerMeterAmount = 100, .Rounding = True, .RoundingAmount = 1000, .AddingUnitCodeToMonthlyChargeAmount = True}, 1, Cs)
 
         Dim charges As DataTable = ChargeCalculation.Calculate(7, 1402, 0, 1, Cs)
 
         Assert.Equal(2, charges.Rows.Count)
         ' 100,250 + 100 m x 1,000 + 3 x 20,000 + 50,000 x 1.5 = 335,250, rounded; the tenant pays.
         Assert.Equal({335000.0, CDbl(tenant)}, {charges.Select("UnitID = " & rented)(0)("Amount"), charges.Select("UnitID = " & rented)(0)("PersonID")})
-        Assert.Equal({38000.0, CDbl(owner)}, {charges.Select("UnitID = " & empty)(0)("Amount"), charges.Select("UnitID = " & empty)(0)("PersonID")})
+        ' 30,000 + 80 m x 100 = 38,000, rounded, then its unit code 12 at its end.
+        Assert.Equal({38012.0, CDbl(owner)}, {charges.Select("UnitID = " & empty)(0)("Amount"), charges.Select("UnitID = " & empty)(0)("PersonID")})
         Assert.False(Dues.IsMonthlychargeInserted("1402/07", Cs))
         Dim stored As List(Of Due) = Dues.InsertMonthlyCharge(charges, "1402/07/01", "مهر 1402", "", 1, Cs)
         Assert.Equal(2, stored.Count)
         Assert.True(Dues.IsMonthlychargeInserted("1402/07", Cs))
         Assert.Equal("1402/07/01", Dues.GetLastInsertedMonthlyCharge(Cs))
         Assert.Equal(335000.0, Dues.GetPersonDuesAmount(tenant, BaseDuesType.All, Cs, 0))
+        ' With the residence start date checked (mngFormula), a tenant who came on the 16th of the
+        ' 30-day month pays its last 15 days: 335,250 x 15 / 30, rounded.
+        Settings.SetSettingValue("UseResidenceRecords", A.i.hh(14471), 1, Cs)
+        Db.Scalar("UPDATE PersonUnit SET EntryDate = '1402/07/16' WHERE PersonID = ?", tenant)
+        Assert.Equal(168000.0, ChargeCalculation.Calculate(7, 1402, 0, 1, Cs).Select("UnitID = " & rented)(0)("Amount"))
     End Sub
 
     <Fact>

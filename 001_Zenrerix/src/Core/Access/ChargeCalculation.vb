@@ -27,12 +27,13 @@ Namespace Core.Access
         ''' else the constant part, the parts per metre and per resident (each at least the minimum
         ''' when that is on), the floor part (the amount times the floor's coefficient or the floor
         ''' number, times the residents or metres when asked), then the assets above their free
-        ''' count, an equal share of the group's undivided costs of the month (or the month before)
-        ''' and the unit code when asked, rounded to the rounding step.
+        ''' count and an equal share of the group's undivided costs of the month (or the month before),
+        ''' for the days from the resident's entry date when the formula's setting checks it, rounded
+        ''' to the rounding step, then the unit code at its end when asked.
         ''' </summary>
         Public Shared Function Calculate(ByVal month As Integer, ByVal year As Integer, ByVal groupId As Integer, ByVal userId As Integer, ByVal connectionString As String) As DataTable
             Dim units As DataTable = Sql.Table(connectionString, "SELECT u.Id, u.UnitName, u.Metraj, u.IsEmpty, u.stage, u.GroupID, g.Name AS GroupName, u.DefaultChargeAmount, u.UnitCode, " &
-                "(SELECT StageValue FROM CoefficientStage c WHERE c.GroupID = u.GroupID AND c.StageNO = u.stage) AS Coefficient, pu.ID AS PersonUnitID, pu.PersonID, pu.PersonCount " &
+                "(SELECT StageValue FROM CoefficientStage c WHERE c.GroupID = u.GroupID AND c.StageNO = u.stage) AS Coefficient, pu.ID AS PersonUnitID, pu.PersonID, pu.PersonCount, pu.EntryDate " &
                 "FROM Unit u LEFT JOIN Groups g ON g.ID = u.GroupID LEFT JOIN PersonUnit pu ON pu.ID = (SELECT x.ID FROM PersonUnit x WHERE x.UnitIDNew = u.Id AND x.Active = 1 ORDER BY x.IsOwner, x.ID DESC LIMIT 1) " &
                 "WHERE u.NoCharge = 0 AND pu.PersonID IS NOT NULL AND (? = 0 OR u.GroupID = ?) ORDER BY u.GroupID, u.Id", groupId, groupId)
             Dim charges As New DataTable
@@ -41,6 +42,8 @@ Namespace Core.Access
             Next
             Dim formulas As New Dictionary(Of Integer, MonthlyChargeFormulaSettings)
             Dim costShares As New Dictionary(Of Integer, Double)
+            Dim days As Integer = Functions.GetDaysNumberOfMonth(year, month)
+            Dim useEntryDate As Boolean = Settings.GetSettingValue(SettingStrings.IsResidencePersistResponse, "", connectionString) = SettingStrings.valueTrue
             For Each unit As DataRow In units.Rows
                 Dim unitGroup As Integer = DbInteger(unit("GroupID"))
                 If Not formulas.ContainsKey(unitGroup) Then
@@ -72,11 +75,13 @@ Namespace Core.Access
                         amount += floorPart
                     End If
                 End If
-                amount += assets + costShares(unitGroup)
-                If formula.AddingUnitCodeToMonthlyChargeAmount Then amount += DbDouble(unit("UnitCode"))
+                Dim occupied As Integer = days
+                If useEntryDate AndAlso DbString(unit("EntryDate")).StartsWith(String.Format("{0}/{1:00}/", year, month)) Then occupied = days - CInt(DbString(unit("EntryDate")).Substring(8, 2)) + 1
+                amount = (amount + assets + costShares(unitGroup)) * occupied / days
                 If formula.Rounding AndAlso formula.RoundingAmount > 0 Then amount = Math.Round(amount / formula.RoundingAmount, MidpointRounding.AwayFromZero) * formula.RoundingAmount
+                If formula.AddingUnitCodeToMonthlyChargeAmount Then amount += DbDouble(unit("UnitCode"))
                 charges.Rows.Add(unit("Id"), unitGroup, unit("GroupName"), unit("UnitName"), unit("PersonID"), unit("PersonUnitID"), DbDouble(unit("PersonCount")), DbDouble(unit("PersonCount")),
-                                 DbDouble(unit("Metraj")), Functions.GetDaysNumberOfMonth(year, month), String.Format("متراژ {0}، نفرات {1}، طبقه {2}", DbDouble(unit("Metraj")), people, floor),
+                                 DbDouble(unit("Metraj")), occupied, String.Format("متراژ {0}، نفرات {1}، طبقه {2}", DbDouble(unit("Metraj")), people, floor),
                                  assets, amount, 0, "", amount)
             Next
             Return charges
