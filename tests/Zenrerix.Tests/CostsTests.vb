@@ -298,6 +298,13 @@ Public Class CostsTests
         Dim kind As Object = Database.Scalar("SELECT CostKindID FROM Cost WHERE id = ?", cost)
         Database.Insert("INSERT INTO CostPriceRange (CostKindID, RangeFrom, RangeTo, Amount, SubtractionItem) VALUES (?, 0, 10, 100, 0), (?, 10, 50, 150, 0)", kind, kind)
         Database.Insert("INSERT INTO ExpenseUnitUsageHistory (UnitIDNew, CostKindID, CostID, CounterNumber, Usage) VALUES (?, ?, ?, 15, 15), (?, ?, ?, 5, 5)", units(0), kind, cost, units(1), kind, cost)
+        ' One by one, the grid's units share the cost by their usage: 112.5 a unit of usage, made whole.
+        Using window As New optHazinehDevideByUsage With {.CostId = cost}
+            window.Show()
+            Part(window, "rdgrpCalcCostType").SelectedIndex = 1
+            Part(window, "btnCalc").PerformClick()
+            Assert.Equal({1688.0, 562.0}, {0, 1}.Select(Function(row) CDbl(Part(window, "GridView1").GetRowCellValue(row, "Amount"))))
+        End Using
         Shown(New optHazinehDevideByUsage With {.CostId = cost},
                Sub(window)
                    Part(window, "rdgrpCalcCostType").SelectedIndex = 2

@@ -122,7 +122,8 @@ namespace DevExpress.XtraEditors.Repository
         public override string GetDisplayText(object editValue)
         {
             if (Values.IsNull(editValue)) return NullText;
-            if (IsNumeric && Mask.UseMaskAsDisplayFormat && !string.IsNullOrEmpty(Mask.EditMask))
+            // Only a numeric format (a standard one, or one with a digit placeholder) formats the value.
+            if (IsNumeric && Mask.UseMaskAsDisplayFormat && System.Text.RegularExpressions.Regex.IsMatch(Mask.EditMask, @"^[A-Za-z]\d*$|[0#]"))
             {
                 // A numeric mask shows at least one digit: zero is "0" where all the mask's digits are optional.
                 string text = FormatInfo.FormatValue(Values.ToNumber(editValue) ?? editValue, Mask.EditMask);

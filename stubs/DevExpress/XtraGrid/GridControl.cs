@@ -126,6 +126,8 @@ namespace DevExpress.XtraGrid
             grid.CloseEditor(false);
             object data = dataSource;
             var set = data as DataSet;
+            // A designer's data set holds its tables only once initialized: bind to them then.
+            if (set != null && !set.IsInitialized) set.Initialized += (s, e) => Bind();
             if (set != null) data = set.Tables.Contains(dataMember) ? set.Tables[dataMember] : set.Tables.Count > 0 ? set.Tables[0] : null;
             var table = data as DataTable;
             source.DataSource = table != null ? new DataView(table) : data == null || data is IList || data is IListSource ? data : Values.Rows(data);
