@@ -226,7 +226,7 @@ Public Class ContractsAssetsSmsHelpTests
             quick.Show()
             about.Show()
             Assert.NotEqual("", quick.Controls.Find("Label1", True)(0).Text)
-            Assert.Contains(GetType(hlpAbout).Assembly.GetName().Version.ToString(), about.Controls.Find("Label1", True)(0).Text)
+            Assert.Contains("Zenrerix 1.0.0.0", about.Controls.Find("Label1", True)(0).Text)
         End Using
     End Sub
 

@@ -52,4 +52,16 @@ Public Class CoreTests
         End Try
     End Sub
 
+    ' The ribbon's windows (people, cost kinds, cheques, transfers ...) keep their size under the
+    ' program's company and product: an assembly that names neither gives the key "\", which the
+    ' registry refuses, so none of them opens.
+    <Fact>
+    Public Sub WindowSizesAreKeptUnderTheProgramsCompanyAndProduct()
+        Dim info As New Microsoft.VisualBasic.ApplicationServices.AssemblyInfo(GetType(coreMain).Assembly)
+        Using key As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(info.CompanyName & "\" & info.ProductName)
+            key.SetValue(info.ProductName & "-Form-optAccountTransfer-Settings", "Maximize")
+            Assert.Equal("Maximize", key.GetValue(info.ProductName & "-Form-optAccountTransfer-Settings"))
+        End Using
+    End Sub
+
 End Class
