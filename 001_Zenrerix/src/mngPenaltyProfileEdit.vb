@@ -220,24 +220,23 @@ Public Class mngPenaltyProfileEdit
                 End If
 
                 ' Every value is converted and saved whatever the penalty kind or range switches
-                ' say. An empty amount box therefore fails the save even when percent is selected,
-                ' and the same holds for the range boxes.
-                PP.Amount = CDbl(Me.txtAmount.Text)
+                ' say; an empty amount or range box counts as 0.
+                PP.Amount = If(Me.txtAmount.Text = "", 0, CDbl(Me.txtAmount.Text))
                 PP.Percent = CSng(Me.spnedtPercent.EditValue)
                 PP.NoPenaltyForEmptyUnits = CBool(Me.chkNopenaltyForEmptyUnits.Checked)
                 PP.OnlyForLastDues = CBool(Me.chkOnlyForLastDue.Checked)
                 PP.ValidAmountFromOn = CBool(Me.chkValidAmountFromOn.Checked)
-                PP.ValidAmountFrom = CDbl(Me.txtValidAmountFrom.Text)
+                PP.ValidAmountFrom = If(Me.txtValidAmountFrom.Text = "", 0, CDbl(Me.txtValidAmountFrom.Text))
                 PP.ValidAmountToOn = CBool(Me.chkValidAmountToOn.Checked)
-                PP.ValidAmountTo = CDbl(Me.txtValidAmountTo.Text)
+                PP.ValidAmountTo = If(Me.txtValidAmountTo.Text = "", 0, CDbl(Me.txtValidAmountTo.Text))
                 PP.ValidDateFromOn = CBool(Me.chkValidDateFromOn.Checked)
                 PP.ValidDateFrom = CStr(Me.PersianDatePickerValidDateFrom.PersianText.Text)
                 PP.ValidDateToOn = CBool(Me.chkValidDateToOn.Checked)
                 PP.ValidDateTo = CStr(Me.PersianDatePickerValidDateTo.PersianText.Text)
                 PP.TotalDuesFromOn = CBool(Me.chkTotalDuesFromOn.Checked)
-                PP.TotalDuesFrom = CDbl(Me.txtTotalDuesFrom.Text)
+                PP.TotalDuesFrom = If(Me.txtTotalDuesFrom.Text = "", 0, CDbl(Me.txtTotalDuesFrom.Text))
                 PP.TotalDuesToOn = CBool(Me.chkTotalDuesToOn.Checked)
-                PP.TotalDuesTo = CDbl(Me.txtTotalDuesTo.Text)
+                PP.TotalDuesTo = If(Me.txtTotalDuesTo.Text = "", 0, CDbl(Me.txtTotalDuesTo.Text))
 
                 If (Me.PenaltyProfileID = 0) Then
                     ' The duplicate check runs only when creating. A result above -1 is the code

@@ -185,14 +185,19 @@ Public Class ContractsAssetsSmsHelpTests
 
     <Fact>
     Public Sub ConsumingThroughTheActionFormLowersTheStock()
-        Dim assetId As Integer = NewAsset(5)
-        Using form As New optAssetsChanges() With {.selectedAsset = assetId, .thisAction = AssetActions.Consume}
-            form.Show()
-            Assert.Equal("5", Find(form, "txtCurrentCount").Text)
-            Find(form, "spnCount").EditValue = 2
-            Find(form, "PersianDatePickerDate").PersianText.Text = "1402/04/01"
-            Find(form, "btnSaveChanges").PerformClick()
-            Assert.Equal(DialogResult.OK, form.DialogResult)
+        Dim assetId As Integer = NewAsset(5), shown As String = Nothing
+        Using list As New optAssets()
+            list.Show()
+            Dim windows As List(Of String) = Dialogs.Answer(Sub() Part(list, "btnConsum").PerformClick(),
+                                                           Sub(form As Form)
+                                                               If Not TypeOf form Is optAssetsChanges Then form.DialogResult = DialogResult.OK : Return
+                                                               shown = Find(form, "txtCurrentCount").Text
+                                                               Find(form, "spnCount").EditValue = 2
+                                                               Find(form, "PersianDatePickerDate").PersianText.Text = "1402/04/01"
+                                                               Find(form, "btnSaveChanges").PerformClick()
+                                                           End Sub)
+            Assert.Equal("5", shown)
+            Assert.Single(windows)
         End Using
         Assert.Equal(3.0, GroupAssets.Get(assetId, Database.ConnectionString).Count)
     End Sub

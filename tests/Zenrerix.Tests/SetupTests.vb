@@ -150,14 +150,12 @@ Public Class SetupTests
     End Sub
 
     ' J22: a penalty profile whose date range ends before it begins is refused, and stored once the
-    ' range is right.
+    ' range is right; the amount boxes a percent profile leaves empty count as 0.
     <Fact>
     Public Sub PenaltyProfileIsStoredOnlyWithItsDatesInOrder()
         Using form As mngPenaltyProfileEdit = Opened(Of mngPenaltyProfileEdit)()
             Part(Of TextEdit)(form, "txtTilte").Text = "Late"
-            For Each amount As String In {"txtAmount", "txtValidAmountFrom", "txtValidAmountTo", "txtTotalDuesFrom", "txtTotalDuesTo"}
-                Part(Of TextEdit)(form, amount).Text = "0"
-            Next
+            Part(Of SpinEdit)(form, "spnedtPercent").EditValue = 2
             Part(Of CheckEdit)(form, "chkValidDateFromOn").Checked = True
             Part(Of CheckEdit)(form, "chkValidDateToOn").Checked = True
             Part(Of PersianDatePicker.PersianDatePicker)(form, "PersianDatePickerValidDateFrom").PersianText.Text = "1403/06/01"
@@ -167,7 +165,7 @@ Public Class SetupTests
             Part(Of PersianDatePicker.PersianDatePicker)(form, "PersianDatePickerValidDateTo").PersianText.Text = "1403/12/29"
             Assert.Equal(0, Click(form, "btnSaveChanges"))
         End Using
-        Assert.Equal("1403/12/29", Database.Scalar("SELECT ValidDateTo FROM PenaltyProfile WHERE Title = 'Late'"))
+        Assert.Equal("1403/12/29|2.0|0.0", Database.Scalar("SELECT ValidDateTo || '|' || Percent || '|' || Amount FROM PenaltyProfile WHERE Title = 'Late'"))
     End Sub
 
     ' J25: an encouragement profile for payments before a day of the month.
@@ -337,15 +335,16 @@ Public Class SetupTests
         Assert.Equal(100, CInt(Database.Scalar("SELECT ByMetrazhForAllUnit FROM ExpenseTypeDivisionMethod WHERE CostKindID = ? AND GroupID = 1", id)))
     End Sub
 
-    ' J12: the receipt rules; the next receipt number and the bank wage's cost kind are stored where
-    ' the receipts and the payments read them.
+    ' J12: the receipt rules; the next receipt number and the bank wage's cost kind, the built-in
+    ' one shown by its title, are stored where the receipts and the payments read them.
     <Fact>
     Public Sub ReceiptRulesAreStoredWhereReceiptsAndPaymentsReadThem()
-        Dim wage As Integer = Database.Insert("INSERT INTO CostKind (Title, CostTypeID, IsSystematic) VALUES ('Wage', 2, 0)")
+        Const wage As Integer = 902
         Using form As mngRecPaySetting = Opened(Of mngRecPaySetting)()
             Part(Of SpinEdit)(form, "spnedtNextResid").EditValue = 25
             Part(Of ToggleSwitch)(form, "tsMustPayAllDues").IsOn = True
             Part(Of CostKindSelector)(form, "CostKindSelectorKarmozd").EditValue = wage
+            Assert.Equal("کارمزد بانکی", Part(Of SearchLookUpEdit)(Part(form, "CostKindSelectorKarmozd"), "SearchLookUpEditCostKind").Text)
             Assert.Equal(0, Click(form, "btnSave"))
         End Using
         Assert.Equal("25", A.l.lwc("LastResid", ""))

@@ -1101,7 +1101,7 @@ INSERT INTO "RoleSectionAccess" ("SectionID", "RoleID", "AllowView", "AllowEdit"
 -- cheques-contracts-assets: the system cost and dues kinds that account transfers, loans, extra
 -- withdrawals and bank fees are filed under (Core.Access.Ledger finds them by title), numbered
 -- apart from the kinds the users make.
-INSERT INTO "CostKind" ("Id", "Title", "IsSystematic") VALUES (901, 'انتقال بین حساب', 1), (902, 'کارمزد بانکی', 1), (903, 'وام پرداختی', 1), (904, 'وام دریافتی', 1), (905, 'برداشت متفرقه', 1);
+INSERT INTO "CostKind" ("Id", "Title", "IsSystematic", "CostTypeID") VALUES (901, 'انتقال بین حساب', 1, 9), (902, 'کارمزد بانکی', 1, 9), (903, 'وام پرداختی', 1, 9), (904, 'وام دریافتی', 1, 9), (905, 'برداشت متفرقه', 1, 9);
 INSERT INTO "DuesKind" ("Id", "Title", "IsSystematic") VALUES (901, 'انتقال بین حساب', 1), (902, 'وام پرداختی', 1), (903, 'وام دریافتی', 1);
 
 -- dues-payments

@@ -29,7 +29,7 @@ Namespace Core.Access
 
         Public Shared Function List(ByVal groupId As Integer, ByVal connectionString As String) As DataTable
             Return Sql.Table(connectionString,
-                "SELECT a.ID AS Id, a.AssetTypeID AS AssetTypeId, t.TopGroup AS TopGroupTitle, t.""Group"" AS GroupTitle, t.Title AS AssetTypeTitle, a.GroupID AS GroupId, a.CountAmount, a.Description, a.IsFund, a.StockThresholdAlarm " &
+                "SELECT a.ID AS Id, a.AssetTypeID AS AssetTypeId, t.TopGroup AS TopGroupTitle, t.""Group"" AS GroupTitle, t.Title AS AssetTypeTitle, a.GroupID AS GroupId, a.CountAmount, a.Description, a.IsFund, IFNULL(a.StockThresholdAlarm, 0) AS StockThresholdAlarm " &
                 "FROM Assets a LEFT JOIN AssetType t ON t.ID = a.AssetTypeID WHERE ? = 0 OR a.GroupID = ? ORDER BY t.Title, a.ID", groupId, groupId)
         End Function
 
