@@ -205,8 +205,8 @@ Public Class optMohasebeSharjMahane
                     End If
                 Next
 
-                ' Current owner and last residence per unit, used below to detect changes since
-                ' the calculation.
+                ' The current resident's period of each unit (the tenant, else the owner), used below to
+                ' detect changes since the calculation.
                 Dim dtPersonUnits As DataTable = PersonUnit.GetPersonUnits(OwnerStatus.LastOwner, ActiveStatus.LastResidence, gAccessConnection.ConnectionString, 0)
 
                 Dim nUnitID As Integer = 0

@@ -46,6 +46,9 @@ Public Class DuesTests
         ' A unit that takes no charge, so that the charged unit's id is not its group's.
         Database.Insert("INSERT INTO Unit (UnitName, GroupID, NoCharge) VALUES ('X', 1, 1)")
         Dim owner = NewOwner("A1")
+        ' The unit's tenant pays its charge, and the residents check finds nothing changed.
+        Dim tenant As Integer = Database.Insert("INSERT INTO Persons (Name) VALUES ('T')")
+        Database.Insert("INSERT INTO PersonUnit (PersonID, UnitIDNew, IsOwner, Active, PersonCount) SELECT ?, UnitIDNew, 0, 1, 3 FROM PersonUnit WHERE ID = ?", tenant, owner.Period)
         MonthlyChargeFormula.SetFormula(1, New MonthlyChargeFormulaSettings With {.ConstantChargeOn = True, .ConstantChargeAmount = 1000, .MeterBasedOn = True, .MeterBasedAmount = 10}, 1, Database.ConnectionString)
         Using form As New optMohasebeSharjMahane()
             Dialogs.Answer(DialogResult.OK, Sub() form.Show())
@@ -53,9 +56,9 @@ Public Class DuesTests
             Assert.Equal(units.Rows(0)("Id"), units.Rows(0)("شناسه واحد"))
             Find(form, "txtYear").EditValue = "1402"
             Find(form, "cmbMonth").SelectedIndex = 6
-            Dialogs.Answer(DialogResult.OK, Sub() Find(form, "btnCalc").PerformClick())
+            Assert.Empty(Dialogs.Answer(Sub() Find(form, "btnCalc").PerformClick()))
             Dialogs.Answer(DialogResult.Yes, Sub() Find(form, "btnSave").PerformClick())
-            Assert.Equal("2000|1402/07/01|" & owner.Person, Database.Scalar("SELECT CAST(Amount AS INT) || '|' || DuesDate || '|' || PersonID FROM Dues WHERE DuesKindID = 1"))
+            Assert.Equal("2000|1402/07/01|" & tenant, Database.Scalar("SELECT CAST(Amount AS INT) || '|' || DuesDate || '|' || PersonID FROM Dues WHERE DuesKindID = 1"))
 
             Dialogs.Answer(DialogResult.OK, Sub() Find(form, "btnCalc").PerformClick())
             Assert.Equal(0, CType(Find(form, "grdCharge").DataSource, DataTable).Rows.Count)

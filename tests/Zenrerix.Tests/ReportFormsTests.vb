@@ -120,12 +120,15 @@ Public Class ReportFormsTests
     End Sub
 
     <Fact>
-    Public Sub TheRentsReportShowsEachUnitsOwnerAndTenant()
+    Public Sub TheRentsReportShowsTheUnitsWithoutATenant()
         NewUnit("A1", "Owner1", "Tenant1")
         NewUnit("A2", "Owner2")
+        ' A unit whose tenant has left.
+        Dim left = NewUnit("A3", "Owner3", "Tenant3")
+        Database.Scalar("UPDATE PersonUnit SET Active = 0 WHERE PersonID = ?", left.Tenant)
         Using report As New rptUnitRents()
             report.Show()
-            Assert.Equal({"A1|Owner1|Tenant1|1499/01/01", "A2|Owner2||"}, Rows(Find(report, "gridUnit"), "UnitID", "OwnerName", "TenantName", "RentFinishDate"))
+            Assert.Equal({"A2|Owner2||", "A3|Owner3||"}, Rows(Find(report, "gridUnit"), "UnitID", "OwnerName", "TenantName", "RentFinishDate"))
         End Using
     End Sub
 

@@ -19,13 +19,16 @@ Namespace Core.Access
 
         ''' <summary>
         ''' The SQL condition on a PersonUnit row (under the alias given) for the owner and active
-        ''' filters: owners, tenants or both; active, ended or both periods.
+        ''' filters: owners, tenants, each unit's resident (LastOwner, as GetResident gives it) or
+        ''' all; active, ended or both periods.
         ''' </summary>
         Friend Shared Function Filter(ByVal owner As OwnerStatus, ByVal active As ActiveStatus, Optional ByVal tableAlias As String = "") As String
             Dim condition As String = ""
             Select Case owner
-                Case OwnerStatus.Owner, OwnerStatus.Ceo, OwnerStatus.LastOwner
+                Case OwnerStatus.Owner, OwnerStatus.Ceo
                     condition &= " AND " & tableAlias & "IsOwner = 1"
+                Case OwnerStatus.LastOwner
+                    condition &= " AND " & tableAlias & "ID IN (SELECT (SELECT x.ID FROM PersonUnit x WHERE x.UnitIDNew = r.Id AND x.Active = 1 ORDER BY x.IsOwner, x.ID DESC LIMIT 1) FROM Unit r)"
                 Case OwnerStatus.Tenant, OwnerStatus.Moein
                     condition &= " AND " & tableAlias & "IsOwner = 0"
             End Select

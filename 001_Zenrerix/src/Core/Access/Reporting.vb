@@ -848,13 +848,14 @@ Namespace Core.Access
         End Function
 
         ''' <summary>
-        ''' Each unit with its owner and tenant, the end of the tenant's contract and the days left
-        ''' to it from the day.
+        ''' Each unit without an active tenant, with its owner; the tenant's columns, the end of his
+        ''' contract and the days left to it from the day, stay empty.
         ''' </summary>
         Public Shared Function UnitRentsReport(ByVal today As String, ByVal connectionString As String) As DataTable
             Dim result As DataTable = NewTable("UnitRents", "GroupID", GetType(Integer), "UnitID", GetType(String), "OwnerName", GetType(String), "TenantName", GetType(String),
                                                "RentFinishDate", GetType(String), "RemainingDays", GetType(Integer))
             For Each unit As DataRow In LoadUnits(connectionString, 0, UnitStatus.All).Rows
+                If Not IsDBNull(unit("TenantID")) Then Continue For
                 Dim finish As String = DbString(unit("TenantEndDate"))
                 result.Rows.Add(unit("GroupID"), unit("UnitName"), unit("OwnerName"), unit("TenantName"), finish, If(finish = "", CObj(DBNull.Value), DaysSince(today, finish)))
             Next
