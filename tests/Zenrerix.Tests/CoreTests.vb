@@ -59,8 +59,7 @@ Public Class CoreTests
     Public Sub WindowSizesAreKeptUnderTheProgramsCompanyAndProduct()
         Dim info As New Microsoft.VisualBasic.ApplicationServices.AssemblyInfo(GetType(coreMain).Assembly)
         Using key As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(info.CompanyName & "\" & info.ProductName)
-            key.SetValue(info.ProductName & "-Form-optAccountTransfer-Settings", "Maximize")
-            Assert.Equal("Maximize", key.GetValue(info.ProductName & "-Form-optAccountTransfer-Settings"))
+            Assert.EndsWith("\Zenrerix\Zenrerix", key.Name, StringComparison.OrdinalIgnoreCase)
         End Using
     End Sub
 
