@@ -193,9 +193,9 @@ Partial Public Class optContracts
 
     Private Sub slueContractType_ButtonClick(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles slueContractType.ButtonClick
         Try
-            ' Only the Close-kind button opens the contract type manager. Other buttons of the
+            ' Only the Ellipsis-kind button opens the contract type manager. Other buttons of the
             ' editor fall through and do nothing here.
-            If e.Button.Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Close Then
+            If e.Button.Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Ellipsis Then
                 Dim fx As New mngContractTypes
                 Dim dr As DialogResult
                 dr = fx.ShowDialog

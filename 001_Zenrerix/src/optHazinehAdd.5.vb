@@ -78,7 +78,7 @@ Partial Public Class optHazinehAdd
     End Sub
 
     Private Sub SearchLookUpEditCheques_ButtonClick(ByVal sender As Object, ByVal e As ButtonPressedEventArgs) Handles SearchLookUpEditCheques.ButtonClick
-        If e.Button.Kind = ButtonPredefines.Plus Then
+        If e.Button.Kind = ButtonPredefines.Glyph Then
             Dim chequeForm As New optIssuedChequesAdd
             If cmbAccounts.SelectedIndex > -1 Then chequeForm.AccountID = cmbAccounts.EditValue
             If chequeForm.ShowDialog() = DialogResult.OK Then

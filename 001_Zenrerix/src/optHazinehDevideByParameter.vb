@@ -24,16 +24,16 @@ Public Class optHazinehDevideByParameter
         ' Below 50, the whole batch goes through even if it passes 50.
         Dim nocallafeh As Integer = Core.Access.Dues.GetCount([Lib].DefaultDBConnection.ConnectionString)
         If nocallafeh >= 50 Then
-            XtraMessageBox.Show(NameOf(My.Resources.optHazinehDevideByParameter_LimitMessage), NameOf(My.Resources.optHazinehDevideByParameter_LimitMessage_Caption), MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
+            XtraMessageBox.Show(My.Resources.optHazinehDevideByParameter_LimitMessage, My.Resources.optHazinehDevideByParameter_LimitMessage_Caption, MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
 
         Else
 
             ' A value below 1 means no payment kind has been chosen. The designer default is 0.
             If DuesKindSelector1.EditValue < 1 Then
-                Dim rslt As DialogResult = XtraMessageBox.Show(NameOf(My.Resources.optHazinehDevideByParameter_NoDueKindSelected), BaseObjects.MessageCaption.Checking, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+                Dim rslt As DialogResult = XtraMessageBox.Show(My.Resources.optHazinehDevideByParameter_NoDueKindSelected, BaseObjects.MessageCaption.Checking, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
             Else
                 Dim msg As String = My.Resources.optHazinehDevideByParameter_ConfirmDuesDevision
-                Dim confirmrslt As DialogResult = XtraMessageBox.Show(msg, NameOf(My.Resources.optHazinehDevideByParameter_ConfirmDuesDevision_Caption), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
+                Dim confirmrslt As DialogResult = XtraMessageBox.Show(msg, My.Resources.optHazinehDevideByParameter_ConfirmDuesDevision_Caption, MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
                 Dim r As DataRow
                 ' No and Cancel both leave everything untouched.
                 If confirmrslt = Windows.Forms.DialogResult.Yes Then
@@ -151,10 +151,10 @@ Public Class optHazinehDevideByParameter
 
                             End If
 
-                            Dim rslt As DialogResult = XtraMessageBox.Show(NameOf(My.Resources.optHazinehDevideByParameter_postdivision), My.Resources.SuccessfulMessageBoxCaption, MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
+                            Dim rslt As DialogResult = XtraMessageBox.Show(My.Resources.optHazinehDevideByParameter_postdivision, My.Resources.SuccessfulMessageBoxCaption, MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
                             Close()
                         Else
-                            XtraMessageBox.Show(NameOf(My.Resources.optHazinehDevideByParameter_devisionnotsuccsess), BaseObjects.MessageCaption.Checking, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+                            XtraMessageBox.Show(My.Resources.optHazinehDevideByParameter_devisionnotsuccsess, BaseObjects.MessageCaption.Checking, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
 
                         End If
 
@@ -172,11 +172,11 @@ Public Class optHazinehDevideByParameter
 
     Private Sub btnPrint_Click(sender As Object, e As EventArgs) Handles btnPrint.Click
         ' Prints the grid as currently shown, with any filter applied.
-        A.l.lwb(grdPortions, String.Format(NameOf(My.Resources.ReportDevidationTemplate1), txtExpType.Text), 100, False)
+        A.l.lwb(grdPortions, String.Format(My.Resources.ReportDevidationTemplate1, txtExpType.Text), 100, False)
     End Sub
 
     Private Sub cmbDueFor_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbDueFor.SelectedIndexChanged
-        btnSave.Text = NameOf(My.Resources.optHazinehDevideByParameter_CalcBasisForThoseInResidence) & cmbDueFor.Text
+        btnSave.Text = My.Resources.optHazinehDevideByParameter_CalcBasisForThoseInResidence & cmbDueFor.Text
         Select Case cmbDueFor.SelectedIndex
             Case 0
                 lciResidenceType.Enabled = False

@@ -457,12 +457,12 @@ Partial Public Class rptSMSList
     End Sub
 
     ''' <summary>
-    ''' The Close-kind button of the lookup opens the template manager. The template list is
+    ''' The Ellipsis-kind button of the lookup opens the template manager. The template list is
     ''' reloaded whatever the dialog returned, so templates added, edited or removed there appear at
     ''' once.
     ''' </summary>
     Private Sub slueMessageTemplates_ButtonClick(sender As Object, e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles slueMessageTemplates.ButtonClick
-        If e.Button.Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Close Then
+        If e.Button.Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Ellipsis Then
             Dim frmSMSTemplatesConfig = New mngSMSTemplates()
             Dim result = frmSMSTemplatesConfig.ShowDialog()
             Call LoadTemplates()

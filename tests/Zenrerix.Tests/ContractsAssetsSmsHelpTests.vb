@@ -58,18 +58,25 @@ Public Class ContractsAssetsSmsHelpTests
 
     <Fact>
     Public Sub TemplateIsAddedUnderATypeAddedInTheGrid()
-        Using form As New mngSMSTemplates()
-            form.Show()
-            Rows(form, "grdMessageTypes").Rows.Add(Nothing, "بدهی")
-            Find(form, "btnMessageTypesSaveChanges").PerformClick()
-            Dim typeId As Integer = CInt(Database.Scalar("SELECT Id FROM MessageType WHERE Title = 'بدهی'"))
-            Find(form, "txtTemplateTitle").Text = "یادآوری"
-            Find(form, "cmbMessageType").EditValue = typeId
-            Find(form, "memoSMSTemplate").Text = "<FirstName> بدهکار است"
-            Find(form, "btnInsert").PerformClick()
-            Assert.Equal(typeId & "|<FirstName> بدهکار است", Database.Scalar("SELECT MessageTypeID || '|' || MessageText FROM MessageTemplate WHERE Title = 'یادآوری'"))
-            Assert.Equal(1, Rows(form, "grdTemplates").Rows.Count)
+        Dim templates As Integer = -1
+        ' The SMS list's template field opens the templates' manager from its ... button.
+        Using list As New rptSMSList()
+            list.Show()
+            Dialogs.Answer(Sub() PressButton(Find(list, "slueMessageTemplates"), 0), Sub(form)
+                                                                                       Rows(form, "grdMessageTypes").Rows.Add(Nothing, "بدهی")
+                                                                                       Find(form, "btnMessageTypesSaveChanges").PerformClick()
+                                                                                       Find(form, "txtTemplateTitle").Text = "یادآوری"
+                                                                                       Find(form, "cmbMessageType").EditValue = CInt(Database.Scalar("SELECT Id FROM MessageType WHERE Title = 'بدهی'"))
+                                                                                       Find(form, "memoSMSTemplate").Text = "<FirstName> بدهکار است"
+                                                                                       Find(form, "btnInsert").PerformClick()
+                                                                                       templates = Rows(form, "grdTemplates").Rows.Count
+                                                                                       Find(form, "btnClose").PerformClick()
+                                                                                   End Sub)
+            Find(list, "slueMessageTemplates").EditValue = CInt(Database.Scalar("SELECT Id FROM MessageTemplate WHERE Title = 'یادآوری'"))
+            Assert.Equal("<FirstName> بدهکار است", Find(list, "memoSMSTemplate").Text)
         End Using
+        Assert.Equal(1, templates)
+        Assert.Equal("بدهی", Database.Scalar("SELECT t.Title FROM MessageTemplate m JOIN MessageType t ON t.Id = m.MessageTypeID"))
     End Sub
 
     <Fact>
@@ -109,12 +116,19 @@ Public Class ContractsAssetsSmsHelpTests
 
     <Fact>
     Public Sub ContractAddedThroughTheListIsListed()
-        Dim typeId As Integer = Database.Insert("INSERT INTO ContractType (Title, Mandatory, HaveReminder) VALUES ('lift', 0, 1)")
-        Dim contractorId As Integer = Database.Insert("INSERT INTO Persons (Name) VALUES ('D')")
+        Dim contractorId As Integer = Database.Insert("INSERT INTO Persons (Name) VALUES ('D')"), typeId As Integer
         Using form As New optContracts()
             form.Show()
+            ' The first contract type is made in the types' manager, which the type field's ... button opens.
+            Dialogs.Answer(Sub() PressButton(Find(form, "slueContractType"), 0), Sub(window)
+                                                                                    Rows(window, "grdContractTypes").Rows.Add(Nothing, "lift", False, True, DBNull.Value)
+                                                                                    Find(window, "btnSaveChanges").PerformClick()
+                                                                                    Find(window, "btnClose").PerformClick()
+                                                                                End Sub)
+            typeId = CInt(Database.Scalar("SELECT Id FROM ContractType WHERE Title = 'lift'"))
             Find(form, "slueContractor").EditValue = contractorId
             Find(form, "slueContractType").EditValue = typeId
+            Assert.Equal("lift", Find(form, "slueContractType").Text)
             Find(form, "txtTitle").Text = "lift service"
             Find(form, "PersianDatePickerStartDate").PersianText.Text = "1402/01/01"
             Find(form, "PersianDatePickerEndDate").PersianText.Text = "1402/12/29"

@@ -28,16 +28,23 @@ Public Class CostsTests
     End Function
 
     ''' <summary>
-    ''' Shows the dialog as the workspace shows it, answering it with reply and the message boxes
-    ''' it opens with Yes.
+    ''' Shows the dialog as the workspace shows it, answering it with reply and the other windows
+    ''' it opens with Yes; gives their captions, each with its message.
     ''' </summary>
-    Private Shared Sub Shown(ByVal dialog As Form, ByVal reply As Action(Of Form))
+    Private Shared Function Shown(ByVal dialog As Form, ByVal reply As Action(Of Form)) As List(Of String)
+        Dim messages As New List(Of String)
         Using dialog
             Dialogs.Answer(Sub() dialog.ShowDialog(), Sub(window)
-                                                          If TypeOf window Is XtraForm Then reply(window) Else window.DialogResult = DialogResult.Yes
+                                                          If TypeOf window Is XtraForm Then
+                                                              reply(window)
+                                                          Else
+                                                              messages.Add(window.Text & ": " & window.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)?.GetValue(window))
+                                                              window.DialogResult = DialogResult.Yes
+                                                          End If
                                                       End Sub)
         End Using
-    End Sub
+        Return messages
+    End Function
 
     ''' <summary>
     ''' Opens the costs workspace with the cost focused, runs the work on it and answers the
@@ -156,13 +163,35 @@ Public Class CostsTests
         Dim units() As Integer = {NewUnit("1", 60), NewUnit("2", 140)}
         Dim cost As Integer = NewCost(10000)
         Database.Insert("INSERT INTO ExpenseTypeDivisionMethod (CostKindID, GroupID, ByMetrazhForAllUnit) SELECT CostKindID, 1, 100 FROM Cost WHERE id = ?", cost)
-        Shown(New optHazinehDevideByParameter With {.CostId = cost},
+        Dim saveCaption As String = Nothing
+        Dim messages As List(Of String) = Shown(New optHazinehDevideByParameter With {.CostId = cost},
                Sub(window)
+                   Part(window, "btnSave").PerformClick()
+                   Part(window, "btnPrint").PerformClick()
+                   saveCaption = Part(window, "btnSave").Text
                    Part(window, "DuesKindSelector1").EditValue = 1
                    Part(window, "btnSave").PerformClick()
                End Sub)
+        ' With no due kind chosen, saving only asks for one; the messages, the print's title and the
+        ' save button show their texts.
+        Assert.Equal({"بررسی: نوع بدهی را انتخاب کنید.", "سهم واحدها از هزینه Lift repair: ", "تایید تقسیم هزینه: هزینه بین واحدها تقسیم و بدهی آنها ثبت شود؟", "عملیات موفق: هزینه تقسیم شد."}, messages)
+        Assert.Equal("محاسبه برای انتخاب تیپ سکونت در واحد", saveCaption)
         Assert.Equal("3000|7000", Database.Scalar("SELECT GROUP_CONCAT(CAST(Amount AS INT), '|') FROM (SELECT Amount FROM Dues WHERE CostID = ? ORDER BY UnitIDNew)", cost))
         Assert.True(CBool(Database.Scalar("SELECT Divided FROM Cost WHERE id = ?", cost)))
+        ' A cost of no amount gives no unit a due, and from 50 dues on the trial divides nothing.
+        Dim refusals As New List(Of String)
+        For Each amount As Double In {0, 500}
+            If amount > 0 Then Database.Insert("WITH RECURSIVE n(i) AS (SELECT 1 UNION ALL SELECT i + 1 FROM n WHERE i < 48) INSERT INTO Dues (Amount, DuesDate) SELECT 1, '1402/01/01' FROM n")
+            Dim other As Integer = Database.Insert("INSERT INTO Cost (CostKindID, Amount, CostDate, GroupID, MoneyT) SELECT CostKindID, ?, CostDate, 1, 0 FROM Cost WHERE id = ?", amount, cost)
+            refusals.AddRange(Shown(New optHazinehDevideByParameter With {.CostId = other},
+                                    Sub(window)
+                                        Part(window, "DuesKindSelector1").EditValue = 1
+                                        Part(window, "btnSave").PerformClick()
+                                        window.Close()
+                                    End Sub))
+        Next
+        Assert.Equal({messages(2), "بررسی: هزینه تقسیم نشد.", "نسخه آزمایشی: در نسخه آزمایشی بیش از ۵۰ بدهی ثبت نمی‌شود."}, refusals)
+        Assert.Equal(50L, Database.Scalar("SELECT COUNT(*) FROM Dues"))
     End Sub
 
     <Fact>
@@ -273,6 +302,32 @@ Public Class CostsTests
         Assert.Equal("800|800|1|1402/03/04", Database.Scalar("SELECT CAST(Amount AS INT) || '|' || CAST(MoneyT AS INT) || '|' || Paid || '|' || CostDate FROM Cost WHERE CostKindID = ?", kind))
         ' The payment is spent from the receipt picked.
         Assert.Equal("800|" & receipt, Database.Scalar("SELECT CAST(SUM(e.Amount) AS INT) || '|' || MAX(e.RecMoneyID) FROM ExpensePaymentHistory e JOIN Cost c ON c.id = e.CostID WHERE c.CostKindID = ?", kind))
+    End Sub
+
+    <Fact>
+    Public Sub AddACostPaidByAChequeAddedFromTheEntry()
+        Dim kind As Integer = Database.Insert("INSERT INTO CostKind (Title, CostTypeID) VALUES ('Lift repair', 1)")
+        Dim bank As Integer = Database.Insert("INSERT INTO Accounts (Name, Enabled, InitialAmount) VALUES ('Bank', 1, 5000)")
+        Shown(New optHazinehAdd(),
+              Sub(window)
+                  If TypeOf window Is optIssuedChequesAdd Then
+                      Part(window, "txtChequeNo").Text = "120"
+                      Part(window, "PersianDatePickerChequeDate").PersianText.Text = "1402/03/04"
+                      Part(window, "CalcEditMoney").EditValue = 800.0
+                      Part(window, "btnInsertIssuedCheque").PerformClick()
+                      Return
+                  End If
+                  Part(window, "CostKindSelector1").EditValue = kind
+                  Part(window, "CalcEditCostValue").EditValue = 800.0
+                  Part(window, "PersianDatePickerCostDate").PersianText.Text = "1402/03/04"
+                  Part(window, "cmbAccounts").EditValue = bank
+                  Part(window, "rdrgrpPayKind").SelectedIndex = 2
+                  ' The cheque field's first button adds a cheque of the account, which the field then holds.
+                  Part(Of Control)(window, "SearchLookUpEditCheques").Controls.OfType(Of Button).First().PerformClick()
+                  Part(window, "btnInsert").PerformClick()
+                  window.Close()
+              End Sub)
+        Assert.Equal("800|120|" & bank, Database.Scalar("SELECT CAST(e.Amount AS INT) || '|' || i.Number || '|' || i.AccountID FROM ExpensePaymentHistory e JOIN IssuedCheques i ON i.ID = e.ChequeID"))
     End Sub
 
     <Fact>
