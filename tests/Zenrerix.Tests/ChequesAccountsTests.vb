@@ -339,6 +339,7 @@ Public Class ChequesAccountsTests
         Dim book As Integer = Database.Insert("INSERT INTO CheckBook (AccountID, Title, StartNumber, EndNumber) VALUES (?, 'Book A', 100, 150)", bank)
         Dim kind As Integer = Database.Insert("INSERT INTO CostKind (Title, CostTypeID) VALUES ('Lift repair', 1)")
         Dim cost As Integer = Database.Insert("INSERT INTO Cost (CostKindID, Amount, CostDate, GroupID, MoneyT) VALUES (?, 300, '1402/01/01', 1, 0)", kind)
+        Dim numberShown As Boolean
         Using payment As New optHazinehAddPaymentMulti()
             payment.Show()
             Find(payment, "cmbAccounts").EditValue = bank
@@ -348,12 +349,14 @@ Public Class ChequesAccountsTests
                            Sub(window)
                                If TypeOf window IsNot optIssuedChequesAdd Then window.DialogResult = DialogResult.OK : Return
                                Find(window, "SearchLookUpEditChequeBooks").EditValue = book
+                               numberShown = Find(window, "txtChequeNo").Visible
                                Find(window, "txtChequeNo").Text = "120"
                                Find(window, "PersianDatePickerChequeDate").PersianText.Text = "1402/01/01"
                                Find(window, "CalcEditMoney").EditValue = 300.0
                                Find(window, "btnInsertIssuedCheque").PerformClick()
                                If window.DialogResult = DialogResult.None Then window.DialogResult = DialogResult.Cancel
                            End Sub)
+            Assert.True(numberShown)
             Find(payment, "CalcEditPaidAmount").EditValue = 300D
             Dialogs.Answer(Sub() Find(payment, "btnPay").PerformClick())
         End Using

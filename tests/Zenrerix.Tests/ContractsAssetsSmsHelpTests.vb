@@ -113,8 +113,11 @@ Public Class ContractsAssetsSmsHelpTests
         Dim contractorId As Integer = Database.Insert("INSERT INTO Persons (Name) VALUES ('D')")
         Using form As New optContracts()
             form.Show()
+            ' The user opens the page that defines a contract.
+            Find(form, "TabPane1").SelectedPage = Find(form, "tnpAdd")
             Find(form, "slueContractor").EditValue = contractorId
             Find(form, "slueContractType").EditValue = typeId
+            Assert.True(Find(form, "txtTitle").Visible)
             Find(form, "txtTitle").Text = "lift service"
             Find(form, "PersianDatePickerStartDate").PersianText.Text = "1402/01/01"
             Find(form, "PersianDatePickerEndDate").PersianText.Text = "1402/12/29"
@@ -132,6 +135,7 @@ Public Class ContractsAssetsSmsHelpTests
         Using form As New optContractEdit() With {.ContractId = contractId}
             form.Show()
             Assert.Equal("c", Find(form, "txtTitle").Text)
+            Assert.True(Find(form, "txtTitle").Visible)
             Find(form, "txtTitle").Text = "lift service"
             Find(form, "PersianDatePickerEndDate").PersianText.Text = "1403/06/31"
             Find(form, "btnEdit").PerformClick()

@@ -68,6 +68,7 @@ Public Class CostsTests
     Public Sub AddProjectStoresIt()
         Using form As New optProjectsAdd()
             form.Show()
+            Assert.True(Find(form, "txtProjectName").Visible)
             Find(form, "txtProjectName").EditValue = "Lobby"
             Find(form, "CalcEditBudget").EditValue = 5000
             Find(form, "PersianDatePickerStartDate").PersianText.Text = "1402/01/05"
@@ -105,8 +106,13 @@ Public Class CostsTests
             Dim projects As DataTable = Find(form, "grdProjects").DataSource
             Assert.Equal(70.0, projects.Rows(0)("CostsAmount"))
             Assert.Equal(1, CType(Find(form, "grdExpenses").DataSource, DataTable).Rows.Count)
-            projects.Rows(0)("Budget") = 250.0
-            Find(form, "btnAcceptChanges").PerformClick()
+            ' The user types the new budget into its cell and goes to the save button: the grid posts the row as it loses focus.
+            Dim cells As DataGridView = Part(Find(form, "grdProjects"), "grid")
+            Dim budget As Integer = cells.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.Tag Is Part(form, "colProjectBudget")).Index
+            cells.GetType().GetMethod("ShowEditor", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(cells, {0, budget, "250"})
+            Dim save As Button = Find(form, "btnAcceptChanges")
+            Assert.True(save.Focus())
+            save.PerformClick()
             ' The list prints in a preview of its pages that needs no printer.
             Dim pages As Integer = -1
             Assert.Equal({"فهرست پروژه‌ها"}, Dialogs.Answer(Sub() Find(form, "btnPrintList").PerformClick(),

@@ -183,8 +183,9 @@ namespace DevExpress.XtraGrid
             return true;
         }
 
-        /// <summary>Closes the open editor, first putting its value in the cell when post is true.</summary>
-        internal void CloseEditor(bool post)
+        /// <summary>Closes the open editor, first putting its value in the cell when post is true; the grid takes the
+        /// focus the editor had, unless the editor is losing it to another control.</summary>
+        internal void CloseEditor(bool post, bool leaving = false)
         {
             BaseEdit edit = editor;
             if (edit == null) return;
@@ -192,7 +193,7 @@ namespace DevExpress.XtraGrid
             if (post && editRow < RowCount) Put(editRow, editColumn, edit.EditValue);
             bool focused = edit.ContainsFocus;
             edit.Visible = false;
-            if (focused) Focus();
+            if (focused && !leaving) Focus();
         }
 
         void Put(int row, int column, object value)
@@ -209,7 +210,7 @@ namespace DevExpress.XtraGrid
             if (editors.TryGetValue(item, out edit)) return edit;
             edit = item.CreateEditor();
             edit.Visible = false;
-            edit.Leave += (s, e) => { if (editor == s) CloseEditor(true); };
+            edit.Leave += (s, e) => { if (editor == s) CloseEditor(true, true); };
             edit.KeyDown += (s, e) =>
             {
                 if (editor != s || (e.KeyCode != Keys.Enter && e.KeyCode != Keys.Escape)) return;

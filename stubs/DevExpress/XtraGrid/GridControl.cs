@@ -310,7 +310,7 @@ namespace DevExpress.XtraGrid
         protected override void OnLeave(EventArgs e)
         {
             base.OnLeave(e);
-            grid.CloseEditor(true);
+            grid.CloseEditor(true, true);
             if (View != null) View.PostRow();
         }
 

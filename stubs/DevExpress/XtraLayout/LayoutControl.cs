@@ -85,22 +85,25 @@ namespace DevExpress.XtraLayout
 
         public void BeginInit() { }
 
-        /// <summary>Hides and disables the controls of the items the designer hid or disabled.</summary>
-        public void EndInit()
-        {
-            if (root == null) return;
-            foreach (var item in root.Descendants().OfType<LayoutControlItem>().Where(i => i.Control != null))
-            {
-                if (!item.Shown) item.Control.Visible = false;
-                if (!item.EffectiveEnabled) item.Control.Enabled = false;
-            }
-            Invalidate();
-        }
+        /// <summary>Shows the controls of the shown items, as the layout decides its controls' visibility.</summary>
+        public void EndInit() { Apply(true); }
 
         protected override void OnCreateControl()
         {
             base.OnCreateControl();
-            EndInit();
+            Apply(false);
+        }
+
+        /// <summary>Hides and disables the controls of the items the designer hid or disabled; with show, shows the others.</summary>
+        void Apply(bool show)
+        {
+            if (root == null) return;
+            foreach (var item in root.Descendants().OfType<LayoutControlItem>().Where(i => i.Control != null))
+            {
+                if (show || !item.Shown) item.Control.Visible = item.Shown;
+                if (!item.EffectiveEnabled) item.Control.Enabled = false;
+            }
+            Invalidate();
         }
 
         bool RightToLeftShown { get { return RightToLeft == RightToLeft.Yes; } }
