@@ -119,6 +119,8 @@ Public Class ContractsAssetsSmsHelpTests
         Dim contractorId As Integer = Database.Insert("INSERT INTO Persons (Name) VALUES ('D')"), typeId As Integer
         Using form As New optContracts()
             form.Show()
+            ' The user opens the page that defines a contract.
+            Find(form, "TabPane1").SelectedPage = Find(form, "tnpAdd")
             ' The first contract type is made in the types' manager, which the type field's ... button opens.
             Dialogs.Answer(Sub() PressButton(Find(form, "slueContractType"), 0), Sub(window)
                                                                                     Rows(window, "grdContractTypes").Rows.Add(Nothing, "lift", False, True, DBNull.Value)
@@ -129,6 +131,7 @@ Public Class ContractsAssetsSmsHelpTests
             Find(form, "slueContractor").EditValue = contractorId
             Find(form, "slueContractType").EditValue = typeId
             Assert.Equal("lift", Find(form, "slueContractType").Text)
+            Assert.True(Find(form, "txtTitle").Visible)
             Find(form, "txtTitle").Text = "lift service"
             Find(form, "PersianDatePickerStartDate").PersianText.Text = "1402/01/01"
             Find(form, "PersianDatePickerEndDate").PersianText.Text = "1402/12/29"
@@ -146,6 +149,7 @@ Public Class ContractsAssetsSmsHelpTests
         Using form As New optContractEdit() With {.ContractId = contractId}
             form.Show()
             Assert.Equal("c", Find(form, "txtTitle").Text)
+            Assert.True(Find(form, "txtTitle").Visible)
             Find(form, "txtTitle").Text = "lift service"
             Find(form, "PersianDatePickerEndDate").PersianText.Text = "1403/06/31"
             Find(form, "btnEdit").PerformClick()
