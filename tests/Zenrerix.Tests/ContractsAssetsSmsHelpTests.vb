@@ -132,6 +132,7 @@ Public Class ContractsAssetsSmsHelpTests
             Find(form, "slueContractType").EditValue = typeId
             Assert.Equal("lift", Find(form, "slueContractType").Text)
             Assert.True(Find(form, "txtTitle").Visible)
+            Assert.False(Find(form, "txtTitle").Bounds.IntersectsWith(Find(form, "CalcEditAmount").Bounds))
             Find(form, "txtTitle").Text = "lift service"
             Find(form, "PersianDatePickerStartDate").PersianText.Text = "1402/01/01"
             Find(form, "PersianDatePickerEndDate").PersianText.Text = "1402/12/29"
@@ -150,6 +151,7 @@ Public Class ContractsAssetsSmsHelpTests
             form.Show()
             Assert.Equal("c", Find(form, "txtTitle").Text)
             Assert.True(Find(form, "txtTitle").Visible)
+            Assert.False(Find(form, "txtTitle").Bounds.IntersectsWith(Find(form, "CalcEditAmount").Bounds))
             Find(form, "txtTitle").Text = "lift service"
             Find(form, "PersianDatePickerEndDate").PersianText.Text = "1403/06/31"
             Find(form, "btnEdit").PerformClick()

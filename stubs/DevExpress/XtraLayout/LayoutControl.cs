@@ -94,13 +94,15 @@ namespace DevExpress.XtraLayout
             Apply(false);
         }
 
-        /// <summary>Hides and disables the controls of the items the designer hid or disabled; with show, shows the others.</summary>
+        /// <summary>Hides and disables the controls of the items the designer hid or disabled; with show, shows the others
+        /// and keeps each in its row, as items, not anchors, place a layout's controls.</summary>
         void Apply(bool show)
         {
             if (root == null) return;
             foreach (var item in root.Descendants().OfType<LayoutControlItem>().Where(i => i.Control != null))
             {
                 if (show || !item.Shown) item.Control.Visible = item.Shown;
+                if (show && (item.Control.Anchor & (AnchorStyles.Top | AnchorStyles.Bottom)) == AnchorStyles.Bottom) item.Control.Anchor ^= AnchorStyles.Bottom | AnchorStyles.Top;
                 if (!item.EffectiveEnabled) item.Control.Enabled = false;
             }
             Invalidate();
