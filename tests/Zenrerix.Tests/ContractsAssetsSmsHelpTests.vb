@@ -9,15 +9,6 @@ Imports Zenrerix.Core.Access
 Public Class ContractsAssetsSmsHelpTests
     Inherits FormTest
 
-    ''' <summary>
-    ''' Clicks the editor's button of the index, shown or not.
-    ''' </summary>
-    Private Shared Sub PressButton(ByVal editor As Control, ByVal index As Integer)
-        For Each button As Button In editor.Controls.OfType(Of Button)()
-            If CType(button.Tag, DevExpress.XtraEditors.Controls.EditorButton).Index = index Then GetType(Button).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(button, {EventArgs.Empty})
-        Next
-    End Sub
-
     <Fact>
     Public Sub ContractTypeAddedInTheGridIsSaved()
         Using form As New mngContractTypes()

@@ -329,7 +329,7 @@ Public Class CostsTests
                   Part(window, "cmbAccounts").EditValue = bank
                   Part(window, "rdrgrpPayKind").SelectedIndex = 2
                   ' The cheque field's first button adds a cheque of the account, which the field then holds.
-                  Part(Of Control)(window, "SearchLookUpEditCheques").Controls.OfType(Of Button).First().PerformClick()
+                  PressButton(Part(window, "SearchLookUpEditCheques"), 0)
                   Part(window, "btnInsert").PerformClick()
                   window.Close()
               End Sub)

@@ -50,4 +50,13 @@ Public MustInherit Class FormTest
         Return CType(Part(form, grid).DataSource, DataTable)
     End Function
 
+    ''' <summary>
+    ''' Clicks the editor's button of the index, shown or not.
+    ''' </summary>
+    Protected Shared Sub PressButton(ByVal editor As Control, ByVal index As Integer)
+        For Each button As Button In editor.Controls.OfType(Of Button)()
+            If CType(button.Tag, DevExpress.XtraEditors.Controls.EditorButton).Index = index Then GetType(Button).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(button, {EventArgs.Empty})
+        Next
+    End Sub
+
 End Class
