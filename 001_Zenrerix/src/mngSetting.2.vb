@@ -362,9 +362,9 @@ Partial Public Class mngSetting
     End Sub
 
     Private Sub cmbCloudServer_ButtonClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles cmbCloudServer.ButtonClick
-        ' Only the Delete button clears credentials. Other buttons on the combo fall through
+        ' Only the Redo button clears credentials. Other buttons on the combo fall through
         ' untouched.
-        If e.Button.Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Delete Then
+        If e.Button.Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Redo Then
             Select Case cmbCloudServer.SelectedIndex
                 ' Index 0 keeps its credentials in DropBoxToken and SpecificFolder, and index 1
                 ' keeps them in GoogleFolderId and GoogleRefreshToken. Only these local values are

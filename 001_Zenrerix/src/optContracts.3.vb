@@ -180,9 +180,10 @@ Partial Public Class optContracts
     End Sub
 
     Private Sub slueContractor_ButtonClick(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles slueContractor.ButtonClick
-        ' The glyph button adds a person. The list is reloaded before the new ID is selected, so
-        ' the lookup already contains that person.
-        If e.Button.Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Glyph Then
+        ' The Combo-kind button adds a person (the Delete-kind one, the action button, opens the
+        ' list). The list is reloaded before the new ID is selected, so the lookup already contains
+        ' that person.
+        If e.Button.Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Combo Then
             Dim fa As New mngPeopleAdd()
             If fa.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
                 LoadContractors()
@@ -192,7 +193,7 @@ Partial Public Class optContracts
     End Sub
 
     Private Sub slueProject_ButtonClick(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles slueProject.ButtonClick
-        If e.Button.Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Glyph Then
+        If e.Button.Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Combo Then
             Dim optProjectsAddForm As New optProjectsAdd()
             ' The project list is reloaded first so the new project ID can be selected.
             If optProjectsAddForm.ShowDialog() = System.Windows.Forms.DialogResult.OK Then

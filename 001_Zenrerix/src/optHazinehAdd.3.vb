@@ -300,8 +300,8 @@ Partial Public Class optHazinehAdd
     End Sub
 
     Private Sub SearchLookUpEditProject_ButtonClick(ByVal e As System.Object, ByVal o As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles SearchLookUpEditProject.ButtonClick
-        ' Only the Up-kind button opens the add-project dialog.
-        If o.Button.Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Up Then
+        ' Only the Glyph-kind button opens the add-project dialog.
+        If o.Button.Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Glyph Then
             Dim frm As New optProjectsAdd
             If frm.ShowDialog = Windows.Forms.DialogResult.OK Then
                 ' The list is refilled before the new ID is assigned, so the ID exists in the data

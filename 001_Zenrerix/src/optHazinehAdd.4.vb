@@ -75,7 +75,7 @@ Partial Public Class optHazinehAdd
     End Sub
 
     Private Sub slueAccTransfers_ButtonClick(sender As Object, e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles slueAccTransfers.ButtonClick
-        If e.Button.Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Close Then
+        If e.Button.Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Ellipsis Then
             Dim transferForm As New optAccountTransfer
             transferForm.ShowDialog()
             Dim waitForm As New DevExpress.Utils.WaitDialogForm(A.i.hh(101466), A.i.hh(46922))

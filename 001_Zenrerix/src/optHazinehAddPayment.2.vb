@@ -49,7 +49,7 @@ Partial Public Class optHazinehAddPayment
     End Sub
 
     Private Sub slueAccTransfers_ButtonClick(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles slueAccTransfers.ButtonClick
-        If e.Button.Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Plus Then
+        If e.Button.Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Ellipsis Then
             Dim dlg As New optAccountTransfer
             Dim res As System.Windows.Forms.DialogResult = dlg.ShowDialog
             Dim waitForm As New DevExpress.Utils.WaitDialogForm(A.i.hh(101466), A.i.hh(46922))

@@ -52,7 +52,7 @@ Partial Public Class optHazinehAddPayment
     Private Sub SearchLookUpEditCheques_ButtonClick(ByVal sender As Object,
                                                     ByVal e As ButtonPressedEventArgs) _
         Handles SearchLookUpEditCheques.ButtonClick
-        If e.Button.Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Plus Then
+        If e.Button.Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Search Then
             Dim optIssuedChequesAddInstance As optIssuedChequesAdd = New optIssuedChequesAdd
             ' A new cheque starts with the account already chosen here.
             If Me.cmbAccounts.SelectedIndex > -1 Then

@@ -107,7 +107,7 @@ Public Class ContractsAssetsSmsHelpTests
 
     <Fact>
     Public Sub ContractAddedThroughTheListIsListed()
-        Dim contractorId As Integer = Database.Insert("INSERT INTO Persons (Name) VALUES ('D')"), typeId As Integer
+        Dim typeId As Integer
         Using form As New optContracts()
             form.Show()
             ' The user opens the page that defines a contract.
@@ -119,7 +119,15 @@ Public Class ContractsAssetsSmsHelpTests
                                                                                     Find(window, "btnClose").PerformClick()
                                                                                 End Sub)
             typeId = CInt(Database.Scalar("SELECT Id FROM ContractType WHERE Title = 'lift'"))
-            Find(form, "slueContractor").EditValue = contractorId
+            ' The contractor and the project are added by their fields' first buttons (the second opens the list), and the fields then hold them.
+            Dialogs.Answer(Sub() PressButton(Find(form, "slueContractor"), 0), Sub(window)
+                                                                                  Find(window, "txtName").EditValue = "D"
+                                                                                  Find(window, "btnSaveChanges").PerformClick()
+                                                                              End Sub)
+            Dialogs.Answer(Sub() PressButton(Find(form, "slueProject"), 0), Sub(window)
+                                                                               Find(window, "txtProjectName").EditValue = "Lobby"
+                                                                               Find(window, "btnInsertIssuedCheque").PerformClick()
+                                                                           End Sub)
             Find(form, "slueContractType").EditValue = typeId
             Assert.Equal("lift", Find(form, "slueContractType").Text)
             Assert.True(Find(form, "txtTitle").Visible)
@@ -131,7 +139,7 @@ Public Class ContractsAssetsSmsHelpTests
             Find(form, "btnAdd").PerformClick()
             Assert.Equal("lift service", Assert.Single(Rows(form, "grdContracts").Rows.Cast(Of DataRow)())("Title"))
         End Using
-        Assert.Equal(contractorId & "|" & typeId & "|1402/12/29|1200.0", Database.Scalar("SELECT ContractorID || '|' || ContractTypeID || '|' || EndDate || '|' || Amount FROM Contracts"))
+        Assert.Equal("D|" & typeId & "|1402/12/29|1200.0|Lobby", Database.Scalar("SELECT p.Name || '|' || c.ContractTypeID || '|' || c.EndDate || '|' || c.Amount || '|' || j.ProjectName FROM Contracts c JOIN Persons p ON p.ID = c.ContractorID JOIN Projects j ON j.Id = c.ProjectID"))
     End Sub
 
     <Fact>

@@ -149,19 +149,25 @@ Public Class CostsTests
     End Sub
 
     <Fact>
-    Public Sub PayACostWithAChequeChosenFromTheAccountsCheques()
+    Public Sub PayACostWithAChequeAndATransferAddedFromThePayment()
         Dim cost As Integer = NewCost(1000)
-        Dim account As Integer = Database.Insert("INSERT INTO Accounts (Name, Enabled, InitialAmount) VALUES ('Bank', 1, 5000)")
-        Dim cheque As Integer = Database.Insert("INSERT INTO IssuedCheques (Number, ChequeDate, Amount, AccountID) VALUES ('8800', '1402/01/02', 400, ?)", account)
+        Dim bank As Integer = Database.Insert("INSERT INTO Accounts (Name, Enabled, InitialAmount) VALUES ('Bank', 1, 5000)")
+        Dim fund As Integer = Database.Insert("INSERT INTO Accounts (Name, Enabled, InitialAmount) VALUES ('Fund', 1, 5000)")
         Shown(New optHazinehAddPayment With {.expid = cost},
                Sub(window)
-                   Part(window, "cmbAccounts").EditValue = account
+                   If AddedFromAField(window, bank, fund) Then Return
+                   Part(window, "cmbAccounts").EditValue = bank
                    Part(window, "rdrgrpPayKind").SelectedIndex = 2
-                   PickFirst(Part(window, "SearchLookUpEditCheques"))
+                   ' The cheque field's first button adds a cheque of the account, which the field then holds.
+                   PressButton(Part(window, "SearchLookUpEditCheques"), 0)
+                   ' The transfers field's first button makes a transfer into the account, which the field then lists.
+                   Part(window, "rdrgrpMoneySource").SelectedIndex = 2
+                   PressButton(Part(window, "slueAccTransfers"), 0)
+                   PickFirst(Part(window, "slueAccTransfers"))
                    Part(window, "CalcEditPaidAmount").EditValue = 400.0
                    Part(window, "btnInsert").PerformClick()
                End Sub)
-        Assert.Equal(CLng(cheque), Database.Scalar("SELECT ChequeID FROM ExpensePaymentHistory WHERE CostID = ?", cost))
+        Assert.Equal("120|" & fund, Database.Scalar("SELECT i.Number || '|' || t.SourceAccountID FROM ExpensePaymentHistory e JOIN IssuedCheques i ON i.ID = e.ChequeID JOIN AccountTransfer t ON t.ID = e.AccountTransferID WHERE e.CostID = ?", cost))
     End Sub
 
     <Fact>
@@ -311,30 +317,58 @@ Public Class CostsTests
     End Sub
 
     <Fact>
-    Public Sub AddACostPaidByAChequeAddedFromTheEntry()
+    Public Sub AddACostOfAProjectPaidByAChequeAndATransferAddedFromTheEntry()
         Dim kind As Integer = Database.Insert("INSERT INTO CostKind (Title, CostTypeID) VALUES ('Lift repair', 1)")
         Dim bank As Integer = Database.Insert("INSERT INTO Accounts (Name, Enabled, InitialAmount) VALUES ('Bank', 1, 5000)")
+        Dim fund As Integer = Database.Insert("INSERT INTO Accounts (Name, Enabled, InitialAmount) VALUES ('Fund', 1, 5000)")
         Shown(New optHazinehAdd(),
               Sub(window)
-                  If TypeOf window Is optIssuedChequesAdd Then
-                      Part(window, "txtChequeNo").Text = "120"
-                      Part(window, "PersianDatePickerChequeDate").PersianText.Text = "1402/03/04"
-                      Part(window, "CalcEditMoney").EditValue = 800.0
-                      Part(window, "btnInsertIssuedCheque").PerformClick()
-                      Return
-                  End If
+                  If AddedFromAField(window, bank, fund) Then Return
                   Part(window, "CostKindSelector1").EditValue = kind
                   Part(window, "CalcEditCostValue").EditValue = 800.0
                   Part(window, "PersianDatePickerCostDate").PersianText.Text = "1402/03/04"
                   Part(window, "cmbAccounts").EditValue = bank
+                  ' The project field's first button adds a project, which the field then holds.
+                  PressButton(Part(window, "SearchLookUpEditProject"), 0)
                   Part(window, "rdrgrpPayKind").SelectedIndex = 2
                   ' The cheque field's first button adds a cheque of the account, which the field then holds.
                   PressButton(Part(window, "SearchLookUpEditCheques"), 0)
+                  ' The transfers field's first button makes a transfer into the account, which the field then lists.
+                  Part(window, "rdrgrpMoneySource").SelectedIndex = 2
+                  PressButton(Part(window, "slueAccTransfers"), 0)
+                  PickFirst(Part(window, "slueAccTransfers"))
                   Part(window, "btnInsert").PerformClick()
                   window.Close()
               End Sub)
-        Assert.Equal("800|120|" & bank, Database.Scalar("SELECT CAST(e.Amount AS INT) || '|' || i.Number || '|' || i.AccountID FROM ExpensePaymentHistory e JOIN IssuedCheques i ON i.ID = e.ChequeID"))
+        Assert.Equal("800|120|" & bank & "|Lobby|" & fund, Database.Scalar("SELECT CAST(e.Amount AS INT) || '|' || i.Number || '|' || i.AccountID || '|' || p.ProjectName || '|' || t.SourceAccountID FROM ExpensePaymentHistory e JOIN IssuedCheques i ON i.ID = e.ChequeID " &
+                                                                       "JOIN Cost c ON c.id = e.CostID JOIN Projects p ON p.Id = c.ProjectID JOIN AccountTransfer t ON t.ID = e.AccountTransferID"))
     End Sub
+
+    ''' <summary>
+    ''' Fills and saves the window that a field's add button opens: a cheque of 800, a project named
+    ''' Lobby, or a transfer of 800 from the fund into the bank; tells whether it was one of them.
+    ''' </summary>
+    Private Shared Function AddedFromAField(ByVal window As Form, ByVal bank As Integer, ByVal fund As Integer) As Boolean
+        If TypeOf window Is optIssuedChequesAdd Then
+            Part(window, "txtChequeNo").Text = "120"
+            Part(window, "PersianDatePickerChequeDate").PersianText.Text = "1402/03/04"
+            Part(window, "CalcEditMoney").EditValue = 800.0
+            Part(window, "btnInsertIssuedCheque").PerformClick()
+        ElseIf TypeOf window Is optProjectsAdd Then
+            Part(window, "txtProjectName").EditValue = "Lobby"
+            Part(window, "btnInsertIssuedCheque").PerformClick()
+        ElseIf TypeOf window Is optAccountTransfer Then
+            Part(window, "cmbSrcAccount").EditValue = fund
+            Part(window, "cmbTargetAccount").EditValue = bank
+            Part(window, "CalcEditMoney").EditValue = 800.0
+            Part(window, "PersianDatePickerTransferDate").PersianText.Text = "1402/03/01"
+            Part(window, "btnTransfer").PerformClick()
+            window.Close()
+        Else
+            Return False
+        End If
+        Return True
+    End Function
 
     <Fact>
     Public Sub TheTrialKeepsTheCostsAtThirty()

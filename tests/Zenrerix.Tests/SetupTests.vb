@@ -232,7 +232,12 @@ Public Class SetupTests
             Assert.True(Part(Of ToggleSwitch)(form, "tsReminder4IncomingCheques").IsOn)
             Assert.Equal(1, Part(Of RadioGroup)(form, "rdgrpRemainigCalcMethod").SelectedIndex)
             Assert.Equal(account, Part(Of ImageComboBoxEdit)(form, "cmbAccounts").EditValue)
+            ' The cloud server's second button, answered Yes, clears the chosen server's stored sign-in.
+            Settings.SetSettingValue("GoogleRefreshToken", "token", 1, Cs)
+            Part(Of ComboBoxEdit)(form, "cmbCloudServer").SelectedIndex = 1
+            Assert.Equal(1, Dialogs.Answer(DialogResult.Yes, Sub() PressButton(Part(form, "cmbCloudServer"), 1)))
         End Using
+        Assert.Equal("", A.l.lwc("GoogleRefreshToken", "unset"))
     End Sub
 
     ' J13: a floor's coefficient in the complex.
