@@ -156,14 +156,7 @@ Public Class CostsTests
         Shown(New optHazinehAddPayment With {.expid = cost},
                Sub(window)
                    If AddedFromAField(window, bank, fund) Then Return
-                   Part(window, "cmbAccounts").EditValue = bank
-                   Part(window, "rdrgrpPayKind").SelectedIndex = 2
-                   ' The cheque field's first button adds a cheque of the account, which the field then holds.
-                   PressButton(Part(window, "SearchLookUpEditCheques"), 0)
-                   ' The transfers field's first button makes a transfer into the account, which the field then lists.
-                   Part(window, "rdrgrpMoneySource").SelectedIndex = 2
-                   PressButton(Part(window, "slueAccTransfers"), 0)
-                   PickFirst(Part(window, "slueAccTransfers"))
+                   PayByAChequeAndATransferAddedFromTheirFields(window, bank)
                    Part(window, "CalcEditPaidAmount").EditValue = 400.0
                    Part(window, "btnInsert").PerformClick()
                End Sub)
@@ -327,21 +320,29 @@ Public Class CostsTests
                   Part(window, "CostKindSelector1").EditValue = kind
                   Part(window, "CalcEditCostValue").EditValue = 800.0
                   Part(window, "PersianDatePickerCostDate").PersianText.Text = "1402/03/04"
-                  Part(window, "cmbAccounts").EditValue = bank
                   ' The project field's first button adds a project, which the field then holds.
                   PressButton(Part(window, "SearchLookUpEditProject"), 0)
-                  Part(window, "rdrgrpPayKind").SelectedIndex = 2
-                  ' The cheque field's first button adds a cheque of the account, which the field then holds.
-                  PressButton(Part(window, "SearchLookUpEditCheques"), 0)
-                  ' The transfers field's first button makes a transfer into the account, which the field then lists.
-                  Part(window, "rdrgrpMoneySource").SelectedIndex = 2
-                  PressButton(Part(window, "slueAccTransfers"), 0)
-                  PickFirst(Part(window, "slueAccTransfers"))
+                  PayByAChequeAndATransferAddedFromTheirFields(window, bank)
                   Part(window, "btnInsert").PerformClick()
                   window.Close()
               End Sub)
         Assert.Equal("800|120|" & bank & "|Lobby|" & fund, Database.Scalar("SELECT CAST(e.Amount AS INT) || '|' || i.Number || '|' || i.AccountID || '|' || p.ProjectName || '|' || t.SourceAccountID FROM ExpensePaymentHistory e JOIN IssuedCheques i ON i.ID = e.ChequeID " &
                                                                        "JOIN Cost c ON c.id = e.CostID JOIN Projects p ON p.Id = c.ProjectID JOIN AccountTransfer t ON t.ID = e.AccountTransferID"))
+    End Sub
+
+    ''' <summary>
+    ''' Pays from the bank by a cheque and out of a transfer into it, as the cost entry and the
+    ''' cost payment both offer: the cheque field's first button adds the cheque, which the field
+    ''' then holds, and the transfers field's first button makes the transfer, which the field then
+    ''' lists and the user picks.
+    ''' </summary>
+    Private Shared Sub PayByAChequeAndATransferAddedFromTheirFields(ByVal window As Form, ByVal bank As Integer)
+        Part(window, "cmbAccounts").EditValue = bank
+        Part(window, "rdrgrpPayKind").SelectedIndex = 2
+        PressButton(Part(window, "SearchLookUpEditCheques"), 0)
+        Part(window, "rdrgrpMoneySource").SelectedIndex = 2
+        PressButton(Part(window, "slueAccTransfers"), 0)
+        PickFirst(Part(window, "slueAccTransfers"))
     End Sub
 
     ''' <summary>
