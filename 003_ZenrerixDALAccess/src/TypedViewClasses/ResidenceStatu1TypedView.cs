@@ -53,12 +53,9 @@ namespace Zenrerix.DALAccess.TypedViewClasses
 		/// <param name="context">Serialization context</param>
 		protected ResidenceStatu1TypedView(SerializationInfo info, StreamingContext context) : base(info, context)
 		{
-			// With fast serialization the columns arrive already present, so only the cached
-			// references have to be pointed at them again; otherwise the fields stay unset here.
-			if(SerializationHelper.Optimization==SerializationOptimization.Fast)
-			{
-				InitMembers();
-			}
+			// In every serialization mode the columns arrive already present, so only the cached
+			// references have to be pointed at them again.
+			InitMembers();
 		}
 
 		/// <summary>Returns the IEntityFields2 object for the ResidenceStatu1 view. </summary>
