@@ -70,13 +70,9 @@ public partial class ContractPeriodicService1TypedView : TypedViewBase<ContractP
 	/// <param name="context"></param>
 	protected ContractPeriodicService1TypedView(SerializationInfo info, StreamingContext context) : base(info, context)
 	{
-		// In Fast mode the base constructor restores the columns but not the cached handles, so
-		// InitMembers looks them up by name. In other modes neither InitClass nor InitMembers runs
-		// here, so the cached handles and _fields stay unset.
-		if (SerializationHelper.Optimization == SerializationOptimization.Fast)
-		{
-			InitMembers();
-		}
+		// In every serialization mode the columns arrive already present, so only the cached
+		// references have to be pointed at them again.
+		InitMembers();
 	}
 		/// <inheritdoc />
 		public virtual IEntityFields2 GetFieldsInfo()

@@ -57,12 +57,9 @@ public partial class ContractType1TypedView : TypedViewBase<ContractType1Row>, I
 	/// <param name="context"></param>
 	protected ContractType1TypedView(SerializationInfo info, StreamingContext context) : base(info, context)
 	{
-		// Only Fast mode restores the cached handles here. In other modes they and _fields stay
-		// null.
-		if (SerializationHelper.Optimization == SerializationOptimization.Fast)
-		{
-			InitMembers();
-		}
+		// In every serialization mode the columns arrive already present, so only the cached
+		// references have to be pointed at them again.
+		InitMembers();
 	}
 		/// <inheritdoc />
 		public virtual IEntityFields2 GetFieldsInfo()

@@ -66,13 +66,9 @@ private const int AmountOfFields = 22;
 		/// <param name="context"></param>
 		protected Due1TypedView(SerializationInfo info, StreamingContext context) : base(info, context)
 		{
-			// In Fast mode the base deserialization rebuilds the columns itself, so only the
-			// cached column references and fields need restoring; in other modes the cached fields
-			// stay unset after this constructor.
-			if(SerializationHelper.Optimization == SerializationOptimization.Fast)
-			{
-				InitMembers();
-			}
+			// In every serialization mode the columns arrive already present, so only the cached
+			// references have to be pointed at them again.
+			InitMembers();
 		}
 		#endregion
 

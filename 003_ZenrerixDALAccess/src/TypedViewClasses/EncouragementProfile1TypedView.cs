@@ -78,14 +78,9 @@ namespace Zenrerix.DALAccess.TypedViewClasses
 		/// <param name="context">Context</param>
 		protected EncouragementProfile1TypedView(System.Runtime.Serialization.SerializationInfo info, System.Runtime.Serialization.StreamingContext context):base(info, context)
 		{
-			// This constructor rebinds the typed column fields only when serialization runs in
-			// Normal mode. In any other mode, InitMembers is skipped here, so every _columnXxx
-			// field and _fields stay null. Anything that reads them after deserializing must first
-			// be sure they have been set.
-			if(SD.LLBLGen.Pro.ORMSupportClasses.SerializationHelper.Optimization==SD.LLBLGen.Pro.ORMSupportClasses.SerializationOptimization.Normal)
-			{
-				InitMembers();
-			}
+			// In every serialization mode the columns arrive already present, so only the cached
+			// references have to be pointed at them again.
+			InitMembers();
 		}
 
 		/// <summary>Returns the fields of this typed view in an IEntityFields2 instance.</summary>

@@ -71,13 +71,9 @@ namespace Zenrerix.DALAccess.TypedViewClasses
 		/// <param name="context">The streaming context.</param>
 		protected EncouragementProfileForDuesTypeAndKindInGroup1TypedView(SerializationInfo info, StreamingContext context) : base(info, context)
 		{
-			// In Fast mode the base constructor restores the column data but not these private
-			// fields. InitMembers rebinds them by name, and the names it uses must match the ones
-			// given in InitClass, or the handles stay null.
-			if(SerializationHelper.Optimization == SerializationOptimization.Fast)
-			{
-				InitMembers();
-			}
+			// In every serialization mode the columns arrive already present, so only the cached
+			// references have to be pointed at them again.
+			InitMembers();
 		}
 		#endregion
 

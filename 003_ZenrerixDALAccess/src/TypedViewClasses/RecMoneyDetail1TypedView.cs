@@ -59,14 +59,11 @@ namespace Zenrerix.DALAccess.TypedViewClasses
 		/// <summary>Constructor, initializes the class with data</summary>
 		protected RecMoneyDetail1TypedView(SerializationInfo info, StreamingContext context):base(info, context)
 		{
-			// With fast serialization the base constructor restores the columns, but the cached
-			// column fields stay null until InitMembers binds them by name.
-			if(SerializationHelper.Optimization == SerializationOptimization.Fast)
-			{
-				// InitMembers looks columns up by name, so the names here must match those used in
-				// InitClass; a mismatch leaves the field null and the row accessors fail.
-				InitMembers();
-			}
+			// In every serialization mode the columns arrive already present, so only the cached
+			// references have to be pointed at them again.
+			// InitMembers looks columns up by name, so the names here must match those used in
+			// InitClass; a mismatch leaves the field null and the row accessors fail.
+			InitMembers();
 		}
 		
 		/// <summary>Returns the IEntityFields2 the typed view is based on.</summary>

@@ -63,13 +63,9 @@ namespace Zenrerix.DALAccess.TypedViewClasses
         /// <summary>Protected CTor for deserialization</summary>
 		protected RecurringCost1TypedView(SerializationInfo info, StreamingContext context) : base(info, context)
 		{
-			// With fast serialization the base rebuilds the columns itself and InitClass does not
-			// run, so the column fields must be looked up again by name. In other modes they are
-			// not set here.
-			if(SerializationHelper.Optimization == SerializationOptimization.Fast)
-			{
-				InitMembers();
-			}
+			// In every serialization mode the columns arrive already present, so only the cached
+			// references have to be pointed at them again.
+			InitMembers();
 		}
 		#region Custom Methods
 		/// <summary> Gets the fields object set (collection of IEntityField2 instances) with detailed information</summary>

@@ -51,12 +51,9 @@ namespace Zenrerix.DALAccess.TypedViewClasses
 		/// <param name="context">Serialization context</param>
 		protected Role1TypedView(SerializationInfo info, StreamingContext context) : base(info, context)
 		{
-			// Only the fast serialization format keeps the columns in a state that InitMembers can
-			// rebind by name.
-			if(SerializationHelper.Optimization==SerializationOptimization.Fast)
-			{
-				InitMembers();
-			}
+			// In every serialization mode the columns arrive already present, so only the cached
+			// references have to be pointed at them again.
+			InitMembers();
 		}
 
 		/// <summary>Returns the IEntityFields2 object for the Role1 view. </summary>

@@ -54,12 +54,9 @@ namespace Zenrerix.DALAccess.TypedViewClasses
 		/// <param name="context">Serialization context</param>
 		protected RoleSectionAccess1TypedView(SerializationInfo info, StreamingContext context) : base(info, context)
 		{
-			// The columns are rebound only for fast serialization; with any other format the
-			// cached fields stay null after deserialization.
-			if(SerializationHelper.Optimization==SerializationOptimization.Fast)
-			{
-				InitMembers();
-			}
+			// In every serialization mode the columns arrive already present, so only the cached
+			// references have to be pointed at them again.
+			InitMembers();
 		}
 
 		/// <summary>Returns the IEntityFields2 object for the RoleSectionAccess1 view. </summary>
