@@ -184,7 +184,7 @@ Friend Module ChequesAccountsNames
     Public Const SubKey As String = Config.RootSubKey
     Public Const FrmRegValueName As String = Config.RootSubKey
     Public Const FrmStateIsMaximized As String = "Maximized"
-    Public ReadOnly MyDocumentsPath As String = A.k.lhn
+    Public ReadOnly MyDocumentsPath As String = A.k.ProgramFolder
     Public ReadOnly FrxResidDaryaftVajhPath As String = A.i.hh(47181)
     Public Const PayMethodColumnName As String = "PayMethod"
     Public Const AccountCodeColumnName As String = "ReferenceId"

@@ -87,7 +87,7 @@ Public Class CostKindSelector
                 Me._expenseType = type
                 ' Without this access right the button stays visible but disabled. Nothing here
                 ' enables it again.
-                If Not Security.GetAccess(A.k.lho, 42, Connection.ConnectionString) Then
+                If Not Security.GetAccess(A.k.UserId, 42, Connection.ConnectionString) Then
                     SearchLookUpEditCostKind.Properties.Buttons(0).Enabled = False
                 End If
                 _dtCostKinds = CostKinds.GetCostKindsAsDataTable("", "", type, Connection.ConnectionString)

@@ -93,7 +93,7 @@ Partial Class optHazinehAddPaymentMulti
     Private NotInheritable Class SettingsManager
         Public Shared ReadOnly Property DBUserID As Integer
             Get
-                Return A.k.lho
+                Return A.k.UserId
             End Get
         End Property
     End Class
@@ -210,7 +210,7 @@ Partial Class optHazinehAddPayment
     Private NotInheritable Class optHazinehStruct
         Public Shared ReadOnly Property OP As Integer
             Get
-                Return A.k.lho
+                Return A.k.UserId
             End Get
         End Property
     End Class
@@ -235,7 +235,7 @@ Partial Class optHazineha
     Private ReadOnly SNo As String = A.i.hh(14568)
     Private Const SysLanguage As String = "SysLanguage"
     Private Const ReportsDir As String = "ResidHazinehReportFile"
-    Private ReadOnly buildingDir As String = A.k.lhn & IO.Path.DirectorySeparatorChar
+    Private ReadOnly buildingDir As String = A.k.ProgramFolder & IO.Path.DirectorySeparatorChar
     Private Const DocsIcon As String = "DocsIcon.png"
     Private Const SubKeyName As String = "Software\SAP\Settings"
     Private Const FormSearchSize As String = "ReportWinState"
@@ -254,7 +254,7 @@ Partial Class optHazineha
 
     Private Shared ReadOnly Property BuildingPasswd As Integer
         Get
-            Return A.k.lho
+            Return A.k.UserId
         End Get
     End Property
 
@@ -265,7 +265,7 @@ Partial Class optHazineha
     Private NotInheritable Class SecNames
         Public Shared ReadOnly Property SpendingsList As Integer
             Get
-                Return A.k.lhp
+                Return A.k.UserRole
             End Get
         End Property
     End Class

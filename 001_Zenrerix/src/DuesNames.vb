@@ -26,7 +26,7 @@ Partial Friend NotInheritable Class Config
     ''' </summary>
     Public Shared ReadOnly Property GetConfigsEntity As Integer
         Get
-            Return A.k.lho
+            Return A.k.UserId
         End Get
     End Property
 End Class

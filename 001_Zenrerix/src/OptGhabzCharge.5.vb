@@ -59,7 +59,7 @@ Partial Public Class optGhabzCharge
         ' The custom title is written only while its checkbox is on. lvz is then reloaded from the
         ' database so it matches before the bill is created.
         If chkUseCustomTitle.Checked Then
-          Settings.SetSettingValue(Configuration.i.hh(49303), Me.txtCustomTitle.Text, Configuration.k.lho, Configuration.l.lvq.ConnectionString)
+          Settings.SetSettingValue(Configuration.i.hh(49303), Me.txtCustomTitle.Text, Configuration.k.UserId, Configuration.l.lvq.ConnectionString)
           Configuration.l.lvz = Settings.GetAllSettingValues(Configuration.l.lvq.ConnectionString)
         End If
         bsp("")
@@ -239,9 +239,9 @@ Partial Public Class optGhabzCharge
         lcgExpenseOptions.Enabled = Me.tsPrintExpenseList.IsOn
         If Me.LoadingSettings = False Then
             If Me.tsPrintExpenseList.IsOn Then
-                Settings.SetSettingValue(Configuration.i.hh(49622), Configuration.i.hh(14471), Configuration.k.lho, Configuration.l.lvq.ConnectionString)
+                Settings.SetSettingValue(Configuration.i.hh(49622), Configuration.i.hh(14471), Configuration.k.UserId, Configuration.l.lvq.ConnectionString)
             Else
-                Settings.SetSettingValue(Configuration.i.hh(49622), Configuration.i.hh(14568), Configuration.k.lho, Configuration.l.lvq.ConnectionString)
+                Settings.SetSettingValue(Configuration.i.hh(49622), Configuration.i.hh(14568), Configuration.k.UserId, Configuration.l.lvq.ConnectionString)
             End If
             ' Every saved setting is followed by a full reload of lvz, so values read later come
             ' from the database.
@@ -282,9 +282,9 @@ Partial Public Class optGhabzCharge
     Private Sub tsDecreaseCashierFromDebit_Toggled(sender As Object, e As EventArgs) Handles tsDecreaseCashierFromDebit.Toggled
         If Me.LoadingSettings = False Then
             If Me.tsDecreaseCashierFromDebit.IsOn = True Then
-                Settings.SetSettingValue(Configuration.i.hh(49356), Configuration.i.hh(14471), Configuration.k.lho, Configuration.l.lvq.ConnectionString)
+                Settings.SetSettingValue(Configuration.i.hh(49356), Configuration.i.hh(14471), Configuration.k.UserId, Configuration.l.lvq.ConnectionString)
             Else
-                Settings.SetSettingValue(Configuration.i.hh(49356), Configuration.i.hh(14568), Configuration.k.lho, Configuration.l.lvq.ConnectionString)
+                Settings.SetSettingValue(Configuration.i.hh(49356), Configuration.i.hh(14568), Configuration.k.UserId, Configuration.l.lvq.ConnectionString)
             End If
             Configuration.l.lvz = Settings.GetAllSettingValues(Configuration.l.lvq.ConnectionString)
         End If
@@ -293,9 +293,9 @@ Partial Public Class optGhabzCharge
     Private Sub tsWithEmptyUnits_Toggled(sender As Object, e As EventArgs) Handles tsWithEmptyUnits.Toggled
         If Me.LoadingSettings = False Then
             If Me.tsWithEmptyUnits.IsOn = True Then
-                Settings.SetSettingValue(Configuration.i.hh(49435), Configuration.i.hh(14471), Configuration.k.lho, Configuration.l.lvq.ConnectionString)
+                Settings.SetSettingValue(Configuration.i.hh(49435), Configuration.i.hh(14471), Configuration.k.UserId, Configuration.l.lvq.ConnectionString)
             Else
-                Settings.SetSettingValue(Configuration.i.hh(49435), Configuration.i.hh(14568), Configuration.k.lho, Configuration.l.lvq.ConnectionString)
+                Settings.SetSettingValue(Configuration.i.hh(49435), Configuration.i.hh(14568), Configuration.k.UserId, Configuration.l.lvq.ConnectionString)
             End If
             Configuration.l.lvz = Settings.GetAllSettingValues(Configuration.l.lvq.ConnectionString)
             Configuration.l.lvz = Settings.GetAllSettingValues(Configuration.l.lvq.ConnectionString)
@@ -305,9 +305,9 @@ Partial Public Class optGhabzCharge
     Private Sub tsPrintIncomeList_Toggled(sender As Object, e As EventArgs) Handles tsPrintIncomeList.Toggled
         If Me.LoadingSettings = False Then
             If Me.tsPrintIncomeList.IsOn = True Then
-                Settings.SetSettingValue(Configuration.i.hh(50782), Configuration.i.hh(14471), Configuration.k.lho, Configuration.l.lvq.ConnectionString)
+                Settings.SetSettingValue(Configuration.i.hh(50782), Configuration.i.hh(14471), Configuration.k.UserId, Configuration.l.lvq.ConnectionString)
             Else
-                Settings.SetSettingValue(Configuration.i.hh(50782), Configuration.i.hh(14568), Configuration.k.lho, Configuration.l.lvq.ConnectionString)
+                Settings.SetSettingValue(Configuration.i.hh(50782), Configuration.i.hh(14568), Configuration.k.UserId, Configuration.l.lvq.ConnectionString)
             End If
             Configuration.l.lvz = Settings.GetAllSettingValues(Configuration.l.lvq.ConnectionString)
         End If
@@ -316,9 +316,9 @@ Partial Public Class optGhabzCharge
     Private Sub tsPrintComment_Toggled(sender As Object, e As EventArgs) Handles tsPrintComment.Toggled
         If Me.LoadingSettings = False Then
             If Me.tsPrintComment.IsOn = True Then
-                Settings.SetSettingValue(Configuration.i.hh(50902), Configuration.i.hh(14471), Configuration.k.lho, Configuration.l.lvq.ConnectionString)
+                Settings.SetSettingValue(Configuration.i.hh(50902), Configuration.i.hh(14471), Configuration.k.UserId, Configuration.l.lvq.ConnectionString)
             Else
-                Settings.SetSettingValue(Configuration.i.hh(50902), Configuration.i.hh(14568), Configuration.k.lho, Configuration.l.lvq.ConnectionString)
+                Settings.SetSettingValue(Configuration.i.hh(50902), Configuration.i.hh(14568), Configuration.k.UserId, Configuration.l.lvq.ConnectionString)
             End If
             Configuration.l.lvz = Settings.GetAllSettingValues(Configuration.l.lvq.ConnectionString)
         End If
@@ -375,7 +375,7 @@ Partial Public Class optGhabzCharge
     ' The chosen list kind is saved only outside Load, so the forced index 2 in Load is not
     ' written back.
     If Me.LoadingSettings = False Then
-        Settings.SetSettingValue(Configuration.i.hh(50957), CStr(Me.cmbDueFor.SelectedIndex), Configuration.k.lho, Configuration.l.lvq.ConnectionString)
+        Settings.SetSettingValue(Configuration.i.hh(50957), CStr(Me.cmbDueFor.SelectedIndex), Configuration.k.UserId, Configuration.l.lvq.ConnectionString)
         Configuration.l.lvz = Settings.GetAllSettingValues(Configuration.l.lvq.ConnectionString)
     End If
     End Sub
@@ -383,9 +383,9 @@ Partial Public Class optGhabzCharge
   Private Sub tsShowOwnerDuesForTenant_Toggled(sender As Object, e As EventArgs) Handles tsShowOwnerDuesForTenant.Toggled
     If Me.LoadingSettings = False Then
         If Me.tsShowOwnerDuesForTenant.IsOn = True Then
-            Settings.SetSettingValue(Configuration.i.hh(51558), Configuration.i.hh(14471), Configuration.k.lho, Configuration.l.lvq.ConnectionString)
+            Settings.SetSettingValue(Configuration.i.hh(51558), Configuration.i.hh(14471), Configuration.k.UserId, Configuration.l.lvq.ConnectionString)
         Else
-            Settings.SetSettingValue(Configuration.i.hh(51558), Configuration.i.hh(14568), Configuration.k.lho, Configuration.l.lvq.ConnectionString)
+            Settings.SetSettingValue(Configuration.i.hh(51558), Configuration.i.hh(14568), Configuration.k.UserId, Configuration.l.lvq.ConnectionString)
         End If
         Configuration.l.lvz = Settings.GetAllSettingValues(Configuration.l.lvq.ConnectionString)
     End If
@@ -394,9 +394,9 @@ Partial Public Class optGhabzCharge
   Private Sub tsShowTenantDuesForOwner_Toggled(sender As Object, e As EventArgs) Handles tsShowTenantDuesForOwner.Toggled
     If Me.LoadingSettings = False Then
         If Me.tsShowTenantDuesForOwner.IsOn = True Then
-            Settings.SetSettingValue(Configuration.i.hh(51633), Configuration.i.hh(14471), Configuration.k.lho, Configuration.l.lvq.ConnectionString)
+            Settings.SetSettingValue(Configuration.i.hh(51633), Configuration.i.hh(14471), Configuration.k.UserId, Configuration.l.lvq.ConnectionString)
         Else
-            Settings.SetSettingValue(Configuration.i.hh(51633), Configuration.i.hh(14568), Configuration.k.lho, Configuration.l.lvq.ConnectionString)
+            Settings.SetSettingValue(Configuration.i.hh(51633), Configuration.i.hh(14568), Configuration.k.UserId, Configuration.l.lvq.ConnectionString)
         End If
         Configuration.l.lvz = Settings.GetAllSettingValues(Configuration.l.lvq.ConnectionString)
     End If
@@ -406,9 +406,9 @@ Partial Public Class optGhabzCharge
         lcgDuesOptions.Enabled = Me.tsPrintDuesList.IsOn
         If Me.LoadingSettings = False Then
             If Me.tsPrintDuesList.IsOn Then
-                Settings.SetSettingValue(Configuration.i.hh(50307), Configuration.i.hh(14471), Configuration.k.lho, Configuration.l.lvq.ConnectionString)
+                Settings.SetSettingValue(Configuration.i.hh(50307), Configuration.i.hh(14471), Configuration.k.UserId, Configuration.l.lvq.ConnectionString)
             Else
-                Settings.SetSettingValue(Configuration.i.hh(50307), Configuration.i.hh(14568), Configuration.k.lho, Configuration.l.lvq.ConnectionString)
+                Settings.SetSettingValue(Configuration.i.hh(50307), Configuration.i.hh(14568), Configuration.k.UserId, Configuration.l.lvq.ConnectionString)
             End If
             Configuration.l.lvz = Settings.GetAllSettingValues(Configuration.l.lvq.ConnectionString)
         End If
@@ -417,9 +417,9 @@ Partial Public Class optGhabzCharge
     Private Sub chkPrintDuesSeparately_CheckedChanged(sender As Object, e As EventArgs) Handles chkPrintDuesSeparately.CheckedChanged
         If Me.LoadingSettings = False Then
             If Me.chkPrintDuesSeparately.Checked Then
-                Settings.SetSettingValue(Configuration.i.hh(50498), Configuration.i.hh(14471), Configuration.k.lho, Configuration.l.lvq.ConnectionString)
+                Settings.SetSettingValue(Configuration.i.hh(50498), Configuration.i.hh(14471), Configuration.k.UserId, Configuration.l.lvq.ConnectionString)
             Else
-                Settings.SetSettingValue(Configuration.i.hh(50498), Configuration.i.hh(14568), Configuration.k.lho, Configuration.l.lvq.ConnectionString)
+                Settings.SetSettingValue(Configuration.i.hh(50498), Configuration.i.hh(14568), Configuration.k.UserId, Configuration.l.lvq.ConnectionString)
             End If
             Configuration.l.lvz = Settings.GetAllSettingValues(Configuration.l.lvq.ConnectionString)
         End If
@@ -431,9 +431,9 @@ Partial Public Class optGhabzCharge
   Private Sub chkPrintJariDues_CheckedChanged(sender As Object, e As EventArgs) Handles chkPrintJariDues.CheckedChanged
     If Me.LoadingSettings = False Then
         If Me.chkPrintJariDues.Checked Then
-            Settings.SetSettingValue(Configuration.i.hh(50364), Configuration.i.hh(14471), Configuration.k.lho, Configuration.l.lvq.ConnectionString)
+            Settings.SetSettingValue(Configuration.i.hh(50364), Configuration.i.hh(14471), Configuration.k.UserId, Configuration.l.lvq.ConnectionString)
         Else
-            Settings.SetSettingValue(Configuration.i.hh(50364), Configuration.i.hh(14568), Configuration.k.lho, Configuration.l.lvq.ConnectionString)
+            Settings.SetSettingValue(Configuration.i.hh(50364), Configuration.i.hh(14568), Configuration.k.UserId, Configuration.l.lvq.ConnectionString)
         End If
         Configuration.l.lvz = Settings.GetAllSettingValues(Configuration.l.lvq.ConnectionString)
     End If
@@ -442,9 +442,9 @@ Partial Public Class optGhabzCharge
   Private Sub chkPrintOtherCharges_CheckedChanged(sender As Object, e As EventArgs) Handles chkPrintOtherCharges.CheckedChanged
     If Me.LoadingSettings = False Then
         If Me.chkPrintOtherCharges.Checked Then
-            Settings.SetSettingValue(Configuration.i.hh(50433), Configuration.i.hh(14471), Configuration.k.lho, Configuration.l.lvq.ConnectionString)
+            Settings.SetSettingValue(Configuration.i.hh(50433), Configuration.i.hh(14471), Configuration.k.UserId, Configuration.l.lvq.ConnectionString)
         Else
-            Settings.SetSettingValue(Configuration.i.hh(50433), Configuration.i.hh(14568), Configuration.k.lho, Configuration.l.lvq.ConnectionString)
+            Settings.SetSettingValue(Configuration.i.hh(50433), Configuration.i.hh(14568), Configuration.k.UserId, Configuration.l.lvq.ConnectionString)
         End If
         Configuration.l.lvz = Settings.GetAllSettingValues(Configuration.l.lvq.ConnectionString)
     End If
@@ -453,9 +453,9 @@ Partial Public Class optGhabzCharge
   Private Sub tsPrintChargeCalcKind_Toggled(sender As Object, e As EventArgs) Handles tsPrintChargeCalcKind.Toggled
     If Me.LoadingSettings = False Then
         If Me.tsPrintChargeCalcKind.IsOn = True Then
-            Settings.SetSettingValue(Configuration.i.hh(49553), Configuration.i.hh(14471), Configuration.k.lho, Configuration.l.lvq.ConnectionString)
+            Settings.SetSettingValue(Configuration.i.hh(49553), Configuration.i.hh(14471), Configuration.k.UserId, Configuration.l.lvq.ConnectionString)
         Else
-            Settings.SetSettingValue(Configuration.i.hh(49553), Configuration.i.hh(14568), Configuration.k.lho, Configuration.l.lvq.ConnectionString)
+            Settings.SetSettingValue(Configuration.i.hh(49553), Configuration.i.hh(14568), Configuration.k.UserId, Configuration.l.lvq.ConnectionString)
         End If
         Configuration.l.lvz = Settings.GetAllSettingValues(Configuration.l.lvq.ConnectionString)
     End If
@@ -474,7 +474,7 @@ Partial Public Class optGhabzCharge
   Private Sub MemoExEditComment_ButtonClick(sender As Object, e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles MemoExEditComment.ButtonClick
     If e.Button.Index = 0 Then
       Try
-          Settings.SetSettingValue(Configuration.i.hh(47133), Me.MemoExEditComment.Text, Configuration.k.lho, Configuration.l.lvq.ConnectionString)
+          Settings.SetSettingValue(Configuration.i.hh(47133), Me.MemoExEditComment.Text, Configuration.k.UserId, Configuration.l.lvq.ConnectionString)
           Configuration.l.lvz = Settings.GetAllSettingValues(Configuration.l.lvq.ConnectionString)
         Dim u As DialogResult = XtraMessageBox.Show(Configuration.i.hh(51708), Configuration.i.hh(51755), MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
       Catch ex As Exception
@@ -486,9 +486,9 @@ Partial Public Class optGhabzCharge
   Private Sub tsPrintEkhtar_Toggled(sender As Object, e As EventArgs) Handles tsPrintEkhtar.Toggled
     If Me.LoadingSettings = False Then
         If Me.tsPrintEkhtar.IsOn = True Then
-            Settings.SetSettingValue(Configuration.i.hh(51000), Configuration.i.hh(14471), Configuration.k.lho, Configuration.l.lvq.ConnectionString)
+            Settings.SetSettingValue(Configuration.i.hh(51000), Configuration.i.hh(14471), Configuration.k.UserId, Configuration.l.lvq.ConnectionString)
         Else
-            Settings.SetSettingValue(Configuration.i.hh(51000), Configuration.i.hh(14568), Configuration.k.lho, Configuration.l.lvq.ConnectionString)
+            Settings.SetSettingValue(Configuration.i.hh(51000), Configuration.i.hh(14568), Configuration.k.UserId, Configuration.l.lvq.ConnectionString)
         End If
         Configuration.l.lvz = Settings.GetAllSettingValues(Configuration.l.lvq.ConnectionString)
     End If
@@ -502,8 +502,8 @@ Partial Public Class optGhabzCharge
   ''' </summary>
   Private Sub btnSaveEkhtar_Click(sender As Object, e As EventArgs) Handles btnSaveEkhtar.Click
     Try
-        Settings.SetSettingValue(Configuration.i.hh(51112), Me.MemoExEditEkhtar.Text, Configuration.k.lho, Configuration.l.lvq.ConnectionString)
-        Settings.SetSettingValue(Configuration.i.hh(51149), CStr(Me.CalcEditEkhtar.EditValue), Configuration.k.lho, Configuration.l.lvq.ConnectionString)
+        Settings.SetSettingValue(Configuration.i.hh(51112), Me.MemoExEditEkhtar.Text, Configuration.k.UserId, Configuration.l.lvq.ConnectionString)
+        Settings.SetSettingValue(Configuration.i.hh(51149), CStr(Me.CalcEditEkhtar.EditValue), Configuration.k.UserId, Configuration.l.lvq.ConnectionString)
         Configuration.l.lvz = Settings.GetAllSettingValues(Configuration.l.lvq.ConnectionString)
         Dim u As DialogResult = XtraMessageBox.Show(Configuration.i.hh(51766), Configuration.i.hh(51755), MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
     Catch ex As Exception
@@ -514,9 +514,9 @@ Partial Public Class optGhabzCharge
   Private Sub tsPrintOwnerInfo_Toggled(sender As Object, e As EventArgs) Handles tsPrintOwnerInfo.Toggled
     If Me.LoadingSettings = False Then
         If Me.tsPrintOwnerInfo.IsOn = True Then
-            Settings.SetSettingValue(Configuration.i.hh(51053), Configuration.i.hh(14471), Configuration.k.lho, Configuration.l.lvq.ConnectionString)
+            Settings.SetSettingValue(Configuration.i.hh(51053), Configuration.i.hh(14471), Configuration.k.UserId, Configuration.l.lvq.ConnectionString)
         Else
-            Settings.SetSettingValue(Configuration.i.hh(51053), Configuration.i.hh(14568), Configuration.k.lho, Configuration.l.lvq.ConnectionString)
+            Settings.SetSettingValue(Configuration.i.hh(51053), Configuration.i.hh(14568), Configuration.k.UserId, Configuration.l.lvq.ConnectionString)
         End If
         Configuration.l.lvz = Settings.GetAllSettingValues(Configuration.l.lvq.ConnectionString)
     End If
@@ -525,9 +525,9 @@ Partial Public Class optGhabzCharge
   Private Sub chkPrintOldDuesAsSummary_CheckedChanged(sender As Object, e As EventArgs) Handles chkPrintOldDuesAsSummary.CheckedChanged
     If Me.LoadingSettings = False Then
         If Me.chkPrintOldDuesAsSummary.Checked Then
-            Settings.SetSettingValue(Configuration.i.hh(50636), Configuration.i.hh(14471), Configuration.k.lho, Configuration.l.lvq.ConnectionString)
+            Settings.SetSettingValue(Configuration.i.hh(50636), Configuration.i.hh(14471), Configuration.k.UserId, Configuration.l.lvq.ConnectionString)
         Else
-            Settings.SetSettingValue(Configuration.i.hh(50636), Configuration.i.hh(14568), Configuration.k.lho, Configuration.l.lvq.ConnectionString)
+            Settings.SetSettingValue(Configuration.i.hh(50636), Configuration.i.hh(14568), Configuration.k.UserId, Configuration.l.lvq.ConnectionString)
         End If
         Configuration.l.lvz = Settings.GetAllSettingValues(Configuration.l.lvq.ConnectionString)
     End If

@@ -60,7 +60,7 @@ End Class
 Friend NotInheritable Class ModuleName
     Public Shared ReadOnly Property ReceivedMoneys As Integer
         Get
-            Return A.k.lhp
+            Return A.k.UserRole
         End Get
     End Property
 End Class

@@ -216,7 +216,7 @@ Partial Class rptTarakonesh
 
     Private Const ProgramName As String = "زنریکس"
     Private ReadOnly CaptionError As String = A.i.hh(1927)
-    Private ReadOnly NRMDCompanyHomeFolder As String = A.k.lhn & IO.Path.DirectorySeparatorChar
+    Private ReadOnly NRMDCompanyHomeFolder As String = A.k.ProgramFolder & IO.Path.DirectorySeparatorChar
 End Class
 
 ''' <summary>
@@ -307,7 +307,7 @@ Partial Public Class rptDues
 
     Private Const FormRegKey As String = Config.RootSubKey
     Private Const RegKeyWindowState As String = "rptDues"
-    Private ReadOnly PicturesAbsoluteFolder As String = A.k.lhn & IO.Path.DirectorySeparatorChar
+    Private ReadOnly PicturesAbsoluteFolder As String = A.k.ProgramFolder & IO.Path.DirectorySeparatorChar
     Private Const SettingsFileName As String = Core.Access.Settings.LogoName
     Private Const ReportSourceName As String = "rptDues_ReportSource"
     Private Const DefaultReportSource As String = "Program"
@@ -408,7 +408,7 @@ Namespace Global
 End Namespace
 
 Partial Class rptPerson
-    Private ReadOnly _LogoPath As String = A.k.lhn & IO.Path.DirectorySeparatorChar
+    Private ReadOnly _LogoPath As String = A.k.ProgramFolder & IO.Path.DirectorySeparatorChar
 
     Private Shared Function GetConnectionProperty(ByVal key As String, ByVal defaultValue As String) As String
         Return A.l.lwc(key, defaultValue)
@@ -474,7 +474,7 @@ End Class
 ''' </summary>
 Partial Class rptBedehiVahedha
     Private ReadOnly LOC As OleDb.OleDbConnection = A.l.lvq
-    Private ReadOnly ApplicationDataPath As String = A.k.lhn & IO.Path.DirectorySeparatorChar
+    Private ReadOnly ApplicationDataPath As String = A.k.ProgramFolder & IO.Path.DirectorySeparatorChar
     Private ReadOnly MessageErrorToolString As String = A.i.hh(1811)
     Private ReadOnly MessageErrorTitleString As String = A.i.hh(1927)
     Private Const NotTsafieShodeUnitsString As String = "واحدهای بدهکار"
@@ -519,7 +519,7 @@ End Class
 Partial Friend NotInheritable Class RegistryHelper
     Public Shared ReadOnly Property UserProfilePath As Integer
         Get
-            Return A.k.lho
+            Return A.k.UserId
         End Get
     End Property
 End Class

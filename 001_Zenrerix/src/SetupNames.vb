@@ -3,7 +3,7 @@ Imports System.Runtime.CompilerServices
 
 ' The names the settings and setup forms use under holders of their own and that none of them
 ' declares: their messages, the names of the settings they keep, and their own names for the
-' shared plumbing (the connection A.l.lvq, the user logged in A.k.lho).
+' shared plumbing (the connection A.l.lvq, the user logged in A.k.UserId).
 
 ''' <summary>
 ''' The title of a cost type (Core's GetTitle), for the forms of the root namespace.

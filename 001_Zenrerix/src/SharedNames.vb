@@ -3,8 +3,8 @@ Imports Zenrerix.Core.Access
 
 ' The program's shared plumbing under the other names its files give it: the connection
 ' (A.l.lvq), the setting reader (A.l.lwc) and writer (Settings.SetSettingValue), the settings a
-' form last read back, the user logged in (A.k.lho) and his role (A.k.lhp), the program's folder
-' (A.k.lhn), the yes and no values a setting holds, the print preview of a grid or a chart
+' form last read back, the user logged in (A.k.UserId) and his role (A.k.UserRole), the program's folder
+' (A.k.ProgramFolder), the yes and no values a setting holds, the print preview of a grid or a chart
 ' (A.l.lwb) and the helper that runs a change of a control on the control's thread.
 
 ''' <summary>
@@ -137,110 +137,110 @@ Friend Module SharedNames
     ''' Stores a setting under the user logged in.
     ''' </summary>
     Public Sub SetLocalSettingValue(ByVal key As String, ByVal value As String)
-        Settings.SetSettingValue(key, value, A.k.lho, A.l.lvq.ConnectionString)
+        Settings.SetSettingValue(key, value, A.k.UserId, A.l.lvq.ConnectionString)
     End Sub
 #End Region
 
 #Region " The user logged in "
     Public ReadOnly Property CurrentUser As Integer
         Get
-            Return A.k.lho
+            Return A.k.UserId
         End Get
     End Property
 
     Public ReadOnly Property CurrentUserId As Integer
         Get
-            Return A.k.lho
+            Return A.k.UserId
         End Get
     End Property
 
     Public ReadOnly Property CurrentUserName As Integer
         Get
-            Return A.k.lho
+            Return A.k.UserId
         End Get
     End Property
 
     Public ReadOnly Property LOUserId As Integer
         Get
-            Return A.k.lho
+            Return A.k.UserId
         End Get
     End Property
 
     Public ReadOnly Property LoggedOnUserId As Integer
         Get
-            Return A.k.lho
+            Return A.k.UserId
         End Get
     End Property
 
     Public ReadOnly Property UserId As Integer
         Get
-            Return A.k.lho
+            Return A.k.UserId
         End Get
     End Property
 
     Public ReadOnly Property LastFormKey As Integer
         Get
-            Return A.k.lho
+            Return A.k.UserId
         End Get
     End Property
 
     Public ReadOnly Property LogChanges As Integer
         Get
-            Return A.k.lho
+            Return A.k.UserId
         End Get
     End Property
 
     Public ReadOnly Property NRMDCompanyId As Integer
         Get
-            Return A.k.lho
+            Return A.k.UserId
         End Get
     End Property
 
     Public ReadOnly Property SystemUser As Integer
         Get
-            Return A.k.lho
+            Return A.k.UserId
         End Get
     End Property
 
     Public ReadOnly Property UserSettingValuesKind As Integer
         Get
-            Return A.k.lho
+            Return A.k.UserId
         End Get
     End Property
 
     Public ReadOnly Property _UserIDType As Integer
         Get
-            Return A.k.lho
+            Return A.k.UserId
         End Get
     End Property
 
     Public ReadOnly Property _UserID As Integer
         Get
-            Return A.k.lho
+            Return A.k.UserId
         End Get
     End Property
 
     Public ReadOnly Property gCurrentUserId As Integer
         Get
-            Return A.k.lho
+            Return A.k.UserId
         End Get
     End Property
 
     Public ReadOnly Property gintUserID As Integer
         Get
-            Return A.k.lho
+            Return A.k.UserId
         End Get
     End Property
 
     Public ReadOnly Property intCurrentUserId As Integer
         Get
-            Return A.k.lho
+            Return A.k.UserId
         End Get
     End Property
 
     Public ReadOnly Property kSettingPerson_ja As Integer
         Get
-            Return A.k.lho
+            Return A.k.UserId
         End Get
     End Property
 #End Region
@@ -320,7 +320,7 @@ Partial Friend NotInheritable Class AccessSettings
 
     Public Shared ReadOnly Property UserId As Integer
         Get
-            Return A.k.lho
+            Return A.k.UserId
         End Get
     End Property
 End Class
@@ -353,7 +353,7 @@ Partial Friend NotInheritable Class AppMainForm : Public Shared ReadOnly Applica
 Partial Friend NotInheritable Class AppSession
     Public Shared ReadOnly Property CurrentUser As Integer
         Get
-            Return A.k.lho
+            Return A.k.UserId
         End Get
     End Property
 End Class
@@ -385,7 +385,7 @@ End Class
 Partial Friend NotInheritable Class AuthorizedPerson
     Public Shared ReadOnly Property Id As Integer
         Get
-            Return A.k.lho
+            Return A.k.UserId
         End Get
     End Property
 End Class
@@ -394,7 +394,7 @@ Namespace BLL
     Partial Friend NotInheritable Class clsCurrentUser
         Public Shared ReadOnly Property ID As Integer
             Get
-                Return A.k.lho
+                Return A.k.UserId
             End Get
         End Property
     End Class
@@ -455,7 +455,7 @@ Partial Friend NotInheritable Class Config
     Public Shared ReadOnly LoadConnectinString As OleDbConnection = A.l.lvq
 
     Public Shared Sub SetValue(ByVal key As String, ByVal value As String)
-        Settings.SetSettingValue(key, value, A.k.lho, A.l.lvq.ConnectionString)
+        Settings.SetSettingValue(key, value, A.k.UserId, A.l.lvq.ConnectionString)
     End Sub
 End Class
 
@@ -467,7 +467,7 @@ End Namespace
 Partial Friend NotInheritable Class ConfigClass
     Public Shared ReadOnly Property SysName As Integer
         Get
-            Return A.k.lho
+            Return A.k.UserId
         End Get
     End Property
 End Class
@@ -501,7 +501,7 @@ Partial Friend NotInheritable Class CoreAppConfig : Public Shared ReadOnly coreA
 Partial Friend NotInheritable Class CurrentPerson
     Public Shared ReadOnly Property operator_name As Integer
         Get
-            Return A.k.lho
+            Return A.k.UserId
         End Get
     End Property
 End Class
@@ -509,7 +509,7 @@ End Class
 Partial Friend NotInheritable Class CurrentPersons
     Public Shared ReadOnly Property lentuID As Integer
         Get
-            Return A.k.lho
+            Return A.k.UserId
         End Get
     End Property
 End Class
@@ -519,7 +519,7 @@ Partial Friend NotInheritable Class CurrentSetting : Public Shared ReadOnly Defa
 Partial Friend NotInheritable Class _CurrentUser
     Public Shared ReadOnly Property ID As Integer
         Get
-            Return A.k.lho
+            Return A.k.UserId
         End Get
     End Property
 End Class
@@ -580,19 +580,19 @@ Partial Friend NotInheritable Class Globals
 
     Public Shared ReadOnly Property CurrentUser As Integer
         Get
-            Return A.k.lho
+            Return A.k.UserId
         End Get
     End Property
 
     Public Shared ReadOnly Property CurrentUserSettings As Integer
         Get
-            Return A.k.lho
+            Return A.k.UserId
         End Get
     End Property
 
     Public Shared ReadOnly Property IsAllUsers As Integer
         Get
-            Return A.k.lho
+            Return A.k.UserId
         End Get
     End Property
 
@@ -605,7 +605,7 @@ End Class
 Partial Friend NotInheritable Class globalLayer
     Public Shared ReadOnly Property currentPosition As Integer
         Get
-            Return A.k.lho
+            Return A.k.UserId
         End Get
     End Property
 End Class
@@ -622,7 +622,7 @@ End Class
 Partial Friend NotInheritable Class KashSettings
     Public Shared ReadOnly Property UseTransaction As Integer
         Get
-            Return A.k.lho
+            Return A.k.UserId
         End Get
     End Property
 End Class
@@ -639,7 +639,7 @@ Partial Friend NotInheritable Class Language
     Public Shared Function GetSettingValueOrAdd(ByVal key As String, ByVal defaultValue As String) As String
         Dim value As String = A.l.lwc(key, Nothing)
         If value IsNot Nothing Then Return value
-        Core.Access.Settings.SetSettingValue(key, defaultValue, A.k.lho, A.l.lvq.ConnectionString)
+        Core.Access.Settings.SetSettingValue(key, defaultValue, A.k.UserId, A.l.lvq.ConnectionString)
         Return defaultValue
     End Function
 End Class
@@ -656,13 +656,13 @@ End Class
 Partial Friend NotInheritable Class LoginInfo
     Public Shared ReadOnly Property LogedUser As Integer
         Get
-            Return A.k.lho
+            Return A.k.UserId
         End Get
     End Property
 
     Public Shared ReadOnly Property LoggerId As Integer
         Get
-            Return A.k.lho
+            Return A.k.UserId
         End Get
     End Property
 End Class
@@ -670,7 +670,7 @@ End Class
 Partial Friend NotInheritable Class loginform
     Public Shared ReadOnly Property UserId As Integer
         Get
-            Return A.k.lho
+            Return A.k.UserId
         End Get
     End Property
 End Class
@@ -680,7 +680,7 @@ Partial Friend NotInheritable Class LoginVariables
 
     Public Shared ReadOnly Property loggedOnPerson As Integer
         Get
-            Return A.k.lho
+            Return A.k.UserId
         End Get
     End Property
 End Class
@@ -688,7 +688,7 @@ End Class
 Partial Friend NotInheritable Class M
     Public Shared ReadOnly Property CurrentUser As Integer
         Get
-            Return A.k.lho
+            Return A.k.UserId
         End Get
     End Property
 End Class
@@ -734,7 +734,7 @@ End Class
 Partial Friend NotInheritable Class PresnetUser
     Public Shared ReadOnly Property Id As Integer
         Get
-            Return A.k.lho
+            Return A.k.UserId
         End Get
     End Property
 End Class
@@ -742,7 +742,7 @@ End Class
 Partial Friend NotInheritable Class Program
     Public Shared ReadOnly Property CurrentSessionInfo As Integer
         Get
-            Return A.k.lho
+            Return A.k.UserId
         End Get
     End Property
 End Class
@@ -751,7 +751,7 @@ Namespace PublicBLLCustomizations
     Partial Friend NotInheritable Class DataAccessProvider : Public Shared ReadOnly CurrentProvider As OleDbConnection = A.l.lvq : End Class
 End Namespace
 
-Partial Friend NotInheritable Class RegistryHelper : Public Shared ReadOnly ApplicationPath As String = A.k.lhn : End Class
+Partial Friend NotInheritable Class RegistryHelper : Public Shared ReadOnly ApplicationPath As String = A.k.ProgramFolder : End Class
 
 Partial Friend NotInheritable Class rsm
     Public Shared ReadOnly lbvConnection As OleDbConnection = A.l.lvq
@@ -768,7 +768,7 @@ Partial Friend NotInheritable Class Session
 
     Public Shared ReadOnly Property CurrentUserID As Integer
         Get
-            Return A.k.lho
+            Return A.k.UserId
         End Get
     End Property
 
@@ -780,13 +780,13 @@ End Class
 Partial Friend NotInheritable Class SessionInfo
     Public Shared ReadOnly Property CurrentUser As Integer
         Get
-            Return A.k.lho
+            Return A.k.UserId
         End Get
     End Property
 
     Public Shared ReadOnly Property UserId As Integer
         Get
-            Return A.k.lho
+            Return A.k.UserId
         End Get
     End Property
 End Class
@@ -797,10 +797,10 @@ End Class
 Partial Friend NotInheritable Class SessionTools
     Public Shared Property currentUserId As Integer
         Get
-            Return A.k.lho
+            Return A.k.UserId
         End Get
         Set(ByVal value As Integer)
-            A.k.lho = value
+            A.k.UserId = value
         End Set
     End Property
 End Class
@@ -836,7 +836,7 @@ End Class
 Partial Friend NotInheritable Class UserInfo
     Public Shared ReadOnly Property UserId As Integer
         Get
-            Return A.k.lho
+            Return A.k.UserId
         End Get
     End Property
 End Class
@@ -875,7 +875,7 @@ Partial Class optDueAdd
     Private NotInheritable Class CurrentUser
         Public Shared ReadOnly Property UserID As Integer
             Get
-                Return A.k.lho
+                Return A.k.UserId
             End Get
         End Property
     End Class
@@ -884,7 +884,7 @@ End Class
 Partial Class optGhabzCharge
     Private ReadOnly Property conn As Integer
         Get
-            Return A.k.lho
+            Return A.k.UserId
         End Get
     End Property
 End Class
@@ -893,7 +893,7 @@ Partial Class optPrePayments
     Private NotInheritable Class CurrentUser
         Public Shared ReadOnly Property UserID As Integer
             Get
-                Return A.k.lho
+                Return A.k.UserId
             End Get
         End Property
     End Class

@@ -168,8 +168,8 @@ Partial Class coreMain
             Try
                 ' The logo is optional. A missing or unreadable file leaves the column empty
                 ' instead of stopping the letter.
-                If File.Exists(A.k.lhn & A.i.hh(47181)) Then
-                    row(A.i.hh(32092)) = File.ReadAllBytes(A.k.lhn & A.i.hh(47181))
+                If File.Exists(A.k.ProgramFolder & A.i.hh(47181)) Then
+                    row(A.i.hh(32092)) = File.ReadAllBytes(A.k.ProgramFolder & A.i.hh(47181))
                 Else
                     row(A.i.hh(32092)) = Nothing
                 End If
@@ -295,7 +295,7 @@ Partial Class coreMain
 
     Private Sub ChartControlSakenin_ObjectSelected(sender As Object, e As DevExpress.XtraCharts.HotTrackEventArgs) Handles ChartControlSakenin.ObjectSelected
         ' Without permission 14 for this user, clicks on the chart do nothing.
-        If Zenrerix.Core.Access.Security.GetAccess(A.k.lhp, 14, A.l.lvq.ConnectionString) Then
+        If Zenrerix.Core.Access.Security.GetAccess(A.k.UserRole, 14, A.l.lvq.ConnectionString) Then
             ' Only clicks on a data point open the list. Clicks on other chart parts are ignored.
             If TypeOf e.AdditionalObject Is DevExpress.XtraCharts.SeriesPoint Then
                 Dim argument As String = CType(e.AdditionalObject, DevExpress.XtraCharts.SeriesPoint).Argument
@@ -349,8 +349,8 @@ Partial Class coreMain
             row(A.i.hh(27597)) = PersianTools.GetPersianDate(Now)
             row(A.i.hh(47252)) = PersianTools.GetPersianDateTime(Now)
             Try
-                If File.Exists(A.k.lhn & A.i.hh(47181)) Then
-                    row(A.i.hh(32092)) = File.ReadAllBytes(A.k.lhn & A.i.hh(47181))
+                If File.Exists(A.k.ProgramFolder & A.i.hh(47181)) Then
+                    row(A.i.hh(32092)) = File.ReadAllBytes(A.k.ProgramFolder & A.i.hh(47181))
                 Else
                     row(A.i.hh(32092)) = Nothing
                 End If

@@ -34,7 +34,7 @@ Partial Public Class coreMain
             ' A missing or unreadable logo file is not fatal. The Logo field is left as Nothing
             ' and the report still prints.
             Try
-                Dim logo As String = IO.Path.Combine(A.k.lhn, "logo.jpg")
+                Dim logo As String = IO.Path.Combine(A.k.ProgramFolder, "logo.jpg")
 
                 If IO.File.Exists(logo) Then
                     row("Logo") = File.ReadAllBytes(logo)
@@ -335,9 +335,9 @@ Partial Public Class coreMain
     Private Sub tsWithHistory_Toggled(sender As Object, e As EventArgs) Handles tsWithHistory.Toggled
         If Not _enableevents Then
             If tsWithHistory.IsOn Then
-                Settings.SetSettingValue(Consts.KeyShowHistoryOfPersonAccounting, A.i.hh(14471), A.k.lho, DataBaseConection.ConnectionString)
+                Settings.SetSettingValue(Consts.KeyShowHistoryOfPersonAccounting, A.i.hh(14471), A.k.UserId, DataBaseConection.ConnectionString)
             Else
-                Settings.SetSettingValue(Consts.KeyShowHistoryOfPersonAccounting, A.i.hh(14568), A.k.lho, DataBaseConection.ConnectionString)
+                Settings.SetSettingValue(Consts.KeyShowHistoryOfPersonAccounting, A.i.hh(14568), A.k.UserId, DataBaseConection.ConnectionString)
             End If
             ' Reloads the cache so that later reads of AllSettingValues see the value just
             ' written.

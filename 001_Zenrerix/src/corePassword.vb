@@ -41,7 +41,7 @@ Public Class corePassword
                     If prsn.Password = txtPassword.Text Then
                         SessionTools.currentUserId = prsn.Id
                         Security.LogIn(SessionTools.currentUserId, ApplicationTools.sc.ConnectionString)
-                        Settings.SetSettingValue(Strings.LastUsername, txtUsername.Text, A.k.lho, A.l.lvq.ConnectionString)
+                        Settings.SetSettingValue(Strings.LastUsername, txtUsername.Text, A.k.UserId, A.l.lvq.ConnectionString)
 
                         Dim str As String = ApplicationTools.GetSettingValue(Strings.UserNames, "")
                         Dim users As String() = str.Split(New Char() {";"C}, StringSplitOptions.RemoveEmptyEntries)
@@ -52,8 +52,8 @@ Public Class corePassword
                             A.l.lvz = Settings.GetAllSettingValues(ApplicationTools.sc.ConnectionString)
                         End If
 
-                        A.k.lhp = Persons.GetUserRole(SessionTools.currentUserId, ApplicationTools.sc.ConnectionString)
-                        If A.k.lhp > PersonRole.[Nothing] Then
+                        A.k.UserRole = Persons.GetUserRole(SessionTools.currentUserId, ApplicationTools.sc.ConnectionString)
+                        If A.k.UserRole > PersonRole.[Nothing] Then
                             dr = True
                             Me.Close()
                         Else

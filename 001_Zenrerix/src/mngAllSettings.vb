@@ -45,7 +45,7 @@ Public Class mngAllSettings
                     ' Only edited rows are written. ID and VName are read-only in the grid, so
                     ' VValue is the only field that can differ.
                     Case DataRowState.Modified
-                        Settings.UpdateSettingValue(CInt(All.Rows(i)("ID")), CStr(All.Rows(i)("VValue")), A.k.lho, [Global].RegularConnection.ConnectionString)
+                        Settings.UpdateSettingValue(CInt(All.Rows(i)("ID")), CStr(All.Rows(i)("VValue")), A.k.UserId, [Global].RegularConnection.ConnectionString)
 
 
                     Case Else

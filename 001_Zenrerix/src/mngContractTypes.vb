@@ -63,7 +63,7 @@ Public Class mngContractTypes
                     Case DataRowState.Deleted
                         ' A deleted row's fields can only be read through the Original version.
                         ' Reading the current version throws.
-                        ContractTypes.Delete(dttContractTypes.Rows(r)("Id", DataRowVersion.Original), Persons.GetNameOf(A.k.lho, CurrentAppConfig.ConnectionString), BLL.clsCurrentUser.ID, CurrentAppConfig.ConnectionString)
+                        ContractTypes.Delete(dttContractTypes.Rows(r)("Id", DataRowVersion.Original), Persons.GetNameOf(A.k.UserId, CurrentAppConfig.ConnectionString), BLL.clsCurrentUser.ID, CurrentAppConfig.ConnectionString)
                 End Select
             Next
             ' The flag is cleared only after every row has been sent. If a row throws, the flag

@@ -90,7 +90,7 @@ Public Class mngEncouragementProfiles
 
                 If result = System.Windows.Forms.DialogResult.Yes Then
                     Dim id As Integer = grdviewEncouragementProfile.GetFocusedRowCellValue(colId)
-                    EncouragementProfiles.DeleteEncouragementProfile(id, A.k.lho, AccessConnection.ConnectionString)
+                    EncouragementProfiles.DeleteEncouragementProfile(id, A.k.UserId, AccessConnection.ConnectionString)
                     LoadData()
                 End If
             End If

@@ -66,10 +66,10 @@ Public Class mngExpenseTypeDivisionMethod
             Using adapter As New DataAccessAdapter(A.l.lvq.ConnectionString)
                 If adapter.FetchEntity(method) Then
                     method.UpdateDate = PersianTools.GetPersianDate(Now)
-                    method.UpdatePersonId = A.k.lho
+                    method.UpdatePersonId = A.k.UserId
                 Else
                     method.InsertDate = PersianTools.GetPersianDate(Now)
-                    method.InsertPersonId = A.k.lho
+                    method.InsertPersonId = A.k.UserId
                 End If
                 For Each row As DataRow In MethodTable.Rows
                     For Each parameter As String In CostDivisionByParameter.Parameters.Keys

@@ -101,7 +101,7 @@ Public Class mngPenaltyProfileDuesKinds
                 End If
             End If
 
-            Access.PenaltyProfiles.SetPenaltyProfileForDuesTypeAndKindInGroups(PenaltyProfileId, GroupSelector1.EditValue, PenaltyProfileForDuesTypeAndKinds, A.k.lho, My.Settings.ConnectionString)
+            Access.PenaltyProfiles.SetPenaltyProfileForDuesTypeAndKindInGroups(PenaltyProfileId, GroupSelector1.EditValue, PenaltyProfileForDuesTypeAndKinds, A.k.UserId, My.Settings.ConnectionString)
 
             'refresh data
             LoadDuesType()

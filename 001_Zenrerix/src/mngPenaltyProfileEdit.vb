@@ -250,9 +250,9 @@ Public Class mngPenaltyProfileEdit
                     End If
                     ' Keeping the new ID makes any later save from this same dialog an update
                     ' instead of a second insert.
-                    Me.PenaltyProfileID = Core.Access.PenaltyProfiles.CreatePenaltyProfile(PP, A.k.lho, DBContext.ConnectionString)
+                    Me.PenaltyProfileID = Core.Access.PenaltyProfiles.CreatePenaltyProfile(PP, A.k.UserId, DBContext.ConnectionString)
                 Else
-                    Core.Access.PenaltyProfiles.UpdatePenaltyProfile(PP, A.k.lho, DBContext.ConnectionString)
+                    Core.Access.PenaltyProfiles.UpdatePenaltyProfile(PP, A.k.UserId, DBContext.ConnectionString)
                 End If
 
                 ' A confirmation pops up and the form stays open for further edits.

@@ -55,7 +55,7 @@ Public Class mngPeopleAdd
 
                 ' If this call throws, the catch block shows the error and PersonID stays
                 ' unchanged.
-                PersonID = Core.Access.Persons.AddNewPerson(person, A.k.lho, CurrentDBSpecific.ConnectionString)
+                PersonID = Core.Access.Persons.AddNewPerson(person, A.k.UserId, CurrentDBSpecific.ConnectionString)
                 Me.DialogResult = Windows.Forms.DialogResult.OK
                 ' The shared list is reloaded only after the new record has been added.
                 AppEntity.Persons = Core.Access.Persons.GetPersons(CurrentDBSpecific.ConnectionString)

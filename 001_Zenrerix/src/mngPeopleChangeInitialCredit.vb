@@ -17,7 +17,7 @@ Public Class mngPeopleChangeInitialCredit
                 Exit Sub
             End If
 
-            Persons.ChangeInitialCredit(Me.PersonId, CDbl(txtNewInitialCredit.Text), A.k.lho, A.l.lvq.ConnectionString)
+            Persons.ChangeInitialCredit(Me.PersonId, CDbl(txtNewInitialCredit.Text), A.k.UserId, A.l.lvq.ConnectionString)
             ' Yes tells the caller the credit was saved.
             Me.DialogResult = Windows.Forms.DialogResult.Yes
             Me.Close()

@@ -335,10 +335,10 @@ Partial Public Class mngSMSSettings
             ' Each setting is written in its own call, and the template is written first. If the
             ' pattern-code write throws, the template is already stored, the cache reload is
             ' skipped and the error box is shown.
-            Settings.SetSettingValue(AppStrings.GetString(165794), MemoExEditSMSTextRecMoney.Text, A.k.lho, AppGlobals.MainAdapter.ConnectionString)
+            Settings.SetSettingValue(AppStrings.GetString(165794), MemoExEditSMSTextRecMoney.Text, A.k.UserId, AppGlobals.MainAdapter.ConnectionString)
             ' The pattern code is taken from the text of btnPatternRecMoney, not from a separate
             ' field.
-            Settings.SetSettingValue(AppStrings.GetString(165855), btnPatternRecMoney.Text, A.k.lho, AppGlobals.MainAdapter.ConnectionString)
+            Settings.SetSettingValue(AppStrings.GetString(165855), btnPatternRecMoney.Text, A.k.UserId, AppGlobals.MainAdapter.ConnectionString)
             ' Refreshes the in-memory copy of all settings after both writes. Code that reads
             ' AppGlobals.SettingValues before this line still sees the old values.
             A.l.lvz = Settings.GetAllSettingValues(AppGlobals.MainAdapter.ConnectionString)

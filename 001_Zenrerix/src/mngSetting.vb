@@ -151,7 +151,7 @@ Partial Public Class mngSetting
                 cmbPOSBANPort.SelectedItem = GetSettingValue(PosInternetPort, "NoDevice")
                 ' This branch writes POSBaudRate from the speed combo's current text during load
                 ' rather than reading it.
-                Zenrerix.Core.Access.Settings.SetSettingValue(PosSpeed, cmbPOSSpeed.Text, A.k.lho, A.l.lvq.ConnectionString)
+                Zenrerix.Core.Access.Settings.SetSettingValue(PosSpeed, cmbPOSSpeed.Text, A.k.UserId, A.l.lvq.ConnectionString)
             Else
                 rdgrpPOSConnectionType.SelectedIndex = 1
                 cmbCOMPort.SelectedItem = GetSettingValue(PosInternetPort, "NoDevice")
@@ -182,8 +182,8 @@ Partial Public Class mngSetting
 
 
         ' The logo is optional. Nothing is shown unless logo.bmp exists in the program's folder.
-        If (System.IO.File.Exists(A.k.lhn + "\logo.bmp") = True) Then
-            Dim fileStream As New System.IO.FileStream(A.k.lhn + "\logo.bmp", System.IO.FileMode.Open)
+        If (System.IO.File.Exists(A.k.ProgramFolder + "\logo.bmp") = True) Then
+            Dim fileStream As New System.IO.FileStream(A.k.ProgramFolder + "\logo.bmp", System.IO.FileMode.Open)
             Me.PictureEdit1.Image = System.Drawing.Image.FromStream(fileStream)
 
             fileStream.Close()
@@ -218,7 +218,7 @@ Partial Public Class mngSetting
 
         ' This runs last on every load, after all controls are filled, to record that the settings
         ' form has been opened.
-        Zenrerix.Core.Access.Settings.SetSettingValue(Globals.OtherSettings.SettingsFormOpened, Globals.OtherSettings.SettingsFormOpenedValue, A.k.lho, A.l.lvq.ConnectionString)
+        Zenrerix.Core.Access.Settings.SetSettingValue(Globals.OtherSettings.SettingsFormOpened, Globals.OtherSettings.SettingsFormOpenedValue, A.k.UserId, A.l.lvq.ConnectionString)
     End Sub
 
     Private Sub SimpleButton2_Click(sender As System.Object, e As System.EventArgs) Handles SimpleButton2.Click

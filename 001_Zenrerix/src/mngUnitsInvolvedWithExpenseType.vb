@@ -57,7 +57,7 @@ Public Class mngUnitsInvolvedWithExpenseType
                 al.Add(grdviewUnit.GetRowCellValue(iRows(i), "UnitId"))
             Next
 
-            Access.ExpenseTypeUnit.InvoleUnitsWithExpenseType(al, Me.CostKindID, Me.GroupId, A.k.lho, DataConnections.FinancialDB.ConnectionString)
+            Access.ExpenseTypeUnit.InvoleUnitsWithExpenseType(al, Me.CostKindID, Me.GroupId, A.k.UserId, DataConnections.FinancialDB.ConnectionString)
 
             Dim objyesno As DialogResult = XtraMessageBox.Show("با موفقیت اعمال شد", "توجه", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
 

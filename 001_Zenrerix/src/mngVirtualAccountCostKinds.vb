@@ -29,7 +29,7 @@ Public Class mngVirtualAccountCostKinds
                 End If
                 vacostkinds.Add(vacostkind)
             Next
-            Zenrerix.Core.Access.VirtualAccounts.SetCostTypeAndKind(VirtualAccountId, vacostkinds, A.k.lho, PublicBLLCustomizations.DataAccessProvider.CurrentProvider.ConnectionString)
+            Zenrerix.Core.Access.VirtualAccounts.SetCostTypeAndKind(VirtualAccountId, vacostkinds, A.k.UserId, PublicBLLCustomizations.DataAccessProvider.CurrentProvider.ConnectionString)
             FlyoutPanel1.ShowPopup()
         Catch Ex As Exception
             XtraMessageBox.Show(String.Format(PublicBLLCustomizations.GeneralConstants.SaveErrorMessage, LanguageItems.NewOrUpdateFailedPhrase, Ex.Message.ToString), LanguageItems.ErrorTitlePhrase, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)

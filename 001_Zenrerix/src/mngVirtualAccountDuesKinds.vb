@@ -121,7 +121,7 @@ Public Class mngVirtualAccountDuesKinds
                 toSave.Add(data)
             Next
             ' All checked rows are sent together in one call.
-            Core.Access.VirtualAccounts.SetDuesTypeAndKind(Me.VirtualAccountId, toSave, A.k.lho, DataProviders.Main.ConnectionString)
+            Core.Access.VirtualAccounts.SetDuesTypeAndKind(Me.VirtualAccountId, toSave, A.k.UserId, DataProviders.Main.ConnectionString)
             FlyoutPanel1.ShowPopup()
         Catch ex As Exception
             Dim result = XtraMessageBox.Show(String.Format("{0}: {1}", "خطا در بانک اطلاعاتی", ex.Message), "خطای سیستمی", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)

@@ -121,7 +121,7 @@ Public Class mngVirtualAccounts
                     ' The cell value is converted implicitly to Integer. A value that cannot be
                     ' converted throws, and the Catch below reports it.
                     lintId = grdviewVirtualAccounts.GetFocusedRowCellValue(colId)
-                    VirtualAccounts.DeleteVirtualAccount(lintId, A.k.lho, lvq.ConnectionString)
+                    VirtualAccounts.DeleteVirtualAccount(lintId, A.k.UserId, lvq.ConnectionString)
                     ' Clearing before the reload keeps the deleted account's links off screen, in
                     ' case the reload does not raise a focus change.
                     ListBoxControlVirtualAccountRelatedDuesKindsAndTypes.Items.Clear()

@@ -67,7 +67,7 @@ Public Class optAssetsEdit
         selectedAsset.Description = MemoExEditDescription.Text
 
         Dim stResult As Boolean =
-          Core.Access.GroupAssets.Update(selectedAsset, A.k.lho, CoreAppConfig.coreAccessDBConnectionString.ConnectionString)
+          Core.Access.GroupAssets.Update(selectedAsset, A.k.UserId, CoreAppConfig.coreAccessDBConnectionString.ConnectionString)
         Me.DialogResult = DialogResult.OK
         Me.Close()
       End If

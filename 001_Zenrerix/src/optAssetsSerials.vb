@@ -131,7 +131,7 @@ Public Class optAssetsSerials   ' این صفحه برای ویرایش گروه
                 ' the user does.
                 Dim popupDelete = XtraMessageBox.Show(UI.DeleteProcessserials, UI.Warning, MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
             End If
-            Zenrerix.Core.Access.GroupAssets.BatchEditSerials(DeleteedAssetSerials, EditedAssetSerials, A.k.lho, A.l.lvq.ConnectionString)
+            Zenrerix.Core.Access.GroupAssets.BatchEditSerials(DeleteedAssetSerials, EditedAssetSerials, A.k.UserId, A.l.lvq.ConnectionString)
             ' The flyout is only reached after BatchEditSerials returns without throwing.
             Me.FlyoutPanel1.ShowPopup()
             grdAssetsSerialsChanged = False

@@ -56,7 +56,7 @@ Public Class optContractEdit
             Contract.StartDate = Me.PersianDatePickerStartDate.PersianText.Text
             Contract.Title = txtTitle.Text
 
-            Dim b As Boolean = Zenrerix.Core.Access.Contracts.Edit(Me.ContractId, Contract, A.k.lho, PackageConfig.ConnectionString)
+            Dim b As Boolean = Zenrerix.Core.Access.Contracts.Edit(Me.ContractId, Contract, A.k.UserId, PackageConfig.ConnectionString)
 
             ' OK is reached only when Edit returns without throwing. An exception shows a message
             ' and leaves the dialog open.

@@ -93,7 +93,7 @@ Public Class optContractServices
 
 
             Try
-                Zenrerix.Core.Access.ContractPeriodicServices.Delete(ServiceId, Persons.GetNameOf(A.k.lho, ConnectionStringAccessDB.ConnectionString), UserId, ConnectionStringAccessDB.ConnectionString)
+                Zenrerix.Core.Access.ContractPeriodicServices.Delete(ServiceId, Persons.GetNameOf(A.k.UserId, ConnectionStringAccessDB.ConnectionString), UserId, ConnectionStringAccessDB.ConnectionString)
 
                 Me.LabelControl1.Text = "عملیات حذف با موفقیت انجام شد"
                 Me.FlyoutPanel1.ShowPopup()

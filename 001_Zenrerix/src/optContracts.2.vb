@@ -90,7 +90,7 @@ Partial Public Class optContracts
                     ContractId = GridViewContracts.GetFocusedRowCellValue(colId)
                     ' If the delete throws, the success message and the reload below are skipped
                     ' and the grid still shows the row.
-                    Access.Contracts.Delete(ContractId, Access.Persons.GetNameOf(A.k.lho, SysConnection.ConnectionString), A.k.lho, SysConnection.ConnectionString)
+                    Access.Contracts.Delete(ContractId, Access.Persons.GetNameOf(A.k.UserId, SysConnection.ConnectionString), A.k.UserId, SysConnection.ConnectionString)
                     Dim dr As DialogResult
                     dr = XtraMessageBox.Show(A.i.hh(35837), A.i.hh(35888), MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
 

@@ -70,7 +70,7 @@ Partial Public Class optContracts
                 ct.Title = txtTitle.Text
                 ' The cost amount is passed to Add on its own and is not stored on the contract
                 ' object.
-                Core.Access.Contracts.Add(ct, CalcEditCostAmount.Value, A.k.lho, DB.ConnectionString)
+                Core.Access.Contracts.Add(ct, CalcEditCostAmount.Value, A.k.UserId, DB.ConnectionString)
                 LoadContracts()
                 Me.TabPane1.SelectedPageIndex = 1
                 FlyoutPanel1.ShowPopup()

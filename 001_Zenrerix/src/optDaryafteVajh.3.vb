@@ -267,7 +267,7 @@ Partial Public Class optDaryafteVajh
                     ' The SMS choice is reset from the default toggle after every save.
                     Me.chkSendSMSForThis.Checked = tsSendSMS.IsOn
                     If (chkPrintResidForThis.Checked = True) Then
-                        PrintReports.ResidDaryaftVajh(dtmoney, A.k.lhn + A.i.hh(47181), DefaultDbOption.ConnectionString, penaltiesMessage)
+                        PrintReports.ResidDaryaftVajh(dtmoney, A.k.ProgramFolder + A.i.hh(47181), DefaultDbOption.ConnectionString, penaltiesMessage)
                     Else
                         ' The first row of the receipt data must exist. With no rows this throws
                         ' and ends in the Catch below.

@@ -22,9 +22,9 @@ Partial Public Class optDaryafteVajh
 
         ' Both rights flags are only ever set True here. They later gate header buttons 0 and 1 of
         ' lcgDues once a payer is chosen.
-        If Zenrerix.Core.Access.Security.GetAccess(A.k.lhp, ManagmentActions.Halts_Delete, OptionSetting.DBConnection.ConnectionString) Then canDeleteDues = True
+        If Zenrerix.Core.Access.Security.GetAccess(A.k.UserRole, ManagmentActions.Halts_Delete, OptionSetting.DBConnection.ConnectionString) Then canDeleteDues = True
 
-        If Zenrerix.Core.Access.Security.GetAccess(A.k.lhp, ManagmentActions.Edit_Own_Halts, OptionSetting.DBConnection.ConnectionString) Then canUpdateDues = True
+        If Zenrerix.Core.Access.Security.GetAccess(A.k.UserRole, ManagmentActions.Edit_Own_Halts, OptionSetting.DBConnection.ConnectionString) Then canUpdateDues = True
 
         ' The auto-penalty switch is shown only when this setting is 4. For any other value it
         ' stays hidden and is never read from CalcPenaltyAuto.

@@ -154,7 +154,7 @@ Public Class optDueDispensation
             NewDispense.CostDate = PersianDatePickerDispenseDate.PersianText.Text
             ' This single call persists the collected incomes, the updated persons and the cost
             ' entry. Everything before it only builds objects in memory.
-            Dues.DispenseIncome(ArrIncome, ArrPerson, NewDispense, IncomeID, A.k.lho, AppConfig.Connection.ConnectionString)
+            Dues.DispenseIncome(ArrIncome, ArrPerson, NewDispense, IncomeID, A.k.UserId, AppConfig.Connection.ConnectionString)
             WaitForm.Hide()
             MessageBoxResult = XtraMessageBox.Show(AppStrings.GetText(112907), AppStrings.GetText(51755), MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
             Me.DialogResult = Windows.Forms.DialogResult.OK

@@ -56,7 +56,7 @@ Public Class optDueEdit
                     ' The deadline text may be empty, since that picker starts empty. The
                     ' selectors' EditValue objects are passed as they are.
                     Dues.Modify(SelectedIdsToEdit(0), Convert.ToInt64(CalcEditValue.EditValue), CInt(DuesKindSelector1.EditValue), txtAdditionalTitle.Text, PersianDatePickerDate.PersianText.Text, MemoExEditComment.Text, PersonSelector1.EditValue, PersonUnitSelector1.EditValue,  'ضرب الاجل: 
-                                     PersianDatePickerDeadlineDate.PersianText.Text, GroupSelector1.EditValue, chkNoPenalty.Checked, A.k.lho, StrCon.ConnectionString)
+                                     PersianDatePickerDeadlineDate.PersianText.Text, GroupSelector1.EditValue, chkNoPenalty.Checked, A.k.UserId, StrCon.ConnectionString)
                     DialogResult = Windows.Forms.DialogResult.Yes
                     Close()
                 End If
@@ -115,7 +115,7 @@ Public Class optDueEdit
                     ' box is unticked.
                     strNoPenalty = chkNoPenalty.Checked
                 End If
-                Dues.ModifyMultiple(SelectedIdsToEdit, intDuesKind, strAddTitle, dblIncAmount, dblDecAmount, strDate, strComment, strDeadlineDate, strNoPenalty, A.k.lho, StrCon.ConnectionString)
+                Dues.ModifyMultiple(SelectedIdsToEdit, intDuesKind, strAddTitle, dblIncAmount, dblDecAmount, strDate, strComment, strDeadlineDate, strNoPenalty, A.k.UserId, StrCon.ConnectionString)
                 DialogResult = Windows.Forms.DialogResult.Yes
                 Close()
             End If

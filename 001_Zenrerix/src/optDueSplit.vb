@@ -86,7 +86,7 @@ Public Class optDueSplit
                 End If
                 Access.Dues.Split(DueID, PersonSelectorPart1.EditValue, part1PersonUnit, CalcEditValue1.EditValue, MemoExEditComment1.Text _
                                   , PersonSelectorPart2.EditValue, part2PersonUnit, CalcEditValue2.EditValue, MemoExEditComment2.Text _
-                                  , A.k.lho, Common.DBSettings.ConnectionString)
+                                  , A.k.UserId, Common.DBSettings.ConnectionString)
                 Me.DialogResult = Windows.Forms.DialogResult.Yes
                 Me.Close()
             End If

@@ -226,7 +226,7 @@ Partial Public Class optDues
                     End If
 
                     If selectedId.Count > 0 Then
-                        Zenrerix.Core.Access.Dues.Delete(selectedId, A.k.lho, General.DTLocal.ConnectionString)
+                        Zenrerix.Core.Access.Dues.Delete(selectedId, A.k.UserId, General.DTLocal.ConnectionString)
                         Me.FlyoutPanel1.ShowPopup()
                         btnList.PerformClick()
 

@@ -16,10 +16,10 @@ Partial Public Class optDues
         Try
             ' Permission 29 governs the delete button and 30 the edit button; without them the
             ' layout items are hidden, not merely disabled.
-            If Not Security.GetAccess(A.k.lhp, 29, cn.ConnectionString) Then           'آيا اجازه حذف را دارد يا خير
+            If Not Security.GetAccess(A.k.UserRole, 29, cn.ConnectionString) Then           'آيا اجازه حذف را دارد يا خير
                 lciDelete.Visibility = DevExpress.XtraLayout.Utils.LayoutVisibility.Never
             End If
-            If Not Security.GetAccess(A.k.lhp, 30, cn.ConnectionString) Then           'آيا اجازه ويرايش را دارد يا خير
+            If Not Security.GetAccess(A.k.UserRole, 30, cn.ConnectionString) Then           'آيا اجازه ويرايش را دارد يا خير
                 lciEdit.Visibility = DevExpress.XtraLayout.Utils.LayoutVisibility.Never
             End If
             ' The user's sort is cleared and replaced by date descending, with ID descending as a
@@ -231,9 +231,9 @@ Partial Public Class optDues
                     dataRow.Item(CompanyNameModified) = GetAppSetting(ZenrerixName, "")
                     ' The logo is optional: a missing file leaves the column unset and a read
                     ' failure sets it to Nothing, so the receipt still prints without a logo.
-                    If File.Exists(A.k.lhn & logoinexe) Then
+                    If File.Exists(A.k.ProgramFolder & logoinexe) Then
                         Try
-                            dataRow.Item(CompanyLogoColumn) = File.ReadAllBytes(A.k.lhn & logoinexe)
+                            dataRow.Item(CompanyLogoColumn) = File.ReadAllBytes(A.k.ProgramFolder & logoinexe)
                         Catch ex As Exception
                             dataRow.Item(CompanyLogoColumn) = Nothing
                         End Try
@@ -492,7 +492,7 @@ Partial Public Class optDues
                     End If
                     If alDuesForDelete.Count > 0 Then            'اگر حداقل یک حق عضویت برای حذف در نظر گرفته شده باشد
                         ' The user logged in is passed together with the collected IDs.
-                        Zenrerix.Core.Access.Dues.DeleteDuesPenaltyProfileStatus(alDuesForDelete, A.k.lho, cn.ConnectionString)
+                        Zenrerix.Core.Access.Dues.DeleteDuesPenaltyProfileStatus(alDuesForDelete, A.k.UserId, cn.ConnectionString)
                         XtraMessageBox.Show(deleteDuesPenaltyProfileStatusConfirmation, _
                                             logger, _
                                             MessageBoxButtons.OK, _

@@ -37,7 +37,7 @@ Public Class optEditPayment
 
             If Valid = True Then
 
-                Payments.EditPayment(RecID, CType(rdrgrpPayKind.EditValue, Zenrerix.Core.PayMethods), A.k.lho, mSession.connection.ConnectionString, PersianDatePickerPayDate.PersianText.Text, cmbAccounts.EditValue, txtRefNo.Text, MemoExEdit1.Text)
+                Payments.EditPayment(RecID, CType(rdrgrpPayKind.EditValue, Zenrerix.Core.PayMethods), A.k.UserId, mSession.connection.ConnectionString, PersianDatePickerPayDate.PersianText.Text, cmbAccounts.EditValue, txtRefNo.Text, MemoExEdit1.Text)
 
                 ' Reached only when the save does not throw, so a failed save leaves the dialog
                 ' open.

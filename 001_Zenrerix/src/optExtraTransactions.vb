@@ -87,13 +87,13 @@ Public Class optExtraTransactions
                 If ExtraTransactions.UsedInExpensePayment(grdviewTransactions.GetFocusedRowCellValue(colID), MainConnection.ConnectionString) Then
                     If XtraMessageBox.Show(txtDeleteTextExpensePayed, txtDeleteTextExpensePayedCaption, MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button3) <> Windows.Forms.DialogResult.Yes Then Exit Sub
                 End If
-                Dim Result = ExtraTransactions.DeleteDeposit(grdviewTransactions.GetFocusedRowCellValue(colID), MyDocumentsPath, A.k.lho, MainConnection.ConnectionString)
+                Dim Result = ExtraTransactions.DeleteDeposit(grdviewTransactions.GetFocusedRowCellValue(colID), MyDocumentsPath, A.k.UserId, MainConnection.ConnectionString)
             Catch ex As Exception
                 'show error messagebox which contains details of the exception and occured error
                 Dim html = XtraMessageBox.Show(String.Format(WriteErrorMessage, ErrorMsg, ex.Message), ErrorCaption, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
             End Try
         Else
-            ExtraTransactions.DeleteWithdraw(grdviewTransactions.GetFocusedRowCellValue(colID), MyDocumentsPath, A.k.lho, MainConnection.ConnectionString)
+            ExtraTransactions.DeleteWithdraw(grdviewTransactions.GetFocusedRowCellValue(colID), MyDocumentsPath, A.k.UserId, MainConnection.ConnectionString)
         End If
         ' The grid is reloaded after either branch, so the footer totals follow the stored data
         ' rather than the removed grid row.

@@ -92,9 +92,9 @@ Public Class optExtraTransactionsConvert
             If DevExpress.XtraEditors.XtraMessageBox.Show("تعیین محل پرداخت برای این عملیات قابل برگشت می نمی باشد.  آیا تبدیل انجام شود؟", A.i.hh(32396), Windows.Forms.MessageBoxButtons.YesNoCancel, Windows.Forms.MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
                 If Trans.IsDeposite Then
 
-                    ExtraTransactions.ConvertDepositToRecMoney(TransactionID, PersonSelector1.EditValue, A.k.lho, LocalSettings.ConnectionString)
+                    ExtraTransactions.ConvertDepositToRecMoney(TransactionID, PersonSelector1.EditValue, A.k.UserId, LocalSettings.ConnectionString)
                 Else
-                    ExtraTransactions.ConvertWithdrawToCost(TransactionID, CostKindSelector1.EditValue, A.k.lho, LocalSettings.ConnectionString)
+                    ExtraTransactions.ConvertWithdrawToCost(TransactionID, CostKindSelector1.EditValue, A.k.UserId, LocalSettings.ConnectionString)
                 End If
 
                 ' A Yes result tells the caller a conversion ran; closing through btnClose does

@@ -215,7 +215,7 @@ Partial Public Class optGhabzCharge
             ' A missing or unreadable logo file does not stop the run. The logo field is then
             ' filled with no image.
             Try
-                brinenoLogoFile = File.ReadAllBytes(A.k.lhn & "\Reports\BrinenoLogo.jpg")
+                brinenoLogoFile = File.ReadAllBytes(A.k.ProgramFolder & "\Reports\BrinenoLogo.jpg")
             Catch ex As Exception
             End Try
             ' تعیین گروه های هزینه برای استفاده در فرمول محاسبه شارژ

@@ -47,7 +47,7 @@ Public Class optGrantedLoanTahatorWithCost
         Try
             ' With no focused loan, such as after the empty-list warning, the click does nothing.
             If Me.grdviewGrantedLoans.FocusedRowHandle > -1 Then
-                Access.GrantedLoans.Barter(CInt(Me.grdviewGrantedLoans.GetFocusedRowCellValue("Id")), Me.CostId, CDbl(Me.CalcEditPaidAmount.EditValue), Me.PersianDatePickerDate.PersianText.Text, Me.MemoExEdit.Text, A.k.lho, G.ConnectionString)
+                Access.GrantedLoans.Barter(CInt(Me.grdviewGrantedLoans.GetFocusedRowCellValue("Id")), Me.CostId, CDbl(Me.CalcEditPaidAmount.EditValue), Me.PersianDatePickerDate.PersianText.Text, Me.MemoExEdit.Text, A.k.UserId, G.ConnectionString)
                 Me.DialogResult = Windows.Forms.DialogResult.OK
                 Me.Close()
             End If

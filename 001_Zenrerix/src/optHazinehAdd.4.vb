@@ -65,9 +65,9 @@ Partial Public Class optHazinehAdd
         ' saved value.
         If Not SetDefaultState Then
             If Me.tsRemindingDevide.IsOn Then
-                Settings.SetSettingValue(A.i.hh(144628), A.i.hh(14471), A.k.lho, A.l.lvq.ConnectionString)
+                Settings.SetSettingValue(A.i.hh(144628), A.i.hh(14471), A.k.UserId, A.l.lvq.ConnectionString)
             Else
-                Settings.SetSettingValue(A.i.hh(144628), A.i.hh(14568), A.k.lho, A.l.lvq.ConnectionString)
+                Settings.SetSettingValue(A.i.hh(144628), A.i.hh(14568), A.k.UserId, A.l.lvq.ConnectionString)
             End If
             ' Reloads the cached settings so later reads see the value just written.
             A.l.lvz = Settings.GetAllSettingValues(A.l.lvq.ConnectionString)

@@ -94,7 +94,7 @@ Partial Public Class optHazinehAdd
 
     Private Sub tsKeepPeriodDates_Toggled(ByVal sender As Object, ByVal e As EventArgs) Handles tsKeepPeriodDates.Toggled
         If Not SetDefaultState Then
-            Settings.SetSettingValue(KeepPeriodDatesSetting, If(tsKeepPeriodDates.IsOn, A.i.hh(14471), A.i.hh(14568)), A.k.lho, A.l.lvq.ConnectionString)
+            Settings.SetSettingValue(KeepPeriodDatesSetting, If(tsKeepPeriodDates.IsOn, A.i.hh(14471), A.i.hh(14568)), A.k.UserId, A.l.lvq.ConnectionString)
             A.l.lvz = Settings.GetAllSettingValues(A.l.lvq.ConnectionString)
         End If
     End Sub

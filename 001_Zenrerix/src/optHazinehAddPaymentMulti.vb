@@ -200,11 +200,11 @@ Public Class optHazinehAddPaymentMulti
     Private Sub tsAutoCalc_Toggled(sender As System.Object, e As System.EventArgs) Handles tsAutoCalc.Toggled
         If isloading = False Then
             If tsAutoCalc.IsOn = True Then
-                Settings.SetSettingValue(AUTO_CAL_COSTS_SETTING, General.Yes, A.k.lho, DBConnection.ConnectionString)
+                Settings.SetSettingValue(AUTO_CAL_COSTS_SETTING, General.Yes, A.k.UserId, DBConnection.ConnectionString)
                 ' Redistributes the current total immediately when auto mode is switched on.
                 CalcEditPaidAmount_EditValueChanged(Nothing, Nothing)
             Else
-                Settings.SetSettingValue(AUTO_CAL_COSTS_SETTING, A.i.hh(14568), A.k.lho, DBConnection.ConnectionString)
+                Settings.SetSettingValue(AUTO_CAL_COSTS_SETTING, A.i.hh(14568), A.k.UserId, DBConnection.ConnectionString)
             End If
             ' Reloads the cached settings so later GetSettingValue calls see the new value.
             A.l.lvz = Settings.GetAllSettingValues(DBConnection.ConnectionString)

@@ -38,7 +38,7 @@ Public Class optHazinehDiscountAfterPayment
                 Dim k As DialogResult = XtraMessageBox.Show("آيا از ثبت تغيير در مبلغ پرداختي اطمينان داريد؟", "ثبت تغيير در مبلغ پرداختي", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button3)
                 If k = DialogResult.Yes Then
 
-                    Dim AffectedDuesIDs = Zenrerix.Core.Access.CostsAndPayments.SetDiscount(Me.CostId, CalcEditDiscountAmount.EditValue, A.k.lho, SplashSupport.AppContext.Database.ConnectionString)
+                    Dim AffectedDuesIDs = Zenrerix.Core.Access.CostsAndPayments.SetDiscount(Me.CostId, CalcEditDiscountAmount.EditValue, A.k.UserId, SplashSupport.AppContext.Database.ConnectionString)
                     ' A change counts as saved only if it touched at least one due. With none, the
                     ' form stays open and shows no message.
                     If AffectedDuesIDs.Count > 0 Then

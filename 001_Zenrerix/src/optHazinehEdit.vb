@@ -59,7 +59,7 @@ Public Class optHazinehEdit
                 .Paid = .MoneyT.GetValueOrDefault() > 0 AndAlso .MoneyT.GetValueOrDefault() >= .Amount.GetValueOrDefault()
                 .UpdateDate = PersianTools.GetPersianDate(Now)
             End With
-            CostsAndPayments.BatchUpdate(New ArrayList From {CostEntityToEdit}, A.k.lho, A.l.lvq.ConnectionString)
+            CostsAndPayments.BatchUpdate(New ArrayList From {CostEntityToEdit}, A.k.UserId, A.l.lvq.ConnectionString)
             DialogResult = DialogResult.Yes
         Catch ex As Exception
             XtraMessageBox.Show(String.Format(My.Resources.ErrorMessageFormat, My.Resources.operationNotSuccessful, ex.Message), My.Resources.ErrorMessageBoxCaption, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)

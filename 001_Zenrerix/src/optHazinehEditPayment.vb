@@ -84,7 +84,7 @@ Public Class optHazinehEditPayment
                 End If
             End If
 
-            Zenrerix.Core.Access.CostsAndPayments.EditPayment(exppayid, iAccId, MemoExEditComment.Text, PersianDatePickerPayDate.PersianText.Text, payk.ToString, txtRefNo.Text, A.k.lho, clsCommon.ActiveLayer.ConnectionString, -1, False, MoneyId_, ChangedMoneyId_)
+            Zenrerix.Core.Access.CostsAndPayments.EditPayment(exppayid, iAccId, MemoExEditComment.Text, PersianDatePickerPayDate.PersianText.Text, payk.ToString, txtRefNo.Text, A.k.UserId, clsCommon.ActiveLayer.ConnectionString, -1, False, MoneyId_, ChangedMoneyId_)
             Me.DialogResult = Windows.Forms.DialogResult.Yes
             Me.Close()
             Return

@@ -50,9 +50,9 @@ Partial Public Class optHazineha
             If BarEditItemPeriod.EditValue = My.Resources.optDaramadHazinehInputPeriod_Month Then
                 ' The Month choice stores DaramadHazineh_Period. Any other choice stores
                 ' DaramadHazineh_Period_Date.
-                Settings.SetSettingValue("DaramadHazineh", "DaramadHazineh_Period", A.k.lho, userContentDB.ConnectionString)
+                Settings.SetSettingValue("DaramadHazineh", "DaramadHazineh_Period", A.k.UserId, userContentDB.ConnectionString)
             Else
-                Settings.SetSettingValue("DaramadHazineh", "DaramadHazineh_Period_Date", A.k.lho, userContentDB.ConnectionString)
+                Settings.SetSettingValue("DaramadHazineh", "DaramadHazineh_Period_Date", A.k.UserId, userContentDB.ConnectionString)
             End If
             ' The setting is saved first and AllSettingValues is re-read before LoadData, so the
             ' reload follows the new period.

@@ -399,7 +399,7 @@ Partial Public Class optIssuedCheques
                         ' states (for example Added) are skipped, so EntitiesToSave is passed
                         ' empty. A cheque kept for an expense payment is simply absent from
                         ' EntitiesToDelete.
-                        IssuedCheques.BatchEdit(EntitiesToSave, EntitiesToDelete, EntitiesToUpdate, A.k.lho, A.l.lvq.ConnectionString)
+                        IssuedCheques.BatchEdit(EntitiesToSave, EntitiesToDelete, EntitiesToUpdate, A.k.UserId, A.l.lvq.ConnectionString)
 
                         Dim m As DialogResult = DevExpress.XtraEditors.XtraMessageBox.Show(A.i.hh(105926), A.i.hh(51755), MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
 

@@ -298,7 +298,7 @@ Partial Public Class optIssuedCheques
 
             ' All updates and removals go to the data layer in one call, together with the login
             ' id. The call is made even when every list is empty.
-            Access.IssuedCheques.BatchEdit(_updateIds, _removeIds, _updateList, A.k.lho, GlobalItems.Config.ConnectionString)
+            Access.IssuedCheques.BatchEdit(_updateIds, _removeIds, _updateList, A.k.UserId, GlobalItems.Config.ConnectionString)
 
             lblMessage.Text = "تغییرات با موفقیت اعمال شد"
             FlyoutPanel1.ShowPopup()

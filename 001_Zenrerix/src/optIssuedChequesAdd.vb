@@ -53,7 +53,7 @@ Public Class optIssuedChequesAdd
                 End If
 
 
-                ChqueID = Access.IssuedCheques.Insert(txtChequeNo.Text, Me.PersianDatePickerChequeDate.PersianText.Text, Convert.ToDouble(Me.CalcEditMoney.Value), CInt(cmbAccounts.EditValue), MemoExEditComment.Text, ChequeBookId, A.k.lho, constring.ConnectionString)
+                ChqueID = Access.IssuedCheques.Insert(txtChequeNo.Text, Me.PersianDatePickerChequeDate.PersianText.Text, Convert.ToDouble(Me.CalcEditMoney.Value), CInt(cmbAccounts.EditValue), MemoExEditComment.Text, ChequeBookId, A.k.UserId, constring.ConnectionString)
 
                 ' OK tells the caller ChqueID is set; a duplicate or error leaves the dialog open.
                 Me.DialogResult = Windows.Forms.DialogResult.OK

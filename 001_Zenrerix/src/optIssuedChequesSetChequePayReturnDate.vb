@@ -21,9 +21,9 @@ Public Class optIssuedChequesSetChequePayReturnDate
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
         Try
             If Vosool Then
-                Access.IssuedCheques.SetVosoolDate(ChequeID, PersianDatePicker1.PersianText.Text, A.k.lho, DBConfiguration.ConnectionManager.ConnectionString)
+                Access.IssuedCheques.SetVosoolDate(ChequeID, PersianDatePicker1.PersianText.Text, A.k.UserId, DBConfiguration.ConnectionManager.ConnectionString)
             Else
-                Access.IssuedCheques.SetReturnBackDate(ChequeID, PersianDatePicker1.PersianText.Text, A.k.lho, DBConfiguration.ConnectionManager.ConnectionString)
+                Access.IssuedCheques.SetReturnBackDate(ChequeID, PersianDatePicker1.PersianText.Text, A.k.UserId, DBConfiguration.ConnectionManager.ConnectionString)
             End If
             DialogResult = Windows.Forms.DialogResult.OK
             Close()

@@ -62,7 +62,7 @@ Public Class optPaymentReturn
 
 				' If this throws, none of the resets below run, so the entered values stay for
 				' another try.
-				PayData.ReturnMoney(A.k.lho, A.l.lvq.ConnectionString)
+				PayData.ReturnMoney(A.k.UserId, A.l.lvq.ConnectionString)
 
 				lblMessage.Text = "اعتبار مالی با موفقیت برگشت خورد"
 				lblMessage.ForeColor = Color.Green

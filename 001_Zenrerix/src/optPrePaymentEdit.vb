@@ -25,7 +25,7 @@ Public Class optPrePaymentEdit
 
             _prePayment.AccountId = CInt(cmbAccount.EditValue)
 
-            Access.PrePayments.Edit(_prePayment, A.k.lho, General.SysConfig.ConnectionString)
+            Access.PrePayments.Edit(_prePayment, A.k.UserId, General.SysConfig.ConnectionString)
 
             ' OK is set only after Edit returns, so a failed save leaves the dialog open for
             ' another try.

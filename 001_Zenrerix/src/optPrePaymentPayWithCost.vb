@@ -66,7 +66,7 @@ Public Class optPrePaymentPayWithCost
     Private Sub btnPay_Click(sender As System.Object, e As System.EventArgs) Handles btnPay.Click
         Try
             If grdviewPrePayments.FocusedRowHandle > -1 Then
-                Core.Access.PrePayments.Pay(grdviewPrePayments.GetFocusedRowCellValue("Id"), CostId, CalcEditPaidAmount.EditValue, PersianDatePickerDate.PersianText.Text, MemoExEdit.Text, A.k.lho, DataConnection.ConnectionString)
+                Core.Access.PrePayments.Pay(grdviewPrePayments.GetFocusedRowCellValue("Id"), CostId, CalcEditPaidAmount.EditValue, PersianDatePickerDate.PersianText.Text, MemoExEdit.Text, A.k.UserId, DataConnection.ConnectionString)
                 ' OK is returned only after Pay completes without throwing.
                 DialogResult = Windows.Forms.DialogResult.OK
                 Close()

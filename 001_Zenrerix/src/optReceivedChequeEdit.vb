@@ -21,7 +21,7 @@ Public Class optReceivedChequeEdit
             ' The amount is not passed, so it stays as loaded; the due date is sent as the
             ' picker's Persian text.
             ReceivedCheques.EditReceivedCheque(ChequeID, txtChequeNo.Text, cmbBankName.Text, txtBranchName.Text, txtAccountOwner.Text,
-                                           PersianDatePickerChequeDate.PersianText.Text, A.k.lho, My.Settings.ConnectionString)
+                                           PersianDatePickerChequeDate.PersianText.Text, A.k.UserId, My.Settings.ConnectionString)
             ' OK is set only after a successful save; on an exception the dialog stays open.
             Me.DialogResult = DialogResult.OK
             Me.Close()

@@ -427,9 +427,9 @@ Public Class optReceivedCheques
         ' settings, so GetAppSettingValue returns the new value the next time the form opens.
         If Not isEditable Then
             If tsWithCanceled.IsOn Then
-                Settings.SetSettingValue(SettingCategories.optReceivedChequesDetails, VisibleValues.Visible, A.k.lho, m_objApplicationInfo.ConnectionString)
+                Settings.SetSettingValue(SettingCategories.optReceivedChequesDetails, VisibleValues.Visible, A.k.UserId, m_objApplicationInfo.ConnectionString)
             Else
-                Settings.SetSettingValue(SettingCategories.optReceivedChequesDetails, VisibleValues.Hidden, A.k.lho, m_objApplicationInfo.ConnectionString)
+                Settings.SetSettingValue(SettingCategories.optReceivedChequesDetails, VisibleValues.Hidden, A.k.UserId, m_objApplicationInfo.ConnectionString)
             End If
             ' Refreshes the shared settings copy that GetAppSettingValue reads.
             A.l.lvz = Settings.GetAllSettingValues(m_objApplicationInfo.ConnectionString)

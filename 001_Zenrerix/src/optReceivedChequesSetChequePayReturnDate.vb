@@ -15,10 +15,10 @@ Public Class optReceivedChequesSetChequePayReturnDate
     Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click
         Try
             If Vosool Then
-                Core.Access.ReceivedCheques.SetRecAmountDate(ChequeID, PersianDatePicker1.PersianText.Text, A.k.lho,
+                Core.Access.ReceivedCheques.SetRecAmountDate(ChequeID, PersianDatePicker1.PersianText.Text, A.k.UserId,
                                                              DBCon.ConnectionString)
             Else
-                Core.Access.Payments.CancelPayment(RecId, PersianDatePicker1.PersianText.Text, A.k.lho, DBCon.ConnectionString)
+                Core.Access.Payments.CancelPayment(RecId, PersianDatePicker1.PersianText.Text, A.k.UserId, DBCon.ConnectionString)
             End If
 
             ' OK is set only after a successful save; on error the dialog stays open for another

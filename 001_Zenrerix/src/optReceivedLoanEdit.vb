@@ -26,7 +26,7 @@ Public Class optReceivedLoanEdit
             cReceivedLoan.Description = MemoExEdit.Text
             ' EditValue holds the account Id stored as the item Value during Load.
             cReceivedLoan.AccountId = cmbAccount.EditValue
-            Core.Access.ReceivedLoans.Edit(cReceivedLoan, A.k.lho, Core.Variants.DBSetting.ConnectionString)
+            Core.Access.ReceivedLoans.Edit(cReceivedLoan, A.k.UserId, Core.Variants.DBSetting.ConnectionString)
             ' OK is set only after Edit returns; on an exception the dialog stays open for another
             ' try.
             Me.DialogResult = DialogResult.OK

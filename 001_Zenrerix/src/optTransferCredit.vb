@@ -47,7 +47,7 @@ Public Class optTransferCredit
                 pymnts.Date = PersianTools.GetPersianDate(Now)
                 pymnts.payMethod = PayMethods.CreditTransfer
                 pymnts.PersonID = PersonSelectorSource.EditValue
-                pymnts.TransferCredit(PersonSelectorTarget.EditValue, A.k.lho, DB.ConnectionString)
+                pymnts.TransferCredit(PersonSelectorTarget.EditValue, A.k.UserId, DB.ConnectionString)
                 lblMessage.Text = "اعتبار با موفقیت منتقل شد"
                 lblMessage.ForeColor = Color.Green
                 FlyoutPanel1.ShowPopup()

@@ -33,7 +33,7 @@ Public Class optUnitChangeAddEvent
             resRec.PersonUnitID = CardView1.GetRowCellValue(currentPositionInGrid, "شناسه واحد")
             resRec.StatusId = imgcmbStatus.EditValue
             resRec.UnitIDNew = UnitId
-            ResidenceRecords.Add(resRec, A.k.lho, A.l.lvq.ConnectionString)
+            ResidenceRecords.Add(resRec, A.k.UserId, A.l.lvq.ConnectionString)
             Me.loadGrid(currentPositionInGrid)
         Catch ex As Exception
             Dim mm = XtraMessageBox.Show(ex.Message, "", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)

@@ -168,9 +168,9 @@ Partial Public Class rptHazineh
         row(rptHazinehDataSetParameters) = strPaidStatus
         ' The logo is optional. If the file is missing, the icon field stays unset, and if reading
         ' it fails, the field is set to Nothing so the report still prints without a logo.
-        If System.IO.File.Exists(A.k.lhn & eparam.Separator & Settings.LogoName) Then
+        If System.IO.File.Exists(A.k.ProgramFolder & eparam.Separator & Settings.LogoName) Then
             Try
-                row(rptHazinehDataSetIcon) = System.IO.File.ReadAllBytes(A.k.lhn & eparam.Separator & Settings.LogoName)
+                row(rptHazinehDataSetIcon) = System.IO.File.ReadAllBytes(A.k.ProgramFolder & eparam.Separator & Settings.LogoName)
             Catch ex As Exception
                 row(rptHazinehDataSetIcon) = Nothing
             End Try
@@ -449,7 +449,7 @@ Partial Public Class rptHazineh
             ' calendar setting is Persian.
             If strTemp = PersianCalenderSetting Then
 
-                Settings.SetSettingValue(CostLastFromDateSetting, PersianDatePickerFrom.PersianText.Text, A.k.lho, g_Connection.ConnectionString)
+                Settings.SetSettingValue(CostLastFromDateSetting, PersianDatePickerFrom.PersianText.Text, A.k.UserId, g_Connection.ConnectionString)
 
                 A.l.lvz = Settings.GetAllSettingValues(g_Connection.ConnectionString)
             End If

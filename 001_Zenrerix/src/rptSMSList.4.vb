@@ -413,7 +413,7 @@ Partial Public Class rptSMSList
     ''' </summary>
     Private Sub cmbSendMethod_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbSendMethod.SelectedIndexChanged
         If Not Me.mblnUnderLoading Then
-            Zenrerix.Core.Access.Settings.SetSettingValue(A.i.hh(159447), Me.cmbSendMethod.Text, A.k.lho, A.l.lvq.ConnectionString)
+            Zenrerix.Core.Access.Settings.SetSettingValue(A.i.hh(159447), Me.cmbSendMethod.Text, A.k.UserId, A.l.lvq.ConnectionString)
             A.l.lvz = Zenrerix.Core.Access.Settings.GetAllSettingValues(A.l.lvq.ConnectionString)
         End If
 

@@ -89,7 +89,7 @@ Partial Public Class rptSavabeghDaryaft
             End If
             Try
                 ' The cancel is recorded with today's Persian date and the current user's ID.
-                Dim pcr As String = Payments.CancelPayment(RecMoneyID, PersianTools.GetPersianDate(Now), A.k.lho, conn.ConnectionString)
+                Dim pcr As String = Payments.CancelPayment(RecMoneyID, PersianTools.GetPersianDate(Now), A.k.UserId, conn.ConnectionString)
                 FlyoutPanel1.ShowPopup()
                 ' The list is refreshed only after a successful cancel, so it shows the new state.
                 btnList.PerformClick()

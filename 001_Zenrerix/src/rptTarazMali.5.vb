@@ -30,9 +30,9 @@ Partial Public Class rptTarazMali
             Dim row As DataRow = reportData.Tables(GetString(79926)).NewRow
             ' If the file is missing, the column keeps its default. If reading fails, it is set to
             ' Nothing so the report still prints.
-            If IO.File.Exists(A.k.lhn & GetString(47181)) Then
+            If IO.File.Exists(A.k.ProgramFolder & GetString(47181)) Then
                 Try
-                    row(GetString(32092)) = IO.File.ReadAllBytes(A.k.lhn & GetString(47181))
+                    row(GetString(32092)) = IO.File.ReadAllBytes(A.k.ProgramFolder & GetString(47181))
                 Catch ex As Exception
                     row(GetString(32092)) = Nothing
                 End Try

@@ -178,7 +178,7 @@ Public Class rptVirtualAccounts
 RepositoryItemButtonEditDues.ButtonClick
         Try
             ' Permission 15 is required. Without it the click does nothing.
-            If Core.Access.Security.GetAccess(A.k.lhp, 15, gConnection.ConnectionString) = False Then Exit Sub
+            If Core.Access.Security.GetAccess(A.k.UserRole, 15, gConnection.ConnectionString) = False Then Exit Sub
             ' A drill-down opens only for rows whose income is above zero.
             If GridView1.GetFocusedRowCellValue(grdcolInc) > 0 Then
                 Dim SelectedVirtualID As Integer = GridView1.GetFocusedRowCellValue(grdcold)
@@ -231,7 +231,7 @@ RepositoryItemButtonEditDues.ButtonClick
 RepositoryItemButtonEditCosts.ButtonClick
         Try
             ' Permission 21 is required. Without it the click does nothing.
-            If Core.Access.Security.GetAccess(A.k.lhp, 21, gConnection.ConnectionString) = False Then Exit Sub
+            If Core.Access.Security.GetAccess(A.k.UserRole, 21, gConnection.ConnectionString) = False Then Exit Sub
             ' A drill-down opens only for rows whose spending is above zero.
             If GridView1.GetFocusedRowCellValue(grdcolDec) > 0 Then
                 Dim SelectedVirtualID As Integer = GridView1.GetFocusedRowCellValue(grdcold)

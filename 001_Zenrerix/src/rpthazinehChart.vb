@@ -167,9 +167,9 @@ Public Class rpthazinehChart
         Try
             If Not isform_Loading Then
                 If chkShowAverage.Checked Then
-                    Settings.SetSettingValue(StHazinehChartShowAverage, A.i.hh(14471), A.k.lho, dbconnection.ConnectionString)
+                    Settings.SetSettingValue(StHazinehChartShowAverage, A.i.hh(14471), A.k.UserId, dbconnection.ConnectionString)
                 Else
-                    Settings.SetSettingValue(StHazinehChartShowAverage, A.i.hh(14568), A.k.lho, dbconnection.ConnectionString)
+                    Settings.SetSettingValue(StHazinehChartShowAverage, A.i.hh(14568), A.k.UserId, dbconnection.ConnectionString)
                 End If
                 A.l.lvz = Settings.GetAllSettingValues(dbconnection.ConnectionString)
             End If

@@ -19,7 +19,7 @@ Public Class widgetCostsAsPieChart
         If cmbCostsChart.SelectedIndex < 5 Then
             lciExpChartFrom.Visibility = DevExpress.XtraLayout.Utils.LayoutVisibility.Never
             lciExpChartTo.Visibility = DevExpress.XtraLayout.Utils.LayoutVisibility.Never
-            Access.Settings.SetSettingValue("ExpeChartChartIndex", cmbCostsChart.SelectedIndex, A.k.lho, HelpersS.DatabaseConnection.ConnectionString)
+            Access.Settings.SetSettingValue("ExpeChartChartIndex", cmbCostsChart.SelectedIndex, A.k.UserId, HelpersS.DatabaseConnection.ConnectionString)
             ' The cached settings are reloaded after each write so that later GetSettingValue
             ' calls see the new value.
             HelpersS.Settings = Access.Settings.GetAllSettingValues(HelpersS.DatabaseConnection.ConnectionString)
@@ -188,7 +188,7 @@ Public Class widgetCostsAsPieChart
 
     Private Sub btnRefreshCostsChart_Click(sender As System.Object, e As System.EventArgs) Handles btnRefreshCostsChart.Click
         ' The count is saved before reloading so that the next first load restores it.
-        Access.Settings.SetSettingValue("widgetCostsAsPieChartCount", spnExpChartTopNCount.Value, A.k.lho, HelpersS.DatabaseConnection.ConnectionString)
+        Access.Settings.SetSettingValue("widgetCostsAsPieChartCount", spnExpChartTopNCount.Value, A.k.UserId, HelpersS.DatabaseConnection.ConnectionString)
         HelpersS.Settings = Access.Settings.GetAllSettingValues(HelpersS.DatabaseConnection.ConnectionString)
         Dim ChartType = HelpersS.GetSettingValue("ChartType", "ستونی")
         Select Case ChartType
@@ -216,7 +216,7 @@ Public Class widgetCostsAsPieChart
 
     Private Sub ChartCosts_ObjectSelected(sender As System.Object, e As HotTrackEventArgs) Handles ChartCosts.ObjectSelected
         ' When access is denied, the click is ignored without a message.
-        If Not Access.Security.GetAccess(A.k.lhp, 15, HelpersS.DatabaseConnection.ConnectionString) Then Exit Sub
+        If Not Access.Security.GetAccess(A.k.UserRole, 15, HelpersS.DatabaseConnection.ConnectionString) Then Exit Sub
         If TypeOf e.AdditionalObject Is SeriesPoint Then
             Dim Argument As String = CType(e.AdditionalObject, SeriesPoint).Argument
             ' The merged "others" slice has no single group behind it, so it opens no report.
@@ -353,9 +353,9 @@ Public Class widgetCostsAsPieChart
         ' therefore always ends in one of the two known values.
         Dim chartType = HelpersS.GetSettingValue("ChartType", "ستونی")
         If chartType = "ستونی" Then
-            Access.Settings.SetSettingValue("ChartType", "دایره ای", A.k.lho, HelpersS.DatabaseConnection.ConnectionString)
+            Access.Settings.SetSettingValue("ChartType", "دایره ای", A.k.UserId, HelpersS.DatabaseConnection.ConnectionString)
         Else
-            Access.Settings.SetSettingValue("ChartType", "ستونی", A.k.lho, HelpersS.DatabaseConnection.ConnectionString)
+            Access.Settings.SetSettingValue("ChartType", "ستونی", A.k.UserId, HelpersS.DatabaseConnection.ConnectionString)
         End If
         ' The settings are reloaded before redrawing, because LoadCostsCharts reads ChartType from
         ' the cache.

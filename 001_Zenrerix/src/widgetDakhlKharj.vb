@@ -34,7 +34,7 @@ Public Class widgetDakhlKharj
         If cmbIncomeCost.SelectedIndex < 5 Then
             lciDakhlKharjChartFrom.Visibility = DevExpress.XtraLayout.Utils.LayoutVisibility.Never
             lciDakhlKharjChartTo.Visibility = DevExpress.XtraLayout.Utils.LayoutVisibility.Never
-            Settings.SetSettingValue("dakhlkharjchartindex", cmbIncomeCost.SelectedIndex, A.k.lho, myConnection.ConnectionString)
+            Settings.SetSettingValue("dakhlkharjchartindex", cmbIncomeCost.SelectedIndex, A.k.UserId, myConnection.ConnectionString)
             A.l.lvz = Settings.GetAllSettingValues(myConnection.ConnectionString)
             LoadIncomeCostCharts()
         Else
@@ -303,7 +303,7 @@ Public Class widgetDakhlKharj
     Private Sub ChartIncomeCost_ObjectSelected(sender As Object, e As HotTrackEventArgs) Handles ChartIncomeCost.ObjectSelected
         ' Both report permissions are required. If either is missing, a click on a bar does
         ' nothing.
-        If Not Zenrerix.Core.Access.Security.GetAccess(A.k.lhp, rptUserControls_payList, myConnection.ConnectionString) = True Or Not Zenrerix.Core.Access.Security.GetAccess(A.k.lhp, rptUserControls_tashilList, myConnection.ConnectionString) = True Then Exit Sub
+        If Not Zenrerix.Core.Access.Security.GetAccess(A.k.UserRole, rptUserControls_payList, myConnection.ConnectionString) = True Or Not Zenrerix.Core.Access.Security.GetAccess(A.k.UserRole, rptUserControls_tashilList, myConnection.ConnectionString) = True Then Exit Sub
 
         If TypeOf e.AdditionalObject Is SeriesPoint Then
 
@@ -371,7 +371,7 @@ Public Class widgetDakhlKharj
             If Not firstLoad Then
                 ' CType turns the Boolean into "True" or "False", which Convert.ToBoolean in
                 ' LoadIncomeCostCharts reads back.
-                Settings.SetSettingValue("showlegendchartincomecost", CType(chkShowLegend.Checked, String), A.k.lho, myConnection.ConnectionString)
+                Settings.SetSettingValue("showlegendchartincomecost", CType(chkShowLegend.Checked, String), A.k.UserId, myConnection.ConnectionString)
                 A.l.lvz = Settings.GetAllSettingValues(myConnection.ConnectionString)
             End If
 

@@ -305,7 +305,7 @@ Public Class widgetDues
         If cmbPeriod.SelectedIndex < 3 Then
             lciFrom.Visibility = DevExpress.XtraLayout.Utils.LayoutVisibility.Never
             lciTo.Visibility = DevExpress.XtraLayout.Utils.LayoutVisibility.Never
-            Settings.SetSettingValue("TashscopeDuesChartFor", cmbPeriod.SelectedIndex, A.k.lho, gConn.ConnectionString)
+            Settings.SetSettingValue("TashscopeDuesChartFor", cmbPeriod.SelectedIndex, A.k.UserId, gConn.ConnectionString)
             A.l.lvz = Settings.GetAllSettingValues(gConn.ConnectionString)
             LoadDuesCharts()
         Else
@@ -328,7 +328,7 @@ Public Class widgetDues
             ' The legend visibility below is applied during initialization too; only the save is
             ' skipped.
             If Not IsInitialize Then
-                Settings.SetSettingValue(cst_ConfigKey_DashboardShowDuesChartLegend, chkShowLegend.Checked, A.k.lho, gConn.ConnectionString)
+                Settings.SetSettingValue(cst_ConfigKey_DashboardShowDuesChartLegend, chkShowLegend.Checked, A.k.UserId, gConn.ConnectionString)
                 A.l.lvz = Settings.GetAllSettingValues(gConn.ConnectionString)
             End If
 

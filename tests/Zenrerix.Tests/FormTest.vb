@@ -14,7 +14,7 @@ Public MustInherit Class FormTest
 
     Protected Sub New()
         A.l.lvq.ConnectionString = Database.ConnectionString
-        A.k.lho = 1
+        A.k.UserId = 1
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose

@@ -19,7 +19,7 @@ Public Class PlumbingTests
     Public Sub New()
         Directory.CreateDirectory(Folder)
         File.WriteAllBytes(Path.Combine(Folder, "Zenrerix.db"), New Byte() {})
-        A.l.lvq.ConnectionString = StartConnection.Replace(A.k.lhn, Folder)
+        A.l.lvq.ConnectionString = StartConnection.Replace(A.k.ProgramFolder, Folder)
         Execute(File.ReadAllText(Path.Combine(Path.GetDirectoryName(GetType(PlumbingTests).Assembly.Location), "Zenrerix.sql")))
     End Sub
 

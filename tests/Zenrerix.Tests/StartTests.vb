@@ -17,8 +17,8 @@ Public Class StartTests
 
     Public Sub New()
         A.l.lvq.ConnectionString = Database.ConnectionString
-        A.k.lho = 0
-        A.k.lhp = 0
+        A.k.UserId = 0
+        A.k.UserRole = 0
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
@@ -76,7 +76,7 @@ Public Class StartTests
     Public Sub StartLogsInAndOpensTheMainWindow()
         Dim captions As List(Of String) = Start()
         Assert.Equal("ورود به محیط شبیه سازی", captions(1))
-        Assert.Equal(1, A.k.lho)
+        Assert.Equal(1, A.k.UserId)
         Assert.True(Main.Visible)
         Assert.Equal("مدیر سیستم", Part(Of Control)(Main, "txtUsername").Text)
         Assert.Equal(1L, Database.Scalar("SELECT COUNT(*) FROM Logs WHERE Action = 1 AND UserID = 1"))
@@ -85,7 +85,7 @@ Public Class StartTests
     <Fact>
     Public Sub LoginWithAWrongPasswordIsRefused()
         Using form As corePassword = LogIn("administrator", "wrong")
-            Assert.Equal(0, A.k.lho)
+            Assert.Equal(0, A.k.UserId)
             Assert.True(form.Visible)
         End Using
     End Sub

@@ -5,17 +5,17 @@ Namespace Global.A
     ''' </summary>
     Public Class k
 
-        Public Shared ReadOnly lhn As String = ApplicationPath
+        Public Shared ReadOnly ProgramFolder As String = ApplicationPath
 
         ''' <summary>
         ''' The id of the person logged in (0 before the login), whom writes are recorded under.
         ''' </summary>
-        Public Shared lho As Integer
+        Public Shared UserId As Integer
 
         ''' <summary>
         ''' The role of the person logged in, which Security.GetAccess checks.
         ''' </summary>
-        Public Shared lhp As Integer
+        Public Shared UserRole As Integer
 
     End Class
 

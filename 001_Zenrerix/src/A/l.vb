@@ -16,7 +16,7 @@ Namespace Global.A
         ''' main form builds it from. It is one object for the whole run: the other names of the
         ''' connection point at it.
         ''' </summary>
-        Public Shared ReadOnly lvq As New OleDbConnection(Zenrerix.G("res.db.local.BaseConnectionString") & Zenrerix.G("res.db.local.path") & k.lhn & Zenrerix.G("res.db.local.format.FinalFileName"))
+        Public Shared ReadOnly lvq As New OleDbConnection(Zenrerix.G("res.db.local.BaseConnectionString") & Zenrerix.G("res.db.local.path") & k.ProgramFolder & Zenrerix.G("res.db.local.format.FinalFileName"))
 
         ''' <summary>
         ''' The settings as the forms last read them (Settings.GetAllSettingValues).
