@@ -125,13 +125,13 @@ Namespace Global
     ''' The setting reader and the people list under the names the SMS list gives them.
     ''' </summary>
     Partial Friend NotInheritable Class Localization
-        Public Shared Function lwc(ByVal key As String, ByVal defaultValue As String) As String
-            Return A.l.lwc(key, defaultValue)
+        Public Shared Function SettingValue(ByVal key As String, ByVal defaultValue As String) As String
+            Return A.l.SettingValue(key, defaultValue)
         End Function
 
         Public Shared ReadOnly Property lvw As DataTable
             Get
-                Return Zenrerix.Core.Access.PersonUnit.GetPersonsWithUnits(False, "", A.l.lvq.ConnectionString)
+                Return Zenrerix.Core.Access.PersonUnit.GetPersonsWithUnits(False, "", A.l.Connection.ConnectionString)
             End Get
         End Property
     End Class

@@ -15,7 +15,7 @@ Friend Module CostsNames
     ''' </summary>
     Public ReadOnly Property Contractors As DataTable
         Get
-            Return Core.Access.Sql.Table(A.l.lvq.ConnectionString, "SELECT ID, Name, Name AS Text, Name AS PersonName, PersonCode AS Code FROM Persons WHERE IFNULL(UserName, '') = '' ORDER BY Name, ID")
+            Return Core.Access.Sql.Table(A.l.Connection.ConnectionString, "SELECT ID, Name, Name AS Text, Name AS PersonName, PersonCode AS Code FROM Persons WHERE IFNULL(UserName, '') = '' ORDER BY Name, ID")
         End Get
     End Property
 
@@ -113,7 +113,7 @@ Partial Friend NotInheritable Class [Lib]
     ''' </summary>
     Public Shared ReadOnly Property PersonNames As DataTable
         Get
-            Return Core.Access.Sql.Table(A.l.lvq.ConnectionString, "SELECT ID AS Id, Name AS FullName FROM Persons ORDER BY Name, ID")
+            Return Core.Access.Sql.Table(A.l.Connection.ConnectionString, "SELECT ID AS Id, Name AS FullName FROM Persons ORDER BY Name, ID")
         End Get
     End Property
 End Class
@@ -259,7 +259,7 @@ Partial Class optHazineha
     End Property
 
     Private Shared Function LanguageSupport(ByVal key As String, ByVal defaultValue As String) As String
-        Return A.l.lwc(key, defaultValue)
+        Return A.l.SettingValue(key, defaultValue)
     End Function
 
     Private NotInheritable Class SecNames

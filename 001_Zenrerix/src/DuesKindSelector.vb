@@ -64,7 +64,7 @@ Public Class DuesKindSelector
     Public Sub LoadData()
         Try
             If Not DesignMode Then
-                _dtDuesKinds = DuesKinds.GetDuesKindsAsDataTable(BaseDuesType.All, True, _withSystemDuesTypes, A.l.lvq.ConnectionString)
+                _dtDuesKinds = DuesKinds.GetDuesKindsAsDataTable(BaseDuesType.All, True, _withSystemDuesTypes, A.l.Connection.ConnectionString)
                 SearchLookUpEditDuesKind.Properties.DataSource = _dtDuesKinds
                 GridViewDuesKinds.BestFitColumns()
 

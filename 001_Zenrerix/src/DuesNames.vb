@@ -228,7 +228,7 @@ Partial Class optDues
     ''' </summary>
     Private ReadOnly Property DueForTypes As DataTable
         Get
-            Return PersonUnit.GetPersonsWithUnits(False, personFilter, A.l.lvq.ConnectionString)
+            Return PersonUnit.GetPersonsWithUnits(False, personFilter, A.l.Connection.ConnectionString)
         End Get
     End Property
 End Class
@@ -299,7 +299,7 @@ Partial Class optMohasebeSharjMahane
     ''' </summary>
     Private ReadOnly Property gPersons As DataTable
         Get
-            Return Core.Access.Sql.Table(A.l.lvq.ConnectionString, "SELECT ID AS Id, Name AS GroupName FROM Persons ORDER BY ID")
+            Return Core.Access.Sql.Table(A.l.Connection.ConnectionString, "SELECT ID AS Id, Name AS GroupName FROM Persons ORDER BY ID")
         End Get
     End Property
 End Class

@@ -65,7 +65,7 @@ Public Class GroupSelector
                         Optional ByVal ExcludedGroupID As Integer = 0, Optional ByVal WithBlankItem As Boolean = False)
         Try
             If Not Me.DesignMode Then
-                Dim Groups As List(Of Zenrerix.Core.Access.Group) = Zenrerix.Core.Access.Groups.GetGroups(A.l.lvq.ConnectionString, ExcludedGroupID)
+                Dim Groups As List(Of Zenrerix.Core.Access.Group) = Zenrerix.Core.Access.Groups.GetGroups(A.l.Connection.ConnectionString, ExcludedGroupID)
                 Me.fGroupsCount = Groups.Count
 
                 If WithBlankItem Then

@@ -77,7 +77,7 @@ Public Class MultiCostKindSelector
 
             ' A kind whose CostTypeId falls outside 1 to 10 matches no Case below and is left out
             ' of the tree.
-            Dim CostKinds As List(Of CostKind) = Core.Access.CostKinds.GetCostKinds(0, "", "", 3, A.l.lvq.ConnectionString)
+            Dim CostKinds As List(Of CostKind) = Core.Access.CostKinds.GetCostKinds(0, "", "", 3, A.l.Connection.ConnectionString)
             For Each Kind As CostKind In CostKinds
                 Dim Path As String = ""
                 ' TopGroup "A", Group "B" and Title "C" give "A-->B-->C". An empty Group gives

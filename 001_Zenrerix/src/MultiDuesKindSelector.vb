@@ -74,7 +74,7 @@ Public Class MultiDuesKindSelector
             Dim nMisc As Integer = trlsDuesKinds.Nodes.Add(6, 0, "متفرقه").Id
 
 
-            Dim dueskinds = Zenrerix.Core.Access.DuesKinds.GetDuesKinds(, True, True, A.l.lvq.ConnectionString, "", "")
+            Dim dueskinds = Zenrerix.Core.Access.DuesKinds.GetDuesKinds(, True, True, A.l.Connection.ConnectionString, "", "")
             Dim title As String
             For Each dk As Zenrerix.Core.Access.DuesKind In dueskinds
                 title = ""

@@ -40,7 +40,7 @@ Public Class MultiPersonSelector
         Try
             If Me.DesignMode = False Then
                 ' The table is loaded once and cached globally; later calls reuse it.
-                If IsNothing(ApplicationStartUp.GlobalPersonsWithUnits) Then ApplicationStartUp.GlobalPersonsWithUnits = Global.Zenrerix.Core.Access.PersonUnit.GetPersonsWithUnits(False, "", A.l.lvq.ConnectionString, 0, 0, 0, False, PersonType.All, True, PersonType.All, True, False, 0, False)
+                If IsNothing(ApplicationStartUp.GlobalPersonsWithUnits) Then ApplicationStartUp.GlobalPersonsWithUnits = Global.Zenrerix.Core.Access.PersonUnit.GetPersonsWithUnits(False, "", A.l.Connection.ConnectionString, 0, 0, 0, False, PersonType.All, True, PersonType.All, True, False, 0, False)
                 ' Works on a copy so this grid's sorting or edits leave the shared cached table
                 ' untouched.
                 tblPersons = ApplicationStartUp.GlobalPersonsWithUnits.Copy

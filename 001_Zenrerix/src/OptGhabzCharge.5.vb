@@ -56,11 +56,11 @@ Partial Public Class optGhabzCharge
             Dim resultd As DialogResult = XtraMessageBox.Show(Configuration.i.hh(49244), Configuration.i.hh(32396), MessageBoxButtons.OK, MessageBoxIcon.Asterisk, MessageBoxDefaultButton.Button1)
             Exit Sub
         End If
-        ' The custom title is written only while its checkbox is on. lvz is then reloaded from the
+        ' The custom title is written only while its checkbox is on. LastReadSettings is then reloaded from the
         ' database so it matches before the bill is created.
         If chkUseCustomTitle.Checked Then
-          Settings.SetSettingValue(Configuration.i.hh(49303), Me.txtCustomTitle.Text, Configuration.k.UserId, Configuration.l.lvq.ConnectionString)
-          Configuration.l.lvz = Settings.GetAllSettingValues(Configuration.l.lvq.ConnectionString)
+          Settings.SetSettingValue(Configuration.i.hh(49303), Me.txtCustomTitle.Text, Configuration.k.UserId, Configuration.l.Connection.ConnectionString)
+          Configuration.l.LastReadSettings = Settings.GetAllSettingValues(Configuration.l.Connection.ConnectionString)
         End If
         bsp("")
     End Sub
@@ -75,87 +75,87 @@ Partial Public Class optGhabzCharge
             ' Each setting is read with a default. A default of hh(14471) makes the option on for
             ' a fresh install, and hh(14568) makes it off. Any stored text other than hh(14471)
             ' counts as off.
-            Dim str As String = Configuration.l.lwc(Configuration.i.hh(49356), Configuration.i.hh(14471))
+            Dim str As String = Configuration.l.SettingValue(Configuration.i.hh(49356), Configuration.i.hh(14471))
             If str = Configuration.i.hh(14471) Then tsDecreaseCashierFromDebit.IsOn = True Else tsDecreaseCashierFromDebit.IsOn = False
-            str = Configuration.l.lwc(Configuration.i.hh(49435), Configuration.i.hh(14568))
+            str = Configuration.l.SettingValue(Configuration.i.hh(49435), Configuration.i.hh(14568))
             If str = Configuration.i.hh(14471) Then tsWithEmptyUnits.IsOn = True Else tsWithEmptyUnits.IsOn = False
 
-            str = Configuration.l.lwc(Configuration.i.hh(49494), Configuration.i.hh(14568))
+            str = Configuration.l.SettingValue(Configuration.i.hh(49494), Configuration.i.hh(14568))
             If str = Configuration.i.hh(14471) Then chkUseCustomTitle.Checked = True Else chkUseCustomTitle.Checked = False
 
-            txtCustomTitle.Text = Configuration.l.lwc(Configuration.i.hh(49303), "")
+            txtCustomTitle.Text = Configuration.l.SettingValue(Configuration.i.hh(49303), "")
 
-            str = Configuration.l.lwc(Configuration.i.hh(49553), Configuration.i.hh(14471))
+            str = Configuration.l.SettingValue(Configuration.i.hh(49553), Configuration.i.hh(14471))
             If str = Configuration.i.hh(14471) Then tsPrintChargeCalcKind.IsOn = True Else tsPrintChargeCalcKind.IsOn = False
 
-            str = Configuration.l.lwc(Configuration.i.hh(49622), Configuration.i.hh(14471))
+            str = Configuration.l.SettingValue(Configuration.i.hh(49622), Configuration.i.hh(14471))
             If str = Configuration.i.hh(14471) Then tsPrintExpenseList.IsOn = True Else tsPrintExpenseList.IsOn = False
 
-            str = Configuration.l.lwc(Configuration.i.hh(49685), Configuration.i.hh(14568))
+            str = Configuration.l.SettingValue(Configuration.i.hh(49685), Configuration.i.hh(14568))
             If str = Configuration.i.hh(14471) Then tsPrintUnitAssets.IsOn = True Else tsPrintUnitAssets.IsOn = False
 
-            str = Configuration.l.lwc(Configuration.i.hh(49746), Configuration.i.hh(14471))
+            str = Configuration.l.SettingValue(Configuration.i.hh(49746), Configuration.i.hh(14471))
             If str = Configuration.i.hh(14471) Then chkDontPrintExpenseWhenIsZero.Checked = True Else chkDontPrintExpenseWhenIsZero.Checked = False
 
-            str = Configuration.l.lwc(Configuration.i.hh(49861), Configuration.i.hh(14471))
+            str = Configuration.l.SettingValue(Configuration.i.hh(49861), Configuration.i.hh(14471))
             If str = Configuration.i.hh(14471) Then chkPrintCostFullName.Checked = True Else chkPrintCostFullName.Checked = False
 
-            str = Configuration.l.lwc(Configuration.i.hh(49958), Configuration.i.hh(14568))
+            str = Configuration.l.SettingValue(Configuration.i.hh(49958), Configuration.i.hh(14568))
             If str = Configuration.i.hh(14471) Then chkPrintExpensePeriod.Checked = True Else chkPrintExpensePeriod.Checked = False
 
-            str = Configuration.l.lwc(Configuration.i.hh(50057), Configuration.i.hh(14471))
+            str = Configuration.l.SettingValue(Configuration.i.hh(50057), Configuration.i.hh(14471))
             If str = Configuration.i.hh(14471) Then chkSameCostsAsOne.Checked = True Else chkSameCostsAsOne.Checked = False
 
             ' The stored text is converted to an integer index, so it must be numeric and within
             ' the combo's item range.
-            cmbGroupExpensesBy.SelectedIndex = Configuration.l.lwc(Configuration.i.hh(50148), Configuration.i.hh(50241))
+            cmbGroupExpensesBy.SelectedIndex = Configuration.l.SettingValue(Configuration.i.hh(50148), Configuration.i.hh(50241))
 
-            str = Configuration.l.lwc(Configuration.i.hh(50244), Configuration.i.hh(14568))
+            str = Configuration.l.SettingValue(Configuration.i.hh(50244), Configuration.i.hh(14568))
             If str = Configuration.i.hh(14471) Then chkPrintCostComment.Checked = True Else chkPrintCostComment.Checked = False
 
-            str = Configuration.l.lwc(Configuration.i.hh(50307), Configuration.i.hh(14471))
+            str = Configuration.l.SettingValue(Configuration.i.hh(50307), Configuration.i.hh(14471))
             If str = Configuration.i.hh(14471) Then tsPrintDuesList.IsOn = True Else tsPrintDuesList.IsOn = False
 
-            str = Configuration.l.lwc(Configuration.i.hh(50364), Configuration.i.hh(14471))
+            str = Configuration.l.SettingValue(Configuration.i.hh(50364), Configuration.i.hh(14471))
             If str = Configuration.i.hh(14471) Then chkPrintJariDues.Checked = True Else chkPrintJariDues.Checked = False
 
-            str = Configuration.l.lwc(Configuration.i.hh(50433), Configuration.i.hh(14471))
+            str = Configuration.l.SettingValue(Configuration.i.hh(50433), Configuration.i.hh(14471))
             If str = Configuration.i.hh(14471) Then chkPrintOtherCharges.Checked = True Else chkPrintOtherCharges.Checked = False
 
 
-            str = Configuration.l.lwc(Configuration.i.hh(50498), Configuration.i.hh(14568))
+            str = Configuration.l.SettingValue(Configuration.i.hh(50498), Configuration.i.hh(14568))
             If str = Configuration.i.hh(14471) Then chkPrintDuesSeparately.Checked = True Else chkPrintDuesSeparately.Checked = False
 
 
-            str = Configuration.l.lwc(Configuration.i.hh(50567), Configuration.i.hh(14568))
+            str = Configuration.l.SettingValue(Configuration.i.hh(50567), Configuration.i.hh(14568))
             If str = Configuration.i.hh(14471) Then chkSeparatePersonsDues.Checked = True Else chkSeparatePersonsDues.Checked = False
 
-            str = Configuration.l.lwc(Configuration.i.hh(50636), Configuration.i.hh(14568))
+            str = Configuration.l.SettingValue(Configuration.i.hh(50636), Configuration.i.hh(14568))
             If str = Configuration.i.hh(14471) Then chkPrintOldDuesAsSummary.Checked = True Else chkPrintOldDuesAsSummary.Checked = False
 
-            str = Configuration.l.lwc(Configuration.i.hh(50709), Configuration.i.hh(14568))
+            str = Configuration.l.SettingValue(Configuration.i.hh(50709), Configuration.i.hh(14568))
             If str = Configuration.i.hh(14471) Then chkPrintDuesDeadlineDate.Checked = True Else chkPrintDuesDeadlineDate.Checked = False
 
-            str = Configuration.l.lwc(Configuration.i.hh(50782), Configuration.i.hh(14568))
+            str = Configuration.l.SettingValue(Configuration.i.hh(50782), Configuration.i.hh(14568))
             If str = Configuration.i.hh(14471) Then tsPrintIncomeList.IsOn = True Else tsPrintIncomeList.IsOn = False
 
-            str = Configuration.l.lwc(Configuration.i.hh(50843), Configuration.i.hh(14568))
+            str = Configuration.l.SettingValue(Configuration.i.hh(50843), Configuration.i.hh(14568))
             If str = Configuration.i.hh(14471) Then tsPrintDiscounts.IsOn = True Else tsPrintDiscounts.IsOn = False
 
-            str = Configuration.l.lwc(Configuration.i.hh(50902), Configuration.i.hh(14471))
+            str = Configuration.l.SettingValue(Configuration.i.hh(50902), Configuration.i.hh(14471))
             If str = Configuration.i.hh(14471) Then tsPrintComment.IsOn = True Else tsPrintComment.IsOn = False
 
             ' The list kind is stored as its index in text form, with "0" as the default.
-            cmbDueFor.SelectedIndex = Configuration.l.lwc(Configuration.i.hh(50957), CStr(0))
-            MemoExEditComment.Text = Configuration.l.lwc(Configuration.i.hh(47133), "")
+            cmbDueFor.SelectedIndex = Configuration.l.SettingValue(Configuration.i.hh(50957), CStr(0))
+            MemoExEditComment.Text = Configuration.l.SettingValue(Configuration.i.hh(47133), "")
 
-            str = Configuration.l.lwc(Configuration.i.hh(51000), Configuration.i.hh(14568))
+            str = Configuration.l.SettingValue(Configuration.i.hh(51000), Configuration.i.hh(14568))
             If str = Configuration.i.hh(14471) Then tsPrintEkhtar.IsOn = True Else tsPrintEkhtar.IsOn = False
-            str = Configuration.l.lwc(Configuration.i.hh(51053), Configuration.i.hh(14568))
+            str = Configuration.l.SettingValue(Configuration.i.hh(51053), Configuration.i.hh(14568))
             If str = Configuration.i.hh(14471) Then tsPrintOwnerInfo.IsOn = True Else tsPrintOwnerInfo.IsOn = False
-            MemoExEditEkhtar.Text = Configuration.l.lwc(Configuration.i.hh(51112), "")
-            CalcEditEkhtar.EditValue = Configuration.l.lwc(Configuration.i.hh(51149), Configuration.i.hh(7209))
-            str = Configuration.l.lwc(Configuration.i.hh(51190), Configuration.i.hh(14568))
+            MemoExEditEkhtar.Text = Configuration.l.SettingValue(Configuration.i.hh(51112), "")
+            CalcEditEkhtar.EditValue = Configuration.l.SettingValue(Configuration.i.hh(51149), Configuration.i.hh(7209))
+            str = Configuration.l.SettingValue(Configuration.i.hh(51190), Configuration.i.hh(14568))
             If str = Configuration.i.hh(14471) Then chkShowFormerlyPersonsDues.Checked = True Else chkShowFormerlyPersonsDues.Checked = False
 
         Me.GroupSelector1.LoadData(True, True, 0, False)
@@ -163,7 +163,7 @@ Partial Public Class optGhabzCharge
         ' str keeps this setting for the rest of Load, and the unit-preselection check further
         ' down depends on that. When it is on, the month list is replaced by twelve other names,
         ' dates come from HijriCalendar, and the person list (index 2) is forced.
-        str = Configuration.l.lwc(Configuration.i.hh(20497), Configuration.i.hh(14568))
+        str = Configuration.l.SettingValue(Configuration.i.hh(20497), Configuration.i.hh(14568))
         If str = Configuration.i.hh(14471) Then
             cmbMonth.Properties.Items.Clear()
             cmbMonth.Properties.Items.AddRange(New String() {Configuration.i.hh(51267), Configuration.i.hh(51276), Configuration.i.hh(51283), Configuration.i.hh(51304), Configuration.i.hh(51327), Configuration.i.hh(51352), Configuration.i.hh(51377), Configuration.i.hh(51384), Configuration.i.hh(51395), Configuration.i.hh(51406), Configuration.i.hh(51415), Configuration.i.hh(51434)})
@@ -172,7 +172,7 @@ Partial Public Class optGhabzCharge
 
         ' When no monthly charge is stored yet, year and month default to today. Otherwise they
         ' come from the last stored charge.
-        Dim lastinsertedchargeforyearmonthquery As String = Dues.GetLastInsertedMonthlyCharge(Configuration.l.lvq.ConnectionString)
+        Dim lastinsertedchargeforyearmonthquery As String = Dues.GetLastInsertedMonthlyCharge(Configuration.l.Connection.ConnectionString)
         If lastinsertedchargeforyearmonthquery = "" Then
             If str = Configuration.i.hh(14471) Then
                 Dim hcoSh As New Globalization.HijriCalendar
@@ -239,13 +239,13 @@ Partial Public Class optGhabzCharge
         lcgExpenseOptions.Enabled = Me.tsPrintExpenseList.IsOn
         If Me.LoadingSettings = False Then
             If Me.tsPrintExpenseList.IsOn Then
-                Settings.SetSettingValue(Configuration.i.hh(49622), Configuration.i.hh(14471), Configuration.k.UserId, Configuration.l.lvq.ConnectionString)
+                Settings.SetSettingValue(Configuration.i.hh(49622), Configuration.i.hh(14471), Configuration.k.UserId, Configuration.l.Connection.ConnectionString)
             Else
-                Settings.SetSettingValue(Configuration.i.hh(49622), Configuration.i.hh(14568), Configuration.k.UserId, Configuration.l.lvq.ConnectionString)
+                Settings.SetSettingValue(Configuration.i.hh(49622), Configuration.i.hh(14568), Configuration.k.UserId, Configuration.l.Connection.ConnectionString)
             End If
-            ' Every saved setting is followed by a full reload of lvz, so values read later come
+            ' Every saved setting is followed by a full reload of LastReadSettings, so values read later come
             ' from the database.
-            Configuration.l.lvz = Settings.GetAllSettingValues(Configuration.l.lvq.ConnectionString)
+            Configuration.l.LastReadSettings = Settings.GetAllSettingValues(Configuration.l.Connection.ConnectionString)
         End If
     End Sub
 
@@ -282,45 +282,45 @@ Partial Public Class optGhabzCharge
     Private Sub tsDecreaseCashierFromDebit_Toggled(sender As Object, e As EventArgs) Handles tsDecreaseCashierFromDebit.Toggled
         If Me.LoadingSettings = False Then
             If Me.tsDecreaseCashierFromDebit.IsOn = True Then
-                Settings.SetSettingValue(Configuration.i.hh(49356), Configuration.i.hh(14471), Configuration.k.UserId, Configuration.l.lvq.ConnectionString)
+                Settings.SetSettingValue(Configuration.i.hh(49356), Configuration.i.hh(14471), Configuration.k.UserId, Configuration.l.Connection.ConnectionString)
             Else
-                Settings.SetSettingValue(Configuration.i.hh(49356), Configuration.i.hh(14568), Configuration.k.UserId, Configuration.l.lvq.ConnectionString)
+                Settings.SetSettingValue(Configuration.i.hh(49356), Configuration.i.hh(14568), Configuration.k.UserId, Configuration.l.Connection.ConnectionString)
             End If
-            Configuration.l.lvz = Settings.GetAllSettingValues(Configuration.l.lvq.ConnectionString)
+            Configuration.l.LastReadSettings = Settings.GetAllSettingValues(Configuration.l.Connection.ConnectionString)
         End If
     End Sub
 
     Private Sub tsWithEmptyUnits_Toggled(sender As Object, e As EventArgs) Handles tsWithEmptyUnits.Toggled
         If Me.LoadingSettings = False Then
             If Me.tsWithEmptyUnits.IsOn = True Then
-                Settings.SetSettingValue(Configuration.i.hh(49435), Configuration.i.hh(14471), Configuration.k.UserId, Configuration.l.lvq.ConnectionString)
+                Settings.SetSettingValue(Configuration.i.hh(49435), Configuration.i.hh(14471), Configuration.k.UserId, Configuration.l.Connection.ConnectionString)
             Else
-                Settings.SetSettingValue(Configuration.i.hh(49435), Configuration.i.hh(14568), Configuration.k.UserId, Configuration.l.lvq.ConnectionString)
+                Settings.SetSettingValue(Configuration.i.hh(49435), Configuration.i.hh(14568), Configuration.k.UserId, Configuration.l.Connection.ConnectionString)
             End If
-            Configuration.l.lvz = Settings.GetAllSettingValues(Configuration.l.lvq.ConnectionString)
-            Configuration.l.lvz = Settings.GetAllSettingValues(Configuration.l.lvq.ConnectionString)
+            Configuration.l.LastReadSettings = Settings.GetAllSettingValues(Configuration.l.Connection.ConnectionString)
+            Configuration.l.LastReadSettings = Settings.GetAllSettingValues(Configuration.l.Connection.ConnectionString)
         End If
     End Sub
 
     Private Sub tsPrintIncomeList_Toggled(sender As Object, e As EventArgs) Handles tsPrintIncomeList.Toggled
         If Me.LoadingSettings = False Then
             If Me.tsPrintIncomeList.IsOn = True Then
-                Settings.SetSettingValue(Configuration.i.hh(50782), Configuration.i.hh(14471), Configuration.k.UserId, Configuration.l.lvq.ConnectionString)
+                Settings.SetSettingValue(Configuration.i.hh(50782), Configuration.i.hh(14471), Configuration.k.UserId, Configuration.l.Connection.ConnectionString)
             Else
-                Settings.SetSettingValue(Configuration.i.hh(50782), Configuration.i.hh(14568), Configuration.k.UserId, Configuration.l.lvq.ConnectionString)
+                Settings.SetSettingValue(Configuration.i.hh(50782), Configuration.i.hh(14568), Configuration.k.UserId, Configuration.l.Connection.ConnectionString)
             End If
-            Configuration.l.lvz = Settings.GetAllSettingValues(Configuration.l.lvq.ConnectionString)
+            Configuration.l.LastReadSettings = Settings.GetAllSettingValues(Configuration.l.Connection.ConnectionString)
         End If
     End Sub
 
     Private Sub tsPrintComment_Toggled(sender As Object, e As EventArgs) Handles tsPrintComment.Toggled
         If Me.LoadingSettings = False Then
             If Me.tsPrintComment.IsOn = True Then
-                Settings.SetSettingValue(Configuration.i.hh(50902), Configuration.i.hh(14471), Configuration.k.UserId, Configuration.l.lvq.ConnectionString)
+                Settings.SetSettingValue(Configuration.i.hh(50902), Configuration.i.hh(14471), Configuration.k.UserId, Configuration.l.Connection.ConnectionString)
             Else
-                Settings.SetSettingValue(Configuration.i.hh(50902), Configuration.i.hh(14568), Configuration.k.UserId, Configuration.l.lvq.ConnectionString)
+                Settings.SetSettingValue(Configuration.i.hh(50902), Configuration.i.hh(14568), Configuration.k.UserId, Configuration.l.Connection.ConnectionString)
             End If
-            Configuration.l.lvz = Settings.GetAllSettingValues(Configuration.l.lvq.ConnectionString)
+            Configuration.l.LastReadSettings = Settings.GetAllSettingValues(Configuration.l.Connection.ConnectionString)
         End If
         ' The comment group is enabled after the save check, so it also follows the value loaded
         ' in Load.
@@ -346,7 +346,7 @@ Partial Public Class optGhabzCharge
     ''' from running twice.
     ''' </summary>
     Private Sub cmbDueFor_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbDueFor.SelectedIndexChanged
-    Dim str As String = Configuration.l.lwc(Configuration.i.hh(20497), Configuration.i.hh(14568))
+    Dim str As String = Configuration.l.SettingValue(Configuration.i.hh(20497), Configuration.i.hh(14568))
     If str = Configuration.i.hh(14471) Then
       If Me.cmbDueFor.SelectedIndex = 0 Then
         Me.cmbDueFor.SelectedIndex = 2
@@ -375,30 +375,30 @@ Partial Public Class optGhabzCharge
     ' The chosen list kind is saved only outside Load, so the forced index 2 in Load is not
     ' written back.
     If Me.LoadingSettings = False Then
-        Settings.SetSettingValue(Configuration.i.hh(50957), CStr(Me.cmbDueFor.SelectedIndex), Configuration.k.UserId, Configuration.l.lvq.ConnectionString)
-        Configuration.l.lvz = Settings.GetAllSettingValues(Configuration.l.lvq.ConnectionString)
+        Settings.SetSettingValue(Configuration.i.hh(50957), CStr(Me.cmbDueFor.SelectedIndex), Configuration.k.UserId, Configuration.l.Connection.ConnectionString)
+        Configuration.l.LastReadSettings = Settings.GetAllSettingValues(Configuration.l.Connection.ConnectionString)
     End If
     End Sub
 
   Private Sub tsShowOwnerDuesForTenant_Toggled(sender As Object, e As EventArgs) Handles tsShowOwnerDuesForTenant.Toggled
     If Me.LoadingSettings = False Then
         If Me.tsShowOwnerDuesForTenant.IsOn = True Then
-            Settings.SetSettingValue(Configuration.i.hh(51558), Configuration.i.hh(14471), Configuration.k.UserId, Configuration.l.lvq.ConnectionString)
+            Settings.SetSettingValue(Configuration.i.hh(51558), Configuration.i.hh(14471), Configuration.k.UserId, Configuration.l.Connection.ConnectionString)
         Else
-            Settings.SetSettingValue(Configuration.i.hh(51558), Configuration.i.hh(14568), Configuration.k.UserId, Configuration.l.lvq.ConnectionString)
+            Settings.SetSettingValue(Configuration.i.hh(51558), Configuration.i.hh(14568), Configuration.k.UserId, Configuration.l.Connection.ConnectionString)
         End If
-        Configuration.l.lvz = Settings.GetAllSettingValues(Configuration.l.lvq.ConnectionString)
+        Configuration.l.LastReadSettings = Settings.GetAllSettingValues(Configuration.l.Connection.ConnectionString)
     End If
   End Sub
 
   Private Sub tsShowTenantDuesForOwner_Toggled(sender As Object, e As EventArgs) Handles tsShowTenantDuesForOwner.Toggled
     If Me.LoadingSettings = False Then
         If Me.tsShowTenantDuesForOwner.IsOn = True Then
-            Settings.SetSettingValue(Configuration.i.hh(51633), Configuration.i.hh(14471), Configuration.k.UserId, Configuration.l.lvq.ConnectionString)
+            Settings.SetSettingValue(Configuration.i.hh(51633), Configuration.i.hh(14471), Configuration.k.UserId, Configuration.l.Connection.ConnectionString)
         Else
-            Settings.SetSettingValue(Configuration.i.hh(51633), Configuration.i.hh(14568), Configuration.k.UserId, Configuration.l.lvq.ConnectionString)
+            Settings.SetSettingValue(Configuration.i.hh(51633), Configuration.i.hh(14568), Configuration.k.UserId, Configuration.l.Connection.ConnectionString)
         End If
-        Configuration.l.lvz = Settings.GetAllSettingValues(Configuration.l.lvq.ConnectionString)
+        Configuration.l.LastReadSettings = Settings.GetAllSettingValues(Configuration.l.Connection.ConnectionString)
     End If
   End Sub
 
@@ -406,22 +406,22 @@ Partial Public Class optGhabzCharge
         lcgDuesOptions.Enabled = Me.tsPrintDuesList.IsOn
         If Me.LoadingSettings = False Then
             If Me.tsPrintDuesList.IsOn Then
-                Settings.SetSettingValue(Configuration.i.hh(50307), Configuration.i.hh(14471), Configuration.k.UserId, Configuration.l.lvq.ConnectionString)
+                Settings.SetSettingValue(Configuration.i.hh(50307), Configuration.i.hh(14471), Configuration.k.UserId, Configuration.l.Connection.ConnectionString)
             Else
-                Settings.SetSettingValue(Configuration.i.hh(50307), Configuration.i.hh(14568), Configuration.k.UserId, Configuration.l.lvq.ConnectionString)
+                Settings.SetSettingValue(Configuration.i.hh(50307), Configuration.i.hh(14568), Configuration.k.UserId, Configuration.l.Connection.ConnectionString)
             End If
-            Configuration.l.lvz = Settings.GetAllSettingValues(Configuration.l.lvq.ConnectionString)
+            Configuration.l.LastReadSettings = Settings.GetAllSettingValues(Configuration.l.Connection.ConnectionString)
         End If
     End Sub
 
     Private Sub chkPrintDuesSeparately_CheckedChanged(sender As Object, e As EventArgs) Handles chkPrintDuesSeparately.CheckedChanged
         If Me.LoadingSettings = False Then
             If Me.chkPrintDuesSeparately.Checked Then
-                Settings.SetSettingValue(Configuration.i.hh(50498), Configuration.i.hh(14471), Configuration.k.UserId, Configuration.l.lvq.ConnectionString)
+                Settings.SetSettingValue(Configuration.i.hh(50498), Configuration.i.hh(14471), Configuration.k.UserId, Configuration.l.Connection.ConnectionString)
             Else
-                Settings.SetSettingValue(Configuration.i.hh(50498), Configuration.i.hh(14568), Configuration.k.UserId, Configuration.l.lvq.ConnectionString)
+                Settings.SetSettingValue(Configuration.i.hh(50498), Configuration.i.hh(14568), Configuration.k.UserId, Configuration.l.Connection.ConnectionString)
             End If
-            Configuration.l.lvz = Settings.GetAllSettingValues(Configuration.l.lvq.ConnectionString)
+            Configuration.l.LastReadSettings = Settings.GetAllSettingValues(Configuration.l.Connection.ConnectionString)
         End If
         ' This overrides the list-kind rule in cmbDueFor_SelectedIndexChanged until the list kind
         ' changes again.
@@ -431,33 +431,33 @@ Partial Public Class optGhabzCharge
   Private Sub chkPrintJariDues_CheckedChanged(sender As Object, e As EventArgs) Handles chkPrintJariDues.CheckedChanged
     If Me.LoadingSettings = False Then
         If Me.chkPrintJariDues.Checked Then
-            Settings.SetSettingValue(Configuration.i.hh(50364), Configuration.i.hh(14471), Configuration.k.UserId, Configuration.l.lvq.ConnectionString)
+            Settings.SetSettingValue(Configuration.i.hh(50364), Configuration.i.hh(14471), Configuration.k.UserId, Configuration.l.Connection.ConnectionString)
         Else
-            Settings.SetSettingValue(Configuration.i.hh(50364), Configuration.i.hh(14568), Configuration.k.UserId, Configuration.l.lvq.ConnectionString)
+            Settings.SetSettingValue(Configuration.i.hh(50364), Configuration.i.hh(14568), Configuration.k.UserId, Configuration.l.Connection.ConnectionString)
         End If
-        Configuration.l.lvz = Settings.GetAllSettingValues(Configuration.l.lvq.ConnectionString)
+        Configuration.l.LastReadSettings = Settings.GetAllSettingValues(Configuration.l.Connection.ConnectionString)
     End If
   End Sub
 
   Private Sub chkPrintOtherCharges_CheckedChanged(sender As Object, e As EventArgs) Handles chkPrintOtherCharges.CheckedChanged
     If Me.LoadingSettings = False Then
         If Me.chkPrintOtherCharges.Checked Then
-            Settings.SetSettingValue(Configuration.i.hh(50433), Configuration.i.hh(14471), Configuration.k.UserId, Configuration.l.lvq.ConnectionString)
+            Settings.SetSettingValue(Configuration.i.hh(50433), Configuration.i.hh(14471), Configuration.k.UserId, Configuration.l.Connection.ConnectionString)
         Else
-            Settings.SetSettingValue(Configuration.i.hh(50433), Configuration.i.hh(14568), Configuration.k.UserId, Configuration.l.lvq.ConnectionString)
+            Settings.SetSettingValue(Configuration.i.hh(50433), Configuration.i.hh(14568), Configuration.k.UserId, Configuration.l.Connection.ConnectionString)
         End If
-        Configuration.l.lvz = Settings.GetAllSettingValues(Configuration.l.lvq.ConnectionString)
+        Configuration.l.LastReadSettings = Settings.GetAllSettingValues(Configuration.l.Connection.ConnectionString)
     End If
   End Sub
 
   Private Sub tsPrintChargeCalcKind_Toggled(sender As Object, e As EventArgs) Handles tsPrintChargeCalcKind.Toggled
     If Me.LoadingSettings = False Then
         If Me.tsPrintChargeCalcKind.IsOn = True Then
-            Settings.SetSettingValue(Configuration.i.hh(49553), Configuration.i.hh(14471), Configuration.k.UserId, Configuration.l.lvq.ConnectionString)
+            Settings.SetSettingValue(Configuration.i.hh(49553), Configuration.i.hh(14471), Configuration.k.UserId, Configuration.l.Connection.ConnectionString)
         Else
-            Settings.SetSettingValue(Configuration.i.hh(49553), Configuration.i.hh(14568), Configuration.k.UserId, Configuration.l.lvq.ConnectionString)
+            Settings.SetSettingValue(Configuration.i.hh(49553), Configuration.i.hh(14568), Configuration.k.UserId, Configuration.l.Connection.ConnectionString)
         End If
-        Configuration.l.lvz = Settings.GetAllSettingValues(Configuration.l.lvq.ConnectionString)
+        Configuration.l.LastReadSettings = Settings.GetAllSettingValues(Configuration.l.Connection.ConnectionString)
     End If
   End Sub
 
@@ -474,8 +474,8 @@ Partial Public Class optGhabzCharge
   Private Sub MemoExEditComment_ButtonClick(sender As Object, e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles MemoExEditComment.ButtonClick
     If e.Button.Index = 0 Then
       Try
-          Settings.SetSettingValue(Configuration.i.hh(47133), Me.MemoExEditComment.Text, Configuration.k.UserId, Configuration.l.lvq.ConnectionString)
-          Configuration.l.lvz = Settings.GetAllSettingValues(Configuration.l.lvq.ConnectionString)
+          Settings.SetSettingValue(Configuration.i.hh(47133), Me.MemoExEditComment.Text, Configuration.k.UserId, Configuration.l.Connection.ConnectionString)
+          Configuration.l.LastReadSettings = Settings.GetAllSettingValues(Configuration.l.Connection.ConnectionString)
         Dim u As DialogResult = XtraMessageBox.Show(Configuration.i.hh(51708), Configuration.i.hh(51755), MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
       Catch ex As Exception
         Dim uxe As DialogResult = XtraMessageBox.Show(String.Format(Configuration.i.hh(1811), Configuration.i.hh(1922), ex.Message), Configuration.i.hh(1927), MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
@@ -486,25 +486,25 @@ Partial Public Class optGhabzCharge
   Private Sub tsPrintEkhtar_Toggled(sender As Object, e As EventArgs) Handles tsPrintEkhtar.Toggled
     If Me.LoadingSettings = False Then
         If Me.tsPrintEkhtar.IsOn = True Then
-            Settings.SetSettingValue(Configuration.i.hh(51000), Configuration.i.hh(14471), Configuration.k.UserId, Configuration.l.lvq.ConnectionString)
+            Settings.SetSettingValue(Configuration.i.hh(51000), Configuration.i.hh(14471), Configuration.k.UserId, Configuration.l.Connection.ConnectionString)
         Else
-            Settings.SetSettingValue(Configuration.i.hh(51000), Configuration.i.hh(14568), Configuration.k.UserId, Configuration.l.lvq.ConnectionString)
+            Settings.SetSettingValue(Configuration.i.hh(51000), Configuration.i.hh(14568), Configuration.k.UserId, Configuration.l.Connection.ConnectionString)
         End If
-        Configuration.l.lvz = Settings.GetAllSettingValues(Configuration.l.lvq.ConnectionString)
+        Configuration.l.LastReadSettings = Settings.GetAllSettingValues(Configuration.l.Connection.ConnectionString)
     End If
     ' The group follows the switch in every case, including the value set during Load.
     lcgPrintEkhtar.Enabled = Me.tsPrintEkhtar.IsOn
   End Sub
 
   ''' <summary>
-  ''' The warning text and the number are saved together, then lvz is reloaded once. If the first
+  ''' The warning text and the number are saved together, then LastReadSettings is reloaded once. If the first
   ''' write succeeds and a later step throws, the text stays saved while the error is shown.
   ''' </summary>
   Private Sub btnSaveEkhtar_Click(sender As Object, e As EventArgs) Handles btnSaveEkhtar.Click
     Try
-        Settings.SetSettingValue(Configuration.i.hh(51112), Me.MemoExEditEkhtar.Text, Configuration.k.UserId, Configuration.l.lvq.ConnectionString)
-        Settings.SetSettingValue(Configuration.i.hh(51149), CStr(Me.CalcEditEkhtar.EditValue), Configuration.k.UserId, Configuration.l.lvq.ConnectionString)
-        Configuration.l.lvz = Settings.GetAllSettingValues(Configuration.l.lvq.ConnectionString)
+        Settings.SetSettingValue(Configuration.i.hh(51112), Me.MemoExEditEkhtar.Text, Configuration.k.UserId, Configuration.l.Connection.ConnectionString)
+        Settings.SetSettingValue(Configuration.i.hh(51149), CStr(Me.CalcEditEkhtar.EditValue), Configuration.k.UserId, Configuration.l.Connection.ConnectionString)
+        Configuration.l.LastReadSettings = Settings.GetAllSettingValues(Configuration.l.Connection.ConnectionString)
         Dim u As DialogResult = XtraMessageBox.Show(Configuration.i.hh(51766), Configuration.i.hh(51755), MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
     Catch ex As Exception
         Dim uxe As DialogResult = XtraMessageBox.Show(String.Format(Configuration.i.hh(1811), Configuration.i.hh(1922), ex.Message), Configuration.i.hh(1927), MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
@@ -514,22 +514,22 @@ Partial Public Class optGhabzCharge
   Private Sub tsPrintOwnerInfo_Toggled(sender As Object, e As EventArgs) Handles tsPrintOwnerInfo.Toggled
     If Me.LoadingSettings = False Then
         If Me.tsPrintOwnerInfo.IsOn = True Then
-            Settings.SetSettingValue(Configuration.i.hh(51053), Configuration.i.hh(14471), Configuration.k.UserId, Configuration.l.lvq.ConnectionString)
+            Settings.SetSettingValue(Configuration.i.hh(51053), Configuration.i.hh(14471), Configuration.k.UserId, Configuration.l.Connection.ConnectionString)
         Else
-            Settings.SetSettingValue(Configuration.i.hh(51053), Configuration.i.hh(14568), Configuration.k.UserId, Configuration.l.lvq.ConnectionString)
+            Settings.SetSettingValue(Configuration.i.hh(51053), Configuration.i.hh(14568), Configuration.k.UserId, Configuration.l.Connection.ConnectionString)
         End If
-        Configuration.l.lvz = Settings.GetAllSettingValues(Configuration.l.lvq.ConnectionString)
+        Configuration.l.LastReadSettings = Settings.GetAllSettingValues(Configuration.l.Connection.ConnectionString)
     End If
   End Sub
 
   Private Sub chkPrintOldDuesAsSummary_CheckedChanged(sender As Object, e As EventArgs) Handles chkPrintOldDuesAsSummary.CheckedChanged
     If Me.LoadingSettings = False Then
         If Me.chkPrintOldDuesAsSummary.Checked Then
-            Settings.SetSettingValue(Configuration.i.hh(50636), Configuration.i.hh(14471), Configuration.k.UserId, Configuration.l.lvq.ConnectionString)
+            Settings.SetSettingValue(Configuration.i.hh(50636), Configuration.i.hh(14471), Configuration.k.UserId, Configuration.l.Connection.ConnectionString)
         Else
-            Settings.SetSettingValue(Configuration.i.hh(50636), Configuration.i.hh(14568), Configuration.k.UserId, Configuration.l.lvq.ConnectionString)
+            Settings.SetSettingValue(Configuration.i.hh(50636), Configuration.i.hh(14568), Configuration.k.UserId, Configuration.l.Connection.ConnectionString)
         End If
-        Configuration.l.lvz = Settings.GetAllSettingValues(Configuration.l.lvq.ConnectionString)
+        Configuration.l.LastReadSettings = Settings.GetAllSettingValues(Configuration.l.Connection.ConnectionString)
     End If
   End Sub
 

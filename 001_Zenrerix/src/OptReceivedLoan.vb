@@ -29,7 +29,7 @@ Public Class optReceivedLoan
     End Sub
 
     Private Sub btnPrint_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnPrint.Click
-        A.l.lwb(grdReceivedLoans, "ليست وام های دریافتی", 100, False)
+        A.l.ShowPrintPreview(grdReceivedLoans, "ليست وام های دریافتی", 100, False)
     End Sub
 
     Private Sub btnDelete_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnDelete.Click

@@ -12,7 +12,7 @@ Imports DevExpress.XtraEditors.Controls
 ''' </summary>
 Partial Friend NotInheritable Class mSession
     Public Shared Function SelectedBranchDBLevel() As String
-        Return If(A.l.lwc(A.i.hh(93055), "") = A.i.hh(14471), "2", "1")
+        Return If(A.l.SettingValue(A.i.hh(93055), "") = A.i.hh(14471), "2", "1")
     End Function
 End Class
 

@@ -35,7 +35,7 @@ Friend NotInheritable Class AppEntity
 
     Public Shared Property Persons As DataTable
         Get
-            If _persons Is Nothing Then _persons = Core.Access.Persons.GetPersons(A.l.lvq.ConnectionString)
+            If _persons Is Nothing Then _persons = Core.Access.Persons.GetPersons(A.l.Connection.ConnectionString)
             Return _persons
         End Get
         Set(ByVal value As DataTable)

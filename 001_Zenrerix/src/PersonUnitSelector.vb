@@ -53,7 +53,7 @@ Public Class PersonUnitSelector
     Public Sub LoadData(ByVal PersonId As Integer)
         Try
             If Not DesignMode Then
-                _dtPersonUnits = PersonUnit.GetUnitsOfPerson(PersonId, A.l.lvq.ConnectionString, 0, False)
+                _dtPersonUnits = PersonUnit.GetUnitsOfPerson(PersonId, A.l.Connection.ConnectionString, 0, False)
                 SearchLookUpEditPersonUnit.Properties.DataSource = _dtPersonUnits
                 GridViewPersonUnits.BestFitColumns()
 

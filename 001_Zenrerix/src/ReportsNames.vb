@@ -11,7 +11,7 @@ Imports Zenrerix.Core
 ''' </summary>
 Friend NotInheritable Class InformationResources
     Public Shared Function GetResourceValue(ByVal key As String, ByVal defaultValue As String) As String
-        Return A.l.lwc(key, defaultValue)
+        Return A.l.SettingValue(key, defaultValue)
     End Function
 End Class
 
@@ -173,7 +173,7 @@ Partial Class rptResidenceChanges
     Private NotInheritable Class DS_Settings
         Public Shared ReadOnly Property pSource_Persons As DataTable
             Get
-                Return Core.Access.Sql.Table(A.l.lvq.ConnectionString, "SELECT p.ID, p.Name AS LastName, EXISTS (SELECT 1 FROM PersonUnit WHERE PersonID = p.ID AND IsOwner = 1) AS IsOwner, " &
+                Return Core.Access.Sql.Table(A.l.Connection.ConnectionString, "SELECT p.ID, p.Name AS LastName, EXISTS (SELECT 1 FROM PersonUnit WHERE PersonID = p.ID AND IsOwner = 1) AS IsOwner, " &
                                              "EXISTS (SELECT 1 FROM PersonUnit WHERE PersonID = p.ID AND IsOwner = 0) AS IsTenant FROM Persons p ORDER BY p.Name")
             End Get
         End Property
@@ -325,7 +325,7 @@ Partial Friend NotInheritable Class App
     ''' </summary>
     Public Shared ReadOnly Property DuesForList As DataTable
         Get
-            Return Core.Access.Sql.Table(A.l.lvq.ConnectionString, "SELECT ID, Name AS FullName FROM Persons ORDER BY Name")
+            Return Core.Access.Sql.Table(A.l.Connection.ConnectionString, "SELECT ID, Name AS FullName FROM Persons ORDER BY Name")
         End Get
     End Property
 End Class
@@ -411,7 +411,7 @@ Partial Class rptPerson
     Private ReadOnly _LogoPath As String = A.k.ProgramFolder & IO.Path.DirectorySeparatorChar
 
     Private Shared Function GetConnectionProperty(ByVal key As String, ByVal defaultValue As String) As String
-        Return A.l.lwc(key, defaultValue)
+        Return A.l.SettingValue(key, defaultValue)
     End Function
 End Class
 
@@ -473,7 +473,7 @@ End Class
 ''' them), its setting keys, error box and the logo's folder.
 ''' </summary>
 Partial Class rptBedehiVahedha
-    Private ReadOnly LOC As OleDb.OleDbConnection = A.l.lvq
+    Private ReadOnly LOC As OleDb.OleDbConnection = A.l.Connection
     Private ReadOnly ApplicationDataPath As String = A.k.ProgramFolder & IO.Path.DirectorySeparatorChar
     Private ReadOnly MessageErrorToolString As String = A.i.hh(1811)
     Private ReadOnly MessageErrorTitleString As String = A.i.hh(1927)
@@ -572,7 +572,7 @@ Partial Class rptHazinehSahmeVahedha
 
     Private ReadOnly Property AllPersons As DataTable
         Get
-            Return Core.Access.Sql.Table(A.l.lvq.ConnectionString, "SELECT ID AS Id, Name AS PaymentOrPerson FROM Persons ORDER BY Name")
+            Return Core.Access.Sql.Table(A.l.Connection.ConnectionString, "SELECT ID AS Id, Name AS PaymentOrPerson FROM Persons ORDER BY Name")
         End Get
     End Property
 End Class
@@ -624,7 +624,7 @@ Partial Friend NotInheritable Class Globals
     ''' The first value the SQL gives, or defaultValue when it gives none.
     ''' </summary>
     Public Shared Function GetScalar(ByVal text As String, ByVal defaultValue As Object) As Object
-        Dim value As Object = Core.Access.Sql.Scalar(A.l.lvq.ConnectionString, text)
+        Dim value As Object = Core.Access.Sql.Scalar(A.l.Connection.ConnectionString, text)
         Return If(value Is Nothing OrElse IsDBNull(value), defaultValue, value)
     End Function
 End Class

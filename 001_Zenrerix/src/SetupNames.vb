@@ -3,7 +3,7 @@ Imports System.Runtime.CompilerServices
 
 ' The names the settings and setup forms use under holders of their own and that none of them
 ' declares: their messages, the names of the settings they keep, and their own names for the
-' shared plumbing (the connection A.l.lvq, the user logged in A.k.UserId).
+' shared plumbing (the connection A.l.Connection, the user logged in A.k.UserId).
 
 ''' <summary>
 ''' The title of a cost type (Core's GetTitle), for the forms of the root namespace.
@@ -62,7 +62,7 @@ End Class
 
 Partial Class mngUnitsInvolvedWithExpenseType
     Private NotInheritable Class DataConnections
-        Public Shared ReadOnly FinancialDB As OleDbConnection = A.l.lvq
+        Public Shared ReadOnly FinancialDB As OleDbConnection = A.l.Connection
     End Class
 
     Private NotInheritable Class ZenrerixMessages

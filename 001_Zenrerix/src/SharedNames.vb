@@ -2,10 +2,10 @@ Imports System.Data.OleDb
 Imports Zenrerix.Core.Access
 
 ' The program's shared plumbing under the other names its files give it: the connection
-' (A.l.lvq), the setting reader (A.l.lwc) and writer (Settings.SetSettingValue), the settings a
+' (A.l.Connection), the setting reader (A.l.SettingValue) and writer (Settings.SetSettingValue), the settings a
 ' form last read back, the user logged in (A.k.UserId) and his role (A.k.UserRole), the program's folder
 ' (A.k.ProgramFolder), the yes and no values a setting holds, the print preview of a grid or a chart
-' (A.l.lwb) and the helper that runs a change of a control on the control's thread.
+' (A.l.ShowPrintPreview) and the helper that runs a change of a control on the control's thread.
 
 ''' <summary>
 ''' The names a file uses bare.
@@ -13,63 +13,62 @@ Imports Zenrerix.Core.Access
 Friend Module SharedNames
 
 #Region " The connection "
-    Public ReadOnly AccessCon As OleDbConnection = A.l.lvq
-    Public ReadOnly AccessConnection As OleDbConnection = A.l.lvq
-    Public ReadOnly ActiveDatabase As OleDbConnection = A.l.lvq
-    Public ReadOnly AppConnection As OleDbConnection = A.l.lvq
-    Public ReadOnly CentericConfig As OleDbConnection = A.l.lvq
-    Public ReadOnly ConnAcc As OleDbConnection = A.l.lvq
-    Public ReadOnly ConnStr As OleDbConnection = A.l.lvq
-    Public ReadOnly Connection As OleDbConnection = A.l.lvq
-    Public ReadOnly ConnectionStringAccessDB As OleDbConnection = A.l.lvq
-    Public ReadOnly CurrentAppConfig As OleDbConnection = A.l.lvq
-    Public ReadOnly CurrentDB As OleDbConnection = A.l.lvq
-    Public ReadOnly CurrentDBSpecific As OleDbConnection = A.l.lvq
-    Public ReadOnly CurrentDatabase As OleDbConnection = A.l.lvq
-    Public ReadOnly CurrentGlobalSettings As OleDbConnection = A.l.lvq
-    Public ReadOnly DAO As OleDbConnection = A.l.lvq
-    Public ReadOnly DBCon As OleDbConnection = A.l.lvq
-    Public ReadOnly DBConnection As OleDbConnection = A.l.lvq
-    Public ReadOnly DBContext As OleDbConnection = A.l.lvq
-    Public ReadOnly DBSpecify As OleDbConnection = A.l.lvq
-    Public ReadOnly DBUtil As OleDbConnection = A.l.lvq
-    Public ReadOnly DataBaseConection As OleDbConnection = A.l.lvq
-    Public ReadOnly DataConnection As OleDbConnection = A.l.lvq
-    Public ReadOnly DatabaseConnection As OleDbConnection = A.l.lvq
-    Public ReadOnly DefaultDbOption As OleDbConnection = A.l.lvq
-    Public ReadOnly FppData As OleDbConnection = A.l.lvq
-    Public ReadOnly GetConnection As OleDbConnection = A.l.lvq
-    Public ReadOnly LayoutConstants As OleDbConnection = A.l.lvq
-    Public ReadOnly LocalSettings As OleDbConnection = A.l.lvq
-    Public ReadOnly MainConnection As OleDbConnection = A.l.lvq
-    Public ReadOnly MyDBLayer As OleDbConnection = A.l.lvq
-    Public ReadOnly PackageConfig As OleDbConnection = A.l.lvq
-    Public ReadOnly ProjectStartUp As OleDbConnection = A.l.lvq
-    Public ReadOnly SQLConnString As OleDbConnection = A.l.lvq
-    Public ReadOnly SQLServerConnectionString As OleDbConnection = A.l.lvq
-    Public ReadOnly StrCon As OleDbConnection = A.l.lvq
-    Public ReadOnly SysConnection As OleDbConnection = A.l.lvq
-    Public ReadOnly SystemData As OleDbConnection = A.l.lvq
-    Public ReadOnly _CoreDALAccessLayerDB As OleDbConnection = A.l.lvq
-    Public _CurrentDB As OleDbConnection = A.l.lvq
-    Public ReadOnly _LocalSettings As OleDbConnection = A.l.lvq
-    Public ReadOnly _OptNama As OleDbConnection = A.l.lvq
-    Public ReadOnly clsMain As OleDbConnection = A.l.lvq
-    Public ReadOnly cnn As OleDbConnection = A.l.lvq
-    Public ReadOnly constring As OleDbConnection = A.l.lvq
-    Public ReadOnly gAboutSoftware As OleDbConnection = A.l.lvq
-    Public ReadOnly gAccessConnection As OleDbConnection = A.l.lvq
-    Public ReadOnly gConn As OleDbConnection = A.l.lvq
-    Public ReadOnly gConnection As OleDbConnection = A.l.lvq
-    Public ReadOnly gCoreDB As OleDbConnection = A.l.lvq
-    Public ReadOnly g_Connection As OleDbConnection = A.l.lvq
-    Public ReadOnly gcon As OleDbConnection = A.l.lvq
-    Public ReadOnly lco As OleDbConnection = A.l.lvq
-    Public ReadOnly lstCon As OleDbConnection = A.l.lvq
-    Public ReadOnly lvq As OleDbConnection = A.l.lvq
-    Public ReadOnly m_objApplicationInfo As OleDbConnection = A.l.lvq
-    Public ReadOnly myConnection As OleDbConnection = A.l.lvq
-    Public ReadOnly userContentDB As OleDbConnection = A.l.lvq
+    Public ReadOnly AccessCon As OleDbConnection = A.l.Connection
+    Public ReadOnly AccessConnection As OleDbConnection = A.l.Connection
+    Public ReadOnly ActiveDatabase As OleDbConnection = A.l.Connection
+    Public ReadOnly AppConnection As OleDbConnection = A.l.Connection
+    Public ReadOnly CentericConfig As OleDbConnection = A.l.Connection
+    Public ReadOnly ConnAcc As OleDbConnection = A.l.Connection
+    Public ReadOnly ConnStr As OleDbConnection = A.l.Connection
+    Public ReadOnly Connection As OleDbConnection = A.l.Connection
+    Public ReadOnly ConnectionStringAccessDB As OleDbConnection = A.l.Connection
+    Public ReadOnly CurrentAppConfig As OleDbConnection = A.l.Connection
+    Public ReadOnly CurrentDB As OleDbConnection = A.l.Connection
+    Public ReadOnly CurrentDBSpecific As OleDbConnection = A.l.Connection
+    Public ReadOnly CurrentDatabase As OleDbConnection = A.l.Connection
+    Public ReadOnly CurrentGlobalSettings As OleDbConnection = A.l.Connection
+    Public ReadOnly DAO As OleDbConnection = A.l.Connection
+    Public ReadOnly DBCon As OleDbConnection = A.l.Connection
+    Public ReadOnly DBConnection As OleDbConnection = A.l.Connection
+    Public ReadOnly DBContext As OleDbConnection = A.l.Connection
+    Public ReadOnly DBSpecify As OleDbConnection = A.l.Connection
+    Public ReadOnly DBUtil As OleDbConnection = A.l.Connection
+    Public ReadOnly DataBaseConection As OleDbConnection = A.l.Connection
+    Public ReadOnly DataConnection As OleDbConnection = A.l.Connection
+    Public ReadOnly DatabaseConnection As OleDbConnection = A.l.Connection
+    Public ReadOnly DefaultDbOption As OleDbConnection = A.l.Connection
+    Public ReadOnly FppData As OleDbConnection = A.l.Connection
+    Public ReadOnly GetConnection As OleDbConnection = A.l.Connection
+    Public ReadOnly LayoutConstants As OleDbConnection = A.l.Connection
+    Public ReadOnly LocalSettings As OleDbConnection = A.l.Connection
+    Public ReadOnly MainConnection As OleDbConnection = A.l.Connection
+    Public ReadOnly MyDBLayer As OleDbConnection = A.l.Connection
+    Public ReadOnly PackageConfig As OleDbConnection = A.l.Connection
+    Public ReadOnly ProjectStartUp As OleDbConnection = A.l.Connection
+    Public ReadOnly SQLConnString As OleDbConnection = A.l.Connection
+    Public ReadOnly SQLServerConnectionString As OleDbConnection = A.l.Connection
+    Public ReadOnly StrCon As OleDbConnection = A.l.Connection
+    Public ReadOnly SysConnection As OleDbConnection = A.l.Connection
+    Public ReadOnly SystemData As OleDbConnection = A.l.Connection
+    Public ReadOnly _CoreDALAccessLayerDB As OleDbConnection = A.l.Connection
+    Public _CurrentDB As OleDbConnection = A.l.Connection
+    Public ReadOnly _LocalSettings As OleDbConnection = A.l.Connection
+    Public ReadOnly _OptNama As OleDbConnection = A.l.Connection
+    Public ReadOnly clsMain As OleDbConnection = A.l.Connection
+    Public ReadOnly cnn As OleDbConnection = A.l.Connection
+    Public ReadOnly constring As OleDbConnection = A.l.Connection
+    Public ReadOnly gAboutSoftware As OleDbConnection = A.l.Connection
+    Public ReadOnly gAccessConnection As OleDbConnection = A.l.Connection
+    Public ReadOnly gConn As OleDbConnection = A.l.Connection
+    Public ReadOnly gConnection As OleDbConnection = A.l.Connection
+    Public ReadOnly gCoreDB As OleDbConnection = A.l.Connection
+    Public ReadOnly g_Connection As OleDbConnection = A.l.Connection
+    Public ReadOnly gcon As OleDbConnection = A.l.Connection
+    Public ReadOnly lco As OleDbConnection = A.l.Connection
+    Public ReadOnly lstCon As OleDbConnection = A.l.Connection
+    Public ReadOnly m_objApplicationInfo As OleDbConnection = A.l.Connection
+    Public ReadOnly myConnection As OleDbConnection = A.l.Connection
+    Public ReadOnly userContentDB As OleDbConnection = A.l.Connection
 #End Region
 
 #Region " The settings a form last read back "
@@ -86,58 +85,58 @@ Friend Module SharedNames
 
 #Region " The setting reader and writer "
     Public Function GetSettingValue(ByVal key As String, ByVal defaultValue As String) As String
-        Return A.l.lwc(key, defaultValue)
+        Return A.l.SettingValue(key, defaultValue)
     End Function
 
     Public Function GetSetting(ByVal key As String, Optional ByVal defaultValue As String = "") As String
-        Return A.l.lwc(key, defaultValue)
+        Return A.l.SettingValue(key, defaultValue)
     End Function
 
     Public Function GetAppSetting(ByVal key As String, ByVal defaultValue As String) As String
-        Return A.l.lwc(key, defaultValue)
+        Return A.l.SettingValue(key, defaultValue)
     End Function
 
     Public Function GetAppSettingValue(ByVal key As String, ByVal defaultValue As String) As String
-        Return A.l.lwc(key, defaultValue)
+        Return A.l.SettingValue(key, defaultValue)
     End Function
 
     Public Function GetCachedSettingValue(ByVal key As String, ByVal defaultValue As String) As String
-        Return A.l.lwc(key, defaultValue)
+        Return A.l.SettingValue(key, defaultValue)
     End Function
 
     Public Function GetLocalSettingValue(ByVal key As String, ByVal defaultValue As String) As String
-        Return A.l.lwc(key, defaultValue)
+        Return A.l.SettingValue(key, defaultValue)
     End Function
 
     Public Function LoadSetting(ByVal key As String, ByVal defaultValue As String) As String
-        Return A.l.lwc(key, defaultValue)
+        Return A.l.SettingValue(key, defaultValue)
     End Function
 
     Public Function Q_String(ByVal key As String, ByVal defaultValue As String) As String
-        Return A.l.lwc(key, defaultValue)
+        Return A.l.SettingValue(key, defaultValue)
     End Function
 
     Public Function ReadAppSettingValue(ByVal key As String, ByVal defaultValue As String) As String
-        Return A.l.lwc(key, defaultValue)
+        Return A.l.SettingValue(key, defaultValue)
     End Function
 
     Public Function ReadSetting(ByVal key As String, ByVal defaultValue As String) As String
-        Return A.l.lwc(key, defaultValue)
+        Return A.l.SettingValue(key, defaultValue)
     End Function
 
     Public Function _GetSetting(ByVal key As String, ByVal defaultValue As String) As String
-        Return A.l.lwc(key, defaultValue)
+        Return A.l.SettingValue(key, defaultValue)
     End Function
 
     Public Function getCorrectSetting(ByVal key As String, ByVal defaultValue As String) As String
-        Return A.l.lwc(key, defaultValue)
+        Return A.l.SettingValue(key, defaultValue)
     End Function
 
     ''' <summary>
     ''' Stores a setting under the user logged in.
     ''' </summary>
     Public Sub SetLocalSettingValue(ByVal key As String, ByVal value As String)
-        Settings.SetSettingValue(key, value, A.k.UserId, A.l.lvq.ConnectionString)
+        Settings.SetSettingValue(key, value, A.k.UserId, A.l.Connection.ConnectionString)
     End Sub
 #End Region
 
@@ -255,27 +254,27 @@ Friend Module SharedNames
 
 #Region " A grid's or a chart's print preview "
     Public Sub ExporGridVie2Excel(ByVal control As Control, ByVal title As String, ByVal scale As Integer, ByVal landscape As Boolean)
-        A.l.lwb(control, title, scale, landscape)
+        A.l.ShowPrintPreview(control, title, scale, landscape)
     End Sub
 
     Public Sub LoadResultDirect2GRID(ByVal control As Control, ByVal title As String, ByVal scale As Integer, ByVal landscape As Boolean)
-        A.l.lwb(control, title, scale, landscape)
+        A.l.ShowPrintPreview(control, title, scale, landscape)
     End Sub
 
     Public Sub PrintControl(ByVal control As Control, ByVal title As String, ByVal scale As Integer, ByVal landscape As Boolean)
-        A.l.lwb(control, title, scale, landscape)
+        A.l.ShowPrintPreview(control, title, scale, landscape)
     End Sub
 
     Public Sub PrintGrid(ByVal control As Control, ByVal title As String, ByVal scale As Integer, ByVal landscape As Boolean)
-        A.l.lwb(control, title, scale, landscape)
+        A.l.ShowPrintPreview(control, title, scale, landscape)
     End Sub
 
     Public Sub PrintGridControl(ByVal control As Control, ByVal title As String, ByVal scale As Integer, ByVal landscape As Boolean)
-        A.l.lwb(control, title, scale, landscape)
+        A.l.ShowPrintPreview(control, title, scale, landscape)
     End Sub
 
     Public Sub SaveAsPicture(ByVal control As Control, ByVal title As String, ByVal scale As Integer, ByVal landscape As Boolean)
-        A.l.lwb(control, title, scale, landscape)
+        A.l.ShowPrintPreview(control, title, scale, landscape)
     End Sub
 #End Region
 
@@ -314,7 +313,7 @@ End Module
 Partial Friend NotInheritable Class AccessSettings
     Public Shared ReadOnly Property ConnectionString As String
         Get
-            Return A.l.lvq.ConnectionString
+            Return A.l.Connection.ConnectionString
         End Get
     End Property
 
@@ -328,27 +327,27 @@ End Class
 Partial Friend Class acfg1
     Public Shared ReadOnly Property ConnectionString As String
         Get
-            Return A.l.lvq.ConnectionString
+            Return A.l.Connection.ConnectionString
         End Get
     End Property
 End Class
 
 Partial Friend NotInheritable Class App
-    Public Shared ReadOnly DBConnection As OleDbConnection = A.l.lvq
+    Public Shared ReadOnly DBConnection As OleDbConnection = A.l.Connection
 
     Public Shared Function GetSettingValue(ByVal key As String, ByVal defaultValue As String) As String
-        Return A.l.lwc(key, defaultValue)
+        Return A.l.SettingValue(key, defaultValue)
     End Function
 End Class
 
-Partial Friend NotInheritable Class AppConfig : Public Shared ReadOnly Connection As OleDbConnection = A.l.lvq : End Class
+Partial Friend NotInheritable Class AppConfig : Public Shared ReadOnly Connection As OleDbConnection = A.l.Connection : End Class
 
 Partial Friend NotInheritable Class AppGlobals
-    Public Shared ReadOnly Connection As OleDbConnection = A.l.lvq
-    Public Shared ReadOnly MainAdapter As OleDbConnection = A.l.lvq
+    Public Shared ReadOnly Connection As OleDbConnection = A.l.Connection
+    Public Shared ReadOnly MainAdapter As OleDbConnection = A.l.Connection
 End Class
 
-Partial Friend NotInheritable Class AppMainForm : Public Shared ReadOnly ApplicationConnection As OleDbConnection = A.l.lvq : End Class
+Partial Friend NotInheritable Class AppMainForm : Public Shared ReadOnly ApplicationConnection As OleDbConnection = A.l.Connection : End Class
 
 Partial Friend NotInheritable Class AppSession
     Public Shared ReadOnly Property CurrentUser As Integer
@@ -359,26 +358,26 @@ Partial Friend NotInheritable Class AppSession
 End Class
 
 Partial Friend NotInheritable Class AppSettings
-    Public Shared ReadOnly AppConn As OleDbConnection = A.l.lvq
-    Public Shared ReadOnly Connection As OleDbConnection = A.l.lvq
+    Public Shared ReadOnly AppConn As OleDbConnection = A.l.Connection
+    Public Shared ReadOnly Connection As OleDbConnection = A.l.Connection
     Public Shared SystemSettingValues As DataTable
 
     Public Shared ReadOnly Property ConnectionString As String
         Get
-            Return A.l.lvq.ConnectionString
+            Return A.l.Connection.ConnectionString
         End Get
     End Property
 
     Public Shared Function GetSettingValue(ByVal key As String, ByVal defaultValue As String) As String
-        Return A.l.lwc(key, defaultValue)
+        Return A.l.SettingValue(key, defaultValue)
     End Function
 End Class
 
 Partial Friend NotInheritable Class ApplicationTools
-    Public Shared ReadOnly sc As OleDbConnection = A.l.lvq
+    Public Shared ReadOnly sc As OleDbConnection = A.l.Connection
 
     Public Shared Function GetSettingValue(ByVal key As String, ByVal defaultValue As String) As String
-        Return A.l.lwc(key, defaultValue)
+        Return A.l.SettingValue(key, defaultValue)
     End Function
 End Class
 
@@ -400,42 +399,42 @@ Namespace BLL
     End Class
 End Namespace
 
-Partial Friend NotInheritable Class ClassData : Public Shared ReadOnly cnString As OleDbConnection = A.l.lvq : End Class
+Partial Friend NotInheritable Class ClassData : Public Shared ReadOnly cnString As OleDbConnection = A.l.Connection : End Class
 
 Partial Friend NotInheritable Class clsCommon
-    Public Shared ReadOnly ActiveLayer As OleDbConnection = A.l.lvq
+    Public Shared ReadOnly ActiveLayer As OleDbConnection = A.l.Connection
 
     Public Shared Function ReadParameter(ByVal key As String, ByVal defaultValue As String) As String
-        Return A.l.lwc(key, defaultValue)
+        Return A.l.SettingValue(key, defaultValue)
     End Function
 End Class
 
 Friend Class clsconvert : Inherits A.l : End Class
 
-Partial Friend NotInheritable Class clsInfo : Public Shared ReadOnly CurrentDbConnection As OleDbConnection = A.l.lvq : End Class
+Partial Friend NotInheritable Class clsInfo : Public Shared ReadOnly CurrentDbConnection As OleDbConnection = A.l.Connection : End Class
 
-Partial Friend NotInheritable Class cls_utility : Public Shared ReadOnly Connection As OleDbConnection = A.l.lvq : End Class
+Partial Friend NotInheritable Class cls_utility : Public Shared ReadOnly Connection As OleDbConnection = A.l.Connection : End Class
 
 Partial Friend NotInheritable Class cn
     Public Shared ReadOnly Property ConnectionString As String
         Get
-            Return A.l.lvq.ConnectionString
+            Return A.l.Connection.ConnectionString
         End Get
     End Property
 
     Public Shared Function GetAppSetting(ByVal key As String, ByVal defaultValue As String) As String
-        Return A.l.lwc(key, defaultValue)
+        Return A.l.SettingValue(key, defaultValue)
     End Function
 End Class
 
-Partial Friend NotInheritable Class co : Public Shared ReadOnly cnString As OleDbConnection = A.l.lvq : End Class
+Partial Friend NotInheritable Class co : Public Shared ReadOnly cnString As OleDbConnection = A.l.Connection : End Class
 
 Partial Friend NotInheritable Class Common
-    Public Shared ReadOnly Database As OleDbConnection = A.l.lvq
-    Public Shared ReadOnly DBSettings As OleDbConnection = A.l.lvq
+    Public Shared ReadOnly Database As OleDbConnection = A.l.Connection
+    Public Shared ReadOnly DBSettings As OleDbConnection = A.l.Connection
 
     Public Shared Function GetConfig(ByVal key As String, ByVal defaultValue As String) As String
-        Return A.l.lwc(key, defaultValue)
+        Return A.l.SettingValue(key, defaultValue)
     End Function
 End Class
 
@@ -452,10 +451,10 @@ End Class
 ''' Config also stands for config, whose SetValue stores a setting under the user logged in.
 ''' </summary>
 Partial Friend NotInheritable Class Config
-    Public Shared ReadOnly LoadConnectinString As OleDbConnection = A.l.lvq
+    Public Shared ReadOnly LoadConnectinString As OleDbConnection = A.l.Connection
 
     Public Shared Sub SetValue(ByVal key As String, ByVal value As String)
-        Settings.SetSettingValue(key, value, A.k.UserId, A.l.lvq.ConnectionString)
+        Settings.SetSettingValue(key, value, A.k.UserId, A.l.Connection.ConnectionString)
     End Sub
 End Class
 
@@ -473,30 +472,30 @@ Partial Friend NotInheritable Class ConfigClass
 End Class
 
 Partial Friend NotInheritable Class ConnectionInfo
-    Public Shared ReadOnly Connection As OleDbConnection = A.l.lvq
+    Public Shared ReadOnly Connection As OleDbConnection = A.l.Connection
 
     Public Shared ReadOnly Property ConnectionString As String
         Get
-            Return A.l.lvq.ConnectionString
+            Return A.l.Connection.ConnectionString
         End Get
     End Property
 End Class
 
 Namespace Core
-    Partial Friend NotInheritable Class Variants : Public Shared ReadOnly DBSetting As OleDbConnection = A.l.lvq : End Class
+    Partial Friend NotInheritable Class Variants : Public Shared ReadOnly DBSetting As OleDbConnection = A.l.Connection : End Class
 
     Friend Module CoreConnection
         Public ReadOnly Property ConnectionString As String
             Get
-                Return A.l.lvq.ConnectionString
+                Return A.l.Connection.ConnectionString
             End Get
         End Property
     End Module
 End Namespace
 
-Partial Friend NotInheritable Class contextLayer : Public Shared ReadOnly contextCurrentDatabase As OleDbConnection = A.l.lvq : End Class
+Partial Friend NotInheritable Class contextLayer : Public Shared ReadOnly contextCurrentDatabase As OleDbConnection = A.l.Connection : End Class
 
-Partial Friend NotInheritable Class CoreAppConfig : Public Shared ReadOnly coreAccessDBConnectionString As OleDbConnection = A.l.lvq : End Class
+Partial Friend NotInheritable Class CoreAppConfig : Public Shared ReadOnly coreAccessDBConnectionString As OleDbConnection = A.l.Connection : End Class
 
 Partial Friend NotInheritable Class CurrentPerson
     Public Shared ReadOnly Property operator_name As Integer
@@ -514,7 +513,7 @@ Partial Friend NotInheritable Class CurrentPersons
     End Property
 End Class
 
-Partial Friend NotInheritable Class CurrentSetting : Public Shared ReadOnly DefaultConnection As OleDbConnection = A.l.lvq : End Class
+Partial Friend NotInheritable Class CurrentSetting : Public Shared ReadOnly DefaultConnection As OleDbConnection = A.l.Connection : End Class
 
 Partial Friend NotInheritable Class _CurrentUser
     Public Shared ReadOnly Property ID As Integer
@@ -524,11 +523,11 @@ Partial Friend NotInheritable Class _CurrentUser
     End Property
 End Class
 
-Partial Friend NotInheritable Class DabGlobals : Public Shared ReadOnly Conn As OleDbConnection = A.l.lvq : End Class
+Partial Friend NotInheritable Class DabGlobals : Public Shared ReadOnly Conn As OleDbConnection = A.l.Connection : End Class
 
-Partial Friend NotInheritable Class DataConnections : Public Shared ReadOnly FinancialDB As OleDbConnection = A.l.lvq : End Class
+Partial Friend NotInheritable Class DataConnections : Public Shared ReadOnly FinancialDB As OleDbConnection = A.l.Connection : End Class
 
-Partial Friend NotInheritable Class DataProviders : Public Shared ReadOnly Main As OleDbConnection = A.l.lvq : End Class
+Partial Friend NotInheritable Class DataProviders : Public Shared ReadOnly Main As OleDbConnection = A.l.Connection : End Class
 
 ''' <summary>
 ''' DB also stands for db.
@@ -536,12 +535,12 @@ Partial Friend NotInheritable Class DataProviders : Public Shared ReadOnly Main 
 Partial Friend NotInheritable Class DB
     Public Shared ReadOnly Property ConnectionString As String
         Get
-            Return A.l.lvq.ConnectionString
+            Return A.l.Connection.ConnectionString
         End Get
     End Property
 End Class
 
-Partial Friend NotInheritable Class DBConfiguration : Public Shared ReadOnly ConnectionManager As OleDbConnection = A.l.lvq : End Class
+Partial Friend NotInheritable Class DBConfiguration : Public Shared ReadOnly ConnectionManager As OleDbConnection = A.l.Connection : End Class
 
 ''' <summary>
 ''' DBSettings also stands for DbSettings.
@@ -549,7 +548,7 @@ Partial Friend NotInheritable Class DBConfiguration : Public Shared ReadOnly Con
 Partial Friend NotInheritable Class DBSettings
     Public Shared ReadOnly Property ConnectionString As String
         Get
-            Return A.l.lvq.ConnectionString
+            Return A.l.Connection.ConnectionString
         End Get
     End Property
 End Class
@@ -564,19 +563,19 @@ Partial Friend NotInheritable Class frmConfigs : Public Shared ReadOnly DefaultY
 Partial Friend NotInheritable Class frmPreferences : Public Shared ReadOnly DefaultNo As String = A.i.hh(14568) : End Class
 
 Partial Friend NotInheritable Class General
-    Public Shared ReadOnly Database As OleDbConnection = A.l.lvq
-    Public Shared ReadOnly DTLocal As OleDbConnection = A.l.lvq
-    Public Shared ReadOnly SysConfig As OleDbConnection = A.l.lvq
+    Public Shared ReadOnly Database As OleDbConnection = A.l.Connection
+    Public Shared ReadOnly DTLocal As OleDbConnection = A.l.Connection
+    Public Shared ReadOnly SysConfig As OleDbConnection = A.l.Connection
     Public Shared ReadOnly Yes As String = A.i.hh(14471)
 End Class
 
-Partial Friend NotInheritable Class [Global] : Public Shared ReadOnly RegularConnection As OleDbConnection = A.l.lvq : End Class
+Partial Friend NotInheritable Class [Global] : Public Shared ReadOnly RegularConnection As OleDbConnection = A.l.Connection : End Class
 
-Partial Friend NotInheritable Class GlobalItems : Public Shared ReadOnly Config As OleDbConnection = A.l.lvq : End Class
+Partial Friend NotInheritable Class GlobalItems : Public Shared ReadOnly Config As OleDbConnection = A.l.Connection : End Class
 
 Partial Friend NotInheritable Class Globals
-    Public Shared ReadOnly Connection As OleDbConnection = A.l.lvq
-    Public Shared ReadOnly DbConnection As OleDbConnection = A.l.lvq
+    Public Shared ReadOnly Connection As OleDbConnection = A.l.Connection
+    Public Shared ReadOnly DbConnection As OleDbConnection = A.l.Connection
 
     Public Shared ReadOnly Property CurrentUser As Integer
         Get
@@ -611,11 +610,11 @@ Partial Friend NotInheritable Class globalLayer
 End Class
 
 Partial Friend NotInheritable Class HelpersS
-    Public Shared ReadOnly DatabaseConnection As OleDbConnection = A.l.lvq
+    Public Shared ReadOnly DatabaseConnection As OleDbConnection = A.l.Connection
     Public Shared Settings As DataTable
 
     Public Shared Function GetSettingValue(ByVal key As String, ByVal defaultValue As String) As String
-        Return A.l.lwc(key, defaultValue)
+        Return A.l.SettingValue(key, defaultValue)
     End Function
 End Class
 
@@ -627,29 +626,29 @@ Partial Friend NotInheritable Class KashSettings
     End Property
 End Class
 
-Partial Friend NotInheritable Class KashGeneral : Public Shared ReadOnly DBConnection As OleDbConnection = A.l.lvq : End Class
+Partial Friend NotInheritable Class KashGeneral : Public Shared ReadOnly DBConnection As OleDbConnection = A.l.Connection : End Class
 
 Partial Friend NotInheritable Class Language
-    Public Shared ReadOnly Connection As OleDbConnection = A.l.lvq
+    Public Shared ReadOnly Connection As OleDbConnection = A.l.Connection
     Public Shared AllSettings As DataTable
 
     ''' <summary>
     ''' The stored value of a setting; one not stored yet is stored with defaultValue.
     ''' </summary>
     Public Shared Function GetSettingValueOrAdd(ByVal key As String, ByVal defaultValue As String) As String
-        Dim value As String = A.l.lwc(key, Nothing)
+        Dim value As String = A.l.SettingValue(key, Nothing)
         If value IsNot Nothing Then Return value
-        Core.Access.Settings.SetSettingValue(key, defaultValue, A.k.UserId, A.l.lvq.ConnectionString)
+        Core.Access.Settings.SetSettingValue(key, defaultValue, A.k.UserId, A.l.Connection.ConnectionString)
         Return defaultValue
     End Function
 End Class
 
 Partial Friend NotInheritable Class [Lib]
-    Public Shared ReadOnly DefaultDBConnection As OleDbConnection = A.l.lvq
+    Public Shared ReadOnly DefaultDBConnection As OleDbConnection = A.l.Connection
     Public Shared CurrentSettings As DataTable
 
     Public Shared Function GetSetting(ByVal key As String, ByVal defaultValue As String) As String
-        Return A.l.lwc(key, defaultValue)
+        Return A.l.SettingValue(key, defaultValue)
     End Function
 End Class
 
@@ -676,7 +675,7 @@ Partial Friend NotInheritable Class loginform
 End Class
 
 Partial Friend NotInheritable Class LoginVariables
-    Public Shared ReadOnly DBSettings As OleDbConnection = A.l.lvq
+    Public Shared ReadOnly DBSettings As OleDbConnection = A.l.Connection
 
     Public Shared ReadOnly Property loggedOnPerson As Integer
         Get
@@ -695,19 +694,19 @@ End Class
 
 Friend Class Method : Inherits A.l : End Class
 
-Partial Friend NotInheritable Class mSession : Public Shared ReadOnly connection As OleDbConnection = A.l.lvq : End Class
+Partial Friend NotInheritable Class mSession : Public Shared ReadOnly connection As OleDbConnection = A.l.Connection : End Class
 
 Namespace My
     Partial Friend NotInheritable Class MySettings
         Public ReadOnly Property ConnectionString As String
             Get
-                Return A.l.lvq.ConnectionString
+                Return A.l.Connection.ConnectionString
             End Get
         End Property
     End Class
 
     Friend Module L
-        Public ReadOnly svr As OleDbConnection = A.l.lvq
+        Public ReadOnly svr As OleDbConnection = A.l.Connection
     End Module
 End Namespace
 
@@ -719,11 +718,11 @@ Partial Friend NotInheritable Class OnOffSwitch
 End Class
 
 Partial Friend NotInheritable Class OptionSetting
-    Public Shared ReadOnly DBConnection As OleDbConnection = A.l.lvq
+    Public Shared ReadOnly DBConnection As OleDbConnection = A.l.Connection
     Public Shared dtAllSettings As DataTable
 
     Public Shared Function GetSettingValue(ByVal key As String, ByVal defaultValue As String) As String
-        Return A.l.lwc(key, defaultValue)
+        Return A.l.SettingValue(key, defaultValue)
     End Function
 
     Public Shared Sub InvokeSafe(ByVal target As Control, ByVal action As MethodInvoker)
@@ -748,13 +747,13 @@ Partial Friend NotInheritable Class Program
 End Class
 
 Namespace PublicBLLCustomizations
-    Partial Friend NotInheritable Class DataAccessProvider : Public Shared ReadOnly CurrentProvider As OleDbConnection = A.l.lvq : End Class
+    Partial Friend NotInheritable Class DataAccessProvider : Public Shared ReadOnly CurrentProvider As OleDbConnection = A.l.Connection : End Class
 End Namespace
 
 Partial Friend NotInheritable Class RegistryHelper : Public Shared ReadOnly ApplicationPath As String = A.k.ProgramFolder : End Class
 
 Partial Friend NotInheritable Class rsm
-    Public Shared ReadOnly lbvConnection As OleDbConnection = A.l.lvq
+    Public Shared ReadOnly lbvConnection As OleDbConnection = A.l.Connection
     Public Shared lbvSettings As DataTable
 
     Public Shared Sub SafeInvoke(ByVal target As Control, ByVal action As MethodInvoker)
@@ -763,7 +762,7 @@ Partial Friend NotInheritable Class rsm
 End Class
 
 Partial Friend NotInheritable Class Session
-    Public Shared ReadOnly UserConnection As OleDbConnection = A.l.lvq
+    Public Shared ReadOnly UserConnection As OleDbConnection = A.l.Connection
     Public Shared SettingValues As DataTable
 
     Public Shared ReadOnly Property CurrentUserID As Integer
@@ -773,7 +772,7 @@ Partial Friend NotInheritable Class Session
     End Property
 
     Public Shared Function GetSetting(ByVal key As String, ByVal defaultValue As String) As String
-        Return A.l.lwc(key, defaultValue)
+        Return A.l.SettingValue(key, defaultValue)
     End Function
 End Class
 
@@ -811,16 +810,16 @@ Partial Friend NotInheritable Class SettingStrings
 End Class
 
 Partial Friend NotInheritable Class SingletonData
-    Public Shared ReadOnly DataConnection As OleDbConnection = A.l.lvq
+    Public Shared ReadOnly DataConnection As OleDbConnection = A.l.Connection
     Public Shared AllSettingValues As DataTable
 
     Public Shared Function GetSettingValue(ByVal key As String, ByVal defaultValue As String) As String
-        Return A.l.lwc(key, defaultValue)
+        Return A.l.SettingValue(key, defaultValue)
     End Function
 End Class
 
 Namespace SplashSupport
-    Partial Friend NotInheritable Class AppContext : Public Shared ReadOnly Database As OleDbConnection = A.l.lvq : End Class
+    Partial Friend NotInheritable Class AppContext : Public Shared ReadOnly Database As OleDbConnection = A.l.Connection : End Class
 End Namespace
 
 Partial Friend NotInheritable Class static_data_ids
@@ -842,7 +841,7 @@ Partial Friend NotInheritable Class UserInfo
 End Class
 
 Namespace XtraUtils
-    Partial Friend NotInheritable Class XtraUtils : Public Shared ReadOnly connStringCORE As OleDbConnection = A.l.lvq : End Class
+    Partial Friend NotInheritable Class XtraUtils : Public Shared ReadOnly connStringCORE As OleDbConnection = A.l.Connection : End Class
 End Namespace
 
 Partial Friend NotInheritable Class YesNoStatus
@@ -858,18 +857,18 @@ Namespace Global
 End Namespace
 
 Namespace Global.ZenrerixBlockADO.clsCore
-    Friend NotInheritable Class CurentDatabase : Public Shared ReadOnly BlockDB As OleDbConnection = A.l.lvq : End Class
+    Friend NotInheritable Class CurentDatabase : Public Shared ReadOnly BlockDB As OleDbConnection = A.l.Connection : End Class
 End Namespace
 
 ' Names a form gives a meaning of its own, which the same name has another one elsewhere.
 
 Partial Class mngDuesKinds
     Partial Private NotInheritable Class Settings
-        Public Shared ReadOnly Database As OleDbConnection = A.l.lvq
+        Public Shared ReadOnly Database As OleDbConnection = A.l.Connection
     End Class
 End Class
 
-Partial Class mngVirtualAccountEdit : Private ReadOnly CurrentUser As OleDbConnection = A.l.lvq : End Class
+Partial Class mngVirtualAccountEdit : Private ReadOnly CurrentUser As OleDbConnection = A.l.Connection : End Class
 
 Partial Class optDueAdd
     Private NotInheritable Class CurrentUser
@@ -901,8 +900,8 @@ End Class
 
 Partial Class optRecurringDuesInsert : Private appSettings As DataTable : End Class
 
-Partial Class rptMoshakhkhasatVahedha : Private ReadOnly CurrentSettings As OleDbConnection = A.l.lvq : End Class
+Partial Class rptMoshakhkhasatVahedha : Private ReadOnly CurrentSettings As OleDbConnection = A.l.Connection : End Class
 
-Partial Class rptSavabeghDaryaft : Private ReadOnly conn As OleDbConnection = A.l.lvq : End Class
+Partial Class rptSavabeghDaryaft : Private ReadOnly conn As OleDbConnection = A.l.Connection : End Class
 
 Partial Class rptTarakonesh : Private CurrentSettings As DataTable : End Class

@@ -11,7 +11,7 @@ Partial Friend NotInheritable Class co
     ''' and defaultState while none is stored.
     ''' </summary>
     Public Shared Function controlVariables(ByVal key As String, ByVal defaultState As controlSetState) As controlSetState
-        Dim value As String = A.l.lwc(key, "")
+        Dim value As String = A.l.SettingValue(key, "")
         If value = A.i.hh(14471) Then Return controlSetState.Active
         If value = A.i.hh(14568) Then Return controlSetState.Inactive
         Return defaultState
@@ -77,7 +77,7 @@ Friend NotInheritable Class Variables
     ''' A column of the complex's row, the first of Groups, or defaultValue while there is none.
     ''' </summary>
     Public Shared Function appSectionRow(ByVal column As String, ByVal defaultValue As String) As String
-        Dim complex As DataTable = Core.Access.Sql.Table(A.l.lvq.ConnectionString, "SELECT * FROM Groups ORDER BY ID LIMIT 1")
+        Dim complex As DataTable = Core.Access.Sql.Table(A.l.Connection.ConnectionString, "SELECT * FROM Groups ORDER BY ID LIMIT 1")
         If complex.Rows.Count = 0 Then Return defaultValue
         Return CStr(complex.Rows(0)(column))
     End Function

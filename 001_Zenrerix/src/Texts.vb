@@ -18,18 +18,18 @@ Friend NotInheritable Class Texts
 
     Public ReadOnly Property Connection As OleDbConnection
         Get
-            Return A.l.lvq
+            Return A.l.Connection
         End Get
     End Property
 
     Public ReadOnly Property ConnectionString As String
         Get
-            Return A.l.lvq.ConnectionString
+            Return A.l.Connection.ConnectionString
         End Get
     End Property
 
     Public Function ReadUserConfiguration(ByVal key As String, ByVal defaultValue As String) As String
-        Return A.l.lwc(key, defaultValue)
+        Return A.l.SettingValue(key, defaultValue)
     End Function
 
 End Class

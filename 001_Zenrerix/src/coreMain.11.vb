@@ -33,7 +33,7 @@ Partial Class coreMain
                 frm.preSelectedAccount = CInt(cmbAccounts.EditValue)
                 ' The default passed here equals the first Case, so an unset value preselects
                 ' Pending. Any value not listed leaves preChequeStatus at the form's own default.
-                Select Case A.l.lwc(A.i.hh(259100), A.i.hh(259137))
+                Select Case A.l.SettingValue(A.i.hh(259100), A.i.hh(259137))
                     Case A.i.hh(259137)
                         frm.preChequeStatus = ChequeStatus.Pending
                     Case A.i.hh(30648)
@@ -50,7 +50,7 @@ Partial Class coreMain
     Private Sub QucikAccessPanel_SizeChanged(sender As Object, e As EventArgs) Handles QucikAccessPanel.SizeChanged
         ' This runs on every size change, so the stored width follows the panel as it is dragged,
         ' but only under the condition shown.
-        If A.l.lvu = A.i.hh(220840) Then Registry.CurrentUser.CreateSubKey(A.i.hh(15712)).SetValue(A.i.hh(258908), QucikAccessPanel.Width)
+        If A.l.QuickAccessPanelWidthCondition = A.i.hh(220840) Then Registry.CurrentUser.CreateSubKey(A.i.hh(15712)).SetValue(A.i.hh(258908), QucikAccessPanel.Width)
     End Sub
 
     Private Sub btnContracts_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnContracts.ItemClick
@@ -176,12 +176,12 @@ Partial Class coreMain
             Catch ex As Exception
                 row(A.i.hh(32092)) = Nothing
             End Try
-            row(A.i.hh(16665)) = A.l.lwc(A.i.hh(47108), "")
-            row(A.i.hh(17020)) = Persons.GetNameOf(PersonSelector1.EditValue, A.l.lvq.ConnectionString)
-            Dim selectedUnit As Zenrerix.Core.Access.Unit = Units.GetUnitById(_unitid, A.l.lvq.ConnectionString)
+            row(A.i.hh(16665)) = A.l.SettingValue(A.i.hh(47108), "")
+            row(A.i.hh(17020)) = Persons.GetNameOf(PersonSelector1.EditValue, A.l.Connection.ConnectionString)
+            Dim selectedUnit As Zenrerix.Core.Access.Unit = Units.GetUnitById(_unitid, A.l.Connection.ConnectionString)
             ' The membership is read for the person in PersonSelector1 and the unit in _unitid. Both
             ' must match for the type text below.
-            Dim membership As PersonUnitEntity = PersonUnit.GetPersonUnit(_unitid, PersonSelector1.EditValue, A.l.lvq.ConnectionString)
+            Dim membership As PersonUnitEntity = PersonUnit.GetPersonUnit(_unitid, PersonSelector1.EditValue, A.l.Connection.ConnectionString)
             ' The owner/tenant text is set first, and the inactive suffix below is appended to it,
             ' so an inactive owner gets both parts. Reversing these steps would lose the suffix.
             If membership.IsOwner Then
@@ -196,18 +196,18 @@ Partial Class coreMain
             ' The group name is added only when more than one group exists. In a single-group
             ' building the letter shows the bare unit name. With two or more groups it shows the
             ' group name, the separator, then the unit name.
-            If Groups.GetGroups(A.l.lvq.ConnectionString, 0).Count > 1 Then groupPrefix = groupPrefix & Groups.GetGroupName(selectedUnit.GroupId, A.l.lvq.ConnectionString) & A.i.hh(695)
+            If Groups.GetGroups(A.l.Connection.ConnectionString, 0).Count > 1 Then groupPrefix = groupPrefix & Groups.GetGroupName(selectedUnit.GroupId, A.l.Connection.ConnectionString) & A.i.hh(695)
             row(A.i.hh(5166)) = groupPrefix & selectedUnit.UnitName
             row(A.i.hh(5187)) = selectedUnit.Stage
             ' The amount is stored as returned, while the unit letter formats it as text first.
-            row(A.i.hh(121923)) = Dues.GetPersonDuesAmount(PersonSelector1.EditValue, BaseDuesType.All, A.l.lvq.ConnectionString, 0)
+            row(A.i.hh(121923)) = Dues.GetPersonDuesAmount(PersonSelector1.EditValue, BaseDuesType.All, A.l.Connection.ConnectionString, 0)
             ds.Tables(0).Rows.Add(row)
             Dim report As New Ekhtarieh()
             ' When this setting matches, the layout is loaded from the stored file path instead of
             ' the built-in letter. The file must hold an Ekhtarieh report or the cast throws, and
             ' that is reported by the Catch below.
-            If A.l.lwd(A.i.hh(138796), A.i.hh(25648)) = A.i.hh(7209) Then
-                report = CType(XtraReport.FromFile(A.l.lwd(A.i.hh(138839), ""), True), Ekhtarieh)
+            If A.l.SettingValueWithDefault(A.i.hh(138796), A.i.hh(25648)) = A.i.hh(7209) Then
+                report = CType(XtraReport.FromFile(A.l.SettingValueWithDefault(A.i.hh(138839), ""), True), Ekhtarieh)
             Else
                 report = New Ekhtarieh()
             End If
@@ -295,7 +295,7 @@ Partial Class coreMain
 
     Private Sub ChartControlSakenin_ObjectSelected(sender As Object, e As DevExpress.XtraCharts.HotTrackEventArgs) Handles ChartControlSakenin.ObjectSelected
         ' Without permission 14 for this user, clicks on the chart do nothing.
-        If Zenrerix.Core.Access.Security.GetAccess(A.k.UserRole, 14, A.l.lvq.ConnectionString) Then
+        If Zenrerix.Core.Access.Security.GetAccess(A.k.UserRole, 14, A.l.Connection.ConnectionString) Then
             ' Only clicks on a data point open the list. Clicks on other chart parts are ignored.
             If TypeOf e.AdditionalObject Is DevExpress.XtraCharts.SeriesPoint Then
                 Dim argument As String = CType(e.AdditionalObject, DevExpress.XtraCharts.SeriesPoint).Argument
@@ -327,7 +327,7 @@ Partial Class coreMain
     Private Sub btnOpenMych_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnOpenMych.ItemClick
         ' An unset value opens the fixed address. Otherwise the stored value is placed between a
         ' fixed prefix and suffix.
-        Dim url As String = A.l.lwc(A.i.hh(261093), "")
+        Dim url As String = A.l.SettingValue(A.i.hh(261093), "")
         If url = "" Then
             url = A.i.hh(262595)
         Else
@@ -357,33 +357,33 @@ Partial Class coreMain
             Catch ex As Exception
                 row(A.i.hh(32092)) = Nothing
             End Try
-            row(A.i.hh(16665)) = A.l.lwc(A.i.hh(47108), "")
+            row(A.i.hh(16665)) = A.l.SettingValue(A.i.hh(47108), "")
             ' The letter goes to the unit's owner, found through the owner's person-unit link and
             ' not through PersonSelector1.
             Dim unitId As Integer = UnitSelector1.EditValue
-            Dim ownerPersonUnitId As Integer = PersonUnit.GetOwner(unitId, A.l.lvq.ConnectionString)
-            Dim activeCount As Integer = PersonUnit.ActivePersonCount(unitId, A.l.lvq.ConnectionString)
+            Dim ownerPersonUnitId As Integer = PersonUnit.GetOwner(unitId, A.l.Connection.ConnectionString)
+            Dim activeCount As Integer = PersonUnit.ActivePersonCount(unitId, A.l.Connection.ConnectionString)
             Dim ownerId As Integer
             ' Any id above -1 counts as an owner, including 0. With no owner, the name and type
             ' columns stay unset and the letter is still printed.
             If ownerPersonUnitId > -1 Then
-                ownerId = PersonUnit.GetPersonID(ownerPersonUnitId, A.l.lvq.ConnectionString)
-                row(A.i.hh(17020)) = Persons.GetNameOf(ownerId, A.l.lvq.ConnectionString)
+                ownerId = PersonUnit.GetPersonID(ownerPersonUnitId, A.l.Connection.ConnectionString)
+                row(A.i.hh(17020)) = Persons.GetNameOf(ownerId, A.l.Connection.ConnectionString)
                 row(A.i.hh(36481)) = A.i.hh(4846)
             End If
-            Dim selectedUnit As Zenrerix.Core.Access.Unit = Units.GetUnitById(unitId, A.l.lvq.ConnectionString)
+            Dim selectedUnit As Zenrerix.Core.Access.Unit = Units.GetUnitById(unitId, A.l.Connection.ConnectionString)
             Dim groupPrefix As String = ""
-            If Groups.GetGroups(A.l.lvq.ConnectionString, 0).Count > 1 Then groupPrefix = groupPrefix & Groups.GetGroupName(selectedUnit.GroupId, A.l.lvq.ConnectionString) & A.i.hh(695)
+            If Groups.GetGroups(A.l.Connection.ConnectionString, 0).Count > 1 Then groupPrefix = groupPrefix & Groups.GetGroupName(selectedUnit.GroupId, A.l.Connection.ConnectionString) & A.i.hh(695)
             row(A.i.hh(5166)) = groupPrefix & selectedUnit.UnitName
             row(A.i.hh(5187)) = selectedUnit.Stage
-            Dim duesAmount As Double = Dues.GetUnitDuesAmount(unitId, BaseDuesType.All, A.l.lvq.ConnectionString)
+            Dim duesAmount As Double = Dues.GetUnitDuesAmount(unitId, BaseDuesType.All, A.l.Connection.ConnectionString)
             ' Unlike the person letter, the unit amount is formatted as text with a fixed format
             ' before it reaches the report.
             row(A.i.hh(121923)) = duesAmount.ToString(A.i.hh(34689))
             ds.Tables(0).Rows.Add(row)
             Dim report As New Ekhtarieh()
-            If A.l.lwd(A.i.hh(138796), A.i.hh(25648)) = A.i.hh(7209) Then
-                report = CType(XtraReport.FromFile(A.l.lwd(A.i.hh(138839), ""), True), Ekhtarieh)
+            If A.l.SettingValueWithDefault(A.i.hh(138796), A.i.hh(25648)) = A.i.hh(7209) Then
+                report = CType(XtraReport.FromFile(A.l.SettingValueWithDefault(A.i.hh(138839), ""), True), Ekhtarieh)
             Else
                 report = New Ekhtarieh()
             End If
@@ -397,20 +397,20 @@ Partial Class coreMain
     End Sub
 
     Private Sub RefreshSumOfMetrazh()
-        lblAllMetrazh.Text = CStr(Statistics.GetSumOfMetrazh(A.l.lvq.ConnectionString))
+        lblAllMetrazh.Text = CStr(Statistics.GetSumOfMetrazh(A.l.Connection.ConnectionString))
     End Sub
 
     Private Sub RefreshUnitCount()
-        lblUnitCount.Text = CStr(Statistics.GetCountOfUnits(A.l.lvq.ConnectionString))
+        lblUnitCount.Text = CStr(Statistics.GetCountOfUnits(A.l.Connection.ConnectionString))
     End Sub
 
     Private Sub RefreshPersonCount()
-        lblAllPersonCount.Text = CStr(Statistics.GetCountOfPersons(A.l.lvq.ConnectionString))
+        lblAllPersonCount.Text = CStr(Statistics.GetCountOfPersons(A.l.Connection.ConnectionString))
     End Sub
 
     Private Sub RefreshGroupFunctionality()
         ' The template decides how the group's figure is shown for the group selected in
         ' GroupSelector1.
-        txtAmalkard.Text = String.Format(A.i.hh(30877), Statistics.GroupFunctionality(A.l.lvq.ConnectionString, GroupSelector1.EditValue))
+        txtAmalkard.Text = String.Format(A.i.hh(30877), Statistics.GroupFunctionality(A.l.Connection.ConnectionString, GroupSelector1.EditValue))
     End Sub
 End Class

@@ -42,7 +42,7 @@ Partial Public Class coreMain
         _DBLocalPath = New String(G("res.db.local.path") & Application.StartupPath & G("res.db.local.format.FinalFileName"))
         _CurrentDB = New OleDbConnection(G("res.db.local.BaseConnectionString") & _DBLocalPath)
         _LicenseUserCount = 10
-        A.l.lvz = Zenrerix.Core.Access.Settings.GetAllSettingValues(_CurrentDB.ConnectionString)
+        A.l.LastReadSettings = Zenrerix.Core.Access.Settings.GetAllSettingValues(_CurrentDB.ConnectionString)
         Dim CompName As String = _GetSetting(G("res.db.table.Setting.field.CompName"), PersianTools.GetPersianDate(DateTime.Now))
         ' End stops the process at once, so coreMain_Closing never runs and no logout, size save
         ' or database copy happens on this path. Any unit count above _LicenseUserCount (10) ends

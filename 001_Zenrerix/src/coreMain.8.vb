@@ -196,7 +196,7 @@ Partial Public Class coreMain
         GroupSelector1.LoadData(True, False, 0, False)
 
         cmbAccounts.Properties.Items.Clear()
-        Dim accs As List(Of Account) = Accounts.GetAccounts(A.l.lvq.ConnectionString, False)
+        Dim accs As List(Of Account) = Accounts.GetAccounts(A.l.Connection.ConnectionString, False)
         ' The "all accounts" entry carries Value 0 and comes before the real accounts. Setting
         ' EditValue to 0 selects it, so no real account may use Id 0.
         Dim i2 As Integer = cmbAccounts.Properties.Items.Add(New DevExpress.XtraEditors.Controls.ImageComboBoxItem With {.Description = "همه حساب ها", .Value = 0})
@@ -246,7 +246,7 @@ Partial Public Class coreMain
         TimerLoad2.Enabled = True
         ' The toggle must be set before loadPersonSelector, which passes tsWithHistory.IsOn to the
         ' selector.
-        Dim str1 As String = A.l.lwc(frmPreferences.cDefaultIsHistory, frmPreferences.DefaultNo)
+        Dim str1 As String = A.l.SettingValue(frmPreferences.cDefaultIsHistory, frmPreferences.DefaultNo)
         If str1 = A.i.hh(14471) Then
             tsWithHistory.IsOn = True
         Else
@@ -280,7 +280,7 @@ Partial Public Class coreMain
                     ' The date string is used in yyyy/MM/dd layout. Its first seven characters
                     ' form the year/month key and the characters from index 8 form the day.
                     Dim dt As String = PersianTools.GetPersianDate(Now)
-                    If Not Dues.IsMonthlychargeInserted(dt.Substring(0, 7), A.l.lvq.ConnectionString) Then
+                    If Not Dues.IsMonthlychargeInserted(dt.Substring(0, 7), A.l.Connection.ConnectionString) Then
                         ' The prompt appears only on or after day m. For example, with m = 5 it is
                         ' skipped on days 1 to 4 and shown from day 5 on.
                         If Not (Convert.ToInt16(dt.Substring(8)) < m) Then

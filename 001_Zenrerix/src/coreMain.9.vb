@@ -45,7 +45,7 @@ Partial Public Class coreMain
             Catch ex As Exception
                 row("Logo") = Nothing
             End Try
-            row("Vahedname") = A.l.lwc(ReportRegistery.Keys.ManagerName, "")
+            row("Vahedname") = A.l.SettingValue(ReportRegistery.Keys.ManagerName, "")
             row("FullName") = Persons.GetNameOf(PersonSelector1.EditValue, DataBaseConection.ConnectionString)
             Dim unit = Units.GetUnitById(_unitid, DataBaseConection.ConnectionString)
             Dim unitOfPerson = PersonUnit.GetPersonUnit(_unitid, PersonSelector1.EditValue, DataBaseConection.ConnectionString)
@@ -77,8 +77,8 @@ Partial Public Class coreMain
             datasource.Tables(0).Rows.Add(row)
             Dim rpt As New Reports.BargeTasvieh
 
-            If A.l.lwc(ReportRegistery.Keys.BargeTasviehName, "default") <> "default" Then
-                rpt = DevExpress.XtraReports.UI.XtraReport.FromFile(A.l.lwc(ReportRegistery.Keys.BargeTasviehPath, ""), True)
+            If A.l.SettingValue(ReportRegistery.Keys.BargeTasviehName, "default") <> "default" Then
+                rpt = DevExpress.XtraReports.UI.XtraReport.FromFile(A.l.SettingValue(ReportRegistery.Keys.BargeTasviehPath, ""), True)
             Else
                 rpt = New Reports.BargeTasvieh
             End If
@@ -341,7 +341,7 @@ Partial Public Class coreMain
             End If
             ' Reloads the cache so that later reads of AllSettingValues see the value just
             ' written.
-            A.l.lvz = Settings.GetAllSettingValues(DataBaseConection.ConnectionString)
+            A.l.LastReadSettings = Settings.GetAllSettingValues(DataBaseConection.ConnectionString)
         End If
         loadPersonSelector()
     End Sub

@@ -19,7 +19,7 @@ Public Class corePassword
                 Dim i As Integer = txtUsername.Properties.Items.Add(user)
             Next
 
-            txtUsername.Text = A.l.lwc(Strings.LastUsername, "administrator")
+            txtUsername.Text = A.l.SettingValue(Strings.LastUsername, "administrator")
             LabelControl1.Text = ApplicationTools.currentLibraryVersion
             If txtUsername.Text.Length > 0 Then
                 txtPassword.Select()
@@ -41,7 +41,7 @@ Public Class corePassword
                     If prsn.Password = txtPassword.Text Then
                         SessionTools.currentUserId = prsn.Id
                         Security.LogIn(SessionTools.currentUserId, ApplicationTools.sc.ConnectionString)
-                        Settings.SetSettingValue(Strings.LastUsername, txtUsername.Text, A.k.UserId, A.l.lvq.ConnectionString)
+                        Settings.SetSettingValue(Strings.LastUsername, txtUsername.Text, A.k.UserId, A.l.Connection.ConnectionString)
 
                         Dim str As String = ApplicationTools.GetSettingValue(Strings.UserNames, "")
                         Dim users As String() = str.Split(New Char() {";"C}, StringSplitOptions.RemoveEmptyEntries)
@@ -49,7 +49,7 @@ Public Class corePassword
                         If i < 0 Then
                             str = str + txtUsername.Text + ";"
                             Settings.SetSettingValue(Strings.UserNames, str, SessionTools.currentUserId, ApplicationTools.sc.ConnectionString)
-                            A.l.lvz = Settings.GetAllSettingValues(ApplicationTools.sc.ConnectionString)
+                            A.l.LastReadSettings = Settings.GetAllSettingValues(ApplicationTools.sc.ConnectionString)
                         End If
 
                         A.k.UserRole = Persons.GetUserRole(SessionTools.currentUserId, ApplicationTools.sc.ConnectionString)
@@ -90,7 +90,7 @@ Public Class corePassword
             Dim str As String = ApplicationTools.GetSettingValue(Strings.UserNames, "")
             str = (";" & str).Replace(";" & e.Item & ";", ";").Substring(1)
             Settings.SetSettingValue(Strings.UserNames, str, SessionTools.currentUserId, ApplicationTools.sc.ConnectionString)
-            A.l.lvz = Settings.GetAllSettingValues(ApplicationTools.sc.ConnectionString)
+            A.l.LastReadSettings = Settings.GetAllSettingValues(ApplicationTools.sc.ConnectionString)
         Catch ex As Exception
             XtraMessageBox.Show(String.Format(Strings.LoginFailed, Strings.Error, ex.Message), Strings.Error, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try

@@ -21,7 +21,7 @@ Public Class mngAccounts
 
     Private Sub SaveChanges()
         Try
-            Dim adminId As Integer = Convert.ToInt32(A.l.lwc("Admin", "0"))
+            Dim adminId As Integer = Convert.ToInt32(A.l.SettingValue("Admin", "0"))
             For i As Integer = 0 To dt.Rows.Count - 1
                 Select Case dt.Rows(i).RowState
                     Case DataRowState.Added
@@ -143,7 +143,7 @@ Public Class mngAccounts
             XtraMessageBox.Show("این حساب استفاده شده است و قابل حذف نیست", "", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
 
         Else
-            _id = Convert.ToInt32(A.l.lwc("Admin", "0"))
+            _id = Convert.ToInt32(A.l.SettingValue("Admin", "0"))
             If GridViewAccounts.GetRowCellValue(e.RowHandle, "Id") = _id Then
                 e.Cancel = True
                 XtraMessageBox.Show("حساب پیش‌فرض قابل حذف نیست", "", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)

@@ -154,7 +154,7 @@ Public Class mngAccountsSetTahator
                 Zenrerix.Core.Access.Settings.SetSettingValue("Takhire_Vamhozane", CStr(accountId), CurrentUser, CurrentGlobalSettings.ConnectionString)
 
                 ' Settings are reloaded so CurrentSettingValues includes the value just written.
-                A.l.lvz = Zenrerix.Core.Access.Settings.GetAllSettingValues(CurrentGlobalSettings.ConnectionString)
+                A.l.LastReadSettings = Zenrerix.Core.Access.Settings.GetAllSettingValues(CurrentGlobalSettings.ConnectionString)
                 DialogResult = System.Windows.Forms.DialogResult.OK
                 Me.Close()
             End If

@@ -21,7 +21,7 @@ Public Class mngAllSettings
     End Sub
 
     Private Sub btnPrint_Click(sender As Object, e As EventArgs) Handles btnPrint.Click
-        A.l.lwb(GridControl1, CommonFunctions.FixReportTitleName(Me.Text), 100, True)
+        A.l.ShowPrintPreview(GridControl1, CommonFunctions.FixReportTitleName(Me.Text), 100, True)
     End Sub
 
     Private Sub btnSaveChanges_Click(sender As Object, e As EventArgs) Handles btnSaveChanges.Click

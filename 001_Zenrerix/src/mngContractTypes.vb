@@ -91,7 +91,7 @@ Public Class mngContractTypes
     End Sub
 
     Private Sub btnPrint_Click(sender As Object, e As EventArgs) Handles btnPrint.Click
-        A.l.lwb(grdContractTypes, "لیست انواع قرارداد", 100, False)
+        A.l.ShowPrintPreview(grdContractTypes, "لیست انواع قرارداد", 100, False)
     End Sub
 
     Private Sub mngContractTypes_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
@@ -123,7 +123,7 @@ Public Class mngContractTypes
     Private Sub mngContractTypes_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             ' The setting is compared as the exact string "True".
-            If A.l.lwc(ConfigBoundry.User, ConfigCategory.AutoFilterRow) = "True" Then
+            If A.l.SettingValue(ConfigBoundry.User, ConfigCategory.AutoFilterRow) = "True" Then
                 GridViewContractTypes.OptionsView.ShowAutoFilterRow = True
             Else
                 GridViewContractTypes.OptionsView.ShowAutoFilterRow = False

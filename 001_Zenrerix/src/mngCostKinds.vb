@@ -131,7 +131,7 @@ Public Class mngCostKinds
     Private Sub mngCostKinds_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             ' The auto-filter row is shown only when the stored setting equals GridLoaded.
-            If A.l.lwc(My.Resources.sgesList, My.Resources.sgesListDefault) = My.Resources.GridLoaded Then
+            If A.l.SettingValue(My.Resources.sgesList, My.Resources.sgesListDefault) = My.Resources.GridLoaded Then
                 Me.GridViewCostKind.OptionsView.ShowAutoFilterRow = True
 
             Else
@@ -218,7 +218,7 @@ Public Class mngCostKinds
     End Sub
 
     Private Sub btnPrint_Click(sender As Object, e As EventArgs) Handles btnPrint.Click
-        A.l.lwb(grdHazinehKind, My.Resources.CostKind, 100, False)
+        A.l.ShowPrintPreview(grdHazinehKind, My.Resources.CostKind, 100, False)
     End Sub
 
     Private Sub GridViewCostKind_ValidateRow(ByVal sender As Object, ByVal e As ValidateRowEventArgs) Handles GridViewCostKind.ValidateRow

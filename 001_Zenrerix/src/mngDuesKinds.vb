@@ -114,7 +114,7 @@ Public Class mngDuesKinds
 
 #Region " Event Handlers "
     Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
-        A.l.lwb(grdDuesKinds, Settings.MsgText("170219"), 100, False)
+        A.l.ShowPrintPreview(grdDuesKinds, Settings.MsgText("170219"), 100, False)
     End Sub
 
     Private Sub btnSaveChanges_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSaveChanges.Click

@@ -18,7 +18,7 @@ Public Class mngExpenseTypeDivisionMethod
 
     Private Sub mngExpenseTypeDivisionMethod_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
-            txtCostKind.Text = CostKinds.GetCostKindFullTitle(CostKindId, A.l.lvq.ConnectionString)
+            txtCostKind.Text = CostKinds.GetCostKindFullTitle(CostKindId, A.l.Connection.ConnectionString)
             GroupSelector1.LoadData(False, False, 0, False)
             If selectedgroup > 0 Then GroupSelector1.EditValue = selectedgroup
             LoadMethod()
@@ -33,7 +33,7 @@ Public Class mngExpenseTypeDivisionMethod
     ''' </summary>
     Private Sub LoadMethod()
         Dim method As New ExpenseTypeDivisionMethodEntity(CostKindId, GroupSelector1.EditValue)
-        Using adapter As New DataAccessAdapter(A.l.lvq.ConnectionString)
+        Using adapter As New DataAccessAdapter(A.l.Connection.ConnectionString)
             adapter.FetchEntity(method)
         End Using
         MethodTable = New DataTable
@@ -63,7 +63,7 @@ Public Class mngExpenseTypeDivisionMethod
     Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click
         Try
             Dim method As New ExpenseTypeDivisionMethodEntity(CostKindId, GroupSelector1.EditValue)
-            Using adapter As New DataAccessAdapter(A.l.lvq.ConnectionString)
+            Using adapter As New DataAccessAdapter(A.l.Connection.ConnectionString)
                 If adapter.FetchEntity(method) Then
                     method.UpdateDate = PersianTools.GetPersianDate(Now)
                     method.UpdatePersonId = A.k.UserId

@@ -202,7 +202,7 @@ Public Class mngFormula
 
 
             ' Reloads lstSettingList after the setting writes above.
-            A.l.lvz = Core.Access.Settings.GetAllSettingValues(lstCon.ConnectionString)
+            A.l.LastReadSettings = Core.Access.Settings.GetAllSettingValues(lstCon.ConnectionString)
 
             lblMessage.Text = "تعرفه برای " & GroupSelector1.GetSelectedGroupName() & " با موفقیت ثبت شد:"
             FlyoutPanel1.ShowPopup()

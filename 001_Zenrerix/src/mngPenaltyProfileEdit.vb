@@ -95,7 +95,7 @@ Public Class mngPenaltyProfileEdit
             ' For this application the charging mode is forced to daily, overriding the stored
             ' value. Selecting index 1 also raises SelectedIndexChanged, which enables the
             ' end-of-month option.
-            Dim IsMarketTahkim As Boolean = A.l.lwc("MainApplication") = "MarketTahkim"
+            Dim IsMarketTahkim As Boolean = A.l.SettingValue("MainApplication") = "MarketTahkim"
             If IsMarketTahkim Then
                 Me.rdgrppMonthlyOrDaily.SelectedIndex = 1
                 Me.rdgrppMonthlyOrDaily.Properties.Items(0).Enabled = False

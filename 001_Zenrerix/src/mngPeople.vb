@@ -35,7 +35,7 @@ Public Class mngPeople
         End If
     End Sub
     Private Sub mngPeople_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        If A.l.lwc("ShowAutoFilterRowFinds", "SS") = "1" Then
+        If A.l.SettingValue("ShowAutoFilterRowFinds", "SS") = "1" Then
             grdviewPeople.OptionsView.ShowAutoFilterRow = True
         Else
             grdviewPeople.OptionsView.ShowAutoFilterRow = False

@@ -17,7 +17,7 @@ Public Class mngPeopleChangeInitialCredit
                 Exit Sub
             End If
 
-            Persons.ChangeInitialCredit(Me.PersonId, CDbl(txtNewInitialCredit.Text), A.k.UserId, A.l.lvq.ConnectionString)
+            Persons.ChangeInitialCredit(Me.PersonId, CDbl(txtNewInitialCredit.Text), A.k.UserId, A.l.Connection.ConnectionString)
             ' Yes tells the caller the credit was saved.
             Me.DialogResult = Windows.Forms.DialogResult.Yes
             Me.Close()
@@ -33,7 +33,7 @@ Public Class mngPeopleChangeInitialCredit
     End Sub
     Private Sub mngPeopleChangeInitialCredit_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
-            Dim _person As Person = Persons.GetPerson(PersonId, A.l.lvq.ConnectionString)
+            Dim _person As Person = Persons.GetPerson(PersonId, A.l.Connection.ConnectionString)
 
             txtPersonName.Text = _person.Name
             txtOldInitialCredit.Text = _person.InitialCredit

@@ -21,7 +21,7 @@ Public Class mngRecurringCosts
     End Sub
 
     Private Sub btnPrint_Click(sender As Object, e As EventArgs) Handles btnPrint.Click
-        A.l.lwb(Me.GridControl1, GridView1.Name & ".txt", 100, True)
+        A.l.ShowPrintPreview(Me.GridControl1, GridView1.Name & ".txt", 100, True)
     End Sub
 
     Private Sub btnSaveChanges_Click(sender As Object, e As EventArgs) Handles btnSaveChanges.Click
@@ -117,7 +117,7 @@ Public Class mngRecurringCosts
     Private Sub DetailWindow_Load(sender As Object, e As EventArgs) Handles Me.Load
 
         ' Any registry value other than the True constant hides the auto-filter row.
-        If A.l.lwc(KashConsts.KashReg, KashConsts.KashReg_ShowSearchBar) = KashConsts.KashReg_ShowSearchBar_True Then
+        If A.l.SettingValue(KashConsts.KashReg, KashConsts.KashReg_ShowSearchBar) = KashConsts.KashReg_ShowSearchBar_True Then
             GridView1.OptionsView.ShowAutoFilterRow = True
         Else
             GridView1.OptionsView.ShowAutoFilterRow = False

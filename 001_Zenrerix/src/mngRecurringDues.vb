@@ -36,7 +36,7 @@ Public Class mngRecurringDues
     End Sub
 
     Private Sub btnPrint_Click(sender As Object, e As EventArgs) Handles btnPrint.Click
-        A.l.lwb(GridControl1, "", 100, True)
+        A.l.ShowPrintPreview(GridControl1, "", 100, True)
     End Sub
 
     Private Sub btnSaveChanges_Click(sender As Object, e As EventArgs) Handles btnSaveChanges.Click
@@ -287,7 +287,7 @@ Public Class mngRecurringDues
 
     Private Sub mngRecurringDues_Load(sender As Object, e As EventArgs) Handles Me.Load
 
-        If A.l.lwc(Constants.WinShowAutoFilterRows, Constants.WinShowAutoFilterRowsDefVal) = Constants.ShowAutoFilterRows Then
+        If A.l.SettingValue(Constants.WinShowAutoFilterRows, Constants.WinShowAutoFilterRowsDefVal) = Constants.ShowAutoFilterRows Then
             GridView1.OptionsView.ShowAutoFilterRow = True
         Else
             GridView1.OptionsView.ShowAutoFilterRow = False

@@ -341,7 +341,7 @@ Partial Public Class mngSMSSettings
             Settings.SetSettingValue(AppStrings.GetString(165855), btnPatternRecMoney.Text, A.k.UserId, AppGlobals.MainAdapter.ConnectionString)
             ' Refreshes the in-memory copy of all settings after both writes. Code that reads
             ' AppGlobals.SettingValues before this line still sees the old values.
-            A.l.lvz = Settings.GetAllSettingValues(AppGlobals.MainAdapter.ConnectionString)
+            A.l.LastReadSettings = Settings.GetAllSettingValues(AppGlobals.MainAdapter.ConnectionString)
             XtraMessageBox.Show(AppStrings.GetString(165922), AppStrings.GetString(51755), MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
 
         Catch ex As Exception

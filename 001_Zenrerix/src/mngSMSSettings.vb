@@ -11,11 +11,11 @@ Partial Public Class mngSMSSettings
     Private Sub mngSMSSettings_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             ' "WebService" is the send method used when none has been saved.
-            cmbSendMethod.Text = clsconvert.lwc("SMSSendMethodOfSendingSMS", "WebService")
+            cmbSendMethod.Text = clsconvert.SettingValue("SMSSendMethodOfSendingSMS", "WebService")
 
 
             Dim SMSID As String = _
-                 clsconvert.lwc("SMSSendSMSAfterRecMoney", "False")
+                 clsconvert.SettingValue("SMSSendSMSAfterRecMoney", "False")
             ' The match is exact and case-sensitive. Any saved value other than "True", such as
             ' "true" or "1", turns the switch off. The switches below follow the same rule.
             If SMSID = "True" Then
@@ -25,64 +25,64 @@ Partial Public Class mngSMSSettings
             End If
             ' This default text is used only when no message text has been saved for received
             ' payments.
-            MemoExEditSMSTextRecMoney.Text = clsconvert.lwc("SMSSendSMSAfterRecMoneySMSText", "مبلغ / که در تاریخ / واریز گردیده است , شماره پیگیری / : URL")
+            MemoExEditSMSTextRecMoney.Text = clsconvert.SettingValue("SMSSendSMSAfterRecMoneySMSText", "مبلغ / که در تاریخ / واریز گردیده است , شماره پیگیری / : URL")
             ' An empty default leaves the pattern code box blank until a code is saved.
-            btnPatternRecMoney.Text = clsconvert.lwc("SMSPatternCodeRecMoney", "")
+            btnPatternRecMoney.Text = clsconvert.SettingValue("SMSPatternCodeRecMoney", "")
 
-            SMSID = clsconvert.lwc("SMSSendSMSAfterSaveOnlinePayment", "False")
+            SMSID = clsconvert.SettingValue("SMSSendSMSAfterSaveOnlinePayment", "False")
             If SMSID = "True" Then
                 chkSendAfterSaveOnlinePayment.Checked = True
             Else
                 chkSendAfterSaveOnlinePayment.Checked = False
             End If
 
-            SMSID = clsconvert.lwc("SMSSendSMSAfterAddOwner", "False")
+            SMSID = clsconvert.SettingValue("SMSSendSMSAfterAddOwner", "False")
             ' This is the single-line form of the same exact "True" check.
             If SMSID = "True" Then tsSendSMSAfterAddOwner.IsOn = True Else tsSendSMSAfterAddOwner.IsOn = False
-            MemoExEditSMSTextAddOwner.Text = clsconvert.lwc("SMSSendSMSAfterAddOwnerSMSText", "واحد / با سهم اعشاری / در مدیریت ساختمان / ثبت شده است ")
-            btnPatternAddOwner.Text = clsconvert.lwc("SMSPatternCodeAddOwner", "")
+            MemoExEditSMSTextAddOwner.Text = clsconvert.SettingValue("SMSSendSMSAfterAddOwnerSMSText", "واحد / با سهم اعشاری / در مدیریت ساختمان / ثبت شده است ")
+            btnPatternAddOwner.Text = clsconvert.SettingValue("SMSPatternCodeAddOwner", "")
 
-            SMSID = clsconvert.lwc("SMSSendSMSAfterAddTenant", "False")
+            SMSID = clsconvert.SettingValue("SMSSendSMSAfterAddTenant", "False")
             If SMSID = "True" Then tsSendSMSAfterAddTenant.IsOn = True Else tsSendSMSAfterAddTenant.IsOn = False
-            MemoExEditSMSTextAddTenant.Text = clsconvert.lwc("SMSSendSMSAfterAddTenantSMSText", "ساکنان محترم اعلام میدارد نام سرپرست شما در پنل مدیریت ساختمان جایگزین شده است ")
-            btnPatternAddTenant.Text = clsconvert.lwc("SMSPatternCodeAddTenant", "")
+            MemoExEditSMSTextAddTenant.Text = clsconvert.SettingValue("SMSSendSMSAfterAddTenantSMSText", "ساکنان محترم اعلام میدارد نام سرپرست شما در پنل مدیریت ساختمان جایگزین شده است ")
+            btnPatternAddTenant.Text = clsconvert.SettingValue("SMSPatternCodeAddTenant", "")
 
-            SMSID = clsconvert.lwc("SMSSendSMSAfterInsertingMonthlyCharge", "False")
+            SMSID = clsconvert.SettingValue("SMSSendSMSAfterInsertingMonthlyCharge", "False")
             If SMSID = "True" Then tsSendSMSAfterInsteringMonthlyChrarge.IsOn = True Else tsSendSMSAfterInsteringMonthlyChrarge.IsOn = False
             ' The five dues types below and the penalties type all share this same default text
             ' when nothing is saved.
-            MemoExEditSMSTextAfterInsertingMonthlyCharge.Text = clsconvert.lwc("SMSSendSMSAfterInsertingMonthlyChargeSMSText", " عوارض ماهانه / در پنل مدیریت ساختمان قابل مشاهده میباشد ")
-            btnPatternAfterInsertingMonthlyCharge.Text = clsconvert.lwc("SMSPatternCodeAfterInsertingMonthlyCharge", "")
+            MemoExEditSMSTextAfterInsertingMonthlyCharge.Text = clsconvert.SettingValue("SMSSendSMSAfterInsertingMonthlyChargeSMSText", " عوارض ماهانه / در پنل مدیریت ساختمان قابل مشاهده میباشد ")
+            btnPatternAfterInsertingMonthlyCharge.Text = clsconvert.SettingValue("SMSPatternCodeAfterInsertingMonthlyCharge", "")
 
-            SMSID = clsconvert.lwc("SMSSendSMSAfterInsertingManualDues", "False")
+            SMSID = clsconvert.SettingValue("SMSSendSMSAfterInsertingManualDues", "False")
             If SMSID = "True" Then tsSendSMSAfterInsteringManualDues.IsOn = True Else tsSendSMSAfterInsteringManualDues.IsOn = False
-            MemoExEditSMSTextAfterInsertingManualDues.Text = clsconvert.lwc("SMSSendSMSAfterInsertingManualDuesSMSText", " عوارض ماهانه / در پنل مدیریت ساختمان قابل مشاهده میباشد ")
-            btnPatternAfterInsertingManualDues.Text = clsconvert.lwc("SMSPatternCodeAfterInsertingManualDues", "")
+            MemoExEditSMSTextAfterInsertingManualDues.Text = clsconvert.SettingValue("SMSSendSMSAfterInsertingManualDuesSMSText", " عوارض ماهانه / در پنل مدیریت ساختمان قابل مشاهده میباشد ")
+            btnPatternAfterInsertingManualDues.Text = clsconvert.SettingValue("SMSPatternCodeAfterInsertingManualDues", "")
 
-            SMSID = clsconvert.lwc("SMSSendSMSAfterInsertingDuesFromExcel", "False")
+            SMSID = clsconvert.SettingValue("SMSSendSMSAfterInsertingDuesFromExcel", "False")
             If SMSID = "True" Then tsSendSMSAfterInsteringDuesFromExcel.IsOn = True Else tsSendSMSAfterInsteringDuesFromExcel.IsOn = False
-            MemoExEditSMSTextAfterInsertingDuesFromExcel.Text = clsconvert.lwc("SMSSendSMSAfterInsertingDuesFromExcelSMSText", " عوارض ماهانه / در پنل مدیریت ساختمان قابل مشاهده میباشد ")
-            btnPatternAfterInsertingDuesFromExcel.Text = clsconvert.lwc("SMSPatternCodeAfterInsertingDuesFromExcel", "")
+            MemoExEditSMSTextAfterInsertingDuesFromExcel.Text = clsconvert.SettingValue("SMSSendSMSAfterInsertingDuesFromExcelSMSText", " عوارض ماهانه / در پنل مدیریت ساختمان قابل مشاهده میباشد ")
+            btnPatternAfterInsertingDuesFromExcel.Text = clsconvert.SettingValue("SMSPatternCodeAfterInsertingDuesFromExcel", "")
 
-            SMSID = clsconvert.lwc("SMSSendSMSAfterInsertingRecurringDues", "False")
+            SMSID = clsconvert.SettingValue("SMSSendSMSAfterInsertingRecurringDues", "False")
             If SMSID = "True" Then tsSendSMSAfterInsteringRecurringDues.IsOn = True Else tsSendSMSAfterInsteringRecurringDues.IsOn = False
-            MemoExEditSMSTextAfterInsertingRecurringDues.Text = clsconvert.lwc("SMSSendSMSAfterInsertingRecurringDuesSMSText", " عوارض ماهانه / در پنل مدیریت ساختمان قابل مشاهده میباشد ")
-            btnPatternAfterInsertingRecurringDues.Text = clsconvert.lwc("SMSPatternCodeAfterInsertingRecurringDues", "")
+            MemoExEditSMSTextAfterInsertingRecurringDues.Text = clsconvert.SettingValue("SMSSendSMSAfterInsertingRecurringDuesSMSText", " عوارض ماهانه / در پنل مدیریت ساختمان قابل مشاهده میباشد ")
+            btnPatternAfterInsertingRecurringDues.Text = clsconvert.SettingValue("SMSPatternCodeAfterInsertingRecurringDues", "")
 
-            SMSID = clsconvert.lwc("SMSSendSMSAfterInsertingDuesDevidedByParams", "False")
+            SMSID = clsconvert.SettingValue("SMSSendSMSAfterInsertingDuesDevidedByParams", "False")
             If SMSID = "True" Then tsSendSMSAfterInsteringDuesDevidedByParams.IsOn = True Else tsSendSMSAfterInsteringDuesDevidedByParams.IsOn = False
-            MemoExEditSMSTextAfterInsertingDuesDevidedByParams.Text = clsconvert.lwc("SMSSendSMSAfterInsertingDuesDevidedByParamsSMSText", " عوارض ماهانه / در پنل مدیریت ساختمان قابل مشاهده میباشد ")
-            btnPatternAfterInsertingDuesDevidedByParams.Text = clsconvert.lwc("SMSPatternCodeAfterInsertingDuesDevidedByParams", "")
+            MemoExEditSMSTextAfterInsertingDuesDevidedByParams.Text = clsconvert.SettingValue("SMSSendSMSAfterInsertingDuesDevidedByParamsSMSText", " عوارض ماهانه / در پنل مدیریت ساختمان قابل مشاهده میباشد ")
+            btnPatternAfterInsertingDuesDevidedByParams.Text = clsconvert.SettingValue("SMSPatternCodeAfterInsertingDuesDevidedByParams", "")
 
-            SMSID = clsconvert.lwc("SMSSendSMSAfterInsertingDuesDevidedByUsage", "False")
+            SMSID = clsconvert.SettingValue("SMSSendSMSAfterInsertingDuesDevidedByUsage", "False")
             If SMSID = "True" Then tsSendSMSAfterInsteringDuesDevidedByUsage.IsOn = True Else tsSendSMSAfterInsteringDuesDevidedByUsage.IsOn = False
-            MemoExEditSMSTextAfterInsertingDuesDevidedByUsage.Text = clsconvert.lwc("SMSSendSMSAfterInsertingDuesDevidedByUsageSMSText", " عوارض ماهانه / در پنل مدیریت ساختمان قابل مشاهده میباشد ")
-            btnPatternAfterInsertingDuesDevidedByUsage.Text = clsconvert.lwc("SMSPatternCodeAfterInsertingDuesDevidedByUsage", "")
+            MemoExEditSMSTextAfterInsertingDuesDevidedByUsage.Text = clsconvert.SettingValue("SMSSendSMSAfterInsertingDuesDevidedByUsageSMSText", " عوارض ماهانه / در پنل مدیریت ساختمان قابل مشاهده میباشد ")
+            btnPatternAfterInsertingDuesDevidedByUsage.Text = clsconvert.SettingValue("SMSPatternCodeAfterInsertingDuesDevidedByUsage", "")
 
-            SMSID = clsconvert.lwc("SMSSendSMSAfterInsertingPenalties", "False")
+            SMSID = clsconvert.SettingValue("SMSSendSMSAfterInsertingPenalties", "False")
             If SMSID = "True" Then tsSendSMSAfterInsteringPenalties.IsOn = True Else tsSendSMSAfterInsteringPenalties.IsOn = False
-            MemoExEditSMSTextAfterInsertingPenalties.Text = clsconvert.lwc("SMSSendSMSAfterInsertingPenaltiesSMSText", " عوارض ماهانه / در پنل مدیریت ساختمان قابل مشاهده میباشد ")
-            btnPatternAfterInsertingPenalties.Text = clsconvert.lwc("SMSPatternCodeAfterInsertingPenalties", "")
+            MemoExEditSMSTextAfterInsertingPenalties.Text = clsconvert.SettingValue("SMSSendSMSAfterInsertingPenaltiesSMSText", " عوارض ماهانه / در پنل مدیریت ساختمان قابل مشاهده میباشد ")
+            btnPatternAfterInsertingPenalties.Text = clsconvert.SettingValue("SMSPatternCodeAfterInsertingPenalties", "")
 
             ' The blank first entry lets the port be left unset. The index returned here is
             ' overwritten by the loop.
@@ -94,48 +94,48 @@ Partial Public Class mngSMSSettings
                 index = cmbPort.Properties.Items.Add(s)
             Next
             ' Port, baud rate and data bits default to empty text when nothing is saved.
-            cmbPort.Text = clsconvert.lwc("SMSPort", "")
-            cmbBaudRate.Text = clsconvert.lwc("SMSBaudRate", "")
-            cmbDataBits.Text = clsconvert.lwc("SMSDataBits", "")
+            cmbPort.Text = clsconvert.SettingValue("SMSPort", "")
+            cmbBaudRate.Text = clsconvert.SettingValue("SMSBaudRate", "")
+            cmbDataBits.Text = clsconvert.SettingValue("SMSDataBits", "")
             ' The saved string is converted implicitly to an Integer index, so it must hold a
             ' whole number. Otherwise the conversion error jumps to the Catch, and every field
             ' below keeps its designer value. The same applies to the next two lines.
-            cmbParity.SelectedIndex = clsconvert.lwc("SMSParity", "")
-            cmbStopBits.SelectedIndex = clsconvert.lwc("SMSStopBits", "")
-            cmbFlowControl.SelectedIndex = clsconvert.lwc("SMSFlowControl", "")
+            cmbParity.SelectedIndex = clsconvert.SettingValue("SMSParity", "")
+            cmbStopBits.SelectedIndex = clsconvert.SettingValue("SMSStopBits", "")
+            cmbFlowControl.SelectedIndex = clsconvert.SettingValue("SMSFlowControl", "")
             ' SelectedItem takes effect only when an item equal to the saved string exists in the
             ' list.
-            cmbDeliveryReport.SelectedItem = clsconvert.lwc("SMSDeliveryReports", "Standard")
+            cmbDeliveryReport.SelectedItem = clsconvert.SettingValue("SMSDeliveryReports", "Standard")
 
-            txtSenderNumber.Text = clsconvert.lwc("SMSSenderNumber", "")
-            txtUsername.Text = clsconvert.lwc("PanelSMSUsername", "")
-            txtPassword.Text = clsconvert.lwc("PanelSMSPassword", "")
-            txtAccessKey.Text = clsconvert.lwc("PanelSMSAccessKey", "")
+            txtSenderNumber.Text = clsconvert.SettingValue("SMSSenderNumber", "")
+            txtUsername.Text = clsconvert.SettingValue("PanelSMSUsername", "")
+            txtPassword.Text = clsconvert.SettingValue("PanelSMSPassword", "")
+            txtAccessKey.Text = clsconvert.SettingValue("PanelSMSAccessKey", "")
             ' This only switches the box on. For any other saved value the box keeps its designer
             ' state.
-            If clsconvert.lwc("PanelSMSReturnsSMSId", "False") = "True" Then chkPanelReturnsSMSID.Checked = True
+            If clsconvert.SettingValue("PanelSMSReturnsSMSId", "False") = "True" Then chkPanelReturnsSMSID.Checked = True
 
-            txtURLBase.Text = clsconvert.lwc("PanelURLBase", "")
+            txtURLBase.Text = clsconvert.SettingValue("PanelURLBase", "")
             ' These defaults are the query parameter names the URL panel expects for user,
             ' password, sender, receiver and text.
-            txtURLUsername.Text = clsconvert.lwc("PanelURLUsername", "UserName")
-            txtURLPassword.Text = clsconvert.lwc("PanelURLPassword", "Password")
-            txtURLSender.Text = clsconvert.lwc("PanelURLSender", "From")
-            txtURLTo.Text = clsconvert.lwc("PanelURLTo", "To")
-            txtURLText.Text = clsconvert.lwc("PanelURLText", "Text")
-            txtURLAdditional.Text = clsconvert.lwc("PanelURLAdditional", "")
+            txtURLUsername.Text = clsconvert.SettingValue("PanelURLUsername", "UserName")
+            txtURLPassword.Text = clsconvert.SettingValue("PanelURLPassword", "Password")
+            txtURLSender.Text = clsconvert.SettingValue("PanelURLSender", "From")
+            txtURLTo.Text = clsconvert.SettingValue("PanelURLTo", "To")
+            txtURLText.Text = clsconvert.SettingValue("PanelURLText", "Text")
+            txtURLAdditional.Text = clsconvert.SettingValue("PanelURLAdditional", "")
 
-            txtURLPatternBase.Text = clsconvert.lwc("PanelURLPatternBase", "")
-            txtURLPatternAccessKey.Text = clsconvert.lwc("PanelURLPatternAccessKey", "apikey")
-            txtURLPatternCode.Text = clsconvert.lwc("PanelURLPatternCode", "templateCode")
+            txtURLPatternBase.Text = clsconvert.SettingValue("PanelURLPatternBase", "")
+            txtURLPatternAccessKey.Text = clsconvert.SettingValue("PanelURLPatternAccessKey", "apikey")
+            txtURLPatternCode.Text = clsconvert.SettingValue("PanelURLPatternCode", "templateCode")
             ' "%%" is the default marker placed before and after each pattern parameter name.
-            txtURLPatternParameterPrePostFix.Text = clsconvert.lwc("PanelURLPatternParameterPrePostFix", "%%")
-            txtURLPatternFrom.Text = clsconvert.lwc("PanelURLPatternFrom", "")
-            txtURLPatternTo.Text = clsconvert.lwc("PanelURLPatternTo", "mobile")
-            txtURLPatternAdditional.Text = clsconvert.lwc("PanelURLPatternAdditional", "")
+            txtURLPatternParameterPrePostFix.Text = clsconvert.SettingValue("PanelURLPatternParameterPrePostFix", "%%")
+            txtURLPatternFrom.Text = clsconvert.SettingValue("PanelURLPatternFrom", "")
+            txtURLPatternTo.Text = clsconvert.SettingValue("PanelURLPatternTo", "mobile")
+            txtURLPatternAdditional.Text = clsconvert.SettingValue("PanelURLPatternAdditional", "")
 
-            txtAvanakUsername.Text = clsconvert.lwc("AvanakUsername", "")
-            txtAvanakPassword.Text = clsconvert.lwc("AvanakPassword", "")
+            txtAvanakUsername.Text = clsconvert.SettingValue("AvanakUsername", "")
+            txtAvanakPassword.Text = clsconvert.SettingValue("AvanakPassword", "")
         Catch ex As Exception
             ' Load errors use the database access wording, with the description and the exception
             ' message filled into the format.
@@ -240,7 +240,7 @@ Partial Public Class mngSMSSettings
             ' This reads the key PatternParameterPrePostFix. The prefix box on the form is loaded
             ' from PanelURLPatternParameterPrePostFix, a separate key. The same string is put on
             ' both sides of each name.
-            Dim PatternParameterPrePostFix As String = clsconvert.lwc("PatternParameterPrePostFix", "%%")
+            Dim PatternParameterPrePostFix As String = clsconvert.SettingValue("PatternParameterPrePostFix", "%%")
             ' This variable holds the whole message text, not only the company name.
             Dim Company As String = smsText
             Company = Company.Replace("%Company", PatternParameterPrePostFix & "Company" & PatternParameterPrePostFix)

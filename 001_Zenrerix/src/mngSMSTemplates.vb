@@ -198,7 +198,7 @@ Public Class mngSMSTemplates
             If (Not IsNothing(grdviewTemplates.GetFocusedRow)) Then
                 ' Each known <Name> token becomes Name wrapped in this configured delimiter. With
                 ' "%", for example, "<FirstName>" becomes "%FirstName%".
-                Dim Context As String = A.l.lwc("AppOption", "Dollar")
+                Dim Context As String = A.l.SettingValue("AppOption", "Dollar")
                 Dim messageStr As String = CType(grdviewTemplates.GetFocusedRowCellValue(colMessageText), String)
                 ' Replace is case-sensitive, and tokens not listed here stay in angle brackets.
                 messageStr = messageStr.Replace("<FirstName>", Context & "FirstName" & Context)

@@ -284,7 +284,7 @@ Partial Public Class mngSetting
 
                 ' GlobalSettings is reloaded only after every write has succeeded, so the rest of
                 ' the program sees the new values only on a complete save.
-                A.l.lvz = Settings.GetAllSettingValues(SQLServerConnectionString.ConnectionString)
+                A.l.LastReadSettings = Settings.GetAllSettingValues(SQLServerConnectionString.ConnectionString)
                 ' The flyout serves as the success notice and is reached only when no exception
                 ' was thrown.
                 FlyoutPanel1.ShowPopup()

@@ -30,7 +30,7 @@ Partial Public Class mngSetting
         Next
 
         ''load accounts
-        Dim dlsf As List(Of Zenrerix.Core.Access.Account) = Zenrerix.Core.Access.Accounts.GetAccounts(A.l.lvq.ConnectionString, True)
+        Dim dlsf As List(Of Zenrerix.Core.Access.Account) = Zenrerix.Core.Access.Accounts.GetAccounts(A.l.Connection.ConnectionString, True)
         For i As Integer = 0 To dlsf.Count - 1
             ' The same item instance goes into both account combos. EditValue on either one is
             ' matched against the account Id stored in Value.
@@ -151,7 +151,7 @@ Partial Public Class mngSetting
                 cmbPOSBANPort.SelectedItem = GetSettingValue(PosInternetPort, "NoDevice")
                 ' This branch writes POSBaudRate from the speed combo's current text during load
                 ' rather than reading it.
-                Zenrerix.Core.Access.Settings.SetSettingValue(PosSpeed, cmbPOSSpeed.Text, A.k.UserId, A.l.lvq.ConnectionString)
+                Zenrerix.Core.Access.Settings.SetSettingValue(PosSpeed, cmbPOSSpeed.Text, A.k.UserId, A.l.Connection.ConnectionString)
             Else
                 rdgrpPOSConnectionType.SelectedIndex = 1
                 cmbCOMPort.SelectedItem = GetSettingValue(PosInternetPort, "NoDevice")
@@ -218,7 +218,7 @@ Partial Public Class mngSetting
 
         ' This runs last on every load, after all controls are filled, to record that the settings
         ' form has been opened.
-        Zenrerix.Core.Access.Settings.SetSettingValue(Globals.OtherSettings.SettingsFormOpened, Globals.OtherSettings.SettingsFormOpenedValue, A.k.UserId, A.l.lvq.ConnectionString)
+        Zenrerix.Core.Access.Settings.SetSettingValue(Globals.OtherSettings.SettingsFormOpened, Globals.OtherSettings.SettingsFormOpenedValue, A.k.UserId, A.l.Connection.ConnectionString)
     End Sub
 
     Private Sub SimpleButton2_Click(sender As System.Object, e As System.EventArgs) Handles SimpleButton2.Click

@@ -29,7 +29,7 @@ Public Class mngUnit
     Private Sub mngUnit_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' The filter row is shown only when the stored value equals i.True. A missing value hides
         ' it.
-        Dim s As String = A.l.lwc(i.GetAutoFilter, i.Registery)
+        Dim s As String = A.l.SettingValue(i.GetAutoFilter, i.Registery)
         If s = i.True Then
             grdviewUnit.OptionsView.ShowAutoFilterRow = True
         Else

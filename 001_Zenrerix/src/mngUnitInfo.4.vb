@@ -133,7 +133,7 @@ Partial Public Class mngUnitInfo
 
         ' The filter row is shown only when the setting is exactly "True". A missing or different
         ' value hides it.
-        If A.l.lwc("ShowGridviewAutoFilterRow", "") = "True" Then
+        If A.l.SettingValue("ShowGridviewAutoFilterRow", "") = "True" Then
             GridViewTenants.OptionsView.ShowAutoFilterRow = True
             GridViewOwners.OptionsView.ShowAutoFilterRow = True
             GridViewUnitAssets.OptionsView.ShowAutoFilterRow = True

@@ -24,7 +24,7 @@ Public Class mngVirtualAccounts
 
             ' Each call replaces the whole table with a fresh query result. Nothing is merged into
             ' the previous data.
-            dtbVirtualAccounts = VirtualAccounts.GetVirtualAccountsAsDataTable(lvq.ConnectionString)
+            dtbVirtualAccounts = VirtualAccounts.GetVirtualAccountsAsDataTable(Connection.ConnectionString)
             grdVirtualAccounts.DataSource = dtbVirtualAccounts
             ' Best fit runs after binding so widths follow the loaded text. The initial amount and
             ' active columns stay within the minimum and maximum widths set in the designer.
@@ -121,7 +121,7 @@ Public Class mngVirtualAccounts
                     ' The cell value is converted implicitly to Integer. A value that cannot be
                     ' converted throws, and the Catch below reports it.
                     lintId = grdviewVirtualAccounts.GetFocusedRowCellValue(colId)
-                    VirtualAccounts.DeleteVirtualAccount(lintId, A.k.UserId, lvq.ConnectionString)
+                    VirtualAccounts.DeleteVirtualAccount(lintId, A.k.UserId, Connection.ConnectionString)
                     ' Clearing before the reload keeps the deleted account's links off screen, in
                     ' case the reload does not raise a focus change.
                     ListBoxControlVirtualAccountRelatedDuesKindsAndTypes.Items.Clear()
@@ -224,7 +224,7 @@ Public Class mngVirtualAccounts
                 lintVirtualAccountID = grdviewVirtualAccounts.GetFocusedRowCellValue(colId)
                 lstrConcatenate = ""
 
-                lcolVirtualAccountDuesTypesAndKinds = VirtualAccounts.GetDuesTypeAndKind(lintVirtualAccountID, lvq.ConnectionString, False)
+                lcolVirtualAccountDuesTypesAndKinds = VirtualAccounts.GetDuesTypeAndKind(lintVirtualAccountID, Connection.ConnectionString, False)
 
                 For Each lobjVirtualAccountDueTypeAndKind As VirtualAccountForDuesTypeAndKind In lcolVirtualAccountDuesTypesAndKinds
 
@@ -246,7 +246,7 @@ Public Class mngVirtualAccounts
 
                 Next
 
-                lcolVirtualAccountCostTypesAndKinds = VirtualAccounts.GetCostTypeAndKind(lintVirtualAccountID, lvq.ConnectionString, False)
+                lcolVirtualAccountCostTypesAndKinds = VirtualAccounts.GetCostTypeAndKind(lintVirtualAccountID, Connection.ConnectionString, False)
 
                 For Each lobjVirtualAccountCostTypeAndKind As VirtualAccountForCostTypeAndKind In lcolVirtualAccountCostTypesAndKinds
 

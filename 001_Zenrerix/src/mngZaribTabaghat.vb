@@ -35,7 +35,7 @@ Public Class mngZaribTabaghat
     End Sub
 
     Private Sub mngZaribTabaghat_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim s As String = A.l.lwc("General", "Operation")
+        Dim s As String = A.l.SettingValue("General", "Operation")
         If s = "Java" Then
             Me.GridViewCoStages.OptionsView.ShowAutoFilterRow = True
         Else

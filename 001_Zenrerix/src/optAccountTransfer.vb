@@ -126,7 +126,7 @@ Partial Public Class optAccountTransfer
     End Sub
 
     Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
-        A.l.lwb(grdAccountTransfers, R.TransferList, 100, True)
+        A.l.ShowPrintPreview(grdAccountTransfers, R.TransferList, 100, True)
     End Sub
 
 

@@ -91,7 +91,7 @@ Public Class optAccountTransferAssociatedExpenses
             ' The values fill the placeholders of DB.ReportFooterFooterTableName by position, so
             ' their order must match it. They come from the displayed texts, so the amount is
             ' already N0-formatted.
-            A.l.lwb(grdExpenses, String.Format(DB.ReportFooterFooterTableName, C.OptAccountTransfersString, txtId.Text, txtDate.Text, txtAmount.Text, moneySrcAuxInfo, "",
+            A.l.ShowPrintPreview(grdExpenses, String.Format(DB.ReportFooterFooterTableName, C.OptAccountTransfersString, txtId.Text, txtDate.Text, txtAmount.Text, moneySrcAuxInfo, "",
                                                                C.OptAccountTransfersString, cmbSrcAccount.Text, cmbTargetAccount.Text, ""), 100, True)
 
         Catch ex As Exception

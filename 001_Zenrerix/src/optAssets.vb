@@ -69,7 +69,7 @@ Public Class optAssets
         ' Description is switched to far alignment only for the export and is put back to near
         ' alignment afterward. Both lines must stay around the call.
         colDescription.AppearanceCell.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
-        A.l.lwb(grdAssets, assetreporttitle, 100, True)
+        A.l.ShowPrintPreview(grdAssets, assetreporttitle, 100, True)
         colDescription.AppearanceCell.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Near
     End Sub
 
@@ -79,7 +79,7 @@ Public Class optAssets
 
     Private Sub optAssets_Load(sender As System.Object, e As System.EventArgs) Handles Me.Load
         ' When the registry value equals enable, the auto-filter row is shown.
-        If A.l.lwc(CompanyRegName, AutoCollapseGroup) = A.i.hh(14471) Then
+        If A.l.SettingValue(CompanyRegName, AutoCollapseGroup) = A.i.hh(14471) Then
             Me.grdviewAssets.OptionsView.ShowAutoFilterRow = True
         Else
             Me.grdviewAssets.OptionsView.ShowAutoFilterRow = False
@@ -149,7 +149,7 @@ Public Class optAssets
             body = String.Format(printbodyassetandhistory, grdviewAssets.GetFocusedRowCellValue(colId), grdviewAssets.GetFocusedRowCellDisplayText(colAssetTypeTitle), grdviewAssets.GetFocusedRowCellValue(colCountAmount))
 
             ' The body is built from the asset Id, its title as displayed, and its current count.
-            A.l.lwb(grdAssetHistory, [String].Format(printassethead, msgerror, body), 100, False)
+            A.l.ShowPrintPreview(grdAssetHistory, [String].Format(printassethead, msgerror, body), 100, False)
         End If
     End Sub
 

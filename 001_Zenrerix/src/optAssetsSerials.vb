@@ -12,16 +12,16 @@ Public Class optAssetsSerials   ' این صفحه برای ویرایش گروه
     End Sub
     Private Sub btnPrint_Click(sender As Object, e As EventArgs) Handles btnPrint.Click
         If AssetId = 0 Then
-            A.l.lwb(grdAssetsSerials, "مدیریت شماره های سریال کالاها", 100, True)
+            A.l.ShowPrintPreview(grdAssetsSerials, "مدیریت شماره های سریال کالاها", 100, True)
         Else
-            A.l.lwb(grdAssetsSerials, "مدیریت شماره های سریال کالاها", 100, True)
+            A.l.ShowPrintPreview(grdAssetsSerials, "مدیریت شماره های سریال کالاها", 100, True)
         End If
     End Sub
 
     Private Sub optAssetsSerials_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             ' Only the exact value "1" shows the auto filter row. Any other value hides it.
-            If A.l.lwc("Options", "AutoFilterRowAvtive") = "1" Then
+            If A.l.SettingValue("Options", "AutoFilterRowAvtive") = "1" Then
                 grdviewAssetsSerials.OptionsView.ShowAutoFilterRow = True
             Else
                 grdviewAssetsSerials.OptionsView.ShowAutoFilterRow = False
@@ -34,7 +34,7 @@ Public Class optAssetsSerials   ' این صفحه برای ویرایش گروه
     Private Sub ReloadAssetsSerials()
         Try
             ' The whole table is replaced, which throws away any edits that have not been saved.
-            grdAssetsSerialsTable = Zenrerix.Core.Access.GroupAssets.ListSerials(AssetId, A.l.lvq.ConnectionString)
+            grdAssetsSerialsTable = Zenrerix.Core.Access.GroupAssets.ListSerials(AssetId, A.l.Connection.ConnectionString)
             grdAssetsSerials.DataSource = grdAssetsSerialsTable
             grdviewAssetsSerials.BestFitColumns()
         Catch ex As Exception
@@ -131,7 +131,7 @@ Public Class optAssetsSerials   ' این صفحه برای ویرایش گروه
                 ' the user does.
                 Dim popupDelete = XtraMessageBox.Show(UI.DeleteProcessserials, UI.Warning, MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
             End If
-            Zenrerix.Core.Access.GroupAssets.BatchEditSerials(DeleteedAssetSerials, EditedAssetSerials, A.k.UserId, A.l.lvq.ConnectionString)
+            Zenrerix.Core.Access.GroupAssets.BatchEditSerials(DeleteedAssetSerials, EditedAssetSerials, A.k.UserId, A.l.Connection.ConnectionString)
             ' The flyout is only reached after BatchEditSerials returns without throwing.
             Me.FlyoutPanel1.ShowPopup()
             grdAssetsSerialsChanged = False

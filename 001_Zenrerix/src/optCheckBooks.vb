@@ -46,7 +46,7 @@ Public Class optCheckBooks
     End Sub
 
     Private Sub btnPrint_Click(sender As Object, e As EventArgs) Handles btnPrint.Click
-        A.l.lwb(grdCheckBooks, "", 100, False)
+        A.l.ShowPrintPreview(grdCheckBooks, "", 100, False)
     End Sub
 
     Private Sub btnInsert_Click(sender As Object, e As EventArgs) Handles btnInsert.Click
@@ -102,12 +102,12 @@ Public Class optCheckBooks
 #Region "Form Loading Handler"
     Private Sub optCheckBooks_Load(sender As Object, e As EventArgs) Handles Me.Load
         Try
-            If A.l.lwc(ConfigurationBase.TransfersViewAutoFilter, ConfigurationBase.ApplicationFalseState) = ConfigurationBase.ApplicationTrueState Then
+            If A.l.SettingValue(ConfigurationBase.TransfersViewAutoFilter, ConfigurationBase.ApplicationFalseState) = ConfigurationBase.ApplicationTrueState Then
                 GridViewCheckBooks.OptionsView.ShowAutoFilterRow = True
             Else
                 GridViewCheckBooks.OptionsView.ShowAutoFilterRow = False
             End If
-            Dim currentUsername As String = A.l.lwc(ConfigurationBase.AccountsName, ConfigurationBase.DefaultAccountName)
+            Dim currentUsername As String = A.l.SettingValue(ConfigurationBase.AccountsName, ConfigurationBase.DefaultAccountName)
             ' The fee field is disabled only while the stored account name equals the default
             ' name.
             If currentUsername = ConfigurationBase.DefaultAccountName Then
@@ -234,6 +234,6 @@ Public Class optCheckBooks
             Exit Sub
         End If
         ' The focused book's title is appended to the print heading.
-        A.l.lwb(grdIssuedCheques, Resources.IssuedChecksPrintTitle & GridViewCheckBooks.GetFocusedRowCellValue(colTitle), 100, False)
+        A.l.ShowPrintPreview(grdIssuedCheques, Resources.IssuedChecksPrintTitle & GridViewCheckBooks.GetFocusedRowCellValue(colTitle), 100, False)
     End Sub
 End Class

@@ -73,7 +73,7 @@ Partial Public Class optContracts
 
 
     Private Sub btnPrint_Click(sender As Object, e As EventArgs) Handles btnPrint.Click
-        A.l.lwb(grdContracts, A.i.hh(35686), 100, True)
+        A.l.ShowPrintPreview(grdContracts, A.i.hh(35686), 100, True)
     End Sub
 
     Private Sub btnDelete_Click(sender As Object, e As EventArgs) Handles btnDelete.Click

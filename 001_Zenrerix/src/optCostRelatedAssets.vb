@@ -15,14 +15,14 @@ Public Class optCostRelatedAssets
         Me.Close()
     End Sub
     Private Sub btnPrint_Click(sender As Object, e As EventArgs) Handles btnPrint.Click
-        A.l.lwb(grdAssets, "هزینه نوع: " & txtExpType.Text & " به تاریخ = " & txtCostDate.Text & " - مبلغ = " & CalcEditCostValue.Value.ToString("n0") & " ریال", 100, True)
+        A.l.ShowPrintPreview(grdAssets, "هزینه نوع: " & txtExpType.Text & " به تاریخ = " & txtCostDate.Text & " - مبلغ = " & CalcEditCostValue.Value.ToString("n0") & " ریال", 100, True)
     End Sub
     Private Sub optRequestedMaterialsByProject_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
 
             ' The filter row is shown only when the stored setting equals this exact text; any
             ' other value, or none, hides it.
-            If A.l.lwc("ShowGridFilterRows", "") = "فعال" Then
+            If A.l.SettingValue("ShowGridFilterRows", "") = "فعال" Then
                 grdviewAssets.OptionsView.ShowAutoFilterRow = True
             Else
                 grdviewAssets.OptionsView.ShowAutoFilterRow = False

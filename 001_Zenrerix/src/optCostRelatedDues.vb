@@ -63,11 +63,11 @@ Public Class optCostRelatedDues
     Private Sub btnPrint_Click(sender As System.Object, e As System.EventArgs) Handles btnPrint.Click
         ' Index 0 is the "all" item (value 4), so the status is left out of the print title.
         If cmbPayStatus.SelectedIndex = 0 Then
-            A.l.lwb(grdDues,
+            A.l.ShowPrintPreview(grdDues,
                                "مشخصات هزینه: " & txtExpType.Text & " مورخ" & txtCostDate.Text & " به مبلغ" & CalcEditCostValue.Value.ToString("n0"),
                                100, True)
         Else
-            A.l.lwb(grdDues, "مشخصات هزینه: " & txtExpType.Text & " مورخ" & txtCostDate.Text & " به مبلغ" & CalcEditCostValue.Value.ToString("n0") & "   وضعیت: " & cmbPayStatus.SelectedItem.ToString(), 100, True)
+            A.l.ShowPrintPreview(grdDues, "مشخصات هزینه: " & txtExpType.Text & " مورخ" & txtCostDate.Text & " به مبلغ" & CalcEditCostValue.Value.ToString("n0") & "   وضعیت: " & cmbPayStatus.SelectedItem.ToString(), 100, True)
         End If
     End Sub
 
@@ -82,7 +82,7 @@ Public Class optCostRelatedDues
 
     Private Sub optCostRelatedDues_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         Try
-            If A.l.lwc(ProjectName, "ShowAutoFilterRow") = A.i.hh(14471) Then
+            If A.l.SettingValue(ProjectName, "ShowAutoFilterRow") = A.i.hh(14471) Then
                 Me.grdviewDues.OptionsView.ShowAutoFilterRow = True
             Else
                 Me.grdviewDues.OptionsView.ShowAutoFilterRow = False

@@ -319,7 +319,7 @@ Public Class optCreditLockUnlonk
     End Sub
 
     Private Sub btnPrintList_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnPrintList.Click
-        A.l.lwb(Me.grdLockedCredis, "قفل اعتبارات", 100, False)
+        A.l.ShowPrintPreview(Me.grdLockedCredis, "قفل اعتبارات", 100, False)
     End Sub
 
     Private Sub grdviewLockedCredits_DoubleClick(ByVal sender As Object, ByVal e As EventArgs) Handles grdviewLockedCredits.DoubleClick

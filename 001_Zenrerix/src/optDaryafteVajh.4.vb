@@ -291,7 +291,7 @@ Partial Public Class optDaryafteVajh
             ' 800 leave 700.
             Dim newCredit As Double = Convert.ToDouble(txtOldCredit.EditValue) + Convert.ToDouble(CalcEditMoney.Value)
 
-            If A.l.lwc(kSettingName_AutoCalcTedadiVojuhPardakhti, "false") = "true" Then
+            If A.l.SettingValue(kSettingName_AutoCalcTedadiVojuhPardakhti, "false") = "true" Then
                 Dim sumDues As Double = 0
                 ' TreeList.Nodes holds only the top-level nodes, so this sum and the loop below do
                 ' not visit child nodes.

@@ -17,7 +17,7 @@ Public Class optDiscounts
 
 #Region "Form Buttons"
     Private Sub btnPrint_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnPrint.ItemClick
-        A.l.lwb(grdDiscounts, "لیست عوارض", 100, True)
+        A.l.ShowPrintPreview(grdDiscounts, "لیست عوارض", 100, True)
     End Sub
 #End Region
 
@@ -39,7 +39,7 @@ Public Class optDiscounts
     End Sub
 
     Private Sub optDiscounts_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Dim showCanceled As String = A.l.lwc(Settings_User_Discounts.ShowCanceledDiscounts, A.i.hh(14568))
+        Dim showCanceled As String = A.l.SettingValue(Settings_User_Discounts.ShowCanceledDiscounts, A.i.hh(14568))
         If showCanceled = A.i.hh(14471) Then
             BarToggleSwitchItemShowCanceled.EditValue = True
         Else
@@ -96,7 +96,7 @@ Public Class optDiscounts
             Settings.SetSettingValue(Settings_User_Discounts.ShowCanceledDiscounts, A.i.hh(14568), LOUserId, gcon.ConnectionString)
         End If
         ' Reloads the shared settings list so it matches the value just stored.
-        A.l.lvz = Settings.GetAllSettingValues(gcon.ConnectionString)
+        A.l.LastReadSettings = Settings.GetAllSettingValues(gcon.ConnectionString)
         SetControlsValuesByDatabase()
     End Sub
 

@@ -15,7 +15,7 @@ Partial Public Class optDueAdd
     ''' Computed once per form instance, before the constructor body runs; later changes are not
     ''' picked up.
     ''' </summary>
-    Private isTestMode As Boolean = A.l.lwc(A.i.hh(20497), A.i.hh(14568)) = A.i.hh(14471)
+    Private isTestMode As Boolean = A.l.SettingValue(A.i.hh(20497), A.i.hh(14568)) = A.i.hh(14471)
     Public preSelectedPerson As Integer = -1
 
     Public Sub New()

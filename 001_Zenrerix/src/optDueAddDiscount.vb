@@ -20,7 +20,7 @@ Public Class optDueAddDiscount
 
     Private Sub optDueAdd_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
-            DueEntity = Zenrerix.Core.Access.Dues.GetDueEntity(DueId, A.l.lvq.ConnectionString)
+            DueEntity = Zenrerix.Core.Access.Dues.GetDueEntity(DueId, A.l.Connection.ConnectionString)
 
             ' Unpaid amount is Amount minus PaidAmount, for example 1000 - 400 = 600.
             CalcEditNotPaidAmount.EditValue = DueEntity.Amount - DueEntity.PaidAmount
@@ -49,7 +49,7 @@ Public Class optDueAddDiscount
                         Discount.Comment = MemoExEditComment.Text
                         Discount.DuesID = DueId
                         Discount.IsSystematic = False
-                        Zenrerix.Core.Access.Discounts.Add(Discount, Config.GetConfigsEntity, A.l.lvq.ConnectionString)
+                        Zenrerix.Core.Access.Discounts.Add(Discount, Config.GetConfigsEntity, A.l.Connection.ConnectionString)
                         ' Yes tells the caller a discount was saved; Close reports No.
                         DialogResult = Windows.Forms.DialogResult.Yes
                         Close()

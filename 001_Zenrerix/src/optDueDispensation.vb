@@ -329,7 +329,7 @@ Public Class optDueDispensation
             Dim NotDefined As Boolean = False
             ' The setting holds the cost kind id. Assigning it to the Integer field converts the
             ' string, and a non-numeric value throws into the Catch below.
-            Dim obj As String = A.l.lwc(AppStrings.GetText(113052), "")
+            Dim obj As String = A.l.SettingValue(AppStrings.GetText(113052), "")
             If Not IsNothing(obj) Then
                 IncomeNotes = obj
             Else

@@ -141,14 +141,14 @@ Public Class optDueEdit
                 ' A Salary-kind record with a loan, or a Loan-kind record with prepayments, gets
                 ' its kind locked. The list is reloaded with system kinds so the record's kind is
                 ' present before it is assigned below.
-                If _Entity.DuesKindId = CDbl(A.l.lwc("Salary", "DuesKind")) Then
+                If _Entity.DuesKindId = CDbl(A.l.SettingValue("Salary", "DuesKind")) Then
                     If GrantedLoans.GetLoanOfDues(_Entity.Id, StrCon.ConnectionString) > 0 Then
                         DuesKindSelector1.WithSystemDuesTypes = True
                         DuesKindSelector1.LoadData()
                         DuesKindSelector1.ReadOnly = True
                     End If
                 End If
-                If _Entity.DuesKindId = CDbl(A.l.lwc("Loan", "DuesKind")) Then
+                If _Entity.DuesKindId = CDbl(A.l.SettingValue("Loan", "DuesKind")) Then
                     If PrePayments.GetPrePaymentsOfDues(_Entity.Id, StrCon.ConnectionString) > 0 Then
                         DuesKindSelector1.WithSystemDuesTypes = True
                         DuesKindSelector1.LoadData()

@@ -43,7 +43,7 @@ Public Class optDueMoreInfo
             End If
             ' The penalties tab stays visible only when the due's kind matches setting 1006. A
             ' non-numeric setting throws and is caught below.
-            If dr.DuesKindId = Convert.ToInt32(A.l.lwc("1006", "SettingValue")) Then
+            If dr.DuesKindId = Convert.ToInt32(A.l.SettingValue("1006", "SettingValue")) Then
                 Dim dt = Zenrerix.Core.Access.Penalty.GetDuesCausedPenalty(DueID, clsInfo.CurrentDbConnection.ConnectionString)
                 grdDuesOfPenalty.DataSource = dt
             Else

@@ -11,7 +11,7 @@ Partial Public Class optDues
     End Sub
 
     Private Sub btnPrint_Click(sender As Object, e As EventArgs) Handles btnPrint.Click
-        A.l.lwb(Me.grdDues, "Dues", 100, True)
+        A.l.ShowPrintPreview(Me.grdDues, "Dues", 100, True)
     End Sub
 
     Private Sub btnEdit_Click(sender As Object, e As EventArgs) Handles btnEdit.Click
@@ -103,7 +103,7 @@ Partial Public Class optDues
             Dim dtDues As DataTable
             If chkOnlyMonthlyCharges.Checked Then
 
-                Dim strUseMonthlyChargctUsageForFirstQuarterOfeveryYear As String = A.l.lwc("UseQuarterForMonthlyCharges", "0")
+                Dim strUseMonthlyChargctUsageForFirstQuarterOfeveryYear As String = A.l.SettingValue("UseQuarterForMonthlyCharges", "0")
 
                 ' With the quarter setting on, the month list is read as quarters: index 0 gives
                 ' month 01, index 1 gives 04, index 3 gives 10. The range still covers only days
@@ -120,7 +120,7 @@ Partial Public Class optDues
                 Dim gldueKind As List(Of Integer) = New List(Of Integer)
                 ' The charge kind comes from a setting that defaults to 0, and optional charges
                 ' are excluded in this mode.
-                gldueKind.Add(Convert.ToInt32(A.l.lwc("DuekindForMonthlyReport", CStr(0))))
+                gldueKind.Add(Convert.ToInt32(A.l.SettingValue("DuekindForMonthlyReport", CStr(0))))
 
                 Dim showOptionalDues As Boolean = False
 

@@ -249,8 +249,8 @@ Partial Public Class optDues
                     ' When the report engine setting equals dexp, the layout is loaded from the
                     ' configured file, which must hold a ResidDaramad or the cast throws;
                     ' otherwise the built-in report is used.
-                    If A.l.lwc(ReportEnginName, noValue) = dexp Then
-                        xrLiruiReport = CType(XtraReport.FromFile(A.l.lwc(PathReportFileName, ""), True), ResidDaramad)
+                    If A.l.SettingValue(ReportEnginName, noValue) = dexp Then
+                        xrLiruiReport = CType(XtraReport.FromFile(A.l.SettingValue(PathReportFileName, ""), True), ResidDaramad)
                     Else
                         xrLiruiReport = New ResidDaramad
                     End If

@@ -68,7 +68,7 @@ Public Class optExtraTransactions
     End Sub
 
     Private Sub btnPrintList_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnPrintList.ItemClick
-        A.l.lwb(grdTransactions, ReportCaption, 100, True)
+        A.l.ShowPrintPreview(grdTransactions, ReportCaption, 100, True)
     End Sub
 
     Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
@@ -210,8 +210,8 @@ Public Class optExtraTransactions
             Dim OrderReport As ResidHazineh
             ' The setting must equal the exact string "True" to load the report from the stored
             ' form file; any other value uses the built-in report.
-            If A.l.lwc(DataNames.FormsPrnUseFormFile, "False") = "True" Then
-                OrderReport = XtraReport.FromFile(A.l.lwc(DataNames.FormsPrnFormFileName, ""), True)
+            If A.l.SettingValue(DataNames.FormsPrnUseFormFile, "False") = "True" Then
+                OrderReport = XtraReport.FromFile(A.l.SettingValue(DataNames.FormsPrnFormFileName, ""), True)
             Else
                 OrderReport = New ResidHazineh
             End If

@@ -23,7 +23,7 @@ Partial Public Class optGhabzCharge
             Dim oDtExpensePortions As New DataTable
             Dim oDtExpenses As New DataTable
             Dim oDtAllExpenses As New DataTable
-            Dim dt As DataTable = Zenrerix.Core.Access.UnitAssets.List(0, Method.lvq.ConnectionString)
+            Dim dt As DataTable = Zenrerix.Core.Access.UnitAssets.List(0, Method.Connection.ConnectionString)
             Dim oDtAssets As New DataTable
             Dim oDtAllAssets As New DataTable
             Dim oDtAssetTypes As New DataTable
@@ -39,13 +39,13 @@ Partial Public Class optGhabzCharge
                 ' Portions are loaded only when this setting is "1091", which uses the selected
                 ' month, or "0", which uses the previous month. Any other value leaves
                 ' oDtExpensePortions empty, so the date-range path below is used.
-                Dim chargePeriod As String = Method.lwc("55", "")
+                Dim chargePeriod As String = Method.SettingValue("55", "")
                 Select Case chargePeriod
                     Case "1091"
                         ghabzNo = cmbMonth.SelectedItem & " ماه " & txtYear.Text
                         ' The period is passed as year and zero-padded month, so month 3 becomes
                         ' ".../03". GroupByType is the combo index plus one.
-                        oDtExpensePortions = Zenrerix.Core.Access.CostDivisionByParameter.GetPortionsOf(Method.lvq.ConnectionString, 0, 0, _
+                        oDtExpensePortions = Zenrerix.Core.Access.CostDivisionByParameter.GetPortionsOf(Method.Connection.ConnectionString, 0, 0, _
                                             year.ToString & "/" & month.ToString("00"), 0, 0, DivisionStatus.Divided, chkSameCostsAsOne.Checked, CType(cmbGroupExpensesBy.SelectedIndex + 1, GroupByType))
                     Case "0"
                         ' ماه قبل
@@ -60,7 +60,7 @@ Partial Public Class optGhabzCharge
                             previousMonth = month - 1
                             previousYear = year
                         End If
-                        oDtExpensePortions = Zenrerix.Core.Access.CostDivisionByParameter.GetPortionsOf(Method.lvq.ConnectionString, 0, 0, _
+                        oDtExpensePortions = Zenrerix.Core.Access.CostDivisionByParameter.GetPortionsOf(Method.Connection.ConnectionString, 0, 0, _
                                             previousYear.ToString & "/" & previousMonth.ToString("00"), 0, 0, DivisionStatus.Divided, chkSameCostsAsOne.Checked, CType(cmbGroupExpensesBy.SelectedIndex + 1, GroupByType))
                 End Select
 
@@ -72,7 +72,7 @@ Partial Public Class optGhabzCharge
                     Dim ghabzEndDate As String = ""
                     Dim comparePrevActionGhabzStartDate As String = ""
                     Dim comparePrevActionGhabzEndDate As String = ""
-                    Dim ghabzDateRangeType As String = Method.lwc("7606", "").ToLower
+                    Dim ghabzDateRangeType As String = Method.SettingValue("7606", "").ToLower
                     Dim daysInMonted As Integer
                     ' The setting is lowercased before the comparison. Only the exact value
                     ' "16328" chooses this range type; every other value takes the Else branch.
@@ -162,16 +162,16 @@ Partial Public Class optGhabzCharge
                         ' difference.
                         oDtAllExpenses = Zenrerix.Core.Access.CostDivisionByParameter.GetPortions(selectedUnitsId, selectedTemplateIds, ghabzStartDate, ghabzEndDate, comparePrevActionGhabzStartDate, comparePrevActionGhabzEndDate, _
                                                                                                CInt(PersianTools.GetDaysNumberBetweenTwoDate(ghabzStartDate, ghabzEndDate) + 1), _
-                                                                                               PersonType.Owner, chkSameCostsAsOne.Checked, CType(cmbGroupExpensesBy.SelectedIndex + 1, GroupByType), False, False, Method.lvq.ConnectionString)
+                                                                                               PersonType.Owner, chkSameCostsAsOne.Checked, CType(cmbGroupExpensesBy.SelectedIndex + 1, GroupByType), False, False, Method.Connection.ConnectionString)
                     End If
                 End If
             End If
             ' چاپ اقلام واحدی
             If tsPrintUnitAssets.IsOn Then
                 ' تعیین اقلام واحدی برای سال و ماه جاری
-                oDtAssets = Zenrerix.Core.Access.UnitAssets.ListOfUnitAssetChargeDetail(txtYear.Text & "/" & (cmbMonth.SelectedIndex + 1).ToString("00"), Method.lvq.ConnectionString)
+                oDtAssets = Zenrerix.Core.Access.UnitAssets.ListOfUnitAssetChargeDetail(txtYear.Text & "/" & (cmbMonth.SelectedIndex + 1).ToString("00"), Method.Connection.ConnectionString)
                 ' تعیین نوع اقلام واحدی
-                oDtAssetTypes = Zenrerix.Core.Access.UnitAssetTypes.List(Method.lvq.ConnectionString)
+                oDtAssetTypes = Zenrerix.Core.Access.UnitAssetTypes.List(Method.Connection.ConnectionString)
             End If
             Dim oDtAllDiscounts As New DataTable
             Dim oDtDiscounts As New DataTable
@@ -188,19 +188,19 @@ Partial Public Class optGhabzCharge
                     strFromDate = txtYear.Text & "/" & cmbMonth.SelectedIndex.ToString("00") & "/01"
                 End If
                 Dim sTo As String = txtYear.Text & "/" & (cmbMonth.SelectedIndex + 1).ToString("00") & "/1"
-                oDtAllDiscounts = Zenrerix.Core.Access.Discounts.GetDiscounts(strFromDate, sTo, Method.lvq.ConnectionString, 0, 0, 0, False, False, "", "")
+                oDtAllDiscounts = Zenrerix.Core.Access.Discounts.GetDiscounts(strFromDate, sTo, Method.Connection.ConnectionString, 0, 0, 0, False, False, "", "")
             End If
             ' This default report is the one previewed when the template setting is not "0".
             Dim oReport As New Zenrerix.Reports.GhabzCharge
             Dim oDs As New Zenrerix.Reports.GhabzChargeDataSet
             ' تعیین عنوان قبض
-            Dim ghabzCaption As String = Method.lwc("1093", "")
+            Dim ghabzCaption As String = Method.SettingValue("1093", "")
             Dim commentText As String = Nothing
             ' A memo row is still added for every bill. commentText stays Nothing when the toggle
             ' is off.
             If tsPrintComment.IsOn Then
                 ' تعیین یادداشت ته قبض
-                commentText = Method.lwc("1099", "")
+                commentText = Method.SettingValue("1099", "")
             End If
             ' تعیین عنوان ماه و سال
             Dim ghabzTitle As String = String.Format("{0}{1} {2}", "", cmbMonth.Text, txtYear.Text)
@@ -221,16 +221,16 @@ Partial Public Class optGhabzCharge
             ' تعیین گروه های هزینه برای استفاده در فرمول محاسبه شارژ
             '    gf = group formula
             If GroupSelector1.EditValue < 1 Then
-                Dim elist As List(Of Zenrerix.Core.Access.Group) = Zenrerix.Core.Access.Groups.GetGroups(Method.lvq.ConnectionString, 0)
+                Dim elist As List(Of Zenrerix.Core.Access.Group) = Zenrerix.Core.Access.Groups.GetGroups(Method.Connection.ConnectionString, 0)
                 ReDim gf(elist.Count - 1, 1)
                 For i As Integer = 0 To elist.Count - 1
                     gf(i, 0) = elist(i).Id
-                    gf(i, 1) = Zenrerix.Core.Access.MonthlyChargeFormula.GetFormulaAsText(Zenrerix.Core.Access.MonthlyChargeFormula.GetFormula(elist(i).Id, Method.lvq.ConnectionString))
+                    gf(i, 1) = Zenrerix.Core.Access.MonthlyChargeFormula.GetFormulaAsText(Zenrerix.Core.Access.MonthlyChargeFormula.GetFormula(elist(i).Id, Method.Connection.ConnectionString))
                 Next
             Else
                 ReDim gf(0, 1)
                 gf(0, 0) = GroupSelector1.EditValue
-                gf(0, 1) = Zenrerix.Core.Access.MonthlyChargeFormula.GetFormulaAsText(Zenrerix.Core.Access.MonthlyChargeFormula.GetFormula(GroupSelector1.EditValue, Method.lvq.ConnectionString))
+                gf(0, 1) = Zenrerix.Core.Access.MonthlyChargeFormula.GetFormulaAsText(Zenrerix.Core.Access.MonthlyChargeFormula.GetFormula(GroupSelector1.EditValue, Method.Connection.ConnectionString))
             End If
             Dim showOwnerDueForTenant As Boolean = False
             If lciShowOwnerDuesForTenant.Enabled = True Then
@@ -246,7 +246,7 @@ Partial Public Class optGhabzCharge
             End If
             Dim printWarning As Boolean = False
             ' تعداد گروه ها برای تعیین این که آیا باید نام گروه هزینه در چاپ بیاید یا خیر
-            Dim countOfGroups As Integer = Zenrerix.Core.Access.Groups.GetGroups(Method.lvq.ConnectionString, 0).Count
+            Dim countOfGroups As Integer = Zenrerix.Core.Access.Groups.GetGroups(Method.Connection.ConnectionString, 0).Count
             Dim isIncluded As Boolean = False
             ' Index 0 bills units from GridView2. Any other index bills persons from GridView1.
             If cmbDueFor.SelectedIndex = 0 Then
@@ -997,7 +997,7 @@ Partial Public Class optGhabzCharge
                         End If
                         dateNumber = String.Format("{0}/{1}*", txtYear.Text, dateNumber)
                         ' Owner receipts for the month are looked up by OwnerId.
-                        Dim op As EntityCollection(Of RecMoneyEntity) = Zenrerix.Core.Access.Dues.GetDispensedIncomeForUnit(GridView2.GetRowCellValue(rowIndexes(i), "OwnerId"), dateNumber, Method.lvq.ConnectionString)
+                        Dim op As EntityCollection(Of RecMoneyEntity) = Zenrerix.Core.Access.Dues.GetDispensedIncomeForUnit(GridView2.GetRowCellValue(rowIndexes(i), "OwnerId"), dateNumber, Method.Connection.ConnectionString)
                         For income As Integer = 0 To op.Count - 1
                             ' The receipt comment must hold the prefix, then the due id, then "
                             ' ماه ". The text before " ماه " is converted to the id, so ": 57 ماه"
@@ -1006,10 +1006,10 @@ Partial Public Class optGhabzCharge
                             ' a DuesKindId.
                             Dim rowHisDue As String = op(income).Comment.Replace("شناسه تاریخچه شارژ: ", "")
                             Dim hisDueId As Integer = rowHisDue.Substring(0, rowHisDue.IndexOf(" ماه "))
-                            Dim gregDueHis As DueEntity = Zenrerix.Core.Access.Dues.GetDueEntity(hisDueId, Method.lvq.ConnectionString)
+                            Dim gregDueHis As DueEntity = Zenrerix.Core.Access.Dues.GetDueEntity(hisDueId, Method.Connection.ConnectionString)
                             oRow = oDs.Tables("DuesIncomes").NewRow
                             oRow("GhabzNO") = ghbzNo
-                            oRow("DueId") = Zenrerix.Core.Access.DuesKinds.GetDuesKind(gregDueHis.DuesKindId.Value, Method.lvq.ConnectionString).Title & " (مالک)"
+                            oRow("DueId") = Zenrerix.Core.Access.DuesKinds.GetDuesKind(gregDueHis.DuesKindId.Value, Method.Connection.ConnectionString).Title & " (مالک)"
                             oRow("DueDate") = op(income).RecDate
                             oRow("Amount") = op(income).Amount
                             oDs.Tables("DuesIncomes").Rows.Add(oRow)
@@ -1019,14 +1019,14 @@ Partial Public Class optGhabzCharge
                         ' the row has a tenant name.
                         If Not IsDBNull(GridView2.GetRowCellValue(rowIndexes(i), "TenantFullName")) Then
                             Dim personId As Integer = GridView2.GetRowCellValue(rowIndexes(i), "MasterOrTenantPersonId")
-                            op = Zenrerix.Core.Access.Dues.GetDispensedIncomeForUnit(personId, dateNumber, Method.lvq.ConnectionString)
+                            op = Zenrerix.Core.Access.Dues.GetDispensedIncomeForUnit(personId, dateNumber, Method.Connection.ConnectionString)
                             For income As Integer = 0 To op.Count - 1
                                 Dim rowHisDue As String = op(income).Comment.Replace("شناسه تاریخچه شارژ: ", "")
                                 Dim hisDueId As Integer = rowHisDue.Substring(0, rowHisDue.IndexOf(" ماه "))
-                                Dim gregDueHis As DueEntity = Zenrerix.Core.Access.Dues.GetDueEntity(hisDueId, Method.lvq.ConnectionString)
+                                Dim gregDueHis As DueEntity = Zenrerix.Core.Access.Dues.GetDueEntity(hisDueId, Method.Connection.ConnectionString)
                                 oRow = oDs.Tables("DuesIncomes").NewRow
                                 oRow("GhabzNO") = ghbzNo
-                                oRow("DueId") = Zenrerix.Core.Access.DuesKinds.GetDuesKind(gregDueHis.DuesKindId.Value, Method.lvq.ConnectionString).Title & " (مستاجر)"
+                                oRow("DueId") = Zenrerix.Core.Access.DuesKinds.GetDuesKind(gregDueHis.DuesKindId.Value, Method.Connection.ConnectionString).Title & " (مستاجر)"
                                 oRow("DueDate") = op(income).RecDate
                                 oRow("Amount") = op(income).Amount
                                 oDs.Tables("DuesIncomes").Rows.Add(oRow)
@@ -1068,9 +1068,9 @@ Partial Public Class optGhabzCharge
                     End If
                     ' ذخیره قبض هر واحد در یک فایل جداگانه
                     If e <> "" Then
-                        Dim useAlternateReportFormat As String = Method.lwd("GhabzChargeTelveNo", "fastprintingtype")
+                        Dim useAlternateReportFormat As String = Method.SettingValueWithDefault("GhabzChargeTelveNo", "fastprintingtype")
                         If useAlternateReportFormat = "0" Then
-                            oReport = CType(XtraReport.FromFile(Method.lwd("fastprinttemplate", ""), True), Zenrerix.Reports.GhabzCharge)
+                            oReport = CType(XtraReport.FromFile(Method.SettingValueWithDefault("fastprinttemplate", ""), True), Zenrerix.Reports.GhabzCharge)
                         Else
                             oReport = New Zenrerix.Reports.GhabzCharge
                         End If
@@ -1091,7 +1091,7 @@ Partial Public Class optGhabzCharge
             Else
                 ' فردی
                 Dim oDtPersonUnit As DataTable = Zenrerix.Core.Access.PersonUnit.GetPersonUnits(OwnerStatus.Owner Or OwnerStatus.Ceo, _
-                                                ActiveStatus.Actives Or ActiveStatus.InActives, Method.lvq.ConnectionString, 0)
+                                                ActiveStatus.Actives Or ActiveStatus.InActives, Method.Connection.ConnectionString, 0)
                 Dim oDtDues As New DataTable
                 Dim oDUnitAssets As New DataTable
                 ' حلقه زدن برای هر شخص انتخاب شده
@@ -1572,8 +1572,8 @@ Partial Public Class optGhabzCharge
                     End If
                     ' ذخیره قبض هر شخص در یک فایل جداگانه
                     If e <> "" Then
-                        If Method.lwd("GhabzChargeTelveNo", "fastprintingtype") = "0" Then
-                            oReport = CType(XtraReport.FromFile(Method.lwd("fastprinttemplate", ""), True), Zenrerix.Reports.GhabzCharge)
+                        If Method.SettingValueWithDefault("GhabzChargeTelveNo", "fastprintingtype") = "0" Then
+                            oReport = CType(XtraReport.FromFile(Method.SettingValueWithDefault("fastprinttemplate", ""), True), Zenrerix.Reports.GhabzCharge)
                         Else
                             oReport = New Zenrerix.Reports.GhabzCharge
                         End If
@@ -1592,9 +1592,9 @@ Partial Public Class optGhabzCharge
             o.Hide()
             ' In preview mode, oDs holds every bill and all of them go into one report.
             If e = "" Then
-                Dim useAlternateReportFormat As String = Method.lwd("GhabzChargeTelveNo", "fastprintingtype")
+                Dim useAlternateReportFormat As String = Method.SettingValueWithDefault("GhabzChargeTelveNo", "fastprintingtype")
                 If useAlternateReportFormat = "0" Then
-                    oReport = CType(XtraReport.FromFile(Method.lwd("fastprinttemplate", ""), True), Zenrerix.Reports.GhabzCharge)
+                    oReport = CType(XtraReport.FromFile(Method.SettingValueWithDefault("fastprinttemplate", ""), True), Zenrerix.Reports.GhabzCharge)
                 End If
                 oReport.DataSource = oDs
                 Dim pt As New ReportPrintTool(oReport)

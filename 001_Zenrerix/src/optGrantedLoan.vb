@@ -33,7 +33,7 @@ Public Class optGrantedLoan
     End Sub
 
     Private Sub btnPrint_Click(sender As Object, e As EventArgs) Handles btnPrint.Click
-        A.l.lwb(grdGrantedLoans, "وام های اعطا شده", 100, False)
+        A.l.ShowPrintPreview(grdGrantedLoans, "وام های اعطا شده", 100, False)
     End Sub
 
     Private Sub btnDelete_Click(sender As Object, e As EventArgs) Handles btnDelete.Click
@@ -151,7 +151,7 @@ Public Class optGrantedLoan
             End If
             ' A reference number is required for transfer (1) and other (3) only when this setting
             ' equals "1".
-            Dim wageControl = A.l.lwc(ScaleConst.karmozd, "")
+            Dim wageControl = A.l.SettingValue(ScaleConst.karmozd, "")
             If wageControl = "1" Then
                 If rdrgrpPayKind.SelectedIndex = 1 Or rdrgrpPayKind.SelectedIndex = 3 Then
                     If txtRefNo.Text = "" Then
@@ -311,7 +311,7 @@ Public Class optGrantedLoan
             ' This overrides the designer default (cash) and raises SelectedIndexChanged, which
             ' sets the cheque and reference items.
             rdrgrpPayKind.SelectedIndex = 1 ' Bank
-            Dim sos = A.l.lwc(ScaleConst.karmozd, ScaleConst.InitCode)
+            Dim sos = A.l.SettingValue(ScaleConst.karmozd, ScaleConst.InitCode)
             ' If the fee setting is absent, the lookup returns the init code and the fee entry is
             ' disabled.
             If sos = ScaleConst.InitCode Then lciKarmozd.Enabled = False

@@ -85,7 +85,7 @@ Public Class optGuaranteeCheques
 
 
     Private Sub btnPrint_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnPrint.ItemClick
-        A.l.lwb(grdGuaranteeCheques, "", 100, True)
+        A.l.ShowPrintPreview(grdGuaranteeCheques, "", 100, True)
     End Sub
     Private Sub GridViewGuaranteeCheques_ValidatingEditor(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.Controls.BaseContainerValidateEditorEventArgs) Handles GridViewGuaranteeCheques.ValidatingEditor
         ' Any non-empty value passes. An empty string or DBNull fails only on the columns listed
@@ -159,7 +159,7 @@ Public Class optGuaranteeCheques
     Private Sub optGuaranteeCheques_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Any registry value other than the Yes resource, including a missing one, hides the
         ' filter row.
-        If A.l.lwc("", My.Resources.ShowAutoFilterRow) = My.Resources.Yes Then
+        If A.l.SettingValue("", My.Resources.ShowAutoFilterRow) = My.Resources.Yes Then
             GridViewGuaranteeCheques.OptionsView.ShowAutoFilterRow = True
         Else
             GridViewGuaranteeCheques.OptionsView.ShowAutoFilterRow = False

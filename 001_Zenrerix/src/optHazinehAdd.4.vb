@@ -65,12 +65,12 @@ Partial Public Class optHazinehAdd
         ' saved value.
         If Not SetDefaultState Then
             If Me.tsRemindingDevide.IsOn Then
-                Settings.SetSettingValue(A.i.hh(144628), A.i.hh(14471), A.k.UserId, A.l.lvq.ConnectionString)
+                Settings.SetSettingValue(A.i.hh(144628), A.i.hh(14471), A.k.UserId, A.l.Connection.ConnectionString)
             Else
-                Settings.SetSettingValue(A.i.hh(144628), A.i.hh(14568), A.k.UserId, A.l.lvq.ConnectionString)
+                Settings.SetSettingValue(A.i.hh(144628), A.i.hh(14568), A.k.UserId, A.l.Connection.ConnectionString)
             End If
             ' Reloads the cached settings so later reads see the value just written.
-            A.l.lvz = Settings.GetAllSettingValues(A.l.lvq.ConnectionString)
+            A.l.LastReadSettings = Settings.GetAllSettingValues(A.l.Connection.ConnectionString)
         End If
     End Sub
 
@@ -81,7 +81,7 @@ Partial Public Class optHazinehAdd
             Dim waitForm As New DevExpress.Utils.WaitDialogForm(A.i.hh(101466), A.i.hh(46922))
             ' Reloads the list after the dialog closes, whatever its result, so a newly created
             ' transfer for the selected account appears.
-            Me.slueAccTransfers.Properties.DataSource = AccountTransfer.List(A.l.lvq.ConnectionString, 0, CInt(Me.cmbAccounts.EditValue))
+            Me.slueAccTransfers.Properties.DataSource = AccountTransfer.List(A.l.Connection.ConnectionString, 0, CInt(Me.cmbAccounts.EditValue))
             waitForm.Close()
         End If
     End Sub

@@ -24,7 +24,7 @@ Partial Public Class optHazinehAdd
         GroupSelector1.LoadData(False, False, 0, False)
         ContractorSelector1.LoadData()
         FillProjectsCombo()
-        For Each account As Account In Accounts.GetAccounts(A.l.lvq.ConnectionString, True)
+        For Each account As Account In Accounts.GetAccounts(A.l.Connection.ConnectionString, True)
             Dim item As New ImageComboBoxItem With {.Description = account.Name, .Value = account.Id}
             cmbAccounts.Properties.Items.Add(item)
             RepositoryItemImageComboBoxSrcAccount.Items.Add(item)
@@ -44,14 +44,14 @@ Partial Public Class optHazinehAdd
     End Sub
 
     Private Sub FillProjectsCombo()
-        SearchLookUpEditProject.Properties.DataSource = Projects.LoadProjects(A.l.lvq.ConnectionString)
+        SearchLookUpEditProject.Properties.DataSource = Projects.LoadProjects(A.l.Connection.ConnectionString)
     End Sub
 
     ''' <summary>
     ''' The cheques of the account chosen.
     ''' </summary>
     Private Sub LoadCheques()
-        SearchLookUpEditCheques.Properties.DataSource = IssuedCheques.LoadIssuedCheques(A.l.lvq.ConnectionString, cmbAccounts.EditValue, 0, True, "", "", "", "", "", "", True, False)
+        SearchLookUpEditCheques.Properties.DataSource = IssuedCheques.LoadIssuedCheques(A.l.Connection.ConnectionString, cmbAccounts.EditValue, 0, True, "", "", "", "", "", "", True, False)
     End Sub
 
     Private Sub btnCancel_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnCancel.Click
@@ -94,8 +94,8 @@ Partial Public Class optHazinehAdd
 
     Private Sub tsKeepPeriodDates_Toggled(ByVal sender As Object, ByVal e As EventArgs) Handles tsKeepPeriodDates.Toggled
         If Not SetDefaultState Then
-            Settings.SetSettingValue(KeepPeriodDatesSetting, If(tsKeepPeriodDates.IsOn, A.i.hh(14471), A.i.hh(14568)), A.k.UserId, A.l.lvq.ConnectionString)
-            A.l.lvz = Settings.GetAllSettingValues(A.l.lvq.ConnectionString)
+            Settings.SetSettingValue(KeepPeriodDatesSetting, If(tsKeepPeriodDates.IsOn, A.i.hh(14471), A.i.hh(14568)), A.k.UserId, A.l.Connection.ConnectionString)
+            A.l.LastReadSettings = Settings.GetAllSettingValues(A.l.Connection.ConnectionString)
         End If
     End Sub
 

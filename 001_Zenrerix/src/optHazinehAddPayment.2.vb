@@ -39,7 +39,7 @@ Partial Public Class optHazinehAddPayment
     Private Sub chkUseTahator_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkUseTahator.CheckedChanged
         If chkUseTahator.Checked Then
             ' Offsetting always uses the configured default account.
-            cmbAccounts.EditValue = Convert.ToInt32(A.l.lwc(A.i.hh(7182), A.i.hh(7209)))
+            cmbAccounts.EditValue = Convert.ToInt32(A.l.SettingValue(A.i.hh(7182), A.i.hh(7209)))
             ' Locking the field keeps the user from replacing that default.
             lciAccount.Enabled = False
         Else
@@ -55,7 +55,7 @@ Partial Public Class optHazinehAddPayment
             Dim waitForm As New DevExpress.Utils.WaitDialogForm(A.i.hh(101466), A.i.hh(46922))
             ' Reloads whatever the dialog returned, filtered by the selected account, so a newly
             ' added transfer appears in the list.
-            slueAccTransfers.Properties.DataSource = AccountTransfer.List(A.l.lvq.ConnectionString, 0, CInt(cmbAccounts.EditValue))
+            slueAccTransfers.Properties.DataSource = AccountTransfer.List(A.l.Connection.ConnectionString, 0, CInt(cmbAccounts.EditValue))
             waitForm.Close()
         End If
     End Sub

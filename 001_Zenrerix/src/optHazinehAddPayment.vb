@@ -361,7 +361,7 @@ Partial Public Class optHazinehAddPayment
             Else
                 Access.Settings.SetSettingValue(acfg1.hh(120910), acfg1.hh(14568), optHazinehStruct.OP, acfg1.ConnectionString)
             End If
-            A.l.lvz = Access.Settings.GetAllSettingValues(acfg1.ConnectionString)
+            A.l.LastReadSettings = Access.Settings.GetAllSettingValues(acfg1.ConnectionString)
         End If
     End Sub
 

@@ -207,7 +207,7 @@ Public Class optHazinehAddPaymentMulti
                 Settings.SetSettingValue(AUTO_CAL_COSTS_SETTING, A.i.hh(14568), A.k.UserId, DBConnection.ConnectionString)
             End If
             ' Reloads the cached settings so later GetSettingValue calls see the new value.
-            A.l.lvz = Settings.GetAllSettingValues(DBConnection.ConnectionString)
+            A.l.LastReadSettings = Settings.GetAllSettingValues(DBConnection.ConnectionString)
         End If
     End Sub
 

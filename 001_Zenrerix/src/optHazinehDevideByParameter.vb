@@ -172,7 +172,7 @@ Public Class optHazinehDevideByParameter
 
     Private Sub btnPrint_Click(sender As Object, e As EventArgs) Handles btnPrint.Click
         ' Prints the grid as currently shown, with any filter applied.
-        A.l.lwb(grdPortions, String.Format(My.Resources.ReportDevidationTemplate1, txtExpType.Text), 100, False)
+        A.l.ShowPrintPreview(grdPortions, String.Format(My.Resources.ReportDevidationTemplate1, txtExpType.Text), 100, False)
     End Sub
 
     Private Sub cmbDueFor_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbDueFor.SelectedIndexChanged

@@ -110,7 +110,7 @@ Partial Public Class optHazinehDevideByUsage
                     Settings.SetSettingValue(Language.Settings.Info_CostRecentDevideRoundValue, txtRoundAmount.Text, LoginVariables.loggedOnPerson, LoginVariables.DBSettings.ConnectionString)
                 End If
                 '------------------ autopay dues 
-                A.l.lvz = Settings.GetAllSettingValues(LoginVariables.DBSettings.ConnectionString)
+                A.l.LastReadSettings = Settings.GetAllSettingValues(LoginVariables.DBSettings.ConnectionString)
                 If chkAutoPay.Checked Then
                     Dim OneDueOfPerson As Access.Due
                     Dim AutoPayCounter As Integer = 0
@@ -184,9 +184,9 @@ Partial Public Class optHazinehDevideByUsage
         ' EditValue above 1 puts the selected group's name into the report title. Otherwise the
         ' title without a group is used.
         If GroupSelector1.EditValue > 1 Then
-            A.l.lwb(GridControl1, String.Format(Language.CostsAndPayments.CostOperation.ReportTitleDividableByUsagePerGroup, GroupSelector1.GetSelectedGroupName, txtExpType.Text), 100, False)
+            A.l.ShowPrintPreview(GridControl1, String.Format(Language.CostsAndPayments.CostOperation.ReportTitleDividableByUsagePerGroup, GroupSelector1.GetSelectedGroupName, txtExpType.Text), 100, False)
         Else
-            A.l.lwb(GridControl1, String.Format(Language.CostsAndPayments.CostOperation.ReportTitleDividableByUsage, txtExpType.Text), 100, False)
+            A.l.ShowPrintPreview(GridControl1, String.Format(Language.CostsAndPayments.CostOperation.ReportTitleDividableByUsage, txtExpType.Text), 100, False)
         End If
     End Sub
 

@@ -48,11 +48,11 @@ Partial Public Class optHazinehDevideByUsage
     Private _cost As CostEntity
     Private _state As Integer = 0
     ''' <summary>
-    ''' VB array bounds are upper bounds, so this holds rows 0 through A.l.lvt + 1 and nine columns,
+    ''' VB array bounds are upper bounds, so this holds rows 0 through A.l.UnitCount + 1 and nine columns,
     ''' 0 through 8. The bound is read once, when the form instance is created, and later changes to
     ''' it do not resize the array.
     ''' </summary>
-    Public Unit(A.l.lvt + 1, 8) As String
+    Public Unit(A.l.UnitCount + 1, 8) As String
 
     ''' <summary>
     ''' Set per instance, so each newly opened form starts with this flag True.

@@ -18,7 +18,7 @@ Public Class optHazinehEdit
             CostKindSelector1.LoadData(ExpenseType.All)
             GroupSelector1.LoadData(False, False, 0, False)
             ContractorSelector1.LoadData()
-            CostEntityToEdit = CostsAndPayments.GetCostEntity(CostId, A.l.lvq.ConnectionString)
+            CostEntityToEdit = CostsAndPayments.GetCostEntity(CostId, A.l.Connection.ConnectionString)
             CostKindSelector1.EditValue = CostEntityToEdit.CostKindId.GetValueOrDefault()
             GroupSelector1.EditValue = CostEntityToEdit.GroupId
             CalcEditCostValue.EditValue = CostEntityToEdit.Amount
@@ -59,7 +59,7 @@ Public Class optHazinehEdit
                 .Paid = .MoneyT.GetValueOrDefault() > 0 AndAlso .MoneyT.GetValueOrDefault() >= .Amount.GetValueOrDefault()
                 .UpdateDate = PersianTools.GetPersianDate(Now)
             End With
-            CostsAndPayments.BatchUpdate(New ArrayList From {CostEntityToEdit}, A.k.UserId, A.l.lvq.ConnectionString)
+            CostsAndPayments.BatchUpdate(New ArrayList From {CostEntityToEdit}, A.k.UserId, A.l.Connection.ConnectionString)
             DialogResult = DialogResult.Yes
         Catch ex As Exception
             XtraMessageBox.Show(String.Format(My.Resources.ErrorMessageFormat, My.Resources.operationNotSuccessful, ex.Message), My.Resources.ErrorMessageBoxCaption, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)

@@ -226,8 +226,8 @@ Partial Public Class optHazineha
         Dim rpt As ResidHazineh
         ' For Farsi, the layout is loaded from the file path stored in the registry; for any other
         ' language the built-in ResidHazineh layout is used.
-        If A.l.lwc(SysLanguage, "fa") = "fa" Then
-            rpt = XtraReport.FromFile(A.l.lwc(ReportsDir, ""), True)
+        If A.l.SettingValue(SysLanguage, "fa") = "fa" Then
+            rpt = XtraReport.FromFile(A.l.SettingValue(ReportsDir, ""), True)
         Else
             rpt = New ResidHazineh
         End If
@@ -274,7 +274,7 @@ Partial Public Class optHazineha
     End Sub
 
     Private Sub btnPrint_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnPrint.ItemClick
-        A.l.lwb(Me.grdExpenses, "LSTitListExpenses", 100, True)
+        A.l.ShowPrintPreview(Me.grdExpenses, "LSTitListExpenses", 100, True)
     End Sub
 
     Private Sub btnSaveChanges_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnSaveChanges.ItemClick

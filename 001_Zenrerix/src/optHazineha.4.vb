@@ -68,7 +68,7 @@ Partial Public Class optHazineha
         ' equals the PaymentsKindVahedDakhili setting. Any other kind is refused before
         ' confirmation is asked.
         If grdviewExpense.GetRowCellValue(grdviewExpense.FocusedRowHandle, colIsSystematic) = "True" Then
-            Dim paymentsKind As Integer = CInt(A.l.lwc("PaymentsKindVahedDakhili", ""))
+            Dim paymentsKind As Integer = CInt(A.l.SettingValue("PaymentsKindVahedDakhili", ""))
             If grdviewExpense.GetRowCellValue(grdviewExpense.FocusedRowHandle, colCostKindId) <> paymentsKind Then
                 XtraMessageBox.Show("این پرداخت مربوط به دوره یا سازمان دیگری است، بنابراین حذف آن بدلیل طی نشدن رویه تهاتر ممکن نمی باشد.", "خطا", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
                 Exit Sub
@@ -296,7 +296,7 @@ Partial Public Class optHazineha
             Dim title As String = String.Format("شناسه هزینه : {0} - {1} - {2} - {3:n0} تومان", grdviewExpense.GetFocusedRowCellValue(colExpId), grdviewExpense.GetFocusedRowCellDisplayText(colExpenseTypeId), grdviewExpense.GetFocusedRowCellValue(colYearMonth), Convert.ToDouble(grdviewExpense.GetFocusedRowCellValue(colExpenseValue)))
             ' Format arguments are ordered so the title comes first and the line break is placed
             ' after it.
-            A.l.lwb(grdExpensePayments, String.Format("گزارش پرداختیهای هزینه {1} {0}", vbNewLine, title), 100, True)
+            A.l.ShowPrintPreview(grdExpensePayments, String.Format("گزارش پرداختیهای هزینه {1} {0}", vbNewLine, title), 100, True)
         End If
     End Sub
 

@@ -56,7 +56,7 @@ Partial Public Class optHazineha
             End If
             ' The setting is saved first and AllSettingValues is re-read before LoadData, so the
             ' reload follows the new period.
-            A.l.lvz = Settings.GetAllSettingValues(userContentDB.ConnectionString)
+            A.l.LastReadSettings = Settings.GetAllSettingValues(userContentDB.ConnectionString)
             LoadData()
         End If
     End Sub

@@ -29,7 +29,7 @@ Partial Public Class optIssuedCheques
 #Region "Banks"
 
     Private Sub FillCheckBooks()
-        Dim data As DataTable = CheckBooks.List(0, A.l.lvq.ConnectionString)
+        Dim data As DataTable = CheckBooks.List(0, A.l.Connection.ConnectionString)
         RepositoryItemSearchLookUpEditCheckBooks.DataSource = data
     End Sub
 
@@ -42,14 +42,14 @@ Partial Public Class optIssuedCheques
         Try
             ' Whether the auto-filter row is shown depends on a stored setting matching a
             ' fixed value.
-            If A.l.lwc(A.i.hh(15823), A.i.hh(15858)) = A.i.hh(15863) Then
+            If A.l.SettingValue(A.i.hh(15823), A.i.hh(15858)) = A.i.hh(15863) Then
                 grdViewIssuedCheques.OptionsView.ShowAutoFilterRow = True
             Else
                 grdViewIssuedCheques.OptionsView.ShowAutoFilterRow = False
             End If
 
             cmbAccounts.Properties.Items.Clear()
-            Dim ACL As List(Of Account) = Accounts.GetAccounts(A.l.lvq.ConnectionString, False)
+            Dim ACL As List(Of Account) = Accounts.GetAccounts(A.l.Connection.ConnectionString, False)
             With cmbAccounts.Properties.Items
                 Dim ImageComboboxItem2 As New DevExpress.XtraEditors.Controls.ImageComboBoxItem
                 ImageComboboxItem2.Description = A.i.hh(2990)
@@ -230,7 +230,7 @@ Partial Public Class optIssuedCheques
             ' An index outside 0 to 6, such as -1 when nothing is selected, leaves both bounds
             ' of that date as empty strings. The account filter passes 0 when the first item
             ' is selected.
-            grd = IssuedCheques.LoadIssuedCheques(A.l.lvq.ConnectionString, CType(cmbAccounts.EditValue, Integer), 0, False, DurationStartCheckDate, DurationEndCheckDate, DurationStartPayDate, DurationEndPayDate, DurationStartVosoolDate, DurationEndVosoolDate, tsWithNotVosooled.IsOn, tsWithAccountTransfer.IsOn)
+            grd = IssuedCheques.LoadIssuedCheques(A.l.Connection.ConnectionString, CType(cmbAccounts.EditValue, Integer), 0, False, DurationStartCheckDate, DurationEndCheckDate, DurationStartPayDate, DurationEndPayDate, DurationStartVosoolDate, DurationEndVosoolDate, tsWithNotVosooled.IsOn, tsWithAccountTransfer.IsOn)
             grdIssuedCheques.DataSource = grd
             grdViewIssuedCheques.BestFitColumns()
             grdViewIssuedCheques.FocusedRowHandle = FocusedRowHandle
@@ -351,7 +351,7 @@ Partial Public Class optIssuedCheques
                                     ' expense payment is left out of the delete list and stays
                                     ' in the database; the flag only triggers one notice after
                                     ' the loop.
-                                    If IssuedCheques.UsedInExpensePayment(CType(grd.Rows(i).Item(A.i.hh(187), DataRowVersion.Original), Integer), A.l.lvq.ConnectionString) Then
+                                    If IssuedCheques.UsedInExpensePayment(CType(grd.Rows(i).Item(A.i.hh(187), DataRowVersion.Original), Integer), A.l.Connection.ConnectionString) Then
                                         result = True
                                     Else
                                         Dim entityId As Int32 = CType(grd.Rows(i).Item(A.i.hh(187), DataRowVersion.Original), Integer)
@@ -399,7 +399,7 @@ Partial Public Class optIssuedCheques
                         ' states (for example Added) are skipped, so EntitiesToSave is passed
                         ' empty. A cheque kept for an expense payment is simply absent from
                         ' EntitiesToDelete.
-                        IssuedCheques.BatchEdit(EntitiesToSave, EntitiesToDelete, EntitiesToUpdate, A.k.UserId, A.l.lvq.ConnectionString)
+                        IssuedCheques.BatchEdit(EntitiesToSave, EntitiesToDelete, EntitiesToUpdate, A.k.UserId, A.l.Connection.ConnectionString)
 
                         Dim m As DialogResult = DevExpress.XtraEditors.XtraMessageBox.Show(A.i.hh(105926), A.i.hh(51755), MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
 

@@ -194,7 +194,7 @@ Partial Public Class optIssuedCheques
                 _dateText = _dateText & " تا تاریخ چک: " & PersianDatePickerVosoolDateTo.PersianText.Text
         End Select
 
-        A.l.lwb(grdIssuedCheques, _dateText, 100, True)
+        A.l.ShowPrintPreview(grdIssuedCheques, _dateText, 100, True)
 
     End Sub
 

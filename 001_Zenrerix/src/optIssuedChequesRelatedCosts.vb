@@ -20,7 +20,7 @@ Public Class optIssuedChequesRelatedCosts
                                                  txtChequeNo.Text, PersianDatePickerChequeDate.PersianText.Text, _
                                                  Convert.ToDouble(CalcEditChequeValue.Value), cmbAccounts.Text)
         ' The CRLFs on both sides put a blank line above and below the printed header.
-        A.l.lwb(grdExpenses, String.Format("{0}{1}{0}", vbCrLf, headerText), 100, True)
+        A.l.ShowPrintPreview(grdExpenses, String.Format("{0}{1}{0}", vbCrLf, headerText), 100, True)
     End Sub
 
     Private Sub optIssuedChequesRelatedCosts_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load

@@ -427,9 +427,9 @@ Public Class optMohasebeSharjMahane
         ' Values above 1 use the single-group header, and anything else uses the all-groups
         ' header.
         If GroupSelector1.EditValue > 1 Then
-            A.l.lwb(grdCharge, String.Format(SoftSettings.CalculateChargeReportHeader, GroupSelector1.GetSelectedGroupName, cmbMonth.SelectedItem, txtYear.Text), 100, False)
+            A.l.ShowPrintPreview(grdCharge, String.Format(SoftSettings.CalculateChargeReportHeader, GroupSelector1.GetSelectedGroupName, cmbMonth.SelectedItem, txtYear.Text), 100, False)
         Else
-            A.l.lwb(grdCharge, String.Format(SoftSettings.CalculateChargeReportHeaderAllGroups, cmbMonth.SelectedItem, txtYear.Text), 100, False)
+            A.l.ShowPrintPreview(grdCharge, String.Format(SoftSettings.CalculateChargeReportHeaderAllGroups, cmbMonth.SelectedItem, txtYear.Text), 100, False)
         End If
 
     End Sub

@@ -62,7 +62,7 @@ Public Class optPaymentReturn
 
 				' If this throws, none of the resets below run, so the entered values stay for
 				' another try.
-				PayData.ReturnMoney(A.k.UserId, A.l.lvq.ConnectionString)
+				PayData.ReturnMoney(A.k.UserId, A.l.Connection.ConnectionString)
 
 				lblMessage.Text = "اعتبار مالی با موفقیت برگشت خورد"
 				lblMessage.ForeColor = Color.Green
@@ -144,7 +144,7 @@ Public Class optPaymentReturn
 
 		cmbAccounts.Properties.Items.Clear()
 
-		Dim accounts As List(Of Zenrerix.Core.Access.Account) = Zenrerix.Core.Access.Accounts.GetAccounts(A.l.lvq.ConnectionString, True)
+		Dim accounts As List(Of Zenrerix.Core.Access.Account) = Zenrerix.Core.Access.Accounts.GetAccounts(A.l.Connection.ConnectionString, True)
 		For i As Integer = 0 To accounts.Count - 1
 
 			Dim image As New DevExpress.XtraEditors.Controls.ImageComboBoxItem
@@ -157,7 +157,7 @@ Public Class optPaymentReturn
 		Next
 
 
-		If A.l.lwc(A.i.hh(93055), "") = "خاموش" Then
+		If A.l.SettingValue(A.i.hh(93055), "") = "خاموش" Then
 			Dim ValidartionRule As New ConditionValidationRule
 			ValidartionRule.ConditionOperator = ConditionOperator.IsNotBlank
 			ValidartionRule.ErrorText = "مبلغ وارده شده نمی تواند کوچکتر یا مساوی با صفر باشد"
@@ -170,7 +170,7 @@ Public Class optPaymentReturn
 
 		rdrgrpPayKind.SelectedIndex = 0
 
-		If A.l.lwc(A.i.hh(32411), A.i.hh(7209)) = A.i.hh(7209) Then
+		If A.l.SettingValue(A.i.hh(32411), A.i.hh(7209)) = A.i.hh(7209) Then
 			lciKarmozd.Enabled = False
 		End If
 
@@ -185,7 +185,7 @@ Public Class optPaymentReturn
 	End Sub
 
 	Public Sub LoadCheques()
-		Dim dt As DataTable = Zenrerix.Core.Access.IssuedCheques.LoadIssuedCheques(A.l.lvq.ConnectionString, CInt(cmbAccounts.EditValue), 0, True, "", "", "", "", "", "", True, False)
+		Dim dt As DataTable = Zenrerix.Core.Access.IssuedCheques.LoadIssuedCheques(A.l.Connection.ConnectionString, CInt(cmbAccounts.EditValue), 0, True, "", "", "", "", "", "", True, False)
 		SearchLookUpEditCheques.Properties.DataSource = dt
 	End Sub
 
@@ -202,7 +202,7 @@ Public Class optPaymentReturn
 			Dim frm As New DevExpress.Utils.WaitDialogForm(A.i.hh(101466), A.i.hh(46922))
 
 
-			slueAccTransfers.Properties.DataSource = Zenrerix.Core.Access.AccountTransfer.List(A.l.lvq.ConnectionString, 0, CInt(cmbAccounts.EditValue))
+			slueAccTransfers.Properties.DataSource = Zenrerix.Core.Access.AccountTransfer.List(A.l.Connection.ConnectionString, 0, CInt(cmbAccounts.EditValue))
 
 
 			frm.Close()
@@ -228,8 +228,8 @@ Public Class optPaymentReturn
 	Private Sub PersonSelector1_EditValueChanged() Handles PersonSelector1.EditValueChanged
 		' Shown credit is credit minus locked amounts, floored at zero. For example, 1,000,000 −
 		' 300,000 gives 700,000, and 1,000,000 − 1,200,000 gives 0.
-		Dim P As Zenrerix.Core.Access.Person = Zenrerix.Core.Access.Persons.GetPerson(PersonSelector1.EditValue, A.l.lvq.ConnectionString)
-		Dim lockedAmount As Double = Zenrerix.Core.Access.CreditLockUnlock.GetLockedCreditAmountOf(P.Id, -1, Zenrerix.Core.CreditLockType.Unknown, A.l.lvq.ConnectionString, "")
+		Dim P As Zenrerix.Core.Access.Person = Zenrerix.Core.Access.Persons.GetPerson(PersonSelector1.EditValue, A.l.Connection.ConnectionString)
+		Dim lockedAmount As Double = Zenrerix.Core.Access.CreditLockUnlock.GetLockedCreditAmountOf(P.Id, -1, Zenrerix.Core.CreditLockType.Unknown, A.l.Connection.ConnectionString, "")
 		Dim lockedCredit As Double = P.Credit - lockedAmount
 		If lockedCredit < 0 Then lockedCredit = 0
 		txtOldCredit.Text = lockedCredit
@@ -253,7 +253,7 @@ Public Class optPaymentReturn
 				' Loaded once on first use, then kept for later switches.
 				If IsNothing(slueRecMoneys.Properties.DataSource) Then
 					Dim frm As New DevExpress.Utils.WaitDialogForm(A.i.hh(101466), A.i.hh(46922))
-					slueRecMoneys.Properties.DataSource = Zenrerix.Core.Access.Payments.ListPayments(A.i.hh(30026), A.i.hh(74769), A.i.hh(24693), A.i.hh(4797), A.i.hh(99465), A.i.hh(4846), A.i.hh(47522), False, "", "", Zenrerix.Core.ChequeStatus.VusoolShodeh, False, A.i.hh(99468), New ArrayList, A.i.hh(99465), A.i.hh(99521), A.i.hh(3919), A.l.lvq.ConnectionString, 0, 0, False, True, "", "", "", "", "", True, False, "", True, True, Zenrerix.Core.PayMethods.All, False, False)
+					slueRecMoneys.Properties.DataSource = Zenrerix.Core.Access.Payments.ListPayments(A.i.hh(30026), A.i.hh(74769), A.i.hh(24693), A.i.hh(4797), A.i.hh(99465), A.i.hh(4846), A.i.hh(47522), False, "", "", Zenrerix.Core.ChequeStatus.VusoolShodeh, False, A.i.hh(99468), New ArrayList, A.i.hh(99465), A.i.hh(99521), A.i.hh(3919), A.l.Connection.ConnectionString, 0, 0, False, True, "", "", "", "", "", True, False, "", True, True, Zenrerix.Core.PayMethods.All, False, False)
 					frm.Close()
 				End If
 			Case 2
@@ -270,7 +270,7 @@ Public Class optPaymentReturn
 			Dim ff As New optAccountTransfer
 			Dim osh As DialogResult = ff.ShowDialog
 			Dim frm As New DevExpress.Utils.WaitDialogForm(A.i.hh(101466), A.i.hh(46922))
-			slueAccTransfers.Properties.DataSource = Zenrerix.Core.Access.AccountTransfer.List(A.l.lvq.ConnectionString, 0, CInt(cmbAccounts.EditValue))
+			slueAccTransfers.Properties.DataSource = Zenrerix.Core.Access.AccountTransfer.List(A.l.Connection.ConnectionString, 0, CInt(cmbAccounts.EditValue))
 			frm.Close()
 		End If
 	End Sub
@@ -279,7 +279,7 @@ Public Class optPaymentReturn
 		If chkUseTahator.Checked = True Then
 			' Forces the account from a setting and locks the choice. Unchecking unlocks it but
 			' keeps the forced account.
-			cmbAccounts.EditValue = Convert.ToInt32(A.l.lwc(A.i.hh(7182), A.i.hh(7209)))
+			cmbAccounts.EditValue = Convert.ToInt32(A.l.SettingValue(A.i.hh(7182), A.i.hh(7209)))
 			lciAccount.Enabled = False
 		Else
 			lciAccount.Enabled = True

@@ -72,7 +72,7 @@ Public Class optPaymentsCorrection
             da.StartTransaction(IsolationLevel.ReadCommitted, "بازنگری سطر های ناصحیح")
             ' Each due gets the next receipt number. The new last number is saved only after
             ' Commit, so a failed run leaves the setting unchanged.
-            Dim intResidNo As Integer = Convert.ToInt32(A.l.lwc("LastResid", ""))
+            Dim intResidNo As Integer = Convert.ToInt32(A.l.SettingValue("LastResid", ""))
             ' The receipts are logged after Commit, on a connection of the log's own.
             Dim logged As New List(Of Integer)
             ' Works on the rows left by the last Show click. If Show was never clicked, the table
@@ -134,7 +134,7 @@ Public Class optPaymentsCorrection
                 Logs.Insert(LogSections.RecMoney, LogActions.Insert, id, AuthorizedPerson.Id, "", ClassData.cnString.ConnectionString)
             Next
             Settings.SetSettingValue("LastResid", intResidNo.ToString, AuthorizedPerson.Id, ClassData.cnString.ConnectionString)
-            A.l.lvz = Settings.GetAllSettingValues(ClassData.cnString.ConnectionString)
+            A.l.LastReadSettings = Settings.GetAllSettingValues(ClassData.cnString.ConnectionString)
             Dim drMsg As DialogResult = XtraMessageBox.Show("فرآیند تصحیح سطر های نا هماهنگ با موفقیت به انجام رسید", "اتمام تصحیح", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
             Exit Sub
         Catch thr As Exception

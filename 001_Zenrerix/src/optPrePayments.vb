@@ -32,7 +32,7 @@ Public Class optPrePayments
 
     Private Sub btnPrint_Click(sender As System.Object, e As System.EventArgs) Handles btnPrint.Click
         Dim PersianDateRange = My.Resources.rptPersianDateRange
-        A.l.lwb(grdPrePayments, PersianDateRange, 100, False)
+        A.l.ShowPrintPreview(grdPrePayments, PersianDateRange, 100, False)
     End Sub
 
     Private Sub btnDelete_Click(sender As Object, e As System.EventArgs) Handles btnDelete.Click
@@ -139,7 +139,7 @@ Public Class optPrePayments
 
             ' The reference number is required only for bank transfer (index 1) and cash deposit
             ' (index 3), and only when this system feature is enabled.
-            Dim ShowFinalTax As String = A.l.lwc(General.CKeyShowFinalTax, "")
+            Dim ShowFinalTax As String = A.l.SettingValue(General.CKeyShowFinalTax, "")
             If ShowFinalTax = A.i.hh(14471) Then
                 If rdrgrpPayKind.SelectedIndex = 1 Or rdrgrpPayKind.SelectedIndex = 3 Then
                     If Me.txtRefNo.Text = "" Then
@@ -278,7 +278,7 @@ Public Class optPrePayments
 
             ' The wage field stays disabled when the record is missing, because the default passed
             ' here is the disabled value.
-            Dim strFeatureShowTax As String = A.l.lwc(General.CKeyShowKarmozd, A.i.hh(14568))
+            Dim strFeatureShowTax As String = A.l.SettingValue(General.CKeyShowKarmozd, A.i.hh(14568))
             If strFeatureShowTax = A.i.hh(14568) Then
                 Me.lciKarmozd.Enabled = False
             End If

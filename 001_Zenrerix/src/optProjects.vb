@@ -113,7 +113,7 @@ Public Class optProjects
     End Sub
     Private Sub btnPrintList_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrintList.Click
 
-        A.l.lwb(grdProjects, StringsEng.PROJECT_LIST_PRINTING_HEADER, 100, True)
+        A.l.ShowPrintPreview(grdProjects, StringsEng.PROJECT_LIST_PRINTING_HEADER, 100, True)
     End Sub
 
     Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
@@ -130,7 +130,7 @@ Public Class optProjects
     Private Sub optProjects_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         ' The stored find-panel setting decides whether the auto filter row shows. Anything other
         ' than the expected value hides it.
-        If (A.l.lwc(StringsEng.PROJECT_SHOW_FIND_PANEL_KEY, StringsEng.FORM_SHOW_FIND_PANEL_VALUE) = StringsEng.FORM_SHOW_FIND_PANEL_VALUE) Then
+        If (A.l.SettingValue(StringsEng.PROJECT_SHOW_FIND_PANEL_KEY, StringsEng.FORM_SHOW_FIND_PANEL_VALUE) = StringsEng.FORM_SHOW_FIND_PANEL_VALUE) Then
             Me.grdViewProjects.OptionsView.ShowAutoFilterRow = True
         Else
             Me.grdViewProjects.OptionsView.ShowAutoFilterRow = False
@@ -231,7 +231,7 @@ Public Class optProjects
         If Not (IsNothing(grdViewProjects.GetFocusedRow)) Then
             ' Prints the expense grid as it is loaded now, that is the expenses of the focused
             ' project.
-            A.l.lwb(grdExpenses, String.Format(StringsEng.PROJECT_EXPENSES_PRINTING_HEADER, _
+            A.l.ShowPrintPreview(grdExpenses, String.Format(StringsEng.PROJECT_EXPENSES_PRINTING_HEADER, _
                                                     grdViewProjects.GetFocusedRowCellValue(Me.colProjectName), _
                                                     grdViewProjects.GetFocusedRowCellValue(Me.colProjectConfirmedDate)), 100, True)
         End If

@@ -18,7 +18,7 @@ Public Class optProjectsAdd
 
         If DxValidationProvider2.Validate Then
             Try
-                ProjectId = Core.Access.Projects.Insert(txtProjectName.Text, PersianDatePickerConfirmedDate.PersianText.Text, CDbl(CalcEditBudget.Value), PersianDatePickerStartDate.PersianText.Text, MemoExEditDescription.Text, CurrentUserId, A.l.lvq.ConnectionString)
+                ProjectId = Core.Access.Projects.Insert(txtProjectName.Text, PersianDatePickerConfirmedDate.PersianText.Text, CDbl(CalcEditBudget.Value), PersianDatePickerStartDate.PersianText.Text, MemoExEditDescription.Text, CurrentUserId, A.l.Connection.ConnectionString)
                 DialogResult = Windows.Forms.DialogResult.OK
                 Close()
             Catch ex As Exception

@@ -432,7 +432,7 @@ Public Class optReceivedCheques
                 Settings.SetSettingValue(SettingCategories.optReceivedChequesDetails, VisibleValues.Hidden, A.k.UserId, m_objApplicationInfo.ConnectionString)
             End If
             ' Refreshes the shared settings copy that GetAppSettingValue reads.
-            A.l.lvz = Settings.GetAllSettingValues(m_objApplicationInfo.ConnectionString)
+            A.l.LastReadSettings = Settings.GetAllSettingValues(m_objApplicationInfo.ConnectionString)
             ShowReceivedCheques()
         End If
     End Sub

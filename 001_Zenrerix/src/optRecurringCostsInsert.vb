@@ -15,7 +15,7 @@ Public Class optRecurringCostsInsert
         Me.Close()
     End Sub
     Private Sub optRecurringCostsInsert_Load(ByVal sender As System.Object, ByVal e As EventArgs) Handles MyBase.Load
-        If A.l.lwc(My.Language.GridFilterMode, My.Language.DefaultFilterMode) = My.Language.ActiveFilterMode Then
+        If A.l.SettingValue(My.Language.GridFilterMode, My.Language.DefaultFilterMode) = My.Language.ActiveFilterMode Then
             GridView1.OptionsView.ShowAutoFilterRow = True
         Else
             GridView1.OptionsView.ShowAutoFilterRow = False

@@ -37,7 +37,7 @@ Public Class optTransferCredit
                     Exit Sub
                 End If
                 Dim pymnts As New Payments
-                pymnts.AccountID = Convert.ToInt32(A.l.lwc("cash_paying_account_nid", "0"))
+                pymnts.AccountID = Convert.ToInt32(A.l.SettingValue("cash_paying_account_nid", "0"))
                 pymnts.Amount = CDbl(CalcEditAmount.EditValue)
                 If MemoExEditComment.Text.Length = 0 Then
                     pymnts.Comments = "انتقال اعتبار از " + PersonSelectorSource.PersonName + " به " + PersonSelectorTarget.PersonName

@@ -33,7 +33,7 @@ Public Class optUnitChangeAddEvent
             resRec.PersonUnitID = CardView1.GetRowCellValue(currentPositionInGrid, "شناسه واحد")
             resRec.StatusId = imgcmbStatus.EditValue
             resRec.UnitIDNew = UnitId
-            ResidenceRecords.Add(resRec, A.k.UserId, A.l.lvq.ConnectionString)
+            ResidenceRecords.Add(resRec, A.k.UserId, A.l.Connection.ConnectionString)
             Me.loadGrid(currentPositionInGrid)
         Catch ex As Exception
             Dim mm = XtraMessageBox.Show(ex.Message, "", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
@@ -49,7 +49,7 @@ Public Class optUnitChangeAddEvent
         PersonSelector1.LoadData(PersonListScheme.CustomScheme, False, UnitId, False, "LastName", 0, 0, 0, False, Zenrerix.Core.PersonType.Keshavarz, True, Zenrerix.Core.PersonType.Keshavarz, True, False)
     End Sub
     Private Sub loadGrid(Optional focusRowHandle As Integer = 0)
-        Dim dt = ResidenceRecords.GetList(UnitId, A.l.lvq.ConnectionString, False, "", 0)
+        Dim dt = ResidenceRecords.GetList(UnitId, A.l.Connection.ConnectionString, False, "", 0)
         grdResidenceRecords.DataSource = dt
         ' A handle of 0 counts as "not given", so after saving on card 0 focus jumps to the
         ' second-to-last card.

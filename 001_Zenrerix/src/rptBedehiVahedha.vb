@@ -112,8 +112,8 @@ Public Class rptBedehiVahedha
             ' The custom layout is used only when the setting is exactly "0". The loaded file must
             ' hold a GozareshBedehiVahedha, or the cast throws and the error box is shown instead
             ' of a preview.
-            If A.l.lwc("UseCustomDebitReport", "-1") = "0" Then
-                report = CType(XtraReport.FromFile(A.l.lwc("CustomDebitReportPath", ""), True), GozareshBedehiVahedha)
+            If A.l.SettingValue("UseCustomDebitReport", "-1") = "0" Then
+                report = CType(XtraReport.FromFile(A.l.SettingValue("CustomDebitReportPath", ""), True), GozareshBedehiVahedha)
             Else
                 report = New GozareshBedehiVahedha
             End If

@@ -25,14 +25,14 @@ Public Class rptBedehkaran
     End Sub
     Private Sub rptBedehkaran_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         ' A missing setting counts as No, so details start off.
-        Dim detailView As String = A.l.lwc(constant.SETTING_DEBITOR_REPORT_SHOW_DETAIL_VIEW, A.i.hh(14568))
+        Dim detailView As String = A.l.SettingValue(constant.SETTING_DEBITOR_REPORT_SHOW_DETAIL_VIEW, A.i.hh(14568))
         If detailView = A.i.hh(14471) Then
             Me.chkShowDetails.Checked = True
         Else
             Me.chkShowDetails.Checked = False
         End If
         ' A missing title falls back to "*".
-        txtCustomTitle.Text = A.l.lwc(constant.SETTING_DEBITOR_REPORT_TITLE, "*")
+        txtCustomTitle.Text = A.l.SettingValue(constant.SETTING_DEBITOR_REPORT_TITLE, "*")
         ' Cleared only after the checkbox is set and before the single report build below.
         formInitialized = False
         CreateReport()
@@ -73,7 +73,7 @@ Public Class rptBedehkaran
                 Zenrerix.Core.Access.Settings.SetSettingValue(constant.SETTING_DEBITOR_REPORT_SHOW_DETAIL_VIEW, A.i.hh(14568), globalLayer.currentPosition, contextLayer.contextCurrentDatabase.ConnectionString)
             End If
             ' Reloads the cached settings so later GetSetting calls see the value just saved.
-            A.l.lvz = Zenrerix.Core.Access.Settings.GetAllSettingValues(contextLayer.contextCurrentDatabase.ConnectionString)
+            A.l.LastReadSettings = Zenrerix.Core.Access.Settings.GetAllSettingValues(contextLayer.contextCurrentDatabase.ConnectionString)
             CreateReport()
         End If
 
@@ -91,7 +91,7 @@ Public Class rptBedehkaran
     Private Sub btnSaveTitle_Click(sender As System.Object, e As System.EventArgs) Handles btnSaveTitle.Click
         Try
             Zenrerix.Core.Access.Settings.SetSettingValue(constant.SETTING_DEBITOR_REPORT_TITLE, txtCustomTitle.Text, globalLayer.currentPosition, contextLayer.contextCurrentDatabase.ConnectionString)
-            A.l.lvz = Zenrerix.Core.Access.Settings.GetAllSettingValues(contextLayer.contextCurrentDatabase.ConnectionString)
+            A.l.LastReadSettings = Zenrerix.Core.Access.Settings.GetAllSettingValues(contextLayer.contextCurrentDatabase.ConnectionString)
             Dim ret As DialogResult = XtraMessageBox.Show(constant.INFO_SAVE_SETTING, constant.COMMON_INFO, MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
         Catch ex As Exception
             XtraMessageBox.Show(String.Format(constant.ERROR_DETAIL_TEXT, constant.ERROR_CORRUPT_OR_MISSING_DB, ex.Message), constant.COMMON_ERROR, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)

@@ -21,7 +21,7 @@ Public Class rptBestankaran
         Try
             ' The checkbox state is passed to the report, so every reload follows the current
             ' filter; the other arguments are fixed here.
-            Dim dt As DataTable = Core.Access.Reporting.CreditorReport(Int16.MinValue, 47522, True, chkOnlyContractors.Checked, (CInt(3919)), A.l.lvq.ConnectionString)
+            Dim dt As DataTable = Core.Access.Reporting.CreditorReport(Int16.MinValue, 47522, True, chkOnlyContractors.Checked, (CInt(3919)), A.l.Connection.ConnectionString)
             grdResult.DataSource = dt
         Catch ex As System.Exception
 
@@ -72,9 +72,9 @@ Public Class rptBestankaran
     Private Sub DropDownButtonPrint_Click(sender As System.Object, e As System.EventArgs) Handles DropDownButtonPrint.Click
         ' The print title follows the checkbox so it matches the rows shown.
         If chkOnlyContractors.Checked Then
-            A.l.lwb(grdResult, "چاپ لیست بستانکاران", 100, False)
+            A.l.ShowPrintPreview(grdResult, "چاپ لیست بستانکاران", 100, False)
         Else
-            A.l.lwb(grdResult, "چاپ لیست طلبکاران", 100, False)
+            A.l.ShowPrintPreview(grdResult, "چاپ لیست طلبکاران", 100, False)
         End If
     End Sub
 

@@ -244,7 +244,7 @@ Partial Public Class rptDues
                     Zenrerix.Core.Access.Settings.SetSettingValue(SR.Setting_Key_Last_Period_Dues_Register_Grid_Show, 7, Globals.IsAllUsers, App.DBConnection.ConnectionString)
             End Select
             ' Reloading keeps App.Settings in step with the value just written.
-            A.l.lvz = Zenrerix.Core.Access.Settings.GetAllSettingValues(App.DBConnection.ConnectionString)
+            A.l.LastReadSettings = Zenrerix.Core.Access.Settings.GetAllSettingValues(App.DBConnection.ConnectionString)
 
         End If
 

@@ -45,7 +45,7 @@ Partial Public Class rptDues
                 cmbGroup.Properties.Items.Clear()
                 cmbGroup.SelectedIndex = -1
                 xNewItem = cmbGroup.Properties.Items.Add("")
-                Dim lstDuesKinds As List(Of DuesKind) = DuesKinds.GetDuesKinds(SelectedDuesKindIDs.SelectedDuesTypes(0), True, True, A.l.lvq.ConnectionString, "", "")
+                Dim lstDuesKinds As List(Of DuesKind) = DuesKinds.GetDuesKinds(SelectedDuesKindIDs.SelectedDuesTypes(0), True, True, A.l.Connection.ConnectionString, "", "")
                 For Each oDuesKind As DuesKind In lstDuesKinds
                     If oDuesKind.TopGroup <> "" Then
                         ' Several kinds can share a group name, so each name is added only once.
@@ -138,7 +138,7 @@ Partial Public Class rptDues
                     rndrData("Logo") = Nothing
                 End Try
             End If
-            rndrData("CompanyName") = A.l.lwc("CompanyName", "")
+            rndrData("CompanyName") = A.l.SettingValue("CompanyName", "")
 
             ' Data related to the report itself
             Dim rptTitle As String = ""
@@ -168,7 +168,7 @@ Partial Public Class rptDues
                     End If
                     ' Each selected unit costs one database lookup to get its group and unit
                     ' names.
-                    Dim oUnit As Unit = Units.GetUnitById(UnitID, A.l.lvq.ConnectionString)
+                    Dim oUnit As Unit = Units.GetUnitById(UnitID, A.l.Connection.ConnectionString)
                     rptTitle += oUnit.GroupName & " - " & oUnit.UnitName
                 Next
             End If
@@ -230,8 +230,8 @@ Partial Public Class rptDues
 
             Dim Report As GozareshBedehihayeAshkhas
             ' Loading report design again
-            If A.l.lwc(ReportSourceName, DefaultReportSource) = DefaultStorageReport Then
-                Report = CType(DevExpress.XtraReports.UI.XtraReport.FromFile(A.l.lwc(ReportKindName, ""), True), GozareshBedehihayeAshkhas)
+            If A.l.SettingValue(ReportSourceName, DefaultReportSource) = DefaultStorageReport Then
+                Report = CType(DevExpress.XtraReports.UI.XtraReport.FromFile(A.l.SettingValue(ReportKindName, ""), True), GozareshBedehihayeAshkhas)
             Else
                 Report = New GozareshBedehihayeAshkhas()
             End If

@@ -451,7 +451,7 @@ Partial Public Class rptHazineh
 
                 Settings.SetSettingValue(CostLastFromDateSetting, PersianDatePickerFrom.PersianText.Text, A.k.UserId, g_Connection.ConnectionString)
 
-                A.l.lvz = Settings.GetAllSettingValues(g_Connection.ConnectionString)
+                A.l.LastReadSettings = Settings.GetAllSettingValues(g_Connection.ConnectionString)
             End If
 
         Catch ex As Exception

@@ -321,7 +321,7 @@ Public Class rptListCharge
                 Settings.SetSettingValue("ShowPortionOfCosts", "Hide", loginform.UserId, GetConnection.ConnectionString)
             End If
             ' Reloads the cached settings so later GetSetting calls see the new value.
-            A.l.lvz = Settings.GetAllSettingValues(GetConnection.ConnectionString)
+            A.l.LastReadSettings = Settings.GetAllSettingValues(GetConnection.ConnectionString)
         End If
         If tsShowPortionOfCosts.IsOn = True Then
             colPortionOfCosts.Visible = True
@@ -338,7 +338,7 @@ Public Class rptListCharge
             Else
                 Settings.SetSettingValue("ShowUnitPersenalAssets", "Hide", loginform.UserId, GetConnection.ConnectionString)
             End If
-            A.l.lvz = Settings.GetAllSettingValues(GetConnection.ConnectionString)
+            A.l.LastReadSettings = Settings.GetAllSettingValues(GetConnection.ConnectionString)
         End If
         If tsShowUnitAssets.IsOn = True Then
             colUnitAssets.Visible = True
@@ -352,9 +352,9 @@ Public Class rptListCharge
         ' Only a group above 1 adds the group name and formula text to the title. The last
         ' argument tells the printer whether the multi-line memo columns are visible.
         If GroupSelector1.EditValue > 1 Then
-            A.l.lwb(grdResult, GetSetting("telephone") + aan + ComboBoxEditMonth.Text + sal + txtYear.Text + ", " & GroupSelector1.GetSelectedGroupName() & ", " & "سال مالی" & MonthlyChargeFormula.GetFormulaAsText(MonthlyChargeFormula.GetFormula(GroupSelector1.EditValue, GetConnection.ConnectionString)), 150, colPortionOfCosts.Visible Or colUnitAssets.Visible)
+            A.l.ShowPrintPreview(grdResult, GetSetting("telephone") + aan + ComboBoxEditMonth.Text + sal + txtYear.Text + ", " & GroupSelector1.GetSelectedGroupName() & ", " & "سال مالی" & MonthlyChargeFormula.GetFormulaAsText(MonthlyChargeFormula.GetFormula(GroupSelector1.EditValue, GetConnection.ConnectionString)), 150, colPortionOfCosts.Visible Or colUnitAssets.Visible)
         Else
-            A.l.lwb(grdResult, GetSetting("telephone") + aan + ComboBoxEditMonth.Text + sal + txtYear.Text, 100, colPortionOfCosts.Visible Or colUnitAssets.Visible)
+            A.l.ShowPrintPreview(grdResult, GetSetting("telephone") + aan + ComboBoxEditMonth.Text + sal + txtYear.Text, 100, colPortionOfCosts.Visible Or colUnitAssets.Visible)
         End If
     End Sub
     Private Sub BarButtonItemExport2Excel_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemExport2Excel.ItemClick

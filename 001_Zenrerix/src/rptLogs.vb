@@ -91,7 +91,7 @@ Public Class rptLogs
 
     Private Sub DropDownButtonPrint_Click(sender As Object, e As EventArgs) Handles DropDownButtonPrint.Click
         Dim strparams As String = "User: " & cmbUserId.SelectedItem.ToString & " Section: " & cmbSection.SelectedItem.ToString & " Action: " & cmbAction.SelectedItem.ToString & " Date: " & PersianDatePicker1.PersianText.Text & " To: " & PersianDatePicker2.PersianText.Text
-        A.l.lwb(Me.grdResult, "List of logs" & Environment.NewLine & strparams, 100, False)
+        A.l.ShowPrintPreview(Me.grdResult, "List of logs" & Environment.NewLine & strparams, 100, False)
     End Sub
 
     Private Sub BarButtonItemExport2Excel_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemExport2Excel.ItemClick

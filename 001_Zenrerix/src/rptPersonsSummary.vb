@@ -307,9 +307,9 @@ Public Class rptPersonsSummary
 
         If chkOnlyDebitors.Checked Then
             ' The debtors-only title adds ParseText116 where the full-list title has a comma.
-            A.l.lwb(grdResult, StringsRes.CommonList & StringsRes.CommonSpace & cmbNameOf.Text & StringsRes.CommonSpace & StringsRes.ParseText116 & StringsRes.CommonSpace & acc, 100, chkShowDetails.Checked)
+            A.l.ShowPrintPreview(grdResult, StringsRes.CommonList & StringsRes.CommonSpace & cmbNameOf.Text & StringsRes.CommonSpace & StringsRes.ParseText116 & StringsRes.CommonSpace & acc, 100, chkShowDetails.Checked)
         Else
-            A.l.lwb(grdResult, StringsRes.CommonList & StringsRes.CommonSpace & cmbNameOf.Text & StringsRes.CommonSpace & StringsRes.CommonComma & StringsRes.CommonSpace & acc, 100, chkShowDetails.Checked)
+            A.l.ShowPrintPreview(grdResult, StringsRes.CommonList & StringsRes.CommonSpace & cmbNameOf.Text & StringsRes.CommonSpace & StringsRes.CommonComma & StringsRes.CommonSpace & acc, 100, chkShowDetails.Checked)
         End If
 
 

@@ -28,13 +28,13 @@ Public Class rptResidenceChanges
 #Region " Events & Handlers "
 
     Private Sub rptResidenceRecord_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
-        If (A.l.lwc(personRelationsFilterRow, cnFilterRowDefault) = AutoFilterRowVisiblity.Visible) Then
+        If (A.l.SettingValue(personRelationsFilterRow, cnFilterRowDefault) = AutoFilterRowVisiblity.Visible) Then
             GridView1.OptionsView.ShowAutoFilterRow = True
         Else
             GridView1.OptionsView.ShowAutoFilterRow = False
         End If
         RepositoryItemSearchLookUpEditPersons.DataSource = DS_Settings.pSource_Persons
-        RepositoryItemSearchLookUpEditUnits.DataSource = Units.GetUnitsWithCommonFields(True, A.l.lvq.ConnectionString)
+        RepositoryItemSearchLookUpEditUnits.DataSource = Units.GetUnitsWithCommonFields(True, A.l.Connection.ConnectionString)
         FirstLoad = False
     End Sub
 
@@ -46,7 +46,7 @@ Public Class rptResidenceChanges
         Try
             ' Both dates are passed as Persian-calendar text. mDT is replaced on each search.
             mDT = Reporting.ResidenceRecordChanges(PersianDatePickerStartDate.PersianText.Text, _
-                                           PersianDatePickerEndDate.PersianText.Text, CInt(cmbStatus.EditValue), A.l.lvq.ConnectionString)
+                                           PersianDatePickerEndDate.PersianText.Text, CInt(cmbStatus.EditValue), A.l.Connection.ConnectionString)
             grdResult.DataSource = mDT
             GridView1.BestFitColumns()
         Catch ex As Exception
@@ -89,7 +89,7 @@ Public Class rptResidenceChanges
         If (cmbStatus.EditValue > 0) Then
             HeaderTitle += " با وضعیت " + cmbStatus.Text
         End If
-        A.l.lwb(grdResult, HeaderTitle, 100, False)
+        A.l.ShowPrintPreview(grdResult, HeaderTitle, 100, False)
     End Sub
 
     Private Sub BarButtonItemExport2Excel_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemExport2Excel.ItemClick

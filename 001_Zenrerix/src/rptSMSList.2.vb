@@ -4,9 +4,9 @@ Partial Public Class rptSMSList
 #Region "The Form Shared Stuff"
 
     ''' <summary>
-    ''' Bounds are inclusive: twelve columns (0 to 11) and rows 0 through A.l.lvt + 1.
+    ''' Bounds are inclusive: twelve columns (0 to 11) and rows 0 through A.l.UnitCount + 1.
     ''' </summary>
-    Public items(A.l.lvt + 1, 11) As String
+    Public items(A.l.UnitCount + 1, 11) As String
     Private initialFlag As Boolean = True
 
 #Region "constructor and destructor"

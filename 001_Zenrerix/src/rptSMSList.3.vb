@@ -32,7 +32,7 @@ Partial Public Class rptSMSList
         ' Only these steps report errors in a message box. The form still opens and the steps
         ' below still run, so the person list or lookup may be left empty.
         Try
-            cmbSendMethod.Text = Localization.lwc("می‌فرستم", "am going to send")
+            cmbSendMethod.Text = Localization.SettingValue("می‌فرستم", "am going to send")
             MultiPersonSelector1.LoadData()
             RepositoryItemSearchLookUpEdit1.DataSource = Localization.lvw
 

@@ -75,7 +75,7 @@ Partial Public Class rptSMSList
                                                                                    GroupSelector1.EditValue,
                                                                                    dSel.SelectedDuesTypes,
                                                                                    dSel.SelectedDuesKinds,
-                                                                                   A.l.lvq.ConnectionString,
+                                                                                   A.l.Connection.ConnectionString,
                                                                                    chkOnlyWithDebit.Checked,
                                                                                    strFromDate,
                                                                                    strEndDate,
@@ -92,7 +92,7 @@ Partial Public Class rptSMSList
                                                                                    GroupSelector1.EditValue,
                                                                                    dSel.SelectedDuesTypes,
                                                                                    dSel.SelectedDuesKinds,
-                                                                                   A.l.lvq.ConnectionString,
+                                                                                   A.l.Connection.ConnectionString,
                                                                                    chkOnlyWithDebit.Checked,
                                                                                    strFromDate,
                                                                                    strEndDate,
@@ -109,7 +109,7 @@ Partial Public Class rptSMSList
                                                                                    GroupSelector1.EditValue,
                                                                                    dSel.SelectedDuesTypes,
                                                                                    dSel.SelectedDuesKinds,
-                                                                                   A.l.lvq.ConnectionString,
+                                                                                   A.l.Connection.ConnectionString,
                                                                                    chkOnlyWithDebit.Checked,
                                                                                    strFromDate,
                                                                                    strEndDate,
@@ -126,7 +126,7 @@ Partial Public Class rptSMSList
                                                                                    GroupSelector1.EditValue,
                                                                                    dSel.SelectedDuesTypes,
                                                                                    dSel.SelectedDuesKinds,
-                                                                                   A.l.lvq.ConnectionString,
+                                                                                   A.l.Connection.ConnectionString,
                                                                                    chkOnlyWithDebit.Checked,
                                                                                    strFromDate,
                                                                                    strEndDate,
@@ -142,7 +142,7 @@ Partial Public Class rptSMSList
                                                                                    GroupSelector1.EditValue,
                                                                                    dSel.SelectedDuesTypes,
                                                                                    dSel.SelectedDuesKinds,
-                                                                                   A.l.lvq.ConnectionString,
+                                                                                   A.l.Connection.ConnectionString,
                                                                                    chkOnlyWithDebit.Checked,
                                                                                    strFromDate,
                                                                                    strEndDate,
@@ -158,7 +158,7 @@ Partial Public Class rptSMSList
                                                                                    GroupSelector1.EditValue,
                                                                                    dSel.SelectedDuesTypes,
                                                                                    dSel.SelectedDuesKinds,
-                                                                                   A.l.lvq.ConnectionString,
+                                                                                   A.l.Connection.ConnectionString,
                                                                                    chkOnlyWithDebit.Checked,
                                                                                    strFromDate,
                                                                                    strEndDate,
@@ -409,12 +409,12 @@ Partial Public Class rptSMSList
 
     ''' <summary>
     ''' Saves the chosen send method by its text, not its index, except while the form is loading.
-    ''' It then reloads all settings into A.l.lvz so later reads see the value just saved.
+    ''' It then reloads all settings into A.l.LastReadSettings so later reads see the value just saved.
     ''' </summary>
     Private Sub cmbSendMethod_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbSendMethod.SelectedIndexChanged
         If Not Me.mblnUnderLoading Then
-            Zenrerix.Core.Access.Settings.SetSettingValue(A.i.hh(159447), Me.cmbSendMethod.Text, A.k.UserId, A.l.lvq.ConnectionString)
-            A.l.lvz = Zenrerix.Core.Access.Settings.GetAllSettingValues(A.l.lvq.ConnectionString)
+            Zenrerix.Core.Access.Settings.SetSettingValue(A.i.hh(159447), Me.cmbSendMethod.Text, A.k.UserId, A.l.Connection.ConnectionString)
+            A.l.LastReadSettings = Zenrerix.Core.Access.Settings.GetAllSettingValues(A.l.Connection.ConnectionString)
         End If
 
         ' Only the first send method enables both URL buttons. Every other method disables them.
@@ -475,7 +475,7 @@ Partial Public Class rptSMSList
     ''' </summary>
     Private Sub LoadTemplates()
         Try
-            Dim dtblTemplates = Zenrerix.Core.Access.MessageTemplates.List(A.l.lvq.ConnectionString)
+            Dim dtblTemplates = Zenrerix.Core.Access.MessageTemplates.List(A.l.Connection.ConnectionString)
             CType(slueMessageTemplates.Properties, DevExpress.XtraEditors.Repository.RepositoryItemLookUpEditBase).DataSource = dtblTemplates
         Catch ex As Exception
             Throw New Exception(ex.Message)
@@ -494,10 +494,10 @@ Partial Public Class rptSMSList
                     End If
                 End If
                 ' EditValue is taken as the template ID.
-                memoSMSTemplate.Text = Zenrerix.Core.Access.MessageTemplates.GetText(CInt(slueMessageTemplates.EditValue), A.l.lvq.ConnectionString)
+                memoSMSTemplate.Text = Zenrerix.Core.Access.MessageTemplates.GetText(CInt(slueMessageTemplates.EditValue), A.l.Connection.ConnectionString)
 
 
-                Dim strPatternCode As String = Zenrerix.Core.Access.MessageTemplates.GetPatternCode(CInt(slueMessageTemplates.EditValue), A.l.lvq.ConnectionString)
+                Dim strPatternCode As String = Zenrerix.Core.Access.MessageTemplates.GetPatternCode(CInt(slueMessageTemplates.EditValue), A.l.Connection.ConnectionString)
                 Me.txtPatternCode.Text = strPatternCode
                 ' A template with a pattern code cannot be edited here, and its code is shown. A
                 ' template without one stays editable, and the code field is hidden.

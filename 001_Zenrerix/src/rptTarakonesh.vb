@@ -424,8 +424,8 @@ Public Class rptTarakonesh
             Dim _report As GozareshTarakoneshha
             ' "Left" loads the layout file at ReportPath, which must hold a GozareshTarakoneshha
             ' report or the cast fails. Any other value uses the built-in layout.
-            If A.l.lwc("LogoPosition", "Left") = "Left" Then
-                _report = CType(XtraReport.FromFile(A.l.lwc("ReportPath", ""), True), GozareshTarakoneshha)
+            If A.l.SettingValue("LogoPosition", "Left") = "Left" Then
+                _report = CType(XtraReport.FromFile(A.l.SettingValue("ReportPath", ""), True), GozareshTarakoneshha)
             Else
                 _report = New GozareshTarakoneshha()
             End If

@@ -276,7 +276,7 @@ Public Class rptTarakoneshSummary
 
             ' Clicking the button body exports with a header. The dropdown item exports the bare
             ' grid instead.
-            A.l.lwb(grdResult, HeaderText, 100, False)
+            A.l.ShowPrintPreview(grdResult, HeaderText, 100, False)
 
         Catch ex As Exception
             Dim result As DialogResult = DevExpress.XtraEditors.XtraMessageBox.Show(String.Format(msgErrorFormat, msgZenrerix, ex.Message), msgError, System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Error, System.Windows.Forms.MessageBoxDefaultButton.Button1)

@@ -175,7 +175,7 @@ Partial Public Class rptTarazMali
         End If
         ' The report is limited to the person id stored in the IdDetailsUnknown setting, which
         ' holds the unknown-payer detail.
-        _Report.preselectedperson = Convert.ToInt32(A.l.lwc(C_S.IdDetailsUnknown, ""))
+        _Report.preselectedperson = Convert.ToInt32(A.l.SettingValue(C_S.IdDetailsUnknown, ""))
         _Report.preselectedaccount = cmbAccounts.EditValue
         _Report.durationstart = PersianDatePicker1.PersianText.Text
         _Report.durationEnd = PersianDatePicker2.PersianText.Text
@@ -263,7 +263,7 @@ Partial Public Class rptTarazMali
         End If
         ' The cached settings are reloaded after saving, and the result, whose titles followed the
         ' old choice, is cleared.
-        A.l.lvz = Settings.GetAllSettingValues(My.L.svr.ConnectionString)
+        A.l.LastReadSettings = Settings.GetAllSettingValues(My.L.svr.ConnectionString)
         ClearResultData()
     End Sub
 

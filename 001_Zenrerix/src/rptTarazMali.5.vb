@@ -37,7 +37,7 @@ Partial Public Class rptTarazMali
                     row(GetString(32092)) = Nothing
                 End Try
             End If
-            row(GetString(16665)) = A.l.lwc(GetString(47108), "")
+            row(GetString(16665)) = A.l.SettingValue(GetString(47108), "")
             Dim GName As String = ""
             ' A value of zero or less means no group is chosen, so both the column and the title
             ' part stay empty.
@@ -99,7 +99,7 @@ Partial Public Class rptTarazMali
                     row = reportData.Tables(GetString(220342)).NewRow
                     ' Looks up each account name separately against the database. A null id makes
                     ' CInt throw, and the outer Catch reports it.
-                    row(GetString(493)) = Zenrerix.Core.Access.Accounts.GetName(CInt(lfq.Tables(2).Rows(i)(GetString(127995))), A.l.lvq.ConnectionString)
+                    row(GetString(493)) = Zenrerix.Core.Access.Accounts.GetName(CInt(lfq.Tables(2).Rows(i)(GetString(127995))), A.l.Connection.ConnectionString)
                     row(GetString(127881)) = lfq.Tables(2).Rows(i)(GetString(128837))
                     row(GetString(100915)) = lfq.Tables(2).Rows(i)(GetString(127641))
                     row(GetString(100926)) = lfq.Tables(2).Rows(i)(GetString(127749))
@@ -130,8 +130,8 @@ Partial Public Class rptTarazMali
             Dim r As Zenrerix.Reports.GozareshTarazMali
             ' The stored layout must be of this report class. Otherwise the assignment to r
             ' throws, and the error message is shown.
-            If A.l.lwc(GetString(137982), GetString(25648)) = GetString(7209) Then
-                r = XtraReport.FromFile(A.l.lwc(GetString(138041), ""), True)
+            If A.l.SettingValue(GetString(137982), GetString(25648)) = GetString(7209) Then
+                r = XtraReport.FromFile(A.l.SettingValue(GetString(138041), ""), True)
             Else
                 r = New Zenrerix.Reports.GozareshTarazMali()
             End If

@@ -371,7 +371,7 @@ Public Class rptUnitDues
             Core.Access.Settings.SetSettingValue(cst_ShowSummary, "False", RegistryHelper.UserProfilePath, AppConnection.ConnectionString)
         End If
         ' The cached settings are reloaded so GetSettingValue returns the value just saved.
-        A.l.lvz = Core.Access.Settings.GetAllSettingValues(AppConnection.ConnectionString)
+        A.l.LastReadSettings = Core.Access.Settings.GetAllSettingValues(AppConnection.ConnectionString)
     End Sub
 
     Private Sub SearchClick(ByVal sender As System.Object, ByVal e As System.EventArgs)

@@ -24,7 +24,7 @@ Public Class rptUnitRents
 
     Private Sub rptUnitRents_Load(sender As Object, e As EventArgs) Handles Me.Load
         ' Only the exact value "1" shows the auto-filter row; a missing or other value hides it.
-        If A.l.lwc(SoftRegSec & "\Settings", "ShowAutoFilterRow") = "1" Then
+        If A.l.SettingValue(SoftRegSec & "\Settings", "ShowAutoFilterRow") = "1" Then
             GridView1.OptionsView.ShowAutoFilterRow = True
         Else
             GridView1.OptionsView.ShowAutoFilterRow = False
@@ -51,7 +51,7 @@ Public Class rptUnitRents
     End Sub
 
     Private Sub DropDownButtonPrint_Click(sender As Object, e As EventArgs) Handles DropDownButtonPrint.Click
-        A.l.lwb(gridUnit, "شماره تماس دار", 100, False)
+        A.l.ShowPrintPreview(gridUnit, "شماره تماس دار", 100, False)
     End Sub
 
     Private Sub BarButtonItemExport2Excel_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemExport2Excel.ItemClick

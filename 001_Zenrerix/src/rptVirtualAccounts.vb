@@ -287,7 +287,7 @@ RepositoryItemButtonEditCosts.ButtonClick
             Dim strFilterSQL As String = LoadSetting("IsCardexReportExportSuttableFormat", "") & gstrMsgPleaseReportToDeveloper
             ' Appends the date range so the printout shows its period.
             strFilterSQL &= String.Format(gstrReportRangeSQLDateformat, PersianDatePicker1.PersianText.Text, PersianDatePicker2.PersianText.Text)
-            A.l.lwb(grdResult, strFilterSQL, 100, False)
+            A.l.ShowPrintPreview(grdResult, strFilterSQL, 100, False)
         Catch ex As Exception
             Dim dr = XtraMessageBox.Show(String.Format(gstrMsgErrOccured, gstrMsgPleaseReportToDeveloper, ex.Message), gstrMsgTitleError,
                                          MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)

@@ -17,7 +17,7 @@ Public Class rptYearlyDuesReport
 
             ' cmbYears.Text must parse as an integer. An empty or non-numeric year throws here,
             ' and the Catch below shows it as an error message.
-            DtResult = Core.Access.Reporting.YearlyMonthlyDuesReport(GroupSelector1.EditValue, CType(cmbYears.Text, Integer), strResult.SelectedDuesTypes, strResult.SelectedDuesKinds, A.l.lvq.ConnectionString)
+            DtResult = Core.Access.Reporting.YearlyMonthlyDuesReport(GroupSelector1.EditValue, CType(cmbYears.Text, Integer), strResult.SelectedDuesTypes, strResult.SelectedDuesKinds, A.l.Connection.ConnectionString)
             ' The hidden colMxxPaid columns keep their Sum summaries, so their footer values are
             ' ready once the data source is set. The month totals below read them.
             grdResult.DataSource = DtResult
@@ -184,7 +184,7 @@ Public Class rptYearlyDuesReport
         bLoading = True
         Try
             ' Whether the auto filter row is shown depends on a stored setting.
-            If A.l.lwc(A.i.hh(15823), A.i.hh(15858)) = A.i.hh(15863) Then
+            If A.l.SettingValue(A.i.hh(15823), A.i.hh(15858)) = A.i.hh(15863) Then
                 GridView1.OptionsView.ShowAutoFilterRow = True
             Else
                 GridView1.OptionsView.ShowAutoFilterRow = False
@@ -201,7 +201,7 @@ Public Class rptYearlyDuesReport
             Dim iStartYear As Integer
             ' The year list runs from the first year that has a monthly charge up to the current
             ' Persian year. If the start year is after the end year, the list stays empty.
-            iStartYear = CType(Core.Access.Dues.Get1stMonthlyChargeYear(A.l.lvq.ConnectionString), Integer)
+            iStartYear = CType(Core.Access.Dues.Get1stMonthlyChargeYear(A.l.Connection.ConnectionString), Integer)
 
             Dim iEndYear As Integer
             ' The first four characters of the Persian date string are taken as the year.
@@ -242,7 +242,7 @@ Public Class rptYearlyDuesReport
     Private Sub DropDownButtonPrintBill_Click(sender As Object, e As EventArgs) Handles DropDownButtonPrint.Click
         ' The print title combines the selected group, the dues kinds and the year, so it follows
         ' the current selectors.
-        A.l.lwb(grdResult, String.Format(A.i.hh(133869), GroupSelector1.GetSelectedGroupName(), A.i.hh(1922), MultiDuesKindSelector1.GetSelectedItemsAsText(), cmbYears.Text), 100, True)
+        A.l.ShowPrintPreview(grdResult, String.Format(A.i.hh(133869), GroupSelector1.GetSelectedGroupName(), A.i.hh(1922), MultiDuesKindSelector1.GetSelectedItemsAsText(), cmbYears.Text), 100, True)
     End Sub
     Private Sub BarButtonItemExport2Excel_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemExport2Excel.ItemClick
         ' The export runs only when the save dialog is confirmed. It writes the grid as shown,

@@ -171,7 +171,7 @@ Public Class rpthazinehChart
                 Else
                     Settings.SetSettingValue(StHazinehChartShowAverage, A.i.hh(14568), A.k.UserId, dbconnection.ConnectionString)
                 End If
-                A.l.lvz = Settings.GetAllSettingValues(dbconnection.ConnectionString)
+                A.l.LastReadSettings = Settings.GetAllSettingValues(dbconnection.ConnectionString)
             End If
 
             Dim [diagram] As XYDiagram = DirectCast(ChartControl1.Diagram, XYDiagram)

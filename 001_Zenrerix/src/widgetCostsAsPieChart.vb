@@ -211,7 +211,7 @@ Public Class widgetCostsAsPieChart
         Else
             ExportTitle = ExportTitle & " - گزارش " + cmbCostsChart.SelectedItem.ToString
         End If
-        A.l.lwb(ChartCosts, "widgetCostsAsPieChart" + ExportTitle, 100, True)
+        A.l.ShowPrintPreview(ChartCosts, "widgetCostsAsPieChart" + ExportTitle, 100, True)
     End Sub
 
     Private Sub ChartCosts_ObjectSelected(sender As System.Object, e As HotTrackEventArgs) Handles ChartCosts.ObjectSelected

@@ -35,7 +35,7 @@ Public Class widgetDakhlKharj
             lciDakhlKharjChartFrom.Visibility = DevExpress.XtraLayout.Utils.LayoutVisibility.Never
             lciDakhlKharjChartTo.Visibility = DevExpress.XtraLayout.Utils.LayoutVisibility.Never
             Settings.SetSettingValue("dakhlkharjchartindex", cmbIncomeCost.SelectedIndex, A.k.UserId, myConnection.ConnectionString)
-            A.l.lvz = Settings.GetAllSettingValues(myConnection.ConnectionString)
+            A.l.LastReadSettings = Settings.GetAllSettingValues(myConnection.ConnectionString)
             LoadIncomeCostCharts()
         Else
             lciDakhlKharjChartFrom.Visibility = DevExpress.XtraLayout.Utils.LayoutVisibility.Always
@@ -48,7 +48,7 @@ Public Class widgetDakhlKharj
     End Sub
 
     Private Sub btnPrintChartIncomeCost_Click(sender As Object, e As EventArgs) Handles btnPrintChartIncomeCost.Click
-        A.l.lwb(ChartIncomeCost, "نمودار هزینه و درآمد - " & cmbIncomeCost.SelectedItem.ToString, 100, True)
+        A.l.ShowPrintPreview(ChartIncomeCost, "نمودار هزینه و درآمد - " & cmbIncomeCost.SelectedItem.ToString, 100, True)
     End Sub
 
     ''' <summary>
@@ -372,7 +372,7 @@ Public Class widgetDakhlKharj
                 ' CType turns the Boolean into "True" or "False", which Convert.ToBoolean in
                 ' LoadIncomeCostCharts reads back.
                 Settings.SetSettingValue("showlegendchartincomecost", CType(chkShowLegend.Checked, String), A.k.UserId, myConnection.ConnectionString)
-                A.l.lvz = Settings.GetAllSettingValues(myConnection.ConnectionString)
+                A.l.LastReadSettings = Settings.GetAllSettingValues(myConnection.ConnectionString)
             End If
 
             ' Legend visibility is applied even during first load, when the setting is not

@@ -306,7 +306,7 @@ Public Class widgetDues
             lciFrom.Visibility = DevExpress.XtraLayout.Utils.LayoutVisibility.Never
             lciTo.Visibility = DevExpress.XtraLayout.Utils.LayoutVisibility.Never
             Settings.SetSettingValue("TashscopeDuesChartFor", cmbPeriod.SelectedIndex, A.k.UserId, gConn.ConnectionString)
-            A.l.lvz = Settings.GetAllSettingValues(gConn.ConnectionString)
+            A.l.LastReadSettings = Settings.GetAllSettingValues(gConn.ConnectionString)
             LoadDuesCharts()
         Else
             lciFrom.Visibility = DevExpress.XtraLayout.Utils.LayoutVisibility.Always
@@ -329,7 +329,7 @@ Public Class widgetDues
             ' skipped.
             If Not IsInitialize Then
                 Settings.SetSettingValue(cst_ConfigKey_DashboardShowDuesChartLegend, chkShowLegend.Checked, A.k.UserId, gConn.ConnectionString)
-                A.l.lvz = Settings.GetAllSettingValues(gConn.ConnectionString)
+                A.l.LastReadSettings = Settings.GetAllSettingValues(gConn.ConnectionString)
             End If
 
             If chkShowLegend.Checked = True Then

@@ -3,22 +3,22 @@ Imports System.Windows.Forms
 
 ''' <summary>
 ''' What the tests of the program's forms share: a fresh database that the program's one
-''' connection (A.l.lvq) points at while the test runs, with user 1 logged in, and the parts of a
+''' connection (A.l.Connection) points at while the test runs, with user 1 logged in, and the parts of a
 ''' form found by their names.
 ''' </summary>
 Public MustInherit Class FormTest
     Implements IDisposable
 
     Protected ReadOnly Database As New TestDatabase()
-    Private ReadOnly StartConnection As String = A.l.lvq.ConnectionString
+    Private ReadOnly StartConnection As String = A.l.Connection.ConnectionString
 
     Protected Sub New()
-        A.l.lvq.ConnectionString = Database.ConnectionString
+        A.l.Connection.ConnectionString = Database.ConnectionString
         A.k.UserId = 1
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        A.l.lvq.ConnectionString = StartConnection
+        A.l.Connection.ConnectionString = StartConnection
         Database.Dispose()
     End Sub
 

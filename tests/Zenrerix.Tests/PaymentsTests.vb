@@ -80,7 +80,7 @@ Public Class PaymentsTests
         Assert.Equal(1000.0, Database.Scalar("SELECT SUM(PartialAmount) FROM RecMoneyDetails WHERE DuesID = ?", due))
         Dim added As Object = Database.Scalar("SELECT RecMoneyID FROM RecMoneyDetails WHERE PartialAmount = 400")
         Assert.Equal(1L, Database.Scalar("SELECT COUNT(*) FROM Logs WHERE ItemID = ? AND Section = ?", added, CInt(Logs.LogSections.RecMoney)))
-        Assert.Equal("2", A.l.lwc("LastResid", ""))
+        Assert.Equal("2", A.l.SettingValue("LastResid", ""))
     End Sub
 
     Private Function NewPerson(ByVal credit As Double) As Integer

@@ -2,7 +2,7 @@ Imports System.IO
 Imports Microsoft.Win32
 Imports Zenrerix.Core.Access
 
-' The program has one connection (A.l.lvq), which each database test points at a fresh database
+' The program has one connection (A.l.Connection), which each database test points at a fresh database
 ' of its own, so the tests of this assembly run one at a time.
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
@@ -13,13 +13,13 @@ Imports Zenrerix.Core.Access
 Public Class PlumbingTests
     Implements IDisposable
 
-    Private Shared ReadOnly StartConnection As String = A.l.lvq.ConnectionString
+    Private Shared ReadOnly StartConnection As String = A.l.Connection.ConnectionString
     Private ReadOnly Folder As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString())
 
     Public Sub New()
         Directory.CreateDirectory(Folder)
         File.WriteAllBytes(Path.Combine(Folder, "Zenrerix.db"), New Byte() {})
-        A.l.lvq.ConnectionString = StartConnection.Replace(A.k.ProgramFolder, Folder)
+        A.l.Connection.ConnectionString = StartConnection.Replace(A.k.ProgramFolder, Folder)
         Execute(File.ReadAllText(Path.Combine(Path.GetDirectoryName(GetType(PlumbingTests).Assembly.Location), "Zenrerix.sql")))
     End Sub
 
@@ -29,9 +29,9 @@ Public Class PlumbingTests
 
     ' The test project also sees System.Data's OleDbCommand, so the stand-in's is made by its type.
     Private Shared Function NewCommand(ByVal text As String) As Object
-        Dim command As Object = Activator.CreateInstance(A.l.lvq.GetType().Assembly.GetType("System.Data.OleDb.OleDbCommand"))
+        Dim command As Object = Activator.CreateInstance(A.l.Connection.GetType().Assembly.GetType("System.Data.OleDb.OleDbCommand"))
         command.CommandText = text
-        command.Connection = A.l.lvq
+        command.Connection = A.l.Connection
         Return command
     End Function
 
@@ -40,26 +40,26 @@ Public Class PlumbingTests
         For Each value As Object In values
             command.Parameters.AddWithValue("?", value)
         Next
-        A.l.lvq.Open()
+        A.l.Connection.Open()
         Try
             Return command.ExecuteNonQuery()
         Finally
-            A.l.lvq.Close()
+            A.l.Connection.Close()
         End Try
     End Function
 
     <Fact>
     Public Sub SettingReadsTheDefaultUntilTheWriterStoresAValue()
-        Dim cs As String = A.l.lvq.ConnectionString
-        Assert.Equal("No", A.l.lwc("ShowTarazMali", "No"))
+        Dim cs As String = A.l.Connection.ConnectionString
+        Assert.Equal("No", A.l.SettingValue("ShowTarazMali", "No"))
         Settings.SetSettingValue("ShowTarazMali", "Yes", 1, cs)
-        Assert.Equal("Yes", A.l.lwc("ShowTarazMali", "No"))
+        Assert.Equal("Yes", A.l.SettingValue("ShowTarazMali", "No"))
         Settings.SetSettingValue("ShowTarazMali", "Later", 1, cs)
         Dim all As DataTable = Settings.GetAllSettingValues(cs)
         Dim row As DataRow = Assert.Single(all.Select("VName = 'ShowTarazMali'"))
         Assert.Equal("Later", row("VValue"))
         Settings.UpdateSettingValue(CInt(row("ID")), "Never", 1, cs)
-        Assert.Equal("Never", A.l.lwc("ShowTarazMali", "No"))
+        Assert.Equal("Never", A.l.SettingValue("ShowTarazMali", "No"))
     End Sub
 
     <Fact>
@@ -73,8 +73,8 @@ Public Class PlumbingTests
         Dim finished As Boolean = copy.Join(30000)
         key.DeleteValue("HesabKol")
         Assert.True(finished)
-        Assert.Equal("101", A.l.lwc("HesabKol", ""))
-        Assert.Equal("", A.l.lwc("ExtraSetting4", "none"))
+        Assert.Equal("101", A.l.SettingValue("HesabKol", ""))
+        Assert.Equal("", A.l.SettingValue("ExtraSetting4", "none"))
     End Sub
 
     ' widgetDakhlKharj's query shape: months by Jet's Left, sums, and ? values bound in order.
@@ -87,9 +87,9 @@ Public Class PlumbingTests
         command.Parameters.AddWithValue("@From", "1402%")
         command.Parameters.AddWithValue("@Group", 1)
         Dim months As New DataTable
-        A.l.lvq.Open()
+        A.l.Connection.Open()
         months.Load(command.ExecuteReader())
-        A.l.lvq.Close()
+        A.l.Connection.Close()
         Assert.Equal({"1402/05", "1402/06"}, months.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("TransactionDate"))).OrderBy(Function(m) m))
         Assert.Equal(15.5, CDbl(months.Select("TransactionDate = '1402/05'")(0)("ExpenseIncome")))
     End Sub
@@ -97,15 +97,15 @@ Public Class PlumbingTests
     ' toolsKBCorrect runs each pass in one transaction, which a failure rolls back whole.
     <Fact>
     Public Sub RolledBackTransactionLeavesNoRows()
-        A.l.lvq.Open()
-        Dim pass = A.l.lvq.BeginTransaction()
+        A.l.Connection.Open()
+        Dim pass = A.l.Connection.BeginTransaction()
         Dim command As Object = NewCommand("INSERT INTO Notes (Title) VALUES ('a')")
         command.Transaction = pass
         command.ExecuteNonQuery()
         pass.Rollback()
         command = NewCommand("SELECT COUNT(*) FROM Notes")
         Assert.Equal(0L, command.ExecuteScalar())
-        A.l.lvq.Close()
+        A.l.Connection.Close()
     End Sub
 
 End Class

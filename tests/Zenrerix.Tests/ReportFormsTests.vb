@@ -53,8 +53,8 @@ Public Class ReportFormsTests
         Dim person As Integer = Database.Insert("INSERT INTO Persons (Name) VALUES ('Payer1')")
         Dim receipt As Integer = Database.Insert("INSERT INTO RecMoney (RecDate, Amount, PayerID, ResidNo, PayKind, Comment) VALUES ('1402/05/01', 250000, ?, 7, '3', 'Note1')", person)
         Dim payments As DataTable = Core.Access.Payments.ListPayments("", "", "", "", "", "", "", True, "", "", Core.ChequeStatus.All, True, "", New ArrayList From {receipt}, "", "", "",
-                                                          A.l.lvq.ConnectionString, 0, 0, True, False, "", "", "", "", "", False, True, "", True, True, Core.PayMethods.All, False, False)
-        Dim text As String = Previewed(Sub() PrintReports.ResidDaryaftVajh(payments, "", A.l.lvq.ConnectionString, ""))
+                                                          A.l.Connection.ConnectionString, 0, 0, True, False, "", "", "", "", "", False, True, "", True, True, Core.PayMethods.All, False, False)
+        Dim text As String = Previewed(Sub() PrintReports.ResidDaryaftVajh(payments, "", A.l.Connection.ConnectionString, ""))
         Assert.Contains("Payer1", text)
         Assert.Contains("Note1", text)
         Assert.Contains("چک", text)
@@ -359,8 +359,8 @@ Public Class ReportFormsTests
         NewAccount()
         ' An income handed out to the members joins their credit, as the receipt's 500 did.
         Dim share As New DALAccess.EntityClasses.RecMoneyEntity With {.RecDate = "1402/04/01", .PayerId = 1, .PayKind = "شارژ", .Amount = 300}
-        Dues.DispenseIncome(New ArrayList From {share}, New ArrayList From {Persons.GetPerson(1, A.l.lvq.ConnectionString)},
-                            New DALAccess.EntityClasses.CostEntity With {.Amount = 300, .MoneyT = 300, .GroupId = 1, .CostDate = "1402/04/01"}, 0, 1, A.l.lvq.ConnectionString)
+        Dues.DispenseIncome(New ArrayList From {share}, New ArrayList From {Persons.GetPerson(1, A.l.Connection.ConnectionString)},
+                            New DALAccess.EntityClasses.CostEntity With {.Amount = 300, .MoneyT = 300, .GroupId = 1, .CostDate = "1402/04/01"}, 0, 1, A.l.Connection.ConnectionString)
         Using report As New rptTarazMali()
             report.Show()
             Find(report, "PersianDatePicker1").PersianText.Text = "1402/01/01"
@@ -395,7 +395,7 @@ Public Class ReportFormsTests
         Database.Insert("INSERT INTO Cost (CostKindID, GroupID, Amount, MoneyT, CostDate, Contractor) VALUES (1, 1, 900, 400, '1402/02/01', ?)", contractor)
         ' A cost paid in full and then discounted leaves its overpaid 100 as his due, not less owed him.
         Dim paid As New CostsAndPayments With {.CostKindId = 1, .Amount = 300, .CostDate = "1402/03/01", .GroupID = 1, .Contractor = contractor, .PaidAmount = 300, .PaidDate = "1402/03/01"}
-        CostsAndPayments.SetDiscount(paid.AddExpensePayment(1, A.l.lvq.ConnectionString), 100, 1, A.l.lvq.ConnectionString)
+        CostsAndPayments.SetDiscount(paid.AddExpensePayment(1, A.l.Connection.ConnectionString), 100, 1, A.l.Connection.ConnectionString)
         Using report As New rptBestankaran()
             report.Show()
             Find(report, "chkOnlyContractors").Checked = False

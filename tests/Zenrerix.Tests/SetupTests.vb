@@ -105,7 +105,7 @@ Public Class SetupTests
             Rows(form, "GridControl1").Select("VName = 'ChartType'")(0)("VValue") = "Bar"
             Assert.Equal(0, Click(form, "btnSaveChanges"))
         End Using
-        Assert.Equal("Bar", A.l.lwc("ChartType", ""))
+        Assert.Equal("Bar", A.l.SettingValue("ChartType", ""))
     End Sub
 
     ' J15: a dues kind added in the grid, then two kinds merged into the first, with their dues.
@@ -223,8 +223,8 @@ Public Class SetupTests
             Assert.Equal(0, Click(form, "btnSave"))
         End Using
         Assert.Equal("Sunrise", Groups.GetGroupName(1, Cs))
-        Assert.Equal(A.i.hh(14471), A.l.lwc("ShowQuickAccessDockPanels", ""))
-        Assert.Equal(A.i.hh(14568), A.l.lwc("Reminder4IssuedCheques", ""))
+        Assert.Equal(A.i.hh(14471), A.l.SettingValue("ShowQuickAccessDockPanels", ""))
+        Assert.Equal(A.i.hh(14568), A.l.SettingValue("Reminder4IssuedCheques", ""))
         Using form As mngSetting = Opened(Of mngSetting)()
             Assert.Equal("Sunrise", Part(Of TextEdit)(form, "txtComplexName").Text)
             Assert.True(Part(Of ToggleSwitch)(form, "tsAlwaysShowMainDockPanels").IsOn)
@@ -237,7 +237,7 @@ Public Class SetupTests
             Part(Of ComboBoxEdit)(form, "cmbCloudServer").SelectedIndex = 1
             Assert.Equal(1, Dialogs.Answer(DialogResult.Yes, Sub() PressButton(Part(form, "cmbCloudServer"), 1)))
         End Using
-        Assert.Equal("", A.l.lwc("GoogleRefreshToken", "unset"))
+        Assert.Equal("", A.l.SettingValue("GoogleRefreshToken", "unset"))
     End Sub
 
     ' J13: a floor's coefficient in the complex.
@@ -352,8 +352,8 @@ Public Class SetupTests
             Assert.Equal("کارمزد بانکی", Part(Of SearchLookUpEdit)(Part(form, "CostKindSelectorKarmozd"), "SearchLookUpEditCostKind").Text)
             Assert.Equal(0, Click(form, "btnSave"))
         End Using
-        Assert.Equal("25", A.l.lwc("LastResid", ""))
-        Assert.Equal(CStr(wage), A.l.lwc("KeyCostKindIdKarmozd", ""))
+        Assert.Equal("25", A.l.SettingValue("LastResid", ""))
+        Assert.Equal(CStr(wage), A.l.SettingValue("KeyCostKindIdKarmozd", ""))
         Using form As mngRecPaySetting = Opened(Of mngRecPaySetting)()
             Assert.True(Part(Of ToggleSwitch)(form, "tsMustPayAllDues").IsOn)
             Assert.Equal(wage, Part(Of CostKindSelector)(form, "CostKindSelectorKarmozd").EditValue)

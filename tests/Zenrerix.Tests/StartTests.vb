@@ -12,18 +12,18 @@ Public Class StartTests
 
     Private Shared ReadOnly ProgramDatabase As String = Application.StartupPath & "/Zenrerix.db"
     Private ReadOnly Database As New TestDatabase(ProgramDatabase)
-    Private ReadOnly StartConnection As String = A.l.lvq.ConnectionString
+    Private ReadOnly StartConnection As String = A.l.Connection.ConnectionString
     Private Main As coreMain
 
     Public Sub New()
-        A.l.lvq.ConnectionString = Database.ConnectionString
+        A.l.Connection.ConnectionString = Database.ConnectionString
         A.k.UserId = 0
         A.k.UserRole = 0
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
         If Main IsNot Nothing AndAlso Not Main.IsDisposed Then Dialogs.Answer(DialogResult.Yes, AddressOf Main.Close)
-        A.l.lvq.ConnectionString = StartConnection
+        A.l.Connection.ConnectionString = StartConnection
         Database.Dispose()
         File.Delete(ProgramDatabase & ".bak")
     End Sub
@@ -99,7 +99,7 @@ Public Class StartTests
                                                     If TypeOf window Is mngAccountsSetTahator Then Part(Of DevExpress.XtraEditors.SimpleButton)(window, "btnSaveChanges").PerformClick() Else Answer(window)
                                                 End Sub)
         Assert.Contains("ثبت", captions)
-        Assert.Equal(CStr(treasury), A.l.lwc("Takhire_Vamhozane", ""))
+        Assert.Equal(CStr(treasury), A.l.SettingValue("Takhire_Vamhozane", ""))
     End Sub
 
     <Fact>
@@ -107,9 +107,9 @@ Public Class StartTests
         Using form As New mngAccountsSetTahator()
             Assert.Equal(DialogResult.OK, form.ShowDialog())
         End Using
-        Dim treasury As Account = Assert.Single(Accounts.GetAccounts(A.l.lvq.ConnectionString, True))
+        Dim treasury As Account = Assert.Single(Accounts.GetAccounts(A.l.Connection.ConnectionString, True))
         Assert.Equal("خزانه", treasury.Name)
-        Assert.Equal(CStr(treasury.Id), A.l.lwc("Takhire_Vamhozane", ""))
+        Assert.Equal(CStr(treasury.Id), A.l.SettingValue("Takhire_Vamhozane", ""))
     End Sub
 
     ' J03: a note whose reminder falls due today is listed in the notifications panel.

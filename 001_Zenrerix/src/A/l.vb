@@ -16,40 +16,40 @@ Namespace Global.A
         ''' main form builds it from. It is one object for the whole run: the other names of the
         ''' connection point at it.
         ''' </summary>
-        Public Shared ReadOnly lvq As New OleDbConnection(Zenrerix.G("res.db.local.BaseConnectionString") & Zenrerix.G("res.db.local.path") & k.ProgramFolder & Zenrerix.G("res.db.local.format.FinalFileName"))
+        Public Shared ReadOnly Connection As New OleDbConnection(Zenrerix.G("res.db.local.BaseConnectionString") & Zenrerix.G("res.db.local.path") & k.ProgramFolder & Zenrerix.G("res.db.local.format.FinalFileName"))
 
         ''' <summary>
         ''' The settings as the forms last read them (Settings.GetAllSettingValues).
         ''' </summary>
-        Public Shared lvz As DataTable
+        Public Shared LastReadSettings As DataTable
 
         ''' <summary>
         ''' Compared with a hidden text before the quick-access panel's width is stored; nothing
         ''' sets it.
         ''' </summary>
-        Public Shared lvu As String = ""
+        Public Shared QuickAccessPanelWidthCondition As String = ""
 
         ''' <summary>
         ''' The number of units in the database, which bounds the forms' per-unit tables.
         ''' </summary>
-        Public Shared ReadOnly Property lvt As Integer
+        Public Shared ReadOnly Property UnitCount As Integer
             Get
-                Return CInt(Sql.Scalar(lvq.ConnectionString, "SELECT COUNT(*) FROM Unit"))
+                Return CInt(Sql.Scalar(Connection.ConnectionString, "SELECT COUNT(*) FROM Unit"))
             End Get
         End Property
 
         ''' <summary>
         ''' The stored value of a setting, or defaultValue (empty when not given) while none is stored.
         ''' </summary>
-        Public Shared Function lwc(ByVal key As String, Optional ByVal defaultValue As String = "") As String
-            Return Settings.GetSettingValue(key, defaultValue, lvq.ConnectionString)
+        Public Shared Function SettingValue(ByVal key As String, Optional ByVal defaultValue As String = "") As String
+            Return Settings.GetSettingValue(key, defaultValue, Connection.ConnectionString)
         End Function
 
         ''' <summary>
         ''' Shows a print preview of a grid's rows under the title, or of another control's picture
         ''' under it at scale percent, across the page when landscape.
         ''' </summary>
-        Public Shared Sub lwb(ByVal control As Control, ByVal title As String, ByVal scale As Integer, ByVal landscape As Boolean)
+        Public Shared Sub ShowPrintPreview(ByVal control As Control, ByVal title As String, ByVal scale As Integer, ByVal landscape As Boolean)
             Dim grid As GridControl = TryCast(control, GridControl)
             If grid IsNot Nothing Then
                 Dim caption As String = grid.MainView.ViewCaption
@@ -88,8 +88,8 @@ Namespace Global.A
             End Using
         End Sub
 
-        Public Shared Function lwd(ByVal key As String, ByVal defaultValue As String) As String
-            Return lwc(key, defaultValue)
+        Public Shared Function SettingValueWithDefault(ByVal key As String, ByVal defaultValue As String) As String
+            Return SettingValue(key, defaultValue)
         End Function
 
     End Class

@@ -6,7 +6,7 @@ Namespace Core
         ''' The stored value of a setting, or defaultValue while none is stored.
         ''' </summary>
         Public Shared Function getSettingValue(ByVal key As String, ByVal defaultValue As String) As String
-            Return A.l.lwc(key, defaultValue)
+            Return A.l.SettingValue(key, defaultValue)
         End Function
 
     End Class

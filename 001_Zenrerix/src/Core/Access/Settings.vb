@@ -8,7 +8,7 @@ Namespace Core.Access
     ''' </summary>
     Partial Public Class Settings
 
-        Public Shared ReadOnly Database As OleDbConnection = A.l.lvq
+        Public Shared ReadOnly Database As OleDbConnection = A.l.Connection
 
         ''' <summary>
         ''' Every setting, with the columns the settings grid shows: ID, VName and VValue.
