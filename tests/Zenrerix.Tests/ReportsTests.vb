@@ -43,8 +43,8 @@ Public Class ReportsTests
 
     <Fact>
     Public Sub TheLettersPrintThePersonAndHisUnitAsTheMainFormFillsThem()
-        ' coreMain.11 (the warning letter) names its columns by hidden strings, coreMain.9 (the
-        ' settlement letter) by plain names.
+        ' coreMain.ContractsAssetsAndWarningLetter (the warning letter) names its columns by hidden
+        ' strings, coreMain.SettlementLetterAndUnitSideBar (the settlement letter) by plain names.
         Dim warning As New EkhtariehDataSet
         Dim row As DataRow = warning.Tables(0).NewRow()
         row(A.i.hh(17020)) = "Person1"
