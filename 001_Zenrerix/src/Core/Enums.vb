@@ -203,8 +203,8 @@ Namespace Core
     End Enum
 
     ''' <summary>
-    ''' Grouping of a list; the group-by combos start at 1 with "none" (optGhabzCharge.4 casts the
-    ''' index plus one), and 4 groups the charge list by unit.
+    ''' Grouping of a list; the group-by combos start at 1 with "none" (optGhabzCharge.BuildBills
+    ''' casts the index plus one), and 4 groups the charge list by unit.
     ''' </summary>
     Public Enum GroupByType
         None = 1
