@@ -1,4 +1,0 @@
-Partial Class optDueAdd
-    Inherits DevExpress.XtraEditors.XtraForm
-
-End Class
