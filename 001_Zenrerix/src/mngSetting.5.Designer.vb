@@ -1,4 +1,0 @@
-Partial Class mngSetting
-    Inherits DevExpress.XtraEditors.XtraForm
-
-End Class
