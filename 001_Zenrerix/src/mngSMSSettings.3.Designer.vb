@@ -1,4 +1,0 @@
-Partial Class mngSMSSettings
-    Inherits DevExpress.XtraEditors.XtraForm
-
-End Class
