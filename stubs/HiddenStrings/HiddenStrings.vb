@@ -40,7 +40,7 @@ Friend Class _msg : Inherits Global.A.i : End Class
 Partial Friend Class acfg1 : Inherits Global.A.i : End Class
 
 ''' <summary>
-''' rptSMSList.3 reads named messages from Msg as well; they belong to another piece of this class.
+''' rptSMSList.LoadAndClosing reads named messages from Msg as well; they belong to another piece of this class.
 ''' </summary>
 Partial Friend Class msg
     Public Shared Function Text(ByVal n As Integer) As String
