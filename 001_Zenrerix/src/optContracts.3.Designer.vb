@@ -1,4 +1,0 @@
-Partial Class optContracts
-    Inherits DevExpress.XtraEditors.XtraForm
-
-End Class
