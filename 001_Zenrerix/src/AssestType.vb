@@ -23,7 +23,7 @@ Public Class AssestType
         Try
             LoadData()
         Catch ex As Exception
-            DevExpress.XtraEditors.XtraMessageBox.Show(String.Format("بروز خطا", "خطا", ex.Message), "", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            DevExpress.XtraEditors.XtraMessageBox.Show(String.Format("بروز خطا: {0}", ex.Message), "", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
     End Sub
     Private Dt As New DataTable
@@ -51,11 +51,11 @@ Public Class AssestType
         End Try
     End Sub
     Private Sub Save()
-
+        Dim Sent As New List(Of DataRow)
         Try
-            ' Deleted rows stay in Rows, because Save never calls AcceptChanges. The same states
-            ' would be sent again on a second Save, which is why the save button reloads the
-            ' tables afterwards.
+            ' Each row that was sent is accepted in the Finally block, so a second Save after a
+            ' failure does not send it again. The save button also reloads the tables
+            ' afterwards.
             For i As Integer = 0 To Dt.Rows.Count - 1
                 Select Case Dt.Rows(i).RowState
                     Case DataRowState.Added
@@ -82,6 +82,7 @@ Public Class AssestType
                         AssetType1.Title = Dt.Rows(i).Item("Title")
                         GroupAssetTypes.Update(AssetType1, SessionInfo.CurrentUser, ConnectionInfo.Connection.ConnectionString)
                 End Select
+                Sent.Add(Dt.Rows(i))
             Next
             For i As Integer = 0 To Dt2.Rows.Count - 1
                 Select Case Dt2.Rows(i).RowState
@@ -102,6 +103,7 @@ Public Class AssestType
 
                         PersonAssetTypes.Update(AssetType1, SessionInfo.CurrentUser, ConnectionInfo.Connection.ConnectionString)
                 End Select
+                Sent.Add(Dt2.Rows(i))
             Next
 
             For i As Integer = 0 To Dt3.Rows.Count - 1
@@ -120,6 +122,7 @@ Public Class AssestType
                         AssetType1.Name = Dt3.Rows(i).Item("Title")
                         UnitAssetTypes.Update(AssetType1, SessionInfo.CurrentUser, ConnectionInfo.Connection.ConnectionString)
                 End Select
+                Sent.Add(Dt3.Rows(i))
             Next
             ' IsChanges is cleared only after all three tables have been processed. If any call
             ' throws, it stays True and the close prompt still appears.
@@ -128,15 +131,24 @@ Public Class AssestType
             ' Callers get only the message text. The original exception type and stack trace are
             ' not kept.
             Throw New Exception(ex.Message)
+        Finally
+            For Each Row As DataRow In Sent
+                Row.AcceptChanges()
+            Next
         End Try
     End Sub
     Private Sub AssestType_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
-        If IsChanges Then
+        If IsChanges OrElse Dt.GetChanges(DataRowState.Deleted) IsNot Nothing OrElse Dt2.GetChanges(DataRowState.Deleted) IsNot Nothing OrElse Dt3.GetChanges(DataRowState.Deleted) IsNot Nothing Then
             ' Button3 (Cancel) is the default, so pressing Enter keeps the form open. Yes saves
-            ' and then lets the close go ahead.
+            ' and then lets the close go ahead unless the save fails.
             Select Case DevExpress.XtraEditors.XtraMessageBox.Show("آیا تغییرات ذخیره شود؟", "ذخیره تغییرات", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button3)
                 Case DialogResult.Yes
-                    Save()
+                    Try
+                        Save()
+                    Catch ex As Exception
+                        e.Cancel = True
+                        DevExpress.XtraEditors.XtraMessageBox.Show(String.Format("بروز خطا: {0}", ex.Message), "", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+                    End Try
                 Case DialogResult.No
                 Case DialogResult.Cancel
                     e.Cancel = True
@@ -164,7 +176,7 @@ Public Class AssestType
             ' sent again by the next Save.
             LoadData()
         Catch ex As Exception
-            DevExpress.XtraEditors.XtraMessageBox.Show(String.Format("بروز خطا", "خطا", ex.Message), "", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            DevExpress.XtraEditors.XtraMessageBox.Show(String.Format("بروز خطا: {0}", ex.Message), "", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
     End Sub
 
@@ -235,7 +247,8 @@ Public Class AssestType
                 DevExpress.XtraEditors.XtraMessageBox.Show("این گروه مورد استفاده قرار گرفته است و قابل حذف نمی باشد", "", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
             End If
         Catch ex As Exception
-            DevExpress.XtraEditors.XtraMessageBox.Show(String.Format("بروز خطا", "خطا", ex.Message), "", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            e.Cancel = True
+            DevExpress.XtraEditors.XtraMessageBox.Show(String.Format("بروز خطا: {0}", ex.Message), "", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
     End Sub
 
@@ -246,7 +259,8 @@ Public Class AssestType
                 DevExpress.XtraEditors.XtraMessageBox.Show("این واحد مورد استفاده قرار گرفته است و قابل حذف نمی باشد", "", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
             End If
         Catch ex As Exception
-            DevExpress.XtraEditors.XtraMessageBox.Show(String.Format("بروز خطا", "خطا", ex.Message), "", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            e.Cancel = True
+            DevExpress.XtraEditors.XtraMessageBox.Show(String.Format("بروز خطا: {0}", ex.Message), "", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
     End Sub
 
@@ -257,7 +271,8 @@ Public Class AssestType
                 DevExpress.XtraEditors.XtraMessageBox.Show("این گروه مورد استفاده قرار گرفته است و قابل حذف نمی باشد", "", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
             End If
         Catch ex As Exception
-            DevExpress.XtraEditors.XtraMessageBox.Show(String.Format("بروز خطا", "خطا", ex.Message), "", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            e.Cancel = True
+            DevExpress.XtraEditors.XtraMessageBox.Show(String.Format("بروز خطا: {0}", ex.Message), "", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
     End Sub
 
