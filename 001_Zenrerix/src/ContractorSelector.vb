@@ -11,6 +11,7 @@ Public Class ContractorSelector
     Dim ContractorsDataTable As New DataTable
     Private m_EditValue As Integer = 0
     Private m_CanAdd As Boolean = True
+    Private m_AddButton As EditorButton = Nothing
     Private m_CanClear As Boolean = True
     Private m_ReadOnly As Boolean = False
     Public PersonName As String = ""
@@ -49,8 +50,15 @@ Public Class ContractorSelector
             m_CanAdd = Value
             If Not IsNothing(m_CanAdd) Then
                 If m_CanAdd = False Then
-                    SearchLookUpEditContractor.Properties.Buttons.RemoveAt(0)
-                    SearchLookUpEditContractor.Properties.ActionButtonIndex = SearchLookUpEditContractor.Properties.Buttons.Count - 1
+                    If m_AddButton Is Nothing Then
+                        m_AddButton = SearchLookUpEditContractor.Properties.Buttons(0)
+                        SearchLookUpEditContractor.Properties.Buttons.RemoveAt(0)
+                        SearchLookUpEditContractor.Properties.ActionButtonIndex = SearchLookUpEditContractor.Properties.Buttons.Count - 1
+                    End If
+                ElseIf m_AddButton IsNot Nothing Then
+                    SearchLookUpEditContractor.Properties.Buttons.Insert(0, m_AddButton)
+                    m_AddButton = Nothing
+                    SearchLookUpEditContractor.Properties.ActionButtonIndex = SearchLookUpEditContractor.Properties.ActionButtonIndex + 1
                 End If
             End If
         End Set
@@ -82,11 +90,12 @@ Public Class ContractorSelector
     End Sub
     Private Sub SearchLookUpEditContractor_ButtonClick(ByVal sender As Object, ByVal e As ButtonPressedEventArgs) Handles SearchLookUpEditContractor.ButtonClick
         If e.Button.Kind = ButtonPredefines.Plus Then
-            Dim personForm As New mngPeopleAdd
-            If personForm.ShowDialog() = DialogResult.OK Then
-                LoadData()
-                SearchLookUpEditContractor.EditValue = personForm.PersonID
-            End If
+            Using personForm As New mngPeopleAdd
+                If personForm.ShowDialog() = DialogResult.OK Then
+                    LoadData()
+                    SearchLookUpEditContractor.EditValue = personForm.PersonID
+                End If
+            End Using
         End If
     End Sub
 
