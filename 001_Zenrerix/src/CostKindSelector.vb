@@ -119,6 +119,7 @@ Public Class CostKindSelector
         If e.Button.Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Ellipsis Then
             Dim frm As New mngCostKinds
             frm.ShowDialog()
+            frm.Dispose()
             ' Reloads after the dialog so edited categories appear. EditValue is kept and
             ' reapplied.
             LoadData(_expenseType)
@@ -132,11 +133,14 @@ Public Class CostKindSelector
                 Dim dataRow As DataRow
                 ' The handle may not be a data row, such as a group row or a row hidden by the
                 ' search filter. In that case the row is read from the data source instead.
-                Dim rowHandle As Integer = lk.Properties.GetIndexByKeyValue(lk.EditValue)
+                Dim rowHandle As Integer = lk.Properties.View.GetRowHandle(lk.Properties.GetIndexByKeyValue(lk.EditValue))
                 If lk.Properties.View.IsDataRow(rowHandle) Then
                     dataRow = lk.Properties.View.GetDataRow(rowHandle)
                 Else
                     Dim row As DataRowView = DirectCast(lk.Properties.GetRowByKeyValue(lk.EditValue), DataRowView)
+                    If row Is Nothing Then
+                        Exit Sub
+                    End If
                     dataRow = row.Row
                 End If
                 Dim tmpDisplayText As String = ""
