@@ -657,7 +657,7 @@ Partial Class optHazineha
         Me.colPaymentDate.Caption = "تاريخ پرداخت"
         Me.colPaymentDate.FieldName = "Date"
         Me.colPaymentDate.MaxWidth = 80
-        Me.colPaymentDate.MinWidth = 91
+        Me.colPaymentDate.MinWidth = 80
         Me.colPaymentDate.Name = "colPaymentDate"
         Me.colPaymentDate.OptionsColumn.AllowEdit = False
         Me.colPaymentDate.OptionsColumn.AllowFocus = False
