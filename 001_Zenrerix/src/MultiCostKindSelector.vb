@@ -10,10 +10,10 @@ Imports Zenrerix.Core.Access
 ''' </summary>
 Public Class MultiCostKindSelector
     ''' <summary>
-    ''' Filled only by PopupContainerEditSelectedCost_Closed, so it is Nothing until that first runs
+    ''' Filled only by PopupContainerEditSelectedCost_Closed, so it is empty until that first runs
     ''' and afterwards reflects the tree as of the last refresh.
     ''' </summary>
-    Dim CheckedNodes As List(Of TreeListNode)
+    Dim CheckedNodes As New List(Of TreeListNode)
     Public Event SelectedItemsChanged()
     Public Function GetSelectedItems() As MultiCostKindSelectedItems
         Try
@@ -49,6 +49,7 @@ Public Class MultiCostKindSelector
             Dim nCostTypeParametrizedItemRoot As Integer
             Dim nCostTypeOneTrialItemRoot As Integer
             trlsCostKinds.BeginUnboundLoad()
+            Try
             trlsCostKinds.ClearNodes()
 
             nCostTypeMasterItemRoot = trlsCostKinds.Nodes.Add(New Object() {1, 0, "کارت اصلی"}).Id
@@ -115,7 +116,9 @@ Public Class MultiCostKindSelector
                 End Select
 
             Next
-            trlsCostKinds.EndUnboundLoad()
+            Finally
+                trlsCostKinds.EndUnboundLoad()
+            End Try
             trlsCostKinds.ExpandAll()
             ' The handler ignores its arguments, so this refreshes CheckedNodes and the text and
             ' raises SelectedItemsChanged without the popup closing.
