@@ -52,6 +52,7 @@ Public Class MultiDuesKindSelector
     ''' </summary>
     Public Sub LoadDuesKinds()
 
+        Dim unboundLoadEnded As Boolean = False
         Try
             trlsDuesKinds.BeginUnboundLoad()
             trlsDuesKinds.ClearNodes()
@@ -114,6 +115,7 @@ Public Class MultiDuesKindSelector
                 End Select
             Next
             trlsDuesKinds.EndUnboundLoad()
+            unboundLoadEnded = True
 
             trlsDuesKinds.ExpandAll()
 
@@ -121,6 +123,7 @@ Public Class MultiDuesKindSelector
             ' passes Nothing, so that handler must not use sender or e.
             PopupContainerEditSelectedDues_Closed(Nothing, Nothing)
         Catch ex As Exception
+            If Not unboundLoadEnded Then trlsDuesKinds.EndUnboundLoad()
             XtraMessageBox.Show(String.Format(Core.MyError_ExceptionMsg, FlipPersianTexts.ExceptionText, ex.Message), FlipPersianTexts.ExceptionTitle, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
 
@@ -178,6 +181,9 @@ Public Class MultiDuesKindSelector
         For i As Integer = 0 To trlsDuesKinds.Nodes.Count - 1
             If IsNothing(trlsDuesKinds.Nodes(i).ParentNode) Then
                 trlsDuesKinds.Nodes(i).Checked = True
+                For j As Integer = 0 To trlsDuesKinds.Nodes(i).Nodes.Count - 1
+                    trlsDuesKinds.Nodes(i).Nodes(j).Checked = False
+                Next
             End If
         Next
     End Sub
