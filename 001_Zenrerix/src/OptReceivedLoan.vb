@@ -85,12 +85,13 @@ Public Class optReceivedLoan
         If Not IsNothing(grdviewReceivedLoans.GetFocusedRow()) Then
             Try
                 Dim id As Integer = grdviewReceivedLoans.GetFocusedRowCellValue(colId)
-                Dim LoanEditDialog As New optReceivedLoanEdit
+                Using LoanEditDialog As New optReceivedLoanEdit
                 LoanEditDialog.LoanId = id
                 ' The list reloads only when the edit dialog returns OK.
                 If LoanEditDialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
                     LoadData()
                 End If
+                End Using
             Catch ex As Exception
                 XtraMessageBox.Show(String.Format("{0} : {1}", "خطای سیستم", ex.Message), "اخطار", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
             End Try
@@ -206,6 +207,7 @@ Public Class optReceivedLoan
             m_Key.SetValue("optReceivedLoan", String.Format("{0},{1}", Me.Width, Me.Height))
 
         End If
+        m_Key.Close()
 
     End Sub
 
