@@ -264,8 +264,9 @@ Public Class PersonSelector
                             Dim i As DataRow
                             ' Falls back to GetRowByKeyValue when the index is not a data row of
                             ' the view.
-                            If se.Properties.View.IsDataRow(rowIndex) Then
-                                i = se.Properties.View.GetDataRow(rowIndex)
+                            Dim rowHandle As Integer = se.Properties.View.GetRowHandle(rowIndex)
+                            If se.Properties.View.IsDataRow(rowHandle) Then
+                                i = se.Properties.View.GetDataRow(rowHandle)
                             Else
                                 Dim dv As DataRowView = se.Properties.GetRowByKeyValue(se.EditValue)
                                 i = dv.Row
@@ -312,15 +313,16 @@ Public Class PersonSelector
         ' Kind 4 is the add button. The share-holder button has Glyph kind, so the branch below
         ' tells it apart by caption.
         If e.Button.Kind = CType(4, ButtonPredefines) Then
-            Dim ml As New mngPeopleAdd()
-            If ml.ShowDialog() = Windows.Forms.DialogResult.OK Then
-                'We got new person
-                LoadData(Zenrerix.PersonListScheme.DefaultScheme, True, _UnitID)
-                ' Reloading with ReloadData True first drops the shared cache, so the new ID can
-                ' be found in the list.
-                Me.SearchLookUpEditPerson.EditValue = ml.PersonID
-                RaiseEvent EditValueChanged()
-            End If
+            Using ml As New mngPeopleAdd()
+                If ml.ShowDialog() = Windows.Forms.DialogResult.OK Then
+                    'We got new person
+                    LoadData(Zenrerix.PersonListScheme.DefaultScheme, True, _UnitID)
+                    ' Reloading with ReloadData True first drops the shared cache, so the new ID can
+                    ' be found in the list. The form then rebuilds its own list.
+                    Me.SearchLookUpEditPerson.EditValue = ml.PersonID
+                    RaiseEvent PersonAdded()
+                End If
+            End Using
         ElseIf e.Button.Caption = "حامل سهام" Then
             SearchLookUpEditPerson.EditValue = Convert.ToInt32(Variables.appSectionRow(SectionData.ID, ""))
         End If
