@@ -128,9 +128,9 @@ Public Class PrintReports
             newRow("BankCardNumber") = dt.Rows(i)!CardNumber
             newRow("PayDate") = dt.Rows(i)!PayDate
 
-            If dt.Rows(0)!VajhDescription.ToString <> "" Then
+            If dt.Rows(i)!VajhDescription.ToString <> "" Then
 
-                newRow("PayDate") += " , " & "VajhDescription"
+                newRow("PayDate") += " , " & dt.Rows(i)!VajhDescription.ToString
             End If
 
             newRow("Sheba") = dt.Rows(i)!ShabaNumber
