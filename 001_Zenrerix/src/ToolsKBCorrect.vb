@@ -288,9 +288,9 @@ Public Class toolsKBCorrect
     ''' text as given.
     ''' </summary>
     Private Shared Function CreateSQLStatment(ByVal cmdType As String, ByVal tableName As String, ByVal str1 As String, ByVal str2 As String) As String
-        ' Example: ("Table01", "Field01", "ShomareHesab", "ShenasehHesab") gives "Table01 Field01
-        ' SET ShomareHesab=ShomareHesab WHERE TafsiliType=ShenasehHesab".
-        Dim msg As String = String.Format("{0} {1} SET ShomareHesab={2} WHERE TafsiliType={3}", cmdType, tableName, str1, str2)
+        ' Example: ("Table01", "Field01", "ShomareHesab", "ShenasehHesab") gives "UPDATE Table01
+        ' SET Field01=ShomareHesab WHERE TafsiliType=ShenasehHesab".
+        Dim msg As String = String.Format("UPDATE {0} SET {1}={2} WHERE TafsiliType={3}", cmdType, tableName, str1, str2)
         Return msg
     End Function
 
@@ -335,14 +335,14 @@ Public Class toolsKBCorrect
         ' Index 0 is the first radio item. Any other index takes the second direction.
         If rdrWhatToChange.SelectedIndex = 0 Then
             ' With index 0, the first statement of each pair becomes "... SET
-            ' ShomareHesab=ShomareHesab WHERE TafsiliType=ShenasehHesab".
+            ' <field>=ShomareHesab WHERE TafsiliType=ShenasehHesab".
             entmodCode = "ShomareHesab"
             entmodYear = "ShenasehHesab"
             HespodaneshAshkharModCode = "ShenasehHesab"
             ashkharYear = "TafsiliType"
         Else
             ' With the other index, the second statement of each pair becomes "... SET
-            ' ShomareHesab=TafsiliType WHERE TafsiliType=ShenasehHesab".
+            ' <field>=TafsiliType WHERE TafsiliType=ShenasehHesab".
             entmodCode = "ShenasehHesab"
             entmodYear = "ShomareHesab"
             HespodaneshAshkharModCode = "TafsiliType"
