@@ -119,8 +119,9 @@ Public Class UnitSelector
 
                         ' Rows the grid view does not hold are read from the DataTable-backed
                         ' source instead, as a DataRowView.
-                        If view.IsDataRow(index) Then
-                            dr = view.GetDataRow(index)
+                        Dim rowHandle As Integer = view.GetRowHandle(index)
+                        If view.IsDataRow(rowHandle) Then
+                            dr = view.GetDataRow(rowHandle)
                         Else
                             Dim obj As DataRowView = DirectCast(sle.Properties.GetRowByKeyValue(sle.EditValue), DataRowView)
                             dr = obj.Row
