@@ -17,7 +17,10 @@ Partial Public Class coreMain
         Using frm As New mngDuesKinds
             ' CreateSubKey opens the settings key and creates it if it is absent, so reading never
             ' fails on a first run. Each form has its own value name.
-            Dim str As String = Registry.CurrentUser.CreateSubKey(My.MySettings.RegistryKey).GetValue(GetType(mngDuesKinds).ToString)
+            Dim str As String
+            Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(My.MySettings.RegistryKey)
+                str = key.GetValue(GetType(mngDuesKinds).ToString)
+            End Using
             ' The saved size is stored as "width;height", so "800;600" gives Width 800 and Height
             ' 600. A missing value comes back as Nothing, which VB compares equal to "", so the
             ' form keeps its designer size. divClose also means no size is used.
@@ -34,30 +37,39 @@ Partial Public Class coreMain
     End Sub
 
     Private Sub btnRecurringIncomes_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnRecurringIncomes.ItemClick
-        Dim frm As New mngRecurringDues
-        Dim str As String = Registry.CurrentUser.CreateSubKey(My.MySettings.RegistryKey).GetValue("RecurringDuesForm")
-        If str <> divClose And str <> "" Then
-            frm.WindowState = FormWindowState.Normal
-            frm.Width = str.Substring(0, str.IndexOf(";"))
-            frm.Height = str.Substring(str.IndexOf(";") + 1)
-        End If
-        Dim dr As DialogResult = frm.ShowDialog()
+        Using frm As New mngRecurringDues
+            Dim str As String
+            Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(My.MySettings.RegistryKey)
+                str = key.GetValue("RecurringDuesForm")
+            End Using
+            If str <> divClose And str <> "" Then
+                frm.WindowState = FormWindowState.Normal
+                frm.Width = str.Substring(0, str.IndexOf(";"))
+                frm.Height = str.Substring(str.IndexOf(";") + 1)
+            End If
+            Dim dr As DialogResult = frm.ShowDialog()
+        End Using
     End Sub
 
     Private Sub btnEncouragementProfiles_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnEncouragementProfiles.ItemClick
         Dim frm As New mngEncouragementProfiles
         Dim dr As DialogResult = frm.ShowDialog()
+        frm.Dispose()
     End Sub
 
     Private Sub btnDiscounts_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnDiscounts.ItemClick
         Dim frm As New optDiscounts
-        Dim str As String = Registry.CurrentUser.CreateSubKey(My.MySettings.RegistryKey).GetValue("DuesReturnWarn")
+        Dim str As String
+        Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(My.MySettings.RegistryKey)
+            str = key.GetValue("DuesReturnWarn")
+        End Using
         If str <> divClose And str <> "" Then
             frm.WindowState = FormWindowState.Normal
             frm.Width = str.Substring(0, str.IndexOf(";"))
             frm.Height = str.Substring(str.IndexOf(";") + 1)
         End If
         Dim dr As DialogResult = frm.ShowDialog()
+        frm.Dispose()
     End Sub
 
     Private Sub UnitSelector1_EditValueChanged() Handles UnitSelector1.EditValueChanged
@@ -136,6 +148,9 @@ Partial Public Class coreMain
                 compact(lblUnitsPhones, Sub() lblUnitsPhones.Text = phonesString)
             Else
                 btnUnitDuesSideBar.Enabled = False
+                btnDuesOfUnitSideBar.Enabled = False
+                btnUnitResidenceChangeSideBar.Enabled = False
+                btnEkhtariehForUnit.Enabled = False
                 btnSodourGhabzVahedSideBar2.Enabled = False
                 btnUnitChangeOwnerSideBar.Enabled = False
                 btnUnitChangeTenantSideBar.Enabled = False
@@ -268,6 +283,7 @@ Partial Public Class coreMain
         If frm.ShowDialog() = Windows.Forms.DialogResult.Yes Then
             AddDues(True)
         End If
+        frm.Dispose()
     End Sub
 
     Private Sub GroupSelector1_EditValueChanged() Handles GroupSelector1.EditValueChanged
@@ -277,7 +293,10 @@ Partial Public Class coreMain
     Private Sub btnPersonDuesSideBar_Click(sender As System.Object, e As System.EventArgs) Handles btnPersonDuesSideBar.Click
         If PersonSelector1.EditValue > 0 Then
             Dim frm As New optDues
-            Dim str As String = Registry.CurrentUser.CreateSubKey(My.MySettings.RegistryKey).GetValue("DuesForm")
+            Dim str As String
+            Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(My.MySettings.RegistryKey)
+                str = key.GetValue("DuesForm")
+            End Using
             If str <> divClose And str <> "" Then
                 frm.WindowState = FormWindowState.Normal
                 frm.Width = str.Substring(0, str.IndexOf(";"))
@@ -286,6 +305,7 @@ Partial Public Class coreMain
             frm.preSelectedPerson = PersonSelector1.EditValue
 
             Dim dr As DialogResult = frm.ShowDialog()
+            frm.Dispose()
             ' Dues are reloaded and the person panel is refilled whatever the dialog returns, so
             ' balances shown match any changes made in it.
             AddDues(True)
@@ -296,7 +316,10 @@ Partial Public Class coreMain
     Private Sub btnDuesOfUnitSideBar_Click(sender As System.Object, e As System.EventArgs) Handles btnDuesOfUnitSideBar.Click
         If UnitSelector1.EditValue > 0 Then
             Dim frm As New optDues
-            Dim str As String = Registry.CurrentUser.CreateSubKey(My.MySettings.RegistryKey).GetValue("DuesForm")
+            Dim str As String
+            Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(My.MySettings.RegistryKey)
+                str = key.GetValue("DuesForm")
+            End Using
             If str <> divClose And str <> "" Then
                 frm.WindowState = FormWindowState.Normal
                 frm.Width = str.Substring(0, str.IndexOf(";"))
@@ -305,6 +328,7 @@ Partial Public Class coreMain
             frm.preSelectedUnit = UnitSelector1.EditValue
 
             Dim dr As DialogResult = frm.ShowDialog()
+            frm.Dispose()
             AddDues(True)
             ' The unit panel is refilled after the dialog so amounts and names reflect any change.
             UnitSelector1_EditValueChanged()
@@ -318,7 +342,10 @@ Partial Public Class coreMain
 
     Private Sub btnDuesReport_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnDuesReport.ItemClick
         Using frm As New rptDues
-            Dim str As String = Registry.CurrentUser.CreateSubKey(My.MySettings.RegistryKey).GetValue("ReportDues")
+            Dim str As String
+            Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(My.MySettings.RegistryKey)
+                str = key.GetValue("ReportDues")
+            End Using
             If str <> divClose And str <> "" Then
                 frm.WindowState = FormWindowState.Normal
                 frm.Width = str.Substring(0, str.IndexOf(";"))
@@ -339,6 +366,7 @@ Partial Public Class coreMain
             Dim frm As New optPaymentReturn
             frm.PreselectedPersonId = personId
             Dim dr As DialogResult = frm.ShowDialog()
+            frm.Dispose()
             ' After a payment return the dues list and the person's balance and credit are
             ' reloaded.
             AddDues(True)
@@ -352,7 +380,10 @@ Partial Public Class coreMain
 
     Private Sub btnReceivedLaons_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnReceivedLaons.ItemClick
         Dim frm As New optReceivedLoan
-        Dim str As String = Registry.CurrentUser.CreateSubKey(My.MySettings.RegistryKey).GetValue("LoanReceivedForm")
+        Dim str As String
+        Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(My.MySettings.RegistryKey)
+            str = key.GetValue("LoanReceivedForm")
+        End Using
         If str <> divClose And str <> "" Then
             frm.WindowState = FormWindowState.Normal
             frm.Width = str.Substring(0, str.IndexOf(";"))
@@ -362,6 +393,7 @@ Partial Public Class coreMain
             frm.WindowState = FormWindowState.Maximized
         End If
         Dim dr As DialogResult = frm.ShowDialog()
+        frm.Dispose()
         ' The dues list is refiltered after the loan form closes so it shows any change made
         ' there.
         FilterDues()
@@ -369,7 +401,10 @@ Partial Public Class coreMain
 
     Private Sub btnGrantedLoans_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnGrantedLoans.ItemClick
         Dim frm As New optGrantedLoan
-        Dim str As String = Registry.CurrentUser.CreateSubKey(My.MySettings.RegistryKey).GetValue("LoanGrantedForm")
+        Dim str As String
+        Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(My.MySettings.RegistryKey)
+            str = key.GetValue("LoanGrantedForm")
+        End Using
         If str <> divClose And str <> "" Then
             frm.WindowState = FormWindowState.Normal
             frm.Width = str.Substring(0, str.IndexOf(";"))
@@ -378,12 +413,16 @@ Partial Public Class coreMain
             frm.WindowState = FormWindowState.Maximized
         End If
         Dim dr As DialogResult = frm.ShowDialog()
+        frm.Dispose()
         FilterDues()
     End Sub
 
     Private Sub btnLog_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnLog.ItemClick
         Dim frm As New rptLogs
-        Dim str As String = Registry.CurrentUser.CreateSubKey(My.MySettings.RegistryKey).GetValue("LogReport")
+        Dim str As String
+        Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(My.MySettings.RegistryKey)
+            str = key.GetValue("LogReport")
+        End Using
         If str <> divClose And str <> "" Then
             frm.WindowState = FormWindowState.Normal
             frm.Width = str.Substring(0, str.IndexOf(";"))
@@ -392,11 +431,15 @@ Partial Public Class coreMain
             frm.WindowState = FormWindowState.Maximized
         End If
         frm.ShowDialog()
+        frm.Dispose()
     End Sub
 
     Private Sub btnYearlyDuesReport_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnYearlyDuesReport.ItemClick
         Using frm As New rptYearlyDuesReport
-            Dim str As String = Registry.CurrentUser.CreateSubKey(My.MySettings.RegistryKey).GetValue("ReportYearlyDuesReport")
+            Dim str As String
+            Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(My.MySettings.RegistryKey)
+                str = key.GetValue("ReportYearlyDuesReport")
+            End Using
             If str <> divClose And str <> "" Then
                 frm.WindowState = FormWindowState.Normal
                 frm.Width = str.Substring(0, str.IndexOf(";"))
@@ -420,7 +463,10 @@ Partial Public Class coreMain
     Private Sub btnViewNotPaidDues_Click(sender As System.Object, e As System.EventArgs) Handles btnViewNotPaidDues.Click
         Try
             Dim frm As New rptDues
-            Dim str As String = Registry.CurrentUser.CreateSubKey(My.MySettings.RegistryKey).GetValue("ReportDues")
+            Dim str As String
+            Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(My.MySettings.RegistryKey)
+                str = key.GetValue("ReportDues")
+            End Using
             If str <> divClose And str <> "" Then
                 frm.WindowState = FormWindowState.Normal
                 frm.Width = str.Substring(0, str.IndexOf(";"))
@@ -436,7 +482,9 @@ Partial Public Class coreMain
             frm.preSelectedDuesTypes = duesTypes
             frm.preSelectedPaidStatus = PayStatus.NotPaid
             Dim dr As DialogResult = frm.ShowDialog
+            frm.Dispose()
         Catch ex As Exception
+            XtraMessageBox.Show(String.Format(msg_err_Unexpected, msg_err, ex.Message), msg_err, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
     End Sub
 
