@@ -21,11 +21,13 @@ Partial Public Class coreMain
                 e.Cancel = True
                 Exit Sub
             End If
-            If WindowState = FormWindowState.Maximized Then
-                Microsoft.Win32.Registry.CurrentUser.CreateSubKey(G("res.registry.key.settings")).SetValue(G("res.registry.key.screenSize"), G("res.registry.value.screenSize.Max"))
-            Else
-                Microsoft.Win32.Registry.CurrentUser.CreateSubKey(G("res.registry.key.settings")).SetValue(G("res.registry.key.screenSize"), String.Format(G("res.formats.NormalScreenSize"), Me.Width, Me.Height))
-            End If
+            Using SettingsKey As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(G("res.registry.key.settings"))
+                If WindowState = FormWindowState.Maximized Then
+                    SettingsKey.SetValue(G("res.registry.key.screenSize"), G("res.registry.value.screenSize.Max"))
+                Else
+                    SettingsKey.SetValue(G("res.registry.key.screenSize"), String.Format(G("res.formats.NormalScreenSize"), Me.Width, Me.Height))
+                End If
+            End Using
             ' Logout runs before the copy, so the copied file already holds the logout.
             Zenrerix.Core.Access.Security.LogOut(_CurrentUser.ID, _CurrentDB.ConnectionString)
             ' The copy overwrites any existing file at the final path.
@@ -56,6 +58,7 @@ Partial Public Class coreMain
             Dim PasswordForm As New corePassword()
             Dim PasswordReturn As DialogResult
             PasswordReturn = PasswordForm.ShowDialog()
+            PasswordForm.Dispose()
         Catch ex As Exception
             XtraMessageBox.Show(String.Format(G("format.ErrorMessageInProgramming"), G("in.Setting.StatisticChart"), ex.Message), G("MsgBox.Title.OmidvaramEnExt"), MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
@@ -113,10 +116,13 @@ Partial Public Class coreMain
             Dim TarazFrm As New mngAccountsSetTahator
             Dim TarazFrmDialog As DialogResult
             TarazFrmDialog = TarazFrm.ShowDialog()
+            TarazFrm.Dispose()
         End If
 
-        ' CreateSubKey opens the key or creates it. A missing value converts to a width of 0.
-        QucikAccessPanel.Width = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(G("res.registry.key.settings")).GetValue(G("res.db.table.Setting.field.ShowQuickAccess"))
+        ' CreateSubKey opens the key or creates it. A missing value keeps the current width.
+        Using key As RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(G("res.registry.key.settings"))
+            QucikAccessPanel.Width = key.GetValue(G("res.db.table.Setting.field.ShowQuickAccess"), QucikAccessPanel.Width)
+        End Using
 
 
         _sLoading = G("Text.AppLoad.Wait")
