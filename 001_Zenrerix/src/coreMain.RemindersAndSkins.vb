@@ -206,7 +206,10 @@ Partial Public Class coreMain
             ' A missing registry value comes back as Nothing, which VB compares equal to "", so
             ' the dialog keeps its designed size. A stored value such as 800, separator, 600 sets
             ' Width 800 and Height 600.
-            Dim valueString As String = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(str.EvvaBex).GetValue(str.Frm_WindowSize)
+            Dim valueString As String
+            Using key As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(str.EvvaBex)
+                valueString = key.GetValue(str.Frm_WindowSize)
+            End Using
             If valueString <> str.Frm_Max And valueString <> "" Then
                 apg.WindowState = FormWindowState.Normal
                 ' The stored value must contain the separator. Otherwise IndexOf returns -1 and
@@ -299,13 +302,17 @@ Partial Public Class coreMain
         Dim f As New mngUnit
         ' This uses a separate registry value from the billing window, so each dialog keeps its
         ' own size.
-        Dim valueString As String = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(str.EvvaBex).GetValue(str.Frm_WindowSize2)
+        Dim valueString As String
+        Using key As RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(str.EvvaBex)
+            valueString = key.GetValue(str.Frm_WindowSize2)
+        End Using
         If valueString <> str.Frm_Max And valueString <> "" Then
             f.WindowState = FormWindowState.Normal
             f.Width = valueString.Substring(0, valueString.IndexOf(str.Seperator))
             f.Height = valueString.Substring(valueString.IndexOf(str.Seperator) + 1)
         End If
         Dim dr = f.ShowDialog
+        f.Dispose()
         ' The unit list is refiltered and reloaded after the dialog closes, so edits made there
         ' appear here.
         UnitSelector1.LoadData(0)
