@@ -29,7 +29,9 @@ Partial Public Class coreMain
             ' Height 650. CreateSubKey creates the key if it is missing. An absent value comes
             ' back as Nothing, which VB string comparison treats as "", so the form keeps its
             ' designed size and state.
-            opt = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(DBSettings.RegistryPath & frmFilters.CodePlace).GetValue(frmFilters.CodeAkharinDABA)
+            Using key As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(DBSettings.RegistryPath & frmFilters.CodePlace)
+                opt = key.GetValue(frmFilters.CodeAkharinDABA)
+            End Using
             If opt <> frmFilters.DefaultOpenForm And opt <> "" Then
                 obj.WindowState = FormWindowState.Normal
                 ' The width is the text before the first semicolon and the height is the text
@@ -51,7 +53,9 @@ Partial Public Class coreMain
         Dim r As DialogResult
 
         Try
-            opt = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(DBSettings.RegistryPath & frmFilters.CodePlace).GetValue(frmFilters.CodeAkharinMalP)
+            Using key As RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(DBSettings.RegistryPath & frmFilters.CodePlace)
+                opt = key.GetValue(frmFilters.CodeAkharinMalP)
+            End Using
             If opt <> frmFilters.DefaultOpenForm And opt <> "" Then
                 obj.WindowState = FormWindowState.Normal
                 obj.Width = opt.Substring(0, opt.IndexOf(";"))
@@ -68,7 +72,9 @@ Partial Public Class coreMain
             Dim opt As String
             Dim r As DialogResult
 
-            opt = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(DBSettings.RegistryPath & frmFilters.CodePlace).GetValue(frmFilters.CodeAkharinB)
+            Using key As RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(DBSettings.RegistryPath & frmFilters.CodePlace)
+                opt = key.GetValue(frmFilters.CodeAkharinB)
+            End Using
             If opt <> frmFilters.DefaultOpenForm And opt <> "" Then
                 obj.WindowState = FormWindowState.Normal
                 obj.Width = opt.Substring(0, opt.IndexOf(";"))
@@ -83,7 +89,9 @@ Partial Public Class coreMain
             Dim opt As String
             Dim r As DialogResult
 
-            opt = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(DBSettings.RegistryPath & frmFilters.CodePlace).GetValue(frmFilters.CodeAkharinBest)
+            Using key As RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(DBSettings.RegistryPath & frmFilters.CodePlace)
+                opt = key.GetValue(frmFilters.CodeAkharinBest)
+            End Using
             If opt <> frmFilters.DefaultOpenForm And opt <> "" Then
                 obj.WindowState = FormWindowState.Normal
                 obj.Width = opt.Substring(0, opt.IndexOf(";"))
@@ -98,7 +106,9 @@ Partial Public Class coreMain
             Dim opt As String
             Dim r As DialogResult
 
-            opt = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(DBSettings.RegistryPath & frmFilters.CodePlace).GetValue(frmFilters.CodeAkharinSharjMahane)
+            Using key As RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(DBSettings.RegistryPath & frmFilters.CodePlace)
+                opt = key.GetValue(frmFilters.CodeAkharinSharjMahane)
+            End Using
             If opt <> frmFilters.DefaultOpenForm And opt <> "" Then
                 obj.WindowState = FormWindowState.Normal
                 obj.Width = opt.Substring(0, opt.IndexOf(";"))
@@ -115,7 +125,9 @@ Partial Public Class coreMain
         Using obj As New rptHazineh
             Dim opt As String
 
-            opt = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(DBSettings.RegistryPath & frmFilters.CodePlace).GetValue(frmFilters.CodeAkharinHazineh)
+            Using key As RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(DBSettings.RegistryPath & frmFilters.CodePlace)
+                opt = key.GetValue(frmFilters.CodeAkharinHazineh)
+            End Using
             If opt <> frmFilters.DefaultOpenForm And opt <> "" Then
                 obj.WindowState = FormWindowState.Normal
                 obj.Width = opt.Substring(0, opt.IndexOf(";"))
@@ -135,13 +147,16 @@ Partial Public Class coreMain
     Private Sub btnListCharge_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnListCharge.ItemClick
         Dim obj As New rptListCharge
         Dim opt As String
-        opt = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(DBSettings.RegistryPath & frmFilters.CodePlace).GetValue(frmFilters.CodeMahane)
+        Using key As RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(DBSettings.RegistryPath & frmFilters.CodePlace)
+            opt = key.GetValue(frmFilters.CodeMahane)
+        End Using
         If opt <> frmFilters.DefaultOpenForm And opt <> "" Then
             obj.WindowState = FormWindowState.Normal
             obj.Width = opt.Substring(0, opt.IndexOf(";"))
             obj.Height = opt.Substring(opt.IndexOf(";") + 1)
         End If
         obj.ShowDialog()
+        obj.Dispose()
     End Sub
 
     Private Sub btnUnitDues_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnUnitDues.ItemClick
@@ -149,7 +164,9 @@ Partial Public Class coreMain
             Dim opt As String
             Dim r As DialogResult
 
-            opt = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(DBSettings.RegistryPath & frmFilters.CodePlace).GetValue(frmFilters.CodeBedehiMahane)
+            Using key As RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(DBSettings.RegistryPath & frmFilters.CodePlace)
+                opt = key.GetValue(frmFilters.CodeBedehiMahane)
+            End Using
             If opt <> frmFilters.DefaultOpenForm And opt <> "" Then
                 obj.WindowState = FormWindowState.Normal
                 obj.Width = opt.Substring(0, opt.IndexOf(";"))
@@ -289,13 +306,16 @@ Partial Public Class coreMain
                             If DevExpress.XtraEditors.XtraMessageBox.Show("ماه جاری درج نشده است، آیا می خواهید صحت صدور در صورتحساب های ماه جاری را بررسی فرمائید؟", "صدور صورتحساب", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1) = Windows.Forms.DialogResult.Yes Then
                                 Dim jj As New optMohasebeSharjMahane
                                 Dim opt1 As String
-                                opt1 = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(DBSettings.RegistryPath & frmFilters.CodePlace).GetValue(frmFilters.CodeAkharinSharjMahane)
+                                Using key As RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(DBSettings.RegistryPath & frmFilters.CodePlace)
+                                    opt1 = key.GetValue(frmFilters.CodeAkharinSharjMahane)
+                                End Using
                                 If opt1 <> frmFilters.DefaultOpenForm And opt1 <> "" Then
                                     jj.WindowState = FormWindowState.Normal
                                     jj.Width = opt1.Substring(0, opt1.IndexOf(";"))
                                     jj.Height = opt1.Substring(opt1.IndexOf(";") + 1)
                                 End If
                                 jj.ShowDialog()
+                                jj.Dispose()
                                 ' mng(True) runs only when the charge form was actually opened.
                                 mng(True)
                             End If
@@ -354,6 +374,7 @@ Partial Public Class coreMain
                 ' mng(True) and mro() run only after the receipt dialog closes. Any exception from
                 ' the dialog or from those calls is discarded without a message.
                 Dim qq As DialogResult = jj.ShowDialog
+                jj.Dispose()
                 mng(True)
                 mro()
             End If
@@ -367,7 +388,9 @@ Partial Public Class coreMain
             Using obj As New rptPerson
                 Dim opt As String
 
-                opt = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(DBSettings.RegistryPath & frmFilters.CodePlace).GetValue(frmFilters.CodeAkharinMalP)
+                Using key As RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(DBSettings.RegistryPath & frmFilters.CodePlace)
+                    opt = key.GetValue(frmFilters.CodeAkharinMalP)
+                End Using
                 If opt <> frmFilters.DefaultOpenForm And opt <> "" Then
                     obj.WindowState = FormWindowState.Normal
                     obj.Width = opt.Substring(0, opt.IndexOf(";"))
@@ -388,7 +411,9 @@ Partial Public Class coreMain
                 obj.SearchAtLoad = True
                 Dim opt As String
 
-                opt = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(DBSettings.RegistryPath & frmFilters.CodePlace).GetValue(frmFilters.CodeAkharinDABA)
+                Using key As RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(DBSettings.RegistryPath & frmFilters.CodePlace)
+                    opt = key.GetValue(frmFilters.CodeAkharinDABA)
+                End Using
                 If opt <> frmFilters.DefaultOpenForm And opt <> "" Then
                     obj.WindowState = FormWindowState.Normal
                     obj.Width = opt.Substring(0, opt.IndexOf(";"))
@@ -408,7 +433,9 @@ Partial Public Class coreMain
                 obj.preselectedperson = PersonSelector1.EditValue
                 Dim opt As String
 
-                opt = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(DBSettings.RegistryPath & frmFilters.CodePlace).GetValue(frmFilters.CodeAkharinGhabzCharge)
+                Using key As RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(DBSettings.RegistryPath & frmFilters.CodePlace)
+                    opt = key.GetValue(frmFilters.CodeAkharinGhabzCharge)
+                End Using
                 If opt <> frmFilters.DefaultOpenForm And opt <> "" Then
                     obj.WindowState = FormWindowState.Normal
                     obj.Width = opt.Substring(0, opt.IndexOf(";"))
@@ -426,7 +453,9 @@ Partial Public Class coreMain
                 obj.preselectedunit = _unitid
                 Dim opt As String
 
-                opt = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(DBSettings.RegistryPath & frmFilters.CodePlace).GetValue(frmFilters.CodeAkharinGhabzCharge)
+                Using key As RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(DBSettings.RegistryPath & frmFilters.CodePlace)
+                    opt = key.GetValue(frmFilters.CodeAkharinGhabzCharge)
+                End Using
                 If opt <> frmFilters.DefaultOpenForm And opt <> "" Then
                     obj.WindowState = FormWindowState.Normal
                     obj.Width = opt.Substring(0, opt.IndexOf(";"))
@@ -451,13 +480,16 @@ Partial Public Class coreMain
         Dim opt As String
         Dim r As DialogResult
 
-        opt = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(DBSettings.RegistryPath & frmFilters.CodePlace).GetValue(frmFilters.CodeAkharinGuaranteeCheque)
+        Using key As RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(DBSettings.RegistryPath & frmFilters.CodePlace)
+            opt = key.GetValue(frmFilters.CodeAkharinGuaranteeCheque)
+        End Using
         If opt <> frmFilters.DefaultOpenForm And opt <> "" Then
             obj.WindowState = FormWindowState.Normal
             obj.Width = opt.Substring(0, opt.IndexOf(";"))
             obj.Height = opt.Substring(opt.IndexOf(";") + 1)
         End If
         r = obj.ShowDialog
+        obj.Dispose()
     End Sub
 
 #End Region
