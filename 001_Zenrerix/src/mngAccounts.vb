@@ -18,6 +18,9 @@ Public Class mngAccounts
     Private Sub GridViewAccounts_RowUpdated(sender As System.Object, e As DevExpress.XtraGrid.Views.Base.RowObjectEventArgs) Handles GridViewAccounts.RowUpdated
         changed = True
     End Sub
+    Private Sub GridViewAccounts_RowDeleted(sender As Object, e As DevExpress.Data.RowDeletedEventArgs) Handles GridViewAccounts.RowDeleted
+        changed = True
+    End Sub
 
     Private Sub SaveChanges()
         Try
@@ -38,6 +41,7 @@ Public Class mngAccounts
                         End If
                         account.Name = dt.Rows(i)("Name")
                         Dim r As Integer = Accounts.Insert(account, CurrentUser, connection.ConnectionString)
+                        dt.Rows(i).AcceptChanges()
                     Case DataRowState.Deleted
                         ' A deleted row's current values can't be read, so its Id comes from the
                         ' Original version.
@@ -88,10 +92,9 @@ Public Class mngAccounts
             ' Reloading gives saved rows their database state, so pressing save again does not
             ' insert them twice.
             Call BindDataSource()
-            ' nRows is the count at load, so this only switches on when the form opened with no
-            ' accounts and now has at least two. Opening with 1 and adding 1 leaves the setting as
-            ' it was.
-            If nRows = 0 And dt.Rows.Count > 1 Then
+            ' nRows is the count at load, so this only switches on when the form opened with fewer
+            ' than two accounts and now has at least two.
+            If nRows < 2 And dt.Rows.Count > 1 Then
                 Settings.SetSettingValue("EnableMultiAcounts", "True", CurrentUser, connection.ConnectionString)
                 AllSettings = Settings.GetAllSettingValues(connection.ConnectionString)
             End If
@@ -117,7 +120,7 @@ Public Class mngAccounts
     Private Sub GridViewAccounts_ValidatingEditor(ByVal sender As Object, ByVal e As BaseContainerValidateEditorEventArgs) Handles GridViewAccounts.ValidatingEditor
 
         ' Any non-empty value passes. Only the name column rejects an empty one.
-        If Not IsDBNull(e.Value) Then
+        If e.Value IsNot Nothing AndAlso Not IsDBNull(e.Value) Then
             If e.Value.ToString.Length > 0 Then Exit Sub
         End If
         ' This compares the column's control name, not its field name.
@@ -158,8 +161,13 @@ Public Class mngAccounts
             Select Case res
                 Case DialogResult.Yes
                     ' Saving here does not reload the grid or update the multi-account setting.
-                    Call SaveChanges()
-                    XtraMessageBox.Show("تغییرات با موفقیت ذخیره شد.", "", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
+                    Try
+                        Call SaveChanges()
+                        XtraMessageBox.Show("تغییرات با موفقیت ذخیره شد.", "", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
+                    Catch ex As Exception
+                        XtraMessageBox.Show(String.Format("خطا در {0}: {1}", "عملیات", ex.Message), "خطا", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+                        e.Cancel = True
+                    End Try
                 Case DialogResult.No
 
                 Case DialogResult.Cancel
