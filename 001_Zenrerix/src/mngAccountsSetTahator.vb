@@ -114,7 +114,7 @@ Public Class mngAccountsSetTahator
             ' shown.
             If accountList.Count = 0 Then
                 cmbAccounts.EditValue = 0
-                btnSaveChanges.PerformClick()
+                btnSaveChanges_Click(btnSaveChanges, EventArgs.Empty)
             End If
 
         Catch ex As Exception
