@@ -28,9 +28,8 @@ Public Class mngContractTypes
     Private Sub SaveChanges()
         Try
             Dim r As Integer
-            ' Rows are picked by RowState. Nothing here accepts the changes, so a row stays Added
-            ' or Modified until RefreshData replaces the table. A second save without a refresh
-            ' sends the same rows again.
+            ' Rows are picked by RowState. Added and Modified rows are accepted as soon as each
+            ' one is written. Deleted rows stay Deleted until RefreshData replaces the table.
             For r = 0 To dttContractTypes.Rows.Count - 1
                 Select Case dttContractTypes.Rows(r).RowState
                     Case DataRowState.Added
@@ -46,6 +45,7 @@ Public Class mngContractTypes
                         End If
 
                         Zenrerix.Core.Access.ContractTypes.Add(objContractType, BLL.clsCurrentUser.ID, CurrentAppConfig.ConnectionString)
+                        dttContractTypes.Rows(r).AcceptChanges()
 
                     Case DataRowState.Modified
                         Dim objContractType As New Zenrerix.Core.Access.ContractType
@@ -59,6 +59,7 @@ Public Class mngContractTypes
                         End If
 
                         Dim rslt = ContractTypes.Edit(dttContractTypes.Rows(r)("Id"), objContractType, BLL.clsCurrentUser.ID, CurrentAppConfig.ConnectionString)
+                        dttContractTypes.Rows(r).AcceptChanges()
 
                     Case DataRowState.Deleted
                         ' A deleted row's fields can only be read through the Original version.
@@ -100,7 +101,12 @@ Public Class mngContractTypes
             Select Case result
                 Case DialogResult.Yes
                     ' There is no refresh here because the form is closing.
-                    SaveChanges()
+                    Try
+                        SaveChanges()
+                    Catch ex As Exception
+                        XtraMessageBox.Show(String.Format(Language.GetSentence("ErrorMessage"), Language.GetWord("Error"), ex.Message), Language.GetWord("Error"), MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+                        e.Cancel = True
+                    End Try
                 Case DialogResult.No
                 Case DialogResult.Cancel
                     e.Cancel = True
@@ -109,14 +115,20 @@ Public Class mngContractTypes
 
         ' This runs even when the close was cancelled above. The value is either "Maximized" or,
         ' for example, "Width:942,Height:550".
-        If Me.WindowState = FormWindowState.Maximized Then
-            Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\" & ConfigureKeyName).SetValue("mngContractTypes", "Maximized")
-        Else
-            Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\" & ConfigureKeyName).SetValue("mngContractTypes", String.Format("Width:{0},Height:{1}", Me.Width, Me.Height))
-        End If
+        Using regKey As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\" & ConfigureKeyName)
+            If Me.WindowState = FormWindowState.Maximized Then
+                regKey.SetValue("mngContractTypes", "Maximized")
+            Else
+                regKey.SetValue("mngContractTypes", String.Format("Width:{0},Height:{1}", Me.Width, Me.Height))
+            End If
+        End Using
     End Sub
     Private Sub GridViewContractTypes_RowUpdated(sender As Object, e As DevExpress.XtraGrid.Views.Base.RowObjectEventArgs) Handles GridViewContractTypes.RowUpdated
         ' This fires for committed edits and new rows, not for deletions.
+        mblnChangesOccured = True
+    End Sub
+
+    Private Sub GridViewContractTypes_RowDeleted(sender As Object, e As DevExpress.Data.RowDeletedEventArgs) Handles GridViewContractTypes.RowDeleted
         mblnChangesOccured = True
     End Sub
 
