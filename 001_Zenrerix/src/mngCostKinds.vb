@@ -6,8 +6,8 @@ Imports DevExpress.XtraEditors
 Imports Microsoft.Win32
 
 ''' <summary>
-''' Category maintenance screen. Edits are kept in grdKindDataTable and written on save; deletes and
-''' merges go to the database at once.
+''' Category maintenance screen. Edits are kept in grdKindDataTable and written on save, or before a
+''' delete or merge; deletes and merges go to the database at once.
 ''' </summary>
 Public Class mngCostKinds
     Dim grdKindDataTable As DataTable = New DataTable
@@ -23,7 +23,12 @@ Public Class mngCostKinds
 
                 Case DialogResult.Yes
 
-                    SavefistimChanges()
+                    Try
+                        SavefistimChanges()
+                    Catch ex As Exception
+                        e.Cancel = True
+                        XtraMessageBox.Show(String.Format(My.Resources.frmMessage, My.Resources.BdDsMsgTitle, ex.Message), My.Resources.Err, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+                    End Try
 
                 Case DialogResult.No
 
@@ -36,11 +41,13 @@ Public Class mngCostKinds
         End If
         ' The maximized state is stored as a marker rather than a size, so the size of the
         ' restored window is not stored in that case.
-        If (Me.WindowState = FormWindowState.Maximized) Then
-            Registry.CurrentUser.CreateSubKey(My.Resources.RegPath).SetValue(My.Resources.LastWindowsSize, My.Resources.maximized)
-        Else
-            Registry.CurrentUser.CreateSubKey(My.Resources.RegPath).SetValue(My.Resources.LastWindowsSize, String.Format(My.Resources.RegPathSizes, Me.Width, Me.Height))
-        End If
+        Using regKey As RegistryKey = Registry.CurrentUser.CreateSubKey(My.Resources.RegPath)
+            If (Me.WindowState = FormWindowState.Maximized) Then
+                regKey.SetValue(My.Resources.LastWindowsSize, My.Resources.maximized)
+            Else
+                regKey.SetValue(My.Resources.LastWindowsSize, String.Format(My.Resources.RegPathSizes, Me.Width, Me.Height))
+            End If
+        End Using
 
     End Sub
     Private Sub ShowFistima()
@@ -101,6 +108,7 @@ Public Class mngCostKinds
                         cost.IsSystematic = False
 
                         Core.Access.CostKinds.Insert(cost, Zenrerix.Program.CurrentSessionInfo, Globals.DbConnection.ConnectionString)
+                        grdKindDataTable.Rows(ithRow).AcceptChanges()
 
                     Case DataRowState.Modified
 
@@ -194,6 +202,7 @@ Public Class mngCostKinds
             If key_Id > 0 Then
                 ' Kinds referenced by a cost are refused before any delete is attempted.
                 If Core.Access.CostKinds.IsUsedInCost(key_Id, Globals.DbConnection.ConnectionString) = True Then XtraMessageBox.Show(My.Resources.CannotBeDeleted, "", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1) : Exit Sub
+                If FistimHasChanged Then SavefistimChanges()
                 Core.Access.CostKinds.Delete(key_Id, Zenrerix.Program.CurrentSessionInfo, Globals.DbConnection.ConnectionString)
                 XtraMessageBox.Show(My.Resources.deletedSuccessfully, "", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
                 ShowFistima()
@@ -236,7 +245,7 @@ Public Class mngCostKinds
     End Sub
     Private Sub GridViewCostKind_ValidatingEditor(ByVal sender As Object, ByVal e As BaseContainerValidateEditorEventArgs) Handles GridViewCostKind.ValidatingEditor
         ' Only title and cost type reject an empty or DBNull value; other columns accept blanks.
-        If Not Information.IsDBNull(e.Value) AndAlso e.Value.ToString().Length > 0 Then Return
+        If e.Value IsNot Nothing AndAlso Not Information.IsDBNull(e.Value) AndAlso e.Value.ToString().Length > 0 Then Return
         Select Case GridViewCostKind.FocusedColumn.Name
 
             Case Me.colTitle.Name
@@ -255,7 +264,8 @@ Public Class mngCostKinds
     End Sub
 
     Private Sub btnHowDevide_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnHowDevide.Click
-        Dim selectedKeyId As Integer = CInt(GridViewCostKind.GetFocusedRowCellValue(Me.colExpenseId))
+        Dim focusedId As Object = GridViewCostKind.GetFocusedRowCellValue(Me.colExpenseId)
+        Dim selectedKeyId As Integer = If(Information.IsDBNull(focusedId), 0, CInt(focusedId))
 
         ' The division-method form is opened only for saved rows.
         If selectedKeyId > 0 Then
@@ -295,6 +305,7 @@ Public Class mngCostKinds
 
                 Next
 
+                If FistimHasChanged Then SavefistimChanges()
                 Core.Access.CostKinds.Merge(ids, Program.CurrentSessionInfo, Globals.DbConnection.ConnectionString)
                 Me.LabelControl1.Text = My.Resources.SuccesFullyDone
                 FlyoutPanel1.ShowPopup()
