@@ -51,6 +51,7 @@ Public Class mngCostPriceRange
                         row.RangeFrom = dtCostPriceRanges.Rows(numIndex)("RangeFrom")
                         row.RangeTo = dtCostPriceRanges.Rows(numIndex)("RangeTo")
                         CostKinds.InsertPriceRange(row, LoginInfo.LoggerId, AppSettings.Connection.ConnectionString)
+                        dtCostPriceRanges.Rows(numIndex).AcceptChanges()
                     Case DataRowState.Deleted
                         ' Only the original version of a deleted row can be read, so the Id comes
                         ' from there.
@@ -129,7 +130,7 @@ Public Class mngCostPriceRange
     Private Sub GridViewCostPriceRanges_ValidatingEditor(sender As Object, e As DevExpress.XtraEditors.Controls.BaseContainerValidateEditorEventArgs) Handles GridViewCostPriceRanges.ValidatingEditor
         ' This check covers only the edited cell: non-empty values pass, while empty or null
         ' values are rejected in the four required columns.
-        If Not IsDBNull(e.Value) Then
+        If e.Value IsNot Nothing AndAlso Not IsDBNull(e.Value) Then
             If e.Value.ToString.Length > 0 Then
                 Return
             End If
