@@ -50,8 +50,8 @@ Public Class mngDuesKinds
     End Sub
     ''' <summary>
     ''' Only Added and Modified rows are written; deleting goes straight to the database in
-    ''' btnDelete_Click. Row states are not accepted here, so callers reload with LoadData;
-    ''' otherwise a second call would insert the added rows again.
+    ''' btnDelete_Click. Each added row is accepted once written, so a second call after a
+    ''' failure does not insert it again; callers reload with LoadData.
     ''' </summary>
     Private Sub SaveChanges()
         Try
@@ -75,6 +75,7 @@ Public Class mngDuesKinds
                         oNewDuesKind.IsSystematic = False
                         oNewDuesKind.HavePenalty = CBool(m_Datatable.Rows(i)("HavePenalty"))
                         Access.DuesKinds.Insert(oNewDuesKind, Session.CurrentUserID, Settings.Database.ConnectionString)
+                        m_Datatable.Rows(i).AcceptChanges()
 
                     Case DataRowState.Modified
                         Dim oDuesKind As New Access.DuesKind
@@ -150,6 +151,7 @@ Public Class mngDuesKinds
                 End If
 
                 'Delete it
+                If m_IsModifiedFlag Then SaveChanges()
                 Access.DuesKinds.Delete(selectedKinds, Session.CurrentUserID, Settings.Database.ConnectionString)
                 'load data
                 LoadData()
@@ -183,7 +185,12 @@ Public Class mngDuesKinds
             Dim dialogRes As DialogResult = XtraMessageBox.Show(Settings.MsgText("170129"), "ذخیره تغییرات", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button3)
             Select Case dialogRes
                 Case Windows.Forms.DialogResult.Yes
-                    SaveChanges()
+                    Try
+                        SaveChanges()
+                    Catch ex As Exception
+                        XtraMessageBox.Show(String.Format(Settings.MsgText("000034"), Settings.MsgText("000309"), ex.Message), Settings.MsgText("000307"), MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+                        e.Cancel = True
+                    End Try
                 Case Windows.Forms.DialogResult.No
                     'Do nothing
                 Case Windows.Forms.DialogResult.Cancel
@@ -193,11 +200,15 @@ Public Class mngDuesKinds
         End If
 
         If WindowState = FormWindowState.Maximized Then
-            Microsoft.Win32.Registry.CurrentUser.CreateSubKey(Settings.MsgText("170087")).SetValue("mngDuesKinds", Settings.MsgText("170256"))
+            Using regKey As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(Settings.MsgText("170087"))
+                regKey.SetValue("mngDuesKinds", Settings.MsgText("170256"))
+            End Using
         Else
             ' For example, a 1014 by 502 window stores the Settings.MsgText("170276") format
             ' filled with 1014 and 502. A maximized window stores a fixed value instead.
-            Microsoft.Win32.Registry.CurrentUser.CreateSubKey(Settings.MsgText("170087")).SetValue("mngDuesKinds", String.Format(Settings.MsgText("170276"), Width, Height))
+            Using regKey As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(Settings.MsgText("170087"))
+                regKey.SetValue("mngDuesKinds", String.Format(Settings.MsgText("170276"), Width, Height))
+            End Using
         End If
     End Sub
 
@@ -262,8 +273,8 @@ Public Class mngDuesKinds
                 ' table index.
                 selectedKinds(i) = GridViewDuesKinds.GetRowCellValue(rowIndices(i), "KindID")
             Next
-            ' Pending grid edits are not saved first; the LoadData below replaces the table and
-            ' drops them.
+            ' Pending grid edits are saved first, as the LoadData below replaces the table.
+            If m_IsModifiedFlag Then SaveChanges()
             Access.DuesKinds.Merge(selectedKinds, Session.CurrentUserID, Settings.Database.ConnectionString)
 
             LabelControl1.Text = Settings.MsgText("mngDuesKinds_Click030")
