@@ -138,6 +138,7 @@ Public Class mngEncouragementProfileDuesKinds
             Dim NodeBranch As Integer
 
             trlsDuesOfEncouragementProfile.BeginUnboundLoad()
+            Try
             ' The tree is rebuilt for every group change and after each save, so ticks from the
             ' previous group are not carried over.
             trlsDuesOfEncouragementProfile.ClearNodes()
@@ -185,9 +186,11 @@ Public Class mngEncouragementProfileDuesKinds
                 End Select
             Next
 
+            Finally
             ' Saved selections are applied only after the unbound load ends, so they land on the
             ' finished tree.
             trlsDuesOfEncouragementProfile.EndUnboundLoad()
+            End Try
 
             Dim encouragementProfileForDuesTypeAndKind As List(Of EncouragementProfileForDuesTypeAndKindInGroups) = EncouragementProfiles.GetEncouragementProfileForDuesTypeAndKindInGroups(_CoreDALAccessLayerDB.ConnectionString, EncouragementProfileId, GroupSelector1.EditValue, 0, 0)
 
@@ -197,12 +200,16 @@ Public Class mngEncouragementProfileDuesKinds
                 ' matched by kind ID. A row with neither ID above 0 checks nothing.
                 If profile.DuesTypeID > 0 Then
                     node = trlsDuesOfEncouragementProfile.FindNodeByFieldValue("trlscolDuesTypeId", profile.DuesTypeID)
-                    node.Checked = True
-                    node.SetValue("Active", profile.Active)
+                    If Not IsNothing(node) Then
+                        node.Checked = True
+                        node.SetValue("Active", profile.Active)
+                    End If
                 ElseIf profile.DuesKindID > 0 Then
                     node = trlsDuesOfEncouragementProfile.FindNodeByFieldValue("trlscolDuesKindId", profile.DuesKindID)
-                    node.Checked = True
-                    node.SetValue("Active", profile.Active)
+                    If Not IsNothing(node) Then
+                        node.Checked = True
+                        node.SetValue("Active", profile.Active)
+                    End If
                 End If
             Next
 
