@@ -350,9 +350,9 @@ Public Class mngFormula
             mnt = ent.UnitAssets
 
             Me.grdUnitAssets.DataSource = mnt
-            ' While the winter option is on, share-of-costs stays off even if the stored formula
-            ' has it on.
-            If tsSeasonalCharge.IsOn Then
+            ' While the winter option, the Hijri month option or a middle trackbar stop is on,
+            ' share-of-costs stays off even if the stored formula has it on.
+            If tsSeasonalCharge.IsOn OrElse tsUseHijriMonth.IsOn OrElse (TrackBarChargeRegDay.Value <> 0 AndAlso TrackBarChargeRegDay.Value <> 30) Then
                 chkUseCosts.Checked = False
             End If
 
