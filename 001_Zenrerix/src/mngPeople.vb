@@ -2,7 +2,7 @@ Imports DevExpress.XtraEditors
 Imports DevExpress.XtraLayout
 Public Class mngPeople
     ''' <summary>
-    ''' Set only by RowUpdated and cleared only by a successful save button click.
+    ''' Set only by RowUpdated and cleared only by a successful save.
     ''' </summary>
     Dim MustSave As Boolean = False
     Public adminmode As Boolean = False
@@ -12,14 +12,24 @@ Public Class mngPeople
         PrintControl(grdPeople, "اشخاص / کاربران", 100, True)
     End Sub
     Private Sub mngPeople_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
-        ' With auto save on, changes are written without asking. An exception from the save is not
-        ' caught here.
+        ' With auto save on, changes are written without asking. A failed save is reported and
+        ' keeps the form open.
         If MustSave And chkAutoSaveChanges.Checked Then
-            SaveChangesOfPeople()
+            Try
+                SaveChangesOfPeople()
+            Catch ex As Exception
+                XtraMessageBox.Show(String.Format(msgerror, vbNewLine, ex.Message), msgR, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+                e.Cancel = True
+            End Try
         ElseIf MustSave Then
             Select Case XtraMessageBox.Show("اطلاعات ذخیره نشده وجود دارند.ذخیره شوند؟", "ذخیره", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button3)
                 Case DialogResult.Yes
-                    SaveChangesOfPeople()
+                    Try
+                        SaveChangesOfPeople()
+                    Catch ex As Exception
+                        XtraMessageBox.Show(String.Format(msgerror, vbNewLine, ex.Message), msgR, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+                        e.Cancel = True
+                    End Try
                 Case DialogResult.No
                 Case DialogResult.Cancel
                     ' Only Cancel keeps the form open; No closes and drops the edits.
@@ -28,11 +38,13 @@ Public Class mngPeople
         End If
         ' Runs even when the close was cancelled above. Stored as "Maximized" or "width;height",
         ' e.g. "1125;547".
-        If Me.WindowState = FormWindowState.Maximized Then
-            Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\1").SetValue("MaxState_" & Me.Name, "Maximized")
-        Else
-            Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\1").SetValue("MaxState_" & Me.Name, String.Format("{0};{1}", Me.Width, Me.Height))
-        End If
+        Using key As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\1")
+            If Me.WindowState = FormWindowState.Maximized Then
+                key.SetValue("MaxState_" & Me.Name, "Maximized")
+            Else
+                key.SetValue("MaxState_" & Me.Name, String.Format("{0};{1}", Me.Width, Me.Height))
+            End If
+        End Using
     End Sub
     Private Sub mngPeople_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         If A.l.SettingValue("ShowAutoFilterRowFinds", "SS") = "1" Then
@@ -77,11 +89,13 @@ Public Class mngPeople
                     F1 = tt.Rows(0)("څUnitCode")
                     F2 = tt.Rows(0)("څBlockCode")
                     s = ""
-                    ' Strips ".0" from the code, e.g. "12.0" becomes "12".
-                    If F1.Length > 0 Then s = "واحد:" & F1.Replace(".0", "")
+                    ' Strips a trailing ".0" from the code, e.g. "12.0" becomes "12".
+                    If F1.EndsWith(".0", StringComparison.Ordinal) Then F1 = F1.Remove(F1.Length - 2)
+                    If F2.EndsWith(".0", StringComparison.Ordinal) Then F2 = F2.Remove(F2.Length - 2)
+                    If F1.Length > 0 Then s = "واحد:" & F1
                     If F2.Length > 0 Then
                         If s.Length > 0 Then s &= vbNewLine
-                        s &= "بلوک:" & F2.Replace(".0", "")
+                        s &= "بلوک:" & F2
                     End If
                     .Rows(I)("Status") = s
                 End If
@@ -180,6 +194,19 @@ Public Class mngPeople
         End Try
     End Sub
 
+    Private Function SavePendingChanges() As Boolean
+        If Not MustSave Then Return True
+        Try
+            SaveChangesOfPeople()
+            tblPeople.AcceptChanges()
+            MustSave = False
+            Return True
+        Catch ex As Exception
+            XtraMessageBox.Show(String.Format(msgerror, vbNewLine, ex.Message), msgR, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            Return False
+        End Try
+    End Function
+
     Private Sub btnSaveChanges_Click(sender As Object, e As EventArgs) Handles btnSaveChanges.Click
         Try
             'update items
@@ -195,6 +222,7 @@ Public Class mngPeople
     End Sub
 
     Private Sub btnAddNewPerson_Click(sender As Object, e As EventArgs) Handles btnAddNewPerson.Click
+        If Not SavePendingChanges() Then Exit Sub
         Dim F As New mngPeopleAdd
         If F.ShowDialog = Windows.Forms.DialogResult.OK Then
             RefreshDataSource()
@@ -202,6 +230,7 @@ Public Class mngPeople
     End Sub
     Private Sub BtnDeletePerson_Click(sender As Object, e As EventArgs) Handles BtnDeletePerson.Click
         Try
+            If Not SavePendingChanges() Then Exit Try
             If grdviewPeople.RowCount > 0 Then
                 If grdviewPeople.GetFocusedRowCellDisplayText(colID).Length > 0 Then
                     ' The person with ID 1 can never be deleted.
@@ -244,6 +273,7 @@ Public Class mngPeople
 
     Private Sub btnChangeInitialCredit_Click(sender As Object, e As EventArgs) Handles btnChangeInitialCredit.Click
         Try
+            If Not SavePendingChanges() Then Exit Try
             If grdviewPeople.SelectedRowsCount > 0 Then
                 Dim fChangeInitialCr As New mngPeopleChangeInitialCredit
                 fChangeInitialCr.PersonId = grdviewPeople.GetFocusedRowCellValue(colID)
