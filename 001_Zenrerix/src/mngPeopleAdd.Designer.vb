@@ -329,7 +329,7 @@ Partial Class mngPeopleAdd
         Me.txtEmail.EnterMoveNextControl = True
         Me.txtEmail.Location = New System.Drawing.Point(350, 76)
         Me.txtEmail.Name = "txtEmail"
-        Me.txtEmail.Properties.Mask.EditMask = "a@a.a"
+        Me.txtEmail.Properties.Mask.EditMask = "[A-Za-z0-9._%+-]+@[A-Za-z0-9.-]+\.[A-Za-z]+"
         Me.txtEmail.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.RegEx
         Me.txtEmail.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.txtEmail.Size = New System.Drawing.Size(166, 28)
