@@ -39,7 +39,8 @@ Public Class mngPeopleChangeInitialCredit
             txtOldInitialCredit.Text = _person.InitialCredit
             txtNewInitialCredit.Text = _person.InitialCredit
         Catch ex As Exception
-
+            btnChange.Enabled = False
+            Dim result As DialogResult = XtraMessageBox.Show(ex.Message, My.Resources.cError, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
     End Sub
 End Class
