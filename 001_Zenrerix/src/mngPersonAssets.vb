@@ -17,6 +17,7 @@ Public Class mngPersonAssets
     ''' </summary>
     Public PersonID As Integer = -1
     Dim valChanged As Boolean = False
+    Dim LoadedUnitId As Object = Nothing
 Private Sub mngPersonAssets_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         Try
@@ -69,8 +70,8 @@ Private Sub mngPersonAssets_Load(sender As Object, e As EventArgs) Handles MyBas
 
     ''' <summary>
     ''' Runs on each unit change. Pending edits of the previous unit are saved, asked about, or
-    ''' dropped before its rows are replaced. Cancel returns early, so the grid keeps the previous
-    ''' unit's rows and valChanged stays set.
+    ''' dropped before its rows are replaced. Cancel restores the previous unit in the lookup and
+    ''' returns early, so the grid keeps the previous unit's rows and valChanged stays set.
     ''' </summary>
     Private Sub DesignInformation()
 
@@ -85,6 +86,9 @@ Private Sub mngPersonAssets_Load(sender As Object, e As EventArgs) Handles MyBas
                     Case DialogResult.Yes
                         SaveInformation()
                     Case DialogResult.Cancel
+                        RemoveHandler SearchLookUpEditPersonUnits.EditValueChanged, AddressOf SearchLookUpEditPersonUnits_EditValueChanged
+                        Me.SearchLookUpEditPersonUnits.EditValue = LoadedUnitId
+                        AddHandler SearchLookUpEditPersonUnits.EditValueChanged, AddressOf SearchLookUpEditPersonUnits_EditValueChanged
                         Exit Sub
                     Case DialogResult.No
                 End Select
@@ -92,6 +96,7 @@ Private Sub mngPersonAssets_Load(sender As Object, e As EventArgs) Handles MyBas
 
             'Load the assets of the selected unit and set them as the grid's data source
             dtPersonAssets = Core.Access.PersonAssets.List(CInt(Me.SearchLookUpEditPersonUnits.EditValue), DBSpecify.ConnectionString)
+            LoadedUnitId = Me.SearchLookUpEditPersonUnits.EditValue
             ' RejectChanges marks every row as unchanged. Only edits made after loading reach
             ' SaveInformation.
             Me.grdAsset.DataSource = dtPersonAssets
@@ -151,6 +156,7 @@ Private Sub mngPersonAssets_Load(sender As Object, e As EventArgs) Handles MyBas
 
                 End Select
             Next
+            dtPersonAssets.AcceptChanges()
             Me.FlyoutPanel1.ShowPopup()
             valChanged = False
 
@@ -169,13 +175,26 @@ Private Sub mngPersonAssets_Load(sender As Object, e As EventArgs) Handles MyBas
     Private Sub grdviewAssets_RowUpdated(sender As Object, e As DevExpress.XtraGrid.Views.Base.RowObjectEventArgs) Handles grdviewAssets.RowUpdated
         valChanged = True
     End Sub
+    Private Sub grdviewAssets_RowDeleted(sender As Object, e As EventArgs) Handles grdviewAssets.RowDeleted
+        valChanged = True
+    End Sub
     Private Sub mngPersonAssets_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
         If valChanged And Me.chkAutoSaveChanges.Checked Then
-            SaveInformation()
+            Try
+                SaveInformation()
+            Catch ex As Exception
+                XtraMessageBox.Show(ex.Message, My.Resources.cError, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+                e.Cancel = True
+            End Try
         ElseIf valChanged Then
             Select Case XtraMessageBox.Show("اطلاعات ذخیره نشده است ذخیر میشود ؟", "&ثبت", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button3)
                 Case DialogResult.Yes
-                    SaveInformation()
+                    Try
+                        SaveInformation()
+                    Catch ex As Exception
+                        XtraMessageBox.Show(ex.Message, My.Resources.cError, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+                        e.Cancel = True
+                    End Try
                 Case DialogResult.No
                 Case DialogResult.Cancel
                     ' Cancel keeps the form open, but the window size below is still written.
@@ -184,12 +203,14 @@ Private Sub mngPersonAssets_Load(sender As Object, e As EventArgs) Handles MyBas
         End If
 
         ' Stored under HKCU\Zenrerix as "Maximized" or "width,height", for example "900,500".
-        If Me.WindowState = FormWindowState.Maximized Then
-            Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Zenrerix").SetValue("mngPersonAssets", "Maximized")
-        Else
-            Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Zenrerix").SetValue("mngPersonAssets", String.Format("{0},{1}", Me.Width, Me.Height))
+        Using key As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Zenrerix")
+            If Me.WindowState = FormWindowState.Maximized Then
+                key.SetValue("mngPersonAssets", "Maximized")
+            Else
+                key.SetValue("mngPersonAssets", String.Format("{0},{1}", Me.Width, Me.Height))
 
-        End If
+            End If
+        End Using
 
     End Sub
 #End Region
