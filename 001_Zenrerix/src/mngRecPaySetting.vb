@@ -17,9 +17,10 @@ Public Class mngRecPaySetting
         Try
 
 
-            ' This read comes first, so a missing setting (an empty string, which Convert.ToInt32
-            ' rejects) jumps to the catch and none of the later settings are loaded.
-            spnedtNextResid.EditValue = Convert.ToInt32(GetSetting(TableCols.KeyResidentCount.ToString, ""))
+            ' A missing setting (an empty string) leaves the editor at its designer value, and
+            ' the later settings are still loaded.
+            Dim nextResid As Integer
+            If Integer.TryParse(GetSetting(TableCols.KeyResidentCount.ToString, ""), nextResid) Then spnedtNextResid.EditValue = nextResid
 
             ' Any stored value other than ValYes, including a missing one (default ValNo), turns
             ' the switch off.
