@@ -281,7 +281,7 @@ Partial Class mngRecurringCosts
         Me.RepositoryItemTextEdit1.AutoHeight = False
         Me.RepositoryItemTextEdit1.Mask.EditMask = "date"
         Me.RepositoryItemTextEdit1.Mask.IgnoreMaskBlank = False
-        Me.RepositoryItemTextEdit1.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.RegEx
+        Me.RepositoryItemTextEdit1.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.None
         Me.RepositoryItemTextEdit1.Name = "RepositoryItemTextEdit1"
         '
         'colToDate
