@@ -38,16 +38,15 @@ Public Class mngRecurringCosts
     End Sub
     Private Sub Save()
         Try
-            ' Rows.Count includes rows marked Deleted, so deletions are reached here. The row
-            ' states are never accepted in this method, so a second Save without reloading would
-            ' insert and update the same rows again.
+            ' Rows.Count includes rows marked Deleted, so deletions are reached here. Added rows
+            ' are accepted as soon as they are inserted, so a second Save without reloading does
+            ' not insert them again, though it repeats the updates and deletes.
             For rowIndex As Integer = 0 To SourceDataTable.Rows.Count - 1
                 Select Case SourceDataTable.Rows(rowIndex).RowState
                     Case DataRowState.Added
                         Dim recurringCostEntity As New DALAccess.EntityClasses.RecurringCostEntity()
                         ' The casts for Amount, CostKindId, FromDate, GroupId and ToDate throw on
-                        ' DBNull. ValidateRow checks these fields only on new rows, so edited rows
-                        ' must also keep them filled.
+                        ' DBNull. ValidateRow checks these fields on new and edited rows.
                         recurringCostEntity.Amount = CType(SourceDataTable.Rows(rowIndex)("Amount"), Double?)
                         If Not IsDBNull(SourceDataTable.Rows(rowIndex)("Comment")) Then
                             recurringCostEntity.Comment = CType(SourceDataTable.Rows(rowIndex)("Comment"), String)
@@ -63,6 +62,7 @@ Public Class mngRecurringCosts
                             recurringCostEntity.ProjectId = CType(SourceDataTable.Rows(rowIndex)("ProjectId"), Integer?)
                         End If
                         Zenrerix.Core.Access.RecurringCosts.Insert(recurringCostEntity, KashSettings.UseTransaction, KashGeneral.DBConnection.ConnectionString)
+                        SourceDataTable.Rows(rowIndex).AcceptChanges()
                     Case DataRowState.Deleted
                         ' A deleted row's current values cannot be read, so its key is taken from
                         ' the Original version.
@@ -148,10 +148,15 @@ Public Class mngRecurringCosts
     Private Sub mngRecurringCosts_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         If EventRowChangedOccured Then
             ' The default button is Cancel, so pressing Enter keeps the form open. If Yes is
-            ' chosen and Save throws, the exception leaves this handler.
+            ' chosen and Save throws, the error is shown and the form stays open.
             Select Case XtraMessageBox.Show(My.Resources.MSG_saving_changes, "ذخیره تغییرات", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button3)
                 Case Windows.Forms.DialogResult.Yes
-                    Save()
+                    Try
+                        Save()
+                    Catch ex As Exception
+                        XtraMessageBox.Show(String.Format(My.Resources.Page_Error_, My.Resources.MSG_saving, ex.Message), My.Resources.Error_, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+                        e.Cancel = True
+                    End Try
                 Case Windows.Forms.DialogResult.No
 
                 Case Windows.Forms.DialogResult.Cancel
@@ -160,20 +165,22 @@ Public Class mngRecurringCosts
             End Select
         End If
         ' The window size is stored whatever the answer, even when closing was cancelled.
-        If Me.WindowState = FormWindowState.Maximized Then
-            Registry.CurrentUser.CreateSubKey(KashConsts.KashReg).SetValue(KashConsts.KashReg_DetailWindowState, KashConsts.KashReg_DetailWindowState_MAX)
-        Else
-            Registry.CurrentUser.CreateSubKey(KashConsts.KashReg).SetValue(KashConsts.KashReg_DetailWindowState, _
-                                                                          String.Format(KashConsts.KashReg_DetailWindowState_NORMAL, Me.Width, Me.Height))
-        End If
+        Using regKey As RegistryKey = Registry.CurrentUser.CreateSubKey(KashConsts.KashReg)
+            If Me.WindowState = FormWindowState.Maximized Then
+                regKey.SetValue(KashConsts.KashReg_DetailWindowState, KashConsts.KashReg_DetailWindowState_MAX)
+            Else
+                regKey.SetValue(KashConsts.KashReg_DetailWindowState, _
+                                String.Format(KashConsts.KashReg_DetailWindowState_NORMAL, Me.Width, Me.Height))
+            End If
+        End Using
     End Sub
 
     Private Sub GridView1_ValidateRow(sender As Object, e As DevExpress.XtraGrid.Views.Base.ValidateRowEventArgs) Handles GridView1.ValidateRow
         Dim View As GridView = TryCast(sender, GridView)
-        ' Only the new-item row is checked. Every rule runs, so all missing fields are flagged at
+        ' The new-item row and edited data rows are checked. Every rule runs, so all missing fields are flagged at
         ' once. DBNull's ToString is empty, which makes blank cells fail. Setting e.Valid to False
         ' keeps the user in the row.
-        If View.IsNewItemRow(e.RowHandle) Then
+        If View.IsNewItemRow(e.RowHandle) OrElse View.IsDataRow(e.RowHandle) Then
             Dim fieldValue As Object
             Dim gColumn As DevExpress.XtraGrid.Columns.GridColumn
             gColumn = View.Columns("GroupId")
