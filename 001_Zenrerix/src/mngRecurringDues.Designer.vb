@@ -358,8 +358,8 @@ Partial Class mngRecurringDues
         'RepositoryItemTextEdit1
         '
         Me.RepositoryItemTextEdit1.AutoHeight = False
-        Me.RepositoryItemTextEdit1.Mask.EditMask = "2017/01/01"
-        Me.RepositoryItemTextEdit1.Mask.IgnoreMaskBlank = False
+        Me.RepositoryItemTextEdit1.Mask.EditMask = "\d{4}/\d{2}/\d{2}"
+        Me.RepositoryItemTextEdit1.Mask.IgnoreMaskBlank = True
         Me.RepositoryItemTextEdit1.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.RegEx
         Me.RepositoryItemTextEdit1.Name = "RepositoryItemTextEdit1"
         '
