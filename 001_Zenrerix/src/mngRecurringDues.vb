@@ -68,8 +68,7 @@ Public Class mngRecurringDues
                         Dim duesType As New RecurringDueEntity
                         duesType.Amount = DirectCast(duesTypes.Rows(i).Item(Constants.Amount), Double?)
                         ' Comments and AdditionalTitle are optional; the other fields are cast
-                        ' directly and are expected to be filled, as ValidateRow requires for new
-                        ' rows.
+                        ' directly and are expected to be filled, as ValidateRow requires.
                         If Not IsDBNull(duesTypes.Rows(i).Item(Constants.Comments)) Then
                             duesType.Comments = CStr(duesTypes.Rows(i).Item(Constants.Comments))
                         End If
@@ -84,6 +83,7 @@ Public Class mngRecurringDues
                         duesType.ToDate = CStr(duesTypes.Rows(i).Item(Constants.ToDate))
                         duesType.PersonUnitId = DirectCast(duesTypes.Rows(i).Item(Constants.PersonUnitId), Int32?)
                         Access.RecurringDues.Insert(duesType, LogChanges, CurrentDatabase.ConnectionString)
+                        duesTypes.Rows(i).AcceptChanges()
                     Case DataRowState.Deleted
                         ' A deleted row's current values can no longer be read, so the key comes
                         ' from the Original version.
@@ -107,6 +107,7 @@ Public Class mngRecurringDues
 
                         duesType.Id = CInt(duesTypes.Rows(i).Item(Constants.ID))
                         Access.RecurringDues.Update(duesType, LogChanges, CurrentDatabase.ConnectionString)
+                        duesTypes.Rows(i).AcceptChanges()
                 End Select
 
             Next
@@ -133,9 +134,8 @@ Public Class mngRecurringDues
 
     Private Sub gvDuesKind_ValidateRow(sender As Object, e As ValidateRowEventArgs) Handles GridView1.ValidateRow
         Dim view As GridView = TryCast(sender, GridView)
-        ' Only the new-item row is checked; edits to existing rows are saved without this
-        ' validation.
-        If view.IsNewItemRow(e.RowHandle) Then
+        ' The new-item row and edited data rows are checked.
+        If view.IsNewItemRow(e.RowHandle) OrElse view.IsDataRow(e.RowHandle) Then
             Dim col As GridColumn = view.Columns(Constants.PersonId)
             Dim value = view.GetRowCellValue(e.RowHandle, col)
             ' DBNull.ToString() returns an empty string, so a DBNull cell also counts as missing.
@@ -264,7 +264,14 @@ Public Class mngRecurringDues
             dr = XtraMessageBox.Show(Constants.SaveChangesMessage, Constants.SaveChanges, MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button3)
             Select Case dr
                 Case DialogResult.Yes
-                    SaveChanges()
+                    Try
+                        SaveChanges()
+                    Catch ex As Exception
+                        Dim msg As String
+                        msg = String.Format(Constants.DatabaseErrorMessage, Constants.DatabaseSaveErrorMessage, ex.Message)
+                        XtraMessageBox.Show(msg, Constants.DatabaseErrorMessageTitle, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+                        e.Cancel = True
+                    End Try
                 Case DialogResult.No
 
                 Case DialogResult.Cancel
@@ -277,11 +284,13 @@ Public Class mngRecurringDues
 
 
         ' The window state or size is written on every close so the form can reopen the same way.
-        If Me.WindowState = FormWindowState.Maximized Then
-            Registry.CurrentUser.CreateSubKey(BaseRegistry).SetValue(Constants.RecurringDuesWinState, Constants.MaximizedState)
-        Else
-            Registry.CurrentUser.CreateSubKey(BaseRegistry).SetValue(Constants.RecurringDuesWinState, String.Format(Constants.RecurringDuesWinSize, Me.Width, Me.Height))
-        End If
+        Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(BaseRegistry)
+            If Me.WindowState = FormWindowState.Maximized Then
+                key.SetValue(Constants.RecurringDuesWinState, Constants.MaximizedState)
+            Else
+                key.SetValue(Constants.RecurringDuesWinState, String.Format(Constants.RecurringDuesWinSize, Me.Width, Me.Height))
+            End If
+        End Using
 
     End Sub
 
