@@ -79,7 +79,7 @@ Public Class mngSMSTemplates
                 ' Only items starting with this prefix take this branch. Every other keyword is
                 ' wrapped in angle brackets.
                 If str.StartsWith("کلید واژه") Then
-                    Select Case str.Substring(7)
+                    Select Case str.Substring("کلید واژه".Length).Trim()
                         Case "نام"
                             str = "FirstName"
                         Case "نام خانوادگی"
