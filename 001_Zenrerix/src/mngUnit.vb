@@ -130,8 +130,11 @@ Public Class mngUnit
             ' The Id comes from display text. On an empty grid the conversion below throws, the
             ' exception is swallowed, and no dialog opens.
             Dim uId As String = Me.grdviewUnit.GetFocusedRowCellDisplayText(Me.colId)
-            Dim dlg As New mngUnitInfo
-            Dim sv As String = CStr(Registry.CurrentUser.CreateSubKey(i.SoftwareRegKey).GetValue(i.mngUnitInfoSizeRegName))
+            Using dlg As New mngUnitInfo
+            Dim sv As String = ""
+            Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(i.SoftwareRegKey)
+                sv = CStr(key.GetValue(i.mngUnitInfoSizeRegName))
+            End Using
 
             ' An empty value or the maximize marker leaves the dialog's own window state. Any
             ' other value is split at the separator, so a bad value throws and the dialog never
@@ -146,6 +149,7 @@ Public Class mngUnit
             Dim result As DialogResult = dlg.ShowDialog()
             ' Rebuilds the panel after the dialog closes so it reflects any edits made there.
             lAddInfo(CInt(uId))
+            End Using
 
         Catch ex As Exception
 
@@ -226,11 +230,13 @@ Public Class mngUnit
     Private Sub mngUnit_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         ' A maximized window stores the marker instead of a size. Otherwise the size is saved as
         ' width, separator, height, e.g. 1024 and 700 become "1024", separator, "700".
-        If Me.WindowState = FormWindowState.Maximized Then
-            Registry.CurrentUser.CreateSubKey(i.SoftwareRegKey).SetValue(i.mngUnitSizeRegName, i.MaximizeRegval)
+        Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(i.SoftwareRegKey)
+            If Me.WindowState = FormWindowState.Maximized Then
+                key.SetValue(i.mngUnitSizeRegName, i.MaximizeRegval)
 
-        Else
-            Registry.CurrentUser.CreateSubKey(i.SoftwareRegKey).SetValue(i.mngUnitSizeRegName, Me.Width & i.SVSeperator & Me.Height)
-        End If
+            Else
+                key.SetValue(i.mngUnitSizeRegName, Me.Width & i.SVSeperator & Me.Height)
+            End If
+        End Using
     End Sub
 End Class
