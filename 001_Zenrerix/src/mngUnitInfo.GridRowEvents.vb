@@ -12,7 +12,7 @@ Partial Class mngUnitInfo
     ''' </summary>
     Private Sub GridView6_InitNewRow(sender As Object, e As DevExpress.XtraGrid.Views.Grid.InitNewRowEventArgs) Handles GridView6.InitNewRow
         ' The cell value is compared late-bound with -1. Values of -1 or lower are refused.
-        If GridViewOwners.GetFocusedRowCellValue(colPersonUnitOwnerID) > -1 Then
+        If GridViewOwners.GetFocusedRowCellValue(colPersonUnitOwnerID) IsNot Nothing AndAlso Not IsDBNull(GridViewOwners.GetFocusedRowCellValue(colPersonUnitOwnerID)) AndAlso GridViewOwners.GetFocusedRowCellValue(colPersonUnitOwnerID) > -1 Then
             GridView6.SetRowCellValue(e.RowHandle, colOwnerAssetPersonUnitID, GridViewOwners.GetFocusedRowCellValue(colPersonUnitOwnerID))
         Else
             DevExpress.XtraEditors.XtraMessageBox.Show("", "", MessageBoxButtons.OK, MessageBoxIcon.Hand, MessageBoxDefaultButton.Button1)
@@ -27,7 +27,7 @@ Partial Class mngUnitInfo
     ''' ID, or it is refused and deleted.
     ''' </summary>
     Private Sub GridView5_InitNewRow(sender As Object, e As DevExpress.XtraGrid.Views.Grid.InitNewRowEventArgs) Handles GridView5.InitNewRow
-        If GridViewTenants.GetFocusedRowCellValue(colPersonUnitTenantID) > -1 Then
+        If GridViewTenants.GetFocusedRowCellValue(colPersonUnitTenantID) IsNot Nothing AndAlso Not IsDBNull(GridViewTenants.GetFocusedRowCellValue(colPersonUnitTenantID)) AndAlso GridViewTenants.GetFocusedRowCellValue(colPersonUnitTenantID) > -1 Then
             GridView5.SetRowCellValue(e.RowHandle, colTenantAssetPersonUnitID, GridViewTenants.GetFocusedRowCellValue(colPersonUnitTenantID))
         Else
             DevExpress.XtraEditors.XtraMessageBox.Show("", "", MessageBoxButtons.OK, MessageBoxIcon.Hand, MessageBoxDefaultButton.Button1)
