@@ -180,9 +180,10 @@ Partial Public Class mngUnitInfo
 
     Private Sub btnAddResidenceRecord_Click(sender As Object, e As EventArgs) Handles btnAddResidenceRecord.Click
         Try
-            Dim fAdd As New optUnitChangeAddEvent
-            fAdd.UnitId = UnitId
-            Dim dlr = fAdd.ShowDialog
+            Using fAdd As New optUnitChangeAddEvent
+                fAdd.UnitId = UnitId
+                Dim dlr = fAdd.ShowDialog
+            End Using
             ' The tenant list is reloaded after the dialog closes, whatever result it returns.
             xFillAllGrids()
 
