@@ -99,8 +99,10 @@ Public Class mngVirtualAccountCostKinds
                     nd.SetValue(colActive.FieldName, vack.Active)
                 ElseIf vack.CostKindID > 0 Then
                     Dim nd As DevExpress.XtraTreeList.Nodes.TreeListNode = trlsCostsOfVirtualAccount.FindNodeByFieldValue(trlscolDuesKindId.FieldName, vack.CostKindID)
-                    nd.Checked = True
-                    nd.SetValue(colActive.FieldName, vack.Active)
+                    If Not IsNothing(nd) Then
+                        nd.Checked = True
+                        nd.SetValue(colActive.FieldName, vack.Active)
+                    End If
                 End If
             Next
             trlsCostsOfVirtualAccount.ExpandAll()
