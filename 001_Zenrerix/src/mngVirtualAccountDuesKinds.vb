@@ -68,8 +68,10 @@ Public Class mngVirtualAccountDuesKinds
                 Else
                     If vad.DuesKindID > 0 Then
                         Dim node As DevExpress.XtraTreeList.Nodes.TreeListNode = trlsDuesOfVirtualAccount.FindNodeByFieldValue("DuesKindId", vad.DuesKindID)
-                        node.Checked = True
-                        node.SetValue("Active", vad.Active)
+                        If node IsNot Nothing Then
+                            node.Checked = True
+                            node.SetValue("Active", vad.Active)
+                        End If
                     End If
                 End If
             Next
