@@ -66,6 +66,7 @@ Public Class mngVirtualAccounts
                     LoadData()
                     grdviewVirtualAccounts.FocusedRowHandle = lintFocusedRowHandle
                 End If
+                lfrm.Dispose()
             End If
 
         Catch exp As Exception
@@ -91,6 +92,7 @@ Public Class mngVirtualAccounts
             If lfrm.ShowDialog = System.Windows.Forms.DialogResult.Yes Then
                 LoadData()
             End If
+            lfrm.Dispose()
 
         Catch exp As Exception
             XtraMessageBox.Show(String.Format(lcnMsgBoxDescriptionError, lcnMsgBoxDescriptionGeneral, exp.Message), _
@@ -155,6 +157,7 @@ Public Class mngVirtualAccounts
                 lfrm = New mngVirtualAccountDuesKinds
                 lfrm.VirtualAccountId = lintVirtualAccountId
                 lfrm.ShowDialog()
+                lfrm.Dispose()
 
                 ' The dialog result is ignored, so the link lists are rebuilt after every close,
                 ' whether or not anything changed. The handler never reads sender or e, which is
@@ -188,6 +191,7 @@ Public Class mngVirtualAccounts
                 lfrm = New mngVirtualAccountCostKinds
                 lfrm.VirtualAccountId = lintVirtualAccountId
                 lfrm.ShowDialog()
+                lfrm.Dispose()
 
                 grdviewVirtualAccounts_FocusedRowObjectChanged(Nothing, Nothing)
 
@@ -237,7 +241,7 @@ Public Class mngVirtualAccounts
                     ' A link refers either to a whole type or to one kind. A positive DuesTypeID
                     ' takes precedence, and entries with neither ID above zero are not listed.
                     If lobjVirtualAccountDueTypeAndKind.DuesTypeID > 0 Then
-                        ListBoxControlVirtualAccountRelatedDuesKindsAndTypes.Items.Add(lobjVirtualAccountDueTypeAndKind.DuesTypeTitle + " - " + lstrConcatenate + ")")
+                        ListBoxControlVirtualAccountRelatedDuesKindsAndTypes.Items.Add("(" + lobjVirtualAccountDueTypeAndKind.DuesTypeTitle + " - " + lstrConcatenate + ")")
                     ElseIf lobjVirtualAccountDueTypeAndKind.DuesKindID > 0 Then
                         ' This shows the kind with its type and status, as "(type - kind -
                         ' status)".
@@ -259,7 +263,7 @@ Public Class mngVirtualAccounts
                     ' This mirrors the dues links. A positive CostTypeID takes precedence, and
                     ' entries with neither ID above zero are skipped.
                     If lobjVirtualAccountCostTypeAndKind.CostTypeID > 0 Then
-                        ListBoxControlVirtualAccountRelatedCostKindsAndTypes.Items.Add(lobjVirtualAccountCostTypeAndKind.CostTypeTitle + " - " + lstrConcatenate + ")")
+                        ListBoxControlVirtualAccountRelatedCostKindsAndTypes.Items.Add("(" + lobjVirtualAccountCostTypeAndKind.CostTypeTitle + " - " + lstrConcatenate + ")")
                     ElseIf lobjVirtualAccountCostTypeAndKind.CostKindID > 0 Then
                         ListBoxControlVirtualAccountRelatedCostKindsAndTypes.Items.Add("(" + lobjVirtualAccountCostTypeAndKind.CostTypeTitle + " - " + lobjVirtualAccountCostTypeAndKind.CostKindTitle + " - " + lstrConcatenate + ")")
                     End If
