@@ -18,12 +18,13 @@ Public Class mngZaribTabaghat
 
     End Sub
     Private Sub mngZaribTabaghat_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        ' edited is set only by RowUpdated and cleared after a save.
+        ' edited is set by RowUpdated, RowDeleted or a save in progress, and cleared after a save.
         If edited Then
             Dim result = DevExpress.XtraEditors.XtraMessageBox.Show("تغییرات شما ذخیره نشده است ؟", "ثبت تغییرات", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button3)
             Select Case result
                 Case Windows.Forms.DialogResult.Yes
                     save_Data()
+                    If edited Then e.Cancel = True
                     Exit Select
                 Case Windows.Forms.DialogResult.No
                     Exit Select
@@ -47,6 +48,9 @@ Public Class mngZaribTabaghat
     Private Sub GridViewCoStages_RowUpdated(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.RowObjectEventArgs) Handles GridViewCoStages.RowUpdated
         edited = True
     End Sub
+    Private Sub GridViewCoStages_RowDeleted(ByVal sender As Object, ByVal e As DevExpress.Data.RowDeletedEventArgs) Handles GridViewCoStages.RowDeleted
+        edited = True
+    End Sub
     Private Sub LoadData()
         Try
             resultTable = CoefficientStage.List(GroupSelector1.EditValue, Core.ConnectionString)
@@ -59,6 +63,7 @@ Public Class mngZaribTabaghat
         End Try
     End Sub
     Private Sub save_Data()
+        Dim sentDeletes As New System.Collections.Generic.List(Of DataRow)
         Try
             ' Deleted rows stay in Rows until changes are accepted, so this index loop still
             ' reaches them.
@@ -70,11 +75,13 @@ Public Class mngZaribTabaghat
                         tst.StageNo = resultTable.Rows(intRowIndex)("StageNo")
                         tst.StageValue = resultTable.Rows(intRowIndex)("StageValue")
                         CoefficientStage.Insert(tst, CurrentUserId, Core.ConnectionString)
+                        resultTable.Rows(intRowIndex).AcceptChanges()
 
                     Case DataRowState.Deleted
                         ' A deleted row throws when its current values are read, so the key comes
                         ' from the Original version.
                         CoefficientStage.Delete(resultTable.Rows(intRowIndex)("GroupID", DataRowVersion.Original), resultTable.Rows(intRowIndex)("StageNo", DataRowVersion.Original), CurrentUserId, Core.ConnectionString)
+                        sentDeletes.Add(resultTable.Rows(intRowIndex))
 
                     Case DataRowState.Modified
                         Dim tst As New CoefficientStageEntity
@@ -82,6 +89,7 @@ Public Class mngZaribTabaghat
                         tst.StageNo = resultTable.Rows(intRowIndex)("StageNo")
                         tst.StageValue = resultTable.Rows(intRowIndex)("StageValue")
                         CoefficientStage.Update(tst, CurrentUserId, Core.ConnectionString)
+                        resultTable.Rows(intRowIndex).AcceptChanges()
                 End Select
             Next
             ' Reloading gives a fresh table with every row Unchanged, so the next save does not
@@ -90,6 +98,9 @@ Public Class mngZaribTabaghat
             LoadData()
             edited = False
         Catch ex As Exception
+            For Each sentRow As DataRow In sentDeletes
+                sentRow.AcceptChanges()
+            Next
             Dim rsl As DialogResult = DevExpress.XtraEditors.XtraMessageBox.Show(String.Format(My.Resources._OperationWithError, My.Resources.RetriveData, ex.Message), My.Resources.Error, MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Error, System.Windows.Forms.MessageBoxDefaultButton.Button1)
         End Try
     End Sub
@@ -99,7 +110,9 @@ Public Class mngZaribTabaghat
         GridViewCoStages.SetRowCellValue(e.RowHandle, Me.colGroupID, GroupSelector1.EditValue)
     End Sub
     Private Sub btnSaveChanges_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSaveChanges.Click
+        edited = True
         save_Data()
+        If edited Then Exit Sub
 
         Me.FlyoutPanel1.ShowPopup()
         edited = False
