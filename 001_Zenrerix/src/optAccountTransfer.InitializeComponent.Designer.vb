@@ -391,7 +391,7 @@ Partial Class optAccountTransfer
         '
         Me.SearchLookUpEditCheques.Location = New System.Drawing.Point(361, 170)
         Me.SearchLookUpEditCheques.Name = "SearchLookUpEditCheques"
-        Me.SearchLookUpEditCheques.Properties.ActionButtonIndex = 1
+        Me.SearchLookUpEditCheques.Properties.ActionButtonIndex = 0
         Me.SearchLookUpEditCheques.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo), New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Clear)})
         Me.SearchLookUpEditCheques.Properties.DisplayMember = "ChequeID"
         Me.SearchLookUpEditCheques.Properties.NullText = ""
