@@ -187,7 +187,7 @@ Partial Public Class optAccountTransfer
                             Else
                                 Call Access.AccountTransfer.Insert(CalcEditMoney.Value, Account_Src_item.Value, Account_target_item.Value, PersianDatePickerTransferDate.PersianText.Text, MemoExEditSrc.EditValue, flg_Src, MemoExEditTarget.EditValue, flg_Target, rdrgrpPayKind.Properties.Items.Item(rdrgrpPayKind.SelectedIndex).Value, txtRefNo.Text, ChequeID, M.CurrentUser, G.Connection.ConnectionString, 0)
                             End If
-                            grdAccountTransfers.DataSource = AccountTransfer.List(G.Connection.ConnectionString, 0, 0)
+                            Call FillGrid()
                             ' After a successful insert the form shows the list page, pops up the
                             ' message panel and resets the entry fields.
                             TabPane1.SelectedPageIndex = 1
@@ -229,7 +229,7 @@ Partial Public Class optAccountTransfer
                     answer = XtraMessageBox.Show(O.RecordDeleted, O.RelatedInformation, MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
                     ' The list is reloaded only after a successful delete. On failure the grid
                     ' keeps the old rows.
-                    grdAccountTransfers.DataSource = AccountTransfer.List(G.Connection.ConnectionString, 0, 0)
+                    Call FillGrid()
                     btnAdd_Click(Nothing, Nothing)
                     NewBlankRow(Nothing, Nothing)
                 Catch ex As Exception
