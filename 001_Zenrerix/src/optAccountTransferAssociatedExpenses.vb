@@ -28,8 +28,8 @@ Public Class optAccountTransferAssociatedExpenses
 
         Try
             Dim moneySrcAuxInfo As String = ""
-            ' The transfer must have a CostId; without one, .Value throws and the empty Catch
-            ' drops the print with no message.
+            ' The transfer must have a CostId; without one, .Value throws and the Catch
+            ' shows the error instead of printing.
             Dim accountTransferEntity As DALAccess.EntityClasses.AccountTransferEntity = Core.Access.AccountTransfer.Get(AccountTransferID, DabGlobals.Conn.ConnectionString)
 
             Dim expensePaymentHistory As DataTable = Core.Access.CostsAndPayments.GetExpensePaymentHistory(accountTransferEntity.CostId.Value, DabGlobals.Conn.ConnectionString)
@@ -95,6 +95,7 @@ Public Class optAccountTransferAssociatedExpenses
                                                                C.OptAccountTransfersString, cmbSrcAccount.Text, cmbTargetAccount.Text, ""), 100, True)
 
         Catch ex As Exception
+            XtraMessageBox.Show(ex.Message, kshne.MessageBoxCaption, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -103,12 +104,14 @@ Public Class optAccountTransferAssociatedExpenses
     ''' CreateSubKey also opens the key if it already exists.
     ''' </summary>
     Private Sub optAccountTransferAssociatedExpenses_FormClosingEvent(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
-        If Me.WindowState = FormWindowState.Maximized Then
-            Microsoft.Win32.Registry.CurrentUser.CreateSubKey(DB.RegistryPath).SetValue("optAccountTransferAssociatedExpenses", DB.FormSizeAsMaximize)
-        Else
-            Microsoft.Win32.Registry.CurrentUser.CreateSubKey(DB.RegistryPath).SetValue("optAccountTransferAssociatedExpenses",
-                                                                                        String.Format(DB.FormSizeFormat, Me.Width, Me.Height))
-        End If
+        Using regKey As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(DB.RegistryPath)
+            If Me.WindowState = FormWindowState.Maximized Then
+                regKey.SetValue("optAccountTransferAssociatedExpenses", DB.FormSizeAsMaximize)
+            Else
+                regKey.SetValue("optAccountTransferAssociatedExpenses",
+                                String.Format(DB.FormSizeFormat, Me.Width, Me.Height))
+            End If
+        End Using
 
     End Sub
 
