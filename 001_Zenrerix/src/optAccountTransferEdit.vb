@@ -79,6 +79,7 @@ Public Class optAccountTransferEdit
             Me.MemoExEditTarget.Text = DuesEntity.Comments
 
         Catch ex As Exception
+            _Entity = Nothing
             XtraMessageBox.Show(String.Format(My.Resources.ErrorMessageHelperText, My.Resources.SotoonSaveInformha, ex.Message),
                                                                 My.Resources.WinformsCaptionError, _
                              Windows.Forms.MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
