@@ -19,6 +19,7 @@ Partial Class optAssets
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(optAssets))
         Me.LayoutControl1 = New DevExpress.XtraLayout.LayoutControl()
         Me.btnAssetSerials = New DevExpress.XtraEditors.SimpleButton()
@@ -26,7 +27,7 @@ Partial Class optAssets
         Me.btnEdit = New DevExpress.XtraEditors.SimpleButton()
         Me.btnPrintAssetAndHistory = New DevExpress.XtraEditors.SimpleButton()
         Me.btnChange = New DevExpress.XtraEditors.DropDownButton()
-        Me.PopupMenuChange = New DevExpress.XtraBars.PopupMenu()
+        Me.PopupMenuChange = New DevExpress.XtraBars.PopupMenu(Me.components)
         Me.btnAdd = New DevExpress.XtraBars.BarButtonItem()
         Me.btnConsum = New DevExpress.XtraBars.BarButtonItem()
         Me.btnLend = New DevExpress.XtraBars.BarButtonItem()
@@ -34,7 +35,7 @@ Partial Class optAssets
         Me.btnThrowAway = New DevExpress.XtraBars.BarButtonItem()
         Me.btnSell = New DevExpress.XtraBars.BarButtonItem()
         Me.btnRepair = New DevExpress.XtraBars.BarButtonItem()
-        Me.BarManager1 = New DevExpress.XtraBars.BarManager()
+        Me.BarManager1 = New DevExpress.XtraBars.BarManager(Me.components)
         Me.Bar1 = New DevExpress.XtraBars.Bar()
         Me.btnAddAsset = New DevExpress.XtraBars.BarButtonItem()
         Me.btnSearch = New DevExpress.XtraBars.BarButtonItem()
@@ -483,7 +484,7 @@ Partial Class optAssets
         Me.colActionDate.Caption = "تاريخ عمليات"
         Me.colActionDate.FieldName = "ActionDateIranianString"
         Me.colActionDate.MaxWidth = 80
-        Me.colActionDate.MinWidth = 91
+        Me.colActionDate.MinWidth = 80
         Me.colActionDate.Name = "colActionDate"
         Me.colActionDate.OptionsColumn.AllowEdit = False
         Me.colActionDate.OptionsColumn.AllowFocus = False
