@@ -115,9 +115,13 @@ Public Class optAssets
         If Me.WindowState = FormWindowState.Maximized Then
             ' The state is saved under the value name "optAssets" in the current user's hive.
             ' CreateSubKey opens the key if it already exists.
-            Registry.CurrentUser.CreateSubKey(RegCompany).SetValue("optAssets", FormMax)
+            Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(RegCompany)
+                key.SetValue("optAssets", FormMax)
+            End Using
         Else
-            Registry.CurrentUser.CreateSubKey(RegCompany).SetValue("optAssets", String.Format(NormalSizeVal, Me.Width, Me.Height))
+            Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(RegCompany)
+                key.SetValue("optAssets", String.Format(NormalSizeVal, Me.Width, Me.Height))
+            End Using
         End If
     End Sub
 
