@@ -122,7 +122,7 @@ Public Class optAssetsChanges
     Private Sub searchLookup1_CustomDisplayText(sender As Object, e As CustomDisplayTextEventArgs) Handles SearchLookUpEditAssetSerial.CustomDisplayText
         Try
             Dim view As SearchLookUpEdit = TryCast(sender, SearchLookUpEdit)
-            Dim rowIndex As Integer = view.Properties.GetIndexByKeyValue(view.EditValue)
+            Dim rowIndex As Integer = view.Properties.View.GetRowHandle(view.Properties.GetIndexByKeyValue(view.EditValue))
 
             ' Verify the row index because the Focused Row changes to invalid handle (-2147483647),
             ' when the end-user clears the editor's text.
