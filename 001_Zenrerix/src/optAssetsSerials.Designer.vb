@@ -166,7 +166,7 @@ Partial Class optAssetsSerials
         Me.grdviewAssetsSerials.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.colID, Me.colAssetTypeTitle, Me.colStatus, Me.colDescription, Me.colInstallDate, Me.colAssetNumber, Me.colSerialNumber, Me.colInstallPlace, Me.colServiceAlarmDays, Me.colInitialValue, Me.colCurrentValue, Me.colWarrantyDate})
         Me.grdviewAssetsSerials.GridControl = Me.grdAssetsSerials
         Me.grdviewAssetsSerials.GroupPanelText = "میتوانید برای گروه بندی اطلاعات عنوان ستون مورد نظر را اینجا آورده و منظم نمایی" & "د  "
-        Me.grdviewAssetsSerials.GroupSummary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridGroupSummaryItem(DevExpress.Data.SummaryItemType.Sum, "AssetNumber", Nothing, "تعداد کالاها {0}"), New DevExpress.XtraGrid.GridGroupSummaryItem(DevExpress.Data.SummaryItemType.Sum, "CurrentValue", Nothing, " ارزش کالا {0}"), New DevExpress.XtraGrid.GridGroupSummaryItem(DevExpress.Data.SummaryItemType.Sum, "AssetsNeedToServiceCount", Nothing, "تعداد کالاها نیازمند سرویس {0}")})
+        Me.grdviewAssetsSerials.GroupSummary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridGroupSummaryItem(DevExpress.Data.SummaryItemType.Count, "AssetNumber", Nothing, "تعداد کالاها {0}"), New DevExpress.XtraGrid.GridGroupSummaryItem(DevExpress.Data.SummaryItemType.Sum, "CurrentValue", Nothing, " ارزش کالا {0}"), New DevExpress.XtraGrid.GridGroupSummaryItem(DevExpress.Data.SummaryItemType.Sum, "AssetsNeedToServiceCount", Nothing, "تعداد کالاها نیازمند سرویس {0}")})
         Me.grdviewAssetsSerials.Name = "grdviewAssetsSerials"
         Me.grdviewAssetsSerials.OptionsFind.AlwaysVisible = True
         Me.grdviewAssetsSerials.OptionsFind.FindNullPrompt = "متن مورد نظر برای جستجو را اینجا بنویسید"
@@ -261,7 +261,7 @@ Partial Class optAssetsSerials
         'RepositoryItemTextEdit1
         '
         Me.RepositoryItemTextEdit1.AutoHeight = False
-        Me.RepositoryItemTextEdit1.Mask.EditMask = "d"
+        Me.RepositoryItemTextEdit1.Mask.EditMask = "\d{4}/\d{2}/\d{2}"
         Me.RepositoryItemTextEdit1.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.RegEx
         Me.RepositoryItemTextEdit1.Name = "RepositoryItemTextEdit1"
         '
