@@ -911,7 +911,7 @@ Partial Class optCheckBooks
         'RepositoryItemTextEdit1
         '
         Me.RepositoryItemTextEdit1.AutoHeight = False
-        Me.RepositoryItemTextEdit1.Mask.EditMask = "AAd, dd AA yyyy"
+        Me.RepositoryItemTextEdit1.Mask.EditMask = "\d{4}/\d{2}/\d{2}"
         Me.RepositoryItemTextEdit1.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.RegEx
         Me.RepositoryItemTextEdit1.Name = "RepositoryItemTextEdit1"
         '
