@@ -89,13 +89,15 @@ Public Class optCheckBooks
 
 #Region "Form Closing Handler"
     Private Sub optCheckBooks_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
-        If Me.WindowState = FormWindowState.Maximized Then
-            Registry.CurrentUser.CreateSubKey(ConfigurationBase.RegistryPath).SetValue("optCheckBooks", ConfigurationBase.WindowStateMaximized)
-        Else
-            ' A normal window is stored as its size text, for example "W=1023;H=561". A maximized
-            ' window stores the maximized marker instead.
-            Registry.CurrentUser.CreateSubKey(ConfigurationBase.RegistryPath).SetValue("optCheckBooks", String.Format("W={0};H={1}", Me.Width, Me.Height))
-        End If
+        Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(ConfigurationBase.RegistryPath)
+            If Me.WindowState = FormWindowState.Maximized Then
+                key.SetValue("optCheckBooks", ConfigurationBase.WindowStateMaximized)
+            Else
+                ' A normal window is stored as its size text, for example "W=1023;H=561". A maximized
+                ' window stores the maximized marker instead.
+                key.SetValue("optCheckBooks", String.Format("W={0};H={1}", Me.Width, Me.Height))
+            End If
+        End Using
     End Sub
 #End Region
 
@@ -148,7 +150,7 @@ Public Class optCheckBooks
 
     Private Sub btnSaveChanges_Click(sender As Object, e As EventArgs) Handles btnSaveChanges.Click
         ' An empty table means there is nothing to delete or edit.
-        If dtCheckBook.Rows.Count = 0 Then
+        If dtCheckBook Is Nothing OrElse dtCheckBook.Rows.Count = 0 Then
             Exit Sub
         End If
 
@@ -205,6 +207,7 @@ Public Class optCheckBooks
                 e.Cancel = True
             End If
         Catch ex As Exception
+            e.Cancel = True
             Dim res As DialogResult = XtraMessageBox.Show(String.Format(Resources.LoadEntityInformationError, Resources.CheckBooks, ex.Message),
                                 Resources.ErrorTitle, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
