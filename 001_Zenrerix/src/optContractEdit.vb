@@ -110,8 +110,9 @@ Public Class optContractEdit
     Private Sub slueContractType_ButtonClick(sender As Object, e As ButtonPressedEventArgs) Handles slueContractType.ButtonClick
         Try
             If Not e.Button.Kind = ButtonPredefines.Ellipsis Then Exit Sub
-            Dim frm As New mngContractTypes
-            Dim rt As DialogResult = frm.ShowDialog
+            Using frm As New mngContractTypes
+                Dim rt As DialogResult = frm.ShowDialog
+            End Using
 
             ' The list is reloaded whatever result the management dialog returns.
             LoadContractType()
@@ -124,33 +125,37 @@ Public Class optContractEdit
 
     ''' <summary>
     ''' Per-payment amount is total divided by count, e.g. 1,200,000 / 12 = 100,000. Changing either
-    ''' the total or the count overwrites any per-payment amount typed by hand.
+    ''' the total or the count overwrites any per-payment amount typed by hand, unless the count is zero.
     ''' </summary>
     Private Sub CalcEditAmount_EditValueChanged(sender As Object, e As EventArgs) Handles CalcEditAmount.EditValueChanged
+        If Me.spnedtPaymentsNumber.Value = 0 Then Exit Sub
         Me.CalcEditPaymentsAmount.Value = Me.CalcEditAmount.Value / Me.spnedtPaymentsNumber.Value
     End Sub
 
     Private Sub spnedtPaymentsNumber_EditValueChanged(sender As Object, e As EventArgs) Handles spnedtPaymentsNumber.EditValueChanged
+        If Me.spnedtPaymentsNumber.Value = 0 Then Exit Sub
         Me.CalcEditPaymentsAmount.Value = Me.CalcEditAmount.Value / Me.spnedtPaymentsNumber.Value
     End Sub
 
     Private Sub slueContractor_ButtonClick(sender As Object, e As ButtonPressedEventArgs) Handles slueContractor.ButtonClick
         If Not e.Button.Kind = ButtonPredefines.Plus Then Exit Sub
-        Dim frm As New mngPeopleAdd
+        Using frm As New mngPeopleAdd
         ' The list is reloaded before the new person is selected, so the new ID exists in the data
         ' source.
         If frm.ShowDialog = Windows.Forms.DialogResult.OK Then
             LoadContractors()
             Me.slueContractor.EditValue = frm.PersonID
         End If
+        End Using
     End Sub
 
     Private Sub calueProject_ButtonClick(sender As Object, e As ButtonPressedEventArgs) Handles slueProject.ButtonClick
         If Not e.Button.Kind = ButtonPredefines.Plus Then Exit Sub
-        Dim frm As New optProjectsAdd
+        Using frm As New optProjectsAdd
         If frm.ShowDialog = Windows.Forms.DialogResult.OK Then
             LoadProject()
             Me.slueProject.EditValue = frm.ProjectId
         End If
+        End Using
     End Sub
 End Class
