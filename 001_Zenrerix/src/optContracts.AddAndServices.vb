@@ -106,7 +106,9 @@ Partial Public Class optContracts
                 ' CreateSubKey opens the key, or creates it if it is absent. A saved value holds
                 ' width and height split by a separator. Width comes from the part before the
                 ' first separator and Height from the part after it.
-                Dim lWindowState As String = Registry.CurrentUser.CreateSubKey(A.i.hh(15712)).GetValue(A.i.hh(35920))
+                Dim lKey As RegistryKey = Registry.CurrentUser.CreateSubKey(A.i.hh(15712))
+                Dim lWindowState As String = lKey.GetValue(A.i.hh(35920))
+                lKey.Close()
                 ' An empty value or the marker value opens the form maximized.
                 If (lWindowState <> A.i.hh(15789)) And (lWindowState <> "") Then
                     lfrmContractServices.WindowState = FormWindowState.Normal
@@ -116,6 +118,7 @@ Partial Public Class optContracts
                     lfrmContractServices.WindowState = FormWindowState.Maximized
                 End If
                 Dim DialogBoxResult As System.Windows.Forms.DialogResult = lfrmContractServices.ShowDialog()
+                lfrmContractServices.Dispose()
             End If
         End If
     End Sub
@@ -139,7 +142,9 @@ Partial Public Class optContracts
                     ' The expenses list is sized from its own registry value. With no saved size
                     ' it keeps the window state it already has, because there is no maximized
                     ' branch.
-                    Dim lWindowState As String = Registry.CurrentUser.CreateSubKey(A.i.hh(15712)).GetValue(A.i.hh(35962))
+                    Dim lKey As RegistryKey = Registry.CurrentUser.CreateSubKey(A.i.hh(15712))
+                    Dim lWindowState As String = lKey.GetValue(A.i.hh(35962))
+                    lKey.Close()
                     If (lWindowState <> A.i.hh(15789)) And (lWindowState <> "") Then
                         frmExpensesList.WindowState = FormWindowState.Normal
                         frmExpensesList.Width = lWindowState.Substring(0, lWindowState.IndexOf(A.i.hh(35959)))
@@ -153,6 +158,7 @@ Partial Public Class optContracts
                     frmExpensesList.preSelectedCostKinds = preSelectedCostKinds
                     frmExpensesList.SearchAtLoad = True
                     frmExpensesList.ShowDialog()
+                    frmExpensesList.Dispose()
                 Else
                     Dim DialogBoxResult As System.Windows.Forms.DialogResult = DevExpress.XtraEditors.XtraMessageBox.Show(A.i.hh(35989), A.i.hh(32396), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Information, System.Windows.Forms.MessageBoxDefaultButton.Button1)
                 End If
@@ -168,7 +174,7 @@ Partial Public Class optContracts
     ''' over 12 payments gives 100,000 each.
     ''' </summary>
     Private Sub CalcEditAmount_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CalcEditAmount.EditValueChanged
-        Me.CalcEditPaymentsAmount.Value = Me.CalcEditAmount.Value / Me.spnedtPaymentsNumber.Value
+        If Me.spnedtPaymentsNumber.Value <> 0 Then Me.CalcEditPaymentsAmount.Value = Me.CalcEditAmount.Value / Me.spnedtPaymentsNumber.Value
     End Sub
 
 
@@ -176,7 +182,7 @@ Partial Public Class optContracts
     ''' This uses the same instalment formula, recomputed whenever the payment count changes.
     ''' </summary>
     Private Sub spnedtPaymentsNumber_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles spnedtPaymentsNumber.EditValueChanged
-        Me.CalcEditPaymentsAmount.Value = Me.CalcEditAmount.Value / Me.spnedtPaymentsNumber.Value
+        If Me.spnedtPaymentsNumber.Value <> 0 Then Me.CalcEditPaymentsAmount.Value = Me.CalcEditAmount.Value / Me.spnedtPaymentsNumber.Value
     End Sub
 
     Private Sub slueContractor_ButtonClick(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles slueContractor.ButtonClick
@@ -184,22 +190,24 @@ Partial Public Class optContracts
         ' list). The list is reloaded before the new ID is selected, so the lookup already contains
         ' that person.
         If e.Button.Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Combo Then
-            Dim fa As New mngPeopleAdd()
+            Using fa As New mngPeopleAdd()
             If fa.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
                 LoadContractors()
                 slueContractor.EditValue = fa.PersonID
             End If
+            End Using
         End If
     End Sub
 
     Private Sub slueProject_ButtonClick(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles slueProject.ButtonClick
         If e.Button.Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Combo Then
-            Dim optProjectsAddForm As New optProjectsAdd()
+            Using optProjectsAddForm As New optProjectsAdd()
             ' The project list is reloaded first so the new project ID can be selected.
             If optProjectsAddForm.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
                 LoadProjects()
                 slueProject.EditValue = optProjectsAddForm.ProjectId
             End If
+            End Using
         End If
     End Sub
     Private Sub CalcEditCostAmount_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CalcEditCostAmount.Enter
