@@ -51,11 +51,13 @@ Public Class optCostRelatedAssets
             Dim regkey As Microsoft.Win32.RegistryKey
             regkey = Registry.CurrentUser.CreateSubKey(registrySubKey)
             regkey.SetValue("optCostRelatedAssets", WSMaximized)
+            regkey.Close()
         Else
             Dim regkey As Microsoft.Win32.RegistryKey
             regkey = Registry.CurrentUser.CreateSubKey(registrySubKey)
             ' Saves width and height, e.g. 1188 and 588, between wsbase and wsbase_end.
             regkey.SetValue("optCostRelatedAssets", String.Format(wsbase & ",{0},{1}" & wsbase_end, Width, Height))
+            regkey.Close()
         End If
     End Sub
 End Class
