@@ -72,12 +72,14 @@ Public Class optCostRelatedDues
     End Sub
 
     Private Sub optCostRelatedDues_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
-        If (Me.WindowState = FormWindowState.Maximized) Then
-            Registry.CurrentUser.CreateSubKey(ProjectName).SetValue("MaximizeOptCostRelatedDuesAccForm", "Yes")
-        Else
-            ' Stores "Yes" when maximized, otherwise the size, e.g. "NO-1188,588".
-            Registry.CurrentUser.CreateSubKey(ProjectName).SetValue("MaximizeOptCostRelatedDuesAccForm", String.Format("NO-{0},{1}", Me.Width, Me.Height))
-        End If
+        Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(ProjectName)
+            If (Me.WindowState = FormWindowState.Maximized) Then
+                key.SetValue("MaximizeOptCostRelatedDuesAccForm", "Yes")
+            Else
+                ' Stores "Yes" when maximized, otherwise the size, e.g. "NO-1188,588".
+                key.SetValue("MaximizeOptCostRelatedDuesAccForm", String.Format("NO-{0},{1}", Me.Width, Me.Height))
+            End If
+        End Using
     End Sub
 
     Private Sub optCostRelatedDues_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
@@ -97,7 +99,7 @@ Public Class optCostRelatedDues
             ' status.
             btnList.PerformClick()
         Catch ex As Exception
-            Dim dr As DialogResult = XtraMessageBox.Show(String.Format(CaptionText, CaptionText, ex.Message), CaptionText,
+            Dim dr As DialogResult = XtraMessageBox.Show(ex.Message, CaptionText,
                                                          MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
 
         End Try
