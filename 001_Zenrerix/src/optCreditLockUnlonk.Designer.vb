@@ -516,21 +516,21 @@ Partial Class optCreditLockUnlonk
         TreeListFormatRule1.Name = "FormatRule2"
         FormatConditionRuleExpression1.Appearance.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
         FormatConditionRuleExpression1.Appearance.Options.UseBackColor = True
-        FormatConditionRuleExpression1.Expression = "trlscolToLock = [مقدار دست نخورده]"
+        FormatConditionRuleExpression1.Expression = "[اعتبار جابجایی] = [مقدار دست نخورده]"
         TreeListFormatRule1.Rule = FormatConditionRuleExpression1
         TreeListFormatRule2.ApplyToRow = True
         TreeListFormatRule2.Column = Me.trlscolLockAmount
         TreeListFormatRule2.Name = "FormatRule3"
         FormatConditionRuleExpression2.Appearance.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
         FormatConditionRuleExpression2.Appearance.Options.UseBackColor = True
-        FormatConditionRuleExpression2.Expression = "0 < trlscolLockAmount and trlscolLockAmount < trlscolToLock"
+        FormatConditionRuleExpression2.Expression = "0 < [مقدار دست نخورده] and [مقدار دست نخورده] < [اعتبار جابجایی]"
         TreeListFormatRule2.Rule = FormatConditionRuleExpression2
         TreeListFormatRule3.ApplyToRow = True
         TreeListFormatRule3.Column = Me.trlscolLockAmount
         TreeListFormatRule3.Name = "Format0"
         FormatConditionRuleExpression3.Appearance.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer))
         FormatConditionRuleExpression3.Appearance.Options.UseBackColor = True
-        FormatConditionRuleExpression3.Expression = "[ مقدار دست نخورده] < trlscolToLock"
+        FormatConditionRuleExpression3.Expression = "[مقدار دست نخورده] < [اعتبار جابجایی]"
         TreeListFormatRule3.Rule = FormatConditionRuleExpression3
         Me.trlsCredits2Lock.FormatRules.Add(TreeListFormatRule1)
         Me.trlsCredits2Lock.FormatRules.Add(TreeListFormatRule2)
@@ -658,7 +658,7 @@ Partial Class optCreditLockUnlonk
         Me.txtNewCredit.Size = New System.Drawing.Size(555, 20)
         Me.txtNewCredit.StyleController = Me.LayoutControl1
         Me.txtNewCredit.TabIndex = 6
-        ConditionValidationRule1.ConditionOperator = DevExpress.XtraEditors.DXErrorProvider.ConditionOperator.NotContains
+        ConditionValidationRule1.ConditionOperator = DevExpress.XtraEditors.DXErrorProvider.ConditionOperator.Greater
         ConditionValidationRule1.ErrorText = "مقدار اعتبار باقیمانده نمی تواند کوچکتر یا مساوی صفر باشد"
         ConditionValidationRule1.Value1 = "0"
         Me.DxValidationProvider1.SetValidationRule(Me.txtNewCredit, ConditionValidationRule1)
