@@ -154,7 +154,8 @@ Public Class optCreditLockUnlonk
     ''' <summary>
     ''' Remaining credit is recomputed from scratch on each call. It fails with a message if any row
     ''' locks more than its to-lock value, or if the total would go below zero. On success it writes
-    ''' txtNewCredit and returns the validation provider's result.
+    ''' txtNewCredit and returns the validation provider's result, which a remaining credit of
+    ''' exactly zero passes too.
     ''' </summary>
     Private Function CheckRemaining(ByVal NewValue As Double) As Boolean
         Try
@@ -181,7 +182,7 @@ Public Class optCreditLockUnlonk
             End If
 
             Me.txtNewCredit.Text = remaining
-            Return Me.DxValidationProvider1.Validate
+            Return Me.DxValidationProvider1.Validate OrElse remaining = 0
         Catch ex As Exception
             Dim dr As DialogResult = DevExpress.XtraEditors.XtraMessageBox.Show(String.Format("{0}" & vbCrLf & "{1}", "خطا در برنامه", ex.Message), "پیغام خطا", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
             Return False
@@ -212,6 +213,9 @@ Public Class optCreditLockUnlonk
             End If
 
             If Me.PersonSelector1.EditValue > 0 Then
+                If Not CheckRemaining(CalcEditCustomValue.Value) Then
+                    Exit Sub
+                End If
                 Dim success As Boolean = False
                 ' Each row with a positive lock amount becomes one Insert. Rows left at 0 are
                 ' skipped.
@@ -260,9 +264,13 @@ Public Class optCreditLockUnlonk
         If Me.WindowState = FormWindowState.Maximized Then
             ' The saved value is either "maximize" or "width,height", under the current user's
             ' key.
-            Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\Zenrerix\Options").SetValue("optCreditLockUnlonk", "maximize")
+            Using key As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\Zenrerix\Options")
+                key.SetValue("optCreditLockUnlonk", "maximize")
+            End Using
         Else
-            Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\Zenrerix\Options").SetValue("optCreditLockUnlonk", String.Format("{0},{1}", Me.Width, Me.Height))
+            Using key As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\Zenrerix\Options")
+                key.SetValue("optCreditLockUnlonk", String.Format("{0},{1}", Me.Width, Me.Height))
+            End Using
         End If
     End Sub
 
@@ -304,7 +312,7 @@ Public Class optCreditLockUnlonk
     ''' </summary>
     Private Sub Search_CalcEdit_CustomDisplayText(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.Controls.CustomDisplayTextEventArgs)
         Dim edit As DevExpress.XtraEditors.SearchLookUpEdit = TryCast(sender, DevExpress.XtraEditors.SearchLookUpEdit)
-        Dim i As Integer = edit.Properties.GetIndexByKeyValue(edit.EditValue)
+        Dim i As Integer = edit.Properties.View.GetRowHandle(edit.Properties.GetIndexByKeyValue(edit.EditValue))
         If edit.Properties.View.IsDataRow(i) = False Then
             Return
         End If
@@ -323,7 +331,7 @@ Public Class optCreditLockUnlonk
     End Sub
 
     Private Sub grdviewLockedCredits_DoubleClick(ByVal sender As Object, ByVal e As EventArgs) Handles grdviewLockedCredits.DoubleClick
-        If Not IsNothing(Me.grdviewLockedCredits.FocusedRowHandle) Then
+        If Me.grdviewLockedCredits.IsDataRow(Me.grdviewLockedCredits.FocusedRowHandle) Then
             Dim PersonID As Integer = Me.grdviewLockedCredits.GetFocusedRowCellValue("행위자아이디")
             Me.PersonSelector1.EditValue = PersonID
             ' After selecting the person, the view jumps to the unlock tab so their locks can be
