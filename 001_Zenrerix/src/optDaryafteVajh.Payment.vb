@@ -198,7 +198,7 @@ Partial Public Class optDaryafteVajh
                 rm.UnknownPaymentId = unknownrecmoneyidtochange
 
                 ' The payment is stored here, before the receipt and the expense. Cancelling the
-                ' later expense question leaves it saved and the entry fields uncleared.
+                ' later expense question leaves it saved without an expense.
                 Dim recMoneyId As Integer = rm.Pay(CurrentUserID, DefaultDbOption.ConnectionString)
 
                 Dim rmIdList As New ArrayList
@@ -315,15 +315,18 @@ Partial Public Class optDaryafteVajh
                         ex.Contractor = ContractorSelector1.EditValue
                         ex.Project = Me.SearchLookUpEditProject.EditValue
                         ex.RecMoneyId = recMoneyId
+                        Dim addExpense As Boolean = True
                         If ex.IsExistCost(DefaultDbOption.ConnectionString) Then
                             Dim dialoresult As DialogResult = XtraMessageBox.Show(A.i.hh(144845), A.i.hh(32396), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button3)
                             If dialoresult <> Windows.Forms.DialogResult.Yes Then
-                                Exit Sub
+                                addExpense = False
                             End If
                         End If
-                        Dim expenseId As Integer = ex.AddExpensePayment(CurrentUserID, DefaultDbOption.ConnectionString)
+                        If addExpense Then
+                            Dim expenseId As Integer = ex.AddExpensePayment(CurrentUserID, DefaultDbOption.ConnectionString)
 
-                        Dim theDialogResult As DialogResult = XtraMessageBox.Show(A.i.hh(207584) & expenseId & A.i.hh(207615), A.i.hh(51755), MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
+                            Dim theDialogResult As DialogResult = XtraMessageBox.Show(A.i.hh(207584) & expenseId & A.i.hh(207615), A.i.hh(51755), MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
+                        End If
 
                     End If
 
