@@ -97,9 +97,9 @@ Partial Public Class optDaryafteVajh
         Dim dt As DataTable = PersonUnit.GetUnitsOfPerson(PersonID, rsm.lbvConnection.ConnectionString, 0, True)
 
         SearchLookUpEditUnits.Properties.DataSource = dt
-        ' With fewer than two units the unit selector is hidden and its EditValue is left as it
-        ' is.
+        ' With fewer than two units the unit selector is hidden and its EditValue is cleared.
         If dt.Rows.Count < 2 Then
+            SearchLookUpEditUnits.EditValue = Nothing
             lciDuesOf.Visibility = LayoutVisibility.Never
             lciDuesOfEmptySpace.Visibility = LayoutVisibility.Never
         Else
@@ -262,7 +262,7 @@ Partial Public Class optDaryafteVajh
         Dim view As DevExpress.XtraEditors.SearchLookUpEdit = TryCast((sender), DevExpress.XtraEditors.SearchLookUpEdit)
 
         ' Without a matching data row the default display text is kept.
-        Dim val As Integer = view.Properties.GetIndexByKeyValue(view.EditValue)
+        Dim val As Integer = view.Properties.View.GetRowHandle(view.Properties.GetIndexByKeyValue(view.EditValue))
         'obtain the underlying View
         If view.Properties.View.IsDataRow(val) Then
             'If the underlying DATA source is a DataTable
