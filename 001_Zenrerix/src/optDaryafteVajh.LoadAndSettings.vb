@@ -253,7 +253,7 @@ Partial Public Class optDaryafteVajh
         If edit.EditValue = Convert.ToInt32(OptionSetting.GetSettingValue(SettingBank.NoUnitId, "")) Then
             e.DisplayText = UnitDisplayTexts.NoUnit
         Else
-            Dim index As Integer = edit.Properties.GetIndexByKeyValue(edit.EditValue)
+            Dim index As Integer = edit.Properties.View.GetRowHandle(edit.Properties.GetIndexByKeyValue(edit.EditValue))
             ' When the key is not in the view's data, no data row is found and the editor keeps
             ' its default text.
             If edit.Properties.View.IsDataRow(index) Then
@@ -294,7 +294,7 @@ Partial Public Class optDaryafteVajh
             btnSavabegh.Text = CommonFunctions.ExtractRes(ResourceTexts.PaymentHistory)
             lcgSavabegh.Enabled = False
         Else
-            lciCalcEditMoney.Enabled = True
+            lciCalcEditMoney.Enabled = (unknownrecmoneyidtochange <= 0 OrElse preselectedPersonID > 0)
             prFillPerson(PersonSelector1.EditValue)
             lcgDues.CustomHeaderButtons(0).Properties.Enabled = canUpdateDues
             lcgDues.CustomHeaderButtons(1).Properties.Enabled = canDeleteDues
@@ -520,18 +520,22 @@ Partial Public Class optDaryafteVajh
             ' equal its resource text exactly.
             Select Case buttonname
                 Case CommonFunctions.ExtractRes(ResourceTexts.Add)
-                    Dim optduad As New optDueAdd
+                    Using optduad As New optDueAdd
                     optduad.preSelectedPerson = PersonSelector1.EditValue 'person holds has been selected
                     ' The payer settings are rebuilt only when the add-due dialog returns Yes.
                     If optduad.ShowDialog = Windows.Forms.DialogResult.Yes Then DesignPayerSettings()
+                    End Using
 
                 Case CommonFunctions.ExtractRes(ResourceTexts.ShowAll)
-                    Dim aqaye As New optDues
+                    Using aqaye As New optDues
                     ' The stored size is "width" + SepKavesh + "height". For example, 800, the
                     ' separator, then 600 gives Width 800 and Height 600. "Max", an empty value or
                     ' a missing value (Nothing compares equal to "" in VB) keeps the form's own
                     ' state. A value without the separator throws and is caught below.
-                    Dim MyFormPos As String = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(RegedirPath).GetValue(RegfmDuesDimFilePos)
+                    Dim MyFormPos As String
+                    Using regKey As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(RegedirPath)
+                        MyFormPos = regKey.GetValue(RegfmDuesDimFilePos)
+                    End Using
                     If MyFormPos <> "Max" And MyFormPos <> "" Then
                         aqaye.WindowState = FormWindowState.Normal
                         aqaye.Width = CInt(MyFormPos.Substring(0, MyFormPos.IndexOf(SepKavesh)))
@@ -543,6 +547,7 @@ Partial Public Class optDaryafteVajh
                     ' After the full dues list closes, the payer settings are rebuilt whatever the
                     ' dialog result.
                     Dim o As String = DesignPayerSettings()
+                    End Using
             End Select
 
         Catch ex As Exception
@@ -557,7 +562,10 @@ Partial Public Class optDaryafteVajh
             srs.SearchAtLoad = True
             ' Same "width, separator, height" format as the dues form. Here there is no Catch, so
             ' a malformed value reaches the caller after Finally disposes the form.
-            Dim MyFormPos As String = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(RegedirPath).GetValue(RegfmTafShmDimFilePos)
+            Dim MyFormPos As String
+            Using regKey As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(RegedirPath)
+                MyFormPos = regKey.GetValue(RegfmTafShmDimFilePos)
+            End Using
             If MyFormPos <> "Max" And MyFormPos <> "" Then
                 srs.WindowState = FormWindowState.Normal
                 srs.Width = CInt(MyFormPos.Substring(0, MyFormPos.IndexOf(SepKavesh)))
