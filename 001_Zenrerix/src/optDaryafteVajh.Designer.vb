@@ -498,7 +498,7 @@ Partial Class optDaryafteVajh
         Me.txtGroupUsage.EditValue = ""
         Me.txtGroupUsage.Location = New System.Drawing.Point(10, 411)
         Me.txtGroupUsage.Name = "txtGroupUsage"
-        Me.txtGroupUsage.Properties.Mask.EditMask = "\dddd"
+        Me.txtGroupUsage.Properties.Mask.EditMask = "\d+"
         Me.txtGroupUsage.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.RegEx
         Me.txtGroupUsage.Properties.Mask.UseMaskAsDisplayFormat = True
         Me.txtGroupUsage.RightToLeft = System.Windows.Forms.RightToLeft.No
