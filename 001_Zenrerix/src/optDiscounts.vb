@@ -53,11 +53,13 @@ Public Class optDiscounts
     End Sub
 
     Private Sub optDiscounts_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        If Me.WindowState = FormWindowState.Maximized Then
-            Registry.CurrentUser.CreateSubKey(Settings_User_FormsSizeKey).SetValue("optDiscounts", FormMaximizedWord)
-        Else
-            Registry.CurrentUser.CreateSubKey(Settings_User_FormsSizeKey).SetValue("optDiscounts", String.Format(FormNormalSizeFormat, Me.Width, Me.Height))
-        End If
+        Using formsSizeKey As RegistryKey = Registry.CurrentUser.CreateSubKey(Settings_User_FormsSizeKey)
+            If Me.WindowState = FormWindowState.Maximized Then
+                formsSizeKey.SetValue("optDiscounts", FormMaximizedWord)
+            Else
+                formsSizeKey.SetValue("optDiscounts", String.Format(FormNormalSizeFormat, Me.Width, Me.Height))
+            End If
+        End Using
     End Sub
 
     Private Sub btnClose_Click(sender As Object, e As EventArgs) Handles btnClose.Click
