@@ -177,13 +177,17 @@ Partial Public Class optDueAdd
                                     ' other branches use ActivePersonCount.
                                     Dim lstPersonsPrevSec As List(Of Person) = Persons.GetPersonsOfUnit(i, ActiveStatus.Active, OwnerStatus.Moein, AccessCon.ConnectionString)
                                     ' With zero or several Moein persons, the first active Owner
-                                    ' is used. If there is no active Owner either, indexing (0)
-                                    ' throws and the Catch reports it.
+                                    ' is used. If there is no active Owner either,
+                                    ' ActivePersonCount is used.
                                     If lstPersonsPrevSec.Count = 1 Then
                                         d = d + (Convert.ToDouble(CalcEditValuePersons.EditValue) * PersonUnit.GetPersonUnit(i, lstPersonsPrevSec(0).Id, AccessCon.ConnectionString).PersonCount)
                                     Else
                                         Dim lstPersonsOfUnit As List(Of Person) = Persons.GetPersonsOfUnit(i, ActiveStatus.Active, OwnerStatus.Owner, AccessCon.ConnectionString)
-                                        d = d + (Convert.ToDouble(CalcEditValuePersons.EditValue) * PersonUnit.GetPersonUnit(i, lstPersonsOfUnit(0).Id, AccessCon.ConnectionString).PersonCount)
+                                        If lstPersonsOfUnit.Count > 0 Then
+                                            d = d + (Convert.ToDouble(CalcEditValuePersons.EditValue) * PersonUnit.GetPersonUnit(i, lstPersonsOfUnit(0).Id, AccessCon.ConnectionString).PersonCount)
+                                        Else
+                                            d = d + (Convert.ToDouble(CalcEditValuePersons.EditValue) * PersonUnit.ActivePersonCount(i, AccessCon.ConnectionString))
+                                        End If
                                     End If
                                 End If
                                 dr(A.StrReg.GetReg("CoreEncouragementAmount122788")) = d
