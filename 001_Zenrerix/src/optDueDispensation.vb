@@ -227,6 +227,7 @@ Public Class optDueDispensation
                 End If
             Next
             trlsUnits.EndUnboundLoad()
+            trlsUnits_AfterCheckNode(Nothing, Nothing)
         Catch ex As Exception
             DialogResult.Hide()
             XtraMessageBox.Show(String.Format(AppStrings.GetText(1811), AppStrings.GetText(1922), ex.Message), AppStrings.GetText(1927), MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
@@ -330,7 +331,7 @@ Public Class optDueDispensation
             ' The setting holds the cost kind id. Assigning it to the Integer field converts the
             ' string, and a non-numeric value throws into the Catch below.
             Dim obj As String = A.l.SettingValue(AppStrings.GetText(113052), "")
-            If Not IsNothing(obj) Then
+            If Not String.IsNullOrEmpty(obj) Then
                 IncomeNotes = obj
             Else
                 NotDefined = True
