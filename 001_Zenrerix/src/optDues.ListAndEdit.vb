@@ -323,7 +323,7 @@ Partial Public Class optDues
 
         ' The first row's expanded state decides the toggle: collapsing closes only the top level,
         ' while expanding opens every level.
-        If Me.grdviewDues.GetRowExpanded(0) Then
+        If Me.grdviewDues.GetRowExpanded(-1) Then
             Me.grdviewDues.CollapseGroupLevel(0)
         Else
             Me.grdviewDues.ExpandAllGroups()
