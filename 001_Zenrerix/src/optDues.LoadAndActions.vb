@@ -145,11 +145,13 @@ Partial Public Class optDues
     ''' </summary>
     Private Sub optDues_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         If Me.WindowState = FormWindowState.Maximized Then
-            Dim rk As RegistryKey = Registry.CurrentUser.CreateSubKey(AppRegistryPath)
-            rk.SetValue(allForms, Maximized)
+            Using rk As RegistryKey = Registry.CurrentUser.CreateSubKey(AppRegistryPath)
+                rk.SetValue(allForms, Maximized)
+            End Using
         Else
-            Dim rk As RegistryKey = Registry.CurrentUser.CreateSubKey(AppRegistryPath)
-            rk.SetValue(allForms, String.Format(NormalMode, Me.Width, Me.Height))
+            Using rk As RegistryKey = Registry.CurrentUser.CreateSubKey(AppRegistryPath)
+                rk.SetValue(allForms, String.Format(NormalMode, Me.Width, Me.Height))
+            End Using
         End If
     End Sub
 
@@ -282,7 +284,10 @@ Partial Public Class optDues
 
         ' The saved size is stored as "width,height", e.g. "900,600" gives width 900 and height
         ' 600. An empty value or Maximized leaves the dialog at its own size and state.
-        Dim objFormSize As String = CStr(Registry.CurrentUser.CreateSubKey(AppRegistryPath).GetValue(FormState))
+        Dim objFormSize As String
+        Using rk As RegistryKey = Registry.CurrentUser.CreateSubKey(AppRegistryPath)
+            objFormSize = CStr(rk.GetValue(FormState))
+        End Using
         If objFormSize <> Maximized And objFormSize <> "" Then            'آيا فرم حداکثر سازی شده است يا خير
             F.WindowState = FormWindowState.Normal
             F.Width = objFormSize.Substring(0, objFormSize.IndexOf(","))
@@ -428,8 +433,10 @@ Partial Public Class optDues
     Private Sub btnReport_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnReport.Click
         ' Using disposes the report form once its dialog closes.
         Using frm As New rptDues
-            Dim objFormSize As String = _
-                  CStr(Registry.CurrentUser.CreateSubKey(AppRegistryPath).GetValue(optDuesState))
+            Dim objFormSize As String
+            Using rk As RegistryKey = Registry.CurrentUser.CreateSubKey(AppRegistryPath)
+                objFormSize = CStr(rk.GetValue(optDuesState))
+            End Using
             ' With no saved size, or a saved Maximized, the report form opens maximized.
             If objFormSize <> Maximized And objFormSize <> "" Then
                 frm.WindowState = FormWindowState.Normal
@@ -470,10 +477,10 @@ Partial Public Class optDues
 
                     ' Rows are walked from last to first, so the IDs are collected in that order.
                     For index As Integer = intDuesArray.Length - 1 To 0 Step -1
-                        ' The ID cell value is the condition here: a row whose ID is empty or zero
-                        ' converts to False and is left out of the list, though its paid flag is
-                        ' still checked below.
-                        If grdviewDues.GetRowCellValue(intDuesArray(index), colID) Then
+                        ' The ID cell value is the condition here, and paid dues are left out: a
+                        ' row whose ID is empty or zero converts to False and is left out of the
+                        ' list, though its paid flag is still checked below.
+                        If grdviewDues.GetRowCellValue(intDuesArray(index), colID) AndAlso Not (grdviewDues.GetRowCellValue(intDuesArray(index), colPaid) = True) Then
                             Dim intDuesId As Integer = grdviewDues.GetRowCellValue(intDuesArray(index), colID) 'شناسه ی حق عضویت
                             alDuesForDelete.Add(intDuesId)           'اضافه کردن شناسه ی حق عضویت به ارایه ی شناسه های حق عضویت جهت ارسال به دیتابیس
                         End If
@@ -481,8 +488,8 @@ Partial Public Class optDues
                             blConatainsPaiddue = True
                         End If
                     Next
-                    ' This notice only informs; paid dues already collected are not removed, and
-                    ' the list is still sent below.
+                    ' This notice only informs; paid dues were left out of the list above, and
+                    ' the remaining list is still sent below.
                     If blConatainsPaiddue Then
                         Dim rs As DialogResult = XtraMessageBox.Show(resetPenaltyNotPermittedForPaidDues, _
                                                                                  allIconInfo, _
