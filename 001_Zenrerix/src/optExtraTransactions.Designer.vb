@@ -297,7 +297,7 @@ Partial Class optExtraTransactions
         Me.colTransDate.Caption = "تاریخ تراکنش"
         Me.colTransDate.FieldName = "TransactionDate"
         Me.colTransDate.MaxWidth = 80
-        Me.colTransDate.MinWidth = 91
+        Me.colTransDate.MinWidth = 80
         Me.colTransDate.Name = "colTransDate"
         Me.colTransDate.OptionsColumn.AllowEdit = False
         Me.colTransDate.OptionsColumn.AllowFocus = False
