@@ -17,9 +17,13 @@ Public Class optExtraTransactions
         If Me.WindowState = FormWindowState.Maximized Then
             ' A maximized window is stored as a marker value; otherwise "width,height" is stored,
             ' for example "964,529".
-            Microsoft.Win32.Registry.CurrentUser.CreateSubKey(FrmRegValueName).SetValue("optExtraTransactions", FrmStateIsMaximized)
+            Using key = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(FrmRegValueName)
+                key.SetValue("optExtraTransactions", FrmStateIsMaximized)
+            End Using
         Else
-            Microsoft.Win32.Registry.CurrentUser.CreateSubKey(FrmRegValueName).SetValue("optExtraTransactions", String.Format("{0},{1}", Me.Width, Me.Height))
+            Using key = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(FrmRegValueName)
+                key.SetValue("optExtraTransactions", String.Format("{0},{1}", Me.Width, Me.Height))
+            End Using
         End If
     End Sub
 
@@ -217,11 +221,13 @@ Public Class optExtraTransactions
             End If
 
             OrderReport.DataSource = resid
-            Dim printTool As New ReportPrintTool(OrderReport)
-            ' The document is built with background page building turned off, before the preview
-            ' opens.
-            printTool.Report.CreateDocument(False)
-            printTool.ShowPreviewDialog()
+            Using printTool As New ReportPrintTool(OrderReport)
+                ' The document is built with background page building turned off, before the preview
+                ' opens.
+                printTool.Report.CreateDocument(False)
+                printTool.ShowPreviewDialog()
+            End Using
+            OrderReport.Dispose()
         End If
     End Sub
 
