@@ -34,8 +34,11 @@ Public Class optExtraTransactionsAddEdit
                 ' the DataSource stays set, so later switches reuse it without querying again.
                 If (IsNothing(slueRecMoneys.Properties.DataSource)) Then
                     Dim f As New DevExpress.Utils.WaitDialogForm("لطفا منتظر بمانید...", "بارگذاری اطلاعات")
-                    slueRecMoneys.Properties.DataSource = Core.Access.Payments.ListPayments("مبلغ", String.Empty, "ResidNo", "ASC", "Payment", "PayKind", "FarsiResidDate", False, "", "", Core.ChequeStatus.None, False, "TempPayments", New ArrayList, "Payment", "PaymentsList", "DESC", DB.ConnectionString, 0, 0, False, True, "", "", "", "", "", True, False, "", True, True, Core.PayMethods.None, False, False)
-                    f.Close()
+                    Try
+                        slueRecMoneys.Properties.DataSource = Core.Access.Payments.ListPayments("مبلغ", String.Empty, "ResidNo", "ASC", "Payment", "PayKind", "FarsiResidDate", False, "", "", Core.ChequeStatus.None, False, "TempPayments", New ArrayList, "Payment", "PaymentsList", "DESC", DB.ConnectionString, 0, 0, False, True, "", "", "", "", "", True, False, "", True, True, Core.PayMethods.None, False, False)
+                    Finally
+                        f.Close()
+                    End Try
                 End If
             Case 2
                 lciRecMoneys.Visibility = DevExpress.XtraLayout.Utils.LayoutVisibility.Never
@@ -165,12 +168,13 @@ Public Class optExtraTransactionsAddEdit
     ''' </summary>
     Private Sub slueIssuedCheques_ButtonClick(sender As Object, e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles slueIssuedCheques.ButtonClick
         If e.Button.Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.OK Then
-            Dim f As New optIssuedChequesAdd
-            f.AccountID = cmbAccounts.EditValue
-            If f.ShowDialog = DialogResult.OK Then
-                LoadCheques()
-                slueIssuedCheques.EditValue = f.ChqueID
-            End If
+            Using f As New optIssuedChequesAdd
+                f.AccountID = cmbAccounts.EditValue
+                If f.ShowDialog = DialogResult.OK Then
+                    LoadCheques()
+                    slueIssuedCheques.EditValue = f.ChqueID
+                End If
+            End Using
         End If
     End Sub
 
@@ -312,7 +316,7 @@ Public Class optExtraTransactionsAddEdit
                     If Not IsNothing(slueAccTransfers.EditValue) Then
                         If rdrgrpMoneySource.SelectedIndex = 2 Then transaction.WithdrawAccountTransferId = slueAccTransfers.EditValue
                     End If
-                    If Not IsNothing(slueIssuedCheques.EditValue) Then
+                    If Not IsNothing(slueIssuedCheques.EditValue) AndAlso rdrgrpPayKind.SelectedIndex = 2 Then
                         transaction.WithdrawChequeId = slueIssuedCheques.EditValue
                         ' Two limits are checked in order: the cheque's own amount, then that
                         ' amount minus its related costs. Example: a 10,000,000 cheque with
