@@ -15,13 +15,16 @@ Partial Public Class optGhabzCharge
             ' CreateSubKey opens the key under HKEY_CURRENT_USER if it exists and creates it
             ' otherwise, so this also works on first run. The setting is kept per Windows user,
             ' not per machine.
-            Registry.CurrentUser.CreateSubKey(A.i.hh(15712)).SetValue(A.i.hh(46866), A.i.hh(15789))
+            Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(A.i.hh(15712))
+                key.SetValue(A.i.hh(46866), A.i.hh(15789))
+            End Using
         Else
             ' Width and Height are read at close time and put into one string value. For example,
             ' a 900 by 650 window stores both numbers together, so whatever reads the value must
             ' parse it with the same format.
-            Registry.CurrentUser.CreateSubKey(A.i.hh(15712)).SetValue(A.i.hh(46866),
-                                                                      String.Format(A.i.hh(15808), Width, Height))
+            Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(A.i.hh(15712))
+                key.SetValue(A.i.hh(46866), String.Format(A.i.hh(15808), Width, Height))
+            End Using
         End If
     End Sub
 End Class
