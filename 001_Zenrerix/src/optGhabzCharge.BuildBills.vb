@@ -364,7 +364,7 @@ Partial Public Class optGhabzCharge
                         Dim ownerOtherUnitIncrease As Double = 0
                         Dim tenantJariUnitIncrease As Double = 0
                         Dim tenantOtherUnitIncrease As Double = 0
-                        Dim ghabzDateNumber As String = String.Format("{0}/{1}", txtYear.Text, cmbMonth.SelectedIndex + 1)
+                        Dim ghabzDateNumber As String = String.Format("{0}/{1}", txtYear.Text, (cmbMonth.SelectedIndex + 1).ToString("00"))
                         ' The filter stays on the shared oDtDuesPivot view, so it is set again for
                         ' every unit. ToTable copies only the matching rows, and the copy does not
                         ' change when the filter changes later.
@@ -464,7 +464,7 @@ Partial Public Class optGhabzCharge
                                 End If
                             Else
                                 ' اگر باید همه بدهی ها یکجا جمع شوند
-                                If (oRow1("BaseDuesType") = BaseDuesType.Jari And chkPrintJariDues.Checked) Or chkPrintOtherCharges.Checked Then
+                                If (oRow1("BaseDuesType") = BaseDuesType.Jari And chkPrintJariDues.Checked) Or (oRow1("BaseDuesType") <> BaseDuesType.Jari And chkPrintOtherCharges.Checked) Then
                                     If chkPrintOldDuesAsSummary.Checked And oRow1("ChargeCreatedDate") < ghabzDateNumber Then
                                         ' With chkSeparatePersonsDues checked, old dues are summed
                                         ' by person and kind into four totals, which later go to
@@ -485,6 +485,12 @@ Partial Public Class optGhabzCharge
                                                         tenantJariUnitIncrease += oRow1("Amount")
                                                     Else
                                                         tenantOtherUnitIncrease += oRow1("Amount")
+                                                    End If
+                                                ElseIf chkShowFormerlyPersonsDues.Checked Then
+                                                    If oRow1("BaseDuesType") = BaseDuesType.Jari Then
+                                                        ownerJariOldDueAddition += oRow1("Amount")
+                                                    Else
+                                                        ownerOtherOldDueAddition += oRow1("Amount")
                                                     End If
                                                 End If
                                             ElseIf chkShowFormerlyPersonsDues.Checked Then
@@ -1175,7 +1181,7 @@ Partial Public Class optGhabzCharge
                         Dim ownerOldDueJariAddition As Double = 0
                         Dim ownerOldDueOtherAddition As Double = 0
 
-                        Dim ghabzDateNumber As String = String.Format("{0}/{1}", txtYear.Text, cmbMonth.SelectedIndex + 1)
+                        Dim ghabzDateNumber As String = String.Format("{0}/{1}", txtYear.Text, (cmbMonth.SelectedIndex + 1).ToString("00"))
 
                         ' Person mode filters dues by person across all of that person's units. It
                         ' adds no role suffix and does not check for former persons.
@@ -1228,7 +1234,7 @@ Partial Public Class optGhabzCharge
                                     End If
                                 End If
                             Else
-                                If (oRowPersonDue("BaseDuesType") = BaseDuesType.Jari And chkPrintJariDues.Checked) Or chkPrintOtherCharges.Checked Then
+                                If (oRowPersonDue("BaseDuesType") = BaseDuesType.Jari And chkPrintJariDues.Checked) Or (oRowPersonDue("BaseDuesType") <> BaseDuesType.Jari And chkPrintOtherCharges.Checked) Then
                                     If chkPrintOldDuesAsSummary.Checked And oRowPersonDue("ChargeCreatedDate") < ghabzDateNumber Then
                                         If oRowPersonDue("BaseDuesType") = BaseDuesType.Jari Then
                                             ownerOldDueJariAddition += oRowPersonDue("Amount")
