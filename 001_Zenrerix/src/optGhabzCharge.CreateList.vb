@@ -7,9 +7,10 @@ Partial Public Class optGhabzCharge
     Private bsm As DataTable
 
     Private Sub buf(e As Object, o As System.EventArgs) Handles btnCreateList.Click
-        ' The wait dialog is hidden only at the end of this handler, after both the per-unit and
-        ' per-person branches have filled the grid.
+        ' The wait dialog is hidden at the end of this handler, after the per-unit or per-person
+        ' branch has filled the grid or an error has stopped it.
         Dim wdf As New WaitDialogForm("لطفا صبر کنید...", "در حال انجام محاسبات")
+        Try
         DataSet1.Tables(0).Clear()
         ' The month combo index is zero-based, so index 0 gives month 1 and index 11 gives month
         ' 12.
@@ -304,7 +305,10 @@ Partial Public Class optGhabzCharge
             Next
             GridView1.BestFitColumns()
         End If
-        wdf.Hide()
+        Finally
+            wdf.Hide()
+            wdf.Dispose()
+        End Try
     End Sub
 
 End Class
