@@ -598,7 +598,7 @@ Partial Class optGrantedLoan
         Me.LayoutControlItem4.Location = New System.Drawing.Point(345, 32)
         Me.LayoutControlItem4.Name = "LayoutControlItem4"
         Me.LayoutControlItem4.Size = New System.Drawing.Size(389, 32)
-        Me.LayoutControlItem4.Text = "کارمزد"
+        Me.LayoutControlItem4.Text = "مبلغ"
         Me.LayoutControlItem4.TextSize = New System.Drawing.Size(66, 13)
         '
         'lciSrcComment
