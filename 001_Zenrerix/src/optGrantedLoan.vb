@@ -71,14 +71,15 @@ Public Class optGrantedLoan
 
     Private Sub SearchLookUpEditCheques_ButtonClick(sender As Object, e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles SearchLookUpEditCheques.ButtonClick
         If e.Button.Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Plus Then
-            Dim add As New optIssuedChequesAdd
-            add.AccountID = cmbAccount.EditValue
-            ' The cheque list is reloaded before the new id is assigned, so that id exists in the
-            ' data source when it is selected.
-            If add.ShowDialog = System.Windows.Forms.DialogResult.OK Then
-                LoadCheques()
-                SearchLookUpEditCheques.EditValue = add.ChqueID
-            End If
+            Using add As New optIssuedChequesAdd
+                add.AccountID = cmbAccount.EditValue
+                ' The cheque list is reloaded before the new id is assigned, so that id exists in the
+                ' data source when it is selected.
+                If add.ShowDialog = System.Windows.Forms.DialogResult.OK Then
+                    LoadCheques()
+                    SearchLookUpEditCheques.EditValue = add.ChqueID
+                End If
+            End Using
         End If
     End Sub
 
@@ -178,7 +179,7 @@ Public Class optGrantedLoan
                 Exit Sub
             End If
 
-            If Not IsNothing(SearchLookUpEditCheques.EditValue) Then
+            If Not IsNothing(SearchLookUpEditCheques.EditValue) And lciCheques.Enabled Then
                 Dim amount = Zenrerix.Core.Access.IssuedCheques.GetIssuedCheque(SearchLookUpEditCheques.EditValue,
                                                                                 FppData.ConnectionString).Amount.Value
                 ' The save first stops if the cheque alone is smaller than the amount. The ElseIf
@@ -252,6 +253,8 @@ Public Class optGrantedLoan
                     SearchLookUpEditCheques.EditValue = Nothing
                     txtRefNo.Text = ""
                     MemoExEditDesc.Text = ""
+                    ' The amount text is cleared only after a successful insert.
+                    CalcEditAmount.Text = ""
 
                 Catch ex As Exception
                     Dim a As DialogResult = XtraMessageBox.Show(String.Format(msgUnknownError, msgExecption, ex.Message),
@@ -260,10 +263,6 @@ Public Class optGrantedLoan
                                  MessageBoxIcon.Error,
                                  MessageBoxDefaultButton.Button1)
                 End Try
-
-                ' This runs whether the insert succeeded or failed, so a failed save also clears
-                ' the amount.
-                CalcEditAmount.Text = ""
             End If
 
         Else
@@ -279,9 +278,13 @@ Public Class optGrantedLoan
         If Me.WindowState = FormWindowState.Maximized Then
             ' The window state is stored per user under SubKey, as "Max" or as width X height,
             ' such as "1109X661".
-            Microsoft.Win32.Registry.CurrentUser.CreateSubKey(SubKey).SetValue("optGrantedLoan", "Max")
+            Using key = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(SubKey)
+                key.SetValue("optGrantedLoan", "Max")
+            End Using
         Else
-            Microsoft.Win32.Registry.CurrentUser.CreateSubKey(SubKey).SetValue("optGrantedLoan", String.Format("{0}X{1}", Me.Width, Me.Height))
+            Using key = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(SubKey)
+                key.SetValue("optGrantedLoan", String.Format("{0}X{1}", Me.Width, Me.Height))
+            End Using
         End If
     End Sub
 
