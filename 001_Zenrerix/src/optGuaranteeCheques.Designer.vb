@@ -242,7 +242,7 @@ Partial Class optGuaranteeCheques
         'RepositoryItemTextEditDate
         '
         Me.RepositoryItemTextEditDate.AutoHeight = False
-        Me.RepositoryItemTextEditDate.Mask.EditMask = "####/##/##"
+        Me.RepositoryItemTextEditDate.Mask.EditMask = "\d\d\d\d/\d\d/\d\d"
         Me.RepositoryItemTextEditDate.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.RegEx
         Me.RepositoryItemTextEditDate.Name = "RepositoryItemTextEditDate"
         '
