@@ -51,6 +51,7 @@ Public Class optGuaranteeCheques
                         ' Id is left unset here, unlike the Modified case, since an added row has
                         ' no stored key yet.
                         Access.GuaranteeCheques.Insert(guaranteeChequeEntity, SystemUser, CurrentSetting.DefaultConnection.ConnectionString)
+                        GuaranteeCheques.Rows(ix).AcceptChanges()
                     Case DataRowState.Deleted
                         ' A deleted row's current values cannot be read, so the key must come from
                         ' the Original version.
@@ -184,10 +185,12 @@ Public Class optGuaranteeCheques
     Private Sub Bank_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' Stores either the maximized marker or the formatted width and height under a value named
         ' after this form.
-        If Me.WindowState = FormWindowState.Maximized Then
-            Registry.CurrentUser.CreateSubKey(My.Resources.MainRegistryKey).SetValue("optGuaranteeCheques", My.Resources.IsMaximized)
-        Else
-            Registry.CurrentUser.CreateSubKey(My.Resources.MainRegistryKey).SetValue("optGuaranteeCheques", String.Format(My.Resources.SizeInRegistery, Width, Height))
-        End If
+        Using regKey As RegistryKey = Registry.CurrentUser.CreateSubKey(My.Resources.MainRegistryKey)
+            If Me.WindowState = FormWindowState.Maximized Then
+                regKey.SetValue("optGuaranteeCheques", My.Resources.IsMaximized)
+            Else
+                regKey.SetValue("optGuaranteeCheques", String.Format(My.Resources.SizeInRegistery, Width, Height))
+            End If
+        End Using
     End Sub
 End Class
