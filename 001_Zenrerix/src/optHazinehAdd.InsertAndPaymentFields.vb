@@ -78,7 +78,7 @@ Partial Public Class optHazinehAdd
                     End If
                     c.AccountID = Me.cmbAccounts.EditValue
                 End If
-                If Not IsNothing(Me.SearchLookUpEditCheques.EditValue) Then
+                If Me.rdrgrpPayKind.SelectedIndex = 2 AndAlso Not IsNothing(Me.SearchLookUpEditCheques.EditValue) Then
                     c.ChequeID = Me.SearchLookUpEditCheques.EditValue
                     Dim quot As Double = IssuedCheques.GetIssuedCheque(Me.SearchLookUpEditCheques.EditValue, _OptNama.ConnectionString).Amount.Value
                     ' A payment larger than the whole cheque is rejected first, with its own
@@ -254,9 +254,12 @@ Partial Public Class optHazinehAdd
                     FlyoutPanel2.ShowBeakForm()
                 End If
                 Dim w As New WaitDialogForm(_msg.hh(101466), _msg.hh(46922))
-                'first paramter(accID) must set to "0" cause otherwise it would be same just like previous account which is choosed
-                Me.slueAccTransfers.Properties.DataSource = AccountTransfer.List(_OptNama.ConnectionString, 0, Me.cmbAccounts.EditValue)
-                w.Close()
+                Try
+                    'first paramter(accID) must set to "0" cause otherwise it would be same just like previous account which is choosed
+                    Me.slueAccTransfers.Properties.DataSource = AccountTransfer.List(_OptNama.ConnectionString, 0, Me.cmbAccounts.EditValue)
+                Finally
+                    w.Close()
+                End Try
             Catch ex As Exception
                 DevExpress.XtraEditors.XtraMessageBox.Show(String.Format(_msg.hh(1811), _msg.hh(1922), ex.Message), _msg.hh(1927), MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
             End Try
@@ -326,8 +329,11 @@ Partial Public Class optHazinehAdd
                 ' reuse the loaded list.
                 If IsNothing(Me.slueRecMoneys.Properties.DataSource) Then
                     Dim w As New WaitDialogForm(_msg.hh(101466), _msg.hh(46922))
-                    Me.slueRecMoneys.Properties.DataSource = Zenrerix.Core.Access.Payments.ListPayments(_msg.hh(30026), _msg.hh(74769), _msg.hh(24693), _msg.hh(4797), _msg.hh(99465), _msg.hh(4846), _msg.hh(47522), False, "", "", ChequeStatus.IsCurrentAccountCheq, False, _msg.hh(99468), New ArrayList, _msg.hh(99465), _msg.hh(99521), _msg.hh(3919), _OptNama.ConnectionString, 0, 0, False, True, "", "", "", "", "", True, False, "", True, True, PayMethods.All, False, False)
-                    w.Close()
+                    Try
+                        Me.slueRecMoneys.Properties.DataSource = Zenrerix.Core.Access.Payments.ListPayments(_msg.hh(30026), _msg.hh(74769), _msg.hh(24693), _msg.hh(4797), _msg.hh(99465), _msg.hh(4846), _msg.hh(47522), False, "", "", ChequeStatus.IsCurrentAccountCheq, False, _msg.hh(99468), New ArrayList, _msg.hh(99465), _msg.hh(99521), _msg.hh(3919), _OptNama.ConnectionString, 0, 0, False, True, "", "", "", "", "", True, False, "", True, True, PayMethods.All, False, False)
+                    Finally
+                        w.Close()
+                    End Try
                 End If
 
 
