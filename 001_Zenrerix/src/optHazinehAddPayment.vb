@@ -53,18 +53,19 @@ Partial Public Class optHazinehAddPayment
                                                     ByVal e As ButtonPressedEventArgs) _
         Handles SearchLookUpEditCheques.ButtonClick
         If e.Button.Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Search Then
-            Dim optIssuedChequesAddInstance As optIssuedChequesAdd = New optIssuedChequesAdd
-            ' A new cheque starts with the account already chosen here.
-            If Me.cmbAccounts.SelectedIndex > -1 Then
-                optIssuedChequesAddInstance.AccountID = Me.cmbAccounts.EditValue
-            End If
+            Using optIssuedChequesAddInstance As optIssuedChequesAdd = New optIssuedChequesAdd
+                ' A new cheque starts with the account already chosen here.
+                If Me.cmbAccounts.SelectedIndex > -1 Then
+                    optIssuedChequesAddInstance.AccountID = Me.cmbAccounts.EditValue
+                End If
 
-            ' The list is reloaded before the new cheque is selected, so that its id exists in the
-            ' data source.
-            If optIssuedChequesAddInstance.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-                LoadCheques()
-                SearchLookUpEditCheques.EditValue = optIssuedChequesAddInstance.ChqueID
-            End If
+                ' The list is reloaded before the new cheque is selected, so that its id exists in the
+                ' data source.
+                If optIssuedChequesAddInstance.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+                    LoadCheques()
+                    SearchLookUpEditCheques.EditValue = optIssuedChequesAddInstance.ChqueID
+                End If
+            End Using
         End If
     End Sub
 
@@ -105,7 +106,7 @@ Partial Public Class optHazinehAddPayment
                 End If
             End If
 
-            If Not IsNothing(Me.SearchLookUpEditCheques.EditValue) Then
+            If Me.rdrgrpPayKind.SelectedIndex = 2 AndAlso Not IsNothing(Me.SearchLookUpEditCheques.EditValue) Then
                 ' The cheque's own amount must cover this payment before its earlier uses are
                 ' considered.
                 Dim mblgh As Double = Access.IssuedCheques.GetIssuedCheque(Me.SearchLookUpEditCheques.EditValue, acfg1.ConnectionString).Amount.Value
@@ -154,7 +155,7 @@ Partial Public Class optHazinehAddPayment
                     op.AccountID = Me.cmbAccounts.EditValue
                 End If
 
-                If Not IsNothing(Me.SearchLookUpEditCheques.EditValue) Then
+                If Me.rdrgrpPayKind.SelectedIndex = 2 AndAlso Not IsNothing(Me.SearchLookUpEditCheques.EditValue) Then
                     op.ChequeID = Me.SearchLookUpEditCheques.EditValue
                 End If
 
@@ -259,11 +260,12 @@ Partial Public Class optHazinehAddPayment
             End If
 
             Dim wt As DevExpress.Utils.WaitDialogForm = New WaitDialogForm(acfg1.hh(101466), acfg1.hh(46922))
-
-            Me.slueAccTransfers.Properties.DataSource =
-                Zenrerix.Core.Access.AccountTransfer.List(acfg1.ConnectionString, 0, Me.cmbAccounts.EditValue)
-
-            wt.Close()
+            Try
+                Me.slueAccTransfers.Properties.DataSource =
+                    Zenrerix.Core.Access.AccountTransfer.List(acfg1.ConnectionString, 0, Me.cmbAccounts.EditValue)
+            Finally
+                wt.Close()
+            End Try
         End If
     End Sub
 
@@ -402,36 +404,39 @@ Partial Public Class optHazinehAddPayment
                 ' data source skips the reload.
                 If IsNothing(Me.slueRecMoneys.Properties.DataSource) Then
                     Dim ww1 As WaitDialogForm = New WaitDialogForm(acfg1.hh(101466), acfg1.hh(46922))
-                    Me.slueRecMoneys.Properties.DataSource = Access.Payments.ListPayments(acfg1.hh(30026),
-                                                                                     acfg1.hh(74769),
-                                                                                     acfg1.hh(24693),
-                                                                                     acfg1.hh(4797),
-                                                                                     acfg1.hh(99465),
-                                                                                     acfg1.hh(4846),
-                                                                                     acfg1.hh(47522),
-                                                                                     False,
-                                                                                     "",
-                                                                                     "",
-                                                                                     ChequeStatus.Passed,
-                                                                                     False,
-                                                                                     acfg1.hh(99468),
-                                                                                     New ArrayList,
-                                                                                     acfg1.hh(99465),
-                                                                                     acfg1.hh(99521),
-                                                                                     acfg1.hh(3919),
-                                                                                     acfg1.ConnectionString,
-                                                                                     0,
-                                                                                     0,
-                                                                                     False,
-                                                                                     True,
-                                                                                     "",
-                                                                                     "",
-                                                                                     "",
-                                                                                     "",
-                                                                                     "",
-                                                                                     True, False, "", True, True,
-                                                                                     PayMethods.All, False, False)
-                    ww1.Close()
+                    Try
+                        Me.slueRecMoneys.Properties.DataSource = Access.Payments.ListPayments(acfg1.hh(30026),
+                                                                                         acfg1.hh(74769),
+                                                                                         acfg1.hh(24693),
+                                                                                         acfg1.hh(4797),
+                                                                                         acfg1.hh(99465),
+                                                                                         acfg1.hh(4846),
+                                                                                         acfg1.hh(47522),
+                                                                                         False,
+                                                                                         "",
+                                                                                         "",
+                                                                                         ChequeStatus.Passed,
+                                                                                         False,
+                                                                                         acfg1.hh(99468),
+                                                                                         New ArrayList,
+                                                                                         acfg1.hh(99465),
+                                                                                         acfg1.hh(99521),
+                                                                                         acfg1.hh(3919),
+                                                                                         acfg1.ConnectionString,
+                                                                                         0,
+                                                                                         0,
+                                                                                         False,
+                                                                                         True,
+                                                                                         "",
+                                                                                         "",
+                                                                                         "",
+                                                                                         "",
+                                                                                         "",
+                                                                                         True, False, "", True, True,
+                                                                                         PayMethods.All, False, False)
+                    Finally
+                        ww1.Close()
+                    End Try
                 End If
             Case 2
                 lciRecMoneys.Visibility = DevExpress.XtraLayout.Utils.LayoutVisibility.Never
