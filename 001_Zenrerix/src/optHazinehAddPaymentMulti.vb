@@ -56,7 +56,7 @@ Public Class optHazinehAddPaymentMulti
         End If
 
         'check for cheque param
-        If IsNothing(Me.SearchLookUpEditCheques.EditValue) = False Then
+        If rdrgrpPayKind.SelectedIndex = 2 AndAlso IsNothing(Me.SearchLookUpEditCheques.EditValue) = False Then
             ' The payment may not exceed the cheque, nor what is left of it after earlier costs.
             ' Example: cheque 5,000,000 with 3,000,000 used rejects 2,500,000.
             Dim issuedChequeAmount As Double = IssuedCheques.GetIssuedCheque(Me.SearchLookUpEditCheques.EditValue, DBConnection.ConnectionString).Amount.Value
@@ -87,7 +87,7 @@ Public Class optHazinehAddPaymentMulti
                     If Me.cmbAccounts.SelectedIndex > -1 Then
                         objCAP.AccountID = Me.cmbAccounts.EditValue
                     End If
-                    If IsNothing(Me.SearchLookUpEditCheques.EditValue) = False Then
+                    If rdrgrpPayKind.SelectedIndex = 2 AndAlso IsNothing(Me.SearchLookUpEditCheques.EditValue) = False Then
                         objCAP.ChequeID = Me.SearchLookUpEditCheques.EditValue
                     End If
                     objCAP.CommentForPayment = Me.MemoExEditPaymentComment.Text
@@ -169,10 +169,12 @@ Public Class optHazinehAddPaymentMulti
         Try
             Dim remainedSum As Double = Me.CalcEditPaidAmount.EditValue
             For i = 0 To Me.trlsExpenses.Nodes.Count - 1
-                ' Every row is subtracted, so the remainder is zero only when the column sum
-                ' equals the total. Example: total 1000 with 400 and 300 leaves 300 and is
-                ' rejected.
-                remainedSum -= Me.trlsExpenses.Nodes(i).Item(Me.trlscolPayValue)
+                ' Only rows above zero are subtracted, as only those are saved, so the remainder
+                ' is zero only when the saved rows sum to the total. Example: total 1000 with 400
+                ' and 300 leaves 300 and is rejected.
+                If Me.trlsExpenses.Nodes(i).Item(Me.trlscolPayValue) > 0 Then
+                    remainedSum -= Me.trlsExpenses.Nodes(i).Item(Me.trlscolPayValue)
+                End If
 
                 If Me.trlsExpenses.Nodes(i).Item(Me.trlscolPayValue) > Me.trlsExpenses.Nodes(i).Item(Me.trlscolNotPaidValue) Then
                     Dim qq = XtraMessageBox.Show("مقدار پرداخت بیش از مقدار باقیمانده می باشد.", "اشکال در داده ها", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
@@ -333,16 +335,17 @@ Public Class optHazinehAddPaymentMulti
     Private Sub SearchLookUpEditCheques_ButtonClick(sender As Object, e As Controls.ButtonPressedEventArgs) Handles SearchLookUpEditCheques.ButtonClick
 
         If e.Button.Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Plus Then
-            Dim frmAddIssuedCheques As New optIssuedChequesAdd
-            If Me.cmbAccounts.SelectedIndex > -1 Then
-                frmAddIssuedCheques.AccountID = Me.cmbAccounts.EditValue
-            End If
+            Using frmAddIssuedCheques As New optIssuedChequesAdd
+                If Me.cmbAccounts.SelectedIndex > -1 Then
+                    frmAddIssuedCheques.AccountID = Me.cmbAccounts.EditValue
+                End If
 
-            If frmAddIssuedCheques.ShowDialog() = DialogResult.OK Then
-                ' Reloads before selecting, so the new cheque ID exists in the data source.
-                LoadCheques()
-                Me.SearchLookUpEditCheques.EditValue = frmAddIssuedCheques.ChqueID
-            End If
+                If frmAddIssuedCheques.ShowDialog() = DialogResult.OK Then
+                    ' Reloads before selecting, so the new cheque ID exists in the data source.
+                    LoadCheques()
+                    Me.SearchLookUpEditCheques.EditValue = frmAddIssuedCheques.ChqueID
+                End If
+            End Using
         End If
     End Sub
 
