@@ -138,16 +138,19 @@ Partial Public Class optHazinehDevideByUsage
         Dim wake As String
         ' The stored value is either the full-screen marker or a width and a height separated by
         ' the marker string. In the full-screen case the dialog keeps its default size.
-        wake = Registry.CurrentUser.CreateSubKey("RegName").GetValue("UsageWinWH")
+        Using key = Registry.CurrentUser.CreateSubKey("RegName")
+            wake = key.GetValue("UsageWinWH")
+        End Using
         If wake <> "FrmWinFullScreenWH" And wake <> "" Then
             mng.WindowState = FormWindowState.Normal
             mng.Width = wake.Substring(0, wake.IndexOf("FrmWinWHdimansionDeliver"))
-            mng.Height = wake.Substring(wake.IndexOf("FrmWinWHdimansionDeliver") + 1)
+            mng.Height = wake.Substring(wake.IndexOf("FrmWinWHdimansionDeliver") + "FrmWinWHdimansionDeliver".Length)
         End If
         mng.CostKindId = dyy.CostKindId
         mng.GroupId = GroupSelector1.EditValue
         mng.ExpDetailGroupId = dyy.GroupId
         Dim mngResult = mng.ShowDialog()
+        mng.Dispose()
         ' After the usage dialog the grid is rebuilt from the cost's own group, not from
         ' GroupSelector1. The amounts go back to the placeholder until the next calculation.
         Dim units = ExpenseUnitUsageHistory.GetUsageOfUnits(dyy.Id, dyy.GroupId, Language.Connection.ConnectionString)
@@ -337,6 +340,8 @@ Partial Public Class optHazinehDevideByUsage
     End Sub
 
     Private Sub tsRoundValue_Toggled(sender As Object, e As EventArgs) Handles tsRoundValue.Toggled
+        ' btnCalc reads lciRoundAmount.Enabled, so it is set before the recalculation below.
+        lciRoundAmount.Enabled = tsRoundValue.IsOn
         If dza = False Then
             If tsRoundValue.IsOn = True Then
                 Settings.SetSettingValue("chkRoundValue", "settingValue_1", Globals.CurrentUserSettings, Language.Connection.ConnectionString)
@@ -347,19 +352,18 @@ Partial Public Class optHazinehDevideByUsage
             ' The grid is recalculated at once so it shows the new rounding choice.
             btnCalc.PerformClick()
         End If
-        ' btnCalc reads lciRoundAmount.Enabled. The PerformClick above runs before this line, so
-        ' that recalculation still sees the previous enabled state.
-        lciRoundAmount.Enabled = tsRoundValue.IsOn
     End Sub
 
     Private Sub optHazinehDevideByUsage_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        If Me.WindowState = FormWindowState.Maximized Then
-            ' The maximized marker or the size is stored so the next opening can restore the
-            ' window.
-            Registry.CurrentUser.CreateSubKey("RegName").SetValue("LLName", "FrmWinFullScreenWH")
-        Else
-            Registry.CurrentUser.CreateSubKey("RegName").SetValue("LLName", String.Format("FrmWinWHdimantionSet", Me.Width, Me.Height))
-        End If
+        Using key = Registry.CurrentUser.CreateSubKey("RegName")
+            If Me.WindowState = FormWindowState.Maximized Then
+                ' The maximized marker or the size is stored so the next opening can restore the
+                ' window.
+                key.SetValue("LLName", "FrmWinFullScreenWH")
+            Else
+                key.SetValue("LLName", String.Format("FrmWinWHdimantionSet", Me.Width, Me.Height))
+            End If
+        End Using
     End Sub
 
     Private Sub chkSpecDeadline_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkSpecDeadline.CheckedChanged
@@ -406,12 +410,13 @@ Partial Public Class optHazinehDevideByUsage
 
     Private Sub btnCostPriceRange_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnCostPriceRange.Click
         Try
-            Dim Frm As New mngCostPriceRange
-            ' The range editor works on this cost's kind, and those ranges drive method 2.
-            Frm.CostKindId = dyy.CostKindId
-            Dim mngResult = Frm.ShowDialog
+            Using Frm As New mngCostPriceRange
+                ' The range editor works on this cost's kind, and those ranges drive method 2.
+                Frm.CostKindId = dyy.CostKindId
+                Dim mngResult = Frm.ShowDialog
+            End Using
         Catch ex As Exception
-
+            XtraMessageBox.Show(String.Format("DataBaseError", "TryCatchedError", ex.Message), "errFaultTitle", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
     End Sub
 
