@@ -58,7 +58,7 @@ Public Class optHazinehDiscountAfterPayment
 
                 End If
             Catch ex As Exception
-                XtraMessageBox.Show(String.Format("عمليات با خطا مواجه شد." & vbNewLine & "{0}", "خطا", ex.Message), "ناموفق", MessageBoxButtons.OK,
+                XtraMessageBox.Show(String.Format("عمليات با خطا مواجه شد." & vbNewLine & "{0}", ex.Message), "ناموفق", MessageBoxButtons.OK,
                                              MessageBoxIcon.Error,
                                             MessageBoxDefaultButton.Button1)
             End Try
@@ -111,7 +111,7 @@ Public Class optHazinehDiscountAfterPayment
                 lciCostDate.Enabled = False
             End If
         Catch ex As Exception
-            Dim A As DialogResult = XtraMessageBox.Show(String.Format("عمليات با خطا مواجه شد." & vbNewLine & "{0}", "خطا", ex.Message), "ناموفق", MessageBoxButtons.OK,
+            Dim A As DialogResult = XtraMessageBox.Show(String.Format("عمليات با خطا مواجه شد." & vbNewLine & "{0}", ex.Message), "ناموفق", MessageBoxButtons.OK,
                                MessageBoxIcon.Error,
                               MessageBoxDefaultButton.Button1)
         End Try
