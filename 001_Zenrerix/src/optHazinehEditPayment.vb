@@ -219,9 +219,12 @@ Public Class optHazinehEditPayment
                 ' of the dialog.
                 If IsNothing(slueRecMoneys.Properties.DataSource) Then
                     Dim wait As New DevExpress.Utils.WaitDialogForm("لطفا منتظر بمانید...", "در حال بارگذاری")
-                    slueRecMoneys.Properties.DataSource = Zenrerix.Core.Access.Payments.ListPayments("مبلغ", "Payer", "ChequeNumber", "SrcAccount", "Bank", "Branch", "RealPaymentDate", False, "", "", ChequeStatus.All, False, "RecvDate", New ArrayList, "Bank", "RecvDate", "PayGroup",
+                    Try
+                        slueRecMoneys.Properties.DataSource = Zenrerix.Core.Access.Payments.ListPayments("مبلغ", "Payer", "ChequeNumber", "SrcAccount", "Bank", "Branch", "RealPaymentDate", False, "", "", ChequeStatus.All, False, "RecvDate", New ArrayList, "Bank", "RecvDate", "PayGroup",
                                                                           clsCommon.ActiveLayer.ConnectionString, 0, 0, False, True, "", "", "", "", "", True, False, "", True, True, Zenrerix.Core.PayMethods.None, False, False)
-                    wait.Close()
+                    Finally
+                        wait.Close()
+                    End Try
                 End If
             Case 2
                 lciRecMoneys.Visibility = DevExpress.XtraLayout.Utils.LayoutVisibility.Never
@@ -231,12 +234,14 @@ Public Class optHazinehEditPayment
     End Sub
 
     Private Sub cmbAccounts_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbAccounts.SelectedIndexChanged
+        Dim wait As DevExpress.Utils.WaitDialogForm = Nothing
         Try
-            Dim wait As New DevExpress.Utils.WaitDialogForm("لطفا منتظر بمانید...", "در حال بارگذاری")
+            wait = New DevExpress.Utils.WaitDialogForm("لطفا منتظر بمانید...", "در حال بارگذاری")
             ' CInt of an empty EditValue gives 0.
             slueAccTransfers.Properties.DataSource = Zenrerix.Core.Access.AccountTransfer.List(clsCommon.ActiveLayer.ConnectionString, 0, CInt(cmbAccounts.EditValue))
             wait.Close()
         Catch ex As Exception
+            If wait IsNot Nothing Then wait.Close()
             Dim drrg As DialogResult = XtraMessageBox.Show(String.Format("{0} {1}", "خطایی رخ داده است:", ex.Message), "پیام خطا", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
             Exit Sub
         End Try
@@ -280,11 +285,15 @@ Public Class optHazinehEditPayment
         ' The first button of slueAccTransfers has the default Ellipsis kind. After the transfer
         ' dialog closes, the list is reloaded whatever its result.
         If e.Button.Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Ellipsis Then
-            Dim frm = New optAccountTransfer()
-            Dim dg As DialogResult = frm.ShowDialog()
+            Using frm = New optAccountTransfer()
+                Dim dg As DialogResult = frm.ShowDialog()
+            End Using
             Dim wait As New DevExpress.Utils.WaitDialogForm("لطفا منتظر بمانید...", "در حال بارگذاری")
-            slueAccTransfers.Properties.DataSource = Zenrerix.Core.Access.AccountTransfer.List(clsCommon.ActiveLayer.ConnectionString, 0, CInt(cmbAccounts.EditValue))
-            wait.Close()
+            Try
+                slueAccTransfers.Properties.DataSource = Zenrerix.Core.Access.AccountTransfer.List(clsCommon.ActiveLayer.ConnectionString, 0, CInt(cmbAccounts.EditValue))
+            Finally
+                wait.Close()
+            End Try
         End If
     End Sub
 End Class
