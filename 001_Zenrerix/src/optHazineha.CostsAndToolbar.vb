@@ -102,7 +102,7 @@ Partial Public Class optHazineha
 
         ' Any non-empty value is accepted in every column; only an empty year-month or amount is
         ' rejected, and other columns may be left empty.
-        If Not IsDBNull(e.Value) Then
+        If Not IsDBNull(e.Value) AndAlso e.Value IsNot Nothing Then
             If e.Value.ToString.Length > 0 Then
                 Return
             End If
@@ -258,6 +258,7 @@ Partial Public Class optHazineha
         ' Nothing on a first run.
         regKey = Registry.CurrentUser.CreateSubKey(SubKeyName)
         command = regKey.GetValue(FormSearchSize)
+        regKey.Close()
         ' The stored size is width and height joined by MarkX: text before the first MarkX becomes
         ' Width and the rest becomes Height. A value that is not numeric makes CInt throw.
         If Not command = FormSearchDefaultSize And Not command = "" Then
@@ -350,6 +351,7 @@ Partial Public Class optHazineha
 
         regKey = Registry.CurrentUser.CreateSubKey(SubKeyName)
         command = regKey.GetValue(FormRecurringCostSize)
+        regKey.Close()
         ' Same size format as the search form, but with no maximize branch: a default or empty
         ' value keeps the form's own size.
         If Not command = FormSearchDefaultSize And Not command = "" Then
