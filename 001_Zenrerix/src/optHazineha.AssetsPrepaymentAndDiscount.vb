@@ -27,7 +27,10 @@ Partial Public Class optHazineha
                     ' CreateSubKey creates if it is missing. A stored value such as "1024*768"
                     ' opens the dialog at width 1024 and height 768. A missing or empty value, or
                     ' "Maximized", opens it maximized.
-                    Dim strOptWindowState As String = Registry.CurrentUser.CreateSubKey("Software\ZalsaFen\Zenrerix").GetValue("MainFormState")
+                    Dim strOptWindowState As String
+                    Using rkZenrerix As RegistryKey = Registry.CurrentUser.CreateSubKey("Software\ZalsaFen\Zenrerix")
+                        strOptWindowState = rkZenrerix.GetValue("MainFormState")
+                    End Using
                     If strOptWindowState <> "Maximized" And strOptWindowState <> "" Then
                         op.WindowState = FormWindowState.Normal
                         ' A value without "*" makes IndexOf return -1, so Substring throws here
