@@ -325,11 +325,13 @@ Partial Public Class optIssuedCheques
     Private Sub optIssuedCheques_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' The window size is written before the unsaved-changes prompt, so it is stored even
         ' when the user then cancels closing.
-        If Me.WindowState = FormWindowState.Maximized Then
-            Microsoft.Win32.Registry.CurrentUser.CreateSubKey(A.i.hh(15712)).SetValue(A.i.hh(147161), A.i.hh(15789))
-        Else
-            Microsoft.Win32.Registry.CurrentUser.CreateSubKey(A.i.hh(15712)).SetValue(A.i.hh(147161), String.Format(A.i.hh(15808), Me.Width, Me.Height))
-        End If
+        Using key As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(A.i.hh(15712))
+            If Me.WindowState = FormWindowState.Maximized Then
+                key.SetValue(A.i.hh(147161), A.i.hh(15789))
+            Else
+                key.SetValue(A.i.hh(147161), String.Format(A.i.hh(15808), Me.Width, Me.Height))
+            End If
+        End Using
 
         If ChangesDone Then
             Dim dr As DialogResult = DevExpress.XtraEditors.XtraMessageBox.Show(A.i.hh(15597), A.i.hh(10787), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button3)
@@ -404,11 +406,12 @@ Partial Public Class optIssuedCheques
                         Dim m As DialogResult = DevExpress.XtraEditors.XtraMessageBox.Show(A.i.hh(105926), A.i.hh(51755), MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
 
                         ' This is reached only if BatchEdit returned without throwing. On an
-                        ' exception the error is shown, ChangesDone stays set, and because
-                        ' e.Cancel is not set the form still closes.
+                        ' exception the error is shown, ChangesDone stays set, and closing
+                        ' is cancelled so the pending edits stay in the grid.
                         ChangesDone = False
                     Catch ex As Exception
                         Dim mr As DialogResult = DevExpress.XtraEditors.XtraMessageBox.Show(String.Format(A.i.hh(1811), A.i.hh(1922), ex.Message), A.i.hh(1927), MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+                        e.Cancel = True
                     End Try
 
                 Case Windows.Forms.DialogResult.No
