@@ -149,49 +149,49 @@ Partial Public Class optIssuedCheques
         Select Case cmbPayDatePeriod.SelectedIndex
             Case 0
                 _dateText = _dateText & " از تاریخ پرداخت: " & Zenrerix.Core.PersianTools.GetPersianDate(_now)
-                _dateText = _dateText & " تا تاریخ چک: " & Zenrerix.Core.PersianTools.GetPersianDate(_now)
+                _dateText = _dateText & " تا تاریخ پرداخت: " & Zenrerix.Core.PersianTools.GetPersianDate(_now)
             Case 1
                 _dateText = _dateText & " از تاریخ پرداخت: " & Zenrerix.Core.PersianTools.GetPersianDate(_now.AddDays(-7))
-                _dateText = _dateText & " تا تاریخ چک: " & Zenrerix.Core.PersianTools.GetPersianDate(_now)
+                _dateText = _dateText & " تا تاریخ پرداخت: " & Zenrerix.Core.PersianTools.GetPersianDate(_now)
             Case 2
                 _dateText = _dateText & " از تاریخ پرداخت: " & Zenrerix.Core.PersianTools.GetPersianDate(_now.AddMonths(-1))
-                _dateText = _dateText & " تا تاریخ چک: " & Zenrerix.Core.PersianTools.GetPersianDate(_now)
+                _dateText = _dateText & " تا تاریخ پرداخت: " & Zenrerix.Core.PersianTools.GetPersianDate(_now)
             Case 3
                 _dateText = _dateText & " از تاریخ پرداخت: " & Zenrerix.Core.PersianTools.GetPersianDate(_now.AddMonths(-3))
-                _dateText = _dateText & " تا تاریخ چک: " & Zenrerix.Core.PersianTools.GetPersianDate(_now)
+                _dateText = _dateText & " تا تاریخ پرداخت: " & Zenrerix.Core.PersianTools.GetPersianDate(_now)
             Case 4
                 _dateText = _dateText & " از تاریخ پرداخت: " & Zenrerix.Core.PersianTools.GetPersianDate(_now.AddMonths(-6))
-                _dateText = _dateText & " تا تاریخ چک: " & Zenrerix.Core.PersianTools.GetPersianDate(_now)
+                _dateText = _dateText & " تا تاریخ پرداخت: " & Zenrerix.Core.PersianTools.GetPersianDate(_now)
             Case 5
                 _dateText = _dateText & " از تاریخ پرداخت: " & Zenrerix.Core.PersianTools.GetPersianDate(_now.AddMonths(-12))
-                _dateText = _dateText & " تا تاریخ چک: " & Zenrerix.Core.PersianTools.GetPersianDate(_now)
+                _dateText = _dateText & " تا تاریخ پرداخت: " & Zenrerix.Core.PersianTools.GetPersianDate(_now)
             Case 6
                 _dateText = _dateText & " از تاریخ پرداخت: " & PersianDatePickerPayDateFrom.PersianText.Text
-                _dateText = _dateText & " تا تاریخ چک: " & PersianDatePickerPayDateTo.PersianText.Text
+                _dateText = _dateText & " تا تاریخ پرداخت: " & PersianDatePickerPayDateTo.PersianText.Text
         End Select
 
         Select Case cmbVosoolDatePeriod.SelectedIndex
             Case 0
                 _dateText = _dateText & " از تاریخ وصول: " & Zenrerix.Core.PersianTools.GetPersianDate(_now)
-                _dateText = _dateText & " تا تاریخ چک: " & Zenrerix.Core.PersianTools.GetPersianDate(_now)
+                _dateText = _dateText & " تا تاریخ وصول: " & Zenrerix.Core.PersianTools.GetPersianDate(_now)
             Case 1
                 _dateText = _dateText & " از تاریخ وصول: " & Zenrerix.Core.PersianTools.GetPersianDate(_now.AddDays(-7))
-                _dateText = _dateText & " تا تاریخ چک: " & Zenrerix.Core.PersianTools.GetPersianDate(_now)
+                _dateText = _dateText & " تا تاریخ وصول: " & Zenrerix.Core.PersianTools.GetPersianDate(_now)
             Case 2
                 _dateText = _dateText & " از تاریخ وصول: " & Zenrerix.Core.PersianTools.GetPersianDate(_now.AddMonths(-1))
-                _dateText = _dateText & " تا تاریخ چک: " & Zenrerix.Core.PersianTools.GetPersianDate(_now)
+                _dateText = _dateText & " تا تاریخ وصول: " & Zenrerix.Core.PersianTools.GetPersianDate(_now)
             Case 3
                 _dateText = _dateText & " از تاریخ وصول: " & Zenrerix.Core.PersianTools.GetPersianDate(_now.AddMonths(-3))
-                _dateText = _dateText & " تا تاریخ چک: " & Zenrerix.Core.PersianTools.GetPersianDate(_now)
+                _dateText = _dateText & " تا تاریخ وصول: " & Zenrerix.Core.PersianTools.GetPersianDate(_now)
             Case 4
                 _dateText = _dateText & " از تاریخ وصول: " & Zenrerix.Core.PersianTools.GetPersianDate(_now.AddMonths(-6))
-                _dateText = _dateText & " تا تاریخ چک: " & Zenrerix.Core.PersianTools.GetPersianDate(_now)
+                _dateText = _dateText & " تا تاریخ وصول: " & Zenrerix.Core.PersianTools.GetPersianDate(_now)
             Case 5
                 _dateText = _dateText & " از تاریخ وصول: " & Zenrerix.Core.PersianTools.GetPersianDate(_now.AddMonths(-12))
-                _dateText = _dateText & " تا تاریخ چک: " & Zenrerix.Core.PersianTools.GetPersianDate(_now)
+                _dateText = _dateText & " تا تاریخ وصول: " & Zenrerix.Core.PersianTools.GetPersianDate(_now)
             Case 6
                 _dateText = _dateText & " از تاریخ وصول: " & PersianDatePickerVosoolDateFrom.PersianText.Text
-                _dateText = _dateText & " تا تاریخ چک: " & PersianDatePickerVosoolDateTo.PersianText.Text
+                _dateText = _dateText & " تا تاریخ وصول: " & PersianDatePickerVosoolDateTo.PersianText.Text
         End Select
 
         A.l.ShowPrintPreview(grdIssuedCheques, _dateText, 100, True)
@@ -202,7 +202,10 @@ Partial Public Class optIssuedCheques
         Dim frm As New optCheckBooks
         ' CreateSubKey opens the key, or creates it if it is absent. The value is stored as width,
         ' "x", height. For example, "1024x768" gives Width 1024 and Height 768.
-        Dim saveSetting As String = CStr(Registry.CurrentUser.CreateSubKey(Config.RootSubKey).GetValue(Config.WindowSizeKey))
+        Dim saveSetting As String
+        Using sizeKey As RegistryKey = Registry.CurrentUser.CreateSubKey(Config.RootSubKey)
+            saveSetting = CStr(sizeKey.GetValue(Config.WindowSizeKey))
+        End Using
         ' In VB a Nothing string compares equal to "", so a missing value and an empty value both
         ' take the maximized branch.
         If (Not saveSetting = "" And Not saveSetting = Nothing) Then
@@ -351,7 +354,10 @@ Partial Public Class optIssuedCheques
                 _frm.IssuedChequeID = CInt(grdViewIssuedCheques.GetFocusedRowCellValue(colID))
                 ' This screen keeps its size under its own registry value, separate from the
                 ' chequebook screen.
-                Dim saveSetting As String = CStr(Registry.CurrentUser.CreateSubKey(Config.RootSubKey).GetValue(Config.RelatedCostsWindowSizeKey))
+                Dim saveSetting As String
+                Using sizeKey As RegistryKey = Registry.CurrentUser.CreateSubKey(Config.RootSubKey)
+                    saveSetting = CStr(sizeKey.GetValue(Config.RelatedCostsWindowSizeKey))
+                End Using
                 If (Not saveSetting = "" And Not saveSetting = Nothing) Then
                     _frm.WindowState = FormWindowState.Normal
                     _frm.Width = CInt(saveSetting.Substring(0, saveSetting.IndexOf("x")))
