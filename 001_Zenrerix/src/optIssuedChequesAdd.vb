@@ -74,6 +74,7 @@ Public Class optIssuedChequesAdd
 
     Private Sub cmbAccounts_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles cmbAccounts.SelectedIndexChanged
         Try
+            Me.SearchLookUpEditChequeBooks.EditValue = Nothing
             Dim dt As DataTable = Access.CheckBooks.List(CInt(cmbAccounts.EditValue), constring.ConnectionString)
 
             Me.SearchLookUpEditChequeBooks.Properties.DataSource = dt
