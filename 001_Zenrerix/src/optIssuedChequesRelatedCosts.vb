@@ -76,9 +76,11 @@ Public Class optIssuedChequesRelatedCosts
         If Me.WindowState = FormWindowState.Maximized Then
             Dim key As RegistryKey = Registry.CurrentUser.CreateSubKey("Software\ZenrerixRegistrySettings")
             key.SetValue("optIssuedChequesRelatedCosts", "maximized")
+            key.Close()
         Else
             Dim key As RegistryKey = Registry.CurrentUser.CreateSubKey("Software\ZenrerixRegistrySettings")
             key.SetValue("optIssuedChequesRelatedCosts", [String].Format("width={0}, height={1}", Me.Width, Me.Height))
+            key.Close()
         End If
     End Sub
 End Class
