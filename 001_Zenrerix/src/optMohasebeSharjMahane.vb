@@ -30,11 +30,13 @@ Public Class optMohasebeSharjMahane
 
     Private Sub optMohasebeSharjMahane_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         ' Either the maximized marker or the current size is stored, under the same value name.
-        If Me.WindowState = FormWindowState.Maximized Then
-            Registry.CurrentUser.CreateSubKey(SoftSettings.RegistryKeyAddress).SetValue(SoftSettings.RegistryMaximized, SoftSettings.RegistryMaximizedValue)
-        Else
-            Registry.CurrentUser.CreateSubKey(SoftSettings.RegistryKeyAddress).SetValue(SoftSettings.RegistryMaximized, String.Format(SoftSettings.RegistrySizeMakValue, Me.Width, Me.Height))
-        End If
+        Using objKey As RegistryKey = Registry.CurrentUser.CreateSubKey(SoftSettings.RegistryKeyAddress)
+            If Me.WindowState = FormWindowState.Maximized Then
+                objKey.SetValue(SoftSettings.RegistryMaximized, SoftSettings.RegistryMaximizedValue)
+            Else
+                objKey.SetValue(SoftSettings.RegistryMaximized, String.Format(SoftSettings.RegistrySizeMakValue, Me.Width, Me.Height))
+            End If
+        End Using
     End Sub
 
     Private Sub optMohasebeSharjMahane_Load(sender As Object, e As EventArgs) Handles Me.Load
@@ -137,7 +139,10 @@ Public Class optMohasebeSharjMahane
             If RecurringCosts.List(PersianTools.GetPersianDate(DateAndTime.Now), gAccessConnection.ConnectionString).Rows.Count > 0 Then
                 If XtraMessageBox.Show(SoftSettings.RecurringMessageText, SoftSettings.RecurringMessageCaption, MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = DialogResult.Yes Then
                     Dim ofrm As New optRecurringCostsInsert
-                    Dim size As String = Registry.CurrentUser.CreateSubKey(SoftSettings.RegistryKeyAddress).GetValue("RecurringCostsInsertMaximized")
+                    Dim size As String
+                    Using objKey As RegistryKey = Registry.CurrentUser.CreateSubKey(SoftSettings.RegistryKeyAddress)
+                        size = objKey.GetValue("RecurringCostsInsertMaximized")
+                    End Using
                     ' A missing registry value compares equal to "" in VB. In that case, and for
                     ' the maximized marker, the form keeps its own state. Otherwise the value is
                     ' split at the comma into width and height.
@@ -186,6 +191,9 @@ Public Class optMohasebeSharjMahane
                 Dim strChargeDay As String = ReadAppSettingValue(SoftSettings.MonthlyPaymentRegisterDay, "0")
 
                 Dim strCompleteDate As String = strMonth & Functions.GetMonthlyChargeRegisterDayOf(strChargeDay, strMonth)
+                If ReadAppSettingValue(SoftSettings.CalendarType, "0") = "1" Then 'HejriType
+                    strCompleteDate = Core.PersianTools.GetPersianDateFromHijri(strCompleteDate)
+                End If
 
                 Dim colDepartments As New List(Of Integer)
                 Dim colDueTypes As New List(Of Integer)
@@ -308,8 +316,8 @@ Public Class optMohasebeSharjMahane
 
                         Dim strCompleteDate As String = strMonth & Functions.GetMonthlyChargeRegisterDayOf(strChargeDay, strMonth)
 
-                        ' Only the save path converts a Hijri date to a Persian date before
-                        ' inserting.
+                        ' A Hijri date is converted to a Persian date before inserting, as in
+                        ' the calculation's existing-dues filter.
                         If ReadAppSettingValue(SoftSettings.CalendarType, "0") = "1" Then 'HejriType
                             strCompleteDate = Core.PersianTools.GetPersianDateFromHijri(strCompleteDate)
                         End If
@@ -407,7 +415,10 @@ Public Class optMohasebeSharjMahane
                                 Dim ofrm As New optRecurringDuesInsert
                                 ' The size is read from the registry the same way as for the
                                 ' recurring costs form in Load.
-                                Dim size As String = Registry.CurrentUser.CreateSubKey(SoftSettings.RegistryKeyAddress).GetValue(SoftSettings.RegistryRecurringDuesInsert)
+                                Dim size As String
+                                Using objKey As RegistryKey = Registry.CurrentUser.CreateSubKey(SoftSettings.RegistryKeyAddress)
+                                    size = objKey.GetValue(SoftSettings.RegistryRecurringDuesInsert)
+                                End Using
                                 If size <> SoftSettings.RegistryMaximizedValue And size <> "" Then
                                     ofrm.WindowState = FormWindowState.Normal
                                     ofrm.Width = CType(size.Substring(0, size.IndexOf(",")), Integer)
