@@ -93,6 +93,9 @@ Public Class optPaymentReturn
 
 	Private Sub CalcEditCredit_EditValueChanged(sender As Object, e As System.EventArgs) Handles CalcEditMoney.EditValueChanged
 		' New credit is old credit minus the amount. For example, 500,000 − 120,000 gives 380,000.
+		If String.IsNullOrEmpty(txtOldCredit.Text) Then
+			Exit Sub
+		End If
 		Dim newcredit As Double = CDbl(txtOldCredit.Text) - Convert.ToDouble(CalcEditMoney.Value)
 		txtNewCredit.EditValue = newcredit
 	End Sub
