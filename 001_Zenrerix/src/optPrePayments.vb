@@ -236,13 +236,13 @@ Public Class optPrePayments
         ' A maximized window stores a marker value; otherwise width and height are stored through
         ' the format string, under the value name "optPrePayments".
         If Me.WindowState = FormWindowState.Maximized Then
-            Dim regkey As RegistryKey
-            regkey = Registry.CurrentUser.CreateSubKey(My.Resources.RegKeyFileName)
-            regkey.SetValue("optPrePayments", My.Resources.taxVarizBankiKey_Maximized)
+            Using regkey As RegistryKey = Registry.CurrentUser.CreateSubKey(My.Resources.RegKeyFileName)
+                regkey.SetValue("optPrePayments", My.Resources.taxVarizBankiKey_Maximized)
+            End Using
         Else
-            Dim regkey As RegistryKey
-            regkey = Registry.CurrentUser.CreateSubKey(My.Resources.RegKeyFileName)
-            regkey.SetValue("optPrePayments", String.Format(My.Resources.RegKeySizeFormatString, Me.Width, Me.Height))
+            Using regkey As RegistryKey = Registry.CurrentUser.CreateSubKey(My.Resources.RegKeyFileName)
+                regkey.SetValue("optPrePayments", String.Format(My.Resources.RegKeySizeFormatString, Me.Width, Me.Height))
+            End Using
         End If
 
 
