@@ -173,7 +173,7 @@ Partial Class optProjects
         'RepositoryItemTextEdit1
         '
         Me.RepositoryItemTextEdit1.AutoHeight = False
-        Me.RepositoryItemTextEdit1.Mask.EditMask = "((1[7-9]\d\d)|(20[0-4]\d))/(0[1,1-6]|1[0-2])/(0[1,2-9]|1,\d,0|1,\d,3,1|2,\d,2)"
+        Me.RepositoryItemTextEdit1.Mask.EditMask = "((1[3-4]\d\d)|(1[7-9]\d\d)|(20[0-4]\d))/(0[1-9]|1[0-2])/(0[1-9]|[12]\d|3[01])"
         Me.RepositoryItemTextEdit1.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.RegEx
         Me.RepositoryItemTextEdit1.Name = "RepositoryItemTextEdit1"
         '
