@@ -7,7 +7,7 @@ Imports DevExpress.XtraEditors
 Public Class optProjects
 
     ''' <summary>
-    ''' Only RowUpdated sets this. Deleting a row does not, so deletions alone raise no save prompt
+    ''' RowUpdated and RowDeleting set this, so edits and deletions both raise a save prompt
     ''' on closing.
     ''' </summary>
     Private mblnModified As Boolean = False
@@ -146,10 +146,12 @@ Public Class optProjects
             ' marker or the formatted width and height.
             key = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(StringsEng.MAIN_SETTINGS_KEY)
             key.SetValue("optProjects", StringsEng.FORM_MAXIMIZED_STATUS_VALUE)
+            key.Close()
         Else
             Dim key As Microsoft.Win32.RegistryKey
             key = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(StringsEng.MAIN_SETTINGS_KEY)
             key.SetValue("optProjects", String.Format(StringsEng.FORMAT_WIDTH_HEIGHT_CYCLE, Me.Width, Me.Height))
+            key.Close()
         End If
 
         If (mblnModified = True) Then
@@ -199,8 +201,8 @@ Public Class optProjects
                             End Select
                         Next
 
-                        ' If this throws, the error is shown but e.Cancel stays False, so the form
-                        ' still closes and the unsaved edits are lost.
+                        ' If this throws, the error is shown and closing is cancelled, so the
+                        ' unsaved edits stay in the grid.
                         Projects.BatchEdit(arlInsert, arlDelete, arlUpdate, CurrentUser, DBSettings.ConnectionString)
                         dlgResult = XtraMessageBox.Show(StringsEng.MSG_SAVED_SUCCESSFULLY _
                                                  , StringsEng.MSG_SUCCESS _
@@ -209,6 +211,7 @@ Public Class optProjects
                                                  MessageBoxDefaultButton.Button1)
                         mblnModified = False
                     Catch ex As Exception
+                        e.Cancel = True
                         dlgResult = XtraMessageBox.Show(String.Format(StringsEng.MSG_ERROR_BODY, StringsEng.MSG_ERROR_HEADER_WORDING, ex.Message) _
                                                     , StringsEng.MSG_ERROR_HEADER_WORDING _
                                                     , MessageBoxButtons.OK, _
@@ -299,6 +302,8 @@ Public Class optProjects
         If (CostsAndPayments.IsProjectRelatedWithCost(CInt(e.Row("Id")), DBSettings.ConnectionString)) Then
             XtraMessageBox.Show(StringsEng.PROJECT_DELETION_RESTRICTION, "", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
             e.Cancel = True
+        Else
+            mblnModified = True
         End If
     End Sub
 End Class
