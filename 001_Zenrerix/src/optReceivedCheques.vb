@@ -333,7 +333,7 @@ Public Class optReceivedCheques
                 XtraMessageBox.Show("برای این چک رسید صادر نشده است.", LoadString(32396), MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
                 Exit Sub
             End If
-            If GridViewReceivedCheques.GetFocusedRowCellValue(colIsCancel) = True Then
+            If Not IsDBNull(GridViewReceivedCheques.GetFocusedRowCellValue(colIsCancel)) AndAlso GridViewReceivedCheques.GetFocusedRowCellValue(colIsCancel) = True Then
                 XtraMessageBox.Show("چک برگشت خورده است.", LoadString(32396), MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
                 Exit Sub
             End If
@@ -417,9 +417,13 @@ Public Class optReceivedCheques
         If Me.WindowState = FormWindowState.Maximized Then
             ' Stored per Windows user, either as "Maximized" or as "width*height", for example
             ' "1200*700".
-            Registry.CurrentUser.CreateSubKey("Software\Dalmerex\Zenrerix").SetValue("optReceivedCheques", "Maximized")
+            Using objKey As RegistryKey = Registry.CurrentUser.CreateSubKey("Software\Dalmerex\Zenrerix")
+                objKey.SetValue("optReceivedCheques", "Maximized")
+            End Using
         Else
-            Registry.CurrentUser.CreateSubKey("Software\Dalmerex\Zenrerix").SetValue("optReceivedCheques", String.Format("{0}*{1}", Me.Width, Me.Height))
+            Using objKey As RegistryKey = Registry.CurrentUser.CreateSubKey("Software\Dalmerex\Zenrerix")
+                objKey.SetValue("optReceivedCheques", String.Format("{0}*{1}", Me.Width, Me.Height))
+            End Using
         End If
     End Sub
     Private Sub tsWithCanceled_Toggled(sender As System.Object, e As System.EventArgs) Handles tsWithCanceled.Toggled
