@@ -102,10 +102,12 @@ Public Class optRecurringCostsInsert
             Dim regKey As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(My.Language.CurrentUserRegPath)
             Dim WinSize As String = My.Language.Maximize
             regKey.SetValue(My.Language.optRecurringCostsInsertFormSize, WinSize)
+            regKey.Close()
         Else
             Dim regKey As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(My.Language.CurrentUserRegPath)
             Dim WinSize As String = String.Format(My.Language.SizeFormat, Me.Width, Me.Height)
             regKey.SetValue(My.Language.optRecurringCostsInsertFormSize, WinSize)
+            regKey.Close()
         End If
     End Sub
 
@@ -116,6 +118,7 @@ Public Class optRecurringCostsInsert
             ' Reads the manager's own saved size, not the key this form writes on closing. A
             ' missing value compares equal to "" in VB, so the manager keeps its default size.
             Dim WinSize As String = regKey.GetValue(My.Language.optReccuringCostsFormSize)
+            regKey.Close()
             If WinSize <> My.Language.Maximize And WinSize <> "" Then
                 Frm.WindowState = FormWindowState.Normal
                 ' The text before the first splitter is the width and the rest is the height. With
@@ -124,6 +127,7 @@ Public Class optRecurringCostsInsert
                 Frm.Height = CInt(WinSize.Substring(WinSize.IndexOf(My.Language.VirgoolSplitter) + 1))
             End If
             Frm.ShowDialog()
+            Frm.Dispose()
             ' Reloads so changes made in the manager show up here.
             Me.LoadCosts(Me.PersianDatePickerInsertDate.PersianText.Text)
         Catch ex As Exception
