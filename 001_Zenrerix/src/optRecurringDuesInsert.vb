@@ -49,7 +49,7 @@ Public Class optRecurringDuesInsert
                 newDue.PersonId = CInt(PersonId)
                 ' The unit link and its UnitIDNew are set only for a positive PersonUnitId.
                 ' Otherwise both keep their defaults.
-                If recDuesList.Rows(i).Item("PersonUnitId") > 0 Then
+                If Not IsDBNull(recDuesList.Rows(i).Item("PersonUnitId")) AndAlso recDuesList.Rows(i).Item("PersonUnitId") > 0 Then
                     newDue.PersonUnitId = CType(recDuesList.Rows(i).Item("PersonUnitId"), Integer)
                     newDue.UnitIDNew = Access.PersonUnit.GetPersonUnitEntity(newDue.PersonUnitId, appConnection.ConnectionString).UnitIdnew.Value
                 End If
@@ -236,13 +236,15 @@ Public Class optRecurringDuesInsert
     End Sub
 
     Private Sub optRecurringDuesInsert_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
-        If Me.WindowState = FormWindowState.Maximized Then
-            ' The size is stored as "IsMaximized" or as "WidthxHeight", for example "900x600".
-            ' btnManage_Click reads this same format for its own form.
-            Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\Zenrerix").SetValue("optRecurringDuesInsert", "IsMaximized")
-        Else
-            Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\Zenrerix").SetValue("optRecurringDuesInsert", $"{Me.Width}x{Me.Height}")
-        End If
+        Using regKey As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\Zenrerix")
+            If Me.WindowState = FormWindowState.Maximized Then
+                ' The size is stored as "IsMaximized" or as "WidthxHeight", for example "900x600".
+                ' btnManage_Click reads this same format for its own form.
+                regKey.SetValue("optRecurringDuesInsert", "IsMaximized")
+            Else
+                regKey.SetValue("optRecurringDuesInsert", $"{Me.Width}x{Me.Height}")
+            End If
+        End Using
     End Sub
 
     Private Sub chkAutoPay_CheckedChanged(sender As Object, e As EventArgs) Handles chkAutoPay.CheckedChanged
@@ -271,7 +273,9 @@ Public Class optRecurringDuesInsert
         Try
             Dim frmADD As New mngRecurringDues
             Dim tmpStrSize As String
-            tmpStrSize = CStr(Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\Zenrerix").GetValue("mngRecurringDues"))
+            Using regKey As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\Zenrerix")
+                tmpStrSize = CStr(regKey.GetValue("mngRecurringDues"))
+            End Using
             ' An empty value or "IsMaximized" leaves the form's designed state. Otherwise the
             ' width and height are split on the "x", for example "900x600" gives 900 and 600.
             If tmpStrSize <> "IsMaximized" And tmpStrSize <> "" Then
@@ -280,6 +284,7 @@ Public Class optRecurringDuesInsert
                 frmADD.Height = CType(tmpStrSize.Substring(tmpStrSize.IndexOf("x") + 1), Integer)
             End If
             Dim m = frmADD.ShowDialog()
+            frmADD.Dispose()
 
             ' Reload PayInsert list
             loadPersons(PersianDatePickerInsertDate.PersianText.Text)
