@@ -75,6 +75,7 @@ Public Class optTransferCredit
             Dim availableAmount As Double = p.Credit - lockedAmount
             If availableAmount < 0 Then availableAmount = 0
             txtOldCreditTarget.Text = availableAmount
+            txtNewCreditTarget.EditValue = CDbl(txtOldCreditTarget.Text) + Convert.ToDouble(CalcEditAmount.Value)
             CalcEditAmount.Focus()
         Catch ex As Exception
             Dim i As DialogResult = XtraMessageBox.Show(String.Format("{0}: {1}", "خطا", ex.Message), "پیغام", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
@@ -108,7 +109,7 @@ Public Class optTransferCredit
 
     Private Sub CalcEditAmount_EditValueChanging(sender As Object, e As DevExpress.XtraEditors.Controls.ChangingEventArgs) Handles CalcEditAmount.EditValueChanging
         ' An empty amount is allowed as null input and skips the balance check.
-        If e.NewValue.ToString <> "" Then
+        If e.NewValue IsNot Nothing AndAlso e.NewValue.ToString <> "" Then
 
             ' Refuses any edit above the source's available balance and keeps the previous amount.
             ' Example: credit 500,000 with 200,000 locked shows 300,000, so typing 350,000 is
