@@ -48,12 +48,11 @@ Public Class optUnitChangeAddEvent
         UnitSelector1.EditValue = UnitId
         PersonSelector1.LoadData(PersonListScheme.CustomScheme, False, UnitId, False, "LastName", 0, 0, 0, False, Zenrerix.Core.PersonType.Keshavarz, True, Zenrerix.Core.PersonType.Keshavarz, True, False)
     End Sub
-    Private Sub loadGrid(Optional focusRowHandle As Integer = 0)
+    Private Sub loadGrid(Optional focusRowHandle As Integer = -1)
         Dim dt = ResidenceRecords.GetList(UnitId, A.l.Connection.ConnectionString, False, "", 0)
         grdResidenceRecords.DataSource = dt
-        ' A handle of 0 counts as "not given", so after saving on card 0 focus jumps to the
-        ' second-to-last card.
-        If focusRowHandle = 0 Then
+        ' A handle of -1 counts as "not given"; any other handle, including 0, is focused as is.
+        If focusRowHandle = -1 Then
             ' No handle given: focus the second-to-last card, e.g. 5 rows gives handle 3. One row
             ' gives -1 and an empty list gives -2.
             CardView1.FocusedRowHandle = dt.Rows.Count - 2
