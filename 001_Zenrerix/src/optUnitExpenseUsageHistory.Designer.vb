@@ -197,7 +197,7 @@ Partial Class optUnitExpenseUsageHistory
         Me.colUnitName.OptionsColumn.AllowEdit = False
         Me.colUnitName.OptionsColumn.AllowFocus = False
         Me.colUnitName.OptionsColumn.ReadOnly = True
-        Me.colUnitName.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Count, "شناسه", "تعداد واحد")})
+        Me.colUnitName.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Count, "شناسه", "تعداد واحد = {0}")})
         Me.colUnitName.Visible = True
         Me.colUnitName.VisibleIndex = 1
         Me.colUnitName.Width = 150
