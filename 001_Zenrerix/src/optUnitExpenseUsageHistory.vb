@@ -171,15 +171,17 @@ Public Class optUnitExpenseUsageHistory
 
     Private Sub optUnitExpenseUsageHistory_FormClosing(sender As Object, e As FormClosingEventArgs) _
         Handles MyBase.FormClosing
-        If (Me.WindowState = FormWindowState.Maximized) Then
-            ' The value is stored under the current user's CompanyName key as "max" or as
-            ' "width*height", for example "1024*768".
-            Microsoft.Win32.Registry.CurrentUser.CreateSubKey(CompanyName).SetValue("optUnitExpenseUsageHistory", "max")
-        Else
-            Microsoft.Win32.Registry.CurrentUser.CreateSubKey(CompanyName).SetValue("optUnitExpenseUsageHistory", String.Format("{0}*{1}",
-                                                                                        Me.Width,
-                                                                                        Me.Height))
-        End If
+        Using regKey As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(CompanyName)
+            If (Me.WindowState = FormWindowState.Maximized) Then
+                ' The value is stored under the current user's CompanyName key as "max" or as
+                ' "width*height", for example "1024*768".
+                regKey.SetValue("optUnitExpenseUsageHistory", "max")
+            Else
+                regKey.SetValue("optUnitExpenseUsageHistory", String.Format("{0}*{1}",
+                                                                            Me.Width,
+                                                                            Me.Height))
+            End If
+        End Using
     End Sub
 
     Private Sub btnDelete_Click(sender As Object, e As EventArgs) Handles btnDelete.Click
