@@ -79,7 +79,7 @@ Public Class rptBedehiVahedha
             ' One detail row per grid row, in the grid's current order and find filter. Text
             ' columns take the display text so the report shows group names and owner captions as
             ' the grid does.
-            For i As Integer = 0 To grdviewResult.RowCount - 1
+            For i As Integer = 0 To grdviewResult.DataRowCount - 1
                 frm.Caption = "لطفا صبر کنید"
                 row = ds.Tables("DebitDetailsTable").NewRow()
                 row("گروه") = grdviewResult.GetRowCellDisplayText(i, colGroup)
@@ -196,10 +196,12 @@ Public Class rptBedehiVahedha
             Dim rk As RegistryKey
             rk = Registry.CurrentUser.CreateSubKey("Software\Zenrerix")
             rk.SetValue(FormSizeSettingKey, "max")
+            rk.Close()
         Else
             Dim rk As RegistryKey
             rk = Registry.CurrentUser.CreateSubKey("Software\Zenrerix")
             rk.SetValue(FormSizeSettingKey, String.Format("{0},{1}", Me.Width, Me.Height))
+            rk.Close()
         End If
     End Sub
 
@@ -260,8 +262,8 @@ Public Class rptBedehiVahedha
         End If
 
         PersianDatePickerFromDate.PersianText.Text = Database.GetMinimumTransactionDate(PersianDatePickerEndDate.PersianText.Text, LOC)
-        ' Substring needs at least 8 characters in the date text, or it throws.
-        PersianDatePickerFromDate.PersianText.Text = String.Format("{0}/01/01", PersianDatePickerFromDate.PersianText.Text.Substring(0, 8))
+        ' Substring needs at least 4 characters in the date text, or it throws.
+        PersianDatePickerFromDate.PersianText.Text = String.Format("{0}/01/01", PersianDatePickerFromDate.PersianText.Text.Substring(0, 4))
 
         ' From here on, check box changes come from the user and are saved.
         normailizingControls = False
@@ -336,7 +338,7 @@ Public Class rptBedehiVahedha
         ClearGrid()
     End Sub
 
-    Private Sub PersianDatePickerEndDate_DateChanged(sender As Object, e As EventArgs) Handles PersianDatePickerEndDate.DateChanged
+    Private Sub PersianDatePickerEndDate_DateChanged(sender As Object, e As EventArgs) Handles PersianDatePickerEndDate.DateChanged, PersianDatePickerFromDate.DateChanged
         ClearGrid()
     End Sub
 
@@ -344,7 +346,7 @@ Public Class rptBedehiVahedha
         ClearGrid()
     End Sub
 
-    Private Sub spnMoreThanOmraniDues_EditValueChanged(sender As Object, e As EventArgs) Handles spnMoreThanOmraniDues.EditValueChanged
+    Private Sub spnMoreThanOmraniDues_EditValueChanged(sender As Object, e As EventArgs) Handles spnMoreThanOmraniDues.EditValueChanged, spnMoreThanOtherDues.EditValueChanged
         ClearGrid()
     End Sub
 
