@@ -7,11 +7,15 @@ Public Class rptBedehkaran
     End Sub
     Private Sub rptBedehkaran_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         If Me.WindowState = FormWindowState.Maximized Then
-            Microsoft.Win32.Registry.CurrentUser.CreateSubKey("CurrentVersion\ApplicationSettings").SetValue("rptBedehkaran", "max")
+            Using key As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("CurrentVersion\ApplicationSettings")
+                key.SetValue("rptBedehkaran", "max")
+            End Using
         Else
             ' Stored as "width,height", for example "900,600"; a maximized window stores "max"
             ' instead.
-            Microsoft.Win32.Registry.CurrentUser.CreateSubKey("CurrentVersion\ApplicationSettings").SetValue("rptBedehkaran", String.Format("{0},{1}", Me.Width, Me.Height))
+            Using key As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("CurrentVersion\ApplicationSettings")
+                key.SetValue("rptBedehkaran", String.Format("{0},{1}", Me.Width, Me.Height))
+            End Using
         End If
     End Sub
     ''' <summary>
@@ -58,6 +62,7 @@ Public Class rptBedehkaran
             Dim optz As New optDaryafteVajh
             optz.preselectedPersonID = currentID
             Dim result As System.Windows.Forms.DialogResult = optz.ShowDialog()
+            optz.Dispose()
             ' Rebuilds whatever the dialog returned, since a payment changes the debts shown.
             CreateReport()
 
