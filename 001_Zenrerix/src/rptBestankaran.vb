@@ -41,10 +41,11 @@ Public Class rptBestankaran
             pay.preselectedPersonID = iPerson
 
             Dim result As DialogResult = pay.ShowDialog()
+            pay.Dispose()
             ' Reloads whatever the dialog result, so totals show any payment just recorded.
             LoadData()
         Catch ex As Exception
-
+            DevExpress.XtraEditors.XtraMessageBox.Show(ex.Message, ("خطا"), MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
 
     End Sub
@@ -58,10 +59,12 @@ Public Class rptBestankaran
             Dim regKey As Microsoft.Win32.RegistryKey
             regKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(RegAppKey)
             regKey.SetValue("rptBestankaran", "Maximized")
+            regKey.Close()
         Else
             Dim regKey As Microsoft.Win32.RegistryKey
             regKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(RegAppKey)
             regKey.SetValue("rptBestankaran", String.Format("Width={0}&Height={1}", Me.Width, Me.Height))
+            regKey.Close()
         End If
     End Sub
 
