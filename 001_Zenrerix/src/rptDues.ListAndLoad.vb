@@ -265,9 +265,13 @@ Partial Public Class rptDues
         If Me.WindowState = System.Windows.Forms.FormWindowState.Maximized Then
             ' Maximized stores only a marker, so the previous size stays in the registry;
             ' otherwise "width,height", e.g. "1024,768".
-            Microsoft.Win32.Registry.CurrentUser.CreateSubKey(FormRegKey).SetValue(RegKeyWindowState, SR.FormMaximized)
+            Using regKey As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(FormRegKey)
+                regKey.SetValue(RegKeyWindowState, SR.FormMaximized)
+            End Using
         Else
-            Microsoft.Win32.Registry.CurrentUser.CreateSubKey(FormRegKey).SetValue(RegKeyWindowState, String.Format("{0},{1}", Me.Width, Me.Height))
+            Using regKey As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(FormRegKey)
+                regKey.SetValue(RegKeyWindowState, String.Format("{0},{1}", Me.Width, Me.Height))
+            End Using
         End If
 
     End Sub
