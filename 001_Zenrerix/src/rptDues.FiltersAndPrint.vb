@@ -187,7 +187,7 @@ Partial Public Class rptDues
                 rptTitle += Language.PayStatus & cmbPayStatus.Text
             End If
             If cmbPaidPeriod.SelectedIndex = 6 Then
-                rptTitle += Language.DuesDate & PersianDatePickerPaidFrom.PersianText.Text & " " & Language.To & " " & PersianDatePickerPaidTo.PersianText.Text
+                rptTitle += Language.PaidDateText & PersianDatePickerPaidFrom.PersianText.Text & " " & Language.To & " " & PersianDatePickerPaidTo.PersianText.Text
             ElseIf cmbPaidPeriod.SelectedIndex < 6 Then
                 rptTitle &= Language.PaidDateText & cmbPaidPeriod.SelectedItem
             End If
