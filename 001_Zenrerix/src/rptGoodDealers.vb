@@ -254,7 +254,7 @@ Public Class rptGoodDealers
         Else
             PersianDatePickerFromDate.PersianText.Text = Database.GetMinimumTransactionDate(PersianDatePickerEndDate.PersianText.Text, gAboutSoftware)
             ' Requires the date text to be at least eight characters, or Substring throws.
-            PersianDatePickerFromDate.PersianText.Text = String.Format("01" & My.Resources.StrPersianDBDateSeperator & "{0}", PersianDatePickerFromDate.PersianText.Text.Substring(0, 8))
+            PersianDatePickerFromDate.PersianText.Text = String.Format("{0}01", PersianDatePickerFromDate.PersianText.Text.Substring(0, 8))
 
         End If
 
@@ -287,9 +287,13 @@ Public Class rptGoodDealers
         If Me.WindowState = FormWindowState.Maximized Then
             ' One registry value per form: either the maximized marker or the formatted width and
             ' height.
-            Registry.CurrentUser.CreateSubKey(My.Resources.StrSubKey).SetValue("rptGoodDealers", My.Resources.StrMaximized)
+            Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(My.Resources.StrSubKey)
+                key.SetValue("rptGoodDealers", My.Resources.StrMaximized)
+            End Using
         Else
-            Registry.CurrentUser.CreateSubKey(My.Resources.StrSubKey).SetValue("rptGoodDealers", String.Format(My.Resources.StrPositionSize, Me.Width, Me.Height))
+            Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(My.Resources.StrSubKey)
+                key.SetValue("rptGoodDealers", String.Format(My.Resources.StrPositionSize, Me.Width, Me.Height))
+            End Using
         End If
     End Sub
 
@@ -317,6 +321,7 @@ Public Class rptGoodDealers
 
     Private Sub btnSelectAllDuesTypes_Click(sender As System.Object, e As System.EventArgs) Handles btnSelectAllDuesTypes.Click
         ' Nodes holds only top-level nodes, so only the type nodes get checked.
+        trlsDuesKinds.UncheckAll()
         For i As Integer = 0 To trlsDuesKinds.Nodes.Count - 1
             If IsNothing(Me.trlsDuesKinds.Nodes(i).ParentNode) Then
                 Me.trlsDuesKinds.Nodes(i).Checked = True
@@ -396,8 +401,12 @@ Public Class rptGoodDealers
 
         If SaveFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
 
-            ' Exports the grid as currently shown, with its sorting and column visibility.
-            grdResult.ExportToXlsx(SaveFileDialog1.FileName)
+            Try
+                ' Exports the grid as currently shown, with its sorting and column visibility.
+                grdResult.ExportToXlsx(SaveFileDialog1.FileName)
+            Catch ex As Exception
+                XtraMessageBox.Show(String.Format(My.Resources.StrMessageWithSystemDescription, My.Resources.StrOperation, ex.Message), My.Resources.StrError, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            End Try
 
         End If
 
