@@ -28,7 +28,7 @@ Partial Public Class rptHazineh
         End If
 
 #Region "پر کردن دادههای گزارش"
-        Dim strPaidStatus As String = rptHazinehDataSetSub1Name
+        Dim strPaidStatus As String = ""
 
         ' Only statuses 1, 2, 3, 5 and 7 add a prefix text. Any other value, including 4, adds
         ' nothing here.
@@ -204,6 +204,10 @@ Partial Public Class rptHazineh
 
                 row(rptHazinehDataSetSub1ChequeDate) = GridView1.GetRowCellValue(selectedRows(i), rptHazinehDataSetSub1ChequeDate)
                 row(rptHazinehDataSetSub1ChequeNo) = GridView1.GetRowCellValue(selectedRows(i), rptHazinehDataSetSub1ChequeNo)
+
+                row(rptHazinehDataSetSub1InsertIModify) = GridView1.GetRowCellValue(selectedRows(i), rptHazinehDataSetSub1InsertIModify)
+
+                row(rptHazinehDataSetSub1CostKind) = GridView1.GetRowCellValue(selectedRows(i), rptHazinehDataSetSub1CostKind)
 
                 row(rptHazinehDataSetSub1CostFollowUp) = GridView1.GetRowCellValue(selectedRows(i), cNameOf.Id)
 
