@@ -238,9 +238,11 @@ Partial Public Class rptHazineh
         If Me.WindowState = System.Windows.Forms.FormWindowState.Maximized Then
             Dim rk As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\SAP\Settings")
             rk.SetValue("ReportWinState", "Maximized")
+            rk.Close()
         Else
             Dim rk As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\SAP\Settings")
             rk.SetValue("ReportWinState", String.Format("{0},{1}", Me.Width, Me.Height))
+            rk.Close()
         End If
     End Sub
     Private Sub cmbPaidStatus_SelectedIndexChanged(ByVal e As Object, ByVal o As System.EventArgs) Handles cmbPaidStatus.SelectedIndexChanged
