@@ -693,7 +693,7 @@ Partial Class rptHazineh
         Me.GridView1.Appearance.FooterPanel.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Near
         Me.GridView1.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.colExpValue, Me.colColumn7, Me.colColumn8, Me.colExpName, Me.colNotPaid, Me.colAmount, Me.colDate, Me.colColumn4, Me.colStartDate, Me.colEndDate, Me.colExpId, Me.colContractor, Me.colUsage, Me.colPaidDate, Me.colDatePay})
         Me.GridView1.GridControl = Me.grdResult
-        Me.GridView1.GroupSummary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridGroupSummaryItem(DevExpress.Data.SummaryItemType.Sum, "نوع_گروه", Me.colAmount, "")})
+        Me.GridView1.GroupSummary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridGroupSummaryItem(DevExpress.Data.SummaryItemType.Sum, "مبلغ", Me.colAmount, "")})
         Me.GridView1.Name = "GridView1"
         Me.GridView1.OptionsSelection.EnableAppearanceFocusedCell = False
         Me.GridView1.OptionsSelection.MultiSelectMode = DevExpress.XtraGrid.Views.Grid.GridMultiSelectMode.CheckBoxRowSelect
