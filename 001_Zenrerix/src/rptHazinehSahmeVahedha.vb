@@ -10,12 +10,14 @@ Public Class rptHazinehSahmeVahedha
 
     Private Sub rptHazinehSahmeVahedha_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         With Me
-            If .WindowState = FormWindowState.Maximized Then
-                ' A maximized window stores a fixed marker instead of its size.
-                Microsoft.Win32.Registry.CurrentUser.CreateSubKey(REGISTRYHomeKey).SetValue("rptHazinehSahmeVahedha", SHORTFORMc01)
-            Else
-                Microsoft.Win32.Registry.CurrentUser.CreateSubKey(REGISTRYHomeKey).SetValue("rptHazinehSahmeVahedha", String.Format(FORMc04, .Width, .Height))
-            End If
+            Using homeKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(REGISTRYHomeKey)
+                If .WindowState = FormWindowState.Maximized Then
+                    ' A maximized window stores a fixed marker instead of its size.
+                    homeKey.SetValue("rptHazinehSahmeVahedha", SHORTFORMc01)
+                Else
+                    homeKey.SetValue("rptHazinehSahmeVahedha", String.Format(FORMc04, .Width, .Height))
+                End If
+            End Using
         End With
     End Sub
 
