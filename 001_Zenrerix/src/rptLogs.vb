@@ -51,12 +51,12 @@ Public Class rptLogs
             Dim regkey As RegistryKey
             regkey = Registry.CurrentUser.CreateSubKey("Software\PelviRel")
             regkey.SetValue("rptLogs", String.Format("{0}x{1}", Me.Width, Me.Height))
-            regkey = Nothing
+            regkey.Close()
         Else
             Dim regkey As RegistryKey
             regkey = Registry.CurrentUser.CreateSubKey("Software\PelviRel")
             regkey.SetValue("rptLogs", "Maximized")
-            regkey = Nothing
+            regkey.Close()
 
         End If
     End Sub
