@@ -144,11 +144,13 @@ Partial Public Class rptMoshakhkhasatVahedha
     ''' Stores "max" when maximized, otherwise "width,height", for example "1024,768".
     ''' </summary>
     Private Sub jnx(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
-        If WindowState = FormWindowState.Maximized Then
-            Microsoft.Win32.Registry.CurrentUser.CreateSubKey("zenrerix").SetValue("rptMoshakhkhasatVahedha", "max")
-        Else
-            Microsoft.Win32.Registry.CurrentUser.CreateSubKey("zenrerix").SetValue("rptMoshakhkhasatVahedha", String.Format("{0},{1}", Width, Height))
-        End If
+        Using key = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("zenrerix")
+            If WindowState = FormWindowState.Maximized Then
+                key.SetValue("rptMoshakhkhasatVahedha", "max")
+            Else
+                key.SetValue("rptMoshakhkhasatVahedha", String.Format("{0},{1}", Width, Height))
+            End If
+        End Using
     End Sub
 
 
