@@ -152,6 +152,11 @@ Public Class rptPersonsSummary
             GridView1.OptionsView.ShowAutoFilterRow = False
         End If
         Dim res As String = GetSettingValue(SettingsRes.CustomerCreditShowCustomerDetails, ConstantVariables.CheckBoxUnCheckedText)
+        If res = "بله" Then
+            chkShowDetails.Checked = True
+        Else
+            chkShowDetails.Checked = False
+        End If
         res = GetSettingValue(SettingsRes.CustomerCreditShowOnlyDebitos, ConstantVariables.CheckBoxUnCheckedText)
         If res = "بله" Then
             chkOnlyDebitors.Checked = True
@@ -294,11 +299,13 @@ Public Class rptPersonsSummary
     ''' "1072,581".
     ''' </summary>
     Private Sub CustomerCredit_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
-        If Me.WindowState = FormWindowState.Maximized Then
-            Registry.CurrentUser.CreateSubKey(RegistrySettings).SetValue("frmPersonsSummary", (RegistryValueCase.Full))
-        Else
-            Registry.CurrentUser.CreateSubKey(RegistrySettings).SetValue("frmPersonsSummary", String.Format("{0},{1}", Me.Width, Me.Height))
-        End If
+        Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(RegistrySettings)
+            If Me.WindowState = FormWindowState.Maximized Then
+                key.SetValue("frmPersonsSummary", (RegistryValueCase.Full))
+            Else
+                key.SetValue("frmPersonsSummary", String.Format("{0},{1}", Me.Width, Me.Height))
+            End If
+        End Using
     End Sub
 
     Private Sub DropDownButtonPrint_Click(sender As Object, e As EventArgs) Handles DropDownButtonPrint.Click
