@@ -61,11 +61,13 @@ Public Class rptResidenceChanges
     ''' restored next session.
     ''' </summary>
     Private Sub rptResidenceChanges_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        If Me.WindowState = FormWindowState.Maximized Then
-            Microsoft.Win32.Registry.CurrentUser.CreateSubKey(rptResidenceChangesKey).SetValue("rptResidenceChanges", msgMaximized)
-        Else
-            Microsoft.Win32.Registry.CurrentUser.CreateSubKey(rptResidenceChangesKey).SetValue("rptResidenceChanges", String.Format(msgWidthHeight, Me.Width, Me.Height))
-        End If
+        Using key As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(rptResidenceChangesKey)
+            If Me.WindowState = FormWindowState.Maximized Then
+                key.SetValue("rptResidenceChanges", msgMaximized)
+            Else
+                key.SetValue("rptResidenceChanges", String.Format(msgWidthHeight, Me.Width, Me.Height))
+            End If
+        End Using
     End Sub
 
     Private Sub cmbStatus_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles cmbStatus.SelectedIndexChanged
