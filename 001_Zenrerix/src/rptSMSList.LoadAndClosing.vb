@@ -9,11 +9,15 @@ Partial Public Class rptSMSList
             ' A maximized window's Width and Height are the screen's size, so only a marker is
             ' stored and the restored size is left as last saved. CreateSubKey opens the key, or
             ' creates it on first run.
-            Registry.CurrentUser.CreateSubKey(REGISTRY_MAIN_KEY).SetValue(REGISTRY_SMSReport_FormSize, "maximized")
+            Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(REGISTRY_MAIN_KEY)
+                key.SetValue(REGISTRY_SMSReport_FormSize, "maximized")
+            End Using
         Else
             ' Stored as text such as "Width:800,Height:600"; code that restores the size has to
             ' parse exactly this format.
-            Registry.CurrentUser.CreateSubKey(REGISTRY_MAIN_KEY).SetValue(REGISTRY_SMSReport_FormSize, String.Format("Width:{0},Height:{1}", Me.Width, Me.Height))
+            Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(REGISTRY_MAIN_KEY)
+                key.SetValue(REGISTRY_SMSReport_FormSize, String.Format("Width:{0},Height:{1}", Me.Width, Me.Height))
+            End Using
         End If
     End Sub
 
