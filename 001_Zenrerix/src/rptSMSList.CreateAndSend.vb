@@ -445,8 +445,9 @@ Partial Public Class rptSMSList
     ''' </summary>
     Private Sub cmbSendMethod_ButtonClick(sender As Object, e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles cmbSendMethod.ButtonClick
         If e.Button.Index = 0 Then
-            Dim frmSMSSettings = New mngSMSSettings()
-            frmSMSSettings.ShowDialog()
+            Using frmSMSSettings = New mngSMSSettings()
+                frmSMSSettings.ShowDialog()
+            End Using
 
             If cmbSendMethod.SelectedIndex = 0 Then
                 Me.btnGetURL.Enabled = True
@@ -463,8 +464,9 @@ Partial Public Class rptSMSList
     ''' </summary>
     Private Sub slueMessageTemplates_ButtonClick(sender As Object, e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles slueMessageTemplates.ButtonClick
         If e.Button.Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Ellipsis Then
-            Dim frmSMSTemplatesConfig = New mngSMSTemplates()
-            Dim result = frmSMSTemplatesConfig.ShowDialog()
+            Using frmSMSTemplatesConfig = New mngSMSTemplates()
+                Dim result = frmSMSTemplatesConfig.ShowDialog()
+            End Using
             Call LoadTemplates()
         End If
     End Sub
