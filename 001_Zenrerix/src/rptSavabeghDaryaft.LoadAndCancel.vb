@@ -232,7 +232,7 @@ Partial Public Class rptSavabeghDaryaft
                 PersonSelector1.EditValue = preselectedperson
                 ' When the passed person differs from the default person, the period becomes index
                 ' 7. This overrides any month or range set just above.
-                If Me.currentPersonId <> preselectedperson Then cmbPeriod.SelectedIndex = 7
+                If String.IsNullOrEmpty(CStr(Me.currentPersonId)) OrElse Me.currentPersonId <> preselectedperson Then cmbPeriod.SelectedIndex = 7
             End If
 
             ' lac is cleared before the explicit list refresh, so that refresh is the only
