@@ -170,11 +170,13 @@ Partial Public Class rptSavabeghDaryaft
             oHKCU = Microsoft.Win32.Registry.CurrentUser
             oHKCU = oHKCU.CreateSubKey(trans.max)
             oHKCU.SetValue(trans.lay, trans.jid)
+            oHKCU.Close()
         Else
             Dim oHKCU As Microsoft.Win32.RegistryKey
             oHKCU = Microsoft.Win32.Registry.CurrentUser
             oHKCU = oHKCU.CreateSubKey(trans.max)
             oHKCU.SetValue(trans.lay, String.Format(trans.mcf, Me.Width, Me.Height))
+            oHKCU.Close()
         End If
     End Sub
 
