@@ -261,9 +261,13 @@ Public Class rptTarakoneshSummary
         If Me.WindowState = FormWindowState.Maximized Then
             ' Stores either the maximized marker or the formatted width and height under the
             ' current user's key.
-            Microsoft.Win32.Registry.CurrentUser.CreateSubKey(msgFormWidthHeigh).SetValue(msgformSize, msgformSizeMaximized)
+            Using sizeKey As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(msgFormWidthHeigh)
+                sizeKey.SetValue(msgformSize, msgformSizeMaximized)
+            End Using
         Else
-            Microsoft.Win32.Registry.CurrentUser.CreateSubKey(msgFormWidthHeigh).SetValue(msgformSize, String.Format(msgformSizeidthHeigh, Me.Width, Me.Height))
+            Using sizeKey As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(msgFormWidthHeigh)
+                sizeKey.SetValue(msgformSize, String.Format(msgformSizeidthHeigh, Me.Width, Me.Height))
+            End Using
         End If
     End Sub
 
