@@ -252,11 +252,13 @@ Partial Public Class rptTarazMali
     ''' "1024*768".
     ''' </summary>
     Private Sub rptTarazMali_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        If Me.WindowState = FormWindowState.Maximized Then
-            Registry.CurrentUser.CreateSubKey(KeyEssentials.WhereToStore).SetValue(KeyEssentials.WindowState, KeyEssentials.WindowStateMaximized)
-        Else
-            Registry.CurrentUser.CreateSubKey(KeyEssentials.WhereToStore).SetValue(KeyEssentials.WindowState, String.Format("{0}*{1}", Me.Width, Me.Height))
-        End If
+        Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(KeyEssentials.WhereToStore)
+            If Me.WindowState = FormWindowState.Maximized Then
+                key.SetValue(KeyEssentials.WindowState, KeyEssentials.WindowStateMaximized)
+            Else
+                key.SetValue(KeyEssentials.WindowState, String.Format("{0}*{1}", Me.Width, Me.Height))
+            End If
+        End Using
 
     End Sub
 
