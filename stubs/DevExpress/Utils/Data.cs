@@ -37,11 +37,16 @@ namespace DevExpress.Data
         public object Row { get; private set; }
     }
 
+    public class RowDeletedEventArgs : EventArgs
+    {
+    }
+
     public class SelectionChangedEventArgs : EventArgs
     {
     }
 
     public delegate void CustomSummaryEventHandler(object sender, CustomSummaryEventArgs e);
     public delegate void RowDeletingEventHandler(object sender, RowDeletingEventArgs e);
+    public delegate void RowDeletedEventHandler(object sender, RowDeletedEventArgs e);
     public delegate void SelectionChangedEventHandler(object sender, SelectionChangedEventArgs e);
 }

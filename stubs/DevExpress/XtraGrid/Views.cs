@@ -82,6 +82,7 @@ namespace DevExpress.XtraGrid.Views.Base
         public event RowObjectEventHandler RowUpdated;
         public event InitNewRowEventHandler InitNewRow;
         public event RowDeletingEventHandler RowDeleting;
+        public event RowDeletedEventHandler RowDeleted;
         public event SelectionChangedEventHandler SelectionChanged;
         public event CancelEventHandler ShowingEditor;
         public event BaseContainerValidateEditorEventHandler ValidatingEditor;
@@ -119,6 +120,8 @@ namespace DevExpress.XtraGrid.Views.Base
         // ---- rows and cells ----
 
         public int RowCount { get { return List.Count; } }
+        /// <summary>The number of data rows, which here are all the rows: no group row takes a handle.</summary>
+        public int DataRowCount { get { return RowCount; } }
         public bool IsDataRow(int rowHandle) { return rowHandle >= 0 && rowHandle < RowCount; }
         /// <summary>The handle of the row at a visible index (the same number here).</summary>
         public int GetRowHandle(int visibleIndex) { return visibleIndex; }
@@ -311,7 +314,7 @@ namespace DevExpress.XtraGrid.Views.Base
             GridControl.RefreshRow(editedRow);
         }
 
-        /// <summary>Deletes a row unless a RowDeleting handler cancels.</summary>
+        /// <summary>Deletes a row unless a RowDeleting handler cancels, then raises RowDeleted.</summary>
         public void DeleteRow(int rowHandle)
         {
             object row = Row(rowHandle);
@@ -323,6 +326,7 @@ namespace DevExpress.XtraGrid.Views.Base
             var view = row as DataRowView;
             if (view != null) view.Delete();
             else GridControl.Source.RemoveAt(rowHandle);
+            RowDeleted?.Invoke(this, new RowDeletedEventArgs());
         }
 
         public void SetColumnError(GridColumn column, string errorText)

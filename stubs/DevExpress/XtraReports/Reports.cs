@@ -107,9 +107,12 @@ namespace DevExpress.XtraReports.UI
         }
     }
 
-    public class ReportPrintTool
+    public class ReportPrintTool : IDisposable
     {
         public ReportPrintTool(XtraReport report) { Report = report; }
+
+        // Each preview and print dialog is released as it closes, so the tool itself holds nothing.
+        public void Dispose() { }
 
         public XtraReport Report { get; }
 
