@@ -66,6 +66,24 @@ Public Class SetupTests
         Assert.Equal(0L, Database.Scalar("SELECT (SELECT COUNT(*) FROM VirtualAccountForDuesTypeAndKind) + (SELECT COUNT(*) FROM VirtualAccountForCostTypeAndKind)"))
     End Sub
 
+    ' J29: a saved kind that the tree no longer lists leaves the account's other kinds checked.
+    <Fact>
+    Public Sub VirtualAccountKeepsItsOtherKindsWhenASavedKindIsNoLongerListed()
+        Dim id As Integer = VirtualAccounts.CreateVirtualAccount(New VirtualAccount With {.Title = "Fund", .Active = True}, 1, Cs)
+        Dim gone As Integer = Database.Insert("INSERT INTO DuesKind (Title, DuesTypeID) VALUES ('Old', 1)")
+        Dim kept As Integer = Database.Insert("INSERT INTO DuesKind (Title, DuesTypeID) VALUES ('Fee', 1)")
+        Using form As mngVirtualAccountDuesKinds = Opened(Of mngVirtualAccountDuesKinds)(Sub(f) f.VirtualAccountId = id)
+            For Each kind As Integer In {gone, kept}
+                Part(Of DevExpress.XtraTreeList.TreeList)(form, "trlsDuesOfVirtualAccount").FindNodeByFieldValue("DuesKindId", kind).Checked = True
+            Next
+            Assert.Equal(0, Click(form, "btnSave"))
+        End Using
+        Database.Scalar("UPDATE DuesKind SET DuesTypeID = 6 WHERE Id = ?", gone)
+        Using form As mngVirtualAccountDuesKinds = Opened(Of mngVirtualAccountDuesKinds)(Sub(f) f.VirtualAccountId = id)
+            Assert.True(Part(Of DevExpress.XtraTreeList.TreeList)(form, "trlsDuesOfVirtualAccount").FindNodeByFieldValue("DuesKindId", kept).Checked)
+        End Using
+    End Sub
+
     ' J20: a type of the group's, the persons' and the units' assets.
     <Fact>
     Public Sub AssetTypesOfEachKindAreSaved()
@@ -249,6 +267,20 @@ Public Class SetupTests
             Assert.Equal(0, Click(form, "btnSaveChanges"))
         End Using
         Assert.Equal(1.5, Database.Scalar("SELECT StageValue FROM CoefficientStage WHERE GroupID = 1 AND StageNO = 2"))
+    End Sub
+
+    ' J13: a repeated stage is refused; once corrected, the save sends only what is not stored yet.
+    <Fact>
+    Public Sub FloorCoefficientsAreSavedAgainAfterARefusedStage()
+        Using form As mngZaribTabaghat = Opened(Of mngZaribTabaghat)()
+            Part(Of GroupSelector)(form, "GroupSelector1").EditValue = 1
+            Rows(form, "grdZaribTabaghat").Rows.Add(2, 1.5, 1)
+            Dim repeated As DataRow = Rows(form, "grdZaribTabaghat").Rows.Add(2, 1.8, 1)
+            Assert.Equal(1, Click(form, "btnSaveChanges"))
+            repeated("StageNo") = 3
+            Assert.Equal(0, Click(form, "btnSaveChanges"))
+        End Using
+        Assert.Equal(1.8, Database.Scalar("SELECT StageValue FROM CoefficientStage WHERE GroupID = 1 AND StageNO = 3"))
     End Sub
 
     ' J14: the complex's charge formula; the winter charge renames the monthly charge's kind.
