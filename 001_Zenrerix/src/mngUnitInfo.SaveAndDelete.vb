@@ -410,15 +410,17 @@ Partial Public Class mngUnitInfo
             End Select
         End If
         ' The window size is written even when closing was cancelled above.
-        If Me.WindowState = FormWindowState.Maximized Then
-            ' A maximized window stores only the maximized marker, not a size.
-            Microsoft.Win32.Registry.CurrentUser.CreateSubKey(R.i.key_frm_GeoDivision_Registry).SetValue(R.i.str_4_MainFrmWindowState, R.i.str_4_WindowStateIsMaxsized)
-        Else
+        Using key As RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(R.i.key_frm_GeoDivision_Registry)
+            If Me.WindowState = FormWindowState.Maximized Then
+                ' A maximized window stores only the maximized marker, not a size.
+                key.SetValue(R.i.str_4_MainFrmWindowState, R.i.str_4_WindowStateIsMaxsized)
+            Else
 
-            ' The value is the width and height put into the resource format string.
-            Microsoft.Win32.Registry.CurrentUser.CreateSubKey(R.i.key_frm_GeoDivision_Registry).SetValue(R.i.str_4_MainFrmWindowState, String.Format(R.i.str_4_WindowStateDescribeWidthHeight, Me.Width, Me.Height))
+                ' The value is the width and height put into the resource format string.
+                key.SetValue(R.i.str_4_MainFrmWindowState, String.Format(R.i.str_4_WindowStateDescribeWidthHeight, Me.Width, Me.Height))
 
-        End If
+            End If
+        End Using
     End Sub
 
     Private Sub xLoadSepcials()
