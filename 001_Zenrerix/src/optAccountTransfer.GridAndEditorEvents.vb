@@ -118,7 +118,9 @@ Partial Public Class optAccountTransfer
     ''' </summary>
     Private Sub optAccountTransfer_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles Me.FormClosing
         Dim size As String = If(WindowState = FormWindowState.Normal, Width & "-" & Height, "")
-        Registry.CurrentUser.CreateSubKey(My.Application.Info.CompanyName & "\" & My.Application.Info.ProductName).SetValue(My.Application.Info.ProductName & "-Form-" & Name & "-Settings", size)
+        Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(My.Application.Info.CompanyName & "\" & My.Application.Info.ProductName)
+            key.SetValue(My.Application.Info.ProductName & "-Form-" & Name & "-Settings", size)
+        End Using
     End Sub
 
 End Class
