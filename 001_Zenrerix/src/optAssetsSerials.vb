@@ -47,11 +47,13 @@ Public Class optAssetsSerials   ' این صفحه برای ویرایش گروه
     ''' form. For example, an 800 by 600 window stores "Width: 800,Height: 600, WindowState:Normal".
     ''' </summary>
     Private Sub frmAssets_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
-        If Me.WindowState = FormWindowState.Maximized Then
-            Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\" & Application.ProductName).SetValue("optAssetsSerials", "WindowState: Maximized")
-        Else
-            Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\" & Application.ProductName).SetValue("optAssetsSerials", String.Format("Width: {0},Height: {1}, WindowState:Normal", Me.Width, Me.Height))
-        End If
+        Using key As RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\" & Application.ProductName)
+            If Me.WindowState = FormWindowState.Maximized Then
+                key.SetValue("optAssetsSerials", "WindowState: Maximized")
+            Else
+                key.SetValue("optAssetsSerials", String.Format("Width: {0},Height: {1}, WindowState:Normal", Me.Width, Me.Height))
+            End If
+        End Using
     End Sub
 
     Private Sub btnAcceptChanges_Click(sender As Object, e As EventArgs) Handles btnAcceptChanges.Click
