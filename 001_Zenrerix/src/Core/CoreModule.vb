@@ -19,14 +19,18 @@ Namespace Core
         ''' is stored; the caller then stores and applies defaultValue.
         ''' </summary>
         Public Function hclpillld(ByVal key As String, ByVal defaultValue As String) As String
-            Return CStr(Registry.CurrentUser.CreateSubKey("Zenrerix").GetValue(key))
+            Using store As RegistryKey = Registry.CurrentUser.CreateSubKey("Zenrerix")
+                Return CStr(store.GetValue(key))
+            End Using
         End Function
 
         ''' <summary>
         ''' Stores a setting of the user interface read by hclpillld.
         ''' </summary>
         Public Sub hcaksplollldddd(ByVal key As String, ByVal value As String)
-            Registry.CurrentUser.CreateSubKey("Zenrerix").SetValue(key, value)
+            Using store As RegistryKey = Registry.CurrentUser.CreateSubKey("Zenrerix")
+                store.SetValue(key, value)
+            End Using
         End Sub
 
         ''' <summary>
