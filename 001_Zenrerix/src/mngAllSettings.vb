@@ -93,13 +93,15 @@ Public Class mngAllSettings
         End If
 
         ' Store the form state
-        If Me.WindowState = FormWindowState.Maximized Then
-            ' This runs even when the close was cancelled. A normal window is stored as
-            ' "W800,H600" for an 800×600 size.
-            Microsoft.Win32.Registry.CurrentUser.CreateSubKey(RegisterySoftware).SetValue("mngAllSettings", "Maximized")
-        Else
-            Microsoft.Win32.Registry.CurrentUser.CreateSubKey(RegisterySoftware).SetValue("mngAllSettings", String.Format("W{0},H{1}", Me.Width, Me.Height))
-        End If
+        Using key As RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(RegisterySoftware)
+            If Me.WindowState = FormWindowState.Maximized Then
+                ' This runs even when the close was cancelled. A normal window is stored as
+                ' "W800,H600" for an 800×600 size.
+                key.SetValue("mngAllSettings", "Maximized")
+            Else
+                key.SetValue("mngAllSettings", String.Format("W{0},H{1}", Me.Width, Me.Height))
+            End If
+        End Using
     End Sub
 
 
