@@ -44,6 +44,7 @@ Public Class mngEncouragementProfiles
                     LoadData()
                     grdviewEncouragementProfile.FocusedRowHandle = lastRowIndex
                 End If
+                frm.Dispose()
             End If
 
         Catch ex As Exception
@@ -62,6 +63,7 @@ Public Class mngEncouragementProfiles
             If (frm.ShowDialog() = System.Windows.Forms.DialogResult.Yes) Then
                 LoadData()
             End If
+            frm.Dispose()
         Catch ex As Exception
             Dim result As DialogResult = XtraMessageBox.Show(String.Format("اشکال در برنامه:{0}{1}", vbCrLf, ex.Message), _
                                                              "خطا در برنامه", _
@@ -111,6 +113,7 @@ Public Class mngEncouragementProfiles
                 Dim frm As New mngEncouragementProfileDuesKinds
                 frm.EncouragementProfileId = encouragementProfileId
                 Dim result As DialogResult = frm.ShowDialog()
+                frm.Dispose()
                 ' The handler is called by hand with Nothing arguments to refresh the details and
                 ' related list after the assignment dialog closes, whatever result it returned.
                 ' The handler never reads sender or e.
