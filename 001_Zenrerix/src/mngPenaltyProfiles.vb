@@ -76,6 +76,7 @@ Public Class mngPenaltyProfiles
                     LoadData()
                     grdviewPenaltyProfiles.FocusedRowHandle = rowHandle
                 End If
+                penaltyEdit.Dispose()
             End If
         Catch ex As Exception
             Dim result As DialogResult = XtraMessageBox.Show(String.Format(MyMessages.LoadingDataError, MyMessages.PenaltyProfile, ex.Message), MyMessages.Err, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
@@ -126,6 +127,7 @@ Public Class mngPenaltyProfiles
             If mngPenaltyProfileEdit.ShowDialog = DialogResult.Yes Then
                 LoadData()
             End If
+            mngPenaltyProfileEdit.Dispose()
         Catch ex As Exception
             Dim result As DialogResult = XtraMessageBox.Show(String.Format(MyMessages.LoadingDataError, MyMessages.PenaltyProfile, ex.Message), MyMessages.Err, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
@@ -166,6 +168,7 @@ Public Class mngPenaltyProfiles
                 Dim mngPenaltyProfileDuesKinds As New mngPenaltyProfileDuesKinds
                 mngPenaltyProfileDuesKinds.PenaltyProfileId = MypenaltyProfileId
                 Dim ii As DialogResult = mngPenaltyProfileDuesKinds.ShowDialog
+                mngPenaltyProfileDuesKinds.Dispose()
 
                 ' Calls the handler directly to rebuild the details and links panel. It ignores
                 ' the dialog result because links may have changed either way. The handler does
