@@ -206,6 +206,7 @@ Partial Public Class mngSMSSettings
                 If frmSMSEditor.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
                     MemoExEditSMSTextAfterInsertingDuesDevidedByParams.Text = frmSMSEditor.SMSText
                 End If
+                frmSMSEditor.Dispose()
             End If
         Catch ex As Exception
             DevExpress.XtraEditors.XtraMessageBox.Show(String.Format(AppStrings.GetString(1811), AppStrings.GetString(1922), ex.Message), AppStrings.GetString(1927), MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
@@ -222,6 +223,7 @@ Partial Public Class mngSMSSettings
                 If frmSMSEditor.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
                     MemoExEditSMSTextAfterInsertingDuesDevidedByUsage.Text = frmSMSEditor.SMSText
                 End If
+                frmSMSEditor.Dispose()
             End If
         Catch ex As Exception
             XtraMessageBox.Show(String.Format(AppStrings.GetString(1811), AppStrings.GetString(1922), ex.Message), AppStrings.GetString(1927), MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
@@ -256,6 +258,7 @@ Partial Public Class mngSMSSettings
                 If frmSMSEditor.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
                     MemoExEditSMSTextAfterInsertingManualDues.Text = frmSMSEditor.SMSText
                 End If
+                frmSMSEditor.Dispose()
             End If
         Catch ex As Exception
             DevExpress.XtraEditors.XtraMessageBox.Show(String.Format(AppStrings.GetString(1811), AppStrings.GetString(1922), ex.Message), AppStrings.GetString(1927), MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
@@ -272,6 +275,7 @@ Partial Public Class mngSMSSettings
                 If frmSMSEditor.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
                     MemoExEditSMSTextAfterInsertingDuesFromExcel.Text = frmSMSEditor.SMSText
                 End If
+                frmSMSEditor.Dispose()
             End If
         Catch ex As Exception
             DevExpress.XtraEditors.XtraMessageBox.Show(String.Format(AppStrings.GetString(1811), AppStrings.GetString(1922), ex.Message), AppStrings.GetString(1927), MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
@@ -288,6 +292,7 @@ Partial Public Class mngSMSSettings
                 If frmSMSEditor.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
                     MemoExEditSMSTextAfterInsertingRecurringDues.Text = frmSMSEditor.SMSText
                 End If
+                frmSMSEditor.Dispose()
             End If
         Catch ex As Exception
             DevExpress.XtraEditors.XtraMessageBox.Show(String.Format(AppStrings.GetString(1811), AppStrings.GetString(1922), ex.Message), AppStrings.GetString(1927), MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
@@ -303,6 +308,7 @@ Partial Public Class mngSMSSettings
                 If frmSMSEditor.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
                     MemoExEditSMSTextAfterInsertingPenalties.Text = frmSMSEditor.SMSText
                 End If
+                frmSMSEditor.Dispose()
             End If
         Catch ex As Exception
             DevExpress.XtraEditors.XtraMessageBox.Show(String.Format(AppStrings.GetString(1811), AppStrings.GetString(1922), ex.Message), AppStrings.GetString(1927), MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
