@@ -310,6 +310,7 @@ Partial Public Class mngSMSSettings
                 If frmSMSTextEditor.ShowDialog = System.Windows.Forms.DialogResult.OK Then
                     MemoExEditSMSTextRecMoney.Text = frmSMSTextEditor.SMSText
                 End If
+                frmSMSTextEditor.Dispose()
             End If
         Catch ex As Exception
 
@@ -337,6 +338,7 @@ Partial Public Class mngSMSSettings
                 If frmSMSTextEditor.ShowDialog = System.Windows.Forms.DialogResult.OK Then
                     MemoExEditSMSTextAddOwner.Text = frmSMSTextEditor.SMSText
                 End If
+                frmSMSTextEditor.Dispose()
             End If
         Catch ex As Exception
             Dim result As System.Windows.Forms.DialogResult = _
@@ -369,6 +371,7 @@ Partial Public Class mngSMSSettings
                 If frmSMSTextEditor.ShowDialog = System.Windows.Forms.DialogResult.OK Then
                     MemoExEditSMSTextAddTenant.Text = frmSMSTextEditor.SMSText
                 End If
+                frmSMSTextEditor.Dispose()
             End If
         Catch ex As Exception
             DevExpress.XtraEditors.XtraMessageBox.Show( _
@@ -397,6 +400,7 @@ Partial Public Class mngSMSSettings
                 If frmSMSTextEditor.ShowDialog = System.Windows.Forms.DialogResult.OK Then
                     MemoExEditSMSTextAfterInsertingMonthlyCharge.Text = frmSMSTextEditor.SMSText
                 End If
+                frmSMSTextEditor.Dispose()
             End If
         Catch ex As Exception
 
