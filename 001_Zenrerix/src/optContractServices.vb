@@ -136,11 +136,13 @@ Public Class optContractServices
     Private Sub optContractServices_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         ' Stored under HKCU\Zenrerix 10 as "Maximized" or "width,height", for example "1048,574".
         ' This runs before the save prompt, so the size is written even if closing is cancelled.
-        If Me.WindowState = FormWindowState.Maximized Then
-            Registry.CurrentUser.CreateSubKey("Zenrerix 10").SetValue("optContractServices", "Maximized")
-        Else
-            Registry.CurrentUser.CreateSubKey("Zenrerix 10").SetValue("optContractServices", String.Format("{0},{1}", Me.Width, Me.Height))
-        End If
+        Using key As RegistryKey = Registry.CurrentUser.CreateSubKey("Zenrerix 10")
+            If Me.WindowState = FormWindowState.Maximized Then
+                key.SetValue("optContractServices", "Maximized")
+            Else
+                key.SetValue("optContractServices", String.Format("{0},{1}", Me.Width, Me.Height))
+            End If
+        End Using
         If Not IsNessecaryForSave Then
             Exit Sub
         End If
