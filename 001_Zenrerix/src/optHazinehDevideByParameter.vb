@@ -352,6 +352,7 @@ Public Class optHazinehDevideByParameter
             expl.selectedgroup = CostEntityDivision.GroupId
             expl.CostKindId = explanationselectedid
             Dim rslt2 As DialogResult = expl.ShowDialog
+            expl.Dispose()
             DoCalc()
         End If
 
@@ -530,13 +531,15 @@ Public Class optHazinehDevideByParameter
 
     Private Sub optHazinehDevideByParameter_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         'Save Window Dimension
-        If WindowState = FormWindowState.Maximized Then
-            ' Stored per user under the form's name. A maximized window saves a marker, and any
-            ' other state saves width and height through the format string.
-            Registry.CurrentUser.CreateSubKey(My.Resources.RegKey_optHazinehDevideByParameter_Save).SetValue("optHazinehDevideByParameter", NameOf(My.Resources.RegKey_optHazinehDevideByParameter_Save_Maximize))
-        Else
-            Registry.CurrentUser.CreateSubKey(My.Resources.RegKey_optHazinehDevideByParameter_Save).SetValue("optHazinehDevideByParameter", String.Format(My.Resources.RegKey_optHazinehDevideByParameter_Save_Width_Height_Format, Me.Width, Me.Height))
-        End If
+        Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(My.Resources.RegKey_optHazinehDevideByParameter_Save)
+            If WindowState = FormWindowState.Maximized Then
+                ' Stored per user under the form's name. A maximized window saves a marker, and any
+                ' other state saves width and height through the format string.
+                key.SetValue("optHazinehDevideByParameter", NameOf(My.Resources.RegKey_optHazinehDevideByParameter_Save_Maximize))
+            Else
+                key.SetValue("optHazinehDevideByParameter", String.Format(My.Resources.RegKey_optHazinehDevideByParameter_Save_Width_Height_Format, Me.Width, Me.Height))
+            End If
+        End Using
 
     End Sub
 End Class
