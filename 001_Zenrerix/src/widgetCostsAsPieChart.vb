@@ -279,7 +279,10 @@ Public Class widgetCostsAsPieChart
                 Dim rpt = New rptHazineh
                 ' CreateSubKey creates the key if it is missing. A missing value comes back as
                 ' Nothing, which VB compares equal to "", so the size is left as default.
-                Dim reportsize As String = CType(Registry.CurrentUser.CreateSubKey("Zenrerix").GetValue("rptHazineh"), String)
+                Dim reportsize As String
+                Using key As RegistryKey = Registry.CurrentUser.CreateSubKey("Zenrerix")
+                    reportsize = CType(key.GetValue("rptHazineh"), String)
+                End Using
                 If reportsize <> "Maximize" And reportsize <> "" Then
                     rpt.WindowState = FormWindowState.Normal
                     ' The stored value is "width;height". For example, "800;600" gives a width of
@@ -331,6 +334,7 @@ Public Class widgetCostsAsPieChart
                 rpt.payStatus = PayStatus.WaitingForPay
                 rpt.SearchAtLoad = True
                 rpt.ShowDialog()
+                rpt.Dispose()
             End If
         End If
     End Sub
@@ -339,13 +343,17 @@ Public Class widgetCostsAsPieChart
         Dim rpt = New widgetCostsAsPieChartPrint
         ' This uses the same "width;height" registry format as the report above, under its own
         ' value name.
-        Dim reportsize As String = CType(Registry.CurrentUser.CreateSubKey("Zenrerix").GetValue("widgetCostsAsPieChart"), String)
+        Dim reportsize As String
+        Using key As RegistryKey = Registry.CurrentUser.CreateSubKey("Zenrerix")
+            reportsize = CType(key.GetValue("widgetCostsAsPieChart"), String)
+        End Using
         If reportsize <> "Maximize" And reportsize <> "" Then
             rpt.WindowState = FormWindowState.Normal
             rpt.Width = reportsize.Substring(0, reportsize.IndexOf(";"))
             rpt.Height = reportsize.Substring(reportsize.IndexOf(";") + 1)
         End If
         rpt.ShowDialog()
+        rpt.Dispose()
     End Sub
 
     Private Sub btnChangeType_Click(sender As System.Object, e As System.EventArgs) Handles btnChangeType.Click
