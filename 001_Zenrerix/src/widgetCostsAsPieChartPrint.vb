@@ -7,14 +7,16 @@ Public Class widgetCostsAsPieChartPrint
 #Region " Form closing data persist "
 
     Private Sub closing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
-        If WindowState = FormWindowState.Maximized Then
-            ' One value, where the chart's expand button reads it, holds either "Maximize" or a size
-            ' string such as "1064;649".
-            Registry.CurrentUser.CreateSubKey("Zenrerix").SetValue("widgetCostsAsPieChart", ("Maximize"))
-        Else
-            ' Width and Height give the outer form size, not ClientSize.
-            Registry.CurrentUser.CreateSubKey("Zenrerix").SetValue("widgetCostsAsPieChart", (String.Format("{0};{1}", Width, Height)))
-        End If
+        Using key As RegistryKey = Registry.CurrentUser.CreateSubKey("Zenrerix")
+            If WindowState = FormWindowState.Maximized Then
+                ' One value, where the chart's expand button reads it, holds either "Maximize" or a size
+                ' string such as "1064;649".
+                key.SetValue("widgetCostsAsPieChart", ("Maximize"))
+            Else
+                ' Width and Height give the outer form size, not ClientSize.
+                key.SetValue("widgetCostsAsPieChart", (String.Format("{0};{1}", Width, Height)))
+            End If
+        End Using
     End Sub
 
     Private Sub formLoad(sender As Object, e As EventArgs) Handles Me.Load
