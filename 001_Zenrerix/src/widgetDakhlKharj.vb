@@ -316,7 +316,9 @@ Public Class widgetDakhlKharj
                 Dim size As String
                 ' The stored size has the form "width~height". A missing value reads as Nothing,
                 ' which equals "" in VB, so the form keeps its default state.
-                size = Registry.CurrentUser.CreateSubKey("AppSettings").GetValue("sizeoflistform")
+                Using key As RegistryKey = Registry.CurrentUser.CreateSubKey("AppSettings")
+                    size = key.GetValue("sizeoflistform")
+                End Using
                 If Not size = "Maximum" And Not size = "" Then
                     rh.WindowState = FormWindowState.Normal
                     rh.Width = size.Substring(0, size.IndexOf("~"))
@@ -337,10 +339,13 @@ Public Class widgetDakhlKharj
                 rh.payStatus = Zenrerix.Core.PayStatus.Paid
                 rh.SearchAtLoad = True
                 rh.ShowDialog()
+                rh.Dispose()
             ElseIf bar = "درآمد" Then
                 Dim rh As New rptSavabeghDaryaft
                 Dim size As String
-                size = Registry.CurrentUser.CreateSubKey("AppSettings").GetValue("sizeofsavabegh")
+                Using key As RegistryKey = Registry.CurrentUser.CreateSubKey("AppSettings")
+                    size = key.GetValue("sizeofsavabegh")
+                End Using
                 If Not size = "Maximum" And Not size = "" Then
                     rh.WindowState = FormWindowState.Normal
                     rh.Width = size.Substring(0, size.IndexOf("~"))
@@ -350,6 +355,7 @@ Public Class widgetDakhlKharj
                 rh.month = pointArgument
                 rh.SearchAtLoad = True
                 Dim res As DialogResult = rh.ShowDialog()
+                rh.Dispose()
             End If
         End If
     End Sub
@@ -357,13 +363,16 @@ Public Class widgetDakhlKharj
     Private Sub btnExpand_Click(sender As Object, e As EventArgs) Handles btnExpand.Click
         Dim rh As New widgetDakhlKharjPrint
         Dim size As String
-        size = Registry.CurrentUser.CreateSubKey("AppSettings").GetValue("sizeOfPrintPreviewDakhlKharjChart")
+        Using key As RegistryKey = Registry.CurrentUser.CreateSubKey("AppSettings")
+            size = key.GetValue("sizeOfPrintPreviewDakhlKharjChart")
+        End Using
         If Not size = "Maximum" And Not size = "" Then
             rh.WindowState = FormWindowState.Normal
             rh.Width = size.Substring(0, size.IndexOf("~"))
             rh.Height = size.Substring(size.IndexOf("~") + 1)
         End If
         rh.ShowDialog()
+        rh.Dispose()
     End Sub
 
     Private Sub chkShowLegend_CheckedChanged(sender As Object, e As EventArgs) Handles chkShowLegend.CheckedChanged
