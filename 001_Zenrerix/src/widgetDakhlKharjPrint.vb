@@ -11,12 +11,14 @@ Public Class widgetDakhlKharjPrint
 
     Private Sub widgetDakhlKharjPrint_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         ' When maximized, "Maximum" replaces the stored size.
-        If Not (Me.WindowState = FormWindowState.Maximized) Then
-            ' Saved as width and height joined by "~", e.g. "1060~649", where the chart's expand
-            ' button reads it.
-            Registry.CurrentUser.CreateSubKey("AppSettings").SetValue("sizeOfPrintPreviewDakhlKharjChart", String.Format("{0}~{1}", Me.Width, Me.Height))
-        Else
-            Registry.CurrentUser.CreateSubKey("AppSettings").SetValue("sizeOfPrintPreviewDakhlKharjChart", "Maximum")
-        End If
+        Using key As RegistryKey = Registry.CurrentUser.CreateSubKey("AppSettings")
+            If Not (Me.WindowState = FormWindowState.Maximized) Then
+                ' Saved as width and height joined by "~", e.g. "1060~649", where the chart's expand
+                ' button reads it.
+                key.SetValue("sizeOfPrintPreviewDakhlKharjChart", String.Format("{0}~{1}", Me.Width, Me.Height))
+            Else
+                key.SetValue("sizeOfPrintPreviewDakhlKharjChart", "Maximum")
+            End If
+        End Using
     End Sub
 End Class
