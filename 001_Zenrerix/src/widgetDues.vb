@@ -277,7 +277,10 @@ Public Class widgetDues
         ' CreateSubKey opens the key and creates it if absent. A missing value comes back as
         ' Nothing, which VB compares equal to "", so the default size is kept. A saved value is
         ' width, splitter, height; e.g. 1024, splitter, 768 gives a 1024×768 window.
-        Dim getFrmDimension As String = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(gAppRegPath).GetValue(gRegKeyFrmDuesChartPrint)
+        Dim getFrmDimension As String
+        Using key As RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(gAppRegPath)
+            getFrmDimension = key.GetValue(gRegKeyFrmDuesChartPrint)
+        End Using
         If getFrmDimension <> gFrmDimensionState And getFrmDimension <> "" Then
             widgetPrint.WindowState = FormWindowState.Normal
             widgetPrint.Width = CInt(getFrmDimension.Substring(0, getFrmDimension.IndexOf(gFrmDimensionStateSplitter)))
@@ -286,6 +289,7 @@ Public Class widgetDues
 
 
         Dim result As System.Windows.Forms.DialogResult = widgetPrint.ShowDialog()
+        widgetPrint.Dispose()
 
     End Sub
 
