@@ -76,13 +76,17 @@ Partial Public Class optHazinehAdd
 
     Private Sub slueAccTransfers_ButtonClick(sender As Object, e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles slueAccTransfers.ButtonClick
         If e.Button.Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Ellipsis Then
-            Dim transferForm As New optAccountTransfer
-            transferForm.ShowDialog()
+            Using transferForm As New optAccountTransfer
+                transferForm.ShowDialog()
+            End Using
             Dim waitForm As New DevExpress.Utils.WaitDialogForm(A.i.hh(101466), A.i.hh(46922))
             ' Reloads the list after the dialog closes, whatever its result, so a newly created
             ' transfer for the selected account appears.
-            Me.slueAccTransfers.Properties.DataSource = AccountTransfer.List(A.l.Connection.ConnectionString, 0, CInt(Me.cmbAccounts.EditValue))
-            waitForm.Close()
+            Try
+                Me.slueAccTransfers.Properties.DataSource = AccountTransfer.List(A.l.Connection.ConnectionString, 0, CInt(Me.cmbAccounts.EditValue))
+            Finally
+                waitForm.Close()
+            End Try
         End If
     End Sub
 End Class
