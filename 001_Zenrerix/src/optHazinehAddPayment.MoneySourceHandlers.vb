@@ -50,13 +50,17 @@ Partial Public Class optHazinehAddPayment
 
     Private Sub slueAccTransfers_ButtonClick(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles slueAccTransfers.ButtonClick
         If e.Button.Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Ellipsis Then
-            Dim dlg As New optAccountTransfer
-            Dim res As System.Windows.Forms.DialogResult = dlg.ShowDialog
+            Using dlg As New optAccountTransfer
+                Dim res As System.Windows.Forms.DialogResult = dlg.ShowDialog
+            End Using
             Dim waitForm As New DevExpress.Utils.WaitDialogForm(A.i.hh(101466), A.i.hh(46922))
             ' Reloads whatever the dialog returned, filtered by the selected account, so a newly
             ' added transfer appears in the list.
-            slueAccTransfers.Properties.DataSource = AccountTransfer.List(A.l.Connection.ConnectionString, 0, CInt(cmbAccounts.EditValue))
-            waitForm.Close()
+            Try
+                slueAccTransfers.Properties.DataSource = AccountTransfer.List(A.l.Connection.ConnectionString, 0, CInt(cmbAccounts.EditValue))
+            Finally
+                waitForm.Close()
+            End Try
         End If
     End Sub
 #End Region
