@@ -164,6 +164,24 @@ Public Class CostsTests
     End Sub
 
     <Fact>
+    Public Sub PayACostInCashAfterPickingAChequeStoresNoCheque()
+        Dim cost As Integer = NewCost(1000)
+        Dim bank As Integer = Database.Insert("INSERT INTO Accounts (Name, Enabled, InitialAmount) VALUES ('Bank', 1, 5000)")
+        Shown(New optHazinehAddPayment With {.expid = cost},
+               Sub(window)
+                   If AddedFromAField(window, bank, bank) Then Return
+                   Part(window, "cmbAccounts").EditValue = bank
+                   Part(window, "rdrgrpPayKind").SelectedIndex = 2
+                   PressButton(Part(window, "SearchLookUpEditCheques"), 0)
+                   ' The user pays in cash after all; the cheque stays in its disabled field.
+                   Part(window, "rdrgrpPayKind").SelectedIndex = 0
+                   Part(window, "CalcEditPaidAmount").EditValue = 400.0
+                   Part(window, "btnInsert").PerformClick()
+               End Sub)
+        Assert.Equal("1|0", Database.Scalar("SELECT COUNT(*) || '|' || COUNT(NULLIF(ChequeID, 0)) FROM ExpensePaymentHistory WHERE CostID = ?", cost))
+    End Sub
+
+    <Fact>
     Public Sub DivideACostByParameterGivesEachUnitADue()
         Dim units() As Integer = {NewUnit("1", 60), NewUnit("2", 140)}
         Dim cost As Integer = NewCost(10000)
@@ -209,6 +227,24 @@ Public Class CostsTests
                    window.Close()
                End Sub)
         Assert.Equal("300|1,300|0", Database.Scalar("SELECT GROUP_CONCAT(CAST(MoneyT AS INT) || '|' || Paid) FROM (SELECT MoneyT, Paid FROM Cost ORDER BY id)"))
+    End Sub
+
+    <Fact>
+    Public Sub PaySeveralCostsRefusesRowsThatPayMoreThanTheTotal()
+        Dim costs() As Integer = {NewCost(400), NewCost(400, "Cleaning"), NewCost(400, "Garden")}
+        Shown(New optHazinehAddPaymentMulti(),
+               Sub(window)
+                   Part(window, "CalcEditPaidAmount").EditValue = 600D
+                   ' The total fills 400 and 200; the user raises the second row to 400, and a
+                   ' double-click on the third fills it with what is left of the total, -200.
+                   Dim tree As Object = Part(window, "trlsExpenses")
+                   tree.Nodes(1).SetValue(Part(window, "trlscolPayValue"), 400D)
+                   tree.FocusedNode = tree.Nodes(2)
+                   GetType(Control).GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(tree, {EventArgs.Empty})
+                   Part(window, "btnPay").PerformClick()
+                   window.Close()
+               End Sub)
+        Assert.Equal(0L, Database.Scalar("SELECT CAST(SUM(MoneyT) AS INT) FROM Cost"))
     End Sub
 
     <Fact>
