@@ -436,6 +436,11 @@ Public Class CostsTests
             Part(window, "rdgrpCalcCostType").SelectedIndex = 1
             Part(window, "btnCalc").PerformClick()
             Assert.Equal({1688.0, 562.0}, {0, 1}.Select(Function(row) CDbl(Part(window, "GridView1").GetRowCellValue(row, "Amount"))))
+            ' Turning rounding on recalculates at once, to the step of 100; the switch is stored, so
+            ' it is turned off again.
+            Part(window, "tsRoundValue").IsOn = True
+            Assert.Equal({1700.0, 600.0}, {0, 1}.Select(Function(row) CDbl(Part(window, "GridView1").GetRowCellValue(row, "Amount"))))
+            Part(window, "tsRoundValue").IsOn = False
         End Using
         Shown(New optHazinehDevideByUsage With {.CostId = cost},
                Sub(window)
