@@ -79,12 +79,13 @@ Partial Public Class optHazinehAdd
 
     Private Sub SearchLookUpEditCheques_ButtonClick(ByVal sender As Object, ByVal e As ButtonPressedEventArgs) Handles SearchLookUpEditCheques.ButtonClick
         If e.Button.Kind = ButtonPredefines.Glyph Then
-            Dim chequeForm As New optIssuedChequesAdd
-            If cmbAccounts.SelectedIndex > -1 Then chequeForm.AccountID = cmbAccounts.EditValue
-            If chequeForm.ShowDialog() = DialogResult.OK Then
-                LoadCheques()
-                SearchLookUpEditCheques.EditValue = chequeForm.ChqueID
-            End If
+            Using chequeForm As New optIssuedChequesAdd
+                If cmbAccounts.SelectedIndex > -1 Then chequeForm.AccountID = cmbAccounts.EditValue
+                If chequeForm.ShowDialog() = DialogResult.OK Then
+                    LoadCheques()
+                    SearchLookUpEditCheques.EditValue = chequeForm.ChqueID
+                End If
+            End Using
         End If
     End Sub
 
