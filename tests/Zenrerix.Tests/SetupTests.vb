@@ -102,7 +102,8 @@ Public Class SetupTests
         Assert.Equal(1L, Database.Scalar("SELECT COUNT(*) FROM UnitAssetType WHERE Name = 'Storage'"))
     End Sub
 
-    ' J11: an account added and another renamed in the grid.
+    ' J11: an account added and another renamed in the grid; with two accounts now, the
+    ' multi-account setting is switched on.
     <Fact>
     Public Sub AccountsAreAddedAndRenamed()
         Dim cash As Integer = Accounts.Insert(New Account With {.Name = "Cash", .Enabled = True}, 1, Cs)
@@ -113,6 +114,7 @@ Public Class SetupTests
         End Using
         Assert.Equal("Treasury", Accounts.GetName(cash, Cs))
         Assert.Equal(1000.0, Database.Scalar("SELECT InitialAmount FROM Accounts WHERE Name = 'Bank'"))
+        Assert.Equal("True", A.l.SettingValue("EnableMultiAcounts", ""))
     End Sub
 
     ' J10: a stored setting's value changed in the raw settings grid.
@@ -350,7 +352,7 @@ Public Class SetupTests
     End Sub
 
     ' J16, J17: a cost kind added in the grid, and how it is divided among the complex's units set
-    ' through its division method button.
+    ' through its division method button, which opens nothing before the kind is saved.
     <Fact>
     Public Sub CostKindIsAddedAndItsDivisionMethodSet()
         Using form As mngCostKinds = Opened(Of mngCostKinds)()
@@ -358,8 +360,10 @@ Public Class SetupTests
             kind("CostTypeId") = 2
             kind("Title") = "Lift"
             Rows(form, "grdHazinehKind").Rows.Add(kind)
-            Assert.Equal(0, Click(form, "btnSaveChanges"))
             Dim view As DevExpress.XtraGrid.Views.Grid.GridView = Part(Of DevExpress.XtraGrid.Views.Grid.GridView)(form, "GridViewCostKind")
+            view.FocusedRowHandle = view.LocateByValue("Title", "Lift")
+            Assert.Equal(0, Click(form, "btnHowDevide"))
+            Assert.Equal(0, Click(form, "btnSaveChanges"))
             view.FocusedRowHandle = view.LocateByValue("Title", "Lift")
             Dialogs.Answer(Sub() Part(Of SimpleButton)(form, "btnHowDevide").PerformClick(),
                            Sub(method)
