@@ -320,7 +320,8 @@ Public Class SetupTests
         End Using
     End Sub
 
-    ' J23, J26: a dues kind linked in the complex to a penalty and to an encouragement profile.
+    ' J23, J26: a dues kind linked in the complex to a penalty and to an encouragement profile; a
+    ' stored link to a kind the tree does not list leaves the others ticked.
     <Fact>
     Public Sub ProfilesAreLinkedToADuesKindInTheGroup()
         Dim kind As Integer = Database.Insert("INSERT INTO DuesKind (Title, DuesTypeID, IsSystematic, HavePenalty) VALUES ('Fee', 3, 0, 1)")
@@ -338,6 +339,12 @@ Public Class SetupTests
         End Using
         Assert.Equal(kind, Assert.Single(PenaltyProfiles.GetPenaltyProfileForDuesTypeAndKindInGroups(Cs, penalty, 1, 0, 0)).DuesKindID)
         Assert.Equal(kind, Assert.Single(EncouragementProfiles.GetEncouragementProfileForDuesTypeAndKindInGroups(Cs, encouragement, 1, 0, 0)).DuesKindID)
+        Dim unlisted As Integer = Database.Insert("INSERT INTO DuesKind (Title, DuesTypeID, IsSystematic, HavePenalty) VALUES ('Other', 5, 0, 0)")
+        EncouragementProfiles.SetEncouragementProfileForDuesTypeAndKindInGroups(encouragement, 1, {unlisted, kind}.Select(Function(id) New EncouragementProfileForDuesTypeAndKindInGroups With {.Active = True, .DuesKindID = id}).ToList(), 1, Cs)
+        Using form As mngEncouragementProfileDuesKinds = Opened(Of mngEncouragementProfileDuesKinds)(Sub(f) f.EncouragementProfileId = encouragement)
+            Assert.Equal(0, Dialogs.Answer(DialogResult.OK, Sub() Part(Of GroupSelector)(form, "GroupSelector1").EditValue = 1))
+            Assert.True(Part(Of DevExpress.XtraTreeList.TreeList)(form, "trlsDuesOfEncouragementProfile").FindNodeByFieldValue("trlscolDuesKindId", kind).Checked)
+        End Using
     End Sub
 
     ' J24: the encouragement profiles' list shows a profile and deletes it.
