@@ -120,7 +120,11 @@ Public Class PaymentsTests
             Part(Of PersonSelector)(form, "PersonSelector1").EditValue = person
             Part(Of CheckEdit)(form, "chkCustom").Checked = True
             Part(Of ImageComboBoxEdit)(form, "cmbLockType").EditValue = CByte(4)
-            ' What is left unlocked may hold no 0 digit, as the form's rule on it asks.
+            ' Any amount up to the credit left is taken, whether what is left holds a 0 digit or is 0.
+            Part(Of CalcEdit)(form, "CalcEditCustomValue").EditValue = 255
+            Assert.Equal(255D, Part(Of CalcEdit)(form, "CalcEditCustomValue").Value)
+            Part(Of CalcEdit)(form, "CalcEditCustomValue").EditValue = 555
+            Assert.Equal(555D, Part(Of CalcEdit)(form, "CalcEditCustomValue").Value)
             Part(Of CalcEdit)(form, "CalcEditCustomValue").EditValue = 222
             Click(form, "btnLock")
             Assert.Equal(222.0, CDbl(Part(Of TextEdit)(form, "txtLockedBefore").Text))
