@@ -213,12 +213,16 @@ Public Class DuesTests
         Dim owner = NewOwner("A1")
         Dim due As Integer = NewDue(owner, NewKind(), 900)
         Database.Insert("INSERT INTO DuesPenaltyProfileStatus (DuesID, PenaltyProfileID, NumberOfOccurrence) VALUES (?, 1, 2)", due)
+        ' A paid due selected with it keeps its history.
+        Dim paid As Integer = NewDue(owner, NewKind(), 400)
+        Database.Insert("UPDATE Dues SET Paid = 1 WHERE ID = ?; INSERT INTO DuesPenaltyProfileStatus (DuesID, PenaltyProfileID, NumberOfOccurrence) VALUES (?, 1, 2)", paid, paid)
         Using form As New optDues() With {.preSelectedPerson = owner.Person}
             Dialogs.Answer(DialogResult.OK, Sub() form.Show())
             Part(form, "grdviewDues").SelectRow(0)
+            Part(form, "grdviewDues").SelectRow(1)
             Dialogs.Answer(DialogResult.Yes, Sub() Find(form, "btnResetPenaltyHistory").PerformClick())
         End Using
-        Assert.Equal(0L, Database.Scalar("SELECT COUNT(*) FROM DuesPenaltyProfileStatus"))
+        Assert.Equal(CLng(paid), Database.Scalar("SELECT DuesID FROM DuesPenaltyProfileStatus"))
     End Sub
 
     <Fact>
