@@ -120,6 +120,7 @@ Partial Public Class optContracts
                 If fe.ShowDialog() = Windows.Forms.DialogResult.OK Then
                     LoadContracts()
                 End If
+                fe.Dispose()
 
             Catch ex As Exception
                 Dim dr As DialogResult
@@ -161,17 +162,19 @@ Partial Public Class optContracts
     End Sub
 
     Private Sub optContracts_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
-        If (Me.WindowState = FormWindowState.Maximized) Then
+        Using key As RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(A.i.hh(15712))
+            If (Me.WindowState = FormWindowState.Maximized) Then
 
-            ' CreateSubKey opens the key if it already exists, so this overwrites the previous
-            ' value instead of failing.
-            Microsoft.Win32.Registry.CurrentUser.CreateSubKey(A.i.hh(15712)).SetValue(A.i.hh(35642), A.i.hh(15789)) ' Form was maximized
-        Else
+                ' CreateSubKey opens the key if it already exists, so this overwrites the previous
+                ' value instead of failing.
+                key.SetValue(A.i.hh(35642), A.i.hh(15789)) ' Form was maximized
+            Else
 
-            ' The size is stored under the current user, so each Windows user keeps their own
-            ' window size.
-            Microsoft.Win32.Registry.CurrentUser.CreateSubKey(A.i.hh(15712)).SetValue(A.i.hh(35642), String.Format(A.i.hh(15808), Me.Width, Me.Height)) ' Form was not maximized
-        End If
+                ' The size is stored under the current user, so each Windows user keeps their own
+                ' window size.
+                key.SetValue(A.i.hh(35642), String.Format(A.i.hh(15808), Me.Width, Me.Height)) ' Form was not maximized
+            End If
+        End Using
     End Sub
 
     Private Sub btnMoreInfo_Click(sender As Object, e As EventArgs) Handles btnMoreInfo.Click
@@ -184,6 +187,7 @@ Partial Public Class optContracts
                 fx.objKind = A.i.hh(35903)
                 ' The dialog result is ignored and the grid is not reloaded afterwards.
                 fx.ShowDialog()
+                fx.Dispose()
             Catch ex As Exception
                 Dim dr As DialogResult
                 dr = XtraMessageBox.Show(String.Format(fa1811, fa1922, ex.Message), fa1927, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
@@ -196,9 +200,10 @@ Partial Public Class optContracts
             ' Only the Ellipsis-kind button opens the contract type manager. Other buttons of the
             ' editor fall through and do nothing here.
             If e.Button.Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Ellipsis Then
-                Dim fx As New mngContractTypes
+                Using fx As New mngContractTypes
                 Dim dr As DialogResult
                 dr = fx.ShowDialog
+                End Using
                 ' The types are reloaded whatever the dialog returns, so types added in the
                 ' manager show up in the lookup and in the grid column.
                 LoadContractTypes()
