@@ -14,7 +14,10 @@ Partial Class coreMain
     Private Sub btnViewAccountTransactions_Click(sender As Object, e As EventArgs) Handles btnViewAccountTransactions.Click
         Try
             Using frm As New rptTarakonesh()
-                Dim size As String = CStr(Registry.CurrentUser.CreateSubKey(A.i.hh(15712)).GetValue(A.i.hh(211054)))
+                Dim size As String
+                Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(A.i.hh(15712))
+                    size = CStr(key.GetValue(A.i.hh(211054)))
+                End Using
                 ' CStr of a missing registry value compares equal to "" in VB. A missing value
                 ' therefore keeps the form's designed size, just like the excluded stored value
                 ' does.
@@ -50,13 +53,20 @@ Partial Class coreMain
     Private Sub QucikAccessPanel_SizeChanged(sender As Object, e As EventArgs) Handles QucikAccessPanel.SizeChanged
         ' This runs on every size change, so the stored width follows the panel as it is dragged,
         ' but only under the condition shown.
-        If A.l.QuickAccessPanelWidthCondition = A.i.hh(220840) Then Registry.CurrentUser.CreateSubKey(A.i.hh(15712)).SetValue(A.i.hh(258908), QucikAccessPanel.Width)
+        If A.l.QuickAccessPanelWidthCondition = A.i.hh(220840) Then
+            Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(A.i.hh(15712))
+                key.SetValue(A.i.hh(258908), QucikAccessPanel.Width)
+            End Using
+        End If
     End Sub
 
     Private Sub btnContracts_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnContracts.ItemClick
         Try
             Dim frm As New optContracts()
-            Dim size As String = CStr(Registry.CurrentUser.CreateSubKey(A.i.hh(15712)).GetValue(A.i.hh(35642)))
+            Dim size As String
+            Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(A.i.hh(15712))
+                size = CStr(key.GetValue(A.i.hh(35642)))
+            End Using
             If size <> A.i.hh(15789) And size <> "" Then
                 frm.WindowState = FormWindowState.Normal
                 frm.Width = CInt(size.Substring(0, size.IndexOf(A.i.hh(35959))))
@@ -67,6 +77,7 @@ Partial Class coreMain
                 frm.WindowState = FormWindowState.Maximized
             End If
             frm.ShowDialog()
+            frm.Dispose()
         Catch ex As Exception
             XtraMessageBox.Show(String.Format(A.i.hh(1811), A.i.hh(1922), ex.Message), A.i.hh(1927), MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
@@ -86,7 +97,10 @@ Partial Class coreMain
     Private Sub btnGoodDealers_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnGoodDealers.ItemClick
         Try
             Dim frm As New rptGoodDealers()
-            Dim size As String = CStr(Registry.CurrentUser.CreateSubKey(A.i.hh(15712)).GetValue(A.i.hh(76247)))
+            Dim size As String
+            Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(A.i.hh(15712))
+                size = CStr(key.GetValue(A.i.hh(76247)))
+            End Using
             If size <> A.i.hh(15789) And size <> "" Then
                 frm.WindowState = FormWindowState.Normal
                 frm.Width = CInt(size.Substring(0, size.IndexOf(A.i.hh(35959))))
@@ -95,6 +109,7 @@ Partial Class coreMain
                 frm.WindowState = FormWindowState.Maximized
             End If
             frm.ShowDialog()
+            frm.Dispose()
         Catch ex As Exception
             XtraMessageBox.Show(String.Format(A.i.hh(1811), A.i.hh(1922), ex.Message), A.i.hh(1927), MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
@@ -134,7 +149,10 @@ Partial Class coreMain
     Private Sub btnVirtualAccounts_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnVirtualAccounts.ItemClick
         Try
             Dim frm As New rptVirtualAccounts()
-            Dim size As String = CStr(Registry.CurrentUser.CreateSubKey(A.i.hh(15712)).GetValue(A.i.hh(128145)))
+            Dim size As String
+            Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(A.i.hh(15712))
+                size = CStr(key.GetValue(A.i.hh(128145)))
+            End Using
             If size <> A.i.hh(15789) And size <> "" Then
                 frm.WindowState = FormWindowState.Normal
                 frm.Width = CInt(size.Substring(0, size.IndexOf(A.i.hh(35959))))
@@ -143,6 +161,7 @@ Partial Class coreMain
                 frm.WindowState = FormWindowState.Maximized
             End If
             frm.ShowDialog()
+            frm.Dispose()
         Catch ex As Exception
             XtraMessageBox.Show(String.Format(A.i.hh(1811), A.i.hh(1922), ex.Message), A.i.hh(1927), MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
@@ -234,13 +253,17 @@ Partial Class coreMain
 
     Private Sub btnResidenceChanges_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnResidenceChanges.ItemClick
         Dim frm As New rptResidenceChanges()
-        Dim size As String = CStr(Registry.CurrentUser.CreateSubKey(A.i.hh(15712)).GetValue(A.i.hh(75055)))
+        Dim size As String
+        Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(A.i.hh(15712))
+            size = CStr(key.GetValue(A.i.hh(75055)))
+        End Using
         If size <> A.i.hh(15789) And size <> "" Then
             frm.WindowState = FormWindowState.Normal
             frm.Width = CInt(size.Substring(0, size.IndexOf(A.i.hh(35959))))
             frm.Height = CInt(size.Substring(size.IndexOf(A.i.hh(35959)) + 1))
         End If
         frm.ShowDialog()
+        frm.Dispose()
     End Sub
 
     Private Sub btnTransferCredit_Click(sender As Object, e As EventArgs) Handles btnTransferCredit.Click
@@ -257,6 +280,7 @@ Partial Class coreMain
                 Dim frm As New optTransferCredit()
                 frm.PreselectedPersonId = personId
                 frm.ShowDialog()
+                frm.Dispose()
                 ' Runs after the dialog closes, however it was closed.
                 mro()
             End If
@@ -267,20 +291,27 @@ Partial Class coreMain
 
     Private Sub btnCostsFromMenu_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnCostsFromMenu.ItemClick
         Dim frm As New optHazineha()
-        Dim size As String = CStr(Registry.CurrentUser.CreateSubKey(A.i.hh(15712)).GetValue(A.i.hh(260703)))
+        Dim size As String
+        Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(A.i.hh(15712))
+            size = CStr(key.GetValue(A.i.hh(260703)))
+        End Using
         If size <> A.i.hh(15789) And size <> "" Then
             frm.WindowState = FormWindowState.Normal
             frm.Width = CInt(size.Substring(0, size.IndexOf(A.i.hh(35959))))
             frm.Height = CInt(size.Substring(size.IndexOf(A.i.hh(35959)) + 1))
         End If
         frm.ShowDialog()
+        frm.Dispose()
         ' Runs after the dialog closes, however it was closed.
         mng(True)
     End Sub
 
     Private Sub btnPrePayments_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnPrePayments.ItemClick
         Dim frm As New optPrePayments()
-        Dim size As String = CStr(Registry.CurrentUser.CreateSubKey(A.i.hh(15712)).GetValue(A.i.hh(55470)))
+        Dim size As String
+        Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(A.i.hh(15712))
+            size = CStr(key.GetValue(A.i.hh(55470)))
+        End Using
         If size <> A.i.hh(15789) And size <> "" Then
             frm.WindowState = FormWindowState.Normal
             frm.Width = CInt(size.Substring(0, size.IndexOf(A.i.hh(35959))))
@@ -289,6 +320,7 @@ Partial Class coreMain
             frm.WindowState = FormWindowState.Maximized
         End If
         frm.ShowDialog()
+        frm.Dispose()
         ' Runs after the dialog closes, however it was closed.
         LoadTenantCharts()
     End Sub
@@ -309,13 +341,17 @@ Partial Class coreMain
                 ElseIf argument.IndexOf(A.i.hh(5774)) = 0 Then
                     frm.preSelectedType = UnitStatus.Empty
                 End If
-                Dim size As String = CStr(Registry.CurrentUser.CreateSubKey(A.i.hh(15712)).GetValue(A.i.hh(191351)))
+                Dim size As String
+                Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(A.i.hh(15712))
+                    size = CStr(key.GetValue(A.i.hh(191351)))
+                End Using
                 If size <> A.i.hh(15789) And size <> "" Then
                     frm.WindowState = FormWindowState.Normal
                     frm.Width = CInt(size.Substring(0, size.IndexOf(A.i.hh(35959))))
                     frm.Height = CInt(size.Substring(size.IndexOf(A.i.hh(35959)) + 1))
                 End If
                 frm.ShowDialog()
+                frm.Dispose()
             End If
         End If
     End Sub
