@@ -105,7 +105,10 @@ Partial Public Class coreMain
             ' The stored size is "width", separator, "height". A stored 1024, separator, 768 gives
             ' Width 1024 and Height 768. CreateSubKey creates the key when absent. A missing value
             ' comes back as Nothing, and CStr turns it into "", which the check below skips.
-            Dim vbLen As String = CStr(Registry.CurrentUser.CreateSubKey(DefaultPathInRegistery).GetValue(AccessDBSpecific.Registery.ReportSizeKeyName))
+            Dim vbLen As String
+            Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(DefaultPathInRegistery)
+                vbLen = CStr(key.GetValue(AccessDBSpecific.Registery.ReportSizeKeyName))
+            End Using
             If vbLen <> DefaultValueInRegistery And vbLen <> "" Then
                 ' The state is forced to Normal first, because a maximized form would ignore the
                 ' restored Width and Height.
@@ -123,7 +126,10 @@ Partial Public Class coreMain
         If UnitSelector1.EditValue > 0 Then
             Using frm As New optGhabzCharge
                 frm.preselectedunit = UnitSelector1.EditValue
-                Dim vbLen As String = CStr(Registry.CurrentUser.CreateSubKey(DefaultPathInRegistery).GetValue(AccessDBSpecific.Registery.OptGhabzChargeKeyName))
+                Dim vbLen As String
+                Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(DefaultPathInRegistery)
+                    vbLen = CStr(key.GetValue(AccessDBSpecific.Registery.OptGhabzChargeKeyName))
+                End Using
                 If vbLen <> DefaultValueInRegistery And vbLen <> "" Then
                     frm.WindowState = System.Windows.Forms.FormWindowState.Normal
                     frm.Width = CInt(vbLen.Substring(0, vbLen.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator)))
@@ -136,7 +142,7 @@ Partial Public Class coreMain
 
     Private Sub UnitSelector1_CustomDisplayText(e As Object, o As DevExpress.XtraEditors.Controls.CustomDisplayTextEventArgs)
         Dim selector As DevExpress.XtraEditors.SearchLookUpEdit = TryCast(e, DevExpress.XtraEditors.SearchLookUpEdit)
-        Dim idx = selector.Properties.GetIndexByKeyValue(selector.EditValue)
+        Dim idx = selector.Properties.View.GetRowHandle(selector.Properties.GetIndexByKeyValue(selector.EditValue))
         If selector.Properties.View.IsDataRow(idx) Then
             Dim arw As DataRow = CType(selector.Properties.View, ColumnView).GetDataRow(idx)
             o.DisplayText = String.Format("بلوک {0} واحد {1}", arw.Item("év"), arw.Item("c"))
@@ -161,13 +167,17 @@ Partial Public Class coreMain
             ' Using-based handlers.
             Dim frm As New mngUnitInfo
             frm.UnitId = UnitSelector1.EditValue
-            Dim vbLen As String = CStr(Registry.CurrentUser.CreateSubKey(DefaultPathInRegistery).GetValue(AccessDBSpecific.Registery.UnitesInformationKeyName))
+            Dim vbLen As String
+            Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(DefaultPathInRegistery)
+                vbLen = CStr(key.GetValue(AccessDBSpecific.Registery.UnitesInformationKeyName))
+            End Using
             If vbLen <> DefaultValueInRegistery And vbLen <> "" Then
                 frm.WindowState = System.Windows.Forms.FormWindowState.Normal
                 frm.Width = CInt(vbLen.Substring(0, vbLen.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator)))
                 frm.Height = CInt(vbLen.Substring(vbLen.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator) + 1))
             End If
             Dim dr = frm.ShowDialog
+            frm.Dispose()
             ' The unit edits may change the person's figures, so the person data and the balance
             ' are reloaded after the dialog closes.
             PersonSelector1_EditValueChanged()
@@ -192,7 +202,10 @@ Partial Public Class coreMain
 
     Private Sub btnMaliShakhsFromMenu_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnMaliShakhsFromMenu.ItemClick
         Using frm As New rptPerson
-            Dim vbLen As String = CStr(Registry.CurrentUser.CreateSubKey(DefaultPathInRegistery).GetValue(AccessDBSpecific.Registery.FinancialPersonKeyName))
+            Dim vbLen As String
+            Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(DefaultPathInRegistery)
+                vbLen = CStr(key.GetValue(AccessDBSpecific.Registery.FinancialPersonKeyName))
+            End Using
             If vbLen <> DefaultValueInRegistery And vbLen <> "" Then
                 frm.WindowState = System.Windows.Forms.FormWindowState.Normal
                 frm.Width = CInt(vbLen.Substring(0, vbLen.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator)))
@@ -205,7 +218,10 @@ Partial Public Class coreMain
 
     Private Sub btnMaliShakhsSummary_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnMaliShakhsSummary.ItemClick
         Using frm As New rptPersonsSummary
-            Dim vbLen As String = CStr(Registry.CurrentUser.CreateSubKey(DefaultPathInRegistery).GetValue(AccessDBSpecific.Registery.PersonsSummaryKeyName))
+            Dim vbLen As String
+            Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(DefaultPathInRegistery)
+                vbLen = CStr(key.GetValue(AccessDBSpecific.Registery.PersonsSummaryKeyName))
+            End Using
             If vbLen <> DefaultValueInRegistery And vbLen <> "" Then
                 frm.WindowState = System.Windows.Forms.FormWindowState.Normal
                 frm.Width = CInt(vbLen.Substring(0, vbLen.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator)))
@@ -250,7 +266,10 @@ Partial Public Class coreMain
 
     Private Sub btnTrakoneshha_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnTrakoneshha.ItemClick
         Using frm As New rptTarakonesh
-            Dim vbLen As String = CStr(Registry.CurrentUser.CreateSubKey(DefaultPathInRegistery).GetValue(AccessDBSpecific.Registery.TarakoneshKeyName))
+            Dim vbLen As String
+            Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(DefaultPathInRegistery)
+                vbLen = CStr(key.GetValue(AccessDBSpecific.Registery.TarakoneshKeyName))
+            End Using
             If vbLen <> DefaultValueInRegistery And vbLen <> "" Then
                 frm.WindowState = System.Windows.Forms.FormWindowState.Normal
                 frm.Width = CInt(vbLen.Substring(0, vbLen.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator)))
@@ -262,7 +281,10 @@ Partial Public Class coreMain
 
     Private Sub btnAccountsStatus_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnAccountsStatus.ItemClick
         Using frm As New rptTarakoneshSummary()
-            Dim vbLen As String = CStr(Registry.CurrentUser.CreateSubKey(DefaultPathInRegistery).GetValue(AccessDBSpecific.Registery.TarakoneshSummaryKeyName))
+            Dim vbLen As String
+            Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(DefaultPathInRegistery)
+                vbLen = CStr(key.GetValue(AccessDBSpecific.Registery.TarakoneshSummaryKeyName))
+            End Using
             If vbLen <> DefaultValueInRegistery And vbLen <> "" Then
                 frm.WindowState = System.Windows.Forms.FormWindowState.Normal
                 frm.Width = CInt(vbLen.Substring(0, vbLen.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator)))
@@ -273,7 +295,10 @@ Partial Public Class coreMain
     End Sub
     Private Sub btnTrakoneshhaFromMenu_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnTrakoneshhaFromMenu.ItemClick
         Using frm As New rptTarakonesh
-            Dim vbLen As String = CStr(Registry.CurrentUser.CreateSubKey(DefaultPathInRegistery).GetValue(AccessDBSpecific.Registery.TarakoneshKeyName))
+            Dim vbLen As String
+            Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(DefaultPathInRegistery)
+                vbLen = CStr(key.GetValue(AccessDBSpecific.Registery.TarakoneshKeyName))
+            End Using
             If vbLen <> DefaultValueInRegistery And vbLen <> "" Then
                 frm.WindowState = System.Windows.Forms.FormWindowState.Normal
                 frm.Width = CInt(vbLen.Substring(0, vbLen.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator)))
@@ -354,7 +379,10 @@ Partial Public Class coreMain
 
     Private Sub btnLockUnlockCredit_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnLockUnlockCredit.ItemClick
         Using frm As New optCreditLockUnlonk
-            Dim vbLen As String = CStr(Registry.CurrentUser.CreateSubKey(DefaultPathInRegistery).GetValue(AccessDBSpecific.Registery.CreditLockKeyName))
+            Dim vbLen As String
+            Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(DefaultPathInRegistery)
+                vbLen = CStr(key.GetValue(AccessDBSpecific.Registery.CreditLockKeyName))
+            End Using
             If vbLen <> DefaultValueInRegistery And vbLen <> "" Then
                 frm.WindowState = System.Windows.Forms.FormWindowState.Normal
                 frm.Width = CInt(vbLen.Substring(0, vbLen.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator)))
@@ -371,7 +399,10 @@ Partial Public Class coreMain
     Private Sub btnPersonAssets_Click(sender As Object, e As EventArgs) Handles btnPersonAssets.Click
         If PersonSelector1.EditValue > 0 And cmbPersonUnits.Properties.Items.Count > 0 Then
             Using frm As New mngPersonAssets
-                Dim vbLen As String = CStr(Registry.CurrentUser.CreateSubKey(DefaultPathInRegistery).GetValue(AccessDBSpecific.Registery.PersonAssetssKeyName))
+                Dim vbLen As String
+                Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(DefaultPathInRegistery)
+                    vbLen = CStr(key.GetValue(AccessDBSpecific.Registery.PersonAssetssKeyName))
+                End Using
                 If vbLen <> DefaultValueInRegistery And vbLen <> "" Then
                     frm.WindowState = System.Windows.Forms.FormWindowState.Normal
                     frm.Width = CInt(vbLen.Substring(0, vbLen.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator)))
@@ -414,7 +445,10 @@ Partial Public Class coreMain
     End Sub
     Private Sub btnExtraTransactions_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnExtraTransactions.ItemClick
         Using frm As New optExtraTransactions
-            Dim vbLen As String = CStr(Registry.CurrentUser.CreateSubKey(DefaultPathInRegistery).GetValue(AccessDBSpecific.Registery.ExtraTransactionsKeyName))
+            Dim vbLen As String
+            Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(DefaultPathInRegistery)
+                vbLen = CStr(key.GetValue(AccessDBSpecific.Registery.ExtraTransactionsKeyName))
+            End Using
             If vbLen <> DefaultValueInRegistery And vbLen <> "" Then
                 frm.WindowState = System.Windows.Forms.FormWindowState.Normal
                 frm.Width = CInt(vbLen.Substring(0, vbLen.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator)))
@@ -433,19 +467,24 @@ Partial Public Class coreMain
     ''' </summary>
     Private Sub btnAllDues_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnAllDues.ItemClick
         Dim frm As New optDues
-        Dim vbLen As String = CStr(Registry.CurrentUser.CreateSubKey(DefaultPathInRegistery).GetValue(AccessDBSpecific.Registery.AllDuesKeyName))
+        Dim vbLen As String
+        Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(DefaultPathInRegistery)
+            vbLen = CStr(key.GetValue(AccessDBSpecific.Registery.AllDuesKeyName))
+        End Using
         If vbLen <> DefaultValueInRegistery And vbLen <> "" Then
             frm.WindowState = System.Windows.Forms.FormWindowState.Normal
             frm.Width = CInt(vbLen.Substring(0, vbLen.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator)))
             frm.Height = CInt(vbLen.Substring(vbLen.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator) + 1))
         End If
         Dim dr = frm.ShowDialog()
+        frm.Dispose()
         ShowCharts(True)
     End Sub
 
     Private Sub btnPenaltyProfiles_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnPenaltyProfiles.ItemClick
         Dim frm As New mngPenaltyProfiles
         Dim dr = frm.ShowDialog
+        frm.Dispose()
     End Sub
 
 End Class
