@@ -50,9 +50,10 @@ Partial Public Class coreMain
             ' named ProductName-Form-<form Name>-Settings, as "width-height". For example,
             ' "900-650" gives Width 900 and Height 650. CreateSubKey creates the key if it does
             ' not exist yet, so the read itself does not fail on a first run.
-            Dim settings As String =
-                CStr(
-                    Registry.CurrentUser.CreateSubKey(My.Application.Info.CompanyName & "\" & My.Application.Info.ProductName).GetValue(My.Application.Info.ProductName & "-" & "Form-" & mu.Name & "-Settings"))
+            Dim settings As String
+            Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(My.Application.Info.CompanyName & "\" & My.Application.Info.ProductName)
+                settings = CStr(key.GetValue(My.Application.Info.ProductName & "-" & "Form-" & mu.Name & "-Settings"))
+            End Using
             ' A missing value comes back as Nothing, and VB string comparison treats Nothing like
             ' "", so the saved size is skipped and the form keeps its designer size.
             If settings <> "" And settings <> "" Then
@@ -72,9 +73,10 @@ Partial Public Class coreMain
     Private Sub btnMaliMojtama_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnMaliMojtama.ItemClick
 
         Using rpt As New Zenrerix.rptTarazMali
-            Dim settings As String =
-                   CStr(
-                       Registry.CurrentUser.CreateSubKey(My.Application.Info.CompanyName & "\" & My.Application.Info.ProductName).GetValue(My.Application.Info.ProductName & "-" & "Form-" & rpt.Name & "-Settings"))
+            Dim settings As String
+            Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(My.Application.Info.CompanyName & "\" & My.Application.Info.ProductName)
+                settings = CStr(key.GetValue(My.Application.Info.ProductName & "-" & "Form-" & rpt.Name & "-Settings"))
+            End Using
             If settings <> "" And settings <> "" Then
                 rpt.WindowState = FormWindowState.Normal
                 rpt.Width = CInt(settings.Substring(0, settings.IndexOf("-")))
@@ -133,8 +135,10 @@ Partial Public Class coreMain
     End Sub
     Private Sub btnHazinehKind_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnHazinehKind.ItemClick
         Using mu As New mngCostKinds
-            Dim settings As String = _
-                    CStr(Registry.CurrentUser.CreateSubKey(My.Application.Info.CompanyName & "\" & My.Application.Info.ProductName).GetValue(My.Application.Info.ProductName & "-" & "Form-" & mu.Name & "-Settings"))
+            Dim settings As String
+            Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(My.Application.Info.CompanyName & "\" & My.Application.Info.ProductName)
+                settings = CStr(key.GetValue(My.Application.Info.ProductName & "-" & "Form-" & mu.Name & "-Settings"))
+            End Using
             If settings <> "" And settings <> "" Then
                 mu.WindowState = FormWindowState.Normal
                 mu.Width = CInt(settings.Substring(0, settings.IndexOf("-")))
@@ -146,9 +150,10 @@ Partial Public Class coreMain
     End Sub
     Private Sub btnSMSList_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnSMSList.ItemClick
         Using rpt As New Zenrerix.rptSMSList
-            Dim settings As String =
-               CStr(
-                   Registry.CurrentUser.CreateSubKey(My.Application.Info.CompanyName & "\" & My.Application.Info.ProductName).GetValue(My.Application.Info.ProductName & "-" & "Form-" & rpt.Name & "-Settings"))
+            Dim settings As String
+            Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(My.Application.Info.CompanyName & "\" & My.Application.Info.ProductName)
+                settings = CStr(key.GetValue(My.Application.Info.ProductName & "-" & "Form-" & rpt.Name & "-Settings"))
+            End Using
             If settings <> "" And settings <> "" Then
                 rpt.WindowState = FormWindowState.Normal
                 rpt.Width = CInt(settings.Substring(0, settings.IndexOf("-")))
@@ -159,86 +164,99 @@ Partial Public Class coreMain
     End Sub
     Private Sub btnRecChecks_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnRecChecks.ItemClick
         Dim rcr As New optReceivedCheques
-        Dim settings As String = _
-            CStr(Registry.CurrentUser.CreateSubKey(My.Application.Info.CompanyName & "\" & My.Application.Info.ProductName).GetValue(My.Application.Info.ProductName & "-" & "Form-" & rcr.Name & "-Settings"))
+        Dim settings As String
+        Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(My.Application.Info.CompanyName & "\" & My.Application.Info.ProductName)
+            settings = CStr(key.GetValue(My.Application.Info.ProductName & "-" & "Form-" & rcr.Name & "-Settings"))
+        End Using
         If settings <> "" And settings <> "" Then
             rcr.WindowState = FormWindowState.Normal
             rcr.Width = CInt(settings.Substring(0, settings.IndexOf("-")))
             rcr.Height = CInt(settings.Substring(settings.IndexOf("-") + 1))
         End If
         Dim _dr As System.Windows.Forms.DialogResult = rcr.ShowDialog()
+        rcr.Dispose()
         ' Cheque data is reloaded after the dialog returns, so cheques recorded or changed in it
         ' are shown.
         _initializeCheques()
     End Sub
     Private Sub btnAcountTransfer_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnAcountTransfer.ItemClick
         Dim rcr As New optAccountTransfer
-        Dim settings As String =
-            CStr(
-                Registry.CurrentUser.CreateSubKey(My.Application.Info.CompanyName & "\" & My.Application.Info.ProductName).GetValue(My.Application.Info.ProductName & "-" & "Form-" & rcr.Name & "-Settings"))
+        Dim settings As String
+        Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(My.Application.Info.CompanyName & "\" & My.Application.Info.ProductName)
+            settings = CStr(key.GetValue(My.Application.Info.ProductName & "-" & "Form-" & rcr.Name & "-Settings"))
+        End Using
         If settings <> "" And settings <> "" Then
             rcr.WindowState = FormWindowState.Normal
             rcr.Width = CInt(settings.Substring(0, settings.IndexOf("-")))
             rcr.Height = CInt(settings.Substring(settings.IndexOf("-") + 1))
         End If
         Dim _dr As System.Windows.Forms.DialogResult = rcr.ShowDialog()
+        rcr.Dispose()
         ' Transfers affect the same cheque and account view, so it is reloaded here as well.
         _initializeCheques()
     End Sub
     Private Sub btnRecurringCosts_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnRecurringCosts.ItemClick
         Dim rcr As New mngRecurringCosts
-        Dim settings As String =
-            CStr(
-                Registry.CurrentUser.CreateSubKey(My.Application.Info.CompanyName & "\" & My.Application.Info.ProductName).GetValue(My.Application.Info.ProductName & "-" & "Form-" & rcr.Name & "-Settings"))
+        Dim settings As String
+        Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(My.Application.Info.CompanyName & "\" & My.Application.Info.ProductName)
+            settings = CStr(key.GetValue(My.Application.Info.ProductName & "-" & "Form-" & rcr.Name & "-Settings"))
+        End Using
         If settings <> "" And settings <> "" Then
             rcr.WindowState = FormWindowState.Normal
             rcr.Width = CInt(settings.Substring(0, settings.IndexOf("-")))
             rcr.Height = CInt(settings.Substring(settings.IndexOf("-") + 1))
         End If
         Dim _dr As System.Windows.Forms.DialogResult = rcr.ShowDialog()
+        rcr.Dispose()
     End Sub
     Private Sub btnNotes_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnNotes.ItemClick
         AccessDBFunctions.ShowMessageOfDemoVersion()
     End Sub
     Private Sub btnUnitRentStatus_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnUnitRentStatus.ItemClick
         Dim rcr As New rptUnitRents
-        Dim settings As String =
-            CStr(
-                Registry.CurrentUser.CreateSubKey(My.Application.Info.CompanyName & "\" & My.Application.Info.ProductName).GetValue(My.Application.Info.ProductName & "-" & "Form-" & rcr.Name & "-Settings"))
+        Dim settings As String
+        Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(My.Application.Info.CompanyName & "\" & My.Application.Info.ProductName)
+            settings = CStr(key.GetValue(My.Application.Info.ProductName & "-" & "Form-" & rcr.Name & "-Settings"))
+        End Using
         If settings <> "" And settings <> "" Then
             rcr.WindowState = FormWindowState.Normal
             rcr.Width = CInt(settings.Substring(0, settings.IndexOf("-")))
             rcr.Height = CInt(settings.Substring(settings.IndexOf("-") + 1))
         End If
         Dim _dr As System.Windows.Forms.DialogResult = rcr.ShowDialog()
+        rcr.Dispose()
     End Sub
     Private Sub btnUserManagement_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnUserManagement.ItemClick
         AccessDBFunctions.ShowMessageOfDemoVersion()
     End Sub
     Private Sub btnHazineha_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnHazineha.ItemClick
         Dim _am As New optHazineha
-        Dim settings As String =
-            CStr(
-                Registry.CurrentUser.CreateSubKey(My.Application.Info.CompanyName & "\" & My.Application.Info.ProductName).GetValue(My.Application.Info.ProductName & "-" & "Form-" & _am.Name & "-Settings"))
+        Dim settings As String
+        Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(My.Application.Info.CompanyName & "\" & My.Application.Info.ProductName)
+            settings = CStr(key.GetValue(My.Application.Info.ProductName & "-" & "Form-" & _am.Name & "-Settings"))
+        End Using
         If settings <> "" And settings <> "" Then
             _am.WindowState = FormWindowState.Normal
             _am.Width = CInt(settings.Substring(0, settings.IndexOf("-")))
             _am.Height = CInt(settings.Substring(settings.IndexOf("-") + 1))
         End If
         Dim _dr As System.Windows.Forms.DialogResult = _am.ShowDialog()
+        _am.Dispose()
         ShowCharts(True)
     End Sub
     Private Sub btnMoshakhkhasatVahedha_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnMoshakhkhasatVahedha.ItemClick
         Dim _am As New rptMoshakhkhasatVahedha
-        Dim settings As String =
-            CStr(
-                Registry.CurrentUser.CreateSubKey(My.Application.Info.CompanyName & "\" & My.Application.Info.ProductName).GetValue(My.Application.Info.ProductName & "-" & "Form-" & _am.Name & "-Settings"))
+        Dim settings As String
+        Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(My.Application.Info.CompanyName & "\" & My.Application.Info.ProductName)
+            settings = CStr(key.GetValue(My.Application.Info.ProductName & "-" & "Form-" & _am.Name & "-Settings"))
+        End Using
         If settings <> "" And settings <> "" Then
             _am.WindowState = FormWindowState.Normal
             _am.Width = CInt(settings.Substring(0, settings.IndexOf("-")))
             _am.Height = CInt(settings.Substring(settings.IndexOf("-") + 1))
         End If
         Dim _dr As System.Windows.Forms.DialogResult = _am.ShowDialog()
+        _am.Dispose()
     End Sub
     Private Sub cmbAccounts_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbAccounts.SelectedIndexChanged
 
@@ -250,15 +268,17 @@ Partial Public Class coreMain
     End Sub
     Private Sub btnIssuedCheque_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnIssuedCheque.ItemClick
         Dim rcr As New optIssuedCheques
-        Dim settings As String =
-            CStr(
-                Registry.CurrentUser.CreateSubKey(My.Application.Info.CompanyName & "\" & My.Application.Info.ProductName).GetValue(My.Application.Info.ProductName & "-" & "Form-" & rcr.Name & "-Settings"))
+        Dim settings As String
+        Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(My.Application.Info.CompanyName & "\" & My.Application.Info.ProductName)
+            settings = CStr(key.GetValue(My.Application.Info.ProductName & "-" & "Form-" & rcr.Name & "-Settings"))
+        End Using
         If settings <> "" And settings <> "" Then
             rcr.WindowState = FormWindowState.Normal
             rcr.Width = CInt(settings.Substring(0, settings.IndexOf("-")))
             rcr.Height = CInt(settings.Substring(settings.IndexOf("-") + 1))
         End If
         Dim _dr As System.Windows.Forms.DialogResult = rcr.ShowDialog()
+        rcr.Dispose()
         _initializeCheques()
     End Sub
     Private Sub btnInstagram_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnInstagram.ItemClick
@@ -285,15 +305,17 @@ Partial Public Class coreMain
 
         Dim mu As New mngSMSSettings
         Dim _dr As System.Windows.Forms.DialogResult = mu.ShowDialog()
+        mu.Dispose()
     End Sub
     Private Sub btnSMSLog_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnSMSLog.ItemClick
         AccessDBFunctions.ShowMessageOfDemoVersion()
     End Sub
     Private Sub btnCostsReport_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnCostsReport.ItemClick
         Using rpt As New Zenrerix.rptHazineh
-            Dim settings As String =
-               CStr(
-                   Registry.CurrentUser.CreateSubKey(My.Application.Info.CompanyName & "\" & My.Application.Info.ProductName).GetValue(My.Application.Info.ProductName & "-" & "Form-" & rpt.Name & "-Settings"))
+            Dim settings As String
+            Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(My.Application.Info.CompanyName & "\" & My.Application.Info.ProductName)
+                settings = CStr(key.GetValue(My.Application.Info.ProductName & "-" & "Form-" & rpt.Name & "-Settings"))
+            End Using
             If settings <> "" And settings <> "" Then
                 rpt.WindowState = FormWindowState.Normal
                 rpt.Width = CInt(settings.Substring(0, settings.IndexOf("-")))
@@ -305,9 +327,10 @@ Partial Public Class coreMain
     End Sub
     Private Sub btnCostChart_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnCostChart.ItemClick
         Using Chart As New rpthazinehChart
-            Dim settings As String =
-              CStr(
-                  Registry.CurrentUser.CreateSubKey(My.Application.Info.CompanyName & "\" & My.Application.Info.ProductName).GetValue(My.Application.Info.ProductName & "-" & "Form-" & Chart.Name & "-Settings"))
+            Dim settings As String
+            Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(My.Application.Info.CompanyName & "\" & My.Application.Info.ProductName)
+                settings = CStr(key.GetValue(My.Application.Info.ProductName & "-" & "Form-" & Chart.Name & "-Settings"))
+            End Using
             If settings <> "" And settings <> "" Then
                 Chart.WindowState = FormWindowState.Normal
                 Chart.Width = CInt(settings.Substring(0, settings.IndexOf("-")))
@@ -319,9 +342,10 @@ Partial Public Class coreMain
     End Sub
     Private Sub btnCostPerUnits_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnCostPerUnits.ItemClick
         Using mu As New rptHazinehSahmeVahedha
-            Dim settings As String =
-               CStr(
-                   Registry.CurrentUser.CreateSubKey(My.Application.Info.CompanyName & "\" & My.Application.Info.ProductName).GetValue(My.Application.Info.ProductName & "-" & "Form-" & mu.Name & "-Settings"))
+            Dim settings As String
+            Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(My.Application.Info.CompanyName & "\" & My.Application.Info.ProductName)
+                settings = CStr(key.GetValue(My.Application.Info.ProductName & "-" & "Form-" & mu.Name & "-Settings"))
+            End Using
             If settings <> "" And settings <> "" Then
                 mu.WindowState = FormWindowState.Normal
                 mu.Width = CInt(settings.Substring(0, settings.IndexOf("-")))
@@ -338,25 +362,34 @@ Partial Public Class coreMain
             Dim fr2 As New mngAllSettings
             ' This reads a fixed value name ending in "mngSettings2-Settings" instead of one built
             ' from fr2.Name, so it does not follow a rename of the mngAllSettings form.
-            Dim settings As String = CStr(Registry.CurrentUser.CreateSubKey(My.Application.Info.CompanyName & "\" & My.Application.Info.ProductName).GetValue(My.Application.Info.ProductName & "-" & "Form-mngSettings2-Settings"))
+            Dim settings As String
+            Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(My.Application.Info.CompanyName & "\" & My.Application.Info.ProductName)
+                settings = CStr(key.GetValue(My.Application.Info.ProductName & "-" & "Form-mngSettings2-Settings"))
+            End Using
             If settings <> "" And settings <> "" Then
                 fr2.WindowState = FormWindowState.Normal
                 fr2.Width = CInt(settings.Substring(0, settings.IndexOf("-")))
                 fr2.Height = CInt(settings.Substring(settings.IndexOf("-") + 1))
             End If
             Dim _dr As System.Windows.Forms.DialogResult = fr2.ShowDialog()
+            fr2.Dispose()
         End If
         If e.Control AndAlso e.Shift AndAlso e.KeyCode = Keys.F7 Then
             Dim fr2 As New optPaymentsCorrection
             Dim _dr As System.Windows.Forms.DialogResult = fr2.ShowDialog()
+            fr2.Dispose()
         End If
         If e.Control AndAlso e.Shift AndAlso e.KeyCode = Keys.F8 Then
             Dim fr2 As New toolsKBCorrect
             Dim _dr As System.Windows.Forms.DialogResult = fr2.ShowDialog()
+            fr2.Dispose()
         End If
         If e.Control AndAlso e.Shift AndAlso e.KeyCode = Keys.F10 Then
             Dim _opt As New mngPeople
-            Dim _mdiSettings As String = CStr(Registry.CurrentUser.CreateSubKey(My.Application.Info.CompanyName & "\" & My.Application.Info.ProductName).GetValue(My.Application.Info.ProductName & "-" & "Form-" & _opt.Name & "-Settings"))
+            Dim _mdiSettings As String
+            Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(My.Application.Info.CompanyName & "\" & My.Application.Info.ProductName)
+                _mdiSettings = CStr(key.GetValue(My.Application.Info.ProductName & "-" & "Form-" & _opt.Name & "-Settings"))
+            End Using
             If _mdiSettings <> "" And _mdiSettings <> "" Then
                 _opt.WindowState = FormWindowState.Normal
                 _opt.Width = CInt(_mdiSettings.Substring(0, _mdiSettings.IndexOf("-")))
@@ -366,10 +399,12 @@ Partial Public Class coreMain
             ' but here it runs with adminmode set.
             _opt.adminmode = True
             Dim _dr As System.Windows.Forms.DialogResult = _opt.ShowDialog()
+            _opt.Dispose()
         End If
         If e.Control AndAlso e.Shift AndAlso e.KeyCode = Keys.F11 Then
             Dim rpt As New mngAccountsSetTahator
             Dim _dr As System.Windows.Forms.DialogResult = rpt.ShowDialog()
+            rpt.Dispose()
         End If
     End Sub
     Private Sub btnSend2WebService_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnSend2WebService.ItemClick
@@ -425,13 +460,17 @@ Partial Public Class coreMain
     Private Sub btnPeople_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnPeople.ItemClick
 
         Dim _opt As New mngPeople
-        Dim _mdiSettings As String = CStr(Registry.CurrentUser.CreateSubKey(My.Application.Info.CompanyName & "\" & My.Application.Info.ProductName).GetValue(My.Application.Info.ProductName & "-" & "Form-" & _opt.Name & "-Settings"))
+        Dim _mdiSettings As String
+        Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(My.Application.Info.CompanyName & "\" & My.Application.Info.ProductName)
+            _mdiSettings = CStr(key.GetValue(My.Application.Info.ProductName & "-" & "Form-" & _opt.Name & "-Settings"))
+        End Using
         If _mdiSettings <> "" And _mdiSettings <> "" Then
             _opt.WindowState = FormWindowState.Normal
             _opt.Width = CInt(_mdiSettings.Substring(0, _mdiSettings.IndexOf("-")))
             _opt.Height = CInt(_mdiSettings.Substring(_mdiSettings.IndexOf("-") + 1))
         End If
         Dim _dr As System.Windows.Forms.DialogResult = _opt.ShowDialog()
+        _opt.Dispose()
         ' The people list is reloaded after the dialog closes so that edits appear in the main
         ' window.
         loadPersonSelector()
