@@ -133,6 +133,18 @@ Public Class CostsTests
     End Sub
 
     <Fact>
+    Public Sub ProjectDeletedInTheListIsSavedOnClosing()
+        Dim project As Integer = Database.Insert("INSERT INTO Projects (ProjectName, ConfirmedDate, Budget) VALUES ('Roof', '1402/01/01', 100)")
+        Using form As New optProjects()
+            form.Show()
+            Dim view As Object = Part(form, "grdViewProjects")
+            view.DeleteRow(view.LocateByValue("Id", project))
+            Dialogs.Answer(DialogResult.Yes, Sub() form.Close())
+        End Using
+        Assert.Equal(0L, Database.Scalar("SELECT COUNT(*) FROM Projects"))
+    End Sub
+
+    <Fact>
     Public Sub PayACostLeavesItsRemaining()
         Dim cost As Integer = NewCost(1000)
         Dim receipt As Integer = Database.Insert("INSERT INTO RecMoney (RecDate, Amount, ResidNo, PayKind) VALUES ('1402/01/01', 700, 12, '1')")
