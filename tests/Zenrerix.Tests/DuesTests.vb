@@ -65,6 +65,23 @@ Public Class DuesTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub MonthlyChargeSavedUnderTheHijriCalendarIsNotOfferedAgain()
+        NewOwner("A1")
+        MonthlyChargeFormula.SetFormula(1, New MonthlyChargeFormulaSettings With {.ConstantChargeOn = True, .ConstantChargeAmount = 1000}, 1, Database.ConnectionString)
+        Settings.SetSettingValue(Settings.LocalizationOptions.CalendarType, "1", 1, Database.ConnectionString)
+        Using form As New optMohasebeSharjMahane()
+            Dialogs.Answer(DialogResult.OK, Sub() form.Show())
+            Find(form, "txtYear").EditValue = "1445"
+            Find(form, "cmbMonth").SelectedIndex = 0
+            Dialogs.Answer(DialogResult.OK, Sub() Find(form, "btnCalc").PerformClick())
+            Dialogs.Answer(DialogResult.Yes, Sub() Find(form, "btnSave").PerformClick())
+            Assert.Equal(1L, Database.Scalar("SELECT COUNT(*) FROM Dues"))
+            Dialogs.Answer(DialogResult.OK, Sub() Find(form, "btnCalc").PerformClick())
+            Assert.Equal(0, CType(Find(form, "grdCharge").DataSource, DataTable).Rows.Count)
+        End Using
+    End Sub
+
     ''' <summary>
     ''' A new dues kind of the simple type.
     ''' </summary>
