@@ -174,7 +174,10 @@ Partial Public Class optHazineha
                 ' Stored sizes have the form "WIDTHXHEIGHT". For example, "1024X768" gives Width
                 ' 1024 and Height 768. A missing value compares equal to "" in VB, so a missing
                 ' value or "Maximized" keeps the dialog's designed size and state.
-                Dim winSize As String = Registry.CurrentUser.CreateSubKey("System\CurrentControlSet\Control\Zenrerix").GetValue("FormOptHazineGozareshfrmDevideByParameter")
+                Dim winSize As String
+                Using key As RegistryKey = Registry.CurrentUser.CreateSubKey("System\CurrentControlSet\Control\Zenrerix")
+                    winSize = key.GetValue("FormOptHazineGozareshfrmDevideByParameter")
+                End Using
                 If winSize <> "Maximized" And winSize <> "" Then
                     optHazinehDevideByUsage.WindowState = FormWindowState.Normal
                     optHazinehDevideByUsage.Width = winSize.Substring(0, winSize.IndexOf("X"))
@@ -201,7 +204,10 @@ Partial Public Class optHazineha
                 End If
                 Dim optHazinehDevideByParameter As New optHazinehDevideByParameter()
                 ' This key is the same one this form writes in FormClosing.
-                Dim winSize As String = Registry.CurrentUser.CreateSubKey("System\CurrentControlSet\Control\Zenrerix").GetValue("FormOptHazineGozareshfrmDevideByParameter2")
+                Dim winSize As String
+                Using key As RegistryKey = Registry.CurrentUser.CreateSubKey("System\CurrentControlSet\Control\Zenrerix")
+                    winSize = key.GetValue("FormOptHazineGozareshfrmDevideByParameter2")
+                End Using
                 If winSize <> "Maximized" And winSize <> "" Then
                     optHazinehDevideByParameter.WindowState = FormWindowState.Normal
                     optHazinehDevideByParameter.Width = winSize.Substring(0, winSize.IndexOf("X"))
@@ -253,17 +259,22 @@ Partial Public Class optHazineha
     ''' The size saved here is later read when the divide-by-parameter dialog opens.
     ''' </summary>
     Private Sub frmOptHazineh_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        If Me.WindowState = FormWindowState.Maximized Then
-            Registry.CurrentUser.CreateSubKey("System\CurrentControlSet\Control\Zenrerix").SetValue("FormOptHazineGozareshfrmDevideByParameter2", "Maximized")
-        Else
-            Registry.CurrentUser.CreateSubKey("System\CurrentControlSet\Control\Zenrerix").SetValue("FormOptHazineGozareshfrmDevideByParameter2", String.Format("{0}X{1}", Me.Width, Me.Height))
-        End If
+        Using key As RegistryKey = Registry.CurrentUser.CreateSubKey("System\CurrentControlSet\Control\Zenrerix")
+            If Me.WindowState = FormWindowState.Maximized Then
+                key.SetValue("FormOptHazineGozareshfrmDevideByParameter2", "Maximized")
+            Else
+                key.SetValue("FormOptHazineGozareshfrmDevideByParameter2", String.Format("{0}X{1}", Me.Width, Me.Height))
+            End If
+        End Using
 
     End Sub
 
     Private Sub btnProjects_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnProjects.ItemClick
         Dim optProjects As New optProjects
-        Dim winSize As String = Registry.CurrentUser.CreateSubKey("System\CurrentControlSet\Control\Zenrerix").GetValue("FormProjectsfrmAddProjectsRel")
+        Dim winSize As String
+        Using key As RegistryKey = Registry.CurrentUser.CreateSubKey("System\CurrentControlSet\Control\Zenrerix")
+            winSize = key.GetValue("FormProjectsfrmAddProjectsRel")
+        End Using
         If winSize <> "Maximized" And winSize <> "" Then
             optProjects.WindowState = FormWindowState.Normal
             optProjects.Width = winSize.Substring(0, winSize.IndexOf("X"))
@@ -340,7 +351,10 @@ Partial Public Class optHazineha
                 If grdviewExpense.GetFocusedRowCellValue(colExpId) > -1 Then
                     optCostRelatedDues.CostId = grdviewExpense.GetFocusedRowCellValue(colExpId)
 
-                    Dim winSize As String = Registry.CurrentUser.CreateSubKey("System\CurrentControlSet\Control\Zenrerix").GetValue("costRelatedDuesfrmcostRelatedDues")
+                    Dim winSize As String
+                    Using key As RegistryKey = Registry.CurrentUser.CreateSubKey("System\CurrentControlSet\Control\Zenrerix")
+                        winSize = key.GetValue("costRelatedDuesfrmcostRelatedDues")
+                    End Using
                     ' Unlike the other dialogs, a missing size or "Maximized" opens this one
                     ' maximized.
                     If winSize <> "Maximized" And winSize <> "" Then
