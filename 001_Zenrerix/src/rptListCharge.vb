@@ -294,12 +294,14 @@ Public Class rptListCharge
     End Sub
 
     Private Sub rptListCharge_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
-        If Me.WindowState = FormWindowState.Maximized Then
-            ' Stores "Max" or "width,height" under the value name rptListCharge.
-            Registry.CurrentUser.CreateSubKey(path).SetValue("rptListCharge", "Max")
-        Else
-            Registry.CurrentUser.CreateSubKey(path).SetValue("rptListCharge", String.Format("{0},{1}", Me.Width, Me.Height))
-        End If
+        Using regKey As RegistryKey = Registry.CurrentUser.CreateSubKey(path)
+            If Me.WindowState = FormWindowState.Maximized Then
+                ' Stores "Max" or "width,height" under the value name rptListCharge.
+                regKey.SetValue("rptListCharge", "Max")
+            Else
+                regKey.SetValue("rptListCharge", String.Format("{0},{1}", Me.Width, Me.Height))
+            End If
+        End Using
     End Sub
 
     Private Sub GroupSelector1_EditValueChanged() Handles GroupSelector1.EditValueChanged
