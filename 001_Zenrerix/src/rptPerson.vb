@@ -187,11 +187,13 @@ Public Class rptPerson
             Dim MyReg As Microsoft.Win32.RegistryKey
             MyReg = CurrKey.CreateSubKey("Software\Zenrerix\PersonFinancialReport")
             MyReg.SetValue("Size", "Maximized")
+            MyReg.Close()
         Else
             Dim CurrKey As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser
             Dim MyReg As Microsoft.Win32.RegistryKey
             MyReg = CurrKey.CreateSubKey("Software\Zenrerix\PersonFinancialReport")
             MyReg.SetValue("Size", String.Format("{0}.{1}", Me.Width, Me.Height))
+            MyReg.Close()
         End If
     End Sub
 
@@ -466,7 +468,7 @@ Public Class rptPerson
 
     Private Sub SearchLookUpEdit1View_CustomDisplayText(sender As Object, e As DevExpress.XtraEditors.Controls.CustomDisplayTextEventArgs)
         Dim edit As SearchLookUpEdit = TryCast(sender, SearchLookUpEdit)
-        Dim dr As Integer = edit.Properties.GetIndexByKeyValue(edit.EditValue)
+        Dim dr As Integer = edit.Properties.View.GetRowHandle(edit.Properties.GetIndexByKeyValue(edit.EditValue))
         If (edit.Properties.View.IsDataRow(dr)) Then
             Dim row As DataRow = edit.Properties.View.GetDataRow(dr)
             Dim PersonUnit As String = ""
