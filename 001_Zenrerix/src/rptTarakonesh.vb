@@ -251,11 +251,13 @@ Public Class rptTarakonesh
 
     Private Sub Form1_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' Stored per user as "Maximized" or "width,height", for example "1024,700".
-        If Me.WindowState = FormWindowState.Maximized Then
-            Registry.CurrentUser.CreateSubKey("Software\Zenrerix").SetValue("rptTarakonehFormSize", "Maximized")
-        Else
-            Registry.CurrentUser.CreateSubKey("Software\Zenrerix").SetValue("rptTarakonehFormSize", String.Format("{0},{1}", Me.Width, Me.Height))
-        End If
+        Using regKey As RegistryKey = Registry.CurrentUser.CreateSubKey("Software\Zenrerix")
+            If Me.WindowState = FormWindowState.Maximized Then
+                regKey.SetValue("rptTarakonehFormSize", "Maximized")
+            Else
+                regKey.SetValue("rptTarakonehFormSize", String.Format("{0},{1}", Me.Width, Me.Height))
+            End If
+        End Using
 
     End Sub
 
