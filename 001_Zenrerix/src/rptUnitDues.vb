@@ -80,13 +80,15 @@ Public Class rptUnitDues
         Me.Close()
     End Sub
     Private Sub frAccountingReporting_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
-        If Me.WindowState = FormWindowState.Maximized Then
-            ' Stored under the current user's hive, either as the full flag or as a width and
-            ' height pair, e.g. "<cst_Width>=908 , <cst_Height>=580".
-            Registry.CurrentUser.CreateSubKey(cst_RegistryProgramKey).SetValue(cst_RegistryUnitDuesKey, cst_Full)
-        Else
-            Registry.CurrentUser.CreateSubKey(cst_RegistryProgramKey).SetValue(cst_RegistryUnitDuesKey, String.Format(cst_Width & "={0} , " & cst_Height & "={1}", Me.Width, Me.Height))
-        End If
+        Using regKey As RegistryKey = Registry.CurrentUser.CreateSubKey(cst_RegistryProgramKey)
+            If Me.WindowState = FormWindowState.Maximized Then
+                ' Stored under the current user's hive, either as the full flag or as a width and
+                ' height pair, e.g. "<cst_Width>=908 , <cst_Height>=580".
+                regKey.SetValue(cst_RegistryUnitDuesKey, cst_Full)
+            Else
+                regKey.SetValue(cst_RegistryUnitDuesKey, String.Format(cst_Width & "={0} , " & cst_Height & "={1}", Me.Width, Me.Height))
+            End If
+        End Using
 
     End Sub
 
