@@ -10,13 +10,15 @@ Public Class rptUnitRents
 #End Region
 #Region "Form Events"
     Private Sub rptUnitRents_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
-        If WindowState = FormWindowState.Maximized Then
-            ' Stores "max" when maximized, otherwise the size as text; an 800 by 600 window gives
-            ' "w:800:h:600".
-            Registry.CurrentUser.CreateSubKey("SOFTWARE\Zenrerix").SetValue("rptUnitRents", "max")
-        Else
-            Registry.CurrentUser.CreateSubKey("SOFTWARE\Zenrerix").SetValue("rptUnitRents", String.Format("w:{0}:h:{1}", Width, Height))
-        End If
+        Using regKey As RegistryKey = Registry.CurrentUser.CreateSubKey("SOFTWARE\Zenrerix")
+            If WindowState = FormWindowState.Maximized Then
+                ' Stores "max" when maximized, otherwise the size as text; an 800 by 600 window gives
+                ' "w:800:h:600".
+                regKey.SetValue("rptUnitRents", "max")
+            Else
+                regKey.SetValue("rptUnitRents", String.Format("w:{0}:h:{1}", Width, Height))
+            End If
+        End Using
     End Sub
     Private Sub btnClose_Click(sender As Object, e As EventArgs) Handles btnClose.Click
         Close()
