@@ -109,13 +109,15 @@ Public Class rptVirtualAccounts
     End Sub
 
     Private Sub rptVirtualAccounts_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        If Me.WindowState = FormWindowState.Maximized Then
-            ' Saved as "Maximized" or "width,height", for example "1024,768", under the form name.
-            ' The drill-down handlers parse the same format for their own forms.
-            Registry.CurrentUser.CreateSubKey(gstrRegistryRoot).SetValue(Me.Name, "Maximized")
-        Else
-            Registry.CurrentUser.CreateSubKey(gstrRegistryRoot).SetValue(Me.Name, String.Format("{0},{1}", Me.Width, Me.Height))
-        End If
+        Using regKey As RegistryKey = Registry.CurrentUser.CreateSubKey(gstrRegistryRoot)
+            If Me.WindowState = FormWindowState.Maximized Then
+                ' Saved as "Maximized" or "width,height", for example "1024,768", under the form name.
+                ' The drill-down handlers parse the same format for their own forms.
+                regKey.SetValue(Me.Name, "Maximized")
+            Else
+                regKey.SetValue(Me.Name, String.Format("{0},{1}", Me.Width, Me.Height))
+            End If
+        End Using
     End Sub
     Private Sub rptVirtualAccounts_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         ' The auto filter row is shown only when report_grid equals "best_fit", a different value
@@ -158,7 +160,10 @@ Public Class rptVirtualAccounts
     Private Sub btnManageVA_Click(sender As System.Object, e As System.EventArgs) Handles btnManageVA.Click
         Try
             Dim rpt As New mngVirtualAccounts()
-            Dim SettingValue As String = CStr(Registry.CurrentUser.CreateSubKey(gstrRegistryRoot).GetValue(rpt.Name))
+            Dim SettingValue As String
+            Using regKey As RegistryKey = Registry.CurrentUser.CreateSubKey(gstrRegistryRoot)
+                SettingValue = CStr(regKey.GetValue(rpt.Name))
+            End Using
             ' An empty or missing value opens the form maximized.
             If SettingValue <> "Maximized" And SettingValue <> "" Then
                 rpt.WindowState = FormWindowState.Normal
@@ -168,6 +173,7 @@ Public Class rptVirtualAccounts
                 rpt.WindowState = FormWindowState.Maximized
             End If
             Dim a = rpt.ShowDialog()
+            rpt.Dispose()
         Catch ex As Exception
             Dim dr = XtraMessageBox.Show(String.Format(gstrMsgErrOccured, gstrMsgPleaseReportToDeveloper, ex.Message), gstrMsgTitleError,
                                          MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
@@ -183,7 +189,10 @@ RepositoryItemButtonEditDues.ButtonClick
             If GridView1.GetFocusedRowCellValue(grdcolInc) > 0 Then
                 Dim SelectedVirtualID As Integer = GridView1.GetFocusedRowCellValue(grdcold)
                 Dim f As New rptDues
-                Dim SettingValue As String = CStr(Registry.CurrentUser.CreateSubKey(gstrRegistryRoot).GetValue(f.Name))
+                Dim SettingValue As String
+                Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(gstrRegistryRoot)
+                    SettingValue = CStr(key.GetValue(f.Name))
+                End Using
                 ' With no else branch, an empty or "Maximized" value leaves the form in its own
                 ' designer window state.
                 If SettingValue <> "Maximized" And SettingValue <> "" Then
@@ -220,6 +229,7 @@ RepositoryItemButtonEditDues.ButtonClick
                 f.preSelectedDuesTypes = SelectedTypeID
                 f.preSelectedDuesKinds = SelectedKindID
                 Dim a = f.ShowDialog
+                f.Dispose()
             End If
         Catch ex As Exception
             Dim dr = XtraMessageBox.Show(String.Format(gstrMsgErrOccured, gstrMsgPleaseReportToDeveloper, ex.Message), gstrMsgTitleError,
@@ -237,7 +247,10 @@ RepositoryItemButtonEditCosts.ButtonClick
                 Dim SelectedVirtualID As Integer = GridView1.GetFocusedRowCellValue(grdcold)
 
                 Dim f As New rptHazineh
-                Dim SettingValue As String = CStr(Registry.CurrentUser.CreateSubKey(gstrRegistryRoot).GetValue(f.Name))
+                Dim SettingValue As String
+                Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(gstrRegistryRoot)
+                    SettingValue = CStr(key.GetValue(f.Name))
+                End Using
                 If SettingValue <> "Maximized" And SettingValue <> "" Then
                     f.WindowState = FormWindowState.Normal
                     f.Width = CType(SettingValue.Substring(0, SettingValue.IndexOf(",")), Integer)
@@ -271,6 +284,7 @@ RepositoryItemButtonEditCosts.ButtonClick
                 ' Makes the costs report search on load with these preset filters.
                 f.SearchAtLoad = True
                 f.ShowDialog()
+                f.Dispose()
             End If
         Catch ex As Exception
             Dim dr = XtraMessageBox.Show(String.Format(gstrMsgErrOccured, gstrMsgPleaseReportToDeveloper, ex.Message), gstrMsgTitleError,
