@@ -232,9 +232,11 @@ Public Class rptYearlyDuesReport
         If Me.WindowState = FormWindowState.Maximized Then
             Dim registry = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(A.i.hh(15712))
             registry.SetValue(A.i.hh(133618), A.i.hh(15789))
+            registry.Close()
         Else
             Dim registry = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(A.i.hh(15712))
             registry.SetValue(A.i.hh(133618), String.Format(A.i.hh(15808), Me.Width, Me.Height))
+            registry.Close()
         End If
 
     End Sub
