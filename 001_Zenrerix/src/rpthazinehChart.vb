@@ -18,12 +18,14 @@ Public Class rpthazinehChart
     End Sub
 
     Private Sub rpthazinehChart_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        If Me.WindowState = FormWindowState.Maximized Then
-            ' When maximized, the state name is stored instead of a size.
-            Microsoft.Win32.Registry.CurrentUser.CreateSubKey(SubKey).SetValue(rpthazinehChartFormWidth, [Enum].GetName(GetType(System.Windows.Forms.FormWindowState), FormWindowState.Maximized))
-        Else
-            Microsoft.Win32.Registry.CurrentUser.CreateSubKey(SubKey).SetValue(rpthazinehChartFormWidth, String.Format(RegistryFormWidthHeight, Me.Width, Me.Height))
-        End If
+        Using regKey As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(SubKey)
+            If Me.WindowState = FormWindowState.Maximized Then
+                ' When maximized, the state name is stored instead of a size.
+                regKey.SetValue(rpthazinehChartFormWidth, [Enum].GetName(GetType(System.Windows.Forms.FormWindowState), FormWindowState.Maximized))
+            Else
+                regKey.SetValue(rpthazinehChartFormWidth, String.Format(RegistryFormWidthHeight, Me.Width, Me.Height))
+            End If
+        End Using
     End Sub
 
     Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
