@@ -73,6 +73,7 @@ Public Class ReportFormsTests
             Dim text As String = Previewed(Sub() Find(report, "DropDownButtonPrint").PerformClick())
             Assert.Contains("Elevator", text)
             Assert.Contains("900", text)
+            Assert.DoesNotContain("DataTable1", text)
         End Using
     End Sub
 
@@ -280,6 +281,8 @@ Public Class ReportFormsTests
         Database.Insert("INSERT INTO Dues (DuesDate, Amount, UnitIDNew, PersonID, DuesKindID, GroupID) VALUES ('1402/05/01', 700, ?, ?, 1, 1)", debtor.Unit, debtor.Owner)
         Using report As New rptBedehiVahedha()
             report.Show()
+            ' The period starts on the first day of the first transaction's year.
+            Assert.Equal("1402/01/01", Find(report, "PersianDatePickerFromDate").PersianText.Text)
             Find(report, "PersianDatePickerFromDate").PersianText.Text = "1402/01/01"
             Find(report, "PersianDatePickerEndDate").PersianText.Text = "1402/12/29"
             Find(report, "cmbUnits").EditValue = 1
