@@ -348,6 +348,7 @@ Public Class ReportFormsTests
         Database.Insert("INSERT INTO Dues (DuesDate, Amount, PaidAmount, UnitIDNew, PersonID, DuesKindID, GroupID) VALUES ('1402/05/01', 700, 0, ?, ?, 1, 1)", late.Unit, late.Owner)
         Using report As New rptGoodDealers()
             report.Show()
+            Assert.Equal("1402/05/01", Find(report, "PersianDatePickerFromDate").PersianText.Text)
             Find(report, "PersianDatePickerFromDate").PersianText.Text = "1402/01/01"
             Find(report, "PersianDatePickerEndDate").PersianText.Text = "1402/12/29"
             Find(report, "cmbUnits").EditValue = 1
