@@ -17,7 +17,10 @@ Partial Public Class rptTarazMali
         Try
             If Not Security.GetAccess(My.Settings.SubSystem, 21, My.L.svr.ConnectionString) Then Exit Sub
             Dim _Report As New rptDues
-            Dim WindowSize As String = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\Lordarel\Settings").GetValue(C_S.rptdues_Size)
+            Dim WindowSize As String
+            Using key As RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\Lordarel\Settings")
+                WindowSize = key.GetValue(C_S.rptdues_Size)
+            End Using
             ' The saved size has the form "width|height", for example "900|650", which gives Width
             ' 900 and Height 650. A missing value comes back as Nothing, which VB treats as equal
             ' to "", so the form keeps its designer size.
@@ -45,6 +48,7 @@ Partial Public Class rptTarazMali
             End If
 
             Dim res As DialogResult = _Report.ShowDialog()
+            _Report.Dispose()
         Catch ex As Exception
             XtraMessageBox.Show(String.Format(C_Message.ErrrorInClosing, C_M.toFetchData, ex.Message), C_M.Error, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
@@ -55,7 +59,10 @@ Partial Public Class rptTarazMali
             ' Can monitoring cost ?
             If Not Security.GetAccess(My.Settings.SubSystem, 15, My.L.svr.ConnectionString) Then Exit Sub
             Dim _Report As New rptHazineh
-            Dim WindowSize As String = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\Lordarel\Settings").GetValue(C_S.rptHazineh_Size)
+            Dim WindowSize As String
+            Using key As RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\Lordarel\Settings")
+                WindowSize = key.GetValue(C_S.rptHazineh_Size)
+            End Using
             If WindowSize <> "ERROR" And WindowSize <> "" Then
                 _Report.WindowState = FormWindowState.Normal
                 _Report.Width = WindowSize.Substring(0, WindowSize.IndexOf("|"))
@@ -78,6 +85,7 @@ Partial Public Class rptTarazMali
             ' behind the summary right away.
             _Report.SearchAtLoad = True
             _Report.ShowDialog()
+            _Report.Dispose()
         Catch ex As Exception
             Dim res As DialogResult = XtraMessageBox.Show(String.Format(C_Message.ErrrorInClosing, C_M.toFetchData, ex.Message), C_M.Error, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
@@ -85,7 +93,10 @@ Partial Public Class rptTarazMali
 
     Private Sub BtnSavabegh_Click(ByVal e As Object, ByVal o As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles txtAllInAmount.ButtonClick
         Dim _Report As New rptSavabeghDaryaft
-        Dim WindowSize As String = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\Lordarel\Settings").GetValue(C_S.rptSavabegh_Size)
+        Dim WindowSize As String
+        Using key As RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\Lordarel\Settings")
+            WindowSize = key.GetValue(C_S.rptSavabegh_Size)
+        End Using
         If WindowSize <> "ERROR" And WindowSize <> "" Then
             _Report.WindowState = FormWindowState.Normal
             _Report.Width = WindowSize.Substring(0, WindowSize.IndexOf("|"))
@@ -107,13 +118,17 @@ Partial Public Class rptTarazMali
         End If
         _Report.SearchAtLoad = True
         Dim res As DialogResult = _Report.ShowDialog
+        _Report.Dispose()
     End Sub
 
     Private Sub btnSabeghehHazSosoode_Click(ByVal e As Object, ByVal o As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles txtObligationsRemained.ButtonClick
         Try
             If Not Security.GetAccess(My.Settings.SubSystem, 15, My.L.svr.ConnectionString) Then Exit Sub
             Dim _Report As New rptHazineh
-            Dim WindowSize As String = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\Lordarel\Settings").GetValue(C_S.rptHazineh_Size)
+            Dim WindowSize As String
+            Using key As RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\Lordarel\Settings")
+                WindowSize = key.GetValue(C_S.rptHazineh_Size)
+            End Using
             If WindowSize <> "ERROR" And WindowSize <> "" Then
                 _Report.WindowState = FormWindowState.Normal
                 _Report.Width = WindowSize.Substring(0, WindowSize.IndexOf("|"))
@@ -133,6 +148,7 @@ Partial Public Class rptTarazMali
             End If
             _Report.SearchAtLoad = True
             Dim res As DialogResult = _Report.ShowDialog()
+            _Report.Dispose()
         Catch ex As Exception
             Dim res As DialogResult = XtraMessageBox.Show(String.Format(C_Message.ErrrorInClosing, C_M.toFetchData, ex.Message), C_M.Error, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
@@ -142,7 +158,10 @@ Partial Public Class rptTarazMali
         Try
             If Not Security.GetAccess(My.Settings.SubSystem, 21, My.L.svr.ConnectionString) Then Exit Sub
             Dim _Report As New rptDues
-            Dim WindowSize As String = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\Lordarel\Settings").GetValue(C_S.rptdues_Size)
+            Dim WindowSize As String
+            Using key As RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\Lordarel\Settings")
+                WindowSize = key.GetValue(C_S.rptdues_Size)
+            End Using
             If WindowSize <> "ERROR" And WindowSize <> "" Then
                 _Report.WindowState = FormWindowState.Normal
                 _Report.Width = WindowSize.Substring(0, WindowSize.IndexOf("|"))
@@ -160,6 +179,7 @@ Partial Public Class rptTarazMali
                 _Report.chequeStatus = ChequeStatus.Passed
             End If
             Dim res As DialogResult = _Report.ShowDialog()
+            _Report.Dispose()
         Catch ex As Exception
             Dim res As DialogResult = XtraMessageBox.Show(String.Format(C_Message.ErrrorInClosing, C_M.toFetchData, ex.Message), C_M.Error, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
@@ -167,7 +187,10 @@ Partial Public Class rptTarazMali
 
     Private Sub btnPardakhteNashenakhteh_Click(ByVal e As Object, ByVal o As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles txtUnknownPayments.ButtonClick
         Dim _Report As New rptSavabeghDaryaft
-        Dim WindowSize As String = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\Lordarel\Settings").GetValue(C_S.rptSavabegh_Size)
+        Dim WindowSize As String
+        Using key As RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\Lordarel\Settings")
+            WindowSize = key.GetValue(C_S.rptSavabegh_Size)
+        End Using
         If WindowSize <> "ERROR" And WindowSize <> "" Then
             _Report.WindowState = FormWindowState.Normal
             _Report.Width = WindowSize.Substring(0, WindowSize.IndexOf("|"))
@@ -190,11 +213,15 @@ Partial Public Class rptTarazMali
         End If
         _Report.SearchAtLoad = True
         Dim res As DialogResult = _Report.ShowDialog
+        _Report.Dispose()
     End Sub
 
     Private Sub btnChequeHaye2asBehDaryaftShodeh_Click(ByVal e As Object, ByVal o As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles txtRecCheques.ButtonClick
         Dim Report As New optReceivedCheques
-        Dim WinSize As String = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\Lordarel\Settings").GetValue(C_S.recieveCheques_Size)
+        Dim WinSize As String
+        Using key As RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\Lordarel\Settings")
+            WinSize = key.GetValue(C_S.recieveCheques_Size)
+        End Using
         If WinSize <> "ERROR" And WinSize <> "" Then
             Report.WindowState = FormWindowState.Normal
             Report.Width = WinSize.Substring(0, WinSize.IndexOf("|"))
@@ -220,11 +247,15 @@ Partial Public Class rptTarazMali
         End If
         Report.ShowUsedInCosts = False
         Dim res As DialogResult = Report.ShowDialog()
+        Report.Dispose()
     End Sub
 
     Private Sub btnChequeHaye2asPardakhteShodeh_Click(ByVal e As Object, ByVal o As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles txtIssuedCheques.ButtonClick
         Dim Report As New optIssuedCheques
-        Dim WinSize As String = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\Lordarel\Settings").GetValue(C_S.IssueCheques_Size)
+        Dim WinSize As String
+        Using key As RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\Lordarel\Settings")
+            WinSize = key.GetValue(C_S.IssueCheques_Size)
+        End Using
         If WinSize <> "ERROR" And WinSize <> "" Then
             Report.WindowState = FormWindowState.Normal
             Report.Width = WinSize.Substring(0, WinSize.IndexOf("|"))
@@ -249,6 +280,7 @@ Partial Public Class rptTarazMali
             Report.AccountId = Me.cmbAccounts.EditValue
         End If
         Dim res As DialogResult = Report.ShowDialog
+        Report.Dispose()
     End Sub
 
     Private Sub OnTsPrintTypeInTitlesToggled(sender As Object, e As EventArgs) Handles tsPrintTypeInTitles.Toggled
