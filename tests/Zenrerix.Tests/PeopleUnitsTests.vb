@@ -55,13 +55,21 @@ Public Class PeopleUnitsTests
             form.Show()
             Dim view = Find(form, "grdPeople").MainView
             view.FocusedRowHandle = view.LocateByValue("ID", person)
-            Dialogs.Answer(Sub() Find(form, "btnChangeInitialCredit").PerformClick(),
+            ' A phone he typed in the list and has not saved yet is saved, not lost, by the change.
+            Dim cells As DataGridView = Part(Find(form, "grdPeople"), "grid")
+            Dim phone As Integer = cells.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.Tag Is Part(form, "colPhone")).Index
+            cells.GetType().GetMethod("ShowEditor", System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Instance).Invoke(cells, {view.FocusedRowHandle, phone, "021"})
+            Dim change As Button = Find(form, "btnChangeInitialCredit")
+            Find(form, "DockPanel1").Show()
+            Assert.True(change.Focus())
+            Dialogs.Answer(Sub() change.PerformClick(),
                            Sub(window)
                                Find(window, "txtNewInitialCredit").Text = "250"
                                Find(window, "btnChange").PerformClick()
                            End Sub)
             Assert.Equal("250|450", Database.Scalar("SELECT CAST(InitialCredit AS INT) || '|' || CAST(Credit AS INT) FROM Persons WHERE ID = ?", person))
             Assert.Equal(450.0, CDbl(view.GetFocusedRowCellValue("Credit")))
+            Assert.Equal("021", Database.Scalar("SELECT Phone FROM Persons WHERE ID = ?", person))
         End Using
     End Sub
 
@@ -85,8 +93,19 @@ Public Class PeopleUnitsTests
             row("PersonUnitID") = period
             assets.Rows.Add(row)
             Find(form, "btnSaveChanges").PerformClick()
+            ' A second save does not write the saved row again.
+            Find(form, "btnSaveChanges").PerformClick()
         End Using
         Assert.Equal("K-7", Database.Scalar("SELECT Number FROM PersonAsset WHERE PersonUnitID = ? AND AssetTypeID = ?", period, key))
+        Assert.Equal(1L, Database.Scalar("SELECT COUNT(*) FROM PersonAsset"))
+        ' An asset deleted in the grid is deleted as the form closes, which saves changes by default.
+        Using form As New mngPersonAssets() With {.PersonID = person}
+            form.Show()
+            Find(form, "SearchLookUpEditPersonUnits").EditValue = period
+            Find(form, "grdAsset").MainView.DeleteRow(0)
+            form.Close()
+        End Using
+        Assert.Equal(0L, Database.Scalar("SELECT COUNT(*) FROM PersonAsset"))
     End Sub
 
     <Fact>
