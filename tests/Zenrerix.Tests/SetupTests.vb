@@ -100,6 +100,13 @@ Public Class SetupTests
         Assert.Equal("Building", Database.Scalar("SELECT TopGroup FROM AssetType WHERE Title = 'Lift'"))
         Assert.Equal(1L, Database.Scalar("SELECT COUNT(*) FROM PersonAssetType WHERE Name = 'Parking'"))
         Assert.Equal(1L, Database.Scalar("SELECT COUNT(*) FROM UnitAssetType WHERE Name = 'Storage'"))
+        ' A type only deleted is still asked about when the form closes, and Yes saves it.
+        Using form As AssestType = Opened(Of AssestType)()
+            Dim storage As DataRow = Rows(form, "grdUnitAssets").Select("Title = 'Storage'")(0)
+            Part(Of DevExpress.XtraGrid.Views.Grid.GridView)(form, "GridViewUnitAssets").DeleteRow(Rows(form, "grdUnitAssets").Rows.IndexOf(storage))
+            Assert.Equal(1, Click(form, "btnClose"))
+        End Using
+        Assert.Equal(0L, Database.Scalar("SELECT COUNT(*) FROM UnitAssetType WHERE Name = 'Storage'"))
     End Sub
 
     ' J11: an account added and another renamed in the grid; with two accounts now, the
