@@ -133,6 +133,18 @@ Public Class CostsTests
     End Sub
 
     <Fact>
+    Public Sub ProjectDeletedInTheListIsSavedOnClosing()
+        Dim project As Integer = Database.Insert("INSERT INTO Projects (ProjectName, ConfirmedDate, Budget) VALUES ('Roof', '1402/01/01', 100)")
+        Using form As New optProjects()
+            form.Show()
+            Dim view As Object = Part(form, "grdViewProjects")
+            view.DeleteRow(view.LocateByValue("Id", project))
+            Dialogs.Answer(DialogResult.Yes, Sub() form.Close())
+        End Using
+        Assert.Equal(0L, Database.Scalar("SELECT COUNT(*) FROM Projects"))
+    End Sub
+
+    <Fact>
     Public Sub PayACostLeavesItsRemaining()
         Dim cost As Integer = NewCost(1000)
         Dim receipt As Integer = Database.Insert("INSERT INTO RecMoney (RecDate, Amount, ResidNo, PayKind) VALUES ('1402/01/01', 700, 12, '1')")
@@ -161,6 +173,24 @@ Public Class CostsTests
                    Part(window, "btnInsert").PerformClick()
                End Sub)
         Assert.Equal("120|" & fund, Database.Scalar("SELECT i.Number || '|' || t.SourceAccountID FROM ExpensePaymentHistory e JOIN IssuedCheques i ON i.ID = e.ChequeID JOIN AccountTransfer t ON t.ID = e.AccountTransferID WHERE e.CostID = ?", cost))
+    End Sub
+
+    <Fact>
+    Public Sub PayACostInCashAfterPickingAChequeStoresNoCheque()
+        Dim cost As Integer = NewCost(1000)
+        Dim bank As Integer = Database.Insert("INSERT INTO Accounts (Name, Enabled, InitialAmount) VALUES ('Bank', 1, 5000)")
+        Shown(New optHazinehAddPayment With {.expid = cost},
+               Sub(window)
+                   If AddedFromAField(window, bank, bank) Then Return
+                   Part(window, "cmbAccounts").EditValue = bank
+                   Part(window, "rdrgrpPayKind").SelectedIndex = 2
+                   PressButton(Part(window, "SearchLookUpEditCheques"), 0)
+                   ' The user pays in cash after all; the cheque stays in its disabled field.
+                   Part(window, "rdrgrpPayKind").SelectedIndex = 0
+                   Part(window, "CalcEditPaidAmount").EditValue = 400.0
+                   Part(window, "btnInsert").PerformClick()
+               End Sub)
+        Assert.Equal("1|0", Database.Scalar("SELECT COUNT(*) || '|' || COUNT(NULLIF(ChequeID, 0)) FROM ExpensePaymentHistory WHERE CostID = ?", cost))
     End Sub
 
     <Fact>
@@ -209,6 +239,24 @@ Public Class CostsTests
                    window.Close()
                End Sub)
         Assert.Equal("300|1,300|0", Database.Scalar("SELECT GROUP_CONCAT(CAST(MoneyT AS INT) || '|' || Paid) FROM (SELECT MoneyT, Paid FROM Cost ORDER BY id)"))
+    End Sub
+
+    <Fact>
+    Public Sub PaySeveralCostsRefusesRowsThatPayMoreThanTheTotal()
+        Dim costs() As Integer = {NewCost(400), NewCost(400, "Cleaning"), NewCost(400, "Garden")}
+        Shown(New optHazinehAddPaymentMulti(),
+               Sub(window)
+                   Part(window, "CalcEditPaidAmount").EditValue = 600D
+                   ' The total fills 400 and 200; the user raises the second row to 400, and a
+                   ' double-click on the third fills it with what is left of the total, -200.
+                   Dim tree As Object = Part(window, "trlsExpenses")
+                   tree.Nodes(1).SetValue(Part(window, "trlscolPayValue"), 400D)
+                   tree.FocusedNode = tree.Nodes(2)
+                   GetType(Control).GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(tree, {EventArgs.Empty})
+                   Part(window, "btnPay").PerformClick()
+                   window.Close()
+               End Sub)
+        Assert.Equal(0L, Database.Scalar("SELECT CAST(SUM(MoneyT) AS INT) FROM Cost"))
     End Sub
 
     <Fact>
@@ -400,6 +448,11 @@ Public Class CostsTests
             Part(window, "rdgrpCalcCostType").SelectedIndex = 1
             Part(window, "btnCalc").PerformClick()
             Assert.Equal({1688.0, 562.0}, {0, 1}.Select(Function(row) CDbl(Part(window, "GridView1").GetRowCellValue(row, "Amount"))))
+            ' Turning rounding on recalculates at once, to the step of 100; the switch is stored, so
+            ' it is turned off again.
+            Part(window, "tsRoundValue").IsOn = True
+            Assert.Equal({1700.0, 600.0}, {0, 1}.Select(Function(row) CDbl(Part(window, "GridView1").GetRowCellValue(row, "Amount"))))
+            Part(window, "tsRoundValue").IsOn = False
         End Using
         Shown(New optHazinehDevideByUsage With {.CostId = cost},
                Sub(window)

@@ -65,6 +65,23 @@ Public Class DuesTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub MonthlyChargeSavedUnderTheHijriCalendarIsNotOfferedAgain()
+        NewOwner("A1")
+        MonthlyChargeFormula.SetFormula(1, New MonthlyChargeFormulaSettings With {.ConstantChargeOn = True, .ConstantChargeAmount = 1000}, 1, Database.ConnectionString)
+        Settings.SetSettingValue(Settings.LocalizationOptions.CalendarType, "1", 1, Database.ConnectionString)
+        Using form As New optMohasebeSharjMahane()
+            Dialogs.Answer(DialogResult.OK, Sub() form.Show())
+            Find(form, "txtYear").EditValue = "1445"
+            Find(form, "cmbMonth").SelectedIndex = 0
+            Dialogs.Answer(DialogResult.OK, Sub() Find(form, "btnCalc").PerformClick())
+            Dialogs.Answer(DialogResult.Yes, Sub() Find(form, "btnSave").PerformClick())
+            Assert.Equal(1L, Database.Scalar("SELECT COUNT(*) FROM Dues"))
+            Dialogs.Answer(DialogResult.OK, Sub() Find(form, "btnCalc").PerformClick())
+            Assert.Equal(0, CType(Find(form, "grdCharge").DataSource, DataTable).Rows.Count)
+        End Using
+    End Sub
+
     ''' <summary>
     ''' A new dues kind of the simple type.
     ''' </summary>
@@ -213,12 +230,16 @@ Public Class DuesTests
         Dim owner = NewOwner("A1")
         Dim due As Integer = NewDue(owner, NewKind(), 900)
         Database.Insert("INSERT INTO DuesPenaltyProfileStatus (DuesID, PenaltyProfileID, NumberOfOccurrence) VALUES (?, 1, 2)", due)
+        ' A paid due selected with it keeps its history.
+        Dim paid As Integer = NewDue(owner, NewKind(), 400)
+        Database.Insert("UPDATE Dues SET Paid = 1 WHERE ID = ?; INSERT INTO DuesPenaltyProfileStatus (DuesID, PenaltyProfileID, NumberOfOccurrence) VALUES (?, 1, 2)", paid, paid)
         Using form As New optDues() With {.preSelectedPerson = owner.Person}
             Dialogs.Answer(DialogResult.OK, Sub() form.Show())
             Part(form, "grdviewDues").SelectRow(0)
+            Part(form, "grdviewDues").SelectRow(1)
             Dialogs.Answer(DialogResult.Yes, Sub() Find(form, "btnResetPenaltyHistory").PerformClick())
         End Using
-        Assert.Equal(0L, Database.Scalar("SELECT COUNT(*) FROM DuesPenaltyProfileStatus"))
+        Assert.Equal(CLng(paid), Database.Scalar("SELECT DuesID FROM DuesPenaltyProfileStatus"))
     End Sub
 
     <Fact>

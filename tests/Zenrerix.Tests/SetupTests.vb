@@ -66,6 +66,24 @@ Public Class SetupTests
         Assert.Equal(0L, Database.Scalar("SELECT (SELECT COUNT(*) FROM VirtualAccountForDuesTypeAndKind) + (SELECT COUNT(*) FROM VirtualAccountForCostTypeAndKind)"))
     End Sub
 
+    ' J29: a saved kind that the tree no longer lists leaves the account's other kinds checked.
+    <Fact>
+    Public Sub VirtualAccountKeepsItsOtherKindsWhenASavedKindIsNoLongerListed()
+        Dim id As Integer = VirtualAccounts.CreateVirtualAccount(New VirtualAccount With {.Title = "Fund", .Active = True}, 1, Cs)
+        Dim gone As Integer = Database.Insert("INSERT INTO DuesKind (Title, DuesTypeID) VALUES ('Old', 1)")
+        Dim kept As Integer = Database.Insert("INSERT INTO DuesKind (Title, DuesTypeID) VALUES ('Fee', 1)")
+        Using form As mngVirtualAccountDuesKinds = Opened(Of mngVirtualAccountDuesKinds)(Sub(f) f.VirtualAccountId = id)
+            For Each kind As Integer In {gone, kept}
+                Part(Of DevExpress.XtraTreeList.TreeList)(form, "trlsDuesOfVirtualAccount").FindNodeByFieldValue("DuesKindId", kind).Checked = True
+            Next
+            Assert.Equal(0, Click(form, "btnSave"))
+        End Using
+        Database.Scalar("UPDATE DuesKind SET DuesTypeID = 6 WHERE Id = ?", gone)
+        Using form As mngVirtualAccountDuesKinds = Opened(Of mngVirtualAccountDuesKinds)(Sub(f) f.VirtualAccountId = id)
+            Assert.True(Part(Of DevExpress.XtraTreeList.TreeList)(form, "trlsDuesOfVirtualAccount").FindNodeByFieldValue("DuesKindId", kept).Checked)
+        End Using
+    End Sub
+
     ' J20: a type of the group's, the persons' and the units' assets.
     <Fact>
     Public Sub AssetTypesOfEachKindAreSaved()
@@ -82,9 +100,17 @@ Public Class SetupTests
         Assert.Equal("Building", Database.Scalar("SELECT TopGroup FROM AssetType WHERE Title = 'Lift'"))
         Assert.Equal(1L, Database.Scalar("SELECT COUNT(*) FROM PersonAssetType WHERE Name = 'Parking'"))
         Assert.Equal(1L, Database.Scalar("SELECT COUNT(*) FROM UnitAssetType WHERE Name = 'Storage'"))
+        ' A type only deleted is still asked about when the form closes, and Yes saves it.
+        Using form As AssestType = Opened(Of AssestType)()
+            Dim storage As DataRow = Rows(form, "grdUnitAssets").Select("Title = 'Storage'")(0)
+            Part(Of DevExpress.XtraGrid.Views.Grid.GridView)(form, "GridViewUnitAssets").DeleteRow(Rows(form, "grdUnitAssets").Rows.IndexOf(storage))
+            Assert.Equal(1, Click(form, "btnClose"))
+        End Using
+        Assert.Equal(0L, Database.Scalar("SELECT COUNT(*) FROM UnitAssetType WHERE Name = 'Storage'"))
     End Sub
 
-    ' J11: an account added and another renamed in the grid.
+    ' J11: an account added and another renamed in the grid; with two accounts now, the
+    ' multi-account setting is switched on.
     <Fact>
     Public Sub AccountsAreAddedAndRenamed()
         Dim cash As Integer = Accounts.Insert(New Account With {.Name = "Cash", .Enabled = True}, 1, Cs)
@@ -95,6 +121,7 @@ Public Class SetupTests
         End Using
         Assert.Equal("Treasury", Accounts.GetName(cash, Cs))
         Assert.Equal(1000.0, Database.Scalar("SELECT InitialAmount FROM Accounts WHERE Name = 'Bank'"))
+        Assert.Equal("True", A.l.SettingValue("EnableMultiAcounts", ""))
     End Sub
 
     ' J10: a stored setting's value changed in the raw settings grid.
@@ -251,6 +278,20 @@ Public Class SetupTests
         Assert.Equal(1.5, Database.Scalar("SELECT StageValue FROM CoefficientStage WHERE GroupID = 1 AND StageNO = 2"))
     End Sub
 
+    ' J13: a repeated stage is refused; once corrected, the save sends only what is not stored yet.
+    <Fact>
+    Public Sub FloorCoefficientsAreSavedAgainAfterARefusedStage()
+        Using form As mngZaribTabaghat = Opened(Of mngZaribTabaghat)()
+            Part(Of GroupSelector)(form, "GroupSelector1").EditValue = 1
+            Rows(form, "grdZaribTabaghat").Rows.Add(2, 1.5, 1)
+            Dim repeated As DataRow = Rows(form, "grdZaribTabaghat").Rows.Add(2, 1.8, 1)
+            Assert.Equal(1, Click(form, "btnSaveChanges"))
+            repeated("StageNo") = 3
+            Assert.Equal(0, Click(form, "btnSaveChanges"))
+        End Using
+        Assert.Equal(1.8, Database.Scalar("SELECT StageValue FROM CoefficientStage WHERE GroupID = 1 AND StageNO = 3"))
+    End Sub
+
     ' J14: the complex's charge formula; the winter charge renames the monthly charge's kind.
     <Fact>
     Public Sub ChargeFormulaIsStoredAndTheWinterChargeRenamesTheChargeKind()
@@ -286,7 +327,8 @@ Public Class SetupTests
         End Using
     End Sub
 
-    ' J23, J26: a dues kind linked in the complex to a penalty and to an encouragement profile.
+    ' J23, J26: a dues kind linked in the complex to a penalty and to an encouragement profile; a
+    ' stored link to a kind the tree does not list leaves the others ticked.
     <Fact>
     Public Sub ProfilesAreLinkedToADuesKindInTheGroup()
         Dim kind As Integer = Database.Insert("INSERT INTO DuesKind (Title, DuesTypeID, IsSystematic, HavePenalty) VALUES ('Fee', 3, 0, 1)")
@@ -304,6 +346,12 @@ Public Class SetupTests
         End Using
         Assert.Equal(kind, Assert.Single(PenaltyProfiles.GetPenaltyProfileForDuesTypeAndKindInGroups(Cs, penalty, 1, 0, 0)).DuesKindID)
         Assert.Equal(kind, Assert.Single(EncouragementProfiles.GetEncouragementProfileForDuesTypeAndKindInGroups(Cs, encouragement, 1, 0, 0)).DuesKindID)
+        Dim unlisted As Integer = Database.Insert("INSERT INTO DuesKind (Title, DuesTypeID, IsSystematic, HavePenalty) VALUES ('Other', 5, 0, 0)")
+        EncouragementProfiles.SetEncouragementProfileForDuesTypeAndKindInGroups(encouragement, 1, {unlisted, kind}.Select(Function(id) New EncouragementProfileForDuesTypeAndKindInGroups With {.Active = True, .DuesKindID = id}).ToList(), 1, Cs)
+        Using form As mngEncouragementProfileDuesKinds = Opened(Of mngEncouragementProfileDuesKinds)(Sub(f) f.EncouragementProfileId = encouragement)
+            Assert.Equal(0, Dialogs.Answer(DialogResult.OK, Sub() Part(Of GroupSelector)(form, "GroupSelector1").EditValue = 1))
+            Assert.True(Part(Of DevExpress.XtraTreeList.TreeList)(form, "trlsDuesOfEncouragementProfile").FindNodeByFieldValue("trlscolDuesKindId", kind).Checked)
+        End Using
     End Sub
 
     ' J24: the encouragement profiles' list shows a profile and deletes it.
@@ -318,7 +366,7 @@ Public Class SetupTests
     End Sub
 
     ' J16, J17: a cost kind added in the grid, and how it is divided among the complex's units set
-    ' through its division method button.
+    ' through its division method button, which opens nothing before the kind is saved.
     <Fact>
     Public Sub CostKindIsAddedAndItsDivisionMethodSet()
         Using form As mngCostKinds = Opened(Of mngCostKinds)()
@@ -326,8 +374,10 @@ Public Class SetupTests
             kind("CostTypeId") = 2
             kind("Title") = "Lift"
             Rows(form, "grdHazinehKind").Rows.Add(kind)
-            Assert.Equal(0, Click(form, "btnSaveChanges"))
             Dim view As DevExpress.XtraGrid.Views.Grid.GridView = Part(Of DevExpress.XtraGrid.Views.Grid.GridView)(form, "GridViewCostKind")
+            view.FocusedRowHandle = view.LocateByValue("Title", "Lift")
+            Assert.Equal(0, Click(form, "btnHowDevide"))
+            Assert.Equal(0, Click(form, "btnSaveChanges"))
             view.FocusedRowHandle = view.LocateByValue("Title", "Lift")
             Dialogs.Answer(Sub() Part(Of SimpleButton)(form, "btnHowDevide").PerformClick(),
                            Sub(method)
