@@ -479,19 +479,11 @@ Partial Public Class optGhabzCharge
                                                 Else
                                                     ownerOtherUnitIncrease += oRow1("Amount")
                                                 End If
-                                            ElseIf Not IsDBNull(GridView2.GetRowCellValue(rowIndexes(i), "MasterOrTenantPersonId")) Then
-                                                If oRow1("PersonId") = GridView2.GetRowCellValue(rowIndexes(i), "MasterOrTenantPersonId") Then
-                                                    If oRow1("BaseDuesType") = BaseDuesType.Jari Then
-                                                        tenantJariUnitIncrease += oRow1("Amount")
-                                                    Else
-                                                        tenantOtherUnitIncrease += oRow1("Amount")
-                                                    End If
-                                                ElseIf chkShowFormerlyPersonsDues.Checked Then
-                                                    If oRow1("BaseDuesType") = BaseDuesType.Jari Then
-                                                        ownerJariOldDueAddition += oRow1("Amount")
-                                                    Else
-                                                        ownerOtherOldDueAddition += oRow1("Amount")
-                                                    End If
+                                            ElseIf Not IsDBNull(GridView2.GetRowCellValue(rowIndexes(i), "MasterOrTenantPersonId")) AndAlso oRow1("PersonId") = GridView2.GetRowCellValue(rowIndexes(i), "MasterOrTenantPersonId") Then
+                                                If oRow1("BaseDuesType") = BaseDuesType.Jari Then
+                                                    tenantJariUnitIncrease += oRow1("Amount")
+                                                Else
+                                                    tenantOtherUnitIncrease += oRow1("Amount")
                                                 End If
                                             ElseIf chkShowFormerlyPersonsDues.Checked Then
                                                 If oRow1("BaseDuesType") = BaseDuesType.Jari Then
