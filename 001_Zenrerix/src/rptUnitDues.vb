@@ -175,9 +175,9 @@ Public Class rptUnitDues
                     dtRow("مبلغ") = _sta
                     dtRow("PaidAmount") = _paid
 
-                    ' This is an exact Double comparison. Only an equal total is marked paid, so
-                    ' an overpayment is marked 0.
-                    If _sta = _paid Then
+                    ' A paid total equal to or above the charged total is marked paid, so an
+                    ' overpayment is marked 1.
+                    If _paid >= _sta Then
                         dtRow("پرداخت") = 1
                     Else
                         dtRow("پرداخت") = 0
@@ -286,7 +286,7 @@ Public Class rptUnitDues
 
             Dim rpt As GozareshVahed
 
-            If GetLocalSettingValue(cst_Kind_security, "") = "(default)" Then
+            If GetLocalSettingValue(cst_Kind_security, "(default)") <> "(default)" Then
                 rpt = DevExpress.XtraReports.UI.XtraReport.FromFile(GetLocalSettingValue(cst_Kind_security, ""), True)
             Else
                 rpt = New GozareshVahed
@@ -473,7 +473,7 @@ Public Class rptUnitDues
 
             Dim TenantsDuesReport As GozareshVahed
 
-            If GetLocalSettingValue(cst_Kind_security, "") = "(default)" Then _
+            If GetLocalSettingValue(cst_Kind_security, "(default)") <> "(default)" Then _
                     TenantsDuesReport = DevExpress.XtraReports.UI.XtraReport.FromFile(GetLocalSettingValue(cst_Kind_security, ""), True) Else _
             TenantsDuesReport = New GozareshVahed
 
