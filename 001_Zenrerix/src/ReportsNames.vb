@@ -333,7 +333,7 @@ End Class
 Partial Class rptVirtualAccounts
     Private Const gstrReportSearchingText As String = "گزارش گیری"
     Private ReadOnly gstrMsgErrOccured As String = A.i.hh(1811)
-    Private Const gstrMsgPleaseReportToDeveloper As String = "گزارش حساب‌های مجازی"
+    Private Const gstrMsgPleaseReportToDeveloper As String = "لطفا با واحد پشتیبانی در ارتباط بوده و خطا را گزارش نمایید."
     Private ReadOnly gstrMsgTitleError As String = A.i.hh(1927)
     Private Const gstrRegistryRoot As String = Config.RootSubKey
     Private Const gstrReportRangeSQLDateformat As String = " از تاریخ {0} تا تاریخ {1}"

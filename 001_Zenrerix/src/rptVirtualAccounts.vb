@@ -298,7 +298,7 @@ RepositoryItemButtonEditCosts.ButtonClick
 
     Private Sub DropDownButtonPrint_Click(sender As Object, e As EventArgs) Handles DropDownButtonPrint.Click
         Try
-            Dim strFilterSQL As String = LoadSetting("IsCardexReportExportSuttableFormat", "") & gstrMsgPleaseReportToDeveloper
+            Dim strFilterSQL As String = Me.Text
             ' Appends the date range so the printout shows its period.
             strFilterSQL &= String.Format(gstrReportRangeSQLDateformat, PersianDatePicker1.PersianText.Text, PersianDatePicker2.PersianText.Text)
             A.l.ShowPrintPreview(grdResult, strFilterSQL, 100, False)
