@@ -8,6 +8,7 @@ Public Class rpthazinehChart
     ''' restored. If Load throws, it stays True and checkbox changes are never saved.
     ''' </summary>
     Private isform_Loading As Boolean = True
+    Private Shared ReadOnly crosshairFont As New Font("Tahoma", 9.75F, FontStyle.Regular)
     Public Sub New()
         MyBase.New()
 
@@ -158,9 +159,9 @@ Public Class rpthazinehChart
     End Sub
     Private Sub ChartControl1_CustomDrawCrosshair(ByVal sender As Object, ByVal e As DevExpress.XtraCharts.CustomDrawCrosshairEventArgs) Handles ChartControl1.CustomDrawCrosshair
         For Each element As CrosshairElementGroup In e.CrosshairElementGroups
-            element.HeaderElement.Font = New Font("Tahoma", 9.75F, FontStyle.Regular)
+            element.HeaderElement.Font = crosshairFont
             For Each elem As CrosshairElement In element.CrosshairElements
-                elem.LabelElement.Font = New Font("Tahoma", 9.75F, FontStyle.Regular)
+                elem.LabelElement.Font = crosshairFont
             Next elem
         Next element
     End Sub
