@@ -7,6 +7,7 @@ Imports Persia
 Public Class widgetCostsAsPieChart
 
     Dim _IsFirstLoad As Boolean = True
+    Private Shared ReadOnly crosshairFont As New Font("Tahoma", 9.75F, FontStyle.Regular)
 
     Private Sub cmbCostsChart_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles cmbCostsChart.SelectedIndexChanged
         ' The guard stops the SelectedIndex restore in LoadCostsCharts from firing this handler
@@ -93,7 +94,7 @@ Public Class widgetCostsAsPieChart
                         Mn = Convert.ToInt16(TodayDateStr.Substring(5, 2)) + 12 - 2
                         If Mn.Length = 1 Then Mn = "0" + Mn
                     End If
-                    whereClause = String.Format("(CostDate >= '{0}/{1}/01' and CostDate <= '{2}') ", Yr, Mn, whereClauseChart)
+                    whereClause = String.Format("(CostDate >= '{0}/{1}/01' and CostDate <= '{2}/31') ", Yr, Mn, TodayDateStr)
                 Case 3 'سه ماه سوم
                     Dim Yr As String = "", Mn As String = ""
                     If TodayDateStr.Substring(5, 2) >= "08" Then
@@ -105,7 +106,7 @@ Public Class widgetCostsAsPieChart
                         Mn = Convert.ToInt16(TodayDateStr.Substring(5, 2)) + 12 - 5
                         If Mn.Length = 1 Then Mn = "0" + Mn
                     End If
-                    whereClause = String.Format("(CostDate >= '{0}/{1}/01' and CostDate <= '{2}') ", Yr, Mn, whereClauseChart)
+                    whereClause = String.Format("(CostDate >= '{0}/{1}/01' and CostDate <= '{2}/31') ", Yr, Mn, TodayDateStr)
                 Case 4 'سه ماه دوم
                     Dim Yr As String = "", Mn As String = ""
                     If TodayDateStr.Substring(5, 2) >= "11" Then
@@ -117,7 +118,7 @@ Public Class widgetCostsAsPieChart
                         Mn = Convert.ToInt16(TodayDateStr.Substring(5, 2)) + 12 - 11
                         If Mn.Length = 1 Then Mn = "0" + Mn
                     End If
-                    whereClause = String.Format("(CostDate >= '{0}/{1}/01' and CostDate <= '{2}') ", Yr, Mn, whereClauseChart)
+                    whereClause = String.Format("(CostDate >= '{0}/{1}/01' and CostDate <= '{2}/31') ", Yr, Mn, TodayDateStr)
                 Case 5 'سه ماه اول
                     Dim Yr As String = "", Mn As String = ""
                     If TodayDateStr.Substring(5, 2) >= "11" Then
@@ -232,7 +233,7 @@ Public Class widgetCostsAsPieChart
                         DateTo = TodayDateStr
                     Case 1 'ماه جاری
                         DateFrom = TodayDateStr.Substring(0, 5) + "01"
-                        DateTo = TodayDateStr.Substring(0, 5) + "11"
+                        DateTo = TodayDateStr.Substring(0, 5) + "12"
                     Case 2 'سه ماه چهارم
                         DateTo = TodayDateStr
                         Dim Yr As String = "", Mn As String = ""
@@ -374,9 +375,9 @@ Public Class widgetCostsAsPieChart
     Private Sub ChartCosts_CustomDrawCrosshair(sender As Object, e As CustomDrawCrosshairEventArgs) Handles ChartCosts.CustomDrawCrosshair
         ' Fonts are set on every draw because the crosshair elements are rebuilt for each draw.
         For Each group As CrosshairElementGroup In e.CrosshairElementGroups
-            group.HeaderElement.Font = New Font("Tahoma", 9.75F, FontStyle.Regular)
+            group.HeaderElement.Font = crosshairFont
             For Each element As CrosshairElement In group.CrosshairElements
-                element.LabelElement.Font = New Font("Tahoma", 9.75F, FontStyle.Regular)
+                element.LabelElement.Font = crosshairFont
             Next
         Next
     End Sub
