@@ -27,6 +27,8 @@ Public Class widgetDakhlKharj
     ''' </summary>
     Dim firstLoad As Boolean = True
 
+    Private Shared ReadOnly crosshairFont As New Font("Tahoma", 9.75, FontStyle.Regular)
+
     Private Sub cmbIncomeCost_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbIncomeCost.SelectedIndexChanged
         If firstLoad Then Exit Sub
         ' Only indexes 0 to 4 are saved and reload at once. Index 5 just shows the date pickers,
@@ -293,9 +295,9 @@ Public Class widgetDakhlKharj
     Private Sub ChartIncomeCost_CustomDrawCrosshair(sender As Object, e As CustomDrawCrosshairEventArgs) Handles ChartIncomeCost.CustomDrawCrosshair
         For Each element As CrosshairElementGroup In e.CrosshairElementGroups
             ' Fonts are set again on every crosshair draw.
-            CType(element.HeaderElement, BaseCrosshairLabelElement).Font = New Font("Tahoma", 9.75, FontStyle.Regular)
+            CType(element.HeaderElement, BaseCrosshairLabelElement).Font = crosshairFont
             For Each elementNormal As CrosshairElement In element.CrosshairElements
-                CType(elementNormal.LabelElement, BaseCrosshairLabelElement).Font = New Font("Tahoma", 9.75, FontStyle.Regular)
+                CType(elementNormal.LabelElement, BaseCrosshairLabelElement).Font = crosshairFont
             Next
         Next
     End Sub
