@@ -11,6 +11,7 @@ Public Class widgetDues
     ''' write them back or reload the chart.
     ''' </summary>
     Dim IsInitialize As Boolean = True
+    Private Shared ReadOnly crosshairFont As New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular)
     Public Sub New()
 
         ' This call is required by the designer.
@@ -208,7 +209,7 @@ Public Class widgetDues
                 End If
             End While
             ' Rows from PointerA onward have no counterpart in dtTemp2.
-            If PointerA < dtTemp.Rows.Count - 1 Then
+            If PointerA < dtTemp.Rows.Count Then
                 For index = PointerA To dtTemp.Rows.Count - 1
                     Dim dr As DataRow = dtChart2.NewRow
                     dr(0) = 0
@@ -217,7 +218,7 @@ Public Class widgetDues
                 Next
             End If
             ' Rows from PointerB onward have no counterpart in dtTemp.
-            If PointerB < dtTemp2.Rows.Count - 1 Then
+            If PointerB < dtTemp2.Rows.Count Then
                 For index = PointerB To dtTemp2.Rows.Count - 1
                     Dim dr As DataRow = dtChart1.NewRow
                     dr(0) = 0
@@ -319,9 +320,9 @@ Public Class widgetDues
     End Sub
     Private Sub ChartDues_CustomDrawCrosshair(ByVal sender As Object, ByVal e As CustomDrawCrosshairEventArgs) Handles ChartDues.CustomDrawCrosshair
         For Each element As CrosshairElementGroup In e.CrosshairElementGroups
-            element.HeaderElement.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular)
+            element.HeaderElement.Font = crosshairFont
             For Each element2 In element.CrosshairElements
-                element2.LabelElement.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular)
+                element2.LabelElement.Font = crosshairFont
             Next
         Next
 
