@@ -312,6 +312,23 @@ Public Class ReportFormsTests
     End Sub
 
     <Fact>
+    Public Sub AnOverpaidUnitPrintsAsPaidInTheUnitsSummary()
+        Dim unit = NewUnit("A1", "Owner1")
+        Database.Insert("INSERT INTO Dues (DuesDate, Amount, PaidAmount, Paid, UnitIDNew, PersonID, DuesKindID, GroupID) VALUES ('1402/05/01', 700, 800, 1, ?, ?, 1, 1)", unit.Unit, unit.Owner)
+        ' The layout setting at its default marker keeps the built-in report.
+        Settings.SetSettingValue("rptUnitDues_ReportFile", "(default)", 1, Database.ConnectionString)
+        Using report As New rptUnitDues()
+            report.Show()
+            Find(report, "PersianDatePicker1").PersianText.Text = "1402/01/01"
+            Find(report, "PersianDatePicker2").PersianText.Text = "1402/12/29"
+            Find(report, "tsSummary").IsOn = True
+            Find(report, "btnSelectAll").PerformClick()
+            Dim text As String = Previewed(Sub() Find(report, "btnPrintMulti").PerformClick())
+            Assert.Contains("700|800||1|", text)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub TheUnitsShareACostByItsKindsDivisionMethod()
         Dim first = NewUnit("A1", "Owner1")
         Dim second = NewUnit("A2", "Owner2", "Tenant2")
