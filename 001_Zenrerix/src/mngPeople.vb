@@ -11,25 +11,25 @@ Public Class mngPeople
     Private Sub btnPrint_Click(sender As Object, e As EventArgs) Handles btnPrint.Click
         PrintControl(grdPeople, "اشخاص / کاربران", 100, True)
     End Sub
+    ''' <summary>
+    ''' Saves the changes as the form closes. A failed save is reported and keeps the form open.
+    ''' </summary>
+    Private Sub SaveOnClosing(ByVal e As FormClosingEventArgs)
+        Try
+            SaveChangesOfPeople()
+        Catch ex As Exception
+            XtraMessageBox.Show(String.Format(msgerror, vbNewLine, ex.Message), msgR, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            e.Cancel = True
+        End Try
+    End Sub
     Private Sub mngPeople_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
-        ' With auto save on, changes are written without asking. A failed save is reported and
-        ' keeps the form open.
+        ' With auto save on, changes are written without asking.
         If MustSave And chkAutoSaveChanges.Checked Then
-            Try
-                SaveChangesOfPeople()
-            Catch ex As Exception
-                XtraMessageBox.Show(String.Format(msgerror, vbNewLine, ex.Message), msgR, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
-                e.Cancel = True
-            End Try
+            SaveOnClosing(e)
         ElseIf MustSave Then
             Select Case XtraMessageBox.Show("اطلاعات ذخیره نشده وجود دارند.ذخیره شوند؟", "ذخیره", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button3)
                 Case DialogResult.Yes
-                    Try
-                        SaveChangesOfPeople()
-                    Catch ex As Exception
-                        XtraMessageBox.Show(String.Format(msgerror, vbNewLine, ex.Message), msgR, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
-                        e.Cancel = True
-                    End Try
+                    SaveOnClosing(e)
                 Case DialogResult.No
                 Case DialogResult.Cancel
                     ' Only Cancel keeps the form open; No closes and drops the edits.

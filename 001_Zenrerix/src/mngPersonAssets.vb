@@ -178,23 +178,24 @@ Private Sub mngPersonAssets_Load(sender As Object, e As EventArgs) Handles MyBas
     Private Sub grdviewAssets_RowDeleted(sender As Object, e As EventArgs) Handles grdviewAssets.RowDeleted
         valChanged = True
     End Sub
+    ''' <summary>
+    ''' Saves the changes as the form closes. A failed save is reported and keeps the form open.
+    ''' </summary>
+    Private Sub SaveOnClosing(ByVal e As FormClosingEventArgs)
+        Try
+            SaveInformation()
+        Catch ex As Exception
+            XtraMessageBox.Show(ex.Message, My.Resources.cError, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            e.Cancel = True
+        End Try
+    End Sub
     Private Sub mngPersonAssets_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
         If valChanged And Me.chkAutoSaveChanges.Checked Then
-            Try
-                SaveInformation()
-            Catch ex As Exception
-                XtraMessageBox.Show(ex.Message, My.Resources.cError, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
-                e.Cancel = True
-            End Try
+            SaveOnClosing(e)
         ElseIf valChanged Then
             Select Case XtraMessageBox.Show("اطلاعات ذخیره نشده است ذخیر میشود ؟", "&ثبت", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button3)
                 Case DialogResult.Yes
-                    Try
-                        SaveInformation()
-                    Catch ex As Exception
-                        XtraMessageBox.Show(ex.Message, My.Resources.cError, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
-                        e.Cancel = True
-                    End Try
+                    SaveOnClosing(e)
                 Case DialogResult.No
                 Case DialogResult.Cancel
                     ' Cancel keeps the form open, but the window size below is still written.
