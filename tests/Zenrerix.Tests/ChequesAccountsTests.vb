@@ -166,7 +166,7 @@ Public Class ChequesAccountsTests
     End Sub
 
     ''' <summary>
-    ''' J106, J107: the edit dialog moves the transfer to another target account and keeps the
+    ''' The edit dialog moves the transfer to another target account and keeps the
     ''' comments and reference it loaded; the costs paid from it are listed.
     ''' </summary>
     <Fact>
@@ -330,7 +330,7 @@ Public Class ChequesAccountsTests
         Assert.Equal("250|250", Database.Scalar("SELECT CAST(r.Amount AS INT) || '|' || CAST(c.Amount AS INT) FROM RecMoney r JOIN ReceivedCheques c ON c.ID = r.ChequeID"))
     End Sub
 
-    ' J96-J99: an issued cheque registered from a payment of costs, a repeated cheque, a cashed
+    ' An issued cheque registered from a payment of costs, a repeated cheque, a cashed
     ' cheque's return and the cheque books' edits and deletions.
 
     <Fact>

@@ -17,7 +17,7 @@ Public Class PaymentsTests
         Return New Payments With {.PersonID = personId, .Amount = amount, .[Date] = "1402/03/01", .payMethod = PayMethods.Cash, .Comments = "first"}.Pay(1, Cs)
     End Function
 
-    ' J82: a payment's date, reference and comment edited.
+    ' A payment's date, reference and comment edited.
     <Fact>
     Public Sub EditPaymentStoresTheChangedFields()
         Dim payment As Integer = NewPayment(Database.Insert("INSERT INTO Persons (Name) VALUES ('p')"), 300)
@@ -33,7 +33,7 @@ Public Class PaymentsTests
         Assert.Equal({"1402/03/05", "R-7", "second"}, {row("RecDate"), row("ReferenceID"), row("Comment")})
     End Sub
 
-    ' J83: who stored a payment and when.
+    ' Who stored a payment and when.
     <Fact>
     Public Sub MoreInfoShowsWhoStoredThePayment()
         Dim payment As Integer = NewPayment(Database.Insert("INSERT INTO Persons (Name) VALUES ('p')"), 300)
@@ -44,7 +44,7 @@ Public Class PaymentsTests
         End Using
     End Sub
 
-    ' J88: a prepayment's date and description edited.
+    ' A prepayment's date and description edited.
     <Fact>
     Public Sub PrePaymentEditStoresTheDateAndDescription()
         Dim account As Integer = Accounts.Insert(New Account With {.Name = "Bank", .Enabled = True}, 1, Cs)
@@ -62,7 +62,7 @@ Public Class PaymentsTests
         Assert.Equal({"1402/01/09", "advance"}, {stored.PaymentDate, stored.Description})
     End Sub
 
-    ' J89: a settled due whose receipts fall short of it gets a receipt for the rest, and the
+    ' A settled due whose receipts fall short of it gets a receipt for the rest, and the
     ' receipt is logged.
     <Fact>
     Public Sub PaymentsCorrectionCompletesTheReceiptsOfASettledDue()
@@ -95,7 +95,7 @@ Public Class PaymentsTests
         Return Dialogs.Answer(answer, Sub() Part(Of SimpleButton)(form, button).PerformClick())
     End Function
 
-    ' J85: credit moved from one person to another; the source may not give more than it has.
+    ' Credit moved from one person to another; the source may not give more than it has.
     <Fact>
     Public Sub TransferCreditMovesTheAmountAndRefusesMoreThanTheSourceHas()
         Dim source As Integer = NewPerson(500), target As Integer = NewPerson(50)
@@ -111,7 +111,7 @@ Public Class PaymentsTests
         Assert.Equal({300.0, 250.0}, {Credit(source), Credit(target)})
     End Sub
 
-    ' J86: part of a person's credit locked, then unlocked with a reason.
+    ' Part of a person's credit locked, then unlocked with a reason.
     <Fact>
     Public Sub CreditIsLockedAndUnlocked()
         Dim person As Integer = NewPerson(555)
@@ -137,7 +137,7 @@ Public Class PaymentsTests
         Assert.Equal("paid", Database.Scalar("SELECT UnlockReason FROM CreditLock"))
     End Sub
 
-    ' J84: part of a person's credit paid back to him; the receipts and the transfers into the
+    ' Part of a person's credit paid back to him; the receipts and the transfers into the
     ' account it may be paid from are offered with their payer or source account, date and comment.
     <Fact>
     Public Sub PaymentReturnPaysBackPartOfTheCredit()
@@ -162,7 +162,7 @@ Public Class PaymentsTests
         Assert.Equal(-200.0, Database.Scalar("SELECT Amount FROM RecMoney WHERE PayerID = ?", person))
     End Sub
 
-    ' J87: a prepayment paid to a person from an account, listed with the others.
+    ' A prepayment paid to a person from an account, listed with the others.
     <Fact>
     Public Sub PrePaymentIsStoredAndListed()
         Dim person As Integer = NewPerson(0)
@@ -184,7 +184,7 @@ Public Class PaymentsTests
         Return Dues.InsertMultiDueEntity(New List(Of Due) From {New Due With {.PersonId = personId, .Amount = amount, .DuesDate = dueDate, .DuesKindId = 1, .GroupId = 1}}, 1, Cs)(0).Id
     End Function
 
-    ' J79: a receipt spread over the payer's dues, the oldest first (each by what it still asks),
+    ' A receipt spread over the payer's dues, the oldest first (each by what it still asks),
     ' with what is locked of his credit kept out of it.
     <Fact>
     Public Sub ReceiptSettlesTheOldestDuesFirstAndLeavesLockedCredit()
@@ -207,7 +207,7 @@ Public Class PaymentsTests
         Assert.Equal(900.0, Database.Scalar("SELECT Amount FROM RecMoney WHERE PayerID = ?", person))
     End Sub
 
-    ' J79: a receipt into the account the settings name for costs books a cost too, of a project
+    ' A receipt into the account the settings name for costs books a cost too, of a project
     ' chosen from a list that shows each project's start.
     <Fact>
     Public Sub ReceiptIntoTheCostsAccountOffersTheProjectsWithTheirStart()

@@ -27,7 +27,7 @@ Public Class SetupTests
         Return Dialogs.Answer(answer, Sub() GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(pressed, {EventArgs.Empty}))
     End Function
 
-    ' J28: a new virtual account with its title and initial amount.
+    ' A new virtual account with its title and initial amount.
     <Fact>
     Public Sub VirtualAccountEditCreatesTheAccount()
         Using form As mngVirtualAccountEdit = Opened(Of mngVirtualAccountEdit)()
@@ -43,7 +43,7 @@ Public Class SetupTests
         Assert.True(account.Active)
     End Sub
 
-    ' J27, J29, J30: the account's dues and cost links, listed and then gone with the account.
+    ' The account's dues and cost links, listed and then gone with the account.
     <Fact>
     Public Sub VirtualAccountLinksAreSavedListedAndDeletedWithTheAccount()
         Dim id As Integer = VirtualAccounts.CreateVirtualAccount(New VirtualAccount With {.Title = "Fund", .Active = True}, 1, Cs)
@@ -66,7 +66,7 @@ Public Class SetupTests
         Assert.Equal(0L, Database.Scalar("SELECT (SELECT COUNT(*) FROM VirtualAccountForDuesTypeAndKind) + (SELECT COUNT(*) FROM VirtualAccountForCostTypeAndKind)"))
     End Sub
 
-    ' J29: a saved kind that the tree no longer lists leaves the account's other kinds checked.
+    ' A saved kind that the tree no longer lists leaves the account's other kinds checked.
     <Fact>
     Public Sub VirtualAccountKeepsItsOtherKindsWhenASavedKindIsNoLongerListed()
         Dim id As Integer = VirtualAccounts.CreateVirtualAccount(New VirtualAccount With {.Title = "Fund", .Active = True}, 1, Cs)
@@ -84,7 +84,7 @@ Public Class SetupTests
         End Using
     End Sub
 
-    ' J20: a type of the group's, the persons' and the units' assets.
+    ' A type of the group's, the persons' and the units' assets.
     <Fact>
     Public Sub AssetTypesOfEachKindAreSaved()
         Using form As AssestType = Opened(Of AssestType)()
@@ -109,7 +109,7 @@ Public Class SetupTests
         Assert.Equal(0L, Database.Scalar("SELECT COUNT(*) FROM UnitAssetType WHERE Name = 'Storage'"))
     End Sub
 
-    ' J11: an account added and another renamed in the grid; with two accounts now, the
+    ' An account added and another renamed in the grid; with two accounts now, the
     ' multi-account setting is switched on.
     <Fact>
     Public Sub AccountsAreAddedAndRenamed()
@@ -124,7 +124,7 @@ Public Class SetupTests
         Assert.Equal("True", A.l.SettingValue("EnableMultiAcounts", ""))
     End Sub
 
-    ' J10: a stored setting's value changed in the raw settings grid.
+    ' A stored setting's value changed in the raw settings grid.
     <Fact>
     Public Sub RawSettingsEditorStoresTheChangedValue()
         Settings.SetSettingValue("ChartType", "Pie", 1, Cs)
@@ -135,7 +135,7 @@ Public Class SetupTests
         Assert.Equal("Bar", A.l.SettingValue("ChartType", ""))
     End Sub
 
-    ' J15: a dues kind added in the grid, then two kinds merged into the first, with their dues.
+    ' A dues kind added in the grid, then two kinds merged into the first, with their dues.
     <Fact>
     Public Sub DuesKindsAreAddedAndMergedWithTheirDues()
         Using form As mngDuesKinds = Opened(Of mngDuesKinds)()
@@ -161,7 +161,7 @@ Public Class SetupTests
         Assert.Equal(CLng(kept), CLng(Database.Scalar("SELECT DuesKindID FROM Dues")))
     End Sub
 
-    ' J15: a dues kind deleted from the grid takes its profile and virtual-account links along.
+    ' A dues kind deleted from the grid takes its profile and virtual-account links along.
     <Fact>
     Public Sub DeletedDuesKindLeavesNoLinks()
         Dim kind As Integer = Database.Insert("INSERT INTO DuesKind (Title, DuesTypeID, IsSystematic, HavePenalty) VALUES ('Fee', 3, 0, 1)")
@@ -176,7 +176,7 @@ Public Class SetupTests
         Assert.Empty(PenaltyProfiles.GetPenaltyProfileForDuesTypeAndKindInGroups(Cs, penalty, 0, 0, 0))
     End Sub
 
-    ' J22: a penalty profile whose date range ends before it begins is refused, and stored once the
+    ' A penalty profile whose date range ends before it begins is refused, and stored once the
     ' range is right; the amount boxes a percent profile leaves empty count as 0.
     <Fact>
     Public Sub PenaltyProfileIsStoredOnlyWithItsDatesInOrder()
@@ -195,7 +195,7 @@ Public Class SetupTests
         Assert.Equal("1403/12/29|2.0|0.0", Database.Scalar("SELECT ValidDateTo || '|' || Percent || '|' || Amount FROM PenaltyProfile WHERE Title = 'Late'"))
     End Sub
 
-    ' J25: an encouragement profile for payments before a day of the month.
+    ' An encouragement profile for payments before a day of the month.
     <Fact>
     Public Sub EncouragementProfileIsStoredWithItsReward()
         Dim id As Integer
@@ -214,7 +214,7 @@ Public Class SetupTests
         Assert.Equal(10, CInt(profile.PaidToDateDay))
     End Sub
 
-    ' J18: the units a cost kind is divided over, chosen from the group's units.
+    ' The units a cost kind is divided over, chosen from the group's units.
     <Fact>
     Public Sub UnitsInvolvedWithACostKindAreStored()
         Dim kind As Integer = Database.Insert("INSERT INTO CostKind (Title, CostTypeID) VALUES ('Lift', 2)")
@@ -234,7 +234,7 @@ Public Class SetupTests
         End Using
     End Sub
 
-    ' J09: the program's settings saved and read back by the settings form, the complex renamed,
+    ' The program's settings saved and read back by the settings form, the complex renamed,
     ' and the reminder and quick-access panel settings stored where the main window reads them.
     <Fact>
     Public Sub SettingsAreStoredWhereTheProgramReadsThemAndShownAgain()
@@ -267,7 +267,7 @@ Public Class SetupTests
         Assert.Equal("", A.l.SettingValue("GoogleRefreshToken", "unset"))
     End Sub
 
-    ' J13: a floor's coefficient in the complex.
+    ' A floor's coefficient in the complex.
     <Fact>
     Public Sub FloorCoefficientIsStoredForTheGroup()
         Using form As mngZaribTabaghat = Opened(Of mngZaribTabaghat)()
@@ -278,7 +278,7 @@ Public Class SetupTests
         Assert.Equal(1.5, Database.Scalar("SELECT StageValue FROM CoefficientStage WHERE GroupID = 1 AND StageNO = 2"))
     End Sub
 
-    ' J13: a repeated stage is refused; once corrected, the save sends only what is not stored yet.
+    ' A repeated stage is refused; once corrected, the save sends only what is not stored yet.
     <Fact>
     Public Sub FloorCoefficientsAreSavedAgainAfterARefusedStage()
         Using form As mngZaribTabaghat = Opened(Of mngZaribTabaghat)()
@@ -292,7 +292,7 @@ Public Class SetupTests
         Assert.Equal(1.8, Database.Scalar("SELECT StageValue FROM CoefficientStage WHERE GroupID = 1 AND StageNO = 3"))
     End Sub
 
-    ' J14: the complex's charge formula; the winter charge renames the monthly charge's kind.
+    ' The complex's charge formula; the winter charge renames the monthly charge's kind.
     <Fact>
     Public Sub ChargeFormulaIsStoredAndTheWinterChargeRenamesTheChargeKind()
         Using form As mngFormula = Opened(Of mngFormula)()
@@ -308,7 +308,7 @@ Public Class SetupTests
         Assert.Equal("هزینه فصل زمستان", DuesKinds.GetDuesKind(1, Cs).Title)
     End Sub
 
-    ' J21, J22: the penalty profiles' settings, and a profile deleted from the list.
+    ' The penalty profiles' settings, and a profile deleted from the list.
     <Fact>
     Public Sub PenaltyProfilesListKeepsItsSettingsAndDeletesAProfile()
         PenaltyProfiles.CreatePenaltyProfile(New PenaltyProfile With {.Title = "Late"}, 1, Cs)
@@ -327,7 +327,7 @@ Public Class SetupTests
         End Using
     End Sub
 
-    ' J23, J26: a dues kind linked in the complex to a penalty and to an encouragement profile; a
+    ' A dues kind linked in the complex to a penalty and to an encouragement profile; a
     ' stored link to a kind the tree does not list leaves the others ticked.
     <Fact>
     Public Sub ProfilesAreLinkedToADuesKindInTheGroup()
@@ -354,7 +354,7 @@ Public Class SetupTests
         End Using
     End Sub
 
-    ' J24: the encouragement profiles' list shows a profile and deletes it.
+    ' The encouragement profiles' list shows a profile and deletes it.
     <Fact>
     Public Sub EncouragementProfilesListDeletesAProfile()
         EncouragementProfiles.CreateEncouragementProfile(New EncouragementProfile With {.Title = "Early"}, 1, Cs)
@@ -365,7 +365,7 @@ Public Class SetupTests
         Assert.Equal(0L, Database.Scalar("SELECT COUNT(*) FROM EncouragementProfile"))
     End Sub
 
-    ' J16, J17: a cost kind added in the grid, and how it is divided among the complex's units set
+    ' A cost kind added in the grid, and how it is divided among the complex's units set
     ' through its division method button, which opens nothing before the kind is saved.
     <Fact>
     Public Sub CostKindIsAddedAndItsDivisionMethodSet()
@@ -390,7 +390,7 @@ Public Class SetupTests
         Assert.Equal(100, CInt(Database.Scalar("SELECT ByMetrazhForAllUnit FROM ExpenseTypeDivisionMethod WHERE CostKindID = ? AND GroupID = 1", id)))
     End Sub
 
-    ' J12: the receipt rules; the next receipt number and the bank wage's cost kind, the built-in
+    ' The receipt rules; the next receipt number and the bank wage's cost kind, the built-in
     ' one shown by its title, are stored where the receipts and the payments read them.
     <Fact>
     Public Sub ReceiptRulesAreStoredWhereReceiptsAndPaymentsReadThem()
@@ -410,7 +410,7 @@ Public Class SetupTests
         End Using
     End Sub
 
-    ' J19: a cost kind's usage price ranges; a range starting inside the one before it is refused.
+    ' A cost kind's usage price ranges; a range starting inside the one before it is refused.
     <Fact>
     Public Sub UsagePriceRangesAreStoredOnlyWhenTheyDoNotOverlap()
         Dim kind As Integer = Database.Insert("INSERT INTO CostKind (Title, CostTypeID, IsSystematic) VALUES ('Water', 2, 0)")

@@ -94,7 +94,7 @@ Partial Public Class StartTests
                             End Function).ToArray()
     End Function
 
-    ' J09-J32: settings and definitions (page "basic information"), the raw settings (Ctrl+Shift+F6)
+    ' Settings and definitions (page "basic information"), the raw settings (Ctrl+Shift+F6)
     ' and the treasury (Ctrl+Shift+F11); a skin chosen in the gallery is used and kept.
     <Fact>
     Public Sub SetupButtonsOpenTheirForms()
@@ -116,7 +116,7 @@ Partial Public Class StartTests
         End Try
     End Sub
 
-    ' J33-J40: people and units, the people as users (Ctrl+Shift+F10), the chosen unit's file and
+    ' People and units, the people as users (Ctrl+Shift+F10), the chosen unit's file and
     ' the person's assets from the panels, after which the panel of the people's assets lists his
     ' key under his name; the person panel shows his phone and, as his mobile, his mobile alone.
     <Fact>
@@ -133,7 +133,7 @@ Partial Public Class StartTests
         Assert.Equal("K-1|Owner|" & person, String.Join(";", assets.Rows.Cast(Of DataRow).Select(Function(row) row("Number") & "|" & row("Name") & "|" & row("PersonId"))))
     End Sub
 
-    ' J44-J56, J59: the dues group, its popup and the person's and unit's dues from the panels.
+    ' The dues group, its popup and the person's and unit's dues from the panels.
     <Fact>
     Public Sub DuesButtonsOpenTheirForms()
         Dim person As Integer = Owner()
@@ -143,14 +143,14 @@ Partial Public Class StartTests
                      Press("btnAllDues", "btnDiscounts", "btnRecurringIncomes", "btnAddDues", "btnAddMonthlyCharge", "btnAddDuesFromExcel", "btnCalcAndInsertPenalty", "btnPersonDuesSideBar", "btnDuesOfUnitSideBar"))
     End Sub
 
-    ' J60-J78: the incomes and costs menu and the recurring costs.
+    ' The incomes and costs menu and the recurring costs.
     <Fact>
     Public Sub CostsButtonsOpenTheirForms()
         StartWithoutCharts()
         Assert.Equal({"optHazineha", "mngRecurringCosts"}, Press("btnCostsFromMenu", "btnRecurringCosts"))
     End Sub
 
-    ' J79-J91: receipts, credit locks and prepayments, the person's receipt, history (listing his
+    ' Receipts, credit locks and prepayments, the person's receipt, history (listing his
     ' receipt ends in its error box, README), refund and credit transfer from his panel, the repairs
     ' (Ctrl+Shift+F7, F8) and the online payments, closed while no online account is set.
     <Fact>
@@ -163,7 +163,7 @@ Partial Public Class StartTests
                      Press("btnQuick", "btnSavabegh", "btnLockUnlockCredit", "btnPrePayments", "btnQuickSideBar", "btnSavabeghSideBar", "btnPaymentReturn", "btnTransferCredit", "F7", "F8", "btnSend2WebService", "btnSyncOnlinePayments"))
     End Sub
 
-    ' J79 from the person's panel: the receipt form chooses him itself, and what he pays, with no
+    ' From the person's panel, the receipt form chooses him itself, and what he pays, with no
     ' credit of his own before, settles his due.
     <Fact>
     Public Sub ReceiptFromThePersonPanelSettlesHisDue()
@@ -185,7 +185,7 @@ Partial Public Class StartTests
         Assert.Equal(700.0, Database.Scalar("SELECT PaidAmount FROM Dues WHERE PersonID = ?", person))
     End Sub
 
-    ' J92-J110: cheques, loans, transfers and bank transactions.
+    ' Cheques, loans, transfers and bank transactions.
     <Fact>
     Public Sub ChequesAndAccountsButtonsOpenTheirForms()
         StartWithoutCharts()
@@ -193,7 +193,7 @@ Partial Public Class StartTests
                      Press("btnRecChecks", "btnIssuedCheque", "btnGuaranteeCheques", "btnGrantedLoans", "btnReceivedLaons", "btnAcountTransfer", "btnExtraTransactions"))
     End Sub
 
-    ' J111-J124, J146-J151: contracts (their window size not yet stored), assets, SMS, the tools
+    ' Contracts (their window size not yet stored), assets, SMS, the tools
     ' the trial keeps closed, and help.
     <Fact>
     Public Sub ContractsAssetsSmsAndHelpButtonsOpenTheirForms()
@@ -207,7 +207,7 @@ Partial Public Class StartTests
                            "btnQuickHelp", "btnStepByStepHelp", "btnShowDifference", "btnAboat", "btnAboutBuildingExp", "btnCheckNewVersion", "btnCurrentVersion", "btnExtendSupport", "btnBuySupport"))
     End Sub
 
-    ' J125-J145: the reports page; the yearly dues fail to open (README).
+    ' The reports page; the yearly dues fail to open (README).
     <Fact>
     Public Sub ReportButtonsOpenTheirForms()
         Owner()
@@ -220,7 +220,7 @@ Partial Public Class StartTests
                            "btnMoshakhkhasatVahedha", "btnUnitRentStatus", "btnResidenceChanges", "btnLog"))
     End Sub
 
-    ' J41-J43, J57, J127, J131, J132, J139, J145: the dashboard's and the panels' reports and
+    ' The dashboard's and the panels' reports and
     ' letters (the settlement only at a zero balance), the occupancy chart's point. The bills stop
     ' in their Load (README) with an error no code catches, so they are not pressed here.
     <Fact>

@@ -70,7 +70,7 @@ Public Class StartTests
         Return form
     End Function
 
-    ' J01: the licence box refuses and the start goes on; the login with the password its form
+    ' The licence box refuses and the start goes on; the login with the password its form
     ' holds reaches the main window under the user's name.
     <Fact>
     Public Sub StartLogsInAndOpensTheMainWindow()
@@ -90,7 +90,7 @@ Public Class StartTests
         End Using
     End Sub
 
-    ' J02: with a treasury account already there, the start asks which account is the treasury
+    ' With a treasury account already there, the start asks which account is the treasury
     ' and stores the one chosen.
     <Fact>
     Public Sub StartStoresTheTreasuryAccountChosen()
@@ -112,7 +112,7 @@ Public Class StartTests
         Assert.Equal(CStr(treasury.Id), A.l.SettingValue("Takhire_Vamhozane", ""))
     End Sub
 
-    ' J03: a note whose reminder falls due today is listed in the notifications panel.
+    ' A note whose reminder falls due today is listed in the notifications panel.
     <Fact>
     Public Sub StartListsTheNotesDueInTheNotifications()
         Database.Insert("INSERT INTO Notes (Title, Body, ReminderDate, ReminderDaysBefore) VALUES ('Lift', 'service', ?, 0)", Core.PersianTools.GetPersianDate(Date.Now))
@@ -121,7 +121,7 @@ Public Class StartTests
         Assert.Contains(notifications.Rows.Cast(Of DataRow), Function(row) CStr(row(0)) = "Lift,service")
     End Sub
 
-    ' J04: while this month's charge is not issued, the start offers it; Yes opens the charge form.
+    ' While this month's charge is not issued, the start offers it; Yes opens the charge form.
     <Fact>
     Public Sub StartOffersThisMonthsCharge()
         Dim captions As List(Of String) = Start(Sub(window)
@@ -130,7 +130,7 @@ Public Class StartTests
         Assert.Equal("محاسبه شارژ و عوارض", captions(captions.IndexOf("صدور صورتحساب") + 1))
     End Sub
 
-    ' J05: the dashboard counts the units (ten do not end the start) and their area, and draws
+    ' The dashboard counts the units (ten do not end the start) and their area, and draws
     ' their occupancy (the two charts the database cannot serve report their errors, answered).
     <Fact>
     Public Sub DashboardShowsTheBuildingsFigures()
@@ -153,7 +153,7 @@ Public Class StartTests
         Assert.Equal(11, Units.GetUnitsCount(Database.ConnectionString))
     End Sub
 
-    ' J06: the income and costs chart, enlarged, shows this month's costs and receipts.
+    ' The income and costs chart, enlarged, shows this month's costs and receipts.
     <Fact>
     Public Sub EnlargedChartShowsThisMonthsCostsAndIncome()
         Dim today As String = Core.PersianTools.GetPersianDate(Date.Now)
@@ -172,7 +172,7 @@ Public Class StartTests
         Assert.Equal({today.Substring(0, 7), "900"}, Assert.Single(income.Rows.Cast(Of DataRow)).ItemArray.Select(Function(value) CStr(value)))
     End Sub
 
-    ' J07: choosing a person fills his quick-look panel with his phones and his units.
+    ' Choosing a person fills his quick-look panel with his phones and his units.
     <Fact>
     Public Sub PersonPanelShowsThePersonChosen()
         Dim unit As Integer = Database.Insert("INSERT INTO Unit (UnitName, Metraj, GroupID) VALUES ('7', 80, 1)")
@@ -185,7 +185,7 @@ Public Class StartTests
         Assert.Equal(1, Part(Of DevExpress.XtraEditors.ImageComboBoxEdit)(Main, "cmbPersonUnits").Properties.Items.Count)
     End Sub
 
-    ' J08: closing asks first: No keeps the window; Yes logs the user out and copies the database.
+    ' Closing asks first: No keeps the window; Yes logs the user out and copies the database.
     <Fact>
     Public Sub ClosingConfirmsLogsOutAndCopiesTheDatabase()
         Start()
