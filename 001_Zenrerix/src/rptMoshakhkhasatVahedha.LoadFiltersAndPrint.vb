@@ -6,11 +6,11 @@ Imports DevExpress.Utils
 Partial Public Class rptMoshakhkhasatVahedha
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Private Sub jnr(sender As Object, e As EventArgs) Handles btnClose.Click
+    Private Sub btnClose_Click(sender As Object, e As EventArgs) Handles btnClose.Click
         Me.Close()
     End Sub
 
-    Private Sub jns(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub rptMoshakhkhasatVahedha_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             GroupSelector1.LoadData(True, True, 0, False)
             Dim grps = Groups.GetGroups(CurrentSettings.ConnectionString, 0)
@@ -28,7 +28,7 @@ Partial Public Class rptMoshakhkhasatVahedha
                 GridColumn132.Visible = False
                 GridColumn2.Visible = False
             End If
-            ' These indices must match the mapping in jnt (5 Rented, 4 OtherType, 3 NonOccupied).
+            ' These indices must match the mapping in LoadData (5 Rented, 4 OtherType, 3 NonOccupied).
             ' Any other preset status leaves the designer's default selection.
             Select Case preSelectedType
                 Case UnitStatus.Rented
@@ -38,13 +38,13 @@ Partial Public Class rptMoshakhkhasatVahedha
                 Case UnitStatus.NonOccupied
                     cmbWhatUnits.SelectedIndex = 3
             End Select
-            jnt()
+            LoadData()
         Catch ex As Exception
             Dim dialogres As DialogResult = DevExpress.XtraEditors.XtraMessageBox.Show(String.Format("خطا در سیستم.{0}{1}", vbCrLf, ex.Message), "احتیاط", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
     End Sub
 
-    Private Sub jnt()
+    Private Sub LoadData()
         Dim WaitDialog As New DevExpress.Utils.WaitDialogForm("لطفا کمی صبر کنید...", "در حال اجرای کوئری")
         Try
             Dim result As New DataTable
@@ -114,8 +114,8 @@ Partial Public Class rptMoshakhkhasatVahedha
         WaitDialog.Close()
     End Sub
 
-    Private Sub jnu(sender As Object, e As EventArgs) Handles btnLoadData.Click
-        jnt()
+    Private Sub btnLoadData_Click(sender As Object, e As EventArgs) Handles btnLoadData.Click
+        LoadData()
     End Sub
 
 
@@ -124,17 +124,17 @@ Partial Public Class rptMoshakhkhasatVahedha
     ''' locks the combo. Setting SelectedIndex also raises cmbWhatUnits.SelectedIndexChanged, so the
     ''' grid is cleared there as well as below.
     ''' </summary>
-    Private Sub jnv(sender As Object, e As EventArgs) Handles cmbViewType.SelectedIndexChanged
+    Private Sub cmbViewType_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbViewType.SelectedIndexChanged
         If cmbViewType.SelectedIndex = 4 Then
             cmbWhatUnits.SelectedIndex = 1
             cmbWhatUnits.Enabled = False
         Else
             cmbWhatUnits.Enabled = True
         End If
-        jnw()
+        ClearGridResult()
     End Sub
 
-    Private Sub jnw()
+    Private Sub ClearGridResult()
         ' Any filter or view change drops the loaded rows, so the grid never shows data from older
         ' filters. The user must press Load again.
         grdResult.DataSource = Nothing
@@ -143,7 +143,7 @@ Partial Public Class rptMoshakhkhasatVahedha
     ''' <summary>
     ''' Stores "max" when maximized, otherwise "width,height", for example "1024,768".
     ''' </summary>
-    Private Sub jnx(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub rptMoshakhkhasatVahedha_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         Using key = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("zenrerix")
             If WindowState = FormWindowState.Maximized Then
                 key.SetValue("rptMoshakhkhasatVahedha", "max")
@@ -154,15 +154,15 @@ Partial Public Class rptMoshakhkhasatVahedha
     End Sub
 
 
-    Private Sub jny(sender As Object, e As EventArgs) Handles cmbWhatUnits.SelectedIndexChanged
-        jnw()
+    Private Sub cmbWhatUnits_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbWhatUnits.SelectedIndexChanged
+        ClearGridResult()
     End Sub
 
-    Private Sub jnz() Handles GroupSelector1.EditValueChanged
-        jnw()
+    Private Sub GroupSelector1_EditValueChanged() Handles GroupSelector1.EditValueChanged
+        ClearGridResult()
     End Sub
 
-    Private Sub joa(sender As Object, e As EventArgs) Handles DropDownButtonPrint.Click
+    Private Sub DropDownButtonPrint_Click(sender As Object, e As EventArgs) Handles DropDownButtonPrint.Click
         Dim s As String = ""
         Select Case cmbViewType.SelectedIndex
 
@@ -194,7 +194,7 @@ Partial Public Class rptMoshakhkhasatVahedha
         End Select
     End Sub
 
-    Private Sub job(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemExport2Excel.ItemClick
+    Private Sub BarButtonItemExport2Excel_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemExport2Excel.ItemClick
         ' The file is written only when the dialog returns OK. The export takes the grid's current
         ' main view.
         If SaveFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
