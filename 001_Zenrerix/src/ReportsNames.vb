@@ -630,22 +630,12 @@ Partial Friend NotInheritable Class Globals
 End Class
 
 ''' <summary>
-''' The financial balance: the result it shows and prints (dsRep and lfq are one), the flag that
-''' keeps Load's settings from being stored back, its setting keys and texts, the print type in
-''' the titles stored where Load reads it, the unknown payer where the receipt form keeps him, and
-''' the place the window's size is kept.
+''' The financial balance: the flag that keeps Load's settings from being stored back, its
+''' setting keys and texts, the print type in the titles stored where Load reads it, the unknown
+''' payer where the receipt form keeps him, and the place the window's size is kept.
 ''' </summary>
 Partial Public Class rptTarazMali
     Private _freezeControls As Boolean = True
-
-    Private Property dsRep As DataSet
-        Get
-            Return lfq
-        End Get
-        Set(ByVal value As DataSet)
-            lfq = value
-        End Set
-    End Property
 
     Private NotInheritable Class KeyEssentials
         Public Const WhereToStore As String = Config.RootSubKey

@@ -10,14 +10,14 @@ Partial Public Class rptTarazMali
     ''' Stays Nothing until results are loaded, and printing refuses to run until then. Print always
     ''' reads Tables(1), and reads Tables(2) only when the additional-info switch is on.
     ''' </summary>
-    Dim lfq As DataSet
+    Dim dsRep As DataSet
 
     ''' <summary>
     ''' Builds a one-row header table, one row per turnover line and the optional summary tables,
     ''' then previews the report.
     ''' </summary>
     Private Sub DropDownButtonPrint_Click(sender As Object, e As EventArgs) Handles DropDownButtonPrint.Click
-        If IsNothing(lfq) Then
+        If IsNothing(dsRep) Then
             XtraMessageBox.Show(GetString(220030), GetString(14553), MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
             Exit Sub
         End If
@@ -63,14 +63,14 @@ Partial Public Class rptTarazMali
             row(GetString(135088)) = String.Format(GetString(129976), Me.PersianDatePicker1.PersianText.Text, Me.PersianDatePicker2.PersianText.Text)
             row(GetString(47252)) = PersianTools.GetPersianDateTime(Date.Now)
             reportData.Tables(GetString(79926)).Rows.Add(row)
-            For i = 0 To lfq.Tables(1).Rows.Count - 1
+            For i = 0 To dsRep.Tables(1).Rows.Count - 1
                 waitForm.Caption = GetString(79850)
                 row = reportData.Tables(GetString(220100)).NewRow
-                row(GetString(220109)) = lfq.Tables(1).Rows(i)(GetString(217067))
-                row(GetString(220136)) = lfq.Tables(1).Rows(i)(GetString(127641))
-                row(GetString(220167)) = lfq.Tables(1).Rows(i)(GetString(217195))
-                row(GetString(52996)) = lfq.Tables(1).Rows(i)(GetString(127749))
-                row(GetString(99718)) = lfq.Tables(1).Rows(i)(GetString(217256))
+                row(GetString(220109)) = dsRep.Tables(1).Rows(i)(GetString(217067))
+                row(GetString(220136)) = dsRep.Tables(1).Rows(i)(GetString(127641))
+                row(GetString(220167)) = dsRep.Tables(1).Rows(i)(GetString(217195))
+                row(GetString(52996)) = dsRep.Tables(1).Rows(i)(GetString(127749))
+                row(GetString(99718)) = dsRep.Tables(1).Rows(i)(GetString(217256))
                 reportData.Tables(GetString(220100)).Rows.Add(row)
             Next
             ' The summary sections come from the form's own text boxes, so they print exactly as
@@ -94,16 +94,16 @@ Partial Public Class rptTarazMali
                 row(GetString(220194)) = Me.lcgAmalkard.Text
                 reportData.Tables(GetString(217644)).Rows.Add(row)
 
-                For i = 0 To lfq.Tables(2).Rows.Count - 1
+                For i = 0 To dsRep.Tables(2).Rows.Count - 1
                     waitForm.Caption = GetString(79850)
                     row = reportData.Tables(GetString(220342)).NewRow
                     ' Looks up each account name separately against the database. A null id makes
                     ' CInt throw, and the outer Catch reports it.
-                    row(GetString(493)) = Zenrerix.Core.Access.Accounts.GetName(CInt(lfq.Tables(2).Rows(i)(GetString(127995))), A.l.Connection.ConnectionString)
-                    row(GetString(127881)) = lfq.Tables(2).Rows(i)(GetString(128837))
-                    row(GetString(100915)) = lfq.Tables(2).Rows(i)(GetString(127641))
-                    row(GetString(100926)) = lfq.Tables(2).Rows(i)(GetString(127749))
-                    row(GetString(128864)) = lfq.Tables(2).Rows(i)(GetString(128877))
+                    row(GetString(493)) = Zenrerix.Core.Access.Accounts.GetName(CInt(dsRep.Tables(2).Rows(i)(GetString(127995))), A.l.Connection.ConnectionString)
+                    row(GetString(127881)) = dsRep.Tables(2).Rows(i)(GetString(128837))
+                    row(GetString(100915)) = dsRep.Tables(2).Rows(i)(GetString(127641))
+                    row(GetString(100926)) = dsRep.Tables(2).Rows(i)(GetString(127749))
+                    row(GetString(128864)) = dsRep.Tables(2).Rows(i)(GetString(128877))
                     reportData.Tables(GetString(220342)).Rows.Add(row)
                 Next
                 ' Only groups shown with Always get a table, so hidden cheque or receivable
