@@ -4,7 +4,7 @@ Partial Public Class rptSavabeghDaryaft
     Inherits DevExpress.XtraEditors.XtraForm
 
 
-    Dim lac As Boolean = True
+    Dim IsLoading As Boolean = True
     Public month As String = ""
     Public durationstart As String = ""
     Public durationEnd As String = ""
@@ -13,7 +13,7 @@ Partial Public Class rptSavabeghDaryaft
     Public chequeStatus As ChequeStatus = ChequeStatus.None
     Public SearchAtLoad As Boolean = False
 
-    Private lad As Object = 0
+    Private UnknownPayerId As Object = 0
 
     Public Sub New()
         InitializeComponent()

@@ -73,26 +73,26 @@ Partial Public Class rptSavabeghDaryaft
             ' DefaultView.RowFilter, instead of one query per payment. The filter text is the
             ' prefix joined with the row's value, so it relies on that value's string form.
             Dim alltables As DataTable = Access.CostsAndPayments.GetExpensePaymentHistoryWithAssosiatedMoneySource(DatabaseConnection.ConnectionString, 0, 0)
-            Dim aa As DataTable
+            Dim sourceRows As DataTable
             Dim banksrcs As String = ""
             Dim chequesrcs As String = ""
             For i As Integer = 0 To res.Rows.Count - 1
                 alltables.DefaultView.RowFilter = trans.lby & res.Rows(i)(trans.aaa)
-                aa = alltables.DefaultView.ToTable
-                If aa.Rows.Count > 0 Then
+                sourceRows = alltables.DefaultView.ToTable
+                If sourceRows.Rows.Count > 0 Then
                     sources = ""
-                    For j As Integer = 0 To aa.Rows.Count - 1
+                    For j As Integer = 0 To sourceRows.Rows.Count - 1
                         ' Sources are joined with a comma and a line break, so sources A and B
                         ' give "A," + CrLf + "B".
                         If sources.Length > 0 Then
                             sources &= "," & vbCrLf
                         End If
-                        sources &= aa.Rows(j)(trans.kek)
+                        sources &= sourceRows.Rows(j)(trans.kek)
                     Next
                     ' Only a single-source payment gets the extra suffix from the first source
                     ' row.
-                    If aa.Rows.Count = 1 Then
-                        sources &= trans.lpz & aa.Rows(0)(trans.gq)
+                    If sourceRows.Rows.Count = 1 Then
+                        sources &= trans.lpz & sourceRows.Rows(0)(trans.gq)
                     End If
                     res.Rows(i)(trans.lbx) = sources
                 End If
@@ -196,7 +196,7 @@ Partial Public Class rptSavabeghDaryaft
     End Sub
 
     Private Sub tsWithAccountTransfer_Toggled(sender As System.Object, e As System.EventArgs) Handles tsWithAccountTransfer.Toggled
-        If lac = False Then
+        If IsLoading = False Then
             If tsWithAccountTransfer.IsOn = True Then
                 Access.Settings.SetSettingValue(trans.jdq, trans.lac, CurrentUserName, DatabaseConnection.ConnectionString)
             Else
@@ -207,7 +207,7 @@ Partial Public Class rptSavabeghDaryaft
     End Sub
 
     Private Sub GridViewRecMoneys_FocusedRowObjectChanged(ByVal sender As System.Object, ByVal e As DevExpress.XtraGrid.Views.Base.FocusedRowObjectChangedEventArgs) Handles GridViewRecMoneys.FocusedRowObjectChanged
-        If GridViewRecMoneys.GetFocusedRowCellValue(Me.colPayerId) = lad And GridViewRecMoneys.GetFocusedRowCellValue(Me.colisCancel) = False Then
+        If GridViewRecMoneys.GetFocusedRowCellValue(Me.colPayerId) = UnknownPayerId And GridViewRecMoneys.GetFocusedRowCellValue(Me.colisCancel) = False Then
             lciSetPayer.Visibility = DevExpress.XtraLayout.Utils.LayoutVisibility.Always
         Else
             lciSetPayer.Visibility = DevExpress.XtraLayout.Utils.LayoutVisibility.Never
@@ -226,7 +226,7 @@ Partial Public Class rptSavabeghDaryaft
     Private Sub PersonSelector1_EditValueChanged() Handles PersonSelector1.EditValueChanged
         ' Only a positive person id triggers a listing. Clearing the selector back to 0 does not
         ' relist.
-        If Not lac And Me.PersonSelector1.EditValue > 0 Then
+        If Not IsLoading And Me.PersonSelector1.EditValue > 0 Then
             btnList.PerformClick()
         End If
     End Sub
@@ -236,7 +236,7 @@ Partial Public Class rptSavabeghDaryaft
     End Sub
 
     Private Sub tsPrintPenaltiesAsOneRecord_Toggled(sender As System.Object, e As System.EventArgs) Handles tsPrintPenaltiesAsOneRecord.Toggled
-        If lac = False Then
+        If IsLoading = False Then
             If tsPrintPenaltiesAsOneRecord.IsOn = True Then
                 Access.Settings.SetSettingValue(trans.jeb, trans.lac, CurrentUserName, DatabaseConnection.ConnectionString)
             Else
@@ -247,7 +247,7 @@ Partial Public Class rptSavabeghDaryaft
     End Sub
 
     Private Sub tsCheckChequeDate_Toggled(sender As System.Object, e As System.EventArgs) Handles tsCheckChequeDate.Toggled
-        If lac = False Then
+        If IsLoading = False Then
             If tsCheckChequeDate.IsOn = True Then
                 Access.Settings.SetSettingValue(trans.jbe, trans.lac, CurrentUserName, DatabaseConnection.ConnectionString)
             Else
@@ -258,12 +258,12 @@ Partial Public Class rptSavabeghDaryaft
             ' user must list again.
             grdResult.DataSource = Nothing
         End If
-        ' Kept outside the lac guard so the radio group's enabled state always follows the toggle.
+        ' Kept outside the IsLoading guard so the radio group's enabled state always follows the toggle.
         lciChequeDateType.Enabled = tsCheckChequeDate.IsOn
     End Sub
 
     Private Sub rdgrpChequeDateType_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdgrpChequeDateType.SelectedIndexChanged
-        If lac = False Then
+        If IsLoading = False Then
             If rdgrpChequeDateType.SelectedIndex = 0 Then
                 ' This setting stores lco or mqb, not the lac and lcc pair used by the toggles.
                 Access.Settings.SetSettingValue(trans.jbh, trans.lco, CurrentUserName, DatabaseConnection.ConnectionString)
@@ -381,7 +381,7 @@ Partial Public Class rptSavabeghDaryaft
     End Sub
 
     Private Sub tsPrintEachDuesKindAsOneRecord_Toggled(sender As System.Object, e As System.EventArgs) Handles tsPrintEachDuesKindAsOneRecord.Toggled
-        If lac = False Then
+        If IsLoading = False Then
             If tsPrintEachDuesKindAsOneRecord.IsOn = True Then
                 Access.Settings.SetSettingValue(trans.jdt, trans.lac, CurrentUserName, DatabaseConnection.ConnectionString)
             Else
@@ -390,7 +390,7 @@ Partial Public Class rptSavabeghDaryaft
             AllSettings = Access.Settings.GetAllSettingValues(DatabaseConnection.ConnectionString)
         End If
         ' Printing each dues kind as one record excludes the penalties option. Forcing that option
-        ' off fires its Toggled handler, which saves the setting unless lac is True.
+        ' off fires its Toggled handler, which saves the setting unless IsLoading is True.
         Me.lciPrintPenaltiesAsOneRecord.Enabled = Me.tsPrintEachDuesKindAsOneRecord.IsOn = False
         If Me.tsPrintEachDuesKindAsOneRecord.IsOn Then
             Me.tsPrintPenaltiesAsOneRecord.IsOn = False

@@ -89,7 +89,7 @@ Partial Public Class rptSavabeghDaryaft
             End If
             Try
                 ' The cancel is recorded with today's Persian date and the current user's ID.
-                Dim pcr As String = Payments.CancelPayment(RecMoneyID, PersianTools.GetPersianDate(Now), A.k.UserId, conn.ConnectionString)
+                Payments.CancelPayment(RecMoneyID, PersianTools.GetPersianDate(Now), A.k.UserId, conn.ConnectionString)
                 FlyoutPanel1.ShowPopup()
                 ' The list is refreshed only after a successful cancel, so it shows the new state.
                 btnList.PerformClick()
@@ -114,7 +114,7 @@ Partial Public Class rptSavabeghDaryaft
 
     Private currentPersonId As Object
     Private Sub rptSavabeghDaryaft_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        lac = True
+        IsLoading = True
         currentPersonId = cn.GetAppSetting("DefaultPerson", "")
 
         ' If any preference fails, one error is shown and the remaining settings in this block are
@@ -235,13 +235,13 @@ Partial Public Class rptSavabeghDaryaft
                 If String.IsNullOrEmpty(CStr(Me.currentPersonId)) OrElse Me.currentPersonId <> preselectedperson Then cmbPeriod.SelectedIndex = 7
             End If
 
-            ' lac is cleared before the explicit list refresh, so that refresh is the only
+            ' IsLoading is cleared before the explicit list refresh, so that refresh is the only
             ' automatic search on this path.
-            lac = False
+            IsLoading = False
             btnList.PerformClick()
         Else
-            ' lac is cleared here, so the period changes below happen with it cleared.
-            lac = False
+            ' IsLoading is cleared here, so the period changes below happen with it cleared.
+            IsLoading = False
             Dim tmpsetting = cn.GetAppSetting("ActivePeriodicDate", My.Resources.Yes)
             If tmpsetting = My.Resources.Yes Then
                 Dim lastperiod = cn.GetAppSetting("DefaultReceivesMonturnbundPeriod", "")
