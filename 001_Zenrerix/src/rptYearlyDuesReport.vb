@@ -27,10 +27,8 @@ Public Class rptYearlyDuesReport
 
             Dim sum As DevExpress.XtraGrid.GridColumnSummaryItem
             sum = colUnit.Summary.Add(DevExpress.Data.SummaryItemType.Custom, A.i.hh(4932), A.i.hh(133767))
-            Dim sum1 As DevExpress.XtraGrid.GridColumnSummaryItem
-            sum1 = colUnit.Summary.Add(DevExpress.Data.SummaryItemType.Custom, A.i.hh(4932), A.i.hh(73464))
-            Dim sum2 As DevExpress.XtraGrid.GridColumnSummaryItem
-            sum2 = colUnit.Summary.Add(DevExpress.Data.SummaryItemType.Custom, A.i.hh(4932), A.i.hh(67972))
+            colUnit.Summary.Add(DevExpress.Data.SummaryItemType.Custom, A.i.hh(4932), A.i.hh(73464))
+            colUnit.Summary.Add(DevExpress.Data.SummaryItemType.Custom, A.i.hh(4932), A.i.hh(67972))
 
             Dim iJam01 As Double, iJam00 As Double
             iJam01 = CType(colM01.SummaryItem.SummaryValue, Double)
@@ -38,83 +36,69 @@ Public Class rptYearlyDuesReport
             ' Every month column below follows the same clear, Sum, paid, outstanding order.
             colM01.Summary.Clear()
             colM01.Summary.Add(DevExpress.Data.SummaryItemType.Sum, A.i.hh(130042), A.i.hh(36875))
-            Dim al As DevExpress.XtraGrid.GridColumnSummaryItem
             ' Custom items here carry fixed text built from the current totals. The footer shows
             ' the values from this click and does not recompute when the rows change.
-            al = colM01.Summary.Add(DevExpress.Data.SummaryItemType.Custom, A.i.hh(130042), (Convert.ToDouble(colM01Paid.SummaryItem.SummaryValue)).ToString(A.i.hh(34689)))
+            colM01.Summary.Add(DevExpress.Data.SummaryItemType.Custom, A.i.hh(130042), (Convert.ToDouble(colM01Paid.SummaryItem.SummaryValue)).ToString(A.i.hh(34689)))
             ' Outstanding for the month is the charged sum minus the paid sum. For example,
             ' 1,200,000 charged and 900,000 paid shows 300,000. colM01.SummaryItem reads the first
             ' summary entry, so the Sum item must stay first in this column's list.
-            al = colM01.Summary.Add(DevExpress.Data.SummaryItemType.Custom, A.i.hh(130042), (Convert.ToDouble(colM01.SummaryItem.SummaryValue) - Convert.ToDouble(colM01Paid.SummaryItem.SummaryValue)).ToString(A.i.hh(34689)))
+            colM01.Summary.Add(DevExpress.Data.SummaryItemType.Custom, A.i.hh(130042), (Convert.ToDouble(colM01.SummaryItem.SummaryValue) - Convert.ToDouble(colM01Paid.SummaryItem.SummaryValue)).ToString(A.i.hh(34689)))
 
             colM02.Summary.Clear()
-            Dim al02 As DevExpress.XtraGrid.GridColumnSummaryItem
-            al02 = colM02.Summary.Add(DevExpress.Data.SummaryItemType.Sum, A.i.hh(130079), A.i.hh(36875))
-            Dim al21 As DevExpress.XtraGrid.GridColumnSummaryItem
-            al21 = colM02.Summary.Add(DevExpress.Data.SummaryItemType.Custom, A.i.hh(130079), (Convert.ToDouble(colM02Paid.SummaryItem.SummaryValue)).ToString(A.i.hh(34689)))
-            al21 = colM02.Summary.Add(DevExpress.Data.SummaryItemType.Custom, A.i.hh(130079), (Convert.ToDouble(colM02.SummaryItem.SummaryValue) - Convert.ToDouble(colM02Paid.SummaryItem.SummaryValue)).ToString(A.i.hh(34689)))
+            colM02.Summary.Add(DevExpress.Data.SummaryItemType.Sum, A.i.hh(130079), A.i.hh(36875))
+            colM02.Summary.Add(DevExpress.Data.SummaryItemType.Custom, A.i.hh(130079), (Convert.ToDouble(colM02Paid.SummaryItem.SummaryValue)).ToString(A.i.hh(34689)))
+            colM02.Summary.Add(DevExpress.Data.SummaryItemType.Custom, A.i.hh(130079), (Convert.ToDouble(colM02.SummaryItem.SummaryValue) - Convert.ToDouble(colM02Paid.SummaryItem.SummaryValue)).ToString(A.i.hh(34689)))
 
             colM03.Summary.Clear()
-            Dim al03 As DevExpress.XtraGrid.GridColumnSummaryItem
-            al03 = colM03.Summary.Add(DevExpress.Data.SummaryItemType.Sum, A.i.hh(130099), A.i.hh(36875))
-            Dim al31 As DevExpress.XtraGrid.GridColumnSummaryItem
-            al31 = colM03.Summary.Add(DevExpress.Data.SummaryItemType.Custom, A.i.hh(130099), (Convert.ToDouble(colM03Paid.SummaryItem.SummaryValue)).ToString(A.i.hh(34689)))
-            al31 = colM03.Summary.Add(DevExpress.Data.SummaryItemType.Custom, A.i.hh(130099), (Convert.ToDouble(colM03.SummaryItem.SummaryValue) - Convert.ToDouble(colM03Paid.SummaryItem.SummaryValue)).ToString(A.i.hh(34689)))
+            colM03.Summary.Add(DevExpress.Data.SummaryItemType.Sum, A.i.hh(130099), A.i.hh(36875))
+            colM03.Summary.Add(DevExpress.Data.SummaryItemType.Custom, A.i.hh(130099), (Convert.ToDouble(colM03Paid.SummaryItem.SummaryValue)).ToString(A.i.hh(34689)))
+            colM03.Summary.Add(DevExpress.Data.SummaryItemType.Custom, A.i.hh(130099), (Convert.ToDouble(colM03.SummaryItem.SummaryValue) - Convert.ToDouble(colM03Paid.SummaryItem.SummaryValue)).ToString(A.i.hh(34689)))
 
             colM04.Summary.Clear()
             colM04.Summary.Add(DevExpress.Data.SummaryItemType.Sum, A.i.hh(130126), A.i.hh(36875))
-            Dim al41 As DevExpress.XtraGrid.GridColumnSummaryItem
-            al41 = colM04.Summary.Add(DevExpress.Data.SummaryItemType.Custom, A.i.hh(130126), (Convert.ToDouble(colM04Paid.SummaryItem.SummaryValue)).ToString(A.i.hh(34689)))
-            al41 = colM04.Summary.Add(DevExpress.Data.SummaryItemType.Custom, A.i.hh(130126), (Convert.ToDouble(colM04.SummaryItem.SummaryValue) - Convert.ToDouble(colM04Paid.SummaryItem.SummaryValue)).ToString(A.i.hh(34689)))
+            colM04.Summary.Add(DevExpress.Data.SummaryItemType.Custom, A.i.hh(130126), (Convert.ToDouble(colM04Paid.SummaryItem.SummaryValue)).ToString(A.i.hh(34689)))
+            colM04.Summary.Add(DevExpress.Data.SummaryItemType.Custom, A.i.hh(130126), (Convert.ToDouble(colM04.SummaryItem.SummaryValue) - Convert.ToDouble(colM04Paid.SummaryItem.SummaryValue)).ToString(A.i.hh(34689)))
 
             colM05.Summary.Clear()
             colM05.Summary.Add(DevExpress.Data.SummaryItemType.Sum, A.i.hh(130146), A.i.hh(36875))
-            Dim al51 As DevExpress.XtraGrid.GridColumnSummaryItem
-            al51 = colM05.Summary.Add(DevExpress.Data.SummaryItemType.Custom, A.i.hh(130146), (Convert.ToDouble(colM05Paid.SummaryItem.SummaryValue)).ToString(A.i.hh(34689)))
-            al51 = colM05.Summary.Add(DevExpress.Data.SummaryItemType.Custom, A.i.hh(130146), (Convert.ToDouble(colM05.SummaryItem.SummaryValue) - Convert.ToDouble(colM05Paid.SummaryItem.SummaryValue)).ToString(A.i.hh(34689)))
+            colM05.Summary.Add(DevExpress.Data.SummaryItemType.Custom, A.i.hh(130146), (Convert.ToDouble(colM05Paid.SummaryItem.SummaryValue)).ToString(A.i.hh(34689)))
+            colM05.Summary.Add(DevExpress.Data.SummaryItemType.Custom, A.i.hh(130146), (Convert.ToDouble(colM05.SummaryItem.SummaryValue) - Convert.ToDouble(colM05Paid.SummaryItem.SummaryValue)).ToString(A.i.hh(34689)))
 
             colM06.Summary.Clear()
-            Dim al61 As DevExpress.XtraGrid.GridColumnSummaryItem
-            al61 = colM06.Summary.Add(DevExpress.Data.SummaryItemType.Sum, A.i.hh(130179), A.i.hh(36875))
-            al61 = colM06.Summary.Add(DevExpress.Data.SummaryItemType.Custom, A.i.hh(130179), (Convert.ToDouble(colM06Paid.SummaryItem.SummaryValue)).ToString(A.i.hh(34689)))
-            al61 = colM06.Summary.Add(DevExpress.Data.SummaryItemType.Custom, A.i.hh(130179), (Convert.ToDouble(colM06.SummaryItem.SummaryValue) - Convert.ToDouble(colM06Paid.SummaryItem.SummaryValue)).ToString(A.i.hh(34689)))
+            colM06.Summary.Add(DevExpress.Data.SummaryItemType.Sum, A.i.hh(130179), A.i.hh(36875))
+            colM06.Summary.Add(DevExpress.Data.SummaryItemType.Custom, A.i.hh(130179), (Convert.ToDouble(colM06Paid.SummaryItem.SummaryValue)).ToString(A.i.hh(34689)))
+            colM06.Summary.Add(DevExpress.Data.SummaryItemType.Custom, A.i.hh(130179), (Convert.ToDouble(colM06.SummaryItem.SummaryValue) - Convert.ToDouble(colM06Paid.SummaryItem.SummaryValue)).ToString(A.i.hh(34689)))
 
 
             colM07.Summary.Clear()
             colM07.Summary.Add(DevExpress.Data.SummaryItemType.Sum, A.i.hh(130199), A.i.hh(36875))
-            Dim al71 As DevExpress.XtraGrid.GridColumnSummaryItem
-            al71 = colM07.Summary.Add(DevExpress.Data.SummaryItemType.Custom, A.i.hh(130199), (Convert.ToDouble(colM07Paid.SummaryItem.SummaryValue)).ToString(A.i.hh(34689)))
-            al71 = colM07.Summary.Add(DevExpress.Data.SummaryItemType.Custom, A.i.hh(130199), (Convert.ToDouble(colM07.SummaryItem.SummaryValue) - Convert.ToDouble(colM07Paid.SummaryItem.SummaryValue)).ToString(A.i.hh(34689)))
+            colM07.Summary.Add(DevExpress.Data.SummaryItemType.Custom, A.i.hh(130199), (Convert.ToDouble(colM07Paid.SummaryItem.SummaryValue)).ToString(A.i.hh(34689)))
+            colM07.Summary.Add(DevExpress.Data.SummaryItemType.Custom, A.i.hh(130199), (Convert.ToDouble(colM07.SummaryItem.SummaryValue) - Convert.ToDouble(colM07Paid.SummaryItem.SummaryValue)).ToString(A.i.hh(34689)))
 
             colM08.Summary.Clear()
             colM08.Summary.Add(DevExpress.Data.SummaryItemType.Sum, A.i.hh(130219), A.i.hh(36875))
-            Dim al81 As DevExpress.XtraGrid.GridColumnSummaryItem
-            al81 = colM08.Summary.Add(DevExpress.Data.SummaryItemType.Custom, A.i.hh(130219), (Convert.ToDouble(colM08Paid.SummaryItem.SummaryValue)).ToString(A.i.hh(34689)))
-            al81 = colM08.Summary.Add(DevExpress.Data.SummaryItemType.Custom, A.i.hh(130219), (Convert.ToDouble(colM08.SummaryItem.SummaryValue) - Convert.ToDouble(colM08Paid.SummaryItem.SummaryValue)).ToString(A.i.hh(34689)))
+            colM08.Summary.Add(DevExpress.Data.SummaryItemType.Custom, A.i.hh(130219), (Convert.ToDouble(colM08Paid.SummaryItem.SummaryValue)).ToString(A.i.hh(34689)))
+            colM08.Summary.Add(DevExpress.Data.SummaryItemType.Custom, A.i.hh(130219), (Convert.ToDouble(colM08.SummaryItem.SummaryValue) - Convert.ToDouble(colM08Paid.SummaryItem.SummaryValue)).ToString(A.i.hh(34689)))
 
             colM09.Summary.Clear()
-            Dim al91 As DevExpress.XtraGrid.GridColumnSummaryItem
-            al91 = colM09.Summary.Add(DevExpress.Data.SummaryItemType.Sum, A.i.hh(130239), A.i.hh(36875))
-            al91 = colM09.Summary.Add(DevExpress.Data.SummaryItemType.Custom, A.i.hh(130239), (Convert.ToDouble(colM09Paid.SummaryItem.SummaryValue)).ToString(A.i.hh(34689)))
-            al91 = colM09.Summary.Add(DevExpress.Data.SummaryItemType.Custom, A.i.hh(130239), (Convert.ToDouble(colM09.SummaryItem.SummaryValue) - Convert.ToDouble(colM09Paid.SummaryItem.SummaryValue)).ToString(A.i.hh(34689)))
+            colM09.Summary.Add(DevExpress.Data.SummaryItemType.Sum, A.i.hh(130239), A.i.hh(36875))
+            colM09.Summary.Add(DevExpress.Data.SummaryItemType.Custom, A.i.hh(130239), (Convert.ToDouble(colM09Paid.SummaryItem.SummaryValue)).ToString(A.i.hh(34689)))
+            colM09.Summary.Add(DevExpress.Data.SummaryItemType.Custom, A.i.hh(130239), (Convert.ToDouble(colM09.SummaryItem.SummaryValue) - Convert.ToDouble(colM09Paid.SummaryItem.SummaryValue)).ToString(A.i.hh(34689)))
 
             colM10.Summary.Clear()
-            Dim al101 As DevExpress.XtraGrid.GridColumnSummaryItem
-            al101 = colM10.Summary.Add(DevExpress.Data.SummaryItemType.Sum, A.i.hh(130259), A.i.hh(36875))
-            al101 = colM10.Summary.Add(DevExpress.Data.SummaryItemType.Custom, A.i.hh(130259), (Convert.ToDouble(colM10Paid.SummaryItem.SummaryValue)).ToString(A.i.hh(34689)))
-            al101 = colM10.Summary.Add(DevExpress.Data.SummaryItemType.Custom, A.i.hh(130259), (Convert.ToDouble(colM10.SummaryItem.SummaryValue) - Convert.ToDouble(colM10Paid.SummaryItem.SummaryValue)).ToString(A.i.hh(34689)))
+            colM10.Summary.Add(DevExpress.Data.SummaryItemType.Sum, A.i.hh(130259), A.i.hh(36875))
+            colM10.Summary.Add(DevExpress.Data.SummaryItemType.Custom, A.i.hh(130259), (Convert.ToDouble(colM10Paid.SummaryItem.SummaryValue)).ToString(A.i.hh(34689)))
+            colM10.Summary.Add(DevExpress.Data.SummaryItemType.Custom, A.i.hh(130259), (Convert.ToDouble(colM10.SummaryItem.SummaryValue) - Convert.ToDouble(colM10Paid.SummaryItem.SummaryValue)).ToString(A.i.hh(34689)))
 
             colM11.Summary.Clear()
-            Dim al01a As DevExpress.XtraGrid.GridColumnSummaryItem
-            al01a = colM11.Summary.Add(DevExpress.Data.SummaryItemType.Sum, A.i.hh(130279), A.i.hh(36875))
-            al01a = colM11.Summary.Add(DevExpress.Data.SummaryItemType.Custom, A.i.hh(130279), (Convert.ToDouble(colM11Paid.SummaryItem.SummaryValue)).ToString(A.i.hh(34689)))
-            al01a = colM11.Summary.Add(DevExpress.Data.SummaryItemType.Custom, A.i.hh(130279), (Convert.ToDouble(colM11.SummaryItem.SummaryValue) - Convert.ToDouble(colM11Paid.SummaryItem.SummaryValue)).ToString(A.i.hh(34689)))
+            colM11.Summary.Add(DevExpress.Data.SummaryItemType.Sum, A.i.hh(130279), A.i.hh(36875))
+            colM11.Summary.Add(DevExpress.Data.SummaryItemType.Custom, A.i.hh(130279), (Convert.ToDouble(colM11Paid.SummaryItem.SummaryValue)).ToString(A.i.hh(34689)))
+            colM11.Summary.Add(DevExpress.Data.SummaryItemType.Custom, A.i.hh(130279), (Convert.ToDouble(colM11.SummaryItem.SummaryValue) - Convert.ToDouble(colM11Paid.SummaryItem.SummaryValue)).ToString(A.i.hh(34689)))
 
             colM12.Summary.Clear()
-            Dim al01b As DevExpress.XtraGrid.GridColumnSummaryItem
-            al01b = colM12.Summary.Add(DevExpress.Data.SummaryItemType.Sum, A.i.hh(130299), A.i.hh(36875))
-            al01b = colM12.Summary.Add(DevExpress.Data.SummaryItemType.Custom, A.i.hh(130299), (Convert.ToDouble(colM12Paid.SummaryItem.SummaryValue)).ToString(A.i.hh(34689)))
-            al01b = colM12.Summary.Add(DevExpress.Data.SummaryItemType.Custom, A.i.hh(130299), (Convert.ToDouble(colM12.SummaryItem.SummaryValue) - Convert.ToDouble(colM12Paid.SummaryItem.SummaryValue)).ToString(A.i.hh(34689)))
+            colM12.Summary.Add(DevExpress.Data.SummaryItemType.Sum, A.i.hh(130299), A.i.hh(36875))
+            colM12.Summary.Add(DevExpress.Data.SummaryItemType.Custom, A.i.hh(130299), (Convert.ToDouble(colM12Paid.SummaryItem.SummaryValue)).ToString(A.i.hh(34689)))
+            colM12.Summary.Add(DevExpress.Data.SummaryItemType.Custom, A.i.hh(130299), (Convert.ToDouble(colM12.SummaryItem.SummaryValue) - Convert.ToDouble(colM12Paid.SummaryItem.SummaryValue)).ToString(A.i.hh(34689)))
 
             colComment.Summary.Clear()
             ' Yearly charged total is the sum of the twelve monthly Sum values. It is read after
@@ -125,14 +109,13 @@ Public Class rptYearlyDuesReport
             iJam00 = Convert.ToDouble(colM01Paid.SummaryItem.SummaryValue) + Convert.ToDouble(colM02Paid.SummaryItem.SummaryValue) + Convert.ToDouble(colM03Paid.SummaryItem.SummaryValue) + Convert.ToDouble(colM04Paid.SummaryItem.SummaryValue) + Convert.ToDouble(colM05Paid.SummaryItem.SummaryValue) + Convert.ToDouble(colM06Paid.SummaryItem.SummaryValue) + Convert.ToDouble(colM07Paid.SummaryItem.SummaryValue) + Convert.ToDouble(colM08Paid.SummaryItem.SummaryValue) + Convert.ToDouble(colM09Paid.SummaryItem.SummaryValue) + Convert.ToDouble(colM10Paid.SummaryItem.SummaryValue) + Convert.ToDouble(colM11Paid.SummaryItem.SummaryValue) + Convert.ToDouble(colM12Paid.SummaryItem.SummaryValue)
 
 
-            Dim agg As DevExpress.XtraGrid.GridColumnSummaryItem
-            agg = colComment.Summary.Add(DevExpress.Data.SummaryItemType.Custom, A.i.hh(31107), A.i.hh(133790) & iJam01.ToString(A.i.hh(34689)))
+            colComment.Summary.Add(DevExpress.Data.SummaryItemType.Custom, A.i.hh(31107), A.i.hh(133790) & iJam01.ToString(A.i.hh(34689)))
 
-            agg = colComment.Summary.Add(DevExpress.Data.SummaryItemType.Custom, A.i.hh(31107), A.i.hh(133817) & iJam00.ToString(A.i.hh(34689)))
+            colComment.Summary.Add(DevExpress.Data.SummaryItemType.Custom, A.i.hh(31107), A.i.hh(133817) & iJam00.ToString(A.i.hh(34689)))
 
             ' Yearly outstanding is charged minus paid. For example, 5,000,000 charged and
             ' 3,200,000 paid gives 1,800,000.
-            agg = colComment.Summary.Add(DevExpress.Data.SummaryItemType.Custom, A.i.hh(31107), A.i.hh(133842) & (iJam01 - iJam00).ToString(A.i.hh(34689)))
+            colComment.Summary.Add(DevExpress.Data.SummaryItemType.Custom, A.i.hh(31107), A.i.hh(133842) & (iJam01 - iJam00).ToString(A.i.hh(34689)))
 
 
             Me.GridView1.BestFitColumns()
@@ -211,8 +194,7 @@ Public Class rptYearlyDuesReport
 
             Dim li As Integer
             For li = iStartYear To iEndYear
-                Dim ae As Integer
-                ae = cmbYears.Properties.Items.Add(li)
+                cmbYears.Properties.Items.Add(li)
             Next
 
             ' Selects the latest year. With an empty list this sets SelectedIndex to -1 and no
