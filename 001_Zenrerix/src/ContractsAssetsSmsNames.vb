@@ -129,7 +129,7 @@ Namespace Global
             Return A.l.SettingValue(key, defaultValue)
         End Function
 
-        Public Shared ReadOnly Property lvw As DataTable
+        Public Shared ReadOnly Property PersonsWithUnits As DataTable
             Get
                 Return Zenrerix.Core.Access.PersonUnit.GetPersonsWithUnits(False, "", A.l.Connection.ConnectionString)
             End Get

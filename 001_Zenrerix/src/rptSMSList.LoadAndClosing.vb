@@ -38,7 +38,7 @@ Partial Public Class rptSMSList
         Try
             cmbSendMethod.Text = Localization.SettingValue("می‌فرستم", "am going to send")
             MultiPersonSelector1.LoadData()
-            RepositoryItemSearchLookUpEdit1.DataSource = Localization.lvw
+            RepositoryItemSearchLookUpEdit1.DataSource = Localization.PersonsWithUnits
 
         Catch ex As Exception
             XtraMessageBox.Show(String.Format(Msg.ErrLoadingFormX, Msg.Title_reporting, ex.Message), Msg.Title_Error, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
