@@ -126,7 +126,7 @@ Public Class rptUnitDues
             Dim group As MultiDuesKindSelectedItems = MultiDuesKindSelector1.GetSelectedItems
             ' Read once before the loop. More than one group means unit labels include the group
             ' ID.
-            Dim _nr As Integer = GroupSelector1.GetGroupsCount()
+            Dim _groupsCount As Integer = GroupSelector1.GetGroupsCount()
             If Me.tsSummary.IsOn Then
                 ' This item is hidden at load when only one group exists, so no block name is
                 ' printed then.
@@ -152,13 +152,13 @@ Public Class rptUnitDues
                     ' In summary mode every row carries the same block subheader here, not its own
                     ' unit number.
                     dtRow("شماره واحد") = ReportSubHeader
-                    If _nr > 1 Then
+                    If _groupsCount > 1 Then
                         dtRow("عنوان") = "واحد " + String.Format("ایوان {0} - {1}", grdviewUnit.GetRowCellValue(selectedMultiUnit(i), "GroupID"), grdviewUnit.GetRowCellValue(selectedMultiUnit(i), "UnitNum"))
                     Else
                         dtRow("عنوان") = "واحد " & grdviewUnit.GetRowCellValue(selectedMultiUnit(i), "UnitNum")
                     End If
 
-                    Dim _sta As Double = 0
+                    Dim _charged As Double = 0
                     Dim _paid As Double = 0
                     ' The hidden Id column is the key passed to the query. UnitNum is used only
                     ' for display.
@@ -167,17 +167,17 @@ Public Class rptUnitDues
 
 
                     For row As Integer = 0 To dt.Rows.Count - 1
-                        _sta += dt.Rows.Item(row).Item("Amount")
+                        _charged += dt.Rows.Item(row).Item("Amount")
                         _paid += dt.Rows.Item(row).Item("PaidAmount")
 
                     Next
 
-                    dtRow("مبلغ") = _sta
+                    dtRow("مبلغ") = _charged
                     dtRow("PaidAmount") = _paid
 
                     ' A paid total equal to or above the charged total is marked paid, so an
                     ' overpayment is marked 1.
-                    If _paid >= _sta Then
+                    If _paid >= _charged Then
                         dtRow("پرداخت") = 1
                     Else
                         dtRow("پرداخت") = 0
@@ -185,13 +185,13 @@ Public Class rptUnitDues
                     ' Worked example: charged 2,000,000 and paid 1,500,000 gives 0.75, so "75%"
                     ' and a difference of "500,000". With a charged total of zero, Double division
                     ' does not throw. The percent prints as NaN or Infinity.
-                    dtRow("توضیحات") = "درصد پرداختی  :  " & Math.Round(_paid / _sta, 2) * 100 & "%" & " - اختلاف مبلغ  :  " & (_sta - _paid).ToString("N00")
+                    dtRow("توضیحات") = "درصد پرداختی  :  " & Math.Round(_paid / _charged, 2) * 100 & "%" & " - اختلاف مبلغ  :  " & (_charged - _paid).ToString("N00")
 
                     ds.Tables("GozareshVahed").Rows.Add(dtRow)
 
                     ' In summary mode the balance adds up over all selected units, and there is
                     ' one footer for the whole report.
-                    _balance += (_sta - _paid)
+                    _balance += (_charged - _paid)
 
                 Next
 
@@ -225,10 +225,10 @@ Public Class rptUnitDues
 
                     waitdlg.Caption = "محاسبه پرداخت واحد " & grdviewUnit.GetRowCellValue(selectedMultiUnit(i), "UnitNum")
 
-                    Dim _sta As Double = 0
+                    Dim _charged As Double = 0
                     Dim _paid As Double = 0
 
-                    If _nr > 1 Then
+                    If _groupsCount > 1 Then
                         ReportSubHeader = String.Format("ایوان {0} - {1}", grdviewUnit.GetRowCellValue(selectedMultiUnit(i), "GroupID"), grdviewUnit.GetRowCellValue(selectedMultiUnit(i), "UnitNum"))
                     Else
                         ReportSubHeader = grdviewUnit.GetRowCellValue(selectedMultiUnit(i), "UnitNum")
@@ -245,7 +245,7 @@ Public Class rptUnitDues
                         dtRow("عنوان") = dt.Rows.Item(row).Item("Title")
 
                         dtRow("مبلغ") = dt.Rows.Item(row).Item("Amount")
-                        _sta += dt.Rows.Item(row).Item("Amount")
+                        _charged += dt.Rows.Item(row).Item("Amount")
                         dtRow("PaidAmount") = dt.Rows.Item(row).Item("PaidAmount")
                         _paid += dt.Rows.Item(row).Item("PaidAmount")
 
@@ -262,7 +262,7 @@ Public Class rptUnitDues
 
                     ' In detail mode the balance is set per unit, not added up, and each unit gets
                     ' its own header row and footer.
-                    _balance = _sta - _paid
+                    _balance = _charged - _paid
 
                     Dim dtRowHead = ds.Tables("نام واحد : ").NewRow()
 
