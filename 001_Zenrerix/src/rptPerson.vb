@@ -402,7 +402,7 @@ Public Class rptPerson
             pt.ShowPreviewDialog()
         Catch ex As Exception
             wait.Hide()
-            Dim xq As DialogResult = XtraMessageBox.Show(String.Format(Global.Localization.ExceptionMessage, Global.Localization.DisplayErrorMessage, ex.Message), Global.Localization.Message, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            XtraMessageBox.Show(String.Format(Global.Localization.ExceptionMessage, Global.Localization.DisplayErrorMessage, ex.Message), Global.Localization.Message, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
         wait.Close()
     End Sub

@@ -151,7 +151,7 @@ Partial Public Class rptTarazMali
             ' Hidden before the message box so it does not sit over the error.
             waitForm.Hide()
 
-            Dim fo As DialogResult = XtraMessageBox.Show(String.Format(GetString(1811), GetString(1922), ex.Message), GetString(1927), MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            XtraMessageBox.Show(String.Format(GetString(1811), GetString(1922), ex.Message), GetString(1927), MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
         waitForm.Close()
     End Sub
