@@ -49,11 +49,7 @@ Partial Public Class rptDues
     Public preSelectedMonth As String = ""
     Public preSelectedPaidDateStart As String = ""
     Public preSelectedPaidDateFinish As String = ""
-    ''' <summary>
-    ''' If no PayStatus member has the value 0, this default still holds 0 and shows as the bare
-    ''' number.
-    ''' </summary>
-    Public preSelectedPaidStatus As Zenrerix.Core.PayStatus = 0
+    Public preSelectedPaidStatus As Zenrerix.Core.PayStatus = Zenrerix.Core.PayStatus.None
     ''' <summary>
     ''' Each form instance gets its own empty list, so a caller can Add to it directly without a
     ''' Nothing check. Assigning Nothing here would break that.
@@ -64,11 +60,7 @@ Partial Public Class rptDues
     Public preSelectedDateStart As String = ""
     Public preSelectedDateFinish As String = ""
     Public TurnChequeOn As Boolean = False
-    ''' <summary>
-    ''' The default is whichever ChequeStatus member has the underlying value 1, so renumbering that
-    ''' enum silently changes this default.
-    ''' </summary>
-    Public chequeStatus As Zenrerix.Core.ChequeStatus = CType(1, Zenrerix.Core.ChequeStatus)
+    Public chequeStatus As Zenrerix.Core.ChequeStatus = Zenrerix.Core.ChequeStatus.OnlyActualCheques
 
     ''' <summary>
     ''' Every control field stays Nothing until InitializeComponent returns, so any setup that
