@@ -549,21 +549,21 @@ End Class
 ''' </summary>
 Partial Class rptHazinehSahmeVahedha
     Private Const REGISTRYHomeKey As String = Config.RootSubKey
-    Private Const SHORTFORMc01 As String = "Maximized"
-    Private Const FORMc04 As String = "{0},{1}"
-    Private Const FORMc05 As String = SoftSettings.PleaseWaitText
-    Private Const TOOLTIPm09 As String = "در حال محاسبه سهم واحدها"
+    Private Const FORMMAXIMIZED As String = "Maximized"
+    Private Const FORMSIZEFORMAT As String = "{0},{1}"
+    Private Const PLEASEWAIT As String = SoftSettings.PleaseWaitText
+    Private Const CALCULATINGSHARES As String = "در حال محاسبه سهم واحدها"
     Private ReadOnly ERRORTEMPLATE As String = A.i.hh(1811)
     Private ReadOnly FORMT04 As String = A.i.hh(1927)
     Private Const CHARGEKINDSUMMERIZED As String = "rptHazinehSahmeVahedha_SameCostsAsOne"
     Private Const HEADGROUPTYPE As String = "rptHazinehSahmeVahedha_GroupExpensesBy"
-    Private Const SHOWASSUMMARYc04 As String = "rptHazinehSahmeVahedha_ShowAsSummary"
-    Private Const GROUPBYUNITc05 As String = "rptHazinehSahmeVahedha_GroupByUnit"
+    Private Const SHOWASSUMMARY As String = "rptHazinehSahmeVahedha_ShowAsSummary"
+    Private Const GROUPBYUNIT As String = "rptHazinehSahmeVahedha_GroupByUnit"
     Private ReadOnly SettingValue As String = A.i.hh(14471)
     Private ReadOnly SettingValue0 As String = A.i.hh(14568)
-    Private Const PERIODPARAMc01 As String = "از تاریخ "
-    Private Const PERIODPARAMc02 As String = "از تاریخ "
-    Private Const ARAMc01 As String = " تا تاریخ "
+    Private Const FROMDATEONLY As String = "از تاریخ "
+    Private Const FROMDATE As String = "از تاریخ "
+    Private Const TODATE As String = " تا تاریخ "
     Private Const PRINTPROPERTIESTITLE As String = "سهم واحدها از هزینه ها "
 
     Private NotInheritable Class MODULENAMES

@@ -13,9 +13,9 @@ Public Class rptHazinehSahmeVahedha
             Using homeKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(REGISTRYHomeKey)
                 If .WindowState = FormWindowState.Maximized Then
                     ' A maximized window stores a fixed marker instead of its size.
-                    homeKey.SetValue("rptHazinehSahmeVahedha", SHORTFORMc01)
+                    homeKey.SetValue("rptHazinehSahmeVahedha", FORMMAXIMIZED)
                 Else
-                    homeKey.SetValue("rptHazinehSahmeVahedha", String.Format(FORMc04, .Width, .Height))
+                    homeKey.SetValue("rptHazinehSahmeVahedha", String.Format(FORMSIZEFORMAT, .Width, .Height))
                 End If
             End Using
         End With
@@ -26,7 +26,7 @@ Public Class rptHazinehSahmeVahedha
     End Sub
 
     Private Sub btnCalc_Click(sender As Object, e As EventArgs) Handles btnCalc.Click
-        Dim myWaitForm As New DevExpress.Utils.WaitDialogForm(FORMc05, TOOLTIPm09)
+        Dim myWaitForm As New DevExpress.Utils.WaitDialogForm(PLEASEWAIT, CALCULATINGSHARES)
         Try
             Dim selectedItems = MultiCostKindSelector1.GetSelectedItems
             Dim portionStartDate = PersianDatePicker1.PersianText.Text
@@ -72,9 +72,9 @@ Public Class rptHazinehSahmeVahedha
     Private Sub chkShowAsSummary_CheckedChanged(sender As Object, e As EventArgs) Handles chkShowAsSummary.CheckedChanged
         If Not isLoading Then
             If chkShowAsSummary.Checked Then
-                Settings.SetSettingValue(SHOWASSUMMARYc04, SettingValue, LastFormKey, DatabaseConnection.ConnectionString)
+                Settings.SetSettingValue(SHOWASSUMMARY, SettingValue, LastFormKey, DatabaseConnection.ConnectionString)
             Else
-                Settings.SetSettingValue(SHOWASSUMMARYc04, SettingValue0, LastFormKey, DatabaseConnection.ConnectionString)
+                Settings.SetSettingValue(SHOWASSUMMARY, SettingValue0, LastFormKey, DatabaseConnection.ConnectionString)
             End If
             AllIntialSettingsValues = Settings.GetAllSettingValues(DatabaseConnection.ConnectionString)
         End If
@@ -100,12 +100,12 @@ Public Class rptHazinehSahmeVahedha
             If GetSettingValue(CHARGEKINDSUMMERIZED, SettingValue) = SettingValue Then
                 chkSameCostsAsOne.Checked = True
             End If
-            If GetSettingValue(GROUPBYUNITc05, SettingValue0) = SettingValue Then
+            If GetSettingValue(GROUPBYUNIT, SettingValue0) = SettingValue Then
                 chkGroupByUnit.Checked = True
             End If
             ' This runs after the group-by-unit restore, so if both settings are saved as on,
             ' summary wins: its handler unchecks group-by-unit again.
-            If GetSettingValue(SHOWASSUMMARYc04, SettingValue) = SettingValue Then
+            If GetSettingValue(SHOWASSUMMARY, SettingValue) = SettingValue Then
                 chkShowAsSummary.Checked = True
             End If
             ' The stored value is the combo index itself, so reordering the items changes what old
@@ -120,9 +120,9 @@ Public Class rptHazinehSahmeVahedha
     Private Sub chkGroupByUnit_CheckedChanged(sender As Object, e As EventArgs) Handles chkGroupByUnit.CheckedChanged
         If Not isLoading Then
             If chkGroupByUnit.Checked Then
-                Settings.SetSettingValue(GROUPBYUNITc05, SettingValue, LastFormKey, DatabaseConnection.ConnectionString)
+                Settings.SetSettingValue(GROUPBYUNIT, SettingValue, LastFormKey, DatabaseConnection.ConnectionString)
             Else
-                Settings.SetSettingValue(GROUPBYUNITc05, SettingValue0, LastFormKey, DatabaseConnection.ConnectionString)
+                Settings.SetSettingValue(GROUPBYUNIT, SettingValue0, LastFormKey, DatabaseConnection.ConnectionString)
             End If
             AllIntialSettingsValues = Settings.GetAllSettingValues(DatabaseConnection.ConnectionString)
         End If
@@ -160,9 +160,9 @@ Public Class rptHazinehSahmeVahedha
         Dim myHeader As String = ""
         If portionStartDate <> "" Then
             If portionEndDate = "" Then
-                myHeader = PERIODPARAMc01 & portionStartDate
+                myHeader = FROMDATEONLY & portionStartDate
             Else
-                myHeader = PERIODPARAMc02 & portionStartDate & ARAMc01 & portionEndDate
+                myHeader = FROMDATE & portionStartDate & TODATE & portionEndDate
             End If
         End If
         ' The separator is always appended, so the header starts with " - " when no start date is
