@@ -200,13 +200,13 @@ Partial Public Class rptTarazMali
         Dim im As New ImageComboBoxItem
         im.Description = "Todo"
         im.Value = 0
-        Dim co = cmbAccounts.Properties.Items.Add(im)
+        cmbAccounts.Properties.Items.Add(im)
         For i = 0 To acConts.Count - 1
             im = New ImageComboBoxItem
             im.Description = acConts(i).Name
             im.Value = acConts(i).Id
-            Dim co1 = cmbAccounts.Properties.Items.Add(im)
-            Dim co2 = RepositoryItemImageComboBoxAccount.Items.Add(im)
+            cmbAccounts.Properties.Items.Add(im)
+            RepositoryItemImageComboBoxAccount.Items.Add(im)
         Next
 
         ' 0 selects all accounts; the EditValue > 0 tests elsewhere mean a single account.
