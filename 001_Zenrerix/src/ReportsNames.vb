@@ -263,8 +263,7 @@ End Class
 ''' <summary>
 ''' The dues report: its texts, the sort orders its sort choices give the dues' rows, its setting
 ''' keys and values, the people its due-for column names, the logo beside the program and the
-''' setting that would take the report's layout from a file. A filter's change empties the grid
-''' (CustomizeReportData), as the other filters' handlers do.
+''' setting that would take the report's layout from a file.
 ''' </summary>
 Partial Public Class rptDues
     Private NotInheritable Class SR
@@ -313,10 +312,6 @@ Partial Public Class rptDues
     Private Const DefaultReportSource As String = "Program"
     Private Const DefaultStorageReport As String = "File"
     Private Const ReportKindName As String = "rptDues_ReportFile"
-
-    Private Sub CustomizeReportData()
-        ClearGridResult()
-    End Sub
 End Class
 
 Partial Friend NotInheritable Class App

@@ -24,7 +24,7 @@ Partial Public Class rptDues
         Else
             lciGroupPerPerson.Visibility = DevExpress.XtraLayout.Utils.LayoutVisibility.Never
         End If
-        CustomizeReportData()
+        ClearGridResult()
     End Sub
 
     Private Sub MultiDuesKindSelector1_SelectedItemsChanged() Handles MultiDuesKindSelector1.SelectedItemsChanged
@@ -63,58 +63,58 @@ Partial Public Class rptDues
                 lciTopGroup.Visibility = DevExpress.XtraLayout.Utils.LayoutVisibility.Never
                 lciGroup.Visibility = DevExpress.XtraLayout.Utils.LayoutVisibility.Never
             End If
-            CustomizeReportData()
+            ClearGridResult()
         Catch ex As Exception
-            ' If loading the kinds fails, CustomizeReportData is skipped and the grid keeps its
+            ' If loading the kinds fails, ClearGridResult is skipped and the grid keeps its
             ' previous contents.
             Dim msgResult As DialogResult = XtraMessageBox.Show(String.Format(Language.ErrLoadDetails, Translate.Msg(0), ex.Message), Translate.Msg(5), MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
     ''' <summary>
-    ''' Every filter change empties the grid through CustomizeReportData.
+    ''' Every filter change empties the grid through ClearGridResult.
     ''' </summary>
     Private Sub PersonSelector1_EditValueChanged() Handles PersonSelector1.EditValueChanged
-        CustomizeReportData()
+        ClearGridResult()
     End Sub
     Private Sub MultiUnitSelector1_EditValueChanged() Handles MultiUnitSelector1.EditValueChanged
-        CustomizeReportData()
+        ClearGridResult()
     End Sub
     Private Sub GroupSelector1_EditValueChanged() Handles GroupSelector1.EditValueChanged
-        CustomizeReportData()
+        ClearGridResult()
     End Sub
 
 
     Private Sub PersianDatePickerFrom_DateChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PersianDatePickerFrom.DateChanged
-        CustomizeReportData()
+        ClearGridResult()
     End Sub
 
     Private Sub PersianDatePickerTo_DateChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PersianDatePickerTo.DateChanged
-        CustomizeReportData()
+        ClearGridResult()
     End Sub
 
     Private Sub PersianDatePickerPaidFrom_DateChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PersianDatePickerPaidFrom.DateChanged
-        CustomizeReportData()
+        ClearGridResult()
     End Sub
 
     Private Sub PersianDatePickerPaidTo_DateChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PersianDatePickerPaidTo.DateChanged
-        CustomizeReportData()
+        ClearGridResult()
     End Sub
 
     Private Sub rdgrpChequeDateType_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdgrpChequeDateType.SelectedIndexChanged
-        CustomizeReportData()
+        ClearGridResult()
     End Sub
 
     Private Sub chkGroupPerPerson_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkGroupPerPerson.CheckedChanged
-        CustomizeReportData()
+        ClearGridResult()
     End Sub
 
     Private Sub cmbSortType_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbSortType.SelectedIndexChanged
-        CustomizeReportData()
+        ClearGridResult()
     End Sub
 
     Private Sub cmbGroup_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbGroup.SelectedIndexChanged
-        CustomizeReportData()
+        ClearGridResult()
     End Sub
 
     ''' <summary>
