@@ -404,10 +404,6 @@ End Namespace
 
 Partial Class rptPerson
     Private ReadOnly _LogoPath As String = A.k.ProgramFolder & IO.Path.DirectorySeparatorChar
-
-    Private Shared Function GetConnectionProperty(ByVal key As String, ByVal defaultValue As String) As String
-        Return A.l.SettingValue(key, defaultValue)
-    End Function
 End Class
 
 ''' <summary>

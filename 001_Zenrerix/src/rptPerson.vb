@@ -387,8 +387,8 @@ Public Class rptPerson
             Dim rpt As Reports.GozareshShakhs
             ' A custom layout is loaded from the file path held in the ReportPath plus DotREPX
             ' property. Otherwise the built-in report is used.
-            If GetConnectionProperty(Global.Localization.ReportPath, Global.Localization.DefaultReport) = Global.Localization.Custom Then
-                rpt = XtraReport.FromFile(GetConnectionProperty(Global.Localization.ReportPath & Global.Localization.DotREPX, ""), True)
+            If GetSettingValue(Global.Localization.ReportPath, Global.Localization.DefaultReport) = Global.Localization.Custom Then
+                rpt = XtraReport.FromFile(GetSettingValue(Global.Localization.ReportPath & Global.Localization.DotREPX, ""), True)
             Else
                 rpt = New Reports.GozareshShakhs
             End If
@@ -615,8 +615,8 @@ Public Class rptPerson
             Next
 
             Dim rpt As Reports.GozareshShakhs
-            If GetConnectionProperty(Global.Localization.ReportPath, "") = Global.Localization.Custom Then
-                rpt = XtraReport.FromFile(GetConnectionProperty(Global.Localization.ReportPath & Global.Localization.DotREPX, ""), True)
+            If GetSettingValue(Global.Localization.ReportPath, "") = Global.Localization.Custom Then
+                rpt = XtraReport.FromFile(GetSettingValue(Global.Localization.ReportPath & Global.Localization.DotREPX, ""), True)
             Else
                 rpt = New Reports.GozareshShakhs
             End If
