@@ -21,7 +21,7 @@ Public Class rptBestankaran
         Try
             ' The checkbox state is passed to the report, so every reload follows the current
             ' filter; the other arguments are fixed here.
-            Dim dt As DataTable = Core.Access.Reporting.CreditorReport(Int16.MinValue, 47522, True, chkOnlyContractors.Checked, (CInt(3919)), A.l.Connection.ConnectionString)
+            Dim dt As DataTable = Core.Access.Reporting.CreditorReport(Int16.MinValue, 47522, True, chkOnlyContractors.Checked, 3919, A.l.Connection.ConnectionString)
             grdResult.DataSource = dt
         Catch ex As System.Exception
 

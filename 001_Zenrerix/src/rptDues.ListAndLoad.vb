@@ -290,7 +290,7 @@ Partial Public Class rptDues
 
             PersonSelector1.LoadData(PersonListScheme.DefaultScheme, False, 0, False, StringResources.GetString(3919), 0, 0, 0, False, PersonType.Unknown, True, PersonType.Unknown, True, False)
             MultiUnitSelector1.LoadData(0)
-            CType(Me.RepositoryItemSearchLookUpEditDueFor, DevExpress.XtraEditors.Repository.RepositoryItemSearchLookUpEdit).DataSource = App.DuesForList
+            Me.RepositoryItemSearchLookUpEditDueFor.DataSource = App.DuesForList
             GroupSelector1.LoadData(True, False, 0, False)
             ' With only one group there is nothing to choose, so the selector is hidden.
             If GroupSelector1.GetGroupsCount = 1 Then

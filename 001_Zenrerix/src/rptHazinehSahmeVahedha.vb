@@ -110,7 +110,7 @@ Public Class rptHazinehSahmeVahedha
             End If
             ' The stored value is the combo index itself, so reordering the items changes what old
             ' settings mean and what GetPortions receives.
-            cmbGroupExpensesBy.SelectedIndex = CInt(GetSettingValue(HEADGROUPTYPE, CStr(3)))
+            cmbGroupExpensesBy.SelectedIndex = CInt(GetSettingValue(HEADGROUPTYPE, "3"))
             isLoading = False
         Catch ex As Exception
             Dim dlgResult As DialogResult = DevExpress.XtraEditors.XtraMessageBox.Show(String.Format(ERRORTEMPLATE, MODULENAMES.DISPLAYDATA, ex.Message), FORMT04, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)

@@ -478,7 +478,7 @@ Partial Public Class rptSMSList
     Private Sub LoadTemplates()
         Try
             Dim dtblTemplates = Zenrerix.Core.Access.MessageTemplates.List(A.l.Connection.ConnectionString)
-            CType(slueMessageTemplates.Properties, DevExpress.XtraEditors.Repository.RepositoryItemLookUpEditBase).DataSource = dtblTemplates
+            slueMessageTemplates.Properties.DataSource = dtblTemplates
         Catch ex As Exception
             Throw New Exception(ex.Message)
         End Try

@@ -165,8 +165,8 @@ Partial Public Class rptTarazMali
         End If
         ' The stored index is parsed with CInt, so a non-numeric setting throws here. The value
         ' must also be a valid index in the combo.
-        cmbGroupExpensesBy.SelectedIndex = CInt(Session.GetSetting(Settings.ReportsOptions.FinancialBalanceExpensesGroupBy, CStr(0)))
-        cmbGroupDuesBy.SelectedIndex = CInt(Session.GetSetting(Settings.ReportsOptions.FinancialBalanceDuesGroupBy, CStr(0)))
+        cmbGroupExpensesBy.SelectedIndex = CInt(Session.GetSetting(Settings.ReportsOptions.FinancialBalanceExpensesGroupBy, "0"))
+        cmbGroupDuesBy.SelectedIndex = CInt(Session.GetSetting(Settings.ReportsOptions.FinancialBalanceDuesGroupBy, "0"))
 
         ' Any stored value other than the received type selects index 1.
         Dim cbrd As String = Session.GetSetting(Settings.ReportsOptions.ChequeDateType, Settings.ChequeDateType.Received)

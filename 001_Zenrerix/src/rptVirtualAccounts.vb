@@ -122,7 +122,7 @@ Public Class rptVirtualAccounts
     Private Sub rptVirtualAccounts_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         ' The auto filter row is shown only when report_grid equals "best_fit", a different value
         ' from the "بلی" checked below.
-        If LoadSetting("report_grid", CType(0, ULong)) = "best_fit" Then
+        If LoadSetting("report_grid", "0") = "best_fit" Then
             GridView1.OptionsView.ShowAutoFilterRow = True
         Else
             GridView1.OptionsView.ShowAutoFilterRow = False
