@@ -11,7 +11,7 @@ Partial Public Class rptHazineh
 
     Private m_flagLoadingSetting As Boolean
 
-    Private Sub Form_Load(ByVal e As System.Object, ByVal o As System.EventArgs) Handles MyBase.Load
+    Private Sub rptHazineh_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             'Load setting, show ID & Auto filter row
             If ReadSetting(DBKey.ShowAutoFilterRow, FilterRowValue.Hidden) = FilterRowValue.Shown Then
@@ -165,12 +165,12 @@ Partial Public Class rptHazineh
         ' here on, every toggle and selection change is written back to the user's settings.
         m_flagLoadingSetting = False
     End Sub
-    Private Sub GridView1_CustomDrawCell(ByVal e As Object, ByVal o As System.EventArgs)
+    Private Sub GridView1_CustomDrawCell(ByVal sender As Object, ByVal e As System.EventArgs)
     End Sub
     ''' <summary>
     ''' Save form top tab user settings
     ''' </summary>
-    Private Sub tsWithTopGroup_Toggled(ByVal e As Object, ByVal o As System.EventArgs) Handles tsWithTopGroup.Toggled
+    Private Sub tsWithTopGroup_Toggled(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsWithTopGroup.Toggled
         ' Settings are persisted only while m_flagLoadingSetting is False. Any programmatic change
         ' made while it is True updates the control without overwriting the stored choice.
         If m_flagLoadingSetting = False Then
@@ -183,7 +183,7 @@ Partial Public Class rptHazineh
             AllSettings = Core.Access.Settings.GetAllSettingValues(CurrentDB.ConnectionString)
         End If
     End Sub
-    Private Sub tsWithGroup_Toggled(ByVal e As Object, ByVal o As System.EventArgs) Handles tsWithGroup.Toggled
+    Private Sub tsWithGroup_Toggled(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsWithGroup.Toggled
         If m_flagLoadingSetting = False Then
             If tsWithGroup.IsOn Then
                 Core.Access.Settings.SetSettingValue(DBKey.WithSubGroup, OnOffSwitch.ON, SessionInfo.UserId, CurrentDB.ConnectionString)
@@ -193,7 +193,7 @@ Partial Public Class rptHazineh
             AllSettings = Core.Access.Settings.GetAllSettingValues(CurrentDB.ConnectionString)
         End If
     End Sub
-    Private Sub tsCheckChequeDate_Toggled(ByVal e As Object, ByVal o As System.EventArgs) Handles tsCheckChequeDate.Toggled
+    Private Sub tsCheckChequeDate_Toggled(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsCheckChequeDate.Toggled
         If m_flagLoadingSetting = False Then
             If tsCheckChequeDate.IsOn Then
                 Core.Access.Settings.SetSettingValue(DBKey.ChequeDate, OnOffSwitch.ON, SessionInfo.UserId, CurrentDB.ConnectionString)
@@ -205,7 +205,7 @@ Partial Public Class rptHazineh
             ' has to search again.
             Me.GridView1_Clear()
         End If
-        ' This block sits outside the loading guard, so it also runs when Form_Load sets the
+        ' This block sits outside the loading guard, so it also runs when rptHazineh_Load sets the
         ' switch. Cheque-date filtering pins the paid period to index 6, the custom range, and
         ' locks it until the switch goes off.
         If tsCheckChequeDate.IsOn = True Then
@@ -217,7 +217,7 @@ Partial Public Class rptHazineh
         lciChequeDateType.Enabled = tsCheckChequeDate.IsOn
     End Sub
 
-    Private Sub tsGroupBy_Toggled(ByVal e As Object, ByVal o As System.EventArgs) Handles tsGroupBy.Toggled
+    Private Sub tsGroupBy_Toggled(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsGroupBy.Toggled
         If m_flagLoadingSetting = False Then
             If tsGroupBy.IsOn Then
                 Core.Access.Settings.SetSettingValue(DBKey.GroupBy, OnOffSwitch.ON, SessionInfo.UserId, CurrentDB.ConnectionString)
@@ -232,7 +232,7 @@ Partial Public Class rptHazineh
         lciGroupByKind.Enabled = tsGroupBy.IsOn
         lciShowID.Enabled = Not (tsGroupBy.IsOn)
     End Sub
-    Private Sub rptBankCheque2_FormClosing(ByVal e As Object, ByVal o As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub rptHazineh_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' The window state is kept per Windows user in the registry. It is stored either as
         ' "Maximized" or as "width,height", for example "1200,800" for a 1200 by 800 window.
         If Me.WindowState = System.Windows.Forms.FormWindowState.Maximized Then
@@ -245,7 +245,7 @@ Partial Public Class rptHazineh
             rk.Close()
         End If
     End Sub
-    Private Sub cmbPaidStatus_SelectedIndexChanged(ByVal e As Object, ByVal o As System.EventArgs) Handles cmbPaidStatus.SelectedIndexChanged
+    Private Sub cmbPaidStatus_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbPaidStatus.SelectedIndexChanged
         ' The paid period is set to index 7 and cheque-date filtering is turned off before the
         ' paid period row is hidden. This keeps a hidden paid range from still applying.
         If cmbPaidStatus.EditValue = 3 Then     'تسویه از پرداختی ملک
@@ -283,7 +283,7 @@ Partial Public Class rptHazineh
         End If
     End Sub
 
-    Private Sub rdgrpChequeDateType_SelectedIndexChanged(ByVal e As Object, ByVal o As System.EventArgs) Handles rdgrpChequeDateType.SelectedIndexChanged
+    Private Sub rdgrpChequeDateType_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles rdgrpChequeDateType.SelectedIndexChanged
         If m_flagLoadingSetting = False Then
             If rdgrpChequeDateType.SelectedIndex = 0 Then
                 Core.Access.Settings.SetSettingValue(DBKey.ChequeDateType, ChequeDateKind.DueDate, SessionInfo.UserId, CurrentDB.ConnectionString)
@@ -300,11 +300,11 @@ Partial Public Class rptHazineh
         grdResult.DataSource = Nothing
     End Sub
 
-    Private Sub PersianDatePickerFrom_DateChanged(ByVal e As Object, ByVal o As System.EventArgs) Handles PersianDatePickerFrom.DateChanged
+    Private Sub PersianDatePickerFrom_DateChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles PersianDatePickerFrom.DateChanged
         GridView1_Clear()
     End Sub
 
-    Private Sub PersianDatePickerTo_DateChanged(ByVal e As Object, ByVal o As System.EventArgs) Handles PersianDatePickerTo.DateChanged
+    Private Sub PersianDatePickerTo_DateChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles PersianDatePickerTo.DateChanged
         GridView1_Clear()
         ' While status 7 is active, the paid end date follows the cost end date. This keeps the
         ' mirrored range set up by cmbPaidStatus_SelectedIndexChanged.
@@ -312,16 +312,16 @@ Partial Public Class rptHazineh
             PersianDatePickerPaidTo.PersianText.Text = PersianDatePickerTo.PersianText.Text
         End If
     End Sub
-    Private Sub cmbAccounts_SelectedIndexChanged(ByVal e As Object, ByVal o As System.EventArgs) Handles cmbAccounts.SelectedIndexChanged
+    Private Sub cmbAccounts_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbAccounts.SelectedIndexChanged
         GridView1_Clear()
     End Sub
-    Private Sub ContractorSelector1_EditValueChanged(ByVal e As Object, ByVal o As System.EventArgs)
+    Private Sub ContractorSelector1_EditValueChanged(ByVal sender As Object, ByVal e As System.EventArgs)
         GridView1_Clear()
     End Sub
-    Private Sub cmbPaidStatus_EditValueChanged(ByVal e As Object, ByVal o As System.EventArgs) Handles cmbPaidStatus.EditValueChanged
+    Private Sub cmbPaidStatus_EditValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbPaidStatus.EditValueChanged
         GridView1_Clear()
     End Sub
-    Private Sub tsShowID_Toggled(ByVal e As Object, ByVal o As System.EventArgs) Handles tsShowID.Toggled
+    Private Sub tsShowID_Toggled(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsShowID.Toggled
         If m_flagLoadingSetting = False Then
             If tsShowID.IsOn Then
                 Core.Access.Settings.SetSettingValue(DBKey.CostShowID, OnOffSwitch.ON, SessionInfo.UserId, CurrentDB.ConnectionString)
@@ -332,7 +332,7 @@ Partial Public Class rptHazineh
             Me.GridView1_Clear()
         End If
     End Sub
-    Private Sub tsShowSelector_Toggled(ByVal e As Object, ByVal o As System.EventArgs) Handles tsShowSelector.Toggled
+    Private Sub tsShowSelector_Toggled(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsShowSelector.Toggled
         ' Multi-select follows the selector switch. This setting is not saved.
         If tsShowSelector.IsOn Then
             GridView1.OptionsSelection.MultiSelect = True
@@ -344,7 +344,7 @@ Partial Public Class rptHazineh
         GridView1_Clear()
     End Sub
 
-    Private Sub cmbGroupBy_SelectedIndexChanged(ByVal e As Object, ByVal o As System.EventArgs) Handles cmbGroupBy.SelectedIndexChanged
+    Private Sub cmbGroupBy_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbGroupBy.SelectedIndexChanged
         If m_flagLoadingSetting = False Then
             Core.Access.Settings.SetSettingValue(DBKey.CostGroupBy, cmbGroupBy.SelectedIndex, SessionInfo.UserId, CurrentDB.ConnectionString)
             AllSettings = Core.Access.Settings.GetAllSettingValues(CurrentDB.ConnectionString)
@@ -352,7 +352,7 @@ Partial Public Class rptHazineh
         End If
     End Sub
 
-    Private Sub PersianDatePickerPaid_DateChanged(ByVal e As Object, ByVal o As System.EventArgs)
+    Private Sub PersianDatePickerPaid_DateChanged(ByVal sender As Object, ByVal e As System.EventArgs)
         GridView1_Clear()
     End Sub
 
@@ -382,7 +382,7 @@ Partial Public Class rptHazineh
         If cmbPaidPeriod.SelectedIndex < 7 And cmbPaidStatus.EditValue = CByte(Core.PayStatus.BaddebtPaid) Then cmbPaidStatus.EditValue = CByte(Core.PayStatus.Paid)
     End Sub
 
-    Private Sub tsBaseOnDuration_Toggled(ByVal e As Object, ByVal o As System.EventArgs) Handles tsBaseOnDuration.Toggled
+    Private Sub tsBaseOnDuration_Toggled(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsBaseOnDuration.Toggled
         If m_flagLoadingSetting = False Then
             If tsBaseOnDuration.IsOn Then
                 Core.Access.Settings.SetSettingValue(DBKey.UseCostDuration, OnOffSwitch.ON, SessionInfo.UserId, CurrentDB.ConnectionString)
@@ -398,11 +398,11 @@ Partial Public Class rptHazineh
         GridView1_Clear()
     End Sub
 
-    Private Sub DropDownButtonPrint_Click(ByVal e As Object, ByVal o As System.EventArgs) Handles DropDownButtonPrint.Click
+    Private Sub DropDownButtonPrint_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles DropDownButtonPrint.Click
         ShowPreviewOrPrintDailyCostReport(False)
     End Sub
 
-    Private Sub BarButtonItemExport2Excel_ItemClick(ByVal e As Object, ByVal o As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemExport2Excel.ItemClick
+    Private Sub BarButtonItemExport2Excel_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemExport2Excel.ItemClick
         ' The export runs only when the dialog returns OK. Cancelling writes nothing.
         If SaveFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
             Me.grdResult.ExportToXlsx(SaveFileDialog1.FileName)
