@@ -13,7 +13,7 @@ Partial Public Class rptTarazMali
 
 #Region " Events "
 
-    Private Sub btnSabeghehDue_Click(ByVal e As Object, ByVal o As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles txtSummaryRemained.ButtonClick
+    Private Sub btnSabeghehDue_Click(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles txtSummaryRemained.ButtonClick
         Try
             If Not Security.GetAccess(My.Settings.SubSystem, 21, A.l.Connection.ConnectionString) Then Exit Sub
             Dim _Report As New rptDues
@@ -54,7 +54,7 @@ Partial Public Class rptTarazMali
         End Try
     End Sub
 
-    Private Sub btnHazineh_Click(ByVal e As Object, ByVal o As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles txtAllOutAmount.ButtonClick
+    Private Sub btnHazineh_Click(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles txtAllOutAmount.ButtonClick
         Try
             ' Can monitoring cost ?
             If Not Security.GetAccess(My.Settings.SubSystem, 15, A.l.Connection.ConnectionString) Then Exit Sub
@@ -91,7 +91,7 @@ Partial Public Class rptTarazMali
         End Try
     End Sub
 
-    Private Sub BtnSavabegh_Click(ByVal e As Object, ByVal o As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles txtAllInAmount.ButtonClick
+    Private Sub BtnSavabegh_Click(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles txtAllInAmount.ButtonClick
         Dim _Report As New rptSavabeghDaryaft
         Dim WindowSize As String
         Using key As RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\Lordarel\Settings")
@@ -121,7 +121,7 @@ Partial Public Class rptTarazMali
         _Report.Dispose()
     End Sub
 
-    Private Sub btnSabeghehHazSosoode_Click(ByVal e As Object, ByVal o As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles txtObligationsRemained.ButtonClick
+    Private Sub btnSabeghehHazSosoode_Click(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles txtObligationsRemained.ButtonClick
         Try
             If Not Security.GetAccess(My.Settings.SubSystem, 15, A.l.Connection.ConnectionString) Then Exit Sub
             Dim _Report As New rptHazineh
@@ -154,7 +154,7 @@ Partial Public Class rptTarazMali
         End Try
     End Sub
 
-    Private Sub btnAghsatDaryaftiMavared_Click(ByVal e As Object, ByVal o As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles txtSummaryRec.ButtonClick
+    Private Sub btnAghsatDaryaftiMavared_Click(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles txtSummaryRec.ButtonClick
         Try
             If Not Security.GetAccess(My.Settings.SubSystem, 21, A.l.Connection.ConnectionString) Then Exit Sub
             Dim _Report As New rptDues
@@ -185,7 +185,7 @@ Partial Public Class rptTarazMali
         End Try
     End Sub
 
-    Private Sub btnPardakhteNashenakhteh_Click(ByVal e As Object, ByVal o As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles txtUnknownPayments.ButtonClick
+    Private Sub btnPardakhteNashenakhteh_Click(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles txtUnknownPayments.ButtonClick
         Dim _Report As New rptSavabeghDaryaft
         Dim WindowSize As String
         Using key As RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\Lordarel\Settings")
@@ -216,7 +216,7 @@ Partial Public Class rptTarazMali
         _Report.Dispose()
     End Sub
 
-    Private Sub btnChequeHaye2asBehDaryaftShodeh_Click(ByVal e As Object, ByVal o As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles txtRecCheques.ButtonClick
+    Private Sub btnChequeHaye2asBehDaryaftShodeh_Click(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles txtRecCheques.ButtonClick
         Dim Report As New optReceivedCheques
         Dim WinSize As String
         Using key As RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\Lordarel\Settings")
@@ -250,7 +250,7 @@ Partial Public Class rptTarazMali
         Report.Dispose()
     End Sub
 
-    Private Sub btnChequeHaye2asPardakhteShodeh_Click(ByVal e As Object, ByVal o As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles txtIssuedCheques.ButtonClick
+    Private Sub btnChequeHaye2asPardakhteShodeh_Click(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles txtIssuedCheques.ButtonClick
         Dim Report As New optIssuedCheques
         Dim WinSize As String
         Using key As RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\Lordarel\Settings")
