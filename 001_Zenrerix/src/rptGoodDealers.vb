@@ -137,7 +137,7 @@ Public Class rptGoodDealers
         Me.Close()
     End Sub
 
-    Private Sub Me_btnCreateReport_Click(sender As System.Object, e As System.EventArgs) Handles btnCreateReport.Click
+    Private Sub btnCreateReport_Click(sender As System.Object, e As System.EventArgs) Handles btnCreateReport.Click
 
         Dim wai As New WaitDialogForm("در حال بازیابی اطلاعات", "لطفا صبر کنید")
         Try
@@ -192,7 +192,7 @@ Public Class rptGoodDealers
         ClearResultGrid()
     End Sub
 
-    Private Sub rptLowPayers_Load(sender As Object, e As System.EventArgs) Handles Me.Load
+    Private Sub rptGoodDealers_Load(sender As Object, e As System.EventArgs) Handles Me.Load
 
 
         GroupSelector1.LoadData(True, True, 0, False)
@@ -329,7 +329,7 @@ Public Class rptGoodDealers
         Next
     End Sub
 
-    Private Sub CashRpt_SelectedTreeItems_AfterCheckNode(sender As System.Object, e As DevExpress.XtraTreeList.NodeEventArgs) Handles trlsDuesKinds.AfterCheckNode
+    Private Sub trlsDuesKinds_AfterCheckNode(sender As System.Object, e As DevExpress.XtraTreeList.NodeEventArgs) Handles trlsDuesKinds.AfterCheckNode
         ' A type node and its kinds are mutually exclusive. Checking the type unchecks its kinds.
         If e.Node.Checked Then
             If e.Node.HasChildren Then

@@ -145,7 +145,7 @@ Public Class rptPersonsSummary
         GridViewPersons.SelectAll()
     End Sub
 
-    Private Sub frmPersonsSummary_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub rptPersonsSummary_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         If GetSettingValue(SettingsRes.ShowFindPanelGrid, "") = "بله" Then
             GridView1.OptionsView.ShowAutoFilterRow = True
         Else
@@ -298,7 +298,7 @@ Public Class rptPersonsSummary
     ''' Stores RegistryValueCase.Full when maximized, otherwise "width,height", for example
     ''' "1072,581".
     ''' </summary>
-    Private Sub CustomerCredit_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
+    Private Sub rptPersonsSummary_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
         Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(RegistrySettings)
             If Me.WindowState = FormWindowState.Maximized Then
                 key.SetValue("frmPersonsSummary", (RegistryValueCase.Full))

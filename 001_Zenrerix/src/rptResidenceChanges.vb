@@ -27,7 +27,7 @@ Public Class rptResidenceChanges
 
 #Region " Events & Handlers "
 
-    Private Sub rptResidenceRecord_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub rptResidenceChanges_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         If (A.l.SettingValue(personRelationsFilterRow, cnFilterRowDefault) = AutoFilterRowVisiblity.Visible) Then
             GridView1.OptionsView.ShowAutoFilterRow = True
         Else

@@ -249,7 +249,7 @@ Public Class rptTarakonesh
         ClearGridView()
     End Sub
 
-    Private Sub Form1_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub rptTarakonesh_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' Stored per user as "Maximized" or "width,height", for example "1024,700".
         Using regKey As RegistryKey = Registry.CurrentUser.CreateSubKey("Software\Zenrerix")
             If Me.WindowState = FormWindowState.Maximized Then

@@ -172,7 +172,7 @@ Public Class rptTarakoneshSummary
         ClearGrid()
     End Sub
 
-    Private Sub rptReachingGooneTajmeei_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub rptTarakoneshSummary_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         If GetSettingValue("ShowAutoFilterGridRow", msgTrue) = msgTrue Then
             GridView1.OptionsView.ShowAutoFilterRow = True

@@ -79,7 +79,7 @@ Public Class rptUnitDues
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
         Me.Close()
     End Sub
-    Private Sub frAccountingReporting_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
+    Private Sub rptUnitDues_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         Using regKey As RegistryKey = Registry.CurrentUser.CreateSubKey(cst_RegistryProgramKey)
             If Me.WindowState = FormWindowState.Maximized Then
                 ' Stored under the current user's hive, either as the full flag or as a width and
@@ -309,7 +309,7 @@ Public Class rptUnitDues
         waitdlg.Close()
     End Sub
 
-    Private Sub rptAccounting_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub rptUnitDues_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' This blocks tsSummary.Toggled from writing the setting back while Load restores the
         ' toggle from that same setting.

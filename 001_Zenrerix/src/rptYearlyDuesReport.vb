@@ -208,7 +208,7 @@ Public Class rptYearlyDuesReport
         bLoading = False
     End Sub
 
-    Private Sub rotYearlyDuesReport_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub rptYearlyDuesReport_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         ' A maximized window stores a fixed marker value. Otherwise the current width and height
         ' are written into the same registry value.
         If Me.WindowState = FormWindowState.Maximized Then
