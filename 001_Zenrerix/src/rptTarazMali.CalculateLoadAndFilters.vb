@@ -349,14 +349,14 @@ Partial Public Class rptTarazMali
         End If
 
     End Sub
-    Private Sub btnClose_Click(e As Object, o As EventArgs) Handles btnClose.Click
+    Private Sub btnClose_Click(sender As Object, e As EventArgs) Handles btnClose.Click
         Me.Close()
     End Sub
     ''' <summary>
     ''' The cheques group is shown only while this switch is off. GroupSelector1_EditValueChanged
     ''' keeps the same rule when it restores the group.
     ''' </summary>
-    Private Sub tsCheckChequeDate_Toggled(e As Object, o As EventArgs) Handles tsCheckChequeDate.Toggled
+    Private Sub tsCheckChequeDate_Toggled(sender As Object, e As EventArgs) Handles tsCheckChequeDate.Toggled
         If _freezeControls = False Then
             If tsCheckChequeDate.IsOn = True Then
                 Access.Settings.SetSettingValue(Settings.ReportsOptions.GetAccountsCheques, "1", SettingTypes.KeepingLastState, Session.UserConnection.ConnectionString)
