@@ -97,8 +97,8 @@ Partial Public Class rptHazineh
                     PersianDatePickerFrom.PersianText.Text = CostDateFrom
                     PersianDatePickerTo.PersianText.Text = CostDateTo
                 End If
-                ' A payStatus of 0 leaves the status combo unchanged.
-                If payStatus <> 0 Then
+                ' A payStatus of None leaves the status combo unchanged.
+                If payStatus <> Zenrerix.Core.PayStatus.None Then
                     cmbPaidStatus.EditValue = CByte(payStatus)
                 End If
                 If PaidDateFrom <> "" And PaidDateTo <> "" Then
