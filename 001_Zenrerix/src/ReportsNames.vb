@@ -263,8 +263,7 @@ End Class
 ''' <summary>
 ''' The dues report: its texts, the sort orders its sort choices give the dues' rows, its setting
 ''' keys and values, the people its due-for column names, the logo beside the program and the
-''' setting that would take the report's layout from a file. A filter's change empties the grid
-''' (CustomizeReportData), as the other filters' handlers do.
+''' setting that would take the report's layout from a file.
 ''' </summary>
 Partial Public Class rptDues
     Private NotInheritable Class SR
@@ -313,10 +312,6 @@ Partial Public Class rptDues
     Private Const DefaultReportSource As String = "Program"
     Private Const DefaultStorageReport As String = "File"
     Private Const ReportKindName As String = "rptDues_ReportFile"
-
-    Private Sub CustomizeReportData()
-        ClearGridResult()
-    End Sub
 End Class
 
 Partial Friend NotInheritable Class App
@@ -409,10 +404,6 @@ End Namespace
 
 Partial Class rptPerson
     Private ReadOnly _LogoPath As String = A.k.ProgramFolder & IO.Path.DirectorySeparatorChar
-
-    Private Shared Function GetConnectionProperty(ByVal key As String, ByVal defaultValue As String) As String
-        Return A.l.SettingValue(key, defaultValue)
-    End Function
 End Class
 
 ''' <summary>
@@ -549,21 +540,21 @@ End Class
 ''' </summary>
 Partial Class rptHazinehSahmeVahedha
     Private Const REGISTRYHomeKey As String = Config.RootSubKey
-    Private Const SHORTFORMc01 As String = "Maximized"
-    Private Const FORMc04 As String = "{0},{1}"
-    Private Const FORMc05 As String = SoftSettings.PleaseWaitText
-    Private Const TOOLTIPm09 As String = "در حال محاسبه سهم واحدها"
+    Private Const FORMMAXIMIZED As String = "Maximized"
+    Private Const FORMSIZEFORMAT As String = "{0},{1}"
+    Private Const PLEASEWAIT As String = SoftSettings.PleaseWaitText
+    Private Const CALCULATINGSHARES As String = "در حال محاسبه سهم واحدها"
     Private ReadOnly ERRORTEMPLATE As String = A.i.hh(1811)
     Private ReadOnly FORMT04 As String = A.i.hh(1927)
     Private Const CHARGEKINDSUMMERIZED As String = "rptHazinehSahmeVahedha_SameCostsAsOne"
     Private Const HEADGROUPTYPE As String = "rptHazinehSahmeVahedha_GroupExpensesBy"
-    Private Const SHOWASSUMMARYc04 As String = "rptHazinehSahmeVahedha_ShowAsSummary"
-    Private Const GROUPBYUNITc05 As String = "rptHazinehSahmeVahedha_GroupByUnit"
+    Private Const SHOWASSUMMARY As String = "rptHazinehSahmeVahedha_ShowAsSummary"
+    Private Const GROUPBYUNIT As String = "rptHazinehSahmeVahedha_GroupByUnit"
     Private ReadOnly SettingValue As String = A.i.hh(14471)
     Private ReadOnly SettingValue0 As String = A.i.hh(14568)
-    Private Const PERIODPARAMc01 As String = "از تاریخ "
-    Private Const PERIODPARAMc02 As String = "از تاریخ "
-    Private Const ARAMc01 As String = " تا تاریخ "
+    Private Const FROMDATEONLY As String = "از تاریخ "
+    Private Const FROMDATE As String = "از تاریخ "
+    Private Const TODATE As String = " تا تاریخ "
     Private Const PRINTPROPERTIESTITLE As String = "سهم واحدها از هزینه ها "
 
     Private NotInheritable Class MODULENAMES
@@ -630,22 +621,12 @@ Partial Friend NotInheritable Class Globals
 End Class
 
 ''' <summary>
-''' The financial balance: the result it shows and prints (dsRep and lfq are one), the flag that
-''' keeps Load's settings from being stored back, its setting keys and texts, the print type in
-''' the titles stored where Load reads it, the unknown payer where the receipt form keeps him, and
-''' the place the window's size is kept.
+''' The financial balance: the flag that keeps Load's settings from being stored back, its
+''' setting keys and texts, the print type in the titles stored where Load reads it, the unknown
+''' payer where the receipt form keeps him, and the place the window's size is kept.
 ''' </summary>
 Partial Public Class rptTarazMali
     Private _freezeControls As Boolean = True
-
-    Private Property dsRep As DataSet
-        Get
-            Return lfq
-        End Get
-        Set(ByVal value As DataSet)
-            lfq = value
-        End Set
-    End Property
 
     Private NotInheritable Class KeyEssentials
         Public Const WhereToStore As String = Config.RootSubKey

@@ -387,8 +387,8 @@ Public Class rptPerson
             Dim rpt As Reports.GozareshShakhs
             ' A custom layout is loaded from the file path held in the ReportPath plus DotREPX
             ' property. Otherwise the built-in report is used.
-            If GetConnectionProperty(Global.Localization.ReportPath, Global.Localization.DefaultReport) = Global.Localization.Custom Then
-                rpt = XtraReport.FromFile(GetConnectionProperty(Global.Localization.ReportPath & Global.Localization.DotREPX, ""), True)
+            If GetSettingValue(Global.Localization.ReportPath, Global.Localization.DefaultReport) = Global.Localization.Custom Then
+                rpt = XtraReport.FromFile(GetSettingValue(Global.Localization.ReportPath & Global.Localization.DotREPX, ""), True)
             Else
                 rpt = New Reports.GozareshShakhs
             End If
@@ -402,7 +402,7 @@ Public Class rptPerson
             pt.ShowPreviewDialog()
         Catch ex As Exception
             wait.Hide()
-            Dim xq As DialogResult = XtraMessageBox.Show(String.Format(Global.Localization.ExceptionMessage, Global.Localization.DisplayErrorMessage, ex.Message), Global.Localization.Message, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            XtraMessageBox.Show(String.Format(Global.Localization.ExceptionMessage, Global.Localization.DisplayErrorMessage, ex.Message), Global.Localization.Message, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
         wait.Close()
     End Sub
@@ -615,8 +615,8 @@ Public Class rptPerson
             Next
 
             Dim rpt As Reports.GozareshShakhs
-            If GetConnectionProperty(Global.Localization.ReportPath, "") = Global.Localization.Custom Then
-                rpt = XtraReport.FromFile(GetConnectionProperty(Global.Localization.ReportPath & Global.Localization.DotREPX, ""), True)
+            If GetSettingValue(Global.Localization.ReportPath, "") = Global.Localization.Custom Then
+                rpt = XtraReport.FromFile(GetSettingValue(Global.Localization.ReportPath & Global.Localization.DotREPX, ""), True)
             Else
                 rpt = New Reports.GozareshShakhs
             End If

@@ -165,8 +165,8 @@ Partial Public Class rptTarazMali
         End If
         ' The stored index is parsed with CInt, so a non-numeric setting throws here. The value
         ' must also be a valid index in the combo.
-        cmbGroupExpensesBy.SelectedIndex = CInt(Session.GetSetting(Settings.ReportsOptions.FinancialBalanceExpensesGroupBy, CStr(0)))
-        cmbGroupDuesBy.SelectedIndex = CInt(Session.GetSetting(Settings.ReportsOptions.FinancialBalanceDuesGroupBy, CStr(0)))
+        cmbGroupExpensesBy.SelectedIndex = CInt(Session.GetSetting(Settings.ReportsOptions.FinancialBalanceExpensesGroupBy, "0"))
+        cmbGroupDuesBy.SelectedIndex = CInt(Session.GetSetting(Settings.ReportsOptions.FinancialBalanceDuesGroupBy, "0"))
 
         ' Any stored value other than the received type selects index 1.
         Dim cbrd As String = Session.GetSetting(Settings.ReportsOptions.ChequeDateType, Settings.ChequeDateType.Received)
@@ -200,13 +200,13 @@ Partial Public Class rptTarazMali
         Dim im As New ImageComboBoxItem
         im.Description = "Todo"
         im.Value = 0
-        Dim co = cmbAccounts.Properties.Items.Add(im)
+        cmbAccounts.Properties.Items.Add(im)
         For i = 0 To acConts.Count - 1
             im = New ImageComboBoxItem
             im.Description = acConts(i).Name
             im.Value = acConts(i).Id
-            Dim co1 = cmbAccounts.Properties.Items.Add(im)
-            Dim co2 = RepositoryItemImageComboBoxAccount.Items.Add(im)
+            cmbAccounts.Properties.Items.Add(im)
+            RepositoryItemImageComboBoxAccount.Items.Add(im)
         Next
 
         ' 0 selects all accounts; the EditValue > 0 tests elsewhere mean a single account.
@@ -349,14 +349,14 @@ Partial Public Class rptTarazMali
         End If
 
     End Sub
-    Private Sub btnClose_Click(e As Object, o As EventArgs) Handles btnClose.Click
+    Private Sub btnClose_Click(sender As Object, e As EventArgs) Handles btnClose.Click
         Me.Close()
     End Sub
     ''' <summary>
     ''' The cheques group is shown only while this switch is off. GroupSelector1_EditValueChanged
     ''' keeps the same rule when it restores the group.
     ''' </summary>
-    Private Sub tsCheckChequeDate_Toggled(e As Object, o As EventArgs) Handles tsCheckChequeDate.Toggled
+    Private Sub tsCheckChequeDate_Toggled(sender As Object, e As EventArgs) Handles tsCheckChequeDate.Toggled
         If _freezeControls = False Then
             If tsCheckChequeDate.IsOn = True Then
                 Access.Settings.SetSettingValue(Settings.ReportsOptions.GetAccountsCheques, "1", SettingTypes.KeepingLastState, Session.UserConnection.ConnectionString)

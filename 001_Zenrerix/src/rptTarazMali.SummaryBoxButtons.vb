@@ -13,9 +13,9 @@ Partial Public Class rptTarazMali
 
 #Region " Events "
 
-    Private Sub btnSabeghehDue_Click(ByVal e As Object, ByVal o As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles txtSummaryRemained.ButtonClick
+    Private Sub btnSabeghehDue_Click(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles txtSummaryRemained.ButtonClick
         Try
-            If Not Security.GetAccess(My.Settings.SubSystem, 21, My.L.svr.ConnectionString) Then Exit Sub
+            If Not Security.GetAccess(My.Settings.SubSystem, 21, A.l.Connection.ConnectionString) Then Exit Sub
             Dim _Report As New rptDues
             Dim WindowSize As String
             Using key As RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\Lordarel\Settings")
@@ -54,10 +54,10 @@ Partial Public Class rptTarazMali
         End Try
     End Sub
 
-    Private Sub btnHazineh_Click(ByVal e As Object, ByVal o As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles txtAllOutAmount.ButtonClick
+    Private Sub btnHazineh_Click(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles txtAllOutAmount.ButtonClick
         Try
             ' Can monitoring cost ?
-            If Not Security.GetAccess(My.Settings.SubSystem, 15, My.L.svr.ConnectionString) Then Exit Sub
+            If Not Security.GetAccess(My.Settings.SubSystem, 15, A.l.Connection.ConnectionString) Then Exit Sub
             Dim _Report As New rptHazineh
             Dim WindowSize As String
             Using key As RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\Lordarel\Settings")
@@ -91,7 +91,7 @@ Partial Public Class rptTarazMali
         End Try
     End Sub
 
-    Private Sub BtnSavabegh_Click(ByVal e As Object, ByVal o As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles txtAllInAmount.ButtonClick
+    Private Sub BtnSavabegh_Click(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles txtAllInAmount.ButtonClick
         Dim _Report As New rptSavabeghDaryaft
         Dim WindowSize As String
         Using key As RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\Lordarel\Settings")
@@ -121,9 +121,9 @@ Partial Public Class rptTarazMali
         _Report.Dispose()
     End Sub
 
-    Private Sub btnSabeghehHazSosoode_Click(ByVal e As Object, ByVal o As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles txtObligationsRemained.ButtonClick
+    Private Sub btnSabeghehHazSosoode_Click(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles txtObligationsRemained.ButtonClick
         Try
-            If Not Security.GetAccess(My.Settings.SubSystem, 15, My.L.svr.ConnectionString) Then Exit Sub
+            If Not Security.GetAccess(My.Settings.SubSystem, 15, A.l.Connection.ConnectionString) Then Exit Sub
             Dim _Report As New rptHazineh
             Dim WindowSize As String
             Using key As RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\Lordarel\Settings")
@@ -154,9 +154,9 @@ Partial Public Class rptTarazMali
         End Try
     End Sub
 
-    Private Sub btnAghsatDaryaftiMavared_Click(ByVal e As Object, ByVal o As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles txtSummaryRec.ButtonClick
+    Private Sub btnAghsatDaryaftiMavared_Click(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles txtSummaryRec.ButtonClick
         Try
-            If Not Security.GetAccess(My.Settings.SubSystem, 21, My.L.svr.ConnectionString) Then Exit Sub
+            If Not Security.GetAccess(My.Settings.SubSystem, 21, A.l.Connection.ConnectionString) Then Exit Sub
             Dim _Report As New rptDues
             Dim WindowSize As String
             Using key As RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\Lordarel\Settings")
@@ -185,7 +185,7 @@ Partial Public Class rptTarazMali
         End Try
     End Sub
 
-    Private Sub btnPardakhteNashenakhteh_Click(ByVal e As Object, ByVal o As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles txtUnknownPayments.ButtonClick
+    Private Sub btnPardakhteNashenakhteh_Click(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles txtUnknownPayments.ButtonClick
         Dim _Report As New rptSavabeghDaryaft
         Dim WindowSize As String
         Using key As RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\Lordarel\Settings")
@@ -216,7 +216,7 @@ Partial Public Class rptTarazMali
         _Report.Dispose()
     End Sub
 
-    Private Sub btnChequeHaye2asBehDaryaftShodeh_Click(ByVal e As Object, ByVal o As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles txtRecCheques.ButtonClick
+    Private Sub btnChequeHaye2asBehDaryaftShodeh_Click(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles txtRecCheques.ButtonClick
         Dim Report As New optReceivedCheques
         Dim WinSize As String
         Using key As RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\Lordarel\Settings")
@@ -250,7 +250,7 @@ Partial Public Class rptTarazMali
         Report.Dispose()
     End Sub
 
-    Private Sub btnChequeHaye2asPardakhteShodeh_Click(ByVal e As Object, ByVal o As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles txtIssuedCheques.ButtonClick
+    Private Sub btnChequeHaye2asPardakhteShodeh_Click(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles txtIssuedCheques.ButtonClick
         Dim Report As New optIssuedCheques
         Dim WinSize As String
         Using key As RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\Lordarel\Settings")
@@ -289,13 +289,13 @@ Partial Public Class rptTarazMali
         If UpdatingTitleFonts Then Exit Sub
         If tsPrintTypeInTitles.IsOn Then
             ' On means the setting is stored as PrintType_All. Off stores PrintType_AvalinMand.
-            Settings.SetSettingValue(C_S.Gozareshat_PrintType, C_S.Gozareshat_PrintType_All, My.Settings.svrConnectionType, My.L.svr.ConnectionString)
+            Settings.SetSettingValue(C_S.Gozareshat_PrintType, C_S.Gozareshat_PrintType_All, My.Settings.svrConnectionType, A.l.Connection.ConnectionString)
         Else
-            Settings.SetSettingValue(C_S.Gozareshat_PrintType, C_S.Gozareshat_PrintType_AvalinMand, My.Settings.svrConnectionType, My.L.svr.ConnectionString)
+            Settings.SetSettingValue(C_S.Gozareshat_PrintType, C_S.Gozareshat_PrintType_AvalinMand, My.Settings.svrConnectionType, A.l.Connection.ConnectionString)
         End If
         ' The cached settings are reloaded after saving, and the result, whose titles followed the
         ' old choice, is cleared.
-        A.l.LastReadSettings = Settings.GetAllSettingValues(My.L.svr.ConnectionString)
+        A.l.LastReadSettings = Settings.GetAllSettingValues(A.l.Connection.ConnectionString)
         ClearResultData()
     End Sub
 
