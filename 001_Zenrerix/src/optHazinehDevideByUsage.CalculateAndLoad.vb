@@ -6,16 +6,16 @@ Imports Zenrerix.DALAccess.EntityClasses
 Partial Public Class optHazinehDevideByUsage
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Dim dyy As CostEntity
-    Dim dyz As Integer
-    Dim dza As Boolean = True
+    Dim GettedCost As CostEntity
+    Dim _unitCount As Integer
+    Dim _isLoading As Boolean = True
 
     Private Sub btnCalc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalc.Click
         If DxValidationProvider1.Validate = False Then Exit Sub
         ' An Integer compared with Nothing is compared with 0, so this means UnitLoad found no
         ' units.
-        If dyz = Nothing Then
-            Dim tmpResult = XtraMessageBox.Show("NoUnitFound", "Important", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+        If _unitCount = Nothing Then
+            XtraMessageBox.Show("NoUnitFound", "Important", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
             Exit Sub
         End If
 
@@ -25,11 +25,11 @@ Partial Public Class optHazinehDevideByUsage
         Dim SubscriptionToDevideSeparately_int As Double = Nothing
         If lciDivideSubscriptionSeparately.Enabled = True Then
             If chkDivideSubscriptionSeparately.Checked = True Then
-                Amount_float = Amount_float - dyy.Subscription
+                Amount_float = Amount_float - GettedCost.Subscription
                 ' The subscription comes out of the amount to divide and is shared equally over
                 ' all grid rows. Convert.ToInt32 rounds to the nearest whole number, with halves
                 ' going to the even one.
-                SubscriptionToDevideSeparately_int = Convert.ToInt32(dyy.Subscription / DataSet1.Tables(0).Rows.Count)
+                SubscriptionToDevideSeparately_int = Convert.ToInt32(GettedCost.Subscription / DataSet1.Tables(0).Rows.Count)
             End If
         End If
 
@@ -39,12 +39,12 @@ Partial Public Class optHazinehDevideByUsage
         ' When the selected group is the cost's own group, the total usage is the grid column
         ' summary. Otherwise the usages are summed from history with group id 0, the same value
         ' UnitLoad uses when no specific group is chosen.
-        If dyy.GroupId = GroupSelector1.EditValue Then
+        If GettedCost.GroupId = GroupSelector1.EditValue Then
             ' This is the price per unit of usage, for example 1,000,000 / 500 = 2000.
             eachUsage_float = Amount_float / colUnitUsage.SummaryItem.SummaryValue
         Else
             Dim totUsage_float As Double = 0
-            Dim usages = ExpenseUnitUsageHistory.GetUsageOfUnits(dyy.Id, 0, Language.Connection.ConnectionString)
+            Dim usages = ExpenseUnitUsageHistory.GetUsageOfUnits(GettedCost.Id, 0, Language.Connection.ConnectionString)
 
             For Each usage As UnitUsageValue In usages
                 If IsNothing(usage.Usage) = False Then
@@ -61,7 +61,7 @@ Partial Public Class optHazinehDevideByUsage
 
         ' The ranges are read again on each calculation, so changes made in the range dialog apply
         ' the next time this runs.
-        Dim allranges = CostKinds.GetCostPriceRangesAsCollection(dyy.CostKindId, Language.Connection.ConnectionString)
+        Dim allranges = CostKinds.GetCostPriceRangesAsCollection(GettedCost.CostKindId, Language.Connection.ConnectionString)
 
         For i As Integer = 0 To DataSet1.Tables(0).Rows.Count - 1
             Dim row As DataRow = DataSet1.Tables(0).Rows(i)
@@ -130,30 +130,30 @@ Partial Public Class optHazinehDevideByUsage
 
     Private Sub btnUsageByCounter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUsageByCounter.Click
         If DxValidationProvider1.Validate = False Then Exit Sub
-        If dyz = Nothing Then
+        If _unitCount = Nothing Then
             XtraMessageBox.Show("NoUnitFound", "Important", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
             Exit Sub
         End If
         Dim mng As New optUnitExpenseUsageHistory
-        Dim wake As String
+        Dim winSize As String
         ' The stored value is either the full-screen marker or a width and a height separated by
         ' the marker string. In the full-screen case the dialog keeps its default size.
         Using key = Registry.CurrentUser.CreateSubKey("RegName")
-            wake = key.GetValue("UsageWinWH")
+            winSize = key.GetValue("UsageWinWH")
         End Using
-        If wake <> "FrmWinFullScreenWH" And wake <> "" Then
+        If winSize <> "FrmWinFullScreenWH" And winSize <> "" Then
             mng.WindowState = FormWindowState.Normal
-            mng.Width = wake.Substring(0, wake.IndexOf("FrmWinWHdimansionDeliver"))
-            mng.Height = wake.Substring(wake.IndexOf("FrmWinWHdimansionDeliver") + "FrmWinWHdimansionDeliver".Length)
+            mng.Width = winSize.Substring(0, winSize.IndexOf("FrmWinWHdimansionDeliver"))
+            mng.Height = winSize.Substring(winSize.IndexOf("FrmWinWHdimansionDeliver") + "FrmWinWHdimansionDeliver".Length)
         End If
-        mng.CostKindId = dyy.CostKindId
+        mng.CostKindId = GettedCost.CostKindId
         mng.GroupId = GroupSelector1.EditValue
-        mng.ExpDetailGroupId = dyy.GroupId
+        mng.ExpDetailGroupId = GettedCost.GroupId
         Dim mngResult = mng.ShowDialog()
         mng.Dispose()
         ' After the usage dialog the grid is rebuilt from the cost's own group, not from
         ' GroupSelector1. The amounts go back to the placeholder until the next calculation.
-        Dim units = ExpenseUnitUsageHistory.GetUsageOfUnits(dyy.Id, dyy.GroupId, Language.Connection.ConnectionString)
+        Dim units = ExpenseUnitUsageHistory.GetUsageOfUnits(GettedCost.Id, GettedCost.GroupId, Language.Connection.ConnectionString)
         DataSet1.Clear()
 
         For Each usageValue In units
@@ -211,23 +211,23 @@ Partial Public Class optHazinehDevideByUsage
 
         GroupSelector1.LoadData(False, False, 0, False)
 
-        ' dyy must be loaded before anything below, since the group, amount, subscription and unit
+        ' GettedCost must be loaded before anything below, since the group, amount, subscription and unit
         ' loading all read it.
-        dyy = CostsAndPayments.GetCostEntity(CostId, Language.Connection.ConnectionString)
+        GettedCost = CostsAndPayments.GetCostEntity(CostId, Language.Connection.ConnectionString)
 
         ' GroupSelector1 must hold the cost's group before UnitLoad, because UnitLoad reads
         ' EditValue.
-        GroupSelector1.EditValue = dyy.GroupId
-        txtExpType.Text = CostKinds.GetCostKindFullTitle(dyy.CostKindId, Language.Connection.ConnectionString)
-        CalcEditCostValue.EditValue = dyy.Amount
-        txtCostDate.Text = dyy.CostDate
-        PersianDatePickerDueDate.PersianText.Text = dyy.CostDate
-        txtGroupUsage.EditValue = dyy.GroupUsage
+        GroupSelector1.EditValue = GettedCost.GroupId
+        txtExpType.Text = CostKinds.GetCostKindFullTitle(GettedCost.CostKindId, Language.Connection.ConnectionString)
+        CalcEditCostValue.EditValue = GettedCost.Amount
+        txtCostDate.Text = GettedCost.CostDate
+        PersianDatePickerDueDate.PersianText.Text = GettedCost.CostDate
+        txtGroupUsage.EditValue = GettedCost.GroupUsage
         ' Splitting the subscription separately is offered only when there is a subscription other
         ' than zero.
-        If IsNothing(dyy.Subscription) = False Then
-            CalcEditSubscription.EditValue = dyy.Subscription
-            If dyy.Subscription = 0 Then
+        If IsNothing(GettedCost.Subscription) = False Then
+            CalcEditSubscription.EditValue = GettedCost.Subscription
+            If GettedCost.Subscription = 0 Then
                 lciDivideSubscriptionSeparately.Enabled = False
             End If
         Else
@@ -253,7 +253,7 @@ Partial Public Class optHazinehDevideByUsage
 
         ' The dues kind is stored per cost kind. "autogenerateError" means nothing has been stored
         ' yet.
-        Dim Ret As String = Language.GetSettingValueOrAdd("Group" & dyy.CostKindId, "autogenerateError")
+        Dim Ret As String = Language.GetSettingValueOrAdd("Group" & GettedCost.CostKindId, "autogenerateError")
         If Ret <> "autogenerateError" Then
             DuesKindSelector1.EditValue = Convert.ToInt32(Ret)
         End If
@@ -278,14 +278,14 @@ Partial Public Class optHazinehDevideByUsage
         Else
             tsSendSMS.IsOn = False
         End If
-        ' The handlers that save settings do so only while dza is False.
-        dza = False
+        ' The handlers that save settings do so only while _isLoading is False.
+        _isLoading = False
         ' Save is enabled only if the caller set CanDevide before showing the form.
         btnSave.Enabled = CanDevide
     End Sub
 
     Private Sub UnitLoad()
-        dyz = 0
+        _unitCount = 0
         Dim UnitsOfGroup As List(Of Zenrerix.Core.Access.Unit)
 
         Dim groupid As Integer = 0
@@ -299,16 +299,16 @@ Partial Public Class optHazinehDevideByUsage
             UnitsOfGroup = Units.GetUnitsOfGroup(groupid, Zenrerix.Core.EmptyStatus.OnlyNotEmptyUnit, Language.Connection.ConnectionString)
             For i As Integer = 0 To UnitsOfGroup.Count - 1
                 ' Unit must already be allocated by the caller with at least as many rows as the
-                ' group has units. dyz ends as the unit count.
-                Unit(dyz, 0) = UnitsOfGroup(i).Id
-                dyz += 1  ''counts The Number Of Units
+                ' group has units. _unitCount ends as the unit count.
+                Unit(_unitCount, 0) = UnitsOfGroup(i).Id
+                _unitCount += 1  ''counts The Number Of Units
             Next
         Catch ex As Exception
             XtraMessageBox.Show(String.Format("DataBaseError", "TryCatchedError", ex.Message), "errFaultTitle", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
 
         ' If there are no units, the grid is not refilled and keeps its earlier content.
-        If dyz = Nothing Then
+        If _unitCount = Nothing Then
             XtraMessageBox.Show("NoUnitFound", "Important", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
             Exit Sub
         End If
@@ -316,7 +316,7 @@ Partial Public Class optHazinehDevideByUsage
         Try
             Using Dialog As New DevExpress.Utils.WaitDialogForm("PleaseWait", "UnitLoad") '////Loads Unit'sUsageValue
                 DataSet1.Clear() '////Member Clear Is For Not Repitivive Every Unit's Value Loaded
-                Dim LoadedUnitUsageValues = ExpenseUnitUsageHistory.GetUsageOfUnits(dyy.Id, groupid, Language.Connection.ConnectionString)
+                Dim LoadedUnitUsageValues = ExpenseUnitUsageHistory.GetUsageOfUnits(GettedCost.Id, groupid, Language.Connection.ConnectionString)
 
                 DataSet1.Clear()
                 For Each UnitUsageValue As Zenrerix.Core.Access.UnitUsageValue In LoadedUnitUsageValues
@@ -342,7 +342,7 @@ Partial Public Class optHazinehDevideByUsage
     Private Sub tsRoundValue_Toggled(sender As Object, e As EventArgs) Handles tsRoundValue.Toggled
         ' btnCalc reads lciRoundAmount.Enabled, so it is set before the recalculation below.
         lciRoundAmount.Enabled = tsRoundValue.IsOn
-        If dza = False Then
+        If _isLoading = False Then
             If tsRoundValue.IsOn = True Then
                 Settings.SetSettingValue("chkRoundValue", "settingValue_1", Globals.CurrentUserSettings, Language.Connection.ConnectionString)
             Else
@@ -371,7 +371,7 @@ Partial Public Class optHazinehDevideByUsage
     End Sub
 
     Private Sub chkDivideSubscriptionSeparately_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkDivideSubscriptionSeparately.CheckedChanged
-        If dza = False Then
+        If _isLoading = False Then
             If chkDivideSubscriptionSeparately.Checked = True Then
                 Settings.SetSettingValue("ChkUnit", "settingValue_1", Globals.CurrentUserSettings, Language.Connection.ConnectionString)
             Else
@@ -384,7 +384,7 @@ Partial Public Class optHazinehDevideByUsage
     End Sub
 
     Private Sub chkAutoPay_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkAutoPay.CheckedChanged
-        If dza = False Then
+        If _isLoading = False Then
             If chkAutoPay.Checked = True Then
                 Settings.SetSettingValue("chkAutoPay", "settingValue_1", Globals.CurrentUserSettings, Language.Connection.ConnectionString)
             Else
@@ -392,12 +392,12 @@ Partial Public Class optHazinehDevideByUsage
             End If
             Language.AllSettings = Settings.GetAllSettingValues(Language.Connection.ConnectionString)
         End If
-        ' The condition combo is usable only while auto-pay is on, whatever the value of dza.
+        ' The condition combo is usable only while auto-pay is on, whatever the value of _isLoading.
         lciAutoPayCondition.Enabled = chkAutoPay.Checked
     End Sub
 
     Private Sub cmbAutoPayCondition_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbAutoPayCondition.SelectedIndexChanged
-        If dza = False Then
+        If _isLoading = False Then
             If cmbAutoPayCondition.SelectedIndex = 0 Then
                 Settings.SetSettingValue("cmbAutoPayCondition", "CostPayedCaption", Globals.CurrentUserSettings, Language.Connection.ConnectionString)
             Else
@@ -412,7 +412,7 @@ Partial Public Class optHazinehDevideByUsage
         Try
             Using Frm As New mngCostPriceRange
                 ' The range editor works on this cost's kind, and those ranges drive method 2.
-                Frm.CostKindId = dyy.CostKindId
+                Frm.CostKindId = GettedCost.CostKindId
                 Dim mngResult = Frm.ShowDialog
             End Using
         Catch ex As Exception
@@ -421,7 +421,7 @@ Partial Public Class optHazinehDevideByUsage
     End Sub
 
     Private Sub tsSendSMS_Toggled(sender As Object, e As EventArgs) Handles tsSendSMS.Toggled
-        If dza = False Then
+        If _isLoading = False Then
             If tsSendSMS.IsOn = True Then
                 Settings.SetSettingValue("chkSendSms", "settingValue_1", Globals.CurrentUserSettings, Language.Connection.ConnectionString)
             Else

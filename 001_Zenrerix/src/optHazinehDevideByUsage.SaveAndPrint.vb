@@ -9,19 +9,6 @@ Imports Zenrerix.Core.PersianTools
 Partial Public Class optHazinehDevideByUsage
     Inherits DevExpress.XtraEditors.XtraForm
 
-#Region "Variables"
-
-    ''' <summary>
-    ''' The cost being divided, which Load reads into dyy.
-    ''' </summary>
-    Private ReadOnly Property GettedCost As CostEntity
-        Get
-            Return dyy
-        End Get
-    End Property
-
-#End Region
-
     Private Sub btnClose_Click(sender As System.Object, e As System.EventArgs) Handles btnClose.Click
         Close()
     End Sub
