@@ -33,7 +33,7 @@ Public Class optHazinehAddPaymentMulti
         End If
 
         If PersianDatePickerPayDate.PersianText.Text = "" Or Me.CalcEditPaidAmount.Text = "" Or Me.CalcEditPaidAmount.Value = 0 Then
-            Dim qq = XtraMessageBox.Show("اطلاعات فرم صحیح نمی باشد.", "اشکال در داده ها", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            XtraMessageBox.Show("اطلاعات فرم صحیح نمی باشد.", "اشکال در داده ها", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
             Exit Sub
         End If
 
@@ -49,7 +49,7 @@ Public Class optHazinehAddPaymentMulti
             ' Indexes 1 and 3 are bank and card, the same modes that enable the reference field.
             If rdrgrpPayKind.SelectedIndex = 1 Or rdrgrpPayKind.SelectedIndex = 3 Then
                 If txtRefNo.Text = "" Then
-                    Dim qq = XtraMessageBox.Show("شماره مدرک نمی تواند خالی باشد.", "اشکال در داده ها", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+                    XtraMessageBox.Show("شماره مدرک نمی تواند خالی باشد.", "اشکال در داده ها", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
                     Exit Sub
                 End If
             End If
@@ -64,7 +64,7 @@ Public Class optHazinehAddPaymentMulti
                 DevExpress.XtraEditors.XtraMessageBox.Show("مبلغ پرداخت بزرگتر از مبلغ چک می باشد.", "اشکال در داده ها", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
                 Exit Sub
             ElseIf issuedChequeAmount - IssuedCheques.GetAmountOfRelatedCosts(Me.SearchLookUpEditCheques.EditValue, DBConnection.ConnectionString) < Me.CalcEditPaidAmount.EditValue Then
-                Dim qq = XtraMessageBox.Show("مقدار مصرفی چک، کمتر از مقدار پرداختی شما به هزینه ها می باشد" + Chr(13) + "آیا قصد ادامه را دارید؟", "اشکال در داده ها", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+                XtraMessageBox.Show("مقدار مصرفی چک، کمتر از مقدار پرداختی شما به هزینه ها می باشد" + Chr(13) + "آیا قصد ادامه را دارید؟", "اشکال در داده ها", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
                 Exit Sub
             End If
         End If
@@ -128,11 +128,11 @@ Public Class optHazinehAddPaymentMulti
         Catch ex As Exception
             ' The cheque-shortfall case is recognised only by the exception message text.
             If ex.Message = COSTS_PAYMENT_EXCEPTION_OPTION Then
-                Dim qq = XtraMessageBox.Show("مقدار مصرف چک، بزرگتر از مقدار پرداخت می باشد. لطفا ابتدا نسبت به اختصاص بخشی یا کل مقدار پرداختی چک به هزینه ها اقدام نمایید.", "اشکال در پرداخت", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+                XtraMessageBox.Show("مقدار مصرف چک، بزرگتر از مقدار پرداخت می باشد. لطفا ابتدا نسبت به اختصاص بخشی یا کل مقدار پرداختی چک به هزینه ها اقدام نمایید.", "اشکال در پرداخت", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
             Else
                 ' The {1} placeholder picks ex.Message; the first argument does not appear in the
                 ' text.
-                Dim qq = XtraMessageBox.Show(String.Format("در عملیات پرداخت خطایی رخ داده است." + ControlChars.NewLine + "جزئیات خطا: {1}", RESOURCE_HELPER_FORMAT_EXCEPTION_MESSAGE, ex.Message), RESOURCE_HELPER_FORMAT_EXCEPTION_TITLE, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+                XtraMessageBox.Show(String.Format("در عملیات پرداخت خطایی رخ داده است." + ControlChars.NewLine + "جزئیات خطا: {1}", RESOURCE_HELPER_FORMAT_EXCEPTION_MESSAGE, ex.Message), RESOURCE_HELPER_FORMAT_EXCEPTION_TITLE, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
             End If
         End Try
 
@@ -177,18 +177,18 @@ Public Class optHazinehAddPaymentMulti
                 End If
 
                 If Me.trlsExpenses.Nodes(i).Item(Me.trlscolPayValue) > Me.trlsExpenses.Nodes(i).Item(Me.trlscolNotPaidValue) Then
-                    Dim qq = XtraMessageBox.Show("مقدار پرداخت بیش از مقدار باقیمانده می باشد.", "اشکال در داده ها", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+                    XtraMessageBox.Show("مقدار پرداخت بیش از مقدار باقیمانده می باشد.", "اشکال در داده ها", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
                     Return False
                 End If
             Next
 
             If remainedSum > 0 Then
-                Dim qq = XtraMessageBox.Show("مقدار پرداختی از مجموع مقادیر پرداخت شده در جدول، بیشتر می باشد.", "اشکال در داده ها", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+                XtraMessageBox.Show("مقدار پرداختی از مجموع مقادیر پرداخت شده در جدول، بیشتر می باشد.", "اشکال در داده ها", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
                 Return False
             End If
 
             If remainedSum < 0 Then
-                Dim qq = XtraMessageBox.Show("مقدار پرداختی از مجموع مقادیر وارد شده در جدول، کمتر است. لطفا نسبت به مخصوص آن در جدول اقدام نمایید." & Chr(13) & "در صورت عدم مصرف پرداخت مازاد، لطفا اطلاعات آن را ثبت نمایید.", "اشکال در داده ها", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+                XtraMessageBox.Show("مقدار پرداختی از مجموع مقادیر وارد شده در جدول، کمتر است. لطفا نسبت به مخصوص آن در جدول اقدام نمایید." & Chr(13) & "در صورت عدم مصرف پرداخت مازاد، لطفا اطلاعات آن را ثبت نمایید.", "اشکال در داده ها", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
                 Return False
             End If
 
@@ -312,7 +312,7 @@ Public Class optHazinehAddPaymentMulti
                 remainder -= Me.trlsExpenses.Nodes(i).Item(Me.trlscolPayValue)
             Next
         Catch ex As Exception
-            Dim qq = XtraMessageBox.Show(String.Format("در عملیات پرداخت خطایی رخ داده است." + ControlChars.NewLine + "جزئیات خطا: {1}", RESOURCE_HELPER_FORMAT_EXCEPTION_MESSAGE, ex.Message), RESOURCE_HELPER_FORMAT_EXCEPTION_TITLE, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            XtraMessageBox.Show(String.Format("در عملیات پرداخت خطایی رخ داده است." + ControlChars.NewLine + "جزئیات خطا: {1}", RESOURCE_HELPER_FORMAT_EXCEPTION_MESSAGE, ex.Message), RESOURCE_HELPER_FORMAT_EXCEPTION_TITLE, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
     End Sub
 
