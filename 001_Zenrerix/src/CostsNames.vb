@@ -206,14 +206,6 @@ End Class
 
 Partial Class optHazinehAddPayment
     Private flgSubmit As Boolean = False
-
-    Private NotInheritable Class optHazinehStruct
-        Public Shared ReadOnly Property OP As Integer
-            Get
-                Return A.k.UserId
-            End Get
-        End Property
-    End Class
 End Class
 
 ''' <summary>

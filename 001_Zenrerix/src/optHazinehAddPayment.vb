@@ -118,12 +118,12 @@ Partial Public Class optHazinehAddPayment
                     Exit Sub
                 End If
 
-                Dim tpco As Double = Access.IssuedCheques.GetAmountOfRelatedCosts(Me.SearchLookUpEditCheques.EditValue, acfg1.ConnectionString)
+                Dim relatedCostsAmount As Double = Access.IssuedCheques.GetAmountOfRelatedCosts(Me.SearchLookUpEditCheques.EditValue, acfg1.ConnectionString)
 
                 ' This checks what is left on the cheque after the costs already tied to it. For
                 ' example, a cheque of 10,000,000 with 7,000,000 already used leaves 3,000,000. A
                 ' payment of 4,000,000 passes the check above but is refused here.
-                If (mblgh - tpco) < Me.CalcEditPaidAmount.EditValue Then
+                If (mblgh - relatedCostsAmount) < Me.CalcEditPaidAmount.EditValue Then
                     Dim resChq As System.Windows.Forms.DialogResult =
                             DevExpress.XtraEditors.XtraMessageBox.Show(acfg1.hh(56004),
                                                                        acfg1.hh(32396),
@@ -203,7 +203,7 @@ Partial Public Class optHazinehAddPayment
                     op.WageAmount = Me.CalcEditKarmozd.Value
                 End If
 
-                op.AddPayment(optHazinehStruct.OP, acfg1.ConnectionString)
+                op.AddPayment(A.k.UserId, acfg1.ConnectionString)
 
                 ' The flag must be set before Close, because the FormClosing handler turns it into
                 ' DialogResult.Yes. If AddPayment throws, the flag stays False and the form stays
@@ -223,10 +223,9 @@ Partial Public Class optHazinehAddPayment
                                                                acfg1.hh(14553),
                                                                MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
                 ElseIf ex.Message = acfg1.hh(102154) Then 'چون تاریخ آخرین پرداختی واریزی به ضمانت با تاریخ هزینه سازگار نمیباشد لطفاًعملیات را مجددا انجام دهید
-                    Dim ressdd As DialogResult =
-                            DevExpress.XtraEditors.XtraMessageBox.Show(acfg1.hh(102189),
-                                                                       acfg1.hh(14553),
-                                                                       MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+                    DevExpress.XtraEditors.XtraMessageBox.Show(acfg1.hh(102189),
+                                                               acfg1.hh(14553),
+                                                               MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
                 Else
                     DevExpress.XtraEditors.XtraMessageBox.Show(String.Format(acfg1.hh(1811), acfg1.hh(1922), ex.Message),
                                                                acfg1.hh(1927),
@@ -250,11 +249,11 @@ Partial Public Class optHazinehAddPayment
             ' The balance preview appears only once an amount is entered, and shows the balance
             ' minus that amount.
             If Me.CalcEditPaidAmount.EditValue > 0 Then
-                Dim mj As Double = Zenrerix.Core.Access.Statistics.LoadMojodi(Me.cmbAccounts.EditValue,
+                Dim mojodi As Double = Zenrerix.Core.Access.Statistics.LoadMojodi(Me.cmbAccounts.EditValue,
                                                                         acfg1.ConnectionString, ChequeStatus.Passed, "")
                 ' Same label text as in CalcEditPaidAmount_EditValueChanged, so that changing
                 ' either the account or the amount refreshes it.
-                lblMojodiAfter.Text = acfg1.hh(120861) & Convert.ToDouble(mj - Me.CalcEditPaidAmount.EditValue).ToString(acfg1.hh(34689)) &
+                lblMojodiAfter.Text = acfg1.hh(120861) & Convert.ToDouble(mojodi - Me.CalcEditPaidAmount.EditValue).ToString(acfg1.hh(34689)) &
                                       acfg1.hh(38132)
                 Me.FlyoutPanel2.ShowBeakForm()
             End If
@@ -291,11 +290,10 @@ Partial Public Class optHazinehAddPayment
             Dim imcboItem As New ImageComboBoxItem
             imcboItem.Description = accs(index).Name
             imcboItem.Value = accs(index).Id
-            Dim ilist As DevExpress.XtraEditors.Controls.ImageComboBoxItem = imcboItem
             ' The same item object goes into both the account box and the grid's source-account
             ' editor, so both show the same names for the same ids.
-            Dim objindex As Integer = cmbAccounts.Properties.Items.Add(ilist)
-            Dim objindex2 As Integer = Me.RepositoryItemImageComboBoxSrcAccount.Items.Add(ilist)
+            Dim objindex As Integer = cmbAccounts.Properties.Items.Add(imcboItem)
+            Dim objindex2 As Integer = Me.RepositoryItemImageComboBoxSrcAccount.Items.Add(imcboItem)
         Next
 
         ' When this setting is on, an account becomes mandatory through the validation provider
@@ -359,9 +357,9 @@ Partial Public Class optHazinehAddPayment
         ' setting sees the change.
         If flgInit = False Then
             If tsCheckMojodi.IsOn Then
-                Access.Settings.SetSettingValue(acfg1.hh(120910), acfg1.hh(14471), optHazinehStruct.OP, acfg1.ConnectionString)
+                Access.Settings.SetSettingValue(acfg1.hh(120910), acfg1.hh(14471), A.k.UserId, acfg1.ConnectionString)
             Else
-                Access.Settings.SetSettingValue(acfg1.hh(120910), acfg1.hh(14568), optHazinehStruct.OP, acfg1.ConnectionString)
+                Access.Settings.SetSettingValue(acfg1.hh(120910), acfg1.hh(14568), A.k.UserId, acfg1.ConnectionString)
             End If
             A.l.LastReadSettings = Access.Settings.GetAllSettingValues(acfg1.ConnectionString)
         End If
@@ -371,9 +369,9 @@ Partial Public Class optHazinehAddPayment
         Handles CalcEditPaidAmount.EditValueChanged
         If Not IsNothing(Me.cmbAccounts.EditValue) Then
             If Me.CalcEditPaidAmount.EditValue > 0 Then
-                Dim mj As Double = Zenrerix.Core.Access.Statistics.LoadMojodi(Me.cmbAccounts.EditValue,
+                Dim mojodi As Double = Zenrerix.Core.Access.Statistics.LoadMojodi(Me.cmbAccounts.EditValue,
                                                                         acfg1.ConnectionString, ChequeStatus.Passed, "")
-                lblMojodiAfter.Text = acfg1.hh(120861) & Convert.ToDouble(mj - Me.CalcEditPaidAmount.EditValue).ToString(acfg1.hh(34689)) &
+                lblMojodiAfter.Text = acfg1.hh(120861) & Convert.ToDouble(mojodi - Me.CalcEditPaidAmount.EditValue).ToString(acfg1.hh(34689)) &
                                       acfg1.hh(38132)
                 Me.FlyoutPanel2.ShowBeakForm()
             End If
@@ -403,7 +401,7 @@ Partial Public Class optHazinehAddPayment
                 ' The list of received money loads once, on first use. After that the non-empty
                 ' data source skips the reload.
                 If IsNothing(Me.slueRecMoneys.Properties.DataSource) Then
-                    Dim ww1 As WaitDialogForm = New WaitDialogForm(acfg1.hh(101466), acfg1.hh(46922))
+                    Dim waitForm As WaitDialogForm = New WaitDialogForm(acfg1.hh(101466), acfg1.hh(46922))
                     Try
                         Me.slueRecMoneys.Properties.DataSource = Access.Payments.ListPayments(acfg1.hh(30026),
                                                                                          acfg1.hh(74769),
@@ -435,7 +433,7 @@ Partial Public Class optHazinehAddPayment
                                                                                          True, False, "", True, True,
                                                                                          PayMethods.All, False, False)
                     Finally
-                        ww1.Close()
+                        waitForm.Close()
                     End Try
                 End If
             Case 2
