@@ -18,8 +18,8 @@ Public Class optHazinehEditPayment
         ' both sides use the same zero-padded year-month-day layout. Any answer but Yes, including
         ' Cancel (the default button), stops the save.
         If PersianDatePickerPayDate.PersianText.Text > Zenrerix.Core.PersianTools.GetPersianDate(Now) Then
-            Dim dresultpdaafter2 As DialogResult = XtraMessageBox.Show("تاریخ پرداخت انتخابی از روز جاری آتی می باشد . آیا ادامه می دهید ؟", "هشیار", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button3)
-            If dresultpdaafter2 <> Windows.Forms.DialogResult.Yes Then
+            Dim answer As DialogResult = XtraMessageBox.Show("تاریخ پرداخت انتخابی از روز جاری آتی می باشد . آیا ادامه می دهید ؟", "هشیار", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button3)
+            If answer <> Windows.Forms.DialogResult.Yes Then
                 Exit Sub
             End If
         End If
@@ -37,16 +37,15 @@ Public Class optHazinehEditPayment
         ' read by index, not by the Byte item values 1 to 3.
         If rdrgrpMoneySource.SelectedIndex = 1 Then
             If IsNothing(slueRecMoneys.EditValue) Then
-                Dim drrg As DialogResult = XtraMessageBox.Show("چنانچه در حال وارد نمودن پرداختی واقعی هستید لطفا احتسابا اقدام به درج پرداخت در بخش دریافتی ها نمایید و سپس تیک خرج نقدی از وجوه دریافتی برجسته گردد.",
+                XtraMessageBox.Show("چنانچه در حال وارد نمودن پرداختی واقعی هستید لطفا احتسابا اقدام به درج پرداخت در بخش دریافتی ها نمایید و سپس تیک خرج نقدی از وجوه دریافتی برجسته گردد.",
                                                                "هشیار", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
                 Exit Sub
             End If
         ElseIf rdrgrpMoneySource.SelectedIndex = 2 Then
             If IsNothing(slueAccTransfers.EditValue) Then
-                Dim drrg As DialogResult =
-                    XtraMessageBox.Show(
-                        "لطفا انتقالی وجه مورد نظر خود را انتخاب نمایید. چنانچه اقدام به ثبت پرداخت واقعی می باشید لازم است ابتدا نسبت به ثبت و تایید پرداخت خود اقدام نمایید و سپس تیک خرج وجهی از وجوه انتقالی برجسته خواهد شد.",
-                        "هشیار", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+                XtraMessageBox.Show(
+                    "لطفا انتقالی وجه مورد نظر خود را انتخاب نمایید. چنانچه اقدام به ثبت پرداخت واقعی می باشید لازم است ابتدا نسبت به ثبت و تایید پرداخت خود اقدام نمایید و سپس تیک خرج وجهی از وجوه انتقالی برجسته خواهد شد.",
+                    "هشیار", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
                 Exit Sub
             End If
         End If
@@ -92,16 +91,16 @@ Public Class optHazinehEditPayment
             ' Errors are matched by exact message text, so these strings must stay identical to
             ' the ones EditPayment throws.
             If exp.Message = "Access denied." Then
-                Dim drrg As DialogResult = XtraMessageBox.Show("شما دسترسی لازم برای انجام این عملیات در حال حاضر را ندارید", "خطا", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+                XtraMessageBox.Show("شما دسترسی لازم برای انجام این عملیات در حال حاضر را ندارید", "خطا", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
                 Exit Sub
             ElseIf exp.Message = "Persian Date format is incorrect" Then
                 XtraMessageBox.Show("فرمت تاریخ وارد شده صحیح نمی باشد", "خطا", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
                 Exit Sub
             ElseIf exp.Message = "The entered amount is bigger than the main cost amount. Please consider existing payments for current cost as well." Then
-                Dim drrg As DialogResult = XtraMessageBox.Show("میزان مبلغ وارد شده جهت پرداخت بالاتر از مبلغ هزینه می باشد. لطفا به پرداخت های ثبت شده قبلی هزینه جاری نیز توجه فرمایید.", "خطا", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+                XtraMessageBox.Show("میزان مبلغ وارد شده جهت پرداخت بالاتر از مبلغ هزینه می باشد. لطفا به پرداخت های ثبت شده قبلی هزینه جاری نیز توجه فرمایید.", "خطا", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
                 Exit Sub
             Else
-                Dim drrg As DialogResult = XtraMessageBox.Show(String.Format("{0} {1}", "خطایی رخ داده است:", exp.Message), "پیام خطا", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+                XtraMessageBox.Show(String.Format("{0} {1}", "خطایی رخ داده است:", exp.Message), "پیام خطا", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
                 Exit Sub
             End If
         End Try
@@ -200,7 +199,7 @@ Public Class optHazinehEditPayment
             End If
 
         Catch exp As Exception
-            Dim drrg As DialogResult = XtraMessageBox.Show(String.Format("{0} {1}", "خطایی رخ داده است:", exp.Message), "پیام خطا", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            XtraMessageBox.Show(String.Format("{0} {1}", "خطایی رخ داده است:", exp.Message), "پیام خطا", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
             Exit Sub
         End Try
     End Sub
@@ -242,7 +241,7 @@ Public Class optHazinehEditPayment
             wait.Close()
         Catch ex As Exception
             If wait IsNot Nothing Then wait.Close()
-            Dim drrg As DialogResult = XtraMessageBox.Show(String.Format("{0} {1}", "خطایی رخ داده است:", ex.Message), "پیام خطا", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            XtraMessageBox.Show(String.Format("{0} {1}", "خطایی رخ داده است:", ex.Message), "پیام خطا", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
             Exit Sub
         End Try
 
