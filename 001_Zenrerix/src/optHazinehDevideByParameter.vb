@@ -39,7 +39,7 @@ Public Class optHazinehDevideByParameter
                 If confirmrslt = Windows.Forms.DialogResult.Yes Then
 
                     Try
-                        Dim newdeusses As New List(Of Core.Access.Due)
+                        Dim newDues As New List(Of Core.Access.Due)
                         Dim refCostId As Integer = -1
 
                         For i As Integer = 0 To dtDues.Rows.Count - 1
@@ -66,15 +66,15 @@ Public Class optHazinehDevideByParameter
                                     nDue.PaymentDeadline = PersianDatePickerSpecDeadline.PersianText.Text
                                 End If
 
-                                newdeusses.Add(nDue)
+                                newDues.Add(nDue)
                             End If
                         Next
 
-                        Dim retl As List(Of Core.Access.Due) = Core.Access.Dues.InsertMultiDueEntity(newdeusses, Globals.CurrentUser, [Lib].DefaultDBConnection.ConnectionString)
+                        Dim insertedDues As List(Of Core.Access.Due) = Core.Access.Dues.InsertMultiDueEntity(newDues, Globals.CurrentUser, [Lib].DefaultDBConnection.ConnectionString)
 
                         ' An empty result leaves the cost not marked as divided, saves no per-kind
                         ' settings, and keeps the form open.
-                        If retl.Count > 0 Then
+                        If insertedDues.Count > 0 Then
                             ' the costentity id is "CostId"
                             Zenrerix.Core.Access.CostsAndPayments.SetDevided(CostId, False, My.Resources.devide_Cost_devided + Core.Access.CostKinds.GetCostKindDivisionMethodAsText(CostEntityDivision.CostKindId, CostEntityDivision.GroupId, [Lib].DefaultDBConnection.ConnectionString), Globals.CurrentUser, [Lib].DefaultDBConnection.ConnectionString)
                             ' These three settings are keyed by cost kind, so Load restores the
@@ -92,9 +92,9 @@ Public Class optHazinehDevideByParameter
                             If chkAutoPay.Checked Then
                                 ' auto pay, if enabled
                                 Dim d As Core.Access.Due
-                                Dim nxPaid As Integer = 0
-                                For n As Integer = 0 To retl.Count - 1
-                                    d = retl.Item(n)
+                                Dim paidCount As Integer = 0
+                                For n As Integer = 0 To insertedDues.Count - 1
+                                    d = insertedDues.Item(n)
 
                                     ' first see creditor has credit
                                     Dim pr As Core.Access.Person = Core.Access.Persons.GetPerson(d.PersonId, [Lib].DefaultDBConnection.ConnectionString)
@@ -109,12 +109,12 @@ Public Class optHazinehDevideByParameter
                                     ' 3,000, locked 500, bill 4,000. Condition 0 skips the bill,
                                     ' and condition 1 pays 2,500.
                                     If (cmbAutoPayCondition.SelectedIndex = 0 And avlbleCredit >= d.Amount) Or (cmbAutoPayCondition.SelectedIndex = 1 And avlbleCredit > 0) Then
-                                        Dim dss As New List(Of Core.Access.Due)
+                                        Dim duesToPay As New List(Of Core.Access.Due)
                                         Dim dsitem As New Core.Access.Due
                                         dsitem.Id = d.Id
                                         dsitem.A_DuesType = Core.BaseDuesType.NormalDue
                                         dsitem.PaidAmount = Math.Min(Convert.ToDouble(d.Amount), avlbleCredit)
-                                        dss.Add(dsitem)
+                                        duesToPay.Add(dsitem)
                                         Dim p As New Core.Access.Payments
                                         ' The payment amount is 0, so no new money is recorded.
                                         ' Only the PaidAmount set on the listed due is applied,
@@ -123,26 +123,26 @@ Public Class optHazinehDevideByParameter
                                         p.Comments = My.Resources.optHazinehDevideByParameter_AutoPaidCaption
                                         p.Date = PersianTools.GetPersianDate(Now)
                                         p.PersonID = pr.Id
-                                        p.AllDues = dss
+                                        p.AllDues = duesToPay
                                         Dim newPID As String = p.Pay(Globals.CurrentUser, [Lib].DefaultDBConnection.ConnectionString)
                                         ' Sums what the person still owes on this unit after the
                                         ' payment. The total is stored on the new payment record.
-                                        Dim x1 As List(Of Core.Access.Due) = Core.Access.Dues.GetPersonDues(p.PersonID, [Lib].DefaultDBConnection.ConnectionString, d.PersonUnitId, False, False, False, False, True)
-                                        Dim nxRemain As Double = 0
-                                        For x11 As Integer = 0 To x1.Count - 1
-                                            nxRemain += x1.Item(x11).A_RemainingAmount
+                                        Dim personDues As List(Of Core.Access.Due) = Core.Access.Dues.GetPersonDues(p.PersonID, [Lib].DefaultDBConnection.ConnectionString, d.PersonUnitId, False, False, False, False, True)
+                                        Dim remainingAmount As Double = 0
+                                        For ix As Integer = 0 To personDues.Count - 1
+                                            remainingAmount += personDues.Item(ix).A_RemainingAmount
                                         Next
                                         ' Pay returns the payment id as text. A non-numeric id
                                         ' throws and ends up in the catch below.
-                                        p.SetRemainingDuesAmountOfPayment(CInt(newPID), nxRemain, Globals.CurrentUser, [Lib].DefaultDBConnection.ConnectionString)
-                                        nxPaid += 1
+                                        p.SetRemainingDuesAmountOfPayment(CInt(newPID), remainingAmount, Globals.CurrentUser, [Lib].DefaultDBConnection.ConnectionString)
+                                        paidCount += 1
                                     End If
                                 Next
-                                If nxPaid > 0 Then
+                                If paidCount > 0 Then
                                     If cmbAutoPayCondition.SelectedIndex = 0 Then
-                                        Dim rsltb As DialogResult = XtraMessageBox.Show(String.Format(My.Resources.optHazinehDevideByParameter_AutoPaidDueInfoFormat1, nxPaid, cmbDueFor.Text), BaseObjects.MessageCaption.Checking, MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
+                                        Dim rsltb As DialogResult = XtraMessageBox.Show(String.Format(My.Resources.optHazinehDevideByParameter_AutoPaidDueInfoFormat1, paidCount, cmbDueFor.Text), BaseObjects.MessageCaption.Checking, MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
                                     Else
-                                        Dim rsltb As DialogResult = XtraMessageBox.Show(String.Format(My.Resources.optHazinehDevideByParameter_AutoPaidDueInfoFormat2, nxPaid, cmbDueFor.Text), BaseObjects.MessageCaption.Checking, MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
+                                        Dim rsltb As DialogResult = XtraMessageBox.Show(String.Format(My.Resources.optHazinehDevideByParameter_AutoPaidDueInfoFormat2, paidCount, cmbDueFor.Text), BaseObjects.MessageCaption.Checking, MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
 
                                     End If
 
@@ -259,12 +259,12 @@ Public Class optHazinehDevideByParameter
             txtGroupUsage.EditValue = CostEntityDivision.GroupUsage
             DuesKindSelector1.LoadData()
 
-            Dim ngitems As List(Of Core.Access.Group) = Core.Access.Groups.GetGroups([Lib].DefaultDBConnection.ConnectionString, 0)
-            For n As Integer = 0 To ngitems.Count - 1
+            Dim groupList As List(Of Core.Access.Group) = Core.Access.Groups.GetGroups([Lib].DefaultDBConnection.ConnectionString, 0)
+            For n As Integer = 0 To groupList.Count - 1
                 Dim itemgr As New DevExpress.XtraEditors.Controls.ImageComboBoxItem
-                itemgr.Description = ngitems.Item(n).Name
-                itemgr.Value = ngitems.Item(n).Id
-                Dim nx As Integer = RepositoryItemImageComboBoxGroups.Items.Add(itemgr)
+                itemgr.Description = groupList.Item(n).Name
+                itemgr.Value = groupList.Item(n).Id
+                RepositoryItemImageComboBoxGroups.Items.Add(itemgr)
             Next
             Dim s As String
 
