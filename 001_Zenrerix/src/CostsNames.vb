@@ -218,8 +218,6 @@ Partial Class optHazineha
     Private Const tID As String = "ID"
     Private Const tSeparator_1_1 As String = "/"
     Private Const tDateRanges_AllDays As String = "همه"
-    Private Const fa1 As String = tDateRanges_AllDays
-    Private ReadOnly fa5 As String = My.Resources.optDaramadHazinehInputPeriod_Month
     Private Const CostsListPeriod As String = "DaramadHazineh"
     Private Const LastSixMonths As String = "DaramadHazineh_Period"
     Private Const ShowFilterRow As String = "optHazineha_ShowAutoFilterRow"
@@ -243,24 +241,6 @@ Partial Class optHazineha
     Private Const Marks12 As String = "کد ملی: "
     Private Const Marks13 As String = "کد اقتصادی: "
     Private Const Marks14 As String = " نشانی: "
-
-    Private Shared ReadOnly Property BuildingPasswd As Integer
-        Get
-            Return A.k.UserId
-        End Get
-    End Property
-
-    Private Shared Function LanguageSupport(ByVal key As String, ByVal defaultValue As String) As String
-        Return A.l.SettingValue(key, defaultValue)
-    End Function
-
-    Private NotInheritable Class SecNames
-        Public Shared ReadOnly Property SpendingsList As Integer
-            Get
-                Return A.k.UserRole
-            End Get
-        End Property
-    End Class
 
     Private NotInheritable Class Messages
         Public Const Message6 As String = "عملیات انجام نشد."

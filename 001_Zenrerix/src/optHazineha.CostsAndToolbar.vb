@@ -65,7 +65,7 @@ Partial Public Class optHazineha
             End If
 
             Try
-                Dim x As Boolean = CostsAndPayments.DeleteCost(Id, buildingDir, BuildingPasswd, ConnectionString)
+                Dim x As Boolean = CostsAndPayments.DeleteCost(Id, buildingDir, A.k.UserId, ConnectionString)
                 ' The notice is shown and the list reloaded only when DeleteCost does not throw.
                 FlyoutPanel1.ShowPopup()
                 LoadData()
@@ -135,7 +135,7 @@ Partial Public Class optHazineha
         DS.Tables(0).Rows.Clear()
         Dim DR As DataRow = DS.Tables(0).NewRow
         DR(ReportResidHazineha.ExpId) = ExpId
-        DR(ReportResidHazineha.System) = LanguageSupport(Captions.Caption15, "")
+        DR(ReportResidHazineha.System) = A.l.SettingValue(Captions.Caption15, "")
         If File.Exists(buildingDir & DocsIcon) Then
 
             Try
@@ -157,7 +157,7 @@ Partial Public Class optHazineha
 
         End If
 
-        DR(ReportResidHazineha.PageTitle) = LanguageSupport("LSTitResidCosts", "")
+        DR(ReportResidHazineha.PageTitle) = A.l.SettingValue("LSTitResidCosts", "")
         DR(ReportResidHazineha.YearMonth) = grdviewExpense.GetFocusedRowCellValue(colYearMonth)
         DR(ReportResidHazineha.Value) = grdviewExpense.GetFocusedRowCellValue(colExpenseValue)
         DR(ReportResidHazineha.ValueHReadable) = HumanReadableInteger.NumberToString(grdviewExpense.GetFocusedRowCellValue(colExpenseValue), Language.Farsi) & Marks5
@@ -334,7 +334,7 @@ Partial Public Class optHazineha
 
             ' Unmodified rows are never sent, so one batch call covers every edit; any exception
             ' shows the error, with no success message.
-            CostsAndPayments.BatchUpdate(CostsToUpdate, BuildingPasswd, ConnectionString)
+            CostsAndPayments.BatchUpdate(CostsToUpdate, A.k.UserId, ConnectionString)
             result = XtraMessageBox.Show(Messages.Message74, Captions.Caption14, MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
         Catch ex As Exception
             result = XtraMessageBox.Show(String.Format("{1}{0}{0}{2}", Enter, Messages.Message6, ex.Message), Messages.MessageTitle1, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
@@ -370,11 +370,11 @@ Partial Public Class optHazineha
 
     Private Sub optHazineha_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
-        If Not Security.GetAccess(SecNames.SpendingsList, 15, ConnectionString) Then
+        If Not Security.GetAccess(A.k.UserRole, 15, ConnectionString) Then
             btnSearch.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
         End If
 
-        If LanguageSupport(ShowFilterRow, SNo) = SYes Then
+        If A.l.SettingValue(ShowFilterRow, SNo) = SYes Then
             grdviewExpense.OptionsView.ShowAutoFilterRow = True
         Else
             grdviewExpense.OptionsView.ShowAutoFilterRow = False
@@ -404,7 +404,7 @@ Partial Public Class optHazineha
             RepositoryItemImageComboBoxAccounts.Items.Add(Item)
         Next
 
-        Dim Value As String = LanguageSupport(ShowSystematics, SYes)
+        Dim Value As String = A.l.SettingValue(ShowSystematics, SYes)
         ' Any stored value other than SYes turns the switch off.
         If Value = SYes Then
             BarToggleSwitchItemShowSystematics.EditValue = True
@@ -412,11 +412,11 @@ Partial Public Class optHazineha
             BarToggleSwitchItemShowSystematics.EditValue = False
         End If
 
-        ' Any stored period other than LastSixMonths selects fa1.
-        If LanguageSupport(CostsListPeriod, LastSixMonths) = LastSixMonths Then
-            BarEditItemPeriod.EditValue = fa5
+        ' Any stored period other than LastSixMonths selects tDateRanges_AllDays.
+        If A.l.SettingValue(CostsListPeriod, LastSixMonths) = LastSixMonths Then
+            BarEditItemPeriod.EditValue = My.Resources.optDaramadHazinehInputPeriod_Month
         Else
-            BarEditItemPeriod.EditValue = fa1
+            BarEditItemPeriod.EditValue = tDateRanges_AllDays
         End If
 
 
