@@ -42,12 +42,12 @@ Public Class optAccountTransferEdit
             Me.cmbTargetAccount.Properties.Items.Clear()
             Dim accounts As List(Of Zenrerix.Core.Access.Account) = Zenrerix.Core.Access.Accounts.GetAccounts(My.Settings.ConnectionString, False)
             For i As Integer = 0 To accounts.Count - 1 Step 1
-                Dim aaa As New DevExpress.XtraEditors.Controls.ImageComboBoxItem()
-                aaa.Description = accounts(i).Name
-                aaa.Value = accounts(i).Id
-                Me.cmbSrcAccount.Properties.Items.Add(aaa)
+                Dim accountItem As New DevExpress.XtraEditors.Controls.ImageComboBoxItem()
+                accountItem.Description = accounts(i).Name
+                accountItem.Value = accounts(i).Id
+                Me.cmbSrcAccount.Properties.Items.Add(accountItem)
                 ' The same item instance is shared by both account lists.
-                Me.cmbTargetAccount.Properties.Items.Add(aaa)
+                Me.cmbTargetAccount.Properties.Items.Add(accountItem)
             Next
             ' The lists are filled first so that the stored account ids below have items to match.
             _Entity = Zenrerix.Core.Access.AccountTransfer.Get(ACCTID, My.Settings.ConnectionString)
