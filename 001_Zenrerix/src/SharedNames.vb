@@ -64,7 +64,6 @@ Friend Module SharedNames
     Public ReadOnly gCoreDB As OleDbConnection = A.l.Connection
     Public ReadOnly g_Connection As OleDbConnection = A.l.Connection
     Public ReadOnly gcon As OleDbConnection = A.l.Connection
-    Public ReadOnly lco As OleDbConnection = A.l.Connection
     Public ReadOnly lstCon As OleDbConnection = A.l.Connection
     Public ReadOnly m_objApplicationInfo As OleDbConnection = A.l.Connection
     Public ReadOnly myConnection As OleDbConnection = A.l.Connection

@@ -21,19 +21,19 @@ Public Class optAssets
     ''' whatever data it had before.
     ''' </summary>
     Public Sub LoadData()
-        Dim so As Integer
+        Dim focusedHandle As Integer
         Try
             ' The focus is saved as a row handle, which is a position rather than an asset Id.
             ' After reload it points at whatever row now sits in that position under the current
             ' sort.
-            so = grdviewAssets.FocusedRowHandle
-            asstable = GroupAssets.List(0, lco.ConnectionString)
+            focusedHandle = grdviewAssets.FocusedRowHandle
+            asstable = GroupAssets.List(0, A.l.Connection.ConnectionString)
             grdAssets.DataSource = asstable
 
             grdviewAssets.BestFitColumns()
             ' Restoring the handle is what lets callers read the focused row right after LoadData,
             ' as the low-stock checks do.
-            grdviewAssets.FocusedRowHandle = so
+            grdviewAssets.FocusedRowHandle = focusedHandle
         Catch ex As Exception
             Dim i As DialogResult
             i = XtraMessageBox.Show(String.Format(insertdatabasemessage, msgerror, ex.Message), msghead, MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -49,7 +49,7 @@ Public Class optAssets
             If itemResponse = DialogResult.Yes Then
                 AssetId = grdviewAssets.GetFocusedRowCellValue(colId)
                 Try
-                    GroupAssets.DeleteAsset(AssetId, CurrentUser, lco.ConnectionString)
+                    GroupAssets.DeleteAsset(AssetId, CurrentUser, A.l.Connection.ConnectionString)
 
                     ' The same flyout shows both success and low-stock notices. Green marks
                     ' success; the low-stock notice uses OrangeRed.
@@ -86,21 +86,21 @@ Public Class optAssets
         End If
 
 
-        Dim srcg As List(Of Group)
+        Dim groupList As List(Of Group)
         ' The list is cleared first so a repeated Load does not add each group twice.
         RepositoryItemImageComboBoxGroups.Items.Clear()
-        srcg = Groups.GetGroups(lco.ConnectionString, 0)
-        For i As Integer = 0 To srcg.Count - 1
+        groupList = Groups.GetGroups(A.l.Connection.ConnectionString, 0)
+        For i As Integer = 0 To groupList.Count - 1
             Dim item As ImageComboBoxItem
             item = New ImageComboBoxItem
-            item.Description = srcg(i).Name
-            item.Value = srcg(i).Id
+            item.Description = groupList(i).Name
+            item.Value = groupList(i).Id
 
             Me.RepositoryItemImageComboBoxGroups.Items.Add(item)
         Next
         ' With exactly one group the warehouse column adds nothing, so it is hidden. With zero or
         ' several groups it stays visible.
-        If srcg.Count = 1 Then
+        If groupList.Count = 1 Then
             colGroupId.Visible = False
         End If
 
@@ -129,16 +129,16 @@ Public Class optAssets
         ' Negative handles, such as group rows or no row, are skipped. In that case the history
         ' grid keeps the previous asset's rows.
         If e.FocusedRowHandle > -1 Then
-            grdAssetHistory.DataSource = Zenrerix.Core.Access.GroupAssets.AssetHistory(grdviewAssets.GetFocusedRowCellValue("Id"), lco.ConnectionString)
+            grdAssetHistory.DataSource = Zenrerix.Core.Access.GroupAssets.AssetHistory(grdviewAssets.GetFocusedRowCellValue("Id"), A.l.Connection.ConnectionString)
             grdviewAssetHistory.BestFitColumns()
         End If
     End Sub
 
     Private Sub btnAddAsset_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnAddAsset.ItemClick
-        Dim asa As optAssetsAdd, i As DialogResult
+        Dim addForm As optAssetsAdd, i As DialogResult
         Try
-            asa = New optAssetsAdd
-            i = asa.ShowDialog()
+            addForm = New optAssetsAdd
+            i = addForm.ShowDialog()
             If i = DialogResult.OK Then
                 LoadData()
             End If
@@ -181,7 +181,7 @@ Public Class optAssets
                     End If
                 End If
 
-                GroupAssets.DeleteAssetHistory(AssetHistoryId, CurrentUser, lco.ConnectionString)
+                GroupAssets.DeleteAssetHistory(AssetHistoryId, CurrentUser, A.l.Connection.ConnectionString)
                 LoadData()
 
             Catch ex As Exception
@@ -360,11 +360,11 @@ Public Class optAssets
         Try
             id = grdviewAssets.GetFocusedRowCellValue(colId)
             ' The edit dialog receives a freshly loaded asset rather than the grid row.
-            nowasset = GroupAssets.Get(id, lco.ConnectionString)
-            Dim eadar As optAssetsEdit
-            eadar = New optAssetsEdit
-            eadar.selectedAsset = nowasset
-            i = eadar.ShowDialog()
+            nowasset = GroupAssets.Get(id, A.l.Connection.ConnectionString)
+            Dim editForm As optAssetsEdit
+            editForm = New optAssetsEdit
+            editForm.selectedAsset = nowasset
+            i = editForm.ShowDialog()
             If i = DialogResult.OK Then LoadData()
         Catch ex As Exception
             i = XtraMessageBox.Show(String.Format(insertdatabasemessage, msgerror, ex.Message), msghead, MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -379,11 +379,11 @@ Public Class optAssets
         Try
             assethistoryid = grdviewAssetHistory.GetFocusedRowCellValue(colAssetHistoryID)
 
-            Dim eadar As optAssetHistoryEdit
-            eadar = New optAssetHistoryEdit
-            eadar.AssetHistoryId = assethistoryid
+            Dim editForm As optAssetHistoryEdit
+            editForm = New optAssetHistoryEdit
+            editForm.AssetHistoryId = assethistoryid
 
-            i = eadar.ShowDialog()
+            i = editForm.ShowDialog()
             If i = DialogResult.OK Then LoadData()
         Catch ex As Exception
             XtraMessageBox.Show(String.Format(insertdatabasemessage, msgerror, ex.Message), msghead, MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -396,9 +396,9 @@ Public Class optAssets
         Try
             id = grdviewAssets.GetFocusedRowCellValue(colId)
             ' Using disposes the dialog once it closes.
-            Using eadar As New optAssetsSerials
-                eadar.AssetId = id
-                i = eadar.ShowDialog()
+            Using editForm As New optAssetsSerials
+                editForm.AssetId = id
+                i = editForm.ShowDialog()
             End Using
         Catch ex As Exception
             i = XtraMessageBox.Show(String.Format(insertdatabasemessage, msgerror, ex.Message), msghead, MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -410,8 +410,8 @@ Public Class optAssets
         Try
             ' AssetId is left unset here, unlike btnAssetSerials_Click. The list does not reload
             ' afterwards.
-            Using eadar As New optAssetsSerials
-                eadar.ShowDialog()
+            Using editForm As New optAssetsSerials
+                editForm.ShowDialog()
             End Using
         Catch ex As Exception
             i = XtraMessageBox.Show(String.Format(insertdatabasemessage, msgerror, ex.Message), msghead, MessageBoxButtons.OK, MessageBoxIcon.Error)
