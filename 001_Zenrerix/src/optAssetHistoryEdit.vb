@@ -44,7 +44,7 @@ Public Class optAssetHistoryEdit
             Me.Close()
 
         Catch ex As Exception
-            Dim resd As DialogResult = DevExpress.XtraEditors.XtraMessageBox.Show(String.Format("An error occurred in {0}: {1}", "Asset history", ex.Message), "Error", MessageBoxButtons.OK, MessageBoxIcon.Hand, MessageBoxDefaultButton.Button1)
+            DevExpress.XtraEditors.XtraMessageBox.Show(String.Format("An error occurred in {0}: {1}", "Asset history", ex.Message), "Error", MessageBoxButtons.OK, MessageBoxIcon.Hand, MessageBoxDefaultButton.Button1)
         End Try
     End Sub
 
@@ -59,9 +59,9 @@ Public Class optAssetHistoryEdit
             SearchLookUpEditAssetSerial.Properties.DataSource = tab
             GroupSelector1.LoadData(False, False, 0, False)
             PersonSelector1.LoadData(PersonListScheme.DefaultScheme, False, 0, False, "", 0, 0, 0, False, Zenrerix.Core.PersonType.All, True, Zenrerix.Core.PersonType.All, True, False)
-            Dim be As Zenrerix.Core.Access.GroupAsset = Zenrerix.Core.Access.GroupAssets.Get(mEditObject.AssetId, ProjectStartUp.ConnectionString)
-            txtAssetType.Text = be.AssetTypeTitle
-            GroupSelector1.EditValue = be.GroupId
+            Dim asset As Zenrerix.Core.Access.GroupAsset = Zenrerix.Core.Access.GroupAssets.Get(mEditObject.AssetId, ProjectStartUp.ConnectionString)
+            txtAssetType.Text = asset.AssetTypeTitle
+            GroupSelector1.EditValue = asset.GroupId
             PersianDatePickerDate.PersianText.Text = mEditObject.ActionDate
             If Not IsNothing(mEditObject.PersonId) Then PersonSelector1.EditValue = mEditObject.PersonId
             If Not IsNothing(mEditObject.CostId) Then If mEditObject.CostId > 0 Then txtCostId.Text = mEditObject.CostId
@@ -117,7 +117,7 @@ Public Class optAssetHistoryEdit
                 End If
             End If
         Catch ex As Exception
-            Dim resd As DialogResult = DevExpress.XtraEditors.XtraMessageBox.Show(String.Format("An error occurred in {0}: {1}", "Asset history", ex.Message), "Error", MessageBoxButtons.OK, MessageBoxIcon.Hand, MessageBoxDefaultButton.Button1)
+            DevExpress.XtraEditors.XtraMessageBox.Show(String.Format("An error occurred in {0}: {1}", "Asset history", ex.Message), "Error", MessageBoxButtons.OK, MessageBoxIcon.Hand, MessageBoxDefaultButton.Button1)
         End Try
     End Sub
 
