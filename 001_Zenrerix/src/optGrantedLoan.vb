@@ -314,10 +314,10 @@ Public Class optGrantedLoan
             ' This overrides the designer default (cash) and raises SelectedIndexChanged, which
             ' sets the cheque and reference items.
             rdrgrpPayKind.SelectedIndex = 1 ' Bank
-            Dim sos = A.l.SettingValue(ScaleConst.karmozd, ScaleConst.InitCode)
+            Dim karmozdSetting = A.l.SettingValue(ScaleConst.karmozd, ScaleConst.InitCode)
             ' If the fee setting is absent, the lookup returns the init code and the fee entry is
             ' disabled.
-            If sos = ScaleConst.InitCode Then lciKarmozd.Enabled = False
+            If karmozdSetting = ScaleConst.InitCode Then lciKarmozd.Enabled = False
 
             ' The flag is cleared before the first Refresh, otherwise the grid would never load.
             _FirsLoad = False
