@@ -187,7 +187,7 @@ Partial Class optGrantedLoanTahatorWithCost
     Private Const cap_Error As String = msg.Title_Error
     Private Const cap_General As String = "زنریکس"
 
-    Private NotInheritable Class CA
+    Private NotInheritable Class Captions
         Public Const fullname As String = "سابق"
         Public Const lblError As String = "{0}" & vbCrLf & "{1}"
     End Class
@@ -195,7 +195,7 @@ Partial Class optGrantedLoanTahatorWithCost
     ''' <summary>
     ''' The texts of the barter; two are the refusals GrantedLoans.Barter throws.
     ''' </summary>
-    Private NotInheritable Class PA
+    Private NotInheritable Class Messages
         Public Const noOpenGrantedLoan As String = "این شخص وام باز ندارد."
         Public Const ErrorInVoghoo As String = Core.Access.GrantedLoans.MoreThanCostRemain
         Public Const operatoins_CheckOustandingTahator As String = Core.Access.GrantedLoans.MoreThanLoanRemain

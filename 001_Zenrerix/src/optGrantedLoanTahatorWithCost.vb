@@ -24,11 +24,11 @@ Public Class optGrantedLoanTahatorWithCost
 
     Private Sub optCancelGrantedLoanTahator_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
-            Me.PersonSelector1.LoadData(PersonListScheme.DefaultScheme, False, 0, False, CA.fullname, 0, 0, 0, False, PersonType.Unknown, True, PersonType.Unknown, True, False)
+            Me.PersonSelector1.LoadData(PersonListScheme.DefaultScheme, False, 0, False, Captions.fullname, 0, 0, 0, False, PersonType.Unknown, True, PersonType.Unknown, True, False)
             Me.PersonSelector1.EditValue = Me.PersonId
             Dim dtTemp As DataTable = Access.GrantedLoans.List(True, G.ConnectionString, Me.PersonId)
             If dtTemp.Rows.Count = 0 Then
-                XtraMessageBox.Show(PA.noOpenGrantedLoan, cap_Warning, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+                XtraMessageBox.Show(Messages.noOpenGrantedLoan, cap_Warning, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
                 Exit Sub
             End If
             Dim oCost As DALAccess.EntityClasses.CostEntity = Zenrerix.Core.Access.CostsAndPayments.GetCostEntity(Me.CostId, G.ConnectionString)
@@ -39,7 +39,7 @@ Public Class optGrantedLoanTahatorWithCost
             Me.grdGrantedLoans.DataSource = dtTemp
             Me.grdviewGrantedLoans.BestFitColumns()
         Catch ex As Exception
-            XtraMessageBox.Show(String.Format(CA.lblError, cap_Error, ex.Message), cap_General, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            XtraMessageBox.Show(String.Format(Captions.lblError, cap_Error, ex.Message), cap_General, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
     End Sub
 
@@ -54,12 +54,12 @@ Public Class optGrantedLoanTahatorWithCost
         Catch ex As Exception
             ' Known failures are recognised only by exact message text, so changing those resource
             ' strings sends them to the generic error.
-            If ex.Message = PA.ErrorInVoghoo Then
-                XtraMessageBox.Show(PA.LabelLoanAmountNotBiggerThanVoghooKharjDaryafti, cap_Warning, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
-            ElseIf ex.Message = PA.operatoins_CheckOustandingTahator Then
-                XtraMessageBox.Show(PA.LabelLoanAmounIsGreater, cap_Warning, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            If ex.Message = Messages.ErrorInVoghoo Then
+                XtraMessageBox.Show(Messages.LabelLoanAmountNotBiggerThanVoghooKharjDaryafti, cap_Warning, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            ElseIf ex.Message = Messages.operatoins_CheckOustandingTahator Then
+                XtraMessageBox.Show(Messages.LabelLoanAmounIsGreater, cap_Warning, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
             Else
-                XtraMessageBox.Show(String.Format(CA.lblError, cap_Error, ex.Message), cap_General, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+                XtraMessageBox.Show(String.Format(Captions.lblError, cap_Error, ex.Message), cap_General, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
             End If
         End Try
     End Sub
@@ -70,16 +70,16 @@ Public Class optGrantedLoanTahatorWithCost
                 ' Suggested amount is DebtRemain minus RefundedAmount, capped at the cost's
                 ' remaining amount. Example: 500,000 - 200,000 = 300,000; with 250,000 left on the
                 ' cost, 250,000 is suggested.
-                Dim mab As Double = grdviewGrantedLoans.GetFocusedRowCellValue("DebtRemain") - grdviewGrantedLoans.GetFocusedRowCellValue("RefundedAmount")
-                If mab <= Me.CalcEditRemain.EditValue Then
-                    Me.CalcEditPaidAmount.EditValue = mab
+                Dim loanRemain As Double = grdviewGrantedLoans.GetFocusedRowCellValue("DebtRemain") - grdviewGrantedLoans.GetFocusedRowCellValue("RefundedAmount")
+                If loanRemain <= Me.CalcEditRemain.EditValue Then
+                    Me.CalcEditPaidAmount.EditValue = loanRemain
                 Else
                     Me.CalcEditPaidAmount.EditValue = Me.CalcEditRemain.EditValue
                 End If
 
             End If
         Catch ex As Exception
-            XtraMessageBox.Show(String.Format(CA.lblError, cap_Error, ex.Message), cap_General, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            XtraMessageBox.Show(String.Format(Captions.lblError, cap_Error, ex.Message), cap_General, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
     End Sub
 End Class
