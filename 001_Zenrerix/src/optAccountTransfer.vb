@@ -97,26 +97,24 @@ Partial Public Class optAccountTransfer
             ' allowed.
             rdrgrpPayKind.SelectedIndex = 1
 
-            Dim lis As List(Of Access.Account) = Accounts.GetAccounts(G.Connection.ConnectionString, True)
-            For i = 0 To lis.Count - 1
+            Dim accountList As List(Of Access.Account) = Accounts.GetAccounts(G.Connection.ConnectionString, True)
+            For i = 0 To accountList.Count - 1
                 Dim ImageComboboxitem As ImageComboBoxItem = New ImageComboBoxItem
-                ImageComboboxitem.Description = lis(i).Name
-                ImageComboboxitem.Value = lis(i).Id
+                ImageComboboxitem.Description = accountList(i).Name
+                ImageComboboxitem.Value = accountList(i).Id
                 ' The same item instance goes into both the source and target combos, so both show
                 ' an identical account list.
-                Dim Item As ImageComboBoxItem = ImageComboboxitem
-                Dim x% = cmbSrcAccount.Properties.Items.Add(Item)
-                cmbTargetAccount.Properties.Items.Add(Item)
+                cmbSrcAccount.Properties.Items.Add(ImageComboboxitem)
+                cmbTargetAccount.Properties.Items.Add(ImageComboboxitem)
             Next
             ' The grid's account editor gets its own list, built with the False argument instead
             ' of True.
-            lis = Accounts.GetAccounts(G.Connection.ConnectionString, False)
-            For i = 0 To lis.Count - 1
+            accountList = Accounts.GetAccounts(G.Connection.ConnectionString, False)
+            For i = 0 To accountList.Count - 1
                 Dim ImageComboboxitem As ImageComboBoxItem = New ImageComboBoxItem
-                ImageComboboxitem.Description = lis(i).Name
-                ImageComboboxitem.Value = lis(i).Id
-                Dim Item As ImageComboBoxItem = ImageComboboxitem
-                Dim y% = RepositoryItemImageComboBoxAccounts.Items.Add(Item)
+                ImageComboboxitem.Description = accountList(i).Name
+                ImageComboboxitem.Value = accountList(i).Id
+                RepositoryItemImageComboBoxAccounts.Items.Add(ImageComboboxitem)
             Next
             Call FillGrid()
 
