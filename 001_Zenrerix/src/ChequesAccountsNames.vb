@@ -127,11 +127,11 @@ End Class
 ''' <summary>
 ''' The costs of a transfer form's texts.
 ''' </summary>
-Friend NotInheritable Class C
+Friend NotInheritable Class TransferTexts
     Public Const OptAccountTransfersString As String = "انتقال بین حساب"
 End Class
 
-Friend NotInheritable Class kshne
+Friend NotInheritable Class ErrorBoxTexts
     Public Shared ReadOnly MsgBoxOnFormLoadError As String = A.i.hh(1811)
     Public Shared ReadOnly MessageBoxCaption As String = A.i.hh(1927)
 End Class

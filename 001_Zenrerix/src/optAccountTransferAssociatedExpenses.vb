@@ -91,11 +91,11 @@ Public Class optAccountTransferAssociatedExpenses
             ' The values fill the placeholders of DB.ReportFooterFooterTableName by position, so
             ' their order must match it. They come from the displayed texts, so the amount is
             ' already N0-formatted.
-            A.l.ShowPrintPreview(grdExpenses, String.Format(DB.ReportFooterFooterTableName, C.OptAccountTransfersString, txtId.Text, txtDate.Text, txtAmount.Text, moneySrcAuxInfo, "",
-                                                               C.OptAccountTransfersString, cmbSrcAccount.Text, cmbTargetAccount.Text, ""), 100, True)
+            A.l.ShowPrintPreview(grdExpenses, String.Format(DB.ReportFooterFooterTableName, TransferTexts.OptAccountTransfersString, txtId.Text, txtDate.Text, txtAmount.Text, moneySrcAuxInfo, "",
+                                                               TransferTexts.OptAccountTransfersString, cmbSrcAccount.Text, cmbTargetAccount.Text, ""), 100, True)
 
         Catch ex As Exception
-            XtraMessageBox.Show(ex.Message, kshne.MessageBoxCaption, MessageBoxButtons.OK, MessageBoxIcon.Error)
+            XtraMessageBox.Show(ex.Message, ErrorBoxTexts.MessageBoxCaption, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -157,7 +157,7 @@ Public Class optAccountTransferAssociatedExpenses
 
             ' After an error the form stays open with whatever was filled before it.
             Dim dial As System.Windows.Forms.DialogResult =
-                        XtraMessageBox.Show(String.Format(kshne.MsgBoxOnFormLoadError, C.OptAccountTransfersString, ex.Message), kshne.MessageBoxCaption,
+                        XtraMessageBox.Show(String.Format(ErrorBoxTexts.MsgBoxOnFormLoadError, TransferTexts.OptAccountTransfersString, ex.Message), ErrorBoxTexts.MessageBoxCaption,
                                             MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
 
         End Try
