@@ -49,7 +49,7 @@ Partial Public Class optIssuedCheques
             End If
 
             cmbAccounts.Properties.Items.Clear()
-            Dim ACL As List(Of Account) = Accounts.GetAccounts(A.l.Connection.ConnectionString, False)
+            Dim accountList As List(Of Account) = Accounts.GetAccounts(A.l.Connection.ConnectionString, False)
             With cmbAccounts.Properties.Items
                 Dim ImageComboboxItem2 As New DevExpress.XtraEditors.Controls.ImageComboBoxItem
                 ImageComboboxItem2.Description = A.i.hh(2990)
@@ -58,13 +58,13 @@ Partial Public Class optIssuedCheques
                 ' names.
                 ImageComboboxItem2.Value = 0
                 .Add(ImageComboboxItem2)
-                For k As Integer = 0 To ACL.Count - 1
+                For k As Integer = 0 To accountList.Count - 1
                     ImageComboboxItem2 = New DevExpress.XtraEditors.Controls.ImageComboBoxItem
-                    ImageComboboxItem2.Description = ACL(k).Name
-                    ImageComboboxItem2.Value = ACL(k).Id
-                    Dim x As Integer = .Add(ImageComboboxItem2)
+                    ImageComboboxItem2.Description = accountList(k).Name
+                    ImageComboboxItem2.Value = accountList(k).Id
+                    .Add(ImageComboboxItem2)
                     Me.RepositoryItemImageComboBoxAccounts2.Items.Add(ImageComboboxItem2)
-                    Dim xx As Integer = Me.RepositoryItemImageComboBoxAccounts4Checkbooks.Items.Add(ImageComboboxItem2)
+                    Me.RepositoryItemImageComboBoxAccounts4Checkbooks.Items.Add(ImageComboboxItem2)
                 Next
             End With
 
@@ -394,7 +394,7 @@ Partial Public Class optIssuedCheques
 
                         If result Then
                             'inform
-                            Dim mr As DialogResult = DevExpress.XtraEditors.XtraMessageBox.Show(A.i.hh(147372), A.i.hh(14553), MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
+                            DevExpress.XtraEditors.XtraMessageBox.Show(A.i.hh(147372), A.i.hh(14553), MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
                         End If
 
                         ' Only deletions and updates are collected above, and rows in other
@@ -403,14 +403,14 @@ Partial Public Class optIssuedCheques
                         ' EntitiesToDelete.
                         IssuedCheques.BatchEdit(EntitiesToSave, EntitiesToDelete, EntitiesToUpdate, A.k.UserId, A.l.Connection.ConnectionString)
 
-                        Dim m As DialogResult = DevExpress.XtraEditors.XtraMessageBox.Show(A.i.hh(105926), A.i.hh(51755), MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
+                        DevExpress.XtraEditors.XtraMessageBox.Show(A.i.hh(105926), A.i.hh(51755), MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
 
                         ' This is reached only if BatchEdit returned without throwing. On an
                         ' exception the error is shown, ChangesDone stays set, and closing
                         ' is cancelled so the pending edits stay in the grid.
                         ChangesDone = False
                     Catch ex As Exception
-                        Dim mr As DialogResult = DevExpress.XtraEditors.XtraMessageBox.Show(String.Format(A.i.hh(1811), A.i.hh(1922), ex.Message), A.i.hh(1927), MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+                        DevExpress.XtraEditors.XtraMessageBox.Show(String.Format(A.i.hh(1811), A.i.hh(1922), ex.Message), A.i.hh(1927), MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
                         e.Cancel = True
                     End Try
 
