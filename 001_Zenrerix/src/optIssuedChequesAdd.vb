@@ -25,7 +25,7 @@ Public Class optIssuedChequesAdd
             Dim cb As Controls.ImageComboBoxItem = New Controls.ImageComboBoxItem()
             cb.Description = Accounts(index).Name
             cb.Value = Accounts(index).Id
-            Dim ix = Me.cmbAccounts.Properties.Items.Add(cb)
+            Me.cmbAccounts.Properties.Items.Add(cb)
         Next
         If AccountID > -1 Then
             ' Items are filled first so this value can match one of them.
