@@ -32,23 +32,21 @@ Public Class optIssuedChequesRelatedCosts
                 item.Value = accountList(accountCounter).Id
                 ' The same item object goes into both the header combo and the grid's account
                 ' editor, so both show the same account names.
-                Dim imgItem As ImageComboBoxItem = item
-                cmbAccounts.Properties.Items.Add(imgItem)
-                RepositoryItemImageComboBoxAccounts.Items.Add(imgItem)
+                cmbAccounts.Properties.Items.Add(item)
+                RepositoryItemImageComboBoxAccounts.Items.Add(item)
             Next
             Dim groupList As List(Of Group) = Groups.GetGroups(cls_utility.Connection.ConnectionString, 0)
             For groupCounter As Integer = 0 To groupList.Count - 1
                 Dim item As New ImageComboBoxItem()
                 item.Description = groupList(groupCounter).Name
                 item.Value = groupList(groupCounter).Id
-                Dim imgItem As ImageComboBoxItem = item
-                RepositoryItemImageComboBoxGroups.Items.Add(imgItem)
+                RepositoryItemImageComboBoxGroups.Items.Add(item)
             Next
-            Dim tblr As DataTable = CostKinds.GetCostKindsAsDataTable("", "", ExpenseType.IssuedCheque, _
+            Dim costKindTable As DataTable = CostKinds.GetCostKindsAsDataTable("", "", ExpenseType.IssuedCheque, _
                                                                       cls_utility.Connection.ConnectionString)
             ' Grid cells hold the cost-kind id; this lookup shows the "title" of the row whose
             ' "id" matches.
-            RepositoryItemSearchLookUpEdit1.DataSource = tblr
+            RepositoryItemSearchLookUpEdit1.DataSource = costKindTable
             Dim dt As IssuedChequeEntity = IssuedCheques.GetIssuedCheque(IssuedChequeID, cls_utility.Connection.ConnectionString)
             ' This runs after the account items are added, so EditValue can match an item's Value
             ' and show its name.
@@ -60,7 +58,7 @@ Public Class optIssuedChequesRelatedCosts
             grdviewExpense.BestFitColumns()
 
         Catch excep As Exception
-            Dim dg As DialogResult = XtraMessageBox.Show(String.Format("کاربر گرامی در خواندن اطلاعات خرج‌های مرتبط با چک مشکلی به وجود آمده است.{0}{1}", vbCrLf, excep.Message), "پیام", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            XtraMessageBox.Show(String.Format("کاربر گرامی در خواندن اطلاعات خرج‌های مرتبط با چک مشکلی به وجود آمده است.{0}{1}", vbCrLf, excep.Message), "پیام", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
     End Sub
 
