@@ -112,15 +112,15 @@ Partial Public Class optContracts
             Try
                 Dim ContractId As Integer
                 ContractId = GridViewContracts.GetFocusedRowCellValue(colId)
-                Dim fe As New optContractEdit
-                fe.ContractId = ContractId
+                Dim editForm As New optContractEdit
+                editForm.ContractId = ContractId
 
                 ' The list is reloaded only when the edit dialog returns OK, so a cancelled edit
                 ' does not requery the database.
-                If fe.ShowDialog() = Windows.Forms.DialogResult.OK Then
+                If editForm.ShowDialog() = Windows.Forms.DialogResult.OK Then
                     LoadContracts()
                 End If
-                fe.Dispose()
+                editForm.Dispose()
 
             Catch ex As Exception
                 Dim dr As DialogResult
@@ -182,12 +182,12 @@ Partial Public Class optContracts
             Try
                 Dim ContractId As Integer
                 ContractId = GridViewContracts.GetFocusedRowCellValue(colId)
-                Dim fx As New optGeneralMoreInfo
-                fx.objID = ContractId
-                fx.objKind = A.i.hh(35903)
+                Dim moreInfoForm As New optGeneralMoreInfo
+                moreInfoForm.objID = ContractId
+                moreInfoForm.objKind = A.i.hh(35903)
                 ' The dialog result is ignored and the grid is not reloaded afterwards.
-                fx.ShowDialog()
-                fx.Dispose()
+                moreInfoForm.ShowDialog()
+                moreInfoForm.Dispose()
             Catch ex As Exception
                 Dim dr As DialogResult
                 dr = XtraMessageBox.Show(String.Format(fa1811, fa1922, ex.Message), fa1927, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
@@ -200,9 +200,9 @@ Partial Public Class optContracts
             ' Only the Ellipsis-kind button opens the contract type manager. Other buttons of the
             ' editor fall through and do nothing here.
             If e.Button.Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Ellipsis Then
-                Using fx As New mngContractTypes
+                Using typesForm As New mngContractTypes
                 Dim dr As DialogResult
-                dr = fx.ShowDialog
+                dr = typesForm.ShowDialog
                 End Using
                 ' The types are reloaded whatever the dialog returns, so types added in the
                 ' manager show up in the lookup and in the grid column.
