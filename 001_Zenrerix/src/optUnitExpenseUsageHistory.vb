@@ -156,7 +156,7 @@ Public Class optUnitExpenseUsageHistory
                                         MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
 
         Catch ex As Exception
-            Dim mm As DialogResult = XtraMessageBox.Show(String.Format(str_ErrorInLoadingX, str_MainData,
+            XtraMessageBox.Show(String.Format(str_ErrorInLoadingX, str_MainData,
                                                                        ex.Message),
                                                        str_CostsAndPayments, MessageBoxButtons.OK, MessageBoxIcon.Error,
                                                        MessageBoxDefaultButton.Button1)
@@ -186,13 +186,13 @@ Public Class optUnitExpenseUsageHistory
 
     Private Sub btnDelete_Click(sender As Object, e As EventArgs) Handles btnDelete.Click
 
-        Dim msgr As DialogResult = XtraMessageBox.Show(str_DoYouWantDeleteCounterAndUsageValue,
+        Dim answer As DialogResult = XtraMessageBox.Show(str_DoYouWantDeleteCounterAndUsageValue,
                                                        str_DeleteData,
                                                        (MessageBoxButtons.YesNoCancel), MessageBoxIcon.Question,
                                                        MessageBoxDefaultButton.Button3)
 
         ' Only Yes continues. No and Cancel both exit, and Cancel is the default button.
-        If Not (msgr = DialogResult.Yes) Then
+        If Not (answer = DialogResult.Yes) Then
 
             Exit Sub
         End If
@@ -210,7 +210,7 @@ Public Class optUnitExpenseUsageHistory
             grdUsages.DataSource = fDTCounterValueOfUnit
 
         Catch ex As Exception
-            Dim mm As DialogResult = XtraMessageBox.Show(String.Format(str_ErrorInLoadingX, str_MainData,
+            XtraMessageBox.Show(String.Format(str_ErrorInLoadingX, str_MainData,
                                                                        ex.Message),
                                                        str_CostsAndPayments, MessageBoxButtons.OK, MessageBoxIcon.Error,
                                                        MessageBoxDefaultButton.Button1)
