@@ -22,7 +22,7 @@ Public Class optUnitChangeAddEvent
                 ' Owner status 3 is rejected only when the focused card is also 3 with the same
                 ' count.
                 If 3 = CardView1.GetRowCellValue(currentPositionInGrid, "StatusId") And SpinEdit1.EditValue = CardView1.GetRowCellValue(currentPositionInGrid, "PersonCount") Then
-                    Dim mm = XtraMessageBox.Show("آخرین ثبت واحد فعلی، در این وضعیت و با این تعداد پرسنل ثبت شده است و نیازمند تغییر نیست.", "هشدار", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+                    XtraMessageBox.Show("آخرین ثبت واحد فعلی، در این وضعیت و با این تعداد پرسنل ثبت شده است و نیازمند تغییر نیست.", "هشدار", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
                     Exit Sub
                 End If
             End If
@@ -36,14 +36,14 @@ Public Class optUnitChangeAddEvent
             ResidenceRecords.Add(resRec, A.k.UserId, A.l.Connection.ConnectionString)
             Me.loadGrid(currentPositionInGrid)
         Catch ex As Exception
-            Dim mm = XtraMessageBox.Show(ex.Message, "", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            XtraMessageBox.Show(ex.Message, "", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
 
     End Sub
 
     Private Sub optUnitChangeAddEvent_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         loadGrid()
-        Dim ss = CardView1.Focus
+        CardView1.Focus()
         UnitSelector1.LoadData(0)
         UnitSelector1.EditValue = UnitId
         PersonSelector1.LoadData(PersonListScheme.CustomScheme, False, UnitId, False, "LastName", 0, 0, 0, False, Zenrerix.Core.PersonType.Keshavarz, True, Zenrerix.Core.PersonType.Keshavarz, True, False)
@@ -67,7 +67,7 @@ Public Class optUnitChangeAddEvent
             ' The last card cannot be focused: focus steps back one card, which raises this event
             ' again for that card.
             If CardView1.IsLastRow Then
-                Dim mm = XtraMessageBox.Show("این واحد یک ثبت جدید را نیاز دارد.", "هشدار", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+                XtraMessageBox.Show("این واحد یک ثبت جدید را نیاز دارد.", "هشدار", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
                 CardView1.FocusedRowHandle = CardView1.FocusedRowHandle - 1
             Else
                 currentPositionInGrid = CardView1.FocusedRowHandle
