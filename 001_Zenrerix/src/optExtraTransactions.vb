@@ -42,14 +42,12 @@ Public Class optExtraTransactions
 
         ' Account names are loaded into the combo before LoadData, so the AccountID column shows
         ' names from the first paint. Each item's value is the account Id and its text the Name.
-        Dim admins As List(Of Account) = Accounts.GetAccounts(MainConnection.ConnectionString, False)
-        For j As Integer = 0 To admins.Count - 1
-            Dim grptransactionstypes As ImageComboBoxItem
+        Dim accountList As List(Of Account) = Accounts.GetAccounts(MainConnection.ConnectionString, False)
+        For j As Integer = 0 To accountList.Count - 1
             Dim cboitem As New ImageComboBoxItem
-            cboitem.Description = admins(j).Name
-            cboitem.Value = admins(j).Id
-            grptransactionstypes = cboitem
-            RepositoryItemImageComboBoxAccounts.Items.Add(grptransactionstypes)
+            cboitem.Description = accountList(j).Name
+            cboitem.Value = accountList(j).Id
+            RepositoryItemImageComboBoxAccounts.Items.Add(cboitem)
         Next
 
         LoadData()
@@ -67,7 +65,7 @@ Public Class optExtraTransactions
             grdTransactions.DataSource = dtExtraCostList
             grdviewTransactions.BestFitColumns()
         Catch ex As Exception
-            Dim html = XtraMessageBox.Show(String.Format(WriteErrorMessage, ErrorMsg, ex.Message), ErrorCaption, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            XtraMessageBox.Show(String.Format(WriteErrorMessage, ErrorMsg, ex.Message), ErrorCaption, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
     End Sub
 
@@ -94,7 +92,7 @@ Public Class optExtraTransactions
                 Dim Result = ExtraTransactions.DeleteDeposit(grdviewTransactions.GetFocusedRowCellValue(colID), MyDocumentsPath, A.k.UserId, MainConnection.ConnectionString)
             Catch ex As Exception
                 'show error messagebox which contains details of the exception and occured error
-                Dim html = XtraMessageBox.Show(String.Format(WriteErrorMessage, ErrorMsg, ex.Message), ErrorCaption, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+                XtraMessageBox.Show(String.Format(WriteErrorMessage, ErrorMsg, ex.Message), ErrorCaption, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
             End Try
         Else
             ExtraTransactions.DeleteWithdraw(grdviewTransactions.GetFocusedRowCellValue(colID), MyDocumentsPath, A.k.UserId, MainConnection.ConnectionString)
@@ -109,8 +107,8 @@ Public Class optExtraTransactions
     End Sub
 
     Private Sub btnAddTransaction_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnAddTransaction.ItemClick
-        Using ft2 As New optExtraTransactionsAddEdit()
-            If ft2.ShowDialog() = Windows.Forms.DialogResult.Yes Then
+        Using frm As New optExtraTransactionsAddEdit()
+            If frm.ShowDialog() = Windows.Forms.DialogResult.Yes Then
                 LoadData()
             End If
         End Using
@@ -121,10 +119,10 @@ Public Class optExtraTransactions
         ' A deposit row prints the receipt of its linked received-money record, fetched as a
         ' single-ID list.
         If IsDBNull(grdviewTransactions.GetFocusedRowCellValue(colWithdrawAmount)) Then
-            Dim rline As New ArrayList
-            rline.Add(grdviewTransactions.GetFocusedRowCellValue(colRecMoney))
+            Dim recMoneyIds As New ArrayList
+            recMoneyIds.Add(grdviewTransactions.GetFocusedRowCellValue(colRecMoney))
             Dim dtPayment As DataTable = Zenrerix.Core.Access.Payments.ListPayments("", "", "", "", "", "", "", True, "", "", Zenrerix.Core.ChequeStatus.All, True,
-                                                   "", rline, "", "", "", MainConnection.ConnectionString, 0, 0, True, False, "", "", "", "", "", False, True, "", True, True, Zenrerix.Core.PayMethods.All, False, False)
+                                                   "", recMoneyIds, "", "", "", MainConnection.ConnectionString, 0, 0, True, False, "", "", "", "", "", False, True, "", True, True, Zenrerix.Core.PayMethods.All, False, False)
             PrintReports.ResidDaryaftVajh(dtPayment, MyDocumentsPath & FrxResidDaryaftVajhPath, MainConnection.ConnectionString, "")
         Else
             ' A withdrawal row prints an expense receipt built from one hand-filled dataset row.
@@ -234,11 +232,11 @@ Public Class optExtraTransactions
     Private Sub btnEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEdit.Click
         If IsNothing(grdviewTransactions.GetFocusedRow) Then Exit Sub
 
-        Using ft2 As New optExtraTransactionsAddEdit()
-            ft2.TransactionID = grdviewTransactions.GetFocusedRowCellValue(colID)
+        Using frm As New optExtraTransactionsAddEdit()
+            frm.TransactionID = grdviewTransactions.GetFocusedRowCellValue(colID)
             ' Only a Yes result reloads the list; closing the dialog any other way keeps the
             ' current rows.
-            If ft2.ShowDialog() = Windows.Forms.DialogResult.Yes Then
+            If frm.ShowDialog() = Windows.Forms.DialogResult.Yes Then
                 LoadData()
             End If
         End Using
@@ -275,29 +273,29 @@ Public Class optExtraTransactions
     Private Sub btnConvertToRecMoney_Click(sender As Object, e As EventArgs) Handles btnConvertToRecMoney.Click
         Try
             If IsNothing(grdviewTransactions.GetFocusedRow) Then Exit Sub
-            Using ft2 As New optExtraTransactionsConvert()
-                ft2.TransactionID = grdviewTransactions.GetFocusedRowCellValue(colID)
-                If ft2.ShowDialog() = Windows.Forms.DialogResult.Yes Then
+            Using frm As New optExtraTransactionsConvert()
+                frm.TransactionID = grdviewTransactions.GetFocusedRowCellValue(colID)
+                If frm.ShowDialog() = Windows.Forms.DialogResult.Yes Then
                     LoadData()
                 End If
             End Using
 
         Catch ex As Exception
-            Dim html = XtraMessageBox.Show(String.Format(WriteErrorMessage, ErrorMsg, ex.Message), ErrorCaption, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            XtraMessageBox.Show(String.Format(WriteErrorMessage, ErrorMsg, ex.Message), ErrorCaption, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
     End Sub
 
     Private Sub btnConvertToCost_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnConvertToCost.Click
         Try
             If IsNothing(grdviewTransactions.GetFocusedRow) Then Exit Sub
-            Using ft2 As New optExtraTransactionsConvert()
-                ft2.TransactionID = grdviewTransactions.GetFocusedRowCellValue(colID)
-                If ft2.ShowDialog() = Windows.Forms.DialogResult.Yes Then
+            Using frm As New optExtraTransactionsConvert()
+                frm.TransactionID = grdviewTransactions.GetFocusedRowCellValue(colID)
+                If frm.ShowDialog() = Windows.Forms.DialogResult.Yes Then
                     LoadData()
                 End If
             End Using
         Catch ex As Exception
-            Dim html = XtraMessageBox.Show(String.Format(WriteErrorMessage, ErrorMsg, ex.Message), ErrorCaption, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            XtraMessageBox.Show(String.Format(WriteErrorMessage, ErrorMsg, ex.Message), ErrorCaption, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
     End Sub
 End Class
