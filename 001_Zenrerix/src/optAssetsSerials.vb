@@ -28,7 +28,7 @@ Public Class optAssetsSerials   ' این صفحه برای ویرایش گروه
             End If
             ReloadAssetsSerials()
         Catch ex As Exception
-            Dim er = XtraMessageBox.Show(String.Format(UI.ErrorMessage, vbCrLf, ex.Message), MessageTitle.Err, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            XtraMessageBox.Show(String.Format(UI.ErrorMessage, vbCrLf, ex.Message), MessageTitle.Err, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
     End Sub
     Private Sub ReloadAssetsSerials()
@@ -38,7 +38,7 @@ Public Class optAssetsSerials   ' این صفحه برای ویرایش گروه
             grdAssetsSerials.DataSource = grdAssetsSerialsTable
             grdviewAssetsSerials.BestFitColumns()
         Catch ex As Exception
-            Dim er = XtraMessageBox.Show(String.Format(UI.ErrorMessage, vbCrLf, ex.Message), MessageTitle.Err, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            XtraMessageBox.Show(String.Format(UI.ErrorMessage, vbCrLf, ex.Message), MessageTitle.Err, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
     End Sub
 
@@ -143,7 +143,7 @@ Public Class optAssetsSerials   ' این صفحه برای ویرایش گروه
             ReloadAssetsSerials()
 
         Catch ex As Exception
-            Dim er = XtraMessageBox.Show(String.Format(UI.ErrorMessage, vbCrLf, ex.Message), MessageTitle.Err, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            XtraMessageBox.Show(String.Format(UI.ErrorMessage, vbCrLf, ex.Message), MessageTitle.Err, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
     End Sub
 
