@@ -28,7 +28,7 @@ Public Class optHazinehDiscountAfterPayment
             ' The new amount may not fall below cost minus paid. With a cost of 1000 and 300
             ' already paid, anything under 700 is rejected.
             If CalcEditDiscountAmount.EditValue < CalcEditCostValue.EditValue - CalcEditPaid.EditValue Then
-                Dim OZ As DialogResult = XtraMessageBox.Show("كاهش مورد نظر نمي تواند از سرجمع هزينه كمتر باشد", "ثبت كاهش مبلغ بعد از پرداخت", MessageBoxButtons.OK,
+                XtraMessageBox.Show("كاهش مورد نظر نمي تواند از سرجمع هزينه كمتر باشد", "ثبت كاهش مبلغ بعد از پرداخت", MessageBoxButtons.OK,
                                              MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
                 Exit Sub
             End If
@@ -46,7 +46,7 @@ Public Class optHazinehDiscountAfterPayment
                             Dim opt As New optDaryafteVajh
                             opt.preselectedPersonID = ContractorSelector1.EditValue
                             opt.preSelectedDuesIDs = AffectedDuesIDs
-                            Dim A = opt.ShowDialog
+                            opt.ShowDialog()
 
                         End If
 
@@ -111,7 +111,7 @@ Public Class optHazinehDiscountAfterPayment
                 lciCostDate.Enabled = False
             End If
         Catch ex As Exception
-            Dim A As DialogResult = XtraMessageBox.Show(String.Format("عمليات با خطا مواجه شد." & vbNewLine & "{0}", ex.Message), "ناموفق", MessageBoxButtons.OK,
+            XtraMessageBox.Show(String.Format("عمليات با خطا مواجه شد." & vbNewLine & "{0}", ex.Message), "ناموفق", MessageBoxButtons.OK,
                                MessageBoxIcon.Error,
                               MessageBoxDefaultButton.Button1)
         End Try
