@@ -80,17 +80,17 @@ Partial Public Class optHazinehAdd
                 End If
                 If Me.rdrgrpPayKind.SelectedIndex = 2 AndAlso Not IsNothing(Me.SearchLookUpEditCheques.EditValue) Then
                     c.ChequeID = Me.SearchLookUpEditCheques.EditValue
-                    Dim quot As Double = IssuedCheques.GetIssuedCheque(Me.SearchLookUpEditCheques.EditValue, _OptNama.ConnectionString).Amount.Value
+                    Dim chequeAmount As Double = IssuedCheques.GetIssuedCheque(Me.SearchLookUpEditCheques.EditValue, _OptNama.ConnectionString).Amount.Value
                     ' A payment larger than the whole cheque is rejected first, with its own
                     ' message.
-                    If quot < Me.CalcEditPaidAmount.EditValue Then
+                    If chequeAmount < Me.CalcEditPaidAmount.EditValue Then
                         Dim result2 As DialogResult = DevExpress.XtraEditors.XtraMessageBox.Show(_msg.hh(55933), _msg.hh(32396), MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
                         Exit Sub
                     Else
                         ' The cheque's remaining capacity is its amount minus the costs already
                         ' linked to it. For example, a cheque of 1,000,000 with 700,000 already
                         ' used leaves 300,000, so a 400,000 payment is refused.
-                        If quot - IssuedCheques.GetAmountOfRelatedCosts(c.ChequeID, _OptNama.ConnectionString) < Me.CalcEditPaidAmount.EditValue Then
+                        If chequeAmount - IssuedCheques.GetAmountOfRelatedCosts(c.ChequeID, _OptNama.ConnectionString) < Me.CalcEditPaidAmount.EditValue Then
                             DevExpress.XtraEditors.XtraMessageBox.Show(_msg.hh(56004), _msg.hh(32396), MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
                             Exit Sub
                         End If
