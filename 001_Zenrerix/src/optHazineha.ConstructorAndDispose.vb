@@ -6,18 +6,6 @@ Partial Public Class optHazineha
 
     Inherits DevExpress.XtraEditors.XtraForm
 
-    ''' <summary>
-    ''' The costs the grid shows (dt), which a save reads back.
-    ''' </summary>
-    Private Property _costs As DataTable
-        Get
-            Return dt
-        End Get
-        Set(ByVal value As DataTable)
-            dt = value
-        End Set
-    End Property
-
     Public Sub New()
         InitializeComponent()
     End Sub

@@ -20,7 +20,7 @@ Partial Public Class optHazineha
     ''' Save reads RowState from these rows, so grid edits must land in this table for them to be
     ''' saved.
     ''' </summary>
-    Private dt As DataTable
+    Private _costs As DataTable
     Private isLoading As Boolean
 
     Private Sub btnDelete_Click(sender As Object, e As EventArgs) Handles btnDelete.Click
@@ -280,7 +280,7 @@ Partial Public Class optHazineha
 
     Private Sub btnSaveChanges_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnSaveChanges.ItemClick
         ' With no rows there is nothing to send, and no success message is shown.
-        If dt.Rows.Count = 0 Then
+        If _costs.Rows.Count = 0 Then
             Return
         End If
         grdviewExpense.ClearColumnsFilter()
@@ -291,39 +291,39 @@ Partial Public Class optHazineha
 
             ' Only rows in the Modified state are collected; Added, Deleted and Unchanged rows are
             ' passed over.
-            For i As Integer = 0 To dt.Rows.Count - 1
-                Select Case dt.Rows(i).RowState
+            For i As Integer = 0 To _costs.Rows.Count - 1
+                Select Case _costs.Rows(i).RowState
                     Case System.Data.DataRowState.Modified
-                        Dim Id As Integer = dt.Rows(i)(CostFields.ExpId)
+                        Dim Id As Integer = _costs.Rows(i)(CostFields.ExpId)
                         Dim ce As New CostEntity(Id)
                         ' Amount and CostDate are always copied, so a null in either would fail
                         ' the cast; the other fields are assigned only when non-null, so a DBNull
                         ' there is not written to the entity.
-                        ce.Amount = DirectCast(dt.Rows(i)(CostFields.Amount), Double?)
-                        ce.CostDate = CType(dt.Rows(i)(CostFields.CostDate), String)
+                        ce.Amount = DirectCast(_costs.Rows(i)(CostFields.Amount), Double?)
+                        ce.CostDate = CType(_costs.Rows(i)(CostFields.CostDate), String)
 
-                        If Not IsDBNull(dt.Rows(i)(CostFields.GroupId)) Then
-                            ce.GroupId = CInt((dt.Rows(i)(CostFields.GroupId)))
+                        If Not IsDBNull(_costs.Rows(i)(CostFields.GroupId)) Then
+                            ce.GroupId = CInt((_costs.Rows(i)(CostFields.GroupId)))
                         End If
 
-                        If Not IsDBNull(dt.Rows(i)(CostFields.CostKindId)) Then
-                            ce.CostKindId = DirectCast(dt.Rows(i)(CostFields.CostKindId), Integer?)
+                        If Not IsDBNull(_costs.Rows(i)(CostFields.CostKindId)) Then
+                            ce.CostKindId = DirectCast(_costs.Rows(i)(CostFields.CostKindId), Integer?)
                         End If
 
-                        If Not IsDBNull(dt.Rows(i)(CostFields.Comment)) Then
-                            ce.Comment = CType(dt.Rows(i)(CostFields.Comment), String)
+                        If Not IsDBNull(_costs.Rows(i)(CostFields.Comment)) Then
+                            ce.Comment = CType(_costs.Rows(i)(CostFields.Comment), String)
                         End If
 
-                        If Not IsDBNull(dt.Rows(i)(CostFields.StartDate)) Then
-                            ce.StartDate = CType(dt.Rows(i)(CostFields.StartDate), String)
+                        If Not IsDBNull(_costs.Rows(i)(CostFields.StartDate)) Then
+                            ce.StartDate = CType(_costs.Rows(i)(CostFields.StartDate), String)
                         End If
 
-                        If Not IsDBNull(dt.Rows(i)(CostFields.FinishDate)) Then
-                            ce.FinishDate = CType(dt.Rows(i)(CostFields.FinishDate), String)
+                        If Not IsDBNull(_costs.Rows(i)(CostFields.FinishDate)) Then
+                            ce.FinishDate = CType(_costs.Rows(i)(CostFields.FinishDate), String)
                         End If
 
-                        If Not IsDBNull(dt.Rows(i)(CostFields.GroupUsage)) Then
-                            ce.GroupUsage = CType(dt.Rows(i)(CostFields.GroupUsage), String)
+                        If Not IsDBNull(_costs.Rows(i)(CostFields.GroupUsage)) Then
+                            ce.GroupUsage = CType(_costs.Rows(i)(CostFields.GroupUsage), String)
                         End If
 
                         CostsToUpdate.Add(ce)

@@ -146,8 +146,8 @@ Partial Public Class optHazineha
                 ' Only the expense grid is refreshed here, using the current toggle value. Keep
                 ' these GetCosts arguments in step with the identical call in
                 ' btnTahatorWithLoan_ItemClick.
-                dt = CostsAndPayments.GetCosts(New List(Of Integer), New List(Of Integer), AppConnection.ConnectionString, CBool(BarToggleSwitchItemShowSystematics.EditValue), False, 0, "", "", 0, DivisionStatus.Composed)
-                grdExpenses.DataSource = dt
+                _costs = CostsAndPayments.GetCosts(New List(Of Integer), New List(Of Integer), AppConnection.ConnectionString, CBool(BarToggleSwitchItemShowSystematics.EditValue), False, 0, "", "", 0, DivisionStatus.Composed)
+                grdExpenses.DataSource = _costs
                 grdviewExpense.FocusedRowHandle = focusedRowHandle
             End If
         Catch ex As Exception
@@ -325,8 +325,8 @@ Partial Public Class optHazineha
             ' This dialog signals success with OK, not Yes as the payment dialogs do.
             If optGrantedLoanTahatorWithCost.ShowDialog = Windows.Forms.DialogResult.OK Then
                 Dim focusedRowHandle As Integer = grdviewExpense.FocusedRowHandle
-                dt = CostsAndPayments.GetCosts(New List(Of Integer), New List(Of Integer), AppConnection.ConnectionString, CBool(BarToggleSwitchItemShowSystematics.EditValue), False, 0, "", "", 0, DivisionStatus.Composed)
-                grdExpenses.DataSource = dt
+                _costs = CostsAndPayments.GetCosts(New List(Of Integer), New List(Of Integer), AppConnection.ConnectionString, CBool(BarToggleSwitchItemShowSystematics.EditValue), False, 0, "", "", 0, DivisionStatus.Composed)
+                grdExpenses.DataSource = _costs
                 grdviewExpense.FocusedRowHandle = focusedRowHandle
             End If
         Else
