@@ -8,15 +8,6 @@ Imports Zenrerix.Core
 Partial Public Class optIssuedCheques
     Inherits DevExpress.XtraEditors.XtraForm
 
-    ''' <summary>
-    ''' The list the grid shows, which RefreshForm loads as grd.
-    ''' </summary>
-    Private ReadOnly Property _issuedChequesDatatable As DataTable
-        Get
-            Return grd
-        End Get
-    End Property
-
 #Region "Add/Edit/Remove"
 
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click

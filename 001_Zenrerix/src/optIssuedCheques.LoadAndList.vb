@@ -10,7 +10,7 @@ Partial Public Class optIssuedCheques
 #Region "Declarations"
 
     Dim ChangesDone As Boolean
-    Dim grd As DataTable
+    Dim _issuedChequesDatatable As DataTable
 
 #End Region
 
@@ -226,12 +226,12 @@ Partial Public Class optIssuedCheques
             ' A row handle is positional. After the reload the same handle focuses whatever
             ' row now sits at that position, not necessarily the same cheque.
             Dim FocusedRowHandle As Integer = grdViewIssuedCheques.FocusedRowHandle
-            grd = New DataTable
+            _issuedChequesDatatable = New DataTable
             ' An index outside 0 to 6, such as -1 when nothing is selected, leaves both bounds
             ' of that date as empty strings. The account filter passes 0 when the first item
             ' is selected.
-            grd = IssuedCheques.LoadIssuedCheques(A.l.Connection.ConnectionString, CType(cmbAccounts.EditValue, Integer), 0, False, DurationStartCheckDate, DurationEndCheckDate, DurationStartPayDate, DurationEndPayDate, DurationStartVosoolDate, DurationEndVosoolDate, tsWithNotVosooled.IsOn, tsWithAccountTransfer.IsOn)
-            grdIssuedCheques.DataSource = grd
+            _issuedChequesDatatable = IssuedCheques.LoadIssuedCheques(A.l.Connection.ConnectionString, CType(cmbAccounts.EditValue, Integer), 0, False, DurationStartCheckDate, DurationEndCheckDate, DurationStartPayDate, DurationEndPayDate, DurationStartVosoolDate, DurationEndVosoolDate, tsWithNotVosooled.IsOn, tsWithAccountTransfer.IsOn)
+            grdIssuedCheques.DataSource = _issuedChequesDatatable
             grdViewIssuedCheques.BestFitColumns()
             grdViewIssuedCheques.FocusedRowHandle = FocusedRowHandle
 
@@ -345,18 +345,18 @@ Partial Public Class optIssuedCheques
                     Dim EntitiesToUpdate As New ArrayList
 
                     Try
-                        For i As Integer = 0 To grd.Rows.Count - 1
-                            Select Case grd.Rows(i).RowState
+                        For i As Integer = 0 To _issuedChequesDatatable.Rows.Count - 1
+                            Select Case _issuedChequesDatatable.Rows(i).RowState
                                 Case DataRowState.Deleted
                                     ' A deleted row only exposes its Original version, so the
                                     ' Id is read from there. A cheque that is used in an
                                     ' expense payment is left out of the delete list and stays
                                     ' in the database; the flag only triggers one notice after
                                     ' the loop.
-                                    If IssuedCheques.UsedInExpensePayment(CType(grd.Rows(i).Item(A.i.hh(187), DataRowVersion.Original), Integer), A.l.Connection.ConnectionString) Then
+                                    If IssuedCheques.UsedInExpensePayment(CType(_issuedChequesDatatable.Rows(i).Item(A.i.hh(187), DataRowVersion.Original), Integer), A.l.Connection.ConnectionString) Then
                                         result = True
                                     Else
-                                        Dim entityId As Int32 = CType(grd.Rows(i).Item(A.i.hh(187), DataRowVersion.Original), Integer)
+                                        Dim entityId As Int32 = CType(_issuedChequesDatatable.Rows(i).Item(A.i.hh(187), DataRowVersion.Original), Integer)
                                         Dim entity As New IssuedChequeEntity(entityId)
                                         EntitiesToDelete.Add(entity)
                                     End If
@@ -366,26 +366,26 @@ Partial Public Class optIssuedCheques
                                     ' are cast without a DBNull check, which relies on
                                     ' ValidateRow having rejected rows where any of these is
                                     ' null.
-                                    Dim entityId As Int32 = CType(grd.Rows(i).Item(A.i.hh(187)), Integer)
+                                    Dim entityId As Int32 = CType(_issuedChequesDatatable.Rows(i).Item(A.i.hh(187)), Integer)
                                     Dim entity As New IssuedChequeEntity(entityId)
-                                    entity.AccountId = CType(grd.Rows(i).Item(A.i.hh(30539)), Integer?)
-                                    entity.Amount = CType(grd.Rows(i).Item(A.i.hh(26840)), Double?)
-                                    entity.ChequeDate = CType(grd.Rows(i).Item(A.i.hh(30648)), String)
-                                    entity.Number = CType(grd.Rows(i).Item(A.i.hh(30507)), String)
+                                    entity.AccountId = CType(_issuedChequesDatatable.Rows(i).Item(A.i.hh(30539)), Integer?)
+                                    entity.Amount = CType(_issuedChequesDatatable.Rows(i).Item(A.i.hh(26840)), Double?)
+                                    entity.ChequeDate = CType(_issuedChequesDatatable.Rows(i).Item(A.i.hh(30648)), String)
+                                    entity.Number = CType(_issuedChequesDatatable.Rows(i).Item(A.i.hh(30507)), String)
 
                                     ' These three columns are assigned only when they hold a
                                     ' value. A DBNull leaves the entity field unset rather
                                     ' than writing null.
-                                    If Not IsDBNull(grd.Rows(i).Item(A.i.hh(31107))) Then
-                                        entity.Comment = CType(grd.Rows(i).Item(A.i.hh(31107)), String)
+                                    If Not IsDBNull(_issuedChequesDatatable.Rows(i).Item(A.i.hh(31107))) Then
+                                        entity.Comment = CType(_issuedChequesDatatable.Rows(i).Item(A.i.hh(31107)), String)
                                     End If
 
-                                    If Not IsDBNull(grd.Rows(i).Item(A.i.hh(31043))) Then
-                                        entity.ReturnBackDate = CType(grd.Rows(i).Item(A.i.hh(31043)), String)
+                                    If Not IsDBNull(_issuedChequesDatatable.Rows(i).Item(A.i.hh(31043))) Then
+                                        entity.ReturnBackDate = CType(_issuedChequesDatatable.Rows(i).Item(A.i.hh(31043)), String)
                                     End If
 
-                                    If Not IsDBNull(grd.Rows(i).Item(A.i.hh(30972))) Then
-                                        entity.VosoolDate = CType(grd.Rows(i).Item(A.i.hh(30972)), String)
+                                    If Not IsDBNull(_issuedChequesDatatable.Rows(i).Item(A.i.hh(30972))) Then
+                                        entity.VosoolDate = CType(_issuedChequesDatatable.Rows(i).Item(A.i.hh(30972)), String)
                                     End If
 
                                     Dim j As Integer = EntitiesToUpdate.Add(entity)
