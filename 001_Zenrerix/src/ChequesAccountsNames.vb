@@ -150,12 +150,12 @@ End Class
 ''' stored report file.
 ''' </summary>
 Friend NotInheritable Class MySettings
-    Public Const FtsNewOrders As String = "optExtraTransactionsAutoFilter"
-    Public Const IsInDefaultLocationAndMemberOfGroup As String = "0"
+    Public Const AutoFilterRow As String = "optExtraTransactionsAutoFilter"
+    Public Const AutoFilterRowOff As String = "0"
 End Class
 
 Friend NotInheritable Class SettingsEnum
-    Public Const ChangeThisItem As String = "1"
+    Public Const AutoFilterRowOn As String = "1"
 End Class
 
 Friend NotInheritable Class DataNames

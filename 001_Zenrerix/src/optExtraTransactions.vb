@@ -33,8 +33,8 @@ Public Class optExtraTransactions
 
     Private Sub optExtraTransactions_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
 
-        ' The auto-filter row is shown only when this setting equals ChangeThisItem.
-        If GetSettingValue(MySettings.FtsNewOrders, MySettings.IsInDefaultLocationAndMemberOfGroup) = SettingsEnum.ChangeThisItem Then
+        ' The auto-filter row is shown only when this setting equals AutoFilterRowOn.
+        If GetSettingValue(MySettings.AutoFilterRow, MySettings.AutoFilterRowOff) = SettingsEnum.AutoFilterRowOn Then
             grdviewTransactions.OptionsView.ShowAutoFilterRow = True
         Else
             grdviewTransactions.OptionsView.ShowAutoFilterRow = False
