@@ -127,11 +127,11 @@ End Class
 ''' <summary>
 ''' The costs of a transfer form's texts.
 ''' </summary>
-Friend NotInheritable Class C
+Friend NotInheritable Class TransferTexts
     Public Const OptAccountTransfersString As String = "انتقال بین حساب"
 End Class
 
-Friend NotInheritable Class kshne
+Friend NotInheritable Class ErrorBoxTexts
     Public Shared ReadOnly MsgBoxOnFormLoadError As String = A.i.hh(1811)
     Public Shared ReadOnly MessageBoxCaption As String = A.i.hh(1927)
 End Class
@@ -150,12 +150,12 @@ End Class
 ''' stored report file.
 ''' </summary>
 Friend NotInheritable Class MySettings
-    Public Const FtsNewOrders As String = "optExtraTransactionsAutoFilter"
-    Public Const IsInDefaultLocationAndMemberOfGroup As String = "0"
+    Public Const AutoFilterRow As String = "optExtraTransactionsAutoFilter"
+    Public Const AutoFilterRowOff As String = "0"
 End Class
 
 Friend NotInheritable Class SettingsEnum
-    Public Const ChangeThisItem As String = "1"
+    Public Const AutoFilterRowOn As String = "1"
 End Class
 
 Friend NotInheritable Class DataNames

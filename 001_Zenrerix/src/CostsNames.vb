@@ -187,7 +187,7 @@ Partial Class optGrantedLoanTahatorWithCost
     Private Const cap_Error As String = msg.Title_Error
     Private Const cap_General As String = "زنریکس"
 
-    Private NotInheritable Class CA
+    Private NotInheritable Class Captions
         Public Const fullname As String = "سابق"
         Public Const lblError As String = "{0}" & vbCrLf & "{1}"
     End Class
@@ -195,7 +195,7 @@ Partial Class optGrantedLoanTahatorWithCost
     ''' <summary>
     ''' The texts of the barter; two are the refusals GrantedLoans.Barter throws.
     ''' </summary>
-    Private NotInheritable Class PA
+    Private NotInheritable Class Messages
         Public Const noOpenGrantedLoan As String = "این شخص وام باز ندارد."
         Public Const ErrorInVoghoo As String = Core.Access.GrantedLoans.MoreThanCostRemain
         Public Const operatoins_CheckOustandingTahator As String = Core.Access.GrantedLoans.MoreThanLoanRemain
@@ -206,14 +206,6 @@ End Class
 
 Partial Class optHazinehAddPayment
     Private flgSubmit As Boolean = False
-
-    Private NotInheritable Class optHazinehStruct
-        Public Shared ReadOnly Property OP As Integer
-            Get
-                Return A.k.UserId
-            End Get
-        End Property
-    End Class
 End Class
 
 ''' <summary>
@@ -226,8 +218,6 @@ Partial Class optHazineha
     Private Const tID As String = "ID"
     Private Const tSeparator_1_1 As String = "/"
     Private Const tDateRanges_AllDays As String = "همه"
-    Private Const fa1 As String = tDateRanges_AllDays
-    Private ReadOnly fa5 As String = My.Resources.optDaramadHazinehInputPeriod_Month
     Private Const CostsListPeriod As String = "DaramadHazineh"
     Private Const LastSixMonths As String = "DaramadHazineh_Period"
     Private Const ShowFilterRow As String = "optHazineha_ShowAutoFilterRow"
@@ -251,24 +241,6 @@ Partial Class optHazineha
     Private Const Marks12 As String = "کد ملی: "
     Private Const Marks13 As String = "کد اقتصادی: "
     Private Const Marks14 As String = " نشانی: "
-
-    Private Shared ReadOnly Property BuildingPasswd As Integer
-        Get
-            Return A.k.UserId
-        End Get
-    End Property
-
-    Private Shared Function LanguageSupport(ByVal key As String, ByVal defaultValue As String) As String
-        Return A.l.SettingValue(key, defaultValue)
-    End Function
-
-    Private NotInheritable Class SecNames
-        Public Shared ReadOnly Property SpendingsList As Integer
-            Get
-                Return A.k.UserRole
-            End Get
-        End Property
-    End Class
 
     Private NotInheritable Class Messages
         Public Const Message6 As String = "عملیات انجام نشد."

@@ -10,7 +10,7 @@ Partial Public Class optIssuedCheques
 #Region "Declarations"
 
     Dim ChangesDone As Boolean
-    Dim grd As DataTable
+    Dim _issuedChequesDatatable As DataTable
 
 #End Region
 
@@ -49,7 +49,7 @@ Partial Public Class optIssuedCheques
             End If
 
             cmbAccounts.Properties.Items.Clear()
-            Dim ACL As List(Of Account) = Accounts.GetAccounts(A.l.Connection.ConnectionString, False)
+            Dim accountList As List(Of Account) = Accounts.GetAccounts(A.l.Connection.ConnectionString, False)
             With cmbAccounts.Properties.Items
                 Dim ImageComboboxItem2 As New DevExpress.XtraEditors.Controls.ImageComboBoxItem
                 ImageComboboxItem2.Description = A.i.hh(2990)
@@ -58,13 +58,13 @@ Partial Public Class optIssuedCheques
                 ' names.
                 ImageComboboxItem2.Value = 0
                 .Add(ImageComboboxItem2)
-                For k As Integer = 0 To ACL.Count - 1
+                For k As Integer = 0 To accountList.Count - 1
                     ImageComboboxItem2 = New DevExpress.XtraEditors.Controls.ImageComboBoxItem
-                    ImageComboboxItem2.Description = ACL(k).Name
-                    ImageComboboxItem2.Value = ACL(k).Id
-                    Dim x As Integer = .Add(ImageComboboxItem2)
+                    ImageComboboxItem2.Description = accountList(k).Name
+                    ImageComboboxItem2.Value = accountList(k).Id
+                    .Add(ImageComboboxItem2)
                     Me.RepositoryItemImageComboBoxAccounts2.Items.Add(ImageComboboxItem2)
-                    Dim xx As Integer = Me.RepositoryItemImageComboBoxAccounts4Checkbooks.Items.Add(ImageComboboxItem2)
+                    Me.RepositoryItemImageComboBoxAccounts4Checkbooks.Items.Add(ImageComboboxItem2)
                 Next
             End With
 
@@ -226,12 +226,12 @@ Partial Public Class optIssuedCheques
             ' A row handle is positional. After the reload the same handle focuses whatever
             ' row now sits at that position, not necessarily the same cheque.
             Dim FocusedRowHandle As Integer = grdViewIssuedCheques.FocusedRowHandle
-            grd = New DataTable
+            _issuedChequesDatatable = New DataTable
             ' An index outside 0 to 6, such as -1 when nothing is selected, leaves both bounds
             ' of that date as empty strings. The account filter passes 0 when the first item
             ' is selected.
-            grd = IssuedCheques.LoadIssuedCheques(A.l.Connection.ConnectionString, CType(cmbAccounts.EditValue, Integer), 0, False, DurationStartCheckDate, DurationEndCheckDate, DurationStartPayDate, DurationEndPayDate, DurationStartVosoolDate, DurationEndVosoolDate, tsWithNotVosooled.IsOn, tsWithAccountTransfer.IsOn)
-            grdIssuedCheques.DataSource = grd
+            _issuedChequesDatatable = IssuedCheques.LoadIssuedCheques(A.l.Connection.ConnectionString, CType(cmbAccounts.EditValue, Integer), 0, False, DurationStartCheckDate, DurationEndCheckDate, DurationStartPayDate, DurationEndPayDate, DurationStartVosoolDate, DurationEndVosoolDate, tsWithNotVosooled.IsOn, tsWithAccountTransfer.IsOn)
+            grdIssuedCheques.DataSource = _issuedChequesDatatable
             grdViewIssuedCheques.BestFitColumns()
             grdViewIssuedCheques.FocusedRowHandle = FocusedRowHandle
 
@@ -345,18 +345,18 @@ Partial Public Class optIssuedCheques
                     Dim EntitiesToUpdate As New ArrayList
 
                     Try
-                        For i As Integer = 0 To grd.Rows.Count - 1
-                            Select Case grd.Rows(i).RowState
+                        For i As Integer = 0 To _issuedChequesDatatable.Rows.Count - 1
+                            Select Case _issuedChequesDatatable.Rows(i).RowState
                                 Case DataRowState.Deleted
                                     ' A deleted row only exposes its Original version, so the
                                     ' Id is read from there. A cheque that is used in an
                                     ' expense payment is left out of the delete list and stays
                                     ' in the database; the flag only triggers one notice after
                                     ' the loop.
-                                    If IssuedCheques.UsedInExpensePayment(CType(grd.Rows(i).Item(A.i.hh(187), DataRowVersion.Original), Integer), A.l.Connection.ConnectionString) Then
+                                    If IssuedCheques.UsedInExpensePayment(CType(_issuedChequesDatatable.Rows(i).Item(A.i.hh(187), DataRowVersion.Original), Integer), A.l.Connection.ConnectionString) Then
                                         result = True
                                     Else
-                                        Dim entityId As Int32 = CType(grd.Rows(i).Item(A.i.hh(187), DataRowVersion.Original), Integer)
+                                        Dim entityId As Int32 = CType(_issuedChequesDatatable.Rows(i).Item(A.i.hh(187), DataRowVersion.Original), Integer)
                                         Dim entity As New IssuedChequeEntity(entityId)
                                         EntitiesToDelete.Add(entity)
                                     End If
@@ -366,26 +366,26 @@ Partial Public Class optIssuedCheques
                                     ' are cast without a DBNull check, which relies on
                                     ' ValidateRow having rejected rows where any of these is
                                     ' null.
-                                    Dim entityId As Int32 = CType(grd.Rows(i).Item(A.i.hh(187)), Integer)
+                                    Dim entityId As Int32 = CType(_issuedChequesDatatable.Rows(i).Item(A.i.hh(187)), Integer)
                                     Dim entity As New IssuedChequeEntity(entityId)
-                                    entity.AccountId = CType(grd.Rows(i).Item(A.i.hh(30539)), Integer?)
-                                    entity.Amount = CType(grd.Rows(i).Item(A.i.hh(26840)), Double?)
-                                    entity.ChequeDate = CType(grd.Rows(i).Item(A.i.hh(30648)), String)
-                                    entity.Number = CType(grd.Rows(i).Item(A.i.hh(30507)), String)
+                                    entity.AccountId = CType(_issuedChequesDatatable.Rows(i).Item(A.i.hh(30539)), Integer?)
+                                    entity.Amount = CType(_issuedChequesDatatable.Rows(i).Item(A.i.hh(26840)), Double?)
+                                    entity.ChequeDate = CType(_issuedChequesDatatable.Rows(i).Item(A.i.hh(30648)), String)
+                                    entity.Number = CType(_issuedChequesDatatable.Rows(i).Item(A.i.hh(30507)), String)
 
                                     ' These three columns are assigned only when they hold a
                                     ' value. A DBNull leaves the entity field unset rather
                                     ' than writing null.
-                                    If Not IsDBNull(grd.Rows(i).Item(A.i.hh(31107))) Then
-                                        entity.Comment = CType(grd.Rows(i).Item(A.i.hh(31107)), String)
+                                    If Not IsDBNull(_issuedChequesDatatable.Rows(i).Item(A.i.hh(31107))) Then
+                                        entity.Comment = CType(_issuedChequesDatatable.Rows(i).Item(A.i.hh(31107)), String)
                                     End If
 
-                                    If Not IsDBNull(grd.Rows(i).Item(A.i.hh(31043))) Then
-                                        entity.ReturnBackDate = CType(grd.Rows(i).Item(A.i.hh(31043)), String)
+                                    If Not IsDBNull(_issuedChequesDatatable.Rows(i).Item(A.i.hh(31043))) Then
+                                        entity.ReturnBackDate = CType(_issuedChequesDatatable.Rows(i).Item(A.i.hh(31043)), String)
                                     End If
 
-                                    If Not IsDBNull(grd.Rows(i).Item(A.i.hh(30972))) Then
-                                        entity.VosoolDate = CType(grd.Rows(i).Item(A.i.hh(30972)), String)
+                                    If Not IsDBNull(_issuedChequesDatatable.Rows(i).Item(A.i.hh(30972))) Then
+                                        entity.VosoolDate = CType(_issuedChequesDatatable.Rows(i).Item(A.i.hh(30972)), String)
                                     End If
 
                                     Dim j As Integer = EntitiesToUpdate.Add(entity)
@@ -394,7 +394,7 @@ Partial Public Class optIssuedCheques
 
                         If result Then
                             'inform
-                            Dim mr As DialogResult = DevExpress.XtraEditors.XtraMessageBox.Show(A.i.hh(147372), A.i.hh(14553), MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
+                            DevExpress.XtraEditors.XtraMessageBox.Show(A.i.hh(147372), A.i.hh(14553), MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
                         End If
 
                         ' Only deletions and updates are collected above, and rows in other
@@ -403,14 +403,14 @@ Partial Public Class optIssuedCheques
                         ' EntitiesToDelete.
                         IssuedCheques.BatchEdit(EntitiesToSave, EntitiesToDelete, EntitiesToUpdate, A.k.UserId, A.l.Connection.ConnectionString)
 
-                        Dim m As DialogResult = DevExpress.XtraEditors.XtraMessageBox.Show(A.i.hh(105926), A.i.hh(51755), MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
+                        DevExpress.XtraEditors.XtraMessageBox.Show(A.i.hh(105926), A.i.hh(51755), MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
 
                         ' This is reached only if BatchEdit returned without throwing. On an
                         ' exception the error is shown, ChangesDone stays set, and closing
                         ' is cancelled so the pending edits stay in the grid.
                         ChangesDone = False
                     Catch ex As Exception
-                        Dim mr As DialogResult = DevExpress.XtraEditors.XtraMessageBox.Show(String.Format(A.i.hh(1811), A.i.hh(1922), ex.Message), A.i.hh(1927), MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+                        DevExpress.XtraEditors.XtraMessageBox.Show(String.Format(A.i.hh(1811), A.i.hh(1922), ex.Message), A.i.hh(1927), MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
                         e.Cancel = True
                     End Try
 
