@@ -578,23 +578,13 @@ Partial Class rptHazinehSahmeVahedha
 End Class
 
 ''' <summary>
-''' The bills: the formulas of the groups (gf), the dues tables the bills read, the loading flag
-''' under the name the form's Load gives it, and the settings its options store, which are the
-''' ones its Load reads back (the hidden keys).
+''' The bills: the formulas of the groups, the dues tables the bills read, and the settings its
+''' options store, which are the ones its Load reads back (the hidden keys).
 ''' </summary>
 Partial Public Class optGhabzCharge
-    Private gf(,) As Object
+    Private groupFormulas(,) As Object
     Private oDtDuesPivot As DataTable
     Private oDtSumOfPrevDues As DataTable
-
-    Private Property LoadingSettings As Boolean
-        Get
-            Return bsi
-        End Get
-        Set(ByVal value As Boolean)
-            bsi = value
-        End Set
-    End Property
 End Class
 
 Partial Friend NotInheritable Class static_data_ids

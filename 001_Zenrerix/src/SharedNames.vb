@@ -880,14 +880,6 @@ Partial Class optDueAdd
     End Class
 End Class
 
-Partial Class optGhabzCharge
-    Private ReadOnly Property conn As Integer
-        Get
-            Return A.k.UserId
-        End Get
-    End Property
-End Class
-
 Partial Class optPrePayments
     Private NotInheritable Class CurrentUser
         Public Shared ReadOnly Property UserID As Integer

@@ -11,12 +11,12 @@ Partial Public Class optGhabzCharge
 
     ''' <summary>
     ''' Builds the charge bills for the rows selected in either the unit grid or the person grid,
-    ''' chosen by cmbDueFor. When e is empty, every bill goes into one dataset and the report is
-    ''' previewed at the end. When e is a folder path, each bill is exported to that folder as its
-    ''' own PDF and the folder is opened afterwards. A bill is the set of rows in the dataset tables
+    ''' chosen by cmbDueFor. When pdfFolder is empty, every bill goes into one dataset and the
+    ''' report is previewed at the end. When pdfFolder is a folder path, each bill is exported to
+    ''' that folder as its own PDF and the folder is opened afterwards. A bill is the set of rows in the dataset tables
     ''' that share one GhabzNO value, so every table filled for a bill must use the same key.
     ''' </summary>
-    Private Sub bsp(Optional ByVal e As String = "")
+    Private Sub PrintBills(Optional ByVal pdfFolder As String = "")
         Using o As New DevExpress.Utils.WaitDialogForm("در حال آماده سازی صورتحساب ها...", "لطفا صبر کنید")
             Dim oRow As DataRow
             Dim rowIndexes() As Integer
@@ -219,18 +219,18 @@ Partial Public Class optGhabzCharge
             Catch ex As Exception
             End Try
             ' تعیین گروه های هزینه برای استفاده در فرمول محاسبه شارژ
-            '    gf = group formula
+            '    groupFormulas = group formula
             If GroupSelector1.EditValue < 1 Then
                 Dim elist As List(Of Zenrerix.Core.Access.Group) = Zenrerix.Core.Access.Groups.GetGroups(Method.Connection.ConnectionString, 0)
-                ReDim gf(elist.Count - 1, 1)
+                ReDim groupFormulas(elist.Count - 1, 1)
                 For i As Integer = 0 To elist.Count - 1
-                    gf(i, 0) = elist(i).Id
-                    gf(i, 1) = Zenrerix.Core.Access.MonthlyChargeFormula.GetFormulaAsText(Zenrerix.Core.Access.MonthlyChargeFormula.GetFormula(elist(i).Id, Method.Connection.ConnectionString))
+                    groupFormulas(i, 0) = elist(i).Id
+                    groupFormulas(i, 1) = Zenrerix.Core.Access.MonthlyChargeFormula.GetFormulaAsText(Zenrerix.Core.Access.MonthlyChargeFormula.GetFormula(elist(i).Id, Method.Connection.ConnectionString))
                 Next
             Else
-                ReDim gf(0, 1)
-                gf(0, 0) = GroupSelector1.EditValue
-                gf(0, 1) = Zenrerix.Core.Access.MonthlyChargeFormula.GetFormulaAsText(Zenrerix.Core.Access.MonthlyChargeFormula.GetFormula(GroupSelector1.EditValue, Method.Connection.ConnectionString))
+                ReDim groupFormulas(0, 1)
+                groupFormulas(0, 0) = GroupSelector1.EditValue
+                groupFormulas(0, 1) = Zenrerix.Core.Access.MonthlyChargeFormula.GetFormulaAsText(Zenrerix.Core.Access.MonthlyChargeFormula.GetFormula(GroupSelector1.EditValue, Method.Connection.ConnectionString))
             End If
             Dim showOwnerDueForTenant As Boolean = False
             If lciShowOwnerDuesForTenant.Enabled = True Then
@@ -708,12 +708,12 @@ Partial Public Class optGhabzCharge
                     If tsPrintChargeCalcKind.IsOn Then
                         oRow = oDs.Tables("GhabzChargeFormulaDT").NewRow
                         oRow("GhabzNO") = ghbzNo
-                        ' gf has two columns, so its Length is twice its row count. With 3 groups,
-                        ' Length is 6 and the loop runs from 0 to 2. If several rows match, the
+                        ' groupFormulas has two columns, so its Length is twice its row count. With
+                        ' 3 groups, Length is 6 and the loop runs from 0 to 2. If several rows match, the
                         ' last one wins. If none matches, GroupFormula stays unset.
-                        For fmlc As Integer = 0 To gf.Length / 2 - 1
-                            If gf(fmlc, 0) = GridView2.GetRowCellValue(rowIndexes(i), "GroupId") Then
-                                oRow("GroupFormula") = gf(fmlc, 1)
+                        For formulaIndex As Integer = 0 To groupFormulas.Length / 2 - 1
+                            If groupFormulas(formulaIndex, 0) = GridView2.GetRowCellValue(rowIndexes(i), "GroupId") Then
+                                oRow("GroupFormula") = groupFormulas(formulaIndex, 1)
                             End If
                         Next
                         oRow("CostCalcTitle") = GridView2.GetRowCellDisplayText(rowIndexes(i), "CostCalcTitle")
@@ -1065,7 +1065,7 @@ Partial Public Class optGhabzCharge
                         End If
                     End If
                     ' ذخیره قبض هر واحد در یک فایل جداگانه
-                    If e <> "" Then
+                    If pdfFolder <> "" Then
                         Dim useAlternateReportFormat As String = Method.SettingValueWithDefault("GhabzChargeTelveNo", "fastprintingtype")
                         If useAlternateReportFormat = "0" Then
                             oReport = CType(XtraReport.FromFile(Method.SettingValueWithDefault("fastprinttemplate", ""), True), Zenrerix.Reports.GhabzCharge)
@@ -1077,9 +1077,9 @@ Partial Public Class optGhabzCharge
                             ' The file name matches the unit label on the bill: UnitNumber alone
                             ' with one group, otherwise the CostCalcTitle text followed by
                             ' UnitNumber.
-                            oReport.ExportToPdf(e & "\" & GridView2.GetRowCellValue(rowIndexes(i), "UnitNumber") & ".pdf")
+                            oReport.ExportToPdf(pdfFolder & "\" & GridView2.GetRowCellValue(rowIndexes(i), "UnitNumber") & ".pdf")
                         Else
-                            oReport.ExportToPdf(e & "\" & String.Format("{0} {1}", GridView2.GetRowCellDisplayText(rowIndexes(i), "CostCalcTitle"), GridView2.GetRowCellValue(rowIndexes(i), "UnitNumber")) & ".pdf")
+                            oReport.ExportToPdf(pdfFolder & "\" & String.Format("{0} {1}", GridView2.GetRowCellDisplayText(rowIndexes(i), "CostCalcTitle"), GridView2.GetRowCellValue(rowIndexes(i), "UnitNumber")) & ".pdf")
                         End If
                         ' Each bill gets a new dataset so that each PDF holds only that bill.
                         ' Without this, every file would also contain all the earlier bills.
@@ -1327,15 +1327,15 @@ Partial Public Class optGhabzCharge
                             End If
                         Next
 
-                        For cll As Integer = 0 To addingTitles.Count - 1 Step 2
+                        For titleIndex As Integer = 0 To addingTitles.Count - 1 Step 2
                             oRow = oDs.Tables("GhabzChargeFormulaDT").NewRow
                             oRow("GhabzNO") = personId
-                            For fmlc As Integer = 0 To gf.Length / 2 - 1
-                                If gf(fmlc, 0) = addingTitles(cll) Then
-                                    oRow("GroupFormula") = gf(fmlc, 1)
+                            For formulaIndex As Integer = 0 To groupFormulas.Length / 2 - 1
+                                If groupFormulas(formulaIndex, 0) = addingTitles(titleIndex) Then
+                                    oRow("GroupFormula") = groupFormulas(formulaIndex, 1)
                                 End If
                             Next
-                            oRow("CostCalcTitle") = addingTitles(cll + 1)
+                            oRow("CostCalcTitle") = addingTitles(titleIndex + 1)
                             oDs.Tables("GhabzChargeFormulaDT").Rows.Add(oRow)
                         Next
                     End If
@@ -1569,7 +1569,7 @@ Partial Public Class optGhabzCharge
                         Next
                     End If
                     ' ذخیره قبض هر شخص در یک فایل جداگانه
-                    If e <> "" Then
+                    If pdfFolder <> "" Then
                         If Method.SettingValueWithDefault("GhabzChargeTelveNo", "fastprintingtype") = "0" Then
                             oReport = CType(XtraReport.FromFile(Method.SettingValueWithDefault("fastprinttemplate", ""), True), Zenrerix.Reports.GhabzCharge)
                         Else
@@ -1578,7 +1578,7 @@ Partial Public Class optGhabzCharge
                         oReport.DataSource = oDs
                         ' File names start with the person id, so two persons with the same name
                         ' still get separate files.
-                        oReport.ExportToPdf(e & "\" & String.Format("{0} {1}", personId, GridView1.GetRowCellDisplayText(rowIndexes(i), "PersonFullName")) & ".pdf")
+                        oReport.ExportToPdf(pdfFolder & "\" & String.Format("{0} {1}", personId, GridView1.GetRowCellDisplayText(rowIndexes(i), "PersonFullName")) & ".pdf")
                         ' Each person gets a new dataset so that each PDF holds only that person's
                         ' bill.
                         oDs = New Zenrerix.Reports.GhabzChargeDataSet
@@ -1589,7 +1589,7 @@ Partial Public Class optGhabzCharge
             ' Using block disposes of it afterwards.
             o.Hide()
             ' In preview mode, oDs holds every bill and all of them go into one report.
-            If e = "" Then
+            If pdfFolder = "" Then
                 Dim useAlternateReportFormat As String = Method.SettingValueWithDefault("GhabzChargeTelveNo", "fastprintingtype")
                 If useAlternateReportFormat = "0" Then
                     oReport = CType(XtraReport.FromFile(Method.SettingValueWithDefault("fastprinttemplate", ""), True), Zenrerix.Reports.GhabzCharge)
@@ -1602,7 +1602,7 @@ Partial Public Class optGhabzCharge
                 pt.ShowPreviewDialog()
             Else
                 ' Starting a folder path opens it in the Windows shell, showing the exported PDFs.
-                Dim PDFProcess As System.Diagnostics.Process = System.Diagnostics.Process.Start(e)
+                Dim PDFProcess As System.Diagnostics.Process = System.Diagnostics.Process.Start(pdfFolder)
             End If
         End Using
     End Sub

@@ -1,5 +1,5 @@
 Partial Public Class optGhabzCharge
-    Private bsi As Boolean = True
+    Private LoadingSettings As Boolean = True
 
     Public Sub New()
         InitializeComponent()

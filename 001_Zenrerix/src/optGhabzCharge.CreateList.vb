@@ -2,11 +2,11 @@ Imports DevExpress.Utils
 Partial Public Class optGhabzCharge
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Private bsk As DataTable
-    Private bsl As DataTable
-    Private bsm As DataTable
+    Private oDtParties As DataTable
+    Private oDtMonthDues As DataTable
+    Private oDtPartyDues As DataTable
 
-    Private Sub buf(e As Object, o As System.EventArgs) Handles btnCreateList.Click
+    Private Sub btnCreateList_Click(sender As Object, e As System.EventArgs) Handles btnCreateList.Click
         ' The wait dialog is hidden at the end of this handler, after the per-unit or per-person
         ' branch has filled the grid or an error has stopped it.
         Dim wdf As New WaitDialogForm("لطفا صبر کنید...", "در حال انجام محاسبات")
@@ -26,52 +26,53 @@ Partial Public Class optGhabzCharge
         If GroupSelector1.GetGroupsCount > 1 Then GroupID = GroupSelector1.EditValue
 
         ' Index 0 builds one row per unit and indexes 1 to 4 build one row per person. For any
-        ' other index, bsk keeps the table from the previous run.
+        ' other index, oDtParties keeps the table from the previous run.
         Select Case cmbDueFor.SelectedIndex
             Case 0
-                bsk = Core.Access.PersonUnit.GetUnitsWithItsPersons(Not chkShowFormerlyPersonsDues.Checked, Globals.Connection.ConnectionString, GroupID, 0)
+                oDtParties = Core.Access.PersonUnit.GetUnitsWithItsPersons(Not chkShowFormerlyPersonsDues.Checked, Globals.Connection.ConnectionString, GroupID, 0)
             Case 1
-                bsk = Core.Access.PersonUnit.GetPersonsWithUnits(False, , Globals.Connection.ConnectionString, 0, 0, GroupID, False, Core.PersonType.OnlyProprietor, tsWithEmptyUnits.IsOn, Core.PersonType.OnlyProprietor, False, False, 0, True)
+                oDtParties = Core.Access.PersonUnit.GetPersonsWithUnits(False, , Globals.Connection.ConnectionString, 0, 0, GroupID, False, Core.PersonType.OnlyProprietor, tsWithEmptyUnits.IsOn, Core.PersonType.OnlyProprietor, False, False, 0, True)
             Case 2
-                bsk = Core.Access.PersonUnit.GetPersonsWithUnits(True, , Globals.Connection.ConnectionString, 0, 0, GroupID, True, Core.PersonType.OnlyTenant, tsWithEmptyUnits.IsOn, Core.PersonType.OnlyProprietor, True, False, 0, False)
+                oDtParties = Core.Access.PersonUnit.GetPersonsWithUnits(True, , Globals.Connection.ConnectionString, 0, 0, GroupID, True, Core.PersonType.OnlyTenant, tsWithEmptyUnits.IsOn, Core.PersonType.OnlyProprietor, True, False, 0, False)
             Case 3
-                bsk = Core.Access.PersonUnit.GetPersonsWithUnits(True, , Globals.Connection.ConnectionString, 0, 0, GroupID, True, Core.PersonType.OnlyOwnerDefacto, tsWithEmptyUnits.IsOn, Core.PersonType.OnlyProprietor, True, False, 0, False)
+                oDtParties = Core.Access.PersonUnit.GetPersonsWithUnits(True, , Globals.Connection.ConnectionString, 0, 0, GroupID, True, Core.PersonType.OnlyOwnerDefacto, tsWithEmptyUnits.IsOn, Core.PersonType.OnlyProprietor, True, False, 0, False)
             Case 4
-                bsk = Core.Access.PersonUnit.GetPersonsWithUnits(True, , Globals.Connection.ConnectionString, 0, 0, GroupID, True, Core.PersonType.OnlyTenantDefacto, tsWithEmptyUnits.IsOn, Core.PersonType.OnlyProprietor, True, False, 0, False)
+                oDtParties = Core.Access.PersonUnit.GetPersonsWithUnits(True, , Globals.Connection.ConnectionString, 0, 0, GroupID, True, Core.PersonType.OnlyTenantDefacto, tsWithEmptyUnits.IsOn, Core.PersonType.OnlyProprietor, True, False, 0, False)
         End Select
 
         Dim DebitBalance As Double = 0, CreditBalance As Double = 0
 
         Dim DrDues, DrRealDues As DataRow
-        Dim bsi, bso, DF As DataTable
+        Dim UnitParties, UnitPartiesCopy, DF As DataTable
 
         Dim MonthlyChargeDueItemTypeID As Integer = Convert.ToInt32(Globals.GetScalar("SELECT MONTHLY_CHARGE_DUE_ITEM FROM GENERAL_SETTINGs", 0))
         Dim dt As New List(Of Integer)
         dt.Add(MonthlyChargeDueItemTypeID)
 
-        ' bsl holds every due of the chosen month. It is later narrowed per party with a
+        ' oDtMonthDues holds every due of the chosen month. It is later narrowed per party with a
         ' RowFilter.
-        bsl = Core.Access.Dues.GetDuesAsDataTable(Core.Access.Dues.GetDuesFilter(0, New List(Of Integer), 0, "", DueFilter, New List(Of Integer), New List(Of Integer), False, "", "", 0, 0), "", , Globals.Connection.ConnectionString, False, True, False, Core.GroupByType.None, False, False, False, cmbDueFor.SelectedIndex <> 0, Core.PayStatus.All, "", "", Core.ChequeStatus.All, 0, False)
-        ' bso1 holds only dues of the monthly charge item (the single ID in dt). It feeds the
-        ' UnitCharge column per unit.
-        Dim bso1 As DataTable = Core.Access.Dues.GetDuesAsDataTable(Core.Access.Dues.GetDuesFilter(0, New List(Of Integer), 0, DueRegisterDateFilter, DueRegisterDateFilter, New List(Of Integer), dt, False, "", "", GroupSelector1.EditValue, 0), "", , Globals.Connection.ConnectionString, True, True, False, Core.GroupByType.None, True, False, False, True, Core.PayStatus.None, "", "", Core.ChequeStatus.All, 0, False)
+        oDtMonthDues = Core.Access.Dues.GetDuesAsDataTable(Core.Access.Dues.GetDuesFilter(0, New List(Of Integer), 0, "", DueFilter, New List(Of Integer), New List(Of Integer), False, "", "", 0, 0), "", , Globals.Connection.ConnectionString, False, True, False, Core.GroupByType.None, False, False, False, cmbDueFor.SelectedIndex <> 0, Core.PayStatus.All, "", "", Core.ChequeStatus.All, 0, False)
+        ' MonthlyChargeDues holds only dues of the monthly charge item (the single ID in dt). It
+        ' feeds the UnitCharge column per unit.
+        Dim MonthlyChargeDues As DataTable = Core.Access.Dues.GetDuesAsDataTable(Core.Access.Dues.GetDuesFilter(0, New List(Of Integer), 0, DueRegisterDateFilter, DueRegisterDateFilter, New List(Of Integer), dt, False, "", "", GroupSelector1.EditValue, 0), "", , Globals.Connection.ConnectionString, True, True, False, Core.GroupByType.None, True, False, False, True, Core.PayStatus.None, "", "", Core.ChequeStatus.All, 0, False)
 
         ' This loads locked credits for all units once. Each row then sums its own unit's share
         ' with Compute.
-        Dim bspayment As DataTable = Core.Access.CreditLockUnlock.GetLockedCredits(0, Globals.Connection.ConnectionString, "", "")
+        Dim LockedCredits As DataTable = Core.Access.CreditLockUnlock.GetLockedCredits(0, Globals.Connection.ConnectionString, "", "")
         Dim LockedCreditAmount As Object
 
         If (cmbDueFor.SelectedIndex = 0) Then
             Dim ES As Core.EmptyStatus
             If (tsWithEmptyUnits.IsOn) Then ES = Core.EmptyStatus.OnlyEmpty Else ES = Core.EmptyStatus.OnlyFilled
-            Dim bsUnits As DataTable = Core.Access.Units.GetUnitsAsDataTable(GroupSelector1.EditValue, Globals.Connection.ConnectionString, True, ES)
-            For Each u As DataRow In bsUnits.Rows
+            Dim UnitsTable As DataTable = Core.Access.Units.GetUnitsAsDataTable(GroupSelector1.EditValue, Globals.Connection.ConnectionString, True, ES)
+            For Each u As DataRow In UnitsTable.Rows
                 ' Setting RowFilter changes the shared DefaultView. ToTable copies the filtered
-                ' rows, so bsi and bso remain valid after the filter moves to the next unit.
-                bsk.DefaultView.RowFilter = String.Format("unit_ID={0}", u("unit_ID"))
-                bsi = bsk.DefaultView.ToTable()
-                bsk.DefaultView.RowFilter = String.Format("unit_ID={0}", u("unit_ID"))
-                bso = bsk.DefaultView.ToTable()
+                ' rows, so UnitParties and UnitPartiesCopy remain valid after the filter moves to the
+                ' next unit.
+                oDtParties.DefaultView.RowFilter = String.Format("unit_ID={0}", u("unit_ID"))
+                UnitParties = oDtParties.DefaultView.ToTable()
+                oDtParties.DefaultView.RowFilter = String.Format("unit_ID={0}", u("unit_ID"))
+                UnitPartiesCopy = oDtParties.DefaultView.ToTable()
 
                 DrDues = DataSet1.Tables(0).NewRow
 
@@ -102,8 +103,8 @@ Partial Public Class optGhabzCharge
                     ' UnitCharge adds up the salary column of the unit's charge rows. UnitTypeName
                     ' lists their unit_ID values separated by vbCr. Any exception here is
                     ' swallowed, and the unit row is still added with what was written so far.
-                    bso1.DefaultView.RowFilter = "unit_id=" & u("unit_ID")
-                    DF = bso1.DefaultView.ToTable
+                    MonthlyChargeDues.DefaultView.RowFilter = "unit_id=" & u("unit_ID")
+                    DF = MonthlyChargeDues.DefaultView.ToTable
                     If DF.Rows.Count > 0 Then
                         For w As Integer = 0 To DF.Rows.Count - 1
                             AreaAmount += DF.Rows(w)("amount")
@@ -121,7 +122,7 @@ Partial Public Class optGhabzCharge
                 Catch ex As Exception
                 End Try
 
-                For Each d As DataRow In bsi.Rows
+                For Each d As DataRow In UnitParties.Rows
                     ' Totals are reset for each person so one occupant's dues are not counted
                     ' against the next.
                     DebitBalance = 0
@@ -129,10 +130,10 @@ Partial Public Class optGhabzCharge
 
                     ChargeAmount = 0
 
-                    bsl.DefaultView.RowFilter = "Party_ID=" & d(Consts.PartyID) & " and Unit_ID=" & d(Consts.UnitID)
-                    bsm = bsl.DefaultView.ToTable()
+                    oDtMonthDues.DefaultView.RowFilter = "Party_ID=" & d(Consts.PartyID) & " and Unit_ID=" & d(Consts.UnitID)
+                    oDtPartyDues = oDtMonthDues.DefaultView.ToTable()
 
-                    For Each dx As DataRow In bsm.Rows
+                    For Each dx As DataRow In oDtPartyDues.Rows
                         ' Normal dues from the monthly charge register date go to ChargeAmount
                         ' rather than DebitBalance. Because this is an assignment, only the last
                         ' matching due is kept.
@@ -161,17 +162,17 @@ Partial Public Class optGhabzCharge
                             DrDues("PropCredit") = CreditBalance
                             ' Compute returns DBNull when no locked credit matches the unit. That
                             ' case is stored as 0.
-                            LockedCreditAmount = bspayment.Compute("sum(total_amount)", "unitid=" & d(Consts.UnitID))
+                            LockedCreditAmount = LockedCredits.Compute("sum(total_amount)", "unitid=" & d(Consts.UnitID))
                             If IsDBNull(LockedCreditAmount) Then
                                 DrDues("PropLockedCredit") = 0
                             Else
                                 DrDues("PropLockedCredit") = Convert.ToDouble(LockedCreditAmount)
                             End If
 
-                            ' The bso row count decides which branch sets PropKarmozd. A count of
-                            ' 1 means the proprietor branch sets it, and a count of 2 means the
-                            ' other branch does. An empty unit gets 0.
-                            If bso.Rows.Count = 1 Then
+                            ' The UnitPartiesCopy row count decides which branch sets PropKarmozd. A
+                            ' count of 1 means the proprietor branch sets it, and a count of 2 means
+                            ' the other branch does. An empty unit gets 0.
+                            If UnitPartiesCopy.Rows.Count = 1 Then
                                 If u("empty") = True Then
                                     DrDues("PropKarmozd") = 0
                                 Else
@@ -207,14 +208,14 @@ Partial Public Class optGhabzCharge
                             DrDues("PropDebit") = DebitBalance
                             DrDues("PropCredit") = CreditBalance
 
-                            LockedCreditAmount = bspayment.Compute("sum(total_amount)", "unitid=" & d(Consts.UnitID))
+                            LockedCreditAmount = LockedCredits.Compute("sum(total_amount)", "unitid=" & d(Consts.UnitID))
                             If IsDBNull(LockedCreditAmount) Then
                                 DrDues("RealPropLockedCredit") = 0
                             Else
                                 DrDues("RealPropLockedCredit") = Convert.ToDouble(LockedCreditAmount)
                             End If
 
-                            If bso.Rows.Count = 2 Then
+                            If UnitPartiesCopy.Rows.Count = 2 Then
                                 If u("empty") = True Then
                                     DrDues("PropKarmozd") = 0
                                 Else
@@ -255,16 +256,16 @@ Partial Public Class optGhabzCharge
                 If tsShowTenantDuesForOwner.IsOn Then bOwnerShowTenantDues = True
             End If
 
-            For Each d As DataRow In bsk.Rows
+            For Each d As DataRow In oDtParties.Rows
                 DebitBalance = 0
                 CreditBalance = 0
 
                 ' In person mode there is no separate charge amount. Every Normal due of the month
                 ' counts as debit.
-                bsl.DefaultView.RowFilter = "Party_ID=" & d("unit_ID")
-                bsm = bsl.DefaultView.ToTable()
+                oDtMonthDues.DefaultView.RowFilter = "Party_ID=" & d("unit_ID")
+                oDtPartyDues = oDtMonthDues.DefaultView.ToTable()
 
-                For Each dx As DataRow In bsm.Rows
+                For Each dx As DataRow In oDtPartyDues.Rows
                     If dx("due_type_id") = Core.BaseDuesType.Normal Then
                         DebitBalance = DebitBalance + dx("amount")
                     Else
@@ -284,7 +285,7 @@ Partial Public Class optGhabzCharge
                 ' This value is overwritten just below by the unit's locked credit sum.
                 DrRealDues("PropLockedCredit") = d("paymentganbeh")
 
-                LockedCreditAmount = bspayment.Compute("sum(total_amount)", "unitid=" & d("unit_ID"))
+                LockedCreditAmount = LockedCredits.Compute("sum(total_amount)", "unitid=" & d("unit_ID"))
                 If IsDBNull(LockedCreditAmount) Then
                     DrRealDues("PropLockedCredit") = 0
                 Else

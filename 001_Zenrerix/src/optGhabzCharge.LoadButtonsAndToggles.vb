@@ -49,11 +49,11 @@ Partial Public Class optGhabzCharge
     ''' </summary>
     Private Sub btnPrint_Click(sender As Object, e As EventArgs) Handles btnPrint.Click
         If (cmbDueFor.SelectedIndex > 0 And GridView1.SelectedRowsCount = 0) Then
-            Dim resultd As DialogResult = XtraMessageBox.Show(Configuration.i.hh(49187), Configuration.i.hh(32396), MessageBoxButtons.OK, MessageBoxIcon.Asterisk, MessageBoxDefaultButton.Button1)
+            XtraMessageBox.Show(Configuration.i.hh(49187), Configuration.i.hh(32396), MessageBoxButtons.OK, MessageBoxIcon.Asterisk, MessageBoxDefaultButton.Button1)
             Exit Sub
         End If
         If (cmbDueFor.SelectedIndex = 0 And GridView2.SelectedRowsCount = 0) Then
-            Dim resultd As DialogResult = XtraMessageBox.Show(Configuration.i.hh(49244), Configuration.i.hh(32396), MessageBoxButtons.OK, MessageBoxIcon.Asterisk, MessageBoxDefaultButton.Button1)
+            XtraMessageBox.Show(Configuration.i.hh(49244), Configuration.i.hh(32396), MessageBoxButtons.OK, MessageBoxIcon.Asterisk, MessageBoxDefaultButton.Button1)
             Exit Sub
         End If
         ' The custom title is written only while its checkbox is on. LastReadSettings is then reloaded from the
@@ -62,7 +62,7 @@ Partial Public Class optGhabzCharge
           Settings.SetSettingValue(Configuration.i.hh(49303), Me.txtCustomTitle.Text, Configuration.k.UserId, Configuration.l.Connection.ConnectionString)
           Configuration.l.LastReadSettings = Settings.GetAllSettingValues(Configuration.l.Connection.ConnectionString)
         End If
-        bsp("")
+        PrintBills("")
     End Sub
 
     ''' <summary>
@@ -175,21 +175,21 @@ Partial Public Class optGhabzCharge
         Dim lastinsertedchargeforyearmonthquery As String = Dues.GetLastInsertedMonthlyCharge(Configuration.l.Connection.ConnectionString)
         If lastinsertedchargeforyearmonthquery = "" Then
             If str = Configuration.i.hh(14471) Then
-                Dim hcoSh As New Globalization.HijriCalendar
-                txtYear.Text = hcoSh.GetYear(Date.Today)
-                cmbMonth.SelectedIndex = hcoSh.GetMonth(Date.Today) - 1
+                Dim hijriCalendar As New Globalization.HijriCalendar
+                txtYear.Text = hijriCalendar.GetYear(Date.Today)
+                cmbMonth.SelectedIndex = hijriCalendar.GetMonth(Date.Today) - 1
             Else
-                Dim rdt As DateTime = Today
+                Dim todayDate As DateTime = Today
                 ' The Persian date text is turned into Latin digits before parsing. The year is
                 ' taken as its first four characters.
-                txtYear.Text = Persia.PersianWord.ConvertToLatinNumber(Persia.Calendar.ConvertToPersian(rdt).ToString(Configuration.i.hh(51451)).Substring(0, 4))
+                txtYear.Text = Persia.PersianWord.ConvertToLatinNumber(Persia.Calendar.ConvertToPersian(todayDate).ToString(Configuration.i.hh(51451)).Substring(0, 4))
 
                 ' The month is the text between the first and last hh(47002) separators. With
-                ' separators at positions 4 and 7 (lomf = 4, lom = 7), this reads Substring(5, 2),
-                ' and month 7 becomes index 6.
-                Dim lom As Integer = Persia.Calendar.ConvertToPersian(rdt).ToString(Configuration.i.hh(51451)).LastIndexOf(Configuration.i.hh(47002))
-                Dim lomf As Integer = Persia.Calendar.ConvertToPersian(rdt).ToString(Configuration.i.hh(51451)).IndexOf(Configuration.i.hh(47002))
-                cmbMonth.SelectedIndex = CDbl(Persia.PersianWord.ConvertToLatinNumber(Persia.Calendar.ConvertToPersian(rdt).ToString(Configuration.i.hh(51451)).Substring(lomf + 1, lom - lomf - 1))) - 1
+                ' separators at positions 4 and 7 (firstSeparator = 4, lastSeparator = 7), this
+                ' reads Substring(5, 2), and month 7 becomes index 6.
+                Dim lastSeparator As Integer = Persia.Calendar.ConvertToPersian(todayDate).ToString(Configuration.i.hh(51451)).LastIndexOf(Configuration.i.hh(47002))
+                Dim firstSeparator As Integer = Persia.Calendar.ConvertToPersian(todayDate).ToString(Configuration.i.hh(51451)).IndexOf(Configuration.i.hh(47002))
+                cmbMonth.SelectedIndex = CDbl(Persia.PersianWord.ConvertToLatinNumber(Persia.Calendar.ConvertToPersian(todayDate).ToString(Configuration.i.hh(51451)).Substring(firstSeparator + 1, lastSeparator - firstSeparator - 1))) - 1
             End If
         Else
             ' The stored value must have a four-digit year in characters 0-3 and a two-digit month
@@ -210,9 +210,9 @@ Partial Public Class optGhabzCharge
             Me.cmbDueFor.SelectedIndex = 1
             Me.btnCreateList.PerformClick()
             Me.btnDeselectAll.PerformClick()
-            Dim lolp As Integer
-            For lolp = 0 To GridView1.RowCount - 1
-                If GridView1.GetRowCellValue(lolp, Configuration.i.hh(187)) = preselectedperson Then Me.GridView1.SelectRow(lolp)
+            Dim rowHandle As Integer
+            For rowHandle = 0 To GridView1.RowCount - 1
+                If GridView1.GetRowCellValue(rowHandle, Configuration.i.hh(187)) = preselectedperson Then Me.GridView1.SelectRow(rowHandle)
             Next
             Me.btnPrint.PerformClick()
         End If
@@ -224,8 +224,8 @@ Partial Public Class optGhabzCharge
         Me.cmbDueFor.SelectedIndex = 0
         Me.btnCreateList.PerformClick()
         Me.btnDeselectAll.PerformClick()
-        For lolp As Integer = 0 To GridView2.RowCount - 1
-            If GridView2.GetRowCellValue(lolp, Configuration.i.hh(4932)) = preselectedunit Then Me.GridView2.SelectRow(lolp)
+        For rowHandle As Integer = 0 To GridView2.RowCount - 1
+            If GridView2.GetRowCellValue(rowHandle, Configuration.i.hh(4932)) = preselectedunit Then Me.GridView2.SelectRow(rowHandle)
         Next
         Me.btnPrint.PerformClick()
 
@@ -254,26 +254,26 @@ Partial Public Class optGhabzCharge
     ''' </summary>
     Private Sub btnSelectAllPersonsWithDebit_Click(sender As Object, e As EventArgs) Handles btnSelectAllPersonsWithDebit.Click
         Me.btnDeselectAll.PerformClick()
-        Dim lop As Integer
+        Dim rowHandle As Integer
 
         If cmbDueFor.SelectedIndex = 0 Then
             ' A unit is selected when hh(40652) is above zero. Otherwise hh(40695) is checked, but
             ' only after a DBNull test, because that column may be empty.
-            For lop = 0 To GridView2.RowCount - 1
-                If GridView2.GetRowCellValue(lop, Configuration.i.hh(40652)) > 0 Then
-                    GridView2.SelectRow(lop)
+            For rowHandle = 0 To GridView2.RowCount - 1
+                If GridView2.GetRowCellValue(rowHandle, Configuration.i.hh(40652)) > 0 Then
+                    GridView2.SelectRow(rowHandle)
                 Else
-                    If Not IsDBNull(GridView2.GetRowCellValue(lop, Configuration.i.hh(40695))) Then
-                        If GridView2.GetRowCellValue(lop, Configuration.i.hh(40695)) > 0 Then
-                            GridView2.SelectRow(lop)
+                    If Not IsDBNull(GridView2.GetRowCellValue(rowHandle, Configuration.i.hh(40695))) Then
+                        If GridView2.GetRowCellValue(rowHandle, Configuration.i.hh(40695)) > 0 Then
+                            GridView2.SelectRow(rowHandle)
                         End If
                     End If
                 End If
             Next
         Else
             ' For persons only hh(40303) is compared with zero.
-            For lop = 0 To GridView1.RowCount - 1
-                If GridView1.GetRowCellValue(lop, Configuration.i.hh(40303)) > 0 Then GridView1.SelectRow(lop)
+            For rowHandle = 0 To GridView1.RowCount - 1
+                If GridView1.GetRowCellValue(rowHandle, Configuration.i.hh(40303)) > 0 Then GridView1.SelectRow(rowHandle)
             Next
 
         End If
@@ -476,9 +476,9 @@ Partial Public Class optGhabzCharge
       Try
           Settings.SetSettingValue(Configuration.i.hh(47133), Me.MemoExEditComment.Text, Configuration.k.UserId, Configuration.l.Connection.ConnectionString)
           Configuration.l.LastReadSettings = Settings.GetAllSettingValues(Configuration.l.Connection.ConnectionString)
-        Dim u As DialogResult = XtraMessageBox.Show(Configuration.i.hh(51708), Configuration.i.hh(51755), MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
+        XtraMessageBox.Show(Configuration.i.hh(51708), Configuration.i.hh(51755), MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
       Catch ex As Exception
-        Dim uxe As DialogResult = XtraMessageBox.Show(String.Format(Configuration.i.hh(1811), Configuration.i.hh(1922), ex.Message), Configuration.i.hh(1927), MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+        XtraMessageBox.Show(String.Format(Configuration.i.hh(1811), Configuration.i.hh(1922), ex.Message), Configuration.i.hh(1927), MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
       End Try
     End If
   End Sub
@@ -505,9 +505,9 @@ Partial Public Class optGhabzCharge
         Settings.SetSettingValue(Configuration.i.hh(51112), Me.MemoExEditEkhtar.Text, Configuration.k.UserId, Configuration.l.Connection.ConnectionString)
         Settings.SetSettingValue(Configuration.i.hh(51149), CStr(Me.CalcEditEkhtar.EditValue), Configuration.k.UserId, Configuration.l.Connection.ConnectionString)
         Configuration.l.LastReadSettings = Settings.GetAllSettingValues(Configuration.l.Connection.ConnectionString)
-        Dim u As DialogResult = XtraMessageBox.Show(Configuration.i.hh(51766), Configuration.i.hh(51755), MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
+        XtraMessageBox.Show(Configuration.i.hh(51766), Configuration.i.hh(51755), MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
     Catch ex As Exception
-        Dim uxe As DialogResult = XtraMessageBox.Show(String.Format(Configuration.i.hh(1811), Configuration.i.hh(1922), ex.Message), Configuration.i.hh(1927), MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+        XtraMessageBox.Show(String.Format(Configuration.i.hh(1811), Configuration.i.hh(1922), ex.Message), Configuration.i.hh(1927), MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
     End Try
   End Sub
 

@@ -17,11 +17,12 @@ Partial Public Class optGhabzCharge
 
 
     ''' <summary>
-    ''' Layout enabling runs before the bsi check so the dependent items follow the checkbox even
-    ''' while settings writes are suppressed. Clearing the two checkboxes raises their own
-    ''' CheckedChanged handlers, which store No for those settings unless bsi is True.
+    ''' Layout enabling runs before the LoadingSettings check so the dependent items follow the
+    ''' checkbox even while settings writes are suppressed. Clearing the two checkboxes raises their
+    ''' own CheckedChanged handlers, which store No for those settings unless LoadingSettings is
+    ''' True.
     ''' </summary>
-    Private Sub chkSameCostsAsOne_CheckedChanged(ByVal e As Object, ByVal o As System.EventArgs) Handles chkSameCostsAsOne.CheckedChanged
+    Private Sub chkSameCostsAsOne_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkSameCostsAsOne.CheckedChanged
 
         lciGroupExpensesBy.Enabled = chkSameCostsAsOne.Checked
         lciPrintExpensePeriod.Enabled = Not chkSameCostsAsOne.Checked
@@ -33,100 +34,100 @@ Partial Public Class optGhabzCharge
 
         ' Writes are skipped here, but the enabled states and forced unchecks above have already
         ' been applied.
-        If bsi = True Then Exit Sub
+        If LoadingSettings = True Then Exit Sub
         If chkSameCostsAsOne.Checked Then
             Settings.SetSettingValue(static_data_ids.PrintExpensesSeperatly,
-                                     static_data_ids.YES_NO_Value_Code_Yes, conn, DBConnection.ConnectionString)
+                                     static_data_ids.YES_NO_Value_Code_Yes, A.k.UserId, DBConnection.ConnectionString)
         Else
             Settings.SetSettingValue(static_data_ids.PrintExpensesSeperatly,
-                                     static_data_ids.YES_NO_Value_Code_No, conn, DBConnection.ConnectionString)
+                                     static_data_ids.YES_NO_Value_Code_No, A.k.UserId, DBConnection.ConnectionString)
         End If
         ' conf is reloaded after each write so code that reads conf sees the value just stored.
         conf = Settings.GetAllSettingValues(DBConnection.ConnectionString)
 
     End Sub
 
-    Private Sub chkPrintCostFullName_CheckedChanged(ByVal e As Object, ByVal o As System.EventArgs) Handles chkPrintCostFullName.CheckedChanged
+    Private Sub chkPrintCostFullName_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkPrintCostFullName.CheckedChanged
 
-        If bsi = True Then Exit Sub
+        If LoadingSettings = True Then Exit Sub
 
         If chkPrintCostFullName.Checked Then
             Settings.SetSettingValue(static_data_ids.PrintCostFullName,
-                                     static_data_ids.YES_NO_Value_Code_Yes, conn, DBConnection.ConnectionString)
+                                     static_data_ids.YES_NO_Value_Code_Yes, A.k.UserId, DBConnection.ConnectionString)
         Else
             Settings.SetSettingValue(static_data_ids.PrintCostFullName,
-                                     static_data_ids.YES_NO_Value_Code_No, conn, DBConnection.ConnectionString)
+                                     static_data_ids.YES_NO_Value_Code_No, A.k.UserId, DBConnection.ConnectionString)
         End If
         conf = Settings.GetAllSettingValues(DBConnection.ConnectionString)
 
     End Sub
 
-    Private Sub cmbGroupExpensesBy_SelectedIndexChanged(ByVal e As Object, ByVal o As System.EventArgs) Handles cmbGroupExpensesBy.SelectedIndexChanged
+    Private Sub cmbGroupExpensesBy_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbGroupExpensesBy.SelectedIndexChanged
 
-        If bsi = True Then Exit Sub
+        If LoadingSettings = True Then Exit Sub
 
         ' The selected index is stored as text, so reordering or inserting combo items changes
         ' what stored values mean. An index of -1 is stored as "-1".
         Settings.SetSettingValue(static_data_ids.GroupExpensesOnPrintDiscountsBy,
-                                     CStr(cmbGroupExpensesBy.SelectedIndex), conn, DBConnection.ConnectionString)
+                                     CStr(cmbGroupExpensesBy.SelectedIndex), A.k.UserId, DBConnection.ConnectionString)
         conf = Settings.GetAllSettingValues(DBConnection.ConnectionString)
     End Sub
 
-    Private Sub chkPrintExpensePeriod_CheckedChanged(ByVal e As Object, ByVal o As System.EventArgs) Handles chkPrintExpensePeriod.CheckedChanged
+    Private Sub chkPrintExpensePeriod_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkPrintExpensePeriod.CheckedChanged
 
-        If bsi = True Then Exit Sub
+        If LoadingSettings = True Then Exit Sub
 
         If chkPrintExpensePeriod.Checked Then
             Settings.SetSettingValue(static_data_ids.PrintCostPeriodAndCreditStatus,
-                                     static_data_ids.YES_NO_Value_Code_Yes, conn, DBConnection.ConnectionString)
+                                     static_data_ids.YES_NO_Value_Code_Yes, A.k.UserId, DBConnection.ConnectionString)
         Else
             Settings.SetSettingValue(static_data_ids.PrintCostPeriodAndCreditStatus,
-                                     static_data_ids.YES_NO_Value_Code_No, conn, DBConnection.ConnectionString)
+                                     static_data_ids.YES_NO_Value_Code_No, A.k.UserId, DBConnection.ConnectionString)
         End If
         conf = Settings.GetAllSettingValues(DBConnection.ConnectionString)
 
     End Sub
 
-    Private Sub chkSeparatePersonsDues_CheckedChanged(ByVal e As Object, ByVal o As System.EventArgs) Handles chkSeparatePersonsDues.CheckedChanged
+    Private Sub chkSeparatePersonsDues_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkSeparatePersonsDues.CheckedChanged
 
-        If bsi = True Then Exit Sub
+        If LoadingSettings = True Then Exit Sub
 
         If chkSeparatePersonsDues.Checked Then
             Settings.SetSettingValue(static_data_ids.SeparatePersonsDuesFromExactCharge,
-                                     static_data_ids.YES_NO_Value_Code_Yes, conn, DBConnection.ConnectionString)
+                                     static_data_ids.YES_NO_Value_Code_Yes, A.k.UserId, DBConnection.ConnectionString)
         Else
             Settings.SetSettingValue(static_data_ids.SeparatePersonsDuesFromExactCharge,
-                                     static_data_ids.YES_NO_Value_Code_No, conn, DBConnection.ConnectionString)
+                                     static_data_ids.YES_NO_Value_Code_No, A.k.UserId, DBConnection.ConnectionString)
         End If
         conf = Settings.GetAllSettingValues(DBConnection.ConnectionString)
 
     End Sub
 
-    Private Sub chkDontPrintExpenseWhenIsZero_CheckedChanged(ByVal e As Object, ByVal o As System.EventArgs) Handles chkDontPrintExpenseWhenIsZero.CheckedChanged
+    Private Sub chkDontPrintExpenseWhenIsZero_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkDontPrintExpenseWhenIsZero.CheckedChanged
 
-        If bsi = True Then Exit Sub
+        If LoadingSettings = True Then Exit Sub
 
         If chkDontPrintExpenseWhenIsZero.Checked Then
             Settings.SetSettingValue(static_data_ids.DontPrintCostsWhenIsZero,
-                                     static_data_ids.YES_NO_Value_Code_Yes, conn, DBConnection.ConnectionString)
+                                     static_data_ids.YES_NO_Value_Code_Yes, A.k.UserId, DBConnection.ConnectionString)
         Else
             Settings.SetSettingValue(static_data_ids.DontPrintCostsWhenIsZero,
-                                     static_data_ids.YES_NO_Value_Code_No, conn, DBConnection.ConnectionString)
+                                     static_data_ids.YES_NO_Value_Code_No, A.k.UserId, DBConnection.ConnectionString)
         End If
         conf = Settings.GetAllSettingValues(DBConnection.ConnectionString)
 
     End Sub
 
-    Private Sub chkShowFormerlyPersonsDues_CheckedChanged(ByVal e As Object, ByVal o As System.EventArgs) Handles chkShowFormerlyPersonsDues.CheckedChanged
+    Private Sub chkShowFormerlyPersonsDues_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkShowFormerlyPersonsDues.CheckedChanged
 
-        If bsi = True Then Exit Sub
+        If LoadingSettings = True Then Exit Sub
 
         If chkShowFormerlyPersonsDues.Checked Then
             Settings.SetSettingValue(static_data_ids.ShowFormerlyPersonsDues,
-                                     static_data_ids.YES_NO_Value_Code_Yes, conn, DBConnection.ConnectionString)
+                                     static_data_ids.YES_NO_Value_Code_Yes, A.k.UserId, DBConnection.ConnectionString)
         Else
             Settings.SetSettingValue(static_data_ids.ShowFormerlyPersonsDues,
-                                     static_data_ids.YES_NO_Value_Code_No, conn, DBConnection.ConnectionString)
+                                     static_data_ids.YES_NO_Value_Code_No, A.k.UserId, DBConnection.ConnectionString)
         End If
         conf = Settings.GetAllSettingValues(DBConnection.ConnectionString)
 
@@ -134,18 +135,18 @@ Partial Public Class optGhabzCharge
     End Sub
 
     ''' <summary>
-    ''' The enabled state of the custom title item is set after the bsi check, so it always follows
-    ''' the checkbox.
+    ''' The enabled state of the custom title item is set after the LoadingSettings check, so it
+    ''' always follows the checkbox.
     ''' </summary>
-    Private Sub chkUseCustomTitle_CheckedChanged(ByVal e As Object, ByVal o As System.EventArgs) Handles chkUseCustomTitle.CheckedChanged
+    Private Sub chkUseCustomTitle_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkUseCustomTitle.CheckedChanged
 
-        If bsi = False Then
+        If LoadingSettings = False Then
             If chkUseCustomTitle.Checked Then
                 Settings.SetSettingValue(static_data_ids.UseCustomTitleOnPrintHeader,
-                                         static_data_ids.YES_NO_Value_Code_Yes, conn, DBConnection.ConnectionString)
+                                         static_data_ids.YES_NO_Value_Code_Yes, A.k.UserId, DBConnection.ConnectionString)
             Else
                 Settings.SetSettingValue(static_data_ids.UseCustomTitleOnPrintHeader,
-                                         static_data_ids.YES_NO_Value_Code_No, conn, DBConnection.ConnectionString)
+                                         static_data_ids.YES_NO_Value_Code_No, A.k.UserId, DBConnection.ConnectionString)
             End If
             conf = Settings.GetAllSettingValues(DBConnection.ConnectionString)
         End If
@@ -153,45 +154,45 @@ Partial Public Class optGhabzCharge
         lciCustomTitle.Enabled = chkUseCustomTitle.Checked
     End Sub
 
-    Private Sub tsPrintUnitAssets_Toggled(ByVal e As Object, ByVal o As System.EventArgs) Handles tsPrintUnitAssets.Toggled
+    Private Sub tsPrintUnitAssets_Toggled(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsPrintUnitAssets.Toggled
 
-        If bsi = True Then Exit Sub
+        If LoadingSettings = True Then Exit Sub
         If tsPrintUnitAssets.IsOn Then
             Settings.SetSettingValue(static_data_ids.PrintUnitAssets,
-                                     static_data_ids.YES_NO_Value_Code_Yes, conn, DBConnection.ConnectionString)
+                                     static_data_ids.YES_NO_Value_Code_Yes, A.k.UserId, DBConnection.ConnectionString)
         Else
             Settings.SetSettingValue(static_data_ids.PrintUnitAssets,
-                                     static_data_ids.YES_NO_Value_Code_No, conn, DBConnection.ConnectionString)
+                                     static_data_ids.YES_NO_Value_Code_No, A.k.UserId, DBConnection.ConnectionString)
         End If
         conf = Settings.GetAllSettingValues(DBConnection.ConnectionString)
 
     End Sub
 
-    Private Sub chkPrintDuesDeadlineDate_CheckedChanged(ByVal e As Object, ByVal o As System.EventArgs) Handles chkPrintDuesDeadlineDate.CheckedChanged
+    Private Sub chkPrintDuesDeadlineDate_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkPrintDuesDeadlineDate.CheckedChanged
 
-        If bsi = True Then Exit Sub
+        If LoadingSettings = True Then Exit Sub
 
         If chkPrintDuesDeadlineDate.Checked Then
             Settings.SetSettingValue(static_data_ids.PrintDeadlineDateInGhabz,
-                                     static_data_ids.YES_NO_Value_Code_Yes, conn, DBConnection.ConnectionString)
+                                     static_data_ids.YES_NO_Value_Code_Yes, A.k.UserId, DBConnection.ConnectionString)
         Else
             Settings.SetSettingValue(static_data_ids.PrintDeadlineDateInGhabz,
-                                     static_data_ids.YES_NO_Value_Code_No, conn, DBConnection.ConnectionString)
+                                     static_data_ids.YES_NO_Value_Code_No, A.k.UserId, DBConnection.ConnectionString)
         End If
         conf = Settings.GetAllSettingValues(DBConnection.ConnectionString)
 
     End Sub
 
-    Private Sub chkPrintCostComment_CheckedChanged(ByVal e As Object, ByVal o As System.EventArgs) Handles chkPrintCostComment.CheckedChanged
+    Private Sub chkPrintCostComment_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkPrintCostComment.CheckedChanged
 
-        If bsi = True Then Exit Sub
+        If LoadingSettings = True Then Exit Sub
 
         If chkPrintCostComment.Checked Then
             Settings.SetSettingValue(static_data_ids.PrintUnitCostCommentOnGhabz,
-                                     static_data_ids.YES_NO_Value_Code_Yes, conn, DBConnection.ConnectionString)
+                                     static_data_ids.YES_NO_Value_Code_Yes, A.k.UserId, DBConnection.ConnectionString)
         Else
             Settings.SetSettingValue(static_data_ids.PrintUnitCostCommentOnGhabz,
-                                     static_data_ids.YES_NO_Value_Code_No, conn, DBConnection.ConnectionString)
+                                     static_data_ids.YES_NO_Value_Code_No, A.k.UserId, DBConnection.ConnectionString)
         End If
         conf = Settings.GetAllSettingValues(DBConnection.ConnectionString)
 
@@ -202,13 +203,13 @@ Partial Public Class optGhabzCharge
     ''' Index 0 of cmbDueFor means bills by unit category, checked against GridView2. Any higher
     ''' index means bills by unit, checked against GridView1.
     ''' </summary>
-    Private Sub bntSaveAsPDF_Click(ByVal e As Object, ByVal o As System.EventArgs) Handles bntSaveAsPDF.Click
+    Private Sub bntSaveAsPDF_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles bntSaveAsPDF.Click
 
         ' And evaluates both sides. That is harmless here because both sides only read state. An
         ' index of -1 matches neither this branch nor the next, so it goes straight to saving.
         If cmbDueFor.SelectedIndex > 0 And GridView1.SelectedRowsCount = 0 Then
 
-            Dim resp As DialogResult = XtraMessageBox.Show(
+            XtraMessageBox.Show(
                 "There is no unit selected. Please select units you want to charge their dues for.",
                                  "ERROR",
                                  MessageBoxButtons.OK,
@@ -218,7 +219,7 @@ Partial Public Class optGhabzCharge
 
         ElseIf cmbDueFor.SelectedIndex = 0 And GridView2.SelectedRowsCount = 0 Then
 
-            Dim resp As DialogResult = XtraMessageBox.Show(
+            XtraMessageBox.Show(
                 "There is no unit category selected. Please select unit categories you want to charge",
                                  "ERROR",
                                  MessageBoxButtons.OK,
@@ -233,14 +234,14 @@ Partial Public Class optGhabzCharge
             If chkUseCustomTitle.Checked Then
                 Settings.SetSettingValue(static_data_ids.CustomTitleOnPrintHeader,
                                          txtCustomTitle.Text,
-                                         conn, DBConnection.ConnectionString)
+                                         A.k.UserId, DBConnection.ConnectionString)
                 conf = Settings.GetAllSettingValues(DBConnection.ConnectionString)
             End If
 
             ' Cancelling the folder dialog ends the click with nothing written. The custom title
             ' stored above is kept either way.
             If (FolderBrowserDialog1.ShowDialog() = Windows.Forms.DialogResult.OK) Then
-                Call bsp(FolderBrowserDialog1.SelectedPath)
+                Call PrintBills(FolderBrowserDialog1.SelectedPath)
             End If
         End If
 
@@ -254,15 +255,15 @@ Partial Public Class optGhabzCharge
 
     End Sub
 
-    Private Sub tsPrintDiscounts_Toggled(ByVal e As Object, ByVal o As System.EventArgs) Handles tsPrintDiscounts.Toggled
+    Private Sub tsPrintDiscounts_Toggled(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsPrintDiscounts.Toggled
 
-        If bsi = True Then Exit Sub
+        If LoadingSettings = True Then Exit Sub
         If tsPrintDiscounts.IsOn Then
             Settings.SetSettingValue(static_data_ids.PrintDiscounts,
-                                     static_data_ids.YES_NO_Value_Code_Yes, conn, DBConnection.ConnectionString)
+                                     static_data_ids.YES_NO_Value_Code_Yes, A.k.UserId, DBConnection.ConnectionString)
         Else
             Settings.SetSettingValue(static_data_ids.PrintDiscounts,
-                                     static_data_ids.YES_NO_Value_Code_No, conn, DBConnection.ConnectionString)
+                                     static_data_ids.YES_NO_Value_Code_No, A.k.UserId, DBConnection.ConnectionString)
         End If
         conf = Settings.GetAllSettingValues(DBConnection.ConnectionString)
 
