@@ -192,7 +192,7 @@ Partial Class rptListCharge
     Private ReadOnly alert_error As String = A.i.hh(1922)
     Private ReadOnly alert As String = A.i.hh(1927)
     Private Const path As String = Config.RootSubKey
-    Private Const aan As String = " ماه "
+    Private Const mah As String = " ماه "
     Private Const sal As String = " سال "
 End Class
 

@@ -39,32 +39,32 @@ Public Class rptListCharge
                 Dim ItemImage As New DevExpress.XtraEditors.Controls.ImageComboBoxItem
                 ItemImage.Description = lstGroups(i).Name
                 ItemImage.Value = lstGroups(i).Id
-                Dim itemIndex As Integer = RepositoryItemImageComboBoxGroup.Items.Add(ItemImage)
+                RepositoryItemImageComboBoxGroup.Items.Add(ItemImage)
             Next
             'Fill Year Mon
             yearmon = "سال مالی"
             ' The code assumes the form yyyy/mm/dd with a zero-padded month, because it reads the
             ' year at 0..3 and the month at 5..6.
-            Dim stday As String = PersianWord.ConvertToLatinNumber(PersianTools.GetPersianDate(Now))
+            Dim todayText As String = PersianWord.ConvertToLatinNumber(PersianTools.GetPersianDate(Now))
 
             ' The setting "UseGregorianCalendar" set to "Show" switches the year and month to
             ' HijriCalendar.
             useHijriCalendar = GetSetting("UseGregorianCalendar", "Hide") = "Show"
             If useHijriCalendar Then
-                Dim day As New HijriCalendar()
-                txtYear.Text = day.GetYear(DateTime.Today)
+                Dim hijriCalendar As New HijriCalendar()
+                txtYear.Text = hijriCalendar.GetYear(DateTime.Today)
                 ComboBoxEditMonth.Properties.Items.Clear()
                 ComboBoxEditMonth.Properties.Items.AddRange(New String() {"ژانویه", "فوریه", "مارس", "آوریل", "می", "ژوئن", "جولای", "آگوست", "سپتامبر", "اکتبر", "نوامبر", "دسامبر"})
-                ComboBoxEditMonth.SelectedIndex = day.GetMonth(DateTime.Today) - 1
+                ComboBoxEditMonth.SelectedIndex = hijriCalendar.GetMonth(DateTime.Today) - 1
             Else
-                txtYear.Text = stday.Substring(0, 4)
+                txtYear.Text = todayText.Substring(0, 4)
                 Select Case GetSetting("CalendarType", "Hide")
                     Case "Show"
                         ComboBoxEditMonth.Properties.Items.Clear()
                         ComboBoxEditMonth.Properties.Items.AddRange(New String() {"اول سال", "دوم سال", "سوم سال", "چهارم سال"})
                         ' Maps the current month to a quarter index: months 01-03 give 0, 10-12
                         ' give 3.
-                        Select Case stday.Substring(5, 2)
+                        Select Case todayText.Substring(5, 2)
                             Case "01", "02", "03"
                                 ComboBoxEditMonth.SelectedIndex = 0
                             Case "04", "05", "06"
@@ -78,9 +78,9 @@ Public Class rptListCharge
                     Case Else
                         ' Takes the month from between the first and last slash, so a month of 07
                         ' selects index 6.
-                        Dim xtup As Integer = stday.LastIndexOf("/")
-                        Dim xtdn As Integer = stday.IndexOf("/")
-                        ComboBoxEditMonth.SelectedIndex = stday.Substring(xtdn + 1, xtup - xtdn - 1) - 1
+                        Dim lastSlash As Integer = todayText.LastIndexOf("/")
+                        Dim firstSlash As Integer = todayText.IndexOf("/")
+                        ComboBoxEditMonth.SelectedIndex = todayText.Substring(firstSlash + 1, lastSlash - firstSlash - 1) - 1
                 End Select
             End If
 
@@ -116,7 +116,7 @@ Public Class rptListCharge
         ' is always closed at the end.
         Dim ws As New DevExpress.Utils.WaitDialogForm("در حال پردازش ...", "لطفا صبر نمایید.")
         Try
-            Dim haspprtionofcosts As Boolean = False, hasUnitAssets As Boolean = False
+            Dim hasPortionOfCosts As Boolean = False, hasUnitAssets As Boolean = False
             Dim lstGroupId As New List(Of Integer)
             lstGroupId.Add(GroupId)
             Dim selectedmonth As String
@@ -171,17 +171,17 @@ Public Class rptListCharge
             'Prepare Gird table
             dt = New DataTable
             ' These column names must match the FieldName values of the grid columns.
-            Dim col1 As DataColumn = dt.Columns.Add("Floor", GetType(Integer))
-            Dim col2 As DataColumn = dt.Columns.Add("UnitName")
-            Dim col3 As DataColumn = dt.Columns.Add("Metraj", GetType(Single))
-            Dim col4 As DataColumn = dt.Columns.Add("PersonCount", GetType(Integer))
-            Dim col5 As DataColumn = dt.Columns.Add("CoStage", GetType(Double))
-            Dim col6 As DataColumn = dt.Columns.Add("IsEmptyUnit", GetType(Boolean))
-            Dim col7 As DataColumn = dt.Columns.Add("PersonName")
-            Dim col8 As DataColumn = dt.Columns.Add("Amount", GetType(Double))
-            Dim col9 As DataColumn = dt.Columns.Add("PortionOfCosts")
-            Dim col10 As DataColumn = dt.Columns.Add("UnitAssets")
-            Dim col11 As DataColumn = dt.Columns.Add("GroupId", GetType(Integer))
+            dt.Columns.Add("Floor", GetType(Integer))
+            dt.Columns.Add("UnitName")
+            dt.Columns.Add("Metraj", GetType(Single))
+            dt.Columns.Add("PersonCount", GetType(Integer))
+            dt.Columns.Add("CoStage", GetType(Double))
+            dt.Columns.Add("IsEmptyUnit", GetType(Boolean))
+            dt.Columns.Add("PersonName")
+            dt.Columns.Add("Amount", GetType(Double))
+            dt.Columns.Add("PortionOfCosts")
+            dt.Columns.Add("UnitAssets")
+            dt.Columns.Add("GroupId", GetType(Integer))
             dt.Columns.Add("Paid", GetType(Boolean))
 
             Dim _DtDivision As DataTable = CostDivisionByParameter.GetPortionsOf(GetConnection.ConnectionString, CostID:=0, UnitId:=0, MonthYear:=yearmon, PersonId:=0, unitRentalId:=0, status:=DivisionStatus.Active, payedfromfund:=False, groupbytype:=GroupByType.Unit)
@@ -195,7 +195,7 @@ Public Class rptListCharge
                 ' The filter is reset for each unit; ToTable copies only the matching rows.
                 DuesTable.DefaultView.RowFilter = "UnitId=" & itemunit.Id
                 Dim DuesAsDatatable As DataTable = DuesTable.DefaultView.ToTable()
-                Dim StayedTAble As DataTable = ResidenceRecords.GetList(itemunit.Id, GetConnection.ConnectionString, True, MonthlyChargeRegisterDate, 0)
+                Dim StayedTable As DataTable = ResidenceRecords.GetList(itemunit.Id, GetConnection.ConnectionString, True, MonthlyChargeRegisterDate, 0)
                 For Each rowdues As DataRow In DuesAsDatatable.Rows
                     Dim newrow As DataRow = dt.NewRow()
                     newrow("GroupId") = itemunit.GroupId
@@ -205,8 +205,8 @@ Public Class rptListCharge
                     newrow("CoStage") = itemunit.Stage
                     ' The residence record is matched by the PersonId of the due. With no match
                     ' the unit shows 0 persons and not empty.
-                    StayedTAble.DefaultView.RowFilter = "PersonId=" & rowdues("PersonId")
-                    Dim currentStayed As DataTable = StayedTAble.DefaultView.ToTable
+                    StayedTable.DefaultView.RowFilter = "PersonId=" & rowdues("PersonId")
+                    Dim currentStayed As DataTable = StayedTable.DefaultView.ToTable
                     If currentStayed.Rows.Count > 0 Then
                         newrow("PersonCount") = currentStayed.Rows(0)("PersonCount")
                         ' Only ResidenceType 4 marks the row as an empty unit.
@@ -239,7 +239,7 @@ Public Class rptListCharge
                         _PortionOfCosts &= _DtCostChild.Rows(0)("CostsChapterTitle") & ":" & Convert.ToDouble(itemrow("Amount")).ToString("n0")
                     Next
                     If _PortionOfCosts.Length > 0 Then
-                        haspprtionofcosts = True
+                        hasPortionOfCosts = True
                     End If
                     newrow("PortionOfCosts") = _PortionOfCosts
 
@@ -262,7 +262,7 @@ Public Class rptListCharge
             Next
             ' Since loading is over, turning a toggle off here also saves "Hide" through its
             ' Toggled handler.
-            If haspprtionofcosts = False Then
+            If hasPortionOfCosts = False Then
                 tsShowPortionOfCosts.IsOn = False
             End If
             If hasUnitAssets = False Then
@@ -272,7 +272,7 @@ Public Class rptListCharge
             ' The Custom summary has no calculation here, so its fixed text carrying paidCount is
             ' rebuilt on each run.
             colPaid.Summary.Clear()
-            Dim GridColumnSummaryItem As DevExpress.XtraGrid.GridColumnSummaryItem = colPaid.Summary.Add(DevExpress.Data.SummaryItemType.Custom, "Paid", "پرداختی:" & paidCount)
+            colPaid.Summary.Add(DevExpress.Data.SummaryItemType.Custom, "Paid", "پرداختی:" & paidCount)
             grdviewList.BestFitColumns()
         Catch ex As Exception
             ws.Hide()
@@ -354,9 +354,9 @@ Public Class rptListCharge
         ' Only a group above 1 adds the group name and formula text to the title. The last
         ' argument tells the printer whether the multi-line memo columns are visible.
         If GroupSelector1.EditValue > 1 Then
-            A.l.ShowPrintPreview(grdResult, GetSetting("telephone") + aan + ComboBoxEditMonth.Text + sal + txtYear.Text + ", " & GroupSelector1.GetSelectedGroupName() & ", " & "سال مالی" & MonthlyChargeFormula.GetFormulaAsText(MonthlyChargeFormula.GetFormula(GroupSelector1.EditValue, GetConnection.ConnectionString)), 150, colPortionOfCosts.Visible Or colUnitAssets.Visible)
+            A.l.ShowPrintPreview(grdResult, GetSetting("telephone") + mah + ComboBoxEditMonth.Text + sal + txtYear.Text + ", " & GroupSelector1.GetSelectedGroupName() & ", " & "سال مالی" & MonthlyChargeFormula.GetFormulaAsText(MonthlyChargeFormula.GetFormula(GroupSelector1.EditValue, GetConnection.ConnectionString)), 150, colPortionOfCosts.Visible Or colUnitAssets.Visible)
         Else
-            A.l.ShowPrintPreview(grdResult, GetSetting("telephone") + aan + ComboBoxEditMonth.Text + sal + txtYear.Text, 100, colPortionOfCosts.Visible Or colUnitAssets.Visible)
+            A.l.ShowPrintPreview(grdResult, GetSetting("telephone") + mah + ComboBoxEditMonth.Text + sal + txtYear.Text, 100, colPortionOfCosts.Visible Or colUnitAssets.Visible)
         End If
     End Sub
     Private Sub BarButtonItemExport2Excel_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemExport2Excel.ItemClick
