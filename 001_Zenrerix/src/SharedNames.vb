@@ -236,12 +236,6 @@ Friend Module SharedNames
             Return A.k.UserId
         End Get
     End Property
-
-    Public ReadOnly Property kSettingPerson_ja As Integer
-        Get
-            Return A.k.UserId
-        End Get
-    End Property
 #End Region
 
 #Region " The yes and no values of a setting "
@@ -751,15 +745,6 @@ Namespace PublicBLLCustomizations
 End Namespace
 
 Partial Friend NotInheritable Class RegistryHelper : Public Shared ReadOnly ApplicationPath As String = A.k.ProgramFolder : End Class
-
-Partial Friend NotInheritable Class rsm
-    Public Shared ReadOnly lbvConnection As OleDbConnection = A.l.Connection
-    Public Shared lbvSettings As DataTable
-
-    Public Shared Sub SafeInvoke(ByVal target As Control, ByVal action As MethodInvoker)
-        RunOnUIThread(target, action)
-    End Sub
-End Class
 
 Partial Friend NotInheritable Class Session
     Public Shared ReadOnly UserConnection As OleDbConnection = A.l.Connection

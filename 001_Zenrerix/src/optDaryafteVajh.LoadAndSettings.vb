@@ -174,9 +174,9 @@ Partial Public Class optDaryafteVajh
 
         Dim groups As List(Of Zenrerix.Core.Access.Group) = Zenrerix.Core.Access.Groups.GetGroups(OptionSetting.DBConnection.ConnectionString, 0)
         Dim item As ImageComboBoxItem
-        For iii As Integer = 0 To groups.Count - 1
+        For i As Integer = 0 To groups.Count - 1
             ' Group ids are mapped to names so the tree's group column shows the name.
-            item = New ImageComboBoxItem With {.Description = groups(iii).Name, .Value = groups(iii).Id}
+            item = New ImageComboBoxItem With {.Description = groups(i).Name, .Value = groups(i).Id}
             RepositoryItemImageComboBoxGroup.Items.Add(item)
         Next
 
@@ -190,8 +190,8 @@ Partial Public Class optDaryafteVajh
         cmbAccounts.Properties.Items.Clear()
 
         Dim accs As List(Of Zenrerix.Core.Access.Account) = Zenrerix.Core.Access.Accounts.GetAccounts(OptionSetting.DBConnection.ConnectionString, True)
-        For iii As Integer = 0 To accs.Count - 1
-            item = New ImageComboBoxItem With {.Description = accs(iii).Name, .Value = accs(iii).Id}
+        For i As Integer = 0 To accs.Count - 1
+            item = New ImageComboBoxItem With {.Description = accs(i).Name, .Value = accs(i).Id}
             cmbAccounts.Properties.Items.Add(item)
         Next
 
@@ -332,14 +332,14 @@ Partial Public Class optDaryafteVajh
 
     Private Sub SearchLookUpEditProject_ButtonClick(sender As Object, e As ButtonPressedEventArgs) Handles SearchLookUpEditProject.ButtonClick
         If e.Button.Kind = ButtonPredefines.Up Then
-            Dim fa As New optProjectsAdd
-            If fa.ShowDialog = Windows.Forms.DialogResult.OK Then
+            Dim frmProjectsAdd As New optProjectsAdd
+            If frmProjectsAdd.ShowDialog = Windows.Forms.DialogResult.OK Then
 
                 Dim dt As DataTable = Zenrerix.Core.Access.Projects.LoadProjects(OptionSetting.DBConnection.ConnectionString)
                 SearchLookUpEditProject.Properties.DataSource = dt
                 ' The projects list is reloaded before selecting the new id so that the id exists
                 ' in the data source.
-                SearchLookUpEditProject.EditValue = fa.ProjectId
+                SearchLookUpEditProject.EditValue = frmProjectsAdd.ProjectId
             End If
         End If
     End Sub
@@ -495,17 +495,17 @@ Partial Public Class optDaryafteVajh
         Try
             If Not chkPrintResidForThis.Checked And lciPrintResidForThis.Visibility = Utils.LayoutVisibility.Always Then XtraMessageBox.Show(CommonFunctions.ExtractRes(ResourceTexts.SetPrintReceivedMoneyResidForAllRecMoExplanation), CommonFunctions.ExtractRes(ResourceTexts.Message), MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
         Catch ex As Exception
-            Dim result As DialogResult = XtraMessageBox.Show(String.Format(CommonFunctions.ExtractRes(ResourceTexts.ErrorAccruedWhileDoingSomethingParameter), CommonFunctions.ExtractRes(ResourceTexts.Receive), ex.Message), CommonFunctions.ExtractRes(ResourceTexts.Error), MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            XtraMessageBox.Show(String.Format(CommonFunctions.ExtractRes(ResourceTexts.ErrorAccruedWhileDoingSomethingParameter), CommonFunctions.ExtractRes(ResourceTexts.Receive), ex.Message), CommonFunctions.ExtractRes(ResourceTexts.Error), MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
     End Sub
 
     Private Sub chkSendSMSForThis_CheckedChanged(sender As Object, e As EventArgs) Handles chkSendSMSForThis.CheckedChanged
         Try
             If Not chkSendSMSForThis.Checked And lciSendSMSForThis.Visibility = Utils.LayoutVisibility.Always Then
-                Dim result As DialogResult = XtraMessageBox.Show(CommonFunctions.ExtractRes(ResourceTexts.SetSMSsendForAllRecMoExplanation), CommonFunctions.ExtractRes(ResourceTexts.Message), MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
+                XtraMessageBox.Show(CommonFunctions.ExtractRes(ResourceTexts.SetSMSsendForAllRecMoExplanation), CommonFunctions.ExtractRes(ResourceTexts.Message), MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
             End If
         Catch ex As Exception
-            Dim result As DialogResult = XtraMessageBox.Show(String.Format(CommonFunctions.ExtractRes(ResourceTexts.ErrorAccruedWhileDoingSomethingParameter), CommonFunctions.ExtractRes(ResourceTexts.Receive), ex.Message), CommonFunctions.ExtractRes(ResourceTexts.Error), MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            XtraMessageBox.Show(String.Format(CommonFunctions.ExtractRes(ResourceTexts.ErrorAccruedWhileDoingSomethingParameter), CommonFunctions.ExtractRes(ResourceTexts.Receive), ex.Message), CommonFunctions.ExtractRes(ResourceTexts.Error), MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
     End Sub
 
@@ -527,7 +527,7 @@ Partial Public Class optDaryafteVajh
                     End Using
 
                 Case CommonFunctions.ExtractRes(ResourceTexts.ShowAll)
-                    Using aqaye As New optDues
+                    Using frmDues As New optDues
                     ' The stored size is "width" + SepKavesh + "height". For example, 800, the
                     ' separator, then 600 gives Width 800 and Height 600. "Max", an empty value or
                     ' a missing value (Nothing compares equal to "" in VB) keeps the form's own
@@ -537,29 +537,29 @@ Partial Public Class optDaryafteVajh
                         MyFormPos = regKey.GetValue(RegfmDuesDimFilePos)
                     End Using
                     If MyFormPos <> "Max" And MyFormPos <> "" Then
-                        aqaye.WindowState = FormWindowState.Normal
-                        aqaye.Width = CInt(MyFormPos.Substring(0, MyFormPos.IndexOf(SepKavesh)))
-                        aqaye.Height = CInt(MyFormPos.Substring(MyFormPos.IndexOf(SepKavesh) + 1))
+                        frmDues.WindowState = FormWindowState.Normal
+                        frmDues.Width = CInt(MyFormPos.Substring(0, MyFormPos.IndexOf(SepKavesh)))
+                        frmDues.Height = CInt(MyFormPos.Substring(MyFormPos.IndexOf(SepKavesh) + 1))
                     End If
 
-                    aqaye.preSelectedPerson = PersonSelector1.EditValue
-                    Dim modal As DialogResult = aqaye.ShowDialog
+                    frmDues.preSelectedPerson = PersonSelector1.EditValue
+                    frmDues.ShowDialog()
                     ' After the full dues list closes, the payer settings are rebuilt whatever the
                     ' dialog result.
-                    Dim o As String = DesignPayerSettings()
+                    DesignPayerSettings()
                     End Using
             End Select
 
         Catch ex As Exception
-            Dim myMsgBox As DialogResult = XtraMessageBox.Show(String.Format(CommonFunctions.ExtractRes(ResourceTexts.ErrorAccruedWhileDoingSomethingParameter), CommonFunctions.ExtractRes(ResourceTexts.Receive), ex.Message), CommonFunctions.ExtractRes(ResourceTexts.Error), MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            XtraMessageBox.Show(String.Format(CommonFunctions.ExtractRes(ResourceTexts.ErrorAccruedWhileDoingSomethingParameter), CommonFunctions.ExtractRes(ResourceTexts.Receive), ex.Message), CommonFunctions.ExtractRes(ResourceTexts.Error), MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
     End Sub
 
     Private Sub btnSavabegh_Click(sender As Object, e As EventArgs) Handles btnSavabegh.Click
-        Dim srs As New rptSavabeghDaryaft
+        Dim frmSavabegh As New rptSavabeghDaryaft
         Try
-            srs.preselectedperson = PersonSelector1.EditValue 'person holds has been selected
-            srs.SearchAtLoad = True
+            frmSavabegh.preselectedperson = PersonSelector1.EditValue 'person holds has been selected
+            frmSavabegh.SearchAtLoad = True
             ' Same "width, separator, height" format as the dues form. Here there is no Catch, so
             ' a malformed value reaches the caller after Finally disposes the form.
             Dim MyFormPos As String
@@ -567,18 +567,18 @@ Partial Public Class optDaryafteVajh
                 MyFormPos = regKey.GetValue(RegfmTafShmDimFilePos)
             End Using
             If MyFormPos <> "Max" And MyFormPos <> "" Then
-                srs.WindowState = FormWindowState.Normal
-                srs.Width = CInt(MyFormPos.Substring(0, MyFormPos.IndexOf(SepKavesh)))
-                srs.Height = CInt(MyFormPos.Substring(MyFormPos.IndexOf(SepKavesh) + 1))
+                frmSavabegh.WindowState = FormWindowState.Normal
+                frmSavabegh.Width = CInt(MyFormPos.Substring(0, MyFormPos.IndexOf(SepKavesh)))
+                frmSavabegh.Height = CInt(MyFormPos.Substring(MyFormPos.IndexOf(SepKavesh) + 1))
             End If
 
-            Dim rt As DialogResult = srs.ShowDialog()
+            frmSavabegh.ShowDialog()
             ' Runs the selection handler again so dues and buttons reload for the same payer after
             ' the history dialog closes.
             PersonSelector1_EditValueChanged()
         Finally
-            If srs IsNot Nothing Then
-                srs.Dispose()
+            If frmSavabegh IsNot Nothing Then
+                frmSavabegh.Dispose()
             End If
         End Try
     End Sub

@@ -91,9 +91,9 @@ Partial Public Class optDaryafteVajh
                     ' button is Cancel.
                     dblId = ReceivedMoneys.IsDuplicatedReferenceId(txtRefNo.Text, PersianDatePickerRecDate.PersianText.Text, 0, DefaultDbOption.ConnectionString)
                     If dblId > 0 Then
-                        Dim q As Zenrerix.DALAccess.EntityClasses.RecMoneyEntity
-                        q = ReceivedMoneys.GetReceivedMoneyEntity(dblId, DefaultDbOption.ConnectionString)
-                        If XtraMessageBox.Show(A.i.hh(206544) & q.ResidNo & A.i.hh(99881) & q.RecDate & A.i.hh(206627) & q.Amount.ToString(A.i.hh(34689)) & A.i.hh(206650), A.i.hh(32396), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button3) <> Windows.Forms.DialogResult.Yes Then
+                        Dim duplicateRecMoney As Zenrerix.DALAccess.EntityClasses.RecMoneyEntity
+                        duplicateRecMoney = ReceivedMoneys.GetReceivedMoneyEntity(dblId, DefaultDbOption.ConnectionString)
+                        If XtraMessageBox.Show(A.i.hh(206544) & duplicateRecMoney.ResidNo & A.i.hh(99881) & duplicateRecMoney.RecDate & A.i.hh(206627) & duplicateRecMoney.Amount.ToString(A.i.hh(34689)) & A.i.hh(206650), A.i.hh(32396), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button3) <> Windows.Forms.DialogResult.Yes Then
                             Exit Sub
                         End If
                     End If
@@ -325,7 +325,7 @@ Partial Public Class optDaryafteVajh
                         If addExpense Then
                             Dim expenseId As Integer = ex.AddExpensePayment(CurrentUserID, DefaultDbOption.ConnectionString)
 
-                            Dim theDialogResult As DialogResult = XtraMessageBox.Show(A.i.hh(207584) & expenseId & A.i.hh(207615), A.i.hh(51755), MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
+                            XtraMessageBox.Show(A.i.hh(207584) & expenseId & A.i.hh(207615), A.i.hh(51755), MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
                         End If
 
                     End If

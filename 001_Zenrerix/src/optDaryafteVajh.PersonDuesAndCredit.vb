@@ -9,10 +9,6 @@ Imports DevExpress.XtraLayout.Utils
 Partial Public Class optDaryafteVajh
     Inherits DevExpress.XtraEditors.XtraForm
 
-    ''' <summary>
-    ''' Hidden in FormClosing when it has been created.
-    ''' </summary>
-    Private wud As WaitDialogForm
     Private curDuesType As Zenrerix.Core.BaseDuesType
 
     Private Sub On_SelectedPayKind_Changed(sender As Object, e As EventArgs) Handles rdrgrpPayKind.SelectedIndexChanged
@@ -34,10 +30,10 @@ Partial Public Class optDaryafteVajh
         ' saved values mean. There is no isloading check, so a change made during loading is
         ' stored too.
         If tsRememberLastPayKind.IsOn Then
-            Settings.SetSettingValue(SettingBank.LastPayKind, CType(rdrgrpPayKind.SelectedIndex, String), kSettingPerson_ja, rsm.lbvConnection.ConnectionString)
-            ' The cached settings are reloaded after each write so rsm.lbvSettings matches the
+            Settings.SetSettingValue(SettingBank.LastPayKind, CType(rdrgrpPayKind.SelectedIndex, String), A.k.UserId, A.l.Connection.ConnectionString)
+            ' The cached settings are reloaded after each write so A.l.LastReadSettings matches the
             ' stored value.
-            rsm.lbvSettings = Settings.GetAllSettingValues(rsm.lbvConnection.ConnectionString)
+            A.l.LastReadSettings = Settings.GetAllSettingValues(A.l.Connection.ConnectionString)
         End If
 
     End Sub
@@ -54,7 +50,7 @@ Partial Public Class optDaryafteVajh
     Private Sub prFillPerson(ByVal idPerson As Integer)
 
         prFillUnitsCMB(idPerson)
-        Dim dt As DataTable = Payments.ListLastPayments("", "", rsm.lbvConnection.ConnectionString, idPerson)
+        Dim dt As DataTable = Payments.ListLastPayments("", "", A.l.Connection.ConnectionString, idPerson)
         If dt.Rows.Count > 0 Then
             ' Only the TypePay of the first row returned by ListLastPayments is shown.
             btnSavabegh.Text = "پرداخت آخر : " & dt.Rows(0)("TypePay")
@@ -66,9 +62,9 @@ Partial Public Class optDaryafteVajh
             lcgSavabegh.Enabled = False
         End If
 
-        Dim person = Persons.GetPerson(idPerson, rsm.lbvConnection.ConnectionString)
+        Dim person = Persons.GetPerson(idPerson, A.l.Connection.ConnectionString)
 
-        Dim NoLockedValue As Double = CreditLockUnlock.GetLockedCreditAmountOf(idPerson, -1, CreditLockType.General_Lock, rsm.lbvConnection.ConnectionString, "")
+        Dim NoLockedValue As Double = CreditLockUnlock.GetLockedCreditAmountOf(idPerson, -1, CreditLockType.General_Lock, A.l.Connection.ConnectionString, "")
 
         ' Locked credit is removed from the spendable credit, and a negative result is clamped to
         ' 0. Example: credit 3000, locked 1000 gives 2000; locked 4000 gives 0.
@@ -78,14 +74,14 @@ Partial Public Class optDaryafteVajh
             curOldCredit = 0
         End If
 
-        rsm.SafeInvoke(txtOldCredit, Sub() txtOldCredit.EditValue = curOldCredit)
+        RunOnUIThread(txtOldCredit, Sub() txtOldCredit.EditValue = curOldCredit)
 
-        rsm.SafeInvoke(txtAccountOwner, Sub() txtAccountOwner.EditValue = person.Name)
+        RunOnUIThread(txtAccountOwner, Sub() txtAccountOwner.EditValue = person.Name)
 
         ' The amount received is reset only when unknownrecmoneyidtochange is 0. Otherwise the
         ' amount already in CalcEditMoney is kept.
         If unknownrecmoneyidtochange = 0 Then
-            rsm.SafeInvoke(CalcEditMoney, AddressOf ResetPayValue)
+            RunOnUIThread(CalcEditMoney, AddressOf ResetPayValue)
         End If
 
         Call SetAllDuesToEntireValue()
@@ -94,7 +90,7 @@ Partial Public Class optDaryafteVajh
 
     Private Sub prFillUnitsCMB(ByVal PersonID As Integer)
         ' fill unit cmb     
-        Dim dt As DataTable = PersonUnit.GetUnitsOfPerson(PersonID, rsm.lbvConnection.ConnectionString, 0, True)
+        Dim dt As DataTable = PersonUnit.GetUnitsOfPerson(PersonID, A.l.Connection.ConnectionString, 0, True)
 
         SearchLookUpEditUnits.Properties.DataSource = dt
         ' With fewer than two units the unit selector is hidden and its EditValue is cleared.
@@ -124,9 +120,9 @@ Partial Public Class optDaryafteVajh
                 tmpUnitID = CType(SearchLookUpEditUnits.EditValue, Integer)
             End If
 
-            Dim allDues = Dues.GetPersonDues(PersonSelector1.EditValue, rsm.lbvConnection.ConnectionString, tmpUnitID, tsShowOwnerDuesForTenant.IsOn, tsShowTenantDuesForOwner.IsOn, False, tsShowOldResidnetsDues.IsOn, False)
+            Dim allDues = Dues.GetPersonDues(PersonSelector1.EditValue, A.l.Connection.ConnectionString, tmpUnitID, tsShowOwnerDuesForTenant.IsOn, tsShowTenantDuesForOwner.IsOn, False, tsShowOldResidnetsDues.IsOn, False)
 
-            rsm.SafeInvoke(trlsDues, AddressOf ClearDuesNodes)
+            RunOnUIThread(trlsDues, AddressOf ClearDuesNodes)
 
             ' Every branch below appends the same value layout: ID, Kind, DueDate, Amount, 0,
             ' Description, 0, then the unit ID or -1, as a row of the list, whatever A_ForOwner,
@@ -140,14 +136,14 @@ Partial Public Class optDaryafteVajh
                             ' The lambda reads the loop variable i when it runs, so every
                             ' SafeInvoke call here must run it before the loop moves on; otherwise
                             ' it would read a later due.
-                            rsm.SafeInvoke(trlsDues, Sub()
+                            RunOnUIThread(trlsDues, Sub()
                                                          Dim newNode As DevExpress.XtraTreeList.Nodes.TreeListNode
                                                          newNode = trlsDues.AppendNode(New Object() {allDues(i).ID, allDues(i).Kind, allDues(i).DueDate, allDues(i).Amount, 0, _
                                                                                allDues(i).Description, 0, -1}, -1)
                                                      End Sub)
 
                         Else
-                            rsm.SafeInvoke(trlsDues, Sub()
+                            RunOnUIThread(trlsDues, Sub()
                                                          Dim newNode As DevExpress.XtraTreeList.Nodes.TreeListNode
                                                          newNode = trlsDues.AppendNode(New Object() {allDues(i).ID, allDues(i).Kind, allDues(i).DueDate, allDues(i).Amount, 0, _
                                                                                allDues(i).Description, 0, allDues(i).UnitIDNew}, -1)
@@ -159,7 +155,7 @@ Partial Public Class optDaryafteVajh
 
                         If allDues(i).UnitIDNew = 0 Then
 
-                            rsm.SafeInvoke(trlsDues, Sub()
+                            RunOnUIThread(trlsDues, Sub()
                                                          Dim newNode As DevExpress.XtraTreeList.Nodes.TreeListNode
                                                          newNode = trlsDues.AppendNode(New Object() {allDues(i).ID, allDues(i).Kind, allDues(i).DueDate, allDues(i).Amount, 0, _
                                                                                allDues(i).Description, 0, -1}, -1)
@@ -167,7 +163,7 @@ Partial Public Class optDaryafteVajh
 
                         Else
 
-                            rsm.SafeInvoke(trlsDues, Sub()
+                            RunOnUIThread(trlsDues, Sub()
                                                          Dim newNode As DevExpress.XtraTreeList.Nodes.TreeListNode
                                                          newNode = trlsDues.AppendNode(New Object() {allDues(i).ID, allDues(i).Kind, allDues(i).DueDate, allDues(i).Amount, 0, _
                                                                                allDues(i).Description, 0, allDues(i).UnitIDNew}, -1)
@@ -183,13 +179,13 @@ Partial Public Class optDaryafteVajh
 
                         If allDues(i).UnitIDNew = 0 Then
 
-                            rsm.SafeInvoke(trlsDues, Sub()
+                            RunOnUIThread(trlsDues, Sub()
                                                          Dim newNode As DevExpress.XtraTreeList.Nodes.TreeListNode
                                                          newNode = trlsDues.AppendNode(New Object() {allDues(i).ID, allDues(i).Kind, allDues(i).DueDate, allDues(i).Amount, 0, _
                                                                                allDues(i).Description, 0, -1}, -1)
                                                      End Sub)
                         Else
-                            rsm.SafeInvoke(trlsDues, Sub()
+                            RunOnUIThread(trlsDues, Sub()
                                                          Dim newNode As DevExpress.XtraTreeList.Nodes.TreeListNode
                                                          newNode = trlsDues.AppendNode(New Object() {allDues(i).ID, allDues(i).Kind, allDues(i).DueDate, allDues(i).Amount, 0, _
                                                                                allDues(i).Description, 0, allDues(i).UnitIDNew}, -1)
@@ -200,13 +196,13 @@ Partial Public Class optDaryafteVajh
 
                         If allDues(i).UnitIDNew = 0 Then
 
-                            rsm.SafeInvoke(trlsDues, Sub()
+                            RunOnUIThread(trlsDues, Sub()
                                                          Dim newNode As DevExpress.XtraTreeList.Nodes.TreeListNode
                                                          newNode = trlsDues.AppendNode(New Object() {allDues(i).ID, allDues(i).Kind, allDues(i).DueDate, allDues(i).Amount, 0, _
                                                                                allDues(i).Description, 0, -1}, -1)
                                                      End Sub)
                         Else
-                            rsm.SafeInvoke(trlsDues, Sub()
+                            RunOnUIThread(trlsDues, Sub()
                                                          Dim newNode As DevExpress.XtraTreeList.Nodes.TreeListNode
                                                          newNode = trlsDues.AppendNode(New Object() {allDues(i).ID, allDues(i).Kind, allDues(i).DueDate, allDues(i).Amount, 0, _
                                                                                allDues(i).Description, 0, allDues(i).UnitIDNew}, -1)
@@ -219,13 +215,13 @@ Partial Public Class optDaryafteVajh
 
                     If allDues(i).UnitIDNew = 0 Then
 
-                        rsm.SafeInvoke(trlsDues, Sub()
+                        RunOnUIThread(trlsDues, Sub()
                                                      Dim newNode As DevExpress.XtraTreeList.Nodes.TreeListNode
                                                      newNode = trlsDues.AppendNode(New Object() {allDues(i).ID, allDues(i).Kind, allDues(i).DueDate, allDues(i).Amount, 0, _
                                                                            allDues(i).Description, 0, -1}, -1)
                                                  End Sub)
                     Else
-                        rsm.SafeInvoke(trlsDues, Sub()
+                        RunOnUIThread(trlsDues, Sub()
                                                      Dim newNode As DevExpress.XtraTreeList.Nodes.TreeListNode
                                                      newNode = trlsDues.AppendNode(New Object() {allDues(i).ID, allDues(i).Kind, allDues(i).DueDate, allDues(i).Amount, 0, _
                                                                            allDues(i).Description, 0, allDues(i).UnitIDNew}, -1)
@@ -269,7 +265,7 @@ Partial Public Class optDaryafteVajh
             Dim dr As DataRow = view.Properties.View.GetDataRow(val)
             ' The text is shown as the group name followed by the door number in parentheses, for
             ' example "Block A(12)". The group name is looked up on every display.
-            e.DisplayText = String.Format("{0}({1})", Groups.GetGroupName(CInt(dr("GroupID")), rsm.lbvConnection.ConnectionString), dr("DoorNo"))
+            e.DisplayText = String.Format("{0}({1})", Groups.GetGroupName(CInt(dr("GroupID")), A.l.Connection.ConnectionString), dr("DoorNo"))
         End If
     End Sub
 
@@ -303,9 +299,8 @@ Partial Public Class optDaryafteVajh
                 If sumDues > newCredit Then
                     Dim titleOfMessage As String = "خطا          "
                     Dim mainText As String = "بدهی های انتخاب شده از سقف طلب ساکن بیشتر است. لطفا تعداد وجوه پرداختی را کاهش دهید"
-                    Dim msgResult As DialogResult
 
-                    msgResult = XtraMessageBox.Show(mainText, titleOfMessage)
+                    XtraMessageBox.Show(mainText, titleOfMessage)
                     Return False
                 End If
             End If
@@ -325,7 +320,7 @@ Partial Public Class optDaryafteVajh
             ' amounts are consistent.
             Return DxValidationProvider1.Validate
         Catch ex As Exception
-            Dim resault As DialogResult = XtraMessageBox.Show(String.Format(rsm.lbvString1, rsm.lbvString3, ex.Message), rsm.lbvString5, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            XtraMessageBox.Show(String.Format(rsm.lbvString1, rsm.lbvString3, ex.Message), rsm.lbvString5, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
             Return False
         End Try
     End Function
@@ -351,25 +346,25 @@ Partial Public Class optDaryafteVajh
         ' loading does not write them back.
         If isloading = False Then
             If tsAutoCalc.IsOn Then
-                Settings.SetSettingValue(kSettingName_AutoCalcTedadiVojuhPardakhti, "true", kSettingPerson_ja, rsm.lbvConnection.ConnectionString)
+                Settings.SetSettingValue(kSettingName_AutoCalcTedadiVojuhPardakhti, "true", A.k.UserId, A.l.Connection.ConnectionString)
                 ' The grid is refilled only when auto-calc is turned on, not when it is turned
                 ' off.
                 Dim comboText As String = prFillGridDues()
             Else
-                Settings.SetSettingValue(kSettingName_AutoCalcTedadiVojuhPardakhti, "false", kSettingPerson_ja, rsm.lbvConnection.ConnectionString)
+                Settings.SetSettingValue(kSettingName_AutoCalcTedadiVojuhPardakhti, "false", A.k.UserId, A.l.Connection.ConnectionString)
             End If
-            rsm.lbvSettings = Settings.GetAllSettingValues(rsm.lbvConnection.ConnectionString)
+            A.l.LastReadSettings = Settings.GetAllSettingValues(A.l.Connection.ConnectionString)
         End If
     End Sub
 
     Private Sub On_cmbPrintResid_Toggled(sender As Object, e As EventArgs) Handles tsPrintResid.Toggled
         If isloading = False Then
             If tsPrintResid.IsOn Then
-                Settings.SetSettingValue(kSettingName_PrintResidAfterPayment, "true", kSettingPerson_ja, rsm.lbvConnection.ConnectionString)
+                Settings.SetSettingValue(kSettingName_PrintResidAfterPayment, "true", A.k.UserId, A.l.Connection.ConnectionString)
             Else
-                Settings.SetSettingValue(kSettingName_PrintResidAfterPayment, "false", kSettingPerson_ja, rsm.lbvConnection.ConnectionString)
+                Settings.SetSettingValue(kSettingName_PrintResidAfterPayment, "false", A.k.UserId, A.l.Connection.ConnectionString)
             End If
-            rsm.lbvSettings = Settings.GetAllSettingValues(rsm.lbvConnection.ConnectionString)
+            A.l.LastReadSettings = Settings.GetAllSettingValues(A.l.Connection.ConnectionString)
         End If
 
         ' Visibility and the per-payment check box are updated outside the isloading check, so
@@ -396,7 +391,7 @@ Partial Public Class optDaryafteVajh
             ' give 2000.
             CalcEditMoney.EditValue = 0
             For Each pre As Integer In preSelectedDuesIDs
-                Dim d = Dues.GetDueEntity(pre, rsm.lbvConnection.ConnectionString)
+                Dim d = Dues.GetDueEntity(pre, A.l.Connection.ConnectionString)
                 CalcEditMoney.EditValue += d.Amount
             Next
             PersianDatePickerRecDate.PersianText.Text = preSelectedDate
@@ -407,11 +402,11 @@ Partial Public Class optDaryafteVajh
     Private Sub On_TsShowOwnerDuesForTenant_Toggled(sender As Object, e As EventArgs) Handles tsShowOwnerDuesForTenant.Toggled
         If isloading = False Then
             If tsShowOwnerDuesForTenant.IsOn Then
-                Settings.SetSettingValue(kSettingName_ShowOwnerDuesForTenant, "true", kSettingPerson_ja, rsm.lbvConnection.ConnectionString)
+                Settings.SetSettingValue(kSettingName_ShowOwnerDuesForTenant, "true", A.k.UserId, A.l.Connection.ConnectionString)
             Else
-                Settings.SetSettingValue(kSettingName_ShowOwnerDuesForTenant, "false", kSettingPerson_ja, rsm.lbvConnection.ConnectionString)
+                Settings.SetSettingValue(kSettingName_ShowOwnerDuesForTenant, "false", A.k.UserId, A.l.Connection.ConnectionString)
             End If
-            rsm.lbvSettings = Settings.GetAllSettingValues(rsm.lbvConnection.ConnectionString)
+            A.l.LastReadSettings = Settings.GetAllSettingValues(A.l.Connection.ConnectionString)
             ' The dues are reloaded with the new owner/tenant filter.
             Dim comboText As String = prFillGridDues()
         End If
@@ -420,11 +415,11 @@ Partial Public Class optDaryafteVajh
     Private Sub On_TsShowTenantDuesForOwner_Toggled(sender As Object, e As EventArgs) Handles tsShowTenantDuesForOwner.Toggled
         If isloading = False Then
             If tsShowTenantDuesForOwner.IsOn Then
-                Settings.SetSettingValue(kSettingName_ShowTenantDuesForOwner, "true", kSettingPerson_ja, rsm.lbvConnection.ConnectionString)
+                Settings.SetSettingValue(kSettingName_ShowTenantDuesForOwner, "true", A.k.UserId, A.l.Connection.ConnectionString)
             Else
-                Settings.SetSettingValue(kSettingName_ShowTenantDuesForOwner, "false", kSettingPerson_ja, rsm.lbvConnection.ConnectionString)
+                Settings.SetSettingValue(kSettingName_ShowTenantDuesForOwner, "false", A.k.UserId, A.l.Connection.ConnectionString)
             End If
-            rsm.lbvSettings = Settings.GetAllSettingValues(rsm.lbvConnection.ConnectionString)
+            A.l.LastReadSettings = Settings.GetAllSettingValues(A.l.Connection.ConnectionString)
             Dim comboText As String = prFillGridDues()
         End If
     End Sub
@@ -555,20 +550,20 @@ Partial Public Class optDaryafteVajh
     End Sub
 
     Private Sub On_optDaryafteVajh_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
-        If Not IsNothing(wud) Then
+        If Not IsNothing(waitDialog) Then
             ' The wait dialog is hidden so it does not stay on screen after the form closes.
-            wud.Hide()
+            waitDialog.Hide()
         End If
     End Sub
 
     Private Sub On_TsSendSMS_Toggled(sender As Object, e As EventArgs) Handles tsSendSMS.Toggled
         If isloading = False Then
             If tsSendSMS.IsOn Then
-                Settings.SetSettingValue(kSettingName_SendSMSAfterPayment, "true", kSettingPerson_ja, rsm.lbvConnection.ConnectionString)
+                Settings.SetSettingValue(kSettingName_SendSMSAfterPayment, "true", A.k.UserId, A.l.Connection.ConnectionString)
             Else
-                Settings.SetSettingValue(kSettingName_SendSMSAfterPayment, "false", kSettingPerson_ja, rsm.lbvConnection.ConnectionString)
+                Settings.SetSettingValue(kSettingName_SendSMSAfterPayment, "false", A.k.UserId, A.l.Connection.ConnectionString)
             End If
-            rsm.lbvSettings = Settings.GetAllSettingValues(rsm.lbvConnection.ConnectionString)
+            A.l.LastReadSettings = Settings.GetAllSettingValues(A.l.Connection.ConnectionString)
 
         End If
         ' Like the receipt switch, this runs during loading too, so the per-payment SMS box
@@ -587,11 +582,11 @@ Partial Public Class optDaryafteVajh
     Private Sub On_TsOnlyWithUnits_Toggled(sender As Object, e As EventArgs) Handles tsOnlyWithUnits.Toggled
         If isloading = False Then
             If tsOnlyWithUnits.IsOn Then
-                Settings.SetSettingValue(kSettingName_ShowJustUnitPeople, "true", kSettingPerson_ja, rsm.lbvConnection.ConnectionString)
+                Settings.SetSettingValue(kSettingName_ShowJustUnitPeople, "true", A.k.UserId, A.l.Connection.ConnectionString)
             Else
-                Settings.SetSettingValue(kSettingName_ShowJustUnitPeople, "false", kSettingPerson_ja, rsm.lbvConnection.ConnectionString)
+                Settings.SetSettingValue(kSettingName_ShowJustUnitPeople, "false", A.k.UserId, A.l.Connection.ConnectionString)
             End If
-            rsm.lbvSettings = Settings.GetAllSettingValues(rsm.lbvConnection.ConnectionString)
+            A.l.LastReadSettings = Settings.GetAllSettingValues(A.l.Connection.ConnectionString)
             ' Changing this filter reloads the person list right away.
             LoadPersons(True)
         End If
