@@ -151,7 +151,7 @@ Public Class optMohasebeSharjMahane
                         ofrm.Width = CType(size.Substring(0, size.IndexOf(",")), Integer)
                         ofrm.Height = CType(size.Substring(size.IndexOf(",") + 1), Integer)
                     End If
-                    Dim ores = ofrm.ShowDialog()
+                    ofrm.ShowDialog()
                 End If
             End If
         End If
@@ -269,19 +269,19 @@ Public Class optMohasebeSharjMahane
             ' An empty result is still bound, so the grid is cleared before the message is shown.
             If dtDues.Rows.Count = 0 Then
                 Wait.Hide()
-                Dim ores = XtraMessageBox.Show(SoftSettings.ChargeCalculation_NoAreasForCalculation, SoftSettings.PopUpTitle, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+                XtraMessageBox.Show(SoftSettings.ChargeCalculation_NoAreasForCalculation, SoftSettings.PopUpTitle, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
             End If
 
             If strError.Length > 0 Then
                 Wait.Hide()
-                Dim ores = XtraMessageBox.Show(SoftSettings.ChargeCalculation_UnitUnderCalculationChanged & strError, SoftSettings.PopUpTitle, MessageBoxButtons.OK, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button1)
+                XtraMessageBox.Show(SoftSettings.ChargeCalculation_UnitUnderCalculationChanged & strError, SoftSettings.PopUpTitle, MessageBoxButtons.OK, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button1)
             End If
 
         Catch ex As Exception
             ' The wait dialog is hidden before any message box so it does not cover it. Close
             ' still runs after both the normal and the caught path.
             Wait.Hide()
-            Dim ores = XtraMessageBox.Show(String.Format(SoftSettings.Exception_Message, SoftSettings.ExceptionTitle, ex.Message), SoftSettings.ExceptionTitle, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            XtraMessageBox.Show(String.Format(SoftSettings.Exception_Message, SoftSettings.ExceptionTitle, ex.Message), SoftSettings.ExceptionTitle, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
         Wait.Close()
 
@@ -290,7 +290,7 @@ Public Class optMohasebeSharjMahane
     Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click
         ' Once 50 or more dues exist, Save only shows the limit message and inserts nothing.
         If Dues.GetCount(gAccessConnection.ConnectionString) >= 50 Then
-            Dim ores = XtraMessageBox.Show(SoftSettings.ShowFreeTrialInsertLimit, SoftSettings.ShowFreeTrialInsertLimitCaption, MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
+            XtraMessageBox.Show(SoftSettings.ShowFreeTrialInsertLimit, SoftSettings.ShowFreeTrialInsertLimitCaption, MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
         Else
             If dtDues.Rows.Count = 0 Then
                 XtraMessageBox.Show(SoftSettings.ChargeCalculation_NoRowsToCalculate, SoftSettings.MessageBoxTypeWarnings, MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
@@ -394,7 +394,7 @@ Public Class optMohasebeSharjMahane
 
                                 XtraMessageBox.Show(String.Format(SoftSettings.ChargeQuestion_FormlySubmittedOnlinePayment_AndFamousOnlinePayment, intCountOfAutoPayment), SoftSettings.PopUpTitle, MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
                             Else
-                                Dim ores = XtraMessageBox.Show(String.Format(SoftSettings.ChargeQuestion_FormlySubmittedOnlinePayment_AndDefamousOnlinePayment, intCountOfAutoPayment), SoftSettings.PopUpTitle, MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
+                                XtraMessageBox.Show(String.Format(SoftSettings.ChargeQuestion_FormlySubmittedOnlinePayment_AndDefamousOnlinePayment, intCountOfAutoPayment), SoftSettings.PopUpTitle, MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
                             End If
                         End If
                         ' This is reached only when nothing above threw, so after a failed save
@@ -403,7 +403,7 @@ Public Class optMohasebeSharjMahane
                         dtDues.Clear()
                     Catch ex As Exception
                         Wait.Hide()
-                        Dim ores = XtraMessageBox.Show(String.Format(SoftSettings.Exception_Message, SoftSettings.ExceptionTitle, ex.Message), SoftSettings.ExceptionTitle, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+                        XtraMessageBox.Show(String.Format(SoftSettings.Exception_Message, SoftSettings.ExceptionTitle, ex.Message), SoftSettings.ExceptionTitle, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
                     End Try
                     Wait.Close()
                     ' The recurring-dues prompt runs after the wait dialog is closed, whether or
@@ -424,7 +424,7 @@ Public Class optMohasebeSharjMahane
                                     ofrm.Width = CType(size.Substring(0, size.IndexOf(",")), Integer)
                                     ofrm.Height = CType(size.Substring(size.IndexOf(",") + 1), Integer)
                                 End If
-                                Dim ores = ofrm.ShowDialog()
+                                ofrm.ShowDialog()
                             End If
                         End If
                     End If
@@ -488,7 +488,7 @@ Public Class optMohasebeSharjMahane
     Private Sub btnFormula_Click(sender As Object, e As EventArgs) Handles btnFormula.Click
 
         Using ofrm As New mngFormula
-            Dim ores = ofrm.ShowDialog()
+            ofrm.ShowDialog()
         End Using
     End Sub
 
