@@ -13,7 +13,7 @@ Public Class optPaymentReturn
 		' Index 2 is the cheque option. A cheque return needs a picked cheque, and every return
 		' needs an amount above zero.
 		If CalcEditMoney.Value <= 0 Or (rdrgrpPayKind.SelectedIndex = 2 And IsNothing(SearchLookUpEditCheques.EditValue)) = True Then
-			Dim osh As DialogResult = XtraMessageBox.Show("زوج های بستانکار یا بدهکار وارد شده صفر نمی باشد", "خطا", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+			XtraMessageBox.Show("زوج های بستانکار یا بدهکار وارد شده صفر نمی باشد", "خطا", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
 			Exit Sub
 		End If
 
@@ -80,7 +80,7 @@ Public Class optPaymentReturn
 			' Core errors are told apart only by exact message text. Changing that text in the
 			' core changes which message is shown here.
 			If ex.Message = "این فرد کارت بانکی فعال ندارد" Then
-				Dim osh As DialogResult = XtraMessageBox.Show("کارت بانکی خود را فعال و سپس دوباره پرداخت نمائید", "هشدار", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+				XtraMessageBox.Show("کارت بانکی خود را فعال و سپس دوباره پرداخت نمائید", "هشدار", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
 			ElseIf ex.Message = "پرداخت با موفقیت انجام شد. سپس این ارتقاء را انجام دهید" Then
 				XtraMessageBox.Show("کارت بانکی با موفقیت فعال شد. یک بار دیگر پرداخت خود را انجام دهید", "هشدار", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
 			Else
@@ -216,13 +216,13 @@ Public Class optPaymentReturn
 
 	Private Sub SearchLookUpEditCheques_ButtonClick(sender As System.Object, e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles SearchLookUpEditCheques.ButtonClick
 		If e.Button.Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Plus Then
-			Dim Fm As New optIssuedChequesAdd
-			Fm.AccountID = CInt(cmbAccounts.EditValue)
-			If Fm.ShowDialog = Windows.Forms.DialogResult.OK Then
+			Dim frmIssuedChequesAdd As New optIssuedChequesAdd
+			frmIssuedChequesAdd.AccountID = CInt(cmbAccounts.EditValue)
+			If frmIssuedChequesAdd.ShowDialog = Windows.Forms.DialogResult.OK Then
 
 				' Reloads before setting EditValue so the new cheque Id exists in the data source.
 				LoadCheques()
-				SearchLookUpEditCheques.EditValue = Fm.ChqueID
+				SearchLookUpEditCheques.EditValue = frmIssuedChequesAdd.ChqueID
 
 			End If
 		End If
@@ -231,16 +231,16 @@ Public Class optPaymentReturn
 	Private Sub PersonSelector1_EditValueChanged() Handles PersonSelector1.EditValueChanged
 		' Shown credit is credit minus locked amounts, floored at zero. For example, 1,000,000 −
 		' 300,000 gives 700,000, and 1,000,000 − 1,200,000 gives 0.
-		Dim P As Zenrerix.Core.Access.Person = Zenrerix.Core.Access.Persons.GetPerson(PersonSelector1.EditValue, A.l.Connection.ConnectionString)
-		Dim lockedAmount As Double = Zenrerix.Core.Access.CreditLockUnlock.GetLockedCreditAmountOf(P.Id, -1, Zenrerix.Core.CreditLockType.Unknown, A.l.Connection.ConnectionString, "")
-		Dim lockedCredit As Double = P.Credit - lockedAmount
+		Dim person As Zenrerix.Core.Access.Person = Zenrerix.Core.Access.Persons.GetPerson(PersonSelector1.EditValue, A.l.Connection.ConnectionString)
+		Dim lockedAmount As Double = Zenrerix.Core.Access.CreditLockUnlock.GetLockedCreditAmountOf(person.Id, -1, Zenrerix.Core.CreditLockType.Unknown, A.l.Connection.ConnectionString, "")
+		Dim lockedCredit As Double = person.Credit - lockedAmount
 		If lockedCredit < 0 Then lockedCredit = 0
 		txtOldCredit.Text = lockedCredit
 		' Clearing the amount on every person change keeps an amount checked against one person's
 		' credit from carrying over to another.
 		CalcEditMoney.Value = 0
 		CalcEditMoney.Text = ""
-		Dim hjk As Boolean = CalcEditMoney.Focus
+		CalcEditMoney.Focus()
 	End Sub
 
 	Private Sub rdrgrpMoneySource_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles rdrgrpMoneySource.SelectedIndexChanged
@@ -270,8 +270,8 @@ Public Class optPaymentReturn
 		' The unnamed first button has the default kind, which is Ellipsis, so it opens the
 		' transfer form. The list reloads whatever the dialog result.
 		If e.Button.Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Ellipsis Then
-			Dim ff As New optAccountTransfer
-			Dim osh As DialogResult = ff.ShowDialog
+			Dim frmAccountTransfer As New optAccountTransfer
+			frmAccountTransfer.ShowDialog()
 			Dim frm As New DevExpress.Utils.WaitDialogForm(A.i.hh(101466), A.i.hh(46922))
 			slueAccTransfers.Properties.DataSource = Zenrerix.Core.Access.AccountTransfer.List(A.l.Connection.ConnectionString, 0, CInt(cmbAccounts.EditValue))
 			frm.Close()
