@@ -203,7 +203,7 @@ Partial Public Class optDues
                                 ' cancels the whole delete before anything is removed, so one such
                                 ' row blocks every other selected row.
                                 Case 6, 7, 9
-                                    Dim drWarning As DialogResult = XtraMessageBox.Show("CanNotDeleteSystematicDues", "Caption.Error", MessageBoxButtons.OK, MessageBoxIcon.Asterisk, MessageBoxDefaultButton.Button1)
+                                    XtraMessageBox.Show("CanNotDeleteSystematicDues", "Caption.Error", MessageBoxButtons.OK, MessageBoxIcon.Asterisk, MessageBoxDefaultButton.Button1)
                                     Return
                                 Case Else
                                     selectedId.Add(currentId)

@@ -131,7 +131,7 @@ Partial Public Class optDues
         Catch ex As Exception
             ' Any failure stops loading at that point; the message is shown and the form stays
             ' open with whatever was filled so far.
-            Dim rs As DialogResult = XtraMessageBox.Show(String.Format(frmExps, allExp, ex.Message), _
+            XtraMessageBox.Show(String.Format(frmExps, allExp, ex.Message), _
                        allExpTitle, MessageBoxButtons.OK, _
                        MessageBoxIcon.Error, _
                        MessageBoxDefaultButton.Button1)
@@ -165,7 +165,7 @@ Partial Public Class optDues
                 If grdviewDues.IsDataRow(grdviewDues.FocusedRowHandle) Then           'آيا شيء که کليک شده داده است يا خير يعنی آيا روی يک ردیف کليک شده است يا خير
                     ' Shared dues are refused first, before the type is checked.
                     If grdviewDues.GetFocusedRowCellValue(colShared) = allYes Then            'آيا اين حق عضويت نفرات شييرحساب مشترک است يا خير
-                        Dim rs As DialogResult = XtraMessageBox.Show(shareDues, allIconInfo, _
+                        XtraMessageBox.Show(shareDues, allIconInfo, _
                                                                      MessageBoxButtons.OK, _
                                                                      MessageBoxIcon.Information, _
                                                                      MessageBoxDefaultButton.Button1)
@@ -202,7 +202,7 @@ Partial Public Class optDues
                 End If
 
             Else            'در صورتی که بیشتز از یک ردیف انتخاب شده باشد
-                Dim rs As DialogResult = XtraMessageBox.Show(rowsHaveMoreThanOneSelectedInGrid, _
+                XtraMessageBox.Show(rowsHaveMoreThanOneSelectedInGrid, _
                                                                allIconInfo, _
                                                                MessageBoxButtons.OK, _
                                                                MessageBoxIcon.Error, _
@@ -247,17 +247,17 @@ Partial Public Class optDues
                     dataRow.Item(CompanyCommentColumn) = grdviewDues.GetFocusedRowCellDisplayText(colComment)
                     dataRow.Item(CaptionPrintTime) = PersianTools.GetPersianDateTime(Date.Now)
                     dataSet.Tables(0).Rows.Add(dataRow)
-                    Dim xrLiruiReport As ResidDaramad
+                    Dim residDaramadReport As ResidDaramad
                     ' When the report engine setting equals dexp, the layout is loaded from the
                     ' configured file, which must hold a ResidDaramad or the cast throws;
                     ' otherwise the built-in report is used.
                     If A.l.SettingValue(ReportEnginName, noValue) = dexp Then
-                        xrLiruiReport = CType(XtraReport.FromFile(A.l.SettingValue(PathReportFileName, ""), True), ResidDaramad)
+                        residDaramadReport = CType(XtraReport.FromFile(A.l.SettingValue(PathReportFileName, ""), True), ResidDaramad)
                     Else
-                        xrLiruiReport = New ResidDaramad
+                        residDaramadReport = New ResidDaramad
                     End If
-                    xrLiruiReport.DataSource = dataSet
-                    Dim printTool As New ReportPrintTool(xrLiruiReport)
+                    residDaramadReport.DataSource = dataSet
+                    Dim printTool As New ReportPrintTool(residDaramadReport)
                     ' The document is built in the foreground (False) so it is complete before the
                     ' preview opens.
                     printTool.Report.CreateDocument(False)
@@ -267,7 +267,7 @@ Partial Public Class optDues
                     FlyoutPanelNoDueSelected.ShowPopup()
                 End If
             Else            'در صورتی که بیشتز از یک ردیف انتخاب شده باشد
-                Dim rs As DialogResult = XtraMessageBox.Show(rowsHaveMoreThanOneSelectedForPrint, _
+                XtraMessageBox.Show(rowsHaveMoreThanOneSelectedForPrint, _
                                                                     allIconInfo, _
                                                                     MessageBoxButtons.OK, _
                                                                     MessageBoxIcon.Error, _
@@ -280,7 +280,7 @@ Partial Public Class optDues
     End Sub
 
     Private Sub btnInsertRecurringDues_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnInsertRecurringDues.Click
-        Dim F As New optRecurringDuesInsert
+        Dim frm As New optRecurringDuesInsert
 
         ' The saved size is stored as "width,height", e.g. "900,600" gives width 900 and height
         ' 600. An empty value or Maximized leaves the dialog at its own size and state.
@@ -289,12 +289,12 @@ Partial Public Class optDues
             objFormSize = CStr(rk.GetValue(FormState))
         End Using
         If objFormSize <> Maximized And objFormSize <> "" Then            'آيا فرم حداکثر سازی شده است يا خير
-            F.WindowState = FormWindowState.Normal
-            F.Width = objFormSize.Substring(0, objFormSize.IndexOf(","))
-            F.Height = objFormSize.Substring(objFormSize.IndexOf(",") + 1)
+            frm.WindowState = FormWindowState.Normal
+            frm.Width = objFormSize.Substring(0, objFormSize.IndexOf(","))
+            frm.Height = objFormSize.Substring(objFormSize.IndexOf(",") + 1)
         End If
         ' Only DialogResult.Yes refreshes the list; any other result leaves the grid as it is.
-        If F.ShowDialog() = DialogResult.Yes Then
+        If frm.ShowDialog() = DialogResult.Yes Then
             ListData()
         End If
     End Sub
@@ -326,7 +326,7 @@ Partial Public Class optDues
                             End If
                         End If
                     Else            'در صورتی که پرداخت شده باشد
-                        Dim rs As DialogResult = XtraMessageBox.Show(deleteNotPermittedForPaidDues, _
+                        XtraMessageBox.Show(deleteNotPermittedForPaidDues, _
                                                                                  allIconInfo, _
                                                                                  MessageBoxButtons.OK, _
                                                                                  MessageBoxIcon.Error, _
@@ -338,7 +338,7 @@ Partial Public Class optDues
                     FlyoutPanelNoDueSelected.ShowPopup()
                 End If
             Else            'در صورتی که بیشتز از یک ردیف انتخاب شده باشد
-                Dim rs As DialogResult = XtraMessageBox.Show(rowsHaveMoreThanOneSelectedForSplit, _
+                XtraMessageBox.Show(rowsHaveMoreThanOneSelectedForSplit, _
                                                                    allIconInfo, _
                                                                    MessageBoxButtons.OK, _
                                                                    MessageBoxIcon.Error, _
@@ -354,9 +354,9 @@ Partial Public Class optDues
         If grdviewDues.SelectedRowsCount > 0 Then            'آيا هيچ ردیفی انتخاب شده است يا خير
             If grdviewDues.SelectedRowsCount = 1 Then           'آيا فقط یک ردیف انتخاب شده است يا خير
                 If grdviewDues.IsDataRow(grdviewDues.FocusedRowHandle) Then           'آيا شيء که کليک شده داده است يا خير يعنی آيا روی يک ردیف کليک شده است يا خير
-                    Dim F As New optDueMoreInfo
-                    F.DueID = grdviewDues.GetFocusedRowCellValue(colID)
-                    F.ShowDialog()
+                    Dim frm As New optDueMoreInfo
+                    frm.DueID = grdviewDues.GetFocusedRowCellValue(colID)
+                    frm.ShowDialog()
                 Else
                     FlyoutPanelNoDueSelected.OwnerControl = DockPanelOperations
                     FlyoutPanelNoDueSelected.ShowPopup()
@@ -383,22 +383,22 @@ Partial Public Class optDues
                     If grdviewDues.GetFocusedRowCellValue(colPaid) = False Then            'چک می کند که آيا اين حق عضويت پرداخت شده است يا خير
                         Dim intDuesTypeID As Integer = grdviewDues.GetFocusedRowCellValue(colDuesTypeId)
                         If intDuesTypeID = 6 Or intDuesTypeID = 7 Or intDuesTypeID = 9 Then
-                            Dim rs As DialogResult = XtraMessageBox.Show(cantSplitDocumentOrLawyer, _
+                            XtraMessageBox.Show(cantSplitDocumentOrLawyer, _
                                                                                  allIconInfo, _
                                                                                  MessageBoxButtons.OK, _
                                                                                  MessageBoxIcon.Information, _
                                                                                  MessageBoxDefaultButton.Button1)
                             Exit Sub
                         End If
-                        Dim F As New optDueAddDiscount
-                        F.DueId = grdviewDues.GetFocusedRowCellValue(colID)
-                        If F.DueId > 0 Then
-                            If F.ShowDialog() = DialogResult.Yes Then
+                        Dim frm As New optDueAddDiscount
+                        frm.DueId = grdviewDues.GetFocusedRowCellValue(colID)
+                        If frm.DueId > 0 Then
+                            If frm.ShowDialog() = DialogResult.Yes Then
                                 btnList.PerformClick()
                             End If
                         End If
                     Else
-                        Dim rs As DialogResult = XtraMessageBox.Show(deleteNotPermittedForPaidDues, _
+                        XtraMessageBox.Show(deleteNotPermittedForPaidDues, _
                                                                                  allIconInfo, _
                                                                                  MessageBoxButtons.OK, _
                                                                                  MessageBoxIcon.Error, _
@@ -445,7 +445,7 @@ Partial Public Class optDues
             Else
                 frm.WindowState = FormWindowState.Maximized
             End If
-            Dim rs As DialogResult = frm.ShowDialog()
+            frm.ShowDialog()
         End Using
     End Sub
 
@@ -491,7 +491,7 @@ Partial Public Class optDues
                     ' This notice only informs; paid dues were left out of the list above, and
                     ' the remaining list is still sent below.
                     If blConatainsPaiddue Then
-                        Dim rs As DialogResult = XtraMessageBox.Show(resetPenaltyNotPermittedForPaidDues, _
+                        XtraMessageBox.Show(resetPenaltyNotPermittedForPaidDues, _
                                                                                  allIconInfo, _
                                                                                  MessageBoxButtons.OK, _
                                                                                  MessageBoxIcon.Information, _
@@ -514,7 +514,7 @@ Partial Public Class optDues
                 End If
             End If
         Catch ex As Exception
-            Dim rs As DialogResult = XtraMessageBox.Show(String.Format(frmExps, allExp, _
+            XtraMessageBox.Show(String.Format(frmExps, allExp, _
                                       ex.Message), allExpTitle, MessageBoxButtons.OK, MessageBoxIcon.Error, _
                                        MessageBoxDefaultButton.Button1)
         End Try
