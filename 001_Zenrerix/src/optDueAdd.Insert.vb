@@ -19,7 +19,7 @@ Partial Public Class optDueAdd
             ' A dues kind of 0 is rejected, because the kind id later drives the encouragement
             ' lookup, the duplicate filter and InsertMultiDue.
             If DuesKindSelector1.EditValue = 0 Then
-                Dim r As DialogResult = XtraMessageBox.Show(A.StrReg.GetReg("CoreMES122464_validate"), A.StrReg.GetReg("CoreError32396_validate"), MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+                XtraMessageBox.Show(A.StrReg.GetReg("CoreMES122464_validate"), A.StrReg.GetReg("CoreError32396_validate"), MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
                 Exit Sub
             End If
             If PersianDatePickerDate.PersianText.Text = "" Then
@@ -30,7 +30,7 @@ Partial Public Class optDueAdd
             ' Choosing specific units (index 2) with none selected would give an empty table, so
             ' it is stopped here.
             If rdgrpUnitSelection.SelectedIndex = 2 And MultiUnitSelector1.EditValue.Count = 0 Then
-                Dim r As DialogResult = XtraMessageBox.Show(A.StrReg.GetReg("CoreMES122586_validate"), A.StrReg.GetReg("CoreError32396_validate"), MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+                XtraMessageBox.Show(A.StrReg.GetReg("CoreMES122586_validate"), A.StrReg.GetReg("CoreError32396_validate"), MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
                 Exit Sub
             End If
             ' At least one amount part must be ticked, and every ticked part must be non-zero. An
@@ -39,7 +39,7 @@ Partial Public Class optDueAdd
                 Or ((chkConst.Checked = True And CalcEditValueConst.EditValue = 0) _
                 Or (chkMetrazh.Checked = True And CalcEditValueMetrazh.EditValue = 0) _
                 Or (chkPersons.Checked = True And CalcEditValuePersons.EditValue = 0)) Then
-                Dim r As DialogResult = XtraMessageBox.Show(A.StrReg.GetReg("CoreMES122635_validate"), A.StrReg.GetReg("CoreError32396_validate"), MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+                XtraMessageBox.Show(A.StrReg.GetReg("CoreMES122635_validate"), A.StrReg.GetReg("CoreError32396_validate"), MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
                 Exit Sub
             End If
             ' The amount, share, wage, deduction and remain columns are typed Double. The other
@@ -70,9 +70,9 @@ Partial Public Class optDueAdd
                         Else
                             u = Units.GetUnitsOfGroup(0, EmptyStatus.MozayanOut, AccessCon.ConnectionString)
                         End If
-                        ' po is declared once, outside the loop, and is not reset to -1 for each
-                        ' unit.
-                        Dim po As Integer = -1
+                        ' personUnitId is declared once, outside the loop, and is not reset to -1
+                        ' for each unit.
+                        Dim personUnitId As Integer = -1
                         For i = 0 To u.Count - 1
                             dr = dt.NewRow
                             dr(A.StrReg.GetReg("CoreDuesUnitId122718")) = u(i).Id
@@ -100,18 +100,18 @@ Partial Public Class optDueAdd
                             End If
                             Select Case cmbDueFor.EditValue
                                 Case 1
-                                    po = PersonUnit.GetResident(u(i).Id, AccessCon.ConnectionString)
+                                    personUnitId = PersonUnit.GetResident(u(i).Id, AccessCon.ConnectionString)
                                 Case 2
-                                    po = PersonUnit.GetOwner(u(i).Id, AccessCon.ConnectionString)
+                                    personUnitId = PersonUnit.GetOwner(u(i).Id, AccessCon.ConnectionString)
                                 Case 3
-                                    po = PersonUnit.GetTenant(u(i).Id, AccessCon.ConnectionString)
+                                    personUnitId = PersonUnit.GetTenant(u(i).Id, AccessCon.ConnectionString)
                             End Select
-                            ' A unit gets a row only when its rounded amount is above zero and po
-                            ' is above -1. Rounding can therefore drop a unit: 400 with a step of
+                            ' A unit gets a row only when its rounded amount is above zero and
+                            ' personUnitId is above -1. Rounding can therefore drop a unit: 400 with a step of
                             ' 1000 becomes 0.
-                            If dr(A.StrReg.GetReg("CorePaymentRemainAmount122977")) > 0 And po > -1 Then
-                                dr(A.StrReg.GetReg("CoreDuesDuesFor122763")) = po
-                                dr(A.StrReg.GetReg("CoreDuesPayerId122746")) = PersonUnit.GetPersonID(po, AccessCon.ConnectionString)
+                            If dr(A.StrReg.GetReg("CorePaymentRemainAmount122977")) > 0 And personUnitId > -1 Then
+                                dr(A.StrReg.GetReg("CoreDuesDuesFor122763")) = personUnitId
+                                dr(A.StrReg.GetReg("CoreDuesPayerId122746")) = PersonUnit.GetPersonID(personUnitId, AccessCon.ConnectionString)
                                 dt.Rows.Add(dr)
                             End If
                         Next
@@ -156,7 +156,7 @@ Partial Public Class optDueAdd
 
                             End If
                         Else
-                            Dim po As Integer = -1
+                            Dim personUnitId As Integer = -1
                             For Each i As Integer In MultiUnitSelector1.EditValue
                                 Dim u As Unit = Units.GetUnitById(i, AccessCon.ConnectionString)
                                 dr = dt.NewRow
@@ -199,15 +199,15 @@ Partial Public Class optDueAdd
                                 End If
                                 Select Case cmbDueFor.EditValue
                                     Case 1
-                                        po = PersonUnit.GetResident(i, AccessCon.ConnectionString)
+                                        personUnitId = PersonUnit.GetResident(i, AccessCon.ConnectionString)
                                     Case 2
-                                        po = PersonUnit.GetOwner(i, AccessCon.ConnectionString)
+                                        personUnitId = PersonUnit.GetOwner(i, AccessCon.ConnectionString)
                                     Case 3
-                                        po = PersonUnit.GetTenant(i, AccessCon.ConnectionString)
+                                        personUnitId = PersonUnit.GetTenant(i, AccessCon.ConnectionString)
                                 End Select
-                                If dr(A.StrReg.GetReg("CorePaymentRemainAmount122977")) > 0 And po > -1 Then
-                                    dr(A.StrReg.GetReg("CoreDuesDuesFor122763")) = po
-                                    dr(A.StrReg.GetReg("CoreDuesPayerId122746")) = PersonUnit.GetPersonID(po, AccessCon.ConnectionString)
+                                If dr(A.StrReg.GetReg("CorePaymentRemainAmount122977")) > 0 And personUnitId > -1 Then
+                                    dr(A.StrReg.GetReg("CoreDuesDuesFor122763")) = personUnitId
+                                    dr(A.StrReg.GetReg("CoreDuesPayerId122746")) = PersonUnit.GetPersonID(personUnitId, AccessCon.ConnectionString)
                                     dt.Rows.Add(dr)
                                 End If
                             Next
@@ -219,7 +219,7 @@ Partial Public Class optDueAdd
                     Case 3
                         ' Index 3 charges one chosen person rather than units.
                         If PersonSelector1.EditValue = 0 Then
-                            Dim r As DialogResult = XtraMessageBox.Show(A.StrReg.GetReg("CoreMES123044_validate"), A.StrReg.GetReg("CoreError32396_validate"), MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+                            XtraMessageBox.Show(A.StrReg.GetReg("CoreMES123044_validate"), A.StrReg.GetReg("CoreError32396_validate"), MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
                             Exit Sub
                         End If
                         dr = dt.NewRow
@@ -269,13 +269,13 @@ Partial Public Class optDueAdd
                 Dim i1 As Integer = dt.Rows.Count
                 ' InsertedRowsCount counts rows removed as duplicates, not rows inserted.
                 Dim InsertedRowsCount As Integer = 0
-                Dim g As List(Of Integer) = New List(Of Integer)
+                Dim lstDuesTypeIds As List(Of Integer) = New List(Of Integer)
                 Dim lstDuesKindIds As List(Of Integer) = New List(Of Integer)
                 lstDuesKindIds.Add(DuesKindSelector1.EditValue)
                 ' The existing dues are narrowed to the chosen date, used as both start and end,
                 ' and to the chosen dues kind.
                 Dim dtOldDues As DataTable = Dues.GetDuesAsDataTable(Dues.GetDuesFilter(0, New List(Of Integer), 0, PersianDatePickerDate.PersianText.Text,
-                                    PersianDatePickerDate.PersianText.Text, g, lstDuesKindIds, False, "", "", 0, 0), "", "", AccessCon.ConnectionString,
+                                    PersianDatePickerDate.PersianText.Text, lstDuesTypeIds, lstDuesKindIds, False, "", "", 0, 0), "", "", AccessCon.ConnectionString,
                                     False, False, False, GroupByType.None, True, False, False, True, PayStatus.All, "", "", ChequeStatus.All, 0, False)
                 ' The loop walks backwards so that RemoveAt(i) does not shift rows that are still
                 ' to be checked.
@@ -307,16 +307,16 @@ Partial Public Class optDueAdd
                     If dt.Rows.Count > 0 Then
                         If XtraMessageBox.Show(A.StrReg.GetReg("CoreMES123297_validate") & InsertedRowsCount & A.StrReg.GetReg("CoreMES123354_validate") & dt.Rows.Count & A.StrReg.GetReg("CoreFilterMessageAsk_Question123013"), A.StrReg.GetReg("CoreFilterMessageCaption_Message63626"), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1) <> System.Windows.Forms.DialogResult.Yes Then Exit Sub
                     Else
-                        Dim r As DialogResult = XtraMessageBox.Show(A.StrReg.GetReg("CoreMES123397_validate"), A.StrReg.GetReg("CoreFilterMessageCaption_error14553"), MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+                        XtraMessageBox.Show(A.StrReg.GetReg("CoreMES123397_validate"), A.StrReg.GetReg("CoreFilterMessageCaption_error14553"), MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
                         Exit Sub
                     End If
                 End If
-                Dim S_Title As String = ""
+                Dim specDeadline As String = ""
                 ' The special deadline is passed only when chkSpecDeadline is ticked; otherwise it
                 ' is an empty string.
-                If chkSpecDeadline.Checked Then S_Title = PersianDatePickerSpecDeadline.PersianText.Text
+                If chkSpecDeadline.Checked Then specDeadline = PersianDatePickerSpecDeadline.PersianText.Text
                 ' Auto-pay and the payment screen both act only on the dues returned here.
-                Dim due_list As List(Of Due) = Dues.InsertMultiDue(dt, DuesKindSelector1.EditValue, txtAdditionalTitle.Text, GroupSelector1.EditValue, PersianDatePickerDate.PersianText.Text, MemoExEditComment.Text, chkNoPenalty.Checked, S_Title, CurrentUserId, AccessCon.ConnectionString)
+                Dim due_list As List(Of Due) = Dues.InsertMultiDue(dt, DuesKindSelector1.EditValue, txtAdditionalTitle.Text, GroupSelector1.EditValue, PersianDatePickerDate.PersianText.Text, MemoExEditComment.Text, chkNoPenalty.Checked, specDeadline, CurrentUserId, AccessCon.ConnectionString)
                 If chkAutoPay.Checked Then
 
                     Dim due As Due
@@ -341,34 +341,34 @@ Partial Public Class optDueAdd
                         ' exists.
                         If cmbAutoPayCondition.SelectedIndex = 0 And creditWithoutLocked >= due.Amount Or cmbAutoPayCondition.SelectedIndex = 1 And creditWithoutLocked > 0 Then
 
-                            Dim dl As New List(Of Due)
+                            Dim paidDues As New List(Of Due)
                             Dim d As New Access.Due
                             d.Id = due.Id
                             d.A_DuesType = BaseDuesType.NewDue
                             ' Only part of the due is paid when credit falls short. A due of 1000
                             ' with 300 usable credit pays 300.
                             d.PaidAmount = Math.Min(Convert.ToDouble(due.Amount), creditWithoutLocked)
-                            dl.Add(d)
-                            Dim p1 As New Payments
+                            paidDues.Add(d)
+                            Dim payment As New Payments
                             ' The payment itself carries Amount 0. The sum to settle is held in
                             ' the due's PaidAmount.
-                            p1.Amount = 0
-                            p1.Comments = A.StrReg.GetReg("CorePayComment_tosave64044")
-                            p1.Date = PersianTools.GetPersianDate(Now)
-                            p1.PersonID = p.Id
-                            p1.AllDues = dl
-                            ' t must parse as an integer, since CInt(t) passes it on as the
-                            ' payment id below.
-                            Dim t As String = p1.Pay(CurrentUserId, AccessCon.ConnectionString)
+                            payment.Amount = 0
+                            payment.Comments = A.StrReg.GetReg("CorePayComment_tosave64044")
+                            payment.Date = PersianTools.GetPersianDate(Now)
+                            payment.PersonID = p.Id
+                            payment.AllDues = paidDues
+                            ' paymentId must parse as an integer, since CInt(paymentId) passes it on
+                            ' as the payment id below.
+                            Dim paymentId As String = payment.Pay(CurrentUserId, AccessCon.ConnectionString)
                             ' The person's dues for this person unit are re-read after Pay, so the
                             ' remaining total reflects this payment.
-                            Dim DueList As List(Of Access.Due) = Dues.GetPersonDues(p1.PersonID, AccessCon.ConnectionString, due.PersonUnitId, False, False, False, False, True)
+                            Dim DueList As List(Of Access.Due) = Dues.GetPersonDues(payment.PersonID, AccessCon.ConnectionString, due.PersonUnitId, False, False, False, False, True)
                             ' i1 is reused here as a loop counter; its earlier role ended with the
                             ' duplicate check.
                             For i1 = 0 To DueList.Count - 1
                                 InsertedAmount += DueList(i1).A_RemainingAmount
                             Next
-                            p1.SetRemainingDuesAmountOfPayment(CInt(t), InsertedAmount, CurrentUserId, AccessCon.ConnectionString)
+                            payment.SetRemainingDuesAmountOfPayment(CInt(paymentId), InsertedAmount, CurrentUserId, AccessCon.ConnectionString)
                             InsertedCount = InsertedCount + 1
                         End If
                     Next
@@ -376,9 +376,9 @@ Partial Public Class optDueAdd
                     If InsertedCount > 0 Then
 
                         If cmbAutoPayCondition.SelectedIndex = 0 Then
-                            Dim r As DialogResult = XtraMessageBox.Show(String.Format(A.StrObj.GetObj("CoreMessage_AutoPayFullAmount123462"), InsertedCount, cmbDueFor.Text), A.StrReg.GetReg("CoreFilterMessageCaption_error14553"), MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
+                            XtraMessageBox.Show(String.Format(A.StrObj.GetObj("CoreMessage_AutoPayFullAmount123462"), InsertedCount, cmbDueFor.Text), A.StrReg.GetReg("CoreFilterMessageCaption_error14553"), MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
                         Else
-                            Dim r As DialogResult = XtraMessageBox.Show(String.Format(A.StrObj.GetObj("CoreMessage_AutoPay123604"), InsertedCount, cmbDueFor.Text), A.StrReg.GetReg("CoreFilterMessageCaption_error14553"), MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
+                            XtraMessageBox.Show(String.Format(A.StrObj.GetObj("CoreMessage_AutoPay123604"), InsertedCount, cmbDueFor.Text), A.StrReg.GetReg("CoreFilterMessageCaption_error14553"), MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
                         End If
 
                     End If
@@ -386,14 +386,14 @@ Partial Public Class optDueAdd
                 ' The payment screen opens only when exactly one due was created, and it is preset
                 ' to that due, person and date.
                 If chkDuesIsPaid.Checked And due_list.Count = 1 Then
-                    Dim pform As New optDaryafteVajh
+                    Dim frmDaryafteVajh As New optDaryafteVajh
                     Dim l As New List(Of Integer)
                     l.Add(due_list(0).Id)
-                    pform.preSelectedDuesIDs = l
-                    pform.preselectedPersonID = due_list(0).PersonId
-                    pform.preSelectedDate = due_list(0).DuesDate
+                    frmDaryafteVajh.preSelectedDuesIDs = l
+                    frmDaryafteVajh.preselectedPersonID = due_list(0).PersonId
+                    frmDaryafteVajh.preSelectedDate = due_list(0).DuesDate
 
-                    pform.ShowDialog()
+                    frmDaryafteVajh.ShowDialog()
                 End If
 
                 ' After a successful insert, the amounts and comment are cleared. Other choices
@@ -417,7 +417,7 @@ Partial Public Class optDueAdd
                 ' A primary-key clash is recognised by a case-sensitive search for "PRIMARY KEY"
                 ' in the exception text. Every other error shows its raw message.
                 If ex.Message.IndexOf("PRIMARY KEY") > -1 Then
-                    Dim r As DialogResult = XtraMessageBox.Show(A.StrReg.GetReg("CoreMES124045_validate"), A.StrReg.GetReg("CoreFilterMessageCaption_error14553"), MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+                    XtraMessageBox.Show(A.StrReg.GetReg("CoreMES124045_validate"), A.StrReg.GetReg("CoreFilterMessageCaption_error14553"), MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
                 Else
                     XtraMessageBox.Show(String.Format(A.StrObj.GetObj("CoreFilterMessage_Error1811"), A.StrReg.GetReg("CoreConvertErrorToPersian1922"), ex.Message), A.StrReg.GetReg("CoreFilterMessageCaption_error1927"), MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
                 End If

@@ -56,8 +56,7 @@ Partial Public Class optDueAdd
             sTemp = SingletonData.GetSettingValue(StringList.optDue_SendSMS, StringList.Val_No)
             If sTemp = StringList.Val_Yes Then tsSendSMS.IsOn = True Else tsSendSMS.IsOn = False
         Catch ex As Exception
-            Dim msgRslt As DialogResult = _
-                XtraMessageBox.Show(String.Format(StringList.ErrorOccuredOn, StringList.Loading, ex.Message), StringList.LoadError, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            XtraMessageBox.Show(String.Format(StringList.ErrorOccuredOn, StringList.Loading, ex.Message), StringList.LoadError, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
         ' This sits outside the Try so that a load error still leaves the handlers able to save
         ' settings.
@@ -183,8 +182,7 @@ Partial Public Class optDueAdd
                 chkDuesIsPaid.Checked = False
             End If
         Catch ex As Exception
-            Dim msgRslt As DialogResult = _
-                XtraMessageBox.Show(String.Format(StringList.ErrorOccuredOn, StringList.Loading, ex.Message), StringList.LoadError, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            XtraMessageBox.Show(String.Format(StringList.ErrorOccuredOn, StringList.Loading, ex.Message), StringList.LoadError, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
     End Sub
 
