@@ -19,7 +19,7 @@ Public Class optCreditLockUnlonk
         LoadPersonUnlocked(PersonID)
 
         ' This recomputes txtNewCredit for the new person. The returned flag is not used.
-        Dim ch As Boolean = CheckRemaining(CalcEditCustomValue.Value)
+        CheckRemaining(CalcEditCustomValue.Value)
 
         ' The locked list for all persons (id 0) is reloaded, not just the selected head's.
         Dim tblLocked As DataTable = Core.Access.CreditLockUnlock.GetLockedCredits(0, Common.Database.ConnectionString, "", "")
@@ -37,7 +37,7 @@ Public Class optCreditLockUnlonk
             ' Values are added by position, so this array must follow the trlsLockCredits2Unlock
             ' column order. The first value lands in trlsLockedId, which btnUnlock passes to
             ' Unlock.
-            Dim nd = Me.trlsLockCredits2Unlock.Nodes.Add(New Object() {row("id"), row("lock_type"), row("نام گروه"), row("واحد"), row("amount")})
+            Me.trlsLockCredits2Unlock.Nodes.Add(New Object() {row("id"), row("lock_type"), row("نام گروه"), row("واحد"), row("amount")})
         Next
         Me.trlsLockCredits2Unlock.EndUnboundLoad()
     End Sub
@@ -49,7 +49,7 @@ Public Class optCreditLockUnlonk
         For Each row As DataRow In tbl.Rows
             ' The array must follow the trlsUnlockedCredits column order, with the unlock date
             ' last.
-            Dim nd = Me.trlsUnlockedCredits.Nodes.Add(New Object() {row("id"), row("lock_type"), row("نام گروه"), row("واحد"), row("amount"), row("lock_date"), row("علت_آزادسازی"), row("unlock_date")})
+            Me.trlsUnlockedCredits.Nodes.Add(New Object() {row("id"), row("lock_type"), row("نام گروه"), row("واحد"), row("amount"), row("lock_date"), row("علت_آزادسازی"), row("unlock_date")})
         Next
         Me.trlsUnlockedCredits.EndUnboundLoad()
     End Sub
@@ -70,7 +70,7 @@ Public Class optCreditLockUnlonk
                         ' The array order must match the trlsCredits2Lock column order: type,
                         ' group, unit, unit id, required, locked, to lock, lock amount. The lock
                         ' amount starts at 0 and is filled by the loop below.
-                        Dim nd = Me.trlsCredits2Lock.Nodes.Add(New Object() {Convert.ToByte(1), rowUnit("نام گروه"), rowUnit("واحد"), rowUnit("شناسه واحد"), PrivilegeCredit, locked, PrivilegeCredit - locked, 0})
+                        Me.trlsCredits2Lock.Nodes.Add(New Object() {Convert.ToByte(1), rowUnit("نام گروه"), rowUnit("واحد"), rowUnit("شناسه واحد"), PrivilegeCredit, locked, PrivilegeCredit - locked, 0})
                     End If
                 End If
 
@@ -79,13 +79,13 @@ Public Class optCreditLockUnlonk
                 If Core.Access.PersonUnit.GetPersonID(Core.Access.PersonUnit.GetResident(rowUnit("شناسه واحد"), Common.Database.ConnectionString), Common.Database.ConnectionString) = PersonID And PrivilegeCreditByHouse > 0 Then
                     Dim locked = Core.Access.CreditLockUnlock.GetLockedCreditAmountOf(PersonID, rowUnit("شناسه واحد"), Core.CreditLockType.LockType_NOT_TAKED_PARENTHOUSE, Common.Database.ConnectionString, "")
                     If locked < PrivilegeCreditByHouse Then
-                        Dim nd = Me.trlsCredits2Lock.Nodes.Add(New Object() {Convert.ToByte(2), rowUnit("نام گروه"), rowUnit("واحد"), rowUnit("شناسه واحد"), PrivilegeCreditByHouse, locked, PrivilegeCreditByHouse - locked, 0})
+                        Me.trlsCredits2Lock.Nodes.Add(New Object() {Convert.ToByte(2), rowUnit("نام گروه"), rowUnit("واحد"), rowUnit("شناسه واحد"), PrivilegeCreditByHouse, locked, PrivilegeCreditByHouse - locked, 0})
                     End If
                 End If
             ElseIf rowUnit("خانه مسکونی") = False And PrivilegeCreditByHouse > 0 Then
                 Dim locked = Core.Access.CreditLockUnlock.GetLockedCreditAmountOf(PersonID, rowUnit("شناسه واحد"), Core.CreditLockType.LockType_NOT_TAKED_PARENTHOUSE, Common.Database.ConnectionString, "")
                 If locked < PrivilegeCreditByHouse Then
-                    Dim nd = Me.trlsCredits2Lock.Nodes.Add(New Object() {Convert.ToByte(2), rowUnit("نام گروه"), rowUnit("واحد"), rowUnit("شناسه واحد"), PrivilegeCreditByHouse, locked, PrivilegeCreditByHouse - locked, 0})
+                    Me.trlsCredits2Lock.Nodes.Add(New Object() {Convert.ToByte(2), rowUnit("نام گروه"), rowUnit("واحد"), rowUnit("شناسه واحد"), PrivilegeCreditByHouse, locked, PrivilegeCreditByHouse - locked, 0})
                 End If
             End If
         Next
@@ -147,7 +147,7 @@ Public Class optCreditLockUnlonk
                 Me.trlsCredits2Lock.FocusedNode(trlscolLockAmount) = 0
             End If
 
-            Dim r As Boolean = CheckRemaining(CalcEditCustomValue.Value)
+            CheckRemaining(CalcEditCustomValue.Value)
         End If
     End Sub
 
@@ -163,7 +163,7 @@ Public Class optCreditLockUnlonk
             Dim last As Integer = Me.trlsCredits2Lock.Nodes.Count - 1
             For i As Integer = 0 To last
                 If Me.trlsCredits2Lock.Nodes.Item(i)(trlscolLockAmount) > Me.trlsCredits2Lock.Nodes.Item(i)(trlscolToLock) Then
-                    Dim dr As DialogResult = DevExpress.XtraEditors.XtraMessageBox.Show("مقدار اعتبار قابل قفل کوچتر از مقداری که به قفل دلخواه انتخاب شده است می باشد", "خطا")
+                    DevExpress.XtraEditors.XtraMessageBox.Show("مقدار اعتبار قابل قفل کوچتر از مقداری که به قفل دلخواه انتخاب شده است می باشد", "خطا")
                     Return False
                 Else
                     remaining = remaining - Me.trlsCredits2Lock.Nodes(i)(trlscolLockAmount)
@@ -177,14 +177,14 @@ Public Class optCreditLockUnlonk
             End If
 
             If remaining < 0 Then
-                Dim dr As DialogResult = DevExpress.XtraEditors.XtraMessageBox.Show("مقدار اعتبار قابل قفل کوچتر از مقداری که به قفل دلخواه انتخاب شده است می باشد", "خطا")
+                DevExpress.XtraEditors.XtraMessageBox.Show("مقدار اعتبار قابل قفل کوچتر از مقداری که به قفل دلخواه انتخاب شده است می باشد", "خطا")
                 Return False
             End If
 
             Me.txtNewCredit.Text = remaining
             Return Me.DxValidationProvider1.Validate OrElse remaining = 0
         Catch ex As Exception
-            Dim dr As DialogResult = DevExpress.XtraEditors.XtraMessageBox.Show(String.Format("{0}" & vbCrLf & "{1}", "خطا در برنامه", ex.Message), "پیغام خطا", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            DevExpress.XtraEditors.XtraMessageBox.Show(String.Format("{0}" & vbCrLf & "{1}", "خطا در برنامه", ex.Message), "پیغام خطا", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
             Return False
         End Try
     End Function
@@ -206,7 +206,7 @@ Public Class optCreditLockUnlonk
                 ' Types 4 and 5 pass without a unit and are inserted with unit 0 below.
                 If Me.cmbLockType.EditValue < Convert.ToByte(3) Then '//اگر نوع قفل، عوارض خودرو نباشد یک واحد را باید انتخاب کند
                     If Me.PersonUnitSelector1.EditValue < 1 Then
-                        Dim dr As DialogResult = DevExpress.XtraEditors.XtraMessageBox.Show("لطفا واحد مورد نظر خود را انتخاب نمایید.", "خطا", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+                        DevExpress.XtraEditors.XtraMessageBox.Show("لطفا واحد مورد نظر خود را انتخاب نمایید.", "خطا", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
                         Exit Sub
                     End If
                 End If
@@ -276,14 +276,14 @@ Public Class optCreditLockUnlonk
 
     Private Sub btnUnlock_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnUnlock.Click
         If Me.MemoEditUnlockReason.Text = "" Then
-            Dim dr As DialogResult = DevExpress.XtraEditors.XtraMessageBox.Show("لطفا علت آزادسازی را یادداشت کنید.", "خطا", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            DevExpress.XtraEditors.XtraMessageBox.Show("لطفا علت آزادسازی را یادداشت کنید.", "خطا", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
             Exit Sub
         End If
 
         ' Checked nodes are counted here, but the loop below walks only top-level nodes. This
         ' works because every row is added at the top level.
         If Me.trlsLockCredits2Unlock.GetAllCheckedNodes.Count = 0 Then
-            Dim dr As DialogResult = DevExpress.XtraEditors.XtraMessageBox.Show("لطفا حداقل یک مورد را جهت آزادسازی انتخاب کنید.", "خطا", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            DevExpress.XtraEditors.XtraMessageBox.Show("لطفا حداقل یک مورد را جهت آزادسازی انتخاب کنید.", "خطا", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
             Exit Sub
         End If
 
@@ -352,7 +352,7 @@ Public Class optCreditLockUnlonk
             End If
 
         Catch ex As Exception
-            Dim dr As DialogResult = DevExpress.XtraEditors.XtraMessageBox.Show(String.Format("{0}" & vbCrLf & "{1}", "خطا در برنامه", ex.Message), "پیغام خطا", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            DevExpress.XtraEditors.XtraMessageBox.Show(String.Format("{0}" & vbCrLf & "{1}", "خطا در برنامه", ex.Message), "پیغام خطا", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
     End Sub
 End Class
