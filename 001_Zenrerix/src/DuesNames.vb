@@ -20,17 +20,6 @@ Partial Friend NotInheritable Class clsInfo
     End Class
 End Class
 
-Partial Friend NotInheritable Class Config
-    ''' <summary>
-    ''' The user logged in, who adds a discount.
-    ''' </summary>
-    Public Shared ReadOnly Property GetConfigsEntity As Integer
-        Get
-            Return A.k.UserId
-        End Get
-    End Property
-End Class
-
 Partial Class optDueAddDiscount
     Private Const ErrorMessageBase As String = Core.MyError_ExceptionMsg
     Private Const ErrorMessageBaseCaption As String = msg.Title_Error

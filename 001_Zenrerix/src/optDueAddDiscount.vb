@@ -27,7 +27,7 @@ Public Class optDueAddDiscount
 
 
         Catch ex As Exception
-            Dim a = XtraMessageBox.Show(String.Format(ErrorMessageBase, "بارگزاری اطلاعات مربوط به پیش فاکتور", ex.Message), ErrorMessageBaseCaption, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            XtraMessageBox.Show(String.Format(ErrorMessageBase, "بارگزاری اطلاعات مربوط به پیش فاکتور", ex.Message), ErrorMessageBaseCaption, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
     End Sub
 
@@ -38,7 +38,7 @@ Public Class optDueAddDiscount
                 ' Rejects only a discount strictly above the unpaid amount, so an equal amount is
                 ' accepted: with 600 unpaid, 600 passes and 601 is refused.
                 If CalcEditDiscountAmount.EditValue > CalcEditNotPaidAmount.EditValue Then
-                    Dim a = XtraMessageBox.Show("مقدار تخفیف نمی تواند از مبلغ باقی مانده بیشتر باشد", MessageBoxCaption, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+                    XtraMessageBox.Show("مقدار تخفیف نمی تواند از مبلغ باقی مانده بیشتر باشد", MessageBoxCaption, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
                 Else
                     ' Cancel is the default button, so pressing Enter does not save; only Yes
                     ' does.
@@ -49,7 +49,7 @@ Public Class optDueAddDiscount
                         Discount.Comment = MemoExEditComment.Text
                         Discount.DuesID = DueId
                         Discount.IsSystematic = False
-                        Zenrerix.Core.Access.Discounts.Add(Discount, Config.GetConfigsEntity, A.l.Connection.ConnectionString)
+                        Zenrerix.Core.Access.Discounts.Add(Discount, A.k.UserId, A.l.Connection.ConnectionString)
                         ' Yes tells the caller a discount was saved; Close reports No.
                         DialogResult = Windows.Forms.DialogResult.Yes
                         Close()
@@ -57,7 +57,7 @@ Public Class optDueAddDiscount
                 End If
             End If
         Catch ex As Exception
-            Dim a = XtraMessageBox.Show(String.Format(ErrorMessageBase, "افزودن پرداخت", ex.Message), ErrorMessageBaseCaption, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            XtraMessageBox.Show(String.Format(ErrorMessageBase, "افزودن پرداخت", ex.Message), ErrorMessageBaseCaption, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
 
     End Sub
