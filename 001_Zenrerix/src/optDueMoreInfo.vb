@@ -21,7 +21,7 @@ Public Class optDueMoreInfo
             grdPaymentHistory.DataSource = Zenrerix.Core.Access.Dues.GetPaymentsHistory(DueID, clsInfo.CurrentDbConnection.ConnectionString)
             grdviewPaymentHistory.BestFitColumns()
         Catch ex As Exception
-            Dim f = DevExpress.XtraEditors.XtraMessageBox.Show(String.Format(clsInfo.MsgText.ERROR_Load, clsInfo.MsgText.TEXT_Data, ex.Message), clsInfo.MsgText.TEXT_Release_Problem, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            DevExpress.XtraEditors.XtraMessageBox.Show(String.Format(clsInfo.MsgText.ERROR_Load, clsInfo.MsgText.TEXT_Data, ex.Message), clsInfo.MsgText.TEXT_Release_Problem, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
     End Sub
 
@@ -55,7 +55,7 @@ Public Class optDueMoreInfo
             GetPaymentHistory()
             LoadDiscounts()
         Catch ex As Exception
-            Dim f = DevExpress.XtraEditors.XtraMessageBox.Show(String.Format(clsInfo.MsgText.ERROR_Load, clsInfo.MsgText.TEXT_Data, ex.Message), clsInfo.MsgText.TEXT_Release_Problem, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            DevExpress.XtraEditors.XtraMessageBox.Show(String.Format(clsInfo.MsgText.ERROR_Load, clsInfo.MsgText.TEXT_Data, ex.Message), clsInfo.MsgText.TEXT_Release_Problem, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
 
     End Sub
