@@ -31,7 +31,7 @@ Public Class optEditPayment
             ' The date check runs whatever the validation result, so an empty date always stops
             ' the save.
             If PersianDatePickerPayDate.PersianText.Text = "" Then
-                Dim res As DialogResult = XtraMessageBox.Show("«—Ê› »«Ìœ Ê—ÊœÌ ›Ì·œ—« Ê«—œ ‰„«ÌÌœ", "Œÿ«", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+                XtraMessageBox.Show("«—Ê› »«Ìœ Ê—ÊœÌ ›Ì·œ—« Ê«—œ ‰„«ÌÌœ", "Œÿ«", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
                 Exit Sub
             End If
 
@@ -49,7 +49,7 @@ Public Class optEditPayment
             ' Matches one exact message text; changing that text elsewhere sends it to the generic
             ' branch.
             If ex.Message = "äÊÊäÓÊÐ ÞÓãÊ ÚÏÏí æÇÑÏ ßäíÏ  »œáíá ÏÓÊÑÓí ÍÓÇ» ÈÇäÌ ãæÌæÏÙ" Then
-                Dim res As DialogResult = XtraMessageBox.Show("ÞÓãÊ ÚÏÏí «‘ÊÈÇÙ ÇÓÊ", "Œÿ«", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+                XtraMessageBox.Show("ÞÓãÊ ÚÏÏí «‘ÊÈÇÙ ÇÓÊ", "Œÿ«", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
             Else
                 XtraMessageBox.Show(String.Format("{0}:{1}", "Œÿ«", ex.Message), "Œÿ«", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
             End If
@@ -105,7 +105,7 @@ Public Class optEditPayment
             If Not IsDBNull(dt.Rows(0).Item("Description")) Then Me.MemoExEdit1.Text = dt.Rows(0).Item("Description")
 
         Catch ex As Exception
-            Dim res As DialogResult = XtraMessageBox.Show(String.Format("{0}:{1}", "Œÿ«", ex.Message), "Œÿ«", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            XtraMessageBox.Show(String.Format("{0}:{1}", "Œÿ«", ex.Message), "Œÿ«", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
 
     End Sub
