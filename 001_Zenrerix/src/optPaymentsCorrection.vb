@@ -39,7 +39,7 @@ Public Class optPaymentsCorrection
             ' Closing is refused while the correction thread runs, so the transaction is not cut
             ' off halfway.
             If thrWorkingThread.ThreadState = ThreadState.Running Then
-                Dim drMsg As DialogResult = XtraMessageBox.Show(" عملیات تصحیح در حالت اجرایی است لطفاً تا پایان عملیات منتظر بمانید", ClassData.rsCaption, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+                XtraMessageBox.Show(" عملیات تصحیح در حالت اجرایی است لطفاً تا پایان عملیات منتظر بمانید", ClassData.rsCaption, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
                 Exit Sub
             End If
             Close()
@@ -135,10 +135,10 @@ Public Class optPaymentsCorrection
             Next
             Settings.SetSettingValue("LastResid", intResidNo.ToString, AuthorizedPerson.Id, ClassData.cnString.ConnectionString)
             A.l.LastReadSettings = Settings.GetAllSettingValues(ClassData.cnString.ConnectionString)
-            Dim drMsg As DialogResult = XtraMessageBox.Show("فرآیند تصحیح سطر های نا هماهنگ با موفقیت به انجام رسید", "اتمام تصحیح", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
+            XtraMessageBox.Show("فرآیند تصحیح سطر های نا هماهنگ با موفقیت به انجام رسید", "اتمام تصحیح", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
             Exit Sub
         Catch thr As Exception
-            Dim drMsg As DialogResult = XtraMessageBox.Show(String.Format(PersianTools.ersLoadingError, ersError, thr.Message), ErorrCaption, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            XtraMessageBox.Show(String.Format(PersianTools.ersLoadingError, ersError, thr.Message), ErorrCaption, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         Finally
             ' StopProgress touches controls, so it is marshalled to the UI thread when this runs
             ' on the worker.
@@ -168,7 +168,7 @@ Public Class optPaymentsCorrection
         Try
             LoadUnitsFactors()
         Catch ex As Exception
-            Dim drMsg As DialogResult = XtraMessageBox.Show(String.Format(PersianTools.ersLoadingError, ersError, ex.Message), ErorrCaption, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            XtraMessageBox.Show(String.Format(PersianTools.ersLoadingError, ersError, ex.Message), ErorrCaption, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
     End Sub
 
@@ -195,7 +195,7 @@ Public Class optPaymentsCorrection
             grdDues.DataSource = dtbDues
             grdviewDues.BestFitColumns()
         Catch ex As Exception
-            Dim drMsg As DialogResult = XtraMessageBox.Show(String.Format(PersianTools.ersLoadingError, ersError, ex.Message), ErorrCaption, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            XtraMessageBox.Show(String.Format(PersianTools.ersLoadingError, ersError, ex.Message), ErorrCaption, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
     End Sub
 End Class
