@@ -33,7 +33,7 @@ Public Class optPrePaymentEdit
             Me.Close()
 
         Catch ex As Exception
-            Dim m As DialogResult = DevExpress.XtraEditors.XtraMessageBox.Show(String.Format(zenrerix_Resources.Utility_ErrorMessageFormat, zenrerix_Resources.Utility_ErrorText, ex.Message), zenrerix_Resources.Utility_ErrorCaption, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            DevExpress.XtraEditors.XtraMessageBox.Show(String.Format(zenrerix_Resources.Utility_ErrorMessageFormat, zenrerix_Resources.Utility_ErrorText, ex.Message), zenrerix_Resources.Utility_ErrorCaption, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
 
     End Sub
@@ -52,7 +52,7 @@ Public Class optPrePaymentEdit
             For i As Int32 = 0 To _accounts.Count - 1
 
                 Dim accs As New DevExpress.XtraEditors.Controls.ImageComboBoxItem() With {.Description = _accounts(i).Name, .Value = _accounts(i).Id}
-                Dim pos As Integer = cmbAccount.Properties.Items.Add(accs)
+                cmbAccount.Properties.Items.Add(accs)
 
             Next
 
