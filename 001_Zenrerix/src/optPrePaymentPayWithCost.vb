@@ -39,7 +39,7 @@ Public Class optPrePaymentPayWithCost
             grdPrePayments.DataSource = dt
             grdviewPrePayments.BestFitColumns()
         Catch ex As Exception
-            Dim res = XtraMessageBox.Show(String.Format(My.Resources.msgSomethingHappendDuringDoing, My.Resources.msgDoingPls, ex.Message), My.Resources.msgOperationFailed, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            XtraMessageBox.Show(String.Format(My.Resources.msgSomethingHappendDuringDoing, My.Resources.msgDoingPls, ex.Message), My.Resources.msgOperationFailed, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
     End Sub
 
@@ -75,11 +75,11 @@ Public Class optPrePaymentPayWithCost
             ' Known failures are recognised by comparing the exception message to resource
             ' strings, so those texts must stay identical.
             If ex.Message = My.Resources.msgSelectedPrePaymnetHasNoneRemainAmount Then
-                Dim defBtn = XtraMessageBox.Show(My.Resources.msgSelectdePrePaymentHasNoRemainAmount, "عدم موجودی در سیستم", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+                XtraMessageBox.Show(My.Resources.msgSelectdePrePaymentHasNoRemainAmount, "عدم موجودی در سیستم", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
             ElseIf ex.Message = My.Resources.msgCostRemainAmountIsZero Then
-                Dim defBtn = XtraMessageBox.Show(My.Resources.msgCostIsFullyPayed, "عدم موجودی در سیستم", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+                XtraMessageBox.Show(My.Resources.msgCostIsFullyPayed, "عدم موجودی در سیستم", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
             Else
-                Dim defBtn = XtraMessageBox.Show(String.Format(My.Resources.msgSomethingHappendDuringDoing, My.Resources.msgDoingPls, ex.Message), My.Resources.msgOperationFailed, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+                XtraMessageBox.Show(String.Format(My.Resources.msgSomethingHappendDuringDoing, My.Resources.msgDoingPls, ex.Message), My.Resources.msgOperationFailed, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
             End If
         End Try
     End Sub
