@@ -54,9 +54,9 @@ Public Class optPrePayments
                     ' this resource string. Changing either text sends the error to the generic
                     ' message.
                     If ex.Message = My.Resources.msgLedgerIsLocked Then
-                        Dim dlgResult2 As DialogResult = XtraMessageBox.Show(My.Resources.msgLedgerIsLocked, My.Resources.MessageCaption_Error, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+                        XtraMessageBox.Show(My.Resources.msgLedgerIsLocked, My.Resources.MessageCaption_Error, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
                     Else
-                        Dim dlgResult2 As DialogResult = XtraMessageBox.Show(String.Format(My.Resources.msgCustomError, My.Resources.msgLoadingDataError, ex.Message), My.Resources.msgLoadingDataError_caption, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+                        XtraMessageBox.Show(String.Format(My.Resources.msgCustomError, My.Resources.msgLoadingDataError, ex.Message), My.Resources.msgLoadingDataError_caption, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
                     End If
                 End Try
             End If
@@ -118,7 +118,7 @@ Public Class optPrePayments
                     LoadPrePaymentsGrid()
                 End If
             Catch ex As Exception
-                Dim dlgResult2 As DialogResult = XtraMessageBox.Show(String.Format(My.Resources.msgCustomError, My.Resources.msgLoadingDataError, ex.Message), My.Resources.msgLoadingDataError_caption, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+                XtraMessageBox.Show(String.Format(My.Resources.msgCustomError, My.Resources.msgLoadingDataError, ex.Message), My.Resources.msgLoadingDataError_caption, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
             End Try
         End If
     End Sub
@@ -133,7 +133,7 @@ Public Class optPrePayments
             ' A person value of 0 means no person is selected, which is the designer default. Or
             ' evaluates all three operands.
             If Me.PersonSelector1.EditValue = 0 Or Me.CalcEditAmount.Value <= 0 Or Me.cmbAccount.SelectedIndex < 0 Then
-                Dim dlgResult2 As DialogResult = XtraMessageBox.Show(My.Resources.msgControlNotes_PrePayment, My.Resources.msgNotesFromProgramm, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+                XtraMessageBox.Show(My.Resources.msgControlNotes_PrePayment, My.Resources.msgNotesFromProgramm, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
                 Exit Sub
             End If
 
@@ -143,7 +143,7 @@ Public Class optPrePayments
             If ShowFinalTax = A.i.hh(14471) Then
                 If rdrgrpPayKind.SelectedIndex = 1 Or rdrgrpPayKind.SelectedIndex = 3 Then
                     If Me.txtRefNo.Text = "" Then
-                        Dim dlgResult2 As DialogResult = XtraMessageBox.Show(My.Resources.txtRefNoEditValueErr_Text, My.Resources.msgNotesFromProgramm, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+                        XtraMessageBox.Show(My.Resources.txtRefNoEditValueErr_Text, My.Resources.msgNotesFromProgramm, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
                         Exit Sub
                     End If
                 End If
@@ -162,7 +162,7 @@ Public Class optPrePayments
                 Dim mfdTotalAmountOfRelatedCosts = Zenrerix.Core.Access.IssuedCheques.GetAmountOfRelatedCosts(CInt(Me.SearchLookUpEditCheques.EditValue), General.Database.ConnectionString)
                 Dim mfdRemainningAmountOfIssuedChequeForPayments = mfdIssuedChequeAmount - mfdTotalAmountOfRelatedCosts
                 If mfdRemainningAmountOfIssuedChequeForPayments < Me.CalcEditAmount.EditValue Then
-                    Dim dlgResult3 As DialogResult = XtraMessageBox.Show(My.Resources.msgChequeBudgetMaxError, My.Resources.msgNotesFromProgramm, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+                    XtraMessageBox.Show(My.Resources.msgChequeBudgetMaxError, My.Resources.msgNotesFromProgramm, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
                     Exit Sub
                 End If
             End If
@@ -205,7 +205,7 @@ Public Class optPrePayments
                     Me.txtRefNo.Text = ""
                     Me.MemoExEditDesc.Text = ""
                 Catch ex As Exception
-                    Dim dlgResult2 As DialogResult = XtraMessageBox.Show(String.Format(My.Resources.msgCustomError, My.Resources.msgLoadingDataError, ex.Message), My.Resources.msgLoadingDataError_caption, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+                    XtraMessageBox.Show(String.Format(My.Resources.msgCustomError, My.Resources.msgLoadingDataError, ex.Message), My.Resources.msgLoadingDataError_caption, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
                 End Try
                 ' This runs after both a successful and a failed insert.
                 Me.CalcEditAmount.Text = ""
