@@ -283,7 +283,7 @@ Public Class optRecurringDuesInsert
                 frmADD.Width = CType(tmpStrSize.Substring(0, tmpStrSize.IndexOf("x")), Integer)
                 frmADD.Height = CType(tmpStrSize.Substring(tmpStrSize.IndexOf("x") + 1), Integer)
             End If
-            Dim m = frmADD.ShowDialog()
+            frmADD.ShowDialog()
             frmADD.Dispose()
 
             ' Reload PayInsert list
