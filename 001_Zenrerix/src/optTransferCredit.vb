@@ -78,7 +78,7 @@ Public Class optTransferCredit
             txtNewCreditTarget.EditValue = CDbl(txtOldCreditTarget.Text) + Convert.ToDouble(CalcEditAmount.Value)
             CalcEditAmount.Focus()
         Catch ex As Exception
-            Dim i As DialogResult = XtraMessageBox.Show(String.Format("{0}: {1}", "خطا", ex.Message), "پیغام", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            XtraMessageBox.Show(String.Format("{0}: {1}", "خطا", ex.Message), "پیغام", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
     End Sub
 
@@ -95,7 +95,7 @@ Public Class optTransferCredit
             CalcEditAmount.Text = ""
             CalcEditAmount.Focus()
         Catch ex As Exception
-            Dim i As DialogResult = XtraMessageBox.Show(String.Format("{0}: {1}", "خطا", ex.Message), "پیغام", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            XtraMessageBox.Show(String.Format("{0}: {1}", "خطا", ex.Message), "پیغام", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
     End Sub
 
