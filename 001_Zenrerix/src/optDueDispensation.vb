@@ -68,7 +68,7 @@ Public Class optDueDispensation
                             ' before the division below. Nothing has been saved yet, so returning
                             ' leaves no partial records.
                             If Convert.ToDouble(GunitsRow.Rows(0).Item("مبلغ نیازمند تغییر")) = 0 Then
-                                Dim DialogResult As DialogResult = XtraMessageBox.Show("درآمد محاسباتی هر واحد عددی متفاوت از صفر می باشد.لذا امکان محاسبه درآمد نسبی هر واحد میسر نمی باشد." & vbCrLf & "در صورت وصول متوازی هر واحد،روش را تعدیل و مجددا تلاش نمایید.", "اطلاعات",
+                                XtraMessageBox.Show("درآمد محاسباتی هر واحد عددی متفاوت از صفر می باشد.لذا امکان محاسبه درآمد نسبی هر واحد میسر نمی باشد." & vbCrLf & "در صورت وصول متوازی هر واحد،روش را تعدیل و مجددا تلاش نمایید.", "اطلاعات",
                                                                                MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
                                 Return
                             End If
@@ -88,17 +88,17 @@ Public Class optDueDispensation
                             ' abort the whole run before anything is written.
                             If trlsUnits.Nodes(i).GetValue(5).ToString <> "" Then
                                 If trlsUnits.Nodes(i).GetValue(5) = 0 Then
-                                    Dim DialogResult As DialogResult = XtraMessageBox.Show("مبلغ هیچ عددی نمی تواند برابر با صفر باشد!", "اطلاعات", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
+                                    XtraMessageBox.Show("مبلغ هیچ عددی نمی تواند برابر با صفر باشد!", "اطلاعات", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
                                     Return
                                 End If
                                 Income.Amount = trlsUnits.Nodes(i).GetValue(5)
                                 TotalDispenseValue += trlsUnits.Nodes(i).GetValue(5)
                             Else
-                                Dim DialogResult As DialogResult = XtraMessageBox.Show("مبلغ هیچ عددی نمی تواند خالی باشد!", "اطلاعات", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
+                                XtraMessageBox.Show("مبلغ هیچ عددی نمی تواند خالی باشد!", "اطلاعات", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
                                 Return
                             End If
                     End Select
-                    Dim index As Int32 = ArrIncome.Add(Income)
+                    ArrIncome.Add(Income)
 
                     Dim ItemPaperId As Integer = trlsUnits.Nodes(i).GetValue(4)
                     Dim Person As Person = Persons.GetPerson(ItemPaperId, AppConfig.Connection.ConnectionString)
@@ -187,7 +187,7 @@ Public Class optDueDispensation
     ''' checked.
     ''' </summary>
     Private Sub LoadTreeList(ByVal GroupId As Integer, ByVal getOwner As Boolean, ByVal onlySelfSubstitute As Boolean)
-        Dim DialogResult As WaitDialogForm = New WaitDialogForm("بارگذاری",
+        Dim WaitForm As WaitDialogForm = New WaitDialogForm("بارگذاری",
                                                                             AppStrings.GetText(46922))
         Try
             Dim UnitList As List(Of Unit) = Units.GetUnitsOfGroup(GroupId, EmptyStatus.All, AppConfig.Connection.ConnectionString)
@@ -197,7 +197,7 @@ Public Class optDueDispensation
             trlsUnits.BeginUnboundLoad()
 
             For i As Int32 = 0 To UnitList.Count - 1
-                DialogResult.Caption = "بارگذاری"
+                WaitForm.Caption = "بارگذاری"
                 Dim ResidentPaperId As Integer = PersonUnit.GetPersonID(PersonUnit.GetResident(UnitList(i).Id, AppConfig.Connection.ConnectionString), AppConfig.Connection.ConnectionString)
                 If getOwner = True Then
                     Dim OwnerPaperId As Integer = PersonUnit.GetPersonID(PersonUnit.GetOwner(UnitList(i).Id, AppConfig.Connection.ConnectionString), AppConfig.Connection.ConnectionString)
@@ -229,12 +229,12 @@ Public Class optDueDispensation
             trlsUnits.EndUnboundLoad()
             trlsUnits_AfterCheckNode(Nothing, Nothing)
         Catch ex As Exception
-            DialogResult.Hide()
+            WaitForm.Hide()
             XtraMessageBox.Show(String.Format(AppStrings.GetText(1811), AppStrings.GetText(1922), ex.Message), AppStrings.GetText(1927), MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
         ' Closed after the Try, so the wait dialog goes away on both the success path and the
         ' error path.
-        DialogResult.Close()
+        WaitForm.Close()
     End Sub
 
 
@@ -337,7 +337,7 @@ Public Class optDueDispensation
                 NotDefined = True
             End If
             If NotDefined Then
-                Dim DialogResult As DialogResult = XtraMessageBox.Show("پینگ برداشت هزینه شما تعریف نشده است و لذا امکان برداشت هزینه جهت دریافت آنلاین فراهم نمی باشد. لطفا ابتدا در قسمت انواع پینگ در دستور پینگ --> داشت حساب مورد درخواست را بر اساس نام انتخاب و در ادامه به تنظیمات نرم افزار وارد شده و در قسمت تنظیمات اولیه صندوق آن پینگ را وارد کرده و سپس مجددا تراکنش را تکرار نمایید", "اطلاعات", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+                XtraMessageBox.Show("پینگ برداشت هزینه شما تعریف نشده است و لذا امکان برداشت هزینه جهت دریافت آنلاین فراهم نمی باشد. لطفا ابتدا در قسمت انواع پینگ در دستور پینگ --> داشت حساب مورد درخواست را بر اساس نام انتخاب و در ادامه به تنظیمات نرم افزار وارد شده و در قسمت تنظیمات اولیه صندوق آن پینگ را وارد کرده و سپس مجددا تراکنش را تکرار نمایید", "اطلاعات", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
                 Me.DialogResult = Windows.Forms.DialogResult.Cancel
                 ' Close does not leave this handler, so the loading below still runs.
                 Me.Close()
@@ -350,7 +350,7 @@ Public Class optDueDispensation
                 Dim cmbItem As New DevExpress.XtraEditors.Controls.ImageComboBoxItem
                 cmbItem.Description = PersonSelectorDT.Rows(i).Item("NamePerson")
                 cmbItem.Value = PersonSelectorDT.Rows(i).Item("PaperID")
-                Dim index As Integer = RepositoryItemImageComboBoxPersons.Items.Add(cmbItem)
+                RepositoryItemImageComboBoxPersons.Items.Add(cmbItem)
             Next
 
             Dim dEntity As DueEntity = Dues.GetDueEntity(Me.IncomeID, AppConfig.Connection.ConnectionString)
