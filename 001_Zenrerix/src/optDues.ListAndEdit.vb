@@ -120,7 +120,7 @@ Partial Public Class optDues
                 Dim gldueKind As List(Of Integer) = New List(Of Integer)
                 ' The charge kind comes from a setting that defaults to 0, and optional charges
                 ' are excluded in this mode.
-                gldueKind.Add(Convert.ToInt32(A.l.SettingValue("DuekindForMonthlyReport", CStr(0))))
+                gldueKind.Add(Convert.ToInt32(A.l.SettingValue("DuekindForMonthlyReport", "0")))
 
                 Dim showOptionalDues As Boolean = False
 
