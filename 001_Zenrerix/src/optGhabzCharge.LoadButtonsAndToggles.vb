@@ -146,7 +146,7 @@ Partial Public Class optGhabzCharge
             If str = Configuration.i.hh(14471) Then tsPrintComment.IsOn = True Else tsPrintComment.IsOn = False
 
             ' The list kind is stored as its index in text form, with "0" as the default.
-            cmbDueFor.SelectedIndex = Configuration.l.SettingValue(Configuration.i.hh(50957), CStr(0))
+            cmbDueFor.SelectedIndex = Configuration.l.SettingValue(Configuration.i.hh(50957), "0")
             MemoExEditComment.Text = Configuration.l.SettingValue(Configuration.i.hh(47133), "")
 
             str = Configuration.l.SettingValue(Configuration.i.hh(51000), Configuration.i.hh(14568))
