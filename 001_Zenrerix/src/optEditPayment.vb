@@ -68,7 +68,7 @@ Public Class optEditPayment
 
             For i = 0 To Accounts.Count - 1
                 Dim NewItem As ImageComboBoxItem = New ImageComboBoxItem With {.Description = Accounts(i).Name, .Value = Accounts(i).Id}
-                Dim NewIndex As Integer = cmbAccounts.Properties.Items.Add(NewItem)
+                cmbAccounts.Properties.Items.Add(NewItem)
             Next
 
             If Accounts.Count = 1 And mSession.SelectedBranchDBLevel() = "2" Then
