@@ -81,7 +81,7 @@ Public Class optPaymentsCorrection
                 ' The due is read inside the transaction, and its stored Amount, not the grid's
                 ' Money, becomes PaidAmount.
                 Dim entDue = New DueEntity(Convert.ToInt32(drDue("Id")))
-                Dim dueResult As Boolean = da.FetchEntity(entDue)
+                da.FetchEntity(entDue)
                 Dim entRecMoney As RecMoneyEntity = New RecMoneyEntity
                 ' The receipt takes the settled date if there is one, otherwise the due date.
                 If Not IsDBNull(drDue("PaidDate")) Then
@@ -124,7 +124,7 @@ Public Class optPaymentsCorrection
                 entDue.PaidDate = entRecMoney.RecDate
                 entDue.UpdateDate = PersianTools.GetPersianDate(Date.Now)
                 entDue.UpdatePersonId = AuthorizedPerson.Id
-                Dim dueResult2 As Boolean = da.SaveEntity(entDue)
+                da.SaveEntity(entDue)
                 intResidNo += 1
                 logged.Add(entRecMoney.Id)
             Next
