@@ -136,7 +136,7 @@ Public Class optRecurringDuesInsert
                 If cmbAutoPayCondition.SelectedIndex = 0 Then
                     XtraMessageBox.Show($"{UntreatedDuesListPayedCount} پرداخت به صورت خودکار با اعتبار تعیین و ثبت شد.", "اطلاعیه", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
                 Else
-                    Dim yesNo = XtraMessageBox.Show($" {UntreatedDuesListPayedCount} پرداخت با پرداخت بخشی اعتبار تعیین شد." & vbNewLine & vbNewLine &
+                    XtraMessageBox.Show($" {UntreatedDuesListPayedCount} پرداخت با پرداخت بخشی اعتبار تعیین شد." & vbNewLine & vbNewLine &
                                                        "آیا مایل به تنظیم پرداخت‌های دیگر هستید؟", "اطلاعیه", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 End If
             Else
