@@ -210,7 +210,7 @@ Partial Class optDues
     Private Const ReportEnginName As String = "ReportEngine"
     Private Const PathReportFileName As String = "ResidDaramadFile"
     Private Const noValue As String = "0"
-    Private Const dexp As String = "1"
+    Private Const fileReportEngine As String = "1"
 
     ''' <summary>
     ''' The persons the grid's person column shows by name.

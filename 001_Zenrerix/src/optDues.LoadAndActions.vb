@@ -248,10 +248,10 @@ Partial Public Class optDues
                     dataRow.Item(CaptionPrintTime) = PersianTools.GetPersianDateTime(Date.Now)
                     dataSet.Tables(0).Rows.Add(dataRow)
                     Dim residDaramadReport As ResidDaramad
-                    ' When the report engine setting equals dexp, the layout is loaded from the
-                    ' configured file, which must hold a ResidDaramad or the cast throws;
+                    ' When the report engine setting equals fileReportEngine, the layout is loaded
+                    ' from the configured file, which must hold a ResidDaramad or the cast throws;
                     ' otherwise the built-in report is used.
-                    If A.l.SettingValue(ReportEnginName, noValue) = dexp Then
+                    If A.l.SettingValue(ReportEnginName, noValue) = fileReportEngine Then
                         residDaramadReport = CType(XtraReport.FromFile(A.l.SettingValue(PathReportFileName, ""), True), ResidDaramad)
                     Else
                         residDaramadReport = New ResidDaramad
