@@ -17,7 +17,7 @@ Partial Public Class optGhabzCharge
     ''' that share one GhabzNO value, so every table filled for a bill must use the same key.
     ''' </summary>
     Private Sub PrintBills(Optional ByVal pdfFolder As String = "")
-        Using o As New DevExpress.Utils.WaitDialogForm("در حال آماده سازی صورتحساب ها...", "لطفا صبر کنید")
+        Using waitDialog As New DevExpress.Utils.WaitDialogForm("در حال آماده سازی صورتحساب ها...", "لطفا صبر کنید")
             Dim oRow As DataRow
             Dim rowIndexes() As Integer
             Dim oDtExpensePortions As New DataTable
@@ -221,11 +221,11 @@ Partial Public Class optGhabzCharge
             ' تعیین گروه های هزینه برای استفاده در فرمول محاسبه شارژ
             '    groupFormulas = group formula
             If GroupSelector1.EditValue < 1 Then
-                Dim elist As List(Of Zenrerix.Core.Access.Group) = Zenrerix.Core.Access.Groups.GetGroups(Method.Connection.ConnectionString, 0)
-                ReDim groupFormulas(elist.Count - 1, 1)
-                For i As Integer = 0 To elist.Count - 1
-                    groupFormulas(i, 0) = elist(i).Id
-                    groupFormulas(i, 1) = Zenrerix.Core.Access.MonthlyChargeFormula.GetFormulaAsText(Zenrerix.Core.Access.MonthlyChargeFormula.GetFormula(elist(i).Id, Method.Connection.ConnectionString))
+                Dim groups As List(Of Zenrerix.Core.Access.Group) = Zenrerix.Core.Access.Groups.GetGroups(Method.Connection.ConnectionString, 0)
+                ReDim groupFormulas(groups.Count - 1, 1)
+                For i As Integer = 0 To groups.Count - 1
+                    groupFormulas(i, 0) = groups(i).Id
+                    groupFormulas(i, 1) = Zenrerix.Core.Access.MonthlyChargeFormula.GetFormulaAsText(Zenrerix.Core.Access.MonthlyChargeFormula.GetFormula(groups(i).Id, Method.Connection.ConnectionString))
                 Next
             Else
                 ReDim groupFormulas(0, 1)
@@ -258,7 +258,7 @@ Partial Public Class optGhabzCharge
                     printWarning = False
                     ' آماده کردن شماره قبض
                     Dim ghbzNo As String = GridView2.GetRowCellValue(rowIndexes(i), "CostCalcTitle") & GridView2.GetRowCellValue(rowIndexes(i), "UnitNumber")
-                    o.Caption = "دریافت اطلاعات برای " & GridView2.GetRowCellValue(rowIndexes(i), "UnitNumber")
+                    waitDialog.Caption = "دریافت اطلاعات برای " & GridView2.GetRowCellValue(rowIndexes(i), "UnitNumber")
                     ' حلقه اصلی
                     oRow = oDs.Tables("GhabzDT").NewRow
                     oRow("GhabzNO") = ghbzNo
@@ -995,21 +995,21 @@ Partial Public Class optGhabzCharge
                         End If
                         dateNumber = String.Format("{0}/{1}*", txtYear.Text, dateNumber)
                         ' Owner receipts for the month are looked up by OwnerId.
-                        Dim op As EntityCollection(Of RecMoneyEntity) = Zenrerix.Core.Access.Dues.GetDispensedIncomeForUnit(GridView2.GetRowCellValue(rowIndexes(i), "OwnerId"), dateNumber, Method.Connection.ConnectionString)
-                        For income As Integer = 0 To op.Count - 1
+                        Dim dispensedIncomes As EntityCollection(Of RecMoneyEntity) = Zenrerix.Core.Access.Dues.GetDispensedIncomeForUnit(GridView2.GetRowCellValue(rowIndexes(i), "OwnerId"), dateNumber, Method.Connection.ConnectionString)
+                        For income As Integer = 0 To dispensedIncomes.Count - 1
                             ' The receipt comment must hold the prefix, then the due id, then "
                             ' ماه ". The text before " ماه " is converted to the id, so ": 57 ماه"
                             ' gives 57. A comment without " ماه ", or with an id that is not a
                             ' number, throws and stops the whole run. The due found must also have
                             ' a DuesKindId.
-                            Dim rowHisDue As String = op(income).Comment.Replace("شناسه تاریخچه شارژ: ", "")
+                            Dim rowHisDue As String = dispensedIncomes(income).Comment.Replace("شناسه تاریخچه شارژ: ", "")
                             Dim hisDueId As Integer = rowHisDue.Substring(0, rowHisDue.IndexOf(" ماه "))
                             Dim gregDueHis As DueEntity = Zenrerix.Core.Access.Dues.GetDueEntity(hisDueId, Method.Connection.ConnectionString)
                             oRow = oDs.Tables("DuesIncomes").NewRow
                             oRow("GhabzNO") = ghbzNo
                             oRow("DueId") = Zenrerix.Core.Access.DuesKinds.GetDuesKind(gregDueHis.DuesKindId.Value, Method.Connection.ConnectionString).Title & " (مالک)"
-                            oRow("DueDate") = op(income).RecDate
-                            oRow("Amount") = op(income).Amount
+                            oRow("DueDate") = dispensedIncomes(income).RecDate
+                            oRow("Amount") = dispensedIncomes(income).Amount
                             oDs.Tables("DuesIncomes").Rows.Add(oRow)
                         Next
 
@@ -1017,16 +1017,16 @@ Partial Public Class optGhabzCharge
                         ' the row has a tenant name.
                         If Not IsDBNull(GridView2.GetRowCellValue(rowIndexes(i), "TenantFullName")) Then
                             Dim personId As Integer = GridView2.GetRowCellValue(rowIndexes(i), "MasterOrTenantPersonId")
-                            op = Zenrerix.Core.Access.Dues.GetDispensedIncomeForUnit(personId, dateNumber, Method.Connection.ConnectionString)
-                            For income As Integer = 0 To op.Count - 1
-                                Dim rowHisDue As String = op(income).Comment.Replace("شناسه تاریخچه شارژ: ", "")
+                            dispensedIncomes = Zenrerix.Core.Access.Dues.GetDispensedIncomeForUnit(personId, dateNumber, Method.Connection.ConnectionString)
+                            For income As Integer = 0 To dispensedIncomes.Count - 1
+                                Dim rowHisDue As String = dispensedIncomes(income).Comment.Replace("شناسه تاریخچه شارژ: ", "")
                                 Dim hisDueId As Integer = rowHisDue.Substring(0, rowHisDue.IndexOf(" ماه "))
                                 Dim gregDueHis As DueEntity = Zenrerix.Core.Access.Dues.GetDueEntity(hisDueId, Method.Connection.ConnectionString)
                                 oRow = oDs.Tables("DuesIncomes").NewRow
                                 oRow("GhabzNO") = ghbzNo
                                 oRow("DueId") = Zenrerix.Core.Access.DuesKinds.GetDuesKind(gregDueHis.DuesKindId.Value, Method.Connection.ConnectionString).Title & " (مستاجر)"
-                                oRow("DueDate") = op(income).RecDate
-                                oRow("Amount") = op(income).Amount
+                                oRow("DueDate") = dispensedIncomes(income).RecDate
+                                oRow("Amount") = dispensedIncomes(income).Amount
                                 oDs.Tables("DuesIncomes").Rows.Add(oRow)
                             Next
                         End If
@@ -1096,7 +1096,7 @@ Partial Public Class optGhabzCharge
                 rowIndexes = GridView1.GetSelectedRows
                 For i As Integer = 0 To rowIndexes.Length - 1
                     Dim personId As Integer = GridView1.GetRowCellValue(rowIndexes(i), "PersonId")
-                    o.Caption = "دریافت اطلاعات برای " & GridView1.GetRowCellDisplayText(rowIndexes(i), "PersonFullName")
+                    waitDialog.Caption = "دریافت اطلاعات برای " & GridView1.GetRowCellDisplayText(rowIndexes(i), "PersonFullName")
                     ' اضافه کردن اطلاعات قبض به داده های گزارش
                     oRow = oDs.Tables("GhabzDT").NewRow
                     ' In person mode the bill key is the person id, so every dataset row of this
@@ -1587,7 +1587,7 @@ Partial Public Class optGhabzCharge
             End If
             ' The wait dialog is hidden before the modal preview or the folder window appears. The
             ' Using block disposes of it afterwards.
-            o.Hide()
+            waitDialog.Hide()
             ' In preview mode, oDs holds every bill and all of them go into one report.
             If pdfFolder = "" Then
                 Dim useAlternateReportFormat As String = Method.SettingValueWithDefault("GhabzChargeTelveNo", "fastprintingtype")
