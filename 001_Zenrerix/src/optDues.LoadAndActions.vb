@@ -14,12 +14,12 @@ Partial Public Class optDues
 
     Private Sub optDues_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
-            ' Permission 29 governs the delete button and 30 the edit button; without them the
-            ' layout items are hidden, not merely disabled.
-            If Not Security.GetAccess(A.k.UserRole, 29, cn.ConnectionString) Then           'آيا اجازه حذف را دارد يا خير
+            ' Permission Halts_Delete governs the delete button and Edit_Own_Halts the edit button;
+            ' without them the layout items are hidden, not merely disabled.
+            If Not Security.GetAccess(A.k.UserRole, ManagmentActions.Halts_Delete, cn.ConnectionString) Then           'آيا اجازه حذف را دارد يا خير
                 lciDelete.Visibility = DevExpress.XtraLayout.Utils.LayoutVisibility.Never
             End If
-            If Not Security.GetAccess(A.k.UserRole, 30, cn.ConnectionString) Then           'آيا اجازه ويرايش را دارد يا خير
+            If Not Security.GetAccess(A.k.UserRole, ManagmentActions.Edit_Own_Halts, cn.ConnectionString) Then           'آيا اجازه ويرايش را دارد يا خير
                 lciEdit.Visibility = DevExpress.XtraLayout.Utils.LayoutVisibility.Never
             End If
             ' The user's sort is cleared and replaced by date descending, with ID descending as a
