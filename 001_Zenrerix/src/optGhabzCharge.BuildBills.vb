@@ -16,7 +16,7 @@ Partial Public Class optGhabzCharge
     ''' that folder as its own PDF and the folder is opened afterwards. A bill is the set of rows in the dataset tables
     ''' that share one GhabzNO value, so every table filled for a bill must use the same key.
     ''' </summary>
-    Private Sub PrintBills(Optional ByVal pdfFolder As String = "")
+    Private Sub CreateGhabz(Optional ByVal pdfFolder As String = "")
         Using waitDialog As New DevExpress.Utils.WaitDialogForm("در حال آماده سازی صورتحساب ها...", "لطفا صبر کنید")
             Dim oRow As DataRow
             Dim rowIndexes() As Integer

@@ -62,7 +62,7 @@ Partial Public Class optGhabzCharge
           Settings.SetSettingValue(Configuration.i.hh(49303), Me.txtCustomTitle.Text, Configuration.k.UserId, Configuration.l.Connection.ConnectionString)
           Configuration.l.LastReadSettings = Settings.GetAllSettingValues(Configuration.l.Connection.ConnectionString)
         End If
-        PrintBills("")
+        CreateGhabz("")
     End Sub
 
     ''' <summary>

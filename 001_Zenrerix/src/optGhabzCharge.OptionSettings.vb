@@ -241,7 +241,7 @@ Partial Public Class optGhabzCharge
             ' Cancelling the folder dialog ends the click with nothing written. The custom title
             ' stored above is kept either way.
             If (FolderBrowserDialog1.ShowDialog() = Windows.Forms.DialogResult.OK) Then
-                Call PrintBills(FolderBrowserDialog1.SelectedPath)
+                Call CreateGhabz(FolderBrowserDialog1.SelectedPath)
             End If
         End If
 
