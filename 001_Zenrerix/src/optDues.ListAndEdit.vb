@@ -120,7 +120,7 @@ Partial Public Class optDues
                 Dim gldueKind As List(Of Integer) = New List(Of Integer)
                 ' The charge kind comes from a setting that defaults to 0, and optional charges
                 ' are excluded in this mode.
-                gldueKind.Add(Convert.ToInt32(A.l.SettingValue("DuekindForMonthlyReport", CStr(0))))
+                gldueKind.Add(Convert.ToInt32(A.l.SettingValue("DuekindForMonthlyReport", "0")))
 
                 Dim showOptionalDues As Boolean = False
 
@@ -203,7 +203,7 @@ Partial Public Class optDues
                                 ' cancels the whole delete before anything is removed, so one such
                                 ' row blocks every other selected row.
                                 Case 6, 7, 9
-                                    Dim drWarning As DialogResult = XtraMessageBox.Show("CanNotDeleteSystematicDues", "Caption.Error", MessageBoxButtons.OK, MessageBoxIcon.Asterisk, MessageBoxDefaultButton.Button1)
+                                    XtraMessageBox.Show("CanNotDeleteSystematicDues", "Caption.Error", MessageBoxButtons.OK, MessageBoxIcon.Asterisk, MessageBoxDefaultButton.Button1)
                                     Return
                                 Case Else
                                     selectedId.Add(currentId)

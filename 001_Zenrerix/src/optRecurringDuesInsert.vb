@@ -136,7 +136,7 @@ Public Class optRecurringDuesInsert
                 If cmbAutoPayCondition.SelectedIndex = 0 Then
                     XtraMessageBox.Show($"{UntreatedDuesListPayedCount} پرداخت به صورت خودکار با اعتبار تعیین و ثبت شد.", "اطلاعیه", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
                 Else
-                    Dim yesNo = XtraMessageBox.Show($" {UntreatedDuesListPayedCount} پرداخت با پرداخت بخشی اعتبار تعیین شد." & vbNewLine & vbNewLine &
+                    XtraMessageBox.Show($" {UntreatedDuesListPayedCount} پرداخت با پرداخت بخشی اعتبار تعیین شد." & vbNewLine & vbNewLine &
                                                        "آیا مایل به تنظیم پرداخت‌های دیگر هستید؟", "اطلاعیه", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 End If
             Else
@@ -283,7 +283,7 @@ Public Class optRecurringDuesInsert
                 frmADD.Width = CType(tmpStrSize.Substring(0, tmpStrSize.IndexOf("x")), Integer)
                 frmADD.Height = CType(tmpStrSize.Substring(tmpStrSize.IndexOf("x") + 1), Integer)
             End If
-            Dim m = frmADD.ShowDialog()
+            frmADD.ShowDialog()
             frmADD.Dispose()
 
             ' Reload PayInsert list
