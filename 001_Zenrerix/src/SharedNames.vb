@@ -704,10 +704,6 @@ Namespace My
             End Get
         End Property
     End Class
-
-    Friend Module L
-        Public ReadOnly svr As OleDbConnection = A.l.Connection
-    End Module
 End Namespace
 
 Partial Friend NotInheritable Class MySettingValues : Public Shared ReadOnly FalseString As String = A.i.hh(14568) : End Class

@@ -15,7 +15,7 @@ Partial Public Class rptTarazMali
 
     Private Sub btnSabeghehDue_Click(ByVal e As Object, ByVal o As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles txtSummaryRemained.ButtonClick
         Try
-            If Not Security.GetAccess(My.Settings.SubSystem, 21, My.L.svr.ConnectionString) Then Exit Sub
+            If Not Security.GetAccess(My.Settings.SubSystem, 21, A.l.Connection.ConnectionString) Then Exit Sub
             Dim _Report As New rptDues
             Dim WindowSize As String
             Using key As RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\Lordarel\Settings")
@@ -57,7 +57,7 @@ Partial Public Class rptTarazMali
     Private Sub btnHazineh_Click(ByVal e As Object, ByVal o As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles txtAllOutAmount.ButtonClick
         Try
             ' Can monitoring cost ?
-            If Not Security.GetAccess(My.Settings.SubSystem, 15, My.L.svr.ConnectionString) Then Exit Sub
+            If Not Security.GetAccess(My.Settings.SubSystem, 15, A.l.Connection.ConnectionString) Then Exit Sub
             Dim _Report As New rptHazineh
             Dim WindowSize As String
             Using key As RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\Lordarel\Settings")
@@ -123,7 +123,7 @@ Partial Public Class rptTarazMali
 
     Private Sub btnSabeghehHazSosoode_Click(ByVal e As Object, ByVal o As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles txtObligationsRemained.ButtonClick
         Try
-            If Not Security.GetAccess(My.Settings.SubSystem, 15, My.L.svr.ConnectionString) Then Exit Sub
+            If Not Security.GetAccess(My.Settings.SubSystem, 15, A.l.Connection.ConnectionString) Then Exit Sub
             Dim _Report As New rptHazineh
             Dim WindowSize As String
             Using key As RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\Lordarel\Settings")
@@ -156,7 +156,7 @@ Partial Public Class rptTarazMali
 
     Private Sub btnAghsatDaryaftiMavared_Click(ByVal e As Object, ByVal o As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles txtSummaryRec.ButtonClick
         Try
-            If Not Security.GetAccess(My.Settings.SubSystem, 21, My.L.svr.ConnectionString) Then Exit Sub
+            If Not Security.GetAccess(My.Settings.SubSystem, 21, A.l.Connection.ConnectionString) Then Exit Sub
             Dim _Report As New rptDues
             Dim WindowSize As String
             Using key As RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\Lordarel\Settings")
@@ -289,13 +289,13 @@ Partial Public Class rptTarazMali
         If UpdatingTitleFonts Then Exit Sub
         If tsPrintTypeInTitles.IsOn Then
             ' On means the setting is stored as PrintType_All. Off stores PrintType_AvalinMand.
-            Settings.SetSettingValue(C_S.Gozareshat_PrintType, C_S.Gozareshat_PrintType_All, My.Settings.svrConnectionType, My.L.svr.ConnectionString)
+            Settings.SetSettingValue(C_S.Gozareshat_PrintType, C_S.Gozareshat_PrintType_All, My.Settings.svrConnectionType, A.l.Connection.ConnectionString)
         Else
-            Settings.SetSettingValue(C_S.Gozareshat_PrintType, C_S.Gozareshat_PrintType_AvalinMand, My.Settings.svrConnectionType, My.L.svr.ConnectionString)
+            Settings.SetSettingValue(C_S.Gozareshat_PrintType, C_S.Gozareshat_PrintType_AvalinMand, My.Settings.svrConnectionType, A.l.Connection.ConnectionString)
         End If
         ' The cached settings are reloaded after saving, and the result, whose titles followed the
         ' old choice, is cleared.
-        A.l.LastReadSettings = Settings.GetAllSettingValues(My.L.svr.ConnectionString)
+        A.l.LastReadSettings = Settings.GetAllSettingValues(A.l.Connection.ConnectionString)
         ClearResultData()
     End Sub
 
