@@ -12,7 +12,7 @@ Partial Public Class coreMain
     ''' <summary>
     ''' The skin applied while none is stored.
     ''' </summary>
-    Private mshkhssxldd As String = "DevExpress Style"
+    Private mDefaultSkinName As String = "DevExpress Style"
 
     Public Sub New()
         MyBase.New()
@@ -40,12 +40,12 @@ Partial Public Class coreMain
         Dim skinStyle As String
 
         Try
-            skinStyle = Zenrerix.core.hclpillld("OfficeSkin", mshkhssxldd)
+            skinStyle = Zenrerix.core.GetUISetting("OfficeSkin", mDefaultSkinName)
 
             ' With no stored value, the default is saved first and then applied.
             If IsNothing(skinStyle) Then
-                Zenrerix.core.hcaksplollldddd("OfficeSkin", mshkhssxldd)
-                skinStyle = mshkhssxldd
+                Zenrerix.core.SaveUISetting("OfficeSkin", mDefaultSkinName)
+                skinStyle = mDefaultSkinName
             End If
 
             DevExpress.LookAndFeel.UserLookAndFeel.Default.SetSkinStyle(skinStyle)
@@ -53,7 +53,7 @@ Partial Public Class coreMain
         Catch ex As Exception
             ' Any failure while reading or applying the saved skin falls back to the default, so
             ' the form always gets a skin.
-            DevExpress.LookAndFeel.UserLookAndFeel.Default.SetSkinStyle(mshkhssxldd)
+            DevExpress.LookAndFeel.UserLookAndFeel.Default.SetSkinStyle(mDefaultSkinName)
         End Try
 
     End Sub

@@ -90,7 +90,7 @@ Partial Public Class coreMain
         ' SetSkinStyle takes the skin name, so the gallery item caption must be the exact skin
         ' name. The same caption is saved so the skin can be restored later.
         UserLookAndFeel.Default.SetSkinStyle(e.Item.Caption)
-        Zenrerix.Core.hcaksplollldddd("OfficeSkin", e.Item.Caption)
+        Zenrerix.Core.SaveUISetting("OfficeSkin", e.Item.Caption)
     End Sub
 
 #End Region

@@ -44,9 +44,9 @@ Public Class CoreTests
     Public Sub SkinSettingIsNothingUntilStored()
         Dim key As String = "OfficeSkinTest" & Guid.NewGuid().ToString("N")
         Try
-            Assert.Null(Zenrerix.Core.hclpillld(key, "Office 2013"))
-            Zenrerix.Core.hcaksplollldddd(key, "Office 2013")
-            Assert.Equal("Office 2013", Zenrerix.Core.hclpillld(key, "Office 2013"))
+            Assert.Null(Zenrerix.Core.GetUISetting(key, "Office 2013"))
+            Zenrerix.Core.SaveUISetting(key, "Office 2013")
+            Assert.Equal("Office 2013", Zenrerix.Core.GetUISetting(key, "Office 2013"))
         Finally
             Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Zenrerix").DeleteValue(key, False)
         End Try

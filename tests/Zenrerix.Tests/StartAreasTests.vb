@@ -109,7 +109,7 @@ Partial Public Class StartTests
             skins.ShowDropDown()
             skins.DropDownItems.Cast(Of ToolStripItem).Single(Function(skin) skin.Text = "Dark").PerformClick()
             Assert.Equal("Dark", DevExpress.LookAndFeel.UserLookAndFeel.Default.SkinName)
-            Assert.Equal("Dark", Core.hclpillld("OfficeSkin", ""))
+            Assert.Equal("Dark", Core.GetUISetting("OfficeSkin", ""))
         Finally
             skins.HideDropDown()
             Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Zenrerix").SetValue("OfficeSkin", If(kept, "Default"))

@@ -18,16 +18,16 @@ Namespace Core
         ''' The stored value of a setting of the user interface (the skin), or Nothing while none
         ''' is stored; the caller then stores and applies defaultValue.
         ''' </summary>
-        Public Function hclpillld(ByVal key As String, ByVal defaultValue As String) As String
+        Public Function GetUISetting(ByVal key As String, ByVal defaultValue As String) As String
             Using store As RegistryKey = Registry.CurrentUser.CreateSubKey("Zenrerix")
                 Return CStr(store.GetValue(key))
             End Using
         End Function
 
         ''' <summary>
-        ''' Stores a setting of the user interface read by hclpillld.
+        ''' Stores a setting of the user interface read by GetUISetting.
         ''' </summary>
-        Public Sub hcaksplollldddd(ByVal key As String, ByVal value As String)
+        Public Sub SaveUISetting(ByVal key As String, ByVal value As String)
             Using store As RegistryKey = Registry.CurrentUser.CreateSubKey("Zenrerix")
                 store.SetValue(key, value)
             End Using
