@@ -282,7 +282,7 @@ Partial Class coreMain
                 frm.ShowDialog()
                 frm.Dispose()
                 ' Runs after the dialog closes, however it was closed.
-                mro()
+                PersonSelector1_EditValueChanged()
             End If
         Catch ex As Exception
             XtraMessageBox.Show(String.Format(A.i.hh(1811), A.i.hh(1922), ex.Message), A.i.hh(1927), MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
@@ -303,7 +303,7 @@ Partial Class coreMain
         frm.ShowDialog()
         frm.Dispose()
         ' Runs after the dialog closes, however it was closed.
-        mng(True)
+        ShowCharts(True)
     End Sub
 
     Private Sub btnPrePayments_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnPrePayments.ItemClick

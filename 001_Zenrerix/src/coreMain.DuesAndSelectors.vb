@@ -456,7 +456,7 @@ Partial Public Class coreMain
             Dim p As Process = System.Diagnostics.Process.Start("http://www.ultraviewer.net")
         Catch ex As Exception
             ' If the shell cannot open the URL directly, explorer.exe is given the URL instead.
-            Dim prInstall As Process = System.Diagnostics.Process.Start(System.Environment.GetEnvironmentVariable("Windir") & "\explorer.exe", "http://www.ultraviewer.net")
+            System.Diagnostics.Process.Start(System.Environment.GetEnvironmentVariable("Windir") & "\explorer.exe", "http://www.ultraviewer.net")
         End Try
     End Sub
 

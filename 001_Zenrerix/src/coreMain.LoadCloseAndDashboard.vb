@@ -71,8 +71,8 @@ Partial Public Class coreMain
 
         _NotificationDT = New DataTable
         Dim NotificationNotSeen As DataRow
-        Dim ftxt As DataColumn = _NotificationDT.Columns.Add(G("grdclm.Txt"))
-        Dim fdtxt As DataColumn = _NotificationDT.Columns.Add(G("grdclm.DateTime"))
+        _NotificationDT.Columns.Add(G("grdclm.Txt"))
+        _NotificationDT.Columns.Add(G("grdclm.DateTime"))
         grdNotifications.DataSource = _NotificationDT
 
         NotificationNotSeen = _NotificationDT.NewRow()
@@ -139,7 +139,7 @@ Partial Public Class coreMain
 
     Private Sub ShowCharts(ByVal ReloadFromDB As Boolean)
         Try
-            If mnc Then
+            If mShowDashboardCharts Then
                 ' Pending window messages are processed first, so the form stays responsive before
                 ' the chart loads run.
                 Application.DoEvents()
@@ -165,11 +165,11 @@ Partial Public Class coreMain
         Try
 
             ' The unit selector reloads even when the form is not ready. Only the figures and
-            ' chart below depend on mnc.
+            ' chart below depend on mShowDashboardCharts.
             UnitSelector1.LoadData(0)
 
 
-            If mnc Then
+            If mShowDashboardCharts Then
 
                 AsyncDo(lblAllMetrazh, Sub() SetTextToLabel(PersianTools.ToPersianNumber(Statistics.AllMetrazhSummery(_CurrentDB.ConnectionString)) & G("Text.M")))
                 AsyncDo(lblUnitCount, Sub() SetTextToLabel(PersianTools.ToPersianNumber(Statistics.GetCountOfUnits(_CurrentDB.ConnectionString)) & G("Text.Item") & " - " & PersianTools.ToPersianNumber(Statistics.GetNoOfUnitsTenantResident(_CurrentDB.ConnectionString)) & G("Text.Person")))

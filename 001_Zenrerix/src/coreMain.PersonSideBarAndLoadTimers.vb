@@ -15,8 +15,8 @@ Partial Public Class coreMain
 #Region "Variables"
 
     Private mna As Integer
-    Private mnb As Boolean
-    Private mnc As Boolean
+    Private mIsLoading As Boolean
+    Private mShowDashboardCharts As Boolean
 
 #End Region
 
@@ -42,9 +42,9 @@ Partial Public Class coreMain
             End If
             Dim r As DialogResult = obj.ShowDialog()
         End Using
-        ' mng(True) runs after the dialog has closed and been disposed, so it sees whatever the
+        ' ShowCharts(True) runs after the dialog has closed and been disposed, so it sees whatever the
         ' dialog saved.
-        mng(True)
+        ShowCharts(True)
     End Sub
 
     Private Sub btnMaliShakhs_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnMaliShakhs.ItemClick
@@ -118,7 +118,7 @@ Partial Public Class coreMain
             PopupControlContainer1.HidePopup()
             r = obj.ShowDialog
         End Using
-        mng(True)
+        ShowCharts(True)
     End Sub
 
     Private Sub btnExpensesFromSubMenu_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnExpensesFromSubMenu.ItemClick
@@ -223,11 +223,11 @@ Partial Public Class coreMain
         Next
         cmbAccounts.EditValue = 0
 
-        ' mnc decides below whether the dashboard charts load or their layout groups are hidden.
+        ' mShowDashboardCharts decides below whether the dashboard charts load or their layout groups are hidden.
         If Functions.getSettingValue("defaultGroupDues", frmConfigs.DefaultYes) = frmConfigs.DefaultYes Then
-            mnc = True
+            mShowDashboardCharts = True
         Else
-            mnc = False
+            mShowDashboardCharts = False
         End If
 
         If Functions.getSettingValue("defaultMasterAccInfo", frmConfigs.DefaultYes) = frmConfigs.DefaultYes Then
@@ -240,9 +240,9 @@ Partial Public Class coreMain
 
         ShowStatisticCharts()
 
-        ' With mnc False none of the chart widgets load, and every dashboard group, including the
+        ' With mShowDashboardCharts False none of the chart widgets load, and every dashboard group, including the
         ' balance and debt groups, is hidden.
-        If mnc = True Then
+        If mShowDashboardCharts = True Then
             WidgetCostsAsPieChart1.LoadCostsCharts(False)
             WidgetDakhlKharj1.LoadIncomeCostCharts(False)
             WidgetMonthlyCharges1.LoadDuesCharts(True, False)
@@ -271,7 +271,7 @@ Partial Public Class coreMain
         End If
         loadPersonSelector()
         LoadTenantCharts()
-        mnb = False
+        mIsLoading = False
     End Sub
 
 
@@ -316,8 +316,8 @@ Partial Public Class coreMain
                                 End If
                                 jj.ShowDialog()
                                 jj.Dispose()
-                                ' mng(True) runs only when the charge form was actually opened.
-                                mng(True)
+                                ' ShowCharts(True) runs only when the charge form was actually opened.
+                                ShowCharts(True)
                             End If
                         End If
                     End If
@@ -371,12 +371,12 @@ Partial Public Class coreMain
                 Dim id As Integer = PersonSelector1.EditValue
                 Dim jj As New optDaryafteVajh
                 jj.preselectedPersonID = id
-                ' mng(True) and mro() run only after the receipt dialog closes. Any exception from
+                ' ShowCharts(True) and PersonSelector1_EditValueChanged() run only after the receipt dialog closes. Any exception from
                 ' the dialog or from those calls is discarded without a message.
-                Dim qq As DialogResult = jj.ShowDialog
+                jj.ShowDialog()
                 jj.Dispose()
-                mng(True)
-                mro()
+                ShowCharts(True)
+                PersonSelector1_EditValueChanged()
             End If
         Catch EX As Exception
 
@@ -422,8 +422,8 @@ Partial Public Class coreMain
                 Dim r As DialogResult = obj.ShowDialog
             End Using
             ' The refresh runs after the report has been disposed.
-            mng(True)
-            mro()
+            ShowCharts(True)
+            PersonSelector1_EditValueChanged()
         End If
     End Sub
 

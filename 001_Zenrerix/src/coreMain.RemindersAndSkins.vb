@@ -207,7 +207,7 @@ Partial Public Class coreMain
             ' the dialog keeps its designed size. A stored value such as 800, separator, 600 sets
             ' Width 800 and Height 600.
             Dim valueString As String
-            Using key As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(str.EvvaBex)
+            Using key As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(str.FormSizesRegPath)
                 valueString = key.GetValue(str.Frm_WindowSize)
             End Using
             If valueString <> str.Frm_Max And valueString <> "" Then
@@ -303,7 +303,7 @@ Partial Public Class coreMain
         ' This uses a separate registry value from the billing window, so each dialog keeps its
         ' own size.
         Dim valueString As String
-        Using key As RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(str.EvvaBex)
+        Using key As RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(str.FormSizesRegPath)
             valueString = key.GetValue(str.Frm_WindowSize2)
         End Using
         If valueString <> str.Frm_Max And valueString <> "" Then

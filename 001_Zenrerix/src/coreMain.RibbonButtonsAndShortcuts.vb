@@ -19,13 +19,13 @@ Partial Public Class coreMain
     Private Sub btnZaribTabaghat_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnZaribTabaghat.ItemClick
         ' Using disposes the dialog once ShowDialog returns. ShowDialog alone does not dispose a
         ' form when it closes.
-        Using mu As New mngZaribTabaghat
-            Dim _dr As System.Windows.Forms.DialogResult = mu.ShowDialog()
+        Using frm As New mngZaribTabaghat
+            Dim _dr As System.Windows.Forms.DialogResult = frm.ShowDialog()
         End Using
     End Sub
     Private Sub btnAppSetting_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnAppSetting.ItemClick
-        Using mu As New mngSetting
-            Dim _dr As System.Windows.Forms.DialogResult = mu.ShowDialog()
+        Using frm As New mngSetting
+            Dim _dr As System.Windows.Forms.DialogResult = frm.ShowDialog()
 
         End Using
     End Sub
@@ -39,34 +39,34 @@ Partial Public Class coreMain
         End Using
     End Sub
     Private Sub btnQuickHelp_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnQuickHelp.ItemClick
-        Using mu As New hlpQuickHelp()
-            Dim _dr As System.Windows.Forms.DialogResult = mu.ShowDialog()
+        Using frm As New hlpQuickHelp()
+            Dim _dr As System.Windows.Forms.DialogResult = frm.ShowDialog()
 
         End Using
     End Sub
     Private Sub btnMahianehBedehiVahedha_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnMahianehBedehiVahedha.ItemClick
-        Using mu As New Zenrerix.rptBedehiVahedha
+        Using frm As New Zenrerix.rptBedehiVahedha
             ' Window sizes are stored under HKCU in the key CompanyName\ProductName, in a value
             ' named ProductName-Form-<form Name>-Settings, as "width-height". For example,
             ' "900-650" gives Width 900 and Height 650. CreateSubKey creates the key if it does
             ' not exist yet, so the read itself does not fail on a first run.
             Dim settings As String
             Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(My.Application.Info.CompanyName & "\" & My.Application.Info.ProductName)
-                settings = CStr(key.GetValue(My.Application.Info.ProductName & "-" & "Form-" & mu.Name & "-Settings"))
+                settings = CStr(key.GetValue(My.Application.Info.ProductName & "-" & "Form-" & frm.Name & "-Settings"))
             End Using
             ' A missing value comes back as Nothing, and VB string comparison treats Nothing like
             ' "", so the saved size is skipped and the form keeps its designer size.
             If settings <> "" And settings <> "" Then
                 ' The window state is set to Normal before the size, so the saved width and height
                 ' apply to a normal window rather than being overridden by a maximized state.
-                mu.WindowState = FormWindowState.Normal
+                frm.WindowState = FormWindowState.Normal
                 ' The text before the first "-" is the width and the rest is the height. A value
                 ' with no "-" makes IndexOf return -1 and Substring throw, and a part that is not
                 ' a number makes CInt throw.
-                mu.Width = CInt(settings.Substring(0, settings.IndexOf("-")))
-                mu.Height = CInt(settings.Substring(settings.IndexOf("-") + 1))
+                frm.Width = CInt(settings.Substring(0, settings.IndexOf("-")))
+                frm.Height = CInt(settings.Substring(settings.IndexOf("-") + 1))
             End If
-            Dim _dr As System.Windows.Forms.DialogResult = mu.ShowDialog()
+            Dim _dr As System.Windows.Forms.DialogResult = frm.ShowDialog()
 
         End Using
     End Sub
@@ -109,8 +109,8 @@ Partial Public Class coreMain
     End Sub
     Private Sub btnAccounts_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnAccounts.ItemClick
         Dim _Accounts As List(Of Account)
-        Using mu As New mngAccounts()
-            Dim _dr As System.Windows.Forms.DialogResult = mu.ShowDialog()
+        Using frm As New mngAccounts()
+            Dim _dr As System.Windows.Forms.DialogResult = frm.ShowDialog()
         End Using
         ' The list is rebuilt from the database after the accounts dialog closes, so additions,
         ' renames and deletions made there appear in the combo.
@@ -134,17 +134,17 @@ Partial Public Class coreMain
         End With
     End Sub
     Private Sub btnHazinehKind_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnHazinehKind.ItemClick
-        Using mu As New mngCostKinds
+        Using frm As New mngCostKinds
             Dim settings As String
             Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(My.Application.Info.CompanyName & "\" & My.Application.Info.ProductName)
-                settings = CStr(key.GetValue(My.Application.Info.ProductName & "-" & "Form-" & mu.Name & "-Settings"))
+                settings = CStr(key.GetValue(My.Application.Info.ProductName & "-" & "Form-" & frm.Name & "-Settings"))
             End Using
             If settings <> "" And settings <> "" Then
-                mu.WindowState = FormWindowState.Normal
-                mu.Width = CInt(settings.Substring(0, settings.IndexOf("-")))
-                mu.Height = CInt(settings.Substring(settings.IndexOf("-") + 1))
+                frm.WindowState = FormWindowState.Normal
+                frm.Width = CInt(settings.Substring(0, settings.IndexOf("-")))
+                frm.Height = CInt(settings.Substring(settings.IndexOf("-") + 1))
             End If
-            Dim _dr As System.Windows.Forms.DialogResult = mu.ShowDialog()
+            Dim _dr As System.Windows.Forms.DialogResult = frm.ShowDialog()
         End Using
 
     End Sub
@@ -163,68 +163,68 @@ Partial Public Class coreMain
         End Using
     End Sub
     Private Sub btnRecChecks_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnRecChecks.ItemClick
-        Dim rcr As New optReceivedCheques
+        Dim frm As New optReceivedCheques
         Dim settings As String
         Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(My.Application.Info.CompanyName & "\" & My.Application.Info.ProductName)
-            settings = CStr(key.GetValue(My.Application.Info.ProductName & "-" & "Form-" & rcr.Name & "-Settings"))
+            settings = CStr(key.GetValue(My.Application.Info.ProductName & "-" & "Form-" & frm.Name & "-Settings"))
         End Using
         If settings <> "" And settings <> "" Then
-            rcr.WindowState = FormWindowState.Normal
-            rcr.Width = CInt(settings.Substring(0, settings.IndexOf("-")))
-            rcr.Height = CInt(settings.Substring(settings.IndexOf("-") + 1))
+            frm.WindowState = FormWindowState.Normal
+            frm.Width = CInt(settings.Substring(0, settings.IndexOf("-")))
+            frm.Height = CInt(settings.Substring(settings.IndexOf("-") + 1))
         End If
-        Dim _dr As System.Windows.Forms.DialogResult = rcr.ShowDialog()
-        rcr.Dispose()
+        Dim _dr As System.Windows.Forms.DialogResult = frm.ShowDialog()
+        frm.Dispose()
         ' Cheque data is reloaded after the dialog returns, so cheques recorded or changed in it
         ' are shown.
         _initializeCheques()
     End Sub
     Private Sub btnAcountTransfer_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnAcountTransfer.ItemClick
-        Dim rcr As New optAccountTransfer
+        Dim frm As New optAccountTransfer
         Dim settings As String
         Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(My.Application.Info.CompanyName & "\" & My.Application.Info.ProductName)
-            settings = CStr(key.GetValue(My.Application.Info.ProductName & "-" & "Form-" & rcr.Name & "-Settings"))
+            settings = CStr(key.GetValue(My.Application.Info.ProductName & "-" & "Form-" & frm.Name & "-Settings"))
         End Using
         If settings <> "" And settings <> "" Then
-            rcr.WindowState = FormWindowState.Normal
-            rcr.Width = CInt(settings.Substring(0, settings.IndexOf("-")))
-            rcr.Height = CInt(settings.Substring(settings.IndexOf("-") + 1))
+            frm.WindowState = FormWindowState.Normal
+            frm.Width = CInt(settings.Substring(0, settings.IndexOf("-")))
+            frm.Height = CInt(settings.Substring(settings.IndexOf("-") + 1))
         End If
-        Dim _dr As System.Windows.Forms.DialogResult = rcr.ShowDialog()
-        rcr.Dispose()
+        Dim _dr As System.Windows.Forms.DialogResult = frm.ShowDialog()
+        frm.Dispose()
         ' Transfers affect the same cheque and account view, so it is reloaded here as well.
         _initializeCheques()
     End Sub
     Private Sub btnRecurringCosts_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnRecurringCosts.ItemClick
-        Dim rcr As New mngRecurringCosts
+        Dim frm As New mngRecurringCosts
         Dim settings As String
         Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(My.Application.Info.CompanyName & "\" & My.Application.Info.ProductName)
-            settings = CStr(key.GetValue(My.Application.Info.ProductName & "-" & "Form-" & rcr.Name & "-Settings"))
+            settings = CStr(key.GetValue(My.Application.Info.ProductName & "-" & "Form-" & frm.Name & "-Settings"))
         End Using
         If settings <> "" And settings <> "" Then
-            rcr.WindowState = FormWindowState.Normal
-            rcr.Width = CInt(settings.Substring(0, settings.IndexOf("-")))
-            rcr.Height = CInt(settings.Substring(settings.IndexOf("-") + 1))
+            frm.WindowState = FormWindowState.Normal
+            frm.Width = CInt(settings.Substring(0, settings.IndexOf("-")))
+            frm.Height = CInt(settings.Substring(settings.IndexOf("-") + 1))
         End If
-        Dim _dr As System.Windows.Forms.DialogResult = rcr.ShowDialog()
-        rcr.Dispose()
+        Dim _dr As System.Windows.Forms.DialogResult = frm.ShowDialog()
+        frm.Dispose()
     End Sub
     Private Sub btnNotes_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnNotes.ItemClick
         AccessDBFunctions.ShowMessageOfDemoVersion()
     End Sub
     Private Sub btnUnitRentStatus_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnUnitRentStatus.ItemClick
-        Dim rcr As New rptUnitRents
+        Dim frm As New rptUnitRents
         Dim settings As String
         Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(My.Application.Info.CompanyName & "\" & My.Application.Info.ProductName)
-            settings = CStr(key.GetValue(My.Application.Info.ProductName & "-" & "Form-" & rcr.Name & "-Settings"))
+            settings = CStr(key.GetValue(My.Application.Info.ProductName & "-" & "Form-" & frm.Name & "-Settings"))
         End Using
         If settings <> "" And settings <> "" Then
-            rcr.WindowState = FormWindowState.Normal
-            rcr.Width = CInt(settings.Substring(0, settings.IndexOf("-")))
-            rcr.Height = CInt(settings.Substring(settings.IndexOf("-") + 1))
+            frm.WindowState = FormWindowState.Normal
+            frm.Width = CInt(settings.Substring(0, settings.IndexOf("-")))
+            frm.Height = CInt(settings.Substring(settings.IndexOf("-") + 1))
         End If
-        Dim _dr As System.Windows.Forms.DialogResult = rcr.ShowDialog()
-        rcr.Dispose()
+        Dim _dr As System.Windows.Forms.DialogResult = frm.ShowDialog()
+        frm.Dispose()
     End Sub
     Private Sub btnUserManagement_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnUserManagement.ItemClick
         AccessDBFunctions.ShowMessageOfDemoVersion()
@@ -267,18 +267,18 @@ Partial Public Class coreMain
         AccessDBFunctions.ShowMessageOfDemoVersion()
     End Sub
     Private Sub btnIssuedCheque_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnIssuedCheque.ItemClick
-        Dim rcr As New optIssuedCheques
+        Dim frm As New optIssuedCheques
         Dim settings As String
         Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(My.Application.Info.CompanyName & "\" & My.Application.Info.ProductName)
-            settings = CStr(key.GetValue(My.Application.Info.ProductName & "-" & "Form-" & rcr.Name & "-Settings"))
+            settings = CStr(key.GetValue(My.Application.Info.ProductName & "-" & "Form-" & frm.Name & "-Settings"))
         End Using
         If settings <> "" And settings <> "" Then
-            rcr.WindowState = FormWindowState.Normal
-            rcr.Width = CInt(settings.Substring(0, settings.IndexOf("-")))
-            rcr.Height = CInt(settings.Substring(settings.IndexOf("-") + 1))
+            frm.WindowState = FormWindowState.Normal
+            frm.Width = CInt(settings.Substring(0, settings.IndexOf("-")))
+            frm.Height = CInt(settings.Substring(settings.IndexOf("-") + 1))
         End If
-        Dim _dr As System.Windows.Forms.DialogResult = rcr.ShowDialog()
-        rcr.Dispose()
+        Dim _dr As System.Windows.Forms.DialogResult = frm.ShowDialog()
+        frm.Dispose()
         _initializeCheques()
     End Sub
     Private Sub btnInstagram_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnInstagram.ItemClick
@@ -303,9 +303,9 @@ Partial Public Class coreMain
     End Sub
     Private Sub btnSMSSettings_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnSMSSettings.ItemClick
 
-        Dim mu As New mngSMSSettings
-        Dim _dr As System.Windows.Forms.DialogResult = mu.ShowDialog()
-        mu.Dispose()
+        Dim frm As New mngSMSSettings
+        Dim _dr As System.Windows.Forms.DialogResult = frm.ShowDialog()
+        frm.Dispose()
     End Sub
     Private Sub btnSMSLog_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnSMSLog.ItemClick
         AccessDBFunctions.ShowMessageOfDemoVersion()
@@ -341,17 +341,17 @@ Partial Public Class coreMain
 
     End Sub
     Private Sub btnCostPerUnits_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnCostPerUnits.ItemClick
-        Using mu As New rptHazinehSahmeVahedha
+        Using frm As New rptHazinehSahmeVahedha
             Dim settings As String
             Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(My.Application.Info.CompanyName & "\" & My.Application.Info.ProductName)
-                settings = CStr(key.GetValue(My.Application.Info.ProductName & "-" & "Form-" & mu.Name & "-Settings"))
+                settings = CStr(key.GetValue(My.Application.Info.ProductName & "-" & "Form-" & frm.Name & "-Settings"))
             End Using
             If settings <> "" And settings <> "" Then
-                mu.WindowState = FormWindowState.Normal
-                mu.Width = CInt(settings.Substring(0, settings.IndexOf("-")))
-                mu.Height = CInt(settings.Substring(settings.IndexOf("-") + 1))
+                frm.WindowState = FormWindowState.Normal
+                frm.Width = CInt(settings.Substring(0, settings.IndexOf("-")))
+                frm.Height = CInt(settings.Substring(settings.IndexOf("-") + 1))
             End If
-            Dim _dr As System.Windows.Forms.DialogResult = mu.ShowDialog()
+            Dim _dr As System.Windows.Forms.DialogResult = frm.ShowDialog()
         End Using
     End Sub
     Private Sub coreMain_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles Me.KeyDown

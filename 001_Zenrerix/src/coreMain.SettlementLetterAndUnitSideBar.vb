@@ -61,15 +61,15 @@ Partial Public Class coreMain
             If Not unitOfPerson.Active Then
                 row("Sath") &= " " & "پلمپ شده"
             End If
-            Dim unnnit As String = ""
+            Dim unitTitle As String = ""
             ' The group name is only prefixed when more than one group exists. For example, group
             ' "A" and unit "12" give "A   12", with three spaces, while a single group gives just
             ' "12".
             If Groups.GetGroups(DataBaseConection.ConnectionString, 0).Count > 1 Then
-                unnnit &= Groups.GetGroupName(unit.GroupId, DataBaseConection.ConnectionString) & "   "
+                unitTitle &= Groups.GetGroupName(unit.GroupId, DataBaseConection.ConnectionString) & "   "
             End If
-            unnnit &= unit.UnitName
-            row("Vahed") = unnnit
+            unitTitle &= unit.UnitName
+            row("Vahed") = unitTitle
             row("Tabaghe") = unit.Stage
 
             ' The row must be added to the table before the report is bound. The report has
@@ -144,8 +144,8 @@ Partial Public Class coreMain
         Dim selector As DevExpress.XtraEditors.SearchLookUpEdit = TryCast(e, DevExpress.XtraEditors.SearchLookUpEdit)
         Dim idx = selector.Properties.View.GetRowHandle(selector.Properties.GetIndexByKeyValue(selector.EditValue))
         If selector.Properties.View.IsDataRow(idx) Then
-            Dim arw As DataRow = CType(selector.Properties.View, ColumnView).GetDataRow(idx)
-            o.DisplayText = String.Format("بلوک {0} واحد {1}", arw.Item("év"), arw.Item("c"))
+            Dim row As DataRow = CType(selector.Properties.View, ColumnView).GetDataRow(idx)
+            o.DisplayText = String.Format("بلوک {0} واحد {1}", row.Item("év"), row.Item("c"))
         End If
     End Sub
 

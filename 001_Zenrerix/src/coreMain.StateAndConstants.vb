@@ -35,9 +35,6 @@ Partial Public Class coreMain
 
 #Region "The refreshes under their other names"
 
-    Private Sub mng(ByVal ReloadFromDB As Boolean)
-        ShowCharts(ReloadFromDB)
-    End Sub
     Private Sub AddDues(ByVal ReloadFromDB As Boolean)
         ShowCharts(ReloadFromDB)
     End Sub
@@ -46,9 +43,6 @@ Partial Public Class coreMain
     End Sub
     Private Sub _initializeCheques()
         LoadTenantCharts()
-    End Sub
-    Private Sub mro()
-        PersonSelector1_EditValueChanged()
     End Sub
 
     ''' <summary>
@@ -112,7 +106,7 @@ Partial Public Class coreMain
     End Class
 
     Private NotInheritable Class str
-        Public Const EvvaBex As String = "Software\Zenrerix\FormSizes"
+        Public Const FormSizesRegPath As String = "Software\Zenrerix\FormSizes"
         Public Const Frm_WindowSize As String = "optGhabzCharge"
         Public Const Frm_WindowSize2 As String = "mngUnit"
         Public Const Frm_Max As String = "Maximized"
