@@ -64,7 +64,6 @@ Friend Module SharedNames
     Public ReadOnly gCoreDB As OleDbConnection = A.l.Connection
     Public ReadOnly g_Connection As OleDbConnection = A.l.Connection
     Public ReadOnly gcon As OleDbConnection = A.l.Connection
-    Public ReadOnly lco As OleDbConnection = A.l.Connection
     Public ReadOnly lstCon As OleDbConnection = A.l.Connection
     Public ReadOnly m_objApplicationInfo As OleDbConnection = A.l.Connection
     Public ReadOnly myConnection As OleDbConnection = A.l.Connection
@@ -236,12 +235,6 @@ Friend Module SharedNames
             Return A.k.UserId
         End Get
     End Property
-
-    Public ReadOnly Property kSettingPerson_ja As Integer
-        Get
-            Return A.k.UserId
-        End Get
-    End Property
 #End Region
 
 #Region " The yes and no values of a setting "
@@ -374,7 +367,6 @@ Partial Friend NotInheritable Class AppSettings
 End Class
 
 Partial Friend NotInheritable Class ApplicationTools
-    Public Shared ReadOnly sc As OleDbConnection = A.l.Connection
 
     Public Shared Function GetSettingValue(ByVal key As String, ByVal defaultValue As String) As String
         Return A.l.SettingValue(key, defaultValue)
@@ -426,8 +418,6 @@ Partial Friend NotInheritable Class cn
         Return A.l.SettingValue(key, defaultValue)
     End Function
 End Class
-
-Partial Friend NotInheritable Class co : Public Shared ReadOnly cnString As OleDbConnection = A.l.Connection : End Class
 
 Partial Friend NotInheritable Class Common
     Public Shared ReadOnly Database As OleDbConnection = A.l.Connection
@@ -499,14 +489,6 @@ Partial Friend NotInheritable Class CoreAppConfig : Public Shared ReadOnly coreA
 
 Partial Friend NotInheritable Class CurrentPerson
     Public Shared ReadOnly Property operator_name As Integer
-        Get
-            Return A.k.UserId
-        End Get
-    End Property
-End Class
-
-Partial Friend NotInheritable Class CurrentPersons
-    Public Shared ReadOnly Property lentuID As Integer
         Get
             Return A.k.UserId
         End Get
@@ -617,16 +599,6 @@ Partial Friend NotInheritable Class HelpersS
         Return A.l.SettingValue(key, defaultValue)
     End Function
 End Class
-
-Partial Friend NotInheritable Class KashSettings
-    Public Shared ReadOnly Property UseTransaction As Integer
-        Get
-            Return A.k.UserId
-        End Get
-    End Property
-End Class
-
-Partial Friend NotInheritable Class KashGeneral : Public Shared ReadOnly DBConnection As OleDbConnection = A.l.Connection : End Class
 
 Partial Friend NotInheritable Class Language
     Public Shared ReadOnly Connection As OleDbConnection = A.l.Connection
@@ -749,8 +721,7 @@ End Namespace
 Partial Friend NotInheritable Class RegistryHelper : Public Shared ReadOnly ApplicationPath As String = A.k.ProgramFolder : End Class
 
 Partial Friend NotInheritable Class rsm
-    Public Shared ReadOnly lbvConnection As OleDbConnection = A.l.Connection
-    Public Shared lbvSettings As DataTable
+    Public Shared LastReadSettings As DataTable
 
     Public Shared Sub SafeInvoke(ByVal target As Control, ByVal action As MethodInvoker)
         RunOnUIThread(target, action)

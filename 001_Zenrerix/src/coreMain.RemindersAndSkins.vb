@@ -20,7 +20,7 @@ Partial Public Class coreMain
         ' the rent report.
         Dim dateToday As String = PersianTools.GetPersianDate(Date.Now)
 
-        Dim entEvents As EntityCollection(Of NoteEntity) = Zenrerix.Core.Access.Events.LoadEvents(co.cnString.ConnectionString)
+        Dim entEvents As EntityCollection(Of NoteEntity) = Zenrerix.Core.Access.Events.LoadEvents(A.l.Connection.ConnectionString)
         For i As Integer = 0 To entEvents.Count - 1
             ' Notes with an empty ReminderDate are skipped before any date arithmetic.
             If entEvents(i).ReminderDate.Length > 0 Then
@@ -42,7 +42,7 @@ Partial Public Class coreMain
         Next
 
         If co.controlVariables(Var._Reminder_OutComingIssuedCheques, controlSetState.Active) = controlSetState.Active Then
-            Dim entOutComingIssuedCheques As EntityCollection(Of IssuedChequeEntity) = IssuedCheques.LoadIncomingIssuedCheques(co.cnString.ConnectionString)
+            Dim entOutComingIssuedCheques As EntityCollection(Of IssuedChequeEntity) = IssuedCheques.LoadIncomingIssuedCheques(A.l.Connection.ConnectionString)
             For i As Integer = 0 To entOutComingIssuedCheques.Count - 1
                 ' Format arguments are {0} the number without Chr(2), {1} a comma, {2} the cheque
                 ' date, {3} empty and {4} the amount as n0. For example, 1234567.8 becomes
@@ -58,7 +58,7 @@ Partial Public Class coreMain
             Next
         End If
         If co.controlVariables(Var._Reminder_InComingReceivedCheques, controlSetState.Active) = controlSetState.Active Then
-            Dim entInComingReceivedCheques As EntityCollection(Of ReceivedChequeEntity) = Zenrerix.Core.Access.ReceivedCheques.LoadIncomingReceivedCheques(co.cnString.ConnectionString)
+            Dim entInComingReceivedCheques As EntityCollection(Of ReceivedChequeEntity) = Zenrerix.Core.Access.ReceivedCheques.LoadIncomingReceivedCheques(A.l.Connection.ConnectionString)
             For i As Integer = 0 To entInComingReceivedCheques.Count - 1
                 AlertControl1.Show(Parent, msg.Text(1525), String.Format(msg.Text(1523), entInComingReceivedCheques(i).Number.Replace(Chr(2), ""), ",", entInComingReceivedCheques(i).ChequeDate, "", Convert.ToDouble(entInComingReceivedCheques(i).Amount).ToString("n0")))
 
@@ -73,8 +73,8 @@ Partial Public Class coreMain
 
 
         If co.controlVariables(Var._Reminder_UnitRents, controlSetState.Inactive) = controlSetState.Active Then
-            Dim entGroups As List(Of Access.Group) = Access.Groups.GetGroups(co.cnString.ConnectionString, 0)
-            Dim dt As DataTable = Reporting.UnitRentsReport(dateToday, co.cnString.ConnectionString)
+            Dim entGroups As List(Of Access.Group) = Access.Groups.GetGroups(A.l.Connection.ConnectionString, 0)
+            Dim dt As DataTable = Reporting.UnitRentsReport(dateToday, A.l.Connection.ConnectionString)
             For Each row As DataRow In dt.Rows
                 ' Only rows of these two sanad types are reported. Or evaluates both comparisons.
                 If row(FieldsSanads._SanadTypeID) = SanadType._Daryafti Or row(FieldsSanads._SanadTypeID) = SanadType._Pardakhti Then
@@ -114,7 +114,7 @@ Partial Public Class coreMain
 
 
         If co.controlVariables(Var._Reminder_ContractsTypesMabna, controlSetState.Active) = controlSetState.Active Then
-            Dim entContractTypeMandatoryOrNotExist As List(Of ContractType) = ContractTypes.ListOfMandatoryOrNotExist(co.cnString.ConnectionString)
+            Dim entContractTypeMandatoryOrNotExist As List(Of ContractType) = ContractTypes.ListOfMandatoryOrNotExist(A.l.Connection.ConnectionString)
 
             Dim typeTitle = ""
             For i As Integer = 0 To entContractTypeMandatoryOrNotExist.Count - 1
@@ -135,7 +135,7 @@ Partial Public Class coreMain
 
 
         If co.controlVariables(Var._Reminder_ContractsTypesCommingSoonExpire, controlSetState.Active) = controlSetState.Active Then
-            Dim entContractTypeCommingSoonExpire As List(Of ContractType) = ContractTypes.ListOfCommingSoonExpiration(co.cnString.ConnectionString)
+            Dim entContractTypeCommingSoonExpire As List(Of ContractType) = ContractTypes.ListOfCommingSoonExpiration(A.l.Connection.ConnectionString)
 
             Dim typeTitle = ""
             For i As Integer = 0 To entContractTypeCommingSoonExpire.Count - 1
@@ -155,13 +155,13 @@ Partial Public Class coreMain
         End If
 
         If co.controlVariables(Var._Reminder_ContractsWithDelayStartDate, controlSetState.Active) = controlSetState.Active Then
-            Dim entContractsWithDelayInService As List(Of Access.Contract) = Contracts.ListOfContractsWithDelayInService(co.cnString.ConnectionString)
+            Dim entContractsWithDelayInService As List(Of Access.Contract) = Contracts.ListOfContractsWithDelayInService(A.l.Connection.ConnectionString)
 
             For i As Integer = 0 To entContractsWithDelayInService.Count - 1
                 ' Each contract needs ContractTypeID and ContractorID set, because Nullable.Value
                 ' throws when empty. This costs two extra lookups per contract.
-                Dim contractTitle As String = ContractTypes.Get(entContractsWithDelayInService(i).ContractTypeID.Value, co.cnString.ConnectionString).Title & "-" & entContractsWithDelayInService(i).Title
-                contractTitle = contractTitle & "-" & Persons.GetNameOf(entContractsWithDelayInService(i).ContractorID.Value, co.cnString.ConnectionString)
+                Dim contractTitle As String = ContractTypes.Get(entContractsWithDelayInService(i).ContractTypeID.Value, A.l.Connection.ConnectionString).Title & "-" & entContractsWithDelayInService(i).Title
+                contractTitle = contractTitle & "-" & Persons.GetNameOf(entContractsWithDelayInService(i).ContractorID.Value, A.l.Connection.ConnectionString)
                 AlertControl1.Show(Parent, "توقف قرارداد در شروع کار", contractTitle)
 
                 Dim dr As DataRow = dtNotifications.NewRow
@@ -173,7 +173,7 @@ Partial Public Class coreMain
 
 
         If co.controlVariables(Var._Reminder_GroupAssets, controlSetState.Active) = controlSetState.Active Then
-            Dim dtGA As DataTable = GroupAssets.ListForAlarm(co.cnString.ConnectionString)
+            Dim dtGA As DataTable = GroupAssets.ListForAlarm(A.l.Connection.ConnectionString)
             Dim strReminders As String = ""
             For Each row As DataRow In dtGA.Rows
                 ' All due tasks are joined into one comma-separated string, so they produce a

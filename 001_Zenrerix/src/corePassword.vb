@@ -36,11 +36,11 @@ Public Class corePassword
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
         If DxValidationProvider1.Validate Then
             Try
-                Dim prsn As Person = Persons.GetPersonByUserName(txtUsername.Text, ApplicationTools.sc.ConnectionString)
+                Dim prsn As Person = Persons.GetPersonByUserName(txtUsername.Text, A.l.Connection.ConnectionString)
                 If prsn IsNot Nothing Then
                     If prsn.Password = txtPassword.Text Then
                         SessionTools.currentUserId = prsn.Id
-                        Security.LogIn(SessionTools.currentUserId, ApplicationTools.sc.ConnectionString)
+                        Security.LogIn(SessionTools.currentUserId, A.l.Connection.ConnectionString)
                         Settings.SetSettingValue(Strings.LastUsername, txtUsername.Text, A.k.UserId, A.l.Connection.ConnectionString)
 
                         Dim str As String = ApplicationTools.GetSettingValue(Strings.UserNames, "")
@@ -48,11 +48,11 @@ Public Class corePassword
                         Dim i = Array.FindIndex(users, Function(u) u = txtUsername.Text)
                         If i < 0 Then
                             str = str + txtUsername.Text + ";"
-                            Settings.SetSettingValue(Strings.UserNames, str, SessionTools.currentUserId, ApplicationTools.sc.ConnectionString)
-                            A.l.LastReadSettings = Settings.GetAllSettingValues(ApplicationTools.sc.ConnectionString)
+                            Settings.SetSettingValue(Strings.UserNames, str, SessionTools.currentUserId, A.l.Connection.ConnectionString)
+                            A.l.LastReadSettings = Settings.GetAllSettingValues(A.l.Connection.ConnectionString)
                         End If
 
-                        A.k.UserRole = Persons.GetUserRole(SessionTools.currentUserId, ApplicationTools.sc.ConnectionString)
+                        A.k.UserRole = Persons.GetUserRole(SessionTools.currentUserId, A.l.Connection.ConnectionString)
                         If A.k.UserRole > PersonRole.[Nothing] Then
                             dr = True
                             Me.Close()
@@ -89,8 +89,8 @@ Public Class corePassword
         Try
             Dim str As String = ApplicationTools.GetSettingValue(Strings.UserNames, "")
             str = (";" & str).Replace(";" & e.Item & ";", ";").Substring(1)
-            Settings.SetSettingValue(Strings.UserNames, str, SessionTools.currentUserId, ApplicationTools.sc.ConnectionString)
-            A.l.LastReadSettings = Settings.GetAllSettingValues(ApplicationTools.sc.ConnectionString)
+            Settings.SetSettingValue(Strings.UserNames, str, SessionTools.currentUserId, A.l.Connection.ConnectionString)
+            A.l.LastReadSettings = Settings.GetAllSettingValues(A.l.Connection.ConnectionString)
         Catch ex As Exception
             XtraMessageBox.Show(String.Format(Strings.LoginFailed, Strings.Error, ex.Message), Strings.Error, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try

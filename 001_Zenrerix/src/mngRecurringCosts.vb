@@ -61,13 +61,13 @@ Public Class mngRecurringCosts
                         If Not IsDBNull(SourceDataTable.Rows(rowIndex)("ProjectId")) Then
                             recurringCostEntity.ProjectId = CType(SourceDataTable.Rows(rowIndex)("ProjectId"), Integer?)
                         End If
-                        Zenrerix.Core.Access.RecurringCosts.Insert(recurringCostEntity, KashSettings.UseTransaction, KashGeneral.DBConnection.ConnectionString)
+                        Zenrerix.Core.Access.RecurringCosts.Insert(recurringCostEntity, A.k.UserId, A.l.Connection.ConnectionString)
                         SourceDataTable.Rows(rowIndex).AcceptChanges()
                     Case DataRowState.Deleted
                         ' A deleted row's current values cannot be read, so its key is taken from
                         ' the Original version.
-                        Zenrerix.Core.Access.RecurringCosts.Delete(CType(SourceDataTable.Rows(rowIndex)("Id", DataRowVersion.Original), Integer), KashSettings.UseTransaction, _
-                                                           KashGeneral.DBConnection.ConnectionString)
+                        Zenrerix.Core.Access.RecurringCosts.Delete(CType(SourceDataTable.Rows(rowIndex)("Id", DataRowVersion.Original), Integer), A.k.UserId, _
+                                                           A.l.Connection.ConnectionString)
                     Case DataRowState.Modified
                         Dim recurringCostEntity As New DALAccess.EntityClasses.RecurringCostEntity()
                         recurringCostEntity.Amount = CType(SourceDataTable.Rows(rowIndex)("Amount"), Double?)
@@ -92,7 +92,7 @@ Public Class mngRecurringCosts
                             ' Cleared project cells are handled the same way as contractor cells.
                             recurringCostEntity.ProjectId = Nothing
                         End If
-                        Zenrerix.Core.Access.RecurringCosts.Update(recurringCostEntity, KashSettings.UseTransaction, KashGeneral.DBConnection.ConnectionString)
+                        Zenrerix.Core.Access.RecurringCosts.Update(recurringCostEntity, A.k.UserId, A.l.Connection.ConnectionString)
                 End Select
             Next
             ' The flag is cleared only after every row has been written. If any insert, update or
@@ -104,7 +104,7 @@ Public Class mngRecurringCosts
     End Sub
     Private Sub LoadRecurringCosts()
 
-        SourceDataTable = Core.Access.RecurringCosts.List("", KashGeneral.DBConnection.ConnectionString)
+        SourceDataTable = Core.Access.RecurringCosts.List("", A.l.Connection.ConnectionString)
         GridControl1.DataSource = SourceDataTable
         GridView1.BestFitColumns()
 
@@ -125,13 +125,13 @@ Public Class mngRecurringCosts
 
         Dim getCostKinds As DataTable
         Dim getProjects As DataTable
-        getCostKinds = CostKinds.GetCostKindsAsDataTable("", "", Core.ExpenseType.Cost, KashGeneral.DBConnection.ConnectionString)
+        getCostKinds = CostKinds.GetCostKindsAsDataTable("", "", Core.ExpenseType.Cost, A.l.Connection.ConnectionString)
         Me.RepositoryItemSearchLookUpEditExp.DataSource = getCostKinds
         Me.RepositoryItemSearchLookUpEditContractor.DataSource = KashGeneral.GetConractors
-        getProjects = Projects.LoadProjects(KashGeneral.DBConnection.ConnectionString)
+        getProjects = Projects.LoadProjects(A.l.Connection.ConnectionString)
         Me.RepositoryItemSearchLookUpEditProject.DataSource = getProjects
 
-        Dim groups As List(Of Core.Access.Group) = Core.Access.Groups.GetGroups(KashGeneral.DBConnection.ConnectionString, 0)
+        Dim groups As List(Of Core.Access.Group) = Core.Access.Groups.GetGroups(A.l.Connection.ConnectionString, 0)
 
         ' The item values are group Ids, which match the GroupId column the combo edits.
         For Selected As Integer = 0 To groups.Count - 1

@@ -27,7 +27,7 @@ Public Class optAssets
             ' After reload it points at whatever row now sits in that position under the current
             ' sort.
             so = grdviewAssets.FocusedRowHandle
-            asstable = GroupAssets.List(0, lco.ConnectionString)
+            asstable = GroupAssets.List(0, A.l.Connection.ConnectionString)
             grdAssets.DataSource = asstable
 
             grdviewAssets.BestFitColumns()
@@ -49,7 +49,7 @@ Public Class optAssets
             If itemResponse = DialogResult.Yes Then
                 AssetId = grdviewAssets.GetFocusedRowCellValue(colId)
                 Try
-                    GroupAssets.DeleteAsset(AssetId, CurrentUser, lco.ConnectionString)
+                    GroupAssets.DeleteAsset(AssetId, CurrentUser, A.l.Connection.ConnectionString)
 
                     ' The same flyout shows both success and low-stock notices. Green marks
                     ' success; the low-stock notice uses OrangeRed.
@@ -89,7 +89,7 @@ Public Class optAssets
         Dim srcg As List(Of Group)
         ' The list is cleared first so a repeated Load does not add each group twice.
         RepositoryItemImageComboBoxGroups.Items.Clear()
-        srcg = Groups.GetGroups(lco.ConnectionString, 0)
+        srcg = Groups.GetGroups(A.l.Connection.ConnectionString, 0)
         For i As Integer = 0 To srcg.Count - 1
             Dim item As ImageComboBoxItem
             item = New ImageComboBoxItem
@@ -129,7 +129,7 @@ Public Class optAssets
         ' Negative handles, such as group rows or no row, are skipped. In that case the history
         ' grid keeps the previous asset's rows.
         If e.FocusedRowHandle > -1 Then
-            grdAssetHistory.DataSource = Zenrerix.Core.Access.GroupAssets.AssetHistory(grdviewAssets.GetFocusedRowCellValue("Id"), lco.ConnectionString)
+            grdAssetHistory.DataSource = Zenrerix.Core.Access.GroupAssets.AssetHistory(grdviewAssets.GetFocusedRowCellValue("Id"), A.l.Connection.ConnectionString)
             grdviewAssetHistory.BestFitColumns()
         End If
     End Sub
@@ -181,7 +181,7 @@ Public Class optAssets
                     End If
                 End If
 
-                GroupAssets.DeleteAssetHistory(AssetHistoryId, CurrentUser, lco.ConnectionString)
+                GroupAssets.DeleteAssetHistory(AssetHistoryId, CurrentUser, A.l.Connection.ConnectionString)
                 LoadData()
 
             Catch ex As Exception
@@ -360,7 +360,7 @@ Public Class optAssets
         Try
             id = grdviewAssets.GetFocusedRowCellValue(colId)
             ' The edit dialog receives a freshly loaded asset rather than the grid row.
-            nowasset = GroupAssets.Get(id, lco.ConnectionString)
+            nowasset = GroupAssets.Get(id, A.l.Connection.ConnectionString)
             Dim eadar As optAssetsEdit
             eadar = New optAssetsEdit
             eadar.selectedAsset = nowasset

@@ -357,9 +357,9 @@ Partial Public Class optDaryafteVajh
     Private Sub tsShowOldResidnetsDues_Toggled(sender As Object, e As EventArgs) Handles tsShowOldResidnetsDues.Toggled
         If Not isloading Then
             If tsShowOldResidnetsDues.IsOn Then
-                Call Settings.SetSettingValue(SettingBank.ShowOldResidentsDues, CommonSettingValues.setValue, CurrentPersons.lentuID, OptionSetting.DBConnection.ConnectionString)
+                Call Settings.SetSettingValue(SettingBank.ShowOldResidentsDues, CommonSettingValues.setValue, A.k.UserId, OptionSetting.DBConnection.ConnectionString)
             Else
-                Call Settings.SetSettingValue(SettingBank.ShowOldResidentsDues, CommonSettingValues.unsetValue, CurrentPersons.lentuID, OptionSetting.DBConnection.ConnectionString)
+                Call Settings.SetSettingValue(SettingBank.ShowOldResidentsDues, CommonSettingValues.unsetValue, A.k.UserId, OptionSetting.DBConnection.ConnectionString)
             End If
             ' The shared settings table is fetched again after each write so it matches what was
             ' just stored.
@@ -372,9 +372,9 @@ Partial Public Class optDaryafteVajh
     Private Sub tsOnlyResidents_Toggled(sender As Object, e As EventArgs) Handles tsOnlyResidents.Toggled
         If Not isloading Then
             If tsOnlyResidents.IsOn Then
-                Call Settings.SetSettingValue(SettingBank.OnlyWriteResidents, CommonSettingValues.setValue, CurrentPersons.lentuID, OptionSetting.DBConnection.ConnectionString)
+                Call Settings.SetSettingValue(SettingBank.OnlyWriteResidents, CommonSettingValues.setValue, A.k.UserId, OptionSetting.DBConnection.ConnectionString)
             Else
-                Call Settings.SetSettingValue(SettingBank.OnlyWriteResidents, CommonSettingValues.unsetValue, CurrentPersons.lentuID, OptionSetting.DBConnection.ConnectionString)
+                Call Settings.SetSettingValue(SettingBank.OnlyWriteResidents, CommonSettingValues.unsetValue, A.k.UserId, OptionSetting.DBConnection.ConnectionString)
             End If
             OptionSetting.dtAllSettings = Settings.GetAllSettingValues(OptionSetting.DBConnection.ConnectionString)
             ' Only this switch and WithHistory rebuild the payer list. The other switches just
@@ -386,11 +386,11 @@ Partial Public Class optDaryafteVajh
     Private Sub tsRememberLastPayKind_Toggled(sender As Object, e As EventArgs) Handles tsRememberLastPayKind.Toggled
         If Not isloading Then
             If tsRememberLastPayKind.IsOn Then
-                Call Settings.SetSettingValue(SettingBank.RememberLastPayKind, CommonSettingValues.setValue, CurrentPersons.lentuID, OptionSetting.DBConnection.ConnectionString)
+                Call Settings.SetSettingValue(SettingBank.RememberLastPayKind, CommonSettingValues.setValue, A.k.UserId, OptionSetting.DBConnection.ConnectionString)
                 ' This stores the pay kind selected at the moment the switch is turned on.
-                Call Settings.SetSettingValue(SettingBank.LastPayKind, CStr(rdrgrpPayKind.SelectedIndex), CurrentPersons.lentuID, OptionSetting.DBConnection.ConnectionString)
+                Call Settings.SetSettingValue(SettingBank.LastPayKind, CStr(rdrgrpPayKind.SelectedIndex), A.k.UserId, OptionSetting.DBConnection.ConnectionString)
             Else
-                Call Settings.SetSettingValue(SettingBank.RememberLastPayKind, CommonSettingValues.unsetValue, CurrentPersons.lentuID, OptionSetting.DBConnection.ConnectionString)
+                Call Settings.SetSettingValue(SettingBank.RememberLastPayKind, CommonSettingValues.unsetValue, A.k.UserId, OptionSetting.DBConnection.ConnectionString)
             End If
             OptionSetting.dtAllSettings = Settings.GetAllSettingValues(OptionSetting.DBConnection.ConnectionString)
         End If
@@ -399,9 +399,9 @@ Partial Public Class optDaryafteVajh
     Private Sub tsWithHistory_Toggled(sender As Object, e As EventArgs) Handles tsWithHistory.Toggled
         If Not isloading Then
             If tsWithHistory.IsOn Then
-                Call Settings.SetSettingValue(SettingBank.WithHistory, CommonSettingValues.setValue, CurrentPersons.lentuID, OptionSetting.DBConnection.ConnectionString)
+                Call Settings.SetSettingValue(SettingBank.WithHistory, CommonSettingValues.setValue, A.k.UserId, OptionSetting.DBConnection.ConnectionString)
             Else
-                Call Settings.SetSettingValue(SettingBank.WithHistory, CommonSettingValues.unsetValue, CurrentPersons.lentuID, OptionSetting.DBConnection.ConnectionString)
+                Call Settings.SetSettingValue(SettingBank.WithHistory, CommonSettingValues.unsetValue, A.k.UserId, OptionSetting.DBConnection.ConnectionString)
             End If
             OptionSetting.dtAllSettings = Settings.GetAllSettingValues(OptionSetting.DBConnection.ConnectionString)
             LoadPayers(True)
@@ -411,9 +411,9 @@ Partial Public Class optDaryafteVajh
     Private Sub tsReselectPayer_Toggled(sender As Object, e As EventArgs) Handles tsReselectPayer.Toggled
         If Not isloading Then
             If tsReselectPayer.IsOn Then
-                Call Settings.SetSettingValue(SettingBank.ReselectPayer, CommonSettingValues.setValue, CurrentPersons.lentuID, OptionSetting.DBConnection.ConnectionString)
+                Call Settings.SetSettingValue(SettingBank.ReselectPayer, CommonSettingValues.setValue, A.k.UserId, OptionSetting.DBConnection.ConnectionString)
             Else
-                Call Settings.SetSettingValue(SettingBank.ReselectPayer, CommonSettingValues.unsetValue, CurrentPersons.lentuID, OptionSetting.DBConnection.ConnectionString)
+                Call Settings.SetSettingValue(SettingBank.ReselectPayer, CommonSettingValues.unsetValue, A.k.UserId, OptionSetting.DBConnection.ConnectionString)
             End If
             OptionSetting.dtAllSettings = Settings.GetAllSettingValues(OptionSetting.DBConnection.ConnectionString)
         End If
@@ -423,9 +423,9 @@ Partial Public Class optDaryafteVajh
     Private Sub tsCanChangeDuesTypeSelection_Toggled(sender As Object, e As EventArgs) Handles tsCanChangeDuesTypeSelection.Toggled
         If Not isloading Then
             If tsCanChangeDuesTypeSelection.IsOn Then
-                Call Settings.SetSettingValue(SettingBank.CanChangeDuesTypeSelection, CommonSettingValues.setValue, CurrentPersons.lentuID, OptionSetting.DBConnection.ConnectionString)
+                Call Settings.SetSettingValue(SettingBank.CanChangeDuesTypeSelection, CommonSettingValues.setValue, A.k.UserId, OptionSetting.DBConnection.ConnectionString)
             Else
-                Call Settings.SetSettingValue(SettingBank.CanChangeDuesTypeSelection, CommonSettingValues.unsetValue, CurrentPersons.lentuID, OptionSetting.DBConnection.ConnectionString)
+                Call Settings.SetSettingValue(SettingBank.CanChangeDuesTypeSelection, CommonSettingValues.unsetValue, A.k.UserId, OptionSetting.DBConnection.ConnectionString)
             End If
             OptionSetting.dtAllSettings = Settings.GetAllSettingValues(OptionSetting.DBConnection.ConnectionString)
         End If
@@ -438,9 +438,9 @@ Partial Public Class optDaryafteVajh
     Private Sub tsShowAdditionalFields_Toggled(sender As Object, e As EventArgs) Handles tsShowAdditionalFields.Toggled
         If Not isloading Then
             If tsShowAdditionalFields.IsOn Then
-                Call Settings.SetSettingValue(SettingBank.ShowAdditionalFields, CommonSettingValues.setValue, CurrentPersons.lentuID, OptionSetting.DBConnection.ConnectionString)
+                Call Settings.SetSettingValue(SettingBank.ShowAdditionalFields, CommonSettingValues.setValue, A.k.UserId, OptionSetting.DBConnection.ConnectionString)
             Else
-                Call Settings.SetSettingValue(SettingBank.ShowAdditionalFields, CommonSettingValues.unsetValue, CurrentPersons.lentuID, OptionSetting.DBConnection.ConnectionString)
+                Call Settings.SetSettingValue(SettingBank.ShowAdditionalFields, CommonSettingValues.unsetValue, A.k.UserId, OptionSetting.DBConnection.ConnectionString)
             End If
             OptionSetting.dtAllSettings = Settings.GetAllSettingValues(OptionSetting.DBConnection.ConnectionString)
         End If
@@ -453,9 +453,9 @@ Partial Public Class optDaryafteVajh
     Private Sub tsCalcPenaltyAuto_Toggled(sender As Object, e As EventArgs) Handles tsCalcPenaltyAuto.Toggled
         If Not isloading Then
             If tsCalcPenaltyAuto.IsOn Then
-                Call Settings.SetSettingValue(SettingBank.CalcPenaltyAuto, CommonSettingValues.setValue, CurrentPersons.lentuID, OptionSetting.DBConnection.ConnectionString)
+                Call Settings.SetSettingValue(SettingBank.CalcPenaltyAuto, CommonSettingValues.setValue, A.k.UserId, OptionSetting.DBConnection.ConnectionString)
             Else
-                Call Settings.SetSettingValue(SettingBank.CalcPenaltyAuto, CommonSettingValues.unsetValue, CurrentPersons.lentuID, OptionSetting.DBConnection.ConnectionString)
+                Call Settings.SetSettingValue(SettingBank.CalcPenaltyAuto, CommonSettingValues.unsetValue, A.k.UserId, OptionSetting.DBConnection.ConnectionString)
             End If
             OptionSetting.dtAllSettings = Settings.GetAllSettingValues(OptionSetting.DBConnection.ConnectionString)
         End If
@@ -468,9 +468,9 @@ Partial Public Class optDaryafteVajh
     Private Sub tsPrintPenaltiesAsOneRecord_Toggled(sender As Object, e As EventArgs) Handles tsPrintPenaltiesAsOneRecord.Toggled
         If Not isloading Then
             If tsPrintPenaltiesAsOneRecord.IsOn Then
-                Call Settings.SetSettingValue(SettingBank.PrintPenaltiesAsOneRecord, CommonSettingValues.setValue, CurrentPersons.lentuID, OptionSetting.DBConnection.ConnectionString)
+                Call Settings.SetSettingValue(SettingBank.PrintPenaltiesAsOneRecord, CommonSettingValues.setValue, A.k.UserId, OptionSetting.DBConnection.ConnectionString)
             Else
-                Call Settings.SetSettingValue(SettingBank.PrintPenaltiesAsOneRecord, CommonSettingValues.unsetValue, CurrentPersons.lentuID, OptionSetting.DBConnection.ConnectionString)
+                Call Settings.SetSettingValue(SettingBank.PrintPenaltiesAsOneRecord, CommonSettingValues.unsetValue, A.k.UserId, OptionSetting.DBConnection.ConnectionString)
             End If
             OptionSetting.dtAllSettings = Settings.GetAllSettingValues(OptionSetting.DBConnection.ConnectionString)
         End If
@@ -479,9 +479,9 @@ Partial Public Class optDaryafteVajh
     Private Sub tsShowDocumentsAfterPayment_Toggled(sender As Object, e As EventArgs) Handles tsShowDocumentsAfterPayment.Toggled
         If Not isloading Then
             If tsShowDocumentsAfterPayment.IsOn Then
-                Call Settings.SetSettingValue(SettingBank.ShowDocumentsAfterPayment, CommonSettingValues.setValue, CurrentPersons.lentuID, OptionSetting.DBConnection.ConnectionString)
+                Call Settings.SetSettingValue(SettingBank.ShowDocumentsAfterPayment, CommonSettingValues.setValue, A.k.UserId, OptionSetting.DBConnection.ConnectionString)
             Else
-                Call Settings.SetSettingValue(SettingBank.ShowDocumentsAfterPayment, CommonSettingValues.unsetValue, CurrentPersons.lentuID, OptionSetting.DBConnection.ConnectionString)
+                Call Settings.SetSettingValue(SettingBank.ShowDocumentsAfterPayment, CommonSettingValues.unsetValue, A.k.UserId, OptionSetting.DBConnection.ConnectionString)
             End If
             OptionSetting.dtAllSettings = Settings.GetAllSettingValues(OptionSetting.DBConnection.ConnectionString)
         End If

@@ -34,10 +34,10 @@ Partial Public Class optDaryafteVajh
         ' saved values mean. There is no isloading check, so a change made during loading is
         ' stored too.
         If tsRememberLastPayKind.IsOn Then
-            Settings.SetSettingValue(SettingBank.LastPayKind, CType(rdrgrpPayKind.SelectedIndex, String), kSettingPerson_ja, rsm.lbvConnection.ConnectionString)
-            ' The cached settings are reloaded after each write so rsm.lbvSettings matches the
+            Settings.SetSettingValue(SettingBank.LastPayKind, CType(rdrgrpPayKind.SelectedIndex, String), A.k.UserId, A.l.Connection.ConnectionString)
+            ' The cached settings are reloaded after each write so rsm.LastReadSettings matches the
             ' stored value.
-            rsm.lbvSettings = Settings.GetAllSettingValues(rsm.lbvConnection.ConnectionString)
+            rsm.LastReadSettings = Settings.GetAllSettingValues(A.l.Connection.ConnectionString)
         End If
 
     End Sub
@@ -54,7 +54,7 @@ Partial Public Class optDaryafteVajh
     Private Sub prFillPerson(ByVal idPerson As Integer)
 
         prFillUnitsCMB(idPerson)
-        Dim dt As DataTable = Payments.ListLastPayments("", "", rsm.lbvConnection.ConnectionString, idPerson)
+        Dim dt As DataTable = Payments.ListLastPayments("", "", A.l.Connection.ConnectionString, idPerson)
         If dt.Rows.Count > 0 Then
             ' Only the TypePay of the first row returned by ListLastPayments is shown.
             btnSavabegh.Text = "پرداخت آخر : " & dt.Rows(0)("TypePay")
@@ -66,9 +66,9 @@ Partial Public Class optDaryafteVajh
             lcgSavabegh.Enabled = False
         End If
 
-        Dim person = Persons.GetPerson(idPerson, rsm.lbvConnection.ConnectionString)
+        Dim person = Persons.GetPerson(idPerson, A.l.Connection.ConnectionString)
 
-        Dim NoLockedValue As Double = CreditLockUnlock.GetLockedCreditAmountOf(idPerson, -1, CreditLockType.General_Lock, rsm.lbvConnection.ConnectionString, "")
+        Dim NoLockedValue As Double = CreditLockUnlock.GetLockedCreditAmountOf(idPerson, -1, CreditLockType.General_Lock, A.l.Connection.ConnectionString, "")
 
         ' Locked credit is removed from the spendable credit, and a negative result is clamped to
         ' 0. Example: credit 3000, locked 1000 gives 2000; locked 4000 gives 0.
@@ -94,7 +94,7 @@ Partial Public Class optDaryafteVajh
 
     Private Sub prFillUnitsCMB(ByVal PersonID As Integer)
         ' fill unit cmb     
-        Dim dt As DataTable = PersonUnit.GetUnitsOfPerson(PersonID, rsm.lbvConnection.ConnectionString, 0, True)
+        Dim dt As DataTable = PersonUnit.GetUnitsOfPerson(PersonID, A.l.Connection.ConnectionString, 0, True)
 
         SearchLookUpEditUnits.Properties.DataSource = dt
         ' With fewer than two units the unit selector is hidden and its EditValue is cleared.
@@ -124,7 +124,7 @@ Partial Public Class optDaryafteVajh
                 tmpUnitID = CType(SearchLookUpEditUnits.EditValue, Integer)
             End If
 
-            Dim allDues = Dues.GetPersonDues(PersonSelector1.EditValue, rsm.lbvConnection.ConnectionString, tmpUnitID, tsShowOwnerDuesForTenant.IsOn, tsShowTenantDuesForOwner.IsOn, False, tsShowOldResidnetsDues.IsOn, False)
+            Dim allDues = Dues.GetPersonDues(PersonSelector1.EditValue, A.l.Connection.ConnectionString, tmpUnitID, tsShowOwnerDuesForTenant.IsOn, tsShowTenantDuesForOwner.IsOn, False, tsShowOldResidnetsDues.IsOn, False)
 
             rsm.SafeInvoke(trlsDues, AddressOf ClearDuesNodes)
 
@@ -269,7 +269,7 @@ Partial Public Class optDaryafteVajh
             Dim dr As DataRow = view.Properties.View.GetDataRow(val)
             ' The text is shown as the group name followed by the door number in parentheses, for
             ' example "Block A(12)". The group name is looked up on every display.
-            e.DisplayText = String.Format("{0}({1})", Groups.GetGroupName(CInt(dr("GroupID")), rsm.lbvConnection.ConnectionString), dr("DoorNo"))
+            e.DisplayText = String.Format("{0}({1})", Groups.GetGroupName(CInt(dr("GroupID")), A.l.Connection.ConnectionString), dr("DoorNo"))
         End If
     End Sub
 
@@ -351,25 +351,25 @@ Partial Public Class optDaryafteVajh
         ' loading does not write them back.
         If isloading = False Then
             If tsAutoCalc.IsOn Then
-                Settings.SetSettingValue(kSettingName_AutoCalcTedadiVojuhPardakhti, "true", kSettingPerson_ja, rsm.lbvConnection.ConnectionString)
+                Settings.SetSettingValue(kSettingName_AutoCalcTedadiVojuhPardakhti, "true", A.k.UserId, A.l.Connection.ConnectionString)
                 ' The grid is refilled only when auto-calc is turned on, not when it is turned
                 ' off.
                 Dim comboText As String = prFillGridDues()
             Else
-                Settings.SetSettingValue(kSettingName_AutoCalcTedadiVojuhPardakhti, "false", kSettingPerson_ja, rsm.lbvConnection.ConnectionString)
+                Settings.SetSettingValue(kSettingName_AutoCalcTedadiVojuhPardakhti, "false", A.k.UserId, A.l.Connection.ConnectionString)
             End If
-            rsm.lbvSettings = Settings.GetAllSettingValues(rsm.lbvConnection.ConnectionString)
+            rsm.LastReadSettings = Settings.GetAllSettingValues(A.l.Connection.ConnectionString)
         End If
     End Sub
 
     Private Sub On_cmbPrintResid_Toggled(sender As Object, e As EventArgs) Handles tsPrintResid.Toggled
         If isloading = False Then
             If tsPrintResid.IsOn Then
-                Settings.SetSettingValue(kSettingName_PrintResidAfterPayment, "true", kSettingPerson_ja, rsm.lbvConnection.ConnectionString)
+                Settings.SetSettingValue(kSettingName_PrintResidAfterPayment, "true", A.k.UserId, A.l.Connection.ConnectionString)
             Else
-                Settings.SetSettingValue(kSettingName_PrintResidAfterPayment, "false", kSettingPerson_ja, rsm.lbvConnection.ConnectionString)
+                Settings.SetSettingValue(kSettingName_PrintResidAfterPayment, "false", A.k.UserId, A.l.Connection.ConnectionString)
             End If
-            rsm.lbvSettings = Settings.GetAllSettingValues(rsm.lbvConnection.ConnectionString)
+            rsm.LastReadSettings = Settings.GetAllSettingValues(A.l.Connection.ConnectionString)
         End If
 
         ' Visibility and the per-payment check box are updated outside the isloading check, so
@@ -396,7 +396,7 @@ Partial Public Class optDaryafteVajh
             ' give 2000.
             CalcEditMoney.EditValue = 0
             For Each pre As Integer In preSelectedDuesIDs
-                Dim d = Dues.GetDueEntity(pre, rsm.lbvConnection.ConnectionString)
+                Dim d = Dues.GetDueEntity(pre, A.l.Connection.ConnectionString)
                 CalcEditMoney.EditValue += d.Amount
             Next
             PersianDatePickerRecDate.PersianText.Text = preSelectedDate
@@ -407,11 +407,11 @@ Partial Public Class optDaryafteVajh
     Private Sub On_TsShowOwnerDuesForTenant_Toggled(sender As Object, e As EventArgs) Handles tsShowOwnerDuesForTenant.Toggled
         If isloading = False Then
             If tsShowOwnerDuesForTenant.IsOn Then
-                Settings.SetSettingValue(kSettingName_ShowOwnerDuesForTenant, "true", kSettingPerson_ja, rsm.lbvConnection.ConnectionString)
+                Settings.SetSettingValue(kSettingName_ShowOwnerDuesForTenant, "true", A.k.UserId, A.l.Connection.ConnectionString)
             Else
-                Settings.SetSettingValue(kSettingName_ShowOwnerDuesForTenant, "false", kSettingPerson_ja, rsm.lbvConnection.ConnectionString)
+                Settings.SetSettingValue(kSettingName_ShowOwnerDuesForTenant, "false", A.k.UserId, A.l.Connection.ConnectionString)
             End If
-            rsm.lbvSettings = Settings.GetAllSettingValues(rsm.lbvConnection.ConnectionString)
+            rsm.LastReadSettings = Settings.GetAllSettingValues(A.l.Connection.ConnectionString)
             ' The dues are reloaded with the new owner/tenant filter.
             Dim comboText As String = prFillGridDues()
         End If
@@ -420,11 +420,11 @@ Partial Public Class optDaryafteVajh
     Private Sub On_TsShowTenantDuesForOwner_Toggled(sender As Object, e As EventArgs) Handles tsShowTenantDuesForOwner.Toggled
         If isloading = False Then
             If tsShowTenantDuesForOwner.IsOn Then
-                Settings.SetSettingValue(kSettingName_ShowTenantDuesForOwner, "true", kSettingPerson_ja, rsm.lbvConnection.ConnectionString)
+                Settings.SetSettingValue(kSettingName_ShowTenantDuesForOwner, "true", A.k.UserId, A.l.Connection.ConnectionString)
             Else
-                Settings.SetSettingValue(kSettingName_ShowTenantDuesForOwner, "false", kSettingPerson_ja, rsm.lbvConnection.ConnectionString)
+                Settings.SetSettingValue(kSettingName_ShowTenantDuesForOwner, "false", A.k.UserId, A.l.Connection.ConnectionString)
             End If
-            rsm.lbvSettings = Settings.GetAllSettingValues(rsm.lbvConnection.ConnectionString)
+            rsm.LastReadSettings = Settings.GetAllSettingValues(A.l.Connection.ConnectionString)
             Dim comboText As String = prFillGridDues()
         End If
     End Sub
@@ -564,11 +564,11 @@ Partial Public Class optDaryafteVajh
     Private Sub On_TsSendSMS_Toggled(sender As Object, e As EventArgs) Handles tsSendSMS.Toggled
         If isloading = False Then
             If tsSendSMS.IsOn Then
-                Settings.SetSettingValue(kSettingName_SendSMSAfterPayment, "true", kSettingPerson_ja, rsm.lbvConnection.ConnectionString)
+                Settings.SetSettingValue(kSettingName_SendSMSAfterPayment, "true", A.k.UserId, A.l.Connection.ConnectionString)
             Else
-                Settings.SetSettingValue(kSettingName_SendSMSAfterPayment, "false", kSettingPerson_ja, rsm.lbvConnection.ConnectionString)
+                Settings.SetSettingValue(kSettingName_SendSMSAfterPayment, "false", A.k.UserId, A.l.Connection.ConnectionString)
             End If
-            rsm.lbvSettings = Settings.GetAllSettingValues(rsm.lbvConnection.ConnectionString)
+            rsm.LastReadSettings = Settings.GetAllSettingValues(A.l.Connection.ConnectionString)
 
         End If
         ' Like the receipt switch, this runs during loading too, so the per-payment SMS box
@@ -587,11 +587,11 @@ Partial Public Class optDaryafteVajh
     Private Sub On_TsOnlyWithUnits_Toggled(sender As Object, e As EventArgs) Handles tsOnlyWithUnits.Toggled
         If isloading = False Then
             If tsOnlyWithUnits.IsOn Then
-                Settings.SetSettingValue(kSettingName_ShowJustUnitPeople, "true", kSettingPerson_ja, rsm.lbvConnection.ConnectionString)
+                Settings.SetSettingValue(kSettingName_ShowJustUnitPeople, "true", A.k.UserId, A.l.Connection.ConnectionString)
             Else
-                Settings.SetSettingValue(kSettingName_ShowJustUnitPeople, "false", kSettingPerson_ja, rsm.lbvConnection.ConnectionString)
+                Settings.SetSettingValue(kSettingName_ShowJustUnitPeople, "false", A.k.UserId, A.l.Connection.ConnectionString)
             End If
-            rsm.lbvSettings = Settings.GetAllSettingValues(rsm.lbvConnection.ConnectionString)
+            rsm.LastReadSettings = Settings.GetAllSettingValues(A.l.Connection.ConnectionString)
             ' Changing this filter reloads the person list right away.
             LoadPersons(True)
         End If
