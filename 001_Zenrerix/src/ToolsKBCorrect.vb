@@ -11,10 +11,10 @@ Public Class toolsKBCorrect
     ''' These four hold column names, not values; CreateSQLStatment pastes them unquoted into the
     ''' SQL text, so they are read as column references.
     ''' </summary>
-    Dim entmodCode As String = ""
-    Dim HespodaneshAshkharModCode As String = ""
-    Dim entmodYear As String = ""
-    Dim ashkharYear As String = ""
+    Dim firstSetColumn As String = ""
+    Dim secondSetColumn As String = ""
+    Dim firstWhereColumn As String = ""
+    Dim secondWhereColumn As String = ""
     ''' <summary>
     ''' Counts passes, 1 through 19. A pass starts another while this is below 20, so it also
     ''' decides when the chain stops.
@@ -51,200 +51,200 @@ Public Class toolsKBCorrect
 
             ' Each column gets its two statements in this order inside the transaction; the second
             ' one sees rows already changed by the first.
-            cmd.CommandText = CreateSQLStatment("Table01", "Field01", entmodCode, entmodYear)
+            cmd.CommandText = CreateSQLStatment("Table01", "Field01", firstSetColumn, firstWhereColumn)
             cmd.ExecuteNonQuery()
-            cmd.CommandText = CreateSQLStatment("Table01", "Field01", HespodaneshAshkharModCode, ashkharYear)
-            cmd.ExecuteNonQuery()
-
-            cmd.CommandText = CreateSQLStatment("Table02", "Field02", entmodCode, entmodYear)
-            cmd.ExecuteNonQuery()
-            cmd.CommandText = CreateSQLStatment("Table02", "Field03", entmodCode, entmodYear)
-            cmd.ExecuteNonQuery()
-            cmd.CommandText = CreateSQLStatment("Table02", "Field04", entmodCode, entmodYear)
-            cmd.ExecuteNonQuery()
-            cmd.CommandText = CreateSQLStatment("Table02", "Field02", HespodaneshAshkharModCode, ashkharYear)
-            cmd.ExecuteNonQuery()
-            cmd.CommandText = CreateSQLStatment("Table02", "Field03", HespodaneshAshkharModCode, ashkharYear)
-            cmd.ExecuteNonQuery()
-            cmd.CommandText = CreateSQLStatment("Table02", "Field04", HespodaneshAshkharModCode, ashkharYear)
+            cmd.CommandText = CreateSQLStatment("Table01", "Field01", secondSetColumn, secondWhereColumn)
             cmd.ExecuteNonQuery()
 
-            cmd.CommandText = CreateSQLStatment("Table03", "Field04", entmodCode, entmodYear)
+            cmd.CommandText = CreateSQLStatment("Table02", "Field02", firstSetColumn, firstWhereColumn)
             cmd.ExecuteNonQuery()
-            cmd.CommandText = CreateSQLStatment("Table03", "Field03", entmodCode, entmodYear)
+            cmd.CommandText = CreateSQLStatment("Table02", "Field03", firstSetColumn, firstWhereColumn)
             cmd.ExecuteNonQuery()
-            cmd.CommandText = CreateSQLStatment("Table03", "Field02", entmodCode, entmodYear)
+            cmd.CommandText = CreateSQLStatment("Table02", "Field04", firstSetColumn, firstWhereColumn)
             cmd.ExecuteNonQuery()
-            cmd.CommandText = CreateSQLStatment("Table03", "Field04", HespodaneshAshkharModCode, ashkharYear)
+            cmd.CommandText = CreateSQLStatment("Table02", "Field02", secondSetColumn, secondWhereColumn)
             cmd.ExecuteNonQuery()
-            cmd.CommandText = CreateSQLStatment("Table03", "Field03", HespodaneshAshkharModCode, ashkharYear)
+            cmd.CommandText = CreateSQLStatment("Table02", "Field03", secondSetColumn, secondWhereColumn)
             cmd.ExecuteNonQuery()
-            cmd.CommandText = CreateSQLStatment("Table03", "Field02", HespodaneshAshkharModCode, ashkharYear)
-            cmd.ExecuteNonQuery()
-
-            cmd.CommandText = CreateSQLStatment("Table04", "Field01", entmodCode, entmodYear)
-            cmd.ExecuteNonQuery()
-            cmd.CommandText = CreateSQLStatment("Table04", "Field01", HespodaneshAshkharModCode, ashkharYear)
+            cmd.CommandText = CreateSQLStatment("Table02", "Field04", secondSetColumn, secondWhereColumn)
             cmd.ExecuteNonQuery()
 
-            cmd.CommandText = CreateSQLStatment("Table05", "Field01", entmodCode, entmodYear)
+            cmd.CommandText = CreateSQLStatment("Table03", "Field04", firstSetColumn, firstWhereColumn)
             cmd.ExecuteNonQuery()
-            cmd.CommandText = CreateSQLStatment("Table05", "Field01", HespodaneshAshkharModCode, ashkharYear)
+            cmd.CommandText = CreateSQLStatment("Table03", "Field03", firstSetColumn, firstWhereColumn)
             cmd.ExecuteNonQuery()
-
-            cmd.CommandText = CreateSQLStatment("Table06", "Field05", entmodCode, entmodYear)
+            cmd.CommandText = CreateSQLStatment("Table03", "Field02", firstSetColumn, firstWhereColumn)
             cmd.ExecuteNonQuery()
-            cmd.CommandText = CreateSQLStatment("Table06", "Field06", entmodCode, entmodYear)
+            cmd.CommandText = CreateSQLStatment("Table03", "Field04", secondSetColumn, secondWhereColumn)
             cmd.ExecuteNonQuery()
-            cmd.CommandText = CreateSQLStatment("Table06", "Field05", HespodaneshAshkharModCode, ashkharYear)
+            cmd.CommandText = CreateSQLStatment("Table03", "Field03", secondSetColumn, secondWhereColumn)
             cmd.ExecuteNonQuery()
-            cmd.CommandText = CreateSQLStatment("Table06", "Field06", HespodaneshAshkharModCode, ashkharYear)
-            cmd.ExecuteNonQuery()
-
-            cmd.CommandText = CreateSQLStatment("Table07", "Field04", entmodCode, entmodYear)
-            cmd.ExecuteNonQuery()
-            cmd.CommandText = CreateSQLStatment("Table07", "Field03", entmodCode, entmodYear)
-            cmd.ExecuteNonQuery()
-            cmd.CommandText = CreateSQLStatment("Table07", "Field02", entmodCode, entmodYear)
-            cmd.ExecuteNonQuery()
-            cmd.CommandText = CreateSQLStatment("Table07", "Field04", HespodaneshAshkharModCode, ashkharYear)
-            cmd.ExecuteNonQuery()
-            cmd.CommandText = CreateSQLStatment("Table07", "Field03", HespodaneshAshkharModCode, ashkharYear)
-            cmd.ExecuteNonQuery()
-            cmd.CommandText = CreateSQLStatment("Table07", "Field02", HespodaneshAshkharModCode, ashkharYear)
+            cmd.CommandText = CreateSQLStatment("Table03", "Field02", secondSetColumn, secondWhereColumn)
             cmd.ExecuteNonQuery()
 
-            cmd.CommandText = CreateSQLStatment("Table08", "Field01", entmodCode, entmodYear)
+            cmd.CommandText = CreateSQLStatment("Table04", "Field01", firstSetColumn, firstWhereColumn)
             cmd.ExecuteNonQuery()
-            cmd.CommandText = CreateSQLStatment("Table08", "Field01", HespodaneshAshkharModCode, ashkharYear)
-            cmd.ExecuteNonQuery()
-
-            cmd.CommandText = CreateSQLStatment("Table09", "Field07", entmodCode, entmodYear)
-            cmd.ExecuteNonQuery()
-            cmd.CommandText = CreateSQLStatment("Table09", "Field07", HespodaneshAshkharModCode, ashkharYear)
+            cmd.CommandText = CreateSQLStatment("Table04", "Field01", secondSetColumn, secondWhereColumn)
             cmd.ExecuteNonQuery()
 
-            cmd.CommandText = CreateSQLStatment("Table10", "Field01", entmodCode, entmodYear)
+            cmd.CommandText = CreateSQLStatment("Table05", "Field01", firstSetColumn, firstWhereColumn)
             cmd.ExecuteNonQuery()
-            cmd.CommandText = CreateSQLStatment("Table10", "Field08", entmodCode, entmodYear)
-            cmd.ExecuteNonQuery()
-            cmd.CommandText = CreateSQLStatment("Table10", "Field01", HespodaneshAshkharModCode, ashkharYear)
-            cmd.ExecuteNonQuery()
-            cmd.CommandText = CreateSQLStatment("Table10", "Field08", HespodaneshAshkharModCode, ashkharYear)
+            cmd.CommandText = CreateSQLStatment("Table05", "Field01", secondSetColumn, secondWhereColumn)
             cmd.ExecuteNonQuery()
 
-            cmd.CommandText = CreateSQLStatment("Table11", "Field04", entmodCode, entmodYear)
+            cmd.CommandText = CreateSQLStatment("Table06", "Field05", firstSetColumn, firstWhereColumn)
             cmd.ExecuteNonQuery()
-            cmd.CommandText = CreateSQLStatment("Table11", "Field09", entmodCode, entmodYear)
+            cmd.CommandText = CreateSQLStatment("Table06", "Field06", firstSetColumn, firstWhereColumn)
             cmd.ExecuteNonQuery()
-            cmd.CommandText = CreateSQLStatment("Table11", "Field04", HespodaneshAshkharModCode, ashkharYear)
+            cmd.CommandText = CreateSQLStatment("Table06", "Field05", secondSetColumn, secondWhereColumn)
             cmd.ExecuteNonQuery()
-            cmd.CommandText = CreateSQLStatment("Table11", "Field09", HespodaneshAshkharModCode, ashkharYear)
-            cmd.ExecuteNonQuery()
-
-            cmd.CommandText = CreateSQLStatment("Table12", "Field10", entmodCode, entmodYear)
-            cmd.ExecuteNonQuery()
-            cmd.CommandText = CreateSQLStatment("Table12", "Field10", HespodaneshAshkharModCode, ashkharYear)
+            cmd.CommandText = CreateSQLStatment("Table06", "Field06", secondSetColumn, secondWhereColumn)
             cmd.ExecuteNonQuery()
 
-            cmd.CommandText = CreateSQLStatment("Table13", "Field04", entmodCode, entmodYear)
+            cmd.CommandText = CreateSQLStatment("Table07", "Field04", firstSetColumn, firstWhereColumn)
             cmd.ExecuteNonQuery()
-            cmd.CommandText = CreateSQLStatment("Table13", "Field11", entmodCode, entmodYear)
+            cmd.CommandText = CreateSQLStatment("Table07", "Field03", firstSetColumn, firstWhereColumn)
             cmd.ExecuteNonQuery()
-            cmd.CommandText = CreateSQLStatment("Table13", "Field04", HespodaneshAshkharModCode, ashkharYear)
+            cmd.CommandText = CreateSQLStatment("Table07", "Field02", firstSetColumn, firstWhereColumn)
             cmd.ExecuteNonQuery()
-            cmd.CommandText = CreateSQLStatment("Table13", "Field11", HespodaneshAshkharModCode, ashkharYear)
+            cmd.CommandText = CreateSQLStatment("Table07", "Field04", secondSetColumn, secondWhereColumn)
             cmd.ExecuteNonQuery()
-
-            cmd.CommandText = CreateSQLStatment("Table14", "Field12", entmodCode, entmodYear)
+            cmd.CommandText = CreateSQLStatment("Table07", "Field03", secondSetColumn, secondWhereColumn)
             cmd.ExecuteNonQuery()
-            cmd.CommandText = CreateSQLStatment("Table14", "Field01", entmodCode, entmodYear)
-            cmd.ExecuteNonQuery()
-            cmd.CommandText = CreateSQLStatment("Table14", "Field12", HespodaneshAshkharModCode, ashkharYear)
-            cmd.ExecuteNonQuery()
-            cmd.CommandText = CreateSQLStatment("Table14", "Field01", HespodaneshAshkharModCode, ashkharYear)
+            cmd.CommandText = CreateSQLStatment("Table07", "Field02", secondSetColumn, secondWhereColumn)
             cmd.ExecuteNonQuery()
 
-            cmd.CommandText = CreateSQLStatment("Table15", "Field10", entmodCode, entmodYear)
+            cmd.CommandText = CreateSQLStatment("Table08", "Field01", firstSetColumn, firstWhereColumn)
             cmd.ExecuteNonQuery()
-            cmd.CommandText = CreateSQLStatment("Table15", "Field01", entmodCode, entmodYear)
-            cmd.ExecuteNonQuery()
-            cmd.CommandText = CreateSQLStatment("Table15", "Field10", HespodaneshAshkharModCode, ashkharYear)
-            cmd.ExecuteNonQuery()
-            cmd.CommandText = CreateSQLStatment("Table15", "Field01", HespodaneshAshkharModCode, ashkharYear)
+            cmd.CommandText = CreateSQLStatment("Table08", "Field01", secondSetColumn, secondWhereColumn)
             cmd.ExecuteNonQuery()
 
-            cmd.CommandText = CreateSQLStatment("Table16", "Field10", entmodCode, entmodYear)
+            cmd.CommandText = CreateSQLStatment("Table09", "Field07", firstSetColumn, firstWhereColumn)
             cmd.ExecuteNonQuery()
-            cmd.CommandText = CreateSQLStatment("Table16", "Field13", entmodCode, entmodYear)
-            cmd.ExecuteNonQuery()
-            cmd.CommandText = CreateSQLStatment("Table16", "Field01", entmodCode, entmodYear)
-            cmd.ExecuteNonQuery()
-            cmd.CommandText = CreateSQLStatment("Table16", "Field14", entmodCode, entmodYear)
-            cmd.ExecuteNonQuery()
-            cmd.CommandText = CreateSQLStatment("Table16", "Field15", entmodCode, entmodYear)
-            cmd.ExecuteNonQuery()
-            cmd.CommandText = CreateSQLStatment("Table16", "Field10", HespodaneshAshkharModCode, ashkharYear)
-            cmd.ExecuteNonQuery()
-            cmd.CommandText = CreateSQLStatment("Table16", "Field13", HespodaneshAshkharModCode, ashkharYear)
-            cmd.ExecuteNonQuery()
-            cmd.CommandText = CreateSQLStatment("Table16", "Field01", HespodaneshAshkharModCode, ashkharYear)
-            cmd.ExecuteNonQuery()
-            cmd.CommandText = CreateSQLStatment("Table16", "Field14", HespodaneshAshkharModCode, ashkharYear)
-            cmd.ExecuteNonQuery()
-            cmd.CommandText = CreateSQLStatment("Table16", "Field15", HespodaneshAshkharModCode, ashkharYear)
+            cmd.CommandText = CreateSQLStatment("Table09", "Field07", secondSetColumn, secondWhereColumn)
             cmd.ExecuteNonQuery()
 
-            cmd.CommandText = CreateSQLStatment("Table17", "Field16", entmodCode, entmodYear)
+            cmd.CommandText = CreateSQLStatment("Table10", "Field01", firstSetColumn, firstWhereColumn)
             cmd.ExecuteNonQuery()
-            cmd.CommandText = CreateSQLStatment("Table17", "Field07", entmodCode, entmodYear)
+            cmd.CommandText = CreateSQLStatment("Table10", "Field08", firstSetColumn, firstWhereColumn)
             cmd.ExecuteNonQuery()
-            cmd.CommandText = CreateSQLStatment("Table17", "Field16", HespodaneshAshkharModCode, ashkharYear)
+            cmd.CommandText = CreateSQLStatment("Table10", "Field01", secondSetColumn, secondWhereColumn)
             cmd.ExecuteNonQuery()
-            cmd.CommandText = CreateSQLStatment("Table17", "Field07", HespodaneshAshkharModCode, ashkharYear)
-            cmd.ExecuteNonQuery()
-
-            cmd.CommandText = CreateSQLStatment("Table18", "Field17", entmodCode, entmodYear)
-            cmd.ExecuteNonQuery()
-            cmd.CommandText = CreateSQLStatment("Table18", "Field18", entmodCode, entmodYear)
-            cmd.ExecuteNonQuery()
-            cmd.CommandText = CreateSQLStatment("Table18", "Field17", HespodaneshAshkharModCode, ashkharYear)
-            cmd.ExecuteNonQuery()
-            cmd.CommandText = CreateSQLStatment("Table18", "Field18", HespodaneshAshkharModCode, ashkharYear)
+            cmd.CommandText = CreateSQLStatment("Table10", "Field08", secondSetColumn, secondWhereColumn)
             cmd.ExecuteNonQuery()
 
-            cmd.CommandText = CreateSQLStatment("Table19", "Field07", entmodCode, entmodYear)
+            cmd.CommandText = CreateSQLStatment("Table11", "Field04", firstSetColumn, firstWhereColumn)
             cmd.ExecuteNonQuery()
-            cmd.CommandText = CreateSQLStatment("Table19", "Field07", HespodaneshAshkharModCode, ashkharYear)
+            cmd.CommandText = CreateSQLStatment("Table11", "Field09", firstSetColumn, firstWhereColumn)
             cmd.ExecuteNonQuery()
-
-            cmd.CommandText = CreateSQLStatment("Table20", "Field01", entmodCode, entmodYear)
+            cmd.CommandText = CreateSQLStatment("Table11", "Field04", secondSetColumn, secondWhereColumn)
             cmd.ExecuteNonQuery()
-            cmd.CommandText = CreateSQLStatment("Table20", "Field01", HespodaneshAshkharModCode, ashkharYear)
-            cmd.ExecuteNonQuery()
-
-            cmd.CommandText = CreateSQLStatment("Table21", "Field01", entmodCode, entmodYear)
-            cmd.ExecuteNonQuery()
-            cmd.CommandText = CreateSQLStatment("Table21", "Field01", HespodaneshAshkharModCode, ashkharYear)
+            cmd.CommandText = CreateSQLStatment("Table11", "Field09", secondSetColumn, secondWhereColumn)
             cmd.ExecuteNonQuery()
 
-            cmd.CommandText = CreateSQLStatment("Table22", "Field05", entmodCode, entmodYear)
+            cmd.CommandText = CreateSQLStatment("Table12", "Field10", firstSetColumn, firstWhereColumn)
             cmd.ExecuteNonQuery()
-            cmd.CommandText = CreateSQLStatment("Table22", "Field06", entmodCode, entmodYear)
-            cmd.ExecuteNonQuery()
-            cmd.CommandText = CreateSQLStatment("Table22", "Field05", HespodaneshAshkharModCode, ashkharYear)
-            cmd.ExecuteNonQuery()
-            cmd.CommandText = CreateSQLStatment("Table22", "Field06", HespodaneshAshkharModCode, ashkharYear)
+            cmd.CommandText = CreateSQLStatment("Table12", "Field10", secondSetColumn, secondWhereColumn)
             cmd.ExecuteNonQuery()
 
-            cmd.CommandText = CreateSQLStatment("Table23", "Field19", entmodCode, entmodYear)
+            cmd.CommandText = CreateSQLStatment("Table13", "Field04", firstSetColumn, firstWhereColumn)
             cmd.ExecuteNonQuery()
-            cmd.CommandText = CreateSQLStatment("Table23", "Field19", HespodaneshAshkharModCode, ashkharYear)
+            cmd.CommandText = CreateSQLStatment("Table13", "Field11", firstSetColumn, firstWhereColumn)
+            cmd.ExecuteNonQuery()
+            cmd.CommandText = CreateSQLStatment("Table13", "Field04", secondSetColumn, secondWhereColumn)
+            cmd.ExecuteNonQuery()
+            cmd.CommandText = CreateSQLStatment("Table13", "Field11", secondSetColumn, secondWhereColumn)
             cmd.ExecuteNonQuery()
 
-            cmd.CommandText = CreateSQLStatment("Table24", "Field01", entmodCode, entmodYear)
+            cmd.CommandText = CreateSQLStatment("Table14", "Field12", firstSetColumn, firstWhereColumn)
             cmd.ExecuteNonQuery()
-            cmd.CommandText = CreateSQLStatment("Table24", "Field01", HespodaneshAshkharModCode, ashkharYear)
+            cmd.CommandText = CreateSQLStatment("Table14", "Field01", firstSetColumn, firstWhereColumn)
+            cmd.ExecuteNonQuery()
+            cmd.CommandText = CreateSQLStatment("Table14", "Field12", secondSetColumn, secondWhereColumn)
+            cmd.ExecuteNonQuery()
+            cmd.CommandText = CreateSQLStatment("Table14", "Field01", secondSetColumn, secondWhereColumn)
+            cmd.ExecuteNonQuery()
+
+            cmd.CommandText = CreateSQLStatment("Table15", "Field10", firstSetColumn, firstWhereColumn)
+            cmd.ExecuteNonQuery()
+            cmd.CommandText = CreateSQLStatment("Table15", "Field01", firstSetColumn, firstWhereColumn)
+            cmd.ExecuteNonQuery()
+            cmd.CommandText = CreateSQLStatment("Table15", "Field10", secondSetColumn, secondWhereColumn)
+            cmd.ExecuteNonQuery()
+            cmd.CommandText = CreateSQLStatment("Table15", "Field01", secondSetColumn, secondWhereColumn)
+            cmd.ExecuteNonQuery()
+
+            cmd.CommandText = CreateSQLStatment("Table16", "Field10", firstSetColumn, firstWhereColumn)
+            cmd.ExecuteNonQuery()
+            cmd.CommandText = CreateSQLStatment("Table16", "Field13", firstSetColumn, firstWhereColumn)
+            cmd.ExecuteNonQuery()
+            cmd.CommandText = CreateSQLStatment("Table16", "Field01", firstSetColumn, firstWhereColumn)
+            cmd.ExecuteNonQuery()
+            cmd.CommandText = CreateSQLStatment("Table16", "Field14", firstSetColumn, firstWhereColumn)
+            cmd.ExecuteNonQuery()
+            cmd.CommandText = CreateSQLStatment("Table16", "Field15", firstSetColumn, firstWhereColumn)
+            cmd.ExecuteNonQuery()
+            cmd.CommandText = CreateSQLStatment("Table16", "Field10", secondSetColumn, secondWhereColumn)
+            cmd.ExecuteNonQuery()
+            cmd.CommandText = CreateSQLStatment("Table16", "Field13", secondSetColumn, secondWhereColumn)
+            cmd.ExecuteNonQuery()
+            cmd.CommandText = CreateSQLStatment("Table16", "Field01", secondSetColumn, secondWhereColumn)
+            cmd.ExecuteNonQuery()
+            cmd.CommandText = CreateSQLStatment("Table16", "Field14", secondSetColumn, secondWhereColumn)
+            cmd.ExecuteNonQuery()
+            cmd.CommandText = CreateSQLStatment("Table16", "Field15", secondSetColumn, secondWhereColumn)
+            cmd.ExecuteNonQuery()
+
+            cmd.CommandText = CreateSQLStatment("Table17", "Field16", firstSetColumn, firstWhereColumn)
+            cmd.ExecuteNonQuery()
+            cmd.CommandText = CreateSQLStatment("Table17", "Field07", firstSetColumn, firstWhereColumn)
+            cmd.ExecuteNonQuery()
+            cmd.CommandText = CreateSQLStatment("Table17", "Field16", secondSetColumn, secondWhereColumn)
+            cmd.ExecuteNonQuery()
+            cmd.CommandText = CreateSQLStatment("Table17", "Field07", secondSetColumn, secondWhereColumn)
+            cmd.ExecuteNonQuery()
+
+            cmd.CommandText = CreateSQLStatment("Table18", "Field17", firstSetColumn, firstWhereColumn)
+            cmd.ExecuteNonQuery()
+            cmd.CommandText = CreateSQLStatment("Table18", "Field18", firstSetColumn, firstWhereColumn)
+            cmd.ExecuteNonQuery()
+            cmd.CommandText = CreateSQLStatment("Table18", "Field17", secondSetColumn, secondWhereColumn)
+            cmd.ExecuteNonQuery()
+            cmd.CommandText = CreateSQLStatment("Table18", "Field18", secondSetColumn, secondWhereColumn)
+            cmd.ExecuteNonQuery()
+
+            cmd.CommandText = CreateSQLStatment("Table19", "Field07", firstSetColumn, firstWhereColumn)
+            cmd.ExecuteNonQuery()
+            cmd.CommandText = CreateSQLStatment("Table19", "Field07", secondSetColumn, secondWhereColumn)
+            cmd.ExecuteNonQuery()
+
+            cmd.CommandText = CreateSQLStatment("Table20", "Field01", firstSetColumn, firstWhereColumn)
+            cmd.ExecuteNonQuery()
+            cmd.CommandText = CreateSQLStatment("Table20", "Field01", secondSetColumn, secondWhereColumn)
+            cmd.ExecuteNonQuery()
+
+            cmd.CommandText = CreateSQLStatment("Table21", "Field01", firstSetColumn, firstWhereColumn)
+            cmd.ExecuteNonQuery()
+            cmd.CommandText = CreateSQLStatment("Table21", "Field01", secondSetColumn, secondWhereColumn)
+            cmd.ExecuteNonQuery()
+
+            cmd.CommandText = CreateSQLStatment("Table22", "Field05", firstSetColumn, firstWhereColumn)
+            cmd.ExecuteNonQuery()
+            cmd.CommandText = CreateSQLStatment("Table22", "Field06", firstSetColumn, firstWhereColumn)
+            cmd.ExecuteNonQuery()
+            cmd.CommandText = CreateSQLStatment("Table22", "Field05", secondSetColumn, secondWhereColumn)
+            cmd.ExecuteNonQuery()
+            cmd.CommandText = CreateSQLStatment("Table22", "Field06", secondSetColumn, secondWhereColumn)
+            cmd.ExecuteNonQuery()
+
+            cmd.CommandText = CreateSQLStatment("Table23", "Field19", firstSetColumn, firstWhereColumn)
+            cmd.ExecuteNonQuery()
+            cmd.CommandText = CreateSQLStatment("Table23", "Field19", secondSetColumn, secondWhereColumn)
+            cmd.ExecuteNonQuery()
+
+            cmd.CommandText = CreateSQLStatment("Table24", "Field01", firstSetColumn, firstWhereColumn)
+            cmd.ExecuteNonQuery()
+            cmd.CommandText = CreateSQLStatment("Table24", "Field01", secondSetColumn, secondWhereColumn)
             cmd.ExecuteNonQuery()
 
             tran.Commit()
@@ -260,7 +260,7 @@ Public Class toolsKBCorrect
             If tran IsNot Nothing Then tran.Rollback()
             ' Each failing pass shows its own error box. The loop keeps going afterwards, so
             ' several boxes can appear in one run.
-            Dim dslstresl As DialogResult = XtraMessageBox.Show(String.Format("در اصلاح {0} اطلاعات خطايي رخ داده است :" & vbCrLf & "{1}", "1922", ex.Message), "خطا", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            XtraMessageBox.Show(String.Format("در اصلاح {0} اطلاعات خطايي رخ داده است :" & vbCrLf & "{1}", "1922", ex.Message), "خطا", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         Finally
             ' Closed after every pass, success or failure, and reopened at the start of the next
             ' pass.
@@ -287,11 +287,10 @@ Public Class toolsKBCorrect
     ''' Callers pass a table name as cmdType and a field name as tableName; both are placed into the
     ''' text as given.
     ''' </summary>
-    Private Shared Function CreateSQLStatment(ByVal cmdType As String, ByVal tableName As String, ByVal str1 As String, ByVal str2 As String) As String
+    Private Shared Function CreateSQLStatment(ByVal tableName As String, ByVal fieldName As String, ByVal setColumn As String, ByVal whereColumn As String) As String
         ' Example: ("Table01", "Field01", "ShomareHesab", "ShenasehHesab") gives "UPDATE Table01
         ' SET Field01=ShomareHesab WHERE TafsiliType=ShenasehHesab".
-        Dim msg As String = String.Format("UPDATE {0} SET {1}={2} WHERE TafsiliType={3}", cmdType, tableName, str1, str2)
-        Return msg
+        Return String.Format("UPDATE {0} SET {1}={2} WHERE TafsiliType={3}", tableName, fieldName, setColumn, whereColumn)
     End Function
 
     ''' <summary>
@@ -307,7 +306,7 @@ Public Class toolsKBCorrect
         ' myThread is created in Load, so before any run its state is Unstarted and the form can
         ' close. While a pass is Running, closing is refused.
         If myThread.ThreadState = Threading.ThreadState.Running Then
-            Dim dslstresl As DialogResult = XtraMessageBox.Show("صبر کنید تا اصلاح اطلاعات به پایان برسد", "هشدار", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            XtraMessageBox.Show("صبر کنید تا اصلاح اطلاعات به پایان برسد", "هشدار", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
 
         Else
             Try
@@ -327,8 +326,8 @@ Public Class toolsKBCorrect
     Private Sub btnCorrect_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCorrect.Click
         ' The default button is Cancel. Only Yes goes on; No and Cancel both leave without
         ' changing anything.
-        Dim dslstresl As DialogResult = XtraMessageBox.Show("عمليات تصحيح حساب ها، چندين بار تکرار خواهد شد" & vbCrLf & vbCrLf & "آيا مايل به ادامه عمليات هستيد؟", "تاييد", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button3)
-        If dslstresl = Windows.Forms.DialogResult.Yes Then
+        Dim dr As DialogResult = XtraMessageBox.Show("عمليات تصحيح حساب ها، چندين بار تکرار خواهد شد" & vbCrLf & vbCrLf & "آيا مايل به ادامه عمليات هستيد؟", "تاييد", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button3)
+        If dr = Windows.Forms.DialogResult.Yes Then
         Else
             Exit Sub
         End If
@@ -336,17 +335,17 @@ Public Class toolsKBCorrect
         If rdrWhatToChange.SelectedIndex = 0 Then
             ' With index 0, the first statement of each pair becomes "... SET
             ' <field>=ShomareHesab WHERE TafsiliType=ShenasehHesab".
-            entmodCode = "ShomareHesab"
-            entmodYear = "ShenasehHesab"
-            HespodaneshAshkharModCode = "ShenasehHesab"
-            ashkharYear = "TafsiliType"
+            firstSetColumn = "ShomareHesab"
+            firstWhereColumn = "ShenasehHesab"
+            secondSetColumn = "ShenasehHesab"
+            secondWhereColumn = "TafsiliType"
         Else
             ' With the other index, the second statement of each pair becomes "... SET
             ' <field>=TafsiliType WHERE TafsiliType=ShenasehHesab".
-            entmodCode = "ShenasehHesab"
-            entmodYear = "ShomareHesab"
-            HespodaneshAshkharModCode = "TafsiliType"
-            ashkharYear = "ShenasehHesab"
+            firstSetColumn = "ShenasehHesab"
+            firstWhereColumn = "ShomareHesab"
+            secondSetColumn = "TafsiliType"
+            secondWhereColumn = "ShenasehHesab"
         End If
 
         MarqueeProgressBarControl1.Properties.Stopped = False
