@@ -21,23 +21,23 @@ Public Class mngPersonAssets
 Private Sub mngPersonAssets_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         Try
-            Dim bsat As DALAccess.HelperClasses.EntityCollection(Of DALAccess.EntityClasses.PersonAssetTypeEntity) = Core.Access.PersonAssetTypes.GetPersonAssetTypes(DBSpecify.ConnectionString)
+            Dim assetTypes As DALAccess.HelperClasses.EntityCollection(Of DALAccess.EntityClasses.PersonAssetTypeEntity) = Core.Access.PersonAssetTypes.GetPersonAssetTypes(DBSpecify.ConnectionString)
 
             'Fill Asset Types
-            For y As Integer = 0 To bsat.Count - 1
-                Dim iacb As New ImageComboBoxItem
-                iacb.Description = bsat.Items(y).Name
-                iacb.Value = bsat.Items(y).Id
-                Me.RepositoryItemImageComboBoxOwnerAssetTypes.Items.Add(iacb)
+            For y As Integer = 0 To assetTypes.Count - 1
+                Dim assetTypeItem As New ImageComboBoxItem
+                assetTypeItem.Description = assetTypes.Items(y).Name
+                assetTypeItem.Value = assetTypes.Items(y).Id
+                Me.RepositoryItemImageComboBoxOwnerAssetTypes.Items.Add(assetTypeItem)
             Next
 
             Dim lstGroups As List(Of Core.Access.Group) = Core.Access.Groups.GetGroups(DBSpecify.ConnectionString, 0)
 
             For i As Integer = 0 To lstGroups.Count - 1
-                Dim iacbg As New ImageComboBoxItem
-                iacbg.Description = lstGroups(i).Name
-                iacbg.Value = lstGroups(i).Id
-                Me.RepositoryItemImageComboBoxGroup.Items.Add(iacbg)
+                Dim groupItem As New ImageComboBoxItem
+                groupItem.Description = lstGroups(i).Name
+                groupItem.Value = lstGroups(i).Id
+                Me.RepositoryItemImageComboBoxGroup.Items.Add(groupItem)
             Next
 
             'Shows the Information Of Person Who Its ID Is 'PersonID' Variable 
@@ -219,7 +219,7 @@ Private Sub mngPersonAssets_Load(sender As Object, e As EventArgs) Handles MyBas
 #Region "Grid"
     Private Sub grdviewAssets_InitNewRow(sender As Object, e As InitNewRowEventArgs) Handles grdviewAssets.InitNewRow
         If IsNothing(Me.SearchLookUpEditPersonUnits.EditValue) Then
-            Dim getewer As DialogResult = XtraMessageBox.Show("دارایی برای مالک امکان پذیر نمی باشد. لطفا ابتدا واحد مالکین را انتخاب کنید.",
+            XtraMessageBox.Show("دارایی برای مالک امکان پذیر نمی باشد. لطفا ابتدا واحد مالکین را انتخاب کنید.",
                                      Form_NewInfo,
                                      MessageBoxButtons.OK,
                                      MessageBoxIcon.Information,
