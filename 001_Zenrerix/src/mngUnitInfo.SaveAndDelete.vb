@@ -37,14 +37,14 @@ Partial Public Class mngUnitInfo
             ' owner is blocked below.
             If OwnerCount > 1 Or TenantCount > 1 Then
 
-                Dim rrr As DialogResult = DevExpress.XtraEditors.XtraMessageBox.Show(R.i.str_4_Enter_OnlyOneOwner_Tenant_Active_InUnit, R.i.str_4_GeoUnitGouper, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+                DevExpress.XtraEditors.XtraMessageBox.Show(R.i.str_4_Enter_OnlyOneOwner_Tenant_Active_InUnit, R.i.str_4_GeoUnitGouper, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
                 Exit Sub
             End If
             ' Every unit needs exactly one active owner. Zero active owners stops the save with
             ' its own message.
             If OwnerCount = 0 Then
 
-                Dim rrr As DialogResult = DevExpress.XtraEditors.XtraMessageBox.Show(R.i.str_4_Enter_One_Active_Owner_For_Unit, R.i.str_4_GeoUnitGouper, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+                DevExpress.XtraEditors.XtraMessageBox.Show(R.i.str_4_Enter_One_Active_Owner_For_Unit, R.i.str_4_GeoUnitGouper, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
                 Exit Sub
             End If
             Dim RowState As DataRowState
@@ -237,7 +237,7 @@ Partial Public Class mngUnitInfo
         Catch ex As Exception
             ' All failures end here, including a failed cast on a row value. Rows sent before the
             ' failure have already been passed to the access layer.
-            Dim rrr As DialogResult = DevExpress.XtraEditors.XtraMessageBox.Show(String.Format(R.i.str_4_Error_In_Save_Changes, R.i.str_4_Error_On_Save, ex.Message), R.i.str_4_Error_On_Save, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            DevExpress.XtraEditors.XtraMessageBox.Show(String.Format(R.i.str_4_Error_In_Save_Changes, R.i.str_4_Error_On_Save, ex.Message), R.i.str_4_Error_On_Save, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
 
     End Sub
@@ -253,7 +253,7 @@ Partial Public Class mngUnitInfo
             xFillAllGrids()
 
         Catch ex As Exception
-            Dim rrr As DialogResult = DevExpress.XtraEditors.XtraMessageBox.Show(String.Format(R.i.str_4_Error_In_Save_Changes, R.i.str_4_Error_On_Save, ex.Message), R.i.str_4_Error_On_Save, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            DevExpress.XtraEditors.XtraMessageBox.Show(String.Format(R.i.str_4_Error_In_Save_Changes, R.i.str_4_Error_On_Save, ex.Message), R.i.str_4_Error_On_Save, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
     End Sub
 #End Region
@@ -305,7 +305,7 @@ Partial Public Class mngUnitInfo
             ' Only inactive owners can be deleted. The owner has to be deactivated and saved
             ' first.
             If GridViewOwners.GetFocusedRowCellValue(colOwnerActive) = True Then
-                Dim rrr As DialogResult = DevExpress.XtraEditors.XtraMessageBox.Show(R.i.str_4_Cannot_Delete_ActiveOwner, R.i.str_4_Error_On_Save, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+                DevExpress.XtraEditors.XtraMessageBox.Show(R.i.str_4_Cannot_Delete_ActiveOwner, R.i.str_4_Error_On_Save, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
                 Exit Sub
             End If
 
@@ -319,7 +319,7 @@ Partial Public Class mngUnitInfo
                     Try
 
                         Zenrerix.Core.Access.PersonUnit.Delete(PersonUnitID, AccessSettings.UserId, AccessSettings.ConnectionString)
-                        Dim rrr As DialogResult = DevExpress.XtraEditors.XtraMessageBox.Show(R.i.str_4_Delete_Successful, R.i.str_4_Operation_Successful, MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
+                        DevExpress.XtraEditors.XtraMessageBox.Show(R.i.str_4_Delete_Successful, R.i.str_4_Operation_Successful, MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
                         xFillAllGrids()
 
                     Catch ex As Exception
@@ -329,16 +329,16 @@ Partial Public Class mngUnitInfo
                         Select Case ex.Message
 
                             Case R.i.str_4_CanNotDeleteThisOwner_HaveAsset
-                                Dim rrr As DialogResult = DevExpress.XtraEditors.XtraMessageBox.Show(R.i.str_4_CanNotDeleteOwner_HaveAsset, R.i.str_4_Error_On_Save, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+                                DevExpress.XtraEditors.XtraMessageBox.Show(R.i.str_4_CanNotDeleteOwner_HaveAsset, R.i.str_4_Error_On_Save, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
                                 Exit Select
                             Case R.i.str_4_CanNotDeleteThisPersonUnit_HaveSubTenants
                                 DevExpress.XtraEditors.XtraMessageBox.Show(R.i.str_4_CanNotDeleteOwner_HaveSubTenant, R.i.str_4_Error_On_Save, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
                                 Exit Select
                             Case R.i.str_4_CanNotDeleteThisPersonUnit_OwnerHaveSubOwners
-                                Dim rrr As DialogResult = DevExpress.XtraEditors.XtraMessageBox.Show(R.i.str_4_CanNotDeletePersonUnit_OwnerHaveSubOwners, R.i.str_4_Error_On_Save, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+                                DevExpress.XtraEditors.XtraMessageBox.Show(R.i.str_4_CanNotDeletePersonUnit_OwnerHaveSubOwners, R.i.str_4_Error_On_Save, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
 
                             Case Else
-                                Dim rrr As DialogResult = DevExpress.XtraEditors.XtraMessageBox.Show(ex.Message, "", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+                                DevExpress.XtraEditors.XtraMessageBox.Show(ex.Message, "", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
                                 Exit Select
                         End Select
 
@@ -354,7 +354,7 @@ Partial Public Class mngUnitInfo
         If GridViewTenants.RowCount > 0 Then
             ' Like owners, an active tenant cannot be deleted.
             If GridViewTenants.GetFocusedRowCellValue(colTenantActive) = True Then
-                Dim rrr As DialogResult = DevExpress.XtraEditors.XtraMessageBox.Show(R.i.str_4_Cannot_Delete_ActiveTenant, R.i.str_4_Error_On_Save, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+                DevExpress.XtraEditors.XtraMessageBox.Show(R.i.str_4_Cannot_Delete_ActiveTenant, R.i.str_4_Error_On_Save, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
                 Exit Sub
             End If
 
@@ -374,14 +374,14 @@ Partial Public Class mngUnitInfo
                     Catch ex As Exception
                         Select Case ex.Message
                             Case R.i.str_4_CanNotDeleteThisPersonUnit_HaveSubTenants
-                                Dim rrr As DialogResult = DevExpress.XtraEditors.XtraMessageBox.Show(R.i.str_4_CanNotDeleteTenant_HaveSubTenant, R.i.str_4_Error_On_Save, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+                                DevExpress.XtraEditors.XtraMessageBox.Show(R.i.str_4_CanNotDeleteTenant_HaveSubTenant, R.i.str_4_Error_On_Save, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
 
 
                             Case R.i.str_4_CanNotDeleteThisPersonUnit_OwnerHaveSubOwners
-                                Dim rrr As DialogResult = DevExpress.XtraEditors.XtraMessageBox.Show(R.i.str_4_CanNotDeletePersonUnit_OwnerHaveSubOwners, R.i.str_4_Error_On_Save, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+                                DevExpress.XtraEditors.XtraMessageBox.Show(R.i.str_4_CanNotDeletePersonUnit_OwnerHaveSubOwners, R.i.str_4_Error_On_Save, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
 
                             Case Else
-                                Dim rrr As DialogResult = DevExpress.XtraEditors.XtraMessageBox.Show(ex.Message, "", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+                                DevExpress.XtraEditors.XtraMessageBox.Show(ex.Message, "", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
                                 Exit Select
                         End Select
 

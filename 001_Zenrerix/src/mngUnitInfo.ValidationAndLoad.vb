@@ -151,24 +151,24 @@ Partial Public Class mngUnitInfo
         Me.Text &= " " & UnitSelector1.DisplayText
 
         '---------------------------------------------------------------
-        Dim pats = PersonAssetTypes.GetPersonAssetTypes(ActiveDatabase.ConnectionString)
-        Dim cik As ImageComboBoxItem
-        For index = 0 To pats.Count - 1
+        Dim personAssetTypeList = PersonAssetTypes.GetPersonAssetTypes(ActiveDatabase.ConnectionString)
+        Dim assetTypeItem As ImageComboBoxItem
+        For index = 0 To personAssetTypeList.Count - 1
             ' The same item object is added to both the owner and tenant combo lists, so both show
             ' the same type names for the stored ids.
-            cik = New ImageComboBoxItem
-            cik.Description = pats.Items(index).Name
-            cik.Value = pats.Items(index).Id
-            Dim tmp = RepositoryItemImageComboBoxOwnerAssetTypes.Items.Add(cik)
-            Dim tmp2 = RepositoryItemImageComboBoxTenantAssetTypes.Items.Add(cik)
+            assetTypeItem = New ImageComboBoxItem
+            assetTypeItem.Description = personAssetTypeList.Items(index).Name
+            assetTypeItem.Value = personAssetTypeList.Items(index).Id
+            RepositoryItemImageComboBoxOwnerAssetTypes.Items.Add(assetTypeItem)
+            RepositoryItemImageComboBoxTenantAssetTypes.Items.Add(assetTypeItem)
         Next
         ' Unit asset types come from a separate list from person asset types.
-        Dim upats = UnitAssetTypes.GetUnitAssetTypes(ActiveDatabase.ConnectionString)
-        For index = 0 To upats.Count - 1
-            cik = New ImageComboBoxItem
-            cik.Description = upats.Items(index).Name
-            cik.Value = upats.Items(index).Id
-            Dim tmp = RepositoryItemImageComboBoxUnitAssetTypes.Items.Add(cik)
+        Dim unitAssetTypeList = UnitAssetTypes.GetUnitAssetTypes(ActiveDatabase.ConnectionString)
+        For index = 0 To unitAssetTypeList.Count - 1
+            assetTypeItem = New ImageComboBoxItem
+            assetTypeItem.Description = unitAssetTypeList.Items(index).Name
+            assetTypeItem.Value = unitAssetTypeList.Items(index).Id
+            RepositoryItemImageComboBoxUnitAssetTypes.Items.Add(assetTypeItem)
         Next
 
 
@@ -182,14 +182,14 @@ Partial Public Class mngUnitInfo
         Try
             Using fAdd As New optUnitChangeAddEvent
                 fAdd.UnitId = UnitId
-                Dim dlr = fAdd.ShowDialog
+                fAdd.ShowDialog()
             End Using
             ' The tenant list is reloaded after the dialog closes, whatever result it returns.
             xFillAllGrids()
 
         Catch ex As Exception
             ' The message names the residence record failure together with the exception text.
-            Dim dlr = DevExpress.XtraEditors.XtraMessageBox.Show(String.Format(strGlobalErrorInErrorHandling, strResidenceRecordDidntSaved, ex.Message), strGlobalServerErrorTitle, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            DevExpress.XtraEditors.XtraMessageBox.Show(String.Format(strGlobalErrorInErrorHandling, strResidenceRecordDidntSaved, ex.Message), strGlobalServerErrorTitle, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
 
     End Sub
