@@ -26,19 +26,19 @@ Partial Public Class mngSetting
         ' empty array. The same text is the fallback value when COMPort is read back below.
         Dim PortNames As String() = System.IO.Ports.SerialPort.GetPortNames()
         For Each portName As String In PortNames
-            Dim dl = cmbCOMPort.Properties.Items.Add(portName)
+            cmbCOMPort.Properties.Items.Add(portName)
         Next
 
         ''load accounts
-        Dim dlsf As List(Of Zenrerix.Core.Access.Account) = Zenrerix.Core.Access.Accounts.GetAccounts(A.l.Connection.ConnectionString, True)
-        For i As Integer = 0 To dlsf.Count - 1
+        Dim accountList As List(Of Zenrerix.Core.Access.Account) = Zenrerix.Core.Access.Accounts.GetAccounts(A.l.Connection.ConnectionString, True)
+        For i As Integer = 0 To accountList.Count - 1
             ' The same item instance goes into both account combos. EditValue on either one is
             ' matched against the account Id stored in Value.
             Dim item1 As New ImageComboBoxItem
-            item1.Description = dlsf(i).Name
-            item1.Value = dlsf(i).Id
-            Dim xcs = cmbAccounts.Properties.Items.Add(item1)
-            Dim xcs2 = cmbTargetAccount.Properties.Items.Add(item1)
+            item1.Description = accountList(i).Name
+            item1.Value = accountList(i).Id
+            cmbAccounts.Properties.Items.Add(item1)
+            cmbTargetAccount.Properties.Items.Add(item1)
         Next
         ''Load Settings
         If (GetLocalSettingValue(CheckNewerVersion, "1") = "1") Then tsCheckNewerVersion.IsOn = True
@@ -169,10 +169,10 @@ Partial Public Class mngSetting
             rmember = GetSettingValue(BackupInCloud, Globals.OtherSettings.No)
             If (rmember = Globals.OtherSettings.Yes) Then tsBackupInCloud.IsOn = True Else tsBackupInCloud.IsOn = False
 
-            Dim aaa = GetSettingValue(CloudServerName, "")
+            Dim cloudServer = GetSettingValue(CloudServerName, "")
             ' An empty stored server leaves the combo's current selection as it is.
-            If aaa <> "" Then
-                cmbCloudServer.SelectedItem = aaa
+            If cloudServer <> "" Then
+                cmbCloudServer.SelectedItem = cloudServer
             End If
             rmember = GetSettingValue(SendDocumentHistoryToCloud, Globals.OtherSettings.No)
             If (rmember = Globals.OtherSettings.Yes) Then tsSendDocuments.IsOn = True Else tsSendDocuments.IsOn = False
