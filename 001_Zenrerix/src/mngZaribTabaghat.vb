@@ -70,11 +70,11 @@ Public Class mngZaribTabaghat
             For intRowIndex = 0 To resultTable.Rows.Count - 1
                 Select Case resultTable.Rows(intRowIndex).RowState
                     Case DataRowState.Added
-                        Dim tst As New CoefficientStageEntity
-                        tst.GroupId = resultTable.Rows(intRowIndex)("GroupID")
-                        tst.StageNo = resultTable.Rows(intRowIndex)("StageNo")
-                        tst.StageValue = resultTable.Rows(intRowIndex)("StageValue")
-                        CoefficientStage.Insert(tst, CurrentUserId, Core.ConnectionString)
+                        Dim stage As New CoefficientStageEntity
+                        stage.GroupId = resultTable.Rows(intRowIndex)("GroupID")
+                        stage.StageNo = resultTable.Rows(intRowIndex)("StageNo")
+                        stage.StageValue = resultTable.Rows(intRowIndex)("StageValue")
+                        CoefficientStage.Insert(stage, CurrentUserId, Core.ConnectionString)
                         resultTable.Rows(intRowIndex).AcceptChanges()
 
                     Case DataRowState.Deleted
@@ -84,11 +84,11 @@ Public Class mngZaribTabaghat
                         sentDeletes.Add(resultTable.Rows(intRowIndex))
 
                     Case DataRowState.Modified
-                        Dim tst As New CoefficientStageEntity
-                        tst.GroupId = resultTable.Rows(intRowIndex)("GroupID")
-                        tst.StageNo = resultTable.Rows(intRowIndex)("StageNo")
-                        tst.StageValue = resultTable.Rows(intRowIndex)("StageValue")
-                        CoefficientStage.Update(tst, CurrentUserId, Core.ConnectionString)
+                        Dim stage As New CoefficientStageEntity
+                        stage.GroupId = resultTable.Rows(intRowIndex)("GroupID")
+                        stage.StageNo = resultTable.Rows(intRowIndex)("StageNo")
+                        stage.StageValue = resultTable.Rows(intRowIndex)("StageValue")
+                        CoefficientStage.Update(stage, CurrentUserId, Core.ConnectionString)
                         resultTable.Rows(intRowIndex).AcceptChanges()
                 End Select
             Next
@@ -101,7 +101,7 @@ Public Class mngZaribTabaghat
             For Each sentRow As DataRow In sentDeletes
                 sentRow.AcceptChanges()
             Next
-            Dim rsl As DialogResult = DevExpress.XtraEditors.XtraMessageBox.Show(String.Format(My.Resources._OperationWithError, My.Resources.RetriveData, ex.Message), My.Resources.Error, MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Error, System.Windows.Forms.MessageBoxDefaultButton.Button1)
+            DevExpress.XtraEditors.XtraMessageBox.Show(String.Format(My.Resources._OperationWithError, My.Resources.RetriveData, ex.Message), My.Resources.Error, MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Error, System.Windows.Forms.MessageBoxDefaultButton.Button1)
         End Try
     End Sub
     Private Sub GridViewCoStages_InitNewRow(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Grid.InitNewRowEventArgs) Handles GridViewCoStages.InitNewRow
@@ -127,7 +127,7 @@ Public Class mngZaribTabaghat
         ' state.
         If CoefficientStage.IsUsed(GridViewCoStages.GetRowCellValue(e.RowHandle, "StageNo"), GroupSelector1.EditValue, Core.ConnectionString) Then
             e.Cancel = True
-            Dim rsl As DialogResult = DevExpress.XtraEditors.XtraMessageBox.Show("این مرحله قبلا تعریف شده و قابل حذف نمی باشد", "", System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Error, System.Windows.Forms.MessageBoxDefaultButton.Button1)
+            DevExpress.XtraEditors.XtraMessageBox.Show("این مرحله قبلا تعریف شده و قابل حذف نمی باشد", "", System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Error, System.Windows.Forms.MessageBoxDefaultButton.Button1)
             Exit Sub
         End If
 
