@@ -73,29 +73,29 @@ Public Class mngPeople
         tblPeople = AppEntity.Persons.Copy
         tblPeople.Columns.Add("Status")
         Dim s As String = ""
-        Dim tU As DataTable
-        Dim tt As DataTable
-        Dim F1 As String = ""
-        Dim F2 As String = ""
+        Dim personsWithUnits As DataTable
+        Dim personUnitRows As DataTable
+        Dim unitCode As String = ""
+        Dim blockCode As String = ""
         With tblPeople
-            tU = Zenrerix.Core.Access.PersonUnit.GetPersonsWithUnits(True, "ا", cn.ConnectionString, 0, 0, 0, False, Zenrerix.Core.PersonType.All, True, Zenrerix.Core.PersonType.All, True, False, 0, False)
+            personsWithUnits = Zenrerix.Core.Access.PersonUnit.GetPersonsWithUnits(True, "ا", cn.ConnectionString, 0, 0, 0, False, Zenrerix.Core.PersonType.All, True, Zenrerix.Core.PersonType.All, True, False, 0, False)
             For I = 0 To .Rows.Count - 1
                 'for personunit
-                tU.DefaultView.RowFilter = "PersonID=" & .Rows(I)("ID")
-                tt = tU.DefaultView.ToTable
+                personsWithUnits.DefaultView.RowFilter = "PersonID=" & .Rows(I)("ID")
+                personUnitRows = personsWithUnits.DefaultView.ToTable
                 ' Status is filled only for a person with exactly one unit row; none or several
                 ' leaves it empty.
-                If tt.Rows.Count = 1 Then
-                    F1 = tt.Rows(0)("څUnitCode")
-                    F2 = tt.Rows(0)("څBlockCode")
+                If personUnitRows.Rows.Count = 1 Then
+                    unitCode = personUnitRows.Rows(0)("څUnitCode")
+                    blockCode = personUnitRows.Rows(0)("څBlockCode")
                     s = ""
                     ' Strips a trailing ".0" from the code, e.g. "12.0" becomes "12".
-                    If F1.EndsWith(".0", StringComparison.Ordinal) Then F1 = F1.Remove(F1.Length - 2)
-                    If F2.EndsWith(".0", StringComparison.Ordinal) Then F2 = F2.Remove(F2.Length - 2)
-                    If F1.Length > 0 Then s = "واحد:" & F1
-                    If F2.Length > 0 Then
+                    If unitCode.EndsWith(".0", StringComparison.Ordinal) Then unitCode = unitCode.Remove(unitCode.Length - 2)
+                    If blockCode.EndsWith(".0", StringComparison.Ordinal) Then blockCode = blockCode.Remove(blockCode.Length - 2)
+                    If unitCode.Length > 0 Then s = "واحد:" & unitCode
+                    If blockCode.Length > 0 Then
                         If s.Length > 0 Then s &= vbNewLine
-                        s &= "بلوک:" & F2
+                        s &= "بلوک:" & blockCode
                     End If
                     .Rows(I)("Status") = s
                 End If
