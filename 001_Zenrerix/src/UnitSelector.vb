@@ -107,14 +107,14 @@ Public Class UnitSelector
             If DesignMode Then
                 Return
             End If
-            Dim sle As SearchLookUpEdit = TryCast(sender, SearchLookUpEdit)
-            If IsNothing(sle.EditValue) Then
+            Dim selector As SearchLookUpEdit = TryCast(sender, SearchLookUpEdit)
+            If IsNothing(selector.EditValue) Then
                 e.DisplayText = My.Resources.Caption.str077_unselected
             Else
-                If sle.EditValue > 0 Then
-                    Dim index As Integer = sle.Properties.GetIndexByKeyValue(sle.EditValue)
+                If selector.EditValue > 0 Then
+                    Dim index As Integer = selector.Properties.GetIndexByKeyValue(selector.EditValue)
                     If index > -1 Then
-                        Dim view As GridView = TryCast(sle.Properties.View, GridView)
+                        Dim view As GridView = TryCast(selector.Properties.View, GridView)
                         Dim dr As DataRow
 
                         ' Rows the grid view does not hold are read from the DataTable-backed
@@ -123,7 +123,7 @@ Public Class UnitSelector
                         If view.IsDataRow(rowHandle) Then
                             dr = view.GetDataRow(rowHandle)
                         Else
-                            Dim obj As DataRowView = DirectCast(sle.Properties.GetRowByKeyValue(sle.EditValue), DataRowView)
+                            Dim obj As DataRowView = DirectCast(selector.Properties.GetRowByKeyValue(selector.EditValue), DataRowView)
                             dr = obj.Row
                         End If
 
