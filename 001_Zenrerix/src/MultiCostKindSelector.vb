@@ -28,10 +28,10 @@ Public Class MultiCostKindSelector
                     SelectedCostKinds.Add(CInt(CheckedNode.GetValue("CostKindId")))
                 End If
             Next
-            Dim sss As New MultiCostKindSelectedItems
-            sss.SelectedCostTypes = SelectedCostTypes
-            sss.SelectedCostKinds = SelectedCostKinds
-            Return sss
+            Dim selectedItems As New MultiCostKindSelectedItems
+            selectedItems.SelectedCostTypes = SelectedCostTypes
+            selectedItems.SelectedCostKinds = SelectedCostKinds
+            Return selectedItems
         Catch ex As Exception
             Throw New Exception(ex.Message)
         End Try
