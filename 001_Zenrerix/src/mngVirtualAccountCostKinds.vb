@@ -91,17 +91,17 @@ Public Class mngVirtualAccountCostKinds
             trlsCostsOfVirtualAccount.EndUnboundLoad()
 
             Dim vacostkinds As List(Of Core.Access.VirtualAccountForCostTypeAndKind) = Core.Access.VirtualAccounts.GetCostTypeAndKind(VirtualAccountId, PublicBLLCustomizations.DataAccessProvider.CurrentProvider.ConnectionString, False)
-            For Each vack As Core.Access.VirtualAccountForCostTypeAndKind In vacostkinds
+            For Each costTypeAndKind As Core.Access.VirtualAccountForCostTypeAndKind In vacostkinds
                 ' Each saved row names either a group or a kind. The group id is checked first.
-                If vack.CostTypeID > 0 Then
-                    Dim nd As DevExpress.XtraTreeList.Nodes.TreeListNode = trlsCostsOfVirtualAccount.FindNodeByFieldValue(trlscolDuesTypeId.FieldName, vack.CostTypeID)
+                If costTypeAndKind.CostTypeID > 0 Then
+                    Dim nd As DevExpress.XtraTreeList.Nodes.TreeListNode = trlsCostsOfVirtualAccount.FindNodeByFieldValue(trlscolDuesTypeId.FieldName, costTypeAndKind.CostTypeID)
                     nd.Checked = True
-                    nd.SetValue(colActive.FieldName, vack.Active)
-                ElseIf vack.CostKindID > 0 Then
-                    Dim nd As DevExpress.XtraTreeList.Nodes.TreeListNode = trlsCostsOfVirtualAccount.FindNodeByFieldValue(trlscolDuesKindId.FieldName, vack.CostKindID)
+                    nd.SetValue(colActive.FieldName, costTypeAndKind.Active)
+                ElseIf costTypeAndKind.CostKindID > 0 Then
+                    Dim nd As DevExpress.XtraTreeList.Nodes.TreeListNode = trlsCostsOfVirtualAccount.FindNodeByFieldValue(trlscolDuesKindId.FieldName, costTypeAndKind.CostKindID)
                     If Not IsNothing(nd) Then
                         nd.Checked = True
-                        nd.SetValue(colActive.FieldName, vack.Active)
+                        nd.SetValue(colActive.FieldName, costTypeAndKind.Active)
                     End If
                 End If
             Next
