@@ -21,7 +21,7 @@ Public Class mngVirtualAccountDuesKinds
             Dim FeeTypeParentID = trlsDuesOfVirtualAccount.Nodes.Add(1, 0, "انواع حق عضویت" & ".", False).Id
             Dim InsuranceTypeParentID = trlsDuesOfVirtualAccount.Nodes.Add(2, 0, "انواع وجوه بیمه ای" & ".", False).Id
             Dim AllowanceTypeParentID = trlsDuesOfVirtualAccount.Nodes.Add(3, 0, "انواع گردش حساب به صورت دستی", False).Id
-            Dim VotkolidtaTypeParrentID = trlsDuesOfVirtualAccount.Nodes.Add(4, 0, "انواع مشارکت در تولید و کالاهای ایرانی", False).Id
+            Dim ParticipationTypeParentID = trlsDuesOfVirtualAccount.Nodes.Add(4, 0, "انواع مشارکت در تولید و کالاهای ایرانی", False).Id
             Dim PolicyTypeParentID = trlsDuesOfVirtualAccount.Nodes.Add(7, 0, "انواع کارمزد", False).Id
 
             Dim dues As List(Of Core.Access.DuesKind) = Core.Access.DuesKinds.GetDuesKinds(Core.BaseDuesType.None, True, False, DataProviders.Main.ConnectionString)
@@ -49,7 +49,7 @@ Public Class mngVirtualAccountDuesKinds
                         trlsDuesOfVirtualAccount.AppendNode(New Object() {dueskind.DuesTypeId, dueskind.Id, DueTitlefullPath, False}, AllowanceTypeParentID)
 
                     Case 4
-                        Dim node = trlsDuesOfVirtualAccount.AppendNode(New Object() {dueskind.DuesTypeId, dueskind.Id, DueTitlefullPath, False}, VotkolidtaTypeParrentID)
+                        Dim node = trlsDuesOfVirtualAccount.AppendNode(New Object() {dueskind.DuesTypeId, dueskind.Id, DueTitlefullPath, False}, ParticipationTypeParentID)
 
                     Case 7
                         Dim node = trlsDuesOfVirtualAccount.AppendNode(New Object() {dueskind.DuesTypeId, dueskind.Id, DueTitlefullPath, False}, PolicyTypeParentID)
@@ -58,19 +58,19 @@ Public Class mngVirtualAccountDuesKinds
             trlsDuesOfVirtualAccount.EndUnboundLoad()
 
             Dim virtualAccountToDuesTypeAndKind As List(Of Core.Access.VirtualAccountForDuesTypeAndKind) = Core.Access.VirtualAccounts.GetDuesTypeAndKind(Me.VirtualAccountId, DataProviders.Main.ConnectionString)
-            For Each vad In virtualAccountToDuesTypeAndKind
+            For Each dueTypeAndKind In virtualAccountToDuesTypeAndKind
                 ' A saved row with a type id stands for the whole group. Only when it has none is
                 ' it matched by its kind id.
-                If vad.DuesTypeID > 0 Then
-                    Dim node As DevExpress.XtraTreeList.Nodes.TreeListNode = trlsDuesOfVirtualAccount.FindNodeByFieldValue("DuesTypeId", vad.DuesTypeID)
+                If dueTypeAndKind.DuesTypeID > 0 Then
+                    Dim node As DevExpress.XtraTreeList.Nodes.TreeListNode = trlsDuesOfVirtualAccount.FindNodeByFieldValue("DuesTypeId", dueTypeAndKind.DuesTypeID)
                     node.Checked = True
-                    node.SetValue("Active", vad.Active)
+                    node.SetValue("Active", dueTypeAndKind.Active)
                 Else
-                    If vad.DuesKindID > 0 Then
-                        Dim node As DevExpress.XtraTreeList.Nodes.TreeListNode = trlsDuesOfVirtualAccount.FindNodeByFieldValue("DuesKindId", vad.DuesKindID)
+                    If dueTypeAndKind.DuesKindID > 0 Then
+                        Dim node As DevExpress.XtraTreeList.Nodes.TreeListNode = trlsDuesOfVirtualAccount.FindNodeByFieldValue("DuesKindId", dueTypeAndKind.DuesKindID)
                         If node IsNot Nothing Then
                             node.Checked = True
-                            node.SetValue("Active", vad.Active)
+                            node.SetValue("Active", dueTypeAndKind.Active)
                         End If
                     End If
                 End If
@@ -109,8 +109,8 @@ Public Class mngVirtualAccountDuesKinds
     Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click
         Try
             Dim toSave As New List(Of Core.Access.VirtualAccountForDuesTypeAndKind)
-            Dim BTrees = trlsDuesOfVirtualAccount.GetAllCheckedNodes()
-            For Each Node As DevExpress.XtraTreeList.Nodes.TreeListNode In BTrees
+            Dim checkedNodes = trlsDuesOfVirtualAccount.GetAllCheckedNodes()
+            For Each Node As DevExpress.XtraTreeList.Nodes.TreeListNode In checkedNodes
                 Dim data As New Core.Access.VirtualAccountForDuesTypeAndKind
                 data.Active = Node.GetValue("Active")
                 ' Top-level rows are saved as a type and child rows as a kind. The other id is
