@@ -85,14 +85,14 @@ Public Class mngUnitsInvolvedWithExpenseType
 
             Me.txtExpenseTitle.Text() = Access.CostKinds.GetCostKind(Me.CostKindID, DataConnections.FinancialDB.ConnectionString).Title
             Dim ExpenseTypeUnit As EntityCollection(Of ExpenseTypeUnitEntity) = Access.ExpenseTypeUnit.GetUnitsInvolvedWithExpenseType(Me.CostKindID, Me.GroupId, DataConnections.FinancialDB.ConnectionString)
-            Dim ittemplest As Int32
+            Dim rowHandle As Int32
 
             For i As Int32 = 0 To ExpenseTypeUnit.Count - 1
                 ' LocateByValue returns Int32.MinValue when no loaded row has that UnitId, so
                 ' linked units outside the listed units are skipped and not preselected.
-                ittemplest = Me.grdviewUnit.LocateByValue("UnitId", ExpenseTypeUnit(i).UnitIdnew)
-                If ittemplest <> Int32.MinValue Then
-                    Me.grdviewUnit.SelectRow(ittemplest)
+                rowHandle = Me.grdviewUnit.LocateByValue("UnitId", ExpenseTypeUnit(i).UnitIdnew)
+                If rowHandle <> Int32.MinValue Then
+                    Me.grdviewUnit.SelectRow(rowHandle)
                 End If
             Next
 
