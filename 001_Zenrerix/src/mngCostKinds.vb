@@ -11,20 +11,20 @@ Imports Microsoft.Win32
 ''' </summary>
 Public Class mngCostKinds
     Dim grdKindDataTable As DataTable = New DataTable
-    Dim FistimHasChanged As Boolean = False
+    Dim KindsHaveChanged As Boolean = False
     Private hasLayoutReloaded As Boolean = True
     ''' <summary>
     ''' Yes saves before closing, No closes without saving, Cancel keeps the form open. The window
     ''' size is written after the prompt whatever the answer.
     ''' </summary>
-    Private Sub FistimBaaz(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
-        If FistimHasChanged Then
+    Private Sub mngCostKinds_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
+        If KindsHaveChanged Then
             Select Case XtraMessageBox.Show(My.Resources.DoyYouWantSomeConfirm, "ذخیره تغییرات", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button3)
 
                 Case DialogResult.Yes
 
                     Try
-                        SavefistimChanges()
+                        SaveCostKindsChanges()
                     Catch ex As Exception
                         e.Cancel = True
                         XtraMessageBox.Show(String.Format(My.Resources.frmMessage, My.Resources.BdDsMsgTitle, ex.Message), My.Resources.Err, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
@@ -50,7 +50,7 @@ Public Class mngCostKinds
         End Using
 
     End Sub
-    Private Sub ShowFistima()
+    Private Sub LoadCostKinds()
         Try
 
             ' Each reload replaces the table, so every row starts Unchanged again; without this,
@@ -85,7 +85,7 @@ Public Class mngCostKinds
     ''' Only Added and Modified rows are written. Deleted and Unchanged rows are ignored, since
     ''' deletion goes through btnDelete directly. IsSystematic is always written as False.
     ''' </summary>
-    Private Sub SavefistimChanges()
+    Private Sub SaveCostKindsChanges()
         Try
             For ithRow As Integer = 0 To grdKindDataTable.Rows.Count - 1
                 Select Case grdKindDataTable.Rows(ithRow).RowState
@@ -131,7 +131,7 @@ Public Class mngCostKinds
             Next
             ' The flag is cleared only when every row succeeds. If a row fails partway, the rows
             ' before it are already written and the flag stays set.
-            FistimHasChanged = False
+            KindsHaveChanged = False
         Catch ex As Exception
             Throw New Exception(ex.Message)
         End Try
@@ -146,7 +146,7 @@ Public Class mngCostKinds
 
                 Me.GridViewCostKind.OptionsView.ShowAutoFilterRow = False
             End If
-            ShowFistima()
+            LoadCostKinds()
             hasLayoutReloaded = False
         Catch ex As Exception
             Dim dr As DialogResult = XtraMessageBox.Show(String.Format(My.Resources.frmMessage, My.Resources.BdDsMsgTitle, ex.Message), _
@@ -161,8 +161,8 @@ Public Class mngCostKinds
     ''' RowUpdated fires once a row's edits are committed to the table, which is what makes the
     ''' close prompt appear.
     ''' </summary>
-    Private Sub frmFistimha_Validated(sender As Object, e As RowObjectEventArgs) Handles GridViewCostKind.RowUpdated
-        FistimHasChanged = True
+    Private Sub GridViewCostKind_RowUpdated(sender As Object, e As RowObjectEventArgs) Handles GridViewCostKind.RowUpdated
+        KindsHaveChanged = True
     End Sub
 
     Private Sub btnClose_Click(ByVal pSender As Object, ByVal pE As EventArgs) Handles btnClose.Click
@@ -171,11 +171,11 @@ Public Class mngCostKinds
     Private Sub btnSaveChanges_Click(sender As Object, e As EventArgs) Handles btnSaveChanges.Click
         Try
             ' The reload comes after the save, so the new rows come back with their database Ids.
-            SavefistimChanges()
+            SaveCostKindsChanges()
             ' LabelControl1 keeps whatever text was set last. After a merge it shows the merge
             ' message here too.
             FlyoutPanel1.ShowPopup()
-            ShowFistima()
+            LoadCostKinds()
 
         Catch ex As Exception
             XtraMessageBox.Show(String.Format(My.Resources.frmMessage, My.Resources.BdDsMsgTitle, ex.Message), _
@@ -202,10 +202,10 @@ Public Class mngCostKinds
             If key_Id > 0 Then
                 ' Kinds referenced by a cost are refused before any delete is attempted.
                 If Core.Access.CostKinds.IsUsedInCost(key_Id, Globals.DbConnection.ConnectionString) = True Then XtraMessageBox.Show(My.Resources.CannotBeDeleted, "", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1) : Exit Sub
-                If FistimHasChanged Then SavefistimChanges()
+                If KindsHaveChanged Then SaveCostKindsChanges()
                 Core.Access.CostKinds.Delete(key_Id, Zenrerix.Program.CurrentSessionInfo, Globals.DbConnection.ConnectionString)
                 XtraMessageBox.Show(My.Resources.deletedSuccessfully, "", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
-                ShowFistima()
+                LoadCostKinds()
             End If
         Catch ex As Exception
 
@@ -305,12 +305,12 @@ Public Class mngCostKinds
 
                 Next
 
-                If FistimHasChanged Then SavefistimChanges()
+                If KindsHaveChanged Then SaveCostKindsChanges()
                 Core.Access.CostKinds.Merge(ids, Program.CurrentSessionInfo, Globals.DbConnection.ConnectionString)
                 Me.LabelControl1.Text = My.Resources.SuccesFullyDone
                 FlyoutPanel1.ShowPopup()
 
-                ShowFistima()
+                LoadCostKinds()
             End If
 
         Catch ex As Exception
