@@ -9,7 +9,7 @@ Imports Zenrerix.Core.Access
 Public Class mngSMSTemplates
 
 
-    Private btemp As New DataTable 'طبقه بندی های پیام اشتراکی در این دیتابیس ذخیره می شود.
+    Private messageTypesTable As New DataTable 'طبقه بندی های پیام اشتراکی در این دیتابیس ذخیره می شود.
     Private Mellat As New DataTable 'الگوهای مختلف پیام ها در این داده ها ذخیره می شود.
 
     Public Sub New()
@@ -32,14 +32,14 @@ Public Class mngSMSTemplates
     ''' </summary>
     Private Sub LoadMessageTypes()
         Try
-            btemp = MessageTypes.List(Config.LoadConnectinString.ConnectionString)
-            grdMessageTypes.DataSource = btemp
+            messageTypesTable = MessageTypes.List(Config.LoadConnectinString.ConnectionString)
+            grdMessageTypes.DataSource = messageTypesTable
 
             ' Both lists are cleared first so that reloading after a save does not duplicate
             ' entries.
             cmbMessageType.Properties.Items.Clear()
             RepositoryItemImageComboBoxMessageType.Items.Clear()
-            For Each row As DataRow In btemp.Rows
+            For Each row As DataRow In messageTypesTable.Rows
                 Dim x1 As New ImageComboBoxItem
                 x1.Description = row.Item("title")
                 ' The value is the category Id, which lets the templates grid show a title for
@@ -111,17 +111,17 @@ Public Class mngSMSTemplates
             Dim i As Integer
             ' Deleted rows stay in Rows until changes are accepted, so this loop still visits
             ' them.
-            For i = 0 To btemp.Rows.Count - 1
-                Select Case btemp.Rows(i).RowState
+            For i = 0 To messageTypesTable.Rows.Count - 1
+                Select Case messageTypesTable.Rows(i).RowState
                     Case DataRowState.Added
                         'استفاده از تابع insert کلاس MessageTypes
-                        Dim iRs As Int32 = MessageTypes.Insert(btemp.Rows(i)("title"), ConfigClass.SysName, Config.LoadConnectinString.ConnectionString)
+                        MessageTypes.Insert(messageTypesTable.Rows(i)("title"), ConfigClass.SysName, Config.LoadConnectinString.ConnectionString)
                     Case DataRowState.Deleted
                         'استفاده از تابع delete کلاس MessageTypes
-                        MessageTypes.Delete(btemp.Rows(i)("Id", DataRowVersion.Original), ConfigClass.SysName, Config.LoadConnectinString.ConnectionString)
+                        MessageTypes.Delete(messageTypesTable.Rows(i)("Id", DataRowVersion.Original), ConfigClass.SysName, Config.LoadConnectinString.ConnectionString)
                     Case DataRowState.Modified
                         'استفاده از تابع update کلاس MessageTypes
-                        MessageTypes.Update(btemp.Rows(i)("Id"), btemp.Rows(i)("title"), ConfigClass.SysName, Config.LoadConnectinString.ConnectionString)
+                        MessageTypes.Update(messageTypesTable.Rows(i)("Id"), messageTypesTable.Rows(i)("title"), ConfigClass.SysName, Config.LoadConnectinString.ConnectionString)
                         Continue For
                 End Select
             Next i
@@ -157,7 +157,7 @@ Public Class mngSMSTemplates
         Try
             ' Title, category and text must all be non-blank.
             If DxValidationProvider1.Validate Then
-                Dim iRs As Integer = MessageTemplates.Insert(txtTemplateTitle.Text, cmbMessageType.EditValue, memoSMSTemplate.Text, ConfigClass.SysName, Config.LoadConnectinString.ConnectionString)
+                MessageTemplates.Insert(txtTemplateTitle.Text, cmbMessageType.EditValue, memoSMSTemplate.Text, ConfigClass.SysName, Config.LoadConnectinString.ConnectionString)
                 ' The category is left selected so several templates can be added to it in a row.
                 memoSMSTemplate.Text = ""
                 txtTemplateTitle.Text = ""
