@@ -20,7 +20,6 @@ Public Class ContractorSelector
             Return m_EditValue
         End Get
         Set(ByVal Value As Integer)
-            Dim ov = m_EditValue
             m_EditValue = Value
             If SearchLookUpEditContractor.EditValue <> m_EditValue Then
                 SearchLookUpEditContractor.EditValue = m_EditValue
@@ -33,7 +32,6 @@ Public Class ContractorSelector
             Return m_CanClear
         End Get
         Set(ByVal Value As Boolean)
-            Dim ov = m_CanClear
             m_CanClear = Value
             If Not IsNothing(m_CanClear) Then
                 SearchLookUpEditContractor.Properties.ShowClearButton = m_CanClear
@@ -46,7 +44,6 @@ Public Class ContractorSelector
             Return m_CanAdd
         End Get
         Set(ByVal Value As Boolean)
-            Dim ov = m_CanAdd
             m_CanAdd = Value
             If Not IsNothing(m_CanAdd) Then
                 If m_CanAdd = False Then
@@ -68,7 +65,6 @@ Public Class ContractorSelector
             Return m_ReadOnly
         End Get
         Set(ByVal Value As Boolean)
-            Dim ov = m_ReadOnly
             m_ReadOnly = Value
             If Not IsNothing(m_ReadOnly) Then
                 SearchLookUpEditContractor.ReadOnly = m_ReadOnly
