@@ -128,16 +128,16 @@ Public Class CostKindSelector
 
     Private Sub SearchLookUpEditCostKind_CustomDisplayText(ByVal sender As Object, ByVal e As CustomDisplayTextEventArgs) Handles SearchLookUpEditCostKind.CustomDisplayText
         If Not DesignMode Then
-            Dim lk As DevExpress.XtraEditors.SearchLookUpEdit = TryCast(sender, DevExpress.XtraEditors.SearchLookUpEdit)
-            If lk.EditValue > 0 Then
+            Dim selector As DevExpress.XtraEditors.SearchLookUpEdit = TryCast(sender, DevExpress.XtraEditors.SearchLookUpEdit)
+            If selector.EditValue > 0 Then
                 Dim dataRow As DataRow
                 ' The handle may not be a data row, such as a group row or a row hidden by the
                 ' search filter. In that case the row is read from the data source instead.
-                Dim rowHandle As Integer = lk.Properties.View.GetRowHandle(lk.Properties.GetIndexByKeyValue(lk.EditValue))
-                If lk.Properties.View.IsDataRow(rowHandle) Then
-                    dataRow = lk.Properties.View.GetDataRow(rowHandle)
+                Dim rowHandle As Integer = selector.Properties.View.GetRowHandle(selector.Properties.GetIndexByKeyValue(selector.EditValue))
+                If selector.Properties.View.IsDataRow(rowHandle) Then
+                    dataRow = selector.Properties.View.GetDataRow(rowHandle)
                 Else
-                    Dim row As DataRowView = DirectCast(lk.Properties.GetRowByKeyValue(lk.EditValue), DataRowView)
+                    Dim row As DataRowView = DirectCast(selector.Properties.GetRowByKeyValue(selector.EditValue), DataRowView)
                     If row Is Nothing Then
                         Exit Sub
                     End If
