@@ -249,26 +249,26 @@ Public Class PersonSelector
     Private Sub SearchLookUpEdit_CustomDisplayText(sender As Object, e As CustomDisplayTextEventArgs) Handles SearchLookUpEditPerson.CustomDisplayText
         Try
             If Me.DesignMode Then Exit Sub
-            Dim se As SearchLookUpEdit = TryCast(sender, SearchLookUpEdit)
-            If Not IsNothing(se.EditValue) Then
+            Dim selector As SearchLookUpEdit = TryCast(sender, SearchLookUpEdit)
+            If Not IsNothing(selector.EditValue) Then
                 ' The share-holder entry is the ID of the current section row, not a row of the
                 ' person table.
-                If se.EditValue = Convert.ToInt32(Variables.appSectionRow(SectionData.ID, "")) Then
+                If selector.EditValue = Convert.ToInt32(Variables.appSectionRow(SectionData.ID, "")) Then
                     e.DisplayText = "حامل سهام"
                 Else
-                    If se.EditValue > 0 Then
+                    If selector.EditValue > 0 Then
                         ' GetIndexByKeyValue returns -1 when the ID is not in the loaded rows. The
                         ' text is then left unchanged.
-                        Dim rowIndex As Integer = se.Properties.GetIndexByKeyValue(se.EditValue)
+                        Dim rowIndex As Integer = selector.Properties.GetIndexByKeyValue(selector.EditValue)
                         If rowIndex > -1 Then
                             Dim i As DataRow
                             ' Falls back to GetRowByKeyValue when the index is not a data row of
                             ' the view.
-                            Dim rowHandle As Integer = se.Properties.View.GetRowHandle(rowIndex)
-                            If se.Properties.View.IsDataRow(rowHandle) Then
-                                i = se.Properties.View.GetDataRow(rowHandle)
+                            Dim rowHandle As Integer = selector.Properties.View.GetRowHandle(rowIndex)
+                            If selector.Properties.View.IsDataRow(rowHandle) Then
+                                i = selector.Properties.View.GetDataRow(rowHandle)
                             Else
-                                Dim dv As DataRowView = se.Properties.GetRowByKeyValue(se.EditValue)
+                                Dim dv As DataRowView = selector.Properties.GetRowByKeyValue(selector.EditValue)
                                 i = dv.Row
                             End If
                             Dim TempTelNo As String = ""
@@ -313,13 +313,13 @@ Public Class PersonSelector
         ' Kind 4 is the add button. The share-holder button has Glyph kind, so the branch below
         ' tells it apart by caption.
         If e.Button.Kind = CType(4, ButtonPredefines) Then
-            Using ml As New mngPeopleAdd()
-                If ml.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            Using frm As New mngPeopleAdd()
+                If frm.ShowDialog() = Windows.Forms.DialogResult.OK Then
                     'We got new person
                     LoadData(Zenrerix.PersonListScheme.DefaultScheme, True, _UnitID)
                     ' Reloading with ReloadData True first drops the shared cache, so the new ID can
                     ' be found in the list. The form then rebuilds its own list.
-                    Me.SearchLookUpEditPerson.EditValue = ml.PersonID
+                    Me.SearchLookUpEditPerson.EditValue = frm.PersonID
                     RaiseEvent PersonAdded()
                 End If
             End Using
