@@ -54,10 +54,10 @@ Public Class mngUnit
             ' Clears the target group shown for the previously focused unit.
             cmbNewGroups.ResetText()
             For i As Integer = 0 To groupList.Count - 1
-                Dim newi As New DevExpress.XtraEditors.Controls.ImageComboBoxItem
-                newi.Description = groupList(i).Name
-                newi.Value = groupList(i).Id
-                Dim index As Integer = Me.cmbNewGroups.Properties.Items.Add(newi)
+                Dim groupItem As New DevExpress.XtraEditors.Controls.ImageComboBoxItem
+                groupItem.Description = groupList(i).Name
+                groupItem.Value = groupList(i).Id
+                Me.cmbNewGroups.Properties.Items.Add(groupItem)
             Next
 
         Else
@@ -80,17 +80,17 @@ Public Class mngUnit
                 ' Line breaks become spaces so each entry stays on one list line.
                 ListBoxControlUnitInfo.Items.Add(i.OwnerOfUnit & owner(0).Name.Replace(vbCrLf, " "))
             Else
-                Dim index As Integer = ListBoxControlUnitInfo.Items.Add(i.OwnerOfUnit_NotDefined)
+                ListBoxControlUnitInfo.Items.Add(i.OwnerOfUnit_NotDefined)
             End If
-            Dim TOR As List(Of Person) = Persons.GetPersonsOfUnit(id, ActiveStatus.Active, OwnerStatus.Tenant, ActiveDatabase.ConnectionString)
-            If TOR.Count = 1 Then
-                Dim index As Integer = ListBoxControlUnitInfo.Items.Add(i.TORofUnit & TOR(0).Name.Replace(vbCrLf, " "))
+            Dim tenants As List(Of Person) = Persons.GetPersonsOfUnit(id, ActiveStatus.Active, OwnerStatus.Tenant, ActiveDatabase.ConnectionString)
+            If tenants.Count = 1 Then
+                ListBoxControlUnitInfo.Items.Add(i.TORofUnit & tenants(0).Name.Replace(vbCrLf, " "))
             Else
                 ListBoxControlUnitInfo.Items.Add(i.TORofUnit_NotDefined)
             End If
             Dim assets As EntityCollection(Of UnitAssetEntity) = UnitAssets.GetUnitAssets(id, -1, ActiveDatabase.ConnectionString)
             If assets.Count > 0 Then
-                Dim index As Integer = ListBoxControlUnitInfo.Items.Add("دارایی ها: " & assets.Count)
+                ListBoxControlUnitInfo.Items.Add("دارایی ها: " & assets.Count)
             Else
                 ListBoxControlUnitInfo.Items.Add("دارایی ها: ندارد")
             End If
