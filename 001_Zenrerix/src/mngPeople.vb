@@ -235,7 +235,7 @@ Public Class mngPeople
                 If grdviewPeople.GetFocusedRowCellDisplayText(colID).Length > 0 Then
                     ' The person with ID 1 can never be deleted.
                     If CDbl(grdviewPeople.GetFocusedRowCellDisplayText(colID)) = 1 Then
-                        Dim d21 As DialogResult = XtraMessageBox.Show("شما مجاز به حذف خط پایه نمی باشید", msgI, MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
+                        XtraMessageBox.Show("شما مجاز به حذف خط پایه نمی باشید", msgI, MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
                         Exit Try
                     End If
                     ' No and Cancel both leave the record untouched.
@@ -255,7 +255,7 @@ Public Class mngPeople
                      "YOU_CANT_DELETE_PERSON_BECAUSE_USED_IN_TREE_SYSYTEM"
                     XtraMessageBox.Show(ex.Message, msgI, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
                 Case Else
-                    Dim d As DialogResult = XtraMessageBox.Show(String.Format(msgerror, vbNewLine, ex.Message), msgR, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+                    XtraMessageBox.Show(String.Format(msgerror, vbNewLine, ex.Message), msgR, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
             End Select
         End Try
     End Sub
@@ -281,9 +281,9 @@ Public Class mngPeople
                 If fChangeInitialCr.ShowDialog = Windows.Forms.DialogResult.Yes Then
                     ' A row handle is a position, not an ID: with the ID sort it lands on the same
                     ' place, which is another person if rows were added or removed before it.
-                    Dim rowhaneManFocus As Integer = grdviewPeople.FocusedRowHandle
+                    Dim focusedRowHandle As Integer = grdviewPeople.FocusedRowHandle
                     RefreshDataSource()
-                    grdviewPeople.FocusedRowHandle = rowhaneManFocus
+                    grdviewPeople.FocusedRowHandle = focusedRowHandle
                 End If
             End If
         Catch ex As Exception
