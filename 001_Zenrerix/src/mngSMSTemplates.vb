@@ -40,13 +40,13 @@ Public Class mngSMSTemplates
             cmbMessageType.Properties.Items.Clear()
             RepositoryItemImageComboBoxMessageType.Items.Clear()
             For Each row As DataRow In messageTypesTable.Rows
-                Dim x1 As New ImageComboBoxItem
-                x1.Description = row.Item("title")
+                Dim typeItem As New ImageComboBoxItem
+                typeItem.Description = row.Item("title")
                 ' The value is the category Id, which lets the templates grid show a title for
                 ' each MessageTypeId.
-                x1.Value = row.Item("Id")
-                Dim cmbMT As Integer = cmbMessageType.Properties.Items.Add(x1)
-                Dim cmbGMT As Integer = RepositoryItemImageComboBoxMessageType.Items.Add(x1)
+                typeItem.Value = row.Item("Id")
+                cmbMessageType.Properties.Items.Add(typeItem)
+                RepositoryItemImageComboBoxMessageType.Items.Add(typeItem)
 
             Next
         Catch ex As Exception
