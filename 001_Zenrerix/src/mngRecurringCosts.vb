@@ -219,8 +219,8 @@ Public Class mngRecurringCosts
     Private Sub RepositoryItemSearchLookUpEditExp_Popup(sender As Object, e As EventArgs) Handles RepositoryItemSearchLookUpEditExp.Popup
         ' The fixed indices follow the popup's internal control tree to reach its find box. If
         ' that tree differs, a cast yields Nothing or an index throws.
-        Dim temp3 As DevExpress.XtraLayout.LayoutControl = TryCast(TryCast(sender, DevExpress.Utils.Win.IPopupControl).PopupWindow.Controls(2).Controls(0), DevExpress.XtraLayout.LayoutControl)
-        CType(CType(CType(CType(temp3.Items(2), DevExpress.XtraLayout.LayoutControlGroup).Items(0), DevExpress.XtraLayout.LayoutControlItem).Control, DevExpress.XtraEditors.TextEdit), Control).RightToLeft = Windows.Forms.RightToLeft.Yes
+        Dim popupLayout As DevExpress.XtraLayout.LayoutControl = TryCast(TryCast(sender, DevExpress.Utils.Win.IPopupControl).PopupWindow.Controls(2).Controls(0), DevExpress.XtraLayout.LayoutControl)
+        CType(CType(CType(popupLayout.Items(2), DevExpress.XtraLayout.LayoutControlGroup).Items(0), DevExpress.XtraLayout.LayoutControlItem).Control, DevExpress.XtraEditors.TextEdit).RightToLeft = Windows.Forms.RightToLeft.Yes
     End Sub
 
     Private Sub RepositoryItemSearchLookUpEditExp_QueryPopUp(sender As Object, e As CancelEventArgs) Handles RepositoryItemSearchLookUpEditExp.QueryPopUp
