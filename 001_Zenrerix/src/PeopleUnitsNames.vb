@@ -53,8 +53,8 @@ End Class
 
 Partial Class mngPeople
     Private Const msgerror As String = "خطا:{0}{1}"
-    Private Const msgI As String = Language.MessageBoxes.InfoTitle
-    Private ReadOnly msgR As String = My.Resources.cError
+    Private Const msgInfoTitle As String = Language.MessageBoxes.InfoTitle
+    Private ReadOnly msgErrorTitle As String = My.Resources.cError
 End Class
 
 Partial Class mngPersonAssets

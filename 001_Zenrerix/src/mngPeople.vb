@@ -18,7 +18,7 @@ Public Class mngPeople
         Try
             SaveChangesOfPeople()
         Catch ex As Exception
-            XtraMessageBox.Show(String.Format(msgerror, vbNewLine, ex.Message), msgR, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            XtraMessageBox.Show(String.Format(msgerror, vbNewLine, ex.Message), msgErrorTitle, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
             e.Cancel = True
         End Try
     End Sub
@@ -202,7 +202,7 @@ Public Class mngPeople
             MustSave = False
             Return True
         Catch ex As Exception
-            XtraMessageBox.Show(String.Format(msgerror, vbNewLine, ex.Message), msgR, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            XtraMessageBox.Show(String.Format(msgerror, vbNewLine, ex.Message), msgErrorTitle, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
             Return False
         End Try
     End Function
@@ -217,7 +217,7 @@ Public Class mngPeople
             RefreshDataSource()
             MustSave = False
         Catch ex As Exception
-            XtraMessageBox.Show(String.Format(msgerror, vbNewLine, ex.Message), msgR, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            XtraMessageBox.Show(String.Format(msgerror, vbNewLine, ex.Message), msgErrorTitle, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
     End Sub
 
@@ -235,7 +235,7 @@ Public Class mngPeople
                 If grdviewPeople.GetFocusedRowCellDisplayText(colID).Length > 0 Then
                     ' The person with ID 1 can never be deleted.
                     If CDbl(grdviewPeople.GetFocusedRowCellDisplayText(colID)) = 1 Then
-                        XtraMessageBox.Show("شما مجاز به حذف خط پایه نمی باشید", msgI, MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
+                        XtraMessageBox.Show("شما مجاز به حذف خط پایه نمی باشید", msgInfoTitle, MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
                         Exit Try
                     End If
                     ' No and Cancel both leave the record untouched.
@@ -253,9 +253,9 @@ Public Class mngPeople
                      "THIS_ORDER_USED_IN_FACTOR",
                      "YOU_CANT_DELETE_PERSON_BECAUSE_USED_IN_TREE_AND_SALE_AND_PURCHASE_SYSTEM",
                      "YOU_CANT_DELETE_PERSON_BECAUSE_USED_IN_TREE_SYSYTEM"
-                    XtraMessageBox.Show(ex.Message, msgI, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+                    XtraMessageBox.Show(ex.Message, msgInfoTitle, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
                 Case Else
-                    XtraMessageBox.Show(String.Format(msgerror, vbNewLine, ex.Message), msgR, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+                    XtraMessageBox.Show(String.Format(msgerror, vbNewLine, ex.Message), msgErrorTitle, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
             End Select
         End Try
     End Sub
@@ -287,7 +287,7 @@ Public Class mngPeople
                 End If
             End If
         Catch ex As Exception
-            XtraMessageBox.Show(String.Format(msgerror, vbNewLine, ex.Message), msgR, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            XtraMessageBox.Show(String.Format(msgerror, vbNewLine, ex.Message), msgErrorTitle, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
     End Sub
 End Class
