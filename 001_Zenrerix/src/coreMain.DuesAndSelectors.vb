@@ -32,7 +32,7 @@ Partial Public Class coreMain
                 frm.Height = str.Substring(str.IndexOf(";") + 1)
             End If
 
-            Dim dr As DialogResult = frm.ShowDialog
+            frm.ShowDialog()
         End Using
     End Sub
 
@@ -47,13 +47,13 @@ Partial Public Class coreMain
                 frm.Width = str.Substring(0, str.IndexOf(";"))
                 frm.Height = str.Substring(str.IndexOf(";") + 1)
             End If
-            Dim dr As DialogResult = frm.ShowDialog()
+            frm.ShowDialog()
         End Using
     End Sub
 
     Private Sub btnEncouragementProfiles_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnEncouragementProfiles.ItemClick
         Dim frm As New mngEncouragementProfiles
-        Dim dr As DialogResult = frm.ShowDialog()
+        frm.ShowDialog()
         frm.Dispose()
     End Sub
 
@@ -68,7 +68,7 @@ Partial Public Class coreMain
             frm.Width = str.Substring(0, str.IndexOf(";"))
             frm.Height = str.Substring(str.IndexOf(";") + 1)
         End If
-        Dim dr As DialogResult = frm.ShowDialog()
+        frm.ShowDialog()
         frm.Dispose()
     End Sub
 
@@ -304,7 +304,7 @@ Partial Public Class coreMain
             End If
             frm.preSelectedPerson = PersonSelector1.EditValue
 
-            Dim dr As DialogResult = frm.ShowDialog()
+            frm.ShowDialog()
             frm.Dispose()
             ' Dues are reloaded and the person panel is refilled whatever the dialog returns, so
             ' balances shown match any changes made in it.
@@ -327,7 +327,7 @@ Partial Public Class coreMain
             End If
             frm.preSelectedUnit = UnitSelector1.EditValue
 
-            Dim dr As DialogResult = frm.ShowDialog()
+            frm.ShowDialog()
             frm.Dispose()
             AddDues(True)
             ' The unit panel is refilled after the dialog so amounts and names reflect any change.
@@ -356,7 +356,7 @@ Partial Public Class coreMain
                 frm.WindowState = FormWindowState.Maximized
             End If
 
-            Dim dr As DialogResult = frm.ShowDialog
+            frm.ShowDialog()
         End Using
     End Sub
 
@@ -365,7 +365,7 @@ Partial Public Class coreMain
             Dim personId As Integer = PersonSelector1.EditValue
             Dim frm As New optPaymentReturn
             frm.PreselectedPersonId = personId
-            Dim dr As DialogResult = frm.ShowDialog()
+            frm.ShowDialog()
             frm.Dispose()
             ' After a payment return the dues list and the person's balance and credit are
             ' reloaded.
@@ -392,7 +392,7 @@ Partial Public Class coreMain
             ' When no size is saved, the loan form opens maximized.
             frm.WindowState = FormWindowState.Maximized
         End If
-        Dim dr As DialogResult = frm.ShowDialog()
+        frm.ShowDialog()
         frm.Dispose()
         ' The dues list is refiltered after the loan form closes so it shows any change made
         ' there.
@@ -412,7 +412,7 @@ Partial Public Class coreMain
         Else
             frm.WindowState = FormWindowState.Maximized
         End If
-        Dim dr As DialogResult = frm.ShowDialog()
+        frm.ShowDialog()
         frm.Dispose()
         FilterDues()
     End Sub
@@ -446,14 +446,14 @@ Partial Public Class coreMain
                 frm.Height = str.Substring(str.IndexOf(";") + 1)
             End If
 
-            Dim dr As DialogResult = frm.ShowDialog
+            frm.ShowDialog()
         End Using
     End Sub
 
     Private Sub btnUltraViewer_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnUltraViewer.ItemClick
         Try
             ' Opening a URL through the shell uses the default browser.
-            Dim p As Process = System.Diagnostics.Process.Start("http://www.ultraviewer.net")
+            System.Diagnostics.Process.Start("http://www.ultraviewer.net")
         Catch ex As Exception
             ' If the shell cannot open the URL directly, explorer.exe is given the URL instead.
             System.Diagnostics.Process.Start(System.Environment.GetEnvironmentVariable("Windir") & "\explorer.exe", "http://www.ultraviewer.net")
@@ -481,7 +481,7 @@ Partial Public Class coreMain
             End If
             frm.preSelectedDuesTypes = duesTypes
             frm.preSelectedPaidStatus = PayStatus.NotPaid
-            Dim dr As DialogResult = frm.ShowDialog
+            frm.ShowDialog()
             frm.Dispose()
         Catch ex As Exception
             XtraMessageBox.Show(String.Format(msg_err_Unexpected, msg_err, ex.Message), msg_err, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)

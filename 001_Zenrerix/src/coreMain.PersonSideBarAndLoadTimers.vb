@@ -40,7 +40,7 @@ Partial Public Class coreMain
                 obj.Width = opt.Substring(0, opt.IndexOf(";"))
                 obj.Height = opt.Substring(opt.IndexOf(";") + 1)
             End If
-            Dim r As DialogResult = obj.ShowDialog()
+            obj.ShowDialog()
         End Using
         ' ShowCharts(True) runs after the dialog has closed and been disposed, so it sees whatever the
         ' dialog saved.
@@ -304,18 +304,18 @@ Partial Public Class coreMain
                             ' Only Yes opens the charge form; No and Cancel both leave the month
                             ' as it is.
                             If DevExpress.XtraEditors.XtraMessageBox.Show("ماه جاری درج نشده است، آیا می خواهید صحت صدور در صورتحساب های ماه جاری را بررسی فرمائید؟", "صدور صورتحساب", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1) = Windows.Forms.DialogResult.Yes Then
-                                Dim jj As New optMohasebeSharjMahane
+                                Dim frm As New optMohasebeSharjMahane
                                 Dim opt1 As String
                                 Using key As RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(DBSettings.RegistryPath & frmFilters.CodePlace)
                                     opt1 = key.GetValue(frmFilters.CodeAkharinSharjMahane)
                                 End Using
                                 If opt1 <> frmFilters.DefaultOpenForm And opt1 <> "" Then
-                                    jj.WindowState = FormWindowState.Normal
-                                    jj.Width = opt1.Substring(0, opt1.IndexOf(";"))
-                                    jj.Height = opt1.Substring(opt1.IndexOf(";") + 1)
+                                    frm.WindowState = FormWindowState.Normal
+                                    frm.Width = opt1.Substring(0, opt1.IndexOf(";"))
+                                    frm.Height = opt1.Substring(opt1.IndexOf(";") + 1)
                                 End If
-                                jj.ShowDialog()
-                                jj.Dispose()
+                                frm.ShowDialog()
+                                frm.Dispose()
                                 ' ShowCharts(True) runs only when the charge form was actually opened.
                                 ShowCharts(True)
                             End If
@@ -324,7 +324,7 @@ Partial Public Class coreMain
                 End If
             End If
         Catch EX As Exception
-            Dim opt As DialogResult = DevExpress.XtraEditors.XtraMessageBox.Show(String.Format("", "", EX.Message), "", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            DevExpress.XtraEditors.XtraMessageBox.Show(String.Format("", "", EX.Message), "", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
     End Sub
 
@@ -336,22 +336,22 @@ Partial Public Class coreMain
         Try
             ' If the shell cannot open the address directly, it is handed to explorer.exe under
             ' SystemRoot. A second failure is shown in a message box.
-            Dim jj As System.Diagnostics.Process = System.Diagnostics.Process.Start("http://www.vendor.example/versions.asp?s=00000&lk=LICENSE_KEY_PLACEHOLDER")
+            System.Diagnostics.Process.Start("http://www.vendor.example/versions.asp?s=00000&lk=LICENSE_KEY_PLACEHOLDER")
         Catch ee As Exception
             Try
                 System.Diagnostics.Process.Start(System.Environment.GetEnvironmentVariable("SystemRoot") & "\explorer.exe", "http://www.vendor.example/versions.asp?s=00000&lk=LICENSE_KEY_PLACEHOLDER")
             Catch ew As Exception
-                Dim se As DialogResult = MessageBox.Show(ew.Message & "" & System.Environment.GetEnvironmentVariable("SystemRoot") & "")
+                MessageBox.Show(ew.Message & "" & System.Environment.GetEnvironmentVariable("SystemRoot") & "")
             End Try
         End Try
     End Sub
 
     Private Sub btnTelegram_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnTelegram.ItemClick
         Try
-            Dim jj As System.Diagnostics.Process = System.Diagnostics.Process.Start("http://www.vendor.example/telegram")
+            System.Diagnostics.Process.Start("http://www.vendor.example/telegram")
         Catch ee As Exception
             ' Same fallback through explorer.exe as the versions button.
-            Dim jj2 As System.Diagnostics.Process = System.Diagnostics.Process.Start(System.Environment.GetEnvironmentVariable("SystemRoot") & "\explorer.exe", "http://www.vendor.example/telegram")
+            System.Diagnostics.Process.Start(System.Environment.GetEnvironmentVariable("SystemRoot") & "\explorer.exe", "http://www.vendor.example/telegram")
         End Try
     End Sub
 
@@ -369,12 +369,12 @@ Partial Public Class coreMain
             ' The sidebar actions run only when the selector value is positive.
             If PersonSelector1.EditValue > 0 Then
                 Dim id As Integer = PersonSelector1.EditValue
-                Dim jj As New optDaryafteVajh
-                jj.preselectedPersonID = id
+                Dim frm As New optDaryafteVajh
+                frm.preselectedPersonID = id
                 ' ShowCharts(True) and PersonSelector1_EditValueChanged() run only after the receipt dialog closes. Any exception from
                 ' the dialog or from those calls is discarded without a message.
-                jj.ShowDialog()
-                jj.Dispose()
+                frm.ShowDialog()
+                frm.Dispose()
                 ShowCharts(True)
                 PersonSelector1_EditValueChanged()
             End If
@@ -397,7 +397,7 @@ Partial Public Class coreMain
                     obj.Height = opt.Substring(opt.IndexOf(";") + 1)
                 End If
                 obj.preselectedPersonID = PersonSelector1.EditValue
-                Dim r As DialogResult = obj.ShowDialog
+                obj.ShowDialog()
             End Using
         End If
     End Sub
@@ -419,7 +419,7 @@ Partial Public Class coreMain
                     obj.Width = opt.Substring(0, opt.IndexOf(";"))
                     obj.Height = opt.Substring(opt.IndexOf(";") + 1)
                 End If
-                Dim r As DialogResult = obj.ShowDialog
+                obj.ShowDialog()
             End Using
             ' The refresh runs after the report has been disposed.
             ShowCharts(True)
@@ -461,7 +461,7 @@ Partial Public Class coreMain
                     obj.Width = opt.Substring(0, opt.IndexOf(";"))
                     obj.Height = opt.Substring(opt.IndexOf(";") + 1)
                 End If
-                Dim r As DialogResult = obj.ShowDialog
+                obj.ShowDialog()
             End Using
         End If
     End Sub
@@ -471,7 +471,7 @@ Partial Public Class coreMain
             System.Diagnostics.Process.Start("http://anydesk.com/download?dv=win&lang=fa")
         Catch ee As Exception
             ' Same explorer.exe fallback as the other link buttons.
-            Dim jj2 As System.Diagnostics.Process = System.Diagnostics.Process.Start(System.Environment.GetEnvironmentVariable("SystemRoot") & "\explorer.exe", "http://anydesk.com/download?dv=win&lang=fa")
+            System.Diagnostics.Process.Start(System.Environment.GetEnvironmentVariable("SystemRoot") & "\explorer.exe", "http://anydesk.com/download?dv=win&lang=fa")
         End Try
     End Sub
 

@@ -218,7 +218,7 @@ Partial Public Class coreMain
                 apg.Width = valueString.Substring(0, valueString.IndexOf(str.Seperator))
                 apg.Height = valueString.Substring(valueString.IndexOf(str.Seperator) + 1)
             End If
-            Dim dr = apg.ShowDialog
+            apg.ShowDialog()
         End Using
     End Sub
 
@@ -295,7 +295,7 @@ Partial Public Class coreMain
 
     Private Sub btnFormula_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnFormula.ItemClick
         Using f As New mngFormula
-            Dim dr = f.ShowDialog()
+            f.ShowDialog()
         End Using
     End Sub
     Private Sub btnUnits_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnUnits.ItemClick
@@ -311,7 +311,7 @@ Partial Public Class coreMain
             f.Width = valueString.Substring(0, valueString.IndexOf(str.Seperator))
             f.Height = valueString.Substring(valueString.IndexOf(str.Seperator) + 1)
         End If
-        Dim dr = f.ShowDialog
+        f.ShowDialog()
         f.Dispose()
         ' The unit list is refiltered and reloaded after the dialog closes, so edits made there
         ' appear here.

@@ -20,12 +20,12 @@ Partial Public Class coreMain
         ' Using disposes the dialog once ShowDialog returns. ShowDialog alone does not dispose a
         ' form when it closes.
         Using frm As New mngZaribTabaghat
-            Dim _dr As System.Windows.Forms.DialogResult = frm.ShowDialog()
+            frm.ShowDialog()
         End Using
     End Sub
     Private Sub btnAppSetting_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnAppSetting.ItemClick
         Using frm As New mngSetting
-            Dim _dr As System.Windows.Forms.DialogResult = frm.ShowDialog()
+            frm.ShowDialog()
 
         End Using
     End Sub
@@ -35,12 +35,12 @@ Partial Public Class coreMain
     End Sub
     Private Sub btnAboat_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnAboat.ItemClick
         Using frm As New Zenrerix.hlpAbout
-            Dim _dr As System.Windows.Forms.DialogResult = frm.ShowDialog()
+            frm.ShowDialog()
         End Using
     End Sub
     Private Sub btnQuickHelp_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnQuickHelp.ItemClick
         Using frm As New hlpQuickHelp()
-            Dim _dr As System.Windows.Forms.DialogResult = frm.ShowDialog()
+            frm.ShowDialog()
 
         End Using
     End Sub
@@ -66,7 +66,7 @@ Partial Public Class coreMain
                 frm.Width = CInt(settings.Substring(0, settings.IndexOf("-")))
                 frm.Height = CInt(settings.Substring(settings.IndexOf("-") + 1))
             End If
-            Dim _dr As System.Windows.Forms.DialogResult = frm.ShowDialog()
+            frm.ShowDialog()
 
         End Using
     End Sub
@@ -82,7 +82,7 @@ Partial Public Class coreMain
                 rpt.Width = CInt(settings.Substring(0, settings.IndexOf("-")))
                 rpt.Height = CInt(settings.Substring(settings.IndexOf("-") + 1))
             End If
-            Dim _dr As System.Windows.Forms.DialogResult = rpt.ShowDialog()
+            rpt.ShowDialog()
         End Using
     End Sub
 
@@ -97,7 +97,7 @@ Partial Public Class coreMain
 #Region "Tabs -MDIs"
     Private Sub btnQuick_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnQuick.ItemClick
         Using DaryafteVajh As New optDaryafteVajh
-            Dim _dr As System.Windows.Forms.DialogResult = DaryafteVajh.ShowDialog()
+            DaryafteVajh.ShowDialog()
         End Using
         ' The navigation data is refreshed after the dialog closes, whatever its DialogResult, so
         ' changes made in the dialog show up in the main window.
@@ -110,7 +110,7 @@ Partial Public Class coreMain
     Private Sub btnAccounts_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnAccounts.ItemClick
         Dim _Accounts As List(Of Account)
         Using frm As New mngAccounts()
-            Dim _dr As System.Windows.Forms.DialogResult = frm.ShowDialog()
+            frm.ShowDialog()
         End Using
         ' The list is rebuilt from the database after the accounts dialog closes, so additions,
         ' renames and deletions made there appear in the combo.
@@ -128,8 +128,7 @@ Partial Public Class coreMain
                 _acc.Description = _Accounts(i).Name
                 ' Each item's value is the account Id, and the display text is the account name.
                 _acc.Value = _Accounts(i).Id
-                Dim im1 As ImageComboBoxItem = _acc
-                cmbAccounts.Properties.Items.Add(im1)
+                cmbAccounts.Properties.Items.Add(_acc)
             Next
         End With
     End Sub
@@ -144,7 +143,7 @@ Partial Public Class coreMain
                 frm.Width = CInt(settings.Substring(0, settings.IndexOf("-")))
                 frm.Height = CInt(settings.Substring(settings.IndexOf("-") + 1))
             End If
-            Dim _dr As System.Windows.Forms.DialogResult = frm.ShowDialog()
+            frm.ShowDialog()
         End Using
 
     End Sub
@@ -159,7 +158,7 @@ Partial Public Class coreMain
                 rpt.Width = CInt(settings.Substring(0, settings.IndexOf("-")))
                 rpt.Height = CInt(settings.Substring(settings.IndexOf("-") + 1))
             End If
-            Dim _dr As System.Windows.Forms.DialogResult = rpt.ShowDialog()
+            rpt.ShowDialog()
         End Using
     End Sub
     Private Sub btnRecChecks_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnRecChecks.ItemClick
@@ -173,7 +172,7 @@ Partial Public Class coreMain
             frm.Width = CInt(settings.Substring(0, settings.IndexOf("-")))
             frm.Height = CInt(settings.Substring(settings.IndexOf("-") + 1))
         End If
-        Dim _dr As System.Windows.Forms.DialogResult = frm.ShowDialog()
+        frm.ShowDialog()
         frm.Dispose()
         ' Cheque data is reloaded after the dialog returns, so cheques recorded or changed in it
         ' are shown.
@@ -190,7 +189,7 @@ Partial Public Class coreMain
             frm.Width = CInt(settings.Substring(0, settings.IndexOf("-")))
             frm.Height = CInt(settings.Substring(settings.IndexOf("-") + 1))
         End If
-        Dim _dr As System.Windows.Forms.DialogResult = frm.ShowDialog()
+        frm.ShowDialog()
         frm.Dispose()
         ' Transfers affect the same cheque and account view, so it is reloaded here as well.
         _initializeCheques()
@@ -206,7 +205,7 @@ Partial Public Class coreMain
             frm.Width = CInt(settings.Substring(0, settings.IndexOf("-")))
             frm.Height = CInt(settings.Substring(settings.IndexOf("-") + 1))
         End If
-        Dim _dr As System.Windows.Forms.DialogResult = frm.ShowDialog()
+        frm.ShowDialog()
         frm.Dispose()
     End Sub
     Private Sub btnNotes_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnNotes.ItemClick
@@ -223,7 +222,7 @@ Partial Public Class coreMain
             frm.Width = CInt(settings.Substring(0, settings.IndexOf("-")))
             frm.Height = CInt(settings.Substring(settings.IndexOf("-") + 1))
         End If
-        Dim _dr As System.Windows.Forms.DialogResult = frm.ShowDialog()
+        frm.ShowDialog()
         frm.Dispose()
     End Sub
     Private Sub btnUserManagement_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnUserManagement.ItemClick
@@ -240,7 +239,7 @@ Partial Public Class coreMain
             _am.Width = CInt(settings.Substring(0, settings.IndexOf("-")))
             _am.Height = CInt(settings.Substring(settings.IndexOf("-") + 1))
         End If
-        Dim _dr As System.Windows.Forms.DialogResult = _am.ShowDialog()
+        _am.ShowDialog()
         _am.Dispose()
         ShowCharts(True)
     End Sub
@@ -255,7 +254,7 @@ Partial Public Class coreMain
             _am.Width = CInt(settings.Substring(0, settings.IndexOf("-")))
             _am.Height = CInt(settings.Substring(settings.IndexOf("-") + 1))
         End If
-        Dim _dr As System.Windows.Forms.DialogResult = _am.ShowDialog()
+        _am.ShowDialog()
         _am.Dispose()
     End Sub
     Private Sub cmbAccounts_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbAccounts.SelectedIndexChanged
@@ -277,7 +276,7 @@ Partial Public Class coreMain
             frm.Width = CInt(settings.Substring(0, settings.IndexOf("-")))
             frm.Height = CInt(settings.Substring(settings.IndexOf("-") + 1))
         End If
-        Dim _dr As System.Windows.Forms.DialogResult = frm.ShowDialog()
+        frm.ShowDialog()
         frm.Dispose()
         _initializeCheques()
     End Sub
@@ -304,7 +303,7 @@ Partial Public Class coreMain
     Private Sub btnSMSSettings_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnSMSSettings.ItemClick
 
         Dim frm As New mngSMSSettings
-        Dim _dr As System.Windows.Forms.DialogResult = frm.ShowDialog()
+        frm.ShowDialog()
         frm.Dispose()
     End Sub
     Private Sub btnSMSLog_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnSMSLog.ItemClick
@@ -321,7 +320,7 @@ Partial Public Class coreMain
                 rpt.Width = CInt(settings.Substring(0, settings.IndexOf("-")))
                 rpt.Height = CInt(settings.Substring(settings.IndexOf("-") + 1))
             End If
-            Dim _dr As System.Windows.Forms.DialogResult = rpt.ShowDialog
+            rpt.ShowDialog()
         End Using
 
     End Sub
@@ -336,7 +335,7 @@ Partial Public Class coreMain
                 Chart.Width = CInt(settings.Substring(0, settings.IndexOf("-")))
                 Chart.Height = CInt(settings.Substring(settings.IndexOf("-") + 1))
             End If
-            Dim _dr As System.Windows.Forms.DialogResult = Chart.ShowDialog
+            Chart.ShowDialog()
         End Using
 
     End Sub
@@ -351,7 +350,7 @@ Partial Public Class coreMain
                 frm.Width = CInt(settings.Substring(0, settings.IndexOf("-")))
                 frm.Height = CInt(settings.Substring(settings.IndexOf("-") + 1))
             End If
-            Dim _dr As System.Windows.Forms.DialogResult = frm.ShowDialog()
+            frm.ShowDialog()
         End Using
     End Sub
     Private Sub coreMain_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles Me.KeyDown
@@ -413,7 +412,7 @@ Partial Public Class coreMain
     End Sub
     Private Sub btnAboutBuildingExp_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnAboutBuildingExp.ItemClick
         Using frm As New Zenrerix.hlpLaw
-            Dim _dr As System.Windows.Forms.DialogResult = frm.ShowDialog()
+            frm.ShowDialog()
         End Using
     End Sub
     Private Sub btnContractSamples_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnContractSamples.ItemClick
@@ -429,7 +428,7 @@ Partial Public Class coreMain
                 ' The message shows the exception text and the Internet Explorer path that was
                 ' tried. The Persian text says the path is wrong and tells the user to start
                 ' Internet Explorer and navigate manually.
-                Dim dr As DialogResult = MessageBox.Show(ee.Message & vbCrLf & _
+                MessageBox.Show(ee.Message & vbCrLf & _
                                 Environment.GetEnvironmentVariable("ProgramFiles") & _
                                  "\Internet Explorer\iexplore.exe' " & _
                                  "مسیر اصلی برنامه اکسپلورر نادرست است. لطفا برنامه اینترنت اکس پلور را اجرا کرده پس از مشاهده صفحه وب سایت اینترنت اکسپلورر را از طریق نوار عنوان ناوبری کنید")
@@ -469,7 +468,7 @@ Partial Public Class coreMain
             _opt.Width = CInt(_mdiSettings.Substring(0, _mdiSettings.IndexOf("-")))
             _opt.Height = CInt(_mdiSettings.Substring(_mdiSettings.IndexOf("-") + 1))
         End If
-        Dim _dr As System.Windows.Forms.DialogResult = _opt.ShowDialog()
+        _opt.ShowDialog()
         _opt.Dispose()
         ' The people list is reloaded after the dialog closes so that edits appear in the main
         ' window.

@@ -91,7 +91,7 @@ Partial Public Class coreMain
             prt.Report.CreateDocument(False)
             prt.ShowPreviewDialog()
         Catch ex As Exception
-            Dim res As DialogResult = DevExpress.XtraEditors.XtraMessageBox.Show(String.Format(LanguageMessageOperationError, LanguageMessageSorry, ex.Message), LanguageMessageOperationErrorTitle, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            DevExpress.XtraEditors.XtraMessageBox.Show(String.Format(LanguageMessageOperationError, LanguageMessageSorry, ex.Message), LanguageMessageOperationErrorTitle, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
     End Sub
 
@@ -118,7 +118,7 @@ Partial Public Class coreMain
                 frm.Width = CInt(vbLen.Substring(0, vbLen.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator)))
                 frm.Height = CInt(vbLen.Substring(vbLen.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator) + 1))
             End If
-            Dim dr = frm.ShowDialog
+            frm.ShowDialog()
         End Using
     End Sub
     Private Sub btnSodourGhabzVahedSideBar2_Click(sender As Object, e As EventArgs) Handles btnSodourGhabzVahedSideBar2.Click
@@ -135,7 +135,7 @@ Partial Public Class coreMain
                     frm.Width = CInt(vbLen.Substring(0, vbLen.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator)))
                     frm.Height = CInt(vbLen.Substring(vbLen.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator) + 1))
                 End If
-                Dim dr = frm.ShowDialog
+                frm.ShowDialog()
             End Using
         End If
     End Sub
@@ -176,7 +176,7 @@ Partial Public Class coreMain
                 frm.Width = CInt(vbLen.Substring(0, vbLen.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator)))
                 frm.Height = CInt(vbLen.Substring(vbLen.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator) + 1))
             End If
-            Dim dr = frm.ShowDialog
+            frm.ShowDialog()
             frm.Dispose()
             ' The unit edits may change the person's figures, so the person data and the balance
             ' are reloaded after the dialog closes.
@@ -211,7 +211,7 @@ Partial Public Class coreMain
                 frm.Width = CInt(vbLen.Substring(0, vbLen.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator)))
                 frm.Height = CInt(vbLen.Substring(vbLen.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator) + 1))
             End If
-            Dim dr = frm.ShowDialog
+            frm.ShowDialog()
         End Using
     End Sub
 
@@ -227,7 +227,7 @@ Partial Public Class coreMain
                 frm.Width = CInt(vbLen.Substring(0, vbLen.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator)))
                 frm.Height = CInt(vbLen.Substring(vbLen.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator) + 1))
             End If
-            Dim dr = frm.ShowDialog
+            frm.ShowDialog()
         End Using
     End Sub
     ''' <summary>
@@ -259,7 +259,7 @@ Partial Public Class coreMain
                 _unitid = p.UnitIdnew.Value
             End If
         Catch ex As Exception
-            Dim res As DialogResult = DevExpress.XtraEditors.XtraMessageBox.Show(String.Format(LanguageMessageOperationError, LanguageMessageSorry, ex.Message), LanguageMessageOperationErrorTitle, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            DevExpress.XtraEditors.XtraMessageBox.Show(String.Format(LanguageMessageOperationError, LanguageMessageSorry, ex.Message), LanguageMessageOperationErrorTitle, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
     End Sub
 
@@ -290,7 +290,7 @@ Partial Public Class coreMain
                 frm.Width = CInt(vbLen.Substring(0, vbLen.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator)))
                 frm.Height = CInt(vbLen.Substring(vbLen.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator) + 1))
             End If
-            Dim dr = frm.ShowDialog
+            frm.ShowDialog()
         End Using
     End Sub
     Private Sub btnTrakoneshhaFromMenu_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnTrakoneshhaFromMenu.ItemClick
@@ -304,7 +304,7 @@ Partial Public Class coreMain
                 frm.Width = CInt(vbLen.Substring(0, vbLen.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator)))
                 frm.Height = CInt(vbLen.Substring(vbLen.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator) + 1))
             End If
-            Dim dr = frm.ShowDialog()
+            frm.ShowDialog()
         End Using
     End Sub
     Private Sub btnBuySupport_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnBuySupport.ItemClick
@@ -328,7 +328,7 @@ Partial Public Class coreMain
 
     Private Sub btnRemoteAccessHowTo_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnRemoteAccessHowTo.ItemClick
         Try
-            Dim prs As Process = System.Diagnostics.Process.Start("http://vendor.example/ar_hw")
+            System.Diagnostics.Process.Start("http://vendor.example/ar_hw")
         Catch ex As Exception
             System.Diagnostics.Process.Start(Environment.GetEnvironmentVariable("windir") & "\explorer.exe  ", "http://vendor.example/ar_hw")
         End Try
@@ -336,7 +336,7 @@ Partial Public Class coreMain
 
     Private Sub btnPDFWithPayment_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnPDFWithPayment.ItemClick
         Try
-            Dim prs As Process = System.Diagnostics.Process.Start("http://vendor.example/pdf")
+            System.Diagnostics.Process.Start("http://vendor.example/pdf")
         Catch ex As Exception
             System.Diagnostics.Process.Start(Environment.GetEnvironmentVariable("windir") & "\explorer.exe  ", "http://vendor.example/pdf")
         End Try
@@ -347,7 +347,7 @@ Partial Public Class coreMain
         Try
             System.Diagnostics.Process.Start("http://vendor.example/pdf_d")
         Catch ex As Exception
-            Dim prs As Process = System.Diagnostics.Process.Start(Environment.GetEnvironmentVariable("windir") & "\explorer.exe  ", "http://vendor.example/pdf_d")
+            System.Diagnostics.Process.Start(Environment.GetEnvironmentVariable("windir") & "\explorer.exe  ", "http://vendor.example/pdf_d")
         End Try
     End Sub
 
@@ -388,7 +388,7 @@ Partial Public Class coreMain
                 frm.Width = CInt(vbLen.Substring(0, vbLen.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator)))
                 frm.Height = CInt(vbLen.Substring(vbLen.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator) + 1))
             End If
-            Dim dr = frm.ShowDialog()
+            frm.ShowDialog()
         End Using
     End Sub
 
@@ -409,7 +409,7 @@ Partial Public Class coreMain
                     frm.Height = CInt(vbLen.Substring(vbLen.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator) + 1))
                 End If
                 frm.PersonID = PersonSelector1.EditValue
-                Dim dr = frm.ShowDialog
+                frm.ShowDialog()
             End Using
             ' Refreshes the asset tiles after the dialog, since it may have changed them.
             ShowPersonsAssets()
@@ -440,7 +440,7 @@ Partial Public Class coreMain
                 DockPanelQuickAccessToPerson.Show()
             End If
         Catch ex As Exception
-            Dim res As DialogResult = DevExpress.XtraEditors.XtraMessageBox.Show(String.Format(LanguageMessageOperationError, LanguageMessageSorry, ex.Message), LanguageMessageOperationErrorTitle, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            DevExpress.XtraEditors.XtraMessageBox.Show(String.Format(LanguageMessageOperationError, LanguageMessageSorry, ex.Message), LanguageMessageOperationErrorTitle, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
     End Sub
     Private Sub btnExtraTransactions_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnExtraTransactions.ItemClick
@@ -454,7 +454,7 @@ Partial Public Class coreMain
                 frm.Width = CInt(vbLen.Substring(0, vbLen.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator)))
                 frm.Height = CInt(vbLen.Substring(vbLen.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator) + 1))
             End If
-            Dim dr = frm.ShowDialog()
+            frm.ShowDialog()
             ' Refreshes the dues data after the dialog closes, with False, while the form is still
             ' inside the Using block.
             ShowCharts(False)
@@ -476,14 +476,14 @@ Partial Public Class coreMain
             frm.Width = CInt(vbLen.Substring(0, vbLen.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator)))
             frm.Height = CInt(vbLen.Substring(vbLen.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator) + 1))
         End If
-        Dim dr = frm.ShowDialog()
+        frm.ShowDialog()
         frm.Dispose()
         ShowCharts(True)
     End Sub
 
     Private Sub btnPenaltyProfiles_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnPenaltyProfiles.ItemClick
         Dim frm As New mngPenaltyProfiles
-        Dim dr = frm.ShowDialog
+        frm.ShowDialog()
         frm.Dispose()
     End Sub
 
