@@ -2,7 +2,7 @@ Imports Zenrerix.Core.Access
 Imports DevExpress.XtraEditors
 
 Public Class corePassword
-    Private dr As Boolean = False
+    Private loggedIn As Boolean = False
 
     Public Sub New()
         InitializeComponent()
@@ -16,7 +16,7 @@ Public Class corePassword
             Dim users As String() = str.Split(New Char() {";"C}, StringSplitOptions.RemoveEmptyEntries)
             ' مقدار دهی به لیست کاربری به صورت خودکار کامپلیت
             For Each user As String In users
-                Dim i As Integer = txtUsername.Properties.Items.Add(user)
+                txtUsername.Properties.Items.Add(user)
             Next
 
             txtUsername.Text = A.l.SettingValue(Strings.LastUsername, "administrator")
@@ -54,7 +54,7 @@ Public Class corePassword
 
                         A.k.UserRole = Persons.GetUserRole(SessionTools.currentUserId, A.l.Connection.ConnectionString)
                         If A.k.UserRole > PersonRole.[Nothing] Then
-                            dr = True
+                            loggedIn = True
                             Me.Close()
                         Else
                             lblMessage.Text = "این کاربر اختیار تغییرات در سیستم را ندارد"
