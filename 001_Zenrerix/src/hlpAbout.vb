@@ -21,16 +21,16 @@ Public Class hlpAbout
 
     Private Sub hlpAbout_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.BackgroundImageLayout = ImageLayout.None
-        Label1.Text = ProgramInfo.VersionTitle + " " + CStr(ProgramInfo.VersionNumber) + "   09120000000"
+        Label1.Text = ProgramInfo.VersionTitle + " " + ProgramInfo.VersionNumber + "   09120000000"
     End Sub
 
 
     Private Sub HyperlinkLabelControlDALDEVIK_HyperlinkClick(ByVal sender As System.Object, ByVal e As DevExpress.Utils.HyperlinkClickEventArgs) Handles HyperlinkLabelControlDALDEVIK.HyperlinkClick
         Try
-            Dim p As Process = System.Diagnostics.Process.Start("http://www.vendor.example")
+            System.Diagnostics.Process.Start("http://www.vendor.example")
         Catch ex As Exception
             ' If the URL cannot be opened directly, Internet Explorer is launched with it.
-            Dim p As Process = System.Diagnostics.Process.Start(Environment.GetEnvironmentVariable("ProgramFiles") + "\Internet Explorer\iexplore.exe", "http://www.vendor.example")
+            System.Diagnostics.Process.Start(Environment.GetEnvironmentVariable("ProgramFiles") + "\Internet Explorer\iexplore.exe", "http://www.vendor.example")
         End Try
     End Sub
 End Class
