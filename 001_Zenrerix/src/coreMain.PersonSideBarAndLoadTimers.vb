@@ -216,7 +216,7 @@ Partial Public Class coreMain
         Dim accs As List(Of Account) = Accounts.GetAccounts(A.l.Connection.ConnectionString, False)
         ' The "all accounts" entry carries Value 0 and comes before the real accounts. Setting
         ' EditValue to 0 selects it, so no real account may use Id 0.
-        Dim i2 As Integer = cmbAccounts.Properties.Items.Add(New DevExpress.XtraEditors.Controls.ImageComboBoxItem With {.Description = "همه حساب ها", .Value = 0})
+        cmbAccounts.Properties.Items.Add(New DevExpress.XtraEditors.Controls.ImageComboBoxItem With {.Description = "همه حساب ها", .Value = 0})
         For ii As Integer = 0 To accs.Count - 1
             Dim ini As New DevExpress.XtraEditors.Controls.ImageComboBoxItem With {.Description = accs(ii).Name, .Value = accs(ii).Id}
             cmbAccounts.Properties.Items.Add(ini)

@@ -122,7 +122,7 @@ Partial Public Class coreMain
             Dim _acc As New ImageComboBoxItem
             _acc.Description = " "
             _acc.Value = 0
-            Dim _i As Integer = .Add(_acc)
+            .Add(_acc)
             For i As Integer = 0 To _Accounts.Count - 1
                 _acc = New ImageComboBoxItem
                 _acc.Description = _Accounts(i).Name
