@@ -126,7 +126,7 @@ Public Class MultiCostKindSelector
         Catch ex As Exception
             ' The failure is only shown to the user and not rethrown, so the caller cannot tell
             ' the load failed.
-            Dim result As DialogResult = XtraMessageBox.Show(String.Format("عملیات بازیابی گروه ها و مشخصه های {0} با خطای '{1}' متوقف شد", "هزینه ها", ex.Message), "خطا در بازیابی اطلاعات", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            XtraMessageBox.Show(String.Format("عملیات بازیابی گروه ها و مشخصه های {0} با خطای '{1}' متوقف شد", "هزینه ها", ex.Message), "خطا در بازیابی اطلاعات", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
     End Sub
 
