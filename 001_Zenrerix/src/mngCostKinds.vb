@@ -149,7 +149,7 @@ Public Class mngCostKinds
             LoadCostKinds()
             hasLayoutReloaded = False
         Catch ex As Exception
-            Dim dr As DialogResult = XtraMessageBox.Show(String.Format(My.Resources.frmMessage, My.Resources.BdDsMsgTitle, ex.Message), _
+            XtraMessageBox.Show(String.Format(My.Resources.frmMessage, My.Resources.BdDsMsgTitle, ex.Message), _
                                                  My.Resources.Err, _
                                                  MessageBoxButtons.OK, _
                                                   MessageBoxIcon.Error, _
