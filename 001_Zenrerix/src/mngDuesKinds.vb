@@ -127,7 +127,7 @@ Public Class mngDuesKinds
             ' Reloading picks up the new KindID values and resets all row states to Unchanged.
             LoadData()
         Catch ex As Exception
-            Dim dialogRes As DialogResult = XtraMessageBox.Show(String.Format(Settings.MsgText("000034"), Settings.MsgText("000309"), ex.Message), Settings.MsgText("000307"), MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            XtraMessageBox.Show(String.Format(Settings.MsgText("000034"), Settings.MsgText("000309"), ex.Message), Settings.MsgText("000307"), MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
     End Sub
 
@@ -176,7 +176,7 @@ Public Class mngDuesKinds
             LoadData()
             m_IsLoadedFlag = False
         Catch ex As Exception
-            Dim dialogRes As DialogResult = XtraMessageBox.Show(String.Format(Settings.MsgText("000034"), Settings.MsgText("000309"), ex.Message), Settings.MsgText("000307"), MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            XtraMessageBox.Show(String.Format(Settings.MsgText("000034"), Settings.MsgText("000309"), ex.Message), Settings.MsgText("000307"), MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
     End Sub
 
