@@ -115,7 +115,7 @@ Public Class mngEncouragementProfileEdit
 
         Catch ex As System.Exception
             ' Any failure while saving lands here, and _IsSaved keeps its earlier value.
-            Dim MyMessageBox = DevExpress.XtraEditors.XtraMessageBox.Show(String.Format(MsgGeneralError, ERORR_TITLE, ex.Message), ERORR_CONECTION_TITLE, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            DevExpress.XtraEditors.XtraMessageBox.Show(String.Format(MsgGeneralError, ERORR_TITLE, ex.Message), ERORR_CONECTION_TITLE, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
     End Sub
 
@@ -192,7 +192,7 @@ Public Class mngEncouragementProfileEdit
                 chkOnlyForWithoutDebtPerson.Checked = objEncouragementProfile.OnlyForWithoutDebtPerson
             End If
         Catch ex As System.Exception
-            Dim MyMessageBox = DevExpress.XtraEditors.XtraMessageBox.Show(String.Format(MsgGeneralError, ERORR_TITLE, ex.Message), ERORR_CONECTION_TITLE, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            DevExpress.XtraEditors.XtraMessageBox.Show(String.Format(MsgGeneralError, ERORR_TITLE, ex.Message), ERORR_CONECTION_TITLE, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
     End Sub
 
