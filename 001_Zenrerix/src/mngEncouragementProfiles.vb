@@ -19,7 +19,7 @@ Public Class mngEncouragementProfiles
             grdEncouragementProfile.DataSource = dt
             grdviewEncouragementProfile.BestFitColumns()
         Catch ex As Exception
-            Dim result As DialogResult = XtraMessageBox.Show(String.Format("اشکال در برنامه:{0}{1}", vbCrLf, ex.Message), _
+            XtraMessageBox.Show(String.Format("اشکال در برنامه:{0}{1}", vbCrLf, ex.Message), _
                                                              "خطا در برنامه", _
                                                              MessageBoxButtons.OK, _
                                                              MessageBoxIcon.Error, _
@@ -65,7 +65,7 @@ Public Class mngEncouragementProfiles
             End If
             frm.Dispose()
         Catch ex As Exception
-            Dim result As DialogResult = XtraMessageBox.Show(String.Format("اشکال در برنامه:{0}{1}", vbCrLf, ex.Message), _
+            XtraMessageBox.Show(String.Format("اشکال در برنامه:{0}{1}", vbCrLf, ex.Message), _
                                                              "خطا در برنامه", _
                                                              MessageBoxButtons.OK, _
                                                              MessageBoxIcon.Error, _
@@ -80,7 +80,7 @@ Public Class mngEncouragementProfiles
                 ' only by the focused-row handler, so this check depends on that handler having
                 ' run for the current row.
                 If ListBoxControlEncouragementProfileRelatedDuesKindsAndTypes.ItemCount > 0 Then
-                    Dim result1 As DialogResult = XtraMessageBox.Show("امکان حذف این مشوق وجود ندارد.این مشوق به برخی از انواع سررسیدها اختصاص داده شده است", "توجه")
+                    XtraMessageBox.Show("امکان حذف این مشوق وجود ندارد.این مشوق به برخی از انواع سررسیدها اختصاص داده شده است", "توجه")
                     Exit Sub
                 End If
                 ' The default button is Cancel, so pressing Enter does not delete.
@@ -160,7 +160,7 @@ Public Class mngEncouragementProfiles
 
             End If
         Catch ex As Exception
-            Dim result As DialogResult = XtraMessageBox.Show(String.Format("اشکال در برنامه:{0}{1}", vbCrLf, ex.Message), _
+            XtraMessageBox.Show(String.Format("اشکال در برنامه:{0}{1}", vbCrLf, ex.Message), _
                                                              "خطا در برنامه", _
                                                              MessageBoxButtons.OK, _
                                                              MessageBoxIcon.Error, _
