@@ -21,7 +21,7 @@ Public Class mngPenaltyProfileDuesKinds
             GroupSelector1.LoadData(False, True, 0, False)
         Catch ex As Exception
             ' A load error is shown and the form stays open.
-            Dim result As DialogResult = XtraMessageBox.Show(String.Format(My.Resources.Messages.ErrorInMode, My.Resources.Titles.Load, ex.Message), My.Resources.Titles.LoadingError, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            XtraMessageBox.Show(String.Format(My.Resources.Messages.ErrorInMode, My.Resources.Titles.Load, ex.Message), My.Resources.Titles.LoadingError, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
     End Sub
 
@@ -205,7 +205,7 @@ Public Class mngPenaltyProfileDuesKinds
             Me.trlsDuesOfPenaltyProfile.ExpandAll()
 
         Catch ex As Exception
-            Dim result As DialogResult = XtraMessageBox.Show(String.Format(My.Resources.Messages.ErrorInMode, My.Resources.Titles.Load, ex.Message), My.Resources.Titles.LoadingError, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            XtraMessageBox.Show(String.Format(My.Resources.Messages.ErrorInMode, My.Resources.Titles.Load, ex.Message), My.Resources.Titles.LoadingError, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
 
     End Sub
