@@ -59,7 +59,7 @@ Public Class mngPenaltyProfiles
             chkUseRounding.Checked = System.Convert.ToBoolean(AppSettings.GetSettingValue(SettingsKeys.UseMoneyRounding, SettingsDefaultValues.UseMoneyRoundingDefaultValue))
             txtRoundAmount.EditValue = AppSettings.GetSettingValue(SettingsKeys.RoundAmount, CStr(1000))
         Catch ex As Exception
-            Dim result As DialogResult = XtraMessageBox.Show(String.Format(MyMessages.LoadingDataError, MyMessages.PenaltyProfile, ex.Message), MyMessages.Err, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            XtraMessageBox.Show(String.Format(MyMessages.LoadingDataError, MyMessages.PenaltyProfile, ex.Message), MyMessages.Err, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
     End Sub
 
@@ -79,7 +79,7 @@ Public Class mngPenaltyProfiles
                 penaltyEdit.Dispose()
             End If
         Catch ex As Exception
-            Dim result As DialogResult = XtraMessageBox.Show(String.Format(MyMessages.LoadingDataError, MyMessages.PenaltyProfile, ex.Message), MyMessages.Err, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            XtraMessageBox.Show(String.Format(MyMessages.LoadingDataError, MyMessages.PenaltyProfile, ex.Message), MyMessages.Err, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
     End Sub
 
@@ -117,7 +117,7 @@ Public Class mngPenaltyProfiles
                 Next
             End If
         Catch ex As Exception
-            Dim result As DialogResult = XtraMessageBox.Show(String.Format(MyMessages.LoadingDataError, MyMessages.PenaltyProfile, ex.Message), MyMessages.Err, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            XtraMessageBox.Show(String.Format(MyMessages.LoadingDataError, MyMessages.PenaltyProfile, ex.Message), MyMessages.Err, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
     End Sub
 
@@ -129,7 +129,7 @@ Public Class mngPenaltyProfiles
             End If
             mngPenaltyProfileEdit.Dispose()
         Catch ex As Exception
-            Dim result As DialogResult = XtraMessageBox.Show(String.Format(MyMessages.LoadingDataError, MyMessages.PenaltyProfile, ex.Message), MyMessages.Err, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            XtraMessageBox.Show(String.Format(MyMessages.LoadingDataError, MyMessages.PenaltyProfile, ex.Message), MyMessages.Err, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
     End Sub
 
@@ -154,7 +154,7 @@ Public Class mngPenaltyProfiles
             ' Matches the exception text exactly; any other wording falls through to the generic
             ' error.
             If ex.Message = AccessMessages.FKConstraintRefError Then
-                Dim fkResult As DialogResult = XtraMessageBox.Show(MyMessages.DeleteReferencesFirst2, MyMessages.Notification, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+                XtraMessageBox.Show(MyMessages.DeleteReferencesFirst2, MyMessages.Notification, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
             Else
                 Dim result As DialogResult = XtraMessageBox.Show(String.Format(MyMessages.LoadingDataError, MyMessages.PenaltyProfile, ex.Message), MyMessages.Err, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
             End If
@@ -167,7 +167,7 @@ Public Class mngPenaltyProfiles
                 Dim MypenaltyProfileId As Integer = grdviewPenaltyProfiles.GetFocusedRowCellValue(colId)
                 Dim mngPenaltyProfileDuesKinds As New mngPenaltyProfileDuesKinds
                 mngPenaltyProfileDuesKinds.PenaltyProfileId = MypenaltyProfileId
-                Dim ii As DialogResult = mngPenaltyProfileDuesKinds.ShowDialog
+                mngPenaltyProfileDuesKinds.ShowDialog()
                 mngPenaltyProfileDuesKinds.Dispose()
 
                 ' Calls the handler directly to rebuild the details and links panel. It ignores
@@ -201,7 +201,7 @@ Public Class mngPenaltyProfiles
             AppSettings.SystemSettingValues = Settings.GetAllSettingValues(AppSettings.AppConn.ConnectionString)
             FlyoutPanel1.ShowPopup()
         Catch ex As Exception
-            Dim result As DialogResult = XtraMessageBox.Show(String.Format(MyMessages.LoadingDataError, MyMessages.PenaltyProfile, ex.Message), MyMessages.Err, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            XtraMessageBox.Show(String.Format(MyMessages.LoadingDataError, MyMessages.PenaltyProfile, ex.Message), MyMessages.Err, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
     End Sub
 
