@@ -61,7 +61,7 @@ Public Class mngPeopleAdd
                 AppEntity.Persons = Core.Access.Persons.GetPersons(CurrentDBSpecific.ConnectionString)
                 Me.Close()
             Catch ex As Exception
-                Dim return_ = DevExpress.XtraEditors.XtraMessageBox.Show(String.Format("{0} {1}", "خطایی در هنگام ثبت اطلاعات مشتری توسط نرم افزار رخ داده است :", ex.Message), "مدیریت اطلاعات مشتری", _
+                DevExpress.XtraEditors.XtraMessageBox.Show(String.Format("{0} {1}", "خطایی در هنگام ثبت اطلاعات مشتری توسط نرم افزار رخ داده است :", ex.Message), "مدیریت اطلاعات مشتری", _
                                                       MessageBoxButtons.OK, _
                                                       MessageBoxIcon.Error, _
                                                       MessageBoxDefaultButton.Button1)
