@@ -40,7 +40,7 @@ Public Class mngPeopleChangeInitialCredit
             txtNewInitialCredit.Text = _person.InitialCredit
         Catch ex As Exception
             btnChange.Enabled = False
-            Dim result As DialogResult = XtraMessageBox.Show(ex.Message, My.Resources.cError, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            XtraMessageBox.Show(ex.Message, My.Resources.cError, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
     End Sub
 End Class
