@@ -52,7 +52,7 @@ Public Class mngRecurringDues
         Catch ex As Exception
             Dim msg As String
             msg = String.Format(Constants.DatabaseErrorMessage, Constants.DatabaseSaveErrorMessage, ex.Message)
-            Dim res As DialogResult = XtraMessageBox.Show(msg, Constants.DatabaseErrorMessageTitle, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            XtraMessageBox.Show(msg, Constants.DatabaseErrorMessageTitle, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
     End Sub
 
