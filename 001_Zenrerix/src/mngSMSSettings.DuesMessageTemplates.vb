@@ -325,7 +325,7 @@ Partial Public Class mngSMSSettings
             ' error and nothing is written. The match is case-sensitive and culture-sensitive, as
             ' String.IndexOf(String) is.
             If MemoExEditSMSTextRecMoney.Text.IndexOf(AppStrings.GetString(164702)) > -1 Then
-                Dim result As System.Windows.Forms.DialogResult = DevExpress.XtraEditors.XtraMessageBox.Show(AppStrings.GetString(165512), AppStrings.GetString(14553), MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+                DevExpress.XtraEditors.XtraMessageBox.Show(AppStrings.GetString(165512), AppStrings.GetString(14553), MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
                 Exit Sub
             End If
             Dim dialogResult1 As System.Windows.Forms.DialogResult
