@@ -292,7 +292,7 @@ Partial Public Class mngSetting
             Catch ex As Exception
                 ' On failure the message shows the exception text, and the flyout and the settings
                 ' reload are both skipped.
-                Dim result As DialogResult = XtraMessageBox.Show(String.Format(msgErrorInDataOParation, txtBtnNo, ex.Message), txtError, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+                XtraMessageBox.Show(String.Format(msgErrorInDataOParation, txtBtnNo, ex.Message), txtError, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
             End Try
 
         End If
@@ -326,7 +326,7 @@ Partial Public Class mngSetting
         ' The timer is stopped before the message box appears. A Forms timer keeps ticking during
         ' the modal box and would otherwise stack repeated error messages.
         TimerPOSResponse.Enabled = False
-        Dim result As DialogResult = XtraMessageBox.Show(msgPoS_ErrorMessage, txtError, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+        XtraMessageBox.Show(msgPoS_ErrorMessage, txtError, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
     End Sub
 
     Private Sub tsBackupInCloud_Toggled(sender As Object, e As EventArgs) Handles tsBackupInCloud.Toggled
@@ -338,10 +338,10 @@ Partial Public Class mngSetting
         Try
             ' Starting the URL directly opens the default browser. If that throws, Internet
             ' Explorer under ProgramFiles is tried with the same address.
-            Dim LinkStart1 As Process = Process.Start(msgOnlinePayWebsite)
+            Process.Start(msgOnlinePayWebsite)
         Catch ex As Exception
             Try
-                Dim LinkStart2 As Process = Process.Start(Environment.GetEnvironmentVariable("ProgramFiles") + "\Internet Explorer\iexplore.exe", msgOnlinePayWebsite)
+                Process.Start(Environment.GetEnvironmentVariable("ProgramFiles") + "\Internet Explorer\iexplore.exe", msgOnlinePayWebsite)
             Catch ey As Exception
                 ' This is reached only when both launch attempts fail. The message includes the
                 ' ProgramFiles path that was tried.
