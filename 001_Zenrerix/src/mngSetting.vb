@@ -177,7 +177,7 @@ Partial Public Class mngSetting
             rmember = GetSettingValue(SendDocumentHistoryToCloud, Globals.OtherSettings.No)
             If (rmember = Globals.OtherSettings.Yes) Then tsSendDocuments.IsOn = True Else tsSendDocuments.IsOn = False
         Catch ex As Exception
-            Dim result1 As DialogResult = DevExpress.XtraEditors.XtraMessageBox.Show(String.Format(DialogInfo_ErrorDescription, "error", ex.Message), "Error", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            DevExpress.XtraEditors.XtraMessageBox.Show(String.Format(DialogInfo_ErrorDescription, "error", ex.Message), "Error", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
 
 
