@@ -146,7 +146,7 @@ Public Class mngUnit
             End If
 
             dlg.UnitId = CInt(uId)
-            Dim result As DialogResult = dlg.ShowDialog()
+            dlg.ShowDialog()
             ' Rebuilds the panel after the dialog closes so it reflects any edits made there.
             lAddInfo(CInt(uId))
             End Using
