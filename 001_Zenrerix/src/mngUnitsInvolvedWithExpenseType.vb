@@ -59,7 +59,7 @@ Public Class mngUnitsInvolvedWithExpenseType
 
             Access.ExpenseTypeUnit.InvoleUnitsWithExpenseType(al, Me.CostKindID, Me.GroupId, A.k.UserId, DataConnections.FinancialDB.ConnectionString)
 
-            Dim objyesno As DialogResult = XtraMessageBox.Show("با موفقیت اعمال شد", "توجه", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
+            XtraMessageBox.Show("با موفقیت اعمال شد", "توجه", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
 
         Catch ex As Exception
             XtraMessageBox.Show(String.Format(ZenrerixMessages.ExceptionHeader & ZenrerixMessages.ExceptionFooterError,
@@ -97,7 +97,7 @@ Public Class mngUnitsInvolvedWithExpenseType
             Next
 
         Catch ex As Exception
-            Dim objyesno As DialogResult = XtraMessageBox.Show(String.Format(ZenrerixMessages.ExceptionHeader & ZenrerixMessages.ExceptionFooterError,
+            XtraMessageBox.Show(String.Format(ZenrerixMessages.ExceptionHeader & ZenrerixMessages.ExceptionFooterError,
                                          ZenrerixMessages.Exception, ex.Message), ZenrerixMessages.Error_Caption,
                                          MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
