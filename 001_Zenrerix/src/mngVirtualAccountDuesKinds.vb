@@ -77,7 +77,7 @@ Public Class mngVirtualAccountDuesKinds
             Next
             trlsDuesOfVirtualAccount.ExpandAll()
         Catch ex As Exception
-            Dim result = XtraMessageBox.Show(String.Format("{0}: {1}", "خطا در بانک اطلاعاتی", ex.Message), "خطای سیستمی", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            XtraMessageBox.Show(String.Format("{0}: {1}", "خطا در بانک اطلاعاتی", ex.Message), "خطای سیستمی", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
 
     End Sub
@@ -126,7 +126,7 @@ Public Class mngVirtualAccountDuesKinds
             Core.Access.VirtualAccounts.SetDuesTypeAndKind(Me.VirtualAccountId, toSave, A.k.UserId, DataProviders.Main.ConnectionString)
             FlyoutPanel1.ShowPopup()
         Catch ex As Exception
-            Dim result = XtraMessageBox.Show(String.Format("{0}: {1}", "خطا در بانک اطلاعاتی", ex.Message), "خطای سیستمی", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            XtraMessageBox.Show(String.Format("{0}: {1}", "خطا در بانک اطلاعاتی", ex.Message), "خطای سیستمی", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
     End Sub
 End Class
