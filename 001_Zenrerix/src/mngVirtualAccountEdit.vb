@@ -54,7 +54,7 @@ Public Class mngVirtualAccountEdit
 
             End If
         Catch ex As Exception
-            Dim result As System.Windows.Forms.DialogResult = DevExpress.XtraEditors.XtraMessageBox.Show(String.Format(Strings.ErrorMessageTemplate, Strings.ErrorTitel, ex.Message), Strings.ErrorTitel, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            DevExpress.XtraEditors.XtraMessageBox.Show(String.Format(Strings.ErrorMessageTemplate, Strings.ErrorTitel, ex.Message), Strings.ErrorTitel, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
     End Sub
 
@@ -72,7 +72,7 @@ Public Class mngVirtualAccountEdit
                 Me.MemoExEditComment.Text = va.Description
             End If
         Catch ex As Exception
-            Dim result As System.Windows.Forms.DialogResult = DevExpress.XtraEditors.XtraMessageBox.Show(String.Format(Strings.ErrorMessageTemplate, Strings.ErrorTitel, ex.Message), Strings.ErrorTitel, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            DevExpress.XtraEditors.XtraMessageBox.Show(String.Format(Strings.ErrorMessageTemplate, Strings.ErrorTitel, ex.Message), Strings.ErrorTitel, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
 
     End Sub
