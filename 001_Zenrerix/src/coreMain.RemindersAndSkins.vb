@@ -202,7 +202,7 @@ Partial Public Class coreMain
     End Sub
 
     Private Sub btnSodourGhabz_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnSodourGhabz.ItemClick
-        Using apg As New optGhabzCharge
+        Using frm As New optGhabzCharge
             ' A missing registry value comes back as Nothing, which VB compares equal to "", so
             ' the dialog keeps its designed size. A stored value such as 800, separator, 600 sets
             ' Width 800 and Height 600.
@@ -211,14 +211,14 @@ Partial Public Class coreMain
                 valueString = key.GetValue(str.Frm_WindowSize)
             End Using
             If valueString <> str.Frm_Max And valueString <> "" Then
-                apg.WindowState = FormWindowState.Normal
+                frm.WindowState = FormWindowState.Normal
                 ' The stored value must contain the separator. Otherwise IndexOf returns -1 and
                 ' Substring(0, -1) throws. The text before the first separator is the width and
                 ' the rest is the height.
-                apg.Width = valueString.Substring(0, valueString.IndexOf(str.Seperator))
-                apg.Height = valueString.Substring(valueString.IndexOf(str.Seperator) + 1)
+                frm.Width = valueString.Substring(0, valueString.IndexOf(str.Seperator))
+                frm.Height = valueString.Substring(valueString.IndexOf(str.Seperator) + 1)
             End If
-            apg.ShowDialog()
+            frm.ShowDialog()
         End Using
     End Sub
 

@@ -96,8 +96,8 @@ Partial Public Class coreMain
 #End Region
 #Region "Tabs -MDIs"
     Private Sub btnQuick_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnQuick.ItemClick
-        Using DaryafteVajh As New optDaryafteVajh
-            DaryafteVajh.ShowDialog()
+        Using frm As New optDaryafteVajh
+            frm.ShowDialog()
         End Using
         ' The navigation data is refreshed after the dialog closes, whatever its DialogResult, so
         ' changes made in the dialog show up in the main window.
@@ -229,33 +229,33 @@ Partial Public Class coreMain
         AccessDBFunctions.ShowMessageOfDemoVersion()
     End Sub
     Private Sub btnHazineha_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnHazineha.ItemClick
-        Dim _am As New optHazineha
+        Dim frm As New optHazineha
         Dim settings As String
         Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(My.Application.Info.CompanyName & "\" & My.Application.Info.ProductName)
-            settings = CStr(key.GetValue(My.Application.Info.ProductName & "-" & "Form-" & _am.Name & "-Settings"))
+            settings = CStr(key.GetValue(My.Application.Info.ProductName & "-" & "Form-" & frm.Name & "-Settings"))
         End Using
         If settings <> "" And settings <> "" Then
-            _am.WindowState = FormWindowState.Normal
-            _am.Width = CInt(settings.Substring(0, settings.IndexOf("-")))
-            _am.Height = CInt(settings.Substring(settings.IndexOf("-") + 1))
+            frm.WindowState = FormWindowState.Normal
+            frm.Width = CInt(settings.Substring(0, settings.IndexOf("-")))
+            frm.Height = CInt(settings.Substring(settings.IndexOf("-") + 1))
         End If
-        _am.ShowDialog()
-        _am.Dispose()
+        frm.ShowDialog()
+        frm.Dispose()
         ShowCharts(True)
     End Sub
     Private Sub btnMoshakhkhasatVahedha_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnMoshakhkhasatVahedha.ItemClick
-        Dim _am As New rptMoshakhkhasatVahedha
+        Dim frm As New rptMoshakhkhasatVahedha
         Dim settings As String
         Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(My.Application.Info.CompanyName & "\" & My.Application.Info.ProductName)
-            settings = CStr(key.GetValue(My.Application.Info.ProductName & "-" & "Form-" & _am.Name & "-Settings"))
+            settings = CStr(key.GetValue(My.Application.Info.ProductName & "-" & "Form-" & frm.Name & "-Settings"))
         End Using
         If settings <> "" And settings <> "" Then
-            _am.WindowState = FormWindowState.Normal
-            _am.Width = CInt(settings.Substring(0, settings.IndexOf("-")))
-            _am.Height = CInt(settings.Substring(settings.IndexOf("-") + 1))
+            frm.WindowState = FormWindowState.Normal
+            frm.Width = CInt(settings.Substring(0, settings.IndexOf("-")))
+            frm.Height = CInt(settings.Substring(settings.IndexOf("-") + 1))
         End If
-        _am.ShowDialog()
-        _am.Dispose()
+        frm.ShowDialog()
+        frm.Dispose()
     End Sub
     Private Sub cmbAccounts_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbAccounts.SelectedIndexChanged
 
@@ -325,17 +325,17 @@ Partial Public Class coreMain
 
     End Sub
     Private Sub btnCostChart_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnCostChart.ItemClick
-        Using Chart As New rpthazinehChart
+        Using frm As New rpthazinehChart
             Dim settings As String
             Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(My.Application.Info.CompanyName & "\" & My.Application.Info.ProductName)
-                settings = CStr(key.GetValue(My.Application.Info.ProductName & "-" & "Form-" & Chart.Name & "-Settings"))
+                settings = CStr(key.GetValue(My.Application.Info.ProductName & "-" & "Form-" & frm.Name & "-Settings"))
             End Using
             If settings <> "" And settings <> "" Then
-                Chart.WindowState = FormWindowState.Normal
-                Chart.Width = CInt(settings.Substring(0, settings.IndexOf("-")))
-                Chart.Height = CInt(settings.Substring(settings.IndexOf("-") + 1))
+                frm.WindowState = FormWindowState.Normal
+                frm.Width = CInt(settings.Substring(0, settings.IndexOf("-")))
+                frm.Height = CInt(settings.Substring(settings.IndexOf("-") + 1))
             End If
-            Chart.ShowDialog()
+            frm.ShowDialog()
         End Using
 
     End Sub
@@ -358,47 +358,47 @@ Partial Public Class coreMain
         ' These are Ctrl+Shift+function-key shortcuts with no menu button. Each check is separate,
         ' but only one can match, because KeyCode holds a single key.
         If e.Control AndAlso e.Shift AndAlso e.KeyCode = Keys.F6 Then
-            Dim fr2 As New mngAllSettings
+            Dim frm As New mngAllSettings
             ' This reads a fixed value name ending in "mngSettings2-Settings" instead of one built
-            ' from fr2.Name, so it does not follow a rename of the mngAllSettings form.
+            ' from frm.Name, so it does not follow a rename of the mngAllSettings form.
             Dim settings As String
             Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(My.Application.Info.CompanyName & "\" & My.Application.Info.ProductName)
                 settings = CStr(key.GetValue(My.Application.Info.ProductName & "-" & "Form-mngSettings2-Settings"))
             End Using
             If settings <> "" And settings <> "" Then
-                fr2.WindowState = FormWindowState.Normal
-                fr2.Width = CInt(settings.Substring(0, settings.IndexOf("-")))
-                fr2.Height = CInt(settings.Substring(settings.IndexOf("-") + 1))
+                frm.WindowState = FormWindowState.Normal
+                frm.Width = CInt(settings.Substring(0, settings.IndexOf("-")))
+                frm.Height = CInt(settings.Substring(settings.IndexOf("-") + 1))
             End If
-            Dim _dr As System.Windows.Forms.DialogResult = fr2.ShowDialog()
-            fr2.Dispose()
+            Dim _dr As System.Windows.Forms.DialogResult = frm.ShowDialog()
+            frm.Dispose()
         End If
         If e.Control AndAlso e.Shift AndAlso e.KeyCode = Keys.F7 Then
-            Dim fr2 As New optPaymentsCorrection
-            Dim _dr As System.Windows.Forms.DialogResult = fr2.ShowDialog()
-            fr2.Dispose()
+            Dim frm As New optPaymentsCorrection
+            Dim _dr As System.Windows.Forms.DialogResult = frm.ShowDialog()
+            frm.Dispose()
         End If
         If e.Control AndAlso e.Shift AndAlso e.KeyCode = Keys.F8 Then
-            Dim fr2 As New toolsKBCorrect
-            Dim _dr As System.Windows.Forms.DialogResult = fr2.ShowDialog()
-            fr2.Dispose()
+            Dim frm As New toolsKBCorrect
+            Dim _dr As System.Windows.Forms.DialogResult = frm.ShowDialog()
+            frm.Dispose()
         End If
         If e.Control AndAlso e.Shift AndAlso e.KeyCode = Keys.F10 Then
-            Dim _opt As New mngPeople
+            Dim frm As New mngPeople
             Dim _mdiSettings As String
             Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(My.Application.Info.CompanyName & "\" & My.Application.Info.ProductName)
-                _mdiSettings = CStr(key.GetValue(My.Application.Info.ProductName & "-" & "Form-" & _opt.Name & "-Settings"))
+                _mdiSettings = CStr(key.GetValue(My.Application.Info.ProductName & "-" & "Form-" & frm.Name & "-Settings"))
             End Using
             If _mdiSettings <> "" And _mdiSettings <> "" Then
-                _opt.WindowState = FormWindowState.Normal
-                _opt.Width = CInt(_mdiSettings.Substring(0, _mdiSettings.IndexOf("-")))
-                _opt.Height = CInt(_mdiSettings.Substring(_mdiSettings.IndexOf("-") + 1))
+                frm.WindowState = FormWindowState.Normal
+                frm.Width = CInt(_mdiSettings.Substring(0, _mdiSettings.IndexOf("-")))
+                frm.Height = CInt(_mdiSettings.Substring(_mdiSettings.IndexOf("-") + 1))
             End If
             ' This is the same people form that btnPeople opens and it shares its size setting,
             ' but here it runs with adminmode set.
-            _opt.adminmode = True
-            Dim _dr As System.Windows.Forms.DialogResult = _opt.ShowDialog()
-            _opt.Dispose()
+            frm.adminmode = True
+            Dim _dr As System.Windows.Forms.DialogResult = frm.ShowDialog()
+            frm.Dispose()
         End If
         If e.Control AndAlso e.Shift AndAlso e.KeyCode = Keys.F11 Then
             Dim rpt As New mngAccountsSetTahator
@@ -458,18 +458,18 @@ Partial Public Class coreMain
     End Sub
     Private Sub btnPeople_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnPeople.ItemClick
 
-        Dim _opt As New mngPeople
+        Dim frm As New mngPeople
         Dim _mdiSettings As String
         Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(My.Application.Info.CompanyName & "\" & My.Application.Info.ProductName)
-            _mdiSettings = CStr(key.GetValue(My.Application.Info.ProductName & "-" & "Form-" & _opt.Name & "-Settings"))
+            _mdiSettings = CStr(key.GetValue(My.Application.Info.ProductName & "-" & "Form-" & frm.Name & "-Settings"))
         End Using
         If _mdiSettings <> "" And _mdiSettings <> "" Then
-            _opt.WindowState = FormWindowState.Normal
-            _opt.Width = CInt(_mdiSettings.Substring(0, _mdiSettings.IndexOf("-")))
-            _opt.Height = CInt(_mdiSettings.Substring(_mdiSettings.IndexOf("-") + 1))
+            frm.WindowState = FormWindowState.Normal
+            frm.Width = CInt(_mdiSettings.Substring(0, _mdiSettings.IndexOf("-")))
+            frm.Height = CInt(_mdiSettings.Substring(_mdiSettings.IndexOf("-") + 1))
         End If
-        _opt.ShowDialog()
-        _opt.Dispose()
+        frm.ShowDialog()
+        frm.Dispose()
         ' The people list is reloaded after the dialog closes so that edits appear in the main
         ' window.
         loadPersonSelector()

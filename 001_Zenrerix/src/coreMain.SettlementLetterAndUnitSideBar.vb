@@ -105,18 +105,18 @@ Partial Public Class coreMain
             ' The stored size is "width", separator, "height". A stored 1024, separator, 768 gives
             ' Width 1024 and Height 768. CreateSubKey creates the key when absent. A missing value
             ' comes back as Nothing, and CStr turns it into "", which the check below skips.
-            Dim vbLen As String
+            Dim size As String
             Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(DefaultPathInRegistery)
-                vbLen = CStr(key.GetValue(AccessDBSpecific.Registery.ReportSizeKeyName))
+                size = CStr(key.GetValue(AccessDBSpecific.Registery.ReportSizeKeyName))
             End Using
-            If vbLen <> DefaultValueInRegistery And vbLen <> "" Then
+            If size <> DefaultValueInRegistery And size <> "" Then
                 ' The state is forced to Normal first, because a maximized form would ignore the
                 ' restored Width and Height.
                 frm.WindowState = System.Windows.Forms.FormWindowState.Normal
                 ' The value must contain the separator. Without it IndexOf returns -1 and
                 ' Substring throws.
-                frm.Width = CInt(vbLen.Substring(0, vbLen.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator)))
-                frm.Height = CInt(vbLen.Substring(vbLen.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator) + 1))
+                frm.Width = CInt(size.Substring(0, size.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator)))
+                frm.Height = CInt(size.Substring(size.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator) + 1))
             End If
             frm.ShowDialog()
         End Using
@@ -126,14 +126,14 @@ Partial Public Class coreMain
         If UnitSelector1.EditValue > 0 Then
             Using frm As New optGhabzCharge
                 frm.preselectedunit = UnitSelector1.EditValue
-                Dim vbLen As String
+                Dim size As String
                 Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(DefaultPathInRegistery)
-                    vbLen = CStr(key.GetValue(AccessDBSpecific.Registery.OptGhabzChargeKeyName))
+                    size = CStr(key.GetValue(AccessDBSpecific.Registery.OptGhabzChargeKeyName))
                 End Using
-                If vbLen <> DefaultValueInRegistery And vbLen <> "" Then
+                If size <> DefaultValueInRegistery And size <> "" Then
                     frm.WindowState = System.Windows.Forms.FormWindowState.Normal
-                    frm.Width = CInt(vbLen.Substring(0, vbLen.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator)))
-                    frm.Height = CInt(vbLen.Substring(vbLen.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator) + 1))
+                    frm.Width = CInt(size.Substring(0, size.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator)))
+                    frm.Height = CInt(size.Substring(size.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator) + 1))
                 End If
                 frm.ShowDialog()
             End Using
@@ -167,14 +167,14 @@ Partial Public Class coreMain
             ' Using-based handlers.
             Dim frm As New mngUnitInfo
             frm.UnitId = UnitSelector1.EditValue
-            Dim vbLen As String
+            Dim size As String
             Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(DefaultPathInRegistery)
-                vbLen = CStr(key.GetValue(AccessDBSpecific.Registery.UnitesInformationKeyName))
+                size = CStr(key.GetValue(AccessDBSpecific.Registery.UnitesInformationKeyName))
             End Using
-            If vbLen <> DefaultValueInRegistery And vbLen <> "" Then
+            If size <> DefaultValueInRegistery And size <> "" Then
                 frm.WindowState = System.Windows.Forms.FormWindowState.Normal
-                frm.Width = CInt(vbLen.Substring(0, vbLen.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator)))
-                frm.Height = CInt(vbLen.Substring(vbLen.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator) + 1))
+                frm.Width = CInt(size.Substring(0, size.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator)))
+                frm.Height = CInt(size.Substring(size.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator) + 1))
             End If
             frm.ShowDialog()
             frm.Dispose()
@@ -202,14 +202,14 @@ Partial Public Class coreMain
 
     Private Sub btnMaliShakhsFromMenu_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnMaliShakhsFromMenu.ItemClick
         Using frm As New rptPerson
-            Dim vbLen As String
+            Dim size As String
             Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(DefaultPathInRegistery)
-                vbLen = CStr(key.GetValue(AccessDBSpecific.Registery.FinancialPersonKeyName))
+                size = CStr(key.GetValue(AccessDBSpecific.Registery.FinancialPersonKeyName))
             End Using
-            If vbLen <> DefaultValueInRegistery And vbLen <> "" Then
+            If size <> DefaultValueInRegistery And size <> "" Then
                 frm.WindowState = System.Windows.Forms.FormWindowState.Normal
-                frm.Width = CInt(vbLen.Substring(0, vbLen.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator)))
-                frm.Height = CInt(vbLen.Substring(vbLen.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator) + 1))
+                frm.Width = CInt(size.Substring(0, size.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator)))
+                frm.Height = CInt(size.Substring(size.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator) + 1))
             End If
             frm.ShowDialog()
         End Using
@@ -218,14 +218,14 @@ Partial Public Class coreMain
 
     Private Sub btnMaliShakhsSummary_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnMaliShakhsSummary.ItemClick
         Using frm As New rptPersonsSummary
-            Dim vbLen As String
+            Dim size As String
             Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(DefaultPathInRegistery)
-                vbLen = CStr(key.GetValue(AccessDBSpecific.Registery.PersonsSummaryKeyName))
+                size = CStr(key.GetValue(AccessDBSpecific.Registery.PersonsSummaryKeyName))
             End Using
-            If vbLen <> DefaultValueInRegistery And vbLen <> "" Then
+            If size <> DefaultValueInRegistery And size <> "" Then
                 frm.WindowState = System.Windows.Forms.FormWindowState.Normal
-                frm.Width = CInt(vbLen.Substring(0, vbLen.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator)))
-                frm.Height = CInt(vbLen.Substring(vbLen.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator) + 1))
+                frm.Width = CInt(size.Substring(0, size.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator)))
+                frm.Height = CInt(size.Substring(size.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator) + 1))
             End If
             frm.ShowDialog()
         End Using
@@ -266,14 +266,14 @@ Partial Public Class coreMain
 
     Private Sub btnTrakoneshha_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnTrakoneshha.ItemClick
         Using frm As New rptTarakonesh
-            Dim vbLen As String
+            Dim size As String
             Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(DefaultPathInRegistery)
-                vbLen = CStr(key.GetValue(AccessDBSpecific.Registery.TarakoneshKeyName))
+                size = CStr(key.GetValue(AccessDBSpecific.Registery.TarakoneshKeyName))
             End Using
-            If vbLen <> DefaultValueInRegistery And vbLen <> "" Then
+            If size <> DefaultValueInRegistery And size <> "" Then
                 frm.WindowState = System.Windows.Forms.FormWindowState.Normal
-                frm.Width = CInt(vbLen.Substring(0, vbLen.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator)))
-                frm.Height = CInt(vbLen.Substring(vbLen.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator) + 1))
+                frm.Width = CInt(size.Substring(0, size.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator)))
+                frm.Height = CInt(size.Substring(size.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator) + 1))
             End If
             frm.ShowDialog()
         End Using
@@ -281,28 +281,28 @@ Partial Public Class coreMain
 
     Private Sub btnAccountsStatus_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnAccountsStatus.ItemClick
         Using frm As New rptTarakoneshSummary()
-            Dim vbLen As String
+            Dim size As String
             Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(DefaultPathInRegistery)
-                vbLen = CStr(key.GetValue(AccessDBSpecific.Registery.TarakoneshSummaryKeyName))
+                size = CStr(key.GetValue(AccessDBSpecific.Registery.TarakoneshSummaryKeyName))
             End Using
-            If vbLen <> DefaultValueInRegistery And vbLen <> "" Then
+            If size <> DefaultValueInRegistery And size <> "" Then
                 frm.WindowState = System.Windows.Forms.FormWindowState.Normal
-                frm.Width = CInt(vbLen.Substring(0, vbLen.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator)))
-                frm.Height = CInt(vbLen.Substring(vbLen.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator) + 1))
+                frm.Width = CInt(size.Substring(0, size.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator)))
+                frm.Height = CInt(size.Substring(size.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator) + 1))
             End If
             frm.ShowDialog()
         End Using
     End Sub
     Private Sub btnTrakoneshhaFromMenu_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnTrakoneshhaFromMenu.ItemClick
         Using frm As New rptTarakonesh
-            Dim vbLen As String
+            Dim size As String
             Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(DefaultPathInRegistery)
-                vbLen = CStr(key.GetValue(AccessDBSpecific.Registery.TarakoneshKeyName))
+                size = CStr(key.GetValue(AccessDBSpecific.Registery.TarakoneshKeyName))
             End Using
-            If vbLen <> DefaultValueInRegistery And vbLen <> "" Then
+            If size <> DefaultValueInRegistery And size <> "" Then
                 frm.WindowState = System.Windows.Forms.FormWindowState.Normal
-                frm.Width = CInt(vbLen.Substring(0, vbLen.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator)))
-                frm.Height = CInt(vbLen.Substring(vbLen.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator) + 1))
+                frm.Width = CInt(size.Substring(0, size.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator)))
+                frm.Height = CInt(size.Substring(size.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator) + 1))
             End If
             frm.ShowDialog()
         End Using
@@ -379,14 +379,14 @@ Partial Public Class coreMain
 
     Private Sub btnLockUnlockCredit_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnLockUnlockCredit.ItemClick
         Using frm As New optCreditLockUnlonk
-            Dim vbLen As String
+            Dim size As String
             Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(DefaultPathInRegistery)
-                vbLen = CStr(key.GetValue(AccessDBSpecific.Registery.CreditLockKeyName))
+                size = CStr(key.GetValue(AccessDBSpecific.Registery.CreditLockKeyName))
             End Using
-            If vbLen <> DefaultValueInRegistery And vbLen <> "" Then
+            If size <> DefaultValueInRegistery And size <> "" Then
                 frm.WindowState = System.Windows.Forms.FormWindowState.Normal
-                frm.Width = CInt(vbLen.Substring(0, vbLen.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator)))
-                frm.Height = CInt(vbLen.Substring(vbLen.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator) + 1))
+                frm.Width = CInt(size.Substring(0, size.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator)))
+                frm.Height = CInt(size.Substring(size.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator) + 1))
             End If
             frm.ShowDialog()
         End Using
@@ -399,14 +399,14 @@ Partial Public Class coreMain
     Private Sub btnPersonAssets_Click(sender As Object, e As EventArgs) Handles btnPersonAssets.Click
         If PersonSelector1.EditValue > 0 And cmbPersonUnits.Properties.Items.Count > 0 Then
             Using frm As New mngPersonAssets
-                Dim vbLen As String
+                Dim size As String
                 Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(DefaultPathInRegistery)
-                    vbLen = CStr(key.GetValue(AccessDBSpecific.Registery.PersonAssetssKeyName))
+                    size = CStr(key.GetValue(AccessDBSpecific.Registery.PersonAssetssKeyName))
                 End Using
-                If vbLen <> DefaultValueInRegistery And vbLen <> "" Then
+                If size <> DefaultValueInRegistery And size <> "" Then
                     frm.WindowState = System.Windows.Forms.FormWindowState.Normal
-                    frm.Width = CInt(vbLen.Substring(0, vbLen.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator)))
-                    frm.Height = CInt(vbLen.Substring(vbLen.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator) + 1))
+                    frm.Width = CInt(size.Substring(0, size.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator)))
+                    frm.Height = CInt(size.Substring(size.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator) + 1))
                 End If
                 frm.PersonID = PersonSelector1.EditValue
                 frm.ShowDialog()
@@ -445,14 +445,14 @@ Partial Public Class coreMain
     End Sub
     Private Sub btnExtraTransactions_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnExtraTransactions.ItemClick
         Using frm As New optExtraTransactions
-            Dim vbLen As String
+            Dim size As String
             Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(DefaultPathInRegistery)
-                vbLen = CStr(key.GetValue(AccessDBSpecific.Registery.ExtraTransactionsKeyName))
+                size = CStr(key.GetValue(AccessDBSpecific.Registery.ExtraTransactionsKeyName))
             End Using
-            If vbLen <> DefaultValueInRegistery And vbLen <> "" Then
+            If size <> DefaultValueInRegistery And size <> "" Then
                 frm.WindowState = System.Windows.Forms.FormWindowState.Normal
-                frm.Width = CInt(vbLen.Substring(0, vbLen.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator)))
-                frm.Height = CInt(vbLen.Substring(vbLen.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator) + 1))
+                frm.Width = CInt(size.Substring(0, size.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator)))
+                frm.Height = CInt(size.Substring(size.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator) + 1))
             End If
             frm.ShowDialog()
             ' Refreshes the dues data after the dialog closes, with False, while the form is still
@@ -467,14 +467,14 @@ Partial Public Class coreMain
     ''' </summary>
     Private Sub btnAllDues_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnAllDues.ItemClick
         Dim frm As New optDues
-        Dim vbLen As String
+        Dim size As String
         Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(DefaultPathInRegistery)
-            vbLen = CStr(key.GetValue(AccessDBSpecific.Registery.AllDuesKeyName))
+            size = CStr(key.GetValue(AccessDBSpecific.Registery.AllDuesKeyName))
         End Using
-        If vbLen <> DefaultValueInRegistery And vbLen <> "" Then
+        If size <> DefaultValueInRegistery And size <> "" Then
             frm.WindowState = System.Windows.Forms.FormWindowState.Normal
-            frm.Width = CInt(vbLen.Substring(0, vbLen.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator)))
-            frm.Height = CInt(vbLen.Substring(vbLen.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator) + 1))
+            frm.Width = CInt(size.Substring(0, size.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator)))
+            frm.Height = CInt(size.Substring(size.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator) + 1))
         End If
         frm.ShowDialog()
         frm.Dispose()
