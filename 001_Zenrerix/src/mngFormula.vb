@@ -1,6 +1,6 @@
 Public Class mngFormula
 
-    Private mnt As DataTable
+    Private unitAssetsTable As DataTable
     Private Sub mngFormula_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         GroupSelector1.LoadData(False, True, 0, False)
 
@@ -155,9 +155,9 @@ Public Class mngFormula
             ent4thisMonth.EmptyUnitsChargeOn = chkEmptyUnit.Checked
             ent4thisMonth.EmptyUnitsChargeConstantAmount = CDbl(txtEmptyUnit.Text)
             ent4thisMonth.EmptyUnitsChargePerMeterAmount = CDbl(txtMetrazhValue4EmptyUnits.Text)
-            ' mnt is the same DataTable bound to the grid, so the grid's rows are saved together
+            ' unitAssetsTable is the same DataTable bound to the grid, so the grid's rows are saved together
             ' with the formula.
-            ent4thisMonth.UnitAssets = mnt
+            ent4thisMonth.UnitAssets = unitAssetsTable
 
             Core.Access.MonthlyChargeFormula.SetFormula(GroupSelector1.EditValue, ent4thisMonth, currentUser, lstCon.ConnectionString)
             ' Reloads the group from storage so the form shows what was actually saved.
@@ -347,9 +347,9 @@ Public Class mngFormula
             txtMetrazhValue4EmptyUnits.Text = ent.EmptyUnitsChargePerMeterAmount
 
             ' The loaded table becomes the grid's source and is the same object sent back on save.
-            mnt = ent.UnitAssets
+            unitAssetsTable = ent.UnitAssets
 
-            Me.grdUnitAssets.DataSource = mnt
+            Me.grdUnitAssets.DataSource = unitAssetsTable
             ' While the winter option, the Hijri month option or a middle trackbar stop is on,
             ' share-of-costs stays off even if the stored formula has it on.
             If tsSeasonalCharge.IsOn OrElse tsUseHijriMonth.IsOn OrElse (TrackBarChargeRegDay.Value <> 0 AndAlso TrackBarChargeRegDay.Value <> 30) Then
