@@ -218,8 +218,8 @@ Partial Public Class coreMain
         ' EditValue to 0 selects it, so no real account may use Id 0.
         cmbAccounts.Properties.Items.Add(New DevExpress.XtraEditors.Controls.ImageComboBoxItem With {.Description = "همه حساب ها", .Value = 0})
         For ii As Integer = 0 To accs.Count - 1
-            Dim ini As New DevExpress.XtraEditors.Controls.ImageComboBoxItem With {.Description = accs(ii).Name, .Value = accs(ii).Id}
-            cmbAccounts.Properties.Items.Add(ini)
+            Dim accountItem As New DevExpress.XtraEditors.Controls.ImageComboBoxItem With {.Description = accs(ii).Name, .Value = accs(ii).Id}
+            cmbAccounts.Properties.Items.Add(accountItem)
         Next
         cmbAccounts.EditValue = 0
 
