@@ -230,9 +230,9 @@ Public Class mngPenaltyProfileEdit
                 PP.ValidAmountToOn = CBool(Me.chkValidAmountToOn.Checked)
                 PP.ValidAmountTo = If(Me.txtValidAmountTo.Text = "", 0, CDbl(Me.txtValidAmountTo.Text))
                 PP.ValidDateFromOn = CBool(Me.chkValidDateFromOn.Checked)
-                PP.ValidDateFrom = CStr(Me.PersianDatePickerValidDateFrom.PersianText.Text)
+                PP.ValidDateFrom = Me.PersianDatePickerValidDateFrom.PersianText.Text
                 PP.ValidDateToOn = CBool(Me.chkValidDateToOn.Checked)
-                PP.ValidDateTo = CStr(Me.PersianDatePickerValidDateTo.PersianText.Text)
+                PP.ValidDateTo = Me.PersianDatePickerValidDateTo.PersianText.Text
                 PP.TotalDuesFromOn = CBool(Me.chkTotalDuesFromOn.Checked)
                 PP.TotalDuesFrom = If(Me.txtTotalDuesFrom.Text = "", 0, CDbl(Me.txtTotalDuesFrom.Text))
                 PP.TotalDuesToOn = CBool(Me.chkTotalDuesToOn.Checked)
