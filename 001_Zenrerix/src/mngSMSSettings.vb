@@ -14,11 +14,11 @@ Partial Public Class mngSMSSettings
             cmbSendMethod.Text = clsconvert.SettingValue("SMSSendMethodOfSendingSMS", "WebService")
 
 
-            Dim SMSID As String = _
+            Dim sendSmsValue As String = _
                  clsconvert.SettingValue("SMSSendSMSAfterRecMoney", "False")
             ' The match is exact and case-sensitive. Any saved value other than "True", such as
             ' "true" or "1", turns the switch off. The switches below follow the same rule.
-            If SMSID = "True" Then
+            If sendSmsValue = "True" Then
                 tsSendSMSAfterRecMoney.IsOn = True
             Else
                 tsSendSMSAfterRecMoney.IsOn = False
@@ -29,58 +29,58 @@ Partial Public Class mngSMSSettings
             ' An empty default leaves the pattern code box blank until a code is saved.
             btnPatternRecMoney.Text = clsconvert.SettingValue("SMSPatternCodeRecMoney", "")
 
-            SMSID = clsconvert.SettingValue("SMSSendSMSAfterSaveOnlinePayment", "False")
-            If SMSID = "True" Then
+            sendSmsValue = clsconvert.SettingValue("SMSSendSMSAfterSaveOnlinePayment", "False")
+            If sendSmsValue = "True" Then
                 chkSendAfterSaveOnlinePayment.Checked = True
             Else
                 chkSendAfterSaveOnlinePayment.Checked = False
             End If
 
-            SMSID = clsconvert.SettingValue("SMSSendSMSAfterAddOwner", "False")
+            sendSmsValue = clsconvert.SettingValue("SMSSendSMSAfterAddOwner", "False")
             ' This is the single-line form of the same exact "True" check.
-            If SMSID = "True" Then tsSendSMSAfterAddOwner.IsOn = True Else tsSendSMSAfterAddOwner.IsOn = False
+            If sendSmsValue = "True" Then tsSendSMSAfterAddOwner.IsOn = True Else tsSendSMSAfterAddOwner.IsOn = False
             MemoExEditSMSTextAddOwner.Text = clsconvert.SettingValue("SMSSendSMSAfterAddOwnerSMSText", "واحد / با سهم اعشاری / در مدیریت ساختمان / ثبت شده است ")
             btnPatternAddOwner.Text = clsconvert.SettingValue("SMSPatternCodeAddOwner", "")
 
-            SMSID = clsconvert.SettingValue("SMSSendSMSAfterAddTenant", "False")
-            If SMSID = "True" Then tsSendSMSAfterAddTenant.IsOn = True Else tsSendSMSAfterAddTenant.IsOn = False
+            sendSmsValue = clsconvert.SettingValue("SMSSendSMSAfterAddTenant", "False")
+            If sendSmsValue = "True" Then tsSendSMSAfterAddTenant.IsOn = True Else tsSendSMSAfterAddTenant.IsOn = False
             MemoExEditSMSTextAddTenant.Text = clsconvert.SettingValue("SMSSendSMSAfterAddTenantSMSText", "ساکنان محترم اعلام میدارد نام سرپرست شما در پنل مدیریت ساختمان جایگزین شده است ")
             btnPatternAddTenant.Text = clsconvert.SettingValue("SMSPatternCodeAddTenant", "")
 
-            SMSID = clsconvert.SettingValue("SMSSendSMSAfterInsertingMonthlyCharge", "False")
-            If SMSID = "True" Then tsSendSMSAfterInsteringMonthlyChrarge.IsOn = True Else tsSendSMSAfterInsteringMonthlyChrarge.IsOn = False
+            sendSmsValue = clsconvert.SettingValue("SMSSendSMSAfterInsertingMonthlyCharge", "False")
+            If sendSmsValue = "True" Then tsSendSMSAfterInsteringMonthlyChrarge.IsOn = True Else tsSendSMSAfterInsteringMonthlyChrarge.IsOn = False
             ' The five dues types below and the penalties type all share this same default text
             ' when nothing is saved.
             MemoExEditSMSTextAfterInsertingMonthlyCharge.Text = clsconvert.SettingValue("SMSSendSMSAfterInsertingMonthlyChargeSMSText", " عوارض ماهانه / در پنل مدیریت ساختمان قابل مشاهده میباشد ")
             btnPatternAfterInsertingMonthlyCharge.Text = clsconvert.SettingValue("SMSPatternCodeAfterInsertingMonthlyCharge", "")
 
-            SMSID = clsconvert.SettingValue("SMSSendSMSAfterInsertingManualDues", "False")
-            If SMSID = "True" Then tsSendSMSAfterInsteringManualDues.IsOn = True Else tsSendSMSAfterInsteringManualDues.IsOn = False
+            sendSmsValue = clsconvert.SettingValue("SMSSendSMSAfterInsertingManualDues", "False")
+            If sendSmsValue = "True" Then tsSendSMSAfterInsteringManualDues.IsOn = True Else tsSendSMSAfterInsteringManualDues.IsOn = False
             MemoExEditSMSTextAfterInsertingManualDues.Text = clsconvert.SettingValue("SMSSendSMSAfterInsertingManualDuesSMSText", " عوارض ماهانه / در پنل مدیریت ساختمان قابل مشاهده میباشد ")
             btnPatternAfterInsertingManualDues.Text = clsconvert.SettingValue("SMSPatternCodeAfterInsertingManualDues", "")
 
-            SMSID = clsconvert.SettingValue("SMSSendSMSAfterInsertingDuesFromExcel", "False")
-            If SMSID = "True" Then tsSendSMSAfterInsteringDuesFromExcel.IsOn = True Else tsSendSMSAfterInsteringDuesFromExcel.IsOn = False
+            sendSmsValue = clsconvert.SettingValue("SMSSendSMSAfterInsertingDuesFromExcel", "False")
+            If sendSmsValue = "True" Then tsSendSMSAfterInsteringDuesFromExcel.IsOn = True Else tsSendSMSAfterInsteringDuesFromExcel.IsOn = False
             MemoExEditSMSTextAfterInsertingDuesFromExcel.Text = clsconvert.SettingValue("SMSSendSMSAfterInsertingDuesFromExcelSMSText", " عوارض ماهانه / در پنل مدیریت ساختمان قابل مشاهده میباشد ")
             btnPatternAfterInsertingDuesFromExcel.Text = clsconvert.SettingValue("SMSPatternCodeAfterInsertingDuesFromExcel", "")
 
-            SMSID = clsconvert.SettingValue("SMSSendSMSAfterInsertingRecurringDues", "False")
-            If SMSID = "True" Then tsSendSMSAfterInsteringRecurringDues.IsOn = True Else tsSendSMSAfterInsteringRecurringDues.IsOn = False
+            sendSmsValue = clsconvert.SettingValue("SMSSendSMSAfterInsertingRecurringDues", "False")
+            If sendSmsValue = "True" Then tsSendSMSAfterInsteringRecurringDues.IsOn = True Else tsSendSMSAfterInsteringRecurringDues.IsOn = False
             MemoExEditSMSTextAfterInsertingRecurringDues.Text = clsconvert.SettingValue("SMSSendSMSAfterInsertingRecurringDuesSMSText", " عوارض ماهانه / در پنل مدیریت ساختمان قابل مشاهده میباشد ")
             btnPatternAfterInsertingRecurringDues.Text = clsconvert.SettingValue("SMSPatternCodeAfterInsertingRecurringDues", "")
 
-            SMSID = clsconvert.SettingValue("SMSSendSMSAfterInsertingDuesDevidedByParams", "False")
-            If SMSID = "True" Then tsSendSMSAfterInsteringDuesDevidedByParams.IsOn = True Else tsSendSMSAfterInsteringDuesDevidedByParams.IsOn = False
+            sendSmsValue = clsconvert.SettingValue("SMSSendSMSAfterInsertingDuesDevidedByParams", "False")
+            If sendSmsValue = "True" Then tsSendSMSAfterInsteringDuesDevidedByParams.IsOn = True Else tsSendSMSAfterInsteringDuesDevidedByParams.IsOn = False
             MemoExEditSMSTextAfterInsertingDuesDevidedByParams.Text = clsconvert.SettingValue("SMSSendSMSAfterInsertingDuesDevidedByParamsSMSText", " عوارض ماهانه / در پنل مدیریت ساختمان قابل مشاهده میباشد ")
             btnPatternAfterInsertingDuesDevidedByParams.Text = clsconvert.SettingValue("SMSPatternCodeAfterInsertingDuesDevidedByParams", "")
 
-            SMSID = clsconvert.SettingValue("SMSSendSMSAfterInsertingDuesDevidedByUsage", "False")
-            If SMSID = "True" Then tsSendSMSAfterInsteringDuesDevidedByUsage.IsOn = True Else tsSendSMSAfterInsteringDuesDevidedByUsage.IsOn = False
+            sendSmsValue = clsconvert.SettingValue("SMSSendSMSAfterInsertingDuesDevidedByUsage", "False")
+            If sendSmsValue = "True" Then tsSendSMSAfterInsteringDuesDevidedByUsage.IsOn = True Else tsSendSMSAfterInsteringDuesDevidedByUsage.IsOn = False
             MemoExEditSMSTextAfterInsertingDuesDevidedByUsage.Text = clsconvert.SettingValue("SMSSendSMSAfterInsertingDuesDevidedByUsageSMSText", " عوارض ماهانه / در پنل مدیریت ساختمان قابل مشاهده میباشد ")
             btnPatternAfterInsertingDuesDevidedByUsage.Text = clsconvert.SettingValue("SMSPatternCodeAfterInsertingDuesDevidedByUsage", "")
 
-            SMSID = clsconvert.SettingValue("SMSSendSMSAfterInsertingPenalties", "False")
-            If SMSID = "True" Then tsSendSMSAfterInsteringPenalties.IsOn = True Else tsSendSMSAfterInsteringPenalties.IsOn = False
+            sendSmsValue = clsconvert.SettingValue("SMSSendSMSAfterInsertingPenalties", "False")
+            If sendSmsValue = "True" Then tsSendSMSAfterInsteringPenalties.IsOn = True Else tsSendSMSAfterInsteringPenalties.IsOn = False
             MemoExEditSMSTextAfterInsertingPenalties.Text = clsconvert.SettingValue("SMSSendSMSAfterInsertingPenaltiesSMSText", " عوارض ماهانه / در پنل مدیریت ساختمان قابل مشاهده میباشد ")
             btnPatternAfterInsertingPenalties.Text = clsconvert.SettingValue("SMSPatternCodeAfterInsertingPenalties", "")
 
@@ -89,8 +89,8 @@ Partial Public Class mngSMSSettings
             Dim index As Integer = cmbPort.Properties.Items.Add("")
             ' The list reflects only the ports present when the window loads. Ports plugged in
             ' later appear only after the window is reopened.
-            Dim sArr() As String = SerialPort.GetPortNames()
-            For Each s As String In sArr
+            Dim portNames() As String = SerialPort.GetPortNames()
+            For Each s As String In portNames
                 index = cmbPort.Properties.Items.Add(s)
             Next
             ' Port, baud rate and data bits default to empty text when nothing is saved.
