@@ -367,7 +367,6 @@ Partial Friend NotInheritable Class AppSettings
 End Class
 
 Partial Friend NotInheritable Class ApplicationTools
-    Public Shared ReadOnly sc As OleDbConnection = A.l.Connection
 
     Public Shared Function GetSettingValue(ByVal key As String, ByVal defaultValue As String) As String
         Return A.l.SettingValue(key, defaultValue)
@@ -419,8 +418,6 @@ Partial Friend NotInheritable Class cn
         Return A.l.SettingValue(key, defaultValue)
     End Function
 End Class
-
-Partial Friend NotInheritable Class co : Public Shared ReadOnly cnString As OleDbConnection = A.l.Connection : End Class
 
 Partial Friend NotInheritable Class Common
     Public Shared ReadOnly Database As OleDbConnection = A.l.Connection
@@ -492,14 +489,6 @@ Partial Friend NotInheritable Class CoreAppConfig : Public Shared ReadOnly coreA
 
 Partial Friend NotInheritable Class CurrentPerson
     Public Shared ReadOnly Property operator_name As Integer
-        Get
-            Return A.k.UserId
-        End Get
-    End Property
-End Class
-
-Partial Friend NotInheritable Class CurrentPersons
-    Public Shared ReadOnly Property lentuID As Integer
         Get
             Return A.k.UserId
         End Get
@@ -610,16 +599,6 @@ Partial Friend NotInheritable Class HelpersS
         Return A.l.SettingValue(key, defaultValue)
     End Function
 End Class
-
-Partial Friend NotInheritable Class KashSettings
-    Public Shared ReadOnly Property UseTransaction As Integer
-        Get
-            Return A.k.UserId
-        End Get
-    End Property
-End Class
-
-Partial Friend NotInheritable Class KashGeneral : Public Shared ReadOnly DBConnection As OleDbConnection = A.l.Connection : End Class
 
 Partial Friend NotInheritable Class Language
     Public Shared ReadOnly Connection As OleDbConnection = A.l.Connection

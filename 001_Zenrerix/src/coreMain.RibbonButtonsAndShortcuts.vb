@@ -19,13 +19,13 @@ Partial Public Class coreMain
     Private Sub btnZaribTabaghat_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnZaribTabaghat.ItemClick
         ' Using disposes the dialog once ShowDialog returns. ShowDialog alone does not dispose a
         ' form when it closes.
-        Using mu As New mngZaribTabaghat
-            Dim _dr As System.Windows.Forms.DialogResult = mu.ShowDialog()
+        Using frm As New mngZaribTabaghat
+            frm.ShowDialog()
         End Using
     End Sub
     Private Sub btnAppSetting_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnAppSetting.ItemClick
-        Using mu As New mngSetting
-            Dim _dr As System.Windows.Forms.DialogResult = mu.ShowDialog()
+        Using frm As New mngSetting
+            frm.ShowDialog()
 
         End Using
     End Sub
@@ -35,38 +35,38 @@ Partial Public Class coreMain
     End Sub
     Private Sub btnAboat_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnAboat.ItemClick
         Using frm As New Zenrerix.hlpAbout
-            Dim _dr As System.Windows.Forms.DialogResult = frm.ShowDialog()
+            frm.ShowDialog()
         End Using
     End Sub
     Private Sub btnQuickHelp_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnQuickHelp.ItemClick
-        Using mu As New hlpQuickHelp()
-            Dim _dr As System.Windows.Forms.DialogResult = mu.ShowDialog()
+        Using frm As New hlpQuickHelp()
+            frm.ShowDialog()
 
         End Using
     End Sub
     Private Sub btnMahianehBedehiVahedha_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnMahianehBedehiVahedha.ItemClick
-        Using mu As New Zenrerix.rptBedehiVahedha
+        Using frm As New Zenrerix.rptBedehiVahedha
             ' Window sizes are stored under HKCU in the key CompanyName\ProductName, in a value
             ' named ProductName-Form-<form Name>-Settings, as "width-height". For example,
             ' "900-650" gives Width 900 and Height 650. CreateSubKey creates the key if it does
             ' not exist yet, so the read itself does not fail on a first run.
             Dim settings As String
             Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(My.Application.Info.CompanyName & "\" & My.Application.Info.ProductName)
-                settings = CStr(key.GetValue(My.Application.Info.ProductName & "-" & "Form-" & mu.Name & "-Settings"))
+                settings = CStr(key.GetValue(My.Application.Info.ProductName & "-" & "Form-" & frm.Name & "-Settings"))
             End Using
             ' A missing value comes back as Nothing, and VB string comparison treats Nothing like
             ' "", so the saved size is skipped and the form keeps its designer size.
             If settings <> "" And settings <> "" Then
                 ' The window state is set to Normal before the size, so the saved width and height
                 ' apply to a normal window rather than being overridden by a maximized state.
-                mu.WindowState = FormWindowState.Normal
+                frm.WindowState = FormWindowState.Normal
                 ' The text before the first "-" is the width and the rest is the height. A value
                 ' with no "-" makes IndexOf return -1 and Substring throw, and a part that is not
                 ' a number makes CInt throw.
-                mu.Width = CInt(settings.Substring(0, settings.IndexOf("-")))
-                mu.Height = CInt(settings.Substring(settings.IndexOf("-") + 1))
+                frm.Width = CInt(settings.Substring(0, settings.IndexOf("-")))
+                frm.Height = CInt(settings.Substring(settings.IndexOf("-") + 1))
             End If
-            Dim _dr As System.Windows.Forms.DialogResult = mu.ShowDialog()
+            frm.ShowDialog()
 
         End Using
     End Sub
@@ -82,7 +82,7 @@ Partial Public Class coreMain
                 rpt.Width = CInt(settings.Substring(0, settings.IndexOf("-")))
                 rpt.Height = CInt(settings.Substring(settings.IndexOf("-") + 1))
             End If
-            Dim _dr As System.Windows.Forms.DialogResult = rpt.ShowDialog()
+            rpt.ShowDialog()
         End Using
     End Sub
 
@@ -90,14 +90,14 @@ Partial Public Class coreMain
         ' SetSkinStyle takes the skin name, so the gallery item caption must be the exact skin
         ' name. The same caption is saved so the skin can be restored later.
         UserLookAndFeel.Default.SetSkinStyle(e.Item.Caption)
-        Zenrerix.Core.hcaksplollldddd("OfficeSkin", e.Item.Caption)
+        Zenrerix.Core.SaveUISetting("OfficeSkin", e.Item.Caption)
     End Sub
 
 #End Region
 #Region "Tabs -MDIs"
     Private Sub btnQuick_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnQuick.ItemClick
-        Using DaryafteVajh As New optDaryafteVajh
-            Dim _dr As System.Windows.Forms.DialogResult = DaryafteVajh.ShowDialog()
+        Using frm As New optDaryafteVajh
+            frm.ShowDialog()
         End Using
         ' The navigation data is refreshed after the dialog closes, whatever its DialogResult, so
         ' changes made in the dialog show up in the main window.
@@ -109,8 +109,8 @@ Partial Public Class coreMain
     End Sub
     Private Sub btnAccounts_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnAccounts.ItemClick
         Dim _Accounts As List(Of Account)
-        Using mu As New mngAccounts()
-            Dim _dr As System.Windows.Forms.DialogResult = mu.ShowDialog()
+        Using frm As New mngAccounts()
+            frm.ShowDialog()
         End Using
         ' The list is rebuilt from the database after the accounts dialog closes, so additions,
         ' renames and deletions made there appear in the combo.
@@ -122,29 +122,28 @@ Partial Public Class coreMain
             Dim _acc As New ImageComboBoxItem
             _acc.Description = " "
             _acc.Value = 0
-            Dim _i As Integer = .Add(_acc)
+            .Add(_acc)
             For i As Integer = 0 To _Accounts.Count - 1
                 _acc = New ImageComboBoxItem
                 _acc.Description = _Accounts(i).Name
                 ' Each item's value is the account Id, and the display text is the account name.
                 _acc.Value = _Accounts(i).Id
-                Dim im1 As ImageComboBoxItem = _acc
-                cmbAccounts.Properties.Items.Add(im1)
+                cmbAccounts.Properties.Items.Add(_acc)
             Next
         End With
     End Sub
     Private Sub btnHazinehKind_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnHazinehKind.ItemClick
-        Using mu As New mngCostKinds
+        Using frm As New mngCostKinds
             Dim settings As String
             Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(My.Application.Info.CompanyName & "\" & My.Application.Info.ProductName)
-                settings = CStr(key.GetValue(My.Application.Info.ProductName & "-" & "Form-" & mu.Name & "-Settings"))
+                settings = CStr(key.GetValue(My.Application.Info.ProductName & "-" & "Form-" & frm.Name & "-Settings"))
             End Using
             If settings <> "" And settings <> "" Then
-                mu.WindowState = FormWindowState.Normal
-                mu.Width = CInt(settings.Substring(0, settings.IndexOf("-")))
-                mu.Height = CInt(settings.Substring(settings.IndexOf("-") + 1))
+                frm.WindowState = FormWindowState.Normal
+                frm.Width = CInt(settings.Substring(0, settings.IndexOf("-")))
+                frm.Height = CInt(settings.Substring(settings.IndexOf("-") + 1))
             End If
-            Dim _dr As System.Windows.Forms.DialogResult = mu.ShowDialog()
+            frm.ShowDialog()
         End Using
 
     End Sub
@@ -159,104 +158,104 @@ Partial Public Class coreMain
                 rpt.Width = CInt(settings.Substring(0, settings.IndexOf("-")))
                 rpt.Height = CInt(settings.Substring(settings.IndexOf("-") + 1))
             End If
-            Dim _dr As System.Windows.Forms.DialogResult = rpt.ShowDialog()
+            rpt.ShowDialog()
         End Using
     End Sub
     Private Sub btnRecChecks_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnRecChecks.ItemClick
-        Dim rcr As New optReceivedCheques
+        Dim frm As New optReceivedCheques
         Dim settings As String
         Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(My.Application.Info.CompanyName & "\" & My.Application.Info.ProductName)
-            settings = CStr(key.GetValue(My.Application.Info.ProductName & "-" & "Form-" & rcr.Name & "-Settings"))
+            settings = CStr(key.GetValue(My.Application.Info.ProductName & "-" & "Form-" & frm.Name & "-Settings"))
         End Using
         If settings <> "" And settings <> "" Then
-            rcr.WindowState = FormWindowState.Normal
-            rcr.Width = CInt(settings.Substring(0, settings.IndexOf("-")))
-            rcr.Height = CInt(settings.Substring(settings.IndexOf("-") + 1))
+            frm.WindowState = FormWindowState.Normal
+            frm.Width = CInt(settings.Substring(0, settings.IndexOf("-")))
+            frm.Height = CInt(settings.Substring(settings.IndexOf("-") + 1))
         End If
-        Dim _dr As System.Windows.Forms.DialogResult = rcr.ShowDialog()
-        rcr.Dispose()
+        frm.ShowDialog()
+        frm.Dispose()
         ' Cheque data is reloaded after the dialog returns, so cheques recorded or changed in it
         ' are shown.
         _initializeCheques()
     End Sub
     Private Sub btnAcountTransfer_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnAcountTransfer.ItemClick
-        Dim rcr As New optAccountTransfer
+        Dim frm As New optAccountTransfer
         Dim settings As String
         Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(My.Application.Info.CompanyName & "\" & My.Application.Info.ProductName)
-            settings = CStr(key.GetValue(My.Application.Info.ProductName & "-" & "Form-" & rcr.Name & "-Settings"))
+            settings = CStr(key.GetValue(My.Application.Info.ProductName & "-" & "Form-" & frm.Name & "-Settings"))
         End Using
         If settings <> "" And settings <> "" Then
-            rcr.WindowState = FormWindowState.Normal
-            rcr.Width = CInt(settings.Substring(0, settings.IndexOf("-")))
-            rcr.Height = CInt(settings.Substring(settings.IndexOf("-") + 1))
+            frm.WindowState = FormWindowState.Normal
+            frm.Width = CInt(settings.Substring(0, settings.IndexOf("-")))
+            frm.Height = CInt(settings.Substring(settings.IndexOf("-") + 1))
         End If
-        Dim _dr As System.Windows.Forms.DialogResult = rcr.ShowDialog()
-        rcr.Dispose()
+        frm.ShowDialog()
+        frm.Dispose()
         ' Transfers affect the same cheque and account view, so it is reloaded here as well.
         _initializeCheques()
     End Sub
     Private Sub btnRecurringCosts_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnRecurringCosts.ItemClick
-        Dim rcr As New mngRecurringCosts
+        Dim frm As New mngRecurringCosts
         Dim settings As String
         Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(My.Application.Info.CompanyName & "\" & My.Application.Info.ProductName)
-            settings = CStr(key.GetValue(My.Application.Info.ProductName & "-" & "Form-" & rcr.Name & "-Settings"))
+            settings = CStr(key.GetValue(My.Application.Info.ProductName & "-" & "Form-" & frm.Name & "-Settings"))
         End Using
         If settings <> "" And settings <> "" Then
-            rcr.WindowState = FormWindowState.Normal
-            rcr.Width = CInt(settings.Substring(0, settings.IndexOf("-")))
-            rcr.Height = CInt(settings.Substring(settings.IndexOf("-") + 1))
+            frm.WindowState = FormWindowState.Normal
+            frm.Width = CInt(settings.Substring(0, settings.IndexOf("-")))
+            frm.Height = CInt(settings.Substring(settings.IndexOf("-") + 1))
         End If
-        Dim _dr As System.Windows.Forms.DialogResult = rcr.ShowDialog()
-        rcr.Dispose()
+        frm.ShowDialog()
+        frm.Dispose()
     End Sub
     Private Sub btnNotes_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnNotes.ItemClick
         AccessDBFunctions.ShowMessageOfDemoVersion()
     End Sub
     Private Sub btnUnitRentStatus_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnUnitRentStatus.ItemClick
-        Dim rcr As New rptUnitRents
+        Dim frm As New rptUnitRents
         Dim settings As String
         Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(My.Application.Info.CompanyName & "\" & My.Application.Info.ProductName)
-            settings = CStr(key.GetValue(My.Application.Info.ProductName & "-" & "Form-" & rcr.Name & "-Settings"))
+            settings = CStr(key.GetValue(My.Application.Info.ProductName & "-" & "Form-" & frm.Name & "-Settings"))
         End Using
         If settings <> "" And settings <> "" Then
-            rcr.WindowState = FormWindowState.Normal
-            rcr.Width = CInt(settings.Substring(0, settings.IndexOf("-")))
-            rcr.Height = CInt(settings.Substring(settings.IndexOf("-") + 1))
+            frm.WindowState = FormWindowState.Normal
+            frm.Width = CInt(settings.Substring(0, settings.IndexOf("-")))
+            frm.Height = CInt(settings.Substring(settings.IndexOf("-") + 1))
         End If
-        Dim _dr As System.Windows.Forms.DialogResult = rcr.ShowDialog()
-        rcr.Dispose()
+        frm.ShowDialog()
+        frm.Dispose()
     End Sub
     Private Sub btnUserManagement_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnUserManagement.ItemClick
         AccessDBFunctions.ShowMessageOfDemoVersion()
     End Sub
     Private Sub btnHazineha_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnHazineha.ItemClick
-        Dim _am As New optHazineha
+        Dim frm As New optHazineha
         Dim settings As String
         Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(My.Application.Info.CompanyName & "\" & My.Application.Info.ProductName)
-            settings = CStr(key.GetValue(My.Application.Info.ProductName & "-" & "Form-" & _am.Name & "-Settings"))
+            settings = CStr(key.GetValue(My.Application.Info.ProductName & "-" & "Form-" & frm.Name & "-Settings"))
         End Using
         If settings <> "" And settings <> "" Then
-            _am.WindowState = FormWindowState.Normal
-            _am.Width = CInt(settings.Substring(0, settings.IndexOf("-")))
-            _am.Height = CInt(settings.Substring(settings.IndexOf("-") + 1))
+            frm.WindowState = FormWindowState.Normal
+            frm.Width = CInt(settings.Substring(0, settings.IndexOf("-")))
+            frm.Height = CInt(settings.Substring(settings.IndexOf("-") + 1))
         End If
-        Dim _dr As System.Windows.Forms.DialogResult = _am.ShowDialog()
-        _am.Dispose()
+        frm.ShowDialog()
+        frm.Dispose()
         ShowCharts(True)
     End Sub
     Private Sub btnMoshakhkhasatVahedha_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnMoshakhkhasatVahedha.ItemClick
-        Dim _am As New rptMoshakhkhasatVahedha
+        Dim frm As New rptMoshakhkhasatVahedha
         Dim settings As String
         Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(My.Application.Info.CompanyName & "\" & My.Application.Info.ProductName)
-            settings = CStr(key.GetValue(My.Application.Info.ProductName & "-" & "Form-" & _am.Name & "-Settings"))
+            settings = CStr(key.GetValue(My.Application.Info.ProductName & "-" & "Form-" & frm.Name & "-Settings"))
         End Using
         If settings <> "" And settings <> "" Then
-            _am.WindowState = FormWindowState.Normal
-            _am.Width = CInt(settings.Substring(0, settings.IndexOf("-")))
-            _am.Height = CInt(settings.Substring(settings.IndexOf("-") + 1))
+            frm.WindowState = FormWindowState.Normal
+            frm.Width = CInt(settings.Substring(0, settings.IndexOf("-")))
+            frm.Height = CInt(settings.Substring(settings.IndexOf("-") + 1))
         End If
-        Dim _dr As System.Windows.Forms.DialogResult = _am.ShowDialog()
-        _am.Dispose()
+        frm.ShowDialog()
+        frm.Dispose()
     End Sub
     Private Sub cmbAccounts_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbAccounts.SelectedIndexChanged
 
@@ -267,18 +266,18 @@ Partial Public Class coreMain
         AccessDBFunctions.ShowMessageOfDemoVersion()
     End Sub
     Private Sub btnIssuedCheque_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnIssuedCheque.ItemClick
-        Dim rcr As New optIssuedCheques
+        Dim frm As New optIssuedCheques
         Dim settings As String
         Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(My.Application.Info.CompanyName & "\" & My.Application.Info.ProductName)
-            settings = CStr(key.GetValue(My.Application.Info.ProductName & "-" & "Form-" & rcr.Name & "-Settings"))
+            settings = CStr(key.GetValue(My.Application.Info.ProductName & "-" & "Form-" & frm.Name & "-Settings"))
         End Using
         If settings <> "" And settings <> "" Then
-            rcr.WindowState = FormWindowState.Normal
-            rcr.Width = CInt(settings.Substring(0, settings.IndexOf("-")))
-            rcr.Height = CInt(settings.Substring(settings.IndexOf("-") + 1))
+            frm.WindowState = FormWindowState.Normal
+            frm.Width = CInt(settings.Substring(0, settings.IndexOf("-")))
+            frm.Height = CInt(settings.Substring(settings.IndexOf("-") + 1))
         End If
-        Dim _dr As System.Windows.Forms.DialogResult = rcr.ShowDialog()
-        rcr.Dispose()
+        frm.ShowDialog()
+        frm.Dispose()
         _initializeCheques()
     End Sub
     Private Sub btnInstagram_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnInstagram.ItemClick
@@ -303,9 +302,9 @@ Partial Public Class coreMain
     End Sub
     Private Sub btnSMSSettings_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnSMSSettings.ItemClick
 
-        Dim mu As New mngSMSSettings
-        Dim _dr As System.Windows.Forms.DialogResult = mu.ShowDialog()
-        mu.Dispose()
+        Dim frm As New mngSMSSettings
+        frm.ShowDialog()
+        frm.Dispose()
     End Sub
     Private Sub btnSMSLog_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnSMSLog.ItemClick
         AccessDBFunctions.ShowMessageOfDemoVersion()
@@ -321,37 +320,37 @@ Partial Public Class coreMain
                 rpt.Width = CInt(settings.Substring(0, settings.IndexOf("-")))
                 rpt.Height = CInt(settings.Substring(settings.IndexOf("-") + 1))
             End If
-            Dim _dr As System.Windows.Forms.DialogResult = rpt.ShowDialog
+            rpt.ShowDialog()
         End Using
 
     End Sub
     Private Sub btnCostChart_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnCostChart.ItemClick
-        Using Chart As New rpthazinehChart
+        Using frm As New rpthazinehChart
             Dim settings As String
             Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(My.Application.Info.CompanyName & "\" & My.Application.Info.ProductName)
-                settings = CStr(key.GetValue(My.Application.Info.ProductName & "-" & "Form-" & Chart.Name & "-Settings"))
+                settings = CStr(key.GetValue(My.Application.Info.ProductName & "-" & "Form-" & frm.Name & "-Settings"))
             End Using
             If settings <> "" And settings <> "" Then
-                Chart.WindowState = FormWindowState.Normal
-                Chart.Width = CInt(settings.Substring(0, settings.IndexOf("-")))
-                Chart.Height = CInt(settings.Substring(settings.IndexOf("-") + 1))
+                frm.WindowState = FormWindowState.Normal
+                frm.Width = CInt(settings.Substring(0, settings.IndexOf("-")))
+                frm.Height = CInt(settings.Substring(settings.IndexOf("-") + 1))
             End If
-            Dim _dr As System.Windows.Forms.DialogResult = Chart.ShowDialog
+            frm.ShowDialog()
         End Using
 
     End Sub
     Private Sub btnCostPerUnits_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnCostPerUnits.ItemClick
-        Using mu As New rptHazinehSahmeVahedha
+        Using frm As New rptHazinehSahmeVahedha
             Dim settings As String
             Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(My.Application.Info.CompanyName & "\" & My.Application.Info.ProductName)
-                settings = CStr(key.GetValue(My.Application.Info.ProductName & "-" & "Form-" & mu.Name & "-Settings"))
+                settings = CStr(key.GetValue(My.Application.Info.ProductName & "-" & "Form-" & frm.Name & "-Settings"))
             End Using
             If settings <> "" And settings <> "" Then
-                mu.WindowState = FormWindowState.Normal
-                mu.Width = CInt(settings.Substring(0, settings.IndexOf("-")))
-                mu.Height = CInt(settings.Substring(settings.IndexOf("-") + 1))
+                frm.WindowState = FormWindowState.Normal
+                frm.Width = CInt(settings.Substring(0, settings.IndexOf("-")))
+                frm.Height = CInt(settings.Substring(settings.IndexOf("-") + 1))
             End If
-            Dim _dr As System.Windows.Forms.DialogResult = mu.ShowDialog()
+            frm.ShowDialog()
         End Using
     End Sub
     Private Sub coreMain_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles Me.KeyDown
@@ -359,47 +358,47 @@ Partial Public Class coreMain
         ' These are Ctrl+Shift+function-key shortcuts with no menu button. Each check is separate,
         ' but only one can match, because KeyCode holds a single key.
         If e.Control AndAlso e.Shift AndAlso e.KeyCode = Keys.F6 Then
-            Dim fr2 As New mngAllSettings
+            Dim frm As New mngAllSettings
             ' This reads a fixed value name ending in "mngSettings2-Settings" instead of one built
-            ' from fr2.Name, so it does not follow a rename of the mngAllSettings form.
+            ' from frm.Name, so it does not follow a rename of the mngAllSettings form.
             Dim settings As String
             Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(My.Application.Info.CompanyName & "\" & My.Application.Info.ProductName)
                 settings = CStr(key.GetValue(My.Application.Info.ProductName & "-" & "Form-mngSettings2-Settings"))
             End Using
             If settings <> "" And settings <> "" Then
-                fr2.WindowState = FormWindowState.Normal
-                fr2.Width = CInt(settings.Substring(0, settings.IndexOf("-")))
-                fr2.Height = CInt(settings.Substring(settings.IndexOf("-") + 1))
+                frm.WindowState = FormWindowState.Normal
+                frm.Width = CInt(settings.Substring(0, settings.IndexOf("-")))
+                frm.Height = CInt(settings.Substring(settings.IndexOf("-") + 1))
             End If
-            Dim _dr As System.Windows.Forms.DialogResult = fr2.ShowDialog()
-            fr2.Dispose()
+            Dim _dr As System.Windows.Forms.DialogResult = frm.ShowDialog()
+            frm.Dispose()
         End If
         If e.Control AndAlso e.Shift AndAlso e.KeyCode = Keys.F7 Then
-            Dim fr2 As New optPaymentsCorrection
-            Dim _dr As System.Windows.Forms.DialogResult = fr2.ShowDialog()
-            fr2.Dispose()
+            Dim frm As New optPaymentsCorrection
+            Dim _dr As System.Windows.Forms.DialogResult = frm.ShowDialog()
+            frm.Dispose()
         End If
         If e.Control AndAlso e.Shift AndAlso e.KeyCode = Keys.F8 Then
-            Dim fr2 As New toolsKBCorrect
-            Dim _dr As System.Windows.Forms.DialogResult = fr2.ShowDialog()
-            fr2.Dispose()
+            Dim frm As New toolsKBCorrect
+            Dim _dr As System.Windows.Forms.DialogResult = frm.ShowDialog()
+            frm.Dispose()
         End If
         If e.Control AndAlso e.Shift AndAlso e.KeyCode = Keys.F10 Then
-            Dim _opt As New mngPeople
+            Dim frm As New mngPeople
             Dim _mdiSettings As String
             Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(My.Application.Info.CompanyName & "\" & My.Application.Info.ProductName)
-                _mdiSettings = CStr(key.GetValue(My.Application.Info.ProductName & "-" & "Form-" & _opt.Name & "-Settings"))
+                _mdiSettings = CStr(key.GetValue(My.Application.Info.ProductName & "-" & "Form-" & frm.Name & "-Settings"))
             End Using
             If _mdiSettings <> "" And _mdiSettings <> "" Then
-                _opt.WindowState = FormWindowState.Normal
-                _opt.Width = CInt(_mdiSettings.Substring(0, _mdiSettings.IndexOf("-")))
-                _opt.Height = CInt(_mdiSettings.Substring(_mdiSettings.IndexOf("-") + 1))
+                frm.WindowState = FormWindowState.Normal
+                frm.Width = CInt(_mdiSettings.Substring(0, _mdiSettings.IndexOf("-")))
+                frm.Height = CInt(_mdiSettings.Substring(_mdiSettings.IndexOf("-") + 1))
             End If
             ' This is the same people form that btnPeople opens and it shares its size setting,
             ' but here it runs with adminmode set.
-            _opt.adminmode = True
-            Dim _dr As System.Windows.Forms.DialogResult = _opt.ShowDialog()
-            _opt.Dispose()
+            frm.adminmode = True
+            Dim _dr As System.Windows.Forms.DialogResult = frm.ShowDialog()
+            frm.Dispose()
         End If
         If e.Control AndAlso e.Shift AndAlso e.KeyCode = Keys.F11 Then
             Dim rpt As New mngAccountsSetTahator
@@ -413,7 +412,7 @@ Partial Public Class coreMain
     End Sub
     Private Sub btnAboutBuildingExp_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnAboutBuildingExp.ItemClick
         Using frm As New Zenrerix.hlpLaw
-            Dim _dr As System.Windows.Forms.DialogResult = frm.ShowDialog()
+            frm.ShowDialog()
         End Using
     End Sub
     Private Sub btnContractSamples_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnContractSamples.ItemClick
@@ -429,7 +428,7 @@ Partial Public Class coreMain
                 ' The message shows the exception text and the Internet Explorer path that was
                 ' tried. The Persian text says the path is wrong and tells the user to start
                 ' Internet Explorer and navigate manually.
-                Dim dr As DialogResult = MessageBox.Show(ee.Message & vbCrLf & _
+                MessageBox.Show(ee.Message & vbCrLf & _
                                 Environment.GetEnvironmentVariable("ProgramFiles") & _
                                  "\Internet Explorer\iexplore.exe' " & _
                                  "مسیر اصلی برنامه اکسپلورر نادرست است. لطفا برنامه اینترنت اکس پلور را اجرا کرده پس از مشاهده صفحه وب سایت اینترنت اکسپلورر را از طریق نوار عنوان ناوبری کنید")
@@ -459,18 +458,18 @@ Partial Public Class coreMain
     End Sub
     Private Sub btnPeople_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnPeople.ItemClick
 
-        Dim _opt As New mngPeople
+        Dim frm As New mngPeople
         Dim _mdiSettings As String
         Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(My.Application.Info.CompanyName & "\" & My.Application.Info.ProductName)
-            _mdiSettings = CStr(key.GetValue(My.Application.Info.ProductName & "-" & "Form-" & _opt.Name & "-Settings"))
+            _mdiSettings = CStr(key.GetValue(My.Application.Info.ProductName & "-" & "Form-" & frm.Name & "-Settings"))
         End Using
         If _mdiSettings <> "" And _mdiSettings <> "" Then
-            _opt.WindowState = FormWindowState.Normal
-            _opt.Width = CInt(_mdiSettings.Substring(0, _mdiSettings.IndexOf("-")))
-            _opt.Height = CInt(_mdiSettings.Substring(_mdiSettings.IndexOf("-") + 1))
+            frm.WindowState = FormWindowState.Normal
+            frm.Width = CInt(_mdiSettings.Substring(0, _mdiSettings.IndexOf("-")))
+            frm.Height = CInt(_mdiSettings.Substring(_mdiSettings.IndexOf("-") + 1))
         End If
-        Dim _dr As System.Windows.Forms.DialogResult = _opt.ShowDialog()
-        _opt.Dispose()
+        frm.ShowDialog()
+        frm.Dispose()
         ' The people list is reloaded after the dialog closes so that edits appear in the main
         ' window.
         loadPersonSelector()

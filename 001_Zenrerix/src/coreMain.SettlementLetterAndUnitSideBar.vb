@@ -61,15 +61,15 @@ Partial Public Class coreMain
             If Not unitOfPerson.Active Then
                 row("Sath") &= " " & "پلمپ شده"
             End If
-            Dim unnnit As String = ""
+            Dim unitTitle As String = ""
             ' The group name is only prefixed when more than one group exists. For example, group
             ' "A" and unit "12" give "A   12", with three spaces, while a single group gives just
             ' "12".
             If Groups.GetGroups(DataBaseConection.ConnectionString, 0).Count > 1 Then
-                unnnit &= Groups.GetGroupName(unit.GroupId, DataBaseConection.ConnectionString) & "   "
+                unitTitle &= Groups.GetGroupName(unit.GroupId, DataBaseConection.ConnectionString) & "   "
             End If
-            unnnit &= unit.UnitName
-            row("Vahed") = unnnit
+            unitTitle &= unit.UnitName
+            row("Vahed") = unitTitle
             row("Tabaghe") = unit.Stage
 
             ' The row must be added to the table before the report is bound. The report has
@@ -91,7 +91,7 @@ Partial Public Class coreMain
             prt.Report.CreateDocument(False)
             prt.ShowPreviewDialog()
         Catch ex As Exception
-            Dim res As DialogResult = DevExpress.XtraEditors.XtraMessageBox.Show(String.Format(LanguageMessageOperationError, LanguageMessageSorry, ex.Message), LanguageMessageOperationErrorTitle, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            DevExpress.XtraEditors.XtraMessageBox.Show(String.Format(LanguageMessageOperationError, LanguageMessageSorry, ex.Message), LanguageMessageOperationErrorTitle, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
     End Sub
 
@@ -105,20 +105,20 @@ Partial Public Class coreMain
             ' The stored size is "width", separator, "height". A stored 1024, separator, 768 gives
             ' Width 1024 and Height 768. CreateSubKey creates the key when absent. A missing value
             ' comes back as Nothing, and CStr turns it into "", which the check below skips.
-            Dim vbLen As String
+            Dim size As String
             Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(DefaultPathInRegistery)
-                vbLen = CStr(key.GetValue(AccessDBSpecific.Registery.ReportSizeKeyName))
+                size = CStr(key.GetValue(AccessDBSpecific.Registery.ReportSizeKeyName))
             End Using
-            If vbLen <> DefaultValueInRegistery And vbLen <> "" Then
+            If size <> DefaultValueInRegistery And size <> "" Then
                 ' The state is forced to Normal first, because a maximized form would ignore the
                 ' restored Width and Height.
                 frm.WindowState = System.Windows.Forms.FormWindowState.Normal
                 ' The value must contain the separator. Without it IndexOf returns -1 and
                 ' Substring throws.
-                frm.Width = CInt(vbLen.Substring(0, vbLen.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator)))
-                frm.Height = CInt(vbLen.Substring(vbLen.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator) + 1))
+                frm.Width = CInt(size.Substring(0, size.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator)))
+                frm.Height = CInt(size.Substring(size.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator) + 1))
             End If
-            Dim dr = frm.ShowDialog
+            frm.ShowDialog()
         End Using
     End Sub
     Private Sub btnSodourGhabzVahedSideBar2_Click(sender As Object, e As EventArgs) Handles btnSodourGhabzVahedSideBar2.Click
@@ -126,16 +126,16 @@ Partial Public Class coreMain
         If UnitSelector1.EditValue > 0 Then
             Using frm As New optGhabzCharge
                 frm.preselectedunit = UnitSelector1.EditValue
-                Dim vbLen As String
+                Dim size As String
                 Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(DefaultPathInRegistery)
-                    vbLen = CStr(key.GetValue(AccessDBSpecific.Registery.OptGhabzChargeKeyName))
+                    size = CStr(key.GetValue(AccessDBSpecific.Registery.OptGhabzChargeKeyName))
                 End Using
-                If vbLen <> DefaultValueInRegistery And vbLen <> "" Then
+                If size <> DefaultValueInRegistery And size <> "" Then
                     frm.WindowState = System.Windows.Forms.FormWindowState.Normal
-                    frm.Width = CInt(vbLen.Substring(0, vbLen.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator)))
-                    frm.Height = CInt(vbLen.Substring(vbLen.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator) + 1))
+                    frm.Width = CInt(size.Substring(0, size.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator)))
+                    frm.Height = CInt(size.Substring(size.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator) + 1))
                 End If
-                Dim dr = frm.ShowDialog
+                frm.ShowDialog()
             End Using
         End If
     End Sub
@@ -144,8 +144,8 @@ Partial Public Class coreMain
         Dim selector As DevExpress.XtraEditors.SearchLookUpEdit = TryCast(e, DevExpress.XtraEditors.SearchLookUpEdit)
         Dim idx = selector.Properties.View.GetRowHandle(selector.Properties.GetIndexByKeyValue(selector.EditValue))
         If selector.Properties.View.IsDataRow(idx) Then
-            Dim arw As DataRow = CType(selector.Properties.View, ColumnView).GetDataRow(idx)
-            o.DisplayText = String.Format("بلوک {0} واحد {1}", arw.Item("év"), arw.Item("c"))
+            Dim row As DataRow = CType(selector.Properties.View, ColumnView).GetDataRow(idx)
+            o.DisplayText = String.Format("بلوک {0} واحد {1}", row.Item("év"), row.Item("c"))
         End If
     End Sub
 
@@ -167,16 +167,16 @@ Partial Public Class coreMain
             ' Using-based handlers.
             Dim frm As New mngUnitInfo
             frm.UnitId = UnitSelector1.EditValue
-            Dim vbLen As String
+            Dim size As String
             Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(DefaultPathInRegistery)
-                vbLen = CStr(key.GetValue(AccessDBSpecific.Registery.UnitesInformationKeyName))
+                size = CStr(key.GetValue(AccessDBSpecific.Registery.UnitesInformationKeyName))
             End Using
-            If vbLen <> DefaultValueInRegistery And vbLen <> "" Then
+            If size <> DefaultValueInRegistery And size <> "" Then
                 frm.WindowState = System.Windows.Forms.FormWindowState.Normal
-                frm.Width = CInt(vbLen.Substring(0, vbLen.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator)))
-                frm.Height = CInt(vbLen.Substring(vbLen.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator) + 1))
+                frm.Width = CInt(size.Substring(0, size.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator)))
+                frm.Height = CInt(size.Substring(size.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator) + 1))
             End If
-            Dim dr = frm.ShowDialog
+            frm.ShowDialog()
             frm.Dispose()
             ' The unit edits may change the person's figures, so the person data and the balance
             ' are reloaded after the dialog closes.
@@ -202,32 +202,32 @@ Partial Public Class coreMain
 
     Private Sub btnMaliShakhsFromMenu_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnMaliShakhsFromMenu.ItemClick
         Using frm As New rptPerson
-            Dim vbLen As String
+            Dim size As String
             Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(DefaultPathInRegistery)
-                vbLen = CStr(key.GetValue(AccessDBSpecific.Registery.FinancialPersonKeyName))
+                size = CStr(key.GetValue(AccessDBSpecific.Registery.FinancialPersonKeyName))
             End Using
-            If vbLen <> DefaultValueInRegistery And vbLen <> "" Then
+            If size <> DefaultValueInRegistery And size <> "" Then
                 frm.WindowState = System.Windows.Forms.FormWindowState.Normal
-                frm.Width = CInt(vbLen.Substring(0, vbLen.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator)))
-                frm.Height = CInt(vbLen.Substring(vbLen.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator) + 1))
+                frm.Width = CInt(size.Substring(0, size.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator)))
+                frm.Height = CInt(size.Substring(size.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator) + 1))
             End If
-            Dim dr = frm.ShowDialog
+            frm.ShowDialog()
         End Using
     End Sub
 
 
     Private Sub btnMaliShakhsSummary_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnMaliShakhsSummary.ItemClick
         Using frm As New rptPersonsSummary
-            Dim vbLen As String
+            Dim size As String
             Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(DefaultPathInRegistery)
-                vbLen = CStr(key.GetValue(AccessDBSpecific.Registery.PersonsSummaryKeyName))
+                size = CStr(key.GetValue(AccessDBSpecific.Registery.PersonsSummaryKeyName))
             End Using
-            If vbLen <> DefaultValueInRegistery And vbLen <> "" Then
+            If size <> DefaultValueInRegistery And size <> "" Then
                 frm.WindowState = System.Windows.Forms.FormWindowState.Normal
-                frm.Width = CInt(vbLen.Substring(0, vbLen.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator)))
-                frm.Height = CInt(vbLen.Substring(vbLen.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator) + 1))
+                frm.Width = CInt(size.Substring(0, size.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator)))
+                frm.Height = CInt(size.Substring(size.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator) + 1))
             End If
-            Dim dr = frm.ShowDialog
+            frm.ShowDialog()
         End Using
     End Sub
     ''' <summary>
@@ -259,21 +259,21 @@ Partial Public Class coreMain
                 _unitid = p.UnitIdnew.Value
             End If
         Catch ex As Exception
-            Dim res As DialogResult = DevExpress.XtraEditors.XtraMessageBox.Show(String.Format(LanguageMessageOperationError, LanguageMessageSorry, ex.Message), LanguageMessageOperationErrorTitle, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            DevExpress.XtraEditors.XtraMessageBox.Show(String.Format(LanguageMessageOperationError, LanguageMessageSorry, ex.Message), LanguageMessageOperationErrorTitle, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
     End Sub
 
 
     Private Sub btnTrakoneshha_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnTrakoneshha.ItemClick
         Using frm As New rptTarakonesh
-            Dim vbLen As String
+            Dim size As String
             Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(DefaultPathInRegistery)
-                vbLen = CStr(key.GetValue(AccessDBSpecific.Registery.TarakoneshKeyName))
+                size = CStr(key.GetValue(AccessDBSpecific.Registery.TarakoneshKeyName))
             End Using
-            If vbLen <> DefaultValueInRegistery And vbLen <> "" Then
+            If size <> DefaultValueInRegistery And size <> "" Then
                 frm.WindowState = System.Windows.Forms.FormWindowState.Normal
-                frm.Width = CInt(vbLen.Substring(0, vbLen.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator)))
-                frm.Height = CInt(vbLen.Substring(vbLen.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator) + 1))
+                frm.Width = CInt(size.Substring(0, size.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator)))
+                frm.Height = CInt(size.Substring(size.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator) + 1))
             End If
             frm.ShowDialog()
         End Using
@@ -281,30 +281,30 @@ Partial Public Class coreMain
 
     Private Sub btnAccountsStatus_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnAccountsStatus.ItemClick
         Using frm As New rptTarakoneshSummary()
-            Dim vbLen As String
+            Dim size As String
             Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(DefaultPathInRegistery)
-                vbLen = CStr(key.GetValue(AccessDBSpecific.Registery.TarakoneshSummaryKeyName))
+                size = CStr(key.GetValue(AccessDBSpecific.Registery.TarakoneshSummaryKeyName))
             End Using
-            If vbLen <> DefaultValueInRegistery And vbLen <> "" Then
+            If size <> DefaultValueInRegistery And size <> "" Then
                 frm.WindowState = System.Windows.Forms.FormWindowState.Normal
-                frm.Width = CInt(vbLen.Substring(0, vbLen.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator)))
-                frm.Height = CInt(vbLen.Substring(vbLen.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator) + 1))
+                frm.Width = CInt(size.Substring(0, size.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator)))
+                frm.Height = CInt(size.Substring(size.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator) + 1))
             End If
-            Dim dr = frm.ShowDialog
+            frm.ShowDialog()
         End Using
     End Sub
     Private Sub btnTrakoneshhaFromMenu_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnTrakoneshhaFromMenu.ItemClick
         Using frm As New rptTarakonesh
-            Dim vbLen As String
+            Dim size As String
             Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(DefaultPathInRegistery)
-                vbLen = CStr(key.GetValue(AccessDBSpecific.Registery.TarakoneshKeyName))
+                size = CStr(key.GetValue(AccessDBSpecific.Registery.TarakoneshKeyName))
             End Using
-            If vbLen <> DefaultValueInRegistery And vbLen <> "" Then
+            If size <> DefaultValueInRegistery And size <> "" Then
                 frm.WindowState = System.Windows.Forms.FormWindowState.Normal
-                frm.Width = CInt(vbLen.Substring(0, vbLen.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator)))
-                frm.Height = CInt(vbLen.Substring(vbLen.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator) + 1))
+                frm.Width = CInt(size.Substring(0, size.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator)))
+                frm.Height = CInt(size.Substring(size.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator) + 1))
             End If
-            Dim dr = frm.ShowDialog()
+            frm.ShowDialog()
         End Using
     End Sub
     Private Sub btnBuySupport_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnBuySupport.ItemClick
@@ -328,7 +328,7 @@ Partial Public Class coreMain
 
     Private Sub btnRemoteAccessHowTo_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnRemoteAccessHowTo.ItemClick
         Try
-            Dim prs As Process = System.Diagnostics.Process.Start("http://vendor.example/ar_hw")
+            System.Diagnostics.Process.Start("http://vendor.example/ar_hw")
         Catch ex As Exception
             System.Diagnostics.Process.Start(Environment.GetEnvironmentVariable("windir") & "\explorer.exe  ", "http://vendor.example/ar_hw")
         End Try
@@ -336,7 +336,7 @@ Partial Public Class coreMain
 
     Private Sub btnPDFWithPayment_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnPDFWithPayment.ItemClick
         Try
-            Dim prs As Process = System.Diagnostics.Process.Start("http://vendor.example/pdf")
+            System.Diagnostics.Process.Start("http://vendor.example/pdf")
         Catch ex As Exception
             System.Diagnostics.Process.Start(Environment.GetEnvironmentVariable("windir") & "\explorer.exe  ", "http://vendor.example/pdf")
         End Try
@@ -347,7 +347,7 @@ Partial Public Class coreMain
         Try
             System.Diagnostics.Process.Start("http://vendor.example/pdf_d")
         Catch ex As Exception
-            Dim prs As Process = System.Diagnostics.Process.Start(Environment.GetEnvironmentVariable("windir") & "\explorer.exe  ", "http://vendor.example/pdf_d")
+            System.Diagnostics.Process.Start(Environment.GetEnvironmentVariable("windir") & "\explorer.exe  ", "http://vendor.example/pdf_d")
         End Try
     End Sub
 
@@ -379,16 +379,16 @@ Partial Public Class coreMain
 
     Private Sub btnLockUnlockCredit_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnLockUnlockCredit.ItemClick
         Using frm As New optCreditLockUnlonk
-            Dim vbLen As String
+            Dim size As String
             Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(DefaultPathInRegistery)
-                vbLen = CStr(key.GetValue(AccessDBSpecific.Registery.CreditLockKeyName))
+                size = CStr(key.GetValue(AccessDBSpecific.Registery.CreditLockKeyName))
             End Using
-            If vbLen <> DefaultValueInRegistery And vbLen <> "" Then
+            If size <> DefaultValueInRegistery And size <> "" Then
                 frm.WindowState = System.Windows.Forms.FormWindowState.Normal
-                frm.Width = CInt(vbLen.Substring(0, vbLen.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator)))
-                frm.Height = CInt(vbLen.Substring(vbLen.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator) + 1))
+                frm.Width = CInt(size.Substring(0, size.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator)))
+                frm.Height = CInt(size.Substring(size.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator) + 1))
             End If
-            Dim dr = frm.ShowDialog()
+            frm.ShowDialog()
         End Using
     End Sub
 
@@ -399,17 +399,17 @@ Partial Public Class coreMain
     Private Sub btnPersonAssets_Click(sender As Object, e As EventArgs) Handles btnPersonAssets.Click
         If PersonSelector1.EditValue > 0 And cmbPersonUnits.Properties.Items.Count > 0 Then
             Using frm As New mngPersonAssets
-                Dim vbLen As String
+                Dim size As String
                 Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(DefaultPathInRegistery)
-                    vbLen = CStr(key.GetValue(AccessDBSpecific.Registery.PersonAssetssKeyName))
+                    size = CStr(key.GetValue(AccessDBSpecific.Registery.PersonAssetssKeyName))
                 End Using
-                If vbLen <> DefaultValueInRegistery And vbLen <> "" Then
+                If size <> DefaultValueInRegistery And size <> "" Then
                     frm.WindowState = System.Windows.Forms.FormWindowState.Normal
-                    frm.Width = CInt(vbLen.Substring(0, vbLen.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator)))
-                    frm.Height = CInt(vbLen.Substring(vbLen.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator) + 1))
+                    frm.Width = CInt(size.Substring(0, size.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator)))
+                    frm.Height = CInt(size.Substring(size.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator) + 1))
                 End If
                 frm.PersonID = PersonSelector1.EditValue
-                Dim dr = frm.ShowDialog
+                frm.ShowDialog()
             End Using
             ' Refreshes the asset tiles after the dialog, since it may have changed them.
             ShowPersonsAssets()
@@ -440,21 +440,21 @@ Partial Public Class coreMain
                 DockPanelQuickAccessToPerson.Show()
             End If
         Catch ex As Exception
-            Dim res As DialogResult = DevExpress.XtraEditors.XtraMessageBox.Show(String.Format(LanguageMessageOperationError, LanguageMessageSorry, ex.Message), LanguageMessageOperationErrorTitle, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            DevExpress.XtraEditors.XtraMessageBox.Show(String.Format(LanguageMessageOperationError, LanguageMessageSorry, ex.Message), LanguageMessageOperationErrorTitle, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
     End Sub
     Private Sub btnExtraTransactions_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnExtraTransactions.ItemClick
         Using frm As New optExtraTransactions
-            Dim vbLen As String
+            Dim size As String
             Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(DefaultPathInRegistery)
-                vbLen = CStr(key.GetValue(AccessDBSpecific.Registery.ExtraTransactionsKeyName))
+                size = CStr(key.GetValue(AccessDBSpecific.Registery.ExtraTransactionsKeyName))
             End Using
-            If vbLen <> DefaultValueInRegistery And vbLen <> "" Then
+            If size <> DefaultValueInRegistery And size <> "" Then
                 frm.WindowState = System.Windows.Forms.FormWindowState.Normal
-                frm.Width = CInt(vbLen.Substring(0, vbLen.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator)))
-                frm.Height = CInt(vbLen.Substring(vbLen.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator) + 1))
+                frm.Width = CInt(size.Substring(0, size.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator)))
+                frm.Height = CInt(size.Substring(size.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator) + 1))
             End If
-            Dim dr = frm.ShowDialog()
+            frm.ShowDialog()
             ' Refreshes the dues data after the dialog closes, with False, while the form is still
             ' inside the Using block.
             ShowCharts(False)
@@ -467,23 +467,23 @@ Partial Public Class coreMain
     ''' </summary>
     Private Sub btnAllDues_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnAllDues.ItemClick
         Dim frm As New optDues
-        Dim vbLen As String
+        Dim size As String
         Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(DefaultPathInRegistery)
-            vbLen = CStr(key.GetValue(AccessDBSpecific.Registery.AllDuesKeyName))
+            size = CStr(key.GetValue(AccessDBSpecific.Registery.AllDuesKeyName))
         End Using
-        If vbLen <> DefaultValueInRegistery And vbLen <> "" Then
+        If size <> DefaultValueInRegistery And size <> "" Then
             frm.WindowState = System.Windows.Forms.FormWindowState.Normal
-            frm.Width = CInt(vbLen.Substring(0, vbLen.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator)))
-            frm.Height = CInt(vbLen.Substring(vbLen.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator) + 1))
+            frm.Width = CInt(size.Substring(0, size.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator)))
+            frm.Height = CInt(size.Substring(size.IndexOf(AccessDBSpecific.Registery.GeneralKeyValueSeperator) + 1))
         End If
-        Dim dr = frm.ShowDialog()
+        frm.ShowDialog()
         frm.Dispose()
         ShowCharts(True)
     End Sub
 
     Private Sub btnPenaltyProfiles_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnPenaltyProfiles.ItemClick
         Dim frm As New mngPenaltyProfiles
-        Dim dr = frm.ShowDialog
+        frm.ShowDialog()
         frm.Dispose()
     End Sub
 

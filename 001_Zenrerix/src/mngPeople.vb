@@ -18,7 +18,7 @@ Public Class mngPeople
         Try
             SaveChangesOfPeople()
         Catch ex As Exception
-            XtraMessageBox.Show(String.Format(msgerror, vbNewLine, ex.Message), msgR, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            XtraMessageBox.Show(String.Format(msgerror, vbNewLine, ex.Message), msgErrorTitle, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
             e.Cancel = True
         End Try
     End Sub
@@ -73,29 +73,29 @@ Public Class mngPeople
         tblPeople = AppEntity.Persons.Copy
         tblPeople.Columns.Add("Status")
         Dim s As String = ""
-        Dim tU As DataTable
-        Dim tt As DataTable
-        Dim F1 As String = ""
-        Dim F2 As String = ""
+        Dim personsWithUnits As DataTable
+        Dim personUnitRows As DataTable
+        Dim unitCode As String = ""
+        Dim blockCode As String = ""
         With tblPeople
-            tU = Zenrerix.Core.Access.PersonUnit.GetPersonsWithUnits(True, "ا", cn.ConnectionString, 0, 0, 0, False, Zenrerix.Core.PersonType.All, True, Zenrerix.Core.PersonType.All, True, False, 0, False)
+            personsWithUnits = Zenrerix.Core.Access.PersonUnit.GetPersonsWithUnits(True, "ا", cn.ConnectionString, 0, 0, 0, False, Zenrerix.Core.PersonType.All, True, Zenrerix.Core.PersonType.All, True, False, 0, False)
             For I = 0 To .Rows.Count - 1
                 'for personunit
-                tU.DefaultView.RowFilter = "PersonID=" & .Rows(I)("ID")
-                tt = tU.DefaultView.ToTable
+                personsWithUnits.DefaultView.RowFilter = "PersonID=" & .Rows(I)("ID")
+                personUnitRows = personsWithUnits.DefaultView.ToTable
                 ' Status is filled only for a person with exactly one unit row; none or several
                 ' leaves it empty.
-                If tt.Rows.Count = 1 Then
-                    F1 = tt.Rows(0)("څUnitCode")
-                    F2 = tt.Rows(0)("څBlockCode")
+                If personUnitRows.Rows.Count = 1 Then
+                    unitCode = personUnitRows.Rows(0)("څUnitCode")
+                    blockCode = personUnitRows.Rows(0)("څBlockCode")
                     s = ""
                     ' Strips a trailing ".0" from the code, e.g. "12.0" becomes "12".
-                    If F1.EndsWith(".0", StringComparison.Ordinal) Then F1 = F1.Remove(F1.Length - 2)
-                    If F2.EndsWith(".0", StringComparison.Ordinal) Then F2 = F2.Remove(F2.Length - 2)
-                    If F1.Length > 0 Then s = "واحد:" & F1
-                    If F2.Length > 0 Then
+                    If unitCode.EndsWith(".0", StringComparison.Ordinal) Then unitCode = unitCode.Remove(unitCode.Length - 2)
+                    If blockCode.EndsWith(".0", StringComparison.Ordinal) Then blockCode = blockCode.Remove(blockCode.Length - 2)
+                    If unitCode.Length > 0 Then s = "واحد:" & unitCode
+                    If blockCode.Length > 0 Then
                         If s.Length > 0 Then s &= vbNewLine
-                        s &= "بلوک:" & F2
+                        s &= "بلوک:" & blockCode
                     End If
                     .Rows(I)("Status") = s
                 End If
@@ -202,7 +202,7 @@ Public Class mngPeople
             MustSave = False
             Return True
         Catch ex As Exception
-            XtraMessageBox.Show(String.Format(msgerror, vbNewLine, ex.Message), msgR, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            XtraMessageBox.Show(String.Format(msgerror, vbNewLine, ex.Message), msgErrorTitle, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
             Return False
         End Try
     End Function
@@ -217,7 +217,7 @@ Public Class mngPeople
             RefreshDataSource()
             MustSave = False
         Catch ex As Exception
-            XtraMessageBox.Show(String.Format(msgerror, vbNewLine, ex.Message), msgR, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            XtraMessageBox.Show(String.Format(msgerror, vbNewLine, ex.Message), msgErrorTitle, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
     End Sub
 
@@ -235,7 +235,7 @@ Public Class mngPeople
                 If grdviewPeople.GetFocusedRowCellDisplayText(colID).Length > 0 Then
                     ' The person with ID 1 can never be deleted.
                     If CDbl(grdviewPeople.GetFocusedRowCellDisplayText(colID)) = 1 Then
-                        Dim d21 As DialogResult = XtraMessageBox.Show("شما مجاز به حذف خط پایه نمی باشید", msgI, MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
+                        XtraMessageBox.Show("شما مجاز به حذف خط پایه نمی باشید", msgInfoTitle, MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
                         Exit Try
                     End If
                     ' No and Cancel both leave the record untouched.
@@ -253,9 +253,9 @@ Public Class mngPeople
                      "THIS_ORDER_USED_IN_FACTOR",
                      "YOU_CANT_DELETE_PERSON_BECAUSE_USED_IN_TREE_AND_SALE_AND_PURCHASE_SYSTEM",
                      "YOU_CANT_DELETE_PERSON_BECAUSE_USED_IN_TREE_SYSYTEM"
-                    XtraMessageBox.Show(ex.Message, msgI, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+                    XtraMessageBox.Show(ex.Message, msgInfoTitle, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
                 Case Else
-                    Dim d As DialogResult = XtraMessageBox.Show(String.Format(msgerror, vbNewLine, ex.Message), msgR, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+                    XtraMessageBox.Show(String.Format(msgerror, vbNewLine, ex.Message), msgErrorTitle, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
             End Select
         End Try
     End Sub
@@ -281,13 +281,13 @@ Public Class mngPeople
                 If fChangeInitialCr.ShowDialog = Windows.Forms.DialogResult.Yes Then
                     ' A row handle is a position, not an ID: with the ID sort it lands on the same
                     ' place, which is another person if rows were added or removed before it.
-                    Dim rowhaneManFocus As Integer = grdviewPeople.FocusedRowHandle
+                    Dim focusedRowHandle As Integer = grdviewPeople.FocusedRowHandle
                     RefreshDataSource()
-                    grdviewPeople.FocusedRowHandle = rowhaneManFocus
+                    grdviewPeople.FocusedRowHandle = focusedRowHandle
                 End If
             End If
         Catch ex As Exception
-            XtraMessageBox.Show(String.Format(msgerror, vbNewLine, ex.Message), msgR, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            XtraMessageBox.Show(String.Format(msgerror, vbNewLine, ex.Message), msgErrorTitle, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
     End Sub
 End Class

@@ -59,7 +59,7 @@ Public Class mngUnitsInvolvedWithExpenseType
 
             Access.ExpenseTypeUnit.InvoleUnitsWithExpenseType(al, Me.CostKindID, Me.GroupId, A.k.UserId, DataConnections.FinancialDB.ConnectionString)
 
-            Dim objyesno As DialogResult = XtraMessageBox.Show("با موفقیت اعمال شد", "توجه", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
+            XtraMessageBox.Show("با موفقیت اعمال شد", "توجه", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
 
         Catch ex As Exception
             XtraMessageBox.Show(String.Format(ZenrerixMessages.ExceptionHeader & ZenrerixMessages.ExceptionFooterError,
@@ -85,19 +85,19 @@ Public Class mngUnitsInvolvedWithExpenseType
 
             Me.txtExpenseTitle.Text() = Access.CostKinds.GetCostKind(Me.CostKindID, DataConnections.FinancialDB.ConnectionString).Title
             Dim ExpenseTypeUnit As EntityCollection(Of ExpenseTypeUnitEntity) = Access.ExpenseTypeUnit.GetUnitsInvolvedWithExpenseType(Me.CostKindID, Me.GroupId, DataConnections.FinancialDB.ConnectionString)
-            Dim ittemplest As Int32
+            Dim rowHandle As Int32
 
             For i As Int32 = 0 To ExpenseTypeUnit.Count - 1
                 ' LocateByValue returns Int32.MinValue when no loaded row has that UnitId, so
                 ' linked units outside the listed units are skipped and not preselected.
-                ittemplest = Me.grdviewUnit.LocateByValue("UnitId", ExpenseTypeUnit(i).UnitIdnew)
-                If ittemplest <> Int32.MinValue Then
-                    Me.grdviewUnit.SelectRow(ittemplest)
+                rowHandle = Me.grdviewUnit.LocateByValue("UnitId", ExpenseTypeUnit(i).UnitIdnew)
+                If rowHandle <> Int32.MinValue Then
+                    Me.grdviewUnit.SelectRow(rowHandle)
                 End If
             Next
 
         Catch ex As Exception
-            Dim objyesno As DialogResult = XtraMessageBox.Show(String.Format(ZenrerixMessages.ExceptionHeader & ZenrerixMessages.ExceptionFooterError,
+            XtraMessageBox.Show(String.Format(ZenrerixMessages.ExceptionHeader & ZenrerixMessages.ExceptionFooterError,
                                          ZenrerixMessages.Exception, ex.Message), ZenrerixMessages.Error_Caption,
                                          MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
