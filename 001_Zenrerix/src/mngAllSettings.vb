@@ -80,8 +80,13 @@ Public Class mngAllSettings
             ' Button3 is Cancel, so pressing Enter keeps the window open.
             Select Case DevExpress.XtraEditors.XtraMessageBox.Show(ObjectNames.AskSaveChanges, "ذخیره‌ی تغییرات", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button3)
                 Case Windows.Forms.DialogResult.Yes
-                    ' save and quit
-                    SaveData()
+                    ' save and quit; a failed save is shown and keeps the window open with its edits
+                    Try
+                        SaveData()
+                    Catch ex As Exception
+                        DevExpress.XtraEditors.XtraMessageBox.Show(String.Format(ObjectNames.TranslatedMessage02, ObjectNames.ErrSaveChangesMessage, ex.Message), ObjectNames.OperationFailure, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+                        e.Cancel = True
+                    End Try
 
                 Case Windows.Forms.DialogResult.No
                     ' quit without save

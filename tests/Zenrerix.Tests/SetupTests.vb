@@ -135,6 +135,23 @@ Public Class SetupTests
         Assert.Equal("Bar", A.l.SettingValue("ChartType", ""))
     End Sub
 
+    ' A value cleared in the raw settings grid fails to save when closing with Yes: the error is
+    ' shown and the window stays open with the edit.
+    <Fact>
+    Public Sub RawSettingsEditorStaysOpenWithItsEditWhenTheSaveOnClosingFails()
+        Settings.SetSettingValue("ChartType", "Pie", 1, Cs)
+        Using form As mngAllSettings = Opened(Of mngAllSettings)()
+            Dim cleared As DataRow = Rows(form, "GridControl1").Select("VName = 'ChartType'")(0)
+            cleared("VValue") = DBNull.Value
+            form.GetType().GetField("HasChanges", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(form, True)
+            Assert.Equal({"ذخیره‌ی تغییرات", "عملیات ناموفق"}, Dialogs.Answer(Sub() form.Close(), Sub(window) window.DialogResult = DialogResult.Yes))
+            Assert.True(form.Visible)
+            Assert.Equal(DataRowState.Modified, cleared.RowState)
+            Dialogs.Answer(DialogResult.No, Sub() form.Close())
+        End Using
+        Assert.Equal("Pie", A.l.SettingValue("ChartType", ""))
+    End Sub
+
     ' A dues kind added in the grid, then two kinds merged into the first, with their dues.
     <Fact>
     Public Sub DuesKindsAreAddedAndMergedWithTheirDues()
