@@ -8,7 +8,7 @@ Partial Public Class mngUnitInfo
     Inherits DevExpress.XtraEditors.XtraForm
 
 #Region "Save Changes"
-    Private Sub xSaveChanges()
+    Private Function xSaveChanges() As Boolean
         Try
             Dim OwnerCount As Integer = 0
             ' The count walks the rows the view shows. GetRowHandle turns each visible index into
@@ -38,14 +38,14 @@ Partial Public Class mngUnitInfo
             If OwnerCount > 1 Or TenantCount > 1 Then
 
                 DevExpress.XtraEditors.XtraMessageBox.Show(R.i.str_4_Enter_OnlyOneOwner_Tenant_Active_InUnit, R.i.str_4_GeoUnitGouper, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
-                Exit Sub
+                Exit Function
             End If
             ' Every unit needs exactly one active owner. Zero active owners stops the save with
             ' its own message.
             If OwnerCount = 0 Then
 
                 DevExpress.XtraEditors.XtraMessageBox.Show(R.i.str_4_Enter_One_Active_Owner_For_Unit, R.i.str_4_GeoUnitGouper, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
-                Exit Sub
+                Exit Function
             End If
             Dim RowState As DataRowState
             ' Only edited residence rows are written. Rows added to or deleted from this table are
@@ -233,6 +233,7 @@ Partial Public Class mngUnitInfo
             ' The flag is cleared only when every step above finished. After an error it stays
             ' set, so closing the form still asks about saving.
             dataChanged = False
+            Return True
 
         Catch ex As Exception
             ' All failures end here, including a failed cast on a row value. Rows sent before the
@@ -240,17 +241,17 @@ Partial Public Class mngUnitInfo
             DevExpress.XtraEditors.XtraMessageBox.Show(String.Format(R.i.str_4_Error_In_Save_Changes, R.i.str_4_Error_On_Save, ex.Message), R.i.str_4_Error_On_Save, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
 
-    End Sub
+    End Function
     Private Sub btnSaveChanges_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSaveChanges.Click
         Try
-            ' xSaveChanges handles its own errors and returns normally after a validation stop or
-            ' a failed save. The flyout and the reload below therefore run in those cases too.
-            xSaveChanges()
-            FlyoutPanel1.ShowPopup()
+            ' xSaveChanges handles its own errors and gives False after a validation stop or a
+            ' failed save, which keep the grids and their edits as they are.
+            If xSaveChanges() Then
+                FlyoutPanel1.ShowPopup()
 
-            ' The reload replaces every table with fresh data. Edits that were not saved are
-            ' dropped.
-            xFillAllGrids()
+                ' The reload replaces every table with fresh data, as saved.
+                xFillAllGrids()
+            End If
 
         Catch ex As Exception
             DevExpress.XtraEditors.XtraMessageBox.Show(String.Format(R.i.str_4_Error_In_Save_Changes, R.i.str_4_Error_On_Save, ex.Message), R.i.str_4_Error_On_Save, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
@@ -402,7 +403,8 @@ Partial Public Class mngUnitInfo
         ElseIf dataChanged Then
             Select Case DevExpress.XtraEditors.XtraMessageBox.Show(R.i.str_4_Ask_Save_On_Close, R.i.str_4_Changes_Not_Saved, MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button3)
                 Case DialogResult.Yes
-                    xSaveChanges()
+                    ' A save stopped by validation or an error keeps the form open with its edits.
+                    e.Cancel = Not xSaveChanges()
                 Case DialogResult.No
                 Case DialogResult.Cancel
                     ' Cancel keeps the form open.

@@ -161,6 +161,37 @@ Public Class PeopleUnitsTests
         Assert.Equal("P-3|1", Database.Scalar("SELECT Number || '|' || CAST(Amount AS INT) FROM UnitAsset WHERE UnitIDNew = ? AND AssetTypeID = ?", unit, parking))
     End Sub
 
+    ' A save refused for the second active owner a unit holds, or failing on a residence record's
+    ' cleared date, keeps the unit file's edits in its grids to be put right, from the save button
+    ' or from closing with Yes.
+    <Fact>
+    Public Sub UnitFileKeepsItsEditsWhenTheSaveIsRefusedOrFails()
+        Dim unit As Integer = Database.Insert("INSERT INTO Unit (UnitName, GroupID) VALUES ('7', 1)")
+        Dim owner As Integer = Database.Insert("INSERT INTO Persons (Name) VALUES ('Owner')")
+        Dim period As Integer = AddPeriod(owner, unit, True)
+        Dim seller As Integer = AddPeriod(Database.Insert("INSERT INTO Persons (Name) VALUES ('Seller')"), unit, True)
+        Dim record As Integer = Database.Insert("INSERT INTO ResidenceRecords (ChangeDate, UnitIDNew, PersonID, PersonUnitID, StatusID, PersonCount) VALUES ('1402/01/01', ?, ?, ?, 3, 2)", unit, owner, period)
+        For Each stored As Object In {"1402/01/05", DBNull.Value}
+            Using form As New mngUnitInfo() With {.UnitId = unit}
+                form.Show()
+                Dim residence As DataTable = Find(form, "grdResidenceRecords").DataSource
+                residence.Select("ID = " & record)(0)("ChangeDate") = stored
+                Assert.Equal(1, Dialogs.Answer(DialogResult.OK, Sub() Find(form, "btnSaveChanges").PerformClick()))
+                Assert.Same(residence, Find(form, "grdResidenceRecords").DataSource)
+                Assert.Equal(DataRowState.Modified, residence.Select("ID = " & record)(0).RowState)
+                If IsDBNull(stored) Then
+                    form.GetType().GetField("dataChanged", System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Instance).SetValue(form, True)
+                    Find(form, "chkAutoSaveChanges").Checked = False
+                    Assert.Equal(2, Dialogs.Answer(DialogResult.Yes, Sub() form.Close()))
+                    Assert.True(form.Visible)
+                    Dialogs.Answer(DialogResult.No, Sub() form.Close())
+                End If
+            End Using
+            Database.Insert("UPDATE PersonUnit SET Active = 0 WHERE ID = ?", seller)
+        Next
+        Assert.Equal("1402/01/01", Database.Scalar("SELECT ChangeDate FROM ResidenceRecords WHERE ID = ?", record))
+    End Sub
+
     <Fact>
     Public Sub ResidenceRecordIsAddedAfterTheUnitsLastOne()
         Dim unit As Integer = Database.Insert("INSERT INTO Unit (UnitName, GroupID) VALUES ('7', 1)")
