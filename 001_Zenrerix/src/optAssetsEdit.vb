@@ -47,10 +47,10 @@ Public Class optAssetsEdit
     Try
       ' A blank asset type fails validation and the dialog stays open.
       If Me.DxValidationProvider1.Validate Then
-        ' The save goes on only when this lookup returns the asset type id the record was loaded
-        ' with, so keeping the record's own type passes the check.
+        ' The save is refused only when another asset already has the chosen type: keeping the
+        ' record's own type, or moving to a type no asset has, passes the check.
         If Core.Access.GroupAssets.ExistAssetForType(SearchLookUpEditAssetType.EditValue,
-                                                     CoreAppConfig.coreAccessDBConnectionString.ConnectionString) <> selectedAsset.AssetTypeId Then
+                                                     CoreAppConfig.coreAccessDBConnectionString.ConnectionString) > 0 AndAlso SearchLookUpEditAssetType.EditValue <> selectedAsset.AssetTypeId Then
           Dim dr As DialogResult =
             XtraMessageBox.Show(MsgStrExistAsset,
                                 MsgTitleInformation, MessageBoxButtons.OK,

@@ -106,6 +106,22 @@ Public Class ContractsAssetsSmsHelpTests
     End Sub
 
     <Fact>
+    Public Sub AssetEditRefusesOnlyATypeAnotherAssetHas()
+        Dim assetId As Integer = NewAsset(3)
+        Dim takenId As Integer = GroupAssets.Get(NewAsset(1), Database.ConnectionString).AssetTypeId
+        Dim fanId As Integer = Database.Insert("INSERT INTO AssetType (Title) VALUES ('fan')")
+        Using form As New optAssetsEdit() With {.selectedAsset = GroupAssets.Get(assetId, Database.ConnectionString)}
+            form.Show()
+            Find(form, "SearchLookUpEditAssetType").EditValue = takenId
+            Assert.Single(Dialogs.Answer(Sub() Find(form, "btnSaveChanges").PerformClick()))
+            Find(form, "SearchLookUpEditAssetType").EditValue = fanId
+            Assert.Empty(Dialogs.Answer(Sub() Find(form, "btnSaveChanges").PerformClick()))
+            Assert.Equal(DialogResult.OK, form.DialogResult)
+        End Using
+        Assert.Equal(CLng(fanId), Database.Scalar("SELECT AssetTypeID FROM Assets WHERE ID = ?", assetId))
+    End Sub
+
+    <Fact>
     Public Sub ContractAddedThroughTheListIsListed()
         Dim typeId As Integer
         Using form As New optContracts()
