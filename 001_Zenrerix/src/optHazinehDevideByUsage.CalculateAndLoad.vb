@@ -62,6 +62,9 @@ Partial Public Class optHazinehDevideByUsage
         ' The ranges are read again on each calculation, so changes made in the range dialog apply
         ' the next time this runs.
         Dim allranges = CostKinds.GetCostPriceRangesAsCollection(GettedCost.CostKindId, Language.Connection.ConnectionString)
+        ' The coefficient is a whole number or a fraction such as 3/4 (its box's mask); a whole
+        ' number n is read as n/1.
+        Dim coeffParts() As String = (txtCoeff.Text & "/1").Split("/"c)
 
         For i As Integer = 0 To DataSet1.Tables(0).Rows.Count - 1
             Dim row As DataRow = DataSet1.Tables(0).Rows(i)
@@ -72,9 +75,9 @@ Partial Public Class optHazinehDevideByUsage
             If IsNothing(row("UnitUsage")) = False And IsDBNull(row("UnitUsage")) = False Then
                 Select Case rdgrpCalcCostType.SelectedIndex
                     Case 0
-                        row("Amount") += row("UnitUsage") * eachAmount_float * txtCoeff.Text
+                        row("Amount") += row("UnitUsage") * eachAmount_float * coeffParts(0) / coeffParts(1)
                     Case 1
-                        row("Amount") += row("UnitUsage") * eachUsage_float * txtCoeff.Text
+                        row("Amount") += row("UnitUsage") * eachUsage_float * coeffParts(0) / coeffParts(1)
                     Case 2
                         ' A usage of zero or less adds nothing here, so the row keeps only its
                         ' subscription share.

@@ -530,7 +530,7 @@ Partial Class optHazinehDevideByUsage
         Me.txtCoeff.Location = New System.Drawing.Point(270, 121)
         Me.txtCoeff.Name = "txtCoeff"
         Me.txtCoeff.Properties.Mask.EditMask = "\d+(/(\d+))?"
-        Me.txtCoeff.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
+        Me.txtCoeff.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.RegEx
         Me.txtCoeff.Properties.Mask.UseMaskAsDisplayFormat = True
         Me.txtCoeff.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.txtCoeff.Size = New System.Drawing.Size(50, 20)

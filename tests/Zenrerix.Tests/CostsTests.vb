@@ -453,6 +453,10 @@ Public Class CostsTests
             Part(window, "tsRoundValue").IsOn = True
             Assert.Equal({1700.0, 600.0}, {0, 1}.Select(Function(row) CDbl(Part(window, "GridView1").GetRowCellValue(row, "Amount"))))
             Part(window, "tsRoundValue").IsOn = False
+            ' A coefficient may be a fraction: a half of each share.
+            Part(window, "txtCoeff").Text = "1/2"
+            Part(window, "btnCalc").PerformClick()
+            Assert.Equal({844.0, 281.0}, {0, 1}.Select(Function(row) CDbl(Part(window, "GridView1").GetRowCellValue(row, "Amount"))))
         End Using
         Shown(New optHazinehDevideByUsage With {.CostId = cost},
                Sub(window)
