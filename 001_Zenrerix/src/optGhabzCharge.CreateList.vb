@@ -15,7 +15,8 @@ Partial Public Class optGhabzCharge
         ' The month combo index is zero-based, so index 0 gives month 1 and index 11 gives month
         ' 12.
         Dim DueFilter As String = String.Format("by_Year={0} and by_Month={1}", txtYear.Text, cmbMonth.SelectedIndex + 1)
-        Dim DueRegisterDateFilter As String = String.Format("ACTUAL_YEAR={0} and ACTUAL_MONTH={1}", txtYear.Text, cmbMonth.SelectedIndex + 1)
+        ' The monthly charge's register date, e.g. 1402/05, its day appended below.
+        Dim DueRegisterDateFilter As String = String.Format("{0}/{1:00}", txtYear.Text, cmbMonth.SelectedIndex + 1)
 
         Dim DueItemTypeID As String = Globals.GetScalar("SELECT MONTHLY_CHARGE_DUE_ITEM FROM GENERAL_SETTINGs", "monthly_charge_due_item")
         DueRegisterDateFilter += Core.Functions.GetMonthlyChargeRegisterDayOf(DueItemTypeID, DueRegisterDateFilter)
