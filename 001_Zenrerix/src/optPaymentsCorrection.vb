@@ -75,8 +75,9 @@ Public Class optPaymentsCorrection
             Dim intResidNo As Integer = Convert.ToInt32(A.l.SettingValue("LastResid", ""))
             ' The receipts are logged after Commit, on a connection of the log's own.
             Dim logged As New List(Of Integer)
-            ' Works on the rows left by the last Show click. If Show was never clicked, the table
-            ' is empty: nothing is written and the setting is saved back unchanged.
+            ' Works on the rows left by the last Show click. If Show was never clicked, or these
+            ' rows were corrected already, the table is empty: nothing is written and the setting
+            ' is saved back unchanged.
             For Each drDue As DataRow In dtbDues.Rows
                 ' The due is read inside the transaction, and its stored Amount, not the grid's
                 ' Money, becomes PaidAmount.
@@ -130,6 +131,8 @@ Public Class optPaymentsCorrection
             Next
             ' All rows are committed together. If any row throws first, Commit is never reached.
             da.Commit()
+            ' The committed rows are done: a second Correct without Show finds none to settle again.
+            dtbDues = New DataTable()
             For Each id As Integer In logged
                 Logs.Insert(LogSections.RecMoney, LogActions.Insert, id, AuthorizedPerson.Id, "", ClassData.cnString.ConnectionString)
             Next

@@ -76,6 +76,8 @@ Public Class PaymentsTests
             Part(Of SimpleButton)(form, "btnCheck").PerformClick()
             ' The correction's work, as the button's thread runs it; its last box tells it is done.
             Assert.Equal(1, Dialogs.Answer(DialogResult.OK, Sub() GetType(optPaymentsCorrection).GetMethod("StartWorking", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(form, Nothing)))
+            ' Correct again without Show: the corrected due is not settled a second time.
+            Assert.Equal(1, Dialogs.Answer(DialogResult.OK, Sub() GetType(optPaymentsCorrection).GetMethod("StartWorking", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(form, Nothing)))
         End Using
         Assert.Equal(1000.0, Database.Scalar("SELECT SUM(PartialAmount) FROM RecMoneyDetails WHERE DuesID = ?", due))
         Dim added As Object = Database.Scalar("SELECT RecMoneyID FROM RecMoneyDetails WHERE PartialAmount = 400")
