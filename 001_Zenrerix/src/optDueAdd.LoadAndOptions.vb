@@ -226,6 +226,9 @@ Partial Public Class optDueAdd
                 lciPersons.Enabled = True
                 lciDuesIsPaid.Visibility = LayoutVisibility.Never
                 chkDuesIsPaid.Checked = False
+                ' The other modes leave their 1/2/3 codes in cmbDueFor, so it is filled again for
+                ' the units still chosen: one unit takes its own people's link IDs.
+                multiUnitSelector1_EditValueChanged()
             Case 3
                 ' The person list is reloaded each time mode 3 is entered.
                 PersonSelector1.LoadData(PersonListScheme.DefaultScheme, False, 0, False, , 0, 0, 0, False, PersonType.Tenant, True, PersonType.Tenant, True, False)

@@ -275,6 +275,28 @@ Public Class DuesTests
         Assert.Equal(2L, Database.Scalar("SELECT COUNT(*) FROM Dues WHERE DuesKindID = ? AND Amount = 500 AND DuesDate = '1402/05/01' AND PersonID IN (?, ?)", kind, first.Person, second.Person))
     End Sub
 
+    ' One chosen unit's due goes to the person picked among its own, also after the choice of
+    ' units was left for another mode and taken again.
+    <Fact>
+    Public Sub DueOfOneChosenUnitIsChargedToItsOwner()
+        NewOwner("A1")
+        Dim second = NewOwner("A2")
+        Dim kind As Integer = NewKind()
+        Using form As New optDueAdd()
+            Dialogs.Answer(DialogResult.OK, Sub() form.Show())
+            Dim units As Object = Part(Find(form, "MultiUnitSelector1"), "grdviewUnit")
+            units.SelectRow(units.LocateByValue("کد واحد", CInt(Database.Scalar("SELECT UnitIDNew FROM PersonUnit WHERE ID = ?", second.Period))))
+            Find(form, "rdgrpUnitSelection").SelectedIndex = 0
+            Find(form, "rdgrpUnitSelection").SelectedIndex = 2
+            Find(form, "DuesKindSelector1").EditValue = kind
+            Find(form, "PersianDatePickerDate").PersianText.Text = "1402/05/01"
+            Find(form, "chkConst").Checked = True
+            Find(form, "CalcEditValueConst").EditValue = 500
+            Dialogs.Answer(DialogResult.Yes, Sub() Find(form, "btnInsert").PerformClick())
+        End Using
+        Assert.Equal(second.Person & "|" & second.Period, Database.Scalar("SELECT PersonID || '|' || PersonUnitID FROM Dues WHERE DuesKindID = ?", kind))
+    End Sub
+
     <Fact>
     Public Sub DueIsAddedToOnePersonInHisUnit()
         Dim owner = NewOwner("A1")
