@@ -232,9 +232,9 @@ Public Class rptPerson
         Select Case cmbNameOf.SelectedIndex
 
             Case 0 'همه اشخاص
-                dtMultiPrint = Access.PersonUnit.GetPersonsWithUnits(True, Global.Localization.PersonText, _LocalSettings.ConnectionString, 0, 0, 0, True, PersonType.Owner, True, PersonType.AllPerson, True, False, 0, False)
+                dtMultiPrint = Access.PersonUnit.GetPersonsWithUnits(True, Global.Localization.PersonText, _LocalSettings.ConnectionString, 0, 0, 0, True, PersonType.AllPerson, True, PersonType.AllPerson, True, False, 0, False)
             Case 1 'همه مالکین
-                dtMultiPrint = Access.PersonUnit.GetPersonsWithUnits(True, Global.Localization.PersonText, _LocalSettings.ConnectionString, 0, 0, 0, True, PersonType.Client, True, PersonType.AllPerson, True, False, 0, False)
+                dtMultiPrint = Access.PersonUnit.GetPersonsWithUnits(True, Global.Localization.PersonText, _LocalSettings.ConnectionString, 0, 0, 0, True, PersonType.Owner, True, PersonType.AllPerson, True, False, 0, False)
             Case 2 'همه مشتریان
                 dtMultiPrint = Access.PersonUnit.GetPersonsWithUnits(True, Global.Localization.PersonText, _LocalSettings.ConnectionString, 0, 0, 0, True, PersonType.Tenant, True, PersonType.AllPerson, True, False, 0, False)
             Case 3 'همه کارکنان و پیمانکاران

@@ -260,6 +260,18 @@ Public Class ReportFormsTests
     End Sub
 
     <Fact>
+    Public Sub TheBatchPrintListsThePeopleOfTheChosenGroup()
+        NewUnit("A1", "Owner1", "Tenant1")
+        Using report As New rptPerson()
+            report.Show()
+            Find(report, "cmbNameOf").SelectedIndex = 0
+            Assert.Equal({"Owner1", "Tenant1"}, Rows(Find(report, "GridControlMultiPrint"), "نام کامل"))
+            Find(report, "cmbNameOf").SelectedIndex = 1
+            Assert.Equal({"Owner1"}, Rows(Find(report, "GridControlMultiPrint"), "نام کامل"))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ThePersonsSummaryGivesEachPersonsDuesReceiptsAndWhatHeMustPay()
         Dim unit = NewUnit("A1", "Owner1")
         Database.Insert("INSERT INTO Dues (DuesDate, Amount, UnitIDNew, PersonID, DuesKindID, GroupID) VALUES ('1402/05/01', 700, ?, ?, 1, 1)", unit.Unit, unit.Owner)
