@@ -227,11 +227,11 @@ Partial Public Class rptTarazMali
             Report.Width = WinSize.Substring(0, WinSize.IndexOf("|"))
             Report.Height = WinSize.Substring(WinSize.IndexOf("|") + 1)
         End If
-        Report.RecDateDurationstart = PersianDatePicker1.PersianText.Text
+        Report.RecDateDurationstart = ""
         Report.RecDateDurationEnd = PersianDatePicker2.PersianText.Text
         If rdgrpChequeDateType.SelectedIndex = 0 Then
-            ' Cheque dates start the day after the period end, so this lists cheques received in
-            ' the period but dated later. These are cheques still in hand when the period closes.
+            ' Cheque dates start the day after the period end, so this lists cheques received by
+            ' the period end but dated later. These are cheques still in hand when the period closes.
             Report.CheckDateDurationstart = PersianTools.GetPersianDate(PersianTools.GetGregorianDate(PersianDatePicker2.PersianText.Text()).AddDays(1.0#))
             Report.CheckDateDurationEnd = ""
         Else

@@ -408,6 +408,27 @@ Public Class ReportFormsTests
     End Sub
 
     <Fact>
+    Public Sub TheChequesInHandListsTheChequeTheBalanceCounts()
+        Dim account As Integer = Database.Insert("INSERT INTO Accounts (Name, Enabled, InitialAmount) VALUES ('Bank1', 1, 0)")
+        ' Received before the period and dated after it: still in hand when the period closes.
+        Dim cheque As Integer = Database.Insert("INSERT INTO ReceivedCheques (Number, ChequeDate, Amount) VALUES ('C1', '1403/06/01', 400)")
+        Database.Insert("INSERT INTO RecMoney (RecDate, Amount, PayerID, ResidNo, AccountID, ChequeID) VALUES ('1402/01/15', 400, 1, 1, ?, ?)", account, cheque)
+        Using report As New rptTarazMali()
+            report.Show()
+            Find(report, "PersianDatePicker1").PersianText.Text = "1402/02/01"
+            Find(report, "PersianDatePicker2").PersianText.Text = "1402/12/29"
+            Find(report, "btnCalc").PerformClick()
+            Assert.Equal("400", Find(report, "txtRecCheques").Text)
+            Dim listed As String() = Nothing
+            Dialogs.Answer(Sub() PressButton(Find(report, "txtRecCheques"), 0), Sub(window)
+                                                                                     listed = Rows(Find(window, "grdReceivedCheques"), "ChequeNumber")
+                                                                                     window.Close()
+                                                                                 End Sub)
+            Assert.Equal({"C1"}, listed)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub TheDebtorsAreThoseWhoseDuesAreMoreThanTheirCredit()
         Dim debtor = NewUnit("A1", "Owner1")
         Dim covered = NewUnit("A2", "Owner2")
