@@ -163,7 +163,7 @@ Public Class rptListCharge
                 If ComboBoxEditMonth.SelectedIndex = 0 Then
                     yearmon = String.Format("{0}/{1}", Convert.ToInt32(txtYear.EditValue) - 1, 12)
                 Else
-                    selectedmonth = ComboBoxEditMonth.SelectedIndex
+                    selectedmonth = CInt(selectedmonth) - 1
                     If selectedmonth.Length = 1 Then selectedmonth = "0" & selectedmonth
                     yearmon = String.Format("{0}/{1}", txtYear.EditValue, selectedmonth)
                 End If

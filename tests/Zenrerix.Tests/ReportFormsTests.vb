@@ -161,6 +161,25 @@ Public Class ReportFormsTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub AQuartersChargeListSharesTheCostsOfTheMonthBeforeTheQuarter()
+        Dim unit = NewUnit("A1", "Owner1")
+        Database.Insert("INSERT INTO Settings (Variable, VValue) VALUES ('CalendarType', 'Show')")
+        Database.Insert("INSERT INTO MonthlyChargeFormula (GroupID, UnitPortionOfCostsBasedOnPastMonth) VALUES (1, 1)")
+        Database.Insert("INSERT INTO Dues (DuesDate, Amount, UnitIDNew, PersonID, DuesKindID, GroupID) VALUES ('1402/07/01', 900, ?, ?, 1, 1)", unit.Unit, unit.Owner)
+        Dim kind As Integer = Database.Insert("INSERT INTO CostKind (Title) VALUES ('Lift')")
+        Dim cost As Integer = Database.Insert("INSERT INTO Cost (CostKindID, Amount, CostDate, GroupID, MoneyT) VALUES (?, 300, '1402/06/10', 1, 0)", kind)
+        Database.Insert("INSERT INTO ExpenseUnitPortionBasedOnParameters (CostID, Amount, UnitIDNew, PersonID) VALUES (?, 300, ?, ?)", cost, unit.Unit, unit.Owner)
+        Using report As New rptListCharge()
+            report.Show()
+            Find(report, "txtYear").Text = "1402"
+            ' The third quarter starts in month 07, so its costs are those of month 06.
+            Find(report, "ComboBoxEditMonth").SelectedIndex = 2
+            Assert.Empty(Dialogs.Answer(Sub() Find(report, "btnCreateList").PerformClick()))
+            Assert.Equal({"A1|900|Lift:300"}, Rows(Find(report, "grdResult"), "UnitName", "Amount", "PortionOfCosts"))
+        End Using
+    End Sub
+
     ''' <summary>
     ''' An account that starts with 1000, takes in a receipt of 500 and pays out 200.
     ''' </summary>
