@@ -54,7 +54,7 @@ Public Class rptListCharge
                 Dim hijriCalendar As New HijriCalendar()
                 txtYear.Text = hijriCalendar.GetYear(DateTime.Today)
                 ComboBoxEditMonth.Properties.Items.Clear()
-                ComboBoxEditMonth.Properties.Items.AddRange(New String() {"ژانویه", "فوریه", "مارس", "آوریل", "می", "ژوئن", "جولای", "آگوست", "سپتامبر", "اکتبر", "نوامبر", "دسامبر"})
+                ComboBoxEditMonth.Properties.Items.AddRange(New String() {"محرم", "صفر", "ربیع الاول", "ربیع الثانی", "جمادی الاول", "جمادی الثانی", "رجب", "شعبان", "رمضان", "شوال", "ذیقعده", "ذیحجه"})
                 ComboBoxEditMonth.SelectedIndex = hijriCalendar.GetMonth(DateTime.Today) - 1
             Else
                 txtYear.Text = todayText.Substring(0, 4)

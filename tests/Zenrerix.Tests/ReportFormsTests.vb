@@ -180,6 +180,16 @@ Public Class ReportFormsTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub UnderTheHijriCalendarTheChargeListOffersTodaysHijriMonth()
+        Database.Insert("INSERT INTO Settings (Variable, VValue) VALUES ('UseGregorianCalendar', 'Show')")
+        Dim hijri As New Globalization.HijriCalendar()
+        Using report As New rptListCharge()
+            report.Show()
+            Assert.Equal(ChargeCalculation.gstrMonths((hijri.GetMonth(Today) - 1) * 3), Find(report, "ComboBoxEditMonth").Text)
+        End Using
+    End Sub
+
     ''' <summary>
     ''' An account that starts with 1000, takes in a receipt of 500 and pays out 200.
     ''' </summary>
