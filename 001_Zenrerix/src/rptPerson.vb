@@ -587,7 +587,7 @@ Public Class rptPerson
             ' that second summary item exists.
             dr(Global.Localization.Total) = colBalanceAmount.SummaryItem.DisplayFormat
             If colBalanceAmount.Summary.Count > 1 Then
-                dr(Global.Localization.Total) = dr(Global.Localization.Total) & Global.Localization.DisplayErrorMessage & CType(colBalanceAmount.Summary(1), GridSummaryItem).DisplayFormat
+                dr(Global.Localization.Total) = dr(Global.Localization.Total) & Global.Localization.SemiColon & CType(colBalanceAmount.Summary(1), GridSummaryItem).DisplayFormat
             End If
 
             If Not IsNothing(LogoImage) Then

@@ -275,6 +275,7 @@ Public Class ReportFormsTests
         Dim unit = NewUnit("A1", "Owner1")
         Database.Insert("INSERT INTO Dues (DuesDate, Amount, UnitIDNew, PersonID, DuesKindID, GroupID) VALUES ('1402/05/01', 700, ?, ?, 1, 1)", unit.Unit, unit.Owner)
         Database.Insert("INSERT INTO RecMoney (RecDate, Amount, PayerID, ResidNo) VALUES ('1402/05/10', 500, ?, 1)", unit.Owner)
+        Database.Insert("INSERT INTO CreditLock (PersonID, LockType, Amount, LockDate) VALUES (?, 1, 100, '1402/01/01')", unit.Owner)
         Using report As New rptPerson()
             report.Show()
             Find(report, "PersianDatePicker1").PersianText.Text = "1402/01/01"
@@ -285,6 +286,8 @@ Public Class ReportFormsTests
             Dim text As String = Previewed(Sub() Find(report, "DropDownButtonPrint").PerformClick())
             Assert.Contains("Owner1", text)
             Assert.Contains("بدهکار: 200", text)
+            ' The locked credit follows the balance as the batch print joins them.
+            Assert.Contains("200؛ اعتبار قفل شده: 100", text)
         End Using
     End Sub
 
