@@ -54,7 +54,7 @@ Public Class rptListCharge
                 Dim hijriCalendar As New HijriCalendar()
                 txtYear.Text = hijriCalendar.GetYear(DateTime.Today)
                 ComboBoxEditMonth.Properties.Items.Clear()
-                ComboBoxEditMonth.Properties.Items.AddRange(New String() {"ژانویه", "فوریه", "مارس", "آوریل", "می", "ژوئن", "جولای", "آگوست", "سپتامبر", "اکتبر", "نوامبر", "دسامبر"})
+                ComboBoxEditMonth.Properties.Items.AddRange(New String() {"محرم", "صفر", "ربیع الاول", "ربیع الثانی", "جمادی الاول", "جمادی الثانی", "رجب", "شعبان", "رمضان", "شوال", "ذیقعده", "ذیحجه"})
                 ComboBoxEditMonth.SelectedIndex = hijriCalendar.GetMonth(DateTime.Today) - 1
             Else
                 txtYear.Text = todayText.Substring(0, 4)
@@ -163,7 +163,7 @@ Public Class rptListCharge
                 If ComboBoxEditMonth.SelectedIndex = 0 Then
                     yearmon = String.Format("{0}/{1}", Convert.ToInt32(txtYear.EditValue) - 1, 12)
                 Else
-                    selectedmonth = ComboBoxEditMonth.SelectedIndex
+                    selectedmonth = CInt(selectedmonth) - 1
                     If selectedmonth.Length = 1 Then selectedmonth = "0" & selectedmonth
                     yearmon = String.Format("{0}/{1}", txtYear.EditValue, selectedmonth)
                 End If

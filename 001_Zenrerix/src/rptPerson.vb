@@ -232,9 +232,9 @@ Public Class rptPerson
         Select Case cmbNameOf.SelectedIndex
 
             Case 0 'همه اشخاص
-                dtMultiPrint = Access.PersonUnit.GetPersonsWithUnits(True, Global.Localization.PersonText, _LocalSettings.ConnectionString, 0, 0, 0, True, PersonType.Owner, True, PersonType.AllPerson, True, False, 0, False)
+                dtMultiPrint = Access.PersonUnit.GetPersonsWithUnits(True, Global.Localization.PersonText, _LocalSettings.ConnectionString, 0, 0, 0, True, PersonType.AllPerson, True, PersonType.AllPerson, True, False, 0, False)
             Case 1 'همه مالکین
-                dtMultiPrint = Access.PersonUnit.GetPersonsWithUnits(True, Global.Localization.PersonText, _LocalSettings.ConnectionString, 0, 0, 0, True, PersonType.Client, True, PersonType.AllPerson, True, False, 0, False)
+                dtMultiPrint = Access.PersonUnit.GetPersonsWithUnits(True, Global.Localization.PersonText, _LocalSettings.ConnectionString, 0, 0, 0, True, PersonType.Owner, True, PersonType.AllPerson, True, False, 0, False)
             Case 2 'همه مشتریان
                 dtMultiPrint = Access.PersonUnit.GetPersonsWithUnits(True, Global.Localization.PersonText, _LocalSettings.ConnectionString, 0, 0, 0, True, PersonType.Tenant, True, PersonType.AllPerson, True, False, 0, False)
             Case 3 'همه کارکنان و پیمانکاران
@@ -587,7 +587,7 @@ Public Class rptPerson
             ' that second summary item exists.
             dr(Global.Localization.Total) = colBalanceAmount.SummaryItem.DisplayFormat
             If colBalanceAmount.Summary.Count > 1 Then
-                dr(Global.Localization.Total) = dr(Global.Localization.Total) & Global.Localization.DisplayErrorMessage & CType(colBalanceAmount.Summary(1), GridSummaryItem).DisplayFormat
+                dr(Global.Localization.Total) = dr(Global.Localization.Total) & Global.Localization.SemiColon & CType(colBalanceAmount.Summary(1), GridSummaryItem).DisplayFormat
             End If
 
             If Not IsNothing(LogoImage) Then

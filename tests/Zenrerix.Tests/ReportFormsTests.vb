@@ -161,6 +161,35 @@ Public Class ReportFormsTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub AQuartersChargeListSharesTheCostsOfTheMonthBeforeTheQuarter()
+        Dim unit = NewUnit("A1", "Owner1")
+        Database.Insert("INSERT INTO Settings (Variable, VValue) VALUES ('CalendarType', 'Show')")
+        Database.Insert("INSERT INTO MonthlyChargeFormula (GroupID, UnitPortionOfCostsBasedOnPastMonth) VALUES (1, 1)")
+        Database.Insert("INSERT INTO Dues (DuesDate, Amount, UnitIDNew, PersonID, DuesKindID, GroupID) VALUES ('1402/07/01', 900, ?, ?, 1, 1)", unit.Unit, unit.Owner)
+        Dim kind As Integer = Database.Insert("INSERT INTO CostKind (Title) VALUES ('Lift')")
+        Dim cost As Integer = Database.Insert("INSERT INTO Cost (CostKindID, Amount, CostDate, GroupID, MoneyT) VALUES (?, 300, '1402/06/10', 1, 0)", kind)
+        Database.Insert("INSERT INTO ExpenseUnitPortionBasedOnParameters (CostID, Amount, UnitIDNew, PersonID) VALUES (?, 300, ?, ?)", cost, unit.Unit, unit.Owner)
+        Using report As New rptListCharge()
+            report.Show()
+            Find(report, "txtYear").Text = "1402"
+            ' The third quarter starts in month 07, so its costs are those of month 06.
+            Find(report, "ComboBoxEditMonth").SelectedIndex = 2
+            Assert.Empty(Dialogs.Answer(Sub() Find(report, "btnCreateList").PerformClick()))
+            Assert.Equal({"A1|900|Lift:300"}, Rows(Find(report, "grdResult"), "UnitName", "Amount", "PortionOfCosts"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub UnderTheHijriCalendarTheChargeListOffersTodaysHijriMonth()
+        Database.Insert("INSERT INTO Settings (Variable, VValue) VALUES ('UseGregorianCalendar', 'Show')")
+        Dim hijri As New Globalization.HijriCalendar()
+        Using report As New rptListCharge()
+            report.Show()
+            Assert.Equal(ChargeCalculation.gstrMonths((hijri.GetMonth(Today) - 1) * 3), Find(report, "ComboBoxEditMonth").Text)
+        End Using
+    End Sub
+
     ''' <summary>
     ''' An account that starts with 1000, takes in a receipt of 500 and pays out 200.
     ''' </summary>
@@ -246,6 +275,7 @@ Public Class ReportFormsTests
         Dim unit = NewUnit("A1", "Owner1")
         Database.Insert("INSERT INTO Dues (DuesDate, Amount, UnitIDNew, PersonID, DuesKindID, GroupID) VALUES ('1402/05/01', 700, ?, ?, 1, 1)", unit.Unit, unit.Owner)
         Database.Insert("INSERT INTO RecMoney (RecDate, Amount, PayerID, ResidNo) VALUES ('1402/05/10', 500, ?, 1)", unit.Owner)
+        Database.Insert("INSERT INTO CreditLock (PersonID, LockType, Amount, LockDate) VALUES (?, 1, 100, '1402/01/01')", unit.Owner)
         Using report As New rptPerson()
             report.Show()
             Find(report, "PersianDatePicker1").PersianText.Text = "1402/01/01"
@@ -256,6 +286,20 @@ Public Class ReportFormsTests
             Dim text As String = Previewed(Sub() Find(report, "DropDownButtonPrint").PerformClick())
             Assert.Contains("Owner1", text)
             Assert.Contains("بدهکار: 200", text)
+            ' The locked credit follows the balance as the batch print joins them.
+            Assert.Contains("200؛ اعتبار قفل شده: 100", text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TheBatchPrintListsThePeopleOfTheChosenGroup()
+        NewUnit("A1", "Owner1", "Tenant1")
+        Using report As New rptPerson()
+            report.Show()
+            Find(report, "cmbNameOf").SelectedIndex = 0
+            Assert.Equal({"Owner1", "Tenant1"}, Rows(Find(report, "GridControlMultiPrint"), "نام کامل"))
+            Find(report, "cmbNameOf").SelectedIndex = 1
+            Assert.Equal({"Owner1"}, Rows(Find(report, "GridControlMultiPrint"), "نام کامل"))
         End Using
     End Sub
 
@@ -392,6 +436,27 @@ Public Class ReportFormsTests
             Assert.Equal("1,300", Find(report, "txtStockRemained").Text)
             Assert.Equal("800", Find(report, "txtExtraPaid").Text)
             Assert.Contains("1000", Previewed(Sub() Find(report, "DropDownButtonPrint").PerformClick()))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TheChequesInHandListsTheChequeTheBalanceCounts()
+        Dim account As Integer = Database.Insert("INSERT INTO Accounts (Name, Enabled, InitialAmount) VALUES ('Bank1', 1, 0)")
+        ' Received before the period and dated after it: still in hand when the period closes.
+        Dim cheque As Integer = Database.Insert("INSERT INTO ReceivedCheques (Number, ChequeDate, Amount) VALUES ('C1', '1403/06/01', 400)")
+        Database.Insert("INSERT INTO RecMoney (RecDate, Amount, PayerID, ResidNo, AccountID, ChequeID) VALUES ('1402/01/15', 400, 1, 1, ?, ?)", account, cheque)
+        Using report As New rptTarazMali()
+            report.Show()
+            Find(report, "PersianDatePicker1").PersianText.Text = "1402/02/01"
+            Find(report, "PersianDatePicker2").PersianText.Text = "1402/12/29"
+            Find(report, "btnCalc").PerformClick()
+            Assert.Equal("400", Find(report, "txtRecCheques").Text)
+            Dim listed As String() = Nothing
+            Dialogs.Answer(Sub() PressButton(Find(report, "txtRecCheques"), 0), Sub(window)
+                                                                                     listed = Rows(Find(window, "grdReceivedCheques"), "ChequeNumber")
+                                                                                     window.Close()
+                                                                                 End Sub)
+            Assert.Equal({"C1"}, listed)
         End Using
     End Sub
 
