@@ -54,7 +54,7 @@ Public Class rptListCharge
                 Dim hijriCalendar As New HijriCalendar()
                 txtYear.Text = hijriCalendar.GetYear(DateTime.Today)
                 ComboBoxEditMonth.Properties.Items.Clear()
-                ComboBoxEditMonth.Properties.Items.AddRange(New String() {"محرم", "صفر", "ربیع الاول", "ربیع الثانی", "جمادی الاول", "جمادی الثانی", "رجب", "شعبان", "رمضان", "شوال", "ذیقعده", "ذیحجه"})
+                ComboBoxEditMonth.Properties.Items.AddRange({ChargeCalculation.gstrMonths(0), ChargeCalculation.gstrMonths(3), ChargeCalculation.gstrMonths(6), ChargeCalculation.gstrMonths(9), ChargeCalculation.gstrMonths(12), ChargeCalculation.gstrMonths(15), ChargeCalculation.gstrMonths(18), ChargeCalculation.gstrMonths(21), ChargeCalculation.gstrMonths(24), ChargeCalculation.gstrMonths(27), ChargeCalculation.gstrMonths(30), ChargeCalculation.gstrMonths(33)})
                 ComboBoxEditMonth.SelectedIndex = hijriCalendar.GetMonth(DateTime.Today) - 1
             Else
                 txtYear.Text = todayText.Substring(0, 4)
