@@ -67,8 +67,9 @@ Public Class optPaymentsCorrection
     Public myDelegate As SetProgress
 #End Region
     Private Sub StartWorking()
+        Dim da As DataAccessAdapter = Nothing
         Try
-            Dim da As DataAccessAdapter = New DataAccessAdapter(ClassData.cnString.ConnectionString)
+            da = New DataAccessAdapter(ClassData.cnString.ConnectionString)
             da.StartTransaction(IsolationLevel.ReadCommitted, "بازنگری سطر های ناصحیح")
             ' Each due gets the next receipt number. The new last number is saved only after
             ' Commit, so a failed run leaves the setting unchanged.
@@ -143,6 +144,9 @@ Public Class optPaymentsCorrection
         Catch thr As Exception
             XtraMessageBox.Show(String.Format(PersianTools.ersLoadingError, ersError, thr.Message), ErorrCaption, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         Finally
+            ' Disposing rolls back the transaction that a failing row left open, and closes the
+            ' connection.
+            If da IsNot Nothing Then da.Dispose()
             ' StopProgress touches controls, so it is marshalled to the UI thread when this runs
             ' on the worker.
             myDelegate = New SetProgress(AddressOf Me.StopProgress)

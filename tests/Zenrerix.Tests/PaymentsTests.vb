@@ -85,6 +85,23 @@ Public Class PaymentsTests
         Assert.Equal("2", A.l.SettingValue("LastResid", ""))
     End Sub
 
+    ' A correction that fails on its second due (a unit's due with no payer) writes nothing and
+    ' leaves the database free for the next save.
+    <Fact>
+    Public Sub PaymentsCorrectionThatFailsOnARowRollsBack()
+        Dim person As Integer = Database.Insert("INSERT INTO Persons (Name) VALUES ('p')")
+        Database.Insert("INSERT INTO Dues (PersonID, DuesKindID, DuesDate, Amount, PaidAmount, Paid, PaidDate) VALUES (?, 1, '1402/01/01', 1000, 1000, 1, '1402/01/05')", person)
+        Database.Insert("INSERT INTO Dues (DuesKindID, DuesDate, Amount, PaidAmount, Paid, PaidDate) VALUES (1, '1402/01/02', 500, 500, 1, '1402/01/05')")
+        Using form As New optPaymentsCorrection()
+            Assert.Equal(0, Dialogs.Answer(DialogResult.OK, Sub() form.Show()))
+            Part(Of PersianDatePicker.PersianDatePicker)(form, "PersianDatePickerDate").PersianText.Text = "1402/12/29"
+            Part(Of SimpleButton)(form, "btnCheck").PerformClick()
+            Assert.Equal(1, Dialogs.Answer(DialogResult.OK, Sub() GetType(optPaymentsCorrection).GetMethod("StartWorking", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(form, Nothing)))
+        End Using
+        Database.Insert("INSERT INTO Persons (Name) VALUES ('q')")
+        Assert.Equal(0L, Database.Scalar("SELECT COUNT(*) FROM RecMoney"))
+    End Sub
+
     Private Function NewPerson(ByVal credit As Double) As Integer
         Return Database.Insert("INSERT INTO Persons (Name, Credit) VALUES ('p', ?)", credit)
     End Function
