@@ -149,7 +149,14 @@ Public Class optContractServices
         Dim dr As DialogResult = XtraMessageBox.Show("اطلاعات تغییر یافته شما ذخیره نشده است        آیا مایلید اطلاعات تغییر یافته شما ذخیره شود ؟", "ذخیره", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button3)
         Select Case dr
             Case Windows.Forms.DialogResult.Yes
-                SaveChanges()
+                ' A failed save is shown as the save button shows it, and keeps the form open with
+                ' its edits.
+                Try
+                    SaveChanges()
+                Catch ex As Exception
+                    XtraMessageBox.Show(String.Format(msgError, "خطای سیستم", ex.Message), "خطای سیستم", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+                    e.Cancel = True
+                End Try
             Case Windows.Forms.DialogResult.No
                 Exit Select
             Case Windows.Forms.DialogResult.Cancel
