@@ -200,14 +200,12 @@ Partial Public Class optGhabzCharge
                             End If
 
                         Else
-                            ' Both branches write PropDebit and PropCredit, so the last proprietor
-                            ' row processed for the unit decides them.
                             DrDues("RealPropName") = d("Name")
                             DrDues("PropRealMobileNumber") = d("mobile")
                             DrDues("RealOwnerBirthDate") = d("BirthDate")
 
-                            DrDues("PropDebit") = DebitBalance
-                            DrDues("PropCredit") = CreditBalance
+                            DrDues("RealPropDebit") = DebitBalance
+                            DrDues("RealPropCredit") = CreditBalance
 
                             LockedCreditAmount = LockedCredits.Compute("sum(total_amount)", "unitid=" & d(Consts.UnitID))
                             If IsDBNull(LockedCreditAmount) Then
