@@ -130,6 +130,7 @@ Public Class rptListCharge
             ' Pads to two digits so yearmon is always yyyy/mm.
             If selectedmonth.Length = 1 Then selectedmonth = "0" & selectedmonth
             yearmon = String.Format("{0}/{1}", txtYear.EditValue, selectedmonth)
+            ym = yearmon
             Dim MonthlyChargeRegisterDate As String
             If useHijriCalendar Then
                 ' Register dates are compared as Persian date strings, so the first of the Hijri
@@ -187,8 +188,9 @@ Public Class rptListCharge
             Dim _DtDivision As DataTable = CostDivisionByParameter.GetPortionsOf(GetConnection.ConnectionString, CostID:=0, UnitId:=0, MonthYear:=yearmon, PersonId:=0, unitRentalId:=0, status:=DivisionStatus.Active, payedfromfund:=False, groupbytype:=GroupByType.Unit)
             ' The string range /01 to /31 covers every day of the month in yyyy/mm/dd form.
             Dim _dtCost As DataTable = CostsAndPayments.GetCosts(New List(Of Integer), New List(Of Integer), GetConnection.ConnectionString, False, False, 0, yearmon + "/01", yearmon + "/31", 0, DivisionStatus.All)
-            ' Uses the selected month unpadded and unshifted, so it can differ from yearmon.
-            Dim _dtUnitAssets As DataTable = UnitAssets.ListOfUnitAssetChargeDetail(String.Format("{0}/{1}", txtYear.EditValue, ComboBoxEditMonth.SelectedIndex + 1), GetConnection.ConnectionString)
+            ' The assets charged in the chosen month (or quarter's first month): ym is yearmon before
+            ' the costs' move to the month before.
+            Dim _dtUnitAssets As DataTable = UnitAssets.ListOfUnitAssetChargeDetail(ym, GetConnection.ConnectionString)
             Dim _list As DataTable = UnitAssetTypes.List(GetConnection.ConnectionString)
             Dim paidCount As Integer = 0
             For Each itemunit As Unit In lstUnits

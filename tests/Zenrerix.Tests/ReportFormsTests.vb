@@ -152,12 +152,14 @@ Public Class ReportFormsTests
         Dim unit = NewUnit("A1", "Owner1")
         Database.Insert("INSERT INTO Dues (DuesDate, Amount, UnitIDNew, PersonID, DuesKindID, GroupID) VALUES ('1402/05/01', 700, ?, ?, 1, 1)", unit.Unit, unit.Owner)
         Database.Insert("INSERT INTO ResidenceRecords (ChangeDate, UnitIDNew, PersonID, StatusID, PersonCount) VALUES ('1402/03/01', ?, ?, 3, 4)", unit.Unit, unit.Owner)
+        Dim parking As Integer = Database.Insert("INSERT INTO UnitAssetType (Name) VALUES ('Parking')")
+        Database.Insert("INSERT INTO UnitAssetChargeDetail (UnitAssetTypeID, UnitAmount, Count, TotalAmount, UnitIDNew, PersonID, ChargeDate) VALUES (?, 50, 2, 100, ?, ?, '1402/05')", parking, unit.Unit, unit.Owner)
         Using report As New rptListCharge()
             report.Show()
             Find(report, "txtYear").Text = "1402"
             Find(report, "ComboBoxEditMonth").SelectedIndex = 4
             Assert.Empty(Dialogs.Answer(Sub() Find(report, "btnCreateList").PerformClick()))
-            Assert.Equal({"A1|Owner1|700|4"}, Rows(Find(report, "grdResult"), "UnitName", "PersonName", "Amount", "PersonCount"))
+            Assert.Equal({"A1|Owner1|700|4|Parking:2:100"}, Rows(Find(report, "grdResult"), "UnitName", "PersonName", "Amount", "PersonCount", "UnitAssets"))
         End Using
     End Sub
 

@@ -28,10 +28,11 @@ Namespace Core.Access
         End Function
 
         ''' <summary>
-        ''' The unit-asset charge details of the charge month ("yyyy/MM").
+        ''' The unit-asset charge details of the charge month ("yyyy/MM"), with the type, count and
+        ''' total amount also as UnitAssetType, Number and Amount, which the charge list reads.
         ''' </summary>
         Public Shared Function ListOfUnitAssetChargeDetail(ByVal chargeMonth As String, ByVal connectionString As String) As DataTable
-            Return Sql.Table(connectionString, "SELECT * FROM UnitAssetChargeDetail WHERE ChargeDate = ? ORDER BY UnitIDNew, Id", chargeMonth)
+            Return Sql.Table(connectionString, "SELECT *, UnitAssetTypeID AS UnitAssetType, Count AS Number, TotalAmount AS Amount FROM UnitAssetChargeDetail WHERE ChargeDate = ? ORDER BY UnitIDNew, Id", chargeMonth)
         End Function
 
         Public Shared Sub Insert(ByVal asset As UnitAssetEntity, ByVal userId As Integer, ByVal connectionString As String)
