@@ -397,9 +397,8 @@ Partial Public Class mngUnitInfo
     Private Sub mngUnitInfo_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' With auto-save checked, changes are saved without a prompt.
         If dataChanged And chkAutoSaveChanges.Checked Then
-            ' A save stopped by validation or an error does not set e.Cancel, so the form still
-            ' closes.
-            xSaveChanges()
+            ' A save stopped by validation or an error keeps the form open with its edits.
+            e.Cancel = Not xSaveChanges()
         ElseIf dataChanged Then
             Select Case DevExpress.XtraEditors.XtraMessageBox.Show(R.i.str_4_Ask_Save_On_Close, R.i.str_4_Changes_Not_Saved, MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button3)
                 Case DialogResult.Yes

@@ -163,7 +163,7 @@ Public Class PeopleUnitsTests
 
     ' A save refused for the second active owner a unit holds, or failing on a residence record's
     ' cleared date, keeps the unit file's edits in its grids to be put right, from the save button
-    ' or from closing with Yes.
+    ' or from closing, with auto-save or with Yes.
     <Fact>
     Public Sub UnitFileKeepsItsEditsWhenTheSaveIsRefusedOrFails()
         Dim unit As Integer = Database.Insert("INSERT INTO Unit (UnitName, GroupID) VALUES ('7', 1)")
@@ -179,13 +179,15 @@ Public Class PeopleUnitsTests
                 Assert.Equal(1, Dialogs.Answer(DialogResult.OK, Sub() Find(form, "btnSaveChanges").PerformClick()))
                 Assert.Same(residence, Find(form, "grdResidenceRecords").DataSource)
                 Assert.Equal(DataRowState.Modified, residence.Select("ID = " & record)(0).RowState)
+                form.GetType().GetField("dataChanged", System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Instance).SetValue(form, True)
+                Assert.Equal(1, Dialogs.Answer(DialogResult.OK, Sub() form.Close()))
+                Assert.True(form.Visible)
+                Find(form, "chkAutoSaveChanges").Checked = False
                 If IsDBNull(stored) Then
-                    form.GetType().GetField("dataChanged", System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Instance).SetValue(form, True)
-                    Find(form, "chkAutoSaveChanges").Checked = False
                     Assert.Equal(2, Dialogs.Answer(DialogResult.Yes, Sub() form.Close()))
                     Assert.True(form.Visible)
-                    Dialogs.Answer(DialogResult.No, Sub() form.Close())
                 End If
+                Dialogs.Answer(DialogResult.No, Sub() form.Close())
             End Using
             Database.Insert("UPDATE PersonUnit SET Active = 0 WHERE ID = ?", seller)
         Next
