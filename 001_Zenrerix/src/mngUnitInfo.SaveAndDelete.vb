@@ -359,7 +359,7 @@ Partial Public Class mngUnitInfo
                 Exit Sub
             End If
 
-            If GridViewTenants.GetFocusedRowCellDisplayText(colTenantID).Length > 0 Then
+            If GridViewTenants.GetFocusedRowCellDisplayText(colPersonUnitTenantID).Length > 0 Then
                 Dim PersonUnitID As Integer = CInt(GridViewTenants.GetFocusedRowCellValue(colPersonUnitTenantID))
                 Dim xRes As DialogResult = DevExpress.XtraEditors.XtraMessageBox.Show(R.i.str_4_Original_Delete_Tenant, R.i.str_ZenrerixCaption, MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button3)
                 If xRes = DialogResult.Yes Then

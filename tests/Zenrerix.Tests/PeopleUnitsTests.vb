@@ -212,7 +212,8 @@ Public Class PeopleUnitsTests
         Assert.Equal("3|" & owner & "|" & period, Database.Scalar("SELECT PersonCount || '|' || PersonID || '|' || PersonUnitID FROM ResidenceRecords WHERE ChangeDate = '1402/03/01'"))
     End Sub
 
-    ' mngUnitInfo tells these refusals apart by their messages.
+    ' mngUnitInfo tells these refusals apart by their messages. A tenant row added there and not
+    ' saved yet has no period to delete.
     <Fact>
     Public Sub PeriodWithAssetsOrTenantsUnderItIsNotDeleted()
         Dim unit As Integer = Database.Insert("INSERT INTO Unit (UnitName, GroupID) VALUES ('1', 1)")
@@ -221,6 +222,15 @@ Public Class PeopleUnitsTests
         Dim ownerPeriod As Integer = AddPeriod(owner, unit, True)
         Dim tenantPeriod As Integer = AddPeriod(tenant, unit, False, owner)
         Database.Insert("INSERT INTO PersonAsset (PersonUnitID, Number) VALUES (?, 'K-1')", tenantPeriod)
+        Using form As New mngUnitInfo() With {.UnitId = unit}
+            form.Show()
+            Dim added As DataRow = CType(Find(form, "grdTenants").DataSource, DataTable).Rows.Add()
+            added("UnitWithPerson") = owner
+            added("IsActive") = False
+            Dim view = Find(form, "grdTenants").MainView
+            view.FocusedRowHandle = view.LocateByValue("UnitWithPerson", owner)
+            Assert.Empty(Dialogs.Answer(Sub() Find(form, "btnDeleteTenant").PerformClick()))
+        End Using
 
         Assert.Equal(A.StrReg.GetReg("str_4_CanNotDeleteThisPersonUnit_HaveSubTenants"), Assert.ThrowsAny(Of Exception)(Sub() PersonUnit.Delete(ownerPeriod, 1, Database.ConnectionString)).Message)
         Assert.Equal(A.StrReg.GetReg("str_4_CanNotDeleteThisOwner_HaveAsset"), Assert.ThrowsAny(Of Exception)(Sub() PersonUnit.Delete(tenantPeriod, 1, Database.ConnectionString)).Message)
