@@ -163,7 +163,7 @@ Public Class PeopleUnitsTests
 
     ' A save refused for the second active owner a unit holds, or failing on a residence record's
     ' cleared date, keeps the unit file's edits in its grids to be put right, from the save button
-    ' or from closing with Yes.
+    ' or from closing, with auto-save or with Yes.
     <Fact>
     Public Sub UnitFileKeepsItsEditsWhenTheSaveIsRefusedOrFails()
         Dim unit As Integer = Database.Insert("INSERT INTO Unit (UnitName, GroupID) VALUES ('7', 1)")
@@ -179,13 +179,15 @@ Public Class PeopleUnitsTests
                 Assert.Equal(1, Dialogs.Answer(DialogResult.OK, Sub() Find(form, "btnSaveChanges").PerformClick()))
                 Assert.Same(residence, Find(form, "grdResidenceRecords").DataSource)
                 Assert.Equal(DataRowState.Modified, residence.Select("ID = " & record)(0).RowState)
+                form.GetType().GetField("dataChanged", System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Instance).SetValue(form, True)
+                Assert.Equal(1, Dialogs.Answer(DialogResult.OK, Sub() form.Close()))
+                Assert.True(form.Visible)
+                Find(form, "chkAutoSaveChanges").Checked = False
                 If IsDBNull(stored) Then
-                    form.GetType().GetField("dataChanged", System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Instance).SetValue(form, True)
-                    Find(form, "chkAutoSaveChanges").Checked = False
                     Assert.Equal(2, Dialogs.Answer(DialogResult.Yes, Sub() form.Close()))
                     Assert.True(form.Visible)
-                    Dialogs.Answer(DialogResult.No, Sub() form.Close())
                 End If
+                Dialogs.Answer(DialogResult.No, Sub() form.Close())
             End Using
             Database.Insert("UPDATE PersonUnit SET Active = 0 WHERE ID = ?", seller)
         Next
@@ -210,7 +212,8 @@ Public Class PeopleUnitsTests
         Assert.Equal("3|" & owner & "|" & period, Database.Scalar("SELECT PersonCount || '|' || PersonID || '|' || PersonUnitID FROM ResidenceRecords WHERE ChangeDate = '1402/03/01'"))
     End Sub
 
-    ' mngUnitInfo tells these refusals apart by their messages.
+    ' mngUnitInfo tells these refusals apart by their messages. A tenant row added there and not
+    ' saved yet has no period to delete.
     <Fact>
     Public Sub PeriodWithAssetsOrTenantsUnderItIsNotDeleted()
         Dim unit As Integer = Database.Insert("INSERT INTO Unit (UnitName, GroupID) VALUES ('1', 1)")
@@ -219,6 +222,15 @@ Public Class PeopleUnitsTests
         Dim ownerPeriod As Integer = AddPeriod(owner, unit, True)
         Dim tenantPeriod As Integer = AddPeriod(tenant, unit, False, owner)
         Database.Insert("INSERT INTO PersonAsset (PersonUnitID, Number) VALUES (?, 'K-1')", tenantPeriod)
+        Using form As New mngUnitInfo() With {.UnitId = unit}
+            form.Show()
+            Dim added As DataRow = CType(Find(form, "grdTenants").DataSource, DataTable).Rows.Add()
+            added("UnitWithPerson") = owner
+            added("IsActive") = False
+            Dim view = Find(form, "grdTenants").MainView
+            view.FocusedRowHandle = view.LocateByValue("UnitWithPerson", owner)
+            Assert.Empty(Dialogs.Answer(Sub() Find(form, "btnDeleteTenant").PerformClick()))
+        End Using
 
         Assert.Equal(A.StrReg.GetReg("str_4_CanNotDeleteThisPersonUnit_HaveSubTenants"), Assert.ThrowsAny(Of Exception)(Sub() PersonUnit.Delete(ownerPeriod, 1, Database.ConnectionString)).Message)
         Assert.Equal(A.StrReg.GetReg("str_4_CanNotDeleteThisOwner_HaveAsset"), Assert.ThrowsAny(Of Exception)(Sub() PersonUnit.Delete(tenantPeriod, 1, Database.ConnectionString)).Message)
