@@ -40,6 +40,7 @@ Public Class optContractServices
                         Dim s = ContractPeriodicServices.Edit(Mytable.Rows(index)("Id"), NService, UserId, ConnectionStringAccessDB.ConnectionString)
                 End Select
             Next
+            IsNessecaryForSave = False
             ' The flyout label is shared with insert and delete, so its text is set on every use.
             Me.LabelControl1.Text = "داده ها با موفقیت  ذخیره شد"
             Me.FlyoutPanel1.ShowPopup()
@@ -48,6 +49,12 @@ Public Class optContractServices
         End Try
     End Sub
 #End Region
+    ''' <summary>
+    ''' A committed grid edit marks the form for the save prompt on close.
+    ''' </summary>
+    Private Sub grdviewServices_RowUpdated(sender As Object, e As DevExpress.XtraGrid.Views.Base.RowObjectEventArgs) Handles grdviewServices.RowUpdated
+        IsNessecaryForSave = True
+    End Sub
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
         Me.Close()
     End Sub
