@@ -197,8 +197,8 @@ Partial Public Class rptTarazMali
             _Report.Height = WindowSize.Substring(WindowSize.IndexOf("|") + 1)
         End If
         ' The report is limited to the person id stored in the IdDetailsUnknown setting, which
-        ' holds the unknown-payer detail.
-        _Report.preselectedperson = Convert.ToInt32(A.l.SettingValue(C_S.IdDetailsUnknown, ""))
+        ' holds the unknown-payer detail; while none is stored, 0 (a new database's value) picks no person.
+        _Report.preselectedperson = Convert.ToInt32(A.l.SettingValue(C_S.IdDetailsUnknown, "0"))
         _Report.preselectedaccount = cmbAccounts.EditValue
         _Report.durationstart = PersianDatePicker1.PersianText.Text
         _Report.durationEnd = PersianDatePicker2.PersianText.Text

@@ -461,6 +461,20 @@ Public Class ReportFormsTests
     End Sub
 
     <Fact>
+    Public Sub TheUnknownPaymentsOpenTheReceiptsWhileNoUnknownPayerIsSet()
+        Database.Scalar("DELETE FROM Settings WHERE Variable = ?", A.i.hh(4543))
+        Using report As New rptTarazMali()
+            report.Show()
+            Dim opened As New List(Of String)
+            Dialogs.Answer(Sub() PressButton(Find(report, "txtUnknownPayments"), 0), Sub(window)
+                                                                                         opened.Add(window.Name)
+                                                                                         window.DialogResult = DialogResult.Cancel
+                                                                                     End Sub)
+            Assert.Equal({"rptSavabeghDaryaft"}, opened)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub TheDebtorsAreThoseWhoseDuesAreMoreThanTheirCredit()
         Dim debtor = NewUnit("A1", "Owner1")
         Dim covered = NewUnit("A2", "Owner2")
