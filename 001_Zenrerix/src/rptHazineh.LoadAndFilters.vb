@@ -137,7 +137,7 @@ Partial Public Class rptHazineh
                 End If
 
                 ' When SearchAtLoad is True, callers must assign both lists, even as empty lists.
-                ' A Nothing list throws here, the Catch swallows it, and the automatic search
+                ' A Nothing list throws here, the Catch shows it, and the automatic search
                 ' never runs.
                 If preSelectedCostTypes.Count > 0 Or preSelectedCostKinds.Count > 0 Then
                     MultiCostKindSelector1.SelectCostTypeAndKind(preSelectedCostTypes, preSelectedCostKinds)
@@ -160,6 +160,7 @@ Partial Public Class rptHazineh
                 PersianDatePickerPaidFrom.PersianText.Text = PersianDatePickerFrom.PersianText.Text
             End If
         Catch ex As Exception
+            XtraMessageBox.Show(System.String.Format(rsglbErrorGetRecords, rsglbDailyCost, ex.Message), rsglbErrGEeneralCaptin, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
         ' This runs after the Try block, so the flag is cleared even when loading throws. From
         ' here on, every toggle and selection change is written back to the user's settings.

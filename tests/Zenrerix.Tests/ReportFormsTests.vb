@@ -75,6 +75,11 @@ Public Class ReportFormsTests
             Assert.Contains("900", text)
             Assert.DoesNotContain("DataTable1", text)
         End Using
+        ' A setting the form cannot load is shown, not passed over with the form half loaded.
+        Settings.SetSettingValue("rptHazineh_CostGroupBy", "", 1, Database.ConnectionString)
+        Using report As New rptHazineh()
+            Assert.Equal({A.i.hh(1927)}, Dialogs.Answer(AddressOf report.Show))
+        End Using
     End Sub
 
     <Fact>
