@@ -75,6 +75,11 @@ Public Class ReportFormsTests
             Assert.Contains("900", text)
             Assert.DoesNotContain("DataTable1", text)
         End Using
+        ' A setting the form cannot load is shown, not passed over with the form half loaded.
+        Settings.SetSettingValue("rptHazineh_CostGroupBy", "", 1, Database.ConnectionString)
+        Using report As New rptHazineh()
+            Assert.Equal({A.i.hh(1927)}, Dialogs.Answer(AddressOf report.Show))
+        End Using
     End Sub
 
     <Fact>
@@ -459,6 +464,20 @@ Public Class ReportFormsTests
                                                                                      window.Close()
                                                                                  End Sub)
             Assert.Equal({"C1"}, listed)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TheUnknownPaymentsOpenTheReceiptsWhileNoUnknownPayerIsSet()
+        Database.Scalar("DELETE FROM Settings WHERE Variable = ?", A.i.hh(4543))
+        Using report As New rptTarazMali()
+            report.Show()
+            Dim opened As New List(Of String)
+            Dialogs.Answer(Sub() PressButton(Find(report, "txtUnknownPayments"), 0), Sub(window)
+                                                                                         opened.Add(window.Name)
+                                                                                         window.DialogResult = DialogResult.Cancel
+                                                                                     End Sub)
+            Assert.Equal({"rptSavabeghDaryaft"}, opened)
         End Using
     End Sub
 
