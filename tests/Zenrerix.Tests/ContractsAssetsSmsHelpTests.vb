@@ -33,9 +33,7 @@ Public Class ContractsAssetsSmsHelpTests
             Assert.Equal("1402/02/01|سرویس", Database.Scalar("SELECT ServiceDate || '|' || Description FROM ContractPeriodicServices WHERE ContractID = ?", contractId))
             Assert.Equal(1, Rows(form, "grdServices").Rows.Count)
             ' A description typed in the grid is offered for saving when the form closes.
-            Dim cells As DataGridView = Part(Find(form, "grdServices"), "grid")
-            Dim description As Integer = cells.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.Tag Is Part(form, "colBody")).Index
-            cells.GetType().GetMethod("ShowEditor", System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Instance).Invoke(cells, {0, description, "سرویس آسانسور"})
+            TypeInCell(Find(form, "grdServices"), 0, Part(form, "colBody"), "سرویس آسانسور")
             Dim close As Button = Find(form, "btnClose")
             Assert.True(close.Focus())
             Assert.Equal(1, Dialogs.Answer(DialogResult.Yes, Sub() close.PerformClick()))

@@ -59,4 +59,14 @@ Public MustInherit Class FormTest
         Next
     End Sub
 
+    ''' <summary>
+    ''' Types the text into the grid's cell of the row and the column, in the cell's editor, as the
+    ''' user does.
+    ''' </summary>
+    Protected Shared Sub TypeInCell(ByVal grid As Object, ByVal row As Integer, ByVal column As Object, ByVal text As String)
+        Dim cells As DataGridView = Part(grid, "grid")
+        Dim index As Integer = cells.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.Tag Is column).Index
+        cells.GetType().GetMethod("ShowEditor", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(cells, {row, index, text})
+    End Sub
+
 End Class

@@ -74,10 +74,10 @@ Public Class PaymentsTests
             Assert.Equal(0, Dialogs.Answer(DialogResult.OK, Sub() form.Show()))
             Part(Of PersianDatePicker.PersianDatePicker)(form, "PersianDatePickerDate").PersianText.Text = "1402/12/29"
             Part(Of SimpleButton)(form, "btnCheck").PerformClick()
-            ' The correction's work, as the button's thread runs it; its last box tells it is done.
-            Assert.Equal(1, Dialogs.Answer(DialogResult.OK, Sub() GetType(optPaymentsCorrection).GetMethod("StartWorking", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(form, Nothing)))
+            ' The correction's last box tells it is done.
+            Assert.Equal(1, Correct(form))
             ' Correct again without Show: the corrected due is not settled a second time.
-            Assert.Equal(1, Dialogs.Answer(DialogResult.OK, Sub() GetType(optPaymentsCorrection).GetMethod("StartWorking", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(form, Nothing)))
+            Assert.Equal(1, Correct(form))
         End Using
         Assert.Equal(1000.0, Database.Scalar("SELECT SUM(PartialAmount) FROM RecMoneyDetails WHERE DuesID = ?", due))
         Dim added As Object = Database.Scalar("SELECT RecMoneyID FROM RecMoneyDetails WHERE PartialAmount = 400")
@@ -96,11 +96,18 @@ Public Class PaymentsTests
             Assert.Equal(0, Dialogs.Answer(DialogResult.OK, Sub() form.Show()))
             Part(Of PersianDatePicker.PersianDatePicker)(form, "PersianDatePickerDate").PersianText.Text = "1402/12/29"
             Part(Of SimpleButton)(form, "btnCheck").PerformClick()
-            Assert.Equal(1, Dialogs.Answer(DialogResult.OK, Sub() GetType(optPaymentsCorrection).GetMethod("StartWorking", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(form, Nothing)))
+            Assert.Equal(1, Correct(form))
         End Using
         Database.Insert("INSERT INTO Persons (Name) VALUES ('q')")
         Assert.Equal(0L, Database.Scalar("SELECT COUNT(*) FROM RecMoney"))
     End Sub
+
+    ''' <summary>
+    ''' The correction's work, as the Correct button's thread runs it; gives how many boxes it showed.
+    ''' </summary>
+    Private Shared Function Correct(ByVal form As optPaymentsCorrection) As Integer
+        Return Dialogs.Answer(DialogResult.OK, Sub() GetType(optPaymentsCorrection).GetMethod("StartWorking", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(form, Nothing))
+    End Function
 
     Private Function NewPerson(ByVal credit As Double) As Integer
         Return Database.Insert("INSERT INTO Persons (Name, Credit) VALUES ('p', ?)", credit)

@@ -56,9 +56,7 @@ Public Class PeopleUnitsTests
             Dim view = Find(form, "grdPeople").MainView
             view.FocusedRowHandle = view.LocateByValue("ID", person)
             ' A phone he typed in the list and has not saved yet is saved, not lost, by the change.
-            Dim cells As DataGridView = Part(Find(form, "grdPeople"), "grid")
-            Dim phone As Integer = cells.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.Tag Is Part(form, "colPhone")).Index
-            cells.GetType().GetMethod("ShowEditor", System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Instance).Invoke(cells, {view.FocusedRowHandle, phone, "021"})
+            TypeInCell(Find(form, "grdPeople"), view.FocusedRowHandle, Part(form, "colPhone"), "021")
             Dim change As Button = Find(form, "btnChangeInitialCredit")
             Find(form, "DockPanel1").Show()
             Assert.True(change.Focus())
